@@ -1,0 +1,9 @@
+Namespace Avail
+''' <summary>
+''' Mail is 0 and so the default, and WebPage is 1.
+''' </summary>
+Public Enum InternetType
+    Mail
+    WebPage
+End Enum
+End Namespace

@@ -1,0 +1,11 @@
+Namespace Avail
+''' <summary>
+''' Values run from Mobile 0 to Fax 3, following declaration order.
+''' </summary>
+Public Enum PhoneType
+    Mobile
+    Home
+    Work
+    Fax
+End Enum
+End Namespace

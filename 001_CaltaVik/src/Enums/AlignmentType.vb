@@ -1,0 +1,9 @@
+Namespace Enums
+''' <summary>
+''' Left is 0, so a default AlignmentType value is Left.
+''' </summary>
+Public Enum AlignmentType
+    Left
+    Right
+End Enum
+End Namespace

@@ -1,0 +1,11 @@
+Namespace Enums.Insurance
+''' <summary>
+''' These explicit values are not consecutive, so keep them unchanged.
+''' </summary>
+Public Enum Company
+    EUB = 7
+    Atlasz = 9
+    Winterthur = 10
+    Norrivik = 11
+End Enum
+End Namespace

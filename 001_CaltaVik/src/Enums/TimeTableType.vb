@@ -1,0 +1,9 @@
+Namespace Enums
+''' <summary>
+''' Assignment is 0 and the default, and Attendance is 1.
+''' </summary>
+Public Enum TimeTableType
+    Assignment
+    Attendance
+End Enum
+End Namespace

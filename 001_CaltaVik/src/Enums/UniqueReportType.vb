@@ -1,0 +1,12 @@
+Namespace Enums
+''' <summary>
+''' Order is 0 and Request is 4, following declaration order.
+''' </summary>
+Public Enum UniqueReportType
+    Order
+    OrderForm
+    Voucher
+    Confirmation
+    Request
+End Enum
+End Namespace

@@ -1,0 +1,45 @@
+Partial Public Class daldelorFlightTicket
+	Inherits CaltaVik.DataForm
+	Friend WithEvents Label20 As System.Windows.Forms.Label
+	Friend WithEvents SqlSelectCommand4 As System.Data.SqlClient.SqlCommand
+	Friend WithEvents SqlInsertCommand4 As System.Data.SqlClient.SqlCommand
+	Friend WithEvents SqlUpdateCommand4 As System.Data.SqlClient.SqlCommand
+	Friend WithEvents SqlDeleteCommand4 As System.Data.SqlClient.SqlCommand
+	Friend WithEvents FlightTicketPaymentDA As System.Data.SqlClient.SqlDataAdapter
+	Friend WithEvents PaymentTabPage As System.Windows.Forms.TabPage
+	Friend WithEvents PaymentView As System.Data.DataView
+	Friend WithEvents DataGridTableStyle5 As System.Windows.Forms.DataGridTableStyle
+	Friend WithEvents DataGridTextBoxColumn23 As System.Windows.Forms.DataGridTextBoxColumn
+	Friend WithEvents DataGridTextBoxColumn24 As System.Windows.Forms.DataGridTextBoxColumn
+	Friend WithEvents DataGridTextBoxColumn25 As System.Windows.Forms.DataGridTextBoxColumn
+	Friend WithEvents DataGridTextBoxColumn26 As System.Windows.Forms.DataGridTextBoxColumn
+	Friend WithEvents DataGridTextBoxColumn27 As System.Windows.Forms.DataGridTextBoxColumn
+	Friend WithEvents PaymentPaymentModeView As System.Data.DataView
+	Friend WithEvents ftpay_paymode_UniId As System.Windows.Forms.ComboBox
+	Friend WithEvents Label41 As System.Windows.Forms.Label
+	Friend WithEvents ftpay_Amount As C1.Win.C1Input.C1TextBox
+	Friend WithEvents ftpay_CreditCardType As System.Windows.Forms.TextBox
+	Friend WithEvents Label47 As System.Windows.Forms.Label
+	Friend WithEvents Label48 As System.Windows.Forms.Label
+	Friend WithEvents ftpay_CreditCardNumber As System.Windows.Forms.TextBox
+	Friend WithEvents ftpay_CreditCardExpiry As C1.Win.C1Input.C1DateEdit
+	Friend WithEvents Label49 As System.Windows.Forms.Label
+	Friend WithEvents Label50 As System.Windows.Forms.Label
+	Friend WithEvents ftpay_CreditCardApproval As System.Windows.Forms.TextBox
+	Friend WithEvents DataGridTextBoxColumn28 As System.Windows.Forms.DataGridTextBoxColumn
+	Friend WithEvents ModifyPaymentBTN As System.Windows.Forms.Button
+	Friend WithEvents AddPaymentBTN As System.Windows.Forms.Button
+	Friend WithEvents SavePaymentBTN As System.Windows.Forms.Button
+	Friend WithEvents CancelPaymentBTN As System.Windows.Forms.Button
+	Friend WithEvents DeletePaymentBTN As System.Windows.Forms.Button
+	Friend WithEvents PaymentGrid As System.Windows.Forms.DataGrid
+	Friend WithEvents Label51 As System.Windows.Forms.Label
+	Friend WithEvents ft_qualara_UniId As System.Windows.Forms.ComboBox
+	Friend WithEvents Label52 As System.Windows.Forms.Label
+	Friend WithEvents c_ft_PositionNumber As System.Windows.Forms.TextBox
+	Friend WithEvents Label53 As System.Windows.Forms.Label
+	Friend WithEvents c_ft_MISRC As System.Windows.Forms.TextBox
+	Friend WithEvents ft_ConnectingNumber As System.Windows.Forms.TextBox
+	Friend WithEvents Label54 As System.Windows.Forms.Label
+	Friend WithEvents NoOriginLabel As System.Windows.Forms.Label
+End Class

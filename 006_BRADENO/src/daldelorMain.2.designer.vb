@@ -1,0 +1,72 @@
+Imports C1.Win.C1Command
+
+Partial Public Class daldelorMain
+    Inherits CaltaVik.MainForm
+
+    Friend WithEvents PaymentGroup_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents BookKeepingSetting_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents BookKeepingSettingType_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents Pretence_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents Currency_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents CurrencyRate_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents TokenType_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents ClosingFinanceYear_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents BankAccountNumber_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents Tool_Organization_MenuItem As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents Tool_Organization_Menu As C1.Win.C1Command.C1CommandMenu
+    Friend WithEvents BusSeatPolicy_MenuItem As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents BusSeatPolicyType_MenuItem As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents Catalog_MenuItem As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents DiscountType_MenuItem As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents Region_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents County_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents City_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents BusSeatPolicy_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents BusSeatPolicyType_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents UnitType_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents Supply_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents AccommodationCategory_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents TransportType_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents Country_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents ProgramType_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents AccommodationType_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents ResortCharacteristic_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents RoomType_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents WhishList_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents BrokerageZone_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents Catalog_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents DiscountType_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents Tool_Insurance_Menu As C1.Win.C1Command.C1CommandMenu
+    Friend WithEvents InsuranceCardRange_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents InsuranceCompany_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents InsuranceProduct_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents InsurancePrice_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents InsuranceAddition_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents InsuranceGeo_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents AirLine_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents Tool_Stock_Menu As C1.Win.C1Command.C1CommandMenu
+    Friend WithEvents StockMoveType_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents Other_Menu As C1.Win.C1Command.C1CommandMenu
+    Friend WithEvents Media_MenuItem As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents PartnerType_MenuItem As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents PassengerProfile_MenuItem As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents Media_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents PartnerType_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents PassengerProfile_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents WorkStatus_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents PaidHoliday_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents TriubleType_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents Faulty_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents ComplaintStatus_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents _MainMenu As C1.Win.C1Command.C1MainMenu
+    Friend WithEvents _CommandHolder As C1.Win.C1Command.C1CommandHolder
+    Friend WithEvents _ImageList As System.Windows.Forms.ImageList
+    Friend WithEvents _StatusBar As System.Windows.Forms.StatusBar
+    Friend WithEvents LoggedUser_Panel As System.Windows.Forms.StatusBarPanel
+    Friend WithEvents ViewOffice_Panel As System.Windows.Forms.StatusBarPanel
+    Friend WithEvents C1ContextMenu1 As C1.Win.C1Command.C1ContextMenu
+    Friend WithEvents C1CommandLink5 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents Logoff_MenuItem As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents RealizeService_Command As C1.Win.C1Command.C1Command
+    Friend WithEvents BrokerageZoneName_MenuItem As C1.Win.C1Command.C1CommandLink
+End Class

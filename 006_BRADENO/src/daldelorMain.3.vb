@@ -1,0 +1,4 @@
+Partial Public Class daldelorMain
+	Inherits CaltaVik.MainForm
+
+End Class

@@ -1,0 +1,48 @@
+Public Class daldelorAirport
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub daldelorAirport__InitializeDataForm() Handles MyBase._InitializeDataForm
+        Dim SearchFields() As String = {"ID", "Légikikötő neve", "IATA"}
+        Dim SearchColumns() As String = {"airport_UniId", "airport_Name", "airport_Code"}
+        Dim SearchWidths() As Short = {0, 300, 100}
+        InitSearch(SearchFields, SearchColumns, SearchWidths)
+
+        SetNaviButtons(True, False, True, False, False, False, True)
+        'Beállítás
+        Me.AirportDA.SelectCommand.Parameters("@where").Value = ""
+
+        SetParentDataSource(Me.AirportDA, "airport_Name", "airport_SysActive=1")
+        AddAssistantView("SELECT city_UniId, city_Name FROM istCity WHERE city_SysActive=1 ORDER BY city_Name", AirportDS1.istCity, "--- Üres ---", 1)
+    End Sub
+
+    Private Sub daldelorAirport__FormStateChanged(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.FormStateChangedEventArg) Handles MyBase._FormStateChanged
+        Select Case FormState
+            Case CaltaVik.Enums.FormStates.vfBrowse
+                DataGrid1.ReadOnly = True
+        End Select
+    End Sub
+
+    Private Sub daldelorAirport__Modify() Handles MyBase._Modify
+        DataGrid1.ReadOnly = False
+    End Sub
+
+    Private Sub c_airport_Code_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles c_airport_Code.TextChanged
+        AirportDS1.istAirport.Rows.Clear()
+        Me.AirportDA.SelectCommand.Parameters("@where").Value = "airport_Code LIKE '" + c_airport_Code.Text.Replace("'", "''") + "%' AND "
+        Me.AirportDA.Fill(AirportDS1.istAirport)
+        ParentTableCM.ResumeBinding()
+    End Sub
+
+
+    Private Sub c_airport_Name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles c_airport_Name.TextChanged
+        AirportDS1.istAirport.Rows.Clear()
+        Me.AirportDA.SelectCommand.Parameters("@where").Value = "airport_Name LIKE '%" + c_airport_Name.Text.Replace("'", "''") + "%' AND "
+        Me.AirportDA.Fill(AirportDS1.istAirport)
+        ParentTableCM.ResumeBinding()
+    End Sub
+
+End Class

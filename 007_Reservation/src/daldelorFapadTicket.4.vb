@@ -1,0 +1,4 @@
+Partial Public Class daldelorFapadTicket
+    Inherits CaltaVik.DataForm
+
+End Class

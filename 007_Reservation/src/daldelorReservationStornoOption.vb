@@ -1,0 +1,86 @@
+Imports CaltaVik.Functions
+Imports CaltaVik.Globals
+Imports CaltaVik.Enums
+Imports CaltaVik.EventArgs
+Imports CaltaVik.CustomException
+Imports C1.Win.C1Input
+
+Public Class daldelorReservationStornoOption
+    Inherits CaltaVik.DataForm
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    ' InitializeDataForm -----------------------------------------------------
+
+    ' Leírás  :Az állapotgép inicializálását végző rutin, az osztályszintű
+    '          konstansokat állítja be.
+
+    Private Sub daldelorReservationStornoOption__InitializeDataForm() Handles Me._InitializeDataForm
+        SetNaviButtons(True, True, True, True, False, False, True)
+        SetParentDataSource(ReservationStornooptionDA, "resstopt_From", "")
+    End Sub
+
+
+#Region " Controls " 
+
+    Private Sub ServicePriceGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid.CurrentCellChanged
+        ' Unselects every row and then reselects only the current one, so a single row stays
+        ' highlighted.
+        If Me.ParentTableCM.Count > 0 Then
+            Dim i As Int16
+            For i = 0 To Me.ParentTableCM.Count - 1
+                Grid.UnSelect(i)
+            Next
+            Grid.Select(Grid.CurrentRowIndex)
+            ' Column 0 is the zero-width resstopt_UniId column, so the cursor sits on the hidden
+            ' key.
+            Grid.CurrentCell = New DataGridCell(Grid.CurrentRowIndex, 0)
+        End If
+    End Sub
+
+#End Region
+
+    Private Sub daldelorReservationStornoOption__Delete(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.DeleteEventArg) Handles Me._Delete
+        e.ConfirmMessage = GetMessage(292)
+    End Sub
+
+    Private Sub daldelorReservationStornoOption_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' ha tartomány van a tábláz;atban akkor az elején az elsö adatra állunk rá
+        If Me.ParentTableCM.Count > 0 Then
+            ' Skipped on an empty table, since there is no row 0 to select.
+            Grid.Select(0)
+        End If
+        Grid.CurrentCell = New DataGridCell(Grid.CurrentRowIndex, 0)
+    End Sub
+
+    Private Sub daldelorReservationStornoOption__Save(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles Me._Save
+
+    End Sub
+
+    Private Sub daldelorReservationStornoOption__FormStateChanged(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.FormStateChangedEventArg) Handles Me._FormStateChanged
+        Select Case e.FormState
+            Case FormStates.EditNew, FormStates.Edit
+                resstopt_From.Focus()
+            Case FormStates.Undefined
+                Me.ErrorProvider.SetError(resstopt_From, "")
+                Me.ErrorProvider.SetError(resstopt_To, "")
+        End Select
+    End Sub
+
+    Private Sub daldelorReservationStornoOption__Cancel() Handles Me._Cancel
+        ' Clears the error icons on both range fields so marks from an abandoned edit do not
+        ' remain.
+        Me.ErrorProvider.SetError(resstopt_From, "")
+        Me.ErrorProvider.SetError(resstopt_To, "")
+    End Sub
+
+    Private Sub resstopt_Percent_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles resstopt_Percent.Leave
+        ' Copies the spinner's value into the current row when focus leaves it, so the row holds
+        ' the shown percentage before a save.
+        ParentTableCM.Current.Item("resstopt_Percent") = resstopt_Percent.Value
+    End Sub
+
+End Class

@@ -1,0 +1,95 @@
+#Region " Imports "
+
+Imports System.Resources
+Imports System.Data.SqlClient
+Imports Base.Language.Resources
+Imports Base.GlobalDef
+Imports Base.DB
+Imports Base.Utils
+Imports Finance.DB
+Imports Finance.Utils
+Imports Reservation.DB
+Imports Reservation.Utils
+
+
+#End Region
+
+Partial Public Class daldelorService
+    Inherits CaltaVik.DataForm
+
+#Region " Designer "
+
+    ''' <summary>
+    ''' These fields are declared WithEvents, so any handler that uses Handles on one of them is
+    ''' attached to whichever control the field currently holds. Assigning a different control to
+    ''' the field moves those handlers to it, and the old control stops raising them here.
+    ''' </summary>
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    ''' <summary>
+    ''' A DataGridTableStyle takes effect only when its MappingName matches the list name of the
+    ''' grid's data source. The column styles inside it are shown only for columns whose MappingName
+    ''' exists in that source.
+    ''' </summary>
+    Friend WithEvents DataGridTableStyle4 As System.Windows.Forms.DataGridTableStyle
+    Friend WithEvents DataGridTextBoxColumn6 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn15 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn16 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn17 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents TransStageGrid As System.Windows.Forms.DataGrid
+    ''' <summary>
+    ''' A DataView filters and sorts the rows of its DataTable without holding its own copy. Edits
+    ''' made through the view change the underlying table.
+    ''' </summary>
+    Friend WithEvents TransStageView As System.Data.DataView
+    Friend WithEvents DataGridTableStyle5 As System.Windows.Forms.DataGridTableStyle
+    Friend WithEvents DataGridTextBoxColumn18 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn19 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn20 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn21 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn22 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn23 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn24 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn25 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn29 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn14 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents resturn_DateTo As C1.Win.C1Input.C1DateEdit
+    Friend WithEvents resturn_DateFrom As C1.Win.C1Input.C1DateEdit
+    Friend WithEvents resturn_UniId As System.Windows.Forms.ComboBox
+    Friend WithEvents ResTurnView As System.Data.DataView
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents AddNewTurnBTN As System.Windows.Forms.Button
+    Friend WithEvents DeleteTurnBTN As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ServicePNL As System.Windows.Forms.Panel
+    Friend WithEvents TurnGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents TransportPNL As System.Windows.Forms.Panel
+    Friend WithEvents ServiceRuleView As System.Data.DataView
+    Friend WithEvents TurnServiceView As System.Data.DataView
+    Friend WithEvents DataGridTextBoxColumn26 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' One ToolTip component serves every control on the form, each with its own text.
+    ''' </summary>
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents search_DateInterval As System.Windows.Forms.ComboBox
+    Friend WithEvents RefreshBTN As System.Windows.Forms.Button
+    Friend WithEvents search_DateTo As C1.Win.C1Input.C1DateEdit
+    Friend WithEvents search_DateFrom As C1.Win.C1Input.C1DateEdit
+    Friend WithEvents OnlyTransportBTN As System.Windows.Forms.Button
+    Friend WithEvents search_Days As System.Windows.Forms.TextBox
+    Friend WithEvents resturn_Days As System.Windows.Forms.TextBox
+    Friend WithEvents DateIntervalView As System.Data.DataView
+    Friend WithEvents res_OnlyTransport As System.Windows.Forms.CheckBox
+    Friend WithEvents DataGridTextBoxColumn28 As System.Windows.Forms.DataGridTextBoxColumn
+
+#End Region
+
+End Class

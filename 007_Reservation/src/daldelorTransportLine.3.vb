@@ -1,0 +1,4 @@
+Partial Public Class daldelorTransportLine
+	Inherits CaltaVik.DataForm
+
+End Class
