@@ -520,7 +520,7 @@ Public Class BradeNoConfig
         Dim b As Boolean = True
         Dim t As Integer
 
-        For Each a As Char In str.Substring(5)
+        For Each a As Char In str.Substring(7)
             c = Asc(a)
             If b Then
                 t = c
