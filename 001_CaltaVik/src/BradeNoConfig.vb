@@ -319,7 +319,7 @@ Public Property Language() As CaltaVik.Enums.Langs
 
         Dim c2, c1, c3 As Integer
         Dim ch3 As Boolean = True
-        For Each c As Char In str.Substring(5)
+        For Each c As Char In str.Substring(7)
             c1 = Asc(c)
             If ch3 Then
                 c3 = c1
