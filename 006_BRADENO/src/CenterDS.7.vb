@@ -11,7 +11,6 @@ Partial Public Class [CenterDS]
     Partial Public Class istCenterRow
         Inherits DataRow
 
-        Private tableistCenter As istCenterDataTable
 
         ''' <summary>
         ''' Writing DBNull marks the setting as absent; the Is...Null check for this column then

@@ -465,18 +465,4 @@ Partial Public Class daldelorMain
         End Sub
     End Class
 
-    ''' <summary>
-    ''' The eight 16-bit fields follow the Win32 SYSTEMTIME order. If this structure is passed
-    ''' to native code, reordering or retyping a field would shift every value after it.
-    ''' </summary>
-    Private Structure SYSTEMTIME
-        Public wYear As Short
-        Public wMonth As Short
-        Public wDayOfWeek As Short
-        Public wDay As Short
-        Public wHour As Short
-        Public wMinute As Short
-        Public wSecond As Short
-        Public wMilliseconds As Short
-    End Structure
 End Class

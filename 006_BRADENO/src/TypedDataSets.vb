@@ -1,0 +1,115 @@
+' The typed DataSets of the BRADENO screens whose schema files are not in the sources: each table
+' with the columns that its screen's DataAdapter maps and binds (types as the adapter's parameters
+' give them). Columns a query adds beyond these are added by Fill.
+Friend Module TypedDataSetSchema
+
+    ''' <summary>
+    ''' Adds a table to the DataSet. columns: "name:type, ..." where type is I (Int32), B (Boolean),
+    ''' S (String), D (DateTime), Y (Byte) or X (Byte()).
+    ''' </summary>
+    Friend Function AddTable(ByVal ds As DataSet, ByVal name As String, ByVal columns As String) As DataTable
+        Dim tbl As New DataTable(name)
+        For Each spec As String In columns.Split(","c)
+            If spec.Trim = "" Then Continue For
+            Dim parts() As String = spec.Trim.Split(":"c)
+            Dim t As Type
+            Select Case parts(1)
+                Case "I" : t = GetType(Int32)
+                Case "B" : t = GetType(Boolean)
+                Case "D" : t = GetType(DateTime)
+                Case "Y" : t = GetType(Byte)
+                Case "X" : t = GetType(Byte())
+                Case Else : t = GetType(String)
+            End Select
+            tbl.Columns.Add(parts(0), t)
+        Next
+        ds.Tables.Add(tbl)
+        Return tbl
+    End Function
+End Module
+
+Public Class UserDS
+    Inherits DataSet
+    Public ReadOnly istUser, istOffice, istLocale, istGroup As DataTable
+
+    Public Sub New()
+        Me.DataSetName = "UserDS"
+        istUser = AddTable(Me, "istUser", "user_UniId:I, user_TechId:I, user_SysActive:B, user_office_TechId:I, user_changeoffice_TechId:I, " & _
+            "user_ChangeDateTo:D, user_ChangeDateFrom:D, user_Login:X, user_Password:X, user_Name:S, user_Nick:S, user_Active:B, user_Code:S, " & _
+            "user_Activity:S, user_DateOfBirth:D, user_BirthPlace:S, user_MotherName:S, user_MaidenName:S, user_IDCardNumber:S, user_TAJNumber:S, " & _
+            "user_TaxNumber:S, user_PensionOrg:S, user_PensionNumber:S, user_DateOfJoin:D, user_DateOfLeave:D, user_Holidays:Y, user_Locale:S, " & _
+            "user_Organizer:B, user_Division:S, user_RelnotesTimestamp:D, user_AllOffice:B, user_WorkTimeOnly:B")
+        istOffice = AddTable(Me, "istOffice", "office_TechId:I, office_Name:S")
+        istLocale = AddTable(Me, "istLocale", "locale_Name:S, locale_Desc:S")
+        istGroup = AddTable(Me, "istGroup", "group_UniId:I, group_Name:S, group_Include:B")
+    End Sub
+End Class
+
+Public Class OfficeDS
+    Inherits DataSet
+    Public ReadOnly istOffice, istCenter, istQUALARA, objAvail As DataTable
+
+    Public Sub New()
+        Me.DataSetName = "OfficeDS"
+        istOffice = AddTable(Me, "istOffice", "office_UniId:I, office_TechId:I, office_SysActive:B, office_center_TechId:I, office_Name:S, " & _
+            "office_PostCode:S, office_City:S, office_Address:S, office_Telephone:S, office_Fax:S, office_Email:S, office_Contact:S, office_NUCode:S, " & _
+            "office_IATA:S, office_Active:B, office_QUALARA_UniId:I, office_trag_UniId:I, office_PCC:S, office_AtlasCode:S, office_NorrivikCode:S, " & _
+            "office_BookkeepingCode:S, office_DefaultDiscountPercent:I, office_DiscountModifiable:B, office_FilterFlightTickets:B, " & _
+            "office_CanCancellationInsurance:B, office_CanInsuranceFromReservation:B, office_DefaultPrinterName:S, office_DefaultPrinterTray:S, " & _
+            "office_SmtpHost:S, office_SmtpPort:I, office_SmtpLogin:S, office_SmtpPassword:S, office_SmtpTo:S, office_SmtpSubject:S")
+        istCenter = AddTable(Me, "istCenter", "center_TechId:I, center_Name:S, center_trag_UniId:I")
+        istQUALARA = AddTable(Me, "istQUALARA", "qualara_UniId:I, qualara_Name:S")
+        objAvail = AddTable(Me, "objAvail", "")
+    End Sub
+End Class
+
+Public Class GroupDS
+    Inherits DataSet
+    Public ReadOnly istGroup, istRule, istRuleCategory As DataTable
+
+    Public Sub New()
+        Me.DataSetName = "GroupDS"
+        istGroup = AddTable(Me, "istGroup", "group_UniId:I, group_Name:S")
+        istRule = AddTable(Me, "istRule", "rule_UniId:I, rule_rulecat_UniId:I, rule_Name:S, rule_Include:B")
+        istRuleCategory = AddTable(Me, "istRuleCategory", "rulecat_UniId:I, rulecat_Name:S")
+    End Sub
+End Class
+
+Public Class TimeTableDS
+    Inherits DataSet
+    Public ReadOnly istTimeTable, istWorkStatus, istUser, isvTimeTable As DataTable
+
+    Public Sub New()
+        Me.DataSetName = "TimeTableDS"
+        istTimeTable = AddTable(Me, "istTimeTable", "timetab_UniId:I, timetab_SysActive:B, timetab_user_TechId:I, timetab_WeekOfYear:I, timetab_Date:D, " & _
+            "timetab_StartTime1:D, timetab_StartTime2:D, timetab_StartTime3:D, timetab_StartTime4:D, timetab_StartTime5:D, timetab_StartTime6:D, timetab_StartTime7:D, " & _
+            "timetab_EndTime1:D, timetab_EndTime2:D, timetab_EndTime3:D, timetab_EndTime4:D, timetab_EndTime5:D, timetab_EndTime6:D, timetab_EndTime7:D, " & _
+            "timetab_workstatus_UniId1:I, timetab_workstatus_UniId2:I, timetab_workstatus_UniId3:I, timetab_workstatus_UniId4:I, " & _
+            "timetab_workstatus_UniId5:I, timetab_workstatus_UniId6:I, timetab_workstatus_UniId7:I, timetab_PrePost:B, timetab_RegDate:D, office_Name:S")
+        istWorkStatus = AddTable(Me, "istWorkStatus", "workstatus_UniId:I, workstatus_Name:S")
+        istUser = AddTable(Me, "istUser", "user_TechId:I, user_Name:S")
+        isvTimeTable = AddTable(Me, "isvTimeTable", "")
+    End Sub
+End Class
+
+Public Class TokenTypeDS
+    Inherits DataSet
+    Public ReadOnly istTokenType, istClient As DataTable
+
+    Public Sub New()
+        Me.DataSetName = "TokenTypeDS"
+        istTokenType = AddTable(Me, "istTokenType", "tokentype_UniId:I, tokentype_SysActive:B, tokentype_client_TechId:I, tokentype_Name:S, " & _
+            "tokentype_Invoice:B, tokentype_Active:B, tokentype_Own:B")
+        istClient = AddTable(Me, "istClient", "client_UniId:I, client_TechId:I, client_Name:S")
+    End Sub
+End Class
+
+Public Class TemplateTextDS
+    Inherits DataSet
+    Public ReadOnly istTemplateText As DataTable
+
+    Public Sub New()
+        Me.DataSetName = "TemplateTextDS"
+        istTemplateText = AddTable(Me, "istTemplateText", "templtext_UniId:I, templtext_Name:S, templtext_Value:S, templtext_Length:I")
+    End Sub
+End Class
