@@ -5,7 +5,7 @@ Friend Module TypedDataSetSchema
 
     ''' <summary>
     ''' Adds a table to the DataSet. columns: "name:type, ..." where type is I (Int32), B (Boolean),
-    ''' S (String), D (DateTime), Y (Byte) or X (Byte()).
+    ''' S (String), D (DateTime), M (Decimal), Y (Byte) or X (Byte()).
     ''' </summary>
     Friend Function AddTable(ByVal ds As DataSet, ByVal name As String, ByVal columns As String) As DataTable
         Dim tbl As New DataTable(name)
@@ -17,6 +17,7 @@ Friend Module TypedDataSetSchema
                 Case "I" : t = GetType(Int32)
                 Case "B" : t = GetType(Boolean)
                 Case "D" : t = GetType(DateTime)
+                Case "M" : t = GetType(Decimal)
                 Case "Y" : t = GetType(Byte)
                 Case "X" : t = GetType(Byte())
                 Case Else : t = GetType(String)
@@ -111,5 +112,19 @@ Public Class TemplateTextDS
     Public Sub New()
         Me.DataSetName = "TemplateTextDS"
         istTemplateText = AddTable(Me, "istTemplateText", "templtext_UniId:I, templtext_Name:S, templtext_Value:S, templtext_Length:I")
+    End Sub
+End Class
+
+Public Class TokenDS
+    Inherits DataSet
+    Public ReadOnly istToken, istTokenDetail, istTokenStatus As DataTable
+
+    Public Sub New()
+        Me.DataSetName = "TokenDS"
+        istToken = AddTable(Me, "istToken", "token_UniId:I, token_Name:S, token_cashrec_UniId:I, token_inv_UniId:I")
+        istTokenDetail = AddTable(Me, "istTokenDetail", "tokendet_UniId:I, tokendet_token_UniId:I, tokendet_office_TechId:I, tokendet_Number:S, " & _
+            "tokendet_Code:S, tokendet_Price:M, tokendet_Sheet:I, tokendet_Validity:D, tokendet_ReservationNumber:S, tokendet_PayDate:D, " & _
+            "tokendet_tokenstat_UniId:I, tokendet_Comment:S")
+        istTokenStatus = AddTable(Me, "istTokenStatus", "tokenstat_UniId:I, tokenstat_Name:S")
     End Sub
 End Class

@@ -1,0 +1,47 @@
+Imports System.Data.SqlClient
+
+''' <summary>
+''' Travel vouchers (Utazási utalvány): each voucher issue (istToken) with its numbered vouchers
+''' (istTokenDetail: number, code, value, validity, status). New vouchers belong to the client
+''' office. Vouchers paid in or invoiced are handled by the finance screens.
+''' </summary>
+Public Class daldelorToken
+    Inherits CaltaVik.DataForm
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub daldelorToken__InitializeDataForm() Handles MyBase._InitializeDataForm
+        Me.SetNaviButtons(True, True, True, False, False, False, True)
+        Me.AddAssistantView("SELECT tokenstat_UniId, tokenstat_Name FROM istTokenStatus ORDER BY tokenstat_UniId", Me.TokenDS1.istTokenStatus, "", -1)
+        Me.SetParentDataSource(Me.TokenDA, "token_Name", "")
+        Me.AddChildDataSource(Me.TokenDS1.istTokenDetail, Me.TokenDetailDA, "token_UniId", "tokendet_token_UniId", True)
+    End Sub
+
+    ''' <summary>A new voucher is issued by the client office, valid for a year, in the first status.</summary>
+    Private Sub TokenDetail_TableNewRow(ByVal sender As Object, ByVal e As DataTableNewRowEventArgs)
+        e.Row("tokendet_office_TechId") = daldelorMain.OfficeTechID_Client
+        e.Row("tokendet_Price") = 0
+        e.Row("tokendet_Sheet") = 1
+        e.Row("tokendet_Validity") = Today.AddYears(1)
+        If TokenDS1.istTokenStatus.Rows.Count > 0 Then e.Row("tokendet_tokenstat_UniId") = TokenDS1.istTokenStatus.Rows(0)("tokenstat_UniId")
+    End Sub
+
+    Private Sub daldelorToken__FormStateChanged(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.FormStateChangedEventArg) Handles MyBase._FormStateChanged
+        Dim editing As Boolean = (Me.FormState = CaltaVik.Enums.FormStates.AddNew Or Me.FormState = CaltaVik.Enums.FormStates.Modify)
+        Me.DetailGrid.ReadOnly = Not editing
+        Me.ListBox1.Enabled = Not editing
+    End Sub
+
+    Private Sub daldelorToken__Save(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Save
+        If Trim(Me.token_Name.Text) = "" Then
+            Me.ErrorProvider.SetError(Me.token_Name, "A megnevezés nem lehet üres!")
+            e.Cancel = True
+        Else
+            Me.ErrorProvider.SetError(Me.token_Name, "")
+        End If
+    End Sub
+
+End Class
