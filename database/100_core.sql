@@ -839,17 +839,17 @@ GO
 
 CREATE TABLE dbo.istTokenDetail (
     tokendet_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    tokendet_Code nvarchar(50),
-    tokendet_Comment nvarchar(500),
+    tokendet_token_UniId int,
+    tokendet_office_TechId int,
     tokendet_Number nvarchar(50),
-    tokendet_PayDate datetime,
-    tokendet_Price decimal(12,2),
-    tokendet_ReservationNumber nvarchar(50),
+    tokendet_Code nvarchar(50),
     tokendet_Sheet int,
     tokendet_Validity datetime,
-    tokendet_office_TechId int,
-    tokendet_token_UniId int,
-    tokendet_tokenstat_UniId int
+    tokendet_ReservationNumber nvarchar(50),
+    tokendet_tokenstat_UniId int,
+    tokendet_Comment nvarchar(500),
+    tokendet_PayDate datetime,
+    tokendet_Price decimal(12,2)
 )
 GO
 
@@ -911,7 +911,6 @@ CREATE TABLE dbo.istInvoice (
     inv_GrossMargin decimal(12,2),
     inv_CreditedDate datetime,
     inv_Country nvarchar(200),
-    inv_invtype_UniId_SelectedIndexChanged int,
     inv_res_UniId int
 )
 GO
