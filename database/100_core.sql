@@ -620,6 +620,7 @@ CREATE TABLE dbo.istVAT (
 GO
 
 CREATE TABLE dbo.istVATChange (
+    vatchange_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     vatchange_Date datetime,
     vatchange_vat_TechId_From int,
     vatchange_vat_TechId_To int

@@ -47,7 +47,7 @@ INSERT INTO istRuleCategory (rulecat_UniId, rulecat_SysActive, rulecat_Name) VAL
 SET IDENTITY_INSERT dbo.istRuleCategory OFF
 GO
 
--- Rules: the ids are the menu commands' UserData and the GetAccess numbers of the code.
+-- Rules: the ids are the menu commands' UserData, the GetAccess numbers of the code and Enums.Accesses/Objects.
 SET IDENTITY_INSERT dbo.istRule ON
 INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (5, 3, 'Vevői számlák')
 INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (6, 3, 'Szállítói számlák')
@@ -102,11 +102,12 @@ INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (111, 3, 
 INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (112, 4, 'Partnerek módosítása')
 INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (113, 1, 'Több ablak egyszerre')
 INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (115, 3, 'BSP feldolgozás')
-INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (116, 7, 'Beosztás tábla módosítása, felvitele')
-INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (117, 7, 'Jelenlét tábla módosítása, felvitele')
-INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (118, 7, 'Más felhasználók beosztásának, jelenlétének módosítása')
-INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (119, 7, 'Nyomtatás a kiírások menüpontból')
 INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (120, 8, 'Kimutatás minden irodára')
+INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (121, 7, 'Beosztás tábla módosítása, felvitele')
+INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (122, 7, 'Jelenlét tábla módosítása, felvitele')
+INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (123, 7, 'Más felhasználók beosztásának, jelenlétének módosítása')
+INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (124, 7, 'Nyomtatás a kiírások menüpontból')
+INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (125, 3, 'Fizetés átutalással')
 INSERT INTO istRule (rule_UniId, rule_rulecat_UniId, rule_Name) VALUES (129, 2, 'B2C foglalások')
 SET IDENTITY_INSERT dbo.istRule OFF
 GO
@@ -128,8 +129,6 @@ INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (75, 'daldelorCenter', 'A két jelszó nem egyezik!', 'The two passwords differ!', '')
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (80, 'daldelorMain', 'Ez a művelet csak akkor végezhető el, ha nincs nyitott ablak. Zárja be az összes ablakot!', 'This needs all windows closed. Close every window first!', '')
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (81, 'daldelorMain', 'Nyitott ablakok', 'Open windows', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (82, 'daldelorMain', 'Biztosan folytatja?', 'Do you want to continue?', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (83, 'daldelorMain', 'Kérdés', 'Question', '')
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (94, 'daldelorUser', 'A jelenlegi és az új iroda nem lehet ugyanaz!', 'The current and the new office cannot be the same!', '')
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (95, 'daldelorUser', 'A kezdő dátum nem lehet későbbi a záró dátumnál!', 'The start date cannot be later than the end date!', '')
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (96, 'daldelorUser', 'Az irodaváltás kezdő dátuma nem lehet üres!', 'The start date of the office change cannot be empty!', '')
@@ -157,6 +156,8 @@ INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (370, 'daldelorOffice', 'Ez az utazási iroda már egy másik irodához tartozik!', 'This travel agency already belongs to another office!', '')
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (376, 'daldelorMain', 'Hiba a menüpontok betöltésekor!', 'Error while loading the menu items!', '')
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (460, 'daldelorSetFinance', 'Ez a szöveg kerül a díjbekérőre a fizetési határidő mellé.', 'This text goes beside the payment deadline on the payment request.', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (1000, 'daldelorMain', 'Biztosan folytatja?', 'Do you want to continue?', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (1001, 'daldelorMain', 'Kérdés', 'Question', '')
 SET IDENTITY_INSERT dbo.istMessage OFF
 GO
 
