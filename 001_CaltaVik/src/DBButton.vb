@@ -48,7 +48,7 @@ Public Class DbButton
 
 #Region "Event Handlers"
 
-    Sub DbButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Click
+    Sub DbButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Click
         ' Remove comes first because Hashtable.Add throws on an existing key. Remove is a no-op
         ' when "Cmd" is absent, so every click sends the current Command.
         _args.Remove("Cmd")

@@ -275,7 +275,7 @@ Public Class DataGridComboBoxColumn
 
 
     ' Copy the content from the combo into the cell
-    Private Sub ComboBoxValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ComboBoxValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' This flag makes the next Commit copy the selection into the data source.
         isEditing = True
 

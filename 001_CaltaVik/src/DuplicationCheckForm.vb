@@ -25,7 +25,7 @@ Partial Public Class DuplicationCheckForm
 
     End Sub
 
-    Private Sub DuplicationCheckForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub DuplicationCheckForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MatchesView.Table = Me.Table
         ' Both views share Table and split it by ID.
         Me.MatchesView.RowFilter = "ID <> 0"
@@ -49,17 +49,17 @@ Partial Public Class DuplicationCheckForm
     ''' <summary>
     ''' The caller reads Ignore as save anyway, OK as open the chosen record, and Cancel as neither.
     ''' </summary>
-    Private Sub SaveBTN_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveBTN.Click
+    Private Sub SaveBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveBTN.Click
         'bezárás mentéssel
         Me.DialogResult = DialogResult.Ignore
     End Sub
 
-    Private Sub CancelBTN_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CancelBTN.Click
+    Private Sub CancelBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelBTN.Click
         'Bezárás mentés nélkül
         Me.DialogResult = DialogResult.Cancel
     End Sub
 
-    Private Sub ChooseBTN_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ChooseBTN.Click
+    Private Sub ChooseBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChooseBTN.Click
         Me.Callform.FormState = Enums.FormStates.Browse
         ' MatchesGrid is bound to MatchesView, so this position is the row selected in the grid.
         Me.Callform.ID = CInt(Me.MatchesView(Me.BindingContext(Me.MatchesView).Position)("ID"))

@@ -523,7 +523,7 @@ NEXT_CONTROL:
 
     Public Shared Function CalculateAge(ByVal Today As DateTime, ByVal DateOfBirth As DateTime) As Integer
         CalculateAge = DateDiff(DateInterval.Year, DateOfBirth, Today)
-        CalculateAge = CalculateAge - (IIf(Today < DateSerial(Year(Today), Month(DateOfBirth), Day(DateOfBirth)), 1, 0))
+        CalculateAge = CalculateAge - (IIf(Today < DateSerial(Year(Today), Month(DateOfBirth), DateAndTime.Day(DateOfBirth)), 1, 0))
     End Function
 
 

@@ -6,6 +6,11 @@
 Public Class ReservationClass
     Inherits AbstractDataClass
 
+    ''' <summary>Values of ReservationType ([dbo].[GetReservationType]).</summary>
+    Public Enum ReservationTypes
+        Agency = 4
+    End Enum
+
     Private _ClientTable As DataTable
     Private _PassengerTable As DataTable
     Private _ResDetailTable As DataTable

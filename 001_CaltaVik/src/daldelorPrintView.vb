@@ -10,6 +10,10 @@ Public Class daldelorPrintView
     ' ReportDocument.PrintOptions.
     SetMargins(TopMargin, BottomMargin, LeftMargin, RightMargin)
   End Sub
+  ''' <summary>A report over DataSet with no selection, parameters or print-time update.</summary>
+  Public Sub New(ByVal ReportFileName As String, ByVal DataSet As DataSet)
+    Me.New(ReportFileName, DataSet, "", Nothing, Nothing, "")
+  End Sub
   Public Sub New(ByVal ReportFileName As String, ByVal DataSet As DataSet, ByVal SelectionFormula As String, ByVal ParameterNames As String(), ByVal ParameterValues As String(),
                  ByVal SQLUpdateStr As String, Optional ByVal SubParameterNames() As String = Nothing, Optional ByVal SubParameterValues() As String = Nothing,
                  Optional ByVal SubParameterReports() As String = Nothing, Optional ByVal FileNameForSave As String = "", Optional TopMargin As Integer = 0, Optional BottomMargin As Integer = 0, Optional LeftMargin As Integer = 0, Optional RightMargin As Integer = 0)

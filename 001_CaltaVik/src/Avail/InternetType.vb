@@ -5,5 +5,8 @@ Namespace Avail
 Public Enum InternetType
     Mail
     WebPage
+    Email = Mail
+    Homepage = WebPage
+    Web = WebPage
 End Enum
 End Namespace

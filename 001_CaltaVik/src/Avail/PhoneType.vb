@@ -7,5 +7,10 @@ Public Enum PhoneType
     Home
     Work
     Fax
+    MOBIL = Mobile
+    Phone = Home
+    LAN = Home
+    Fixed = Home
+    Business = Work
 End Enum
 End Namespace

@@ -5,5 +5,6 @@ Namespace Enums
 Public Enum AlignmentType
     Left
     Right
+    LeftAlign = Left
 End Enum
 End Namespace

@@ -5,5 +5,8 @@ Namespace Enums
 Public Enum AvailGridType
     Personal
     Company
+    Passenger = Personal
+    Comprehensive = 2
+    AvailGrid = Comprehensive
 End Enum
 End Namespace

@@ -6,5 +6,10 @@ Public Enum ClientType
     Partner
     Customer
     Supplier
+    Client = Customer
+    FirmClient = Customer
+    Self = 3
+    Helping = 4
+    Undefined = 5
 End Enum
 End Namespace

@@ -9,5 +9,46 @@ Public Enum FormTypes
     InsertForm
     PrintForm
     SubForm
+    ' Names other screens use for the types above
+    Insert = InsertForm
+    prPaste = InsertForm
+    SelectMode = InsertForm
+    Lookup = InsertForm
+    ftForeground = InsertForm
+    Avail = InsertForm
+    Passenger = InsertForm
+    ClientSupplier = InsertForm
+    AccomodationReservation = InsertForm
+    MaintForm = InsertForm
+    Other = InsertForm
+    Browse = ShowForm
+    BrowseOnly = ShowForm
+    View = ShowForm
+    ShowFromPassenger = ShowForm
+    Normal = DataFrom
+    ClassicForm = DataFrom
+    AutoForm = DataFrom
+    Edit = DataFrom
+    Modify = DataFrom
+    Maintaince = DataFrom
+    Masolat = DataFrom
+    SearchForm = DataFrom
+    New_Form = DataFrom
+    MasterDetail = DataFrom
+    HasDataListBox = DataFrom
+    daldelorFinanceTool = DataFrom
+    InvoiceListForm = DataFrom
+    SupplierListForm = DataFrom
+    EventLogListForm = DataFrom
+    Detail = SubForm
+    Container = SubForm
+    CHILD_ONLY = SubForm
+    SecondaryForm = SubForm
+    dlgEdit = SubForm
+    ' Types of their own, which the screens test themselves
+    Delete = 6
+    Transaction = 7
+    Non_Transaction = 8
+    AS_CHILD_EDIT_PARENT = 9
 End Enum
 End Namespace

@@ -11,5 +11,19 @@ Public Enum InvoiceType
     PaymentrequestExterior
     OppressInterior
     OppressExterior
+    ' Names other screens use for the types above
+    [Default] = CustomerInterior
+    Invoice = CustomerInterior
+    InlandCustomer = CustomerInterior
+    ForeignCustomer = CustomerExterior
+    Advance = AdvanceInterior
+    AdvanceInvoice = AdvanceInterior
+    InlandAdvance = AdvanceInterior
+    ForeignAdvance = AdvanceExterior
+    Paymentrequest = PaymentrequestInterior
+    InlandPaymentRequest = PaymentrequestInterior
+    ForeignPaymentRequest = PaymentrequestExterior
+    InlandOppress = OppressInterior
+    ForeignOppress = OppressExterior
 End Enum
 End Namespace

@@ -6,5 +6,6 @@ Public Enum MainFormExitReason As Byte
     ShutDown
     RestartMainForm
     ReLogin
+    None = 3
 End Enum
 End Namespace

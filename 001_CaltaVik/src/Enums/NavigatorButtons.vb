@@ -22,5 +22,34 @@ Public Enum NavigatorButtons
     ''' This takes 17, and inserting earlier members shifts every later value.
     ''' </summary>
     CancelSearchBTN
+    ' Names other screens use for the buttons above
+    First = TopBTN
+    Pervious = UpBTN
+    MoveNext = DownBTN
+    AddNew = AddNewBTN
+    NewRecord = AddNewBTN
+    NewBtn = AddNewBTN
+    BtnAppend = AddNewBTN
+    Save = SaveBTN
+    Print = PrintToPrinterBTN
+    PrintBTN = PrintToPrinterBTN
+    Nyomtat = PrintToPrinterBTN
+    PrintDirect = PrintToPrinterBTN
+    nvPrintNoView = PrintToPrinterBTN
+    SendTo_Print = PrintToPrinterBTN
+    PrintPreview = PrintViewBTN
+    nvPrint = PrintViewBTN
+    Browse = PrintViewBTN
+    Birth = PrintViewBTN
+    Print2 = PrintViewBTN
+    Form = PrintViewBTN
+    Export = PrintToFileBTN
+    ExportBTN = PrintToFileBTN
+    SendToExcel = PrintToFileBTN
+    nvPrintToFile = PrintToFileBTN
+    ' Buttons of their own
+    BirthdayBTN = 18
+    GenerateCancellation = 19
+    Pap = 20
 End Enum
 End Namespace

@@ -8,5 +8,12 @@ Public Enum NavigatorEventTypes
     Search = 2
     Print = 3
     Close = 4
+    ' Names other screens use for the types above
+    ToNewRecord = Edit
+    Click = Edit
+    Birth = Edit
+    Append = Edit
+    NewBtnClick = Edit
+    PositionChanged = Move
 End Enum
 End Namespace

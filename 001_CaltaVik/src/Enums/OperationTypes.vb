@@ -5,5 +5,6 @@ Namespace Enums
 Public Enum OperationTypes
     Delete
     Update
+    LogicalDelete = Update
 End Enum
 End Namespace

@@ -14,5 +14,29 @@ Public Enum PaymentMode
     ''' No member has value 11, and XAirplus is explicitly 12.
     ''' </summary>
     XAirplus = 12
+    ' Names other screens use for the modes above
+    K = Cash
+    KeszpenzAtvetel = Cash
+    Atutalas = Banktransfer
+    Transfer = Banktransfer
+    Bankwire = Banktransfer
+    Bankcard = CreditCard
+    CardReceipt = CreditCard
+    EuroCard = CreditCard
+    MasterCard = CreditCard
+    Cheque = Check
+    ' Modes of their own
+    AtutalasAtvetel = 13
+    Voucher = 14
+    Utalvany = Voucher
+    Walletpay = 15
+    Employee = 16
+    Token = 17
+    Lakoss = 18
+    OTP_Cafeteria_k = 19
+    SzepKartya = 20
+    CofidisEredeti = 21
+    CofidisMasolat = 22
+    GenerateAuto = 23
 End Enum
 End Namespace

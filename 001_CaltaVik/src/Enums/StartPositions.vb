@@ -5,5 +5,11 @@ Namespace Enums
 Public Enum StartPositions
     First
     Last
+    WindowsDefault = First
+    TopRight = First
+    AfterID = First
+    BottomLeft = Last
+    ''' <summary>Starts on a new record after loading.</summary>
+    NewRecord = 2
 End Enum
 End Namespace

@@ -7,5 +7,10 @@ Public Enum SupplierType
     SupplierExterior
     SettlementInterior
     SettlementExterior
+    Normal = SupplierInterior
+    InlandSupplier = SupplierInterior
+    ForeignSupplier = SupplierExterior
+    InlandSettlement = SettlementInterior
+    ForeignSettlement = SettlementExterior
 End Enum
 End Namespace

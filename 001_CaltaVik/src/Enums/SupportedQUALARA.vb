@@ -7,5 +7,6 @@ Public Enum SupportedQUALARA
     Amadeus = 2
     WorldSpan = 3
     Manual = 4
+    AmadeusWTDS = 5
 End Enum
 End Namespace

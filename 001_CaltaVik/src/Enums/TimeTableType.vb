@@ -5,5 +5,9 @@ Namespace Enums
 Public Enum TimeTableType
     Assignment
     Attendance
+    Beosztas = Assignment
+    Duty = Assignment
+    Jelenlet = Attendance
+    Presence = Attendance
 End Enum
 End Namespace

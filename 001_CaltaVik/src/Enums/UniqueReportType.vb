@@ -8,5 +8,8 @@ Public Enum UniqueReportType
     Voucher
     Confirmation
     Request
+    PurchaseOrder = Order
+    Schedule = 5
+    IncentiveCommercialProposal = 6
 End Enum
 End Namespace

@@ -7,5 +7,6 @@ Public Enum Company
     Atlasz = 9
     Winterthur = 10
     Norrivik = 11
+    AviationPartner = 12
 End Enum
 End Namespace

@@ -8,5 +8,11 @@ Public Enum AuthResult As Byte
     UserDisabled
     WorkTimeOnly
     Unknown
+    Ok = Success
+    Login = Success
+    NotAuthorized = AuthFailure
+    NotActive = UserDisabled
+    NotWorktime = WorkTimeOnly
+    NotDefined = Unknown
 End Enum
 End Namespace

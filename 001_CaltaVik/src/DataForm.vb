@@ -1,0 +1,933 @@
+Imports System.ComponentModel
+Imports System.Data.SqlClient
+
+''' <summary>
+''' Base of every data screen. It creates the connection and the designer components before the
+''' subclass's InitializeComponent runs, loads the parent table and the child tables on Load, and
+''' turns each toolbar command of MainForm (NavigatorEvents) into moves, search, add, modify,
+''' delete, save, cancel, print, paste and close. Subclasses hook in only through the events below.
+''' </summary>
+Public Class DataForm
+    Inherits System.Windows.Forms.Form
+
+    Public Delegate Sub InsertEventHandler(ByVal Sender As Object, ByVal e As EventArgs.InsertEventArg)
+
+#Region " Events "
+
+    Public Event _InitializeDataForm()
+    Public Event _FormStateChanged(ByVal Sender As Object, ByVal e As EventArgs.FormStateChangedEventArg)
+    Public Event _AddNew()
+    Public Event _BeforeModify(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Public Event _Modify()
+    Public Event _BeforeSaveing(ByVal Sender As Object, ByVal e As EventArgs.SaveEventArg)
+    Public Event _Save(ByVal Sender As Object, ByVal e As EventArgs.SaveEventArg)
+    Public Event _Saveing(ByVal Sender As Object, ByVal e As EventArgs.SaveEventArg)
+    Public Event _Saved(ByVal Sender As Object, ByVal e As EventArgs.SaveEventArg)
+    Public Event _SaveSqlEx(ByVal sender As Object, ByVal e As SqlException)
+    Public Event _Cancel()
+    Public Event _Canceled()
+    Public Event _Delete(ByVal Sender As Object, ByVal e As EventArgs.DeleteEventArg)
+    Public Event _Deleting(ByVal Sender As Object, ByVal e As EventArgs.DeleteEventArg)
+    Public Event _Deleted(ByVal Sender As Object, ByVal e As EventArgs.DeleteEventArg)
+    Public Event _Step()
+    Public Event _PositonChanged()
+    Public Event _BeforeSearch()
+    Public Event _SearchCanceled()
+    Public Event _Print(ByVal Sender As Object, ByVal e As EventArgs.PrintEventArg)
+    Public Event _Copy(ByVal Sender As Object, ByVal e As EventArgs.InsertEventArg)
+    Public Event _PasteCheck(ByVal Sender As Object, ByVal e As EventArgs.InsertEventArg)
+    Public Event _Paste(ByVal Sender As Object, ByVal e As EventArgs.InsertEventArg)
+    Public Event _Refresh(ByVal Sender As Object, ByVal e As EventArgs.InsertEventArg)
+    Public Event _ZoomFactorChange(ByVal Sender As Object, ByVal e As EventArgs.ZoomEventArg)
+
+#End Region
+
+#Region " Components "
+
+    Private DataFormComponents As New System.ComponentModel.Container
+    Public Connection As SqlConnection
+    Public ParentView As DataView
+    Public SearchResult As DataTable
+    Public ImageList As ImageList
+    Public ErrorProvider As ErrorProvider
+
+#End Region
+
+#Region " Variables "
+
+    Public ParentTableCM As CurrencyManager
+    Public ParentTableFilter As String = ""
+    Public ParentTableSort As String = ""
+    Public ColumnName() As String = New String() {}
+    Public ColumnCaption() As String = New String() {}
+    Public ColumnLength() As Short = New Short() {}
+    Public ColumnPrefix As String = ""
+    Public SearchResultFrm As SearchResultForm
+    Public CallForm As InsertEventHandler
+    Public AvailGrid As AvailGrid
+    ''' <summary>When set, every save and delete writes LogFields of the row to istEventLog.</summary>
+    Public Log As Boolean = False
+    Public LogFields As String = ""
+    Public TableStartPosition As Enums.StartPositions = Enums.StartPositions.First
+    Public TranIsolationLevel As IsolationLevel = IsolationLevel.ReadCommitted
+    ''' <summary>False refuses the toolbar's Close; the form's own code can still close it.</summary>
+    Public AllowClose As Boolean = True
+    Public NoConfirmOnClose As Boolean = False
+
+    'Button permissions of this form (SetNaviButtons), read by MainForm
+    Public _Steping As Boolean = True
+    Public _AddingNew As Boolean = True
+    Public _Modifying As Boolean = True
+    Public _Deleteing As Boolean = True
+    Public _Searching As Boolean = True
+    Public _PrintingPNL As Boolean = True
+    Public _Closing As Boolean = True
+
+    Private _ID As Integer = 0
+    Private _FormState As Enums.FormStates = Enums.FormStates.Browse
+    Private _FormType As Enums.FormTypes = Enums.FormTypes.DataFrom
+    Private ParentDA As SqlDataAdapter
+    Private Children As New ArrayList
+    Private PageStep As Integer = 1
+    Private Loaded As Boolean = False
+    Private QuietPosition As Boolean = False
+    Private SearchRowAdded As Boolean = False
+    Private SearchPosition As Integer = 0
+    Private SearchColors As New Hashtable
+
+    ''' <summary>One child table given by AddChildDataSource.</summary>
+    Private Class ChildSource
+        Public Table As DataTable
+        Public DA As SqlDataAdapter
+        Public ParentKey As String
+        Public ChildKey As String
+        Public AutoSave As Boolean
+    End Class
+
+#End Region
+
+#Region " Constructors "
+
+    Public Sub New()
+        MyBase.New()
+        Connection = New SqlConnection(Globals.ConnectionString)
+        ParentView = New DataView
+        SearchResult = New DataTable("Matches")
+        ImageList = New ImageList(DataFormComponents)
+        ErrorProvider = New ErrorProvider
+        ErrorProvider.ContainerControl = Me
+        KeyPreview = True
+    End Sub
+
+    ''' <summary>ID 0 means no given record.</summary>
+    Public Sub New(ByVal ID As Integer, ByVal FormType As Enums.FormTypes)
+        Me.New()
+        _ID = ID
+        _FormType = FormType
+    End Sub
+
+    Public Sub New(ByVal CallForm As Object, ByVal FormType As Enums.FormTypes)
+        Me.New()
+        _FormType = FormType
+        If TypeOf CallForm Is DataForm Then Me.CallForm = New InsertEventHandler(AddressOf CType(CallForm, DataForm).Pasted)
+    End Sub
+
+#End Region
+
+#Region " Properties "
+
+    ''' <summary>
+    ''' The key of the record. Once the form is loaded, setting it moves to that record, reloading the
+    ''' parent table when the record is not among the loaded rows.
+    ''' </summary>
+    Public Property ID() As Integer
+        Get
+            Return _ID
+        End Get
+        Set(ByVal Value As Integer)
+            _ID = Value
+            If Loaded AndAlso Not IsNothing(ParentTableCM) Then
+                Dim i As Integer = FindRow(Value)
+                If i < 0 AndAlso Not IsNothing(ParentDA) Then
+                    Reload_ParentTable()
+                    i = FindRow(Value)
+                End If
+                If i >= 0 Then MoveTo(i)
+            End If
+        End Set
+    End Property
+
+    Public Property FormState() As Enums.FormStates
+        Get
+            Return _FormState
+        End Get
+        Set(ByVal Value As Enums.FormStates)
+            Dim WasSearch As Boolean = (_FormState = Enums.FormStates.Search)
+            _FormState = Value
+            Select Case Value
+                Case Enums.FormStates.AddNew, Enums.FormStates.Modify
+                    Globals.OpenCloseInput(Me, True, "INPUT")
+                Case Enums.FormStates.Search
+                    SaveSearchColors(Me)
+                    Globals.OpenCloseInput(Me, True, "SEARCH")
+                Case Enums.FormStates.Browse, Enums.FormStates.NoData
+                    If WasSearch Then Globals.OpenCloseInput(Me, False, "SEARCH")
+                    Globals.OpenCloseInput(Me, False, "INPUT")
+            End Select
+            If WasSearch AndAlso Value <> Enums.FormStates.Search Then RestoreSearchColors()
+            RaiseEvent _FormStateChanged(Me, New EventArgs.FormStateChangedEventArg(Value))
+            TellNavigator()
+        End Set
+    End Property
+
+    Public Property FormType() As Enums.FormTypes
+        Get
+            Return _FormType
+        End Get
+        Set(ByVal Value As Enums.FormTypes)
+            _FormType = Value
+        End Set
+    End Property
+
+    ''' <summary>Object, so that the main window's own members can be reached late-bound.</summary>
+    Public Shadows Property MdiParent() As Object
+        Get
+            Return MyBase.MdiParent
+        End Get
+        Set(ByVal Value As Object)
+            MyBase.MdiParent = Value
+        End Set
+    End Property
+
+#End Region
+
+#Region " Methods called by the subclasses "
+
+    Public Sub SetNaviButtons(ByVal Steping As Boolean, ByVal AddingNew As Boolean, ByVal Modifying As Boolean, ByVal Deleting As Boolean, ByVal Searching As Boolean, ByVal Printing As Boolean, ByVal Closing As Boolean)
+        _Steping = Steping
+        _AddingNew = AddingNew
+        _Modifying = Modifying
+        _Deleteing = Deleting
+        _Searching = Searching
+        _PrintingPNL = Printing
+        _Closing = Closing
+        If Loaded Then TellNavigator()
+    End Sub
+
+    ''' <summary>
+    ''' Form whose delete is named otherwise (e.g. a storno); the form can always be closed.
+    ''' </summary>
+    Public Sub SetNaviButtons(ByVal Steping As Boolean, ByVal AddingNew As Boolean, ByVal Modifying As Boolean, ByVal Deleting As Boolean, ByVal Searching As Boolean, ByVal Printing As Boolean, ByVal DeleteText As String)
+        SetNaviButtons(Steping, AddingNew, Modifying, Deleting, Searching, Printing, True)
+    End Sub
+
+    ''' <summary>
+    ''' Loads the parent table through DA (its select parameters must be set before), sorted by Sort
+    ''' and filtered by Filter, and makes ParentTableCM.
+    ''' </summary>
+    Public Sub SetParentDataSource(ByVal DA As SqlDataAdapter, ByVal Sort As String, Optional ByVal Filter As String = "")
+        ParentDA = DA
+        ParentTableSort = Sort
+        ParentTableFilter = Filter
+        If IsNothing(ParentView.Table) Then ParentView.Table = New DataTable
+        FillTable(DA, ParentView.Table)
+        ParentView.Sort = Sort
+        ParentView.RowFilter = Filter
+        MakeParentTableCM()
+    End Sub
+
+    ''' <summary>
+    ''' Fills a lookup table. A placeholder row with EmptyText in column EmptyColumn (0 in the other
+    ''' number columns) goes first; EmptyColumn -1 means no placeholder.
+    ''' </summary>
+    Public Sub AddAssistantView(ByVal SQL As String, ByVal Table As DataTable, ByVal EmptyText As String, ByVal EmptyColumn As Integer)
+        FillAssistant(SQL, Table)
+        If EmptyColumn < 0 OrElse EmptyColumn >= Table.Columns.Count Then Exit Sub
+        Dim Row As DataRow = Table.NewRow()
+        For Each Col As DataColumn In Table.Columns
+            If IsNumberType(Col.DataType) Then
+                Row(Col) = 0
+            ElseIf Col.DataType Is GetType(String) Then
+                Row(Col) = ""
+            ElseIf Col.DataType Is GetType(Boolean) Then
+                Row(Col) = False
+            End If
+        Next
+        Row(EmptyColumn) = EmptyText
+        InsertFirst(Table, Row)
+    End Sub
+
+    ''' <summary>Fills a lookup table; the placeholder row, if any, is given in full.</summary>
+    Public Sub AddAssistantView(ByVal SQL As String, ByVal Table As DataTable, ByVal ParamArray EmptyRow() As Object)
+        FillAssistant(SQL, Table)
+        If IsNothing(EmptyRow) OrElse EmptyRow.Length = 0 Then Exit Sub
+        ' The whole row may also come as one Object array.
+        If EmptyRow.Length = 1 AndAlso TypeOf EmptyRow(0) Is Object() Then EmptyRow = CType(EmptyRow(0), Object())
+        Dim Row As DataRow = Table.NewRow()
+        For i As Integer = 0 To Math.Min(EmptyRow.Length, Table.Columns.Count) - 1
+            Row(i) = IIf(IsNothing(EmptyRow(i)), DBNull.Value, EmptyRow(i))
+        Next
+        InsertFirst(Table, Row)
+    End Sub
+
+    ''' <summary>
+    ''' Detail rows of the current parent record: DA is filled with ChildKey = the parent's ParentKey
+    ''' at every position. AutoSave children are saved with the parent, in its transaction.
+    ''' </summary>
+    Public Sub AddChildDataSource(ByVal Child As DataTable, ByVal DA As SqlDataAdapter, ByVal ParentKey As String, ByVal ChildKey As String, ByVal AutoSave As Boolean)
+        Dim c As New ChildSource
+        c.Table = Child
+        c.DA = DA
+        c.ParentKey = ParentKey
+        c.ChildKey = ChildKey
+        c.AutoSave = AutoSave
+        Children.Add(c)
+        If Not IsNothing(ParentTableCM) Then LoadChild(c)
+    End Sub
+
+    ''' <summary>
+    ''' Columns of the search result list. The first field is the key (xxx_UniId); its prefix xxx
+    ''' names the key column of the results.
+    ''' </summary>
+    Public Sub InitSearch(ByVal Captions() As String, ByVal Fields() As String, ByVal Widths() As Short)
+        ColumnCaption = Captions
+        ColumnName = Fields
+        ColumnLength = Widths
+        If Fields.Length > 0 Then ColumnPrefix = Fields(0).Replace("_UniId", "")
+    End Sub
+
+    ''' <summary>Refills the parent table and stays on the same record where it still exists.</summary>
+    Public Sub Reload_ParentTable()
+        If IsNothing(ParentDA) Then Exit Sub
+        Dim Key As Object = CurrentKey()
+        QuietPosition = True
+        Try
+            ParentView.Table.Clear()
+            FillTable(ParentDA, ParentView.Table)
+            ParentView.RowFilter = ParentTableFilter
+            If IsNothing(ParentTableCM) Then MakeParentTableCM()
+            ParentTableCM.Refresh()
+            Dim i As Integer = -1
+            If Not IsNothing(Key) Then i = FindRow(Key)
+            If i >= 0 Then ParentTableCM.Position = i
+        Finally
+            QuietPosition = False
+        End Try
+        PositionChanged()
+        If _FormState = Enums.FormStates.Browse Or _FormState = Enums.FormStates.NoData Then FormState = BrowseOrNoData()
+    End Sub
+
+    ''' <summary>Up and Down (and PageUp/PageDown) step n records.</summary>
+    Public Sub SetPageing(ByVal n As Integer)
+        If n > 0 Then PageStep = n
+    End Sub
+
+    Public Sub _Move(ByVal Button As Enums.NavigatorButtons)
+        If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 Then Exit Sub
+        Dim NewPosition As Integer = ParentTableCM.Position
+        Select Case Button
+            Case Enums.NavigatorButtons.TopBTN
+                NewPosition = 0
+            Case Enums.NavigatorButtons.UpBTN
+                NewPosition = Math.Max(0, NewPosition - PageStep)
+            Case Enums.NavigatorButtons.DownBTN
+                NewPosition = Math.Min(ParentTableCM.Count - 1, NewPosition + PageStep)
+            Case Enums.NavigatorButtons.BottomBTN
+                NewPosition = ParentTableCM.Count - 1
+        End Select
+        MoveTo(NewPosition)
+        RaiseEvent _Step()
+    End Sub
+
+    Public Sub SetZoomFactor(ByVal ZoomFactor As Enums.ZoomFactors)
+        RaiseEvent _ZoomFactorChange(Me, New EventArgs.ZoomEventArg(ZoomFactor))
+    End Sub
+
+    ''' <summary>A form opened from this one hands its record back here.</summary>
+    Public Sub Pasted(ByVal Sender As Object, ByVal e As EventArgs.InsertEventArg)
+        RaiseEvent _PasteCheck(Sender, e)
+        If e.Cancel Then Exit Sub
+        RaiseEvent _Paste(Sender, e)
+    End Sub
+
+#End Region
+
+#Region " Navigator "
+
+    ''' <summary>The one entry point of every toolbar command.</summary>
+    Public Sub NavigatorEvents(ByVal e As EventArgs.NavigatorEventTypeEventArg)
+        Select Case e.NavigatorEventType
+            Case Enums.NavigatorEventTypes.Move
+                _Move(e.NavigatorButton)
+            Case Enums.NavigatorEventTypes.Edit
+                Select Case e.NavigatorButton
+                    Case Enums.NavigatorButtons.AddNewBTN
+                        DoAddNew()
+                    Case Enums.NavigatorButtons.ModifyBTN
+                        DoModify()
+                    Case Enums.NavigatorButtons.DeleteBTN
+                        DoDelete()
+                    Case Enums.NavigatorButtons.SaveBTN
+                        DoSave()
+                    Case Enums.NavigatorButtons.CancelSaveBTN
+                        DoCancel()
+                End Select
+            Case Enums.NavigatorEventTypes.Search
+                Select Case e.NavigatorButton
+                    Case Enums.NavigatorButtons.SearchBTN
+                        DoSearch()
+                    Case Enums.NavigatorButtons.SeekBTN
+                        DoSeek()
+                    Case Enums.NavigatorButtons.CancelSearchBTN
+                        DoCancelSearch()
+                End Select
+            Case Enums.NavigatorEventTypes.Print
+                RaiseEvent _Print(Me, New EventArgs.PrintEventArg(False, e.NavigatorButton))
+            Case Enums.NavigatorEventTypes.Close
+                If e.NavigatorButton = Enums.NavigatorButtons.InsertBTN Then
+                    DoPaste()
+                ElseIf AllowClose Then
+                    Close()
+                End If
+        End Select
+    End Sub
+
+    Private Sub DoAddNew()
+        If IsNothing(ParentTableCM) Then Exit Sub
+        ErrorProvider.SetError(Me, "")
+        QuietPosition = True
+        Try
+            ParentTableCM.AddNew()
+        Finally
+            QuietPosition = False
+        End Try
+        ClearChildren()
+        RaiseEvent _AddNew()
+        FormState = Enums.FormStates.AddNew
+    End Sub
+
+    Private Sub DoModify()
+        If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 Then Exit Sub
+        Dim e As New CancelEventArgs(False)
+        RaiseEvent _BeforeModify(Me, e)
+        If e.Cancel Then Exit Sub
+        FormState = Enums.FormStates.Modify
+        RaiseEvent _Modify()
+    End Sub
+
+    ''' <summary>
+    ''' Validates and writes the parent row and the AutoSave children in one transaction; _Saveing
+    ''' joins it. A SqlException rolls everything back and leaves the form in SaveFailed.
+    ''' </summary>
+    Private Sub DoSave()
+        Dim e As New EventArgs.SaveEventArg(False, Nothing)
+        RaiseEvent _BeforeSaveing(Me, e)
+        If e.Cancel Then Exit Sub
+        Try
+            ParentTableCM.EndCurrentEdit()
+            For Each c As ChildSource In Children
+                BindingContext(c.Table).EndCurrentEdit()
+            Next
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Text)
+            Exit Sub
+        End Try
+
+        Dim WasOpen As Boolean = (Connection.State = ConnectionState.Open)
+        Dim Tran As SqlTransaction = Nothing
+        Dim Row As DataRowView = Nothing
+        If ParentTableCM.Count > 0 AndAlso ParentTableCM.Position >= 0 Then Row = CType(ParentTableCM.Current, DataRowView)
+        Try
+            If Not WasOpen Then Connection.Open()
+            Tran = Connection.BeginTransaction(TranIsolationLevel)
+            e.Transaction = Tran
+            RaiseEvent _Save(Me, e)
+            If e.Cancel Then
+                Tran.Rollback()
+                Exit Sub
+            End If
+            Dim OldKey As Object = Nothing
+            If Not IsNothing(Row) Then OldKey = Row.Row.Item(KeyColumn)
+            UpdateTable(ParentDA, ParentView.Table, Tran)
+            For Each c As ChildSource In Children
+                If c.AutoSave Then
+                    If Not IsNothing(Row) Then SetChildKeys(c, Row, OldKey)
+                    UpdateTable(c.DA, c.Table, Tran)
+                End If
+            Next
+            RaiseEvent _Saveing(Me, e)
+            If e.Cancel Then
+                Tran.Rollback()
+                Exit Sub
+            End If
+            If Log AndAlso Not IsNothing(Row) Then
+                Globals.WriteToLog(IIf(_FormState = Enums.FormStates.AddNew, 1, 2), Name, LogText(Row), "", "", "", New SqlCommand("", Connection, Tran))
+            End If
+            Tran.Commit()
+        Catch ex As SqlException
+            Try
+                Tran.Rollback()
+            Catch
+            End Try
+            If Not WasOpen Then Connection.Close()
+            FormState = Enums.FormStates.SaveFailed
+            RaiseEvent _SaveSqlEx(Me, ex)
+            Exit Sub
+        Catch ex As Exception
+            Try
+                If Not IsNothing(Tran) AndAlso Not IsNothing(Tran.Connection) Then Tran.Rollback()
+            Catch
+            End Try
+            If Not WasOpen Then Connection.Close()
+            FormState = Enums.FormStates.SaveFailed
+            Globals.Log(ex, ex.Message, Name)
+            Exit Sub
+        End Try
+        If Not WasOpen Then Connection.Close()
+
+        e.Transaction = Nothing
+        RaiseEvent _Saved(Me, e)
+        If e.Cancel Then
+            ParentView.Table.RejectChanges()
+        Else
+            ParentView.Table.AcceptChanges()
+            For Each c As ChildSource In Children
+                If c.AutoSave Then c.Table.AcceptChanges()
+            Next
+            If Not IsNothing(Row) AndAlso Not IsNothing(Row.Row.Table.Columns(KeyColumn)) AndAlso Row.Row.RowState <> DataRowState.Detached Then
+                If IsNumeric(Row.Row.Item(KeyColumn)) Then _ID = CInt(Row.Row.Item(KeyColumn))
+            End If
+        End If
+        FormState = BrowseOrNoData()
+        PositionChanged()
+    End Sub
+
+    Private Sub DoCancel()
+        RaiseEvent _Cancel()
+        ParentTableCM.CancelCurrentEdit()
+        ParentView.Table.RejectChanges()
+        For Each c As ChildSource In Children
+            BindingContext(c.Table).CancelCurrentEdit()
+            c.Table.RejectChanges()
+        Next
+        Globals.ClearErrorsRecursive(Me, ErrorProvider, False, False)
+        ParentTableCM.Refresh()
+        FormState = BrowseOrNoData()
+        PositionChanged()
+        RaiseEvent _Canceled()
+    End Sub
+
+    ''' <summary>
+    ''' Asks with the handler's text, then deletes the row, or writes it back as it stands for a
+    ''' logical delete (OperationTypes.Update), in a transaction.
+    ''' </summary>
+    Private Sub DoDelete()
+        If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 Then Exit Sub
+        Dim e As New EventArgs.DeleteEventArg(False, "Biztosan törli a kiválasztott rekordot?")
+        RaiseEvent _Delete(Me, e)
+        If e.Cancel Then Exit Sub
+        If MsgBox(e.ConfirmMessage, MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, Text) <> MsgBoxResult.Yes Then
+            ParentTableCM.CancelCurrentEdit()
+            ParentView.Table.RejectChanges()
+            ParentTableCM.Refresh()
+            Exit Sub
+        End If
+        RaiseEvent _Deleting(Me, e)
+        If e.Cancel Then
+            ParentTableCM.CancelCurrentEdit()
+            ParentView.Table.RejectChanges()
+            ParentTableCM.Refresh()
+            Exit Sub
+        End If
+        Dim Row As DataRowView = CType(ParentTableCM.Current, DataRowView)
+        Dim LogLine As String = LogText(Row)
+        Dim Position As Integer = ParentTableCM.Position
+        QuietPosition = True
+        Dim WasOpen As Boolean = (Connection.State = ConnectionState.Open)
+        Dim Tran As SqlTransaction = Nothing
+        Try
+            If e.Operation = Enums.OperationTypes.Delete Then
+                ParentTableCM.RemoveAt(Position)
+            Else
+                ParentTableCM.EndCurrentEdit()
+            End If
+            If Not WasOpen Then Connection.Open()
+            Tran = Connection.BeginTransaction(TranIsolationLevel)
+            UpdateTable(ParentDA, ParentView.Table, Tran)
+            If Log Then Globals.WriteToLog(3, Name, LogLine, "", "", "", New SqlCommand("", Connection, Tran))
+            Tran.Commit()
+            ParentView.Table.AcceptChanges()
+        Catch ex As Exception
+            Try
+                If Not IsNothing(Tran) AndAlso Not IsNothing(Tran.Connection) Then Tran.Rollback()
+            Catch
+            End Try
+            ParentView.Table.RejectChanges()
+            Globals.Log(ex, ex.Message, Name)
+        Finally
+            If Not WasOpen Then Connection.Close()
+            QuietPosition = False
+        End Try
+        ParentTableCM.Refresh()
+        If ParentTableCM.Count > 0 Then ParentTableCM.Position = Math.Min(Position, ParentTableCM.Count - 1)
+        FormState = BrowseOrNoData()
+        PositionChanged()
+        RaiseEvent _Deleted(Me, e)
+    End Sub
+
+    ''' <summary>
+    ''' Search mode: the bound controls show an empty row to type the conditions into; the controls
+    ''' tagged SEARCH are opened.
+    ''' </summary>
+    Private Sub DoSearch()
+        RaiseEvent _BeforeSearch()
+        SearchRowAdded = False
+        If Not IsNothing(ParentTableCM) Then
+            SearchPosition = ParentTableCM.Position
+            If ParentView.AllowNew Then
+                QuietPosition = True
+                Try
+                    ParentTableCM.AddNew()
+                    SearchRowAdded = True
+                Finally
+                    QuietPosition = False
+                End Try
+            End If
+        End If
+        FormState = Enums.FormStates.Search
+    End Sub
+
+    ''' <summary>
+    ''' Runs the parent adapter's procedure with the conditions of the SEARCH controls (GenCmd). One
+    ''' hit moves to it; several open the result list.
+    ''' </summary>
+    Private Sub DoSeek()
+        Dim Conditions As String = Globals.GenCmd(Me)
+        EndSearchRow()
+        If Conditions.StartsWith(",") Then Conditions = Conditions.Substring(1)
+        SearchResult.Rows.Clear()
+        SearchResult.Columns.Clear()
+        Try
+            Dim Cmd As New SqlCommand("EXEC " & ParentDA.SelectCommand.CommandText & " " & Conditions.Trim, Connection)
+            Dim DA As New SqlDataAdapter(Cmd)
+            DA.Fill(SearchResult)
+        Catch ex As Exception
+            FormState = BrowseOrNoData()
+            Globals.Log(ex, ex.Message, Name, "EXEC " & ParentDA.SelectCommand.CommandText & " " & Conditions)
+            Exit Sub
+        End Try
+        FormState = BrowseOrNoData()
+        Select Case SearchResult.Rows.Count
+            Case 0
+                MsgBox("Nincs a feltételeknek megfelelő rekord.", MsgBoxStyle.Information, Text)
+                PositionChanged()
+            Case 1
+                ID = CInt(SearchResult.Rows(0).Item(KeyColumnOf(SearchResult)))
+            Case Else
+                If Not IsNothing(SearchResultFrm) Then SearchResultFrm.Close()
+                SearchResultFrm = New SearchResultForm(Me)
+                If TypeOf MdiParent Is MainForm Then
+                    MdiParent.FormBirth(SearchResultFrm, Nothing)
+                Else
+                    SearchResultFrm.Show()
+                End If
+        End Select
+    End Sub
+
+    Private Sub DoCancelSearch()
+        EndSearchRow()
+        FormState = BrowseOrNoData()
+        PositionChanged()
+        RaiseEvent _SearchCanceled()
+    End Sub
+
+    Private Sub EndSearchRow()
+        If SearchRowAdded Then
+            QuietPosition = True
+            Try
+                ParentTableCM.CancelCurrentEdit()
+                If ParentTableCM.Count > 0 Then ParentTableCM.Position = Math.Min(SearchPosition, ParentTableCM.Count - 1)
+            Finally
+                QuietPosition = False
+            End Try
+            SearchRowAdded = False
+        End If
+    End Sub
+
+    ''' <summary>Hands the current record to the form that opened this one (InsertForm).</summary>
+    Private Sub DoPaste()
+        If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 Then Exit Sub
+        Dim e As New EventArgs.InsertEventArg(False, CType(ParentTableCM.Current, DataRowView), AvailGrid, True)
+        RaiseEvent _Copy(Me, e)
+        If e.Cancel Then Exit Sub
+        If Not IsNothing(CallForm) Then CallForm.Invoke(Me, e)
+        If e.Close AndAlso Not e.Cancel Then Close()
+    End Sub
+
+#End Region
+
+#Region " Form events "
+
+    ''' <summary>
+    ''' _InitializeDataForm runs before the Load handlers, so they find the tables loaded.
+    ''' </summary>
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        If Not DesignMode Then
+            RaiseEvent _InitializeDataForm()
+            If IsNothing(ParentTableCM) AndAlso Not IsNothing(ParentView.Table) Then MakeParentTableCM()
+            Loaded = True
+            If Not IsNothing(ParentTableCM) AndAlso ParentTableCM.Count > 0 Then
+                Dim i As Integer = -1
+                If _ID > 0 Then i = FindRow(_ID)
+                If i < 0 Then
+                    If TableStartPosition = Enums.StartPositions.Last Then i = ParentTableCM.Count - 1 Else i = 0
+                End If
+                QuietPosition = True
+                ParentTableCM.Position = i
+                QuietPosition = False
+                LoadChildren()
+            End If
+            FormState = BrowseOrNoData()
+            PositionChanged()
+        End If
+        MyBase.OnLoad(e)
+    End Sub
+
+    Protected Overrides Sub OnActivated(ByVal e As System.EventArgs)
+        MyBase.OnActivated(e)
+        If TypeOf MdiParent Is MainForm AndAlso Visible Then CType(MdiParent, MainForm).WhichForm = Me
+    End Sub
+
+    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+        MyBase.OnKeyDown(e)
+        If TypeOf MdiParent Is MainForm Then CType(MdiParent, MainForm).CheckShortCut(Me, e)
+    End Sub
+
+    ''' <summary>Unsaved changes are confirmed unless NoConfirmOnClose.</summary>
+    Protected Overrides Sub OnClosing(ByVal e As CancelEventArgs)
+        If Not NoConfirmOnClose AndAlso (_FormState = Enums.FormStates.AddNew Or _FormState = Enums.FormStates.Modify Or _FormState = Enums.FormStates.SaveFailed) Then
+            If MsgBox("A módosítások elvesznek. Bezárja az ablakot?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, Text) <> MsgBoxResult.Yes Then
+                e.Cancel = True
+            End If
+        End If
+        MyBase.OnClosing(e)
+    End Sub
+
+    ''' <summary>The main window forgets this form and the calling form comes back.</summary>
+    Protected Overrides Sub OnClosed(ByVal e As System.EventArgs)
+        MyBase.OnClosed(e)
+        If Not IsNothing(SearchResultFrm) Then SearchResultFrm.Close()
+        If TypeOf MdiParent Is MainForm Then CType(MdiParent, MainForm).FormDeath(Me)
+        If Not IsNothing(CallForm) AndAlso TypeOf CallForm.Target Is DataForm Then
+            CType(CallForm.Target, DataForm).CalledFormClosed(Me)
+        End If
+    End Sub
+
+    ''' <summary>A form opened from this one has closed: show again and reload unless _Refresh cancels.</summary>
+    Friend Sub CalledFormClosed(ByVal Child As DataForm)
+        If IsDisposed Then Exit Sub
+        Show()
+        Activate()
+        Dim e As New EventArgs.InsertEventArg(False, Nothing, Nothing, False)
+        RaiseEvent _Refresh(Child, e)
+        If Not e.Cancel AndAlso (_FormState = Enums.FormStates.Browse Or _FormState = Enums.FormStates.NoData) Then Reload_ParentTable()
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            DataFormComponents.Dispose()
+            ErrorProvider.Dispose()
+            Connection.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+#End Region
+
+#Region " Helpers "
+
+    Private Sub TellNavigator()
+        If TypeOf MdiParent Is MainForm Then
+            Dim Main As MainForm = CType(MdiParent, MainForm)
+            If Main.WhichForm Is Me Then Main.NavigatorState = _FormState
+        End If
+    End Sub
+
+    Private Function BrowseOrNoData() As Enums.FormStates
+        If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 Then Return Enums.FormStates.NoData
+        Return Enums.FormStates.Browse
+    End Function
+
+    Private Sub MakeParentTableCM()
+        ParentTableCM = CType(BindingContext(ParentView), CurrencyManager)
+        RemoveHandler ParentTableCM.PositionChanged, AddressOf ParentTableCM_PositionChanged
+        AddHandler ParentTableCM.PositionChanged, AddressOf ParentTableCM_PositionChanged
+    End Sub
+
+    ''' <summary>A move by a bound list or by code also counts as a change of record.</summary>
+    Private Sub ParentTableCM_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Loaded AndAlso Not QuietPosition AndAlso (_FormState = Enums.FormStates.Browse Or _FormState = Enums.FormStates.NoData) Then
+            PositionChanged()
+        End If
+    End Sub
+
+    Private Sub MoveTo(ByVal Position As Integer)
+        QuietPosition = True
+        Try
+            ParentTableCM.Position = Position
+        Finally
+            QuietPosition = False
+        End Try
+        PositionChanged()
+    End Sub
+
+    Private Sub PositionChanged()
+        If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 OrElse ParentTableCM.Position < 0 Then
+            ClearChildren()
+            Exit Sub
+        End If
+        LoadChildren()
+        RaiseEvent _PositonChanged()
+    End Sub
+
+    Private Sub LoadChildren()
+        For Each c As ChildSource In Children
+            LoadChild(c)
+        Next
+    End Sub
+
+    Private Sub LoadChild(ByVal c As ChildSource)
+        If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 OrElse ParentTableCM.Position < 0 Then Exit Sub
+        Dim Current As DataRowView = CType(ParentTableCM.Current, DataRowView)
+        If Not Current.Row.Table.Columns.Contains(c.ParentKey) Then Exit Sub
+        Dim Value As Object = Current.Row.Item(c.ParentKey)
+        Dim Params As SqlParameterCollection = c.DA.SelectCommand.Parameters
+        If Params.Contains("@" & c.ChildKey) Then
+            Params("@" & c.ChildKey).Value = Value
+        Else
+            For Each p As SqlParameter In Params
+                If p.Direction = ParameterDirection.Input Then p.Value = Value
+            Next
+        End If
+        c.Table.Clear()
+        FillTable(c.DA, c.Table)
+    End Sub
+
+    Private Sub ClearChildren()
+        For Each c As ChildSource In Children
+            c.Table.Clear()
+        Next
+    End Sub
+
+    ''' <summary>New detail rows take the parent's key once the parent has its own.</summary>
+    Private Sub SetChildKeys(ByVal c As ChildSource, ByVal Parent As DataRowView, ByVal OldKey As Object)
+        If Not Parent.Row.Table.Columns.Contains(c.ParentKey) OrElse Not c.Table.Columns.Contains(c.ChildKey) Then Exit Sub
+        Dim NewKey As Object = Parent.Row.Item(c.ParentKey)
+        For Each r As DataRow In c.Table.Rows
+            If r.RowState = DataRowState.Added Then
+                If IsDBNull(r(c.ChildKey)) OrElse (Not IsNothing(OldKey) AndAlso r(c.ChildKey).Equals(OldKey)) Then r(c.ChildKey) = NewKey
+            End If
+        Next
+    End Sub
+
+    Private Sub FillTable(ByVal DA As SqlDataAdapter, ByVal Table As DataTable)
+        If IsNothing(DA.SelectCommand.Connection) Then DA.SelectCommand.Connection = Connection
+        If Globals.DataAdapterTimeout > 0 Then DA.SelectCommand.CommandTimeout = Globals.DataAdapterTimeout
+        DA.Fill(Table)
+    End Sub
+
+    Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable)
+        Table.Clear()
+        Dim DA As New SqlDataAdapter(SQL, Connection)
+        If Globals.DataAdapterTimeout > 0 Then DA.SelectCommand.CommandTimeout = Globals.DataAdapterTimeout
+        DA.Fill(Table)
+    End Sub
+
+    ''' <summary>Writes the table's changes in Tran; the rows are accepted only after the commit.</summary>
+    Private Sub UpdateTable(ByVal DA As SqlDataAdapter, ByVal Table As DataTable, ByVal Tran As SqlTransaction)
+        If IsNothing(DA) Then Exit Sub
+        For Each Cmd As SqlCommand In New SqlCommand() {DA.InsertCommand, DA.UpdateCommand, DA.DeleteCommand, DA.SelectCommand}
+            If Not IsNothing(Cmd) Then
+                Cmd.Connection = Tran.Connection
+                Cmd.Transaction = Tran
+            End If
+        Next
+        DA.AcceptChangesDuringUpdate = False
+        Try
+            DA.Update(Table)
+        Finally
+            If Not IsNothing(DA.SelectCommand) Then DA.SelectCommand.Transaction = Nothing
+        End Try
+    End Sub
+
+    Private Shared Sub InsertFirst(ByVal Table As DataTable, ByVal Row As DataRow)
+        Table.Rows.InsertAt(Row, 0)
+        Row.AcceptChanges()
+    End Sub
+
+    Private Shared Function IsNumberType(ByVal t As Type) As Boolean
+        Return t Is GetType(Integer) OrElse t Is GetType(Short) OrElse t Is GetType(Long) OrElse t Is GetType(Byte) OrElse t Is GetType(Decimal) OrElse t Is GetType(Double) OrElse t Is GetType(Single)
+    End Function
+
+    ''' <summary>The key column: the table's primary key, else ColumnPrefix_UniId, else the first column.</summary>
+    Private Function KeyColumn() As String
+        If IsNothing(ParentView.Table) Then Return ""
+        Return KeyColumnOf(ParentView.Table)
+    End Function
+
+    Private Function KeyColumnOf(ByVal Table As DataTable) As String
+        If Table.PrimaryKey.Length = 1 AndAlso Table.Columns.Contains(Table.PrimaryKey(0).ColumnName) Then Return Table.PrimaryKey(0).ColumnName
+        If ColumnPrefix <> "" AndAlso Table.Columns.Contains(ColumnPrefix & "_UniId") Then Return ColumnPrefix & "_UniId"
+        If Not IsNothing(ParentView.Table) AndAlso ParentView.Table.PrimaryKey.Length = 1 AndAlso Table.Columns.Contains(ParentView.Table.PrimaryKey(0).ColumnName) Then Return ParentView.Table.PrimaryKey(0).ColumnName
+        For Each c As DataColumn In Table.Columns
+            If c.ColumnName.EndsWith("_UniId") Then Return c.ColumnName
+        Next
+        Return Table.Columns(0).ColumnName
+    End Function
+
+    Private Function CurrentKey() As Object
+        If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 OrElse ParentTableCM.Position < 0 Then Return Nothing
+        Return CType(ParentTableCM.Current, DataRowView).Row.Item(KeyColumn)
+    End Function
+
+    ''' <summary>Index in ParentView of the row whose key is Key, or -1.</summary>
+    Private Function FindRow(ByVal Key As Object) As Integer
+        If IsNothing(ParentView.Table) OrElse ParentView.Table.Columns.Count = 0 Then Return -1
+        Dim Column As String = KeyColumn()
+        For i As Integer = 0 To ParentView.Count - 1
+            Dim v As Object = ParentView(i).Row.Item(Column)
+            If Not IsDBNull(v) AndAlso v.ToString = Key.ToString Then Return i
+        Next
+        Return -1
+    End Function
+
+    Private Function LogText(ByVal Row As DataRowView) As String
+        Dim s As String = ""
+        For Each f As String In LogFields.Split(","c)
+            If f.Trim <> "" AndAlso Row.Row.Table.Columns.Contains(f.Trim) Then
+                Dim r As DataRow = Row.Row
+                Dim v As Object
+                If r.RowState = DataRowState.Deleted Then v = r(f.Trim, DataRowVersion.Original) Else v = r(f.Trim)
+                s &= IIf(s = "", "", ", ") & v.ToString
+            End If
+        Next
+        Return s
+    End Function
+
+    Private Sub SaveSearchColors(ByVal Parent As Control)
+        For Each c As Control In Parent.Controls
+            If Not SearchColors.ContainsKey(c) Then SearchColors(c) = c.BackColor
+            SaveSearchColors(c)
+        Next
+    End Sub
+
+    Private Sub RestoreSearchColors()
+        For Each c As Control In SearchColors.Keys
+            c.BackColor = CType(SearchColors(c), Color)
+        Next
+        SearchColors.Clear()
+    End Sub
+
+#End Region
+
+End Class
