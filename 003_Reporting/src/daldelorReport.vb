@@ -1072,7 +1072,7 @@ Public Class daldelorReport
             Next
             Return Nothing
         Catch ex As Exception
-            Log(ex, "Hiba a (getControlFromName) függvényben", Me.GetType.ToString)
+            CaltaVik.Globals.Log(ex, "Hiba a (getControlFromName) függvényben", Me.GetType.ToString)
         End Try
     End Function
 

@@ -142,7 +142,7 @@ Partial Public Class daldelorInsurancePolicy
             End If
         Catch Exc As Exception
             If Not IsNothing(SqlTrans) Then SqlTrans.Rollback()
-            Log(Exc, "Hiba történt a bizonylat generálása során.", "daldelorInsurancePolicy", SQLStr)
+            CaltaVik.Globals.Log(Exc, "Hiba történt a bizonylat generálása során.", "daldelorInsurancePolicy", SQLStr)
         Finally
             ' The connection is closed on every path, including when it was already open before
             ' this handler ran.
