@@ -627,6 +627,13 @@ CREATE TABLE dbo.istVATChange (
 )
 GO
 
+CREATE TABLE dbo.istPretenceType (
+    pretype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    pretype_SysActive bit NOT NULL DEFAULT (1),
+    pretype_Name nvarchar(50)
+)
+GO
+
 CREATE TABLE dbo.istPretence (
     pretence_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     pretence_TechId int,

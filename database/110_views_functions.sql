@@ -45,3 +45,16 @@ LEFT OUTER JOIN istEventType ON istEventType.eventtype_UniId = istEventLog.event
 LEFT OUTER JOIN istOffice ON istOffice.office_TechId = istEventLog.eventlog_office_TechId AND istOffice.office_SysActive = 1
 LEFT OUTER JOIN istUser ON istUser.user_TechId = istEventLog.eventlog_user_TechId AND istUser.user_SysActive = 1
 GO
+
+-- The "Jogcímek" report (istReport 1, PrintViewDS.isvPretence): each pretence with its type.
+CREATE VIEW dbo.isvPretence
+AS
+SELECT istPretence.pretence_Name AS Megnevezes, istPretenceType.pretype_Name AS Tipus,
+    istPretence.pretence_UniId, istPretence.pretence_TechId, istPretence.pretence_SysActive,
+    istPretence.pretence_pretencetype_UniId, istPretence.pretence_Name, istPretence.pretence_LedgerNumInterior,
+    istPretence.pretence_LedgerNumEU, istPretence.pretence_LedgerNumNonEU, istPretence.pretence_LedgerNumVAT,
+    istPretence.pretence_CenterView, istPretence.pretence_PlantCode, istPretence.pretence_Package,
+    istPretenceType.pretype_UniId, istPretenceType.pretype_SysActive, istPretenceType.pretype_Name
+FROM istPretence
+LEFT OUTER JOIN istPretenceType ON istPretenceType.pretype_UniId = istPretence.pretence_pretencetype_UniId
+GO

@@ -298,12 +298,23 @@ INSERT INTO istTemplateText (templtext_UniId, templtext_Name, templtext_Value, t
 SET IDENTITY_INSERT dbo.istTemplateText OFF
 GO
 
+-- Reports (daldelorReport): categories, and one report whose layout is Reports\Jogcimek.rpt.
 SET IDENTITY_INSERT dbo.istReportCategory ON
 INSERT INTO istReportCategory (repcat_UniId, repcat_Name) VALUES (1, 'Foglalások')
 INSERT INTO istReportCategory (repcat_UniId, repcat_Name) VALUES (2, 'Pénzügy')
 INSERT INTO istReportCategory (repcat_UniId, repcat_Name) VALUES (3, 'Biztosítás')
 INSERT INTO istReportCategory (repcat_UniId, repcat_Name) VALUES (4, 'Rendszer')
 SET IDENTITY_INSERT dbo.istReportCategory OFF
+GO
+
+SET IDENTITY_INSERT dbo.istReport ON
+INSERT INTO istReport (rep_UniId, rep_repcat_UniId, rep_rule_UniId, rep_Name, rep_Desc, rep_ReportFileName, rep_ReportDSName) VALUES (1, 2, 111, 'Jogcímek', 'A jogcímek listája típusukkal és főkönyvi számaikkal.', 'Jogcimek.rpt', 'PrintViewDS')
+SET IDENTITY_INSERT dbo.istReport OFF
+GO
+
+SET IDENTITY_INSERT dbo.istReportTable ON
+INSERT INTO istReportTable (reptab_UniId, reptab_rep_UniId, reptab_TableName, reptab_Query) VALUES (1, 1, 'isvPretence', 'SELECT * FROM isvPretence WHERE pretence_SysActive=1 ORDER BY pretence_Name')
+SET IDENTITY_INSERT dbo.istReportTable OFF
 GO
 
 -- List screens (daldelorListForm): 1 invoices, 2 supplier invoices, 3 event log (the FormTypes list ids), 4 reservations, 5 vouchers.
