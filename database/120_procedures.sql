@@ -249,7 +249,7 @@ CREATE PROCEDURE dbo.istCenterSP_Update
 AS
 UPDATE istCenter
 SET center_TechId = @center_TechId,
-    center_SysActive = @center_SysActive,
+    center_SysActive = ISNULL(@center_SysActive, 1),
     center_MiteNia_UniId = @center_MiteNia_UniId,
     center_trag_UniId = @center_trag_UniId,
     center_Name = @center_Name,
@@ -275,132 +275,132 @@ SET center_TechId = @center_TechId,
     center_ModifyFee = @center_ModifyFee,
     center_CancelFee = @center_CancelFee,
     center_StornoFee = @center_StornoFee,
-    center_StornoNone = @center_StornoNone,
-    center_StornoInc = @center_StornoInc,
-    center_StornoAdd = @center_StornoAdd,
+    center_StornoNone = ISNULL(@center_StornoNone, 0),
+    center_StornoInc = ISNULL(@center_StornoInc, 0),
+    center_StornoAdd = ISNULL(@center_StornoAdd, 0),
     center_StornoDateFrom = @center_StornoDateFrom,
-    center_CurrencyEnabled = @center_CurrencyEnabled,
-    center_ReceiptRequired = @center_ReceiptRequired,
-    center_DetailedInvoice = @center_DetailedInvoice,
-    center_ShowPaymentInvoice = @center_ShowPaymentInvoice,
-    center_ShowMite = @center_ShowMite,
+    center_CurrencyEnabled = ISNULL(@center_CurrencyEnabled, 0),
+    center_ReceiptRequired = ISNULL(@center_ReceiptRequired, 0),
+    center_DetailedInvoice = ISNULL(@center_DetailedInvoice, 0),
+    center_ShowPaymentInvoice = ISNULL(@center_ShowPaymentInvoice, 0),
+    center_ShowMite = ISNULL(@center_ShowMite, 0),
     center_defaultcurrency_UniId = @center_defaultcurrency_UniId,
     center_bookkeeper_UniId = @center_bookkeeper_UniId,
     center_QUALARAFilePath = @center_QUALARAFilePath,
     center_NUraIP = @center_NUraIP,
     center_NALogin = @center_NALogin,
     center_NAPassword = @center_NAPassword,
-    center_FinancialClose = @center_FinancialClose,
+    center_FinancialClose = ISNULL(@center_FinancialClose, 0),
     center_CompanyLogo = @center_CompanyLogo,
-    center_Lock = @center_Lock,
+    center_Lock = ISNULL(@center_Lock, 0),
     center_VersionMajor = @center_VersionMajor,
     center_VersionMinor = @center_VersionMinor,
     center_VersionBuild = @center_VersionBuild,
     center_PdfFilesPath = @center_PdfFilesPath,
-    center_BookKeepingMarkDelivered = @center_BookKeepingMarkDelivered,
-    center_UsePartnerBookingCode = @center_UsePartnerBookingCode,
-    center_InvoiceAdvance = @center_InvoiceAdvance,
-    center_InvoicePaymentrequest = @center_InvoicePaymentrequest,
-    center_InvoiceOppress = @center_InvoiceOppress,
-    center_InvoiceNumberYearly = @center_InvoiceNumberYearly,
-    center_CashReceiptNumberYearly = @center_CashReceiptNumberYearly,
+    center_BookKeepingMarkDelivered = ISNULL(@center_BookKeepingMarkDelivered, 0),
+    center_UsePartnerBookingCode = ISNULL(@center_UsePartnerBookingCode, 0),
+    center_InvoiceAdvance = ISNULL(@center_InvoiceAdvance, 0),
+    center_InvoicePaymentrequest = ISNULL(@center_InvoicePaymentrequest, 0),
+    center_InvoiceOppress = ISNULL(@center_InvoiceOppress, 0),
+    center_InvoiceNumberYearly = ISNULL(@center_InvoiceNumberYearly, 0),
+    center_CashReceiptNumberYearly = ISNULL(@center_CashReceiptNumberYearly, 0),
     center_FinancialCloseDate = @center_FinancialCloseDate,
-    center_InvoiceMargin = @center_InvoiceMargin,
-    center_ClientCodeIsNumber = @center_ClientCodeIsNumber,
-    center_InvoiceCheckFulFilment = @center_InvoiceCheckFulFilment,
-    center_GenerateInvoice = @center_GenerateInvoice,
+    center_InvoiceMargin = ISNULL(@center_InvoiceMargin, 0),
+    center_ClientCodeIsNumber = ISNULL(@center_ClientCodeIsNumber, 0),
+    center_InvoiceCheckFulFilment = ISNULL(@center_InvoiceCheckFulFilment, 0),
+    center_GenerateInvoice = ISNULL(@center_GenerateInvoice, 0),
     center_GenerateDays = @center_GenerateDays,
-    center_Ticket = @center_Ticket,
-    center_Voucher = @center_Voucher,
-    center_InvoiceWithoutInsurance = @center_InvoiceWithoutInsurance,
-    center_DetailedAdvanceInvoice = @center_DetailedAdvanceInvoice,
-    center_InvoiceRequired = @center_InvoiceRequired,
-    center_UniqueOrder = @center_UniqueOrder,
-    center_UniqueOrderForm = @center_UniqueOrderForm,
-    center_UniqueVoucher = @center_UniqueVoucher,
-    center_UniqueConfirmation = @center_UniqueConfirmation,
-    center_UniqueRequest = @center_UniqueRequest,
+    center_Ticket = ISNULL(@center_Ticket, 0),
+    center_Voucher = ISNULL(@center_Voucher, 0),
+    center_InvoiceWithoutInsurance = ISNULL(@center_InvoiceWithoutInsurance, 0),
+    center_DetailedAdvanceInvoice = ISNULL(@center_DetailedAdvanceInvoice, 0),
+    center_InvoiceRequired = ISNULL(@center_InvoiceRequired, 0),
+    center_UniqueOrder = ISNULL(@center_UniqueOrder, 0),
+    center_UniqueOrderForm = ISNULL(@center_UniqueOrderForm, 0),
+    center_UniqueVoucher = ISNULL(@center_UniqueVoucher, 0),
+    center_UniqueConfirmation = ISNULL(@center_UniqueConfirmation, 0),
+    center_UniqueRequest = ISNULL(@center_UniqueRequest, 0),
     center_DefaultSupplierCurrency_UniId = @center_DefaultSupplierCurrency_UniId,
     center_ReservationDeadline = @center_ReservationDeadline,
     center_ReservationConditional = @center_ReservationConditional,
     center_ReservationMaxLength = @center_ReservationMaxLength,
-    center_CashReceiptandInvoice = @center_CashReceiptandInvoice,
-    center_InvoiceandCashReceipt = @center_InvoiceandCashReceipt,
-    center_ManualCashRegister = @center_ManualCashRegister,
-    center_CheckonInvoice = @center_CheckonInvoice,
-    center_PackageWithGeneralProfit = @center_PackageWithGeneralProfit,
-    center_NonPackageWithGeneralProfit = @center_NonPackageWithGeneralProfit,
+    center_CashReceiptandInvoice = ISNULL(@center_CashReceiptandInvoice, 0),
+    center_InvoiceandCashReceipt = ISNULL(@center_InvoiceandCashReceipt, 0),
+    center_ManualCashRegister = ISNULL(@center_ManualCashRegister, 0),
+    center_CheckonInvoice = ISNULL(@center_CheckonInvoice, 0),
+    center_PackageWithGeneralProfit = ISNULL(@center_PackageWithGeneralProfit, 0),
+    center_NonPackageWithGeneralProfit = ISNULL(@center_NonPackageWithGeneralProfit, 0),
     center_PackageDiscount = @center_PackageDiscount,
-    center_PaySupplierAfterConfirmed = @center_PaySupplierAfterConfirmed,
-    center_CurrencyRateImport = @center_CurrencyRateImport,
-    center_ReservationStornoInvoiceAdvance = @center_ReservationStornoInvoiceAdvance,
-    center_ReservationStornoInvoice = @center_ReservationStornoInvoice,
-    center_GenerateAdvanceInvoice = @center_GenerateAdvanceInvoice,
+    center_PaySupplierAfterConfirmed = ISNULL(@center_PaySupplierAfterConfirmed, 0),
+    center_CurrencyRateImport = ISNULL(@center_CurrencyRateImport, 0),
+    center_ReservationStornoInvoiceAdvance = ISNULL(@center_ReservationStornoInvoiceAdvance, 0),
+    center_ReservationStornoInvoice = ISNULL(@center_ReservationStornoInvoice, 0),
+    center_GenerateAdvanceInvoice = ISNULL(@center_GenerateAdvanceInvoice, 0),
     center_ModulesCode = @center_ModulesCode,
     center_EventLogMonth = @center_EventLogMonth,
     center_tokeninvtype_UniId = @center_tokeninvtype_UniId,
-    center_StornoAddReq = @center_StornoAddReq,
+    center_StornoAddReq = ISNULL(@center_StornoAddReq, 0),
     center_DutyNumber = @center_DutyNumber,
     center_Collateral = @center_Collateral,
     center_ProxyHost = @center_ProxyHost,
     center_ProxyPort = @center_ProxyPort,
     center_ProxyLogin = @center_ProxyLogin,
     center_ProxyPassword = @center_ProxyPassword,
-    center_FlightTicketImport = @center_FlightTicketImport,
+    center_FlightTicketImport = ISNULL(@center_FlightTicketImport, 0),
     center_UpdateDir = @center_UpdateDir,
-    center_TokenCode = @center_TokenCode,
+    center_TokenCode = ISNULL(@center_TokenCode, 0),
     center_IndividualCatalogCode = @center_IndividualCatalogCode,
-    center_ReservationRetro = @center_ReservationRetro,
-    center_InvoiceClientTransfer = @center_InvoiceClientTransfer,
-    center_StornoInvoiceOnResMod = @center_StornoInvoiceOnResMod,
+    center_ReservationRetro = ISNULL(@center_ReservationRetro, 0),
+    center_InvoiceClientTransfer = ISNULL(@center_InvoiceClientTransfer, 0),
+    center_StornoInvoiceOnResMod = ISNULL(@center_StornoInvoiceOnResMod, 0),
     center_PaymentDeadlineText = @center_PaymentDeadlineText,
     center_InsuranceInvoiceCopy = @center_InsuranceInvoiceCopy,
-    center_MediaOnReports = @center_MediaOnReports,
-    center_FlightTicketInvoicing = @center_FlightTicketInvoicing,
+    center_MediaOnReports = ISNULL(@center_MediaOnReports, 0),
+    center_FlightTicketInvoicing = ISNULL(@center_FlightTicketInvoicing, 0),
     center_StornoDays = @center_StornoDays,
-    center_PaqReqUseContractPrice = @center_PaqReqUseContractPrice,
-    center_StornoMustPrint = @center_StornoMustPrint,
+    center_PaqReqUseContractPrice = ISNULL(@center_PaqReqUseContractPrice, 0),
+    center_StornoMustPrint = ISNULL(@center_StornoMustPrint, 0),
     center_TopMargin = @center_TopMargin,
     center_BottomMargin = @center_BottomMargin,
     center_LeftMargin = @center_LeftMargin,
     center_RightMargin = @center_RightMargin,
-    center_VoucherDouble = @center_VoucherDouble,
+    center_VoucherDouble = ISNULL(@center_VoucherDouble, 0),
     center_TransDayDiff = @center_TransDayDiff,
-    center_FTinvoiceNumber = @center_FTinvoiceNumber,
-    center_FTinvoicePassanger = @center_FTinvoicePassanger,
-    center_FTinvoiceRealizeService = @center_FTinvoiceRealizeService,
-    center_FTinvoicePretence = @center_FTinvoicePretence,
-    center_FTinvoiceAsk = @center_FTinvoiceAsk,
-    center_FTRegFeeToPrice = @center_FTRegFeeToPrice,
-    center_FTRegFeeToTAX = @center_FTRegFeeToTAX,
-    center_FTRegFeeSeparate = @center_FTRegFeeSeparate,
+    center_FTinvoiceNumber = ISNULL(@center_FTinvoiceNumber, 0),
+    center_FTinvoicePassanger = ISNULL(@center_FTinvoicePassanger, 0),
+    center_FTinvoiceRealizeService = ISNULL(@center_FTinvoiceRealizeService, 0),
+    center_FTinvoicePretence = ISNULL(@center_FTinvoicePretence, 0),
+    center_FTinvoiceAsk = ISNULL(@center_FTinvoiceAsk, 0),
+    center_FTRegFeeToPrice = ISNULL(@center_FTRegFeeToPrice, 0),
+    center_FTRegFeeToTAX = ISNULL(@center_FTRegFeeToTAX, 0),
+    center_FTRegFeeSeparate = ISNULL(@center_FTRegFeeSeparate, 0),
     center_ftpricerealserv_TechId = @center_ftpricerealserv_TechId,
     center_fttaxrealserv_TechId = @center_fttaxrealserv_TechId,
     center_ftregfeerealserv_TechId = @center_ftregfeerealserv_TechId,
     center_fthandlingfeerealserv_TechId = @center_fthandlingfeerealserv_TechId,
-    center_InvoiceInHeader = @center_InvoiceInHeader,
-    center_ServiceCommentOnContract = @center_ServiceCommentOnContract,
-    center_CheckSupplierNumber = @center_CheckSupplierNumber,
+    center_InvoiceInHeader = ISNULL(@center_InvoiceInHeader, 0),
+    center_ServiceCommentOnContract = ISNULL(@center_ServiceCommentOnContract, 0),
+    center_CheckSupplierNumber = ISNULL(@center_CheckSupplierNumber, 0),
     center_Accompic_Url = @center_Accompic_Url,
-    center_PaypromptTextOnReservation = @center_PaypromptTextOnReservation,
-    center_inv_PriceIsZero = @center_inv_PriceIsZero,
-    center_GenerateInvoiceWithBrokerage = @center_GenerateInvoiceWithBrokerage,
+    center_PaypromptTextOnReservation = ISNULL(@center_PaypromptTextOnReservation, 0),
+    center_inv_PriceIsZero = ISNULL(@center_inv_PriceIsZero, 0),
+    center_GenerateInvoiceWithBrokerage = ISNULL(@center_GenerateInvoiceWithBrokerage, 0),
     center_tokenstat_UniId_OnInvoice = @center_tokenstat_UniId_OnInvoice,
     center_tokenstat_UniId_OnReceipt = @center_tokenstat_UniId_OnReceipt,
-    center_FTInvoiceRoute = @center_FTInvoiceRoute,
-    center_FTInvoiceComment = @center_FTInvoiceComment,
+    center_FTInvoiceRoute = ISNULL(@center_FTInvoiceRoute, 0),
+    center_FTInvoiceComment = ISNULL(@center_FTInvoiceComment, 0),
     center_ftdiscountrealserv_TechId = @center_ftdiscountrealserv_TechId,
-    center_FTDiscountToPrice = @center_FTDiscountToPrice,
-    center_FTDiscountSeparate = @center_FTDiscountSeparate,
-    center_UseCorrectionInvoice = @center_UseCorrectionInvoice,
+    center_FTDiscountToPrice = ISNULL(@center_FTDiscountToPrice, 0),
+    center_FTDiscountSeparate = ISNULL(@center_FTDiscountSeparate, 0),
+    center_UseCorrectionInvoice = ISNULL(@center_UseCorrectionInvoice, 0),
     center_Default_realserv_TechId = @center_Default_realserv_TechId,
     center_DefaultFT_office_TechId = @center_DefaultFT_office_TechId,
-    center_ReservationMustInsured = @center_ReservationMustInsured,
+    center_ReservationMustInsured = ISNULL(@center_ReservationMustInsured, 0),
     center_fprealserv_TechId = @center_fprealserv_TechId,
     center_DefaultBSPPretence_UniId = @center_DefaultBSPPretence_UniId,
-    center_InsuranceSending = @center_InsuranceSending,
-    center_AtlasDaily = @center_AtlasDaily,
-    center_AtlasMonthly = @center_AtlasMonthly,
+    center_InsuranceSending = ISNULL(@center_InsuranceSending, 0),
+    center_AtlasDaily = ISNULL(@center_AtlasDaily, 0),
+    center_AtlasMonthly = ISNULL(@center_AtlasMonthly, 0),
     center_AtlasEmail = @center_AtlasEmail,
     center_AtlasSubject = @center_AtlasSubject,
     center_SMTPHost = @center_SMTPHost,
@@ -411,17 +411,17 @@ SET center_TechId = @center_TechId,
     center_user_TechId_Colombus = @center_user_TechId_Colombus,
     center_office_TechId_Colombus = @center_office_TechId_Colombus,
     center_ColombusFolder = @center_ColombusFolder,
-    center_Colombus = @center_Colombus,
-    center_InsuranceInvoicePassengerName = @center_InsuranceInvoicePassengerName,
-    center_FPinvoiceRealizeService = @center_FPinvoiceRealizeService,
-    center_FPinvoiceNumber = @center_FPinvoiceNumber,
-    center_FPinvoicePassanger = @center_FPinvoicePassanger,
-    center_FPinvoiceAirline = @center_FPinvoiceAirline,
-    center_FPinvoiceRoute = @center_FPinvoiceRoute,
-    center_FPinvoiceAsk = @center_FPinvoiceAsk,
+    center_Colombus = ISNULL(@center_Colombus, 0),
+    center_InsuranceInvoicePassengerName = ISNULL(@center_InsuranceInvoicePassengerName, 0),
+    center_FPinvoiceRealizeService = ISNULL(@center_FPinvoiceRealizeService, 0),
+    center_FPinvoiceNumber = ISNULL(@center_FPinvoiceNumber, 0),
+    center_FPinvoicePassanger = ISNULL(@center_FPinvoicePassanger, 0),
+    center_FPinvoiceAirline = ISNULL(@center_FPinvoiceAirline, 0),
+    center_FPinvoiceRoute = ISNULL(@center_FPinvoiceRoute, 0),
+    center_FPinvoiceAsk = ISNULL(@center_FPinvoiceAsk, 0),
     center_DefaultBSPWithPositionNumberPretence_UniId = @center_DefaultBSPWithPositionNumberPretence_UniId,
-    center_InvoiceMustPrint = @center_InvoiceMustPrint,
-    center_FTInvoiceAirline = @center_FTInvoiceAirline,
+    center_InvoiceMustPrint = ISNULL(@center_InvoiceMustPrint, 0),
+    center_FTInvoiceAirline = ISNULL(@center_FTInvoiceAirline, 0),
     center_CustomerInteriorBegin = @center_CustomerInteriorBegin,
     center_CustomerExteriorBegin = @center_CustomerExteriorBegin,
     center_AdvanceInteriorBegin = @center_AdvanceInteriorBegin,
@@ -430,13 +430,13 @@ SET center_TechId = @center_TechId,
     center_PaymentrequestExteriorBegin = @center_PaymentrequestExteriorBegin,
     center_OppressInteriorBegin = @center_OppressInteriorBegin,
     center_OppressExteriorBegin = @center_OppressExteriorBegin,
-    center_IsResdetDateOnVoucher = @center_IsResdetDateOnVoucher,
+    center_IsResdetDateOnVoucher = ISNULL(@center_IsResdetDateOnVoucher, 0),
     center_XAirplusTextOnInvoice = @center_XAirplusTextOnInvoice,
-    center_RouteToComment = @center_RouteToComment,
+    center_RouteToComment = ISNULL(@center_RouteToComment, 0),
     center_NorrivikFrom = @center_NorrivikFrom,
     center_NorrivikEmail = @center_NorrivikEmail,
     center_NorrivikSubject = @center_NorrivikSubject,
-    center_VATDetailVisible = @center_VATDetailVisible
+    center_VATDetailVisible = ISNULL(@center_VATDetailVisible, 0)
 WHERE (center_UniId = @Original_center_UniId);
 SELECT istCenter.center_UniId, istCenter.center_TechId, istCenter.center_SysActive, istCenter.center_MiteNia_UniId, istCenter.center_Name, istCenter.center_ShortName, istCenter.center_PostCode, istCenter.center_City, istCenter.center_Address, istCenter.center_Country, istCenter.center_BillPostCode, istCenter.center_BillCity, istCenter.center_BillAddress, istCenter.center_Telephone, istCenter.center_Fax, istCenter.center_Email, istCenter.center_Web, istCenter.center_TaxNumber, istCenter.center_EUTaxNumber, istCenter.center_Licence, istCenter.center_Date, istCenter.center_InvoiceCopy, istCenter.center_InvoiceDeadLine, istCenter.center_GeneralProfit, istCenter.center_ModifyFee, istCenter.center_CancelFee, istCenter.center_StornoFee, istCenter.center_StornoNone, istCenter.center_StornoInc, istCenter.center_StornoAdd, istCenter.center_StornoDateFrom, istCenter.center_Proforma, istCenter.center_CurrencyEnabled, istCenter.center_ReceiptRequired, istCenter.center_DetailedInvoice, istCenter.center_ShowPaymentInvoice, istCenter.center_ShowMite, istCenter.center_StornoFullFillToday, istCenter.center_defaultcurrency_UniId, istCenter.center_bookkeeper_UniId, istCenter.center_QUALARAFilePath, istCenter.center_NUraIP, istCenter.center_NALogin, istCenter.center_NAPassword, istCenter.center_MiteNiaSQLLogin, istCenter.center_MiteNiaSQLPassword, istCenter.center_FinancialClose, istCenter.center_CompanyLogo, istCenter.center_Lock, istCenter.center_VersionMajor, istCenter.center_VersionMinor, istCenter.center_VersionBuild, istCenter.center_PdfFilesPath, istCenter.center_BookKeepingMarkDelivered, istCenter.center_UsePartnerBookingCode, istCenter.center_trag_UniId, istCenter.center_InvoiceAdvance, istCenter.center_InvoicePaymentrequest, istCenter.center_InvoiceOppress, istCenter.center_InvoiceNumberYearly, istCenter.center_CashReceiptNumberYearly, istCenter.center_FinancialCloseDate, istCenter.center_InvoiceMargin, istCenter.center_ClientCodeIsNumber, istCenter.center_DefaultSupplierCurrency_UniId, istCenter.center_ReservationDeadline, istCenter.center_ReservationConditional, istCenter.center_ReservationMaxLength, istCenter.center_InvoiceCheckFulFilment, istCenter.center_GenerateInvoice, istCenter.center_GenerateDays, istCenter.center_Ticket, istCenter.center_Voucher, istCenter.center_InvoiceWithoutInsurance, istCenter.center_DetailedAdvanceInvoice, istCenter.center_InvoiceRequired, istCenter.center_UniqueOrder, istCenter.center_UniqueOrderForm, istCenter.center_UniqueVoucher, istCenter.center_UniqueConfirmation, istCenter.center_UniqueRequest, istCenter.center_CashReceiptandInvoice, istCenter.center_InvoiceandCashReceipt, istCenter.center_ManualCashRegister, istCenter.center_CheckonInvoice, istCenter.center_PackageWithGeneralProfit, istCenter.center_NonPackageWithGeneralProfit, istCenter.center_PackageDiscount, istCenter.center_PaySupplierAfterConfirmed, istCenter.center_CurrencyRateImport, istCenter.center_ReservationStornoInvoiceAdvance, istCenter.center_ReservationStornoInvoice, istCenter.center_GenerateAdvanceInvoice, istCenter.center_ModulesCode, istCenter.center_EventLogMonth, istCenter.center_tokeninvtype_UniId, istCenter.center_StornoAddReq, istCenter.center_DutyNumber, istCenter.center_Collateral, istCenter.center_ProxyHost, istCenter.center_ProxyPort, istCenter.center_ProxyLogin, istCenter.center_ProxyPassword, istCenter.center_FlightTicketImport, istCenter.center_UpdateDir, istCenter.center_TokenCode, istCenter.center_IndividualCatalogCode, istCenter.center_ReservationRetro, istCenter.center_InvoiceClientTransfer, istCenter.center_StornoInvoiceOnResMod, istCenter.center_PaymentDeadlineText, istCenter.center_InsuranceInvoiceCopy, istCenter.center_MediaOnReports, istCenter.center_FlightTicketInvoicing, istCenter.center_StornoDays, istCenter.center_PaqReqUseContractPrice, istCenter.center_StornoMustPrint, istCenter.center_TopMargin, istCenter.center_BottomMargin, istCenter.center_LeftMargin, istCenter.center_RightMargin, istCenter.center_VoucherDouble, istCenter.center_InvoiceInHeader, istCenter.center_inv_PriceIsZero, istCenter.center_XAirplusTextOnInvoice, istCenter.center_VATDetailVisible, istCenter.center_TransDayDiff, istCenter.center_FTinvoiceNumber, istCenter.center_FTinvoicePassanger, istCenter.center_FTinvoiceRealizeService, istCenter.center_FTinvoicePretence, istCenter.center_FTinvoiceAsk, istCenter.center_FTRegFeeToPrice, istCenter.center_FTRegFeeToTAX, istCenter.center_FTRegFeeSeparate, istCenter.center_ftpricerealserv_TechId, istCenter.center_fttaxrealserv_TechId, istCenter.center_ftregfeerealserv_TechId, istCenter.center_fthandlingfeerealserv_TechId, istCenter.center_ServiceCommentOnContract, istCenter.center_CheckSupplierNumber, istCenter.center_Accompic_Url, istCenter.center_PaypromptTextOnReservation, istCenter.center_GenerateInvoiceWithBrokerage, istCenter.center_tokenstat_UniId_OnInvoice, istCenter.center_tokenstat_UniId_OnReceipt, istCenter.center_FTInvoiceRoute, istCenter.center_FTInvoiceComment, istCenter.center_ftdiscountrealserv_TechId, istCenter.center_FTDiscountToPrice, istCenter.center_FTDiscountSeparate, istCenter.center_UseCorrectionInvoice, istCenter.center_Default_realserv_TechId, istCenter.center_DefaultFT_office_TechId, istCenter.center_ReservationMustInsured, istCenter.center_fprealserv_TechId, istCenter.center_DefaultBSPPretence_UniId, istCenter.center_SMTPHost, istCenter.center_SMTPPort, istCenter.center_SMTPUser, istCenter.center_SMTPPassword, istCenter.center_AtlasDaily, istCenter.center_AtlasMonthly, istCenter.center_AtlasEmail, istCenter.center_AtlasSubject, istCenter.center_InsuranceSending, istCenter.center_AtlasFrom, istCenter.center_user_TechId_Colombus, istCenter.center_office_TechId_Colombus, istCenter.center_ColombusFolder, istCenter.center_Colombus, istCenter.center_InsuranceInvoicePassengerName, istCenter.center_FPinvoiceRealizeService, istCenter.center_FPinvoiceNumber, istCenter.center_FPinvoicePassanger, istCenter.center_FPinvoiceAirline, istCenter.center_FPinvoiceRoute, istCenter.center_FPinvoiceAsk, istCenter.center_DefaultBSPWithPositionNumberPretence_UniId, istCenter.center_InvoiceMustPrint, istCenter.center_FTInvoiceAirline, istCenter.center_CustomerInteriorBegin, istCenter.center_CustomerExteriorBegin, istCenter.center_AdvanceInteriorBegin, istCenter.center_AdvanceExteriorBegin, istCenter.center_PaymentrequestInteriorBegin, istCenter.center_PaymentrequestExteriorBegin, istCenter.center_OppressInteriorBegin, istCenter.center_OppressExteriorBegin, istCenter.center_IsResdetDateOnVoucher, istCenter.center_RouteToComment, istCenter.center_NorrivikFrom, istCenter.center_NorrivikEmail, istCenter.center_NorrivikSubject, istCenter.center_Logo, istCenter.center_DetailedPaymentrequest
 FROM istCenter
@@ -472,7 +472,7 @@ CREATE PROCEDURE dbo.istBankAccountSP_Insert
 )
 AS
 INSERT INTO istBankAccount (bankacc_TechId, bankacc_SysActive, bankacc_AccountNumber, bankacc_EUAccountNumber, bankacc_BankName, bankacc_curr_UniId, bankacc_DateFrom, bankacc_DateTo, bankacc_user_TechId, bankacc_office_TechId, bankacc_center_TechId, bankacc_SWIFT, bankacc_Default)
-VALUES (@bankacc_TechId, @bankacc_SysActive, @bankacc_AccountNumber, @bankacc_EUAccountNumber, @bankacc_BankName, @bankacc_curr_UniId, @bankacc_DateFrom, @bankacc_DateTo, @bankacc_user_TechId, @bankacc_office_TechId, @bankacc_center_TechId, @bankacc_SWIFT, @bankacc_Default);
+VALUES (@bankacc_TechId, ISNULL(@bankacc_SysActive, 1), @bankacc_AccountNumber, @bankacc_EUAccountNumber, @bankacc_BankName, @bankacc_curr_UniId, @bankacc_DateFrom, @bankacc_DateTo, @bankacc_user_TechId, @bankacc_office_TechId, @bankacc_center_TechId, @bankacc_SWIFT, ISNULL(@bankacc_Default, 0));
 DECLARE @NewId int
 SET @NewId = SCOPE_IDENTITY()
 IF ISNULL(@bankacc_TechId, 0) = 0
@@ -503,7 +503,7 @@ CREATE PROCEDURE dbo.istBankAccountSP_Update
 AS
 UPDATE istBankAccount
 SET bankacc_TechId = @bankacc_TechId,
-    bankacc_SysActive = @bankacc_SysActive,
+    bankacc_SysActive = ISNULL(@bankacc_SysActive, 1),
     bankacc_AccountNumber = @bankacc_AccountNumber,
     bankacc_EUAccountNumber = @bankacc_EUAccountNumber,
     bankacc_BankName = @bankacc_BankName,
@@ -514,7 +514,7 @@ SET bankacc_TechId = @bankacc_TechId,
     bankacc_office_TechId = @bankacc_office_TechId,
     bankacc_center_TechId = @bankacc_center_TechId,
     bankacc_SWIFT = @bankacc_SWIFT,
-    bankacc_Default = @bankacc_Default
+    bankacc_Default = ISNULL(@bankacc_Default, 0)
 WHERE (bankacc_UniId = @Original_bankacc_UniId);
 SELECT istBankAccount.bankacc_UniId, istBankAccount.bankacc_TechId, istBankAccount.bankacc_SysActive, istBankAccount.bankacc_AccountNumber, istBankAccount.bankacc_BankName, istBankAccount.bankacc_curr_UniId, istBankAccount.bankacc_DateFrom, istBankAccount.bankacc_DateTo, istBankAccount.bankacc_user_TechId, istBankAccount.bankacc_office_TechId, istBankAccount.bankacc_center_TechId, istBankAccount.bankacc_SWIFT, istBankAccount.bankacc_EUAccountNumber, istBankAccount.bankacc_Default
 FROM istBankAccount
@@ -575,7 +575,7 @@ CREATE PROCEDURE dbo.istOfficeSP_Insert
 )
 AS
 INSERT INTO istOffice (office_TechId, office_SysActive, office_center_TechId, office_Name, office_PostCode, office_City, office_Address, office_Telephone, office_Fax, office_Email, office_Contact, office_NUCode, office_IATA, office_Active, office_QUALARA_UniId, office_trag_UniId, office_PCC, office_FilterFlightTickets, office_DefaultDiscountPercent, office_DiscountModifiable, office_SmtpHost, office_SmtpPort, office_SmtpLogin, office_SmtpPassword, office_SmtpSubject, office_SmtpTo, office_DefaultPrinterName, office_DefaultPrinterTray, office_BookkeepingCode, office_CanInsuranceFromReservation, office_CanCancellationInsurance, office_AtlasCode, office_NorrivikCode)
-VALUES (@office_TechId, @office_SysActive, @office_center_TechId, @office_Name, @office_PostCode, @office_City, @office_Address, @office_Telephone, @office_Fax, @office_Email, @office_Contact, @office_NUCode, @office_IATA, @office_Active, @office_QUALARA_UniId, @office_trag_UniId, @office_PCC, @office_FilterFlightTickets, @office_DefaultDiscountPercent, @office_DiscountModifiable, @office_SmtpHost, @office_SmtpPort, @office_SmtpLogin, @office_SmtpPassword, @office_SmtpSubject, @office_SmtpTo, @office_DefaultPrinterName, @office_DefaultPrinterTray, @office_BookkeepingCode, @office_CanInsuranceFromReservation, @office_CanCancellationInsurance, @office_AtlasCode, @office_NorrivikCode);
+VALUES (@office_TechId, ISNULL(@office_SysActive, 1), @office_center_TechId, @office_Name, @office_PostCode, @office_City, @office_Address, @office_Telephone, @office_Fax, @office_Email, @office_Contact, @office_NUCode, @office_IATA, ISNULL(@office_Active, 0), @office_QUALARA_UniId, @office_trag_UniId, @office_PCC, ISNULL(@office_FilterFlightTickets, 0), @office_DefaultDiscountPercent, ISNULL(@office_DiscountModifiable, 0), @office_SmtpHost, @office_SmtpPort, @office_SmtpLogin, @office_SmtpPassword, @office_SmtpSubject, @office_SmtpTo, @office_DefaultPrinterName, @office_DefaultPrinterTray, @office_BookkeepingCode, ISNULL(@office_CanInsuranceFromReservation, 0), ISNULL(@office_CanCancellationInsurance, 0), @office_AtlasCode, @office_NorrivikCode);
 DECLARE @NewId int
 SET @NewId = SCOPE_IDENTITY()
 IF ISNULL(@office_TechId, 0) = 0
@@ -626,7 +626,7 @@ CREATE PROCEDURE dbo.istOfficeSP_Update
 AS
 UPDATE istOffice
 SET office_TechId = @office_TechId,
-    office_SysActive = @office_SysActive,
+    office_SysActive = ISNULL(@office_SysActive, 1),
     office_center_TechId = @office_center_TechId,
     office_Name = @office_Name,
     office_PostCode = @office_PostCode,
@@ -638,13 +638,13 @@ SET office_TechId = @office_TechId,
     office_Contact = @office_Contact,
     office_NUCode = @office_NUCode,
     office_IATA = @office_IATA,
-    office_Active = @office_Active,
+    office_Active = ISNULL(@office_Active, 0),
     office_QUALARA_UniId = @office_QUALARA_UniId,
     office_trag_UniId = @office_trag_UniId,
     office_PCC = @office_PCC,
-    office_FilterFlightTickets = @office_FilterFlightTickets,
+    office_FilterFlightTickets = ISNULL(@office_FilterFlightTickets, 0),
     office_DefaultDiscountPercent = @office_DefaultDiscountPercent,
-    office_DiscountModifiable = @office_DiscountModifiable,
+    office_DiscountModifiable = ISNULL(@office_DiscountModifiable, 0),
     office_SmtpHost = @office_SmtpHost,
     office_SmtpPort = @office_SmtpPort,
     office_SmtpLogin = @office_SmtpLogin,
@@ -654,8 +654,8 @@ SET office_TechId = @office_TechId,
     office_DefaultPrinterName = @office_DefaultPrinterName,
     office_DefaultPrinterTray = @office_DefaultPrinterTray,
     office_BookkeepingCode = @office_BookkeepingCode,
-    office_CanInsuranceFromReservation = @office_CanInsuranceFromReservation,
-    office_CanCancellationInsurance = @office_CanCancellationInsurance,
+    office_CanInsuranceFromReservation = ISNULL(@office_CanInsuranceFromReservation, 0),
+    office_CanCancellationInsurance = ISNULL(@office_CanCancellationInsurance, 0),
     office_AtlasCode = @office_AtlasCode,
     office_NorrivikCode = @office_NorrivikCode
 WHERE (office_UniId = @Original_office_UniId);
@@ -728,7 +728,7 @@ CREATE PROCEDURE dbo.istUserSP_Insert
 )
 AS
 INSERT INTO istUser (user_TechId, user_SysActive, user_office_TechId, user_changeoffice_TechId, user_ChangeDateTo, user_ChangeDateFrom, user_Login, user_Password, user_Name, user_Nick, user_Active, user_Code, user_Activity, user_DateOfBirth, user_BirthPlace, user_MotherName, user_MaidenName, user_IDCardNumber, user_TAJNumber, user_TaxNumber, user_PensionOrg, user_PensionNumber, user_DateOfJoin, user_DateOfLeave, user_Holidays, user_Locale, user_Organizer, user_Division, user_RelnotesTimestamp, user_AllOffice, user_WorkTimeOnly)
-VALUES (@user_TechId, @user_SysActive, @user_office_TechId, @user_changeoffice_TechId, @user_ChangeDateTo, @user_ChangeDateFrom, @user_Login, @user_Password, @user_Name, @user_Nick, @user_Active, @user_Code, @user_Activity, @user_DateOfBirth, @user_BirthPlace, @user_MotherName, @user_MaidenName, @user_IDCardNumber, @user_TAJNumber, @user_TaxNumber, @user_PensionOrg, @user_PensionNumber, @user_DateOfJoin, @user_DateOfLeave, @user_Holidays, @user_Locale, @user_Organizer, @user_Division, @user_RelnotesTimestamp, @user_AllOffice, @user_WorkTimeOnly);
+VALUES (@user_TechId, ISNULL(@user_SysActive, 1), @user_office_TechId, @user_changeoffice_TechId, @user_ChangeDateTo, @user_ChangeDateFrom, @user_Login, @user_Password, @user_Name, @user_Nick, ISNULL(@user_Active, 0), @user_Code, @user_Activity, @user_DateOfBirth, @user_BirthPlace, @user_MotherName, @user_MaidenName, @user_IDCardNumber, @user_TAJNumber, @user_TaxNumber, @user_PensionOrg, @user_PensionNumber, @user_DateOfJoin, @user_DateOfLeave, @user_Holidays, @user_Locale, ISNULL(@user_Organizer, 0), @user_Division, @user_RelnotesTimestamp, ISNULL(@user_AllOffice, 0), ISNULL(@user_WorkTimeOnly, 0));
 DECLARE @NewId int
 SET @NewId = SCOPE_IDENTITY()
 IF ISNULL(@user_TechId, 0) = 0
@@ -777,7 +777,7 @@ CREATE PROCEDURE dbo.istUserSP_Update
 AS
 UPDATE istUser
 SET user_TechId = @user_TechId,
-    user_SysActive = @user_SysActive,
+    user_SysActive = ISNULL(@user_SysActive, 1),
     user_office_TechId = @user_office_TechId,
     user_changeoffice_TechId = @user_changeoffice_TechId,
     user_ChangeDateTo = @user_ChangeDateTo,
@@ -786,7 +786,7 @@ SET user_TechId = @user_TechId,
     user_Password = @user_Password,
     user_Name = @user_Name,
     user_Nick = @user_Nick,
-    user_Active = @user_Active,
+    user_Active = ISNULL(@user_Active, 0),
     user_Code = @user_Code,
     user_Activity = @user_Activity,
     user_DateOfBirth = @user_DateOfBirth,
@@ -802,11 +802,11 @@ SET user_TechId = @user_TechId,
     user_DateOfLeave = @user_DateOfLeave,
     user_Holidays = @user_Holidays,
     user_Locale = @user_Locale,
-    user_Organizer = @user_Organizer,
+    user_Organizer = ISNULL(@user_Organizer, 0),
     user_Division = @user_Division,
     user_RelnotesTimestamp = @user_RelnotesTimestamp,
-    user_AllOffice = @user_AllOffice,
-    user_WorkTimeOnly = @user_WorkTimeOnly
+    user_AllOffice = ISNULL(@user_AllOffice, 0),
+    user_WorkTimeOnly = ISNULL(@user_WorkTimeOnly, 0)
 WHERE (user_UniId = @Original_user_UniId);
 SELECT istUser.user_UniId, istUser.user_TechId, istUser.user_SysActive, istUser.user_office_TechId, istUser.user_changeoffice_TechId, istUser.user_ChangeDateTo, istUser.user_ChangeDateFrom, istUser.user_Login, istUser.user_Password, istUser.user_Name, istUser.user_Nick, istUser.user_Active, istUser.user_Code, istUser.user_Activity, istUser.user_DateOfBirth, istUser.user_BirthPlace, istUser.user_MotherName, istUser.user_MaidenName, istUser.user_IDCardNumber, istUser.user_TAJNumber, istUser.user_TaxNumber, istUser.user_PensionOrg, istUser.user_PensionNumber, istUser.user_DateOfJoin, istUser.user_DateOfLeave, istUser.user_Holidays, istUser.user_Locale, istUser.user_Organizer, istUser.user_Division, istUser.user_RelnotesTimestamp, istUser.user_AllOffice, istUser.user_WorkTimeOnly
 FROM istUser
@@ -1023,7 +1023,7 @@ CREATE PROCEDURE dbo.istTokenTypeSP_Insert
 )
 AS
 INSERT INTO istTokenType (tokentype_SysActive, tokentype_client_TechId, tokentype_Name, tokentype_Invoice, tokentype_Active, tokentype_Own)
-VALUES (@tokentype_SysActive, @tokentype_client_TechId, @tokentype_Name, @tokentype_Invoice, @tokentype_Active, @tokentype_Own);
+VALUES (ISNULL(@tokentype_SysActive, 1), @tokentype_client_TechId, @tokentype_Name, ISNULL(@tokentype_Invoice, 0), ISNULL(@tokentype_Active, 0), ISNULL(@tokentype_Own, 0));
 DECLARE @NewId int
 SET @NewId = SCOPE_IDENTITY()
 SELECT istTokenType.tokentype_UniId, istTokenType.tokentype_SysActive, istTokenType.tokentype_client_TechId, istTokenType.tokentype_Name, istTokenType.tokentype_Invoice, istTokenType.tokentype_Active, istTokenType.tokentype_Own
@@ -1044,12 +1044,12 @@ CREATE PROCEDURE dbo.istTokenTypeSP_Update
 )
 AS
 UPDATE istTokenType
-SET tokentype_SysActive = @tokentype_SysActive,
+SET tokentype_SysActive = ISNULL(@tokentype_SysActive, 1),
     tokentype_client_TechId = @tokentype_client_TechId,
     tokentype_Name = @tokentype_Name,
-    tokentype_Invoice = @tokentype_Invoice,
-    tokentype_Active = @tokentype_Active,
-    tokentype_Own = @tokentype_Own
+    tokentype_Invoice = ISNULL(@tokentype_Invoice, 0),
+    tokentype_Active = ISNULL(@tokentype_Active, 0),
+    tokentype_Own = ISNULL(@tokentype_Own, 0)
 WHERE (tokentype_UniId = @Original_tokentype_UniId);
 SELECT istTokenType.tokentype_UniId, istTokenType.tokentype_SysActive, istTokenType.tokentype_client_TechId, istTokenType.tokentype_Name, istTokenType.tokentype_Invoice, istTokenType.tokentype_Active, istTokenType.tokentype_Own
 FROM istTokenType
@@ -1113,7 +1113,7 @@ CREATE PROCEDURE dbo.istTimeTableSP_Insert
 )
 AS
 INSERT INTO istTimeTable (timetab_SysActive, timetab_user_TechId, timetab_WeekOfYear, timetab_Date, timetab_StartTime1, timetab_StartTime2, timetab_StartTime3, timetab_StartTime4, timetab_StartTime5, timetab_StartTime6, timetab_StartTime7, timetab_EndTime1, timetab_EndTime2, timetab_EndTime3, timetab_EndTime4, timetab_EndTime5, timetab_EndTime6, timetab_EndTime7, timetab_workstatus_UniId1, timetab_workstatus_UniId2, timetab_workstatus_UniId3, timetab_workstatus_UniId4, timetab_workstatus_UniId5, timetab_workstatus_UniId6, timetab_workstatus_UniId7, timetab_PrePost, timetab_RegDate)
-VALUES (@timetab_SysActive, @timetab_user_TechId, @timetab_WeekOfYear, @timetab_Date, @timetab_StartTime1, @timetab_StartTime2, @timetab_StartTime3, @timetab_StartTime4, @timetab_StartTime5, @timetab_StartTime6, @timetab_StartTime7, @timetab_EndTime1, @timetab_EndTime2, @timetab_EndTime3, @timetab_EndTime4, @timetab_EndTime5, @timetab_EndTime6, @timetab_EndTime7, @timetab_workstatus_UniId1, @timetab_workstatus_UniId2, @timetab_workstatus_UniId3, @timetab_workstatus_UniId4, @timetab_workstatus_UniId5, @timetab_workstatus_UniId6, @timetab_workstatus_UniId7, @timetab_PrePost, @timetab_RegDate);
+VALUES (ISNULL(@timetab_SysActive, 1), @timetab_user_TechId, @timetab_WeekOfYear, @timetab_Date, @timetab_StartTime1, @timetab_StartTime2, @timetab_StartTime3, @timetab_StartTime4, @timetab_StartTime5, @timetab_StartTime6, @timetab_StartTime7, @timetab_EndTime1, @timetab_EndTime2, @timetab_EndTime3, @timetab_EndTime4, @timetab_EndTime5, @timetab_EndTime6, @timetab_EndTime7, @timetab_workstatus_UniId1, @timetab_workstatus_UniId2, @timetab_workstatus_UniId3, @timetab_workstatus_UniId4, @timetab_workstatus_UniId5, @timetab_workstatus_UniId6, @timetab_workstatus_UniId7, ISNULL(@timetab_PrePost, 0), @timetab_RegDate);
 DECLARE @NewId int
 SET @NewId = SCOPE_IDENTITY()
 SELECT istTimeTable.timetab_UniId, istTimeTable.timetab_SysActive, istTimeTable.timetab_user_TechId, istTimeTable.timetab_WeekOfYear, istTimeTable.timetab_Date, istTimeTable.timetab_StartTime1, istTimeTable.timetab_StartTime2, istTimeTable.timetab_StartTime3, istTimeTable.timetab_StartTime4, istTimeTable.timetab_StartTime5, istTimeTable.timetab_StartTime6, istTimeTable.timetab_StartTime7, istTimeTable.timetab_EndTime1, istTimeTable.timetab_EndTime2, istTimeTable.timetab_EndTime3, istTimeTable.timetab_EndTime4, istTimeTable.timetab_EndTime5, istTimeTable.timetab_EndTime6, istTimeTable.timetab_EndTime7, istTimeTable.timetab_workstatus_UniId1, istTimeTable.timetab_workstatus_UniId2, istTimeTable.timetab_workstatus_UniId3, istTimeTable.timetab_workstatus_UniId4, istTimeTable.timetab_workstatus_UniId5, istTimeTable.timetab_workstatus_UniId6, istTimeTable.timetab_workstatus_UniId7, istTimeTable.timetab_PrePost, istTimeTable.timetab_RegDate, istOffice.office_Name
@@ -1157,7 +1157,7 @@ CREATE PROCEDURE dbo.istTimeTableSP_Update
 )
 AS
 UPDATE istTimeTable
-SET timetab_SysActive = @timetab_SysActive,
+SET timetab_SysActive = ISNULL(@timetab_SysActive, 1),
     timetab_user_TechId = @timetab_user_TechId,
     timetab_WeekOfYear = @timetab_WeekOfYear,
     timetab_Date = @timetab_Date,
@@ -1182,7 +1182,7 @@ SET timetab_SysActive = @timetab_SysActive,
     timetab_workstatus_UniId5 = @timetab_workstatus_UniId5,
     timetab_workstatus_UniId6 = @timetab_workstatus_UniId6,
     timetab_workstatus_UniId7 = @timetab_workstatus_UniId7,
-    timetab_PrePost = @timetab_PrePost,
+    timetab_PrePost = ISNULL(@timetab_PrePost, 0),
     timetab_RegDate = @timetab_RegDate
 WHERE (timetab_UniId = @Original_timetab_UniId);
 SELECT istTimeTable.timetab_UniId, istTimeTable.timetab_SysActive, istTimeTable.timetab_user_TechId, istTimeTable.timetab_WeekOfYear, istTimeTable.timetab_Date, istTimeTable.timetab_StartTime1, istTimeTable.timetab_StartTime2, istTimeTable.timetab_StartTime3, istTimeTable.timetab_StartTime4, istTimeTable.timetab_StartTime5, istTimeTable.timetab_StartTime6, istTimeTable.timetab_StartTime7, istTimeTable.timetab_EndTime1, istTimeTable.timetab_EndTime2, istTimeTable.timetab_EndTime3, istTimeTable.timetab_EndTime4, istTimeTable.timetab_EndTime5, istTimeTable.timetab_EndTime6, istTimeTable.timetab_EndTime7, istTimeTable.timetab_workstatus_UniId1, istTimeTable.timetab_workstatus_UniId2, istTimeTable.timetab_workstatus_UniId3, istTimeTable.timetab_workstatus_UniId4, istTimeTable.timetab_workstatus_UniId5, istTimeTable.timetab_workstatus_UniId6, istTimeTable.timetab_workstatus_UniId7, istTimeTable.timetab_PrePost, istTimeTable.timetab_RegDate, istOffice.office_Name
