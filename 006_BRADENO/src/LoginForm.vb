@@ -61,7 +61,7 @@ Public Class LoginForm
 
 
     Private Sub TimerEventProcessor(ByVal myObject As Object, _
-                                            ByVal myEventArgs As EventArgs)
+                                            ByVal myEventArgs As System.EventArgs)
         ' With both boxes empty the tick does nothing. Otherwise the input is cleared and a fresh
         ' 30-second window starts.
         If LoginTB.Text.Length > 0 Or PasswordTB.Text.Length > 0 Then

@@ -7,8 +7,8 @@ Friend Module TypedDataSetSchema
     ''' Adds a table to the DataSet. columns: "name:type, ..." where type is I (Int32), B (Boolean),
     ''' S (String), D (DateTime), M (Decimal), Y (Byte) or X (Byte()).
     ''' </summary>
-    Friend Function AddTable(ByVal ds As DataSet, ByVal name As String, ByVal columns As String) As DataTable
-        Dim tbl As New DataTable(name)
+    Friend Function AddTable(ByVal ds As DataSet, ByVal name As String, ByVal columns As String) As SchemaTable
+        Dim tbl As New SchemaTable(name)
         For Each spec As String In columns.Split(","c)
             If spec.Trim = "" Then Continue For
             Dim parts() As String = spec.Trim.Split(":"c)
@@ -29,9 +29,31 @@ Friend Module TypedDataSetSchema
     End Function
 End Module
 
+''' <summary>A table of these DataSets; For Each walks its rows, as over a typed table.</summary>
+Public Class SchemaTable
+    Inherits DataTable
+    Implements IEnumerable
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Sub New(ByVal name As String)
+        MyBase.New(name)
+    End Sub
+
+    Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+        Return Me.Rows.GetEnumerator
+    End Function
+
+    Protected Overrides Function CreateInstance() As DataTable
+        Return New SchemaTable()
+    End Function
+End Class
+
 Public Class UserDS
     Inherits DataSet
-    Public ReadOnly istUser, istOffice, istLocale, istGroup As DataTable
+    Public ReadOnly istUser, istOffice, istLocale, istGroup As SchemaTable
 
     Public Sub New()
         Me.DataSetName = "UserDS"
@@ -48,7 +70,7 @@ End Class
 
 Public Class OfficeDS
     Inherits DataSet
-    Public ReadOnly istOffice, istCenter, istQUALARA, objAvail As DataTable
+    Public ReadOnly istOffice, istCenter, istQUALARA, objAvail As SchemaTable
 
     Public Sub New()
         Me.DataSetName = "OfficeDS"
@@ -66,7 +88,7 @@ End Class
 
 Public Class GroupDS
     Inherits DataSet
-    Public ReadOnly istGroup, istRule, istRuleCategory As DataTable
+    Public ReadOnly istGroup, istRule, istRuleCategory As SchemaTable
 
     Public Sub New()
         Me.DataSetName = "GroupDS"
@@ -78,7 +100,7 @@ End Class
 
 Public Class TimeTableDS
     Inherits DataSet
-    Public ReadOnly istTimeTable, istWorkStatus, istUser, isvTimeTable As DataTable
+    Public ReadOnly istTimeTable, istWorkStatus, istUser, isvTimeTable As SchemaTable
 
     Public Sub New()
         Me.DataSetName = "TimeTableDS"
@@ -95,7 +117,7 @@ End Class
 
 Public Class TokenTypeDS
     Inherits DataSet
-    Public ReadOnly istTokenType, istClient As DataTable
+    Public ReadOnly istTokenType, istClient As SchemaTable
 
     Public Sub New()
         Me.DataSetName = "TokenTypeDS"
@@ -107,7 +129,7 @@ End Class
 
 Public Class TemplateTextDS
     Inherits DataSet
-    Public ReadOnly istTemplateText As DataTable
+    Public ReadOnly istTemplateText As SchemaTable
 
     Public Sub New()
         Me.DataSetName = "TemplateTextDS"
@@ -117,7 +139,7 @@ End Class
 
 Public Class TokenDS
     Inherits DataSet
-    Public ReadOnly istToken, istTokenDetail, istTokenStatus As DataTable
+    Public ReadOnly istToken, istTokenDetail, istTokenStatus As SchemaTable
 
     Public Sub New()
         Me.DataSetName = "TokenDS"
