@@ -78,23 +78,23 @@ Partial Public Class daldelorSetFinance
         End If
     End Sub
 
-    Private Sub center_FPinvoiceRealizeService_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub center_FPinvoiceRealizeService_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles center_FPinvoiceRealizeService.CheckedChanged
         UpdateFapadTicketInvoicePattern()
     End Sub
 
-    Private Sub center_FPinvoiceNumber_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub center_FPinvoiceNumber_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles center_FPinvoiceNumber.CheckedChanged
         UpdateFapadTicketInvoicePattern()
     End Sub
 
-    Private Sub center_FPinvoicePassanger_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub center_FPinvoicePassanger_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles center_FPinvoicePassanger.CheckedChanged
         UpdateFapadTicketInvoicePattern()
     End Sub
 
-    Private Sub center_FPinvoiceAirline_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub center_FPinvoiceAirline_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles center_FPinvoiceAirline.CheckedChanged
         UpdateFapadTicketInvoicePattern()
     End Sub
 
-    Private Sub center_FPinvoiceRoute_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub center_FPinvoiceRoute_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles center_FPinvoiceRoute.CheckedChanged
         UpdateFapadTicketInvoicePattern()
     End Sub
 
@@ -185,7 +185,7 @@ Partial Public Class daldelorSetFinance
     ''' center_InvoiceRequired to this box. Unticking it also clears the InvoiceRequired box on
     ''' screen.
     ''' </summary>
-    Private Sub center_CashReceiptandInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub center_CashReceiptandInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles center_CashReceiptandInvoice.Click
         If FormState = CaltaVik.Enums.FormStates.Edit Then
             ParentTableCM.Current.Item("center_CashReceiptandInvoice") = center_CashReceiptandInvoice.Checked
             ParentTableCM.Current.Item("center_InvoiceRequired") = center_CashReceiptandInvoice.Checked
@@ -198,7 +198,7 @@ Partial Public Class daldelorSetFinance
     ''' <summary>
     ''' This mirrors the cash receipt handler, but ties center_ReceiptRequired to this box.
     ''' </summary>
-    Private Sub center_InvoiceandCashReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub center_InvoiceandCashReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles center_InvoiceandCashReceipt.Click
         If FormState = CaltaVik.Enums.FormStates.Edit Then
             ParentTableCM.Current.Item("center_InvoiceandCashReceipt") = center_InvoiceandCashReceipt.Checked
             ParentTableCM.Current.Item("center_ReceiptRequired") = center_InvoiceandCashReceipt.Checked
@@ -228,7 +228,7 @@ Partial Public Class daldelorSetFinance
     ''' The row is updated before the storno check runs, so that check sees the new advance
     ''' invoice state.
     ''' </summary>
-    Private Sub center_InvoiceAdvance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub center_InvoiceAdvance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles center_InvoiceAdvance.Click
         If FormState = CaltaVik.Enums.FormStates.Edit Then
             ParentTableCM.Current.Item("center_InvoiceAdvance") = center_InvoiceAdvance.Checked
             CheckReservationStornoInvoiceAdvance()

@@ -315,8 +315,6 @@ Partial Class daldelorUser
         Me.TabPage1.Controls.Add(Me.c_user_Nick)
         Me.TabPage1.Controls.Add(Me.Label2)
         Me.TabPage1.Controls.Add(Me.c_user_Name)
-        Me.ErrorProvider.SetIconAlignment(Me.TabPage1, System.Windows.Forms.ErrorIconAlignment.TopLeft)
-        Me.ErrorProvider.SetIconPadding(Me.TabPage1, -20)
         Me.TabPage1.Location = New System.Drawing.Point(4, 22)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.Size = New System.Drawing.Size(328, 350)
