@@ -6,8 +6,11 @@ Imports CaltaVik.Globals
 Public Class LoginForm
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function GetKeyState Lib "user32" Alias "GetKeyState" _
-(ByVal nVirtKey As Integer) As Short
+    ' The toggle state of a key as user32's GetKeyState gives it in its low bit (1 = on), read
+    ' through Windows Forms, since user32 is not there on every platform.
+    Private Shared Function GetKeyState(ByVal nVirtKey As Integer) As Short
+        Return IIf(Control.IsKeyLocked(CType(nVirtKey, Keys)), 1, 0)
+    End Function
 
     Private Declare Function GetAsyncKeyState Lib "user32" Alias "GetAsyncKeyState" _
     (ByVal nVirtKey As Integer) As Short
