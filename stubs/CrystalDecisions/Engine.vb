@@ -21,7 +21,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
         ''' <summary>Remembers the layout file. The layouts are blank placeholders; a file written by
         ''' ExportToDisk/ExportToStream in the CrystalReport format brings its data and values back.</summary>
         Public Overridable Sub Load(ByVal filename As String)
-            Dim path As String = Rendition.LocalPath(filename)
+            Dim path As String = If(IO.File.Exists(filename), filename, Rendition.LocalPath(filename))
             If Not IO.File.Exists(path) Then
                 Throw New IO.FileNotFoundException("Report file not found: " & filename, filename)
             End If

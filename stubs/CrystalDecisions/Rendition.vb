@@ -171,6 +171,8 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 Dim name As String = Convert.ToString(row("Name"))
                 Dim value As String = Convert.ToString(row("Value"))
                 Select Case Convert.ToString(row("Kind"))
+                    Case "Layout"
+                        If name.Length > 0 Then report.LayoutFile = name
                     Case "Selection"
                         report.RecordSelectionFormula = value
                     Case "Parameter"
@@ -283,15 +285,15 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Using w As Xml.XmlWriter = Xml.XmlWriter.Create(s, settings)
                 w.WriteStartDocument()
                 w.WriteProcessingInstruction("mso-application", "progid=""Excel.Sheet""")
-                w.WriteStartElement("Workbook", Ns)
+                w.WriteStartElement("", "Workbook", Ns)
                 w.WriteAttributeString("xmlns", "ss", Nothing, Ns)
                 Dim sheets As New List(Of DataTable)(r.Tables)
                 If sheets.Count = 0 Then sheets.Add(New DataTable("Report"))
                 For Each table As DataTable In sheets
-                    w.WriteStartElement("Worksheet", Ns)
+                    w.WriteStartElement("", "Worksheet", Ns)
                     Dim sheetName As String = Regex.Replace(table.TableName, "[\[\]:*?/\\]", "_")
-                    w.WriteAttributeString("Name", Ns, If(sheetName.Length > 31, sheetName.Substring(0, 31), sheetName))
-                    w.WriteStartElement("Table", Ns)
+                    w.WriteAttributeString("ss", "Name", Ns, If(sheetName.Length > 31, sheetName.Substring(0, 31), sheetName))
+                    w.WriteStartElement("", "Table", Ns)
                     Dim heading As New List(Of String)
                     heading.Add(r.Title)
                     heading.AddRange(r.HeaderLines)
@@ -316,13 +318,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
         End Sub
 
         Private Shared Sub WriteRow(ByVal w As Xml.XmlWriter, ByVal ns As String, ByVal values As Object())
-            w.WriteStartElement("Row", ns)
+            w.WriteStartElement("", "Row", ns)
             For Each value As Object In values
-                w.WriteStartElement("Cell", ns)
-                w.WriteStartElement("Data", ns)
+                w.WriteStartElement("", "Cell", ns)
+                w.WriteStartElement("", "Data", ns)
                 Dim number As Boolean = TypeOf value Is Decimal OrElse TypeOf value Is Double OrElse TypeOf value Is Single OrElse
                     TypeOf value Is Integer OrElse TypeOf value Is Long OrElse TypeOf value Is Short OrElse TypeOf value Is Byte
-                w.WriteAttributeString("Type", ns, If(number, "Number", "String"))
+                w.WriteAttributeString("ss", "Type", ns, If(number, "Number", "String"))
                 If number Then
                     w.WriteString(Convert.ToString(value, Globalization.CultureInfo.InvariantCulture))
                 Else

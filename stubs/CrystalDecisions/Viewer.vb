@@ -196,10 +196,15 @@ Namespace CrystalDecisions.Windows.Forms
                 End If
             End If
             view.Header.Text = String.Join(Environment.NewLine, header.ToArray())
-            view.Grid.DataSource = page
             Dim percent As Integer = If(_zoomFactor <= 2, 100, _zoomFactor)
-            view.Grid.Font = New Font(Font.FontFamily, Math.Max(1.0F, 8.25F * percent / 100.0F))
+            Dim zoomed As New Font(Font.FontFamily, Math.Max(1.0F, Font.Size * percent / 100.0F))
+            view.Grid.DefaultCellStyle.Font = zoomed
+            view.Grid.ColumnHeadersDefaultCellStyle.Font = zoomed
+            view.Grid.RowTemplate.Height = zoomed.Height + 6
+            view.Grid.ColumnHeadersHeight = zoomed.Height + 8
+            view.Grid.DataSource = page
             view.Grid.AutoSizeColumnsMode = If(_zoomFactor <= 2, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.AllCells)
+            view.Grid.ClearSelection()
             view.Status.Text = "Page " & (If(_pages.Count = 0, 0, _currentPage + 1)).ToString() & " / " & _pages.Count.ToString() &
                 "   Zoom: " & If(_zoomFactor = 1, "page width", If(_zoomFactor = 2, "whole page", _zoomFactor.ToString() & "%"))
         End Sub
