@@ -14,7 +14,9 @@ Public Class Splash
         VersionLBL.Refresh()
     End Sub
 
+    ''' <summary>After a new login the closed splash gets the steps of the new main window: they are dropped.</summary>
     Public Sub SetText(ByVal text As String)
+        If Me.IsDisposed Then Return
         StepLBL.Text = text
         StepLBL.Refresh()
     End Sub

@@ -519,8 +519,8 @@ Partial Public Class daldelorMain
 
         CaltaVik.Globals.WriteToLog(42, "daldelorMain")
 
-        ' Set before any child form is closed.
-        FinalExit = True
+        ' Set before any child form is closed; a closing for a new login keeps the program running.
+        If ExitReason <> CaltaVik.Enums.MainFormExitReason.ReLogin Then FinalExit = True
 
         'Close all child windows so they have a chance to save layout
         'if prompted asks Save changes

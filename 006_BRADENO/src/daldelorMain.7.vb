@@ -35,6 +35,7 @@ Partial Public Class daldelorMain
                     System.Windows.Forms.Application.Exit()
                 Else
                     FinalExit = False
+                    ExitReason = CaltaVik.Enums.MainFormExitReason.ReLogin
                     System.Windows.Forms.Application.DoEvents()
                     System.Windows.Forms.Application.Exit()
                 End If
