@@ -154,6 +154,20 @@ Namespace Global.C1.Win.C1Input
             RaiseEvent ValueChanged(Me, e)
         End Sub
 
+        ''' <summary>Hands a value the user gave on to the record that DataBindings ties Value to. A value the
+        ''' record refuses stays here; the binding's own write on validation reports it.</summary>
+        Friend Sub WriteBindings()
+            For Each b As Binding In DataBindings
+                If String.Equals(b.PropertyName, "Value", StringComparison.OrdinalIgnoreCase) Then
+                    Try
+                        b.WriteValue()
+                    Catch ex As Exception When TypeOf ex Is ArgumentException OrElse TypeOf ex Is InvalidCastException _
+                                              OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is DataException
+                    End Try
+                End If
+            Next
+        End Sub
+
 #End Region
 
 #Region "Format and parse"
@@ -412,6 +426,7 @@ Namespace Global.C1.Win.C1Input
             End If
             If ok Then
                 SetValueCore(v)
+                WriteBindings()
                 Return True
             End If
             If _errorInfo.BeepOnError Then Beep()
@@ -770,7 +785,7 @@ Namespace Global.C1.Win.C1Input
         Inherits C1DropDownControl
 
         Private ReadOnly _calendar As New DropDownCalendar()
-        Private _popup As ToolStripDropDown
+        Private _popup As Form
 
         Public Sub New()
             DataType = GetType(DateTime)
@@ -808,6 +823,7 @@ Namespace Global.C1.Win.C1Input
         Friend Overrides Sub OnUpDownButton(ByVal direction As Integer)
             Dim d As DateTime = If(IsDBNull(Value), DateTime.Today, CDate(Value))
             Value = d.AddDays(direction)
+            WriteBindings()
         End Sub
 
         Friend Overrides Sub OnDropDownButton()
@@ -818,34 +834,54 @@ Namespace Global.C1.Win.C1Input
             Dim current As Object = Value
             If Not IsDBNull(current) Then _calendar.SetDate(CDate(current))
 
-            Dim panel As New FlowLayoutPanel() With {.FlowDirection = FlowDirection.TopDown, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Margin = Padding.Empty}
-            _calendar.Margin = Padding.Empty
+            Dim panel As New Panel()
             panel.Controls.Add(_calendar)
-            Dim buttons As New FlowLayoutPanel() With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Margin = Padding.Empty}
+            ' Mono's MonthCalendar leaves the day numbers out at small font sizes: the calendar gets 11 points at least.
+            If _calendar.Font.SizeInPoints < 11 Then _calendar.Font = New Font(_calendar.Font.FontFamily, 11.0!)
+            _calendar.Location = Point.Empty
+            Dim calendarSize As Size = _calendar.Size
+            Dim x As Integer = 2
+            Dim y As Integer = calendarSize.Height + 2
+            Dim buttonHeight As Integer = 0
             If _calendar.ShowTodayButton Then
-                Dim today As New Button() With {.Text = "Today", .AutoSize = True}
+                Dim today As New Button() With {.Text = "Today", .Location = New Point(x, y)}
+                today.Size = New Size(Math.Max(60, today.PreferredSize.Width), today.PreferredSize.Height)
                 AddHandler today.Click, Sub(s As Object, e As EventArgs) Choose(DateTime.Today)
-                buttons.Controls.Add(today)
+                panel.Controls.Add(today)
+                x += today.Width + 4
+                buttonHeight = today.Height
             End If
             If _calendar.ShowClearButton AndAlso AllowDbNull Then
-                Dim clear As New Button() With {.Text = "Clear", .AutoSize = True}
+                Dim clear As New Button() With {.Text = "Clear", .Location = New Point(x, y)}
+                clear.Size = New Size(Math.Max(60, clear.PreferredSize.Width), clear.PreferredSize.Height)
                 AddHandler clear.Click, Sub(s As Object, e As EventArgs) Choose(DBNull.Value)
-                buttons.Controls.Add(clear)
+                panel.Controls.Add(clear)
+                x += clear.Width + 4
+                buttonHeight = clear.Height
             End If
-            If buttons.Controls.Count > 0 Then panel.Controls.Add(buttons)
+            panel.Size = New Size(Math.Max(calendarSize.Width, x), calendarSize.Height + If(buttonHeight > 0, buttonHeight + 4, 0))
 
-            _popup = New ToolStripDropDown() With {.Padding = Padding.Empty}
-            Dim host As New ToolStripControlHost(panel) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = True}
-            _popup.Items.Add(host)
-            Dim popup As ToolStripDropDown = _popup
-            AddHandler popup.Closed, Sub(s As Object, e As ToolStripDropDownClosedEventArgs)
-                                         panel.Controls.Remove(_calendar)
-                                         popup.BeginInvoke(New MethodInvoker(AddressOf popup.Dispose))
-                                     End Sub
+            ' A borderless window of its own under the box; it closes when it loses the focus.
+            _popup = New Form() With {.FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False,
+                                      .StartPosition = FormStartPosition.Manual, .KeyPreview = True}
+            Dim popup As Form = _popup
+            panel.Location = Point.Empty
+            popup.Controls.Add(panel)
+            popup.ClientSize = panel.Size
+            Dim left As Integer = If(DropDownFormAlign = DropDownFormAlignmentEnum.Right, Width - panel.Width, 0)
+            popup.Location = PointToScreen(New Point(left, Height + GapHeight))
+            AddHandler popup.KeyDown, Sub(s As Object, e As KeyEventArgs)
+                                          If e.KeyCode = Keys.Escape Then popup.Close()
+                                      End Sub
+            AddHandler popup.Deactivate, Sub(s As Object, e As EventArgs) popup.Close()
+            AddHandler popup.FormClosed, Sub(s As Object, e As FormClosedEventArgs)
+                                             panel.Controls.Remove(_calendar)
+                                             If _popup Is popup Then _popup = Nothing
+                                             popup.BeginInvoke(New MethodInvoker(AddressOf popup.Dispose))
+                                         End Sub
             RemoveHandler _calendar.DateSelected, AddressOf Calendar_DateSelected
             AddHandler _calendar.DateSelected, AddressOf Calendar_DateSelected
-            Dim x As Integer = If(DropDownFormAlign = DropDownFormAlignmentEnum.Right, Width - panel.PreferredSize.Width, 0)
-            _popup.Show(Me, New Point(x, Height + GapHeight))
+            popup.Show(FindForm())
         End Sub
 
         Private Sub Calendar_DateSelected(ByVal sender As Object, ByVal e As DateRangeEventArgs)
@@ -856,6 +892,7 @@ Namespace Global.C1.Win.C1Input
         Private Sub Choose(ByVal picked As Object)
             If Not IsDBNull(picked) AndAlso Not IsDBNull(Value) Then picked = CDate(picked).Date + CDate(Value).TimeOfDay
             Value = picked
+            WriteBindings()
             If _popup IsNot Nothing Then _popup.Close()
             Focus()
         End Sub
@@ -894,7 +931,10 @@ Namespace Global.C1.Win.C1Input
         Friend Overrides Sub OnUpDownButton(ByVal direction As Integer)
             Dim current As Decimal = If(IsDBNull(Value), 0D, Convert.ToDecimal(Value, CultureInfo.InvariantCulture))
             Dim stepped As Object = Coerce(current + direction * Convert.ToDecimal(_increment, CultureInfo.InvariantCulture))
-            If PostValidation.Accepts(stepped) Then Value = stepped
+            If PostValidation.Accepts(stepped) Then
+                Value = stepped
+                WriteBindings()
+            End If
         End Sub
 
         Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
