@@ -186,9 +186,17 @@ Namespace CrystalDecisions.Windows.Forms
                 If _pages.Count > 0 Then
                     Dim table As DataTable = _rendition.Tables(_pages(_currentPage)(0))
                     Dim first As Integer = _pages(_currentPage)(1)
-                    page = table.Clone()
+                    ' The page holds the values as the rendition writes them, so every column is text.
+                    page = New DataTable(table.TableName)
+                    For Each column As DataColumn In table.Columns
+                        page.Columns.Add(column.ColumnName, GetType(String))
+                    Next
                     For r As Integer = first To Math.Min(table.Rows.Count, first + RowsPerPage) - 1
-                        page.ImportRow(table.Rows(r))
+                        Dim cells(table.Columns.Count - 1) As Object
+                        For c As Integer = 0 To table.Columns.Count - 1
+                            cells(c) = Rendition.CellText(table.Rows(r)(c))
+                        Next
+                        page.Rows.Add(cells)
                     Next
                     header.Add("[" & table.TableName & "]")
                 Else
