@@ -203,7 +203,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
             _name = name
         End Sub
 
-        Public ReadOnly Property Name() As String
+        Friend ReadOnly Property Name() As String
             Get
                 Return _name
             End Get
@@ -266,7 +266,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
             _name = name
         End Sub
 
-        Public ReadOnly Property Name() As String Implements IParameterField.Name
+        Friend ReadOnly Property Name() As String
             Get
                 Return _name
             End Get
@@ -387,7 +387,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
             _fields = New DatabaseFieldDefinitions(name)
         End Sub
 
-        Public ReadOnly Property Name() As String
+        Friend ReadOnly Property Name() As String
             Get
                 Return _name
             End Get

@@ -1,8 +1,8 @@
 ' Stands in for Crystal Reports (CrystalDecisions.Shared): a plain stand-in without the report engine.
 Namespace CrystalDecisions.Shared
 
+    ''' <summary>A report parameter, as the generated report classes hand it out.</summary>
     Public Interface IParameterField
-        ReadOnly Property Name() As String
     End Interface
 
     ''' <summary>One value handed to a report parameter.</summary>
