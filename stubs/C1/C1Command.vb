@@ -240,7 +240,7 @@ Namespace Global.C1.Win.C1Command
             Dim strip As New ContextMenuStrip()
             Dim imageList As ImageList = If(Holder Is Nothing, Nothing, Holder.ImageList)
             If imageList IsNot Nothing Then strip.ImageScalingSize = imageList.ImageSize
-            LinkItems.Fill(strip.Items, CommandLinks, False, 0, control)
+            LinkItems.Fill(strip.Items, CommandLinks, False, control)
             AddHandler strip.Closed, Sub(s As Object, e As ToolStripDropDownClosedEventArgs)
                                          ' Disposed after the click has run.
                                          strip.BeginInvoke(New MethodInvoker(AddressOf strip.Dispose))
@@ -397,6 +397,17 @@ Namespace Global.C1.Win.C1Command
         Private Sub OnLinkChanged(ByVal sender As Object, ByVal e As EventArgs)
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
+
+        ''' <summary>What the items shown for these links are made of: which command each link has and
+        ''' where separators stand. When it changes the items are made again, else only brought up to date.</summary>
+        Friend Function Layout() As String
+            Dim sb As New Text.StringBuilder()
+            For Each link As C1CommandLink In Me
+                sb.Append(If(link.Command Is Nothing, 0, Runtime.CompilerServices.RuntimeHelpers.GetHashCode(link.Command)))
+                sb.Append(If(link.Delimiter, "|", ","))
+            Next
+            Return sb.ToString()
+        End Function
     End Class
 
     ''' <summary>The commands of a holder.</summary>
@@ -541,7 +552,7 @@ Namespace Global.C1.Win.C1Command
     Friend Module LinkItems
 
         ''' <summary>Fills a menu's items from its links; the sub-menus fill again each time they open.</summary>
-        Friend Sub Fill(ByVal items As ToolStripItemCollection, ByVal links As C1CommandLinks, ByVal toolBar As Boolean, Optional ByVal minButtonSize As Integer = 0, Optional ByVal source As Control = Nothing)
+        Friend Sub Fill(ByVal items As ToolStripItemCollection, ByVal links As C1CommandLinks, ByVal toolBar As Boolean, Optional ByVal source As Control = Nothing)
             items.Clear()
             For Each link As C1CommandLink In links
                 Dim cmd As C1Command = link.Command
@@ -549,12 +560,12 @@ Namespace Global.C1.Win.C1Command
                 If link.Delimiter AndAlso items.Count > 0 Then
                     items.Add(New ToolStripSeparator() With {.Tag = link})
                 End If
-                items.Add(MakeItem(link, toolBar, minButtonSize, source))
+                items.Add(MakeItem(link, toolBar, source))
             Next
             Refresh(items, source)
         End Sub
 
-        Private Function MakeItem(ByVal link As C1CommandLink, ByVal toolBar As Boolean, ByVal minButtonSize As Integer, ByVal source As Control) As ToolStripItem
+        Private Function MakeItem(ByVal link As C1CommandLink, ByVal toolBar As Boolean, ByVal source As Control) As ToolStripItem
             Dim cmd As C1Command = link.Command
             Dim menu As C1CommandMenu = TryCast(cmd, C1CommandMenu)
             Dim item As ToolStripItem
@@ -571,14 +582,13 @@ Namespace Global.C1.Win.C1Command
                     item = New ToolStripButton()
                     AddHandler item.Click, Sub(s As Object, e As EventArgs) If link.Enabled Then cmd.PerformClick()
                 End If
-                If minButtonSize > 0 Then item.Padding = New Padding(Math.Max(0, (minButtonSize - 32) \ 2))
             Else
                 Dim mi As New ToolStripMenuItem()
                 If menu IsNot Nothing Then
-                    Fill(mi.DropDownItems, menu.CommandLinks, False, 0, source)
+                    Fill(mi.DropDownItems, menu.CommandLinks, False, source)
                     AddHandler mi.DropDownOpening, Sub(s As Object, e As EventArgs)
                                                        menu.RaisePopup()
-                                                       Fill(mi.DropDownItems, menu.CommandLinks, False, 0, source)
+                                                       Fill(mi.DropDownItems, menu.CommandLinks, False, source)
                                                    End Sub
                 Else
                     AddHandler mi.Click, Sub(s As Object, e As EventArgs) If link.Enabled Then cmd.PerformClick(source)
@@ -607,7 +617,7 @@ Namespace Global.C1.Win.C1Command
                 item.Text = link.Text
                 Dim drop As ToolStripDropDownItem = TryCast(item, ToolStripDropDownItem)
                 If drop IsNot Nothing AndAlso TypeOf cmd Is C1CommandMenu AndAlso drop.DropDownItems.Count = 0 Then
-                    Fill(drop.DropDownItems, DirectCast(cmd, C1CommandMenu).CommandLinks, False, 0, source)
+                    Fill(drop.DropDownItems, DirectCast(cmd, C1CommandMenu).CommandLinks, False, source)
                 End If
                 item.Image = cmd.GetImage()
                 Dim tip As String = link.ToolTipText
@@ -635,7 +645,7 @@ Namespace Global.C1.Win.C1Command
 
         Private WithEvents _links As New C1CommandLinks()
         Private _holder As C1CommandHolder
-        Private _built As Integer = -1
+        Private _built As String
 
         Public Sub New()
             Dock = DockStyle.Top
@@ -659,11 +669,11 @@ Namespace Global.C1.Win.C1Command
 
         Private Sub Rebuild()
             LinkItems.Fill(Items, _links, False)
-            _built = _links.Count
+            _built = _links.Layout()
         End Sub
 
         Private Sub _links_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles _links.Changed
-            If _built <> _links.Count OrElse Items.Count = 0 Then
+            If _built <> _links.Layout() Then
                 Rebuild()
             Else
                 LinkItems.Refresh(Items)
@@ -680,7 +690,7 @@ Namespace Global.C1.Win.C1Command
         Private _holder As C1CommandHolder
         Private _minButtonSize As Integer
         Private _movable As Boolean = True
-        Private _built As Integer = -1
+        Private _built As String
 
         Public Sub New()
             MyBase.New(New ToolStripItem() {})
@@ -724,17 +734,31 @@ Namespace Global.C1.Win.C1Command
         End Property
 
         Private Sub Rebuild()
-            If _holder IsNot Nothing AndAlso _holder.ImageList IsNot Nothing Then ImageScalingSize = _holder.ImageList.ImageSize
-            LinkItems.Fill(Items, _links, True, _minButtonSize)
-            _built = _links.Count
+            LinkItems.Fill(Items, _links, True)
+            _built = _links.Layout()
+            SizeButtons()
         End Sub
 
         Private Sub _links_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles _links.Changed
-            If _built <> _links.Count OrElse Items.Count = 0 Then
+            If _built <> _links.Layout() Then
                 Rebuild()
             Else
                 LinkItems.Refresh(Items)
+                SizeButtons()
             End If
+        End Sub
+
+        ''' <summary>Pictures at the holder's image size; buttons at least MinButtonSize square.</summary>
+        Private Sub SizeButtons()
+            If _holder IsNot Nothing AndAlso _holder.ImageList IsNot Nothing Then ImageScalingSize = _holder.ImageList.ImageSize
+            If _minButtonSize <= 0 Then Return
+            For Each item As ToolStripItem In Items
+                If TypeOf item Is ToolStripSeparator Then Continue For
+                item.AutoSize = True
+                Dim preferred As Size = item.GetPreferredSize(Size.Empty)
+                item.AutoSize = False
+                item.Size = New Size(Math.Max(preferred.Width, _minButtonSize), Math.Max(preferred.Height, _minButtonSize - 4))
+            Next
         End Sub
     End Class
 

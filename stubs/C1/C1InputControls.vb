@@ -118,7 +118,7 @@ Namespace Global.C1.Win.C1Input
             Set(ByVal value As String)
                 MyBase.Text = value
                 ' Text set from code while the box isn't being edited is read into Value at once.
-                If Not _showing AndAlso Not _initializing AndAlso Not Focused Then
+                If Not _showing AndAlso Not _initializing AndAlso _parseInfo IsNot Nothing AndAlso Not Focused Then
                     Dim v As Object = Nothing
                     If TryParseText(If(value, ""), v) Then SetValueCore(v, False)
                 End If
