@@ -2,8 +2,8 @@
 -- active version; update_ProgramURL names the RAR archive under the configured iServer_UpdateURL.
 CREATE TABLE [dbo].[istUpdate] (
     [update_UniId] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [update_ProgramVersion] varchar(50) NOT NULL DEFAULT (''),
-    [update_ProgramURL] varchar(255) NOT NULL DEFAULT (''),
+    [update_ProgramVersion] nvarchar(50) NOT NULL DEFAULT (''),
+    [update_ProgramURL] nvarchar(255) NOT NULL DEFAULT (''),
     [update_ReleaseDate] datetime NOT NULL,
     [update_SysActive] bit NOT NULL DEFAULT (1)
 )
@@ -11,11 +11,11 @@ GO
 
 -- 1 when @Version1 is newer than @Version2, -1 when it is older, 0 when both are the same.
 -- The dot-separated parts are compared as numbers; a missing part counts as 0.
-CREATE FUNCTION [dbo].[VersionCompare] (@Version1 varchar(50), @Version2 varchar(50))
+CREATE FUNCTION [dbo].[VersionCompare] (@Version1 nvarchar(50), @Version2 nvarchar(50))
 RETURNS int
 AS
 BEGIN
-    DECLARE @Rest1 varchar(51), @Rest2 varchar(51), @Part1 int, @Part2 int
+    DECLARE @Rest1 nvarchar(51), @Rest2 nvarchar(51), @Part1 int, @Part2 int
     SET @Rest1 = ISNULL(@Version1, '') + '.'
     SET @Rest2 = ISNULL(@Version2, '') + '.'
     WHILE @Rest1 <> '' OR @Rest2 <> ''

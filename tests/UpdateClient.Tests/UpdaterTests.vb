@@ -31,7 +31,7 @@ Public Class UpdaterTests
             Return
         End Try
         Threading.Interlocked.Increment(requests)
-        Dim file As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", Path.GetFileName(context.Request.Url.AbsolutePath))
+        Dim file As String = Path.Combine(Path.GetDirectoryName(GetType(UpdaterTests).Assembly.Location), "data", Path.GetFileName(context.Request.Url.AbsolutePath))
         If IO.File.Exists(file) Then
             Dim bytes As Byte() = IO.File.ReadAllBytes(file)
             context.Response.OutputStream.Write(bytes, 0, bytes.Length)
