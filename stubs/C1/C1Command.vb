@@ -580,7 +580,7 @@ Namespace Global.C1.Win.C1Command
                     item = b
                 Else
                     item = New ToolStripButton()
-                    AddHandler item.Click, Sub(s As Object, e As EventArgs) If link.Enabled Then cmd.PerformClick()
+                    AddHandler item.Click, Sub(s As Object, e As EventArgs) RunCommand(DirectCast(s, ToolStripItem), link, Nothing)
                 End If
             Else
                 Dim mi As New ToolStripMenuItem()
@@ -591,13 +591,32 @@ Namespace Global.C1.Win.C1Command
                                                        Fill(mi.DropDownItems, menu.CommandLinks, False, source)
                                                    End Sub
                 Else
-                    AddHandler mi.Click, Sub(s As Object, e As EventArgs) If link.Enabled Then cmd.PerformClick(source)
+                    AddHandler mi.Click, Sub(s As Object, e As EventArgs) RunCommand(DirectCast(s, ToolStripItem), link, source)
                 End If
                 item = mi
             End If
             item.Tag = link
             Return item
         End Function
+
+        ''' <summary>Runs a link's command. A menu or tool bar takes no focus, so the input box being edited
+        ''' first hands its value on to the record, as leaving it would.</summary>
+        Private Sub RunCommand(ByVal item As ToolStripItem, ByVal link As C1CommandLink, ByVal source As Control)
+            If Not link.Enabled Then Return
+            Dim owner As ToolStrip = item.Owner
+            While TypeOf owner Is ToolStripDropDown AndAlso DirectCast(owner, ToolStripDropDown).OwnerItem IsNot Nothing
+                owner = DirectCast(owner, ToolStripDropDown).OwnerItem.Owner
+            End While
+            Dim form As Form = If(source IsNot Nothing, source.FindForm(), If(owner Is Nothing, Nothing, owner.FindForm()))
+            If form IsNot Nothing AndAlso form.IsMdiContainer AndAlso form.ActiveMdiChild IsNot Nothing Then form = form.ActiveMdiChild
+            Dim active As Control = If(form Is Nothing, Nothing, form.ActiveControl)
+            While TypeOf active Is ContainerControl AndAlso DirectCast(active, ContainerControl).ActiveControl IsNot Nothing
+                active = DirectCast(active, ContainerControl).ActiveControl
+            End While
+            Dim box As C1.Win.C1Input.C1TextBox = TryCast(active, C1.Win.C1Input.C1TextBox)
+            If box IsNot Nothing Then box.CommitText()
+            link.Command.PerformClick(source)
+        End Sub
 
         ''' <summary>Brings items up to date with their links' and commands' state.</summary>
         Friend Sub Refresh(ByVal items As ToolStripItemCollection, Optional ByVal source As Control = Nothing)

@@ -829,6 +829,44 @@ Namespace Global.C1.Win.C1Input
             MaxSelectionCount = 1
         End Sub
 
+        ' Nothing clears the bolded dates, as on .NET (Mono's MonthCalendar refuses Nothing).
+        Public Shadows Property AnnuallyBoldedDates() As DateTime()
+            Get
+                Return MyBase.AnnuallyBoldedDates
+            End Get
+            Set(ByVal value As DateTime())
+                MyBase.AnnuallyBoldedDates = If(value, New DateTime() {})
+            End Set
+        End Property
+
+        Public Shadows Property BoldedDates() As DateTime()
+            Get
+                Return MyBase.BoldedDates
+            End Get
+            Set(ByVal value As DateTime())
+                MyBase.BoldedDates = If(value, New DateTime() {})
+            End Set
+        End Property
+
+        Public Shadows Property MonthlyBoldedDates() As DateTime()
+            Get
+                Return MyBase.MonthlyBoldedDates
+            End Get
+            Set(ByVal value As DateTime())
+                MyBase.MonthlyBoldedDates = If(value, New DateTime() {})
+            End Set
+        End Property
+
+        ''' <summary>Months across and down; the drop-down shows at least one.</summary>
+        Public Shadows Property CalendarDimensions() As Size
+            Get
+                Return MyBase.CalendarDimensions
+            End Get
+            Set(ByVal value As Size)
+                MyBase.CalendarDimensions = New Size(Math.Max(1, value.Width), Math.Max(1, value.Height))
+            End Set
+        End Property
+
         Public Property ShowClearButton() As Boolean
             Get
                 Return _showClearButton
