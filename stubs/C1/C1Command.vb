@@ -270,6 +270,13 @@ Namespace Global.C1.Win.C1Command
 
         Friend Event Changed As EventHandler
 
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal command As C1Command)
+            _command = command
+        End Sub
+
         ''' <summary>Whether this link can be clicked: it and its command are enabled.</summary>
         Public Property Enabled() As Boolean
             Get
@@ -577,6 +584,10 @@ Namespace Global.C1.Win.C1Command
                                                       menu.RaisePopup()
                                                       Fill(b.DropDownItems, menu.CommandLinks, False)
                                                   End Sub
+                    ' A menu without links runs as a plain command.
+                    AddHandler b.Click, Sub(s As Object, e As EventArgs)
+                                            If menu.CommandLinks.Count = 0 Then RunCommand(DirectCast(s, ToolStripItem), link, Nothing)
+                                        End Sub
                     item = b
                 Else
                     item = New ToolStripButton()
@@ -590,6 +601,10 @@ Namespace Global.C1.Win.C1Command
                                                        menu.RaisePopup()
                                                        Fill(mi.DropDownItems, menu.CommandLinks, False, source)
                                                    End Sub
+                    ' A menu without links runs as a plain command.
+                    AddHandler mi.Click, Sub(s As Object, e As EventArgs)
+                                             If menu.CommandLinks.Count = 0 Then RunCommand(DirectCast(s, ToolStripItem), link, source)
+                                         End Sub
                 Else
                     AddHandler mi.Click, Sub(s As Object, e As EventArgs) RunCommand(DirectCast(s, ToolStripItem), link, source)
                 End If

@@ -176,6 +176,7 @@ Namespace Global.C1.Win.C1Input
         DownArrow = 16
         Tab = 32
         Enter = 64
+        X = 128
     End Enum
 
     ''' <summary>The error a value that can't be taken gives.</summary>
