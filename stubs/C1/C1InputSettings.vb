@@ -646,9 +646,10 @@ Namespace Global.C1.Win.C1Input
     Public Class ValueIntervalCollection
         Inherits ObjectModel.Collection(Of ValueInterval)
 
+        ''' <summary>Adds the intervals; a missing one (Nothing) adds none.</summary>
         Public Sub AddRange(ByVal intervals As ValueInterval())
             For Each i As ValueInterval In intervals
-                Add(i)
+                If i IsNot Nothing Then Add(i)
             Next
         End Sub
     End Class
