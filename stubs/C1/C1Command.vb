@@ -199,10 +199,6 @@ Namespace Global.C1.Win.C1Command
         Protected Overridable Sub OnClick(ByVal e As ClickEventArgs)
             RaiseEvent Click(Me, e)
         End Sub
-
-        Public Overrides Function ToString() As String
-            Return _text
-        End Function
     End Class
 
     ''' <summary>A command that holds links: a sub-menu.</summary>
@@ -465,11 +461,6 @@ Namespace Global.C1.Win.C1Command
             _commands = New C1Commands(Me)
         End Sub
 
-        Public Sub New(ByVal container As IContainer)
-            Me.New()
-            container.Add(Me)
-        End Sub
-
         Public ReadOnly Property Commands() As C1Commands
             Get
                 Return _commands
@@ -629,7 +620,8 @@ Namespace Global.C1.Win.C1Command
                 active = DirectCast(active, ContainerControl).ActiveControl
             End While
             Dim box As C1.Win.C1Input.C1TextBox = TryCast(active, C1.Win.C1Input.C1TextBox)
-            If box IsNot Nothing Then box.CommitText()
+            ' Text that can't be read keeps the box, as it keeps the focus: the command doesn't run.
+            If box IsNot Nothing AndAlso Not box.CommitText() Then Return
             link.Command.PerformClick(source)
         End Sub
 
