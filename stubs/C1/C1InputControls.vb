@@ -691,6 +691,13 @@ Namespace Global.C1.Win.C1Input
             If direction = 0 Then OnDropDownButton() Else OnUpDownButton(direction)
         End Sub
 
+        ''' <summary>Whether the box has something to drop down.</summary>
+        Friend Overridable ReadOnly Property HasDropDown() As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
         ''' <summary>The drop-down button was pressed.</summary>
         Friend Overridable Sub OnDropDownButton()
         End Sub
@@ -700,7 +707,7 @@ Namespace Global.C1.Win.C1Input
         End Sub
 
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
-            If e.Alt AndAlso e.KeyCode = Keys.Down AndAlso (_visibleButtons And DropDownControlButtonFlags.DropDown) <> 0 Then
+            If e.Alt AndAlso e.KeyCode = Keys.Down AndAlso _dropButton.Visible Then
                 ButtonPressed(0)
                 e.Handled = True
             ElseIf (e.KeyCode = Keys.Up AndAlso (NumericInputKeys And NumericInputKeyFlags.UpArrow) <> 0) _
@@ -719,7 +726,7 @@ Namespace Global.C1.Win.C1Input
         Private Sub LayoutButtons()
             Dim h As Integer = Math.Max(ClientSize.Height, 8)
             Dim right As Integer = ClientSize.Width
-            Dim showDrop As Boolean = (_visibleButtons And DropDownControlButtonFlags.DropDown) <> 0
+            Dim showDrop As Boolean = (_visibleButtons And DropDownControlButtonFlags.DropDown) <> 0 AndAlso HasDropDown
             Dim showUpDown As Boolean = (_visibleButtons And (DropDownControlButtonFlags.UpDown Or DropDownControlButtonFlags.Spinner)) <> 0
             _dropButton.Visible = showDrop
             If showDrop Then
@@ -803,6 +810,12 @@ Namespace Global.C1.Win.C1Input
         Public ReadOnly Property DropDownCalendar() As DropDownCalendar
             Get
                 Return _calendar
+            End Get
+        End Property
+
+        Friend Overrides ReadOnly Property HasDropDown() As Boolean
+            Get
+                Return True
             End Get
         End Property
 
