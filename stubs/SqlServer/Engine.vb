@@ -381,7 +381,8 @@ Public Class Engine
                     For i = 0 To r.FieldCount - 1
                         Dim col As New ResultColumn With {.Name = r.GetName(i)}
                         col.Type = ResolveType(Me, decls(i), i, col.Name, t, rs.Rows)
-                        If schema IsNot Nothing AndAlso i < schema.Rows.Count Then
+                        Dim plain = Not t.HintsByPosition OrElse i >= t.PlainColumns.Count OrElse t.PlainColumns(i)
+                        If schema IsNot Nothing AndAlso i < schema.Rows.Count AndAlso plain Then
                             Dim sr = schema.Rows(i)
                             col.BaseTable = Convert.ToString(sr("BaseTableName"))
                             col.BaseColumn = Convert.ToString(sr("BaseColumnName"))
@@ -1064,7 +1065,7 @@ Public Class Engine
         Conn.CreateFunction(Of Object, Object, Object)("tsql_add", Function(a, b) Guard(Function() AddValues(a, b)), True)
         Conn.CreateFunction(Of Object, Object, Object, Object, Object)("tsql_convert", Function(t, v, st, src) Guard(Function() ConvertValue(CStr(t), v, st, CStr(If(IsNull(src), "", src)))), True)
         Conn.CreateFunction(Of Object, Object, Object, Object)("tsql_substring", Function(s, a, n) Guard(Function() Substring(s, a, n)), True)
-        Conn.CreateFunction(Of Object(), Object)("tsql_charindex", Function(a) Guard(Function() CharIndex(a)), True)
+        Conn.CreateFunction(Of Object)("tsql_charindex", Function(a As Object()) Guard(Function() CharIndex(a)), True)
         Conn.CreateFunction(Of Object, Object, Object, Object)("tsql_replace", Function(s, f, r) If(IsNull(s) OrElse IsNull(f) OrElse IsNull(r), DBNull.Value, If(CStr(ToStr(f)) = "", ToStr(s), CStr(ToStr(s)).Replace(ToStr(f), ToStr(r), StringComparison.OrdinalIgnoreCase))), True)
         Conn.CreateFunction(Of Object, Object, Object)("tsql_right", Function(s, n) If(IsNull(s) OrElse IsNull(n), DBNull.Value, RightOf(ToStr(s), CInt(ToDouble(n)))), True)
         Conn.CreateFunction(Of Object, Object, Object)("tsql_datepart", Function(p, d) Guard(Function() DatePart(CStr(p), d)), True)
@@ -1075,11 +1076,11 @@ Public Class Engine
         Conn.CreateFunction(Of Object, Object)("tsql_isnumeric", Function(v) If(IsNull(v), 0L, If(TypeOf v Is Long OrElse TypeOf v Is Double OrElse Double.TryParse(CStr(v), Globalization.NumberStyles.Float, Inv, Nothing), 1L, 0L)), True)
         Conn.CreateFunction(Of Object, Object)("tsql_space", Function(n) If(IsNull(n), DBNull.Value, New String(" "c, Math.Max(0, CInt(ToDouble(n))))), True)
         Conn.CreateFunction(Of Object, Object, Object)("tsql_replicate", Function(s, n) If(IsNull(s) OrElse IsNull(n), DBNull.Value, String.Concat(Enumerable.Repeat(ToStr(s), Math.Max(0, CInt(ToDouble(n)))))), True)
-        Conn.CreateFunction(Of Object(), Object)("tsql_str", Function(a) StrValue(a), True)
+        Conn.CreateFunction(Of Object)("tsql_str", Function(a As Object()) StrValue(a), True)
         Conn.CreateFunction(Of Object, Object, Object)("tsql_power", Function(a, b) If(IsNull(a) OrElse IsNull(b), DBNull.Value, CObj(Math.Pow(ToDouble(a), ToDouble(b)))), True)
         Conn.CreateFunction(Of Object, Object, Object, Object)("tsql_roundtrunc", Function(v, n, f) If(IsNull(v), DBNull.Value, If(ToDouble(f) <> 0, CObj(Math.Truncate(ToDouble(v) * Math.Pow(10, ToDouble(n))) / Math.Pow(10, ToDouble(n))), CObj(Math.Round(ToDouble(v), CInt(ToDouble(n)), MidpointRounding.AwayFromZero)))), True)
         Conn.CreateFunction(Of Object, Object)("tsql_object_id", Function(n) ObjectId(n), False)
-        Conn.CreateFunction(Of Object(), Object)("tsql_udf", Function(a) Guard(Function() ToSqlite(CallFunction(CStr(a(0)), a.Skip(1).ToArray()))), False)
+        Conn.CreateFunction(Of Object)("tsql_udf", Function(a As Object()) Guard(Function() ToSqlite(CallFunction(CStr(a(0)), a.Skip(1).ToArray()))), False)
     End Sub
 
     Private Shared Function ToStr(v As Object) As String

@@ -7,6 +7,7 @@ Public Class Translation
     Public Vars As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
     Public Hints As New List(Of KeyValuePair(Of String, TType))
     Public HintsByPosition As Boolean = True
+    Public PlainColumns As New List(Of Boolean)
 End Class
 
 Public Class Translator
@@ -92,6 +93,7 @@ Public Class Translator
                     name = DirectCast(s.Expression, ColumnReferenceExpression).MultiPartIdentifier.Identifiers.Last().Value
                 End If
                 res.Hints.Add(New KeyValuePair(Of String, TType)(name, InferType(s.Expression)))
+                res.PlainColumns.Add(TypeOf s.Expression Is ColumnReferenceExpression)
             Else
                 res.HintsByPosition = False
             End If
