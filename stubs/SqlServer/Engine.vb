@@ -308,7 +308,10 @@ Public Class Engine
         Return t
     End Function
 
+    Private Shared ReadOnly LogSql As Boolean = Environment.GetEnvironmentVariable("SQLSTANDIN_LOG") = "2"
+
     Private Function Command(t As Translation, c As Ctx) As SqliteCommand
+        If LogSql Then Console.WriteLine("  sqlite: " & t.Sql)
         Dim cmd = Conn.CreateCommand()
         cmd.CommandText = t.Sql
         For Each v In t.Vars
@@ -516,6 +519,8 @@ Public Class Engine
         Select Case True
             Case TypeOf st Is SelectStatement
                 ExecSelect(DirectCast(st, SelectStatement), c)
+            Case c.Session.FmtOnly AndAlso (TypeOf st Is InsertStatement OrElse TypeOf st Is UpdateStatement OrElse TypeOf st Is DeleteStatement)
+                ' SET FMTONLY ON: only result shapes are wanted, nothing is changed
             Case TypeOf st Is InsertStatement
                 Dim ins = DirectCast(st, InsertStatement)
                 Dim n = NonQuery(Tr(st, c), c)

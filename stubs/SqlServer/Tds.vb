@@ -107,7 +107,7 @@ Public Class TdsSession
     Private lastDonePos As Long = -1
     Private tdsVersion As Byte() = {&H74, 0, 0, 4}
     Private ReadOnly collation As Byte() = {&HE, &H4, &HD0, &H0, &H0} ' Hungarian_CI_AS: LCID 0x040E, code page 1250
-    Private Shared ReadOnly Log As Boolean = Environment.GetEnvironmentVariable("SQLSTANDIN_LOG") = "1"
+    Private Shared ReadOnly Log As Boolean = Environment.GetEnvironmentVariable("SQLSTANDIN_LOG") <> ""
 
     Public Sub New(client As TcpClient, eng As Engine)
         Me.client = client

@@ -30,7 +30,7 @@ Public Class Translator
                      TypeOf node Is LeftFunctionCall, TypeOf node Is RightFunctionCall, TypeOf node Is ParameterlessCall,
                      TypeOf node Is GlobalVariableExpression, TypeOf node Is IIfCall, TypeOf node Is NamedTableReference,
                      TypeOf node Is InsertStatement, TypeOf node Is DeleteStatement, TypeOf node Is UpdateStatement,
-                     TypeOf node Is SelectSetVariable, TypeOf node Is AssignmentSetClause
+                     TypeOf node Is SelectSetVariable, TypeOf node Is AssignmentSetClause, TypeOf node Is ExistsPredicate
                     Found.Add(node)
                 Case TypeOf node Is SelectScalarExpression
                     Dim s = DirectCast(node, SelectScalarExpression)
@@ -233,6 +233,10 @@ Public Class Translator
                 Return Emit(s.Expression) & " AS " & Quote(s.ColumnName.Value)
             Case TypeOf f Is SelectSetVariable
                 Return Emit(DirectCast(f, SelectSetVariable).Expression)
+            Case TypeOf f Is ExistsPredicate
+                ' right after IF or WHILE the parser leaves the EXISTS keyword out of the predicate
+                If tokens(f.FirstTokenIndex).TokenType <> TSqlTokenType.Exists Then Return "EXISTS " & EmitRange(f.FirstTokenIndex, f.LastTokenIndex)
+                Return EmitRange(f.FirstTokenIndex, f.LastTokenIndex)
             Case TypeOf f Is BinaryExpression
                 Dim b = DirectCast(f, BinaryExpression)
                 Dim t1 = InferType(b.FirstExpression), t2 = InferType(b.SecondExpression)
@@ -409,7 +413,7 @@ Public Class Translator
             Case TypeOf e Is StringLiteral
                 Dim s = DirectCast(e, StringLiteral)
                 If IsDateLiteral(s.Value) Then Return TType.DateTime
-                Return New TType(If(s.IsNational, "nvarchar", "varchar"), Math.Max(1, s.Value.Length))
+                Return New TType(If(s.IsNational, "nvarchar", "varchar"), Math.Max(4000, s.Value.Length))
             Case TypeOf e Is IntegerLiteral : Return TType.Int
             Case TypeOf e Is NumericLiteral : Return New TType("decimal", 0, 38, 10)
             Case TypeOf e Is MoneyLiteral : Return New TType("money", 0, 19, 4)
