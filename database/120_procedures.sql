@@ -14,7 +14,7 @@ CREATE PROCEDURE dbo.LoginSP
     @office_TechId int = 0
 )
 AS
-DECLARE @UniId int, @TechId int, @WorkTimeOnly bit, @Now datetime
+DECLARE @UniId int, @TechId int, @WorkTimeOnly bit, @Now datetime, @OnDuty int
 SET @Now = GETDATE()
 SELECT TOP 1 @UniId = user_UniId, @TechId = user_TechId, @WorkTimeOnly = user_WorkTimeOnly
 FROM istUser
@@ -29,7 +29,7 @@ BEGIN
     SELECT 0
     RETURN
 END
-IF @WorkTimeOnly = 1 AND NOT EXISTS (SELECT timetab_UniId FROM istTimeTable
+SELECT @OnDuty = COUNT(*) FROM istTimeTable
     WHERE timetab_SysActive = 1 AND timetab_PrePost = 0 AND timetab_user_TechId = @TechId
       AND ((timetab_StartTime1 <= @Now AND @Now <= timetab_EndTime1)
         OR (timetab_StartTime2 <= @Now AND @Now <= timetab_EndTime2)
@@ -37,7 +37,8 @@ IF @WorkTimeOnly = 1 AND NOT EXISTS (SELECT timetab_UniId FROM istTimeTable
         OR (timetab_StartTime4 <= @Now AND @Now <= timetab_EndTime4)
         OR (timetab_StartTime5 <= @Now AND @Now <= timetab_EndTime5)
         OR (timetab_StartTime6 <= @Now AND @Now <= timetab_EndTime6)
-        OR (timetab_StartTime7 <= @Now AND @Now <= timetab_EndTime7)))
+        OR (timetab_StartTime7 <= @Now AND @Now <= timetab_EndTime7))
+IF @WorkTimeOnly = 1 AND @OnDuty = 0
 BEGIN
     SELECT -3
     RETURN
@@ -828,10 +829,10 @@ CREATE PROCEDURE dbo.istUserGroupSP_Select
 )
 AS
 SELECT istGroup.group_UniId, istGroup.group_Name,
-    CAST(CASE WHEN EXISTS (SELECT usergroup_UniId FROM istUserGroup
-        WHERE usergroup_group_UniId = istGroup.group_UniId AND usergroup_user_TechId = @usergroup_user_TechId)
-        THEN 1 ELSE 0 END AS bit) AS group_Include
+    CAST(CASE WHEN istUserGroup.usergroup_UniId IS NULL THEN 0 ELSE 1 END AS bit) AS group_Include
 FROM istGroup
+LEFT OUTER JOIN istUserGroup ON istUserGroup.usergroup_group_UniId = istGroup.group_UniId
+    AND istUserGroup.usergroup_user_TechId = @usergroup_user_TechId
 ORDER BY istGroup.group_Name
 GO
 
@@ -908,10 +909,10 @@ CREATE PROCEDURE dbo.istRuleSP_Select
 )
 AS
 SELECT istRule.rule_UniId, istRule.rule_rulecat_UniId, istRule.rule_Name,
-    CAST(CASE WHEN EXISTS (SELECT grouprule_UniId FROM istGroupRule
-        WHERE grouprule_rule_UniId = istRule.rule_UniId AND grouprule_group_UniId = @grouprule_group_UniId)
-        THEN 1 ELSE 0 END AS bit) AS rule_Include
+    CAST(CASE WHEN istGroupRule.grouprule_UniId IS NULL THEN 0 ELSE 1 END AS bit) AS rule_Include
 FROM istRule
+LEFT OUTER JOIN istGroupRule ON istGroupRule.grouprule_rule_UniId = istRule.rule_UniId
+    AND istGroupRule.grouprule_group_UniId = @grouprule_group_UniId
 ORDER BY istRule.rule_rulecat_UniId, istRule.rule_Name
 GO
 
