@@ -178,6 +178,7 @@ Public Class Engine
                 For Each e In sink.Errors
                     Console.Error.WriteLine(Path.GetFileName(f) & " batch " & n & ": " & e)
                 Next
+                DropTempTables()
             Next
         Next
         Console.WriteLine("database built from " & files.Count & " script(s) in " & dir)
@@ -725,7 +726,14 @@ Public Class Engine
         End If
         If s.Into IsNot Nothing Then
             Dim name = s.Into.BaseIdentifier.Value
-            Raw("CREATE " & If(name.StartsWith("#"), "TEMP ", "") & "TABLE " & Translator.Quote(name) & " AS " & t.Sql)
+            Dim body = Regex.Replace(t.Sql, "\bINTO\s+(?:""dbo""\s*\.\s*|dbo\s*\.\s*)?" & Regex.Escape(Translator.Quote(name)), " ", RegexOptions.IgnoreCase)
+            Using cmd = Command(New Translation With {.Sql = "CREATE " & If(name.StartsWith("#"), "TEMP ", "") & "TABLE " & Translator.Quote(name) & " AS " & body, .Vars = t.Vars}, c)
+                Try
+                    cmd.ExecuteNonQuery()
+                Catch e As SqliteException
+                    Throw Wrap(e)
+                End Try
+            End Using
             RefreshTable(name)
             Return
         End If
@@ -1029,6 +1037,21 @@ Public Class Engine
         If TranCount = 0 Then Throw New SqlError(628, "Cannot issue SAVE TRANSACTION when there is no active transaction.")
         Raw("SAVEPOINT " & Translator.Quote(name))
         savepoints.Add(name)
+    End Sub
+
+    ''' <summary>Temporary #tables live as long as the request that made them.</summary>
+    Public Sub DropTempTables()
+        Dim names As New List(Of String)
+        Using cmd = Conn.CreateCommand()
+            cmd.CommandText = "SELECT name FROM sqlite_temp_master WHERE type = 'table'"
+            Using r = cmd.ExecuteReader()
+                While r.Read() : names.Add(r.GetString(0)) : End While
+            End Using
+        End Using
+        For Each n In names
+            Raw("DROP TABLE temp." & Translator.Quote(n))
+            Tables.Remove(n)
+        Next
     End Sub
 
     ''' <summary>A closed or reset connection leaves no transaction open.</summary>

@@ -285,6 +285,7 @@ Public Class TdsSession
         SyncLock eng.Lock
             eng.Current = New Ctx With {.Session = sess}
             eng.ExecBatch(text, sess, Me)
+            eng.DropTempTables()
         End SyncLock
         FinishDone(TokDone)
         Flush()
@@ -359,6 +360,7 @@ Public Class TdsSession
                     Next
                 End If
                 WriteDone(TokDoneProc, If(ok, 0, 2) Or 1, 0, 0)
+                eng.DropTempTables()
             End SyncLock
         End While
         FinishDone(TokDoneProc)

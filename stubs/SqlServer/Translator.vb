@@ -284,7 +284,23 @@ Public Class Translator
                 Return HandleInsert(DirectCast(f, InsertStatement))
             Case TypeOf f Is DeleteStatement
                 Dim d = DirectCast(f, DeleteStatement).DeleteSpecification
-                If d.FromClause IsNot Nothing Then Throw New SqlError(40000, "DELETE with a second FROM clause is not supported by the SQL Server stand-in.")
+                If d.FromClause IsNot Nothing Then
+                    ' DELETE t FROM t JOIN x ... WHERE ...: the rows of t that the FROM finds, by rowid
+                    Dim targetName = DirectCast(d.Target, NamedTableReference).SchemaObject.BaseIdentifier.Value
+                    Dim realName = targetName
+                    Dim reference = Quote(targetName)
+                    Dim finder As New TableFinder()
+                    d.FromClause.Accept(finder)
+                    For Each n In finder.Found
+                        If n.Alias IsNot Nothing AndAlso n.Alias.Value.Equals(targetName, StringComparison.OrdinalIgnoreCase) Then
+                            realName = n.SchemaObject.BaseIdentifier.Value : reference = Quote(n.Alias.Value) : Exit For
+                        End If
+                        If n.SchemaObject.BaseIdentifier.Value.Equals(targetName, StringComparison.OrdinalIgnoreCase) Then
+                            reference = If(n.Alias Is Nothing, Quote(targetName), Quote(n.Alias.Value)) : Exit For
+                        End If
+                    Next
+                    Return "DELETE FROM " & Quote(realName) & " WHERE rowid IN (SELECT " & reference & ".rowid " & Emit(d.FromClause) & If(d.WhereClause Is Nothing, "", " " & Emit(d.WhereClause)) & ")"
+                End If
                 Return "DELETE FROM " & Emit(d.Target) & " " & EmitRange(d.Target.LastTokenIndex + 1, f.LastTokenIndex)
             Case TypeOf f Is UpdateStatement
                 Return HandleUpdate(DirectCast(f, UpdateStatement))
@@ -302,6 +318,14 @@ Public Class Translator
         End Select
         Return EmitRange(f.FirstTokenIndex, f.LastTokenIndex)
     End Function
+
+    Private Class TableFinder
+        Inherits TSqlFragmentVisitor
+        Public Found As New List(Of NamedTableReference)
+        Public Overrides Sub ExplicitVisit(node As NamedTableReference)
+            Found.Add(node)
+        End Sub
+    End Class
 
     Public Shared Function TableName(o As SchemaObjectName) As String
         Return Quote(o.BaseIdentifier.Value)
@@ -329,12 +353,25 @@ Public Class Translator
     Private Function HandleUpdate(up As UpdateStatement) As String
         Dim spec = up.UpdateSpecification
         If spec.FromClause IsNot Nothing Then
-            ' UPDATE t SET ... FROM t JOIN x ... WHERE ...: rows of t picked by rowid
-            Dim target = TableName(DirectCast(spec.Target, NamedTableReference).SchemaObject)
-            Dim sb0 As New StringBuilder("UPDATE " & target & " SET ")
+            ' UPDATE t SET ... FROM t JOIN x ... WHERE ...: the target row is the FROM row with the same rowid
+            Dim targetName = DirectCast(spec.Target, NamedTableReference).SchemaObject.BaseIdentifier.Value
+            Dim realName = targetName
+            Dim reference = Quote(targetName)
+            Dim finder As New TableFinder()
+            spec.FromClause.Accept(finder)
+            For Each n In finder.Found
+                If n.Alias IsNot Nothing AndAlso n.Alias.Value.Equals(targetName, StringComparison.OrdinalIgnoreCase) Then
+                    realName = n.SchemaObject.BaseIdentifier.Value : reference = Quote(n.Alias.Value) : Exit For
+                End If
+                If n.SchemaObject.BaseIdentifier.Value.Equals(targetName, StringComparison.OrdinalIgnoreCase) Then
+                    reference = If(n.Alias Is Nothing, Quote(targetName), Quote(n.Alias.Value)) : Exit For
+                End If
+            Next
+            Dim sb0 As New StringBuilder("UPDATE " & Quote(realName) & " AS ""__u"" SET ")
             sb0.Append(String.Join(", ", spec.SetClauses.Select(Function(c) Emit(c))))
             sb0.Append(" FROM " & EmitRange(spec.FromClause.FirstTokenIndex + 1, spec.FromClause.LastTokenIndex))
-            If spec.WhereClause IsNot Nothing Then sb0.Append(" " & Emit(spec.WhereClause))
+            sb0.Append(" WHERE ""__u"".rowid = " & reference & ".rowid")
+            If spec.WhereClause IsNot Nothing Then sb0.Append(" AND (" & EmitRange(spec.WhereClause.FirstTokenIndex + 1, spec.WhereClause.LastTokenIndex) & ")")
             Return sb0.ToString()
         End If
         Dim sb As New StringBuilder("UPDATE ")
