@@ -237,6 +237,13 @@ INSERT INTO istVAT (vat_UniId, vat_TechId, vat_SysActive, vat_Name, vat_Multiply
 SET IDENTITY_INSERT dbo.istVAT OFF
 GO
 
+-- One cash register of the office, in HUF: its in side (1) and its out side (2), as the main window pairs them.
+SET IDENTITY_INSERT dbo.istCashRegister ON
+INSERT INTO istCashRegister (cashreg_UniId, cashreg_SysActive, cashreg_center_TechId, cashreg_office_TechId, cashreg_user_TechId, cashreg_curr_UniId, cashreg_cashregtype_UniId, cashreg_paymode_UniId, cashreg_Name, cashreg_InOut, cashreg_in_UniId, cashreg_Prefix, cashreg_RegisterBook, cashreg_NumberBegin, cashreg_ReadOnly, cashreg_BookKeeping, cashreg_bankacc_UniId) VALUES (1, 1, 1, 1, 0, 1, 1, 1, 'Házipénztár', 1, 0, 'B', '', 1, 0, 0, 0)
+INSERT INTO istCashRegister (cashreg_UniId, cashreg_SysActive, cashreg_center_TechId, cashreg_office_TechId, cashreg_user_TechId, cashreg_curr_UniId, cashreg_cashregtype_UniId, cashreg_paymode_UniId, cashreg_Name, cashreg_InOut, cashreg_in_UniId, cashreg_Prefix, cashreg_RegisterBook, cashreg_NumberBegin, cashreg_ReadOnly, cashreg_BookKeeping, cashreg_bankacc_UniId) VALUES (2, 1, 1, 1, 0, 1, 1, 1, 'Házipénztár (kiadás)', 0, 1, 'K', '', 1, 0, 0, 0)
+SET IDENTITY_INSERT dbo.istCashRegister OFF
+GO
+
 SET IDENTITY_INSERT dbo.istInvoiceType ON
 INSERT INTO istInvoiceType (invtype_UniId, invtype_SysActive, invtype_Name) VALUES (1, 1, 'Számla')
 INSERT INTO istInvoiceType (invtype_UniId, invtype_SysActive, invtype_Name) VALUES (2, 1, 'Előlegszámla')
