@@ -835,7 +835,13 @@ Public Class Engine
                 Throw New SqlError(201, "Procedure or function '" & m.Name & "' expects parameter '" & p.Name & "', which was not supplied.")
             End If
         Next
-        ExecList(m.Body, c)
+        ' SET options made inside a procedure end with it
+        Dim noCount = c.Session.NoCount
+        Try
+            ExecList(m.Body, c)
+        Finally
+            c.Session.NoCount = noCount
+        End Try
         For Each kv In bound
             If kv.Value.IsOutput Then kv.Value.Value = c.Scope.Lookup(kv.Key.Name).Value : kv.Value.Type = kv.Key.Type
         Next

@@ -371,6 +371,7 @@ Public Class TdsSession
         Dim r As New TdsReader(msg)
         SkipAllHeaders(r)
         Dim req = r.U16()
+        If Log Then Console.WriteLine("transaction request " & req)
         w = New TdsWriter()
         SyncLock eng.Lock
             Try
