@@ -14,6 +14,14 @@ Public Class TableInfo
     Public NotNull As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
 End Class
 
+Public Class VariableFinder
+    Inherits TSqlFragmentVisitor
+    Public Names As New List(Of String)
+    Public Overrides Sub ExplicitVisit(node As VariableReference)
+        Names.Add(node.Name)
+    End Sub
+End Class
+
 Public Class ModuleParam
     Public Name As String
     Public Type As TType
@@ -634,6 +642,12 @@ Public Class Engine
                 ' accepted and not needed here
             Case TypeOf st Is CreateTableStatement
                 CreateTable(DirectCast(st, CreateTableStatement), c)
+            Case TypeOf st Is DeclareTableVariableStatement
+                ' a table variable lives as a temporary table named after it
+                Dim b = DirectCast(st, DeclareTableVariableStatement).Body
+                Dim name = "@" & b.VariableName.Value.TrimStart("@"c)
+                Raw("DROP TABLE IF EXISTS temp." & Translator.Quote(name))
+                CreateTable(name, b.Definition, c)
             Case TypeOf st Is AlterTableAddTableElementStatement
                 Dim a = DirectCast(st, AlterTableAddTableElementStatement)
                 Dim tname = a.SchemaObjectName.BaseIdentifier.Value
@@ -710,6 +724,34 @@ Public Class Engine
         Dim spec = Translator.FirstSpec(s.QueryExpression)
         Dim t = Tr(s, c)
         If spec IsNot Nothing AndAlso spec.SelectElements.Any(Function(e) TypeOf e Is SelectSetVariable) Then
+            Dim assigned = spec.SelectElements.OfType(Of SelectSetVariable)().Select(Function(e) e.Variable.Name).ToList()
+            Dim finder As New VariableFinder()
+            For Each e In spec.SelectElements.OfType(Of SelectSetVariable)()
+                e.Expression.Accept(finder)
+            Next
+            If finder.Names.Any(Function(n) assigned.Contains(n, StringComparer.OrdinalIgnoreCase)) Then
+                ' SELECT @s = @s + x FROM ...: each row sees the value the row before it left
+                Dim k = 0
+                Dim count = 0
+                Do
+                    c.Scope.Declare("@__row", TType.Int, k)
+                    Dim one As New Translation With {.Sql = "SELECT * FROM (" & t.Sql & ") LIMIT 1 OFFSET @v___row", .Vars = New HashSet(Of String)(t.Vars.Concat({"__row"}), StringComparer.OrdinalIgnoreCase)}
+                    Dim rs1 = Query(one, c)
+                    If rs1.Rows.Count = 0 Then Exit Do
+                    For i = 0 To spec.SelectElements.Count - 1
+                        Dim sv = TryCast(spec.SelectElements(i), SelectSetVariable)
+                        If sv Is Nothing Then Continue For
+                        Dim v = c.Scope.Lookup(sv.Variable.Name)
+                        If v Is Nothing Then Throw New SqlError(137, "Must declare the scalar variable """ & sv.Variable.Name & """.", 15)
+                        v.Value = Coerce(rs1.Rows(0)(i), v.Type)
+                    Next
+                    k += 1
+                    count += 1
+                Loop
+                c.Scope.Vars.Remove("@__row")
+                c.Session.RowCount = count
+                Return
+            End If
             Dim rs = Query(t, c)
             If rs.Rows.Count > 0 Then
                 Dim row = rs.Rows.Last()
@@ -940,7 +982,11 @@ Public Class Engine
     End Function
 
     Private Sub CreateTable(s As CreateTableStatement, c As Ctx)
-        Dim name = s.SchemaObjectName.BaseIdentifier.Value
+        CreateTable(s.SchemaObjectName.BaseIdentifier.Value, s.Definition, c)
+    End Sub
+
+    Private Sub CreateTable(name As String, definition As TableDefinition, c As Ctx)
+        Dim s = New With {.Definition = definition}
         Dim keys As New List(Of String)
         Dim parts As New List(Of String)
         Dim identity As String = Nothing
@@ -960,7 +1006,7 @@ Public Class Engine
         Next
         keys = keys.Where(Function(k) identity Is Nothing OrElse Not k.Equals(identity, StringComparison.OrdinalIgnoreCase)).ToList()
         If keys.Count > 0 AndAlso identity Is Nothing Then parts.Add("PRIMARY KEY (" & String.Join(", ", keys.Select(Function(x) Translator.Quote(x))) & ")")
-        Dim temp = name.StartsWith("#")
+        Dim temp = name.StartsWith("#") OrElse name.StartsWith("@")
         Raw("CREATE " & If(temp, "TEMP ", "") & "TABLE " & Translator.Quote(name) & " (" & String.Join(", ", parts) & ")")
         If identity IsNot Nothing AndAlso seed <> 1 Then
             Raw("INSERT INTO sqlite_sequence(name, seq) VALUES (" & Translator.QuoteLit(name) & ", " & (seed - 1) & ")")
@@ -1049,13 +1095,16 @@ Public Class Engine
     Public Sub DropTempTables()
         Dim names As New List(Of String)
         Using cmd = Conn.CreateCommand()
-            cmd.CommandText = "SELECT name FROM sqlite_temp_master WHERE type = 'table'"
+            cmd.CommandText = "SELECT name FROM sqlite_temp_master WHERE type = 'table' AND name NOT LIKE 'sqlite_%'"
             Using r = cmd.ExecuteReader()
                 While r.Read() : names.Add(r.GetString(0)) : End While
             End Using
         End Using
         For Each n In names
-            Raw("DROP TABLE temp." & Translator.Quote(n))
+            Try
+                Raw("DROP TABLE temp." & Translator.Quote(n))
+            Catch e As SqlError
+            End Try
             Tables.Remove(n)
         Next
     End Sub

@@ -30,7 +30,8 @@ Public Class Translator
                      TypeOf node Is LeftFunctionCall, TypeOf node Is RightFunctionCall, TypeOf node Is ParameterlessCall,
                      TypeOf node Is GlobalVariableExpression, TypeOf node Is IIfCall, TypeOf node Is NamedTableReference,
                      TypeOf node Is InsertStatement, TypeOf node Is DeleteStatement, TypeOf node Is UpdateStatement,
-                     TypeOf node Is SelectSetVariable, TypeOf node Is AssignmentSetClause, TypeOf node Is ExistsPredicate
+                     TypeOf node Is SelectSetVariable, TypeOf node Is AssignmentSetClause, TypeOf node Is ExistsPredicate,
+                     TypeOf node Is VariableTableReference
                     Found.Add(node)
                 Case TypeOf node Is SelectScalarExpression
                     Dim s = DirectCast(node, SelectScalarExpression)
@@ -240,7 +241,8 @@ Public Class Translator
             Case TypeOf f Is BinaryExpression
                 Dim b = DirectCast(f, BinaryExpression)
                 Dim t1 = InferType(b.FirstExpression), t2 = InferType(b.SecondExpression)
-                If (t1 IsNot Nothing AndAlso t1.IsString) OrElse (t2 IsNot Nothing AndAlso t2.IsString) Then
+                ' strings are joined only when both sides are strings; a number on either side makes it an addition
+                If t1 IsNot Nothing AndAlso t1.IsString AndAlso t2 IsNot Nothing AndAlso t2.IsString Then
                     Return "(" & Emit(b.FirstExpression) & " || " & Emit(b.SecondExpression) & ")"
                 End If
                 If t1 IsNot Nothing AndAlso t2 IsNot Nothing AndAlso t1.IsNumeric AndAlso t2.IsNumeric Then
@@ -280,6 +282,9 @@ Public Class Translator
                 Dim s = TableName(n.SchemaObject)
                 If n.Alias IsNot Nothing Then s &= " AS " & Quote(n.Alias.Value)
                 Return s
+            Case TypeOf f Is VariableTableReference
+                Dim v = DirectCast(f, VariableTableReference)
+                Return Quote("@" & v.Variable.Name.TrimStart("@"c)) & If(v.Alias Is Nothing, "", " AS " & Quote(v.Alias.Value))
             Case TypeOf f Is InsertStatement
                 Return HandleInsert(DirectCast(f, InsertStatement))
             Case TypeOf f Is DeleteStatement
@@ -497,9 +502,11 @@ Public Class Translator
             Case TypeOf e Is BinaryExpression
                 Dim b = DirectCast(e, BinaryExpression)
                 Dim t1 = InferType(b.FirstExpression), t2 = InferType(b.SecondExpression)
-                If b.BinaryExpressionType = BinaryExpressionType.Add AndAlso ((t1 IsNot Nothing AndAlso t1.IsString) OrElse (t2 IsNot Nothing AndAlso t2.IsString)) Then Return New TType("nvarchar", 4000)
+                If b.BinaryExpressionType = BinaryExpressionType.Add AndAlso ((t1 IsNot Nothing AndAlso t1.IsString AndAlso (t2 Is Nothing OrElse t2.IsString)) OrElse (t2 IsNot Nothing AndAlso t2.IsString AndAlso t1 Is Nothing)) Then Return New TType("nvarchar", 4000)
                 If t1 Is Nothing Then Return t2
                 If t2 Is Nothing Then Return t1
+                If t1.IsString Then Return t2
+                If t2.IsString Then Return t1
                 If t1.IsDate Then Return t1
                 If t1.IsFloat OrElse t2.IsFloat Then Return TType.Float
                 If t1.IsDecimal Then Return t1
