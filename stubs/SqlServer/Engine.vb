@@ -1163,8 +1163,54 @@ Public Class Engine
         Conn.CreateFunction(Of Object, Object, Object)("tsql_power", Function(a, b) If(IsNull(a) OrElse IsNull(b), DBNull.Value, CObj(Math.Pow(ToDouble(a), ToDouble(b)))), True)
         Conn.CreateFunction(Of Object, Object, Object, Object)("tsql_roundtrunc", Function(v, n, f) If(IsNull(v), DBNull.Value, If(ToDouble(f) <> 0, CObj(Math.Truncate(ToDouble(v) * Math.Pow(10, ToDouble(n))) / Math.Pow(10, ToDouble(n))), CObj(Math.Round(ToDouble(v), CInt(ToDouble(n)), MidpointRounding.AwayFromZero)))), True)
         Conn.CreateFunction(Of Object, Object)("tsql_object_id", Function(n) ObjectId(n), False)
+        ' LIKE as a case-insensitive collation does it, for accented letters too, with T-SQL's [set] patterns
+        Conn.CreateFunction(Of Object, Object, Object)("like", Function(p, v) LikeMatch(p, v, Nothing), True)
+        Conn.CreateFunction(Of Object, Object, Object, Object)("like", Function(p, v, e) LikeMatch(p, v, e), True)
         Conn.CreateFunction(Of Object)("tsql_udf", Function(a As Object()) Guard(Function() ToSqlite(CallFunction(CStr(a(0)), a.Skip(1).ToArray()))), False)
     End Sub
+
+    Private Shared ReadOnly likeCache As New Dictionary(Of String, Regex)
+
+    Private Shared Function LikeMatch(p As Object, v As Object, esc As Object) As Object
+        If IsNull(p) OrElse IsNull(v) Then Return DBNull.Value
+        Dim pattern = ToStr(p)
+        Dim escape = If(IsNull(esc), "", ToStr(esc))
+        Dim key = escape & ChrW(0) & pattern
+        Dim rx As Regex = Nothing
+        SyncLock likeCache
+            If Not likeCache.TryGetValue(key, rx) Then
+                Dim sb As New StringBuilder("^")
+                Dim i = 0
+                While i < pattern.Length
+                    Dim ch = pattern(i)
+                    If escape <> "" AndAlso ch = escape(0) AndAlso i + 1 < pattern.Length Then
+                        sb.Append(Regex.Escape(pattern(i + 1).ToString())) : i += 2 : Continue While
+                    End If
+                    Select Case ch
+                        Case "%"c : sb.Append(".*")
+                        Case "_"c : sb.Append(".")
+                        Case "["c
+                            Dim j = pattern.IndexOf("]"c, i + 1)
+                            If j > i + 1 Then
+                                Dim body = pattern.Substring(i + 1, j - i - 1)
+                                Dim neg = body.StartsWith("^")
+                                If neg Then body = body.Substring(1)
+                                sb.Append("[" & If(neg, "^", "") & body.Replace("\", "\\").Replace("[", "\[") & "]")
+                                i = j
+                            Else
+                                sb.Append("\[")
+                            End If
+                        Case Else : sb.Append(Regex.Escape(ch.ToString()))
+                    End Select
+                    i += 1
+                End While
+                sb.Append("$")
+                rx = New Regex(sb.ToString(), RegexOptions.IgnoreCase Or RegexOptions.Singleline Or RegexOptions.CultureInvariant)
+                likeCache(key) = rx
+            End If
+        End SyncLock
+        Return If(rx.IsMatch(ToStr(v).TrimEnd(" "c)) OrElse rx.IsMatch(ToStr(v)), 1L, 0L)
+    End Function
 
     Private Shared Function ToStr(v As Object) As String
         If TypeOf v Is Double Then Return CDbl(v).ToString("0.###############", Inv)

@@ -34,8 +34,7 @@ Public Class Translator
                      TypeOf node Is VariableTableReference
                     Found.Add(node)
                 Case TypeOf node Is SelectScalarExpression
-                    Dim s = DirectCast(node, SelectScalarExpression)
-                    If s.ColumnName IsNot Nothing AndAlso s.ColumnName.FirstTokenIndex < s.Expression.FirstTokenIndex Then Found.Add(node)
+                    If DirectCast(node, SelectScalarExpression).ColumnName IsNot Nothing Then Found.Add(node)
                 Case TypeOf node Is BinaryExpression
                     If DirectCast(node, BinaryExpression).BinaryExpressionType = BinaryExpressionType.Add Then Found.Add(node)
             End Select
@@ -164,6 +163,8 @@ Public Class Translator
     Private Function VarName(name As String) As String
         Dim n = name.TrimStart("@"c)
         vars.Add(n)
+        Dim v = scope?.Lookup(n)
+        If v IsNot Nothing AndAlso v.Type IsNot Nothing AndAlso v.Type.IsString Then Return "(@v_" & n.ToLowerInvariant() & " COLLATE TSQLCI)"
         Return "@v_" & n.ToLowerInvariant()
     End Function
 
@@ -175,7 +176,8 @@ Public Class Translator
                 Dim v = StringLiteralValue(t.Text)
                 Dim d As Date
                 If IsDateLiteral(v) AndAlso TryParseDate(v, d) Then v = FormatDate(d)
-                Return QuoteLit(v)
+                ' text compares case-insensitively, as under the server's CI collation
+                Return QuoteLit(v) & " COLLATE TSQLCI"
             Case TSqlTokenType.HexLiteral
                 Dim h = t.Text.Substring(2)
                 If h.Length Mod 2 = 1 Then h = "0" & h
