@@ -122,7 +122,7 @@ Public Class TdsSession
                 Dim type As Byte, status As Byte
                 Dim msg = ReadMessage(type, status)
                 If msg Is Nothing Then Exit Do
-                If (status And &H18) <> 0 Then
+                If (status And &H8) <> 0 Then
                     SyncLock eng.Lock
                         eng.EndSession(sess)
                     End SyncLock
@@ -371,7 +371,7 @@ Public Class TdsSession
         Dim r As New TdsReader(msg)
         SkipAllHeaders(r)
         Dim req = r.U16()
-        If Log Then Console.WriteLine("transaction request " & req)
+        If Log Then Console.WriteLine("transaction request " & req & ": " & BitConverter.ToString(msg, r.Pos))
         w = New TdsWriter()
         SyncLock eng.Lock
             Try
@@ -381,7 +381,7 @@ Public Class TdsSession
                         eng.BeginTran(sess)
                         TranEnv(8, True)
                     Case 7 ' commit
-                        Dim name = If(r.AtEnd, "", r.BVarChar())
+                        Dim name = TmName(r)
                         Dim flags = If(r.AtEnd, 0, r.B())
                         Dim id = eng.TranId
                         eng.CommitTran(sess)
@@ -391,7 +391,7 @@ Public Class TdsSession
                             TranEnv(8, True)
                         End If
                     Case 8 ' rollback
-                        Dim name = If(r.AtEnd, "", r.BVarChar())
+                        Dim name = TmName(r)
                         Dim flags = If(r.AtEnd, 0, r.B())
                         Dim id = eng.TranId
                         eng.RollbackTran(sess, name)
@@ -401,7 +401,7 @@ Public Class TdsSession
                             TranEnv(8, True)
                         End If
                     Case 9 ' save
-                        eng.SaveTran(r.BVarChar())
+                        eng.SaveTran(TmName(r))
                     Case Else
                         Throw New SqlError(40000, "Transaction manager request " & req & " is not supported by the SQL Server stand-in.")
                 End Select
@@ -412,6 +412,13 @@ Public Class TdsSession
         FinishDone(TokDone)
         Flush()
     End Sub
+
+    ''' <summary>A name in a transaction request: its length is given in bytes.</summary>
+    Private Shared Function TmName(r As TdsReader) As String
+        If r.AtEnd Then Return ""
+        Dim n = r.B()
+        Return Encoding.Unicode.GetString(r.Bytes(n))
+    End Function
 
     Private Sub TranEnv(type As Integer, begin As Boolean, Optional id As Long = 0)
         w.B(TokEnvChange)
