@@ -1162,6 +1162,7 @@ Public Class Engine
         Conn.CreateFunction(Of Object)("tsql_str", Function(a As Object()) StrValue(a), True)
         Conn.CreateFunction(Of Object, Object, Object)("tsql_power", Function(a, b) If(IsNull(a) OrElse IsNull(b), DBNull.Value, CObj(Math.Pow(ToDouble(a), ToDouble(b)))), True)
         Conn.CreateFunction(Of Object, Object, Object, Object)("tsql_roundtrunc", Function(v, n, f) If(IsNull(v), DBNull.Value, If(ToDouble(f) <> 0, CObj(Math.Truncate(ToDouble(v) * Math.Pow(10, ToDouble(n))) / Math.Pow(10, ToDouble(n))), CObj(Math.Round(ToDouble(v), CInt(ToDouble(n)), MidpointRounding.AwayFromZero)))), True)
+        Conn.CreateFunction(Of Object, Object, Object, Object)("tsql_div", Function(a, b, i) Guard(Function() Divide(a, b, i)), True)
         Conn.CreateFunction(Of Object, Object)("tsql_object_id", Function(n) ObjectId(n), False)
         ' LIKE as a case-insensitive collation does it, for accented letters too, with T-SQL's [set] patterns
         Conn.CreateFunction(Of Object, Object, Object)("like", Function(p, v) LikeMatch(p, v, Nothing), True)
@@ -1239,6 +1240,15 @@ Public Class Engine
         If an AndAlso Double.TryParse(CStr(b), Globalization.NumberStyles.Float, Inv, dummy) Then Return If(TypeOf a Is Long AndAlso Long.TryParse(CStr(b), lv), CObj(CLng(a) + lv), CObj(ToDouble(a) + dummy))
         If bn AndAlso Double.TryParse(CStr(a), Globalization.NumberStyles.Float, Inv, dummy) Then Return If(TypeOf b Is Long AndAlso Long.TryParse(CStr(a), lv), CObj(CLng(b) + lv), CObj(ToDouble(b) + dummy))
         Return ToStr(a) & ToStr(b)
+    End Function
+
+    Private Shared Function Divide(a As Object, b As Object, intDiv As Object) As Object
+        If IsNull(a) OrElse IsNull(b) Then Return DBNull.Value
+        Dim d = ToDouble(b)
+        If d = 0 Then Throw New SqlError(8134, "Divide by zero error encountered.")
+        Dim whole = If(IsNull(intDiv), TypeOf a Is Long AndAlso TypeOf b Is Long, ToDouble(intDiv) <> 0)
+        If whole Then Return CLng(Math.Truncate(ToDouble(a))) \ CLng(Math.Truncate(d))
+        Return ToDouble(a) / d
     End Function
 
     Private Shared Function Substring(s As Object, a As Object, n As Object) As Object

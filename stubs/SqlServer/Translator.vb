@@ -36,7 +36,8 @@ Public Class Translator
                 Case TypeOf node Is SelectScalarExpression
                     If DirectCast(node, SelectScalarExpression).ColumnName IsNot Nothing Then Found.Add(node)
                 Case TypeOf node Is BinaryExpression
-                    If DirectCast(node, BinaryExpression).BinaryExpressionType = BinaryExpressionType.Add Then Found.Add(node)
+                    Dim t = DirectCast(node, BinaryExpression).BinaryExpressionType
+                    If t = BinaryExpressionType.Add OrElse t = BinaryExpressionType.Divide Then Found.Add(node)
             End Select
         End Sub
     End Class
@@ -243,6 +244,12 @@ Public Class Translator
             Case TypeOf f Is BinaryExpression
                 Dim b = DirectCast(f, BinaryExpression)
                 Dim t1 = InferType(b.FirstExpression), t2 = InferType(b.SecondExpression)
+                If b.BinaryExpressionType = BinaryExpressionType.Divide Then
+                    ' decimals divide as decimals even where SQLite keeps a whole value as an integer; a zero divisor is an error
+                    Dim intDiv = If(t1 IsNot Nothing AndAlso t2 IsNot Nothing AndAlso (t1.IsInteger OrElse t1.Name = "bit") AndAlso (t2.IsInteger OrElse t2.Name = "bit"), "1",
+                                    If((t1 IsNot Nothing AndAlso (t1.IsDecimal OrElse t1.IsFloat)) OrElse (t2 IsNot Nothing AndAlso (t2.IsDecimal OrElse t2.IsFloat)), "0", "NULL"))
+                    Return "tsql_div(" & Emit(b.FirstExpression) & ", " & Emit(b.SecondExpression) & ", " & intDiv & ")"
+                End If
                 ' strings are joined only when both sides are strings; a number on either side makes it an addition
                 If t1 IsNot Nothing AndAlso t1.IsString AndAlso t2 IsNot Nothing AndAlso t2.IsString Then
                     Return "(" & Emit(b.FirstExpression) & " || " & Emit(b.SecondExpression) & ")"
