@@ -110,6 +110,14 @@ Public Class Session
     Public FmtOnly As Boolean
     Public BrowseInfo As Boolean
     Public Database As String = "BRADENO"
+    Public FetchStatus As Integer = -1
+    Public Cursors As New Dictionary(Of String, Cursor)(StringComparer.OrdinalIgnoreCase)
+End Class
+
+Public Class Cursor
+    Public Query As SelectStatement
+    Public Rows As List(Of Object())
+    Public Position As Integer = -1
 End Class
 
 Public Class Ctx
@@ -331,6 +339,7 @@ Public Class Engine
                 Case "__error" : value = c.Session.LastError
                 Case "__trancount" : value = TranCount
                 Case "__errmsg" : value = c.Session.ErrorMessage
+                Case "__fetch" : value = c.Session.FetchStatus
                 Case Else
                     Dim var = c.Scope.Lookup(v)
                     If var Is Nothing Then
@@ -640,6 +649,40 @@ Public Class Engine
                  TypeOf st Is GrantStatement, TypeOf st Is DenyStatement, TypeOf st Is RevokeStatement, TypeOf st Is CreateStatisticsStatement,
                  TypeOf st Is SetOnOffStatement
                 ' accepted and not needed here
+            Case TypeOf st Is DeclareCursorStatement
+                Dim d = DirectCast(st, DeclareCursorStatement)
+                c.Session.Cursors(d.Name.Value) = New Cursor With {.Query = d.CursorDefinition.Select}
+            Case TypeOf st Is OpenCursorStatement
+                Dim cur = FindCursor(DirectCast(st, OpenCursorStatement).Cursor, c)
+                cur.Rows = Query(Tr(cur.Query, c), c).Rows
+                cur.Position = -1
+            Case TypeOf st Is FetchCursorStatement
+                Dim f = DirectCast(st, FetchCursorStatement)
+                Dim cur = FindCursor(f.Cursor, c)
+                If cur.Rows Is Nothing Then Throw New SqlError(16917, "Cursor is not open.")
+                Dim orient = If(f.FetchType Is Nothing, FetchOrientation.Next, f.FetchType.Orientation)
+                Select Case orient
+                    Case FetchOrientation.First : cur.Position = 0
+                    Case FetchOrientation.Last : cur.Position = cur.Rows.Count - 1
+                    Case FetchOrientation.Prior : cur.Position -= 1
+                    Case Else : cur.Position += 1
+                End Select
+                If cur.Position >= 0 AndAlso cur.Position < cur.Rows.Count Then
+                    c.Session.FetchStatus = 0
+                    Dim row = cur.Rows(cur.Position)
+                    For i = 0 To f.IntoVariables.Count - 1
+                        Dim v = c.Scope.Lookup(f.IntoVariables(i).Name)
+                        If v Is Nothing Then Throw New SqlError(137, "Must declare the scalar variable """ & f.IntoVariables(i).Name & """.", 15)
+                        v.Value = Coerce(row(i), v.Type)
+                    Next
+                Else
+                    c.Session.FetchStatus = -1
+                    cur.Position = Math.Max(-1, Math.Min(cur.Position, cur.Rows.Count))
+                End If
+            Case TypeOf st Is CloseCursorStatement
+                FindCursor(DirectCast(st, CloseCursorStatement).Cursor, c).Rows = Nothing
+            Case TypeOf st Is DeallocateCursorStatement
+                c.Session.Cursors.Remove(DirectCast(st, DeallocateCursorStatement).Cursor.Name.Value)
             Case TypeOf st Is CreateTableStatement
                 CreateTable(DirectCast(st, CreateTableStatement), c)
             Case TypeOf st Is DeclareTableVariableStatement
@@ -709,6 +752,12 @@ Public Class Engine
     End Function
 
     Private catching As Integer
+
+    Private Shared Function FindCursor(id As CursorId, c As Ctx) As Cursor
+        Dim cur As Cursor = Nothing
+        If Not c.Session.Cursors.TryGetValue(id.Name.Value, cur) Then Throw New SqlError(16916, "A cursor with the name '" & id.Name.Value & "' does not exist.")
+        Return cur
+    End Function
 
     Private Shared Function FormatMessage(msg As String, args As List(Of Object)) As String
         Dim i = 0

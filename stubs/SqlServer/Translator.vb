@@ -207,7 +207,7 @@ Public Class Translator
             Case "@@SPID" : Return "51"
             Case "@@VERSION" : Return "'SQL Server stand-in (SQLite)'"
             Case "@@SERVERNAME", "@@SERVICENAME" : Return "'localhost'"
-            Case "@@FETCH_STATUS" : Return "-1"
+            Case "@@FETCH_STATUS" : Return VarName("@__fetch")
             Case "@@DATEFIRST" : Return "7"
         End Select
         Return "NULL"
