@@ -111,6 +111,7 @@ Public Class Session
     Public BrowseInfo As Boolean
     Public Database As String = "BRADENO"
     Public FetchStatus As Integer = -1
+    Public RowLimit As Integer
     Public Cursors As New Dictionary(Of String, Cursor)(StringComparer.OrdinalIgnoreCase)
 End Class
 
@@ -539,6 +540,8 @@ Public Class Engine
                 ExecSelect(DirectCast(st, SelectStatement), c)
             Case c.Session.FmtOnly AndAlso (TypeOf st Is InsertStatement OrElse TypeOf st Is UpdateStatement OrElse TypeOf st Is DeleteStatement)
                 ' SET FMTONLY ON: only result shapes are wanted, nothing is changed
+            Case TypeOf st Is InsertStatement AndAlso TypeOf DirectCast(st, InsertStatement).InsertSpecification.InsertSource Is ExecuteInsertSource
+                InsertExec(DirectCast(st, InsertStatement), c)
             Case TypeOf st Is InsertStatement
                 Dim ins = DirectCast(st, InsertStatement)
                 Dim n = NonQuery(Tr(st, c), c)
@@ -644,8 +647,10 @@ Public Class Engine
                 If (s.Options And SetOptions.NoCount) <> 0 Then c.Session.NoCount = s.IsOn
                 If (s.Options And SetOptions.FmtOnly) <> 0 Then c.Session.FmtOnly = s.IsOn
                 If (s.Options And SetOptions.NoBrowsetable) <> 0 Then c.Session.BrowseInfo = s.IsOn
+            Case TypeOf st Is SetRowCountStatement
+                c.Session.RowLimit = CInt(ToDouble(Evaluate(DirectCast(st, SetRowCountStatement).NumberRows, c)))
             Case TypeOf st Is SetTransactionIsolationLevelStatement, TypeOf st Is SetIdentityInsertStatement, 
-                 TypeOf st Is SetCommandStatement, TypeOf st Is UseStatement, TypeOf st Is CreateIndexStatement, TypeOf st Is SetRowCountStatement,
+                 TypeOf st Is SetCommandStatement, TypeOf st Is UseStatement, TypeOf st Is CreateIndexStatement,
                  TypeOf st Is GrantStatement, TypeOf st Is DenyStatement, TypeOf st Is RevokeStatement, TypeOf st Is CreateStatisticsStatement,
                  TypeOf st Is SetOnOffStatement
                 ' accepted and not needed here
@@ -753,6 +758,53 @@ Public Class Engine
 
     Private catching As Integer
 
+    ''' <summary>Collects the result sets of an INSERT ... EXEC.</summary>
+    Private Class CaptureSink
+        Inherits NullSink
+        Implements ISink
+        Public Results As New List(Of ResultSet)
+        Public Shadows Sub SendResult(rs As ResultSet, inProc As Boolean) Implements ISink.SendResult
+            Results.Add(rs)
+        End Sub
+    End Class
+
+    Private Sub InsertExec(ins As InsertStatement, c As Ctx)
+        Dim spec = ins.InsertSpecification
+        Dim src = DirectCast(spec.InsertSource, ExecuteInsertSource)
+        Dim capture As New CaptureSink()
+        Dim inner As New Ctx With {.Session = c.Session, .Scope = c.Scope, .Sink = capture, .InProc = True, .Depth = c.Depth}
+        ExecExecute(New ExecuteStatement With {.ExecuteSpecification = src.Execute}, inner)
+        Dim target As String
+        If TypeOf spec.Target Is VariableTableReference Then
+            target = Translator.Quote("@" & DirectCast(spec.Target, VariableTableReference).Variable.Name.TrimStart("@"c))
+        Else
+            target = Translator.TableName(DirectCast(spec.Target, NamedTableReference).SchemaObject)
+        End If
+        Dim cols = spec.Columns.Select(Function(x) Translator.Quote(x.MultiPartIdentifier.Identifiers.Last().Value)).ToList()
+        If cols.Count = 0 Then
+            Dim ti = GetTable(target.Trim(""""c))
+            If ti IsNot Nothing Then cols = ti.Columns.Where(Function(x) Not x.Equals(ti.Identity, StringComparison.OrdinalIgnoreCase)).Select(Function(x) Translator.Quote(x)).ToList()
+        End If
+        Dim n = 0
+        For Each rs In capture.Results
+            For Each row In rs.Rows
+                Using cmd = Conn.CreateCommand()
+                    Dim names = Enumerable.Range(0, row.Length).Select(Function(i) "@p" & i).ToList()
+                    cmd.CommandText = "INSERT INTO " & target & If(cols.Count > 0, " (" & String.Join(", ", cols.Take(row.Length)) & ")", "") & " VALUES (" & String.Join(", ", names) & ")"
+                    For i = 0 To row.Length - 1
+                        cmd.Parameters.AddWithValue(names(i), ToSqlite(row(i)))
+                    Next
+                    Try
+                        n += cmd.ExecuteNonQuery()
+                    Catch e As SqliteException
+                        Throw Wrap(e)
+                    End Try
+                End Using
+            Next
+        Next
+        Done(c, n, CurInsert)
+    End Sub
+
     Private Shared Function FindCursor(id As CursorId, c As Ctx) As Cursor
         Dim cur As Cursor = Nothing
         If Not c.Session.Cursors.TryGetValue(id.Name.Value, cur) Then Throw New SqlError(16916, "A cursor with the name '" & id.Name.Value & "' does not exist.")
@@ -830,6 +882,7 @@ Public Class Engine
         End If
         Dim result = Query(t, c)
         If c.Session.FmtOnly Then result.Rows.Clear()
+        If c.Session.RowLimit > 0 AndAlso result.Rows.Count > c.Session.RowLimit Then result.Rows.RemoveRange(c.Session.RowLimit, result.Rows.Count - c.Session.RowLimit)
         c.Sink.SendResult(result, c.InProc)
         Done(c, result.Rows.Count, CurSelect)
     End Sub

@@ -347,7 +347,6 @@ Public Class Translator
 
     Private Function HandleInsert(ins As InsertStatement) As String
         Dim spec = ins.InsertSpecification
-        If TypeOf spec.InsertSource Is ExecuteInsertSource Then Throw New SqlError(40000, "INSERT ... EXEC is not supported by the SQL Server stand-in.")
         Dim sb As New StringBuilder("INSERT INTO ")
         sb.Append(Emit(spec.Target))
         Dim rest As Integer = spec.Target.LastTokenIndex + 1
