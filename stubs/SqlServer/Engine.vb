@@ -208,6 +208,12 @@ Public Class Engine
             Using r = cmd.ExecuteReader()
                 While r.Read() : names.Add(r.GetString(0)) : End While
             End Using
+            cmd.CommandText = "SELECT view, col, type FROM __tsql_viewcols WHERE view IN (SELECT name FROM sqlite_master WHERE type = 'table')"
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    colTypes(r.GetString(1)) = TType.Parse(r.GetString(2))
+                End While
+            End Using
             For Each n In names : RefreshTable(n) : Next
             cmd.CommandText = "SELECT view, col, type FROM __tsql_viewcols"
             Using r = cmd.ExecuteReader()
@@ -468,7 +474,11 @@ Public Class Engine
             If m.Count = 1 Then hint = m(0).Value
         End If
         If hint IsNot Nothing Then Return hint
-        If decl = "INTEGER" Then Return TType.Int
+        If decl = "INTEGER" Then
+            ' an identity column: SQLite keeps it as INTEGER, the catalog knows whether it is int or bigint
+            Dim known = eng.ColumnType(name)
+            Return If(known IsNot Nothing AndAlso known.IsInteger, known, TType.Int)
+        End If
         For Each rw In rows
             If Not IsNull(rw(i)) Then Return TypeOfValue(rw(i))
         Next
@@ -1097,6 +1107,17 @@ Public Class Engine
             parts.Add(ColumnSql(cd, c, keys))
             If cd.IdentityOptions IsNot Nothing Then
                 identity = cd.ColumnIdentifier.Value
+                Dim it = TType.FromRef(cd.DataType)
+                If it IsNot Nothing AndAlso it.Name <> "int" AndAlso Not name.StartsWith("#") AndAlso Not name.StartsWith("@") Then
+                    colTypes(identity) = it
+                    Using cmd = Conn.CreateCommand()
+                        cmd.CommandText = "INSERT INTO __tsql_viewcols VALUES (@v, @c, @t)"
+                        cmd.Parameters.AddWithValue("@v", name)
+                        cmd.Parameters.AddWithValue("@c", identity)
+                        cmd.Parameters.AddWithValue("@t", it.Sql())
+                        cmd.ExecuteNonQuery()
+                    End Using
+                End If
                 If cd.IdentityOptions.IdentitySeed IsNot Nothing Then seed = CLng(ToDouble(Evaluate(cd.IdentityOptions.IdentitySeed, c)))
             End If
         Next
