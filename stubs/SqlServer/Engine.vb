@@ -313,6 +313,10 @@ Public Class Engine
         Catch e As SqlError
             session.LastError = e.Number
             sink.SendError(e, False)
+        Catch e As Exception When Not TypeOf e Is IOException
+            ' whatever the stand-in itself trips over reaches the client as an error, not as a dropped connection
+            session.LastError = 50000
+            sink.SendError(New SqlError(50000, e.Message), False)
         End Try
     End Sub
 

@@ -314,15 +314,21 @@ Public Class TdsSession
             End If
             r.U16() ' option flags
             Dim pars As New List(Of RpcParam)
-            While Not r.AtEnd
-                Dim peek = msg(r.Pos)
-                If peek = &H80 OrElse peek = &HFF OrElse peek = &HFE Then r.Pos += 1 : Exit While
-                Dim p As New RpcParam()
-                p.Name = r.BVarChar()
-                p.Status = r.B()
-                p.Value = ReadTypedValue(r, p.Type)
-                pars.Add(p)
-            End While
+            Try
+                While Not r.AtEnd
+                    Dim peek = msg(r.Pos)
+                    If peek = &H80 OrElse peek = &HFF OrElse peek = &HFE Then r.Pos += 1 : Exit While
+                    Dim p As New RpcParam()
+                    p.Name = r.BVarChar()
+                    p.Status = r.B()
+                    p.Value = ReadTypedValue(r, p.Type)
+                    pars.Add(p)
+                End While
+            Catch e As SqlError
+                SendError(e, True)
+                WriteDone(TokDoneProc, 2 Or 1, 0, 0)
+                Exit While
+            End Try
             Dim procName = name.Split("."c).Last().Trim("["c, "]"c)
             If Log Then Console.WriteLine("rpc " & procName & "(" & String.Join(", ", pars.Select(Function(p) p.Name & "=" & Convert.ToString(p.Value))) & ")")
             SyncLock eng.Lock
@@ -340,6 +346,10 @@ Public Class TdsSession
                 Catch e As SqlError
                     sess.LastError = e.Number
                     SendError(e, True)
+                    ok = False
+                Catch e As Exception When Not TypeOf e Is IOException
+                    sess.LastError = 50000
+                    SendError(New SqlError(50000, e.Message), True)
                     ok = False
                 End Try
                 If ok Then
@@ -407,6 +417,8 @@ Public Class TdsSession
                 End Select
             Catch e As SqlError
                 SendError(e, False)
+            Catch e As Exception When Not TypeOf e Is IOException
+                SendError(New SqlError(50000, e.Message), False)
             End Try
         End SyncLock
         FinishDone(TokDone)
@@ -706,6 +718,18 @@ Public Class TdsSession
     End Sub
 
     Public Sub SendResult(rs As ResultSet, inProc As Boolean) Implements ISink.SendResult
+        Dim start = w.Buf.Length
+        Try
+            WriteResult(rs)
+        Catch e As Exception When Not TypeOf e Is IOException
+            ' a value that doesn't fit its column: nothing of the result goes out, its error does
+            w.Buf.SetLength(start)
+            w.Buf.Position = start
+            Throw New SqlError(50000, e.Message)
+        End Try
+    End Sub
+
+    Private Sub WriteResult(rs As ResultSet)
         w.B(TokColMetadata)
         w.U16(rs.Columns.Count)
         For Each c In rs.Columns
