@@ -1272,6 +1272,7 @@ Public Class Engine
 
     Private Sub RegisterFunctions()
         Conn.CreateCollation("TSQLCI", Function(a As String, b As String) String.Compare(a.TrimEnd(" "c), b.TrimEnd(" "c), StringComparison.OrdinalIgnoreCase))
+        Conn.CreateFunction(Of Object)("tsql_getdate", Function() FormatDate(RoundDateTime(Date.Now)), False)
         Conn.CreateFunction(Of Object, Object, Object)("tsql_add", Function(a, b) Guard(Function() AddValues(a, b)), True)
         Conn.CreateFunction(Of Object, Object, Object, Object, Object)("tsql_convert", Function(t, v, st, src) Guard(Function() ConvertValue(CStr(t), v, st, CStr(If(IsNull(src), "", src)))), True)
         Conn.CreateFunction(Of Object, Object, Object, Object)("tsql_substring", Function(s, a, n) Guard(Function() Substring(s, a, n)), True)

@@ -11,7 +11,7 @@ Public Class Translation
 End Class
 
 Public Class Translator
-    Public Const NowExpr As String = "strftime('%Y-%m-%d %H:%M:%f','now','localtime')"
+    Public Const NowExpr As String = "tsql_getdate()"
 
     Private ReadOnly tokens As IList(Of TSqlParserToken)
     Private ReadOnly special As New Dictionary(Of Integer, List(Of TSqlFragment))

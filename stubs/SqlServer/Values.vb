@@ -169,6 +169,12 @@ Public Module Values
         Return d.ToString(DateFormat, Inv)
     End Function
 
+    ''' <summary>A datetime keeps time in 1/300 seconds, as SQL Server's datetime does.</summary>
+    Public Function RoundDateTime(d As Date) As Date
+        Dim ticks300 = Math.Round(d.TimeOfDay.TotalMilliseconds * 0.3, MidpointRounding.AwayFromZero)
+        Return d.Date.AddMilliseconds(Math.Round(ticks300 * 10.0 / 3.0, MidpointRounding.AwayFromZero))
+    End Function
+
     Public Function IsNull(v As Object) As Boolean
         Return v Is Nothing OrElse TypeOf v Is DBNull
     End Function
@@ -177,7 +183,7 @@ Public Module Values
     Public Function ToSqlite(v As Object) As Object
         If IsNull(v) Then Return DBNull.Value
         Select Case True
-            Case TypeOf v Is Date : Return FormatDate(CDate(v))
+            Case TypeOf v Is Date : Return FormatDate(RoundDateTime(CDate(v)))
             Case TypeOf v Is Boolean : Return If(CBool(v), 1L, 0L)
             Case TypeOf v Is Decimal
                 Dim dv = CDec(v)
