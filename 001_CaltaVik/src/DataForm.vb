@@ -395,6 +395,11 @@ Public Class DataForm
     Private Sub DoAddNew()
         If IsNothing(ParentTableCM) Then Exit Sub
         ErrorProvider.SetError(Me, "")
+        ' A check box bound to a new row shows it unticked, so the row starts False there.
+        For Each b As Binding In ParentTableCM.Bindings
+            Dim Col As DataColumn = ParentView.Table.Columns(b.BindingMemberInfo.BindingField)
+            If Not IsNothing(Col) AndAlso Col.DataType Is GetType(Boolean) AndAlso IsDBNull(Col.DefaultValue) Then Col.DefaultValue = False
+        Next
         QuietPosition = True
         Try
             ParentTableCM.AddNew()
@@ -423,10 +428,12 @@ Public Class DataForm
         Dim e As New EventArgs.SaveEventArg(False, Nothing)
         RaiseEvent _BeforeSaveing(Me, e)
         If e.Cancel Then Exit Sub
+        Dim Row As DataRowView = Nothing
+        If ParentTableCM.Count > 0 AndAlso ParentTableCM.Position >= 0 Then Row = CType(ParentTableCM.Current, DataRowView)
         Try
-            ParentTableCM.EndCurrentEdit()
+            EndEdit(ParentTableCM)
             For Each c As ChildSource In Children
-                BindingContext(c.Table).EndCurrentEdit()
+                EndEdit(CType(BindingContext(c.Table), CurrencyManager))
             Next
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, Text)
@@ -435,8 +442,6 @@ Public Class DataForm
 
         Dim WasOpen As Boolean = (Connection.State = ConnectionState.Open)
         Dim Tran As SqlTransaction = Nothing
-        Dim Row As DataRowView = Nothing
-        If ParentTableCM.Count > 0 AndAlso ParentTableCM.Position >= 0 Then Row = CType(ParentTableCM.Current, DataRowView)
         Try
             If Not WasOpen Then Connection.Open()
             Tran = Connection.BeginTransaction(TranIsolationLevel)
@@ -496,6 +501,13 @@ Public Class DataForm
             Next
             If Not IsNothing(Row) AndAlso Not IsNothing(Row.Row.Table.Columns(KeyColumn)) AndAlso Row.Row.RowState <> DataRowState.Detached Then
                 If IsNumeric(Row.Row.Item(KeyColumn)) Then _ID = CInt(Row.Row.Item(KeyColumn))
+                ' The saved record stays current wherever the sort has put it.
+                Dim i As Integer = FindRow(_ID)
+                If i >= 0 Then
+                    QuietPosition = True
+                    ParentTableCM.Position = i
+                    QuietPosition = False
+                End If
             End If
         End If
         FormState = BrowseOrNoData()
@@ -510,7 +522,6 @@ Public Class DataForm
             BindingContext(c.Table).CancelCurrentEdit()
             c.Table.RejectChanges()
         Next
-        Globals.ClearErrorsRecursive(Me, ErrorProvider, False, False)
         ParentTableCM.Refresh()
         FormState = BrowseOrNoData()
         PositionChanged()
@@ -745,6 +756,14 @@ Public Class DataForm
 #End Region
 
 #Region " Helpers "
+
+    ''' <summary>Takes what the bound controls show into the current row, then ends its edit.</summary>
+    Private Sub EndEdit(ByVal CM As CurrencyManager)
+        For Each b As Binding In CM.Bindings
+            b.WriteValue()
+        Next
+        CM.EndCurrentEdit()
+    End Sub
 
     Private Sub TellNavigator()
         If TypeOf MdiParent Is MainForm Then

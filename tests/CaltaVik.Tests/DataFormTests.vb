@@ -1,0 +1,180 @@
+Imports System.Data.SqlClient
+Imports Xunit
+
+Namespace Global.CaltaVik.Tests
+
+    ''' <summary>
+    ''' Drives the main program's token-type screen (a DataForm) through the toolbar's entry point,
+    ''' NavigatorEvents, against the SQL Server stand-in.
+    ''' </summary>
+    Public Class DataFormTests
+        Implements IDisposable
+
+        Private ReadOnly Sql As New BRADENO.SqlStandIn()
+        Private ReadOnly Screen As BRADENO.daldelorTokenType
+        Private Main As CaltaVik.MainForm
+
+        Public Sub New()
+            Globals.ConnectionString = Sql.ConnectionString
+            Sql.Execute("INSERT INTO istTokenType (tokentype_SysActive, tokentype_Name, tokentype_Invoice, tokentype_Active, tokentype_Own) VALUES (1, @p0, 0, 1, 0)", "Béta utalvány")
+            Sql.Execute("INSERT INTO istTokenType (tokentype_SysActive, tokentype_Name, tokentype_Invoice, tokentype_Active, tokentype_Own) VALUES (1, @p0, 1, 1, 0)", "Alfa kártya")
+            Sql.Execute("INSERT INTO istTokenType (tokentype_SysActive, tokentype_Name, tokentype_Invoice, tokentype_Active, tokentype_Own) VALUES (0, @p0, 0, 0, 0)", "Régi")
+            Screen = New BRADENO.daldelorTokenType()
+        End Sub
+
+        Private Sub Open()
+            Screen.Show()
+            Application.DoEvents()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Screen.NoConfirmOnClose = True
+            Screen.Close()
+            Screen.Dispose()
+            If Not IsNothing(Main) Then Main.Dispose()
+            Sql.Dispose()
+        End Sub
+
+        Private Sub Press(ByVal Type As NavigatorEventTypes, ByVal Button As NavigatorButtons)
+            Screen.NavigatorEvents(New EventArgs.NavigatorEventTypeEventArg(Type, Button))
+            Application.DoEvents()
+        End Sub
+
+        Private Function Scalar(ByVal Query As String) As Object
+            Using c As New SqlConnection(Sql.ConnectionString), cmd As New SqlCommand(Query, c)
+                c.Open()
+                Return cmd.ExecuteScalar()
+            End Using
+        End Function
+
+        Private Function CurrentName() As String
+            Return CStr(Screen.ParentTableCM.Current("tokentype_Name"))
+        End Function
+
+        ''' <summary>Answers the next message box with Button, from inside its modal loop.</summary>
+        Private Sub Answer(ByVal Button As DialogResult)
+            Dim t As New Timer
+            t.Interval = 100
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.GetType.Name = "MessageBoxForm" Then
+                                           t.Stop()
+                                           f.DialogResult = Button
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+        End Sub
+
+        <Fact>
+        Public Sub MainFormToolbarFollowsTheScreen()
+            Main = New CaltaVik.MainForm()
+            Main.Show()
+            Main.FormBirth(Screen, Nothing)
+            Application.DoEvents()
+
+            Assert.Same(Screen, Main.WhichForm)
+            Assert.Equal(FormStates.Browse, Main.NavigatorState)
+            Assert.True(Main.Modify_Command.Enabled)
+            Assert.False(Main.Ok_Command.Enabled)
+            ' The screen allows no printing (SetNaviButtons).
+            Assert.False(Main.Print_Command.Enabled)
+
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+            Assert.Equal(FormStates.Modify, Main.NavigatorState)
+            Assert.True(Main.Ok_Command.Enabled)
+            Assert.False(Main.Modify_Command.Enabled)
+
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.CancelSaveBTN)
+            Assert.Equal(FormStates.Browse, Main.NavigatorState)
+            Assert.True(Main.Modify_Command.Enabled)
+        End Sub
+
+        <Fact>
+        Public Sub LoadShowsTheFilteredRowsSortedOnTheFirstRecord()
+            Open()
+            Assert.Equal(2, Screen.ParentTableCM.Count)
+            Assert.Equal("Alfa kártya", CurrentName())
+            Assert.Equal(FormStates.Browse, Screen.FormState)
+            Assert.False(Screen.tokentype_Name.Enabled)
+            ' The lookup list starts with the placeholder row.
+            Assert.Equal("--- Üres ---", Screen.TokenTypeDS1.istClient.Rows(0)("client_Name"))
+        End Sub
+
+        <Fact>
+        Public Sub MovesFollowTheToolbar()
+            Open()
+            Press(NavigatorEventTypes.Move, NavigatorButtons.BottomBTN)
+            Assert.Equal("Béta utalvány", CurrentName())
+            Press(NavigatorEventTypes.Move, NavigatorButtons.DownBTN)
+            Assert.Equal(1, Screen.ParentTableCM.Position)
+            Press(NavigatorEventTypes.Move, NavigatorButtons.UpBTN)
+            Assert.Equal("Alfa kártya", CurrentName())
+        End Sub
+
+        <Fact>
+        Public Sub NewRecordIsSavedAndGetsItsKey()
+            Open()
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+            Assert.Equal(FormStates.AddNew, Screen.FormState)
+            Assert.True(Screen.tokentype_Name.Enabled)
+            Screen.tokentype_Name.Text = "Cafeteria"
+            Screen.tokentype_Active.Checked = True
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+
+            Assert.Equal(FormStates.Browse, Screen.FormState)
+            Dim id As Integer = CInt(Scalar("SELECT tokentype_UniId FROM istTokenType WHERE tokentype_Name = 'Cafeteria'"))
+            Assert.Equal(id, CInt(Screen.ParentTableCM.Current("tokentype_UniId")))
+            Assert.Equal(id, Screen.ID)
+            Assert.Equal(3, Screen.ParentTableCM.Count)
+        End Sub
+
+        <Fact>
+        Public Sub ModifiedRecordIsWrittenBack()
+            Open()
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+            Assert.Equal(FormStates.Modify, Screen.FormState)
+            Screen.tokentype_Name.Text = "Alfa kártya 2"
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+
+            Assert.Equal(FormStates.Browse, Screen.FormState)
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istTokenType WHERE tokentype_Name = 'Alfa kártya 2'")))
+            Assert.Equal(DataRowState.Unchanged, CType(Screen.ParentTableCM.Current, DataRowView).Row.RowState)
+        End Sub
+
+        <Fact>
+        Public Sub CancelDropsTheNewRecord()
+            Open()
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+            Screen.tokentype_Name.Text = "Eldobott"
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.CancelSaveBTN)
+
+            Assert.Equal(FormStates.Browse, Screen.FormState)
+            Assert.Equal(2, Screen.ParentTableCM.Count)
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM istTokenType WHERE tokentype_Name = 'Eldobott'")))
+        End Sub
+
+        <Fact>
+        Public Sub DeleteAskedAndConfirmedRemovesTheRecord()
+            Open()
+            Answer(DialogResult.Yes)
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.DeleteBTN)
+
+            Assert.Equal(1, Screen.ParentTableCM.Count)
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM istTokenType WHERE tokentype_Name = 'Alfa kártya'")))
+        End Sub
+
+        <Fact>
+        Public Sub DeleteRefusedKeepsTheRecord()
+            Open()
+            Answer(DialogResult.No)
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.DeleteBTN)
+
+            Assert.Equal(2, Screen.ParentTableCM.Count)
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istTokenType WHERE tokentype_Name = 'Alfa kártya'")))
+        End Sub
+
+    End Class
+
+End Namespace
