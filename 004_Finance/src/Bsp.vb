@@ -119,11 +119,11 @@ Public Class Bsp
                         dataRow.bsp_Commission & "," & _
                         dataRow.bsp_CommissionRate.ToString.Replace(",", ".") & ",'" & _
                         Month(dataRow.bsp_MakeoutDate.ToString) & "/" & _
-                        Day(dataRow.bsp_MakeoutDate.ToString) & "/" & _
+                        DateAndTime.Day(dataRow.bsp_MakeoutDate.ToString) & "/" & _
                         Year(dataRow.bsp_MakeoutDate.ToString) & "'," & _
                         qualara & ",'" & _
                         Month(dataRow.bsp_Month.ToString) & "/" & _
-                        Day(dataRow.bsp_Month.ToString) & "/" & _
+                        DateAndTime.Day(dataRow.bsp_Month.ToString) & "/" & _
                         Year(dataRow.bsp_Month.ToString) & "'," & _
                         dataRow.bsp_CancelationPenalty & ",'" & _
                         dataRow.bsp_Line.Replace("'", "''") & "')"
