@@ -5,7 +5,7 @@ Partial Public Class PrintViewDS
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Public Function AddisvReservationWithoutInvoiceRow( _
+        Public Overloads Function AddisvReservationWithoutInvoiceRow( _
                     ByVal office_UniId As Integer,  _
                     ByVal office_TechId As Integer,  _
                     ByVal office_SysActive As Boolean,  _
