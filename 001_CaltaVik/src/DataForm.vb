@@ -422,7 +422,7 @@ Public Class DataForm
 
     ''' <summary>
     ''' Validates and writes the parent row and the AutoSave children in one transaction; _Saveing
-    ''' joins it. A SqlException rolls everything back and leaves the form in SaveFailed.
+    ''' joins it. A SqlException rolls everything back; the record stays in edit and the toolbar shows SaveFailed.
     ''' </summary>
     Private Sub DoSave()
         Dim e As New EventArgs.SaveEventArg(False, Nothing)
@@ -439,6 +439,8 @@ Public Class DataForm
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, Text)
             Exit Sub
         End Try
+        ' The record stays current wherever the sort has put it.
+        If Not IsNothing(Row) Then Reposition(Row.Row)
 
         Dim WasOpen As Boolean = (Connection.State = ConnectionState.Open)
         Dim Tran As SqlTransaction = Nothing
@@ -449,6 +451,7 @@ Public Class DataForm
             RaiseEvent _Save(Me, e)
             If e.Cancel Then
                 Tran.Rollback()
+                If Not WasOpen Then Connection.Close()
                 Exit Sub
             End If
             Dim OldKey As Object = Nothing
@@ -463,6 +466,7 @@ Public Class DataForm
             RaiseEvent _Saveing(Me, e)
             If e.Cancel Then
                 Tran.Rollback()
+                If Not WasOpen Then Connection.Close()
                 Exit Sub
             End If
             If Log AndAlso Not IsNothing(Row) Then
@@ -475,7 +479,10 @@ Public Class DataForm
             Catch
             End Try
             If Not WasOpen Then Connection.Close()
-            FormState = Enums.FormStates.SaveFailed
+            ' The record stays in edit; the toolbar also offers Close.
+            TellNavigator(Enums.FormStates.SaveFailed)
+            ' A screen that handles the error shows it itself.
+            If IsNothing(_SaveSqlExEvent) Then Globals.Log(ex, ex.Message, Name)
             RaiseEvent _SaveSqlEx(Me, ex)
             Exit Sub
         Catch ex As Exception
@@ -484,7 +491,7 @@ Public Class DataForm
             Catch
             End Try
             If Not WasOpen Then Connection.Close()
-            FormState = Enums.FormStates.SaveFailed
+            TellNavigator(Enums.FormStates.SaveFailed)
             Globals.Log(ex, ex.Message, Name)
             Exit Sub
         End Try
@@ -501,13 +508,7 @@ Public Class DataForm
             Next
             If Not IsNothing(Row) AndAlso Not IsNothing(Row.Row.Table.Columns(KeyColumn)) AndAlso Row.Row.RowState <> DataRowState.Detached Then
                 If IsNumeric(Row.Row.Item(KeyColumn)) Then _ID = CInt(Row.Row.Item(KeyColumn))
-                ' The saved record stays current wherever the sort has put it.
-                Dim i As Integer = FindRow(_ID)
-                If i >= 0 Then
-                    QuietPosition = True
-                    ParentTableCM.Position = i
-                    QuietPosition = False
-                End If
+                Reposition(Row.Row)
             End If
         End If
         FormState = BrowseOrNoData()
@@ -516,8 +517,11 @@ Public Class DataForm
 
     Private Sub DoCancel()
         RaiseEvent _Cancel()
+        Dim Row As DataRow = Nothing
+        If ParentTableCM.Count > 0 AndAlso ParentTableCM.Position >= 0 Then Row = CType(ParentTableCM.Current, DataRowView).Row
         ParentTableCM.CancelCurrentEdit()
         ParentView.Table.RejectChanges()
+        If Not IsNothing(Row) AndAlso Row.RowState <> DataRowState.Detached Then Reposition(Row)
         For Each c As ChildSource In Children
             BindingContext(c.Table).CancelCurrentEdit()
             c.Table.RejectChanges()
@@ -766,9 +770,13 @@ Public Class DataForm
     End Sub
 
     Private Sub TellNavigator()
+        TellNavigator(_FormState)
+    End Sub
+
+    Private Sub TellNavigator(ByVal State As Enums.FormStates)
         If TypeOf MdiParent Is MainForm Then
             Dim Main As MainForm = CType(MdiParent, MainForm)
-            If Main.WhichForm Is Me Then Main.NavigatorState = _FormState
+            If Main.WhichForm Is Me Then Main.NavigatorState = State
         End If
     End Sub
 
@@ -903,6 +911,18 @@ Public Class DataForm
         Next
         Return Table.Columns(0).ColumnName
     End Function
+
+    ''' <summary>Makes Row current without counting it as a move.</summary>
+    Private Sub Reposition(ByVal Row As DataRow)
+        For i As Integer = 0 To ParentView.Count - 1
+            If ParentView(i).Row Is Row Then
+                QuietPosition = True
+                ParentTableCM.Position = i
+                QuietPosition = False
+                Exit Sub
+            End If
+        Next
+    End Sub
 
     Private Function CurrentKey() As Object
         If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 OrElse ParentTableCM.Position < 0 Then Return Nothing

@@ -16,6 +16,7 @@ Namespace Global.CaltaVik.Tests
 
         Public Sub New()
             Globals.ConnectionString = Sql.ConnectionString
+            Globals.Version = New Version(3, 0)
             Sql.Execute("INSERT INTO istTokenType (tokentype_SysActive, tokentype_Name, tokentype_Invoice, tokentype_Active, tokentype_Own) VALUES (1, @p0, 0, 1, 0)", "Béta utalvány")
             Sql.Execute("INSERT INTO istTokenType (tokentype_SysActive, tokentype_Name, tokentype_Invoice, tokentype_Active, tokentype_Own) VALUES (1, @p0, 1, 1, 0)", "Alfa kártya")
             Sql.Execute("INSERT INTO istTokenType (tokentype_SysActive, tokentype_Name, tokentype_Invoice, tokentype_Active, tokentype_Own) VALUES (0, @p0, 0, 0, 0)", "Régi")
@@ -51,13 +52,13 @@ Namespace Global.CaltaVik.Tests
             Return CStr(Screen.ParentTableCM.Current("tokentype_Name"))
         End Function
 
-        ''' <summary>Answers the next message box with Button, from inside its modal loop.</summary>
+        ''' <summary>Answers the next message box (or error window) with Button, from inside its modal loop.</summary>
         Private Sub Answer(ByVal Button As DialogResult)
             Dim t As New Timer
             t.Interval = 100
             AddHandler t.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
-                                       If f.GetType.Name = "MessageBoxForm" Then
+                                       If f.GetType.Name = "MessageBoxForm" OrElse TypeOf f Is CaltaVik.ErrorForm Then
                                            t.Stop()
                                            f.DialogResult = Button
                                            Exit For
@@ -89,6 +90,27 @@ Namespace Global.CaltaVik.Tests
             Press(NavigatorEventTypes.Edit, NavigatorButtons.CancelSaveBTN)
             Assert.Equal(FormStates.Browse, Main.NavigatorState)
             Assert.True(Main.Modify_Command.Enabled)
+        End Sub
+
+        <Fact>
+        Public Sub PasteClosesTheCalledFormAndShowsTheCallingOne()
+            Main = New CaltaVik.MainForm()
+            Main.Show()
+            Main.FormBirth(Screen, Nothing)
+            Application.DoEvents()
+            Dim Called As New BRADENO.daldelorTokenType()
+            Main.FormBirth(Called, Screen)
+            Application.DoEvents()
+            Assert.False(Screen.Visible)
+            Assert.Same(Called, Main.WhichForm)
+
+            Called.NavigatorEvents(New EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Close, NavigatorButtons.InsertBTN))
+            Application.DoEvents()
+
+            Assert.False(Called.Visible)
+            Assert.True(Screen.Visible)
+            Assert.Same(Screen, Main.WhichForm)
+            Assert.Equal(2, Screen.ParentTableCM.Count)
         End Sub
 
         <Fact>
@@ -141,6 +163,27 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(FormStates.Browse, Screen.FormState)
             Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istTokenType WHERE tokentype_Name = 'Alfa kártya 2'")))
             Assert.Equal(DataRowState.Unchanged, CType(Screen.ParentTableCM.Current, DataRowView).Row.RowState)
+        End Sub
+
+        <Fact>
+        Public Sub FailedSaveRollsBackAndKeepsTheRecordInEdit()
+            Main = New CaltaVik.MainForm()
+            Main.Show()
+            Main.FormBirth(Screen, Nothing)
+            Application.DoEvents()
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+            Screen.tokentype_Name.Text = "Soha"
+            Sql.Execute("DROP TABLE istTokenType")
+            Answer(DialogResult.OK)
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+
+            Assert.Equal(FormStates.Modify, Screen.FormState)
+            Assert.Equal(FormStates.SaveFailed, Main.NavigatorState)
+            Assert.Equal(DataRowState.Modified, CType(Screen.ParentTableCM.Current, DataRowView).Row.RowState)
+
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.CancelSaveBTN)
+            Assert.Equal(FormStates.Browse, Screen.FormState)
+            Assert.Equal("Alfa kártya", CurrentName())
         End Sub
 
         <Fact>
