@@ -395,14 +395,9 @@ Public Class DataForm
     Private Sub DoAddNew()
         If IsNothing(ParentTableCM) Then Exit Sub
         ErrorProvider.SetError(Me, "")
-        ' A check box bound to a new row shows it unticked, so the row starts False there.
-        For Each b As Binding In ParentTableCM.Bindings
-            Dim Col As DataColumn = ParentView.Table.Columns(b.BindingMemberInfo.BindingField)
-            If Not IsNothing(Col) AndAlso Col.DataType Is GetType(Boolean) AndAlso IsDBNull(Col.DefaultValue) Then Col.DefaultValue = False
-        Next
         QuietPosition = True
         Try
-            ParentTableCM.AddNew()
+            NewRow()
         Finally
             QuietPosition = False
         End Try
@@ -602,7 +597,7 @@ Public Class DataForm
             If ParentView.AllowNew Then
                 QuietPosition = True
                 Try
-                    ParentTableCM.AddNew()
+                    NewRow()
                     SearchRowAdded = True
                 Finally
                     QuietPosition = False
@@ -760,6 +755,18 @@ Public Class DataForm
 #End Region
 
 #Region " Helpers "
+
+    ''' <summary>
+    ''' Adds a row to ParentView. A check box bound to a new row shows it unticked, so the row starts
+    ''' False there.
+    ''' </summary>
+    Private Sub NewRow()
+        For Each b As Binding In ParentTableCM.Bindings
+            Dim Col As DataColumn = ParentView.Table.Columns(b.BindingMemberInfo.BindingField)
+            If Not IsNothing(Col) AndAlso Col.DataType Is GetType(Boolean) AndAlso IsDBNull(Col.DefaultValue) Then Col.DefaultValue = False
+        Next
+        ParentTableCM.AddNew()
+    End Sub
 
     ''' <summary>Takes what the bound controls show into the current row, then ends its edit.</summary>
     Private Sub EndEdit(ByVal CM As CurrencyManager)

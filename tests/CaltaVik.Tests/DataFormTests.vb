@@ -186,6 +186,39 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal("Alfa kártya", CurrentName())
         End Sub
 
+        ' The token-type screen has no search of its own and no SEARCH controls, so the seek asks its
+        ' procedure for every active record; the result columns are given as a searching screen's
+        ' _InitializeDataForm gives them.
+        <Fact>
+        Public Sub SeekWithSeveralHitsOpensTheResultList()
+            Open()
+            Screen.InitSearch(New String() {"ID", "Név"}, New String() {"tokentype_UniId", "tokentype_Name"}, New Short() {0, 200})
+            Press(NavigatorEventTypes.Search, NavigatorButtons.SearchBTN)
+            Assert.Equal(FormStates.Search, Screen.FormState)
+            Press(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN)
+
+            Assert.Equal(FormStates.Browse, Screen.FormState)
+            Assert.Equal(2, Screen.SearchResult.Rows.Count)
+            Assert.True(Screen.SearchResultFrm.Visible)
+            Assert.Equal(FormTypes.ShowForm, Screen.FormType)
+            Screen.SearchResultFrm.Close()
+            Application.DoEvents()
+            Assert.Null(Screen.SearchResultFrm)
+            Assert.Equal(FormTypes.DataFrom, Screen.FormType)
+        End Sub
+
+        <Fact>
+        Public Sub SeekWithOneHitMovesToIt()
+            Open()
+            Sql.Execute("UPDATE istTokenType SET tokentype_SysActive = 0 WHERE tokentype_Name = @p0", "Alfa kártya")
+            Press(NavigatorEventTypes.Search, NavigatorButtons.SearchBTN)
+            Press(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN)
+
+            Assert.Null(Screen.SearchResultFrm)
+            Assert.Equal("Béta utalvány", CurrentName())
+            Assert.Equal(2, Screen.ParentTableCM.Count)
+        End Sub
+
         <Fact>
         Public Sub CancelDropsTheNewRecord()
             Open()
