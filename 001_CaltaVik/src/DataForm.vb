@@ -701,6 +701,8 @@ Public Class DataForm
             PositionChanged()
         End If
         MyBase.OnLoad(e)
+        ' A form not opened for a given record may start on a new one.
+        If Not DesignMode AndAlso TableStartPosition = Enums.StartPositions.NewRecord AndAlso _ID <= 0 Then DoAddNew()
     End Sub
 
     Protected Overrides Sub OnActivated(ByVal e As System.EventArgs)
