@@ -311,12 +311,6 @@ Partial Public Class daldelorInsurancePolicy
 
     Public Delegate Sub AfterPolicyModifiedDelegate(ByVal ins_UniId As Integer)
 
-    Private Enum CommandEditTypes As Byte
-        Accept
-        Cancel
-        Outdoor
-    End Enum
-
 #End Region
 
 End Class
