@@ -3409,6 +3409,12 @@ Partial Public Class ReservationSearchDS
         Private columnaccom_Name As Global.System.Data.DataColumn
         Private columnaccom_Code As Global.System.Data.DataColumn
         Private columnprogserv_client_TechId As Global.System.Data.DataColumn
+        Private columnservprice_brokzonename_UniId As Global.System.Data.DataColumn
+        Private columnservprice_brokerage As Global.System.Data.DataColumn
+        Private columnservprice_brokeragepercentbit As Global.System.Data.DataColumn
+        Private columnservprice_brokeragepercent As Global.System.Data.DataColumn
+        Private columnclient_Name As Global.System.Data.DataColumn
+        Private columnprogserv_realizeservice_TechId As Global.System.Data.DataColumn
         Friend Sub New()
             MyBase.New("istProgramService")
             Me.InitClass
@@ -3564,6 +3570,16 @@ Partial Public Class ReservationSearchDS
                 Return Me.columnprogserv_client_TechId
             End Get
         End Property
+        Friend ReadOnly Property client_NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnclient_Name
+            End Get
+        End Property
+        Friend ReadOnly Property progserv_realizeservice_TechIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnprogserv_realizeservice_TechId
+            End Get
+        End Property
         Public Event istProgramServiceRowDeleting As istProgramServiceRowChangeEventHandler
         Public Event istProgramServiceRowDeleted As istProgramServiceRowChangeEventHandler
         Public Event istProgramServiceRowChanging As istProgramServiceRowChangeEventHandler
@@ -3571,6 +3587,78 @@ Partial Public Class ReservationSearchDS
     End Class
 
     Partial Public Class istProgramServiceRow
+        Public Property servprice_brokzonename_UniId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistProgramService.servprice_brokzonename_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistProgramService.servprice_brokzonename_UniIdColumn) = value
+            End Set
+        End Property
+        Public Property servprice_brokerage() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistProgramService.servprice_brokerageColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistProgramService.servprice_brokerageColumn) = value
+            End Set
+        End Property
+        Public Property servprice_brokeragepercentbit() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistProgramService.servprice_brokeragepercentbitColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistProgramService.servprice_brokeragepercentbitColumn) = value
+            End Set
+        End Property
+        Public Property servprice_brokeragepercent() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistProgramService.servprice_brokeragepercentColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistProgramService.servprice_brokeragepercentColumn) = value
+            End Set
+        End Property
+        Public Property client_Name() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableistProgramService.client_NameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistProgramService.client_NameColumn) = value
+            End Set
+        End Property
+        Public Property progserv_realizeservice_TechId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistProgramService.progserv_realizeservice_TechIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistProgramService.progserv_realizeservice_TechIdColumn) = value
+            End Set
+        End Property
     End Class
 
     '''<summary>
