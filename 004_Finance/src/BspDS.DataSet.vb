@@ -66,6 +66,7 @@ Partial Public Class BspDS
         Private columnbsp_Month As Global.System.Data.DataColumn
         Private columnbsp_Line As Global.System.Data.DataColumn
         Private columnbsp_CancelationPenalty As Global.System.Data.DataColumn
+        Private columnbsp_supp_UniId As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -171,6 +172,12 @@ Partial Public Class BspDS
             End Get
         End Property
 
+        Public ReadOnly Property bsp_supp_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnbsp_supp_UniId
+            End Get
+        End Property
+
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -188,9 +195,9 @@ Partial Public Class BspDS
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddistBSPRow(ByVal bsp_bsptranstype_UniId As Integer, ByVal bsp_FlightTicketNumber As String, ByVal bsp_AirlineCode As String, ByVal bsp_IATACode As String, ByVal bsp_PriceNet As Decimal, ByVal bsp_PriceGross As Decimal, ByVal bsp_QUALARAPriceGross As Decimal, ByVal bsp_Tax As Decimal, ByVal bsp_Commission As Decimal, ByVal bsp_CommissionRate As Decimal, ByVal bsp_MakeoutDate As Date, ByVal bsp_QUALARA As Boolean, ByVal bsp_Month As Date, ByVal bsp_Line As String, ByVal bsp_CancelationPenalty As Decimal) As istBSPRow
+        Public Overloads Function AddistBSPRow(ByVal bsp_bsptranstype_UniId As Integer, ByVal bsp_FlightTicketNumber As String, ByVal bsp_AirlineCode As String, ByVal bsp_IATACode As String, ByVal bsp_PriceNet As Decimal, ByVal bsp_PriceGross As Decimal, ByVal bsp_QUALARAPriceGross As Decimal, ByVal bsp_Tax As Decimal, ByVal bsp_Commission As Decimal, ByVal bsp_CommissionRate As Decimal, ByVal bsp_MakeoutDate As Date, ByVal bsp_QUALARA As Boolean, ByVal bsp_Month As Date, ByVal bsp_Line As String, ByVal bsp_CancelationPenalty As Decimal, ByVal bsp_supp_UniId As Integer) As istBSPRow
             Dim rowistBSPRow As istBSPRow = CType(Me.NewRow,istBSPRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, bsp_bsptranstype_UniId, bsp_FlightTicketNumber, bsp_AirlineCode, bsp_IATACode, bsp_PriceNet, bsp_PriceGross, bsp_QUALARAPriceGross, bsp_Tax, bsp_Commission, bsp_CommissionRate, bsp_MakeoutDate, bsp_QUALARA, bsp_Month, bsp_Line, bsp_CancelationPenalty}
+            Dim columnValuesArray() As Object = New Object() {Nothing, bsp_bsptranstype_UniId, bsp_FlightTicketNumber, bsp_AirlineCode, bsp_IATACode, bsp_PriceNet, bsp_PriceGross, bsp_QUALARAPriceGross, bsp_Tax, bsp_Commission, bsp_CommissionRate, bsp_MakeoutDate, bsp_QUALARA, bsp_Month, bsp_Line, bsp_CancelationPenalty, bsp_supp_UniId}
             rowistBSPRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowistBSPRow)
             Return rowistBSPRow
@@ -231,6 +238,7 @@ Partial Public Class BspDS
             Me.columnbsp_Month = MyBase.Columns("bsp_Month")
             Me.columnbsp_Line = MyBase.Columns("bsp_Line")
             Me.columnbsp_CancelationPenalty = MyBase.Columns("bsp_CancelationPenalty")
+            Me.columnbsp_supp_UniId = MyBase.Columns("bsp_supp_UniId")
         End Sub
 
         Private Sub InitClass()
@@ -266,6 +274,8 @@ Partial Public Class BspDS
             MyBase.Columns.Add(Me.columnbsp_Line)
             Me.columnbsp_CancelationPenalty = New Global.System.Data.DataColumn("bsp_CancelationPenalty", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnbsp_CancelationPenalty)
+            Me.columnbsp_supp_UniId = New Global.System.Data.DataColumn("bsp_supp_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbsp_supp_UniId)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnbsp_UniId}, true))
             Me.columnbsp_UniId.AutoIncrement = true
             Me.columnbsp_UniId.AutoIncrementSeed = -1
@@ -505,6 +515,19 @@ Partial Public Class BspDS
             End Set
         End Property
 
+        Public Property bsp_supp_UniId() As Integer
+            Get
+                Try
+                    Return CType(Me(Me.tableistBSP.bsp_supp_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableistBSP.bsp_supp_UniIdColumn) = value
+            End Set
+        End Property
+
         Public Function Isbsp_bsptranstype_UniIdNull() As Boolean
             Return Me.IsNull(Me.tableistBSP.bsp_bsptranstype_UniIdColumn)
         End Function
@@ -623,6 +646,14 @@ Partial Public Class BspDS
 
         Public Sub Setbsp_CancelationPenaltyNull()
             Me(Me.tableistBSP.bsp_CancelationPenaltyColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function Isbsp_supp_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistBSP.bsp_supp_UniIdColumn)
+        End Function
+
+        Public Sub Setbsp_supp_UniIdNull()
+            Me(Me.tableistBSP.bsp_supp_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class

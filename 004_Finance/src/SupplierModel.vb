@@ -150,7 +150,7 @@ Public Class SupplierModel
             ' supp_UniId.
             Me.SupplierDetail.Init()
 
-            Me.SupplierDetail.Filters.Add(supp_UniId)
+            Me.SupplierDetail.Filters.Add(New SqlParameter("@suppdet_supp_UniId", supp_UniId))
             Me.SupplierDetail.FilteredLoad()
         End If
 
