@@ -6,6 +6,7 @@ Namespace Global.CaltaVik.Tests
     ''' The contact grid as the payment prompt and the insurance screens use it: a client's contacts
     ''' are loaded by table and id, and read back by kind.
     ''' </summary>
+    <Collection("Globals")>
     Public Class AvailGridTests
         Implements IDisposable
 

@@ -5,8 +5,10 @@ Namespace Global.CaltaVik.Tests
 
     ''' <summary>
     ''' Drives the main program's token-type screen (a DataForm) through the toolbar's entry point,
-    ''' NavigatorEvents, against the SQL Server stand-in.
+    ''' NavigatorEvents, against the SQL Server stand-in. Globals.ConnectionString is shared, so the
+    ''' test classes run one at a time.
     ''' </summary>
+    <Collection("Globals")>
     Public Class DataFormTests
         Implements IDisposable
 
