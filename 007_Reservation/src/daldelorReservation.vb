@@ -1,20 +1,76 @@
+Imports System.Data.SqlClient
+
 ''' <summary>
 ''' The reservation record. The main menu opens it by kind (1 own/interior, 2 taken from Mitenia,
-''' 3 B2C, 4 B2B); the passenger screen and the list form open one reservation by its id.
+''' 3 B2C, 4 B2B); the passenger screen and the list form open one reservation by its id. The
+''' search screen fills a new reservation's header and detail rows here.
 ''' </summary>
 Public Class daldelorReservation
     Inherits CaltaVik.DataForm
 
+    Friend WithEvents ReservationDS As ReservationDS
+    Friend WithEvents ReservationDA As SqlDataAdapter
+    Friend WithEvents ReservationGrid As System.Windows.Forms.DataGrid
+
     Private _ReservationKind As Integer
     Private _MiteniaComm As CaltaVik.MiteniaComm
+    Private _ResDays As Integer
 
     Public Sub New(ByVal ReservationKind As Integer)
         MyBase.New()
         _ReservationKind = ReservationKind
+        InitializeComponent()
     End Sub
 
     Public Sub New(ByVal res_UniId As Integer, ByVal FormType As CaltaVik.Enums.FormTypes)
         MyBase.New(res_UniId, FormType)
+        InitializeComponent()
+    End Sub
+
+    Private Sub InitializeComponent()
+        Me.ReservationDS = New ReservationDS
+        Me.ReservationDA = New SqlDataAdapter
+        Me.ReservationGrid = New System.Windows.Forms.DataGrid
+        CType(Me.ReservationGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ParentView
+        '
+        Me.ParentView.Table = Me.ReservationDS.istReservation
+        '
+        'ReservationDA
+        '
+        Me.ReservationDA.SelectCommand = New SqlCommand("SELECT * FROM istReservation WHERE res_SysActive = 1 AND (@res_UniId = 0 OR res_UniId = @res_UniId)")
+        Me.ReservationDA.SelectCommand.Parameters.Add(New SqlParameter("@res_UniId", SqlDbType.Int, 4))
+        '
+        'ReservationGrid
+        '
+        Me.ReservationGrid.DataSource = Me.ParentView
+        Me.ReservationGrid.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ReservationGrid.Name = "ReservationGrid"
+        Me.ReservationGrid.ReadOnly = True
+        Me.ReservationGrid.TabIndex = 0
+        '
+        'daldelorReservation
+        '
+        Me.ClientSize = New System.Drawing.Size(760, 420)
+        Me.Controls.Add(Me.ReservationGrid)
+        Me.Name = "daldelorReservation"
+        Me.Text = "Foglalás"
+        CType(Me.ReservationGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+    End Sub
+
+    Private Sub daldelorReservation__InitializeDataForm() Handles MyBase._InitializeDataForm
+        ReservationDA.SelectCommand.Parameters("@res_UniId").Value = ID
+        ReservationDA.SelectCommand.Connection = Connection
+        Dim Builder As New SqlCommandBuilder(ReservationDA)
+        ReservationDA.InsertCommand = Builder.GetInsertCommand()
+        ReservationDA.UpdateCommand = Builder.GetUpdateCommand()
+        ReservationDA.DeleteCommand = Builder.GetDeleteCommand()
+        SetNaviButtons(True, True, True, True, False, False, True)
+        SetParentDataSource(ReservationDA, "res_UniId", "")
+        ReservationDS.istReservation.res_BookingDateColumn.DefaultValue = Today
     End Sub
 
     ''' <summary>The logged-in Mitenia link of a reservation taken from Mitenia; Nothing otherwise.</summary>
@@ -26,5 +82,45 @@ Public Class daldelorReservation
             _MiteniaComm = Value
         End Set
     End Property
+
+    ''' <summary>Days of the current reservation, as CountResDays last counted them.</summary>
+    Public ReadOnly Property ResDays() As Integer
+        Get
+            Return _ResDays
+        End Get
+    End Property
+
+    ''' <summary>Counts the days between the current reservation's first and last date.</summary>
+    Public Sub CountResDays()
+        If IsNothing(ParentTableCM) OrElse ParentTableCM.Position < 0 Then Exit Sub
+        If IsDBNull(ParentTableCM.Current("res_DateFrom")) OrElse IsDBNull(ParentTableCM.Current("res_DateTo")) Then
+            _ResDays = 0
+        Else
+            _ResDays = CInt(DateDiff(DateInterval.Day, ParentTableCM.Current("res_DateFrom"), ParentTableCM.Current("res_DateTo")))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Sets each active detail row's total as the line editor does: the per-unit discount comes
+    ''' off the gross price, times persons, times units.
+    ''' </summary>
+    Public Sub SetPrices()
+        For Each Row As ReservationDS.istReservationDetailRow In ReservationDS.istReservationDetail.Rows
+            If Row.RowState <> DataRowState.Deleted AndAlso Not Row.Isresdet_PriceGrossNull AndAlso Not Row.Isresdet_PersonNull AndAlso Not Row.Isresdet_AmountNull Then
+                Row.resdet_PriceSum = (Row.resdet_PriceGross - IIf(Row.Isresdet_DiscountNull, 0, Row("resdet_Discount"))) * Row.resdet_Person * Row.resdet_Amount
+            End If
+        Next
+        SumPrice()
+    End Sub
+
+    ''' <summary>The reservation's price is the sum of its active detail rows' totals.</summary>
+    Public Sub SumPrice()
+        If IsNothing(ParentTableCM) OrElse ParentTableCM.Position < 0 Then Exit Sub
+        Dim Sum As Decimal = 0
+        For Each Row As ReservationDS.istReservationDetailRow In ReservationDS.istReservationDetail.Rows
+            If Row.RowState <> DataRowState.Deleted AndAlso Not Row.Isresdet_PriceSumNull Then Sum += Row.resdet_PriceSum
+        Next
+        ParentTableCM.Current("res_Price") = Sum
+    End Sub
 
 End Class

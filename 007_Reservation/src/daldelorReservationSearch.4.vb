@@ -308,6 +308,7 @@ Partial Public Class daldelorReservationSearch
 
                 ' These calls must come before the With block, which writes into ReservationFrm's
                 ' current row.
+                ReservationFrm = New daldelorReservation(1)
                 MdiParent.FormBirth(ReservationFrm, Me)
                 ReservationFrm.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(CaltaVik.Enums.NavigatorEventTypes.PositionChanged, CaltaVik.Enums.NavigatorButtons.MoveNext))
 

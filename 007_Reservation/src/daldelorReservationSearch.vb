@@ -79,4 +79,52 @@ Partial Public Class daldelorReservationSearch
        Friend WithEvents Label2 As System.Windows.Forms.Label
        Friend WithEvents C1DateEdit1 As C1.Win.C1Input.C1DateEdit
 
+       Public Sub New()
+              MyBase.New()
+              InitializeComponent()
+       End Sub
+
+       Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+       Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+       Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+       Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+       Friend WithEvents Label16 As System.Windows.Forms.Label
+       Friend WithEvents Label17 As System.Windows.Forms.Label
+       Friend WithEvents Label18 As System.Windows.Forms.Label
+       Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+       Friend WithEvents Label10 As System.Windows.Forms.Label
+       Friend WithEvents Label13 As System.Windows.Forms.Label
+       Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+       Friend WithEvents Search_Accom_UniId As System.Windows.Forms.ComboBox
+       Friend WithEvents Label6 As System.Windows.Forms.Label
+       Friend WithEvents Search_AccomCategory_UniId As System.Windows.Forms.ComboBox
+       Friend WithEvents Label7 As System.Windows.Forms.Label
+       Friend WithEvents Search_AccomType_UniId As System.Windows.Forms.ComboBox
+       Friend WithEvents Label9 As System.Windows.Forms.Label
+       Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+       Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+       Friend WithEvents Search_City_UniId As System.Windows.Forms.ComboBox
+       Friend WithEvents Label5 As System.Windows.Forms.Label
+       Friend WithEvents Search_Country_UniId As System.Windows.Forms.ComboBox
+       Friend WithEvents Label3 As System.Windows.Forms.Label
+       Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+       Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+       Friend WithEvents Search_Reseller_TechId As System.Windows.Forms.ComboBox
+       Friend WithEvents Label23 As System.Windows.Forms.Label
+       Friend WithEvents Search_Program_UniId As System.Windows.Forms.ComboBox
+       Friend WithEvents Label1 As System.Windows.Forms.Label
+       Friend WithEvents Label4 As System.Windows.Forms.Label
+       Friend WithEvents Search_Region_UniId As System.Windows.Forms.ComboBox
+       Friend WithEvents Label8 As System.Windows.Forms.Label
+       Friend WithEvents Label20 As System.Windows.Forms.Label
+       Friend WithEvents Label31 As System.Windows.Forms.Label
+       Friend WithEvents BackBTN As System.Windows.Forms.Button
+       Friend WithEvents NextBTN As System.Windows.Forms.Button
+
+       Private ReservationFrm As daldelorReservation
+       Private ResDetContRow As ReservationDS.istReservationDetailContRow
+       Private TurnRow As ReservationSearchDS.istTurnRow
+       Private AccomRow As ReservationSearchDS.istAccomRow
+       Private ClientType As Integer
+
 End Class
