@@ -37,9 +37,6 @@ Public Enum FormTypes
     MasterDetail = DataFrom
     HasDataListBox = DataFrom
     daldelorFinanceTool = DataFrom
-    InvoiceListForm = DataFrom
-    SupplierListForm = DataFrom
-    EventLogListForm = DataFrom
     Detail = SubForm
     Container = SubForm
     CHILD_ONLY = SubForm
@@ -50,5 +47,9 @@ Public Enum FormTypes
     Transaction = 7
     Non_Transaction = 8
     AS_CHILD_EDIT_PARENT = 9
+    ' The list screens' ids in istListForm, which daldelorListForm opens by them
+    InvoiceListForm = 1
+    SupplierListForm = 2
+    EventLogListForm = 3
 End Enum
 End Namespace
