@@ -1322,7 +1322,7 @@ Partial Public Class BookkeepingDS
             End Get
         End Property
         
-        Public Sub AddisvBookkeeping_CashReceiptRow(ByVal row As isvBookkeeping_CashReceiptRow)
+        Public Overloads Sub AddisvBookkeeping_CashReceiptRow(ByVal row As isvBookkeeping_CashReceiptRow)
             Me.Rows.Add(row)
         End Sub
         
