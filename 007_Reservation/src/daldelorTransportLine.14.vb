@@ -8,17 +8,6 @@ Partial Public Class daldelorTransportLine
     Inherits CaltaVik.DataForm
 
     Private WithEvents transTimeTableCM As CurrencyManager
-    ''' <summary>
-    ''' Only active bus types that no other active type points to through bustype_lower_UniId are
-    ''' listed. The column order here must match the five values of the empty row added for
-    ''' istBusType.
-    ''' </summary>
-    Private Const SqlBusType As String = "SELECT bustype_UniId, bustype_Name, bustype_MaxSpace, bustype_lower_UniId, bustype_UpperDeck" _
-                                        & " FROM istBustype AS b" _
-                                        & " WHERE (SELECT COUNT(*) FROM istBusType" _
-                                        & " WHERE bustype_lower_UniId=b.bustype_UniId AND bustype_SysActive=1)=0" _
-                                        & " AND bustype_SysActive=1" _
-                                        & " ORDER BY bustype_Name"
 
     Private Const MSG_TRANSPORTLINE_ON_RESERVATION As String = "A járat foglaláshoz tartozik, ezért nem törölhető!"
     Private Const MSG_TRANSPORTLINE_IN_TRANSCONT As String = "A járat járatcsoportban van ezért nem törölhető!"

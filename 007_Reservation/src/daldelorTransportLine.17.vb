@@ -13,26 +13,6 @@ Imports CaltaVik
 
 Partial Public Class daldelorTransportLine
     Inherits CaltaVik.DataForm
-#Region "SQL"
-    Private Const SqlPassengersOnSeats As String = _
-        "SELECT COUNT(*) " & _
-            "FROM istSeat, istTransportCont " & _
-            "WHERE seat_transcont_UniId=transcont_UniId AND seat_respass_UniId>0 AND transcont_transline_UniId=@transline_UniId AND transcont_SysActive=1 AND seat_SysActive=1"
-    Private Const SqlPassengersOnSeatsByTransportCont As String = _
-        "SELECT COUNT(*) " & _
-            "FROM istSeat " & _
-            "WHERE seat_transcont_UniId=@transcont_UniId AND seat_respass_UniId>0 AND seat_SysActive=1"
-    ''' <summary>
-    ''' Only active rows are counted, at every level from line to reservation.
-    ''' </summary>
-    Private Const SQL_IS_TRANSPORTLINE_ON_RESERVATION As String = _
-        "SELECT ISNULL(COUNT(*),0) FROM istTransportLine " & _
-            "INNER JOIN istTransportCont ON transcont_transline_UniId=transline_UniId AND transcont_SysActive=1 " & _
-            "INNER JOIN istReservationDetailCont ON resdetcont_transcont_UniId=transcont_UniId AND resdetcont_SysActive=1 " & _
-            "INNER JOIN istReservationDetail ON resdetcont_resdet_UniId=resdet_UniId AND resdet_SysActive=1 " & _
-            "INNER JOIN istReservation ON resdet_res_TechId=res_TechId ANd res_SysActive=1 " & _
-            "WHERE transline_SysActive=1 AND transline_UniId=@transline_UniId"
-#End Region
 #Region "Languages"
     Private Const MSG_TIMETABLE_NAME_IS_EMPTY As String = "A menetrend neve nincs kitöltve!"
     Private Const MSG_TRANSTIMETABLE_ON_TRANSCONT As String = "A menetrend már közlekedés kontingenshez van rendelve, ezért nem törölhető!"
