@@ -394,6 +394,11 @@ Partial Public Class StockDS
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
 
+        Private columnstock_UniId As Global.System.Data.DataColumn
+        Private columnstock_TechId As Global.System.Data.DataColumn
+        Private columnstock_SysActive As Global.System.Data.DataColumn
+        Private columnstock_Name As Global.System.Data.DataColumn
+        Private columnstock_Price As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -402,6 +407,36 @@ Partial Public Class StockDS
             Me.InitClass
             Me.EndInit
         End Sub
+
+        Public ReadOnly Property stock_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnstock_UniId
+            End Get
+        End Property
+
+        Public ReadOnly Property stock_TechIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnstock_TechId
+            End Get
+        End Property
+
+        Public ReadOnly Property stock_SysActiveColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnstock_SysActive
+            End Get
+        End Property
+
+        Public ReadOnly Property stock_NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnstock_Name
+            End Get
+        End Property
+
+        Public ReadOnly Property stock_PriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnstock_Price
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -420,9 +455,9 @@ Partial Public Class StockDS
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddistStockRow() As istStockRow
+        Public Overloads Function AddistStockRow(ByVal stock_UniId As Integer, ByVal stock_TechId As Integer, ByVal stock_SysActive As Boolean, ByVal stock_Name As String, ByVal stock_Price As Decimal) As istStockRow
             Dim rowistStockRow As istStockRow = CType(Me.NewRow,istStockRow)
-            Dim columnValuesArray() As Object = New Object() {}
+            Dim columnValuesArray() As Object = New Object() {stock_UniId, stock_TechId, stock_SysActive, stock_Name, stock_Price}
             rowistStockRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowistStockRow)
             Return rowistStockRow
@@ -443,9 +478,24 @@ Partial Public Class StockDS
         End Function
 
         Friend Sub InitVars()
+            Me.columnstock_UniId = MyBase.Columns("stock_UniId")
+            Me.columnstock_TechId = MyBase.Columns("stock_TechId")
+            Me.columnstock_SysActive = MyBase.Columns("stock_SysActive")
+            Me.columnstock_Name = MyBase.Columns("stock_Name")
+            Me.columnstock_Price = MyBase.Columns("stock_Price")
         End Sub
 
         Private Sub InitClass()
+            Me.columnstock_UniId = New Global.System.Data.DataColumn("stock_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstock_UniId)
+            Me.columnstock_TechId = New Global.System.Data.DataColumn("stock_TechId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstock_TechId)
+            Me.columnstock_SysActive = New Global.System.Data.DataColumn("stock_SysActive", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstock_SysActive)
+            Me.columnstock_Name = New Global.System.Data.DataColumn("stock_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstock_Name)
+            Me.columnstock_Price = New Global.System.Data.DataColumn("stock_Price", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstock_Price)
         End Sub
 
         Public Function NewistStockRow() As istStockRow
@@ -473,6 +523,111 @@ Partial Public Class StockDS
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableistStock = CType(Me.Table,istStockDataTable)
+        End Sub
+
+        Public Property stock_UniId() As Integer
+            Get
+                Try
+                    Return CType(Me(Me.tableistStock.stock_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableistStock.stock_UniIdColumn) = value
+            End Set
+        End Property
+
+        Public Property stock_TechId() As Integer
+            Get
+                Try
+                    Return CType(Me(Me.tableistStock.stock_TechIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableistStock.stock_TechIdColumn) = value
+            End Set
+        End Property
+
+        Public Property stock_SysActive() As Boolean
+            Get
+                Try
+                    Return CType(Me(Me.tableistStock.stock_SysActiveColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set(ByVal value As Boolean)
+                Me(Me.tableistStock.stock_SysActiveColumn) = value
+            End Set
+        End Property
+
+        Public Property stock_Name() As String
+            Get
+                Try
+                    Return CType(Me(Me.tableistStock.stock_NameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableistStock.stock_NameColumn) = value
+            End Set
+        End Property
+
+        Public Property stock_Price() As Decimal
+            Get
+                Try
+                    Return CType(Me(Me.tableistStock.stock_PriceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set(ByVal value As Decimal)
+                Me(Me.tableistStock.stock_PriceColumn) = value
+            End Set
+        End Property
+
+        Public Function Isstock_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistStock.stock_UniIdColumn)
+        End Function
+
+        Public Sub Setstock_UniIdNull()
+            Me(Me.tableistStock.stock_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function Isstock_TechIdNull() As Boolean
+            Return Me.IsNull(Me.tableistStock.stock_TechIdColumn)
+        End Function
+
+        Public Sub Setstock_TechIdNull()
+            Me(Me.tableistStock.stock_TechIdColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function Isstock_SysActiveNull() As Boolean
+            Return Me.IsNull(Me.tableistStock.stock_SysActiveColumn)
+        End Function
+
+        Public Sub Setstock_SysActiveNull()
+            Me(Me.tableistStock.stock_SysActiveColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function Isstock_NameNull() As Boolean
+            Return Me.IsNull(Me.tableistStock.stock_NameColumn)
+        End Function
+
+        Public Sub Setstock_NameNull()
+            Me(Me.tableistStock.stock_NameColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function Isstock_PriceNull() As Boolean
+            Return Me.IsNull(Me.tableistStock.stock_PriceColumn)
+        End Function
+
+        Public Sub Setstock_PriceNull()
+            Me(Me.tableistStock.stock_PriceColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
