@@ -1693,7 +1693,7 @@ Partial Public Class ReservationXML
             MyBase.Columns.Add(Me.columnrespass_Name)
             Me.columnrespass_Main = New Global.System.Data.DataColumn("respass_Main", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnrespass_Main)
-            Me.columnrespass_Child = New Global.System.Data.DataColumn("respass_Child", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnrespass_Child = New Global.System.Data.DataColumn("respass_Child", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnrespass_Child)
             Me.columnrespass_mister_UniId = New Global.System.Data.DataColumn("respass_mister_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnrespass_mister_UniId)
@@ -1852,10 +1852,10 @@ Partial Public Class ReservationXML
             End Set
         End Property
         
-        Public Property respass_Child() As Integer
+        Public Property respass_Child() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableistReservationPassenger.respass_ChildColumn),Integer)
+                    Return CType(Me(Me.tableistReservationPassenger.respass_ChildColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
