@@ -1,0 +1,305 @@
+Imports System.Data.SqlClient
+Imports CaltaVik
+
+''' <summary>
+''' Customer invoices (istInvoice) with their items (istInvoiceDetail): invoices, advance invoices,
+''' payment requests and recharge invoices, inland (HUF) or foreign, as the main menu opens them;
+''' one invoice by id from the other screens (flight tickets, invoice generation, the list screens).
+''' The form's name is what daldelorFinanceTool and daldelorFlightTicket ask for.
+''' </summary>
+Public Class daldelorInvoice
+    Inherits CaltaVik.DataForm
+
+    Friend WithEvents InvoiceGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents HeaderPanel As System.Windows.Forms.Panel
+    Friend WithEvents DetailGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents c_inv_Number As System.Windows.Forms.TextBox
+    Friend WithEvents inv_client_UniId As System.Windows.Forms.ComboBox
+    Friend WithEvents c_inv_Name As System.Windows.Forms.TextBox
+    Friend WithEvents c_inv_PostCode As System.Windows.Forms.TextBox
+    Friend WithEvents c_inv_City As System.Windows.Forms.TextBox
+    Friend WithEvents c_inv_Address As System.Windows.Forms.TextBox
+    Friend WithEvents d_inv_MakeOutDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents d_inv_FulFilmentDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents d_inv_DeadlineDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents inv_curr_UniId As System.Windows.Forms.ComboBox
+    Friend WithEvents inv_paymode_UniId As System.Windows.Forms.ComboBox
+    Friend WithEvents c_inv_CommentHeader As System.Windows.Forms.TextBox
+    Friend WithEvents n_inv_Price As System.Windows.Forms.TextBox
+    Friend WithEvents InvoiceDS1 As Finance.InvoiceDS
+    Friend WithEvents InvoiceDA As System.Data.SqlClient.SqlDataAdapter
+    Friend WithEvents InvoiceDetailDA As System.Data.SqlClient.SqlDataAdapter
+    Friend WithEvents DetailView As System.Data.DataView
+
+    Private _InvoiceType As Enums.InvoiceType
+    Private _invtype_UniId As Integer
+
+    ''' <summary>The invoices of one kind, as the main menu opens them.</summary>
+    Public Sub New(ByVal InvoiceType As Enums.InvoiceType)
+        MyBase.New()
+        _InvoiceType = InvoiceType
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>One invoice, opened by its id; its kind is read from the row.</summary>
+    Public Sub New(ByVal inv_UniId As Integer, ByVal FormType As Enums.FormTypes)
+        MyBase.New(inv_UniId, FormType)
+        Dim invtype As Object = Globals.ExecuteScalar("SELECT inv_invtype_UniId FROM istInvoice WHERE inv_UniId=" & inv_UniId.ToString, Nothing, False)
+        Dim curr As Object = Globals.ExecuteScalar("SELECT inv_curr_UniId FROM istInvoice WHERE inv_UniId=" & inv_UniId.ToString, Nothing, False)
+        Dim Exterior As Integer = IIf(IsNumeric(curr) AndAlso CInt(curr) <> 1, 1, 0)
+        Dim Kind As Integer = IIf(IsNumeric(invtype), CInt(invtype), 1)
+        _InvoiceType = CType((Kind - 1) * 2 + Exterior, Enums.InvoiceType)
+        InitializeComponent()
+    End Sub
+
+    Private Function AddLabel(ByVal Text As String, ByVal x As Integer, ByVal y As Integer) As System.Windows.Forms.Label
+        Dim l As New System.Windows.Forms.Label
+        l.Text = Text
+        l.Location = New System.Drawing.Point(x, y + 3)
+        l.Size = New System.Drawing.Size(92, 18)
+        HeaderPanel.Controls.Add(l)
+        Return l
+    End Function
+
+    Private Sub Place(ByVal c As System.Windows.Forms.Control, ByVal Name As String, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal Tag As String)
+        c.Name = Name
+        c.Location = New System.Drawing.Point(x, y)
+        c.Size = New System.Drawing.Size(w, 20)
+        c.Tag = Tag
+        HeaderPanel.Controls.Add(c)
+    End Sub
+
+    Private Sub InitializeComponent()
+        ' istInvoiceType ids 1-4 in the order of Enums.InvoiceType, interior (even) and exterior (odd).
+        _invtype_UniId = CInt(_InvoiceType) \ 2 + 1
+        Me.InvoiceDS1 = New Finance.InvoiceDS
+        Me.InvoiceGrid = New System.Windows.Forms.DataGrid
+        Me.HeaderPanel = New System.Windows.Forms.Panel
+        Me.DetailGrid = New System.Windows.Forms.DataGrid
+        Me.DetailView = New System.Data.DataView
+        Me.c_inv_Number = New System.Windows.Forms.TextBox
+        Me.inv_client_UniId = New System.Windows.Forms.ComboBox
+        Me.c_inv_Name = New System.Windows.Forms.TextBox
+        Me.c_inv_PostCode = New System.Windows.Forms.TextBox
+        Me.c_inv_City = New System.Windows.Forms.TextBox
+        Me.c_inv_Address = New System.Windows.Forms.TextBox
+        Me.d_inv_MakeOutDate = New System.Windows.Forms.DateTimePicker
+        Me.d_inv_FulFilmentDate = New System.Windows.Forms.DateTimePicker
+        Me.d_inv_DeadlineDate = New System.Windows.Forms.DateTimePicker
+        Me.inv_curr_UniId = New System.Windows.Forms.ComboBox
+        Me.inv_paymode_UniId = New System.Windows.Forms.ComboBox
+        Me.c_inv_CommentHeader = New System.Windows.Forms.TextBox
+        Me.n_inv_Price = New System.Windows.Forms.TextBox
+        Me.InvoiceDA = New System.Data.SqlClient.SqlDataAdapter
+        Me.InvoiceDetailDA = New System.Data.SqlClient.SqlDataAdapter
+        CType(Me.InvoiceGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DetailGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.HeaderPanel.SuspendLayout()
+        Me.SuspendLayout()
+        Me.ParentView.Table = Me.InvoiceDS1.istInvoice
+        Me.DetailView.Table = Me.InvoiceDS1.istInvoiceDetail
+        '
+        'InvoiceGrid
+        '
+        Me.InvoiceGrid.CaptionText = "Számlák"
+        Me.InvoiceGrid.DataSource = Me.ParentView
+        Me.InvoiceGrid.Dock = System.Windows.Forms.DockStyle.Top
+        Me.InvoiceGrid.Name = "InvoiceGrid"
+        Me.InvoiceGrid.ReadOnly = True
+        Me.InvoiceGrid.Size = New System.Drawing.Size(760, 170)
+        Me.InvoiceGrid.Tag = "CONTROL"
+        '
+        'HeaderPanel
+        '
+        Me.HeaderPanel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.HeaderPanel.Name = "HeaderPanel"
+        Me.HeaderPanel.Size = New System.Drawing.Size(760, 160)
+        AddLabel("Sorszám", 8, 8)
+        Place(Me.c_inv_Number, "c_inv_Number", 100, 8, 140, "CONTROL")
+        Me.c_inv_Number.ReadOnly = True
+        AddLabel("Vevő", 8, 34)
+        Place(Me.inv_client_UniId, "inv_client_UniId", 100, 34, 260, "INPUT")
+        AddLabel("Név", 8, 60)
+        Place(Me.c_inv_Name, "c_inv_Name", 100, 60, 260, "INPUT-SEARCH")
+        AddLabel("Cím", 8, 86)
+        Place(Me.c_inv_PostCode, "c_inv_PostCode", 100, 86, 50, "INPUT")
+        Place(Me.c_inv_City, "c_inv_City", 154, 86, 206, "INPUT")
+        Place(Me.c_inv_Address, "c_inv_Address", 100, 112, 260, "INPUT")
+        AddLabel("Megjegyzés", 8, 138)
+        Place(Me.c_inv_CommentHeader, "c_inv_CommentHeader", 100, 136, 260, "INPUT")
+        AddLabel("Kiállítás", 380, 8)
+        Place(Me.d_inv_MakeOutDate, "d_inv_MakeOutDate", 472, 8, 120, "INPUT")
+        AddLabel("Teljesítés", 380, 34)
+        Place(Me.d_inv_FulFilmentDate, "d_inv_FulFilmentDate", 472, 34, 120, "INPUT")
+        AddLabel("Fizetési határidő", 380, 60)
+        Place(Me.d_inv_DeadlineDate, "d_inv_DeadlineDate", 472, 60, 120, "INPUT")
+        AddLabel("Pénznem", 380, 86)
+        Place(Me.inv_curr_UniId, "inv_curr_UniId", 472, 86, 120, "INPUT")
+        AddLabel("Fizetési mód", 380, 112)
+        Place(Me.inv_paymode_UniId, "inv_paymode_UniId", 472, 112, 180, "INPUT")
+        AddLabel("Végösszeg", 380, 138)
+        Place(Me.n_inv_Price, "n_inv_Price", 472, 136, 120, "CONTROL")
+        Me.n_inv_Price.ReadOnly = True
+        Me.n_inv_Price.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        For Each d As System.Windows.Forms.DateTimePicker In New System.Windows.Forms.DateTimePicker() {Me.d_inv_MakeOutDate, Me.d_inv_FulFilmentDate, Me.d_inv_DeadlineDate}
+            d.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Next
+        Me.inv_client_UniId.DataSource = Me.InvoiceDS1.istClient
+        Me.inv_client_UniId.DisplayMember = "client_Name"
+        Me.inv_client_UniId.ValueMember = "client_UniId"
+        Me.inv_curr_UniId.DataSource = Me.InvoiceDS1.istCurrency
+        Me.inv_curr_UniId.DisplayMember = "curr_Name"
+        Me.inv_curr_UniId.ValueMember = "curr_UniId"
+        Me.inv_paymode_UniId.DataSource = Me.InvoiceDS1.istPaymentMode
+        Me.inv_paymode_UniId.DisplayMember = "paymode_NameHun"
+        Me.inv_paymode_UniId.ValueMember = "paymode_UniId"
+        For Each c As System.Windows.Forms.ComboBox In New System.Windows.Forms.ComboBox() {Me.inv_client_UniId, Me.inv_curr_UniId, Me.inv_paymode_UniId}
+            c.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Next
+        Me.c_inv_Number.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ParentView, "inv_Number"))
+        Me.inv_client_UniId.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ParentView, "inv_client_UniId"))
+        Me.c_inv_Name.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ParentView, "inv_Name"))
+        Me.c_inv_PostCode.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ParentView, "inv_PostCode"))
+        Me.c_inv_City.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ParentView, "inv_City"))
+        Me.c_inv_Address.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ParentView, "inv_Address"))
+        Me.c_inv_CommentHeader.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ParentView, "inv_CommentHeader"))
+        Me.d_inv_MakeOutDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ParentView, "inv_MakeOutDate"))
+        Me.d_inv_FulFilmentDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ParentView, "inv_FulFilmentDate"))
+        Me.d_inv_DeadlineDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ParentView, "inv_DeadlineDate"))
+        Me.inv_curr_UniId.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ParentView, "inv_curr_UniId"))
+        Me.inv_paymode_UniId.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ParentView, "inv_paymode_UniId"))
+        Me.n_inv_Price.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ParentView, "inv_Price"))
+        '
+        'DetailGrid
+        '
+        Me.DetailGrid.CaptionText = "Számlatételek"
+        Me.DetailGrid.DataSource = Me.DetailView
+        Me.DetailGrid.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DetailGrid.Name = "DetailGrid"
+        Me.DetailGrid.Tag = "INPUT"
+        '
+        'InvoiceDA
+        '
+        Me.InvoiceDA.SelectCommand = New SqlCommand("[istInvoiceSP_Select]", Me.Connection)
+        Me.InvoiceDA.SelectCommand.CommandType = CommandType.StoredProcedure
+        Me.InvoiceDA.SelectCommand.Parameters.Add(New SqlParameter("@inv_invtype_UniId", SqlDbType.Int, 4)).Value = _invtype_UniId
+        Me.InvoiceDA.SelectCommand.Parameters.Add(New SqlParameter("@Interior", SqlDbType.Bit, 1)).Value = (CInt(_InvoiceType) Mod 2 = 0)
+        Me.InvoiceDA.SelectCommand.Parameters.Add(New SqlParameter("@inv_UniId", SqlDbType.Int, 4)).Value = Me.ID
+        Me.InvoiceDA.InsertCommand = New SqlCommand("[istInvoiceSP_Insert]", Me.Connection)
+        Me.InvoiceDA.InsertCommand.CommandType = CommandType.StoredProcedure
+        Me.InvoiceDA.UpdateCommand = New SqlCommand("[istInvoiceSP_Update]", Me.Connection)
+        Me.InvoiceDA.UpdateCommand.CommandType = CommandType.StoredProcedure
+        For Each Cmd As SqlCommand In New SqlCommand() {Me.InvoiceDA.InsertCommand, Me.InvoiceDA.UpdateCommand}
+            Cmd.Parameters.Add(New SqlParameter("@inv_invtype_UniId", SqlDbType.Int, 4, "inv_invtype_UniId"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_client_UniId", SqlDbType.Int, 4, "inv_client_UniId"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_curr_UniId", SqlDbType.Int, 4, "inv_curr_UniId"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_paymode_UniId", SqlDbType.Int, 4, "inv_paymode_UniId"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_office_UniId", SqlDbType.Int, 4, "inv_office_UniId"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_user_UniId", SqlDbType.Int, 4, "inv_user_UniId"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_Name", SqlDbType.NVarChar, 100, "inv_Name"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_PostCode", SqlDbType.NVarChar, 10, "inv_PostCode"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_City", SqlDbType.NVarChar, 50, "inv_City"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_Address", SqlDbType.NVarChar, 100, "inv_Address"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_MakeOutDate", SqlDbType.DateTime, 8, "inv_MakeOutDate"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_FulFilmentDate", SqlDbType.DateTime, 8, "inv_FulFilmentDate"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_DeadlineDate", SqlDbType.DateTime, 8, "inv_DeadlineDate"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_Price", SqlDbType.Money, 8, "inv_Price"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_CommentHeader", SqlDbType.NVarChar, 200, "inv_CommentHeader"))
+        Next
+        Me.InvoiceDA.UpdateCommand.Parameters.Add(New SqlParameter("@Original_inv_UniId", SqlDbType.Int, 4, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "inv_UniId", DataRowVersion.Original, Nothing))
+        '
+        'InvoiceDetailDA
+        '
+        Me.InvoiceDetailDA.SelectCommand = New SqlCommand("SELECT * FROM istInvoiceDetail WHERE invdet_inv_UniId = @invdet_inv_UniId", Me.Connection)
+        Me.InvoiceDetailDA.SelectCommand.Parameters.Add(New SqlParameter("@invdet_inv_UniId", SqlDbType.Int, 4))
+        Dim DetailBuilder As New SqlCommandBuilder(Me.InvoiceDetailDA)
+        '
+        'daldelorInvoice
+        '
+        Me.ClientSize = New System.Drawing.Size(760, 520)
+        Me.Controls.Add(Me.DetailGrid)
+        Me.Controls.Add(Me.HeaderPanel)
+        Me.Controls.Add(Me.InvoiceGrid)
+        Me.Name = "daldelorInvoice"
+        Me.Text = "Számlák"
+        CType(Me.InvoiceGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DetailGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.HeaderPanel.ResumeLayout(False)
+        Me.ResumeLayout(False)
+    End Sub
+
+    Private Sub daldelorInvoice__InitializeDataForm() Handles MyBase._InitializeDataForm
+        SetNaviButtons(True, True, True, False, False, True, True)
+        AddAssistantView("SELECT client_UniId, client_TechId, client_Name, client_TAXNumber FROM istClient WHERE client_SysActive = 1 AND client_Client = 1 ORDER BY client_Name", InvoiceDS1.istClient, "--- Üres ---", 2)
+        AddAssistantView("SELECT curr_UniId, curr_Name FROM istCurrency WHERE curr_SysActive = 1 ORDER BY curr_UniId", InvoiceDS1.istCurrency, "", -1)
+        AddAssistantView("SELECT paymode_UniId, paymode_NameHun FROM istPaymentMode WHERE paymode_SysActive = 1 ORDER BY paymode_NameHun", InvoiceDS1.istPaymentMode, "", -1)
+        AddAssistantView("SELECT * FROM istCenter WHERE center_SysActive = 1", InvoiceDS1.istCenter, "", -1)
+        SetParentDataSource(InvoiceDA, "inv_Number DESC", "")
+        AddChildDataSource(InvoiceDS1.istInvoiceDetail, InvoiceDetailDA, "inv_UniId", "invdet_inv_UniId", True)
+    End Sub
+
+    Private Sub daldelorInvoice__PositonChanged() Handles MyBase._PositonChanged
+        If ParentTableCM Is Nothing OrElse ParentTableCM.Count = 0 Then
+            DetailView.RowFilter = "invdet_inv_UniId = 0"
+        Else
+            DetailView.RowFilter = "invdet_inv_UniId = " & ParentTableCM.Current("inv_UniId").ToString
+        End If
+    End Sub
+
+    Private Sub daldelorInvoice__AddNew() Handles MyBase._AddNew
+        ' A new invoice of the screen's kind, dated today, in HUF for inland invoices.
+        ParentTableCM.Current("inv_invtype_UniId") = _invtype_UniId
+        ParentTableCM.Current("inv_MakeOutDate") = Today
+        ParentTableCM.Current("inv_FulFilmentDate") = Today
+        ParentTableCM.Current("inv_DeadlineDate") = Today.AddDays(8)
+        ParentTableCM.Current("inv_curr_UniId") = 1
+        ParentTableCM.Current("inv_paymode_UniId") = 1
+        ParentTableCM.Current("inv_Price") = 0
+        ParentTableCM.Current("inv_office_UniId") = CType(MdiParent, Object).OfficeTechID_Client
+        ParentTableCM.Current("inv_user_UniId") = CType(MdiParent, Object).User_View.UniId
+    End Sub
+
+    Private Sub inv_client_UniId_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles inv_client_UniId.SelectionChangeCommitted
+        ' The customer's name goes on the invoice; it can be changed afterwards.
+        If Not IsNothing(inv_client_UniId.SelectedValue) AndAlso CInt(inv_client_UniId.SelectedValue) > 0 Then
+            c_inv_Name.Text = inv_client_UniId.Text
+        End If
+    End Sub
+
+    Private Sub daldelorInvoice__Save(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Save
+        If c_inv_Name.Text.Trim.Length = 0 Then
+            Me.ErrorProvider.SetError(c_inv_Name, Globals.GetMessage(29))
+            e.Cancel = True
+            Exit Sub
+        End If
+        Me.ErrorProvider.SetError(c_inv_Name, "")
+        ' The invoice total is the sum of its items' gross prices.
+        Dim Total As Decimal = 0
+        For Each r As DataRowView In DetailView
+            If Not IsDBNull(r("invdet_GrossPrice")) Then Total += CDec(r("invdet_GrossPrice"))
+        Next
+        ParentTableCM.Current("inv_Price") = Total
+    End Sub
+
+    ''' <summary>
+    ''' Prints (or exports, with the argument's button) the current invoice on Szamla.rpt and marks
+    ''' it printed. Also called by daldelorGenerateInvoice for each generated invoice; Nothing prints
+    ''' directly.
+    ''' </summary>
+    Public Sub daldelorInvoice__Print(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.PrintEventArg) Handles MyBase._Print
+        If ParentTableCM Is Nothing OrElse ParentTableCM.Count = 0 Then Exit Sub
+        Dim inv_UniId As Integer = CInt(ParentTableCM.Current("inv_UniId"))
+        Dim PV As New daldelorPrintView("Szamla.rpt", InvoiceDS1, "{istInvoice.inv_UniId} = " & inv_UniId.ToString, New String() {}, New String() {}, _
+            "UPDATE istInvoice SET inv_Printed = 1, inv_PrintCount = ISNULL(inv_PrintCount, 0) + 1 WHERE inv_UniId = " & inv_UniId.ToString, inv_UniId)
+        If IsNothing(e) Then
+            PV.Print()
+        ElseIf e.NavigatorBTN = Enums.NavigatorButtons.PrintPreview Then
+            CType(MdiParent, Object).FormBirth(PV, Me)
+        ElseIf e.NavigatorBTN = Enums.NavigatorButtons.Print Then
+            PV.Print()
+        Else
+            PV.Export()
+        End If
+    End Sub
+
+End Class
