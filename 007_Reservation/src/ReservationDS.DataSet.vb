@@ -2112,6 +2112,14 @@ Partial Public Class ReservationDS
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
+        Private columnprog_TurnHandler As Global.System.Data.DataColumn
+        
+        Private columnprog_AllowMoreTurn As Global.System.Data.DataColumn
+        
+        Private columnprog_UniId As Global.System.Data.DataColumn
+        
+        Private columnprog_UniId_TO As Global.System.Data.DataColumn
+        
         Friend Sub New()
             MyBase.New("istProgram")
             Me.InitClass
@@ -2138,6 +2146,30 @@ Partial Public Class ReservationDS
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
+            End Get
+        End Property
+        
+        Friend ReadOnly Property prog_TurnHandlerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnprog_TurnHandler
+            End Get
+        End Property
+        
+        Friend ReadOnly Property prog_AllowMoreTurnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnprog_AllowMoreTurn
+            End Get
+        End Property
+        
+        Friend ReadOnly Property prog_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnprog_UniId
+            End Get
+        End Property
+        
+        Friend ReadOnly Property prog_UniId_TOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnprog_UniId_TO
             End Get
         End Property
         
@@ -2174,9 +2206,21 @@ Partial Public Class ReservationDS
         End Function
         
         Friend Sub InitVars()
+            Me.columnprog_TurnHandler = MyBase.Columns("prog_TurnHandler")
+            Me.columnprog_AllowMoreTurn = MyBase.Columns("prog_AllowMoreTurn")
+            Me.columnprog_UniId = MyBase.Columns("prog_UniId")
+            Me.columnprog_UniId_TO = MyBase.Columns("prog_UniId_TO")
         End Sub
         
         Private Sub InitClass()
+            Me.columnprog_TurnHandler = New Global.System.Data.DataColumn("prog_TurnHandler", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnprog_TurnHandler)
+            Me.columnprog_AllowMoreTurn = New Global.System.Data.DataColumn("prog_AllowMoreTurn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnprog_AllowMoreTurn)
+            Me.columnprog_UniId = New Global.System.Data.DataColumn("prog_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnprog_UniId)
+            Me.columnprog_UniId_TO = New Global.System.Data.DataColumn("prog_UniId_TO", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnprog_UniId_TO)
         End Sub
         
         Public Function NewistProgramRow() As istProgramRow
@@ -2237,6 +2281,90 @@ Partial Public Class ReservationDS
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableistProgram = CType(Me.Table,istProgramDataTable)
+        End Sub
+        
+        Public Property prog_TurnHandler() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableistProgram.prog_TurnHandlerColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistProgram.prog_TurnHandlerColumn) = value
+            End Set
+        End Property
+        
+        Public Property prog_AllowMoreTurn() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableistProgram.prog_AllowMoreTurnColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistProgram.prog_AllowMoreTurnColumn) = value
+            End Set
+        End Property
+        
+        Public Property prog_UniId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistProgram.prog_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistProgram.prog_UniIdColumn) = value
+            End Set
+        End Property
+        
+        Public Property prog_UniId_TO() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistProgram.prog_UniId_TOColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistProgram.prog_UniId_TOColumn) = value
+            End Set
+        End Property
+        
+        Public Function Isprog_TurnHandlerNull() As Boolean
+            Return Me.IsNull(Me.tableistProgram.prog_TurnHandlerColumn)
+        End Function
+        
+        Public Sub Setprog_TurnHandlerNull()
+            Me(Me.tableistProgram.prog_TurnHandlerColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isprog_AllowMoreTurnNull() As Boolean
+            Return Me.IsNull(Me.tableistProgram.prog_AllowMoreTurnColumn)
+        End Function
+        
+        Public Sub Setprog_AllowMoreTurnNull()
+            Me(Me.tableistProgram.prog_AllowMoreTurnColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isprog_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistProgram.prog_UniIdColumn)
+        End Function
+        
+        Public Sub Setprog_UniIdNull()
+            Me(Me.tableistProgram.prog_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isprog_UniId_TONull() As Boolean
+            Return Me.IsNull(Me.tableistProgram.prog_UniId_TOColumn)
+        End Function
+        
+        Public Sub Setprog_UniId_TONull()
+            Me(Me.tableistProgram.prog_UniId_TOColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class
@@ -7274,6 +7402,20 @@ Partial Public Class ReservationDS
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
+        Private columnresturn_DateFrom As Global.System.Data.DataColumn
+        
+        Private columnresturn_DateTo As Global.System.Data.DataColumn
+        
+        Private columnresturn_SysActive As Global.System.Data.DataColumn
+        
+        Private columnresturn_Name As Global.System.Data.DataColumn
+        
+        Private columnresturn_res_TechId As Global.System.Data.DataColumn
+        
+        Private columnresturn_UniId As Global.System.Data.DataColumn
+        
+        Private columnresturn_UniId_DataSet As Global.System.Data.DataColumn
+        
         Friend Sub New()
             MyBase.New("istReservationTurn")
             Me.InitClass
@@ -7300,6 +7442,48 @@ Partial Public Class ReservationDS
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
+            End Get
+        End Property
+        
+        Friend ReadOnly Property resturn_DateFromColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresturn_DateFrom
+            End Get
+        End Property
+        
+        Friend ReadOnly Property resturn_DateToColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresturn_DateTo
+            End Get
+        End Property
+        
+        Friend ReadOnly Property resturn_SysActiveColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresturn_SysActive
+            End Get
+        End Property
+        
+        Friend ReadOnly Property resturn_NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresturn_Name
+            End Get
+        End Property
+        
+        Friend ReadOnly Property resturn_res_TechIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresturn_res_TechId
+            End Get
+        End Property
+        
+        Friend ReadOnly Property resturn_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresturn_UniId
+            End Get
+        End Property
+        
+        Friend ReadOnly Property resturn_UniId_DataSetColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresturn_UniId_DataSet
             End Get
         End Property
         
@@ -7336,9 +7520,30 @@ Partial Public Class ReservationDS
         End Function
         
         Friend Sub InitVars()
+            Me.columnresturn_DateFrom = MyBase.Columns("resturn_DateFrom")
+            Me.columnresturn_DateTo = MyBase.Columns("resturn_DateTo")
+            Me.columnresturn_SysActive = MyBase.Columns("resturn_SysActive")
+            Me.columnresturn_Name = MyBase.Columns("resturn_Name")
+            Me.columnresturn_res_TechId = MyBase.Columns("resturn_res_TechId")
+            Me.columnresturn_UniId = MyBase.Columns("resturn_UniId")
+            Me.columnresturn_UniId_DataSet = MyBase.Columns("resturn_UniId_DataSet")
         End Sub
         
         Private Sub InitClass()
+            Me.columnresturn_DateFrom = New Global.System.Data.DataColumn("resturn_DateFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresturn_DateFrom)
+            Me.columnresturn_DateTo = New Global.System.Data.DataColumn("resturn_DateTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresturn_DateTo)
+            Me.columnresturn_SysActive = New Global.System.Data.DataColumn("resturn_SysActive", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresturn_SysActive)
+            Me.columnresturn_Name = New Global.System.Data.DataColumn("resturn_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresturn_Name)
+            Me.columnresturn_res_TechId = New Global.System.Data.DataColumn("resturn_res_TechId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresturn_res_TechId)
+            Me.columnresturn_UniId = New Global.System.Data.DataColumn("resturn_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresturn_UniId)
+            Me.columnresturn_UniId_DataSet = New Global.System.Data.DataColumn("resturn_UniId_DataSet", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresturn_UniId_DataSet)
         End Sub
         
         Public Function NewistReservationTurnRow() As istReservationTurnRow
@@ -7401,6 +7606,153 @@ Partial Public Class ReservationDS
             Me.tableistReservationTurn = CType(Me.Table,istReservationTurnDataTable)
         End Sub
         
+        Public Property resturn_DateFrom() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationTurn.resturn_DateFromColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationTurn.resturn_DateFromColumn) = value
+            End Set
+        End Property
+        
+        Public Property resturn_DateTo() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationTurn.resturn_DateToColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationTurn.resturn_DateToColumn) = value
+            End Set
+        End Property
+        
+        Public Property resturn_SysActive() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationTurn.resturn_SysActiveColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationTurn.resturn_SysActiveColumn) = value
+            End Set
+        End Property
+        
+        Public Property resturn_Name() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationTurn.resturn_NameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationTurn.resturn_NameColumn) = value
+            End Set
+        End Property
+        
+        Public Property resturn_res_TechId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationTurn.resturn_res_TechIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationTurn.resturn_res_TechIdColumn) = value
+            End Set
+        End Property
+        
+        Public Property resturn_UniId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationTurn.resturn_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationTurn.resturn_UniIdColumn) = value
+            End Set
+        End Property
+        
+        Public Property resturn_UniId_DataSet() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationTurn.resturn_UniId_DataSetColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationTurn.resturn_UniId_DataSetColumn) = value
+            End Set
+        End Property
+        
+        Public Function Isresturn_DateFromNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationTurn.resturn_DateFromColumn)
+        End Function
+        
+        Public Sub Setresturn_DateFromNull()
+            Me(Me.tableistReservationTurn.resturn_DateFromColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isresturn_DateToNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationTurn.resturn_DateToColumn)
+        End Function
+        
+        Public Sub Setresturn_DateToNull()
+            Me(Me.tableistReservationTurn.resturn_DateToColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isresturn_SysActiveNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationTurn.resturn_SysActiveColumn)
+        End Function
+        
+        Public Sub Setresturn_SysActiveNull()
+            Me(Me.tableistReservationTurn.resturn_SysActiveColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isresturn_NameNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationTurn.resturn_NameColumn)
+        End Function
+        
+        Public Sub Setresturn_NameNull()
+            Me(Me.tableistReservationTurn.resturn_NameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isresturn_res_TechIdNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationTurn.resturn_res_TechIdColumn)
+        End Function
+        
+        Public Sub Setresturn_res_TechIdNull()
+            Me(Me.tableistReservationTurn.resturn_res_TechIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isresturn_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationTurn.resturn_UniIdColumn)
+        End Function
+        
+        Public Sub Setresturn_UniIdNull()
+            Me(Me.tableistReservationTurn.resturn_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isresturn_UniId_DataSetNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationTurn.resturn_UniId_DataSetColumn)
+        End Function
+        
+        Public Sub Setresturn_UniId_DataSetNull()
+            Me(Me.tableistReservationTurn.resturn_UniId_DataSetColumn) = Global.System.Convert.DBNull
+        End Sub
+        
     End Class
     
     '''<summary>
@@ -7441,6 +7793,10 @@ Partial Public Class ReservationDS
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
+        Private columnrespassturn_resturn_UniId As Global.System.Data.DataColumn
+        
+        Private columnrespassturn_respass_UniId As Global.System.Data.DataColumn
+        
         Friend Sub New()
             MyBase.New("istReservationPassengerTurn")
             Me.InitClass
@@ -7467,6 +7823,18 @@ Partial Public Class ReservationDS
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
+            End Get
+        End Property
+        
+        Friend ReadOnly Property respassturn_resturn_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnrespassturn_resturn_UniId
+            End Get
+        End Property
+        
+        Friend ReadOnly Property respassturn_respass_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnrespassturn_respass_UniId
             End Get
         End Property
         
@@ -7503,9 +7871,15 @@ Partial Public Class ReservationDS
         End Function
         
         Friend Sub InitVars()
+            Me.columnrespassturn_resturn_UniId = MyBase.Columns("respassturn_resturn_UniId")
+            Me.columnrespassturn_respass_UniId = MyBase.Columns("respassturn_respass_UniId")
         End Sub
         
         Private Sub InitClass()
+            Me.columnrespassturn_resturn_UniId = New Global.System.Data.DataColumn("respassturn_resturn_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnrespassturn_resturn_UniId)
+            Me.columnrespassturn_respass_UniId = New Global.System.Data.DataColumn("respassturn_respass_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnrespassturn_respass_UniId)
         End Sub
         
         Public Function NewistReservationPassengerTurnRow() As istReservationPassengerTurnRow
@@ -7566,6 +7940,48 @@ Partial Public Class ReservationDS
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableistReservationPassengerTurn = CType(Me.Table,istReservationPassengerTurnDataTable)
+        End Sub
+        
+        Public Property respassturn_resturn_UniId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationPassengerTurn.respassturn_resturn_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationPassengerTurn.respassturn_resturn_UniIdColumn) = value
+            End Set
+        End Property
+        
+        Public Property respassturn_respass_UniId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationPassengerTurn.respassturn_respass_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationPassengerTurn.respassturn_respass_UniIdColumn) = value
+            End Set
+        End Property
+        
+        Public Function Isrespassturn_resturn_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationPassengerTurn.respassturn_resturn_UniIdColumn)
+        End Function
+        
+        Public Sub Setrespassturn_resturn_UniIdNull()
+            Me(Me.tableistReservationPassengerTurn.respassturn_resturn_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isrespassturn_respass_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationPassengerTurn.respassturn_respass_UniIdColumn)
+        End Function
+        
+        Public Sub Setrespassturn_respass_UniIdNull()
+            Me(Me.tableistReservationPassengerTurn.respassturn_respass_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class

@@ -11,6 +11,8 @@ Public Class daldelorReservation
     Friend WithEvents ReservationDS As ReservationDS
     Friend WithEvents ReservationDA As SqlDataAdapter
     Friend WithEvents ReservationGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents res_client_TechId_TourOperator As System.Windows.Forms.ComboBox
+    Friend WithEvents ReservationDetailContView As System.Data.DataView
 
     Private _ReservationKind As Integer
     Private _MiteniaComm As CaltaVik.MiteniaComm
@@ -31,6 +33,8 @@ Public Class daldelorReservation
         Me.ReservationDS = New ReservationDS
         Me.ReservationDA = New SqlDataAdapter
         Me.ReservationGrid = New System.Windows.Forms.DataGrid
+        Me.res_client_TechId_TourOperator = New System.Windows.Forms.ComboBox
+        Me.ReservationDetailContView = New System.Data.DataView
         CType(Me.ReservationGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -42,6 +46,22 @@ Public Class daldelorReservation
         '
         Me.ReservationDA.SelectCommand = New SqlCommand("SELECT * FROM istReservation WHERE res_SysActive = 1 AND (@res_UniId = 0 OR res_UniId = @res_UniId)")
         Me.ReservationDA.SelectCommand.Parameters.Add(New SqlParameter("@res_UniId", SqlDbType.Int, 4))
+        '
+        'ReservationDetailContView
+        '
+        Me.ReservationDetailContView.Table = Me.ReservationDS.istReservationDetailCont
+        '
+        'res_client_TechId_TourOperator
+        '
+        Me.res_client_TechId_TourOperator.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ParentView, "res_client_TechId_TourOperator"))
+        Me.res_client_TechId_TourOperator.DataSource = Me.ReservationDS.istClient
+        Me.res_client_TechId_TourOperator.DisplayMember = "client_Name"
+        Me.res_client_TechId_TourOperator.Dock = System.Windows.Forms.DockStyle.Top
+        Me.res_client_TechId_TourOperator.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.res_client_TechId_TourOperator.Name = "res_client_TechId_TourOperator"
+        Me.res_client_TechId_TourOperator.TabIndex = 1
+        Me.res_client_TechId_TourOperator.Tag = "INPUT"
+        Me.res_client_TechId_TourOperator.ValueMember = "client_TechId"
         '
         'ReservationGrid
         '
@@ -55,6 +75,7 @@ Public Class daldelorReservation
         '
         Me.ClientSize = New System.Drawing.Size(760, 420)
         Me.Controls.Add(Me.ReservationGrid)
+        Me.Controls.Add(Me.res_client_TechId_TourOperator)
         Me.Name = "daldelorReservation"
         Me.Text = "Foglalás"
         CType(Me.ReservationGrid, System.ComponentModel.ISupportInitialize).EndInit()
@@ -69,6 +90,7 @@ Public Class daldelorReservation
         ReservationDA.UpdateCommand = Builder.GetUpdateCommand()
         ReservationDA.DeleteCommand = Builder.GetDeleteCommand()
         SetNaviButtons(True, True, True, True, False, False, True)
+        AddAssistantView("SELECT client_UniId, client_TechId, client_Name, client_trag_UniId FROM istClient WHERE client_SysActive = 1 AND client_Organizer = 1 ORDER BY client_Name", ReservationDS.istClient, "", -1)
         SetParentDataSource(ReservationDA, "res_UniId", "")
         ReservationDS.istReservation.res_BookingDateColumn.DefaultValue = Today
     End Sub
@@ -112,6 +134,28 @@ Public Class daldelorReservation
         Next
         SumPrice()
     End Sub
+
+    ''' <summary>
+    ''' A reseller booking as agent earns brokerage, so its service lines get it calculated.
+    ''' </summary>
+    Public ReadOnly Property NeedBrokerAge() As Boolean
+        Get
+            If IsNothing(ParentTableCM) OrElse ParentTableCM.Position < 0 Then Return False
+            Return Not IsDBNull(ParentTableCM.Current("res_ResellerAgent")) AndAlso CBool(ParentTableCM.Current("res_ResellerAgent"))
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The brokerage of one detail line from its price period: a percentage of the line total, or
+    ''' an amount per person and unit.
+    ''' </summary>
+    Public Function CalculateBrokerage(ByVal ResDetailRow As ReservationDS.istReservationDetailRow, ByVal ProgServRow As ReservationDS.istProgramServiceRow) As Decimal
+        If IsDBNull(ProgServRow("servprice_brokerage")) Then Return 0
+        If Not IsDBNull(ProgServRow("servprice_brokeragepercentbit")) AndAlso CBool(ProgServRow("servprice_brokeragepercentbit")) Then
+            Return ResDetailRow.resdet_PriceSum * CDec(ProgServRow("servprice_brokeragepercent")) / 100
+        End If
+        Return CDec(ProgServRow("servprice_brokerage")) * ResDetailRow.resdet_Person * ResDetailRow.resdet_Amount
+    End Function
 
     ''' <summary>The reservation's price is the sum of its active detail rows' totals.</summary>
     Public Sub SumPrice()

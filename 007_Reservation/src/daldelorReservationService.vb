@@ -53,41 +53,6 @@ Partial Public Class daldelorReservationService
 #End Region
 
 #Region " Class Elemek "
-    Private Const SQL_RESERVATIONDETAIL_SELECT As String = _
-    "SELECT DISTINCT " & _
-    "resdet_Name, " & _
-    "resdet_client_TechId, " & _
-    "resdet_PriceGross, " & _
-    "resdet_DateFrom, " & _
-    "resdet_DateTo " & _
-    "FROM istReservationDetail, istReservation " & _
-    "WHERE resdet_SysActive=1 " & _
-    "AND resdet_Generated=0 " & _
-    "AND resdet_res_TechId=res_TechId " & _
-    "AND dbo.GetDateOnly(resdet_DateFrom)=dbo.GetDateOnly(@res_DateFrom) " & _
-    "AND dbo.GetDateOnly(resdet_DateTo)=dbo.GetDateOnly(@res_DateTo) " & _
-    "AND res_program_UniId=@res_program_UniId"
-
-    ''' <summary>
-    ''' An inactive or unknown accommodation id returns no row rather than raising an error. The
-    ''' name and code then stay as they were.
-    ''' </summary>
-    Private Const SQL_GET_ACCOMODATION As String = _
-    "SELECT accom_Name, accom_Code FROM istAccomodation WHERE accom_SysActive=1 AND accom_UniId=@accom_UniId"
-
-    ''' <summary>
-    ''' A program id with no match returns no row, so the catalog id must be checked before use.
-    ''' </summary>
-    Private Const SQL_GET_CATALOG_UNIID As String = _
-    "SELECT prog_catalog_UniId FROM istProgram WHERE prog_UniId=@prog_UniId"
-
-    ''' <summary>
-    ''' The filter has no key, so the value comes from whichever center rows are active. With no
-    ''' active center the query returns no row, and callers must handle that empty result.
-    ''' </summary>
-    Private Const SQL_GET_DEFAULT_REALSERV_TECHID As String = _
-    "SELECT center_Default_realserv_TechId FROM istCenter WHERE center_SysActive=1"
-
     Private ResDet_State As CaltaVik.Enums.FormStates
     Private CurrencyId As Integer
 

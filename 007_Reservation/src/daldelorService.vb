@@ -90,6 +90,42 @@ Partial Public Class daldelorService
     Friend WithEvents res_OnlyTransport As System.Windows.Forms.CheckBox
     Friend WithEvents DataGridTextBoxColumn28 As System.Windows.Forms.DataGridTextBoxColumn
 
+    Friend WithEvents OkBTN As System.Windows.Forms.Button
+    Friend WithEvents AccomodationPNL As System.Windows.Forms.GroupBox
+    Friend WithEvents ServPriceGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents DataGridTableStyle2 As System.Windows.Forms.DataGridTableStyle
+    Friend WithEvents DataGridTextBoxColumn7 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn8 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn9 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridBoolColumn1 As System.Windows.Forms.DataGridBoolColumn
+    Friend WithEvents ProgServGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents DataGridTableStyle1 As System.Windows.Forms.DataGridTableStyle
+    Friend WithEvents DataGridTextBoxColumn1 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn2 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn3 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn5 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTableStyle3 As System.Windows.Forms.DataGridTableStyle
+    Friend WithEvents DataGridTextBoxColumn4 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn10 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn11 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn12 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn13 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents AddServiceBTN As System.Windows.Forms.Button
+    Friend WithEvents DeleteServiceBTN As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Private components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' The service picker works on the reservation's own ReservationDS: InitializeComponent builds
+    ''' the controls, ChangeDataSource points the views at the reservation's tables, InitForm fills
+    ''' the rest.
+    ''' </summary>
+    Public Sub New(ByVal Reservation As daldelorReservation)
+        MyBase.New()
+        InitializeComponent()
+        ChangeDataSource(Reservation)
+        InitForm()
+    End Sub
 #End Region
 
 End Class
