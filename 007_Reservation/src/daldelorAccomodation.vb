@@ -97,24 +97,6 @@ Partial Public Class daldelorAccomodation
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' Counts active reservation lines on active reservations that point at this lodging; a
-    ''' non-zero result means the lodging must not be deleted. Reservations whose status id is 6 are
-    ''' left out, so only they can share a lodging that still gets deleted.
-    ''' </summary>
-    Private Const SQL_IS_ACCOMODATION_ON_RESERVATION As String = "SELECT ISNULL(COUNT(*),0) FROM istAccomodation INNER JOIN istReservationDetail ON resdet_accom_UniId=accom_UniId AND resdet_SysActive=1 INNER JOIN istReservation ON resdet_res_TechId=res_TechId AND res_SysActive=1 AND res_resstat_UniId<>6 WHERE accom_SysActive=1 AND accom_UniId=@accom_UniId"
-    ''' <summary>
-    ''' Unlike the lodging check, this one has no reservation status filter: any active reservation
-    ''' on the room type blocks it. It also requires the parent lodging to be active, so a room type
-    ''' under an inactive lodging counts 0 here. The detail must match both the lodging and the room
-    ''' type id.
-    ''' </summary>
-    Private Const SQL_IS_ACCOMROOMTYPE_ON_RESERVATION As String = "SELECT ISNULL(COUNT(*),0) FROM istAccomRoomType INNER JOIN istAccomodation ON accomroomtype_accom_UniId=accom_UniId AND accom_SysActive=1 INNER JOIN istReservationDetail ON resdet_accom_UniId=accom_UniId AND resdet_accomroomtype_UniId=accomroomtype_UniId AND resdet_SysActive=1 INNER JOIN istReservation ON resdet_res_TechId=res_TechId AND res_SysActive=1 WHERE accomroomtype_SysActive=1 AND accomroomtype_UniId=@accomroomtype_UniId"
-    ''' <summary>
-    ''' Counts active offered services that use the room type; any non-zero result blocks its
-    ''' deletion, independently of the reservation check above.
-    ''' </summary>
-    Private Const SQL_IS_ACCOMROOMTYPE_ON_PROGRAMSERVICE As String = "SELECT ISNULL(COUNT(*),0) FROM istAccomRoomType INNER JOIN istProgramService ON progserv_accomroomtype_UniId=accomroomtype_UniId AND progserv_SysActive=1 WHERE accomroomtype_SysActive=1 AND accomroomtype_UniId=@accomroomtype_UniId"
-    ''' <summary>
     ''' User-facing refusal texts, one for each check above; keep each in step with the condition
     ''' its query tests.
     ''' </summary>
