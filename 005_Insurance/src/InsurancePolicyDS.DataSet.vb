@@ -1128,6 +1128,7 @@ Partial Public Class InsurancePolicyDS
         Private columninsdet_PassportNumber As DataColumn
         Private columninsdet_PassportDate As DataColumn
         Private columninsdet_PassportOrg As DataColumn
+        Private columnrespass_UniId As DataColumn
         Private columninsdet_Price As DataColumn
 
         Public Event istInsuranceDetailRowChanging As istInsuranceDetailRowChangeEventHandler
@@ -1225,6 +1226,7 @@ Partial Public Class InsurancePolicyDS
             Me.columninsdet_PassportNumber = MyBase.Columns("insdet_PassportNumber")
             Me.columninsdet_PassportDate = MyBase.Columns("insdet_PassportDate")
             Me.columninsdet_PassportOrg = MyBase.Columns("insdet_PassportOrg")
+            Me.columnrespass_UniId = MyBase.Columns("respass_UniId")
             Me.columninsdet_Price = MyBase.Columns("insdet_Price")
         End Sub
 
@@ -1259,6 +1261,8 @@ Partial Public Class InsurancePolicyDS
             MyBase.Columns.Add(Me.columninsdet_PassportDate)
             Me.columninsdet_PassportOrg = New DataColumn("insdet_PassportOrg", GetType(String), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columninsdet_PassportOrg)
+            Me.columnrespass_UniId = New DataColumn("respass_UniId", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnrespass_UniId)
             Me.columninsdet_Price = New DataColumn("insdet_Price", GetType(Decimal), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columninsdet_Price)
             Me.Constraints.Add(New UniqueConstraint("Constraint1", New DataColumn() {Me.columninsdet_UniId}, True))
