@@ -249,6 +249,10 @@ Partial Public Class daldelorSetFinance
         CType(Me.center_EventLogMonth, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
+        'ParentView
+        '
+        Me.ParentView.Table = Me.CenterDS.istCenter
+        '
         'SetFinanceDA
         '
         Me.SetFinanceDA.SelectCommand = Me.SqlSelectCommand1

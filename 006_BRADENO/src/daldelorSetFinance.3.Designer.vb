@@ -475,16 +475,16 @@ Partial Public Class daldelorSetFinance
         '
         Me.center_DefaultSupplierCurrency_UniId.AccessibleRole = System.Windows.Forms.AccessibleRole.None
         Me.center_DefaultSupplierCurrency_UniId.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(225, Byte), Integer))
-        Me.center_DefaultSupplierCurrency_UniId.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.CenterDS, "istCenter.center_DefaultSupplierCurrency_UniId"))
-        Me.center_DefaultSupplierCurrency_UniId.DataSource = Me.CenterDS
-        Me.center_DefaultSupplierCurrency_UniId.DisplayMember = "istCurrency.curr_Name"
+        Me.center_DefaultSupplierCurrency_UniId.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ParentView, "center_DefaultSupplierCurrency_UniId"))
+        Me.center_DefaultSupplierCurrency_UniId.DataSource = Me.CenterDS.istCurrency
+        Me.center_DefaultSupplierCurrency_UniId.DisplayMember = "curr_Name"
         Me.center_DefaultSupplierCurrency_UniId.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.center_DefaultSupplierCurrency_UniId.Location = New System.Drawing.Point(392, 312)
         Me.center_DefaultSupplierCurrency_UniId.Name = "center_DefaultSupplierCurrency_UniId"
         Me.center_DefaultSupplierCurrency_UniId.Size = New System.Drawing.Size(64, 21)
         Me.center_DefaultSupplierCurrency_UniId.TabIndex = 339
         Me.center_DefaultSupplierCurrency_UniId.Tag = "INPUT"
-        Me.center_DefaultSupplierCurrency_UniId.ValueMember = "istCurrency.curr_UniId"
+        Me.center_DefaultSupplierCurrency_UniId.ValueMember = "curr_UniId"
         '
         'Label16
         '

@@ -88,7 +88,13 @@ Public Class ScreenTests
     Public Sub SettingIsSaved()
         Dim f As daldelorSetFinance = Open(Of daldelorSetFinance)("SetFinance_MenuItem")
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        TheProgram.ShowTab(f.center_EventLogMonth)
         f.center_EventLogMonth.Value = 7
+        ' An invoice line pattern needs at least one part, for flight tickets and low-cost tickets alike.
+        TheProgram.ShowTab(f.center_FTinvoiceNumber)
+        f.center_FTinvoiceNumber.Checked = True
+        TheProgram.ShowTab(f.center_FPinvoiceNumber)
+        f.center_FPinvoiceNumber.Checked = True
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, f.FormState)
         Assert.Equal(7, CInt(P.Scalar("SELECT center_EventLogMonth FROM istCenter WHERE center_TechId = 1")))

@@ -16,7 +16,14 @@ Public Class TheProgram
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "bradeno-" & Guid.NewGuid.ToString("N"))
     Public ReadOnly Main As daldelorMain
 
+    ''' <summary>The error reports that the program showed (Globals.Log's dialog), answered with "continue".</summary>
+    Public Shared ReadOnly Errors As New List(Of String)
+    Private ReadOnly ErrorWatch As New Timer
+
     Public Sub New()
+        ErrorWatch.Interval = 200
+        AddHandler ErrorWatch.Tick, AddressOf AnswerErrorReports
+        ErrorWatch.Start()
         Directory.CreateDirectory(Folder)
         Dim konfig As New BradeNoConfig(New BradeNoConfigDS)
         konfig.SQLHostname = "127.0.0.1"
@@ -26,6 +33,8 @@ Public Class TheProgram
         konfig.SQLPassword = "sa"
         konfig.SQLPacketSize = 4096
         konfig.SQLTimeOut = 5
+        konfig.SQLEncryption = False
+        konfig.Internet_Time = False
         konfig.OfficeID = 1
         File.WriteAllText(Path.Combine(Folder, "bradeno.cfg"), konfig.ToString())
         Directory.SetCurrentDirectory(Folder)
@@ -40,6 +49,19 @@ Public Class TheProgram
         Main.spl = New Splash
         Main.Show()
         Application.DoEvents()
+    End Sub
+
+    Private Shared Sub AnswerErrorReports(ByVal sender As Object, ByVal e As System.EventArgs)
+        For Each f As Form In Application.OpenForms
+            If f.GetType.Name = "ErrorForm" AndAlso f.Visible Then
+                Dim detail As Control() = f.Controls.Find("DetailTB", True)
+                Dim report As String = f.Text & ": " & IIf(detail.Length > 0, detail(0).Text, "")
+                Errors.Add(report)
+                Console.WriteLine(report)
+                CType(f.Controls.Find("OkButton", True)(0), Button).PerformClick()
+                Exit For
+            End If
+        Next
     End Sub
 
     Public Shared Function Shared_(ByVal name As String, ByVal ParamArray args() As Object) As Object
@@ -81,7 +103,19 @@ Public Class TheProgram
     Public Shared Sub Press(ByVal form As DataForm, ByVal button As NavigatorButtons)
         Dim type As NavigatorEventTypes = NavigatorEventTypes.Edit
         If button = NavigatorButtons.TopBTN Or button = NavigatorButtons.UpBTN Or button = NavigatorButtons.DownBTN Or button = NavigatorButtons.BottomBTN Then type = NavigatorEventTypes.Move
+        ' What the user typed reaches the record when the field is left, as a click on the toolbar does.
+        If button = NavigatorButtons.SaveBTN Then form.ValidateChildren(ValidationConstraints.None)
         form.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(type, button))
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Brings up the tab page that holds the control, as the user does before using it.</summary>
+    Public Shared Sub ShowTab(ByVal c As Control)
+        Dim p As Control = c.Parent
+        Do Until p Is Nothing
+            If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
+            p = p.Parent
+        Loop
         Application.DoEvents()
     End Sub
 
@@ -117,6 +151,7 @@ Public Class TheProgram
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ErrorWatch.Stop()
         CloseChildren()
         Main.Dispose()
         Sql.Dispose()

@@ -1,0 +1,48 @@
+Imports Xunit
+
+Namespace Global.BRADENO.Tests
+
+' A screen's search: the seek runs the screen's select procedure with the SEARCH-tagged boxes' values
+' as its parameters (DataForm, Globals.GenCmd).
+<Collection("program")>
+Public Class SearchTests
+    Implements IDisposable
+
+    Private ReadOnly P As TheProgram
+
+    Public Sub New(ByVal p As TheProgram)
+        Me.P = p
+        P.Sql.Execute("INSERT INTO istOffice (office_TechId, office_SysActive, office_center_TechId, office_Name, office_Active) VALUES (90, 1, 1, @p0, 1)", "Szegedi iroda")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        P.CloseChildren()
+        P.Sql.Execute("UPDATE istOffice SET office_SysActive = 0 WHERE office_TechId = 90")
+    End Sub
+
+    Private Shared Sub Press(ByVal form As DataForm, ByVal button As NavigatorButtons)
+        form.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, button))
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub OfficeSearchByNameFindsTheMatchingOffice()
+        P.CloseChildren()
+        P.Click("Office_Command")
+        Dim f As daldelorOffice = P.Child(Of daldelorOffice)()
+        Assert.Equal("Központi iroda", CStr(f.ParentTableCM.Current("office_Name")))
+
+        Press(f, NavigatorButtons.SearchBTN)
+        Assert.True(f.c_office_Name.Enabled)
+        f.c_office_Name.Text = "Szeg"
+        Press(f, NavigatorButtons.SeekBTN)
+
+        Assert.Equal(1, f.SearchResult.Rows.Count)
+        Assert.Equal("Szegedi iroda", CStr(f.SearchResult.Rows(0)("office_Name")))
+        Assert.Equal("Szegedi iroda", CStr(f.ParentTableCM.Current("office_Name")))
+        Assert.Equal(FormStates.Browse, f.FormState)
+    End Sub
+
+End Class
+
+End Namespace
