@@ -312,7 +312,7 @@ Partial Public Class daldelorProgram
         If _isOpenedFromReservation Then
             ' When opened from a reservation with a program already current, it is passed to the
             ' reservation at once.
-            If Not IsNothing(reservationCM) AndAlso Not reservationCM.Current Is Nothing _
+            If Not IsNothing(_reservationCM) AndAlso Not _reservationCM.Current Is Nothing _
                 AndAlso _
                 ParentTableCM.Position > -1 AndAlso Not CType(ParentTableCM, CurrencyManager).Current Is Nothing Then
                 daldelorProgram__PositonChanged()
@@ -481,11 +481,11 @@ Partial Public Class daldelorProgram
     End Sub
 
     Private Sub SetProgramOnReservation()
-        If _isOpenedFromReservation AndAlso Not IsNothing(reservationCM) AndAlso Not reservationCM.Current Is Nothing _
+        If _isOpenedFromReservation AndAlso Not IsNothing(_reservationCM) AndAlso Not _reservationCM.Current Is Nothing _
                 AndAlso Not ParentTableCM.Current Is Nothing Then
             ' Writes the current program into the reservation's current row. This runs on every
             ' position change and after each save.
-            CType(reservationCM.Current, DataRowView)("res_program_UniId") = CType(ParentTableCM.Current, DataRowView)("prog_UniId")
+            CType(_reservationCM.Current, DataRowView)("res_program_UniId") = CType(ParentTableCM.Current, DataRowView)("prog_UniId")
         End If
     End Sub
 

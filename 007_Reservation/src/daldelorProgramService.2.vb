@@ -9,6 +9,20 @@ Partial Public Class daldelorProgramService
 #Region " Member variables "
 
     ''' <summary>
+    ''' The main window's reservation year types (daldelorMain.ReservationYearType), by the codes
+    ''' its year setting stores.
+    ''' </summary>
+    Private Class isMDIContainer
+        Public Enum enumYearType
+            Aktuális = 1
+            Minden = 2
+            Készlet = 3
+            Egyévesek = 4
+            Statisztikai = 5
+        End Enum
+    End Class
+
+    ''' <summary>
     ''' The setter ignores Nothing, so the last real selection survives and cancel can restore it.
     ''' </summary>
     Private Property SelectedNode() As TreeNode

@@ -1,7 +1,7 @@
 Partial Public Class daldelorProgramService
     Inherits CaltaVik.DataForm
 
-    Private WithEvents SelectedNode As System.Windows.Forms.TreeNode
+    Private WithEvents _SelectedNode As System.Windows.Forms.TreeNode
 
 #Region "ServicePrice"
 
