@@ -22,7 +22,14 @@ Friend Module TypedDataSetSchema
                 Case "X" : t = GetType(Byte())
                 Case Else : t = GetType(String)
             End Select
-            tbl.Columns.Add(parts(0), t)
+            Dim col As DataColumn = tbl.Columns.Add(parts(0), t)
+            ' As in the typed tables: a new record starts with 0 and False (active when it is the
+            ' SysActive flag), so bound check boxes and lists get a value.
+            If t Is GetType(Boolean) Then
+                col.DefaultValue = parts(0).EndsWith("_SysActive")
+            ElseIf t Is GetType(Int32) Or t Is GetType(Decimal) Or t Is GetType(Byte) Then
+                col.DefaultValue = Convert.ChangeType(0, t)
+            End If
         Next
         ds.Tables.Add(tbl)
         Return tbl

@@ -137,6 +137,8 @@ Public Class daldelorUser
     End Sub
 
     Private Sub n_user_change_office_TechId_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles n_user_change_office_TechId.SelectedValueChanged
+        ' Under Mono the box reports a change while its office list fills, before the form has its records.
+        If ParentTableCM Is Nothing Then Exit Sub
         ' Choosing 0 (no transfer) empties both dates and clears their errors, so CheckChangeDates
         ' is not required.
         If (n_user_change_office_TechId.SelectedValue = 0) Then
