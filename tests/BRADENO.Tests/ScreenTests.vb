@@ -74,7 +74,9 @@ Public Class ScreenTests
     <Fact>
     Public Sub GroupRuleIsGrantedAndSaved()
         Dim f As daldelorPermissions = Open(Of daldelorPermissions)("Permission_Command")
-        f.ParentTableCM.Position = f.GroupDS1.istGroup.Rows.IndexOf(f.GroupDS1.istGroup.Select("group_UniId = 3")(0))
+        For i As Integer = 0 To f.ParentView.Count - 1
+            If CInt(f.ParentView(i)("group_UniId")) = 3 Then f.ParentTableCM.Position = i
+        Next
         Application.DoEvents()
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
         f.PermCLB.SetItemChecked(0, True)
