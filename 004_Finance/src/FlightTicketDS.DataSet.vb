@@ -3580,6 +3580,8 @@ Partial Public Class FlightTicketDS
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
 
+        Private columnclass_UniId As Global.System.Data.DataColumn
+        Private columnclass_Name As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -3588,6 +3590,18 @@ Partial Public Class FlightTicketDS
             Me.InitClass
             Me.EndInit
         End Sub
+
+        Public ReadOnly Property class_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnclass_UniId
+            End Get
+        End Property
+
+        Public ReadOnly Property class_NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnclass_Name
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -3611,9 +3625,9 @@ Partial Public Class FlightTicketDS
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddistClassRow() As istClassRow
+        Public Overloads Function AddistClassRow(ByVal class_UniId As Integer, ByVal class_Name As String) As istClassRow
             Dim rowistClassRow As istClassRow = CType(Me.NewRow,istClassRow)
-            Dim columnValuesArray() As Object = New Object() {}
+            Dim columnValuesArray() As Object = New Object() {class_UniId, class_Name}
             rowistClassRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowistClassRow)
             Return rowistClassRow
@@ -3634,9 +3648,15 @@ Partial Public Class FlightTicketDS
         End Function
 
         Friend Sub InitVars()
+            Me.columnclass_UniId = MyBase.Columns("class_UniId")
+            Me.columnclass_Name = MyBase.Columns("class_Name")
         End Sub
 
         Private Sub InitClass()
+            Me.columnclass_UniId = New Global.System.Data.DataColumn("class_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnclass_UniId)
+            Me.columnclass_Name = New Global.System.Data.DataColumn("class_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnclass_Name)
         End Sub
 
         Public Function NewistClassRow() As istClassRow
@@ -3684,6 +3704,48 @@ Partial Public Class FlightTicketDS
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableistClass = CType(Me.Table,istClassDataTable)
+        End Sub
+
+        Public Property class_UniId() As Integer
+            Get
+                Try
+                    Return CType(Me(Me.tableistClass.class_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableistClass.class_UniIdColumn) = value
+            End Set
+        End Property
+
+        Public Property class_Name() As String
+            Get
+                Try
+                    Return CType(Me(Me.tableistClass.class_NameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableistClass.class_NameColumn) = value
+            End Set
+        End Property
+
+        Public Function Isclass_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistClass.class_UniIdColumn)
+        End Function
+
+        Public Sub Setclass_UniIdNull()
+            Me(Me.tableistClass.class_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function Isclass_NameNull() As Boolean
+            Return Me.IsNull(Me.tableistClass.class_NameColumn)
+        End Function
+
+        Public Sub Setclass_NameNull()
+            Me(Me.tableistClass.class_NameColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class

@@ -349,7 +349,7 @@ Partial Public Class daldelorFlightTicket
         ParentView.RowFilter = ""
     End Sub
 
-    Private Sub InvoiceBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InvoiceBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InvoiceBTN.Click
 
         ' The invoice form opens only for tickets linked to an invoice, and it opens that invoice
         ' for modification.
