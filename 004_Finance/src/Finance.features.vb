@@ -82,6 +82,8 @@ Partial Public Class daldelorFlightTicket
         Me.FlightTicketGrid.RowHeaderWidth = 15
         Me.FlightTicketGrid.Size = New System.Drawing.Size(578, 110)
         Me.FlightTicketGrid.TabIndex = 259
+        ' Named before it is added: two unnamed styles in one grid collide.
+        Me.DataGridTableStyle1.MappingName = "istFlightTicket"
         Me.FlightTicketGrid.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle1, Me.DataGridTableStyle2})
         Me.FlightTicketGrid.Tag = "CONTROL"
         Me.DataGridTableStyle1.AllowSorting = False

@@ -98,6 +98,17 @@ Partial Public Class daldelorFlightTicket
         Me.TaxGrid.Size = New System.Drawing.Size(552, 296)
         Me.TaxGrid.Tag = "CONTROL"
         Me.FlightTicketTaxView.Table = Me.FlightTicketDS1.istFlightTicketTax
+        Me.DataGridTableStyle4.MappingName = "istFlightTicketTax"
+        Me.DataGridTableStyle4.DataGrid = Me.TaxGrid
+        Me.DataGridTextBoxColumn19.HeaderText = "Adónem"
+        Me.DataGridTextBoxColumn19.MappingName = "fttax_Type"
+        Me.DataGridTextBoxColumn19.Width = 120
+        Me.DataGridTextBoxColumn20.HeaderText = "Összeg"
+        Me.DataGridTextBoxColumn20.MappingName = "fttax_Amount"
+        Me.DataGridTextBoxColumn20.Format = "N2"
+        Me.DataGridTextBoxColumn20.Width = 120
+        Me.DataGridTableStyle4.GridColumnStyles.AddRange(New System.Windows.Forms.DataGridColumnStyle() {Me.DataGridTextBoxColumn19, Me.DataGridTextBoxColumn20})
+        Me.TaxGrid.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle4})
         Part2Caption(Me.Label44, "Adónem:", 8, 316)
         Me.fttax_Type.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FlightTicketTaxView, "fttax_Type"))
         Me.fttax_Type.Location = New System.Drawing.Point(88, 316)
