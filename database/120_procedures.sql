@@ -530,11 +530,17 @@ AS
 UPDATE istBankAccount SET bankacc_SysActive = 0 WHERE (bankacc_UniId = @Original_bankacc_UniId)
 GO
 
+-- The office screen's search (DataForm's seek, Globals.GenCmd) passes the name box's text, two characters
+-- or more, as @office_Name: the offices whose name starts with it.
 CREATE PROCEDURE dbo.istOfficeSP_Select
+(
+    @office_Name varchar(50) = NULL
+)
 AS
 SELECT istOffice.office_UniId, istOffice.office_TechId, istOffice.office_SysActive, istOffice.office_Name, istOffice.office_center_TechId, istOffice.office_PostCode, istOffice.office_City, istOffice.office_Address, istOffice.office_Telephone, istOffice.office_Fax, istOffice.office_Email, istOffice.office_Contact, istOffice.office_NUCode, istOffice.office_IATA, istOffice.office_Active, istOffice.office_QUALARA_UniId, istOffice.office_trag_UniId, istOffice.office_PCC, istOffice.office_FilterFlightTickets, istOffice.office_DefaultDiscountPercent, istOffice.office_DiscountModifiable, istOffice.office_SmtpHost, istOffice.office_SmtpPort, istOffice.office_SmtpLogin, istOffice.office_SmtpPassword, istOffice.office_SmtpSubject, istOffice.office_SmtpTo, istOffice.office_DefaultPrinterName, istOffice.office_DefaultPrinterTray, istOffice.office_BookkeepingCode, istOffice.office_CanInsuranceFromReservation, istOffice.office_CanCancellationInsurance, istOffice.office_AtlasCode, istOffice.office_NorrivikCode, istOffice.office_Amadeus, istOffice.office_Galileo, istOffice.office_Worldspan
 FROM istOffice
 WHERE istOffice.office_SysActive = 1
+  AND (@office_Name IS NULL OR istOffice.office_Name LIKE @office_Name + '%')
 ORDER BY istOffice.office_Name
 GO
 
