@@ -39,6 +39,7 @@ Public Enum NavigatorButtons
     SendTo_Print = PrintToPrinterBTN
     PrintPreview = PrintViewBTN
     nvPrint = PrintViewBTN
+    Papírképt = PrintViewBTN
     Browse = PrintViewBTN
     Birth = PrintViewBTN
     Print2 = PrintViewBTN
@@ -50,6 +51,5 @@ Public Enum NavigatorButtons
     ' Buttons of their own
     BirthdayBTN = 18
     GenerateCancellation = 19
-    Pap = 20
 End Enum
 End Namespace
