@@ -50,6 +50,7 @@ Public Class ScreenTests
         Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istOffice WHERE office_Name = 'Debreceni iroda' AND office_SysActive = 1")))
         f = Open(Of daldelorOffice)("Office_Command")
         Assert.Equal(2, f.ParentTableCM.Count)
+        P.Scalar("UPDATE istOffice SET office_SysActive = 0 WHERE office_Name = 'Debreceni iroda'")
     End Sub
 
     <Fact>

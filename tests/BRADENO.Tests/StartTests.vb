@@ -62,9 +62,9 @@ Public Class StartTests
             Assert.False(P.Main.Center_Command.Enabled)
             Assert.True(P.Main.Office_Command.Enabled)
         Finally
+            ' Back to the seeded user, with the menus set up as after the login.
             CaltaVik.Globals.UserTechIdLogged = 1
-            CaltaVik.Globals.LoadPermissions(1)
-            GetType(daldelorMain).GetMethod("EnableMenuByPermission", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(P.Main, Nothing)
+            GetType(daldelorMain).GetMethod("UpdateUserData", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(P.Main, Nothing)
         End Try
         Assert.True(P.Main.Center_Command.Enabled)
     End Sub
