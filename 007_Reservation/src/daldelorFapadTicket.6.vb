@@ -565,7 +565,6 @@ Partial Public Class daldelorFapadTicket
         TabPage1.Controls.Add(Label12)
         TabPage1.Controls.Add(fp_curr_UniId_Foreign)
         TabPage1.Controls.Add(fp_NotInvoice)
-        Me.ErrorProvider.SetIconAlignment(TabPage1, System.Windows.Forms.ErrorIconAlignment.BottomLeft)
         TabPage1.Location = New System.Drawing.Point(4, 22)
         TabPage1.Name = "TabPage1"
         TabPage1.Size = New System.Drawing.Size(568, 262)
