@@ -394,7 +394,6 @@ Public Class DataForm
 
     Private Sub DoAddNew()
         If IsNothing(ParentTableCM) Then Exit Sub
-        ErrorProvider.SetError(Me, "")
         QuietPosition = True
         Try
             NewRow()

@@ -233,7 +233,12 @@ Public Class MainForm
     ''' <summary>
     ''' Closing the main window ends the whole application, whatever child forms are open.
     ''' </summary>
+    Private Exiting As Boolean
+
     Private Sub MainForm_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        ' Mono's Application.Exit closes this window again, which would call it once more
+        If Exiting Then Exit Sub
+        Exiting = True
         Application.Exit()
     End Sub
 
