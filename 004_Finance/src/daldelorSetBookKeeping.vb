@@ -23,6 +23,7 @@ Public Class daldelorSetBookKeeping
         Me.FieldsPanel = New System.Windows.Forms.Panel
         Me.BookKeepingConfigDA = New System.Data.SqlClient.SqlDataAdapter
         Me.SuspendLayout()
+        Me.ParentView.Table = New System.Data.DataTable("istBookKeepingConfig")
         '
         'FieldsPanel
         '

@@ -1,0 +1,898 @@
+-- 310_finance.sql: the finance module's own objects (004_Finance): the tables its screens keep that no
+-- earlier script makes, and the procedures the screens' DataAdapters call, written as the DataAdapter
+-- wizard writes them (Select returns the columns of the adapter's TableMapping, joined ones included;
+-- Insert returns the new row; Update/Delete by the @Original_ key; a versioned table's Delete clears
+-- its x_SysActive).
+
+-- Partner types (daldelorClientType).
+
+CREATE TABLE dbo.istClientType (
+    clienttype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    clienttype_SysActive bit NOT NULL DEFAULT (1),
+    clienttype_Name nvarchar(50)
+)
+GO
+
+CREATE PROCEDURE dbo.istClientTypeSP_Select
+AS
+SELECT istClientType.clienttype_UniId, istClientType.clienttype_SysActive, istClientType.clienttype_Name
+FROM istClientType
+WHERE istClientType.clienttype_SysActive = 1
+ORDER BY clienttype_Name
+GO
+
+CREATE PROCEDURE dbo.istClientTypeSP_Insert
+(
+    @clienttype_SysActive bit,
+    @clienttype_Name nvarchar(50)
+)
+AS
+INSERT INTO istClientType (clienttype_SysActive, clienttype_Name)
+VALUES (ISNULL(@clienttype_SysActive, 1), @clienttype_Name);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istClientType.clienttype_UniId, istClientType.clienttype_SysActive, istClientType.clienttype_Name
+FROM istClientType
+WHERE (istClientType.clienttype_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istClientTypeSP_Update
+(
+    @clienttype_SysActive bit,
+    @clienttype_Name nvarchar(50),
+    @Original_clienttype_UniId int,
+    @clienttype_UniId int = NULL
+)
+AS
+UPDATE istClientType
+SET clienttype_SysActive = ISNULL(@clienttype_SysActive, 1),
+    clienttype_Name = @clienttype_Name
+WHERE (clienttype_UniId = @Original_clienttype_UniId);
+SELECT istClientType.clienttype_UniId, istClientType.clienttype_SysActive, istClientType.clienttype_Name
+FROM istClientType
+WHERE (istClientType.clienttype_UniId = @Original_clienttype_UniId)
+GO
+
+CREATE PROCEDURE dbo.istClientTypeSP_Delete
+(
+    @Original_clienttype_UniId int
+)
+AS
+UPDATE istClientType SET clienttype_SysActive = 0 WHERE (clienttype_UniId = @Original_clienttype_UniId)
+GO
+
+-- Commission band names (daldelorBrokerageZoneName).
+
+CREATE TABLE dbo.istBrokerageZoneName (
+    brokzonename_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    brokzonename_SysActive bit NOT NULL DEFAULT (1),
+    brokzonename_Name nvarchar(50)
+)
+GO
+
+CREATE PROCEDURE dbo.istBrokerageZoneNameSP_Select
+AS
+SELECT istBrokerageZoneName.brokzonename_UniId, istBrokerageZoneName.brokzonename_SysActive, istBrokerageZoneName.brokzonename_Name
+FROM istBrokerageZoneName
+WHERE istBrokerageZoneName.brokzonename_SysActive = 1
+ORDER BY brokzonename_Name
+GO
+
+CREATE PROCEDURE dbo.istBrokerageZoneNameSP_Insert
+(
+    @brokzonename_SysActive bit,
+    @brokzonename_Name nvarchar(50)
+)
+AS
+INSERT INTO istBrokerageZoneName (brokzonename_SysActive, brokzonename_Name)
+VALUES (ISNULL(@brokzonename_SysActive, 1), @brokzonename_Name);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istBrokerageZoneName.brokzonename_UniId, istBrokerageZoneName.brokzonename_SysActive, istBrokerageZoneName.brokzonename_Name
+FROM istBrokerageZoneName
+WHERE (istBrokerageZoneName.brokzonename_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istBrokerageZoneNameSP_Update
+(
+    @brokzonename_SysActive bit,
+    @brokzonename_Name nvarchar(50),
+    @Original_brokzonename_UniId int,
+    @brokzonename_UniId int = NULL
+)
+AS
+UPDATE istBrokerageZoneName
+SET brokzonename_SysActive = ISNULL(@brokzonename_SysActive, 1),
+    brokzonename_Name = @brokzonename_Name
+WHERE (brokzonename_UniId = @Original_brokzonename_UniId);
+SELECT istBrokerageZoneName.brokzonename_UniId, istBrokerageZoneName.brokzonename_SysActive, istBrokerageZoneName.brokzonename_Name
+FROM istBrokerageZoneName
+WHERE (istBrokerageZoneName.brokzonename_UniId = @Original_brokzonename_UniId)
+GO
+
+CREATE PROCEDURE dbo.istBrokerageZoneNameSP_Delete
+(
+    @Original_brokzonename_UniId int
+)
+AS
+UPDATE istBrokerageZoneName SET brokzonename_SysActive = 0 WHERE (brokzonename_UniId = @Original_brokzonename_UniId)
+GO
+
+-- Pretences (daldelorPretence).
+
+CREATE PROCEDURE dbo.istPretenceSP_Select
+AS
+SELECT istPretence.pretence_UniId, istPretence.pretence_TechId, istPretence.pretence_SysActive, istPretence.pretence_pretencetype_UniId, istPretence.pretence_Name, istPretence.pretence_LedgerNumInterior, istPretence.pretence_LedgerNumEU, istPretence.pretence_LedgerNumNonEU, istPretence.pretence_LedgerNumVAT, istPretence.pretence_CenterView, istPretence.pretence_PlantCode, istPretence.pretence_Package
+FROM istPretence
+WHERE istPretence.pretence_SysActive = 1
+ORDER BY pretence_Name
+GO
+
+CREATE PROCEDURE dbo.istPretenceSP_Insert
+(
+    @pretence_TechId int,
+    @pretence_SysActive bit,
+    @pretence_pretencetype_UniId int,
+    @pretence_Name nvarchar(200),
+    @pretence_LedgerNumInterior nvarchar(10),
+    @pretence_LedgerNumEU nvarchar(10),
+    @pretence_LedgerNumNonEU nvarchar(10),
+    @pretence_LedgerNumVAT nvarchar(10),
+    @pretence_CenterView bit,
+    @pretence_PlantCode nvarchar(5),
+    @pretence_Package bit
+)
+AS
+INSERT INTO istPretence (pretence_TechId, pretence_SysActive, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior, pretence_LedgerNumEU, pretence_LedgerNumNonEU, pretence_LedgerNumVAT, pretence_CenterView, pretence_PlantCode, pretence_Package)
+VALUES (@pretence_TechId, ISNULL(@pretence_SysActive, 1), @pretence_pretencetype_UniId, @pretence_Name, @pretence_LedgerNumInterior, @pretence_LedgerNumEU, @pretence_LedgerNumNonEU, @pretence_LedgerNumVAT, ISNULL(@pretence_CenterView, 0), @pretence_PlantCode, ISNULL(@pretence_Package, 0));
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+UPDATE istPretence SET pretence_TechId = pretence_UniId WHERE pretence_UniId = @NewId AND ISNULL(pretence_TechId, 0) = 0;
+SELECT istPretence.pretence_UniId, istPretence.pretence_TechId, istPretence.pretence_SysActive, istPretence.pretence_pretencetype_UniId, istPretence.pretence_Name, istPretence.pretence_LedgerNumInterior, istPretence.pretence_LedgerNumEU, istPretence.pretence_LedgerNumNonEU, istPretence.pretence_LedgerNumVAT, istPretence.pretence_CenterView, istPretence.pretence_PlantCode, istPretence.pretence_Package
+FROM istPretence
+WHERE (istPretence.pretence_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istPretenceSP_Update
+(
+    @pretence_TechId int,
+    @pretence_SysActive bit,
+    @pretence_pretencetype_UniId int,
+    @pretence_Name nvarchar(200),
+    @pretence_LedgerNumInterior nvarchar(10),
+    @pretence_LedgerNumEU nvarchar(10),
+    @pretence_LedgerNumNonEU nvarchar(10),
+    @pretence_LedgerNumVAT nvarchar(10),
+    @pretence_CenterView bit,
+    @pretence_PlantCode nvarchar(5),
+    @pretence_Package bit,
+    @Original_pretence_UniId int,
+    @pretence_UniId int = NULL
+)
+AS
+UPDATE istPretence
+SET pretence_TechId = @pretence_TechId,
+    pretence_SysActive = ISNULL(@pretence_SysActive, 1),
+    pretence_pretencetype_UniId = @pretence_pretencetype_UniId,
+    pretence_Name = @pretence_Name,
+    pretence_LedgerNumInterior = @pretence_LedgerNumInterior,
+    pretence_LedgerNumEU = @pretence_LedgerNumEU,
+    pretence_LedgerNumNonEU = @pretence_LedgerNumNonEU,
+    pretence_LedgerNumVAT = @pretence_LedgerNumVAT,
+    pretence_CenterView = ISNULL(@pretence_CenterView, 0),
+    pretence_PlantCode = @pretence_PlantCode,
+    pretence_Package = ISNULL(@pretence_Package, 0)
+WHERE (pretence_UniId = @Original_pretence_UniId);
+SELECT istPretence.pretence_UniId, istPretence.pretence_TechId, istPretence.pretence_SysActive, istPretence.pretence_pretencetype_UniId, istPretence.pretence_Name, istPretence.pretence_LedgerNumInterior, istPretence.pretence_LedgerNumEU, istPretence.pretence_LedgerNumNonEU, istPretence.pretence_LedgerNumVAT, istPretence.pretence_CenterView, istPretence.pretence_PlantCode, istPretence.pretence_Package
+FROM istPretence
+WHERE (istPretence.pretence_UniId = @Original_pretence_UniId)
+GO
+
+CREATE PROCEDURE dbo.istPretenceSP_Delete
+(
+    @Original_pretence_UniId int
+)
+AS
+UPDATE istPretence SET pretence_SysActive = 0 WHERE (pretence_UniId = @Original_pretence_UniId)
+GO
+
+-- Daily currency rates (daldelorCurrencyRate), with the currency's name.
+
+CREATE PROCEDURE dbo.istCurrencyRateSP_Select
+AS
+SELECT istCurrencyRate.currrate_UniId, istCurrencyRate.currrate_SysActive, istCurrencyRate.currrate_curr_UniId, istCurrencyRate.currrate_Date, istCurrencyRate.currrate_Rate, istCurrencyRate.currrate_Amount, curr_Name
+FROM istCurrencyRate
+LEFT OUTER JOIN istCurrency ON curr_UniId = currrate_curr_UniId
+WHERE istCurrencyRate.currrate_SysActive = 1
+ORDER BY currrate_Date DESC
+GO
+
+CREATE PROCEDURE dbo.istCurrencyRateSP_Insert
+(
+    @currrate_SysActive bit,
+    @currrate_curr_UniId int,
+    @currrate_Date datetime,
+    @currrate_Rate decimal(12,2),
+    @currrate_Amount tinyint
+)
+AS
+INSERT INTO istCurrencyRate (currrate_SysActive, currrate_curr_UniId, currrate_Date, currrate_Rate, currrate_Amount)
+VALUES (ISNULL(@currrate_SysActive, 1), @currrate_curr_UniId, @currrate_Date, @currrate_Rate, @currrate_Amount);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istCurrencyRate.currrate_UniId, istCurrencyRate.currrate_SysActive, istCurrencyRate.currrate_curr_UniId, istCurrencyRate.currrate_Date, istCurrencyRate.currrate_Rate, istCurrencyRate.currrate_Amount, curr_Name
+FROM istCurrencyRate
+LEFT OUTER JOIN istCurrency ON curr_UniId = currrate_curr_UniId
+WHERE (istCurrencyRate.currrate_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istCurrencyRateSP_Update
+(
+    @currrate_SysActive bit,
+    @currrate_curr_UniId int,
+    @currrate_Date datetime,
+    @currrate_Rate decimal(12,2),
+    @currrate_Amount tinyint,
+    @Original_currrate_UniId int,
+    @currrate_UniId int = NULL
+)
+AS
+UPDATE istCurrencyRate
+SET currrate_SysActive = ISNULL(@currrate_SysActive, 1),
+    currrate_curr_UniId = @currrate_curr_UniId,
+    currrate_Date = @currrate_Date,
+    currrate_Rate = @currrate_Rate,
+    currrate_Amount = @currrate_Amount
+WHERE (currrate_UniId = @Original_currrate_UniId);
+SELECT istCurrencyRate.currrate_UniId, istCurrencyRate.currrate_SysActive, istCurrencyRate.currrate_curr_UniId, istCurrencyRate.currrate_Date, istCurrencyRate.currrate_Rate, istCurrencyRate.currrate_Amount, curr_Name
+FROM istCurrencyRate
+LEFT OUTER JOIN istCurrency ON curr_UniId = currrate_curr_UniId
+WHERE (istCurrencyRate.currrate_UniId = @Original_currrate_UniId)
+GO
+
+CREATE PROCEDURE dbo.istCurrencyRateSP_Delete
+(
+    @Original_currrate_UniId int
+)
+AS
+UPDATE istCurrencyRate SET currrate_SysActive = 0 WHERE (currrate_UniId = @Original_currrate_UniId)
+GO
+
+-- Cash registers (daldelorCashRegister).
+
+CREATE PROCEDURE dbo.istCashRegisterSP_Select
+AS
+SELECT istCashRegister.cashreg_UniId, istCashRegister.cashreg_SysActive, istCashRegister.cashreg_center_TechId, istCashRegister.cashreg_office_TechId, istCashRegister.cashreg_user_TechId, istCashRegister.cashreg_curr_UniId, istCashRegister.cashreg_cashregtype_UniId, istCashRegister.cashreg_Name, istCashRegister.cashreg_InOut, istCashRegister.cashreg_Prefix
+FROM istCashRegister
+WHERE istCashRegister.cashreg_SysActive = 1
+ORDER BY cashreg_Name
+GO
+
+CREATE PROCEDURE dbo.istCashRegisterSP_Insert
+(
+    @cashreg_SysActive bit,
+    @cashreg_center_TechId int,
+    @cashreg_office_TechId int,
+    @cashreg_user_TechId int,
+    @cashreg_curr_UniId int,
+    @cashreg_cashregtype_UniId int,
+    @cashreg_Name nvarchar(50),
+    @cashreg_InOut bit,
+    @cashreg_Prefix nvarchar(10),
+    @cashreg_BookKeeping bit,
+    @cashreg_T bit,
+    @cashreg_K bit,
+    @cashreg_Number_T nvarchar(20),
+    @cashreg_Number_K nvarchar(20),
+    @cashreg_bankacc_UniId int,
+    @cashreg_RegisterBook nvarchar(4),
+    @cashreg_ReadOnly bit,
+    @cashreg_NumberBegin int
+)
+AS
+INSERT INTO istCashRegister (cashreg_SysActive, cashreg_center_TechId, cashreg_office_TechId, cashreg_user_TechId, cashreg_curr_UniId, cashreg_cashregtype_UniId, cashreg_Name, cashreg_InOut, cashreg_Prefix, cashreg_BookKeeping, cashreg_T, cashreg_K, cashreg_Number_T, cashreg_Number_K, cashreg_bankacc_UniId, cashreg_RegisterBook, cashreg_ReadOnly, cashreg_NumberBegin)
+VALUES (ISNULL(@cashreg_SysActive, 1), @cashreg_center_TechId, @cashreg_office_TechId, @cashreg_user_TechId, @cashreg_curr_UniId, @cashreg_cashregtype_UniId, @cashreg_Name, ISNULL(@cashreg_InOut, 0), @cashreg_Prefix, ISNULL(@cashreg_BookKeeping, 0), ISNULL(@cashreg_T, 0), ISNULL(@cashreg_K, 0), @cashreg_Number_T, @cashreg_Number_K, @cashreg_bankacc_UniId, @cashreg_RegisterBook, ISNULL(@cashreg_ReadOnly, 0), @cashreg_NumberBegin);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istCashRegister.cashreg_UniId, istCashRegister.cashreg_SysActive, istCashRegister.cashreg_center_TechId, istCashRegister.cashreg_office_TechId, istCashRegister.cashreg_user_TechId, istCashRegister.cashreg_curr_UniId, istCashRegister.cashreg_cashregtype_UniId, istCashRegister.cashreg_Name, istCashRegister.cashreg_InOut, istCashRegister.cashreg_Prefix
+FROM istCashRegister
+WHERE (istCashRegister.cashreg_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istCashRegisterSP_Update
+(
+    @cashreg_SysActive bit,
+    @cashreg_center_TechId int,
+    @cashreg_office_TechId int,
+    @cashreg_user_TechId int,
+    @cashreg_curr_UniId int,
+    @cashreg_cashregtype_UniId int,
+    @cashreg_Name nvarchar(50),
+    @cashreg_InOut bit,
+    @cashreg_Prefix nvarchar(10),
+    @Original_cashreg_UniId int,
+    @cashreg_UniId int = NULL,
+    @cashreg_T bit,
+    @cashreg_K bit,
+    @cashreg_Number_T nvarchar(20),
+    @cashreg_Number_K nvarchar(20),
+    @cashreg_BookKeeping bit,
+    @cashreg_bankacc_UniId int,
+    @cashreg_RegisterBook nvarchar(4),
+    @cashreg_ReadOnly bit,
+    @cashreg_NumberBegin int
+)
+AS
+UPDATE istCashRegister
+SET cashreg_SysActive = ISNULL(@cashreg_SysActive, 1),
+    cashreg_center_TechId = @cashreg_center_TechId,
+    cashreg_office_TechId = @cashreg_office_TechId,
+    cashreg_user_TechId = @cashreg_user_TechId,
+    cashreg_curr_UniId = @cashreg_curr_UniId,
+    cashreg_cashregtype_UniId = @cashreg_cashregtype_UniId,
+    cashreg_Name = @cashreg_Name,
+    cashreg_InOut = ISNULL(@cashreg_InOut, 0),
+    cashreg_Prefix = @cashreg_Prefix,
+    cashreg_T = ISNULL(@cashreg_T, 0),
+    cashreg_K = ISNULL(@cashreg_K, 0),
+    cashreg_Number_T = @cashreg_Number_T,
+    cashreg_Number_K = @cashreg_Number_K,
+    cashreg_BookKeeping = ISNULL(@cashreg_BookKeeping, 0),
+    cashreg_bankacc_UniId = @cashreg_bankacc_UniId,
+    cashreg_RegisterBook = @cashreg_RegisterBook,
+    cashreg_ReadOnly = ISNULL(@cashreg_ReadOnly, 0),
+    cashreg_NumberBegin = @cashreg_NumberBegin
+WHERE (cashreg_UniId = @Original_cashreg_UniId);
+SELECT istCashRegister.cashreg_UniId, istCashRegister.cashreg_SysActive, istCashRegister.cashreg_center_TechId, istCashRegister.cashreg_office_TechId, istCashRegister.cashreg_user_TechId, istCashRegister.cashreg_curr_UniId, istCashRegister.cashreg_cashregtype_UniId, istCashRegister.cashreg_Name, istCashRegister.cashreg_InOut, istCashRegister.cashreg_Prefix
+FROM istCashRegister
+WHERE (istCashRegister.cashreg_UniId = @Original_cashreg_UniId)
+GO
+
+CREATE PROCEDURE dbo.istCashRegisterSP_Delete
+(
+    @Original_cashreg_UniId int
+)
+AS
+UPDATE istCashRegister SET cashreg_SysActive = 0 WHERE (cashreg_UniId = @Original_cashreg_UniId)
+GO
+
+-- Travel agencies (daldelorTravelAgency).
+
+CREATE PROCEDURE dbo.istTravelAgencySP_Select
+(
+    @FilterSQL nvarchar(300) = NULL
+)
+AS
+SELECT istTravelAgency.trag_UniId, istTravelAgency.trag_SysActive, istTravelAgency.trag_country_UniId, istTravelAgency.trag_Name, istTravelAgency.trag_Active, istTravelAgency.trag_TAXNumber, istTravelAgency.trag_BankName, istTravelAgency.trag_UID, istTravelAgency.trag_Organizer, istTravelAgency.trag_Reseller, istTravelAgency.trag_Selectable, istTravelAgency.trag_trag_UniId, istTravelAgency.trag_MITENIA, istTravelAgency.trag_center_UniId, istTravelAgency.trag_LicenceNumber, istTravelAgency.trag_cprogtype_UniId, istTravelAgency.trag_ForeignId
+FROM istTravelAgency
+WHERE istTravelAgency.trag_SysActive = 1
+ORDER BY trag_Name
+GO
+
+-- Bookkeeping settings (daldelorSetBookKeeping; read by the bookkeeping export): one row of ledger numbers,
+-- register books and switches.
+CREATE TABLE dbo.istBookKeepingConfig (
+    bookcfg_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    bookcfg_Customer bit NOT NULL DEFAULT (0),
+    bookcfg_Customer_T nvarchar(50),
+    bookcfg_Customer_Else bit NOT NULL DEFAULT (0),
+    bookcfg_Advance bit NOT NULL DEFAULT (0),
+    bookcfg_Advance_T nvarchar(50),
+    bookcfg_Advance_K nvarchar(50),
+    bookcfg_Advance_AFA nvarchar(50),
+    bookcfg_ExternalCustomer bit NOT NULL DEFAULT (0),
+    bookcfg_ExternalCustomer_T nvarchar(50),
+    bookcfg_ExternalCustomerRepr_T nvarchar(50),
+    bookcfg_ExternalAdvance bit NOT NULL DEFAULT (0),
+    bookcfg_ExternalAdvance_T nvarchar(50),
+    bookcfg_ExternalAdvance_K nvarchar(50),
+    bookcfg_ExternalAdvance_AFA nvarchar(50),
+    bookcfg_ExternalAdvanceRepr_T nvarchar(50),
+    bookcfg_Supplier bit NOT NULL DEFAULT (0),
+    bookcfg_Supplier_T nvarchar(50),
+    bookcfg_ExternalSupplier bit NOT NULL DEFAULT (0),
+    bookcfg_ExternalSupplier_T nvarchar(50),
+    bookcfg_InvoiceOrBookingReference bit NOT NULL DEFAULT (0),
+    bookcfg_CheckBefore bit NOT NULL DEFAULT (0),
+    bookcfg_CloseAfter bit NOT NULL DEFAULT (0),
+    bookcfg_SettlementInterior bit NOT NULL DEFAULT (0),
+    bookcfg_SettlementInterior_T nvarchar(50),
+    bookcfg_SettlementExterior bit NOT NULL DEFAULT (0),
+    bookcfg_SettlementExterior_T nvarchar(50),
+    bookcfg_CustomerRegisterBook nvarchar(50),
+    bookcfg_ExternalCustomerRegisterBook nvarchar(50),
+    bookcfg_AdvanceRegisterBook nvarchar(50),
+    bookcfg_ExternalAdvanceRegisterBook nvarchar(50),
+    bookcfg_SupplierRegisterBook nvarchar(50),
+    bookcfg_ExternalSupplierRegisterBook nvarchar(50),
+    bookcfg_SettlementInteriorRegisterBook nvarchar(50),
+    bookcfg_SettlementExteriorRegisterBook nvarchar(50),
+    bookcfg_CustomerFlightTicketNumber nvarchar(50),
+    bookcfg_CustomerTaxNumber nvarchar(50),
+    bookcfg_CustomerRegFeeNumber nvarchar(50),
+    bookcfg_SupplierFlightTicketNumber nvarchar(50),
+    bookcfg_SupplierTaxNumber nvarchar(50),
+    bookcfg_SupplierOutFlightTicketNumber nvarchar(50),
+    bookcfg_SupplierOutTaxNumber nvarchar(50),
+    bookcfg_AdvanceCredit bit NOT NULL DEFAULT (0),
+    bookcfg_InsuranceOnReservation bit NOT NULL DEFAULT (0)
+)
+GO
+
+INSERT INTO istBookKeepingConfig DEFAULT VALUES
+GO
+
+-- Ledger numbers and register book of each insurer's invoices (daldelorSetBookkeepingInsurance).
+CREATE TABLE dbo.istBookkeepingConfigInsurance (
+    bookcfgins_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    bookcfgins_insco_TechId int,
+    bookcfgins_LedgerNum_K nvarchar(20),
+    bookcfgins_LedgerNum_T nvarchar(20),
+    bookcfgins_RegisterBook nvarchar(20)
+)
+GO
+
+-- Stock items, the kinds of stock moves (sign: +1 adds to the stock, -1 takes from it), the stock of
+-- each office and the moves (daldelorStock, daldelorStockOwn, daldelorStockMove).
+CREATE TABLE dbo.istStock (
+    stock_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    stock_TechId int,
+    stock_SysActive bit NOT NULL DEFAULT (1),
+    stock_Name nvarchar(50),
+    stock_Price money NOT NULL DEFAULT (0)
+)
+GO
+
+CREATE TABLE dbo.istStockMoveType (
+    stockmovetype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    stockmovetype_SysActive bit NOT NULL DEFAULT (1),
+    stockmovetype_Name nvarchar(50),
+    stockmovetype_Sign int NOT NULL DEFAULT (1)
+)
+GO
+
+SET IDENTITY_INSERT dbo.istStockMoveType ON
+INSERT INTO istStockMoveType (stockmovetype_UniId, stockmovetype_SysActive, stockmovetype_Name, stockmovetype_Sign) VALUES (1, 1, 'Bevételezés', 1)
+INSERT INTO istStockMoveType (stockmovetype_UniId, stockmovetype_SysActive, stockmovetype_Name, stockmovetype_Sign) VALUES (2, 1, 'Kiadás', -1)
+INSERT INTO istStockMoveType (stockmovetype_UniId, stockmovetype_SysActive, stockmovetype_Name, stockmovetype_Sign) VALUES (3, 1, 'Selejtezés', -1)
+INSERT INTO istStockMoveType (stockmovetype_UniId, stockmovetype_SysActive, stockmovetype_Name, stockmovetype_Sign) VALUES (4, 1, 'Törlés', -1)
+SET IDENTITY_INSERT dbo.istStockMoveType OFF
+GO
+
+CREATE TABLE dbo.istStockOwn (
+    stockown_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    stockown_SysActive bit NOT NULL DEFAULT (1),
+    stockown_office_TechId int,
+    stockown_stock_TechId int,
+    stockown_Amount int NOT NULL DEFAULT (0)
+)
+GO
+
+CREATE TABLE dbo.istStockMove (
+    stockmove_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    stockmove_stock_UniId int,
+    stockmove_stockmovetype_UniId int,
+    stockmove_office_TechId int,
+    stockmove_user_TechId int,
+    stockmove_Date datetime,
+    stockmove_Amount int NOT NULL DEFAULT (0),
+    stockmove_Comment nvarchar(200)
+)
+GO
+
+CREATE PROCEDURE dbo.istStockSP_Select
+AS
+SELECT istStock.stock_UniId, istStock.stock_TechId, istStock.stock_SysActive, istStock.stock_Name, istStock.stock_Price
+FROM istStock
+WHERE istStock.stock_SysActive = 1
+ORDER BY stock_Name
+GO
+
+CREATE PROCEDURE dbo.istStockSP_Insert
+(
+    @stock_Name nvarchar(50),
+    @stock_Price money
+)
+AS
+INSERT INTO istStock (stock_SysActive, stock_Name, stock_Price) VALUES (1, @stock_Name, ISNULL(@stock_Price, 0));
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+UPDATE istStock SET stock_TechId = stock_UniId WHERE stock_UniId = @NewId;
+SELECT istStock.stock_UniId, istStock.stock_TechId, istStock.stock_SysActive, istStock.stock_Name, istStock.stock_Price
+FROM istStock
+WHERE (istStock.stock_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istStockSP_Update
+(
+    @stock_Name nvarchar(50),
+    @stock_Price money,
+    @Original_stock_UniId int
+)
+AS
+UPDATE istStock SET stock_Name = @stock_Name, stock_Price = ISNULL(@stock_Price, 0) WHERE (stock_UniId = @Original_stock_UniId);
+SELECT istStock.stock_UniId, istStock.stock_TechId, istStock.stock_SysActive, istStock.stock_Name, istStock.stock_Price
+FROM istStock
+WHERE (istStock.stock_UniId = @Original_stock_UniId)
+GO
+
+CREATE PROCEDURE dbo.istStockSP_Delete
+(
+    @Original_stock_UniId int
+)
+AS
+UPDATE istStock SET stock_SysActive = 0 WHERE (stock_UniId = @Original_stock_UniId)
+GO
+
+-- The stock of one office: each item with its amount.
+CREATE PROCEDURE dbo.istStockOwnSP_Select
+(
+    @office_TechId int = NULL
+)
+AS
+SELECT istStockOwn.stockown_UniId, istStockOwn.stockown_SysActive, istStockOwn.stockown_office_TechId, istStockOwn.stockown_stock_TechId, istStockOwn.stockown_Amount, stock_Name, istStockOwn.stockown_Amount AS Amount
+FROM istStockOwn
+LEFT OUTER JOIN istStock ON stock_TechId = stockown_stock_TechId AND stock_SysActive = 1
+WHERE istStockOwn.stockown_SysActive = 1 AND (@office_TechId IS NULL OR istStockOwn.stockown_office_TechId = @office_TechId)
+ORDER BY stock_Name
+GO
+
+-- The new amount of an item in an office: the office's row of the item is kept, one a pair.
+CREATE PROCEDURE dbo.istStockOwnSP_Insert
+(
+    @stockown_SysActive bit,
+    @stockown_office_TechId int,
+    @stockown_stock_TechId int,
+    @stockown_Amount int
+)
+AS
+DECLARE @Id int
+SELECT @Id = stockown_UniId FROM istStockOwn WHERE stockown_SysActive = 1 AND stockown_office_TechId = @stockown_office_TechId AND stockown_stock_TechId = @stockown_stock_TechId
+IF @Id IS NULL
+BEGIN
+    INSERT INTO istStockOwn (stockown_SysActive, stockown_office_TechId, stockown_stock_TechId, stockown_Amount)
+    VALUES (ISNULL(@stockown_SysActive, 1), @stockown_office_TechId, @stockown_stock_TechId, ISNULL(@stockown_Amount, 0));
+    SET @Id = SCOPE_IDENTITY()
+END
+ELSE
+    UPDATE istStockOwn SET stockown_Amount = ISNULL(@stockown_Amount, 0) WHERE stockown_UniId = @Id;
+SELECT istStockOwn.stockown_UniId, istStockOwn.stockown_SysActive, istStockOwn.stockown_office_TechId, istStockOwn.stockown_stock_TechId, istStockOwn.stockown_Amount, stock_Name, istStockOwn.stockown_Amount AS Amount
+FROM istStockOwn
+LEFT OUTER JOIN istStock ON stock_TechId = stockown_stock_TechId AND stock_SysActive = 1
+WHERE (istStockOwn.stockown_UniId = @Id)
+GO
+
+CREATE PROCEDURE dbo.istStockMoveSP_Insert
+(
+    @stockmove_stock_UniId int,
+    @stockmove_stockmovetype_UniId int,
+    @stockmove_office_TechId int,
+    @stockmove_user_TechId int,
+    @stockmove_Date datetime = NULL,
+    @stockmove_Amount int,
+    @stockmove_Comment nvarchar(200) = NULL
+)
+AS
+INSERT INTO istStockMove (stockmove_stock_UniId, stockmove_stockmovetype_UniId, stockmove_office_TechId, stockmove_user_TechId, stockmove_Date, stockmove_Amount, stockmove_Comment)
+VALUES (@stockmove_stock_UniId, @stockmove_stockmovetype_UniId, @stockmove_office_TechId, @stockmove_user_TechId, ISNULL(@stockmove_Date, GETDATE()), ISNULL(@stockmove_Amount, 0), @stockmove_Comment)
+GO
+
+-- The HUF rate, 1, that the currency rate screen keeps on top.
+INSERT INTO istCurrencyRate (currrate_SysActive, currrate_curr_UniId, currrate_Date, currrate_Rate, currrate_Amount) VALUES (1, 1, '2000-01-01', 1, 1)
+GO
+
+-- Items of customer and supplier invoices (daldelorInvoice, daldelorSupplier, the e-invoice).
+CREATE TABLE dbo.istInvoiceDetail (
+    invdet_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    invdet_inv_UniId int,
+    invdet_realserv_UniId int,
+    invdet_vat_UniId int,
+    invdet_Name nvarchar(200),
+    invdet_Amount decimal(12,2),
+    invdet_NetPrice decimal(12,2),
+    invdet_GrossPrice decimal(12,2)
+)
+GO
+
+CREATE TABLE dbo.istSupplierDetail (
+    suppdet_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    suppdet_supp_UniId int,
+    suppdet_VAT_UniId int,
+    suppdet_NetPrice decimal(12,2),
+    suppdet_VATPrice decimal(12,2),
+    suppdet_PositionNumber nvarchar(30),
+    suppdet_ReservationNumber nvarchar(30),
+    suppdet_Comment nvarchar(200)
+)
+GO
+
+-- Customer invoices of one kind (inv_invtype_UniId; inland ones in HUF, foreign ones in other currencies),
+-- or one invoice by its id.
+CREATE PROCEDURE dbo.istInvoiceSP_Select
+(
+    @inv_invtype_UniId int = NULL,
+    @Interior bit = NULL,
+    @inv_UniId int = NULL
+)
+AS
+SELECT istInvoice.*
+FROM istInvoice
+WHERE (ISNULL(@inv_UniId, 0) > 0 AND inv_UniId = @inv_UniId)
+   OR (ISNULL(@inv_UniId, 0) = 0 AND inv_invtype_UniId = @inv_invtype_UniId
+       AND ((ISNULL(@Interior, 1) = 1 AND inv_curr_UniId = 1) OR (ISNULL(@Interior, 1) = 0 AND inv_curr_UniId <> 1)))
+ORDER BY inv_Number DESC
+GO
+
+-- A new invoice's number: the code of its kind as the bookkeeping export reads it (4 and 5: invoices inland
+-- and foreign, 0 and 1: advance invoices, then 6 and 7: payment requests, 8 and 9: recharge invoices) with a
+-- running number of that kind.
+CREATE PROCEDURE dbo.istInvoiceSP_Insert
+(
+    @inv_invtype_UniId int,
+    @inv_client_UniId int = NULL,
+    @inv_curr_UniId int = NULL,
+    @inv_paymode_UniId int = NULL,
+    @inv_office_UniId int = NULL,
+    @inv_user_UniId int = NULL,
+    @inv_Name nvarchar(100) = NULL,
+    @inv_PostCode nvarchar(10) = NULL,
+    @inv_City nvarchar(50) = NULL,
+    @inv_Address nvarchar(100) = NULL,
+    @inv_MakeOutDate datetime = NULL,
+    @inv_FulFilmentDate datetime = NULL,
+    @inv_DeadlineDate datetime = NULL,
+    @inv_Price money = NULL,
+    @inv_CommentHeader nvarchar(200) = NULL
+)
+AS
+DECLARE @Prefix nvarchar(2)
+SET @Prefix = CASE ISNULL(@inv_invtype_UniId, 1) WHEN 2 THEN '0' WHEN 3 THEN '6' WHEN 4 THEN '8' ELSE '4' END
+IF ISNULL(@inv_curr_UniId, 1) <> 1
+    SET @Prefix = CAST(CAST(@Prefix AS int) + 1 AS nvarchar(2))
+INSERT INTO istInvoice (inv_invtype_UniId, inv_client_UniId, inv_curr_UniId, inv_paymode_UniId, inv_office_UniId, inv_user_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CommentHeader)
+VALUES (@inv_invtype_UniId, ISNULL(@inv_client_UniId, 0), ISNULL(@inv_curr_UniId, 1), ISNULL(@inv_paymode_UniId, 1), @inv_office_UniId, @inv_user_UniId,
+        @Prefix + RIGHT('00000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 8),
+        @inv_Name, @inv_PostCode, @inv_City, @inv_Address, @inv_MakeOutDate, @inv_FulFilmentDate, @inv_DeadlineDate, ISNULL(@inv_Price, 0),
+        CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN ISNULL(@inv_Price, 0) ELSE 0 END, @inv_CommentHeader);
+SELECT istInvoice.* FROM istInvoice WHERE inv_UniId = SCOPE_IDENTITY()
+GO
+
+CREATE PROCEDURE dbo.istInvoiceSP_Update
+(
+    @inv_invtype_UniId int,
+    @inv_client_UniId int = NULL,
+    @inv_curr_UniId int = NULL,
+    @inv_paymode_UniId int = NULL,
+    @inv_office_UniId int = NULL,
+    @inv_user_UniId int = NULL,
+    @inv_Name nvarchar(100) = NULL,
+    @inv_PostCode nvarchar(10) = NULL,
+    @inv_City nvarchar(50) = NULL,
+    @inv_Address nvarchar(100) = NULL,
+    @inv_MakeOutDate datetime = NULL,
+    @inv_FulFilmentDate datetime = NULL,
+    @inv_DeadlineDate datetime = NULL,
+    @inv_Price money = NULL,
+    @inv_CommentHeader nvarchar(200) = NULL,
+    @Original_inv_UniId int
+)
+AS
+UPDATE istInvoice
+SET inv_client_UniId = ISNULL(@inv_client_UniId, 0),
+    inv_curr_UniId = ISNULL(@inv_curr_UniId, 1),
+    inv_paymode_UniId = ISNULL(@inv_paymode_UniId, 1),
+    inv_Name = @inv_Name,
+    inv_PostCode = @inv_PostCode,
+    inv_City = @inv_City,
+    inv_Address = @inv_Address,
+    inv_MakeOutDate = @inv_MakeOutDate,
+    inv_FulFilmentDate = @inv_FulFilmentDate,
+    inv_DeadlineDate = @inv_DeadlineDate,
+    inv_Price = ISNULL(@inv_Price, 0),
+    inv_PriceHUF = CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN ISNULL(@inv_Price, 0) ELSE inv_PriceHUF END,
+    inv_CommentHeader = @inv_CommentHeader
+WHERE inv_UniId = @Original_inv_UniId;
+SELECT istInvoice.* FROM istInvoice WHERE inv_UniId = @Original_inv_UniId
+GO
+
+-- Program types of travel agencies (daldelorTravelAgency's list; the partner screen's agencies).
+CREATE TABLE dbo.istClientProgType (
+    cprogtype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    cprogtype_SysActive bit NOT NULL DEFAULT (1),
+    cprogtype_Name nvarchar(50)
+)
+GO
+
+-- Supplier invoices (daldelorSupplier, SupplierModel of the BSP generation). A new invoice's number is the
+-- code of its kind (@Prefix: 2 and 3 supplier invoices inland and foreign, 13 and 14 settlements; 2 when not
+-- given) with a running number of that kind, as the bookkeeping export selects them by their first digits.
+CREATE PROCEDURE dbo.istSupplierSP_Insert
+(
+    @supp_supptype_UniId int = NULL,
+    @supp_paymode_UniId int = NULL,
+    @supp_curr_UniId int = NULL,
+    @supp_office_UniId int = NULL,
+    @supp_user_UniId int = NULL,
+    @supp_client_UniId int = NULL,
+    @supp_res_TechId int = NULL,
+    @supp_supp_UniId_Storno int = NULL,
+    @supp_Number nvarchar(13) = NULL,
+    @supp_OriginalNumber nvarchar(50) = NULL,
+    @supp_Name nvarchar(100) = NULL,
+    @supp_PostCode nvarchar(5) = NULL,
+    @supp_City nvarchar(50) = NULL,
+    @supp_Address nvarchar(100) = NULL,
+    @supp_country_UniId int = NULL,
+    @supp_MakeOutDate datetime = NULL,
+    @supp_OriginalMakeOutDate datetime = NULL,
+    @supp_FulFilmentDate datetime = NULL,
+    @supp_DeadlineDate datetime = NULL,
+    @supp_PaymentDate datetime = NULL,
+    @supp_TripDateFrom datetime = NULL,
+    @supp_TripDateTo datetime = NULL,
+    @supp_Price decimal(12,2) = NULL,
+    @supp_PriceHUF decimal(12,2) = NULL,
+    @supp_CurrRateFulFill decimal(12,2) = NULL,
+    @supp_CurrRatePayment decimal(12,2) = NULL,
+    @supp_CommentHeader nvarchar(200) = NULL,
+    @supp_OriginalInvoicePdfFileName nvarchar(200) = NULL,
+    @supp_Package bit = NULL,
+    @supp_StornoDate datetime = NULL,
+    @supp_Delivered bit = NULL,
+    @supp_DeliveredDate datetime = NULL,
+    @supp_PositionNumber nvarchar(30) = NULL,
+    @supp_Generated bit = NULL,
+    @supp_Premium bit = NULL,
+    @supp_VATClosed bit = NULL,
+    @supp_office_TechId_Cost int = NULL,
+    @supp_Verified bit = NULL,
+    @supp_pretence_UniId int = NULL,
+    @supp_Detailed bit = NULL,
+    @supp_VAT_UniId int = NULL,
+    @supp_NetPrice decimal(12,2) = NULL,
+    @supp_VATPrice decimal(12,2) = NULL,
+    @supp_PremiumPrice decimal(12,2) = NULL,
+    @supp_confirmed_user_TechId int = NULL,
+    @supp_confirmedDate datetime = NULL,
+    @supp_vatDate datetime = NULL,
+    @supp_MainPassanger nvarchar(150) = NULL,
+    @supp_ContractPrice decimal(12,2) = NULL,
+    @supp_CustomerName nvarchar(100) = NULL,
+    @supp_CustomerPostCode nvarchar(5) = NULL,
+    @supp_CustomerCity nvarchar(50) = NULL,
+    @supp_CustomerAddress nvarchar(100) = NULL,
+    @supp_CustomerCountry_UniId int = NULL,
+    @supp_Penalty bit = NULL,
+    @supp_fp_UniId bit = NULL,
+    @Prefix nvarchar(10) = NULL
+)
+AS
+DECLARE @Number nvarchar(13)
+SET @Prefix = ISNULL(@Prefix, '2')
+SET @Number = ISNULL(NULLIF(@supp_Number, ''), @Prefix + RIGHT('00000000' + CAST((SELECT COUNT(*) + 1 FROM istSupplier WHERE supp_Number LIKE @Prefix + '%') AS nvarchar(10)), 8))
+INSERT INTO istSupplier (supp_Number, supp_supptype_UniId, supp_paymode_UniId, supp_curr_UniId, supp_office_UniId, supp_user_UniId, supp_client_UniId, supp_res_TechId, supp_supp_UniId_Storno, supp_OriginalNumber, supp_Name, supp_PostCode, supp_City, supp_Address, supp_country_UniId, supp_MakeOutDate, supp_OriginalMakeOutDate, supp_FulFilmentDate, supp_DeadlineDate, supp_PaymentDate, supp_TripDateFrom, supp_TripDateTo, supp_Price, supp_PriceHUF, supp_CurrRateFulFill, supp_CurrRatePayment, supp_CommentHeader, supp_OriginalInvoicePdfFileName, supp_Package, supp_StornoDate, supp_Delivered, supp_DeliveredDate, supp_PositionNumber, supp_Generated, supp_Premium, supp_VATClosed, supp_office_TechId_Cost, supp_Verified, supp_pretence_UniId, supp_Detailed, supp_VAT_UniId, supp_NetPrice, supp_VATPrice, supp_PremiumPrice, supp_confirmed_user_TechId, supp_ConfirmedDate, supp_VATDate, supp_MainPassanger, supp_ContractPrice, supp_CustomerName, supp_CustomerPostCode, supp_CustomerCity, supp_CustomerAddress, supp_CustomerCountry_UniId, supp_Penalty, supp_fp_UniId)
+VALUES (@Number, ISNULL(@supp_supptype_UniId, 0), ISNULL(@supp_paymode_UniId, 0), ISNULL(@supp_curr_UniId, 0), ISNULL(@supp_office_UniId, 0), ISNULL(@supp_user_UniId, 0), ISNULL(@supp_client_UniId, 0), ISNULL(@supp_res_TechId, 0), ISNULL(@supp_supp_UniId_Storno, 0), @supp_OriginalNumber, @supp_Name, @supp_PostCode, @supp_City, @supp_Address, ISNULL(@supp_country_UniId, 0), @supp_MakeOutDate, @supp_OriginalMakeOutDate, @supp_FulFilmentDate, @supp_DeadlineDate, @supp_PaymentDate, @supp_TripDateFrom, @supp_TripDateTo, ISNULL(@supp_Price, 0), ISNULL(@supp_PriceHUF, 0), ISNULL(@supp_CurrRateFulFill, 0), ISNULL(@supp_CurrRatePayment, 0), @supp_CommentHeader, @supp_OriginalInvoicePdfFileName, ISNULL(@supp_Package, 0), @supp_StornoDate, ISNULL(@supp_Delivered, 0), @supp_DeliveredDate, @supp_PositionNumber, ISNULL(@supp_Generated, 0), ISNULL(@supp_Premium, 0), ISNULL(@supp_VATClosed, 0), ISNULL(@supp_office_TechId_Cost, 0), ISNULL(@supp_Verified, 0), ISNULL(@supp_pretence_UniId, 0), ISNULL(@supp_Detailed, 0), ISNULL(@supp_VAT_UniId, 0), ISNULL(@supp_NetPrice, 0), ISNULL(@supp_VATPrice, 0), ISNULL(@supp_PremiumPrice, 0), ISNULL(@supp_confirmed_user_TechId, 0), @supp_confirmedDate, @supp_vatDate, @supp_MainPassanger, ISNULL(@supp_ContractPrice, 0), @supp_CustomerName, @supp_CustomerPostCode, @supp_CustomerCity, @supp_CustomerAddress, ISNULL(@supp_CustomerCountry_UniId, 0), ISNULL(@supp_Penalty, 0), ISNULL(@supp_fp_UniId, 0));
+SELECT * FROM istSupplier WHERE supp_UniId = SCOPE_IDENTITY()
+GO
+
+CREATE PROCEDURE dbo.istSupplierSP_Update
+(
+    @supp_supptype_UniId int = NULL,
+    @supp_paymode_UniId int = NULL,
+    @supp_curr_UniId int = NULL,
+    @supp_office_UniId int = NULL,
+    @supp_user_UniId int = NULL,
+    @supp_client_UniId int = NULL,
+    @supp_res_TechId int = NULL,
+    @supp_supp_UniId_Storno int = NULL,
+    @supp_Number nvarchar(13) = NULL,
+    @supp_OriginalNumber nvarchar(50) = NULL,
+    @supp_Name nvarchar(100) = NULL,
+    @supp_PostCode nvarchar(5) = NULL,
+    @supp_City nvarchar(50) = NULL,
+    @supp_Address nvarchar(100) = NULL,
+    @supp_country_UniId int = NULL,
+    @supp_MakeOutDate datetime = NULL,
+    @supp_OriginalMakeOutDate datetime = NULL,
+    @supp_FulFilmentDate datetime = NULL,
+    @supp_DeadlineDate datetime = NULL,
+    @supp_PaymentDate datetime = NULL,
+    @supp_TripDateFrom datetime = NULL,
+    @supp_TripDateTo datetime = NULL,
+    @supp_Price decimal(12,2) = NULL,
+    @supp_PriceHUF decimal(12,2) = NULL,
+    @supp_CurrRateFulFill decimal(12,2) = NULL,
+    @supp_CurrRatePayment decimal(12,2) = NULL,
+    @supp_CommentHeader nvarchar(200) = NULL,
+    @supp_OriginalInvoicePdfFileName nvarchar(200) = NULL,
+    @supp_Package bit = NULL,
+    @supp_StornoDate datetime = NULL,
+    @supp_Delivered bit = NULL,
+    @supp_DeliveredDate datetime = NULL,
+    @supp_PositionNumber nvarchar(30) = NULL,
+    @supp_Generated bit = NULL,
+    @supp_Premium bit = NULL,
+    @supp_VATClosed bit = NULL,
+    @supp_office_TechId_Cost int = NULL,
+    @supp_Verified bit = NULL,
+    @supp_pretence_UniId int = NULL,
+    @supp_Detailed bit = NULL,
+    @supp_VAT_UniId int = NULL,
+    @supp_NetPrice decimal(12,2) = NULL,
+    @supp_VATPrice decimal(12,2) = NULL,
+    @supp_PremiumPrice decimal(12,2) = NULL,
+    @supp_confirmed_user_TechId int = NULL,
+    @supp_confirmedDate datetime = NULL,
+    @supp_vatDate datetime = NULL,
+    @supp_MainPassanger nvarchar(150) = NULL,
+    @supp_ContractPrice decimal(12,2) = NULL,
+    @supp_CustomerName nvarchar(100) = NULL,
+    @supp_CustomerPostCode nvarchar(5) = NULL,
+    @supp_CustomerCity nvarchar(50) = NULL,
+    @supp_CustomerAddress nvarchar(100) = NULL,
+    @supp_CustomerCountry_UniId int = NULL,
+    @supp_Penalty bit = NULL,
+    @supp_fp_UniId bit = NULL,
+    @Original_supp_UniId int
+)
+AS
+UPDATE istSupplier
+SET supp_supptype_UniId = ISNULL(@supp_supptype_UniId, supp_supptype_UniId),
+    supp_paymode_UniId = ISNULL(@supp_paymode_UniId, supp_paymode_UniId),
+    supp_curr_UniId = ISNULL(@supp_curr_UniId, supp_curr_UniId),
+    supp_office_UniId = ISNULL(@supp_office_UniId, supp_office_UniId),
+    supp_user_UniId = ISNULL(@supp_user_UniId, supp_user_UniId),
+    supp_client_UniId = ISNULL(@supp_client_UniId, supp_client_UniId),
+    supp_res_TechId = ISNULL(@supp_res_TechId, supp_res_TechId),
+    supp_supp_UniId_Storno = ISNULL(@supp_supp_UniId_Storno, supp_supp_UniId_Storno),
+    supp_OriginalNumber = ISNULL(@supp_OriginalNumber, supp_OriginalNumber),
+    supp_Name = ISNULL(@supp_Name, supp_Name),
+    supp_PostCode = ISNULL(@supp_PostCode, supp_PostCode),
+    supp_City = ISNULL(@supp_City, supp_City),
+    supp_Address = ISNULL(@supp_Address, supp_Address),
+    supp_country_UniId = ISNULL(@supp_country_UniId, supp_country_UniId),
+    supp_MakeOutDate = ISNULL(@supp_MakeOutDate, supp_MakeOutDate),
+    supp_OriginalMakeOutDate = ISNULL(@supp_OriginalMakeOutDate, supp_OriginalMakeOutDate),
+    supp_FulFilmentDate = ISNULL(@supp_FulFilmentDate, supp_FulFilmentDate),
+    supp_DeadlineDate = ISNULL(@supp_DeadlineDate, supp_DeadlineDate),
+    supp_PaymentDate = ISNULL(@supp_PaymentDate, supp_PaymentDate),
+    supp_TripDateFrom = ISNULL(@supp_TripDateFrom, supp_TripDateFrom),
+    supp_TripDateTo = ISNULL(@supp_TripDateTo, supp_TripDateTo),
+    supp_Price = ISNULL(@supp_Price, supp_Price),
+    supp_PriceHUF = ISNULL(@supp_PriceHUF, supp_PriceHUF),
+    supp_CurrRateFulFill = ISNULL(@supp_CurrRateFulFill, supp_CurrRateFulFill),
+    supp_CurrRatePayment = ISNULL(@supp_CurrRatePayment, supp_CurrRatePayment),
+    supp_CommentHeader = ISNULL(@supp_CommentHeader, supp_CommentHeader),
+    supp_OriginalInvoicePdfFileName = ISNULL(@supp_OriginalInvoicePdfFileName, supp_OriginalInvoicePdfFileName),
+    supp_Package = ISNULL(@supp_Package, supp_Package),
+    supp_StornoDate = ISNULL(@supp_StornoDate, supp_StornoDate),
+    supp_Delivered = ISNULL(@supp_Delivered, supp_Delivered),
+    supp_DeliveredDate = ISNULL(@supp_DeliveredDate, supp_DeliveredDate),
+    supp_PositionNumber = ISNULL(@supp_PositionNumber, supp_PositionNumber),
+    supp_Generated = ISNULL(@supp_Generated, supp_Generated),
+    supp_Premium = ISNULL(@supp_Premium, supp_Premium),
+    supp_VATClosed = ISNULL(@supp_VATClosed, supp_VATClosed),
+    supp_office_TechId_Cost = ISNULL(@supp_office_TechId_Cost, supp_office_TechId_Cost),
+    supp_Verified = ISNULL(@supp_Verified, supp_Verified),
+    supp_pretence_UniId = ISNULL(@supp_pretence_UniId, supp_pretence_UniId),
+    supp_Detailed = ISNULL(@supp_Detailed, supp_Detailed),
+    supp_VAT_UniId = ISNULL(@supp_VAT_UniId, supp_VAT_UniId),
+    supp_NetPrice = ISNULL(@supp_NetPrice, supp_NetPrice),
+    supp_VATPrice = ISNULL(@supp_VATPrice, supp_VATPrice),
+    supp_PremiumPrice = ISNULL(@supp_PremiumPrice, supp_PremiumPrice),
+    supp_confirmed_user_TechId = ISNULL(@supp_confirmed_user_TechId, supp_confirmed_user_TechId),
+    supp_ConfirmedDate = ISNULL(@supp_confirmedDate, supp_ConfirmedDate),
+    supp_VATDate = ISNULL(@supp_vatDate, supp_VATDate),
+    supp_MainPassanger = ISNULL(@supp_MainPassanger, supp_MainPassanger),
+    supp_ContractPrice = ISNULL(@supp_ContractPrice, supp_ContractPrice),
+    supp_CustomerName = ISNULL(@supp_CustomerName, supp_CustomerName),
+    supp_CustomerPostCode = ISNULL(@supp_CustomerPostCode, supp_CustomerPostCode),
+    supp_CustomerCity = ISNULL(@supp_CustomerCity, supp_CustomerCity),
+    supp_CustomerAddress = ISNULL(@supp_CustomerAddress, supp_CustomerAddress),
+    supp_CustomerCountry_UniId = ISNULL(@supp_CustomerCountry_UniId, supp_CustomerCountry_UniId),
+    supp_Penalty = ISNULL(@supp_Penalty, supp_Penalty),
+    supp_fp_UniId = ISNULL(@supp_fp_UniId, supp_fp_UniId)
+WHERE supp_UniId = @Original_supp_UniId;
+SELECT * FROM istSupplier WHERE supp_UniId = @Original_supp_UniId
+GO
+
