@@ -22,6 +22,10 @@ Public Class daldelorHeadCount
         Me.HeadCountDA = New SqlDataAdapter
         Me.SuspendLayout()
         '
+        'ParentView
+        '
+        Me.ParentView.Table = New DataTable("istHeadCount")
+        '
         'HeadCount
         '
         Me.HeadCount.Location = New System.Drawing.Point(8, 8)

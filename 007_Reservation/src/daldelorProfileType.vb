@@ -6,6 +6,11 @@ Imports CaltaVik.EventArgs
 Imports Insurance.NewTypes
 Public Class daldelorProfileType
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
     Private Sub daldelorProfileType__InitializeDataForm() Handles MyBase._InitializeDataForm
         SetNaviButtons(True, True, True, True, False, False, True)
         SetParentDataSource(Me.ProfileTypeDA, "profiletype_name", "")

@@ -1,0 +1,833 @@
+-- 330_reservation.sql: the reservation module's own objects (007_Reservation): the tables its master-data
+-- screens keep that no earlier script makes, and the procedures the screens' DataAdapters call, written as
+-- the DataAdapter wizard writes them (Select returns the columns of the adapter's TableMapping, joined ones
+-- included; Insert returns the new row; Update/Delete by the @Original_ key; Delete clears x_SysActive).
+
+-- Media the customers heard of the agency through (daldelorMedia).
+
+IF OBJECT_ID('dbo.istMedia') IS NULL
+CREATE TABLE dbo.istMedia (
+    media_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    media_SysActive bit NOT NULL DEFAULT (1),
+    media_Name nvarchar(50)
+)
+GO
+
+CREATE PROCEDURE dbo.istMediaSP_Select
+AS
+SELECT istMedia.media_UniId, istMedia.media_SysActive, istMedia.media_Name
+FROM istMedia
+WHERE istMedia.media_SysActive = 1
+ORDER BY media_Name
+GO
+
+CREATE PROCEDURE dbo.istMediaSP_Insert
+(
+    @media_SysActive bit,
+    @media_Name nvarchar(50)
+)
+AS
+INSERT INTO istMedia (media_SysActive, media_Name)
+VALUES (ISNULL(@media_SysActive, 1), @media_Name);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istMedia.media_UniId, istMedia.media_SysActive, istMedia.media_Name
+FROM istMedia
+WHERE (istMedia.media_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istMediaSP_Update
+(
+    @media_SysActive bit,
+    @media_Name nvarchar(50),
+    @Original_media_UniId int,
+    @media_UniId int = NULL
+)
+AS
+UPDATE istMedia
+SET media_SysActive = ISNULL(@media_SysActive, 1),
+    media_Name = @media_Name
+WHERE (media_UniId = @Original_media_UniId);
+SELECT istMedia.media_UniId, istMedia.media_SysActive, istMedia.media_Name
+FROM istMedia
+WHERE (istMedia.media_UniId = @Original_media_UniId)
+GO
+
+CREATE PROCEDURE dbo.istMediaSP_Delete
+(
+    @Original_media_UniId int
+)
+AS
+UPDATE istMedia SET media_SysActive = 0 WHERE (media_UniId = @Original_media_UniId)
+GO
+
+-- Discount types (daldelorDiscountType).
+
+IF OBJECT_ID('dbo.istDiscountType') IS NULL
+CREATE TABLE dbo.istDiscountType (
+    disctype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    disctype_SysActive bit NOT NULL DEFAULT (1),
+    disctype_Name nvarchar(50)
+)
+GO
+
+CREATE PROCEDURE dbo.istDiscountTypeSP_Select
+AS
+SELECT istDiscountType.disctype_UniId, istDiscountType.disctype_SysActive, istDiscountType.disctype_Name
+FROM istDiscountType
+WHERE istDiscountType.disctype_SysActive = 1
+ORDER BY disctype_Name
+GO
+
+CREATE PROCEDURE dbo.istDiscountTypeSP_Insert
+(
+    @disctype_SysActive bit,
+    @disctype_Name nvarchar(50)
+)
+AS
+INSERT INTO istDiscountType (disctype_SysActive, disctype_Name)
+VALUES (ISNULL(@disctype_SysActive, 1), @disctype_Name);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istDiscountType.disctype_UniId, istDiscountType.disctype_SysActive, istDiscountType.disctype_Name
+FROM istDiscountType
+WHERE (istDiscountType.disctype_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istDiscountTypeSP_Update
+(
+    @disctype_SysActive bit,
+    @disctype_Name nvarchar(50),
+    @Original_disctype_UniId int,
+    @disctype_UniId int = NULL
+)
+AS
+UPDATE istDiscountType
+SET disctype_SysActive = ISNULL(@disctype_SysActive, 1),
+    disctype_Name = @disctype_Name
+WHERE (disctype_UniId = @Original_disctype_UniId);
+SELECT istDiscountType.disctype_UniId, istDiscountType.disctype_SysActive, istDiscountType.disctype_Name
+FROM istDiscountType
+WHERE (istDiscountType.disctype_UniId = @Original_disctype_UniId)
+GO
+
+CREATE PROCEDURE dbo.istDiscountTypeSP_Delete
+(
+    @Original_disctype_UniId int
+)
+AS
+UPDATE istDiscountType SET disctype_SysActive = 0 WHERE (disctype_UniId = @Original_disctype_UniId)
+GO
+
+-- Passenger profile types (daldelorProfileType).
+
+IF OBJECT_ID('dbo.istProfileType') IS NULL
+CREATE TABLE dbo.istProfileType (
+    profiletype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    profiletype_SysActive bit NOT NULL DEFAULT (1),
+    profiletype_Name nvarchar(100),
+    profiletype_Discount bit NOT NULL DEFAULT (0)
+)
+GO
+
+CREATE PROCEDURE dbo.istProfileTypeSP_Select
+AS
+SELECT istProfileType.profiletype_UniId, istProfileType.profiletype_SysActive, istProfileType.profiletype_Name, istProfileType.profiletype_Discount
+FROM istProfileType
+WHERE istProfileType.profiletype_SysActive = 1
+ORDER BY profiletype_Name
+GO
+
+CREATE PROCEDURE dbo.istProfileTypeSP_Insert
+(
+    @profiletype_SysActive bit,
+    @profiletype_Name nvarchar(100),
+    @profiletype_Discount bit
+)
+AS
+INSERT INTO istProfileType (profiletype_SysActive, profiletype_Name, profiletype_Discount)
+VALUES (ISNULL(@profiletype_SysActive, 1), @profiletype_Name, @profiletype_Discount);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istProfileType.profiletype_UniId, istProfileType.profiletype_SysActive, istProfileType.profiletype_Name, istProfileType.profiletype_Discount
+FROM istProfileType
+WHERE (istProfileType.profiletype_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istProfileTypeSP_Update
+(
+    @profiletype_SysActive bit,
+    @profiletype_Name nvarchar(100),
+    @profiletype_Discount bit,
+    @Original_profiletype_UniId int,
+    @profiletype_UniId int = NULL
+)
+AS
+UPDATE istProfileType
+SET profiletype_SysActive = ISNULL(@profiletype_SysActive, 1),
+    profiletype_Name = @profiletype_Name,
+    profiletype_Discount = @profiletype_Discount
+WHERE (profiletype_UniId = @Original_profiletype_UniId);
+SELECT istProfileType.profiletype_UniId, istProfileType.profiletype_SysActive, istProfileType.profiletype_Name, istProfileType.profiletype_Discount
+FROM istProfileType
+WHERE (istProfileType.profiletype_UniId = @Original_profiletype_UniId)
+GO
+
+CREATE PROCEDURE dbo.istProfileTypeSP_Delete
+(
+    @Original_profiletype_UniId int
+)
+AS
+UPDATE istProfileType SET profiletype_SysActive = 0 WHERE (profiletype_UniId = @Original_profiletype_UniId)
+GO
+
+-- Passenger fields a reservation requires (daldelorPassengerRequiredField).
+
+IF OBJECT_ID('dbo.istPassengerRequiredField') IS NULL
+CREATE TABLE dbo.istPassengerRequiredField (
+    passreqfield_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    passreqfield_SysActive bit NOT NULL DEFAULT (1),
+    passreqfield_Name varchar(50),
+    passreqfield_Value bit NOT NULL DEFAULT (0)
+)
+GO
+
+CREATE PROCEDURE dbo.istPassengerRequiredFieldSP_Select
+AS
+SELECT istPassengerRequiredField.passreqfield_UniId, istPassengerRequiredField.passreqfield_SysActive, istPassengerRequiredField.passreqfield_Name, istPassengerRequiredField.passreqfield_Value
+FROM istPassengerRequiredField
+WHERE istPassengerRequiredField.passreqfield_SysActive = 1
+ORDER BY passreqfield_Name
+GO
+
+CREATE PROCEDURE dbo.istPassengerRequiredFieldSP_Insert
+(
+    @passreqfield_SysActive bit,
+    @passreqfield_Name varchar(50),
+    @passreqfield_Value bit
+)
+AS
+INSERT INTO istPassengerRequiredField (passreqfield_SysActive, passreqfield_Name, passreqfield_Value)
+VALUES (ISNULL(@passreqfield_SysActive, 1), @passreqfield_Name, @passreqfield_Value);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istPassengerRequiredField.passreqfield_UniId, istPassengerRequiredField.passreqfield_SysActive, istPassengerRequiredField.passreqfield_Name, istPassengerRequiredField.passreqfield_Value
+FROM istPassengerRequiredField
+WHERE (istPassengerRequiredField.passreqfield_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istPassengerRequiredFieldSP_Update
+(
+    @passreqfield_SysActive bit,
+    @passreqfield_Name varchar(50),
+    @passreqfield_Value bit,
+    @Original_passreqfield_UniId int,
+    @passreqfield_UniId int = NULL
+)
+AS
+UPDATE istPassengerRequiredField
+SET passreqfield_SysActive = ISNULL(@passreqfield_SysActive, 1),
+    passreqfield_Name = @passreqfield_Name,
+    passreqfield_Value = @passreqfield_Value
+WHERE (passreqfield_UniId = @Original_passreqfield_UniId);
+SELECT istPassengerRequiredField.passreqfield_UniId, istPassengerRequiredField.passreqfield_SysActive, istPassengerRequiredField.passreqfield_Name, istPassengerRequiredField.passreqfield_Value
+FROM istPassengerRequiredField
+WHERE (istPassengerRequiredField.passreqfield_UniId = @Original_passreqfield_UniId)
+GO
+
+CREATE PROCEDURE dbo.istPassengerRequiredFieldSP_Delete
+(
+    @Original_passreqfield_UniId int
+)
+AS
+UPDATE istPassengerRequiredField SET passreqfield_SysActive = 0 WHERE (passreqfield_UniId = @Original_passreqfield_UniId)
+GO
+
+-- Client fields a reservation requires (daldelorClientRequiredField).
+
+IF OBJECT_ID('dbo.istClientRequiredField') IS NULL
+CREATE TABLE dbo.istClientRequiredField (
+    clientreqfield_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    clientreqfield_SysActive bit NOT NULL DEFAULT (1),
+    clientreqfield_Name nvarchar(50),
+    clientreqfield_Value bit NOT NULL DEFAULT (0)
+)
+GO
+
+CREATE PROCEDURE dbo.istClientRequiredFieldSP_Select
+AS
+SELECT istClientRequiredField.clientreqfield_UniId, istClientRequiredField.clientreqfield_SysActive, istClientRequiredField.clientreqfield_Name, istClientRequiredField.clientreqfield_Value
+FROM istClientRequiredField
+WHERE istClientRequiredField.clientreqfield_SysActive = 1
+ORDER BY clientreqfield_Name
+GO
+
+CREATE PROCEDURE dbo.istClientRequiredFieldSP_Insert
+(
+    @clientreqfield_SysActive bit,
+    @clientreqfield_Name nvarchar(50),
+    @clientreqfield_Value bit
+)
+AS
+INSERT INTO istClientRequiredField (clientreqfield_SysActive, clientreqfield_Name, clientreqfield_Value)
+VALUES (ISNULL(@clientreqfield_SysActive, 1), @clientreqfield_Name, @clientreqfield_Value);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istClientRequiredField.clientreqfield_UniId, istClientRequiredField.clientreqfield_SysActive, istClientRequiredField.clientreqfield_Name, istClientRequiredField.clientreqfield_Value
+FROM istClientRequiredField
+WHERE (istClientRequiredField.clientreqfield_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istClientRequiredFieldSP_Update
+(
+    @clientreqfield_SysActive bit,
+    @clientreqfield_Name nvarchar(50),
+    @clientreqfield_Value bit,
+    @Original_clientreqfield_UniId int,
+    @clientreqfield_UniId int = NULL
+)
+AS
+UPDATE istClientRequiredField
+SET clientreqfield_SysActive = ISNULL(@clientreqfield_SysActive, 1),
+    clientreqfield_Name = @clientreqfield_Name,
+    clientreqfield_Value = @clientreqfield_Value
+WHERE (clientreqfield_UniId = @Original_clientreqfield_UniId);
+SELECT istClientRequiredField.clientreqfield_UniId, istClientRequiredField.clientreqfield_SysActive, istClientRequiredField.clientreqfield_Name, istClientRequiredField.clientreqfield_Value
+FROM istClientRequiredField
+WHERE (istClientRequiredField.clientreqfield_UniId = @Original_clientreqfield_UniId)
+GO
+
+CREATE PROCEDURE dbo.istClientRequiredFieldSP_Delete
+(
+    @Original_clientreqfield_UniId int,
+    @Original_clientreqfield_Name nvarchar(50) = NULL,
+    @Original_clientreqfield_SysActive bit = NULL,
+    @Original_clientreqfield_Value bit = NULL
+)
+AS
+UPDATE istClientRequiredField SET clientreqfield_SysActive = 0 WHERE (clientreqfield_UniId = @Original_clientreqfield_UniId)
+GO
+
+-- Parts of the reservation position number, in order (daldelorPositionNumberOption).
+
+IF OBJECT_ID('dbo.istPositionNumberOption') IS NULL
+CREATE TABLE dbo.istPositionNumberOption (
+    posnumop_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    posnumop_SysActive bit NOT NULL DEFAULT (1),
+    posnumop_Name nvarchar(50),
+    posnumop_Value bit NOT NULL DEFAULT (0),
+    posnumop_Number int
+)
+GO
+
+CREATE PROCEDURE dbo.istPositionNumberOptionSP_Select
+AS
+SELECT istPositionNumberOption.posnumop_UniId, istPositionNumberOption.posnumop_SysActive, istPositionNumberOption.posnumop_Name, istPositionNumberOption.posnumop_Value
+FROM istPositionNumberOption
+WHERE istPositionNumberOption.posnumop_SysActive = 1
+ORDER BY posnumop_Number
+GO
+
+CREATE PROCEDURE dbo.istPositionNumberOptionSP_Insert
+(
+    @posnumop_SysActive bigint,
+    @posnumop_Name nvarchar(50),
+    @posnumop_Value bit
+)
+AS
+INSERT INTO istPositionNumberOption (posnumop_SysActive, posnumop_Name, posnumop_Value)
+VALUES (ISNULL(@posnumop_SysActive, 1), @posnumop_Name, @posnumop_Value);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istPositionNumberOption.posnumop_UniId, istPositionNumberOption.posnumop_SysActive, istPositionNumberOption.posnumop_Name, istPositionNumberOption.posnumop_Value
+FROM istPositionNumberOption
+WHERE (istPositionNumberOption.posnumop_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istPositionNumberOptionSP_Update
+(
+    @posnumop_SysActive bigint,
+    @posnumop_Name nvarchar(50),
+    @posnumop_Value bit,
+    @Original_posnumop_UniId int,
+    @posnumop_UniId int = NULL
+)
+AS
+UPDATE istPositionNumberOption
+SET posnumop_SysActive = ISNULL(@posnumop_SysActive, 1),
+    posnumop_Name = @posnumop_Name,
+    posnumop_Value = @posnumop_Value
+WHERE (posnumop_UniId = @Original_posnumop_UniId);
+SELECT istPositionNumberOption.posnumop_UniId, istPositionNumberOption.posnumop_SysActive, istPositionNumberOption.posnumop_Name, istPositionNumberOption.posnumop_Value
+FROM istPositionNumberOption
+WHERE (istPositionNumberOption.posnumop_UniId = @Original_posnumop_UniId)
+GO
+
+CREATE PROCEDURE dbo.istPositionNumberOptionSP_Delete
+(
+    @Original_posnumop_UniId int
+)
+AS
+UPDATE istPositionNumberOption SET posnumop_SysActive = 0 WHERE (posnumop_UniId = @Original_posnumop_UniId)
+GO
+
+-- Cancellation fee tiers by days before departure (daldelorReservationStornoOption).
+
+IF OBJECT_ID('dbo.istReservationStornoOption') IS NULL
+CREATE TABLE dbo.istReservationStornoOption (
+    resstopt_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    resstopt_SysActive bit NOT NULL DEFAULT (1),
+    resstopt_From int,
+    resstopt_To int,
+    resstopt_Percent decimal(12,2)
+)
+GO
+
+CREATE PROCEDURE dbo.istReservationStornoOptionSP_Select
+AS
+SELECT istReservationStornoOption.resstopt_UniId, istReservationStornoOption.resstopt_SysActive, istReservationStornoOption.resstopt_From, istReservationStornoOption.resstopt_To, istReservationStornoOption.resstopt_Percent
+FROM istReservationStornoOption
+WHERE istReservationStornoOption.resstopt_SysActive = 1
+ORDER BY resstopt_From
+GO
+
+CREATE PROCEDURE dbo.istReservationStornoOptionSP_Insert
+(
+    @resstopt_SysActive bit,
+    @resstopt_From int,
+    @resstopt_To int,
+    @resstopt_Percent decimal(12,2)
+)
+AS
+INSERT INTO istReservationStornoOption (resstopt_SysActive, resstopt_From, resstopt_To, resstopt_Percent)
+VALUES (ISNULL(@resstopt_SysActive, 1), @resstopt_From, @resstopt_To, @resstopt_Percent);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istReservationStornoOption.resstopt_UniId, istReservationStornoOption.resstopt_SysActive, istReservationStornoOption.resstopt_From, istReservationStornoOption.resstopt_To, istReservationStornoOption.resstopt_Percent
+FROM istReservationStornoOption
+WHERE (istReservationStornoOption.resstopt_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istReservationStornoOptionSP_Update
+(
+    @resstopt_SysActive bit,
+    @resstopt_From int,
+    @resstopt_To int,
+    @resstopt_Percent decimal(12,2),
+    @Original_resstopt_UniId int,
+    @resstopt_UniId int = NULL
+)
+AS
+UPDATE istReservationStornoOption
+SET resstopt_SysActive = ISNULL(@resstopt_SysActive, 1),
+    resstopt_From = @resstopt_From,
+    resstopt_To = @resstopt_To,
+    resstopt_Percent = @resstopt_Percent
+WHERE (resstopt_UniId = @Original_resstopt_UniId);
+SELECT istReservationStornoOption.resstopt_UniId, istReservationStornoOption.resstopt_SysActive, istReservationStornoOption.resstopt_From, istReservationStornoOption.resstopt_To, istReservationStornoOption.resstopt_Percent
+FROM istReservationStornoOption
+WHERE (istReservationStornoOption.resstopt_UniId = @Original_resstopt_UniId)
+GO
+
+CREATE PROCEDURE dbo.istReservationStornoOptionSP_Delete
+(
+    @Original_resstopt_UniId int
+)
+AS
+UPDATE istReservationStornoOption SET resstopt_SysActive = 0 WHERE (resstopt_UniId = @Original_resstopt_UniId)
+GO
+
+-- Travel and cancellation conditions of the catalogs (daldelorTravelCondition).
+
+IF OBJECT_ID('dbo.istTravelCondition') IS NULL
+CREATE TABLE dbo.istTravelCondition (
+    travcond_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    travcond_SysActive bit NOT NULL DEFAULT (1),
+    travcond_Name nvarchar(50),
+    travcond_TravelCondition ntext,
+    travcond_CancelCondition ntext
+)
+GO
+
+CREATE PROCEDURE dbo.istTravelConditionSP_Select
+AS
+SELECT istTravelCondition.travcond_UniId, istTravelCondition.travcond_SysActive, istTravelCondition.travcond_Name, istTravelCondition.travcond_TravelCondition, istTravelCondition.travcond_CancelCondition
+FROM istTravelCondition
+WHERE istTravelCondition.travcond_SysActive = 1
+ORDER BY travcond_Name
+GO
+
+CREATE PROCEDURE dbo.istTravelConditionSP_Insert
+(
+    @travcond_SysActive bit,
+    @travcond_Name nvarchar(50),
+    @travcond_TravelCondition nvarchar(1073741823),
+    @travcond_CancelCondition nvarchar(1073741823)
+)
+AS
+INSERT INTO istTravelCondition (travcond_SysActive, travcond_Name, travcond_TravelCondition, travcond_CancelCondition)
+VALUES (ISNULL(@travcond_SysActive, 1), @travcond_Name, @travcond_TravelCondition, @travcond_CancelCondition);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istTravelCondition.travcond_UniId, istTravelCondition.travcond_SysActive, istTravelCondition.travcond_Name, istTravelCondition.travcond_TravelCondition, istTravelCondition.travcond_CancelCondition
+FROM istTravelCondition
+WHERE (istTravelCondition.travcond_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istTravelConditionSP_Update
+(
+    @travcond_SysActive bit,
+    @travcond_Name nvarchar(50),
+    @travcond_TravelCondition nvarchar(1073741823),
+    @travcond_CancelCondition nvarchar(1073741823),
+    @Original_travcond_UniId int,
+    @travcond_UniId int = NULL
+)
+AS
+UPDATE istTravelCondition
+SET travcond_SysActive = ISNULL(@travcond_SysActive, 1),
+    travcond_Name = @travcond_Name,
+    travcond_TravelCondition = @travcond_TravelCondition,
+    travcond_CancelCondition = @travcond_CancelCondition
+WHERE (travcond_UniId = @Original_travcond_UniId);
+SELECT istTravelCondition.travcond_UniId, istTravelCondition.travcond_SysActive, istTravelCondition.travcond_Name, istTravelCondition.travcond_TravelCondition, istTravelCondition.travcond_CancelCondition
+FROM istTravelCondition
+WHERE (istTravelCondition.travcond_UniId = @Original_travcond_UniId)
+GO
+
+CREATE PROCEDURE dbo.istTravelConditionSP_Delete
+(
+    @Original_travcond_UniId int
+)
+AS
+UPDATE istTravelCondition SET travcond_SysActive = 0 WHERE (travcond_UniId = @Original_travcond_UniId)
+GO
+
+-- Airlines (daldelorAirline).
+
+IF OBJECT_ID('dbo.istAirline') IS NULL
+CREATE TABLE dbo.istAirline (
+    airline_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    airline_SysActive bit NOT NULL DEFAULT (1),
+    airline_Name nvarchar(50),
+    airline_BSPCode nvarchar(3),
+    airline_QUALARACode nvarchar(2),
+    airline_Important bit NOT NULL DEFAULT (0)
+)
+GO
+
+CREATE PROCEDURE dbo.istAirlineSP_Select
+AS
+SELECT istAirline.airline_UniId, istAirline.airline_SysActive, istAirline.airline_Name, istAirline.airline_BSPCode, istAirline.airline_QUALARACode, istAirline.airline_Important
+FROM istAirline
+WHERE istAirline.airline_SysActive = 1
+ORDER BY airline_Name
+GO
+
+CREATE PROCEDURE dbo.istAirlineSP_Update
+(
+    @airline_SysActive bit,
+    @airline_Name nvarchar(50),
+    @airline_BSPCode nvarchar(3),
+    @airline_QUALARACode nvarchar(2),
+    @airline_Important bit,
+    @Original_airline_UniId int,
+    @airline_UniId int = NULL
+)
+AS
+UPDATE istAirline
+SET airline_SysActive = ISNULL(@airline_SysActive, 1),
+    airline_Name = @airline_Name,
+    airline_BSPCode = @airline_BSPCode,
+    airline_QUALARACode = @airline_QUALARACode,
+    airline_Important = @airline_Important
+WHERE (airline_UniId = @Original_airline_UniId);
+SELECT istAirline.airline_UniId, istAirline.airline_SysActive, istAirline.airline_Name, istAirline.airline_BSPCode, istAirline.airline_QUALARACode, istAirline.airline_Important
+FROM istAirline
+WHERE (istAirline.airline_UniId = @Original_airline_UniId)
+GO
+
+-- Catalog types (the catalog screen's type list).
+
+IF OBJECT_ID('dbo.istCatalogType') IS NULL
+CREATE TABLE dbo.istCatalogType (
+    cattype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    cattype_SysActive bit NOT NULL DEFAULT (1),
+    cattype_Name nvarchar(50)
+)
+GO
+
+-- Catalogs (daldelorCatalog).
+
+IF OBJECT_ID('dbo.istCatalog') IS NULL
+CREATE TABLE dbo.istCatalog (
+    catalog_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    catalog_SysActive bit NOT NULL DEFAULT (1),
+    catalog_Name nvarchar(100),
+    catalog_Image image,
+    catalog_Code nvarchar(10),
+    catalog_DateFrom datetime,
+    catalog_DateTo datetime,
+    catalog_travcond_UniId int,
+    catalog_Active bit NOT NULL DEFAULT (0),
+    catalog_B2B bit NOT NULL DEFAULT (0),
+    catalog_B2C bit NOT NULL DEFAULT (0),
+    catalog_cattype_UniId int,
+    catalog_Realizable bit NOT NULL DEFAULT (0)
+)
+GO
+
+CREATE PROCEDURE dbo.istCatalogSP_Select
+AS
+SELECT istCatalog.catalog_UniId, istCatalog.catalog_SysActive, istCatalog.catalog_Name, istCatalog.catalog_Image, istCatalog.catalog_Code, istCatalog.catalog_DateFrom, istCatalog.catalog_DateTo, istCatalog.catalog_travcond_UniId, istCatalog.catalog_Active, istCatalog.catalog_B2B, istCatalog.catalog_B2C, istCatalog.catalog_cattype_UniId, istCatalog.catalog_Realizable
+FROM istCatalog
+WHERE istCatalog.catalog_SysActive = 1
+ORDER BY catalog_Name
+GO
+
+CREATE PROCEDURE dbo.istCatalogSP_Insert
+(
+    @catalog_SysActive bit,
+    @catalog_Name nvarchar(100),
+    @catalog_Image varbinary(max),
+    @catalog_Code nvarchar(10),
+    @catalog_DateFrom datetime,
+    @catalog_DateTo datetime,
+    @catalog_travcond_UniId int,
+    @catalog_Active bit,
+    @catalog_B2B bit,
+    @catalog_B2C bit,
+    @catalog_cattype_UniId int,
+    @catalog_Realizable bit
+)
+AS
+INSERT INTO istCatalog (catalog_SysActive, catalog_Name, catalog_Image, catalog_Code, catalog_DateFrom, catalog_DateTo, catalog_travcond_UniId, catalog_Active, catalog_B2B, catalog_B2C, catalog_cattype_UniId, catalog_Realizable)
+VALUES (ISNULL(@catalog_SysActive, 1), @catalog_Name, @catalog_Image, @catalog_Code, @catalog_DateFrom, @catalog_DateTo, @catalog_travcond_UniId, @catalog_Active, @catalog_B2B, @catalog_B2C, @catalog_cattype_UniId, @catalog_Realizable);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istCatalog.catalog_UniId, istCatalog.catalog_SysActive, istCatalog.catalog_Name, istCatalog.catalog_Image, istCatalog.catalog_Code, istCatalog.catalog_DateFrom, istCatalog.catalog_DateTo, istCatalog.catalog_travcond_UniId, istCatalog.catalog_Active, istCatalog.catalog_B2B, istCatalog.catalog_B2C, istCatalog.catalog_cattype_UniId, istCatalog.catalog_Realizable
+FROM istCatalog
+WHERE (istCatalog.catalog_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istCatalogSP_Update
+(
+    @catalog_SysActive bit,
+    @catalog_Name nvarchar(100),
+    @catalog_Image varbinary(max),
+    @catalog_Code nvarchar(10),
+    @catalog_DateFrom datetime,
+    @catalog_DateTo datetime,
+    @catalog_travcond_UniId int,
+    @Original_catalog_UniId int,
+    @catalog_UniId int = NULL,
+    @catalog_Active bit,
+    @catalog_B2B bit,
+    @catalog_B2C bit,
+    @catalog_cattype_UniId int,
+    @catalog_Realizable bit
+)
+AS
+UPDATE istCatalog
+SET catalog_SysActive = ISNULL(@catalog_SysActive, 1),
+    catalog_Name = @catalog_Name,
+    catalog_Image = @catalog_Image,
+    catalog_Code = @catalog_Code,
+    catalog_DateFrom = @catalog_DateFrom,
+    catalog_DateTo = @catalog_DateTo,
+    catalog_travcond_UniId = @catalog_travcond_UniId,
+    catalog_Active = @catalog_Active,
+    catalog_B2B = @catalog_B2B,
+    catalog_B2C = @catalog_B2C,
+    catalog_cattype_UniId = @catalog_cattype_UniId,
+    catalog_Realizable = @catalog_Realizable
+WHERE (catalog_UniId = @Original_catalog_UniId);
+SELECT istCatalog.catalog_UniId, istCatalog.catalog_SysActive, istCatalog.catalog_Name, istCatalog.catalog_Image, istCatalog.catalog_Code, istCatalog.catalog_DateFrom, istCatalog.catalog_DateTo, istCatalog.catalog_travcond_UniId, istCatalog.catalog_Active, istCatalog.catalog_B2B, istCatalog.catalog_B2C, istCatalog.catalog_cattype_UniId, istCatalog.catalog_Realizable
+FROM istCatalog
+WHERE (istCatalog.catalog_UniId = @Original_catalog_UniId)
+GO
+
+CREATE PROCEDURE dbo.istCatalogSP_Delete
+(
+    @Original_catalog_UniId int
+)
+AS
+UPDATE istCatalog SET catalog_SysActive = 0 WHERE (catalog_UniId = @Original_catalog_UniId)
+GO
+
+-- Airports (daldelorAirport). The screen narrows the list by code or name: @where is a condition that
+-- ends in AND.
+
+IF OBJECT_ID('dbo.istAirport') IS NULL
+CREATE TABLE dbo.istAirport (
+    airport_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    airport_SysActive bit NOT NULL DEFAULT (1),
+    airport_city_UniId int,
+    airport_Name nvarchar(200),
+    airport_Code nvarchar(10),
+    airport_Important bit NOT NULL DEFAULT (0)
+)
+GO
+
+CREATE PROCEDURE dbo.istAirportSP_Select
+(
+    @where nvarchar(1000) = ''
+)
+AS
+DECLARE @sql nvarchar(2000)
+SET @sql = 'SELECT istAirport.airport_UniId, istAirport.airport_SysActive, istAirport.airport_city_UniId, istAirport.airport_Name, istAirport.airport_Code, istAirport.airport_Important FROM istAirport WHERE ' + ISNULL(@where, '') + ' istAirport.airport_SysActive = 1 ORDER BY airport_Name'
+EXEC (@sql)
+GO
+
+CREATE PROCEDURE dbo.istAirportSP_Update
+(
+    @airport_SysActive bit,
+    @airport_city_UniId int,
+    @airport_Name nvarchar(200),
+    @airport_Code nvarchar(10),
+    @airport_Important bit,
+    @Original_airport_UniId int,
+    @airport_UniId int = NULL
+)
+AS
+UPDATE istAirport
+SET airport_SysActive = ISNULL(@airport_SysActive, 1),
+    airport_city_UniId = @airport_city_UniId,
+    airport_Name = @airport_Name,
+    airport_Code = @airport_Code,
+    airport_Important = @airport_Important
+WHERE (airport_UniId = @Original_airport_UniId);
+SELECT istAirport.airport_UniId, istAirport.airport_SysActive, istAirport.airport_city_UniId, istAirport.airport_Name, istAirport.airport_Code, istAirport.airport_Important
+FROM istAirport
+WHERE (istAirport.airport_UniId = @Original_airport_UniId)
+GO
+
+-- Continents and the country columns the country, region and accommodation screens read
+-- (daldelorCountry, daldelorRegion).
+
+IF OBJECT_ID('dbo.istContinent') IS NULL
+CREATE TABLE dbo.istContinent (
+    cont_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    cont_SysActive bit NOT NULL DEFAULT (1),
+    cont_Name nvarchar(100)
+)
+GO
+
+ALTER TABLE dbo.istCountry ADD country_cont_UniId int
+GO
+ALTER TABLE dbo.istCountry ADD country_EU bit NOT NULL DEFAULT (0)
+GO
+ALTER TABLE dbo.istCountry ADD country_TelPrefix nvarchar(10)
+GO
+ALTER TABLE dbo.istCountry ADD country_IsHungary bit NOT NULL DEFAULT (0)
+GO
+ALTER TABLE dbo.istCountry ADD country_Code nvarchar(10)
+GO
+ALTER TABLE dbo.istCountry ADD country_curr_UniId int
+GO
+
+CREATE PROCEDURE dbo.istCountrySP_Select
+AS
+SELECT istCountry.country_UniId, istCountry.country_SysActive, istCountry.country_NameHun, istCountry.country_cont_UniId, istCountry.country_EU, istCountry.country_TelPrefix, istCountry.country_IsHungary, istCountry.country_Code, istCountry.country_curr_UniId
+FROM istCountry
+WHERE istCountry.country_SysActive = 1
+ORDER BY country_NameHun
+GO
+
+-- Regions of the countries (daldelorRegion).
+
+IF OBJECT_ID('dbo.istRegion') IS NULL
+CREATE TABLE dbo.istRegion (
+    region_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    region_SysActive bit NOT NULL DEFAULT (1),
+    region_mitenia_UniId int,
+    region_Name nvarchar(100),
+    region_country_UniId int,
+    region_Code nvarchar(10)
+)
+GO
+
+CREATE PROCEDURE dbo.istRegionSP_Select
+AS
+SELECT istRegion.region_UniId, istRegion.region_SysActive, istRegion.region_mitenia_UniId, istRegion.region_Name, istRegion.region_country_UniId, istRegion.region_Code
+FROM istRegion
+WHERE istRegion.region_SysActive = 1
+ORDER BY region_Name
+GO
+
+-- Hungarian counties and the settlements (daldelorCity); a city's country comes through its region.
+
+IF OBJECT_ID('dbo.istCountyHUN') IS NULL
+CREATE TABLE dbo.istCountyHUN (
+    countyhun_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    countyhun_SysActive bit NOT NULL DEFAULT (1),
+    countyhun_Name nvarchar(100)
+)
+GO
+
+CREATE PROCEDURE dbo.istCitySP_Select
+AS
+SELECT istCity.city_UniId, istCity.city_SysActive, istCity.city_Name, istCity.city_PostCode, istCity.city_region_UniId, istCity.city_county_UniId, istCity.city_Hungarian, istCity.city_IATA, istRegion.region_country_UniId AS country_UniId
+FROM istCity LEFT OUTER JOIN istRegion ON istCity.city_region_UniId = istRegion.region_UniId
+WHERE istCity.city_SysActive = 1
+ORDER BY city_Name
+GO
+
+-- Head-count contingents (daldelorHeadCount).
+
+IF OBJECT_ID('dbo.istHeadCount') IS NULL
+CREATE TABLE dbo.istHeadCount (
+    headcount_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    headcount_SysActive bit NOT NULL DEFAULT (1),
+    headcount_Name nvarchar(50),
+    headcount_program_UniId int
+)
+GO
+
+CREATE PROCEDURE dbo.istHeadCountSP_Select
+AS
+SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name
+FROM istHeadCount
+WHERE istHeadCount.headcount_SysActive = 1
+ORDER BY headcount_Name
+GO
+
+CREATE PROCEDURE dbo.istHeadCountSP_Insert
+(
+    @headcount_SysActive bit,
+    @headcount_Name nvarchar(50)
+)
+AS
+INSERT INTO istHeadCount (headcount_SysActive, headcount_Name)
+VALUES (ISNULL(@headcount_SysActive, 1), @headcount_Name);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name
+FROM istHeadCount
+WHERE (istHeadCount.headcount_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istHeadCountSP_Update
+(
+    @headcount_SysActive bit,
+    @headcount_Name nvarchar(50),
+    @Original_headcount_UniId int,
+    @headcount_UniId int = NULL
+)
+AS
+UPDATE istHeadCount
+SET headcount_SysActive = ISNULL(@headcount_SysActive, 1),
+    headcount_Name = @headcount_Name
+WHERE (headcount_UniId = @Original_headcount_UniId);
+SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name
+FROM istHeadCount
+WHERE (istHeadCount.headcount_UniId = @Original_headcount_UniId)
+GO
+
+CREATE PROCEDURE dbo.istHeadCountSP_Delete
+(
+    @Original_headcount_UniId int
+)
+AS
+UPDATE istHeadCount SET headcount_SysActive = 0 WHERE (headcount_UniId = @Original_headcount_UniId)
+GO
