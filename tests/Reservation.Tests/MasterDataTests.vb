@@ -1,0 +1,70 @@
+Imports Xunit
+
+''' <summary>
+''' The reservation master-data screens against the SQL Server stand-in and database/330_reservation.sql:
+''' a new entry is saved through the screen's procedures and listed again; the airport list narrows by
+''' the code typed (the @where condition of istAirportSP_Select).
+''' </summary>
+<Collection("Globals")>
+Public Class MasterDataTests
+    Implements IDisposable
+
+    Private ReadOnly Sql As New SqlStandIn()
+    Private Screen As DataForm
+
+    Public Sub New()
+        CaltaVik.Globals.ConnectionString = Sql.ConnectionString
+        CaltaVik.Globals.Version = New Version(3, 0)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not IsNothing(Screen) Then
+            Screen.NoConfirmOnClose = True
+            Screen.Close()
+            Screen.Dispose()
+        End If
+        Sql.Dispose()
+    End Sub
+
+    Private Sub Open(ByVal f As DataForm)
+        Screen = f
+        Screen.Show()
+        Application.DoEvents()
+    End Sub
+
+    Private Sub Press(ByVal Type As NavigatorEventTypes, ByVal Button As NavigatorButtons)
+        Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(Type, Button))
+        Application.DoEvents()
+    End Sub
+
+    Private Function Field(ByVal Name As String) As Control
+        Return Screen.Controls.Find(Name, True)(0)
+    End Function
+
+    <Fact>
+    Public Sub NewMediumIsSavedAndListedAgain()
+        Open(New Reservation.daldelorMedia)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Field("c_media_Name").Text = "Rádió"
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Screen.NoConfirmOnClose = True
+        Screen.Close()
+        Open(New Reservation.daldelorMedia)
+        Assert.Equal(1, Screen.ParentTableCM.Count)
+        Assert.Equal("Rádió", CStr(Screen.ParentTableCM.Current("media_Name")))
+    End Sub
+
+    <Fact>
+    Public Sub AirportListNarrowsByTheCodeTyped()
+        Sql.Execute("INSERT INTO istAirport (airport_SysActive, airport_Name, airport_Code, airport_Important) VALUES (1, @p0, @p1, 1)", "Budapest Liszt Ferenc", "BUD")
+        Sql.Execute("INSERT INTO istAirport (airport_SysActive, airport_Name, airport_Code, airport_Important) VALUES (1, @p0, @p1, 1)", "Debrecen", "DEB")
+        Open(New Reservation.daldelorAirport)
+        Assert.Equal(2, Screen.ParentView.Count)
+        Field("c_airport_Code").Text = "DE"
+        Application.DoEvents()
+        Assert.Equal(1, Screen.ParentView.Count)
+        Assert.Equal("Debrecen", CStr(Screen.ParentView(0)("airport_Name")))
+    End Sub
+
+End Class
