@@ -19,9 +19,9 @@ Public Class daldelorInvoice
     Friend WithEvents c_inv_PostCode As System.Windows.Forms.TextBox
     Friend WithEvents c_inv_City As System.Windows.Forms.TextBox
     Friend WithEvents c_inv_Address As System.Windows.Forms.TextBox
-    Friend WithEvents d_inv_MakeOutDate As System.Windows.Forms.DateTimePicker
-    Friend WithEvents d_inv_FulFilmentDate As System.Windows.Forms.DateTimePicker
-    Friend WithEvents d_inv_DeadlineDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents d_inv_MakeOutDate As C1.Win.C1Input.C1DateEdit
+    Friend WithEvents d_inv_FulFilmentDate As C1.Win.C1Input.C1DateEdit
+    Friend WithEvents d_inv_DeadlineDate As C1.Win.C1Input.C1DateEdit
     Friend WithEvents inv_curr_UniId As System.Windows.Forms.ComboBox
     Friend WithEvents inv_paymode_UniId As System.Windows.Forms.ComboBox
     Friend WithEvents c_inv_CommentHeader As System.Windows.Forms.TextBox
@@ -83,9 +83,9 @@ Public Class daldelorInvoice
         Me.c_inv_PostCode = New System.Windows.Forms.TextBox
         Me.c_inv_City = New System.Windows.Forms.TextBox
         Me.c_inv_Address = New System.Windows.Forms.TextBox
-        Me.d_inv_MakeOutDate = New System.Windows.Forms.DateTimePicker
-        Me.d_inv_FulFilmentDate = New System.Windows.Forms.DateTimePicker
-        Me.d_inv_DeadlineDate = New System.Windows.Forms.DateTimePicker
+        Me.d_inv_MakeOutDate = New C1.Win.C1Input.C1DateEdit
+        Me.d_inv_FulFilmentDate = New C1.Win.C1Input.C1DateEdit
+        Me.d_inv_DeadlineDate = New C1.Win.C1Input.C1DateEdit
         Me.inv_curr_UniId = New System.Windows.Forms.ComboBox
         Me.inv_paymode_UniId = New System.Windows.Forms.ComboBox
         Me.c_inv_CommentHeader = New System.Windows.Forms.TextBox
@@ -141,8 +141,8 @@ Public Class daldelorInvoice
         Place(Me.n_inv_Price, "n_inv_Price", 472, 136, 120, "CONTROL")
         Me.n_inv_Price.ReadOnly = True
         Me.n_inv_Price.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        For Each d As System.Windows.Forms.DateTimePicker In New System.Windows.Forms.DateTimePicker() {Me.d_inv_MakeOutDate, Me.d_inv_FulFilmentDate, Me.d_inv_DeadlineDate}
-            d.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        For Each d As C1.Win.C1Input.C1DateEdit In New C1.Win.C1Input.C1DateEdit() {Me.d_inv_MakeOutDate, Me.d_inv_FulFilmentDate, Me.d_inv_DeadlineDate}
+            d.FormatType = C1.Win.C1Input.FormatTypeEnum.ShortDate
         Next
         Me.inv_client_UniId.DataSource = Me.InvoiceDS1.istClient
         Me.inv_client_UniId.DisplayMember = "client_Name"

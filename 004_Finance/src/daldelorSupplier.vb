@@ -21,9 +21,9 @@ Public Class daldelorSupplier
     Friend WithEvents c_supp_PostCode As System.Windows.Forms.TextBox
     Friend WithEvents c_supp_City As System.Windows.Forms.TextBox
     Friend WithEvents c_supp_Address As System.Windows.Forms.TextBox
-    Friend WithEvents d_supp_MakeOutDate As System.Windows.Forms.DateTimePicker
-    Friend WithEvents d_supp_FulFilmentDate As System.Windows.Forms.DateTimePicker
-    Friend WithEvents d_supp_DeadlineDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents d_supp_MakeOutDate As C1.Win.C1Input.C1DateEdit
+    Friend WithEvents d_supp_FulFilmentDate As C1.Win.C1Input.C1DateEdit
+    Friend WithEvents d_supp_DeadlineDate As C1.Win.C1Input.C1DateEdit
     Friend WithEvents supp_curr_UniId As System.Windows.Forms.ComboBox
     Friend WithEvents supp_paymode_UniId As System.Windows.Forms.ComboBox
     Friend WithEvents c_supp_CommentHeader As System.Windows.Forms.TextBox
@@ -114,9 +114,9 @@ Public Class daldelorSupplier
         Me.c_supp_PostCode = New System.Windows.Forms.TextBox
         Me.c_supp_City = New System.Windows.Forms.TextBox
         Me.c_supp_Address = New System.Windows.Forms.TextBox
-        Me.d_supp_MakeOutDate = New System.Windows.Forms.DateTimePicker
-        Me.d_supp_FulFilmentDate = New System.Windows.Forms.DateTimePicker
-        Me.d_supp_DeadlineDate = New System.Windows.Forms.DateTimePicker
+        Me.d_supp_MakeOutDate = New C1.Win.C1Input.C1DateEdit
+        Me.d_supp_FulFilmentDate = New C1.Win.C1Input.C1DateEdit
+        Me.d_supp_DeadlineDate = New C1.Win.C1Input.C1DateEdit
         Me.supp_curr_UniId = New System.Windows.Forms.ComboBox
         Me.supp_paymode_UniId = New System.Windows.Forms.ComboBox
         Me.c_supp_CommentHeader = New System.Windows.Forms.TextBox
@@ -175,8 +175,8 @@ Public Class daldelorSupplier
         AddLabel("Végösszeg", 380, 138)
         Place(Me.n_supp_Price, "n_supp_Price", 472, 136, 120, "INPUT", "Text", "supp_Price")
         Me.n_supp_Price.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        For Each d As System.Windows.Forms.DateTimePicker In New System.Windows.Forms.DateTimePicker() {Me.d_supp_MakeOutDate, Me.d_supp_FulFilmentDate, Me.d_supp_DeadlineDate}
-            d.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        For Each d As C1.Win.C1Input.C1DateEdit In New C1.Win.C1Input.C1DateEdit() {Me.d_supp_MakeOutDate, Me.d_supp_FulFilmentDate, Me.d_supp_DeadlineDate}
+            d.FormatType = C1.Win.C1Input.FormatTypeEnum.ShortDate
         Next
         '
         'DetailGrid
