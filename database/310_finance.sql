@@ -369,6 +369,540 @@ WHERE istTravelAgency.trag_SysActive = 1
 ORDER BY trag_Name
 GO
 
+-- Partners (daldelorClient): the screen adds its partner kind to the filter (@FilterSQL, AND ...).
+
+CREATE PROCEDURE dbo.istClientSP_Select
+(
+    @MaxRowsInPage int = NULL,
+    @CurrentPage int = NULL,
+    @ClientType int = NULL,
+    @FilterSQL nvarchar(300) = NULL
+)
+AS
+DECLARE @sql nvarchar(4000)
+SET @sql = N'SELECT istClient.* FROM istClient WHERE istClient.client_SysActive = 1 '  + CASE @ClientType WHEN 1 THEN N' AND client_Client = 1 ' WHEN 2 THEN N' AND client_Supplier = 1 ' ELSE N'' END + ISNULL(@FilterSQL, N'') + N' ORDER BY client_Name'
+EXEC sp_executesql @sql
+GO
+
+CREATE PROCEDURE dbo.istClientSP_Insert
+(
+    @client_TechId int,
+    @client_SysActive bit,
+    @client_office_TechId int,
+    @client_user_TechId int,
+    @client_clienttype_UniId int,
+    @client_country_UniId int,
+    @client_Name nvarchar(100),
+    @client_CompressedName nvarchar(100),
+    @client_Code nvarchar(10),
+    @client_Date datetime,
+    @client_KeepBookingClientCode nvarchar(20),
+    @client_Active bit,
+    @client_TAXNumber nvarchar(50),
+    @client_BankName nvarchar(50),
+    @client_Client bit,
+    @client_Supplier bit,
+    @client_ClientBookingCode nvarchar(10),
+    @client_SupplierBookingCode nvarchar(10),
+    @client_Organizer bit,
+    @client_Reseller bit,
+    @client_OrganizerAgent bit,
+    @client_OrganizerConsignee bit,
+    @client_ResellerAgent bit,
+    @client_ResellerConsignee bit,
+    @client_Representation bit,
+    @client_client_TechId int,
+    @client_Comment nvarchar(1000),
+    @client_trag_UniId int,
+    @client_B2C int,
+    @client_B2B int,
+    @client_OrganizerMixed bit,
+    @client_ResellerMixed bit,
+    @client_ContactName nvarchar(200),
+    @client_ContactPhone nvarchar(100),
+    @client_Delivered bit,
+    @client_airline_BSPCode nvarchar(3),
+    @client_PCC nvarchar(10),
+    @client_CustomDeadline bit,
+    @client_CustomDeadlineDays int,
+    @client_Guide nvarchar(100),
+    @client_airline_UniId int,
+    @clienttype_SysActive bit,
+    @clienttype_Name nvarchar(50)
+)
+AS
+INSERT INTO istClient (client_TechId, client_SysActive, client_office_TechId, client_user_TechId, client_clienttype_UniId, client_country_UniId, client_Name, client_CompressedName, client_Code, client_Date, client_KeepBookingClientCode, client_Active, client_TAXNumber, client_BankName, client_Client, client_Supplier, client_ClientBookingCode, client_SupplierBookingCode, client_Organizer, client_Reseller, client_OrganizerAgent, client_OrganizerConsignee, client_ResellerAgent, client_ResellerConsignee, client_Representation, client_client_TechId, client_Comment, client_trag_UniId, client_B2C, client_B2B, client_OrganizerMixed, client_ResellerMixed, client_ContactName, client_ContactPhone, client_Delivered, client_airline_BSPCode, client_PCC, client_CustomDeadline, client_CustomDeadlineDays, client_Guide, client_airline_UniId)
+VALUES (@client_TechId, ISNULL(@client_SysActive, 1), @client_office_TechId, @client_user_TechId, @client_clienttype_UniId, @client_country_UniId, @client_Name, @client_CompressedName, @client_Code, @client_Date, @client_KeepBookingClientCode, ISNULL(@client_Active, 0), @client_TAXNumber, @client_BankName, ISNULL(@client_Client, 0), ISNULL(@client_Supplier, 0), @client_ClientBookingCode, @client_SupplierBookingCode, ISNULL(@client_Organizer, 0), ISNULL(@client_Reseller, 0), ISNULL(@client_OrganizerAgent, 0), ISNULL(@client_OrganizerConsignee, 0), ISNULL(@client_ResellerAgent, 0), ISNULL(@client_ResellerConsignee, 0), ISNULL(@client_Representation, 0), @client_client_TechId, @client_Comment, @client_trag_UniId, @client_B2C, @client_B2B, ISNULL(@client_OrganizerMixed, 0), ISNULL(@client_ResellerMixed, 0), @client_ContactName, @client_ContactPhone, ISNULL(@client_Delivered, 0), @client_airline_BSPCode, @client_PCC, ISNULL(@client_CustomDeadline, 0), @client_CustomDeadlineDays, @client_Guide, @client_airline_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+UPDATE istClient SET client_TechId = client_UniId WHERE client_UniId = @NewId AND ISNULL(client_TechId, 0) = 0;
+SELECT istClient.*
+FROM istClient
+WHERE (istClient.client_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istClientSP_Update
+(
+    @client_TechId int,
+    @client_SysActive bit,
+    @client_office_TechId int,
+    @client_user_TechId int,
+    @client_clienttype_UniId int,
+    @client_country_UniId int,
+    @client_Name nvarchar(100),
+    @client_CompressedName nvarchar(100),
+    @client_Code nvarchar(10),
+    @client_Date datetime,
+    @client_KeepBookingClientCode nvarchar(20),
+    @client_Active bit,
+    @client_TAXNumber nvarchar(50),
+    @client_BankName nvarchar(50),
+    @client_Client bit,
+    @client_Supplier bit,
+    @client_ClientBookingCode nvarchar(10),
+    @client_SupplierBookingCode nvarchar(10),
+    @client_Organizer bit,
+    @client_Reseller bit,
+    @client_OrganizerAgent bit,
+    @client_OrganizerConsignee bit,
+    @client_ResellerAgent bit,
+    @client_ResellerConsignee bit,
+    @client_Representation bit,
+    @Original_client_UniId int,
+    @client_UniId int = NULL,
+    @client_client_TechId int,
+    @client_Comment nvarchar(1000),
+    @client_trag_UniId int,
+    @client_B2C int,
+    @client_B2B int,
+    @client_OrganizerMixed bit,
+    @client_ResellerMIxed bit,
+    @client_ContactName nvarchar(200),
+    @client_ContactPhone nvarchar(100),
+    @client_Delivered bit,
+    @client_airline_BSPCode nvarchar(3),
+    @client_PCC nvarchar(10),
+    @client_CustomDeadline bit,
+    @client_CustomDeadlineDays int,
+    @client_Guide nvarchar(100),
+    @client_airline_UniId int,
+    @clienttype_SysActive bit,
+    @clienttype_Name nvarchar(50),
+    @Original_clienttype_UniId int,
+    @clienttype_UniId int
+)
+AS
+UPDATE istClient
+SET client_TechId = @client_TechId,
+    client_SysActive = ISNULL(@client_SysActive, 1),
+    client_office_TechId = @client_office_TechId,
+    client_user_TechId = @client_user_TechId,
+    client_clienttype_UniId = @client_clienttype_UniId,
+    client_country_UniId = @client_country_UniId,
+    client_Name = @client_Name,
+    client_CompressedName = @client_CompressedName,
+    client_Code = @client_Code,
+    client_Date = @client_Date,
+    client_KeepBookingClientCode = @client_KeepBookingClientCode,
+    client_Active = ISNULL(@client_Active, 0),
+    client_TAXNumber = @client_TAXNumber,
+    client_BankName = @client_BankName,
+    client_Client = ISNULL(@client_Client, 0),
+    client_Supplier = ISNULL(@client_Supplier, 0),
+    client_ClientBookingCode = @client_ClientBookingCode,
+    client_SupplierBookingCode = @client_SupplierBookingCode,
+    client_Organizer = ISNULL(@client_Organizer, 0),
+    client_Reseller = ISNULL(@client_Reseller, 0),
+    client_OrganizerAgent = ISNULL(@client_OrganizerAgent, 0),
+    client_OrganizerConsignee = ISNULL(@client_OrganizerConsignee, 0),
+    client_ResellerAgent = ISNULL(@client_ResellerAgent, 0),
+    client_ResellerConsignee = ISNULL(@client_ResellerConsignee, 0),
+    client_Representation = ISNULL(@client_Representation, 0),
+    client_client_TechId = @client_client_TechId,
+    client_Comment = @client_Comment,
+    client_B2C = @client_B2C,
+    client_OrganizerMixed = ISNULL(@client_OrganizerMixed, 0),
+    client_ResellerMIxed = ISNULL(@client_ResellerMIxed, 0),
+    client_ContactName = @client_ContactName,
+    client_ContactPhone = @client_ContactPhone,
+    client_airline_BSPCode = @client_airline_BSPCode,
+    client_PCC = @client_PCC,
+    client_CustomDeadline = ISNULL(@client_CustomDeadline, 0),
+    client_CustomDeadlineDays = @client_CustomDeadlineDays,
+    client_Guide = @client_Guide,
+    client_airline_UniId = @client_airline_UniId
+WHERE (client_UniId = @Original_client_UniId);
+SELECT istClient.*
+FROM istClient
+WHERE (istClient.client_UniId = @Original_client_UniId)
+GO
+
+CREATE PROCEDURE dbo.istClientSP_Delete
+(
+    @Original_client_UniId int,
+    @Original_clienttype_UniId int
+)
+AS
+UPDATE istClient SET client_SysActive = 0 WHERE (client_UniId = @Original_client_UniId)
+GO
+
+-- Passengers and their profiles (daldelorPassenger), with the name of the passenger's firm.
+
+CREATE TABLE dbo.istPassenger (
+    pass_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    pass_TechId int,
+    pass_SysActive bit NOT NULL DEFAULT (1),
+    pass_Office_TechId int,
+    pass_User_TechId int,
+    pass_Code nvarchar(10),
+    pass_FirstName nvarchar(50),
+    pass_LastName nvarchar(50),
+    pass_MotherName nvarchar(50),
+    pass_Name nvarchar(150),
+    pass_CompressedName nvarchar(150),
+    pass_CertNumber nvarchar(20),
+    pass_CertFillOutDate datetime,
+    pass_CertExpDate datetime,
+    pass_Comment nvarchar(500),
+    pass_DateOfBirth datetime,
+    pass_Etiquette bit NOT NULL DEFAULT (0),
+    pass_Date datetime,
+    pass_Sex tinyint,
+    pass_Mister_UniId int,
+    pass_MembershipCard nvarchar(50),
+    pass_Media_UniId int,
+    pass_Child bit NOT NULL DEFAULT (0),
+    pass_Banned bit NOT NULL DEFAULT (0),
+    pass_FirstTripDate datetime,
+    pass_LastTripDate datetime,
+    pass_TripCount int,
+    pass_Client_TechId int,
+    pass_Price decimal(12,2),
+    pass_prefix_UniId int,
+    pass_client_TechId_Transfered int
+)
+GO
+
+CREATE PROCEDURE dbo.istPassengerSP_Select
+(
+    @MaxRowsInPage int = NULL,
+    @CurrentPage int = NULL
+)
+AS
+SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, client_Name
+FROM istPassenger
+LEFT OUTER JOIN istClient ON client_TechId = pass_Client_TechId AND client_SysActive = 1
+WHERE istPassenger.pass_SysActive = 1
+ORDER BY pass_Name
+GO
+
+CREATE PROCEDURE dbo.istPassengerSP_Insert
+(
+    @pass_TechId int,
+    @pass_SysActive bit,
+    @pass_Office_TechId int,
+    @pass_User_TechId int,
+    @pass_Code nvarchar(10),
+    @pass_FirstName nvarchar(50),
+    @pass_LastName nvarchar(50),
+    @pass_MotherName nvarchar(50),
+    @pass_Name nvarchar(150),
+    @pass_CompressedName nvarchar(150),
+    @pass_CertNumber nvarchar(20),
+    @pass_CertFillOutDate datetime,
+    @pass_CertExpDate datetime,
+    @pass_Comment nvarchar(500),
+    @pass_DateOfBirth datetime,
+    @pass_Etiquette bit,
+    @pass_Date datetime,
+    @pass_Sex tinyint,
+    @pass_Mister_UniId int,
+    @pass_MembershipCard nvarchar(50),
+    @pass_Media_UniId int,
+    @pass_Child bit,
+    @pass_Banned bit,
+    @pass_FirstTripDate datetime,
+    @pass_LastTripDate datetime,
+    @pass_TripCount int,
+    @pass_Client_TechId int,
+    @pass_Price decimal(12,2),
+    @pass_prefix_UniId int,
+    @pass_client_TechId_Transfered int
+)
+AS
+INSERT INTO istPassenger (pass_TechId, pass_SysActive, pass_Office_TechId, pass_User_TechId, pass_Code, pass_FirstName, pass_LastName, pass_MotherName, pass_Name, pass_CompressedName, pass_CertNumber, pass_CertFillOutDate, pass_CertExpDate, pass_Comment, pass_DateOfBirth, pass_Etiquette, pass_Date, pass_Sex, pass_Mister_UniId, pass_MembershipCard, pass_Media_UniId, pass_Child, pass_Banned, pass_FirstTripDate, pass_LastTripDate, pass_TripCount, pass_Client_TechId, pass_Price, pass_prefix_UniId, pass_client_TechId_Transfered)
+VALUES (@pass_TechId, ISNULL(@pass_SysActive, 1), @pass_Office_TechId, @pass_User_TechId, @pass_Code, @pass_FirstName, @pass_LastName, @pass_MotherName, @pass_Name, @pass_CompressedName, @pass_CertNumber, @pass_CertFillOutDate, @pass_CertExpDate, @pass_Comment, @pass_DateOfBirth, ISNULL(@pass_Etiquette, 0), @pass_Date, @pass_Sex, @pass_Mister_UniId, @pass_MembershipCard, @pass_Media_UniId, ISNULL(@pass_Child, 0), ISNULL(@pass_Banned, 0), @pass_FirstTripDate, @pass_LastTripDate, @pass_TripCount, @pass_Client_TechId, @pass_Price, @pass_prefix_UniId, @pass_client_TechId_Transfered);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+UPDATE istPassenger SET pass_TechId = pass_UniId WHERE pass_UniId = @NewId AND ISNULL(pass_TechId, 0) = 0;
+SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, client_Name
+FROM istPassenger
+LEFT OUTER JOIN istClient ON client_TechId = pass_Client_TechId AND client_SysActive = 1
+WHERE (istPassenger.pass_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istPassengerSP_Update
+(
+    @pass_TechId int,
+    @pass_SysActive bit,
+    @pass_Office_TechId int,
+    @pass_User_TechId int,
+    @pass_Code nvarchar(10),
+    @pass_FirstName nvarchar(50),
+    @pass_LastName nvarchar(50),
+    @pass_MotherName nvarchar(50),
+    @pass_Name nvarchar(150),
+    @pass_CompressedName nvarchar(150),
+    @pass_CertNumber nvarchar(20),
+    @pass_CertFillOutDate datetime,
+    @pass_CertExpDate datetime,
+    @pass_Comment nvarchar(500),
+    @pass_DateOfBirth datetime,
+    @pass_Etiquette bit,
+    @pass_Date datetime,
+    @pass_Sex tinyint,
+    @pass_Mister_UniId int,
+    @pass_MembershipCard nvarchar(50),
+    @pass_Media_UniId int,
+    @pass_Child bit,
+    @pass_Banned bit,
+    @pass_FirstTripDate datetime,
+    @pass_LastTripDate datetime,
+    @pass_TripCount int,
+    @pass_Client_TechId int,
+    @pass_Price decimal(12,2),
+    @Original_pass_UniId int,
+    @pass_UniId int = NULL,
+    @pass_prefix_UniId int,
+    @pass_client_TechId_Transfered int
+)
+AS
+UPDATE istPassenger
+SET pass_TechId = @pass_TechId,
+    pass_SysActive = ISNULL(@pass_SysActive, 1),
+    pass_Office_TechId = @pass_Office_TechId,
+    pass_User_TechId = @pass_User_TechId,
+    pass_Code = @pass_Code,
+    pass_FirstName = @pass_FirstName,
+    pass_LastName = @pass_LastName,
+    pass_MotherName = @pass_MotherName,
+    pass_Name = @pass_Name,
+    pass_CompressedName = @pass_CompressedName,
+    pass_CertNumber = @pass_CertNumber,
+    pass_CertFillOutDate = @pass_CertFillOutDate,
+    pass_CertExpDate = @pass_CertExpDate,
+    pass_Comment = @pass_Comment,
+    pass_DateOfBirth = @pass_DateOfBirth,
+    pass_Etiquette = ISNULL(@pass_Etiquette, 0),
+    pass_Date = @pass_Date,
+    pass_Sex = @pass_Sex,
+    pass_Mister_UniId = @pass_Mister_UniId,
+    pass_MembershipCard = @pass_MembershipCard,
+    pass_Media_UniId = @pass_Media_UniId,
+    pass_Child = ISNULL(@pass_Child, 0),
+    pass_Banned = ISNULL(@pass_Banned, 0),
+    pass_FirstTripDate = @pass_FirstTripDate,
+    pass_LastTripDate = @pass_LastTripDate,
+    pass_TripCount = @pass_TripCount,
+    pass_Client_TechId = @pass_Client_TechId,
+    pass_Price = @pass_Price,
+    pass_prefix_UniId = @pass_prefix_UniId,
+    pass_client_TechId_Transfered = @pass_client_TechId_Transfered
+WHERE (pass_UniId = @Original_pass_UniId);
+SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, client_Name
+FROM istPassenger
+LEFT OUTER JOIN istClient ON client_TechId = pass_Client_TechId AND client_SysActive = 1
+WHERE (istPassenger.pass_UniId = @Original_pass_UniId)
+GO
+
+CREATE PROCEDURE dbo.istPassengerSP_Delete
+(
+    @Original_pass_UniId int
+)
+AS
+UPDATE istPassenger SET pass_SysActive = 0 WHERE (pass_UniId = @Original_pass_UniId)
+GO
+
+CREATE TABLE dbo.istProfile (
+    prof_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    prof_pass_TechId int,
+    prof_profiletype_UniId int,
+    prof_Date datetime,
+    prof_Comment nvarchar(100)
+)
+GO
+
+CREATE PROCEDURE dbo.istProfileSP_Select
+(
+    @prof_pass_TechId int = NULL
+)
+AS
+SELECT istProfile.prof_pass_TechId, istProfile.prof_profiletype_UniId, istProfile.prof_Date, istProfile.prof_Comment
+FROM istProfile
+WHERE istProfile.prof_pass_TechId = @prof_pass_TechId
+GO
+
+CREATE PROCEDURE dbo.istProfileSP_Insert
+(
+    @prof_pass_TechId int,
+    @prof_profiletype_UniId int,
+    @prof_Date datetime,
+    @prof_Comment nvarchar(100)
+)
+AS
+INSERT INTO istProfile (prof_pass_TechId, prof_profiletype_UniId, prof_Date, prof_Comment)
+VALUES (@prof_pass_TechId, @prof_profiletype_UniId, @prof_Date, @prof_Comment);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istProfile.prof_pass_TechId, istProfile.prof_profiletype_UniId, istProfile.prof_Date, istProfile.prof_Comment
+FROM istProfile
+WHERE (istProfile.prof_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istProfileSP_Update
+(
+    @prof_pass_TechId int,
+    @prof_profiletype_UniId int,
+    @prof_Date datetime,
+    @prof_Comment nvarchar(100),
+    @Original_prof_pass_TechId int,
+    @Original_prof_profiletype_UniId int,
+    @Original_prof_UniId int
+)
+AS
+UPDATE istProfile
+SET prof_pass_TechId = @prof_pass_TechId,
+    prof_profiletype_UniId = @prof_profiletype_UniId,
+    prof_Date = @prof_Date,
+    prof_Comment = @prof_Comment
+WHERE (prof_UniId = @Original_prof_UniId);
+SELECT istProfile.prof_pass_TechId, istProfile.prof_profiletype_UniId, istProfile.prof_Date, istProfile.prof_Comment
+FROM istProfile
+WHERE (istProfile.prof_UniId = @Original_prof_UniId)
+GO
+
+CREATE PROCEDURE dbo.istProfileSP_Delete
+(
+    @Original_prof_pass_TechId int,
+    @Original_prof_profiletype_UniId int
+)
+AS
+DELETE FROM istProfile WHERE (prof_UniId = @Original_prof_UniId)
+GO
+
+-- Commission bands of one partner (daldelorBrokerageZone).
+
+CREATE TABLE dbo.istBrokerageZone (
+    brokzone_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    brokzone_SysActive bit NOT NULL DEFAULT (1),
+    brokzone_client_TechId int,
+    brokzone_Comission decimal(12,2),
+    brokzone_brokzonename_UniId int
+)
+GO
+
+CREATE PROCEDURE dbo.istBrokerageZoneSP_Select
+(
+    @client_TechId int = NULL
+)
+AS
+SELECT istBrokerageZone.brokzone_UniId, istBrokerageZone.brokzone_SysActive, istBrokerageZone.brokzone_client_TechId, istBrokerageZone.brokzone_Comission, istBrokerageZone.brokzone_brokzonename_UniId, brokzonename_Name, client_Name
+FROM istBrokerageZone
+LEFT OUTER JOIN istBrokerageZoneName ON brokzonename_UniId = brokzone_brokzonename_UniId
+LEFT OUTER JOIN istClient ON client_TechId = brokzone_client_TechId AND client_SysActive = 1
+WHERE istBrokerageZone.brokzone_SysActive = 1 AND istBrokerageZone.brokzone_client_TechId = @client_TechId
+GO
+
+CREATE PROCEDURE dbo.istBrokerageZoneSP_Insert
+(
+    @brokzone_SysActive bit,
+    @brokzone_client_TechId int,
+    @brokzone_Comission decimal(12,2),
+    @brokzone_brokzonename_UniId int
+)
+AS
+INSERT INTO istBrokerageZone (brokzone_SysActive, brokzone_client_TechId, brokzone_Comission, brokzone_brokzonename_UniId)
+VALUES (ISNULL(@brokzone_SysActive, 1), @brokzone_client_TechId, @brokzone_Comission, @brokzone_brokzonename_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istBrokerageZone.brokzone_UniId, istBrokerageZone.brokzone_SysActive, istBrokerageZone.brokzone_client_TechId, istBrokerageZone.brokzone_Comission, istBrokerageZone.brokzone_brokzonename_UniId, brokzonename_Name, client_Name
+FROM istBrokerageZone
+LEFT OUTER JOIN istBrokerageZoneName ON brokzonename_UniId = brokzone_brokzonename_UniId
+LEFT OUTER JOIN istClient ON client_TechId = brokzone_client_TechId AND client_SysActive = 1
+WHERE (istBrokerageZone.brokzone_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istBrokerageZoneSP_Update
+(
+    @brokzone_SysActive bit,
+    @brokzone_client_TechId int,
+    @brokzone_Comission decimal(12,2),
+    @brokzone_brokzonename_UniId int,
+    @Original_brokzone_UniId int
+)
+AS
+UPDATE istBrokerageZone
+SET brokzone_SysActive = ISNULL(@brokzone_SysActive, 1),
+    brokzone_client_TechId = @brokzone_client_TechId,
+    brokzone_Comission = @brokzone_Comission,
+    brokzone_brokzonename_UniId = @brokzone_brokzonename_UniId
+WHERE (brokzone_UniId = @Original_brokzone_UniId);
+SELECT istBrokerageZone.brokzone_UniId, istBrokerageZone.brokzone_SysActive, istBrokerageZone.brokzone_client_TechId, istBrokerageZone.brokzone_Comission, istBrokerageZone.brokzone_brokzonename_UniId, brokzonename_Name, client_Name
+FROM istBrokerageZone
+LEFT OUTER JOIN istBrokerageZoneName ON brokzonename_UniId = brokzone_brokzonename_UniId
+LEFT OUTER JOIN istClient ON client_TechId = brokzone_client_TechId AND client_SysActive = 1
+WHERE (istBrokerageZone.brokzone_UniId = @Original_brokzone_UniId)
+GO
+
+CREATE PROCEDURE dbo.istBrokerageZoneSP_Delete
+(
+    @Original_brokzone_UniId int
+)
+AS
+UPDATE istBrokerageZone SET brokzone_SysActive = 0 WHERE (brokzone_UniId = @Original_brokzone_UniId)
+GO
+
+-- List screen settings (daldelorListFormSettings).
+
+CREATE PROCEDURE dbo.istListFormSP_Select
+AS
+SELECT istListForm.listform_UniId, istListForm.listform_Name
+FROM istListForm
+ORDER BY listform_Name
+GO
+
+CREATE PROCEDURE dbo.istListFormColumnSP_Select
+(
+    @listformcolumn_listform_UniId int = NULL
+)
+AS
+SELECT istListFormColumn.listformcolumn_UniId, istListFormColumn.listformcolumn_listform_UniId, istListFormColumn.listformcolumn_Name, istListFormColumn.listformcolumn_Order, istListFormColumn.listformcolumn_Visible
+FROM istListFormColumn
+WHERE istListFormColumn.listformcolumn_listform_UniId = @listformcolumn_listform_UniId
+ORDER BY listformcolumn_Order
+GO
+
+CREATE PROCEDURE dbo.istListFormColumnSP_Update
+(
+    @listformcolumn_listform_UniId int,
+    @listformcolumn_Name nvarchar(50),
+    @listformcolumn_Order int,
+    @listformcolumn_Visible bit,
+    @Original_listformcolumn_UniId int,
+    @listformcolumn_UniId int = NULL
+)
+AS
+UPDATE istListFormColumn
+SET listformcolumn_listform_UniId = @listformcolumn_listform_UniId,
+    listformcolumn_Name = @listformcolumn_Name,
+    listformcolumn_Order = @listformcolumn_Order,
+    listformcolumn_Visible = ISNULL(@listformcolumn_Visible, 0)
+WHERE (listformcolumn_UniId = @Original_listformcolumn_UniId);
+SELECT istListFormColumn.listformcolumn_UniId, istListFormColumn.listformcolumn_listform_UniId, istListFormColumn.listformcolumn_Name, istListFormColumn.listformcolumn_Order, istListFormColumn.listformcolumn_Visible
+FROM istListFormColumn
+WHERE (istListFormColumn.listformcolumn_UniId = @Original_listformcolumn_UniId)
+GO
+
 -- Bookkeeping settings (daldelorSetBookKeeping; read by the bookkeeping export): one row of ledger numbers,
 -- register books and switches.
 CREATE TABLE dbo.istBookKeepingConfig (
@@ -700,6 +1234,62 @@ CREATE TABLE dbo.istClientProgType (
     cprogtype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     cprogtype_SysActive bit NOT NULL DEFAULT (1),
     cprogtype_Name nvarchar(50)
+)
+GO
+
+-- Lookup lists of the passenger and partner screens: forms of address, name prefixes, how the passenger
+-- heard of the agency, profile kinds, sexes, and the fields each screen requires.
+CREATE TABLE dbo.istMister (
+    mist_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    mist_SysActive bit NOT NULL DEFAULT (1),
+    mist_Name nvarchar(50)
+)
+GO
+
+CREATE TABLE dbo.istPrefix (
+    prefix_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    prefix_SysActive bit NOT NULL DEFAULT (1),
+    prefix_Name nvarchar(50)
+)
+GO
+
+CREATE TABLE dbo.istMedia (
+    media_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    media_SysActive bit NOT NULL DEFAULT (1),
+    media_Name nvarchar(50)
+)
+GO
+
+CREATE TABLE dbo.istProfileType (
+    profiletype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    profiletype_SysActive bit NOT NULL DEFAULT (1),
+    profiletype_Name nvarchar(50)
+)
+GO
+
+CREATE TABLE dbo.istSex (
+    sex_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    sex_Name nvarchar(20)
+)
+GO
+
+INSERT INTO istSex (sex_Name) VALUES ('Férfi')
+INSERT INTO istSex (sex_Name) VALUES ('Nő')
+GO
+
+CREATE TABLE dbo.istPassengerRequiredField (
+    passreqfield_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    passreqfield_SysActive bit NOT NULL DEFAULT (1),
+    passreqfield_Name nvarchar(50),
+    passreqfield_Value bit NOT NULL DEFAULT (0)
+)
+GO
+
+CREATE TABLE dbo.istClientRequiredField (
+    clientreqfield_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    clientreqfield_SysActive bit NOT NULL DEFAULT (1),
+    clientreqfield_Name nvarchar(50),
+    clientreqfield_Value bit NOT NULL DEFAULT (0)
 )
 GO
 
