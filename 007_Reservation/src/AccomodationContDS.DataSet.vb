@@ -537,11 +537,11 @@ Partial Public Class AccomodationContDS
         
         Private columnaccomcont_Free As Global.System.Data.DataColumn
         
+        Private columnaccomcont_accomroomtype_UniId As Global.System.Data.DataColumn
+        
         Private columnaccomcont_UniId As Global.System.Data.DataColumn
         
         Private columnaccomcont_SysActive As Global.System.Data.DataColumn
-        
-        Private columnaccomcont_AccomRoomType_UniId As Global.System.Data.DataColumn
         
         Private columnaccomcont_Amount As Global.System.Data.DataColumn
         
@@ -608,6 +608,12 @@ Partial Public Class AccomodationContDS
             End Get
         End Property
         
+        Friend ReadOnly Property accomcont_accomroomtype_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaccomcont_accomroomtype_UniId
+            End Get
+        End Property
+        
         Friend ReadOnly Property accomcont_UniIdColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnaccomcont_UniId
@@ -617,12 +623,6 @@ Partial Public Class AccomodationContDS
         Friend ReadOnly Property accomcont_SysActiveColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnaccomcont_SysActive
-            End Get
-        End Property
-        
-        Friend ReadOnly Property accomcont_AccomRoomType_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnaccomcont_AccomRoomType_UniId
             End Get
         End Property
         
@@ -754,9 +754,9 @@ Partial Public Class AccomodationContDS
         
         Friend Sub InitVars()
             Me.columnaccomcont_Free = MyBase.Columns("accomcont_Free")
+            Me.columnaccomcont_accomroomtype_UniId = MyBase.Columns("accomcont_accomroomtype_UniId")
             Me.columnaccomcont_UniId = MyBase.Columns("accomcont_UniId")
             Me.columnaccomcont_SysActive = MyBase.Columns("accomcont_SysActive")
-            Me.columnaccomcont_AccomRoomType_UniId = MyBase.Columns("accomcont_AccomRoomType_UniId")
             Me.columnaccomcont_Amount = MyBase.Columns("accomcont_Amount")
             Me.columnaccomcont_Booked = MyBase.Columns("accomcont_Booked")
             Me.columnaccomcont_Guarantee = MyBase.Columns("accomcont_Guarantee")
@@ -777,12 +777,12 @@ Partial Public Class AccomodationContDS
         Private Sub InitClass()
             Me.columnaccomcont_Free = New Global.System.Data.DataColumn("accomcont_Free", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomcont_Free)
+            Me.columnaccomcont_accomroomtype_UniId = New Global.System.Data.DataColumn("accomcont_accomroomtype_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaccomcont_accomroomtype_UniId)
             Me.columnaccomcont_UniId = New Global.System.Data.DataColumn("accomcont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomcont_UniId)
             Me.columnaccomcont_SysActive = New Global.System.Data.DataColumn("accomcont_SysActive", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomcont_SysActive)
-            Me.columnaccomcont_AccomRoomType_UniId = New Global.System.Data.DataColumn("accomcont_AccomRoomType_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnaccomcont_AccomRoomType_UniId)
             Me.columnaccomcont_Amount = New Global.System.Data.DataColumn("accomcont_Amount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomcont_Amount)
             Me.columnaccomcont_Booked = New Global.System.Data.DataColumn("accomcont_Booked", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -892,6 +892,19 @@ Partial Public Class AccomodationContDS
             End Set
         End Property
         
+        Public Property accomcont_accomroomtype_UniId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistAccomodationCont.accomcont_accomroomtype_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistAccomodationCont.accomcont_accomroomtype_UniIdColumn) = value
+            End Set
+        End Property
+        
         Public Property accomcont_UniId() As Integer
             Get
                 Return CType(Me(Me.tableistAccomodationCont.accomcont_UniIdColumn),Integer)
@@ -911,19 +924,6 @@ Partial Public Class AccomodationContDS
             End Get
             Set
                 Me(Me.tableistAccomodationCont.accomcont_SysActiveColumn) = value
-            End Set
-        End Property
-        
-        Public Property accomcont_AccomRoomType_UniId() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableistAccomodationCont.accomcont_AccomRoomType_UniIdColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistAccomodationCont.accomcont_AccomRoomType_UniIdColumn) = value
             End Set
         End Property
         
@@ -1130,20 +1130,20 @@ Partial Public Class AccomodationContDS
             Me(Me.tableistAccomodationCont.accomcont_FreeColumn) = Global.System.Convert.DBNull
         End Sub
         
+        Public Function Isaccomcont_accomroomtype_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistAccomodationCont.accomcont_accomroomtype_UniIdColumn)
+        End Function
+        
+        Public Sub Setaccomcont_accomroomtype_UniIdNull()
+            Me(Me.tableistAccomodationCont.accomcont_accomroomtype_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
         Public Function Isaccomcont_SysActiveNull() As Boolean
             Return Me.IsNull(Me.tableistAccomodationCont.accomcont_SysActiveColumn)
         End Function
         
         Public Sub Setaccomcont_SysActiveNull()
             Me(Me.tableistAccomodationCont.accomcont_SysActiveColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        Public Function Isaccomcont_AccomRoomType_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistAccomodationCont.accomcont_AccomRoomType_UniIdColumn)
-        End Function
-        
-        Public Sub Setaccomcont_AccomRoomType_UniIdNull()
-            Me(Me.tableistAccomodationCont.accomcont_AccomRoomType_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
         Public Function Isaccomcont_AmountNull() As Boolean

@@ -1116,6 +1116,8 @@ Partial Public Class AccomodationDS
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
+        Private columnaccomcont_accomroomtype_UniId As Global.System.Data.DataColumn
+        
         Private columnaccom_UniId As Global.System.Data.DataColumn
         
         Private columnaccom_SysActive As Global.System.Data.DataColumn
@@ -1172,6 +1174,12 @@ Partial Public Class AccomodationDS
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
+            End Get
+        End Property
+        
+        Friend ReadOnly Property accomcont_accomroomtype_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaccomcont_accomroomtype_UniId
             End Get
         End Property
         
@@ -1302,6 +1310,7 @@ Partial Public Class AccomodationDS
         End Function
         
         Friend Sub InitVars()
+            Me.columnaccomcont_accomroomtype_UniId = MyBase.Columns("accomcont_accomroomtype_UniId")
             Me.columnaccom_UniId = MyBase.Columns("accom_UniId")
             Me.columnaccom_SysActive = MyBase.Columns("accom_SysActive")
             Me.columnaccom_Name = MyBase.Columns("accom_Name")
@@ -1320,6 +1329,8 @@ Partial Public Class AccomodationDS
         End Sub
         
         Private Sub InitClass()
+            Me.columnaccomcont_accomroomtype_UniId = New Global.System.Data.DataColumn("accomcont_accomroomtype_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaccomcont_accomroomtype_UniId)
             Me.columnaccom_UniId = New Global.System.Data.DataColumn("accom_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccom_UniId)
             Me.columnaccom_SysActive = New Global.System.Data.DataColumn("accom_SysActive", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
@@ -1415,6 +1426,19 @@ Partial Public Class AccomodationDS
             MyBase.New(rb)
             Me.tableistAccomodation = CType(Me.Table,istAccomodationDataTable)
         End Sub
+        
+        Public Property accomcont_accomroomtype_UniId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistAccomodation.accomcont_accomroomtype_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistAccomodation.accomcont_accomroomtype_UniIdColumn) = value
+            End Set
+        End Property
         
         Public Property accom_UniId() As Integer
             Get
@@ -1606,6 +1630,14 @@ Partial Public Class AccomodationDS
                 Me(Me.tableistAccomodation.client_NameColumn) = value
             End Set
         End Property
+        
+        Public Function Isaccomcont_accomroomtype_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistAccomodation.accomcont_accomroomtype_UniIdColumn)
+        End Function
+        
+        Public Sub Setaccomcont_accomroomtype_UniIdNull()
+            Me(Me.tableistAccomodation.accomcont_accomroomtype_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
         
         Public Function Isaccom_SysActiveNull() As Boolean
             Return Me.IsNull(Me.tableistAccomodation.accom_SysActiveColumn)
@@ -1996,13 +2028,13 @@ Partial Public Class AccomodationDS
         
         Private columncity_UniId As Global.System.Data.DataColumn
         
-        Private columncity_Name As Global.System.Data.DataColumn
-        
-        Private columnregion_UniId As Global.System.Data.DataColumn
+        Private columncont_UniId As Global.System.Data.DataColumn
         
         Private columncountry_UniId As Global.System.Data.DataColumn
         
-        Private columncont_UniId As Global.System.Data.DataColumn
+        Private columnregion_UniId As Global.System.Data.DataColumn
+        
+        Private columncity_Name As Global.System.Data.DataColumn
         
         Friend Sub New()
             MyBase.New("istCity")
@@ -2039,15 +2071,9 @@ Partial Public Class AccomodationDS
             End Get
         End Property
         
-        Friend ReadOnly Property city_NameColumn() As Global.System.Data.DataColumn
+        Friend ReadOnly Property cont_UniIdColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columncity_Name
-            End Get
-        End Property
-        
-        Friend ReadOnly Property region_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnregion_UniId
+                Return Me.columncont_UniId
             End Get
         End Property
         
@@ -2057,9 +2083,15 @@ Partial Public Class AccomodationDS
             End Get
         End Property
         
-        Friend ReadOnly Property cont_UniIdColumn() As Global.System.Data.DataColumn
+        Friend ReadOnly Property region_UniIdColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columncont_UniId
+                Return Me.columnregion_UniId
+            End Get
+        End Property
+        
+        Friend ReadOnly Property city_NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncity_Name
             End Get
         End Property
         
@@ -2097,23 +2129,23 @@ Partial Public Class AccomodationDS
         
         Friend Sub InitVars()
             Me.columncity_UniId = MyBase.Columns("city_UniId")
-            Me.columncity_Name = MyBase.Columns("city_Name")
-            Me.columnregion_UniId = MyBase.Columns("region_UniId")
-            Me.columncountry_UniId = MyBase.Columns("country_UniId")
             Me.columncont_UniId = MyBase.Columns("cont_UniId")
+            Me.columncountry_UniId = MyBase.Columns("country_UniId")
+            Me.columnregion_UniId = MyBase.Columns("region_UniId")
+            Me.columncity_Name = MyBase.Columns("city_Name")
         End Sub
         
         Private Sub InitClass()
             Me.columncity_UniId = New Global.System.Data.DataColumn("city_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncity_UniId)
-            Me.columncity_Name = New Global.System.Data.DataColumn("city_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columncity_Name)
-            Me.columnregion_UniId = New Global.System.Data.DataColumn("region_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnregion_UniId)
-            Me.columncountry_UniId = New Global.System.Data.DataColumn("country_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columncountry_UniId)
             Me.columncont_UniId = New Global.System.Data.DataColumn("cont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncont_UniId)
+            Me.columncountry_UniId = New Global.System.Data.DataColumn("country_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncountry_UniId)
+            Me.columnregion_UniId = New Global.System.Data.DataColumn("region_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnregion_UniId)
+            Me.columncity_Name = New Global.System.Data.DataColumn("city_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncity_Name)
         End Sub
         
         Public Function NewistCityRow() As istCityRow
@@ -2189,29 +2221,16 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
-        Public Property city_Name() As String
+        Public Property cont_UniId() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableistCity.city_NameColumn),String)
+                    Return CType(Me(Me.tableistCity.cont_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableistCity.city_NameColumn) = value
-            End Set
-        End Property
-        
-        Public Property region_UniId() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableistCity.region_UniIdColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistCity.region_UniIdColumn) = value
+                Me(Me.tableistCity.cont_UniIdColumn) = value
             End Set
         End Property
         
@@ -2228,16 +2247,29 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
-        Public Property cont_UniId() As Integer
+        Public Property region_UniId() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableistCity.cont_UniIdColumn),Integer)
+                    Return CType(Me(Me.tableistCity.region_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableistCity.cont_UniIdColumn) = value
+                Me(Me.tableistCity.region_UniIdColumn) = value
+            End Set
+        End Property
+        
+        Public Property city_Name() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableistCity.city_NameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistCity.city_NameColumn) = value
             End Set
         End Property
         
@@ -2249,20 +2281,12 @@ Partial Public Class AccomodationDS
             Me(Me.tableistCity.city_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
-        Public Function Iscity_NameNull() As Boolean
-            Return Me.IsNull(Me.tableistCity.city_NameColumn)
+        Public Function Iscont_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistCity.cont_UniIdColumn)
         End Function
         
-        Public Sub Setcity_NameNull()
-            Me(Me.tableistCity.city_NameColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        Public Function Isregion_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistCity.region_UniIdColumn)
-        End Function
-        
-        Public Sub Setregion_UniIdNull()
-            Me(Me.tableistCity.region_UniIdColumn) = Global.System.Convert.DBNull
+        Public Sub Setcont_UniIdNull()
+            Me(Me.tableistCity.cont_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
         Public Function Iscountry_UniIdNull() As Boolean
@@ -2273,12 +2297,20 @@ Partial Public Class AccomodationDS
             Me(Me.tableistCity.country_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
-        Public Function Iscont_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistCity.cont_UniIdColumn)
+        Public Function Isregion_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistCity.region_UniIdColumn)
         End Function
         
-        Public Sub Setcont_UniIdNull()
-            Me(Me.tableistCity.cont_UniIdColumn) = Global.System.Convert.DBNull
+        Public Sub Setregion_UniIdNull()
+            Me(Me.tableistCity.region_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Iscity_NameNull() As Boolean
+            Return Me.IsNull(Me.tableistCity.city_NameColumn)
+        End Function
+        
+        Public Sub Setcity_NameNull()
+            Me(Me.tableistCity.city_NameColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class
@@ -2558,9 +2590,9 @@ Partial Public Class AccomodationDS
         
         Private columncountry_UniId As Global.System.Data.DataColumn
         
-        Private columncountry_NameHUN As Global.System.Data.DataColumn
-        
         Private columncont_UniId As Global.System.Data.DataColumn
+        
+        Private columncountry_NameHUN As Global.System.Data.DataColumn
         
         Friend Sub New()
             MyBase.New("istCountry")
@@ -2597,15 +2629,15 @@ Partial Public Class AccomodationDS
             End Get
         End Property
         
-        Friend ReadOnly Property country_NameHUNColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columncountry_NameHUN
-            End Get
-        End Property
-        
         Friend ReadOnly Property cont_UniIdColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncont_UniId
+            End Get
+        End Property
+        
+        Friend ReadOnly Property country_NameHUNColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncountry_NameHUN
             End Get
         End Property
         
@@ -2643,17 +2675,17 @@ Partial Public Class AccomodationDS
         
         Friend Sub InitVars()
             Me.columncountry_UniId = MyBase.Columns("country_UniId")
-            Me.columncountry_NameHUN = MyBase.Columns("country_NameHUN")
             Me.columncont_UniId = MyBase.Columns("cont_UniId")
+            Me.columncountry_NameHUN = MyBase.Columns("country_NameHUN")
         End Sub
         
         Private Sub InitClass()
             Me.columncountry_UniId = New Global.System.Data.DataColumn("country_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncountry_UniId)
-            Me.columncountry_NameHUN = New Global.System.Data.DataColumn("country_NameHUN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columncountry_NameHUN)
             Me.columncont_UniId = New Global.System.Data.DataColumn("cont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncont_UniId)
+            Me.columncountry_NameHUN = New Global.System.Data.DataColumn("country_NameHUN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncountry_NameHUN)
         End Sub
         
         Public Function NewistCountryRow() As istCountryRow
@@ -2729,19 +2761,6 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
-        Public Property country_NameHUN() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableistCountry.country_NameHUNColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistCountry.country_NameHUNColumn) = value
-            End Set
-        End Property
-        
         Public Property cont_UniId() As Integer
             Get
                 Try 
@@ -2755,6 +2774,19 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
+        Public Property country_NameHUN() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableistCountry.country_NameHUNColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistCountry.country_NameHUNColumn) = value
+            End Set
+        End Property
+        
         Public Function Iscountry_UniIdNull() As Boolean
             Return Me.IsNull(Me.tableistCountry.country_UniIdColumn)
         End Function
@@ -2763,20 +2795,20 @@ Partial Public Class AccomodationDS
             Me(Me.tableistCountry.country_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
-        Public Function Iscountry_NameHUNNull() As Boolean
-            Return Me.IsNull(Me.tableistCountry.country_NameHUNColumn)
-        End Function
-        
-        Public Sub Setcountry_NameHUNNull()
-            Me(Me.tableistCountry.country_NameHUNColumn) = Global.System.Convert.DBNull
-        End Sub
-        
         Public Function Iscont_UniIdNull() As Boolean
             Return Me.IsNull(Me.tableistCountry.cont_UniIdColumn)
         End Function
         
         Public Sub Setcont_UniIdNull()
             Me(Me.tableistCountry.cont_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Iscountry_NameHUNNull() As Boolean
+            Return Me.IsNull(Me.tableistCountry.country_NameHUNColumn)
+        End Function
+        
+        Public Sub Setcountry_NameHUNNull()
+            Me(Me.tableistCountry.country_NameHUNColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class
@@ -2823,11 +2855,11 @@ Partial Public Class AccomodationDS
         
         Private columnregion_UniId As Global.System.Data.DataColumn
         
-        Private columnregion_Name As Global.System.Data.DataColumn
+        Private columncont_UniId As Global.System.Data.DataColumn
         
         Private columncountry_UniId As Global.System.Data.DataColumn
         
-        Private columncont_UniId As Global.System.Data.DataColumn
+        Private columnregion_Name As Global.System.Data.DataColumn
         
         Friend Sub New()
             MyBase.New("istRegion")
@@ -2864,9 +2896,9 @@ Partial Public Class AccomodationDS
             End Get
         End Property
         
-        Friend ReadOnly Property region_NameColumn() As Global.System.Data.DataColumn
+        Friend ReadOnly Property cont_UniIdColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnregion_Name
+                Return Me.columncont_UniId
             End Get
         End Property
         
@@ -2876,9 +2908,9 @@ Partial Public Class AccomodationDS
             End Get
         End Property
         
-        Friend ReadOnly Property cont_UniIdColumn() As Global.System.Data.DataColumn
+        Friend ReadOnly Property region_NameColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columncont_UniId
+                Return Me.columnregion_Name
             End Get
         End Property
         
@@ -2916,20 +2948,20 @@ Partial Public Class AccomodationDS
         
         Friend Sub InitVars()
             Me.columnregion_UniId = MyBase.Columns("region_UniId")
-            Me.columnregion_Name = MyBase.Columns("region_Name")
-            Me.columncountry_UniId = MyBase.Columns("country_UniId")
             Me.columncont_UniId = MyBase.Columns("cont_UniId")
+            Me.columncountry_UniId = MyBase.Columns("country_UniId")
+            Me.columnregion_Name = MyBase.Columns("region_Name")
         End Sub
         
         Private Sub InitClass()
             Me.columnregion_UniId = New Global.System.Data.DataColumn("region_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnregion_UniId)
-            Me.columnregion_Name = New Global.System.Data.DataColumn("region_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnregion_Name)
-            Me.columncountry_UniId = New Global.System.Data.DataColumn("country_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columncountry_UniId)
             Me.columncont_UniId = New Global.System.Data.DataColumn("cont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncont_UniId)
+            Me.columncountry_UniId = New Global.System.Data.DataColumn("country_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncountry_UniId)
+            Me.columnregion_Name = New Global.System.Data.DataColumn("region_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnregion_Name)
         End Sub
         
         Public Function NewistRegionRow() As istRegionRow
@@ -3005,16 +3037,16 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
-        Public Property region_Name() As String
+        Public Property cont_UniId() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableistRegion.region_NameColumn),String)
+                    Return CType(Me(Me.tableistRegion.cont_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableistRegion.region_NameColumn) = value
+                Me(Me.tableistRegion.cont_UniIdColumn) = value
             End Set
         End Property
         
@@ -3031,16 +3063,16 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
-        Public Property cont_UniId() As Integer
+        Public Property region_Name() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableistRegion.cont_UniIdColumn),Integer)
+                    Return CType(Me(Me.tableistRegion.region_NameColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableistRegion.cont_UniIdColumn) = value
+                Me(Me.tableistRegion.region_NameColumn) = value
             End Set
         End Property
         
@@ -3052,12 +3084,12 @@ Partial Public Class AccomodationDS
             Me(Me.tableistRegion.region_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
-        Public Function Isregion_NameNull() As Boolean
-            Return Me.IsNull(Me.tableistRegion.region_NameColumn)
+        Public Function Iscont_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistRegion.cont_UniIdColumn)
         End Function
         
-        Public Sub Setregion_NameNull()
-            Me(Me.tableistRegion.region_NameColumn) = Global.System.Convert.DBNull
+        Public Sub Setcont_UniIdNull()
+            Me(Me.tableistRegion.cont_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
         Public Function Iscountry_UniIdNull() As Boolean
@@ -3068,12 +3100,12 @@ Partial Public Class AccomodationDS
             Me(Me.tableistRegion.country_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
-        Public Function Iscont_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistRegion.cont_UniIdColumn)
+        Public Function Isregion_NameNull() As Boolean
+            Return Me.IsNull(Me.tableistRegion.region_NameColumn)
         End Function
         
-        Public Sub Setcont_UniIdNull()
-            Me(Me.tableistRegion.cont_UniIdColumn) = Global.System.Convert.DBNull
+        Public Sub Setregion_NameNull()
+            Me(Me.tableistRegion.region_NameColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class

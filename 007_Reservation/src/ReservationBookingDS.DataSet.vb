@@ -1221,19 +1221,9 @@ Partial Public Class ReservationBookingDS
                 Return Me.Rows.Count
             End Get
         End Property
-        Friend ReadOnly Property accomcont_UniIdColumn() As Global.System.Data.DataColumn
+        Friend ReadOnly Property accomcont_selectedColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnaccomcont_UniId
-            End Get
-        End Property
-        Friend ReadOnly Property accomroomtype_accom_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnaccomroomtype_accom_UniId
-            End Get
-        End Property
-        Friend ReadOnly Property roomtype_NameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnroomtype_Name
+                Return Me.columnaccomcont_selected
             End Get
         End Property
         Friend ReadOnly Property accomcont_DateFromColumn() As Global.System.Data.DataColumn
@@ -1241,9 +1231,29 @@ Partial Public Class ReservationBookingDS
                 Return Me.columnaccomcont_DateFrom
             End Get
         End Property
+        Friend ReadOnly Property accomroomtype_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaccomroomtype_UniId
+            End Get
+        End Property
         Friend ReadOnly Property accomcont_DateToColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnaccomcont_DateTo
+            End Get
+        End Property
+        Friend ReadOnly Property accomroomtype_accom_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaccomroomtype_accom_UniId
+            End Get
+        End Property
+        Friend ReadOnly Property accomcont_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaccomcont_UniId
+            End Get
+        End Property
+        Friend ReadOnly Property roomtype_NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnroomtype_Name
             End Get
         End Property
         Friend ReadOnly Property accomcont_FreeColumn() As Global.System.Data.DataColumn
@@ -1256,19 +1266,9 @@ Partial Public Class ReservationBookingDS
                 Return Me.columnaccomcont_Guarantee
             End Get
         End Property
-        Friend ReadOnly Property accomcont_SelectedColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnaccomcont_Selected
-            End Get
-        End Property
         Friend ReadOnly Property accomcont_AmountColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnaccomcont_Amount
-            End Get
-        End Property
-        Friend ReadOnly Property accomroomtype_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnaccomroomtype_UniId
             End Get
         End Property
         Friend ReadOnly Property accomcont_FreeViewColumn() As Global.System.Data.DataColumn
@@ -3299,6 +3299,12 @@ Partial Public Class ReservationBookingDS
         
         Private columntransline_Number As Global.System.Data.DataColumn
         
+        Private columntransline_Back As Global.System.Data.DataColumn
+        
+        Private columntranscont_DateTimeFrom As Global.System.Data.DataColumn
+        
+        Private columntransline_There As Global.System.Data.DataColumn
+        
         Friend Sub New()
             MyBase.New("istTransportCont")
             Me.InitClass
@@ -3340,6 +3346,24 @@ Partial Public Class ReservationBookingDS
             End Get
         End Property
         
+        Friend ReadOnly Property transline_BackColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntransline_Back
+            End Get
+        End Property
+        
+        Friend ReadOnly Property transcont_DateTimeFromColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntranscont_DateTimeFrom
+            End Get
+        End Property
+        
+        Friend ReadOnly Property transline_ThereColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntransline_There
+            End Get
+        End Property
+        
         Public Default ReadOnly Property Item(ByVal index As Integer) As istTransportContRow
             Get
                 Return CType(Me.Rows(index),istTransportContRow)
@@ -3375,6 +3399,9 @@ Partial Public Class ReservationBookingDS
         Friend Sub InitVars()
             Me.columntranscont_FreeSpace = MyBase.Columns("transcont_FreeSpace")
             Me.columntransline_Number = MyBase.Columns("transline_Number")
+            Me.columntransline_Back = MyBase.Columns("transline_Back")
+            Me.columntranscont_DateTimeFrom = MyBase.Columns("transcont_DateTimeFrom")
+            Me.columntransline_There = MyBase.Columns("transline_There")
         End Sub
         
         Private Sub InitClass()
@@ -3382,6 +3409,12 @@ Partial Public Class ReservationBookingDS
             MyBase.Columns.Add(Me.columntranscont_FreeSpace)
             Me.columntransline_Number = New Global.System.Data.DataColumn("transline_Number", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntransline_Number)
+            Me.columntransline_Back = New Global.System.Data.DataColumn("transline_Back", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntransline_Back)
+            Me.columntranscont_DateTimeFrom = New Global.System.Data.DataColumn("transcont_DateTimeFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntranscont_DateTimeFrom)
+            Me.columntransline_There = New Global.System.Data.DataColumn("transline_There", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntransline_There)
         End Sub
         
         Public Function NewistTransportContRow() As istTransportContRow
@@ -3470,6 +3503,45 @@ Partial Public Class ReservationBookingDS
             End Set
         End Property
         
+        Public Property transline_Back() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableistTransportCont.transline_BackColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistTransportCont.transline_BackColumn) = value
+            End Set
+        End Property
+        
+        Public Property transcont_DateTimeFrom() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableistTransportCont.transcont_DateTimeFromColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistTransportCont.transcont_DateTimeFromColumn) = value
+            End Set
+        End Property
+        
+        Public Property transline_There() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableistTransportCont.transline_ThereColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistTransportCont.transline_ThereColumn) = value
+            End Set
+        End Property
+        
         Public Function Istranscont_FreeSpaceNull() As Boolean
             Return Me.IsNull(Me.tableistTransportCont.transcont_FreeSpaceColumn)
         End Function
@@ -3484,6 +3556,30 @@ Partial Public Class ReservationBookingDS
         
         Public Sub Settransline_NumberNull()
             Me(Me.tableistTransportCont.transline_NumberColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Istransline_BackNull() As Boolean
+            Return Me.IsNull(Me.tableistTransportCont.transline_BackColumn)
+        End Function
+        
+        Public Sub Settransline_BackNull()
+            Me(Me.tableistTransportCont.transline_BackColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Istranscont_DateTimeFromNull() As Boolean
+            Return Me.IsNull(Me.tableistTransportCont.transcont_DateTimeFromColumn)
+        End Function
+        
+        Public Sub Settranscont_DateTimeFromNull()
+            Me(Me.tableistTransportCont.transcont_DateTimeFromColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Istransline_ThereNull() As Boolean
+            Return Me.IsNull(Me.tableistTransportCont.transline_ThereColumn)
+        End Function
+        
+        Public Sub Settransline_ThereNull()
+            Me(Me.tableistTransportCont.transline_ThereColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class

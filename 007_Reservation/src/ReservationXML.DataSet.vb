@@ -1032,14 +1032,49 @@ Partial Public Class ReservationXML
                 Return Me.Rows.Count
             End Get
         End Property
-        Friend ReadOnly Property resdetcont_AmountColumn() As Global.System.Data.DataColumn
+        Friend ReadOnly Property resdetcont_UniIdColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnresdetcont_Amount
+                Return Me.columnresdetcont_UniId
+            End Get
+        End Property
+        Friend ReadOnly Property resdetcont_SysActiveColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresdetcont_SysActive
+            End Get
+        End Property
+        Friend ReadOnly Property resdetcont_resdet_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresdetcont_resdet_UniId
+            End Get
+        End Property
+        Friend ReadOnly Property resdetcont_transcont_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresdetcont_transcont_UniId
+            End Get
+        End Property
+        Friend ReadOnly Property resdetcont_transstage_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresdetcont_transstage_UniId
             End Get
         End Property
         Friend ReadOnly Property resdetcont_HeadCountColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnresdetcont_HeadCount
+            End Get
+        End Property
+        Friend ReadOnly Property resdetcont_accomcont_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresdetcont_accomcont_UniId
+            End Get
+        End Property
+        Friend ReadOnly Property resdetcont_AmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresdetcont_Amount
+            End Get
+        End Property
+        Friend ReadOnly Property resdetcont_headcont_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresdetcont_headcont_UniId
             End Get
         End Property
         Friend ReadOnly Property resdetcont_RequestColumn() As Global.System.Data.DataColumn
@@ -1060,41 +1095,6 @@ Partial Public Class ReservationXML
         Friend ReadOnly Property resdetcont_StatusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnresdetcont_Status
-            End Get
-        End Property
-        Friend ReadOnly Property resdetcont_SysActiveColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnresdetcont_SysActive
-            End Get
-        End Property
-        Friend ReadOnly Property resdetcont_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnresdetcont_UniId
-            End Get
-        End Property
-        Friend ReadOnly Property resdetcont_accomcont_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnresdetcont_accomcont_UniId
-            End Get
-        End Property
-        Friend ReadOnly Property resdetcont_headcont_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnresdetcont_headcont_UniId
-            End Get
-        End Property
-        Friend ReadOnly Property resdetcont_resdet_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnresdetcont_resdet_UniId
-            End Get
-        End Property
-        Friend ReadOnly Property resdetcont_transcont_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnresdetcont_transcont_UniId
-            End Get
-        End Property
-        Friend ReadOnly Property resdetcont_transstage_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnresdetcont_transstage_UniId
             End Get
         End Property
         Public Default ReadOnly Property Item(ByVal index As Integer) As istReservationDetailContRow
@@ -1118,25 +1118,39 @@ Partial Public Class ReservationXML
             Return New istReservationDetailContDataTable
         End Function
         Friend Sub InitVars()
-            Me.columnresdetcont_Amount = MyBase.Columns("resdetcont_Amount")
+            Me.columnresdetcont_UniId = MyBase.Columns("resdetcont_UniId")
+            Me.columnresdetcont_SysActive = MyBase.Columns("resdetcont_SysActive")
+            Me.columnresdetcont_resdet_UniId = MyBase.Columns("resdetcont_resdet_UniId")
+            Me.columnresdetcont_transcont_UniId = MyBase.Columns("resdetcont_transcont_UniId")
+            Me.columnresdetcont_transstage_UniId = MyBase.Columns("resdetcont_transstage_UniId")
             Me.columnresdetcont_HeadCount = MyBase.Columns("resdetcont_HeadCount")
+            Me.columnresdetcont_accomcont_UniId = MyBase.Columns("resdetcont_accomcont_UniId")
+            Me.columnresdetcont_Amount = MyBase.Columns("resdetcont_Amount")
+            Me.columnresdetcont_headcont_UniId = MyBase.Columns("resdetcont_headcont_UniId")
             Me.columnresdetcont_Request = MyBase.Columns("resdetcont_Request")
             Me.columnresdetcont_Requested = MyBase.Columns("resdetcont_Requested")
             Me.columnresdetcont_RowState = MyBase.Columns("resdetcont_RowState")
             Me.columnresdetcont_Status = MyBase.Columns("resdetcont_Status")
-            Me.columnresdetcont_SysActive = MyBase.Columns("resdetcont_SysActive")
-            Me.columnresdetcont_UniId = MyBase.Columns("resdetcont_UniId")
-            Me.columnresdetcont_accomcont_UniId = MyBase.Columns("resdetcont_accomcont_UniId")
-            Me.columnresdetcont_headcont_UniId = MyBase.Columns("resdetcont_headcont_UniId")
-            Me.columnresdetcont_resdet_UniId = MyBase.Columns("resdetcont_resdet_UniId")
-            Me.columnresdetcont_transcont_UniId = MyBase.Columns("resdetcont_transcont_UniId")
-            Me.columnresdetcont_transstage_UniId = MyBase.Columns("resdetcont_transstage_UniId")
         End Sub
         Private Sub InitClass()
-            Me.columnresdetcont_Amount = New Global.System.Data.DataColumn("resdetcont_Amount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnresdetcont_Amount)
+            Me.columnresdetcont_UniId = New Global.System.Data.DataColumn("resdetcont_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresdetcont_UniId)
+            Me.columnresdetcont_SysActive = New Global.System.Data.DataColumn("resdetcont_SysActive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresdetcont_SysActive)
+            Me.columnresdetcont_resdet_UniId = New Global.System.Data.DataColumn("resdetcont_resdet_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresdetcont_resdet_UniId)
+            Me.columnresdetcont_transcont_UniId = New Global.System.Data.DataColumn("resdetcont_transcont_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresdetcont_transcont_UniId)
+            Me.columnresdetcont_transstage_UniId = New Global.System.Data.DataColumn("resdetcont_transstage_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresdetcont_transstage_UniId)
             Me.columnresdetcont_HeadCount = New Global.System.Data.DataColumn("resdetcont_HeadCount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_HeadCount)
+            Me.columnresdetcont_accomcont_UniId = New Global.System.Data.DataColumn("resdetcont_accomcont_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresdetcont_accomcont_UniId)
+            Me.columnresdetcont_Amount = New Global.System.Data.DataColumn("resdetcont_Amount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresdetcont_Amount)
+            Me.columnresdetcont_headcont_UniId = New Global.System.Data.DataColumn("resdetcont_headcont_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresdetcont_headcont_UniId)
             Me.columnresdetcont_Request = New Global.System.Data.DataColumn("resdetcont_Request", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_Request)
             Me.columnresdetcont_Requested = New Global.System.Data.DataColumn("resdetcont_Requested", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -1145,20 +1159,6 @@ Partial Public Class ReservationXML
             MyBase.Columns.Add(Me.columnresdetcont_RowState)
             Me.columnresdetcont_Status = New Global.System.Data.DataColumn("resdetcont_Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_Status)
-            Me.columnresdetcont_SysActive = New Global.System.Data.DataColumn("resdetcont_SysActive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnresdetcont_SysActive)
-            Me.columnresdetcont_UniId = New Global.System.Data.DataColumn("resdetcont_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnresdetcont_UniId)
-            Me.columnresdetcont_accomcont_UniId = New Global.System.Data.DataColumn("resdetcont_accomcont_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnresdetcont_accomcont_UniId)
-            Me.columnresdetcont_headcont_UniId = New Global.System.Data.DataColumn("resdetcont_headcont_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnresdetcont_headcont_UniId)
-            Me.columnresdetcont_resdet_UniId = New Global.System.Data.DataColumn("resdetcont_resdet_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnresdetcont_resdet_UniId)
-            Me.columnresdetcont_transcont_UniId = New Global.System.Data.DataColumn("resdetcont_transcont_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnresdetcont_transcont_UniId)
-            Me.columnresdetcont_transstage_UniId = New Global.System.Data.DataColumn("resdetcont_transstage_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnresdetcont_transstage_UniId)
         End Sub
         Public Function NewistReservationDetailContRow() As istReservationDetailContRow
             Return CType(Me.NewRow,istReservationDetailContRow)
@@ -1212,16 +1212,68 @@ Partial Public Class ReservationXML
             Me.tableistReservationDetailCont = CType(Me.Table,istReservationDetailContDataTable)
         End Sub
         
-        Public Property resdetcont_Amount() As String
+        Public Property resdetcont_UniId() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_AmountColumn),String)
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_UniIdColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableistReservationDetailCont.resdetcont_AmountColumn) = value
+                Me(Me.tableistReservationDetailCont.resdetcont_UniIdColumn) = value
+            End Set
+        End Property
+        
+        Public Property resdetcont_SysActive() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_SysActiveColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationDetailCont.resdetcont_SysActiveColumn) = value
+            End Set
+        End Property
+        
+        Public Property resdetcont_resdet_UniId() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_resdet_UniIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationDetailCont.resdetcont_resdet_UniIdColumn) = value
+            End Set
+        End Property
+        
+        Public Property resdetcont_transcont_UniId() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_transcont_UniIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationDetailCont.resdetcont_transcont_UniIdColumn) = value
+            End Set
+        End Property
+        
+        Public Property resdetcont_transstage_UniId() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_transstage_UniIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationDetailCont.resdetcont_transstage_UniIdColumn) = value
             End Set
         End Property
         
@@ -1235,6 +1287,45 @@ Partial Public Class ReservationXML
             End Get
             Set
                 Me(Me.tableistReservationDetailCont.resdetcont_HeadCountColumn) = value
+            End Set
+        End Property
+        
+        Public Property resdetcont_accomcont_UniId() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_accomcont_UniIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationDetailCont.resdetcont_accomcont_UniIdColumn) = value
+            End Set
+        End Property
+        
+        Public Property resdetcont_Amount() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_AmountColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationDetailCont.resdetcont_AmountColumn) = value
+            End Set
+        End Property
+        
+        Public Property resdetcont_headcont_UniId() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_headcont_UniIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistReservationDetailCont.resdetcont_headcont_UniIdColumn) = value
             End Set
         End Property
         
@@ -1290,96 +1381,61 @@ Partial Public Class ReservationXML
             End Set
         End Property
         
-        Public Property resdetcont_SysActive() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_SysActiveColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistReservationDetailCont.resdetcont_SysActiveColumn) = value
-            End Set
-        End Property
+        Public Function Isresdetcont_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_UniIdColumn)
+        End Function
         
-        Public Property resdetcont_UniId() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_UniIdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistReservationDetailCont.resdetcont_UniIdColumn) = value
-            End Set
-        End Property
+        Public Sub Setresdetcont_UniIdNull()
+            Me(Me.tableistReservationDetailCont.resdetcont_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
         
-        Public Property resdetcont_accomcont_UniId() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_accomcont_UniIdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistReservationDetailCont.resdetcont_accomcont_UniIdColumn) = value
-            End Set
-        End Property
+        Public Function Isresdetcont_SysActiveNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_SysActiveColumn)
+        End Function
         
-        Public Property resdetcont_headcont_UniId() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_headcont_UniIdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistReservationDetailCont.resdetcont_headcont_UniIdColumn) = value
-            End Set
-        End Property
+        Public Sub Setresdetcont_SysActiveNull()
+            Me(Me.tableistReservationDetailCont.resdetcont_SysActiveColumn) = Global.System.Convert.DBNull
+        End Sub
         
-        Public Property resdetcont_resdet_UniId() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_resdet_UniIdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistReservationDetailCont.resdetcont_resdet_UniIdColumn) = value
-            End Set
-        End Property
+        Public Function Isresdetcont_resdet_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_resdet_UniIdColumn)
+        End Function
         
-        Public Property resdetcont_transcont_UniId() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_transcont_UniIdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistReservationDetailCont.resdetcont_transcont_UniIdColumn) = value
-            End Set
-        End Property
+        Public Sub Setresdetcont_resdet_UniIdNull()
+            Me(Me.tableistReservationDetailCont.resdetcont_resdet_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
         
-        Public Property resdetcont_transstage_UniId() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_transstage_UniIdColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistReservationDetailCont.resdetcont_transstage_UniIdColumn) = value
-            End Set
-        End Property
+        Public Function Isresdetcont_transcont_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_transcont_UniIdColumn)
+        End Function
+        
+        Public Sub Setresdetcont_transcont_UniIdNull()
+            Me(Me.tableistReservationDetailCont.resdetcont_transcont_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isresdetcont_transstage_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_transstage_UniIdColumn)
+        End Function
+        
+        Public Sub Setresdetcont_transstage_UniIdNull()
+            Me(Me.tableistReservationDetailCont.resdetcont_transstage_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isresdetcont_HeadCountNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_HeadCountColumn)
+        End Function
+        
+        Public Sub Setresdetcont_HeadCountNull()
+            Me(Me.tableistReservationDetailCont.resdetcont_HeadCountColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isresdetcont_accomcont_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_accomcont_UniIdColumn)
+        End Function
+        
+        Public Sub Setresdetcont_accomcont_UniIdNull()
+            Me(Me.tableistReservationDetailCont.resdetcont_accomcont_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
         
         Public Function Isresdetcont_AmountNull() As Boolean
             Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_AmountColumn)
@@ -1389,12 +1445,12 @@ Partial Public Class ReservationXML
             Me(Me.tableistReservationDetailCont.resdetcont_AmountColumn) = Global.System.Convert.DBNull
         End Sub
         
-        Public Function Isresdetcont_HeadCountNull() As Boolean
-            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_HeadCountColumn)
+        Public Function Isresdetcont_headcont_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_headcont_UniIdColumn)
         End Function
         
-        Public Sub Setresdetcont_HeadCountNull()
-            Me(Me.tableistReservationDetailCont.resdetcont_HeadCountColumn) = Global.System.Convert.DBNull
+        Public Sub Setresdetcont_headcont_UniIdNull()
+            Me(Me.tableistReservationDetailCont.resdetcont_headcont_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
         Public Function Isresdetcont_RequestNull() As Boolean
@@ -1427,62 +1483,6 @@ Partial Public Class ReservationXML
         
         Public Sub Setresdetcont_StatusNull()
             Me(Me.tableistReservationDetailCont.resdetcont_StatusColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        Public Function Isresdetcont_SysActiveNull() As Boolean
-            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_SysActiveColumn)
-        End Function
-        
-        Public Sub Setresdetcont_SysActiveNull()
-            Me(Me.tableistReservationDetailCont.resdetcont_SysActiveColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        Public Function Isresdetcont_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_UniIdColumn)
-        End Function
-        
-        Public Sub Setresdetcont_UniIdNull()
-            Me(Me.tableistReservationDetailCont.resdetcont_UniIdColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        Public Function Isresdetcont_accomcont_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_accomcont_UniIdColumn)
-        End Function
-        
-        Public Sub Setresdetcont_accomcont_UniIdNull()
-            Me(Me.tableistReservationDetailCont.resdetcont_accomcont_UniIdColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        Public Function Isresdetcont_headcont_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_headcont_UniIdColumn)
-        End Function
-        
-        Public Sub Setresdetcont_headcont_UniIdNull()
-            Me(Me.tableistReservationDetailCont.resdetcont_headcont_UniIdColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        Public Function Isresdetcont_resdet_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_resdet_UniIdColumn)
-        End Function
-        
-        Public Sub Setresdetcont_resdet_UniIdNull()
-            Me(Me.tableistReservationDetailCont.resdetcont_resdet_UniIdColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        Public Function Isresdetcont_transcont_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_transcont_UniIdColumn)
-        End Function
-        
-        Public Sub Setresdetcont_transcont_UniIdNull()
-            Me(Me.tableistReservationDetailCont.resdetcont_transcont_UniIdColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        Public Function Isresdetcont_transstage_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistReservationDetailCont.resdetcont_transstage_UniIdColumn)
-        End Function
-        
-        Public Sub Setresdetcont_transstage_UniIdNull()
-            Me(Me.tableistReservationDetailCont.resdetcont_transstage_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class

@@ -2094,16 +2094,40 @@ Partial Public Class TransportLineDS
     End Class
 
     Partial Public Class istTransportHeadCountRow
-        Public Property transcont_transline_UniId() As Integer
+        Public Property transheadcount_SysActive() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableistTransportHeadCount.transcont_transline_UniIdColumn),Integer)
+                    Return CType(Me(Me.tableistTransportHeadCount.transheadcount_SysActiveColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableistTransportHeadCount.transcont_transline_UniIdColumn) = value
+                Me(Me.tableistTransportHeadCount.transheadcount_SysActiveColumn) = value
+            End Set
+        End Property
+        Public Property transheadcount_transstage_UniId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistTransportHeadCount.transheadcount_transstage_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistTransportHeadCount.transheadcount_transstage_UniIdColumn) = value
+            End Set
+        End Property
+        Public Property transheadcount_transcont_UniId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistTransportHeadCount.transheadcount_transcont_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistTransportHeadCount.transheadcount_transcont_UniIdColumn) = value
             End Set
         End Property
         Public Property transheadcount_Booked() As Integer
@@ -2130,40 +2154,16 @@ Partial Public Class TransportLineDS
                 Me(Me.tableistTransportHeadCount.transheadcount_ExistColumn) = value
             End Set
         End Property
-        Public Property transheadcount_SysActive() As Boolean
+        Public Property transcont_transline_UniId() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableistTransportHeadCount.transheadcount_SysActiveColumn),Boolean)
+                    Return CType(Me(Me.tableistTransportHeadCount.transcont_transline_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableistTransportHeadCount.transheadcount_SysActiveColumn) = value
-            End Set
-        End Property
-        Public Property transheadcount_transcont_UniId() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableistTransportHeadCount.transheadcount_transcont_UniIdColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistTransportHeadCount.transheadcount_transcont_UniIdColumn) = value
-            End Set
-        End Property
-        Public Property transheadcount_transstage_UniId() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableistTransportHeadCount.transheadcount_transstage_UniIdColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistTransportHeadCount.transheadcount_transstage_UniIdColumn) = value
+                Me(Me.tableistTransportHeadCount.transcont_transline_UniIdColumn) = value
             End Set
         End Property
     End Class

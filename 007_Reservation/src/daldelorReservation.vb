@@ -59,7 +59,7 @@ Public Class daldelorReservation
         Me.res_client_TechId_TourOperator.Dock = System.Windows.Forms.DockStyle.Top
         Me.res_client_TechId_TourOperator.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.res_client_TechId_TourOperator.Name = "res_client_TechId_TourOperator"
-        Me.res_client_TechId_TourOperator.TabIndex = 1
+        Me.res_client_TechId_TourOperator.TabIndex = 0
         Me.res_client_TechId_TourOperator.Tag = "INPUT"
         Me.res_client_TechId_TourOperator.ValueMember = "client_TechId"
         '
@@ -69,7 +69,8 @@ Public Class daldelorReservation
         Me.ReservationGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ReservationGrid.Name = "ReservationGrid"
         Me.ReservationGrid.ReadOnly = True
-        Me.ReservationGrid.TabIndex = 0
+        Me.ReservationGrid.TabIndex = 1
+        Me.ReservationGrid.TabStop = False
         '
         'daldelorReservation
         '
