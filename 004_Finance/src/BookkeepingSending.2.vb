@@ -5,48 +5,20 @@ Partial Public MustInherit Class BookkeepingSending
 
 #Region " Constants "
 
-	Private Const SqlVevoiSzamla As String = "SELECT isvBookkeeping_Invoice.* " + _
-				"FROM isvBookkeeping_Invoice " + _
-				"WHERE (inv_Delivered = 0) AND (inv_MakeoutDate >= @DateFrom) AND (inv_MakeoutDate <= @DateTo) " + _
-				"AND (inv_Number LIKE @Type) /*AND (inv_inv_UniId_Storno=0)*/ ORDER BY inv_Number DESC"
 
 	''' <summary>
 	''' Advance invoices are filtered by fulfilment date, while customer invoices use the make-out
 	''' date.
 	''' </summary>
-	Private Const SqlElolegSzamla As String = "SELECT isvBookkeeping_Invoice.* " + _
-			"FROM isvBookkeeping_Invoice " + _
-			"WHERE (inv_Delivered = 0) AND (inv_FulFilmentDate >= @DateFrom) AND (inv_FulFilmentDate <= @DateTo) " + _
-			"AND (inv_Number LIKE @Type) /*AND (inv_inv_UniId_Storno=0)*/ ORDER BY inv_Number DESC"
 
-	Private Const SqlPenztar As String = "SELECT isvBookkeeping_CashReceipt.* " + _
-				"FROM isvBookkeeping_CashReceipt " + _
-				"WHERE cashrec_Delivered=0 AND (cashreg_InOut = @InOut) AND (cashrec_Date_Only >= @DateFrom) AND (cashrec_Date_Only <= @DateTo) " + _
-				"AND (cashreg_cashregtype_UniId = @Type) /*AND cashrec_Storno=0*/ ORDER BY cashrec_Number DESC"
 
 	''' <summary>
 	''' Bank receipts fall in the period by their bank receipt date, not by the receipt date used
 	''' for cash and card.
 	''' </summary>
-	Private Const SqlBank As String = "SELECT isvBookkeeping_CashReceipt.* " + _
-				"FROM isvBookkeeping_CashReceipt " + _
-				"WHERE cashrec_Delivered=0 AND (cashrec_BankReceiptDate >= @DateFrom) AND (cashrec_BankReceiptDate <= @DateTo) " + _
-				"AND (cashreg_cashregtype_UniId = @Type) ORDER BY cashrec_Number DESC"
 
-	Private Const SqlHitelkartyas As String = "SELECT isvBookkeeping_CashReceipt.* " + _
-				"FROM isvBookkeeping_CashReceipt " + _
-				"WHERE cashrec_Delivered=0 AND (cashrec_Date_Only >= @DateFrom) AND (cashrec_Date_Only <= @DateTo) " + _
-				"AND (cashreg_cashregtype_UniId = @Type) ORDER BY cashrec_Number DESC"
 
-	Private Const SqlBiztositas As String = "SELECT * FROM isvBookkeeping_InsuranceInvoice WHERE insinv_Delivered=0 " + _
-				"AND dbo.GetDateOnly(insinv_MakeOutDate)>=@DateFrom AND dbo.GetDateOnly(insinv_MakeOutDate)<=@DateTo /*AND insinv_Storno=0 AND insinv_StornoDate IS NULL*/"
 
-	Private Const SqlCenter As String = "SELECT istCenter.* FROM istCenter " + _
-							"WHERE (center_SysActive = 1)"
-	Private Const SqlClient As String = "SELECT * FROM istClient LEFT OUTER JOIN objAvail ON avail_ForeignTable = 'istClient' AND avail_ForeignId = client_TechId AND avail_Invoice = 1 AND avail_AvailType = 0 " + _
-			 "LEFT OUTER JOIN istCountry ON country_UniId=avail_Country AND country_SysActive=1 " + _
-			 "WHERE client_SysActive = 1 " + _
-			 "AND client_TechId=@client_TechId"
 
 #End Region
 

@@ -19,9 +19,6 @@ Partial Public MustInherit Class BookkeepingSending
 
 #Region "Könyvelési konfiguráció üzenetküldés a lezáráskor"
 
-    Private Const SqlBookkeepingCfg As String = _
-                            "SELECT istBookKeepingConfig.*" & _
-                            " FROM istBookKeepingConfig"
 
 #End Region
 
@@ -30,19 +27,6 @@ Partial Public MustInherit Class BookkeepingSending
     ''' The left joins keep a client with no invoice address, with null address and country
     ''' columns. The address filters sit in ON so they do not drop such clients.
     ''' </summary>
-    Private Const SqlClient As String = _
-        "SELECT *" & _
-        " FROM istClient" & _
-            " LEFT OUTER JOIN objAvail" & _
-            " ON avail_ForeignTable = 'istClient'" & _
-            " AND avail_ForeignId = client_TechId" & _
-            " AND avail_Invoice = 1" & _
-            " AND avail_AvailType = 0" & _
-            " LEFT OUTER JOIN istCountry" & _
-            " ON country_UniId=avail_Country" & _
-            " AND country_SysActive=1" & _
-        " WHERE client_SysActive = 1" & _
-            " AND client_TechId=@client_TechId"
 #End Region
 
 #Region "Könyvelendő tételek összegyűjtése"
@@ -56,19 +40,11 @@ Partial Public MustInherit Class BookkeepingSending
     ''' <summary>
     ''' A supplier counts as BSP generated if any istBSP row refers to it.
     ''' </summary>
-    Private Const SqlIsSupplierGeneratedFromBSP As String = _
-        "SELECT COUNT(*)" & _
-        " FROM istBSP" & _
-        " WHERE bsp_supp_UniId=@supp_UniId"
 
 #End Region
 
 #Region "Supplier Number querying"
 
-    Private Const SqlGetSupplierNumber As String = _
-        "SELECT supp_Number" & _
-        " FROM istSupplier" & _
-        " WHERE supp_UniId=@supp_UniId"
 #End Region
 
 #End Region

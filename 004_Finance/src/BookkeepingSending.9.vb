@@ -4,7 +4,6 @@ Imports System.Data.SqlClient
 Partial Public MustInherit Class BookkeepingSending
     Inherits CaltaVik.AbstractModel
 
-    Private Const SqlClient As String = "SELECT * FROM istClient LEFT OUTER JOIN objAvail ON avail_ForeignTable = 'istClient' AND avail_ForeignId = client_TechId AND avail_Invoice = 1 AND avail_AvailType = 0 LEFT OUTER JOIN istCountry ON country_UniId=avail_Country AND country_SysActive=1 WHERE client_SysActive = 1 AND client_TechId=@client_TechId"
 
     Private Structure ClosedElementType
         Dim Id As Integer

@@ -450,7 +450,7 @@ Partial Public MustInherit Class BookkeepingSending
     Protected FokonyviSzam2, Partneradoszam, Partneradoszam2, AdoszamEU, AdoszamHU, Partnercim, Megnevezes1, Megnevezes2, Partnerume, Mennyiseg As String
     Protected Egysegar As Decimal
     Protected AFAFokonyviszam As String
-    Protected AfaSzazalek, BizonylatOsszeg, SumOfVat, CheckOkSld As Decimal
+    Protected AfaSzazalek, BizonylatOsszeg, CheckOkSld As Decimal
     Protected ModositoOkirat, Partnerbanknev, PartnerBankszamszam, Korrresz As String
     Protected Icp_keletkezes, Icp_Meghatalmazas As DateTime
     Protected Malevfoko, BejegyzesDatuma, Telefon, Postacim As String
