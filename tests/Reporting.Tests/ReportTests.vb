@@ -1,0 +1,154 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Data.SqlClient
+Imports Xunit
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Namespace Global.Reporting.Tests
+
+    ''' <summary>The main window's logged-in user and viewed office, which the screens read from MdiParent.</summary>
+    Public Class MainWindow
+        Inherits CaltaVik.MainForm
+
+        Public Class User
+            Public TechId As Integer = 1
+        End Class
+
+        Public Shared User_Logged As New User
+        Public Shared User_View As New User
+        Public Shared OfficeTechId_View As Integer = 1
+    End Class
+
+    ''' <summary>
+    ''' The report wizard (Kimutatás tündér) and the favourite-report screen, opened in a main window as the
+    ''' superuser, against the SQL Server stand-in; the layout is the placeholder Reports\Jogcimek.rpt.
+    ''' </summary>
+    Public Class ReportTests
+        Implements IDisposable
+
+        Private ReadOnly Sql As New SqlStandIn()
+        Private ReadOnly Main As New MainWindow
+        ''' <summary>The message boxes and error reports shown, each answered with OK.</summary>
+        Private ReadOnly Shown As New List(Of String)
+        Private WithEvents Answer As New Timer
+
+        Public Sub New()
+            Answer.Interval = 200
+            Answer.Start()
+            Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
+            CaltaVik.Globals.MyDir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory).FullName.TrimEnd("/"c) & "\"
+            CaltaVik.Globals.ConnectionString = Sql.ConnectionString
+            CaltaVik.Globals.Version = New Version(3, 0)
+            CaltaVik.Globals.UserTechIdLogged = 1
+            CaltaVik.Globals.LoadPermissions(1)
+            Main.Show()
+        End Sub
+
+        Private Sub AnswerModal(ByVal sender As Object, ByVal e As System.EventArgs) Handles Answer.Tick
+            For Each f As Form In Application.OpenForms
+                If f.Modal AndAlso f.Visible Then
+                    Dim Text As String = f.Text
+                    For Each c As Control In f.Controls
+                        Text &= " " & c.Text
+                    Next
+                    For Each fi As FieldInfo In f.GetType.GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+                        If fi.FieldType Is GetType(String) Then Text &= " " & CStr(fi.GetValue(f))
+                    Next
+                    Shown.Add(Text)
+                    f.DialogResult = DialogResult.OK
+                    Exit For
+                End If
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Answer.Stop()
+            For Each f As Form In Main.MdiChildren
+                If TypeOf f Is CaltaVik.DataForm Then CType(f, CaltaVik.DataForm).NoConfirmOnClose = True
+                f.Close()
+            Next
+            Main.Dispose()
+            Sql.Dispose()
+        End Sub
+
+        Private Function Open(Of T As Form)(ByVal Screen As T) As T
+            Main.FormBirth(Screen, Nothing)
+            Application.DoEvents()
+            Return Screen
+        End Function
+
+        Private Shared Function Find(Of T As Control)(ByVal Parent As Control, ByVal Name As String) As T
+            Return CType(Parent.Controls.Find(Name, True)(0), T)
+        End Function
+
+        Private Shared Sub SelectReport(ByVal Tree As TreeView, ByVal rep_UniId As Integer)
+            For Each Category As TreeNode In Tree.Nodes
+                For Each Report As TreeNode In Category.Nodes
+                    If Report.Tag.ToString = rep_UniId.ToString Then Tree.SelectedNode = Report
+                Next
+            Next
+            Application.DoEvents()
+        End Sub
+
+        Private Function RunReport() As CaltaVik.daldelorPrintView
+            Dim Wizard As Reporting.daldelorReport = Open(New Reporting.daldelorReport)
+            SelectReport(Find(Of TreeView)(Wizard, "ReportTV"), 1)
+            Find(Of Button)(Wizard, "OKBTN").PerformClick()
+            Application.DoEvents()
+            For Each f As Form In Main.MdiChildren
+                If TypeOf f Is CaltaVik.daldelorPrintView Then Return CType(f, CaltaVik.daldelorPrintView)
+            Next
+            Assert.Equal("A megadott feltételeknek megfelelő adat nincs!", Wizard.ErrorProvider.GetError(Find(Of Button)(Wizard, "OKBTN")))
+            Return Nothing
+        End Function
+
+        <Fact>
+        Public Sub TheChosenReportOpensInThePrintViewWithItsData()
+            Sql.Execute("INSERT INTO istPretenceType (pretype_SysActive, pretype_Name) VALUES (1, @p0)", "Bevétel")
+            Sql.Execute("INSERT INTO istPretence (pretence_TechId, pretence_SysActive, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior) VALUES (1, 1, 1, @p0, @p1)", "Szállás", "9110")
+            Sql.Execute("INSERT INTO istPretence (pretence_TechId, pretence_SysActive, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior) VALUES (2, 0, 1, @p0, @p1)", "Régi", "9100")
+            Sql.Execute("INSERT INTO istPretence (pretence_TechId, pretence_SysActive, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior) VALUES (3, 1, 1, @p0, @p1)", "Repülőjegy", "9120")
+
+            Dim View As CaltaVik.daldelorPrintView = RunReport()
+
+            Assert.Empty(Shown)
+            Assert.NotNull(View)
+            Dim Data As Reporting.PrintViewDS = CType(GetType(CaltaVik.daldelorPrintView).GetField("_DataSet", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(View), Reporting.PrintViewDS)
+            Assert.Equal(2, Data.isvPretence.Count)
+            Assert.Equal("Repülőjegy", Data.isvPretence(0).pretence_Name)
+            Assert.Equal("Bevétel", Data.isvPretence(1).Tipus)
+        End Sub
+
+        <Fact>
+        Public Sub AReportWithoutDataOpensNoPrintView()
+            Assert.Null(RunReport())
+        End Sub
+
+        <Fact>
+        Public Sub AFavouriteAddedIsSavedAndListedInTheWizard()
+            Sql.Execute("INSERT INTO istReport (rep_repcat_UniId, rep_rule_UniId, rep_Name, rep_Desc, rep_ReportFileName, rep_ReportDSName) VALUES (1, 0, @p0, '', @p1, @p2)", "Foglalások listája", "Jogcimek.rpt", "PrintViewDS")
+            Sql.Execute("INSERT INTO istUserReport (userrep_user_TechId, userrep_rep_UniId) VALUES (1, 1)")
+            Dim Favourites As Reporting.daldelorUserReport = Open(New Reporting.daldelorUserReport)
+
+            Favourites.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN))
+            SelectReport(Find(Of TreeView)(Favourites, "ReportTV"), 2)
+            Find(Of Button)(Favourites, "AddReportButton").PerformClick()
+            Favourites.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
+            Application.DoEvents()
+
+            Using c As New SqlConnection(Sql.ConnectionString), cmd As New SqlCommand("SELECT COUNT(*) FROM istUserReport WHERE userrep_user_TechId = 1", c)
+                c.Open()
+                Assert.Equal(2, CInt(cmd.ExecuteScalar()))
+            End Using
+            Dim Wizard As Reporting.daldelorReport = Open(New Reporting.daldelorReport)
+            Dim Listed As TreeNode = Find(Of TreeView)(Wizard, "ReportTV").Nodes(0)
+            Assert.Equal("Kedvencek", Listed.Text)
+            Assert.Equal(2, Listed.Nodes.Count)
+            Assert.Equal("(Foglalások) Foglalások listája", Listed.Nodes(0).Text)
+            Assert.Equal("(Pénzügy) Jogcímek", Listed.Nodes(1).Text)
+        End Sub
+
+    End Class
+
+End Namespace
