@@ -831,3 +831,155 @@ CREATE PROCEDURE dbo.istHeadCountSP_Delete
 AS
 UPDATE istHeadCount SET headcount_SysActive = 0 WHERE (headcount_UniId = @Original_headcount_UniId)
 GO
+
+-- Transport types and lines, as far as the transport groups read them (daldelorTransportGroup).
+
+IF OBJECT_ID('dbo.istTransportType') IS NULL
+CREATE TABLE dbo.istTransportType (
+    transtype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    transtype_SysActive bit NOT NULL DEFAULT (1),
+    transtype_Name nvarchar(50)
+)
+GO
+
+IF OBJECT_ID('dbo.istTransportLine') IS NULL
+CREATE TABLE dbo.istTransportLine (
+    transline_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    transline_SysActive bit NOT NULL DEFAULT (1),
+    transline_transtype_UniId int,
+    transline_client_TechId int,
+    transline_Name nvarchar(50),
+    transline_Number nvarchar(20),
+    transline_Code nvarchar(20),
+    transline_Comment nvarchar(500),
+    transline_UseStageCont bit NOT NULL DEFAULT (0),
+    transline_Caption nvarchar(100),
+    transline_There bit NOT NULL DEFAULT (0),
+    transline_Back bit NOT NULL DEFAULT (0),
+    transline_Active bit NOT NULL DEFAULT (1)
+)
+GO
+
+-- Transport groups and the lines in them (daldelorTransportGroup).
+
+IF OBJECT_ID('dbo.istTransportGroup') IS NULL
+CREATE TABLE dbo.istTransportGroup (
+    transgroup_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    transgroup_SysActive bit NOT NULL DEFAULT (1),
+    transgroup_Name varchar(200)
+)
+GO
+
+CREATE PROCEDURE dbo.istTransportGroupSP_Select
+AS
+SELECT istTransportGroup.transgroup_UniId, istTransportGroup.transgroup_SysActive, istTransportGroup.transgroup_Name
+FROM istTransportGroup
+WHERE istTransportGroup.transgroup_SysActive = 1
+ORDER BY transgroup_Name
+GO
+
+CREATE PROCEDURE dbo.istTransportGroupSP_Insert
+(
+    @transgroup_SysActive bit,
+    @transgroup_Name varchar(200)
+)
+AS
+INSERT INTO istTransportGroup (transgroup_SysActive, transgroup_Name)
+VALUES (ISNULL(@transgroup_SysActive, 1), @transgroup_Name);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istTransportGroup.transgroup_UniId, istTransportGroup.transgroup_SysActive, istTransportGroup.transgroup_Name
+FROM istTransportGroup
+WHERE (istTransportGroup.transgroup_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istTransportGroupSP_Update
+(
+    @transgroup_SysActive bit,
+    @transgroup_Name varchar(200),
+    @Original_transgroup_UniId int,
+    @transgroup_UniId int = NULL
+)
+AS
+UPDATE istTransportGroup
+SET transgroup_SysActive = ISNULL(@transgroup_SysActive, 1),
+    transgroup_Name = @transgroup_Name
+WHERE (transgroup_UniId = @Original_transgroup_UniId);
+SELECT istTransportGroup.transgroup_UniId, istTransportGroup.transgroup_SysActive, istTransportGroup.transgroup_Name
+FROM istTransportGroup
+WHERE (istTransportGroup.transgroup_UniId = @Original_transgroup_UniId)
+GO
+
+CREATE PROCEDURE dbo.istTransportGroupSP_Delete
+(
+    @Original_transgroup_UniId int
+)
+AS
+UPDATE istTransportGroup SET transgroup_SysActive = 0 WHERE (transgroup_UniId = @Original_transgroup_UniId)
+GO
+
+IF OBJECT_ID('dbo.istTransportLineGroup') IS NULL
+CREATE TABLE dbo.istTransportLineGroup (
+    translinegroup_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    translinegroup_SysActive bit NOT NULL DEFAULT (1),
+    translinegroup_transline_UniId int,
+    translinegroup_transgroup_UniId int
+)
+GO
+
+CREATE PROCEDURE dbo.istTransportLineGroupSP_Select
+(
+    @translinegroup_transgroup_UniId int
+)
+AS
+SELECT istTransportLineGroup.translinegroup_UniId, istTransportLineGroup.translinegroup_SysActive, istTransportLineGroup.translinegroup_transline_UniId, istTransportLineGroup.translinegroup_transgroup_UniId,
+    istTransportLine.transline_Number, istTransportType.transtype_Name, istTransportLine.transline_Active
+FROM istTransportLineGroup
+    INNER JOIN istTransportLine ON istTransportLineGroup.translinegroup_transline_UniId = istTransportLine.transline_UniId
+    LEFT OUTER JOIN istTransportType ON istTransportLine.transline_transtype_UniId = istTransportType.transtype_UniId
+WHERE istTransportLineGroup.translinegroup_SysActive = 1 AND istTransportLineGroup.translinegroup_transgroup_UniId = @translinegroup_transgroup_UniId
+ORDER BY transline_Number
+GO
+
+CREATE PROCEDURE dbo.istTransportLineGroupSP_Insert
+(
+    @translinegroup_SysActive bit,
+    @translinegroup_transline_UniId int,
+    @translinegroup_transgroup_UniId int
+)
+AS
+INSERT INTO istTransportLineGroup (translinegroup_SysActive, translinegroup_transline_UniId, translinegroup_transgroup_UniId)
+VALUES (ISNULL(@translinegroup_SysActive, 1), @translinegroup_transline_UniId, @translinegroup_transgroup_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istTransportLineGroup.translinegroup_UniId, istTransportLineGroup.translinegroup_SysActive, istTransportLineGroup.translinegroup_transline_UniId, istTransportLineGroup.translinegroup_transgroup_UniId
+FROM istTransportLineGroup
+WHERE (istTransportLineGroup.translinegroup_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istTransportLineGroupSP_Update
+(
+    @translinegroup_SysActive bit,
+    @translinegroup_transline_UniId int,
+    @translinegroup_transgroup_UniId int,
+    @Original_translinegroup_UniId int,
+    @translinegroup_UniId int = NULL
+)
+AS
+UPDATE istTransportLineGroup
+SET translinegroup_SysActive = ISNULL(@translinegroup_SysActive, 1),
+    translinegroup_transline_UniId = @translinegroup_transline_UniId,
+    translinegroup_transgroup_UniId = @translinegroup_transgroup_UniId
+WHERE (translinegroup_UniId = @Original_translinegroup_UniId);
+SELECT istTransportLineGroup.translinegroup_UniId, istTransportLineGroup.translinegroup_SysActive, istTransportLineGroup.translinegroup_transline_UniId, istTransportLineGroup.translinegroup_transgroup_UniId
+FROM istTransportLineGroup
+WHERE (istTransportLineGroup.translinegroup_UniId = @Original_translinegroup_UniId)
+GO
+
+CREATE PROCEDURE dbo.istTransportLineGroupSP_Delete
+(
+    @Original_translinegroup_UniId int
+)
+AS
+UPDATE istTransportLineGroup SET translinegroup_SysActive = 0 WHERE (translinegroup_UniId = @Original_translinegroup_UniId)
+GO
