@@ -349,29 +349,6 @@ Partial Public Class FlightTicketDS
             Me.InitClass
         End Sub
         
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New(table.TableName)
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-            Me.DisplayExpression = table.DisplayExpression
-        End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
         Public Event isvFlightTicketRowChanged As isvFlightTicketRowChangeEventHandler
         
         Public Event isvFlightTicketRowChanging As isvFlightTicketRowChangeEventHandler
@@ -1049,18 +1026,6 @@ Partial Public Class FlightTicketDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvFlightTicketRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Public Delegate Sub isvFlightTicketRowChangeEventHandler(ByVal sender As Object, ByVal e As isvFlightTicketRowChangeEvent)
@@ -1197,29 +1162,6 @@ Partial Public Class FlightTicketDS
             MyBase.New("isvFlightTicketBSPlike")
             Me.InitClass
         End Sub
-        
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New(table.TableName)
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-            Me.DisplayExpression = table.DisplayExpression
-        End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event isvFlightTicketBSPlikeRowChanged As isvFlightTicketBSPlikeRowChangeEventHandler
         
@@ -1399,18 +1341,6 @@ Partial Public Class FlightTicketDS
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-        
-        Public ReadOnly Property Row() As isvFlightTicketBSPlikeRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
         
     End Class
     

@@ -14,7 +14,6 @@ Partial Public Class PrintViewDS
 
     Partial Public Class istCurrencyDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("istCurrency")
@@ -37,54 +36,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event istCurrencyRowChanged As istCurrencyRowChangeEventHandler
-        
-        Public Event istCurrencyRowChanging As istCurrencyRowChangeEventHandler
-        
-        Public Event istCurrencyRowDeleted As istCurrencyRowChangeEventHandler
-        
-        Public Event istCurrencyRowDeleting As istCurrencyRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As istCurrencyRow
-            Get
-                Return CType(Me.Rows(index),istCurrencyRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddistCurrencyRow(ByVal row As istCurrencyRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As istCurrencyDataTable = CType(MyBase.Clone,istCurrencyDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New istCurrencyDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewistCurrencyRow() As istCurrencyRow
-            Return CType(Me.NewRow,istCurrencyRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New istCurrencyRow(builder)
@@ -93,30 +49,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(istCurrencyRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent istCurrencyRowChanged(Me, New istCurrencyRowChangeEvent(CType(e.Row,istCurrencyRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent istCurrencyRowChanging(Me, New istCurrencyRowChangeEvent(CType(e.Row,istCurrencyRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent istCurrencyRowDeleted(Me, New istCurrencyRowChangeEvent(CType(e.Row,istCurrencyRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent istCurrencyRowDeleting(Me, New istCurrencyRowChangeEvent(CType(e.Row,istCurrencyRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveistCurrencyRow(ByVal row As istCurrencyRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -145,23 +77,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As istCurrencyRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvCashReceiptByOfficeCurrencyDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvCashReceiptByOfficeCurrency")
@@ -184,54 +103,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvCashReceiptByOfficeCurrencyRowChanged As isvCashReceiptByOfficeCurrencyRowChangeEventHandler
-        
-        Public Event isvCashReceiptByOfficeCurrencyRowChanging As isvCashReceiptByOfficeCurrencyRowChangeEventHandler
-        
-        Public Event isvCashReceiptByOfficeCurrencyRowDeleted As isvCashReceiptByOfficeCurrencyRowChangeEventHandler
-        
-        Public Event isvCashReceiptByOfficeCurrencyRowDeleting As isvCashReceiptByOfficeCurrencyRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvCashReceiptByOfficeCurrencyRow
-            Get
-                Return CType(Me.Rows(index),isvCashReceiptByOfficeCurrencyRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvCashReceiptByOfficeCurrencyRow(ByVal row As isvCashReceiptByOfficeCurrencyRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvCashReceiptByOfficeCurrencyDataTable = CType(MyBase.Clone,isvCashReceiptByOfficeCurrencyDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvCashReceiptByOfficeCurrencyDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvCashReceiptByOfficeCurrencyRow() As isvCashReceiptByOfficeCurrencyRow
-            Return CType(Me.NewRow,isvCashReceiptByOfficeCurrencyRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvCashReceiptByOfficeCurrencyRow(builder)
@@ -240,30 +116,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvCashReceiptByOfficeCurrencyRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvCashReceiptByOfficeCurrencyRowChanged(Me, New isvCashReceiptByOfficeCurrencyRowChangeEvent(CType(e.Row,isvCashReceiptByOfficeCurrencyRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvCashReceiptByOfficeCurrencyRowChanging(Me, New isvCashReceiptByOfficeCurrencyRowChangeEvent(CType(e.Row,isvCashReceiptByOfficeCurrencyRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvCashReceiptByOfficeCurrencyRowDeleted(Me, New isvCashReceiptByOfficeCurrencyRowChangeEvent(CType(e.Row,isvCashReceiptByOfficeCurrencyRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvCashReceiptByOfficeCurrencyRowDeleting(Me, New isvCashReceiptByOfficeCurrencyRowChangeEvent(CType(e.Row,isvCashReceiptByOfficeCurrencyRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvCashReceiptByOfficeCurrencyRow(ByVal row As isvCashReceiptByOfficeCurrencyRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -291,18 +143,6 @@ Partial Public Class PrintViewDS
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-        
-        Public ReadOnly Property Row() As isvCashReceiptByOfficeCurrencyRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
         
     End Class
     
@@ -458,13 +298,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event isvInvoiceVATRowChanged As isvInvoiceVATRowChangeEventHandler
         
@@ -864,28 +697,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvInvoiceVATRow
-            Get
-                Return CType(Me.Rows(index),isvInvoiceVATRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvInvoiceVATRow(ByVal row As isvInvoiceVATRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvInvoiceVATDataTable = CType(MyBase.Clone,isvInvoiceVATDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvInvoiceVATDataTable
         End Function
         
         Friend Sub InitVars()
@@ -970,18 +783,6 @@ Partial Public Class PrintViewDS
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-        
-        Public ReadOnly Property Row() As isvInvoiceVATRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
         
     End Class
     
@@ -1141,13 +942,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event isvSupplierVATRowChanged As isvSupplierVATRowChangeEventHandler
         
@@ -1472,23 +1266,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvSupplierVATRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class istVATDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("istVAT")
@@ -1511,54 +1292,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event istVATRowChanged As istVATRowChangeEventHandler
-        
-        Public Event istVATRowChanging As istVATRowChangeEventHandler
-        
-        Public Event istVATRowDeleted As istVATRowChangeEventHandler
-        
-        Public Event istVATRowDeleting As istVATRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As istVATRow
-            Get
-                Return CType(Me.Rows(index),istVATRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddistVATRow(ByVal row As istVATRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As istVATDataTable = CType(MyBase.Clone,istVATDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New istVATDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewistVATRow() As istVATRow
-            Return CType(Me.NewRow,istVATRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New istVATRow(builder)
@@ -1567,30 +1305,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(istVATRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent istVATRowChanged(Me, New istVATRowChangeEvent(CType(e.Row,istVATRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent istVATRowChanging(Me, New istVATRowChangeEvent(CType(e.Row,istVATRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent istVATRowDeleted(Me, New istVATRowChangeEvent(CType(e.Row,istVATRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent istVATRowDeleting(Me, New istVATRowChangeEvent(CType(e.Row,istVATRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveistVATRow(ByVal row As istVATRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -1619,23 +1333,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As istVATRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class istCurrencyRateDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("istCurrencyRate")
@@ -1658,54 +1359,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event istCurrencyRateRowChanged As istCurrencyRateRowChangeEventHandler
-        
-        Public Event istCurrencyRateRowChanging As istCurrencyRateRowChangeEventHandler
-        
-        Public Event istCurrencyRateRowDeleted As istCurrencyRateRowChangeEventHandler
-        
-        Public Event istCurrencyRateRowDeleting As istCurrencyRateRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As istCurrencyRateRow
-            Get
-                Return CType(Me.Rows(index),istCurrencyRateRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddistCurrencyRateRow(ByVal row As istCurrencyRateRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As istCurrencyRateDataTable = CType(MyBase.Clone,istCurrencyRateDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New istCurrencyRateDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewistCurrencyRateRow() As istCurrencyRateRow
-            Return CType(Me.NewRow,istCurrencyRateRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New istCurrencyRateRow(builder)
@@ -1714,30 +1372,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(istCurrencyRateRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent istCurrencyRateRowChanged(Me, New istCurrencyRateRowChangeEvent(CType(e.Row,istCurrencyRateRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent istCurrencyRateRowChanging(Me, New istCurrencyRateRowChangeEvent(CType(e.Row,istCurrencyRateRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent istCurrencyRateRowDeleted(Me, New istCurrencyRateRowChangeEvent(CType(e.Row,istCurrencyRateRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent istCurrencyRateRowDeleting(Me, New istCurrencyRateRowChangeEvent(CType(e.Row,istCurrencyRateRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveistCurrencyRateRow(ByVal row As istCurrencyRateRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -1766,23 +1400,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As istCurrencyRateRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class istUserDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("istUser")
@@ -1805,54 +1426,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event istUserRowChanged As istUserRowChangeEventHandler
-        
-        Public Event istUserRowChanging As istUserRowChangeEventHandler
-        
-        Public Event istUserRowDeleted As istUserRowChangeEventHandler
-        
-        Public Event istUserRowDeleting As istUserRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As istUserRow
-            Get
-                Return CType(Me.Rows(index),istUserRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddistUserRow(ByVal row As istUserRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As istUserDataTable = CType(MyBase.Clone,istUserDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New istUserDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewistUserRow() As istUserRow
-            Return CType(Me.NewRow,istUserRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New istUserRow(builder)
@@ -1861,30 +1439,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(istUserRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent istUserRowChanged(Me, New istUserRowChangeEvent(CType(e.Row,istUserRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent istUserRowChanging(Me, New istUserRowChangeEvent(CType(e.Row,istUserRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent istUserRowDeleted(Me, New istUserRowChangeEvent(CType(e.Row,istUserRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent istUserRowDeleting(Me, New istUserRowChangeEvent(CType(e.Row,istUserRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveistUserRow(ByVal row As istUserRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -1913,18 +1467,6 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As istUserRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvInvoiceFlightTicketDataTable
@@ -1949,13 +1491,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Friend ReadOnly Property LegitarsasagColumn() As Global.System.Data.DataColumn
             Get
@@ -2158,18 +1693,6 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvInvoiceFlightTicketRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvFlightTicketDataTable
@@ -2322,18 +1845,6 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvFlightTicketRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvStockOwnDataTable
@@ -2430,13 +1941,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event isvStockOwnRowChanged As isvStockOwnRowChangeEventHandler
         
@@ -2662,28 +2166,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvStockOwnRow
-            Get
-                Return CType(Me.Rows(index),isvStockOwnRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvStockOwnRow(ByVal row As isvStockOwnRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvStockOwnDataTable = CType(MyBase.Clone,isvStockOwnDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvStockOwnDataTable
         End Function
         
         Friend Sub InitVars()
@@ -2740,23 +2224,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvStockOwnRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvTransportContDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvTransportCont")
@@ -2779,54 +2250,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvTransportContRowChanged As isvTransportContRowChangeEventHandler
-        
-        Public Event isvTransportContRowChanging As isvTransportContRowChangeEventHandler
-        
-        Public Event isvTransportContRowDeleted As isvTransportContRowChangeEventHandler
-        
-        Public Event isvTransportContRowDeleting As isvTransportContRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvTransportContRow
-            Get
-                Return CType(Me.Rows(index),isvTransportContRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvTransportContRow(ByVal row As isvTransportContRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvTransportContDataTable = CType(MyBase.Clone,isvTransportContDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvTransportContDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvTransportContRow() As isvTransportContRow
-            Return CType(Me.NewRow,isvTransportContRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvTransportContRow(builder)
@@ -2835,30 +2263,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvTransportContRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvTransportContRowChanged(Me, New isvTransportContRowChangeEvent(CType(e.Row,isvTransportContRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvTransportContRowChanging(Me, New isvTransportContRowChangeEvent(CType(e.Row,isvTransportContRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvTransportContRowDeleted(Me, New isvTransportContRowChangeEvent(CType(e.Row,isvTransportContRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvTransportContRowDeleting(Me, New isvTransportContRowChangeEvent(CType(e.Row,isvTransportContRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvTransportContRow(ByVal row As isvTransportContRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -2886,18 +2290,6 @@ Partial Public Class PrintViewDS
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-        
-        Public ReadOnly Property Row() As isvTransportContRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
         
     End Class
     
@@ -2988,13 +2380,6 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
         Friend ReadOnly Property stockmove_UniIdColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnstockmove_UniId
@@ -3070,23 +2455,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvStockMoveRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvUserRulesDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvUserRules")
@@ -3109,54 +2481,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvUserRulesRowChanged As isvUserRulesRowChangeEventHandler
-        
-        Public Event isvUserRulesRowChanging As isvUserRulesRowChangeEventHandler
-        
-        Public Event isvUserRulesRowDeleted As isvUserRulesRowChangeEventHandler
-        
-        Public Event isvUserRulesRowDeleting As isvUserRulesRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvUserRulesRow
-            Get
-                Return CType(Me.Rows(index),isvUserRulesRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvUserRulesRow(ByVal row As isvUserRulesRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvUserRulesDataTable = CType(MyBase.Clone,isvUserRulesDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvUserRulesDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvUserRulesRow() As isvUserRulesRow
-            Return CType(Me.NewRow,isvUserRulesRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvUserRulesRow(builder)
@@ -3165,30 +2494,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvUserRulesRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvUserRulesRowChanged(Me, New isvUserRulesRowChangeEvent(CType(e.Row,isvUserRulesRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvUserRulesRowChanging(Me, New isvUserRulesRowChangeEvent(CType(e.Row,isvUserRulesRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvUserRulesRowDeleted(Me, New isvUserRulesRowChangeEvent(CType(e.Row,isvUserRulesRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvUserRulesRowDeleting(Me, New isvUserRulesRowChangeEvent(CType(e.Row,isvUserRulesRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvUserRulesRow(ByVal row As isvUserRulesRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -3216,18 +2521,6 @@ Partial Public Class PrintViewDS
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-        
-        Public ReadOnly Property Row() As isvUserRulesRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
         
     End Class
     
@@ -3393,13 +2686,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event isvListForm_ClientRowChanged As isvListForm_ClientRowChangeEventHandler
         
@@ -3829,28 +3115,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvListForm_ClientRow
-            Get
-                Return CType(Me.Rows(index),isvListForm_ClientRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvListForm_ClientRow(ByVal row As isvListForm_ClientRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvListForm_ClientDataTable = CType(MyBase.Clone,isvListForm_ClientDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvListForm_ClientDataTable
         End Function
         
         Friend Sub InitVars()
@@ -3941,23 +3207,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvListForm_ClientRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvTokenDetailDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvTokenDetail")
@@ -3980,54 +3233,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvTokenDetailRowChanged As isvTokenDetailRowChangeEventHandler
-        
-        Public Event isvTokenDetailRowChanging As isvTokenDetailRowChangeEventHandler
-        
-        Public Event isvTokenDetailRowDeleted As isvTokenDetailRowChangeEventHandler
-        
-        Public Event isvTokenDetailRowDeleting As isvTokenDetailRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvTokenDetailRow
-            Get
-                Return CType(Me.Rows(index),isvTokenDetailRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvTokenDetailRow(ByVal row As isvTokenDetailRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvTokenDetailDataTable = CType(MyBase.Clone,isvTokenDetailDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvTokenDetailDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvTokenDetailRow() As isvTokenDetailRow
-            Return CType(Me.NewRow,isvTokenDetailRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvTokenDetailRow(builder)
@@ -4036,30 +3246,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvTokenDetailRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvTokenDetailRowChanged(Me, New isvTokenDetailRowChangeEvent(CType(e.Row,isvTokenDetailRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvTokenDetailRowChanging(Me, New isvTokenDetailRowChangeEvent(CType(e.Row,isvTokenDetailRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvTokenDetailRowDeleted(Me, New isvTokenDetailRowChangeEvent(CType(e.Row,isvTokenDetailRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvTokenDetailRowDeleting(Me, New isvTokenDetailRowChangeEvent(CType(e.Row,isvTokenDetailRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvTokenDetailRow(ByVal row As isvTokenDetailRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -4088,23 +3274,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvTokenDetailRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvAccountVista_CustomerDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvAccountVista_Customer")
@@ -4127,54 +3300,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvAccountVista_CustomerRowChanged As isvAccountVista_CustomerRowChangeEventHandler
-        
-        Public Event isvAccountVista_CustomerRowChanging As isvAccountVista_CustomerRowChangeEventHandler
-        
-        Public Event isvAccountVista_CustomerRowDeleted As isvAccountVista_CustomerRowChangeEventHandler
-        
-        Public Event isvAccountVista_CustomerRowDeleting As isvAccountVista_CustomerRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvAccountVista_CustomerRow
-            Get
-                Return CType(Me.Rows(index),isvAccountVista_CustomerRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvAccountVista_CustomerRow(ByVal row As isvAccountVista_CustomerRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvAccountVista_CustomerDataTable = CType(MyBase.Clone,isvAccountVista_CustomerDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvAccountVista_CustomerDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvAccountVista_CustomerRow() As isvAccountVista_CustomerRow
-            Return CType(Me.NewRow,isvAccountVista_CustomerRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvAccountVista_CustomerRow(builder)
@@ -4183,30 +3313,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvAccountVista_CustomerRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvAccountVista_CustomerRowChanged(Me, New isvAccountVista_CustomerRowChangeEvent(CType(e.Row,isvAccountVista_CustomerRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvAccountVista_CustomerRowChanging(Me, New isvAccountVista_CustomerRowChangeEvent(CType(e.Row,isvAccountVista_CustomerRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvAccountVista_CustomerRowDeleted(Me, New isvAccountVista_CustomerRowChangeEvent(CType(e.Row,isvAccountVista_CustomerRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvAccountVista_CustomerRowDeleting(Me, New isvAccountVista_CustomerRowChangeEvent(CType(e.Row,isvAccountVista_CustomerRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvAccountVista_CustomerRow(ByVal row As isvAccountVista_CustomerRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -4235,23 +3341,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvAccountVista_CustomerRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvAccountVista_SupplierDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvAccountVista_Supplier")
@@ -4274,54 +3367,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvAccountVista_SupplierRowChanged As isvAccountVista_SupplierRowChangeEventHandler
-        
-        Public Event isvAccountVista_SupplierRowChanging As isvAccountVista_SupplierRowChangeEventHandler
-        
-        Public Event isvAccountVista_SupplierRowDeleted As isvAccountVista_SupplierRowChangeEventHandler
-        
-        Public Event isvAccountVista_SupplierRowDeleting As isvAccountVista_SupplierRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvAccountVista_SupplierRow
-            Get
-                Return CType(Me.Rows(index),isvAccountVista_SupplierRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvAccountVista_SupplierRow(ByVal row As isvAccountVista_SupplierRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvAccountVista_SupplierDataTable = CType(MyBase.Clone,isvAccountVista_SupplierDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvAccountVista_SupplierDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvAccountVista_SupplierRow() As isvAccountVista_SupplierRow
-            Return CType(Me.NewRow,isvAccountVista_SupplierRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvAccountVista_SupplierRow(builder)
@@ -4330,30 +3380,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvAccountVista_SupplierRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvAccountVista_SupplierRowChanged(Me, New isvAccountVista_SupplierRowChangeEvent(CType(e.Row,isvAccountVista_SupplierRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvAccountVista_SupplierRowChanging(Me, New isvAccountVista_SupplierRowChangeEvent(CType(e.Row,isvAccountVista_SupplierRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvAccountVista_SupplierRowDeleted(Me, New isvAccountVista_SupplierRowChangeEvent(CType(e.Row,isvAccountVista_SupplierRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvAccountVista_SupplierRowDeleting(Me, New isvAccountVista_SupplierRowChangeEvent(CType(e.Row,isvAccountVista_SupplierRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvAccountVista_SupplierRow(ByVal row As isvAccountVista_SupplierRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -4382,23 +3408,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvAccountVista_SupplierRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvAccountVista_ProgramDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvAccountVista_Program")
@@ -4421,54 +3434,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvAccountVista_ProgramRowChanged As isvAccountVista_ProgramRowChangeEventHandler
-        
-        Public Event isvAccountVista_ProgramRowChanging As isvAccountVista_ProgramRowChangeEventHandler
-        
-        Public Event isvAccountVista_ProgramRowDeleted As isvAccountVista_ProgramRowChangeEventHandler
-        
-        Public Event isvAccountVista_ProgramRowDeleting As isvAccountVista_ProgramRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvAccountVista_ProgramRow
-            Get
-                Return CType(Me.Rows(index),isvAccountVista_ProgramRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvAccountVista_ProgramRow(ByVal row As isvAccountVista_ProgramRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvAccountVista_ProgramDataTable = CType(MyBase.Clone,isvAccountVista_ProgramDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvAccountVista_ProgramDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvAccountVista_ProgramRow() As isvAccountVista_ProgramRow
-            Return CType(Me.NewRow,isvAccountVista_ProgramRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvAccountVista_ProgramRow(builder)
@@ -4477,30 +3447,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvAccountVista_ProgramRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvAccountVista_ProgramRowChanged(Me, New isvAccountVista_ProgramRowChangeEvent(CType(e.Row,isvAccountVista_ProgramRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvAccountVista_ProgramRowChanging(Me, New isvAccountVista_ProgramRowChangeEvent(CType(e.Row,isvAccountVista_ProgramRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvAccountVista_ProgramRowDeleted(Me, New isvAccountVista_ProgramRowChangeEvent(CType(e.Row,isvAccountVista_ProgramRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvAccountVista_ProgramRowDeleting(Me, New isvAccountVista_ProgramRowChangeEvent(CType(e.Row,isvAccountVista_ProgramRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvAccountVista_ProgramRow(ByVal row As isvAccountVista_ProgramRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -4529,23 +3475,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvAccountVista_ProgramRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvAccountVista_InvoiceDetailDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Private columninv_FulfilmentDate As Global.System.Data.DataColumn
         
@@ -4597,21 +3530,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvAccountVista_InvoiceDetailRowChanged As isvAccountVista_InvoiceDetailRowChangeEventHandler
-        
-        Public Event isvAccountVista_InvoiceDetailRowChanging As isvAccountVista_InvoiceDetailRowChangeEventHandler
-        
-        Public Event isvAccountVista_InvoiceDetailRowDeleted As isvAccountVista_InvoiceDetailRowChangeEventHandler
-        
-        Public Event isvAccountVista_InvoiceDetailRowDeleting As isvAccountVista_InvoiceDetailRowChangeEventHandler
         
         Friend ReadOnly Property inv_FulfilmentDateColumn() As Global.System.Data.DataColumn
             Get
@@ -4703,30 +3621,6 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvAccountVista_InvoiceDetailRow
-            Get
-                Return CType(Me.Rows(index),isvAccountVista_InvoiceDetailRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvAccountVista_InvoiceDetailRow(ByVal row As isvAccountVista_InvoiceDetailRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvAccountVista_InvoiceDetailDataTable = CType(MyBase.Clone,isvAccountVista_InvoiceDetailDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvAccountVista_InvoiceDetailDataTable
-        End Function
-        
         Friend Sub InitVars()
             Me.columninv_FulfilmentDate = MyBase.Columns("inv_FulfilmentDate")
             Me.columnDestination = MyBase.Columns("Destination")
@@ -4778,10 +3672,6 @@ Partial Public Class PrintViewDS
             MyBase.Columns.Add(Me.columncurr_Name)
         End Sub
         
-        Public Function NewisvAccountVista_InvoiceDetailRow() As isvAccountVista_InvoiceDetailRow
-            Return CType(Me.NewRow,isvAccountVista_InvoiceDetailRow)
-        End Function
-        
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvAccountVista_InvoiceDetailRow(builder)
         End Function
@@ -4789,30 +3679,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvAccountVista_InvoiceDetailRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvAccountVista_InvoiceDetailRowChanged(Me, New isvAccountVista_InvoiceDetailRowChangeEvent(CType(e.Row,isvAccountVista_InvoiceDetailRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvAccountVista_InvoiceDetailRowChanging(Me, New isvAccountVista_InvoiceDetailRowChangeEvent(CType(e.Row,isvAccountVista_InvoiceDetailRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvAccountVista_InvoiceDetailRowDeleted(Me, New isvAccountVista_InvoiceDetailRowChangeEvent(CType(e.Row,isvAccountVista_InvoiceDetailRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvAccountVista_InvoiceDetailRowDeleting(Me, New isvAccountVista_InvoiceDetailRowChangeEvent(CType(e.Row,isvAccountVista_InvoiceDetailRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvAccountVista_InvoiceDetailRow(ByVal row As isvAccountVista_InvoiceDetailRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -4842,23 +3708,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvAccountVista_SupplierDetailRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvSupplierOnReservationDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvSupplierOnReservation")
@@ -4881,54 +3734,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvSupplierOnReservationRowChanged As isvSupplierOnReservationRowChangeEventHandler
-        
-        Public Event isvSupplierOnReservationRowChanging As isvSupplierOnReservationRowChangeEventHandler
-        
-        Public Event isvSupplierOnReservationRowDeleted As isvSupplierOnReservationRowChangeEventHandler
-        
-        Public Event isvSupplierOnReservationRowDeleting As isvSupplierOnReservationRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvSupplierOnReservationRow
-            Get
-                Return CType(Me.Rows(index),isvSupplierOnReservationRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvSupplierOnReservationRow(ByVal row As isvSupplierOnReservationRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvSupplierOnReservationDataTable = CType(MyBase.Clone,isvSupplierOnReservationDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvSupplierOnReservationDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvSupplierOnReservationRow() As isvSupplierOnReservationRow
-            Return CType(Me.NewRow,isvSupplierOnReservationRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvSupplierOnReservationRow(builder)
@@ -4937,30 +3747,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvSupplierOnReservationRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvSupplierOnReservationRowChanged(Me, New isvSupplierOnReservationRowChangeEvent(CType(e.Row,isvSupplierOnReservationRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvSupplierOnReservationRowChanging(Me, New isvSupplierOnReservationRowChangeEvent(CType(e.Row,isvSupplierOnReservationRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvSupplierOnReservationRowDeleted(Me, New isvSupplierOnReservationRowChangeEvent(CType(e.Row,isvSupplierOnReservationRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvSupplierOnReservationRowDeleting(Me, New isvSupplierOnReservationRowChangeEvent(CType(e.Row,isvSupplierOnReservationRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvSupplierOnReservationRow(ByVal row As isvSupplierOnReservationRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -4988,18 +3774,6 @@ Partial Public Class PrintViewDS
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-        
-        Public ReadOnly Property Row() As isvSupplierOnReservationRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
         
     End Class
     
@@ -5109,17 +3883,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvListForm_ReservationRowChanged As isvListForm_ReservationRowChangeEventHandler
-        
-        Public Event isvListForm_ReservationRowChanging As isvListForm_ReservationRowChangeEventHandler
         
         Friend ReadOnly Property res_office_TechIdColumn() As Global.System.Data.DataColumn
             Get
@@ -5373,28 +4136,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvListForm_ReservationRow
-            Get
-                Return CType(Me.Rows(index),isvListForm_ReservationRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvListForm_ReservationRow(ByVal row As isvListForm_ReservationRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvListForm_ReservationDataTable = CType(MyBase.Clone,isvListForm_ReservationDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvListForm_ReservationDataTable
         End Function
         
         Friend Sub InitVars()
@@ -5529,10 +4272,6 @@ Partial Public Class PrintViewDS
             MyBase.Columns.Add(Me.columnuser_Name)
         End Sub
         
-        Public Function NewisvListForm_ReservationRow() As isvListForm_ReservationRow
-            Return CType(Me.NewRow,isvListForm_ReservationRow)
-        End Function
-        
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvListForm_ReservationRow(builder)
         End Function
@@ -5540,16 +4279,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvListForm_ReservationRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvListForm_ReservationRowChanged(Me, New isvListForm_ReservationRowChangeEvent(CType(e.Row,isvListForm_ReservationRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvListForm_ReservationRowChanging(Me, New isvListForm_ReservationRowChangeEvent(CType(e.Row,isvListForm_ReservationRow), e.Action))
-        End Sub
         
     End Class
     
@@ -5579,13 +4308,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event isvSupplierMediaRowChanged As isvSupplierMediaRowChangeEventHandler
         
@@ -6890,13 +5612,6 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
         Public Event isvInvoiceRowChanged As isvInvoiceRowChangeEventHandler
         
         Public Event isvInvoiceRowChanging As isvInvoiceRowChangeEventHandler
@@ -7789,13 +6504,6 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
         Friend ReadOnly Property TorzsszamColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnTorzsszam
@@ -8462,28 +7170,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvPassengerEmailsRow
-            Get
-                Return CType(Me.Rows(index),isvPassengerEmailsRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvPassengerEmailsRow(ByVal row As isvPassengerEmailsRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvPassengerEmailsDataTable = CType(MyBase.Clone,isvPassengerEmailsDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvPassengerEmailsDataTable
         End Function
         
         Friend Sub InitVars()
@@ -8615,23 +7303,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvPassengerEmailsRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class PassengerList_PassengerDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("PassengerList_Passenger")
@@ -8654,54 +7329,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event PassengerList_PassengerRowChanged As PassengerList_PassengerRowChangeEventHandler
-        
-        Public Event PassengerList_PassengerRowChanging As PassengerList_PassengerRowChangeEventHandler
-        
-        Public Event PassengerList_PassengerRowDeleted As PassengerList_PassengerRowChangeEventHandler
-        
-        Public Event PassengerList_PassengerRowDeleting As PassengerList_PassengerRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As PassengerList_PassengerRow
-            Get
-                Return CType(Me.Rows(index),PassengerList_PassengerRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddPassengerList_PassengerRow(ByVal row As PassengerList_PassengerRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As PassengerList_PassengerDataTable = CType(MyBase.Clone,PassengerList_PassengerDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New PassengerList_PassengerDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewPassengerList_PassengerRow() As PassengerList_PassengerRow
-            Return CType(Me.NewRow,PassengerList_PassengerRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New PassengerList_PassengerRow(builder)
@@ -8710,30 +7342,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(PassengerList_PassengerRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent PassengerList_PassengerRowChanged(Me, New PassengerList_PassengerRowChangeEvent(CType(e.Row,PassengerList_PassengerRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent PassengerList_PassengerRowChanging(Me, New PassengerList_PassengerRowChangeEvent(CType(e.Row,PassengerList_PassengerRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent PassengerList_PassengerRowDeleted(Me, New PassengerList_PassengerRowChangeEvent(CType(e.Row,PassengerList_PassengerRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent PassengerList_PassengerRowDeleting(Me, New PassengerList_PassengerRowChangeEvent(CType(e.Row,PassengerList_PassengerRow), e.Action))
-        End Sub
-        
-        Public Sub RemovePassengerList_PassengerRow(ByVal row As PassengerList_PassengerRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -8762,23 +7370,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As PassengerList_PassengerRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class PassengerList_RoomTypeDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("PassengerList_RoomType")
@@ -8801,54 +7396,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event PassengerList_RoomTypeRowChanged As PassengerList_RoomTypeRowChangeEventHandler
-        
-        Public Event PassengerList_RoomTypeRowChanging As PassengerList_RoomTypeRowChangeEventHandler
-        
-        Public Event PassengerList_RoomTypeRowDeleted As PassengerList_RoomTypeRowChangeEventHandler
-        
-        Public Event PassengerList_RoomTypeRowDeleting As PassengerList_RoomTypeRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As PassengerList_RoomTypeRow
-            Get
-                Return CType(Me.Rows(index),PassengerList_RoomTypeRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddPassengerList_RoomTypeRow(ByVal row As PassengerList_RoomTypeRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As PassengerList_RoomTypeDataTable = CType(MyBase.Clone,PassengerList_RoomTypeDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New PassengerList_RoomTypeDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewPassengerList_RoomTypeRow() As PassengerList_RoomTypeRow
-            Return CType(Me.NewRow,PassengerList_RoomTypeRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New PassengerList_RoomTypeRow(builder)
@@ -8857,30 +7409,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(PassengerList_RoomTypeRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent PassengerList_RoomTypeRowChanged(Me, New PassengerList_RoomTypeRowChangeEvent(CType(e.Row,PassengerList_RoomTypeRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent PassengerList_RoomTypeRowChanging(Me, New PassengerList_RoomTypeRowChangeEvent(CType(e.Row,PassengerList_RoomTypeRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent PassengerList_RoomTypeRowDeleted(Me, New PassengerList_RoomTypeRowChangeEvent(CType(e.Row,PassengerList_RoomTypeRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent PassengerList_RoomTypeRowDeleting(Me, New PassengerList_RoomTypeRowChangeEvent(CType(e.Row,PassengerList_RoomTypeRow), e.Action))
-        End Sub
-        
-        Public Sub RemovePassengerList_RoomTypeRow(ByVal row As PassengerList_RoomTypeRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -8909,23 +7437,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As PassengerList_RoomTypeRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class PassengerList_ReservationDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("PassengerList_Reservation")
@@ -8948,54 +7463,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event PassengerList_ReservationRowChanged As PassengerList_ReservationRowChangeEventHandler
-        
-        Public Event PassengerList_ReservationRowChanging As PassengerList_ReservationRowChangeEventHandler
-        
-        Public Event PassengerList_ReservationRowDeleted As PassengerList_ReservationRowChangeEventHandler
-        
-        Public Event PassengerList_ReservationRowDeleting As PassengerList_ReservationRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As PassengerList_ReservationRow
-            Get
-                Return CType(Me.Rows(index),PassengerList_ReservationRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddPassengerList_ReservationRow(ByVal row As PassengerList_ReservationRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As PassengerList_ReservationDataTable = CType(MyBase.Clone,PassengerList_ReservationDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New PassengerList_ReservationDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewPassengerList_ReservationRow() As PassengerList_ReservationRow
-            Return CType(Me.NewRow,PassengerList_ReservationRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New PassengerList_ReservationRow(builder)
@@ -9004,30 +7476,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(PassengerList_ReservationRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent PassengerList_ReservationRowChanged(Me, New PassengerList_ReservationRowChangeEvent(CType(e.Row,PassengerList_ReservationRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent PassengerList_ReservationRowChanging(Me, New PassengerList_ReservationRowChangeEvent(CType(e.Row,PassengerList_ReservationRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent PassengerList_ReservationRowDeleted(Me, New PassengerList_ReservationRowChangeEvent(CType(e.Row,PassengerList_ReservationRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent PassengerList_ReservationRowDeleting(Me, New PassengerList_ReservationRowChangeEvent(CType(e.Row,PassengerList_ReservationRow), e.Action))
-        End Sub
-        
-        Public Sub RemovePassengerList_ReservationRow(ByVal row As PassengerList_ReservationRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -9055,18 +7503,6 @@ Partial Public Class PrintViewDS
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-        
-        Public ReadOnly Property Row() As PassengerList_ReservationRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
         
     End Class
     
@@ -9150,13 +7586,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event istOfficeRowChanged As istOfficeRowChangeEventHandler
         
@@ -9340,28 +7769,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As istOfficeRow
-            Get
-                Return CType(Me.Rows(index),istOfficeRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddistOfficeRow(ByVal row As istOfficeRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As istOfficeDataTable = CType(MyBase.Clone,istOfficeDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New istOfficeDataTable
         End Function
         
         Friend Sub InitVars()
@@ -9411,23 +7820,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As istOfficeRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class istBookKeepingConfigDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("istBookKeepingConfig")
@@ -9450,54 +7846,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event istBookKeepingConfigRowChanged As istBookKeepingConfigRowChangeEventHandler
-        
-        Public Event istBookKeepingConfigRowChanging As istBookKeepingConfigRowChangeEventHandler
-        
-        Public Event istBookKeepingConfigRowDeleted As istBookKeepingConfigRowChangeEventHandler
-        
-        Public Event istBookKeepingConfigRowDeleting As istBookKeepingConfigRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As istBookKeepingConfigRow
-            Get
-                Return CType(Me.Rows(index),istBookKeepingConfigRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddistBookKeepingConfigRow(ByVal row As istBookKeepingConfigRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As istBookKeepingConfigDataTable = CType(MyBase.Clone,istBookKeepingConfigDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New istBookKeepingConfigDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewistBookKeepingConfigRow() As istBookKeepingConfigRow
-            Return CType(Me.NewRow,istBookKeepingConfigRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New istBookKeepingConfigRow(builder)
@@ -9506,30 +7859,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(istBookKeepingConfigRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent istBookKeepingConfigRowChanged(Me, New istBookKeepingConfigRowChangeEvent(CType(e.Row,istBookKeepingConfigRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent istBookKeepingConfigRowChanging(Me, New istBookKeepingConfigRowChangeEvent(CType(e.Row,istBookKeepingConfigRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent istBookKeepingConfigRowDeleted(Me, New istBookKeepingConfigRowChangeEvent(CType(e.Row,istBookKeepingConfigRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent istBookKeepingConfigRowDeleting(Me, New istBookKeepingConfigRowChangeEvent(CType(e.Row,istBookKeepingConfigRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveistBookKeepingConfigRow(ByVal row As istBookKeepingConfigRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -9557,18 +7886,6 @@ Partial Public Class PrintViewDS
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-        
-        Public ReadOnly Property Row() As istBookKeepingConfigRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
         
     End Class
     
@@ -9660,13 +7977,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event isvInvoiceItemsRowChanged As isvInvoiceItemsRowChangeEventHandler
         
@@ -9841,18 +8151,6 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvInvoiceItemsRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvPretenceDataTable
@@ -9877,13 +8175,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Friend ReadOnly Property MegnevezesColumn() As Global.System.Data.DataColumn
             Get
@@ -9987,28 +8278,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvPretenceRow
-            Get
-                Return CType(Me.Rows(index),isvPretenceRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvPretenceRow(ByVal row As isvPretenceRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvPretenceDataTable = CType(MyBase.Clone,isvPretenceDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvPretenceDataTable
         End Function
         
         Friend Sub InitVars()
@@ -10055,13 +8326,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Friend ReadOnly Property center_UniIdColumn() As Global.System.Data.DataColumn
             Get
@@ -10741,28 +9005,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As istCenterRow
-            Get
-                Return CType(Me.Rows(index),istCenterRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddistCenterRow(ByVal row As istCenterRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As istCenterDataTable = CType(MyBase.Clone,istCenterDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New istCenterDataTable
         End Function
         
     End Class
@@ -10784,23 +9028,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvInvoicePositionRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvContractMonetaryTransactionsDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvContractMonetaryTransactions")
@@ -10823,54 +9054,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvContractMonetaryTransactionsRowChanged As isvContractMonetaryTransactionsRowChangeEventHandler
-        
-        Public Event isvContractMonetaryTransactionsRowChanging As isvContractMonetaryTransactionsRowChangeEventHandler
-        
-        Public Event isvContractMonetaryTransactionsRowDeleted As isvContractMonetaryTransactionsRowChangeEventHandler
-        
-        Public Event isvContractMonetaryTransactionsRowDeleting As isvContractMonetaryTransactionsRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvContractMonetaryTransactionsRow
-            Get
-                Return CType(Me.Rows(index),isvContractMonetaryTransactionsRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvContractMonetaryTransactionsRow(ByVal row As isvContractMonetaryTransactionsRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvContractMonetaryTransactionsDataTable = CType(MyBase.Clone,isvContractMonetaryTransactionsDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvContractMonetaryTransactionsDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvContractMonetaryTransactionsRow() As isvContractMonetaryTransactionsRow
-            Return CType(Me.NewRow,isvContractMonetaryTransactionsRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvContractMonetaryTransactionsRow(builder)
@@ -10879,30 +9067,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvContractMonetaryTransactionsRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvContractMonetaryTransactionsRowChanged(Me, New isvContractMonetaryTransactionsRowChangeEvent(CType(e.Row,isvContractMonetaryTransactionsRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvContractMonetaryTransactionsRowChanging(Me, New isvContractMonetaryTransactionsRowChangeEvent(CType(e.Row,isvContractMonetaryTransactionsRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvContractMonetaryTransactionsRowDeleted(Me, New isvContractMonetaryTransactionsRowChangeEvent(CType(e.Row,isvContractMonetaryTransactionsRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvContractMonetaryTransactionsRowDeleting(Me, New isvContractMonetaryTransactionsRowChangeEvent(CType(e.Row,isvContractMonetaryTransactionsRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvContractMonetaryTransactionsRow(ByVal row As isvContractMonetaryTransactionsRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -10931,23 +9095,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvContractMonetaryTransactionsRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvReservationWithoutPremiumNotMadeOutDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvReservationWithoutPremiumNotMadeOut")
@@ -10970,54 +9121,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvReservationWithoutPremiumNotMadeOutRowChanged As isvReservationWithoutPremiumNotMadeOutRowChangeEventHandler
-        
-        Public Event isvReservationWithoutPremiumNotMadeOutRowChanging As isvReservationWithoutPremiumNotMadeOutRowChangeEventHandler
-        
-        Public Event isvReservationWithoutPremiumNotMadeOutRowDeleted As isvReservationWithoutPremiumNotMadeOutRowChangeEventHandler
-        
-        Public Event isvReservationWithoutPremiumNotMadeOutRowDeleting As isvReservationWithoutPremiumNotMadeOutRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvReservationWithoutPremiumNotMadeOutRow
-            Get
-                Return CType(Me.Rows(index),isvReservationWithoutPremiumNotMadeOutRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvReservationWithoutPremiumNotMadeOutRow(ByVal row As isvReservationWithoutPremiumNotMadeOutRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvReservationWithoutPremiumNotMadeOutDataTable = CType(MyBase.Clone,isvReservationWithoutPremiumNotMadeOutDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvReservationWithoutPremiumNotMadeOutDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvReservationWithoutPremiumNotMadeOutRow() As isvReservationWithoutPremiumNotMadeOutRow
-            Return CType(Me.NewRow,isvReservationWithoutPremiumNotMadeOutRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvReservationWithoutPremiumNotMadeOutRow(builder)
@@ -11026,30 +9134,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvReservationWithoutPremiumNotMadeOutRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvReservationWithoutPremiumNotMadeOutRowChanged(Me, New isvReservationWithoutPremiumNotMadeOutRowChangeEvent(CType(e.Row,isvReservationWithoutPremiumNotMadeOutRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvReservationWithoutPremiumNotMadeOutRowChanging(Me, New isvReservationWithoutPremiumNotMadeOutRowChangeEvent(CType(e.Row,isvReservationWithoutPremiumNotMadeOutRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvReservationWithoutPremiumNotMadeOutRowDeleted(Me, New isvReservationWithoutPremiumNotMadeOutRowChangeEvent(CType(e.Row,isvReservationWithoutPremiumNotMadeOutRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvReservationWithoutPremiumNotMadeOutRowDeleting(Me, New isvReservationWithoutPremiumNotMadeOutRowChangeEvent(CType(e.Row,isvReservationWithoutPremiumNotMadeOutRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvReservationWithoutPremiumNotMadeOutRow(ByVal row As isvReservationWithoutPremiumNotMadeOutRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -11078,23 +9162,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvReservationWithoutPremiumNotMadeOutRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvReservationWithoutPremiumDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Private columninv_Price As Global.System.Data.DataColumn
         
@@ -11154,21 +9225,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvReservationWithoutPremiumRowChanged As isvReservationWithoutPremiumRowChangeEventHandler
-        
-        Public Event isvReservationWithoutPremiumRowChanging As isvReservationWithoutPremiumRowChangeEventHandler
-        
-        Public Event isvReservationWithoutPremiumRowDeleted As isvReservationWithoutPremiumRowChangeEventHandler
-        
-        Public Event isvReservationWithoutPremiumRowDeleting As isvReservationWithoutPremiumRowChangeEventHandler
         
         Friend ReadOnly Property inv_PriceColumn() As Global.System.Data.DataColumn
             Get
@@ -11284,30 +9340,6 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvReservationWithoutPremiumRow
-            Get
-                Return CType(Me.Rows(index),isvReservationWithoutPremiumRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvReservationWithoutPremiumRow(ByVal row As isvReservationWithoutPremiumRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvReservationWithoutPremiumDataTable = CType(MyBase.Clone,isvReservationWithoutPremiumDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvReservationWithoutPremiumDataTable
-        End Function
-        
         Friend Sub InitVars()
             Me.columninv_Price = MyBase.Columns("inv_Price")
             Me.columncurr_Name = MyBase.Columns("curr_Name")
@@ -11371,10 +9403,6 @@ Partial Public Class PrintViewDS
             MyBase.Columns.Add(Me.columnres_PositionNumber)
         End Sub
         
-        Public Function NewisvReservationWithoutPremiumRow() As isvReservationWithoutPremiumRow
-            Return CType(Me.NewRow,isvReservationWithoutPremiumRow)
-        End Function
-        
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvReservationWithoutPremiumRow(builder)
         End Function
@@ -11382,30 +9410,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvReservationWithoutPremiumRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvReservationWithoutPremiumRowChanged(Me, New isvReservationWithoutPremiumRowChangeEvent(CType(e.Row,isvReservationWithoutPremiumRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvReservationWithoutPremiumRowChanging(Me, New isvReservationWithoutPremiumRowChangeEvent(CType(e.Row,isvReservationWithoutPremiumRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvReservationWithoutPremiumRowDeleted(Me, New isvReservationWithoutPremiumRowChangeEvent(CType(e.Row,isvReservationWithoutPremiumRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvReservationWithoutPremiumRowDeleting(Me, New isvReservationWithoutPremiumRowChangeEvent(CType(e.Row,isvReservationWithoutPremiumRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvReservationWithoutPremiumRow(ByVal row As isvReservationWithoutPremiumRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -11435,23 +9439,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvInsuranceInvoiceRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvCashRegisterDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvCashRegister")
@@ -11474,54 +9465,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvCashRegisterRowChanged As isvCashRegisterRowChangeEventHandler
-        
-        Public Event isvCashRegisterRowChanging As isvCashRegisterRowChangeEventHandler
-        
-        Public Event isvCashRegisterRowDeleted As isvCashRegisterRowChangeEventHandler
-        
-        Public Event isvCashRegisterRowDeleting As isvCashRegisterRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvCashRegisterRow
-            Get
-                Return CType(Me.Rows(index),isvCashRegisterRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvCashRegisterRow(ByVal row As isvCashRegisterRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvCashRegisterDataTable = CType(MyBase.Clone,isvCashRegisterDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvCashRegisterDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvCashRegisterRow() As isvCashRegisterRow
-            Return CType(Me.NewRow,isvCashRegisterRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvCashRegisterRow(builder)
@@ -11530,30 +9478,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvCashRegisterRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvCashRegisterRowChanged(Me, New isvCashRegisterRowChangeEvent(CType(e.Row,isvCashRegisterRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvCashRegisterRowChanging(Me, New isvCashRegisterRowChangeEvent(CType(e.Row,isvCashRegisterRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvCashRegisterRowDeleted(Me, New isvCashRegisterRowChangeEvent(CType(e.Row,isvCashRegisterRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvCashRegisterRowDeleting(Me, New isvCashRegisterRowChangeEvent(CType(e.Row,isvCashRegisterRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvCashRegisterRow(ByVal row As isvCashRegisterRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -11581,18 +9505,6 @@ Partial Public Class PrintViewDS
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-        
-        Public ReadOnly Property Row() As isvCashRegisterRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
         
     End Class
     
@@ -11722,13 +9634,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event isvFlightTicketStatRowChanged As isvFlightTicketStatRowChangeEventHandler
         
@@ -12050,12 +9955,6 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvFlightTicketStatRow
-            Get
-                Return CType(Me.Rows(index),isvFlightTicketStatRow)
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvFlightTicketStatRowChangeEvent
@@ -12070,18 +9969,6 @@ Partial Public Class PrintViewDS
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-        
-        Public ReadOnly Property Row() As isvFlightTicketStatRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
         
     End Class
     
@@ -12177,13 +10064,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Friend ReadOnly Property office_UniIdColumn() As Global.System.Data.DataColumn
             Get
@@ -12420,13 +10300,6 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
         Friend ReadOnly Property supp_MainPassangerColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnsupp_MainPassanger
@@ -12475,28 +10348,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvSettlementRow
-            Get
-                Return CType(Me.Rows(index),isvSettlementRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvSettlementRow(ByVal row As isvSettlementRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvSettlementDataTable = CType(MyBase.Clone,isvSettlementDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvSettlementDataTable
         End Function
         
         Friend Sub InitVars()
@@ -12529,10 +10382,6 @@ Partial Public Class PrintViewDS
             MyBase.Columns.Add(Me.columnSzallito)
         End Sub
         
-        Public Function NewisvSettlementRow() As isvSettlementRow
-            Return CType(Me.NewRow,isvSettlementRow)
-        End Function
-        
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvSettlementRow(builder)
         End Function
@@ -12540,30 +10389,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvSettlementRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvSettlementRowChanged(Me, New isvSettlementRowChangeEvent(CType(e.Row,isvSettlementRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvSettlementRowChanging(Me, New isvSettlementRowChangeEvent(CType(e.Row,isvSettlementRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvSettlementRowDeleted(Me, New isvSettlementRowChangeEvent(CType(e.Row,isvSettlementRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvSettlementRowDeleting(Me, New isvSettlementRowChangeEvent(CType(e.Row,isvSettlementRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvSettlementRow(ByVal row As isvSettlementRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -12592,18 +10417,6 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvSettlementRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvActualReceiptsAtLargeDataTable
@@ -12628,13 +10441,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event isvActualReceiptsAtLargeRowChanged As isvActualReceiptsAtLargeRowChangeEventHandler
         
@@ -12758,28 +10564,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvActualReceiptsAtLargeRow
-            Get
-                Return CType(Me.Rows(index),isvActualReceiptsAtLargeRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvActualReceiptsAtLargeRow(ByVal row As isvActualReceiptsAtLargeRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvActualReceiptsAtLargeDataTable = CType(MyBase.Clone,isvActualReceiptsAtLargeDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvActualReceiptsAtLargeDataTable
         End Function
         
         Friend Sub InitVars()
@@ -12829,15 +10615,6 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvAirlineSalesRowDeleted As isvAirlineSalesRowChangeEventHandler
-        
         Friend ReadOnly Property ft_UniIdColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnft_UniId
@@ -12859,12 +10636,6 @@ Partial Public Class PrintViewDS
         Friend ReadOnly Property ft_paymode_UniIdColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnft_paymode_UniId
-            End Get
-        End Property
-        
-        Friend ReadOnly Property LégitársaságColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLégitársaság
             End Get
         End Property
         
@@ -12970,12 +10741,6 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Friend ReadOnly Property Repjegy_típusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRepjegy_típus
-            End Get
-        End Property
-        
         Friend ReadOnly Property ValutaColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnValuta
@@ -12988,28 +10753,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvAirlineSalesRow
-            Get
-                Return CType(Me.Rows(index),isvAirlineSalesRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvAirlineSalesRow(ByVal row As isvAirlineSalesRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvAirlineSalesDataTable = CType(MyBase.Clone,isvAirlineSalesDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvAirlineSalesDataTable
         End Function
         
         Friend Sub InitVars()
@@ -13093,10 +10838,6 @@ Partial Public Class PrintViewDS
             MyBase.Columns.Add(Me.columncurr_LongName)
         End Sub
         
-        Public Function NewisvAirlineSalesRow() As isvAirlineSalesRow
-            Return CType(Me.NewRow,isvAirlineSalesRow)
-        End Function
-        
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvAirlineSalesRow(builder)
         End Function
@@ -13104,30 +10845,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvAirlineSalesRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvAirlineSalesRowChanged(Me, New isvAirlineSalesRowChangeEvent(CType(e.Row,isvAirlineSalesRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvAirlineSalesRowChanging(Me, New isvAirlineSalesRowChangeEvent(CType(e.Row,isvAirlineSalesRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvAirlineSalesRowDeleted(Me, New isvAirlineSalesRowChangeEvent(CType(e.Row,isvAirlineSalesRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvAirlineSalesRowDeleting(Me, New isvAirlineSalesRowChangeEvent(CType(e.Row,isvAirlineSalesRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvAirlineSalesRow(ByVal row As isvAirlineSalesRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -13156,23 +10873,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvAirlineSalesRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class istReservationPassengerDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Private columnrespass_seat_UniId_There As Global.System.Data.DataColumn
         
@@ -13222,21 +10926,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event istReservationPassengerRowChanged As istReservationPassengerRowChangeEventHandler
-        
-        Public Event istReservationPassengerRowChanging As istReservationPassengerRowChangeEventHandler
-        
-        Public Event istReservationPassengerRowDeleted As istReservationPassengerRowChangeEventHandler
-        
-        Public Event istReservationPassengerRowDeleting As istReservationPassengerRowChangeEventHandler
         
         Friend ReadOnly Property respass_seat_UniId_ThereColumn() As Global.System.Data.DataColumn
             Get
@@ -13322,30 +11011,6 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As istReservationPassengerRow
-            Get
-                Return CType(Me.Rows(index),istReservationPassengerRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddistReservationPassengerRow(ByVal row As istReservationPassengerRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As istReservationPassengerDataTable = CType(MyBase.Clone,istReservationPassengerDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New istReservationPassengerDataTable
-        End Function
-        
         Friend Sub InitVars()
             Me.columnrespass_seat_UniId_There = MyBase.Columns("respass_seat_UniId_There")
             Me.columnrespass_seat_UniId_Back = MyBase.Columns("respass_seat_UniId_Back")
@@ -13394,10 +11059,6 @@ Partial Public Class PrintViewDS
             MyBase.Columns.Add(Me.columnrespass_Main)
         End Sub
         
-        Public Function NewistReservationPassengerRow() As istReservationPassengerRow
-            Return CType(Me.NewRow,istReservationPassengerRow)
-        End Function
-        
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New istReservationPassengerRow(builder)
         End Function
@@ -13405,30 +11066,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(istReservationPassengerRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent istReservationPassengerRowChanged(Me, New istReservationPassengerRowChangeEvent(CType(e.Row,istReservationPassengerRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent istReservationPassengerRowChanging(Me, New istReservationPassengerRowChangeEvent(CType(e.Row,istReservationPassengerRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent istReservationPassengerRowDeleted(Me, New istReservationPassengerRowChangeEvent(CType(e.Row,istReservationPassengerRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent istReservationPassengerRowDeleting(Me, New istReservationPassengerRowChangeEvent(CType(e.Row,istReservationPassengerRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveistReservationPassengerRow(ByVal row As istReservationPassengerRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -13458,18 +11095,6 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvAccomodationContRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvTimeTableDataTable
@@ -13494,13 +11119,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event isvTimeTableRowChanged As isvTimeTableRowChangeEventHandler
         
@@ -14089,13 +11707,6 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
         Public Event isvBSPWithSupplierRowChanged As isvBSPWithSupplierRowChangeEventHandler
         
         Public Event isvBSPWithSupplierRowChanging As isvBSPWithSupplierRowChangeEventHandler
@@ -14542,28 +12153,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvBSPWithSupplierRow
-            Get
-                Return CType(Me.Rows(index),isvBSPWithSupplierRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvBSPWithSupplierRow(ByVal row As isvBSPWithSupplierRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvBSPWithSupplierDataTable = CType(MyBase.Clone,isvBSPWithSupplierDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvBSPWithSupplierDataTable
         End Function
         
         Friend Sub InitVars()
@@ -14657,23 +12248,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvBSPWithSupplierRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvReservationDetailDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Private columnresdet_accom_UniId As Global.System.Data.DataColumn
         
@@ -14769,21 +12347,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvReservationDetailRowChanged As isvReservationDetailRowChangeEventHandler
-        
-        Public Event isvReservationDetailRowChanging As isvReservationDetailRowChangeEventHandler
-        
-        Public Event isvReservationDetailRowDeleted As isvReservationDetailRowChangeEventHandler
-        
-        Public Event isvReservationDetailRowDeleting As isvReservationDetailRowChangeEventHandler
         
         Friend ReadOnly Property resdet_accom_UniIdColumn() As Global.System.Data.DataColumn
             Get
@@ -15007,30 +12570,6 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvReservationDetailRow
-            Get
-                Return CType(Me.Rows(index),isvReservationDetailRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvReservationDetailRow(ByVal row As isvReservationDetailRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvReservationDetailDataTable = CType(MyBase.Clone,isvReservationDetailDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvReservationDetailDataTable
-        End Function
-        
         Friend Sub InitVars()
             Me.columnresdet_accom_UniId = MyBase.Columns("resdet_accom_UniId")
             Me.columnresdet_transgroup_UniId = MyBase.Columns("resdet_transgroup_UniId")
@@ -15148,10 +12687,6 @@ Partial Public Class PrintViewDS
             MyBase.Columns.Add(Me.columnresdet_progserv_UniId)
         End Sub
         
-        Public Function NewisvReservationDetailRow() As isvReservationDetailRow
-            Return CType(Me.NewRow,isvReservationDetailRow)
-        End Function
-        
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvReservationDetailRow(builder)
         End Function
@@ -15159,30 +12694,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvReservationDetailRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvReservationDetailRowChanged(Me, New isvReservationDetailRowChangeEvent(CType(e.Row,isvReservationDetailRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvReservationDetailRowChanging(Me, New isvReservationDetailRowChangeEvent(CType(e.Row,isvReservationDetailRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvReservationDetailRowDeleted(Me, New isvReservationDetailRowChangeEvent(CType(e.Row,isvReservationDetailRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvReservationDetailRowDeleting(Me, New isvReservationDetailRowChangeEvent(CType(e.Row,isvReservationDetailRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvReservationDetailRow(ByVal row As isvReservationDetailRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -15208,23 +12719,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvReservationDetailRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvStornoInsuranceDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvStornoInsurance")
@@ -15247,54 +12745,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvStornoInsuranceRowChanged As isvStornoInsuranceRowChangeEventHandler
-        
-        Public Event isvStornoInsuranceRowChanging As isvStornoInsuranceRowChangeEventHandler
-        
-        Public Event isvStornoInsuranceRowDeleted As isvStornoInsuranceRowChangeEventHandler
-        
-        Public Event isvStornoInsuranceRowDeleting As isvStornoInsuranceRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvStornoInsuranceRow
-            Get
-                Return CType(Me.Rows(index),isvStornoInsuranceRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvStornoInsuranceRow(ByVal row As isvStornoInsuranceRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvStornoInsuranceDataTable = CType(MyBase.Clone,isvStornoInsuranceDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvStornoInsuranceDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvStornoInsuranceRow() As isvStornoInsuranceRow
-            Return CType(Me.NewRow,isvStornoInsuranceRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvStornoInsuranceRow(builder)
@@ -15303,30 +12758,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvStornoInsuranceRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvStornoInsuranceRowChanged(Me, New isvStornoInsuranceRowChangeEvent(CType(e.Row,isvStornoInsuranceRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvStornoInsuranceRowChanging(Me, New isvStornoInsuranceRowChangeEvent(CType(e.Row,isvStornoInsuranceRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvStornoInsuranceRowDeleted(Me, New isvStornoInsuranceRowChangeEvent(CType(e.Row,isvStornoInsuranceRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvStornoInsuranceRowDeleting(Me, New isvStornoInsuranceRowChangeEvent(CType(e.Row,isvStornoInsuranceRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvStornoInsuranceRow(ByVal row As isvStornoInsuranceRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -15355,23 +12786,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvStornoInsuranceRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvReservationInsuranceDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvReservationInsurance")
@@ -15394,54 +12812,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvReservationInsuranceRowChanged As isvReservationInsuranceRowChangeEventHandler
-        
-        Public Event isvReservationInsuranceRowChanging As isvReservationInsuranceRowChangeEventHandler
-        
-        Public Event isvReservationInsuranceRowDeleted As isvReservationInsuranceRowChangeEventHandler
-        
-        Public Event isvReservationInsuranceRowDeleting As isvReservationInsuranceRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvReservationInsuranceRow
-            Get
-                Return CType(Me.Rows(index),isvReservationInsuranceRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvReservationInsuranceRow(ByVal row As isvReservationInsuranceRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvReservationInsuranceDataTable = CType(MyBase.Clone,isvReservationInsuranceDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvReservationInsuranceDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvReservationInsuranceRow() As isvReservationInsuranceRow
-            Return CType(Me.NewRow,isvReservationInsuranceRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvReservationInsuranceRow(builder)
@@ -15450,30 +12825,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvReservationInsuranceRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvReservationInsuranceRowChanged(Me, New isvReservationInsuranceRowChangeEvent(CType(e.Row,isvReservationInsuranceRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvReservationInsuranceRowChanging(Me, New isvReservationInsuranceRowChangeEvent(CType(e.Row,isvReservationInsuranceRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvReservationInsuranceRowDeleted(Me, New isvReservationInsuranceRowChangeEvent(CType(e.Row,isvReservationInsuranceRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvReservationInsuranceRowDeleting(Me, New isvReservationInsuranceRowChangeEvent(CType(e.Row,isvReservationInsuranceRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvReservationInsuranceRow(ByVal row As isvReservationInsuranceRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -15502,18 +12853,6 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvReservationInsuranceRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvCostTypeDataTable
@@ -15538,13 +12877,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Friend ReadOnly Property pretence_NameColumn() As Global.System.Data.DataColumn
             Get
@@ -15654,28 +12986,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvCostTypeRow
-            Get
-                Return CType(Me.Rows(index),isvCostTypeRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvCostTypeRow(ByVal row As isvCostTypeRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvCostTypeDataTable = CType(MyBase.Clone,isvCostTypeDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvCostTypeDataTable
         End Function
         
     End Class
@@ -16072,13 +13384,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Friend ReadOnly Property respass_UniIdColumn() As Global.System.Data.DataColumn
             Get
@@ -16933,13 +14238,6 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
         Friend ReadOnly Property res_TechIdColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnres_TechId
@@ -17180,28 +14478,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvReservationCashFlowRow
-            Get
-                Return CType(Me.Rows(index),isvReservationCashFlowRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvReservationCashFlowRow(ByVal row As isvReservationCashFlowRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvReservationCashFlowDataTable = CType(MyBase.Clone,isvReservationCashFlowDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvReservationCashFlowDataTable
         End Function
         
         Friend Sub InitVars()
@@ -17330,10 +14608,6 @@ Partial Public Class PrintViewDS
             MyBase.Columns.Add(Me.columnErtekesitoKod)
         End Sub
         
-        Public Function NewisvReservationCashFlowRow() As isvReservationCashFlowRow
-            Return CType(Me.NewRow,isvReservationCashFlowRow)
-        End Function
-        
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvReservationCashFlowRow(builder)
         End Function
@@ -17341,30 +14615,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvReservationCashFlowRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvReservationCashFlowRowChanged(Me, New isvReservationCashFlowRowChangeEvent(CType(e.Row,isvReservationCashFlowRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvReservationCashFlowRowChanging(Me, New isvReservationCashFlowRowChangeEvent(CType(e.Row,isvReservationCashFlowRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvReservationCashFlowRowDeleted(Me, New isvReservationCashFlowRowChangeEvent(CType(e.Row,isvReservationCashFlowRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvReservationCashFlowRowDeleting(Me, New isvReservationCashFlowRowChangeEvent(CType(e.Row,isvReservationCashFlowRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvReservationCashFlowRow(ByVal row As isvReservationCashFlowRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -17390,23 +14640,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvReservationCashFlowRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvReservationServTypeDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvReservationServType")
@@ -17429,54 +14666,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvReservationServTypeRowChanged As isvReservationServTypeRowChangeEventHandler
-        
-        Public Event isvReservationServTypeRowChanging As isvReservationServTypeRowChangeEventHandler
-        
-        Public Event isvReservationServTypeRowDeleted As isvReservationServTypeRowChangeEventHandler
-        
-        Public Event isvReservationServTypeRowDeleting As isvReservationServTypeRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvReservationServTypeRow
-            Get
-                Return CType(Me.Rows(index),isvReservationServTypeRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvReservationServTypeRow(ByVal row As isvReservationServTypeRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvReservationServTypeDataTable = CType(MyBase.Clone,isvReservationServTypeDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvReservationServTypeDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvReservationServTypeRow() As isvReservationServTypeRow
-            Return CType(Me.NewRow,isvReservationServTypeRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvReservationServTypeRow(builder)
@@ -17485,30 +14679,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvReservationServTypeRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvReservationServTypeRowChanged(Me, New isvReservationServTypeRowChangeEvent(CType(e.Row,isvReservationServTypeRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvReservationServTypeRowChanging(Me, New isvReservationServTypeRowChangeEvent(CType(e.Row,isvReservationServTypeRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvReservationServTypeRowDeleted(Me, New isvReservationServTypeRowChangeEvent(CType(e.Row,isvReservationServTypeRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvReservationServTypeRowDeleting(Me, New isvReservationServTypeRowChangeEvent(CType(e.Row,isvReservationServTypeRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvReservationServTypeRow(ByVal row As isvReservationServTypeRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -17537,23 +14707,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvReservationServTypeRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvReservationWithoutSupplierDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvReservationWithoutSupplier")
@@ -17576,54 +14733,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvReservationWithoutSupplierRowChanged As isvReservationWithoutSupplierRowChangeEventHandler
-        
-        Public Event isvReservationWithoutSupplierRowChanging As isvReservationWithoutSupplierRowChangeEventHandler
-        
-        Public Event isvReservationWithoutSupplierRowDeleted As isvReservationWithoutSupplierRowChangeEventHandler
-        
-        Public Event isvReservationWithoutSupplierRowDeleting As isvReservationWithoutSupplierRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvReservationWithoutSupplierRow
-            Get
-                Return CType(Me.Rows(index),isvReservationWithoutSupplierRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvReservationWithoutSupplierRow(ByVal row As isvReservationWithoutSupplierRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvReservationWithoutSupplierDataTable = CType(MyBase.Clone,isvReservationWithoutSupplierDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvReservationWithoutSupplierDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvReservationWithoutSupplierRow() As isvReservationWithoutSupplierRow
-            Return CType(Me.NewRow,isvReservationWithoutSupplierRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvReservationWithoutSupplierRow(builder)
@@ -17632,30 +14746,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvReservationWithoutSupplierRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvReservationWithoutSupplierRowChanged(Me, New isvReservationWithoutSupplierRowChangeEvent(CType(e.Row,isvReservationWithoutSupplierRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvReservationWithoutSupplierRowChanging(Me, New isvReservationWithoutSupplierRowChangeEvent(CType(e.Row,isvReservationWithoutSupplierRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvReservationWithoutSupplierRowDeleted(Me, New isvReservationWithoutSupplierRowChangeEvent(CType(e.Row,isvReservationWithoutSupplierRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvReservationWithoutSupplierRowDeleting(Me, New isvReservationWithoutSupplierRowChangeEvent(CType(e.Row,isvReservationWithoutSupplierRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvReservationWithoutSupplierRow(ByVal row As isvReservationWithoutSupplierRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -17684,23 +14774,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvReservationWithoutSupplierRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvInsuranceOnReservationDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvInsuranceOnReservation")
@@ -17723,54 +14800,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvInsuranceOnReservationRowChanged As isvInsuranceOnReservationRowChangeEventHandler
-        
-        Public Event isvInsuranceOnReservationRowChanging As isvInsuranceOnReservationRowChangeEventHandler
-        
-        Public Event isvInsuranceOnReservationRowDeleted As isvInsuranceOnReservationRowChangeEventHandler
-        
-        Public Event isvInsuranceOnReservationRowDeleting As isvInsuranceOnReservationRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvInsuranceOnReservationRow
-            Get
-                Return CType(Me.Rows(index),isvInsuranceOnReservationRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvInsuranceOnReservationRow(ByVal row As isvInsuranceOnReservationRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvInsuranceOnReservationDataTable = CType(MyBase.Clone,isvInsuranceOnReservationDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvInsuranceOnReservationDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvInsuranceOnReservationRow() As isvInsuranceOnReservationRow
-            Return CType(Me.NewRow,isvInsuranceOnReservationRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvInsuranceOnReservationRow(builder)
@@ -17779,30 +14813,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvInsuranceOnReservationRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvInsuranceOnReservationRowChanged(Me, New isvInsuranceOnReservationRowChangeEvent(CType(e.Row,isvInsuranceOnReservationRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvInsuranceOnReservationRowChanging(Me, New isvInsuranceOnReservationRowChangeEvent(CType(e.Row,isvInsuranceOnReservationRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvInsuranceOnReservationRowDeleted(Me, New isvInsuranceOnReservationRowChangeEvent(CType(e.Row,isvInsuranceOnReservationRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvInsuranceOnReservationRowDeleting(Me, New isvInsuranceOnReservationRowChangeEvent(CType(e.Row,isvInsuranceOnReservationRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvInsuranceOnReservationRow(ByVal row As isvInsuranceOnReservationRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -17831,23 +14841,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvInsuranceOnReservationRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvFlightTicketForeignDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvFlightTicketForeign")
@@ -17870,54 +14867,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvFlightTicketForeignRowChanged As isvFlightTicketForeignRowChangeEventHandler
-        
-        Public Event isvFlightTicketForeignRowChanging As isvFlightTicketForeignRowChangeEventHandler
-        
-        Public Event isvFlightTicketForeignRowDeleted As isvFlightTicketForeignRowChangeEventHandler
-        
-        Public Event isvFlightTicketForeignRowDeleting As isvFlightTicketForeignRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvFlightTicketForeignRow
-            Get
-                Return CType(Me.Rows(index),isvFlightTicketForeignRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvFlightTicketForeignRow(ByVal row As isvFlightTicketForeignRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvFlightTicketForeignDataTable = CType(MyBase.Clone,isvFlightTicketForeignDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvFlightTicketForeignDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvFlightTicketForeignRow() As isvFlightTicketForeignRow
-            Return CType(Me.NewRow,isvFlightTicketForeignRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvFlightTicketForeignRow(builder)
@@ -17926,30 +14880,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvFlightTicketForeignRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvFlightTicketForeignRowChanged(Me, New isvFlightTicketForeignRowChangeEvent(CType(e.Row,isvFlightTicketForeignRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvFlightTicketForeignRowChanging(Me, New isvFlightTicketForeignRowChangeEvent(CType(e.Row,isvFlightTicketForeignRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvFlightTicketForeignRowDeleted(Me, New isvFlightTicketForeignRowChangeEvent(CType(e.Row,isvFlightTicketForeignRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvFlightTicketForeignRowDeleting(Me, New isvFlightTicketForeignRowChangeEvent(CType(e.Row,isvFlightTicketForeignRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvFlightTicketForeignRow(ByVal row As isvFlightTicketForeignRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -17978,23 +14908,10 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvFlightTicketForeignRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvInvoiceTopSupplierDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
         
         Friend Sub New()
             MyBase.New("isvInvoiceTopSupplier")
@@ -18017,54 +14934,11 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Public Event isvInvoiceTopSupplierRowChanged As isvInvoiceTopSupplierRowChangeEventHandler
-        
-        Public Event isvInvoiceTopSupplierRowChanging As isvInvoiceTopSupplierRowChangeEventHandler
-        
-        Public Event isvInvoiceTopSupplierRowDeleted As isvInvoiceTopSupplierRowChangeEventHandler
-        
-        Public Event isvInvoiceTopSupplierRowDeleting As isvInvoiceTopSupplierRowChangeEventHandler
-        
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvInvoiceTopSupplierRow
-            Get
-                Return CType(Me.Rows(index),isvInvoiceTopSupplierRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvInvoiceTopSupplierRow(ByVal row As isvInvoiceTopSupplierRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvInvoiceTopSupplierDataTable = CType(MyBase.Clone,isvInvoiceTopSupplierDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvInvoiceTopSupplierDataTable
-        End Function
-        
         Friend Sub InitVars()
         End Sub
         
         Private Sub InitClass()
         End Sub
-        
-        Public Function NewisvInvoiceTopSupplierRow() As isvInvoiceTopSupplierRow
-            Return CType(Me.NewRow,isvInvoiceTopSupplierRow)
-        End Function
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New isvInvoiceTopSupplierRow(builder)
@@ -18073,30 +14947,6 @@ Partial Public Class PrintViewDS
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(isvInvoiceTopSupplierRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent isvInvoiceTopSupplierRowChanged(Me, New isvInvoiceTopSupplierRowChangeEvent(CType(e.Row,isvInvoiceTopSupplierRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent isvInvoiceTopSupplierRowChanging(Me, New isvInvoiceTopSupplierRowChangeEvent(CType(e.Row,isvInvoiceTopSupplierRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent isvInvoiceTopSupplierRowDeleted(Me, New isvInvoiceTopSupplierRowChangeEvent(CType(e.Row,isvInvoiceTopSupplierRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent isvInvoiceTopSupplierRowDeleting(Me, New isvInvoiceTopSupplierRowChangeEvent(CType(e.Row,isvInvoiceTopSupplierRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveisvInvoiceTopSupplierRow(ByVal row As isvInvoiceTopSupplierRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
@@ -18125,18 +14975,6 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvInvoiceTopSupplierRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvInvoiceTopCustomerDataTable
@@ -18161,13 +14999,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Friend ReadOnly Property inv_UniIdColumn() As Global.System.Data.DataColumn
             Get
@@ -18277,28 +15108,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvInvoiceTopCustomerRow
-            Get
-                Return CType(Me.Rows(index),isvInvoiceTopCustomerRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvInvoiceTopCustomerRow(ByVal row As isvInvoiceTopCustomerRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvInvoiceTopCustomerDataTable = CType(MyBase.Clone,isvInvoiceTopCustomerDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvInvoiceTopCustomerDataTable
         End Function
         
         Friend Sub InitVars()
@@ -18346,13 +15157,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Friend ReadOnly Property respass_UniIdColumn() As Global.System.Data.DataColumn
             Get
@@ -19123,13 +15927,6 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
         Public Event isvFlightsPerPartnerRowChanged As isvFlightsPerPartnerRowChangeEventHandler
         
         Public Event isvFlightsPerPartnerRowChanging As isvFlightsPerPartnerRowChangeEventHandler
@@ -19846,12 +16643,6 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvFlightsPerPartnerRow
-            Get
-                Return CType(Me.Rows(index),isvFlightsPerPartnerRow)
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvReservationDebitDataTable
@@ -20258,13 +17049,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Friend ReadOnly Property IrodaColumn() As Global.System.Data.DataColumn
             Get
@@ -21096,22 +17880,6 @@ Partial Public Class PrintViewDS
         
     End Class
     
-    Partial Public Class isvReservationDebitRowChangeEvent
-        
-        Public ReadOnly Property Row() As isvReservationDebitRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
-    End Class
-    
     Partial Public Class isvFapadTicketDataTable
         
         Private columnfp_UniId As Global.System.Data.DataColumn
@@ -21246,13 +18014,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event isvFapadTicketRowChanged As isvFapadTicketRowChangeEventHandler
         
@@ -21598,28 +18359,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvFapadTicketRow
-            Get
-                Return CType(Me.Rows(index),isvFapadTicketRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvFapadTicketRow(ByVal row As isvFapadTicketRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvFapadTicketDataTable = CType(MyBase.Clone,isvFapadTicketDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvFapadTicketDataTable
         End Function
         
         Friend Sub InitVars()
@@ -21695,18 +18436,6 @@ Partial Public Class PrintViewDS
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-        
-        Public ReadOnly Property Row() As isvFapadTicketRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
         
     End Class
     
@@ -21844,13 +18573,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event isvPassengerListRowChanged As isvPassengerListRowChangeEventHandler
         
@@ -22196,28 +18918,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvPassengerListRow
-            Get
-                Return CType(Me.Rows(index),isvPassengerListRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvPassengerListRow(ByVal row As isvPassengerListRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvPassengerListDataTable = CType(MyBase.Clone,isvPassengerListDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvPassengerListDataTable
         End Function
         
         Friend Sub InitVars()
@@ -22294,18 +18996,6 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvPassengerListRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvCashReceiptDataTable
@@ -22330,13 +19020,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event isvCashReceiptRowChanged As isvCashReceiptRowChangeEventHandler
         
@@ -22901,18 +19584,6 @@ Partial Public Class PrintViewDS
             Me.eventAction = action
         End Sub
         
-        Public ReadOnly Property Row() As isvCashReceiptRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvBSPDataTable
@@ -22937,13 +19608,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Friend ReadOnly Property bsp_bsptranstype_UniIdColumn() As Global.System.Data.DataColumn
             Get
@@ -23005,18 +19669,6 @@ Partial Public Class PrintViewDS
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-        
-        Public ReadOnly Property Row() As isvBrokerageRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
         
     End Class
     
@@ -23168,13 +19820,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Public Event isvPassengerListWithAvailRowChanged As isvPassengerListWithAvailRowChangeEventHandler
         
@@ -23562,12 +20207,6 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvPassengerListWithAvailRow
-            Get
-                Return CType(Me.Rows(index),isvPassengerListWithAvailRow)
-            End Get
-        End Property
-        
     End Class
     
     Partial Public Class isvReservationDataTable
@@ -23592,13 +20231,6 @@ Partial Public Class PrintViewDS
             Me.MinimumCapacity = table.MinimumCapacity
             Me.DisplayExpression = table.DisplayExpression
         End Sub
-        
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
         
         Friend ReadOnly Property office_UniIdColumn() As Global.System.Data.DataColumn
             Get
@@ -24381,13 +21013,6 @@ Partial Public Class PrintViewDS
             Me.DisplayExpression = table.DisplayExpression
         End Sub
         
-        <Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
         Public Event isvInsuranceRowChanged As isvInsuranceRowChangeEventHandler
         
         Public Event isvInsuranceRowChanging As isvInsuranceRowChangeEventHandler
@@ -24934,28 +21559,8 @@ Partial Public Class PrintViewDS
             End Get
         End Property
         
-        Public Default ReadOnly Property Item(ByVal index As Integer) As isvInsuranceRow
-            Get
-                Return CType(Me.Rows(index),isvInsuranceRow)
-            End Get
-        End Property
-        
-        Public Overloads Sub AddisvInsuranceRow(ByVal row As isvInsuranceRow)
-            Me.Rows.Add(row)
-        End Sub
-        
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
-        End Function
-        
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As isvInsuranceDataTable = CType(MyBase.Clone,isvInsuranceDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New isvInsuranceDataTable
         End Function
         
         Friend Sub InitVars()

@@ -115,9 +115,9 @@ Namespace Global.Reporting.Tests
             Assert.Empty(Shown)
             Assert.NotNull(View)
             Dim Data As Reporting.PrintViewDS = CType(GetType(CaltaVik.daldelorPrintView).GetField("_DataSet", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(View), Reporting.PrintViewDS)
-            Assert.Equal(2, Data.isvPretence.Count)
-            Assert.Equal("Repülőjegy", Data.isvPretence(0).pretence_Name)
-            Assert.Equal("Bevétel", Data.isvPretence(1).Tipus)
+            Assert.Equal(2, Data.isvPretence.Rows.Count)
+            Assert.Equal("Repülőjegy", CType(Data.isvPretence.Rows(0), Reporting.PrintViewDS.isvPretenceRow).pretence_Name)
+            Assert.Equal("Bevétel", CType(Data.isvPretence.Rows(1), Reporting.PrintViewDS.isvPretenceRow).Tipus)
         End Sub
 
         <Fact>
