@@ -903,6 +903,277 @@ FROM istListFormColumn
 WHERE (istListFormColumn.listformcolumn_UniId = @Original_listformcolumn_UniId)
 GO
 
+-- Invoice items (daldelorRealizeService): the list shows code and name; the VAT change of the item's VAT rate
+
+-- comes with it.
+
+CREATE PROCEDURE dbo.istRealizeServiceSP_Select
+AS
+SELECT ISNULL(istRealizeService.realserv_Code, '') + ' ' + ISNULL(istRealizeService.realserv_Name, '') AS FullName, istRealizeService.*, vatchange_Date, vatchange_vat_TechId_To
+FROM istRealizeService
+LEFT OUTER JOIN istVATChange ON vatchange_vat_TechId_From = realserv_vat_TechId
+WHERE istRealizeService.realserv_SysActive = 1
+ORDER BY realserv_Name
+GO
+
+CREATE PROCEDURE dbo.istRealizeServiceSP_Insert
+(
+    @realserv_TechId int,
+    @realserv_SysActive bit,
+    @realserv_pretence_TechId int,
+    @realserv_vat_TechId int,
+    @realserv_Name nvarchar(50),
+    @realserv_Code nvarchar(20),
+    @realserv_Sign nvarchar(20),
+    @realserv_Active bit,
+    @realserv_CenterView bit,
+    @realserv_Margin bit,
+    @realserv_Protected bit,
+    @realserv_Service bit,
+    @realserv_Interior bit,
+    @realserv_EU bit,
+    @realserv_NonEU bit,
+    @realserv_InvoiceString bit,
+    @realserv_Comment nvarchar(200)
+)
+AS
+INSERT INTO istRealizeService (realserv_TechId, realserv_SysActive, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Code, realserv_Sign, realserv_Active, realserv_CenterView, realserv_Margin, realserv_Protected, realserv_Service, realserv_Interior, realserv_EU, realserv_NonEU, realserv_InvoiceString, realserv_Comment)
+VALUES (@realserv_TechId, ISNULL(@realserv_SysActive, 1), @realserv_pretence_TechId, @realserv_vat_TechId, @realserv_Name, @realserv_Code, @realserv_Sign, ISNULL(@realserv_Active, 0), ISNULL(@realserv_CenterView, 0), ISNULL(@realserv_Margin, 0), ISNULL(@realserv_Protected, 0), ISNULL(@realserv_Service, 0), ISNULL(@realserv_Interior, 0), ISNULL(@realserv_EU, 0), ISNULL(@realserv_NonEU, 0), ISNULL(@realserv_InvoiceString, 0), @realserv_Comment);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+UPDATE istRealizeService SET realserv_TechId = realserv_UniId WHERE realserv_UniId = @NewId AND ISNULL(realserv_TechId, 0) = 0;
+SELECT ISNULL(istRealizeService.realserv_Code, '') + ' ' + ISNULL(istRealizeService.realserv_Name, '') AS FullName, istRealizeService.*, vatchange_Date, vatchange_vat_TechId_To
+FROM istRealizeService
+LEFT OUTER JOIN istVATChange ON vatchange_vat_TechId_From = realserv_vat_TechId
+WHERE (istRealizeService.realserv_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istRealizeServiceSP_Update
+(
+    @realserv_TechId int,
+    @realserv_SysActive bit,
+    @realserv_pretence_TechId int,
+    @realserv_vat_TechId int,
+    @realserv_Name nvarchar(50),
+    @realserv_Code nvarchar(20),
+    @realserv_Sign nvarchar(20),
+    @realserv_Active bit,
+    @realserv_CenterView bit,
+    @Original_realserv_UniId int,
+    @realserv_UniId int = NULL,
+    @realserv_Margin bit,
+    @realserv_Protected bit,
+    @realserv_Service bit,
+    @realserv_Interior bit,
+    @realserv_EU bit,
+    @realserv_NonEU bit,
+    @realserv_InvoiceString bit,
+    @realserv_Comment nvarchar(200)
+)
+AS
+UPDATE istRealizeService
+SET realserv_TechId = @realserv_TechId,
+    realserv_SysActive = ISNULL(@realserv_SysActive, 1),
+    realserv_pretence_TechId = @realserv_pretence_TechId,
+    realserv_vat_TechId = @realserv_vat_TechId,
+    realserv_Name = @realserv_Name,
+    realserv_Code = @realserv_Code,
+    realserv_Sign = @realserv_Sign,
+    realserv_Active = ISNULL(@realserv_Active, 0),
+    realserv_CenterView = ISNULL(@realserv_CenterView, 0),
+    realserv_Margin = ISNULL(@realserv_Margin, 0),
+    realserv_Protected = ISNULL(@realserv_Protected, 0),
+    realserv_Service = ISNULL(@realserv_Service, 0),
+    realserv_Interior = ISNULL(@realserv_Interior, 0),
+    realserv_EU = ISNULL(@realserv_EU, 0),
+    realserv_NonEU = ISNULL(@realserv_NonEU, 0),
+    realserv_InvoiceString = ISNULL(@realserv_InvoiceString, 0),
+    realserv_Comment = @realserv_Comment
+WHERE (realserv_UniId = @Original_realserv_UniId);
+SELECT ISNULL(istRealizeService.realserv_Code, '') + ' ' + ISNULL(istRealizeService.realserv_Name, '') AS FullName, istRealizeService.*, vatchange_Date, vatchange_vat_TechId_To
+FROM istRealizeService
+LEFT OUTER JOIN istVATChange ON vatchange_vat_TechId_From = realserv_vat_TechId
+WHERE (istRealizeService.realserv_UniId = @Original_realserv_UniId)
+GO
+
+CREATE PROCEDURE dbo.istRealizeServiceSP_Delete
+(
+    @Original_realserv_UniId int
+)
+AS
+UPDATE istRealizeService SET realserv_SysActive = 0 WHERE (realserv_UniId = @Original_realserv_UniId)
+GO
+
+-- Cash receipts of one register (daldelorCashReceipt), in the finance year when one is given.
+
+CREATE TABLE dbo.istCashReceipt (
+    cashrec_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    cashrec_SysActive bit NOT NULL DEFAULT (1),
+    cashrec_cashreg_UniId int,
+    cashrec_office_TechId int,
+    cashrec_user_TechId int,
+    cashrec_res_TechId int,
+    cashrec_inv_TechId int,
+    cashrec_supp_TechId int,
+    cashrec_insinv_TechId int,
+    cashrec_tokentype_TechId int,
+    cashrec_Number nvarchar(10),
+    cashrec_Date datetime,
+    cashrec_Name nvarchar(50),
+    cashrec_curr_UniId int,
+    cashrec_PriceSum decimal(12,2),
+    cashrec_CurrencyRate decimal(12,4),
+    cashrec_PriceSumHUF decimal(12,2),
+    cashrec_Item1 nvarchar(100),
+    cashrec_Item2 nvarchar(100),
+    cashrec_Item3 nvarchar(100),
+    cashrec_Price1 decimal(12,2),
+    cashrec_Price2 decimal(12,2),
+    cashrec_Price3 decimal(12,2),
+    cashrec_PriceHUF1 decimal(12,2),
+    cashrec_PriceHUF2 decimal(12,2),
+    cashrec_PriceHUF3 decimal(12,2),
+    cashrec_pretence_UniId int,
+    cashrec_Printed bit NOT NULL DEFAULT (0),
+    cashrec_Storno bit NOT NULL DEFAULT (0),
+    cashrec_TransNumber nvarchar(20),
+    cashrec_BankAccountNumber nvarchar(20),
+    cashrec_TokenNumber nvarchar(200),
+    cashrec_TokenMemberNumber nvarchar(20),
+    cashrec_Delivered bit NOT NULL DEFAULT (0),
+    cashrec_DeliveredDate datetime,
+    cashrec_PositionNumber nvarchar(30),
+    cashrec_TokenCardNumber nvarchar(19),
+    cashrec_TokenLicenseNumber nvarchar(8),
+    cashrec_BankReceiptNumber nvarchar(50),
+    cashrec_BankReceiptDate datetime,
+    cashrec_Comment nvarchar(500),
+    cashrec_inv_UniId int,
+    cashrec_supp_UniId int,
+    cashrec_insinv_UniId int,
+    cashrec_PricePayed decimal(12,2),
+    cashrec_PriceBase decimal(12,2)
+)
+GO
+
+CREATE PROCEDURE dbo.istCashReceiptSP_Select
+(
+    @MaxRowsInPage int = NULL,
+    @CurrentPage int = NULL,
+    @CashRegister_UniId int = NULL,
+    @office_TechId int = NULL,
+    @FinanceYear int = NULL
+)
+AS
+SELECT istCashReceipt.*
+FROM istCashReceipt
+WHERE istCashReceipt.cashrec_SysActive = 1 AND istCashReceipt.cashrec_cashreg_UniId = @CashRegister_UniId AND (ISNULL(@FinanceYear, 0) = 0 OR YEAR(istCashReceipt.cashrec_Date) = @FinanceYear)
+ORDER BY cashrec_Number
+GO
+
+CREATE PROCEDURE dbo.istCashReceiptSP_Update
+(
+    @cashrec_SysActive bit,
+    @cashrec_cashreg_UniId int,
+    @cashrec_office_TechId int,
+    @cashrec_user_TechId int,
+    @cashrec_res_TechId int,
+    @cashrec_inv_UniId int,
+    @cashrec_supp_UniId int,
+    @cashrec_insinv_UniId int,
+    @cashrec_tokentype_TechId int,
+    @cashrec_Number nvarchar(10),
+    @cashrec_Date datetime,
+    @cashrec_Name nvarchar(50),
+    @cashrec_curr_UniId int,
+    @cashrec_PriceSum decimal(12,2),
+    @cashrec_PricePayed decimal(12,2),
+    @cashrec_PriceSumHUF decimal(12,2),
+    @cashrec_Item1 nvarchar(100),
+    @cashrec_Item2 nvarchar(100),
+    @cashrec_Item3 nvarchar(100),
+    @cashrec_Price1 decimal(12,2),
+    @cashrec_Price2 decimal(12,2),
+    @cashrec_Price3 decimal(12,2),
+    @cashrec_PriceHUF1 decimal(12,2),
+    @cashrec_PriceHUF2 decimal(12,2),
+    @cashrec_PriceHUF3 decimal(12,2),
+    @cashrec_pretence_UniId int,
+    @cashrec_Printed bit,
+    @cashrec_Storno bit,
+    @cashrec_TransNumber nvarchar(20),
+    @cashrec_BankAccountNumber nvarchar(20),
+    @cashrec_TokenNumber nvarchar(200),
+    @cashrec_TokenMemberNumber nvarchar(20),
+    @cashrec_Delivered bit,
+    @cashrec_DeliveredDate datetime,
+    @cashrec_PositionNumber nvarchar(30),
+    @cashrec_TokenCardNumber nvarchar(19),
+    @cashrec_TokenLicenseNumber nvarchar(8),
+    @cashrec_BankReceiptNumber nvarchar(50),
+    @cashrec_BankReceiptDate datetime,
+    @cashrec_Comment nvarchar(500),
+    @Original_cashrec_UniId int,
+    @cashrec_UniId int = NULL,
+    @cashrec_PriceBase decimal(12,2)
+)
+AS
+UPDATE istCashReceipt
+SET cashrec_SysActive = ISNULL(@cashrec_SysActive, 1),
+    cashrec_cashreg_UniId = @cashrec_cashreg_UniId,
+    cashrec_office_TechId = @cashrec_office_TechId,
+    cashrec_user_TechId = @cashrec_user_TechId,
+    cashrec_res_TechId = @cashrec_res_TechId,
+    cashrec_inv_UniId = @cashrec_inv_UniId,
+    cashrec_supp_UniId = @cashrec_supp_UniId,
+    cashrec_insinv_UniId = @cashrec_insinv_UniId,
+    cashrec_tokentype_TechId = @cashrec_tokentype_TechId,
+    cashrec_Number = @cashrec_Number,
+    cashrec_Date = @cashrec_Date,
+    cashrec_Name = @cashrec_Name,
+    cashrec_curr_UniId = @cashrec_curr_UniId,
+    cashrec_PriceSum = @cashrec_PriceSum,
+    cashrec_PricePayed = @cashrec_PricePayed,
+    cashrec_PriceSumHUF = @cashrec_PriceSumHUF,
+    cashrec_Item1 = @cashrec_Item1,
+    cashrec_Item2 = @cashrec_Item2,
+    cashrec_Item3 = @cashrec_Item3,
+    cashrec_Price1 = @cashrec_Price1,
+    cashrec_Price2 = @cashrec_Price2,
+    cashrec_Price3 = @cashrec_Price3,
+    cashrec_PriceHUF1 = @cashrec_PriceHUF1,
+    cashrec_PriceHUF2 = @cashrec_PriceHUF2,
+    cashrec_PriceHUF3 = @cashrec_PriceHUF3,
+    cashrec_pretence_UniId = @cashrec_pretence_UniId,
+    cashrec_Printed = ISNULL(@cashrec_Printed, 0),
+    cashrec_Storno = ISNULL(@cashrec_Storno, 0),
+    cashrec_TransNumber = @cashrec_TransNumber,
+    cashrec_BankAccountNumber = @cashrec_BankAccountNumber,
+    cashrec_TokenNumber = @cashrec_TokenNumber,
+    cashrec_TokenMemberNumber = @cashrec_TokenMemberNumber,
+    cashrec_Delivered = ISNULL(@cashrec_Delivered, 0),
+    cashrec_DeliveredDate = @cashrec_DeliveredDate,
+    cashrec_PositionNumber = @cashrec_PositionNumber,
+    cashrec_TokenCardNumber = @cashrec_TokenCardNumber,
+    cashrec_TokenLicenseNumber = @cashrec_TokenLicenseNumber,
+    cashrec_BankReceiptNumber = @cashrec_BankReceiptNumber,
+    cashrec_BankReceiptDate = @cashrec_BankReceiptDate,
+    cashrec_Comment = @cashrec_Comment,
+    cashrec_PriceBase = @cashrec_PriceBase
+WHERE (cashrec_UniId = @Original_cashrec_UniId);
+SELECT istCashReceipt.*
+FROM istCashReceipt
+WHERE (istCashReceipt.cashrec_UniId = @Original_cashrec_UniId)
+GO
+
+CREATE PROCEDURE dbo.istCashReceiptSP_Delete
+(
+    @Original_cashrec_UniId int
+)
+AS
+UPDATE istCashReceipt SET cashrec_SysActive = 0 WHERE (cashrec_UniId = @Original_cashrec_UniId)
+GO
+
 -- Bookkeeping settings (daldelorSetBookKeeping; read by the bookkeeping export): one row of ledger numbers,
 -- register books and switches.
 CREATE TABLE dbo.istBookKeepingConfig (
@@ -1291,6 +1562,64 @@ CREATE TABLE dbo.istClientRequiredField (
     clientreqfield_Name nvarchar(50),
     clientreqfield_Value bit NOT NULL DEFAULT (0)
 )
+GO
+
+-- A cash receipt (daldelorCashReceipt, the payment tools, the insurance policy screen): the parameters in
+-- the order of the screen's columns, as the callers that pass them by position expect. A receipt without a
+-- number gets its register's prefix and the register's next running number; without a date, today.
+CREATE PROCEDURE dbo.istCashReceiptSP_Insert
+(
+    @cashrec_SysActive bit = NULL,
+    @cashrec_cashreg_UniId int = NULL,
+    @cashrec_office_TechId int = NULL,
+    @cashrec_user_TechId int = NULL,
+    @cashrec_res_TechId int = NULL,
+    @cashrec_inv_UniId int = NULL,
+    @cashrec_supp_UniId int = NULL,
+    @cashrec_insinv_UniId int = NULL,
+    @cashrec_tokentype_TechId int = NULL,
+    @cashrec_Number nvarchar(10) = NULL,
+    @cashrec_Date datetime = NULL,
+    @cashrec_Name nvarchar(50) = NULL,
+    @cashrec_curr_UniId int = NULL,
+    @cashrec_PriceSum decimal(12,2) = NULL,
+    @cashrec_PricePayed decimal(12,2) = NULL,
+    @cashrec_PriceSumHUF decimal(12,2) = NULL,
+    @cashrec_Item1 nvarchar(100) = NULL,
+    @cashrec_Item2 nvarchar(100) = NULL,
+    @cashrec_Item3 nvarchar(100) = NULL,
+    @cashrec_Price1 decimal(12,2) = NULL,
+    @cashrec_Price2 decimal(12,2) = NULL,
+    @cashrec_Price3 decimal(12,2) = NULL,
+    @cashrec_PriceHUF1 decimal(12,2) = NULL,
+    @cashrec_PriceHUF2 decimal(12,2) = NULL,
+    @cashrec_PriceHUF3 decimal(12,2) = NULL,
+    @cashrec_pretence_UniId int = NULL,
+    @cashrec_Printed bit = NULL,
+    @cashrec_Storno bit = NULL,
+    @cashrec_TransNumber nvarchar(20) = NULL,
+    @cashrec_BankAccountNumber nvarchar(20) = NULL,
+    @cashrec_TokenNumber nvarchar(200) = NULL,
+    @cashrec_TokenMemberNumber nvarchar(20) = NULL,
+    @cashrec_Delivered bit = NULL,
+    @cashrec_DeliveredDate datetime = NULL,
+    @cashrec_PositionNumber nvarchar(30) = NULL,
+    @cashrec_TokenCardNumber nvarchar(19) = NULL,
+    @cashrec_TokenLicenseNumber nvarchar(8) = NULL,
+    @cashrec_BankReceiptNumber nvarchar(50) = NULL,
+    @cashrec_BankReceiptDate datetime = NULL,
+    @cashrec_Comment nvarchar(500) = NULL,
+    @cashrec_PriceBase decimal(12,2) = NULL
+)
+AS
+DECLARE @Number nvarchar(10)
+SET @Number = NULLIF(@cashrec_Number, '')
+IF @Number IS NULL
+    SELECT @Number = ISNULL(cashreg_Prefix, '') + CAST((SELECT COUNT(*) + 1 FROM istCashReceipt WHERE cashrec_cashreg_UniId = @cashrec_cashreg_UniId) AS nvarchar(10))
+    FROM istCashRegister WHERE cashreg_UniId = @cashrec_cashreg_UniId
+INSERT INTO istCashReceipt (cashrec_SysActive, cashrec_cashreg_UniId, cashrec_office_TechId, cashrec_user_TechId, cashrec_res_TechId, cashrec_inv_UniId, cashrec_supp_UniId, cashrec_insinv_UniId, cashrec_tokentype_TechId, cashrec_Number, cashrec_Date, cashrec_Name, cashrec_curr_UniId, cashrec_PriceSum, cashrec_PricePayed, cashrec_PriceSumHUF, cashrec_Item1, cashrec_Item2, cashrec_Item3, cashrec_Price1, cashrec_Price2, cashrec_Price3, cashrec_PriceHUF1, cashrec_PriceHUF2, cashrec_PriceHUF3, cashrec_pretence_UniId, cashrec_Printed, cashrec_Storno, cashrec_TransNumber, cashrec_BankAccountNumber, cashrec_TokenNumber, cashrec_TokenMemberNumber, cashrec_Delivered, cashrec_DeliveredDate, cashrec_PositionNumber, cashrec_TokenCardNumber, cashrec_TokenLicenseNumber, cashrec_BankReceiptNumber, cashrec_BankReceiptDate, cashrec_Comment, cashrec_PriceBase)
+VALUES (ISNULL(@cashrec_SysActive, 1), @cashrec_cashreg_UniId, @cashrec_office_TechId, @cashrec_user_TechId, ISNULL(@cashrec_res_TechId, 0), ISNULL(@cashrec_inv_UniId, 0), ISNULL(@cashrec_supp_UniId, 0), ISNULL(@cashrec_insinv_UniId, 0), ISNULL(@cashrec_tokentype_TechId, 0), @Number, ISNULL(@cashrec_Date, GETDATE()), @cashrec_Name, ISNULL(@cashrec_curr_UniId, 1), ISNULL(@cashrec_PriceSum, 0), ISNULL(@cashrec_PricePayed, 0), ISNULL(@cashrec_PriceSumHUF, 0), @cashrec_Item1, @cashrec_Item2, @cashrec_Item3, ISNULL(@cashrec_Price1, 0), ISNULL(@cashrec_Price2, 0), ISNULL(@cashrec_Price3, 0), ISNULL(@cashrec_PriceHUF1, 0), ISNULL(@cashrec_PriceHUF2, 0), ISNULL(@cashrec_PriceHUF3, 0), ISNULL(@cashrec_pretence_UniId, 0), ISNULL(@cashrec_Printed, 0), ISNULL(@cashrec_Storno, 0), @cashrec_TransNumber, @cashrec_BankAccountNumber, @cashrec_TokenNumber, @cashrec_TokenMemberNumber, ISNULL(@cashrec_Delivered, 0), @cashrec_DeliveredDate, @cashrec_PositionNumber, @cashrec_TokenCardNumber, @cashrec_TokenLicenseNumber, @cashrec_BankReceiptNumber, @cashrec_BankReceiptDate, @cashrec_Comment, ISNULL(@cashrec_PriceBase, 0));
+SELECT istCashReceipt.* FROM istCashReceipt WHERE cashrec_UniId = SCOPE_IDENTITY()
 GO
 
 -- Supplier invoices (daldelorSupplier, SupplierModel of the BSP generation). A new invoice's number is the

@@ -1057,8 +1057,8 @@ Partial Public Class RealizeServiceDS
         Implements Global.System.Collections.IEnumerable
 
         Private columnvat_UniId As Global.System.Data.DataColumn
-        Private columnvat_TechId As Global.System.Data.DataColumn
         Private columnvat_Name As Global.System.Data.DataColumn
+        Private columnvat_TechId As Global.System.Data.DataColumn
         Private columnvat_Multiply As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -1075,15 +1075,15 @@ Partial Public Class RealizeServiceDS
             End Get
         End Property
 
-        Public ReadOnly Property vat_TechIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnvat_TechId
-            End Get
-        End Property
-
         Public ReadOnly Property vat_NameColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnvat_Name
+            End Get
+        End Property
+
+        Public ReadOnly Property vat_TechIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnvat_TechId
             End Get
         End Property
 
@@ -1110,9 +1110,9 @@ Partial Public Class RealizeServiceDS
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddistVATRow(ByVal vat_UniId As Integer, ByVal vat_TechId As Integer, ByVal vat_Name As String, ByVal vat_Multiply As Decimal) As istVATRow
+        Public Overloads Function AddistVATRow(ByVal vat_UniId As Integer, ByVal vat_Name As String, ByVal vat_TechId As Integer, ByVal vat_Multiply As Decimal) As istVATRow
             Dim rowistVATRow As istVATRow = CType(Me.NewRow,istVATRow)
-            Dim columnValuesArray() As Object = New Object() {vat_UniId, vat_TechId, vat_Name, vat_Multiply}
+            Dim columnValuesArray() As Object = New Object() {vat_UniId, vat_Name, vat_TechId, vat_Multiply}
             rowistVATRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowistVATRow)
             Return rowistVATRow
@@ -1134,18 +1134,18 @@ Partial Public Class RealizeServiceDS
 
         Friend Sub InitVars()
             Me.columnvat_UniId = MyBase.Columns("vat_UniId")
-            Me.columnvat_TechId = MyBase.Columns("vat_TechId")
             Me.columnvat_Name = MyBase.Columns("vat_Name")
+            Me.columnvat_TechId = MyBase.Columns("vat_TechId")
             Me.columnvat_Multiply = MyBase.Columns("vat_Multiply")
         End Sub
 
         Private Sub InitClass()
             Me.columnvat_UniId = New Global.System.Data.DataColumn("vat_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvat_UniId)
-            Me.columnvat_TechId = New Global.System.Data.DataColumn("vat_TechId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnvat_TechId)
             Me.columnvat_Name = New Global.System.Data.DataColumn("vat_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvat_Name)
+            Me.columnvat_TechId = New Global.System.Data.DataColumn("vat_TechId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvat_TechId)
             Me.columnvat_Multiply = New Global.System.Data.DataColumn("vat_Multiply", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvat_Multiply)
         End Sub
@@ -1190,19 +1190,6 @@ Partial Public Class RealizeServiceDS
             End Set
         End Property
 
-        Public Property vat_TechId() As Integer
-            Get
-                Try
-                    Return CType(Me(Me.tableistVAT.vat_TechIdColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set(ByVal value As Integer)
-                Me(Me.tableistVAT.vat_TechIdColumn) = value
-            End Set
-        End Property
-
         Public Property vat_Name() As String
             Get
                 Try
@@ -1213,6 +1200,19 @@ Partial Public Class RealizeServiceDS
             End Get
             Set(ByVal value As String)
                 Me(Me.tableistVAT.vat_NameColumn) = value
+            End Set
+        End Property
+
+        Public Property vat_TechId() As Integer
+            Get
+                Try
+                    Return CType(Me(Me.tableistVAT.vat_TechIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableistVAT.vat_TechIdColumn) = value
             End Set
         End Property
 
@@ -1237,20 +1237,20 @@ Partial Public Class RealizeServiceDS
             Me(Me.tableistVAT.vat_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function Isvat_TechIdNull() As Boolean
-            Return Me.IsNull(Me.tableistVAT.vat_TechIdColumn)
-        End Function
-
-        Public Sub Setvat_TechIdNull()
-            Me(Me.tableistVAT.vat_TechIdColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function Isvat_NameNull() As Boolean
             Return Me.IsNull(Me.tableistVAT.vat_NameColumn)
         End Function
 
         Public Sub Setvat_NameNull()
             Me(Me.tableistVAT.vat_NameColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function Isvat_TechIdNull() As Boolean
+            Return Me.IsNull(Me.tableistVAT.vat_TechIdColumn)
+        End Function
+
+        Public Sub Setvat_TechIdNull()
+            Me(Me.tableistVAT.vat_TechIdColumn) = Global.System.Convert.DBNull
         End Sub
 
         Public Function Isvat_MultiplyNull() As Boolean
