@@ -17,7 +17,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("istCurrency")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -37,9 +36,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -84,7 +80,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvCashReceiptByOfficeCurrency")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -104,9 +99,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -1273,7 +1265,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("istVAT")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -1293,9 +1284,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -1340,7 +1328,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("istCurrencyRate")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -1360,9 +1347,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -1407,7 +1391,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("istUser")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -1427,9 +1410,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -2231,7 +2211,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvTransportCont")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -2251,9 +2230,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -2462,7 +2438,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvUserRules")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -2482,9 +2457,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -3214,7 +3186,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvTokenDetail")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -3234,9 +3205,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -3281,7 +3249,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvAccountVista_Customer")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -3301,9 +3268,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -3348,7 +3312,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvAccountVista_Supplier")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -3368,9 +3331,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -3415,7 +3375,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvAccountVista_Program")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -3435,9 +3394,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -3715,7 +3671,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvSupplierOnReservation")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -3735,9 +3690,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -7310,7 +7262,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("PassengerList_Passenger")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -7330,9 +7281,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -7377,7 +7325,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("PassengerList_RoomType")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -7397,9 +7344,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -7444,7 +7388,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("PassengerList_Reservation")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -7464,9 +7407,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -7827,7 +7767,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("istBookKeepingConfig")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -7847,9 +7786,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -9035,7 +8971,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvContractMonetaryTransactions")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -9055,9 +8990,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -9102,7 +9034,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvReservationWithoutPremiumNotMadeOut")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -9122,9 +9053,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -9446,7 +9374,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvCashRegister")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -9466,9 +9393,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -12726,7 +12650,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvStornoInsurance")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -12746,9 +12669,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -12793,7 +12713,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvReservationInsurance")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -12813,9 +12732,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -14647,7 +14563,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvReservationServType")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -14667,9 +14582,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -14714,7 +14626,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvReservationWithoutSupplier")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -14734,9 +14645,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -14781,7 +14689,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvInsuranceOnReservation")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -14801,9 +14708,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -14848,7 +14752,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvFlightTicketForeign")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -14868,9 +14771,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -14915,7 +14815,6 @@ Partial Public Class PrintViewDS
         
         Friend Sub New()
             MyBase.New("isvInvoiceTopSupplier")
-            Me.InitClass
         End Sub
         
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -14935,9 +14834,6 @@ Partial Public Class PrintViewDS
         End Sub
         
         Friend Sub InitVars()
-        End Sub
-        
-        Private Sub InitClass()
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
