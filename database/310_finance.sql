@@ -1174,6 +1174,450 @@ AS
 UPDATE istCashReceipt SET cashrec_SysActive = 0 WHERE (cashrec_UniId = @Original_cashrec_UniId)
 GO
 
+-- Scheduled flight tickets (daldelorFlightTicket): the screen builds its filter (@FilterSQL: CRS source, office,
+
+-- active and not yet invoiced tickets); the invoice a ticket is on comes with it. Its segments, taxes and
+
+-- payments.
+
+CREATE PROCEDURE dbo.istFlightTicketSP_Select
+(
+    @FilterSQL nvarchar(200) = NULL
+)
+AS
+DECLARE @sql nvarchar(4000)
+SET @sql = N'SELECT istFlightTicket.*, inv_Number, inv_MakeOutDate FROM istFlightTicket LEFT OUTER JOIN istInvoice ON inv_UniId = ft_inv_UniId WHERE 1 = 1 '  + ISNULL(@FilterSQL, N'') + N' ORDER BY ft_MakeOutDate DESC'
+EXEC sp_executesql @sql
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketSP_Insert
+(
+    @ft_SysActive bit,
+    @ft_Type nvarchar(1),
+    @ft_airlines_UniId int,
+    @ft_inv_UniId int,
+    @ft_user_TechId int,
+    @ft_office_TechId int,
+    @ft_bookinguser_TechId int,
+    @ft_bookingoffice_TechId int,
+    @ft_MakeOutDate datetime,
+    @ft_Number nvarchar(10),
+    @ft_Price decimal(12,2),
+    @ft_Discount decimal(12,2),
+    @ft_DiscountPercent decimal(12,2),
+    @ft_TAX decimal(12,2),
+    @ft_TAXExtra decimal(12,2),
+    @ft_PassangerName nvarchar(100),
+    @ft_PassangerType nvarchar(1),
+    @ft_Route nvarchar(200),
+    @ft_destcountry_UniId int,
+    @ft_Distance int,
+    @ft_Comment nvarchar(1000),
+    @ft_cashrecdet_TechId int,
+    @ft_Segments int,
+    @ft_ImportFile nvarchar(50),
+    @ft_ImportDate datetime,
+    @ft_curr_UniId int,
+    @ft_qualara_UniId int,
+    @ft_paymode_UniId int,
+    @ft_NotInvoice bit,
+    @ft_ExchangeType nvarchar(1),
+    @ft_RegistrationFee decimal(12,2),
+    @ft_class_UniId int,
+    @ft_DepartureDate datetime,
+    @ft_RecordLocator nvarchar(10),
+    @ft_TransactionNumber int,
+    @ft_TourCode nvarchar(20),
+    @ft_ElectronicTicket bit,
+    @ft_ConnectingNumber nvarchar(5),
+    @ft_Discount2 decimal(12,2),
+    @ft_ManualPricing bit,
+    @ft_GlobalFares bit,
+    @ft_STP bit,
+    @ft_ExchangeNumber nvarchar(10),
+    @ft_PriceExtra decimal(12,2),
+    @ft_HandlingFee decimal(12,2),
+    @ft_FreeText ntext,
+    @ft_GroupName nvarchar(50),
+    @ft_PriceHUF decimal(12,2),
+    @ft_client_TechId int,
+    @ft_PositionNumber nvarchar(30),
+    @ft_MISRC nvarchar(30)
+)
+AS
+INSERT INTO istFlightTicket (ft_SysActive, ft_Type, ft_airlines_UniId, ft_inv_UniId, ft_user_TechId, ft_office_TechId, ft_bookinguser_TechId, ft_bookingoffice_TechId, ft_MakeOutDate, ft_Number, ft_Price, ft_Discount, ft_DiscountPercent, ft_TAX, ft_TAXExtra, ft_PassangerName, ft_PassangerType, ft_Route, ft_destcountry_UniId, ft_Distance, ft_Comment, ft_cashrecdet_TechId, ft_Segments, ft_ImportFile, ft_ImportDate, ft_curr_UniId, ft_qualara_UniId, ft_paymode_UniId, ft_NotInvoice, ft_ExchangeType, ft_RegistrationFee, ft_class_UniId, ft_DepartureDate, ft_RecordLocator, ft_TransactionNumber, ft_TourCode, ft_ElectronicTicket, ft_ConnectingNumber, ft_Discount2, ft_ManualPricing, ft_GlobalFares, ft_STP, ft_ExchangeNumber, ft_PriceExtra, ft_HandlingFee, ft_FreeText, ft_GroupName, ft_PriceHUF, ft_client_TechId, ft_PositionNumber, ft_MISRC)
+VALUES (ISNULL(@ft_SysActive, 1), @ft_Type, @ft_airlines_UniId, @ft_inv_UniId, @ft_user_TechId, @ft_office_TechId, @ft_bookinguser_TechId, @ft_bookingoffice_TechId, @ft_MakeOutDate, @ft_Number, @ft_Price, @ft_Discount, @ft_DiscountPercent, @ft_TAX, @ft_TAXExtra, @ft_PassangerName, @ft_PassangerType, @ft_Route, @ft_destcountry_UniId, @ft_Distance, @ft_Comment, @ft_cashrecdet_TechId, @ft_Segments, @ft_ImportFile, @ft_ImportDate, @ft_curr_UniId, @ft_qualara_UniId, @ft_paymode_UniId, ISNULL(@ft_NotInvoice, 0), @ft_ExchangeType, @ft_RegistrationFee, @ft_class_UniId, @ft_DepartureDate, @ft_RecordLocator, @ft_TransactionNumber, @ft_TourCode, ISNULL(@ft_ElectronicTicket, 0), @ft_ConnectingNumber, @ft_Discount2, ISNULL(@ft_ManualPricing, 0), ISNULL(@ft_GlobalFares, 0), ISNULL(@ft_STP, 0), @ft_ExchangeNumber, @ft_PriceExtra, @ft_HandlingFee, @ft_FreeText, @ft_GroupName, @ft_PriceHUF, @ft_client_TechId, @ft_PositionNumber, @ft_MISRC);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istFlightTicket.*, inv_Number, inv_MakeOutDate
+FROM istFlightTicket
+LEFT OUTER JOIN istInvoice ON inv_UniId = ft_inv_UniId
+WHERE (istFlightTicket.ft_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketSP_Update
+(
+    @ft_SysActive bit,
+    @ft_Type nvarchar(1),
+    @ft_airlines_UniId int,
+    @ft_inv_UniId int,
+    @ft_user_TechId int,
+    @ft_office_TechId int,
+    @ft_MakeOutDate datetime,
+    @ft_Number nvarchar(10),
+    @ft_Price decimal(12,2),
+    @ft_Discount decimal(12,2),
+    @ft_DiscountPercent decimal(12,2),
+    @ft_TAX decimal(12,2),
+    @ft_TAXExtra decimal(12,2),
+    @ft_PassangerName nvarchar(100),
+    @ft_PassangerType nvarchar(1),
+    @ft_Route nvarchar(200),
+    @ft_destcountry_UniId int,
+    @ft_Distance int,
+    @ft_Comment nvarchar(1000),
+    @ft_cashrecdet_TechId int,
+    @ft_Segments int,
+    @ft_ImportFile nvarchar(50),
+    @ft_ImportDate datetime,
+    @ft_curr_UniId int,
+    @ft_qualara_UniId int,
+    @ft_paymode_UniId int,
+    @ft_NotInvoice bit,
+    @ft_ExchangeType nvarchar(1),
+    @ft_RegistrationFee decimal(12,2),
+    @ft_class_UniId int,
+    @ft_DepartureDate datetime,
+    @Original_ft_UniId int,
+    @ft_UniId int = NULL,
+    @ft_RecordLocator nvarchar(10),
+    @ft_TransactionNumber int,
+    @ft_TourCode nvarchar(20),
+    @ft_ElectronicTicket bit,
+    @ft_ConnectingNumber nvarchar(5),
+    @ft_Discount2 int,
+    @ft_bookinguser_TechId int,
+    @ft_bookingoffice_TechId int,
+    @ft_ManualPricing bit,
+    @ft_GlobalFares bit,
+    @ft_STP bit,
+    @ft_ExchangeNumber nvarchar(10),
+    @ft_PriceExtra decimal(12,2),
+    @ft_HandlingFee decimal(12,2),
+    @ft_FreeText ntext,
+    @ft_GroupName nvarchar(50),
+    @ft_PriceHUF decimal(12,2),
+    @ft_client_TechId int,
+    @ft_PositionNumber nvarchar(30),
+    @ft_MISRC nvarchar(30)
+)
+AS
+UPDATE istFlightTicket
+SET ft_SysActive = ISNULL(@ft_SysActive, 1),
+    ft_Type = @ft_Type,
+    ft_airlines_UniId = @ft_airlines_UniId,
+    ft_inv_UniId = @ft_inv_UniId,
+    ft_user_TechId = @ft_user_TechId,
+    ft_office_TechId = @ft_office_TechId,
+    ft_MakeOutDate = @ft_MakeOutDate,
+    ft_Number = @ft_Number,
+    ft_Price = @ft_Price,
+    ft_Discount = @ft_Discount,
+    ft_DiscountPercent = @ft_DiscountPercent,
+    ft_TAX = @ft_TAX,
+    ft_TAXExtra = @ft_TAXExtra,
+    ft_PassangerName = @ft_PassangerName,
+    ft_PassangerType = @ft_PassangerType,
+    ft_Route = @ft_Route,
+    ft_destcountry_UniId = @ft_destcountry_UniId,
+    ft_Distance = @ft_Distance,
+    ft_Comment = @ft_Comment,
+    ft_cashrecdet_TechId = @ft_cashrecdet_TechId,
+    ft_Segments = @ft_Segments,
+    ft_ImportFile = @ft_ImportFile,
+    ft_ImportDate = @ft_ImportDate,
+    ft_curr_UniId = @ft_curr_UniId,
+    ft_qualara_UniId = @ft_qualara_UniId,
+    ft_paymode_UniId = @ft_paymode_UniId,
+    ft_NotInvoice = ISNULL(@ft_NotInvoice, 0),
+    ft_ExchangeType = @ft_ExchangeType,
+    ft_RegistrationFee = @ft_RegistrationFee,
+    ft_class_UniId = @ft_class_UniId,
+    ft_DepartureDate = @ft_DepartureDate,
+    ft_RecordLocator = @ft_RecordLocator,
+    ft_TransactionNumber = @ft_TransactionNumber,
+    ft_TourCode = @ft_TourCode,
+    ft_ElectronicTicket = ISNULL(@ft_ElectronicTicket, 0),
+    ft_ConnectingNumber = @ft_ConnectingNumber,
+    ft_Discount2 = @ft_Discount2,
+    ft_bookinguser_TechId = @ft_bookinguser_TechId,
+    ft_bookingoffice_TechId = @ft_bookingoffice_TechId,
+    ft_ManualPricing = ISNULL(@ft_ManualPricing, 0),
+    ft_GlobalFares = ISNULL(@ft_GlobalFares, 0),
+    ft_STP = ISNULL(@ft_STP, 0),
+    ft_ExchangeNumber = @ft_ExchangeNumber,
+    ft_PriceExtra = @ft_PriceExtra,
+    ft_HandlingFee = @ft_HandlingFee,
+    ft_FreeText = @ft_FreeText,
+    ft_GroupName = @ft_GroupName,
+    ft_PriceHUF = @ft_PriceHUF,
+    ft_client_TechId = @ft_client_TechId,
+    ft_PositionNumber = @ft_PositionNumber,
+    ft_MISRC = @ft_MISRC
+WHERE (ft_UniId = @Original_ft_UniId);
+SELECT istFlightTicket.*, inv_Number, inv_MakeOutDate
+FROM istFlightTicket
+LEFT OUTER JOIN istInvoice ON inv_UniId = ft_inv_UniId
+WHERE (istFlightTicket.ft_UniId = @Original_ft_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketSP_Delete
+(
+    @Original_ft_UniId int
+)
+AS
+UPDATE istFlightTicket SET ft_SysActive = 0 WHERE (ft_UniId = @Original_ft_UniId)
+GO
+
+CREATE TABLE dbo.istFlightTicketSegments (
+    ftseg_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    ftseg_ft_UniId int,
+    ftseg_NoOfSegment tinyint,
+    ftseg_Departure nvarchar(50),
+    ftseg_Arrival nvarchar(50),
+    ftseg_Class nvarchar(1),
+    ftseg_FlyTime smallint,
+    ftseg_AirlineQUALARA nvarchar(2),
+    ftseg_DepartureDate datetime,
+    ftseg_departureairport_UniId int,
+    ftseg_arrivalairport_UniId int,
+    ftseg_FareBase nvarchar(50),
+    ftseg_Aircraft nvarchar(5),
+    ftseg_FlightNo nvarchar(5),
+    ftseg_Baggage nvarchar(5)
+)
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketSegmentsSP_Select
+(
+    @ftseg_ft_UniId int = NULL
+)
+AS
+SELECT istFlightTicketSegments.ftseg_UniId, istFlightTicketSegments.ftseg_ft_UniId, istFlightTicketSegments.ftseg_NoOfSegment, istFlightTicketSegments.ftseg_Departure, istFlightTicketSegments.ftseg_Arrival, istFlightTicketSegments.ftseg_Class, istFlightTicketSegments.ftseg_FlyTime, istFlightTicketSegments.ftseg_AirlineQUALARA, istFlightTicketSegments.ftseg_DepartureDate
+FROM istFlightTicketSegments
+WHERE istFlightTicketSegments.ftseg_ft_UniId = @ftseg_ft_UniId
+ORDER BY ftseg_NoOfSegment
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketSegmentsSP_Insert
+(
+    @ftseg_ft_UniId int,
+    @ftseg_NoOfSegment tinyint,
+    @ftseg_departureairport_UniId int,
+    @ftseg_arrivalairport_UniId int,
+    @ftseg_Class nvarchar(1),
+    @ftseg_FlyTime smallint,
+    @ftseg_AirlineQUALARA nvarchar(2),
+    @ftseg_DepartureDate datetime,
+    @ftseg_FareBase nvarchar(50),
+    @ftseg_Aircraft nvarchar(5),
+    @ftseg_FlightNo nvarchar(5),
+    @ftseg_Baggage nvarchar(5)
+)
+AS
+INSERT INTO istFlightTicketSegments (ftseg_ft_UniId, ftseg_NoOfSegment, ftseg_departureairport_UniId, ftseg_arrivalairport_UniId, ftseg_Class, ftseg_FlyTime, ftseg_AirlineQUALARA, ftseg_DepartureDate, ftseg_FareBase, ftseg_Aircraft, ftseg_FlightNo, ftseg_Baggage)
+VALUES (@ftseg_ft_UniId, @ftseg_NoOfSegment, @ftseg_departureairport_UniId, @ftseg_arrivalairport_UniId, @ftseg_Class, @ftseg_FlyTime, @ftseg_AirlineQUALARA, @ftseg_DepartureDate, @ftseg_FareBase, @ftseg_Aircraft, @ftseg_FlightNo, @ftseg_Baggage);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istFlightTicketSegments.ftseg_UniId, istFlightTicketSegments.ftseg_ft_UniId, istFlightTicketSegments.ftseg_NoOfSegment, istFlightTicketSegments.ftseg_Departure, istFlightTicketSegments.ftseg_Arrival, istFlightTicketSegments.ftseg_Class, istFlightTicketSegments.ftseg_FlyTime, istFlightTicketSegments.ftseg_AirlineQUALARA, istFlightTicketSegments.ftseg_DepartureDate
+FROM istFlightTicketSegments
+WHERE (istFlightTicketSegments.ftseg_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketSegmentsSP_Update
+(
+    @ftseg_ft_UniId int,
+    @ftseg_NoOfSegment tinyint,
+    @ftseg_departureairport_UniId int,
+    @ftseg_arrivalairport_UniId int,
+    @ftseg_Class nvarchar(1),
+    @ftseg_FlyTime smallint,
+    @ftseg_AirlineQUALARA nvarchar(2),
+    @ftseg_DepartureDate datetime,
+    @Original_ftseg_UniId int,
+    @ftseg_UniId int = NULL,
+    @ftseg_FareBase nvarchar(50),
+    @ftseg_Aircraft nvarchar(5),
+    @ftseg_FlightNo nvarchar(5),
+    @ftseg_Baggage nvarchar(5)
+)
+AS
+UPDATE istFlightTicketSegments
+SET ftseg_ft_UniId = @ftseg_ft_UniId,
+    ftseg_NoOfSegment = @ftseg_NoOfSegment,
+    ftseg_departureairport_UniId = @ftseg_departureairport_UniId,
+    ftseg_arrivalairport_UniId = @ftseg_arrivalairport_UniId,
+    ftseg_Class = @ftseg_Class,
+    ftseg_FlyTime = @ftseg_FlyTime,
+    ftseg_AirlineQUALARA = @ftseg_AirlineQUALARA,
+    ftseg_DepartureDate = @ftseg_DepartureDate,
+    ftseg_FareBase = @ftseg_FareBase,
+    ftseg_Aircraft = @ftseg_Aircraft,
+    ftseg_FlightNo = @ftseg_FlightNo,
+    ftseg_Baggage = @ftseg_Baggage
+WHERE (ftseg_UniId = @Original_ftseg_UniId);
+SELECT istFlightTicketSegments.ftseg_UniId, istFlightTicketSegments.ftseg_ft_UniId, istFlightTicketSegments.ftseg_NoOfSegment, istFlightTicketSegments.ftseg_Departure, istFlightTicketSegments.ftseg_Arrival, istFlightTicketSegments.ftseg_Class, istFlightTicketSegments.ftseg_FlyTime, istFlightTicketSegments.ftseg_AirlineQUALARA, istFlightTicketSegments.ftseg_DepartureDate
+FROM istFlightTicketSegments
+WHERE (istFlightTicketSegments.ftseg_UniId = @Original_ftseg_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketSegmentsSP_Delete
+(
+    @Original_ftseg_UniId int
+)
+AS
+DELETE FROM istFlightTicketSegments WHERE (ftseg_UniId = @Original_ftseg_UniId)
+GO
+
+CREATE TABLE dbo.istFlightTicketTax (
+    fttax_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    fttax_ft_UniId int,
+    fttax_Type nvarchar(2),
+    fttax_Amount decimal(12,2)
+)
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketTaxSP_Select
+(
+    @fttax_ft_UniId int = NULL
+)
+AS
+SELECT istFlightTicketTax.fttax_UniId, istFlightTicketTax.fttax_ft_UniId, istFlightTicketTax.fttax_Type, istFlightTicketTax.fttax_Amount
+FROM istFlightTicketTax
+WHERE istFlightTicketTax.fttax_ft_UniId = @fttax_ft_UniId
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketTaxSP_Insert
+(
+    @fttax_ft_UniId int,
+    @fttax_Type nvarchar(2),
+    @fttax_Amount decimal(12,2)
+)
+AS
+INSERT INTO istFlightTicketTax (fttax_ft_UniId, fttax_Type, fttax_Amount)
+VALUES (@fttax_ft_UniId, @fttax_Type, @fttax_Amount);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istFlightTicketTax.fttax_UniId, istFlightTicketTax.fttax_ft_UniId, istFlightTicketTax.fttax_Type, istFlightTicketTax.fttax_Amount
+FROM istFlightTicketTax
+WHERE (istFlightTicketTax.fttax_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketTaxSP_Update
+(
+    @fttax_ft_UniId int,
+    @fttax_Type nvarchar(2),
+    @fttax_Amount decimal(12,2),
+    @Original_fttax_UniId int,
+    @fttax_UniId int = NULL
+)
+AS
+UPDATE istFlightTicketTax
+SET fttax_ft_UniId = @fttax_ft_UniId,
+    fttax_Type = @fttax_Type,
+    fttax_Amount = @fttax_Amount
+WHERE (fttax_UniId = @Original_fttax_UniId);
+SELECT istFlightTicketTax.fttax_UniId, istFlightTicketTax.fttax_ft_UniId, istFlightTicketTax.fttax_Type, istFlightTicketTax.fttax_Amount
+FROM istFlightTicketTax
+WHERE (istFlightTicketTax.fttax_UniId = @Original_fttax_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketTaxSP_Delete
+(
+    @Original_fttax_UniId int
+)
+AS
+DELETE FROM istFlightTicketTax WHERE (fttax_UniId = @Original_fttax_UniId)
+GO
+
+CREATE TABLE dbo.istFlightTicketPayment (
+    ftpay_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    ftpay_ft_UniId int,
+    ftpay_PaymentCode nvarchar(50),
+    ftpay_Amount decimal(12,2),
+    ftpay_CreditCardType nvarchar(2),
+    ftpay_CreditCardNumber nvarchar(25),
+    ftpay_CreditCardExpiry datetime,
+    ftpay_CreditCardApproval nvarchar(10),
+    ftpay_paymode_UniId int
+)
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketPaymentSP_Select
+(
+    @ftpay_ft_UniId int = NULL
+)
+AS
+SELECT istFlightTicketPayment.ftpay_UniId, istFlightTicketPayment.ftpay_ft_UniId, istFlightTicketPayment.ftpay_PaymentCode, istFlightTicketPayment.ftpay_Amount, istFlightTicketPayment.ftpay_CreditCardType, istFlightTicketPayment.ftpay_CreditCardNumber, istFlightTicketPayment.ftpay_CreditCardExpiry, istFlightTicketPayment.ftpay_CreditCardApproval
+FROM istFlightTicketPayment
+WHERE istFlightTicketPayment.ftpay_ft_UniId = @ftpay_ft_UniId
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketPaymentSP_Insert
+(
+    @ftpay_ft_UniId int,
+    @ftpay_paymode_UniId int,
+    @ftpay_Amount decimal(12,2),
+    @ftpay_CreditCardType nvarchar(2),
+    @ftpay_CreditCardNumber nvarchar(25),
+    @ftpay_CreditCardExpiry datetime,
+    @ftpay_CreditCardApproval nvarchar(10)
+)
+AS
+INSERT INTO istFlightTicketPayment (ftpay_ft_UniId, ftpay_paymode_UniId, ftpay_Amount, ftpay_CreditCardType, ftpay_CreditCardNumber, ftpay_CreditCardExpiry, ftpay_CreditCardApproval)
+VALUES (@ftpay_ft_UniId, @ftpay_paymode_UniId, @ftpay_Amount, @ftpay_CreditCardType, @ftpay_CreditCardNumber, @ftpay_CreditCardExpiry, @ftpay_CreditCardApproval);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istFlightTicketPayment.ftpay_UniId, istFlightTicketPayment.ftpay_ft_UniId, istFlightTicketPayment.ftpay_PaymentCode, istFlightTicketPayment.ftpay_Amount, istFlightTicketPayment.ftpay_CreditCardType, istFlightTicketPayment.ftpay_CreditCardNumber, istFlightTicketPayment.ftpay_CreditCardExpiry, istFlightTicketPayment.ftpay_CreditCardApproval
+FROM istFlightTicketPayment
+WHERE (istFlightTicketPayment.ftpay_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketPaymentSP_Update
+(
+    @ftpay_ft_UniId int,
+    @ftpay_paymode_UniId int,
+    @ftpay_Amount decimal(12,2),
+    @ftpay_CreditCardType nvarchar(2),
+    @ftpay_CreditCardNumber nvarchar(25),
+    @ftpay_CreditCardExpiry datetime,
+    @ftpay_CreditCardApproval nvarchar(10),
+    @Original_ftpay_UniId int,
+    @ftpay_UniId int = NULL
+)
+AS
+UPDATE istFlightTicketPayment
+SET ftpay_ft_UniId = @ftpay_ft_UniId,
+    ftpay_paymode_UniId = @ftpay_paymode_UniId,
+    ftpay_Amount = @ftpay_Amount,
+    ftpay_CreditCardType = @ftpay_CreditCardType,
+    ftpay_CreditCardNumber = @ftpay_CreditCardNumber,
+    ftpay_CreditCardExpiry = @ftpay_CreditCardExpiry,
+    ftpay_CreditCardApproval = @ftpay_CreditCardApproval
+WHERE (ftpay_UniId = @Original_ftpay_UniId);
+SELECT istFlightTicketPayment.ftpay_UniId, istFlightTicketPayment.ftpay_ft_UniId, istFlightTicketPayment.ftpay_PaymentCode, istFlightTicketPayment.ftpay_Amount, istFlightTicketPayment.ftpay_CreditCardType, istFlightTicketPayment.ftpay_CreditCardNumber, istFlightTicketPayment.ftpay_CreditCardExpiry, istFlightTicketPayment.ftpay_CreditCardApproval
+FROM istFlightTicketPayment
+WHERE (istFlightTicketPayment.ftpay_UniId = @Original_ftpay_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFlightTicketPaymentSP_Delete
+(
+    @Original_ftpay_UniId int
+)
+AS
+DELETE FROM istFlightTicketPayment WHERE (ftpay_UniId = @Original_ftpay_UniId)
+GO
+
 -- Bookkeeping settings (daldelorSetBookKeeping; read by the bookkeeping export): one row of ledger numbers,
 -- register books and switches.
 CREATE TABLE dbo.istBookKeepingConfig (
@@ -1620,6 +2064,14 @@ IF @Number IS NULL
 INSERT INTO istCashReceipt (cashrec_SysActive, cashrec_cashreg_UniId, cashrec_office_TechId, cashrec_user_TechId, cashrec_res_TechId, cashrec_inv_UniId, cashrec_supp_UniId, cashrec_insinv_UniId, cashrec_tokentype_TechId, cashrec_Number, cashrec_Date, cashrec_Name, cashrec_curr_UniId, cashrec_PriceSum, cashrec_PricePayed, cashrec_PriceSumHUF, cashrec_Item1, cashrec_Item2, cashrec_Item3, cashrec_Price1, cashrec_Price2, cashrec_Price3, cashrec_PriceHUF1, cashrec_PriceHUF2, cashrec_PriceHUF3, cashrec_pretence_UniId, cashrec_Printed, cashrec_Storno, cashrec_TransNumber, cashrec_BankAccountNumber, cashrec_TokenNumber, cashrec_TokenMemberNumber, cashrec_Delivered, cashrec_DeliveredDate, cashrec_PositionNumber, cashrec_TokenCardNumber, cashrec_TokenLicenseNumber, cashrec_BankReceiptNumber, cashrec_BankReceiptDate, cashrec_Comment, cashrec_PriceBase)
 VALUES (ISNULL(@cashrec_SysActive, 1), @cashrec_cashreg_UniId, @cashrec_office_TechId, @cashrec_user_TechId, ISNULL(@cashrec_res_TechId, 0), ISNULL(@cashrec_inv_UniId, 0), ISNULL(@cashrec_supp_UniId, 0), ISNULL(@cashrec_insinv_UniId, 0), ISNULL(@cashrec_tokentype_TechId, 0), @Number, ISNULL(@cashrec_Date, GETDATE()), @cashrec_Name, ISNULL(@cashrec_curr_UniId, 1), ISNULL(@cashrec_PriceSum, 0), ISNULL(@cashrec_PricePayed, 0), ISNULL(@cashrec_PriceSumHUF, 0), @cashrec_Item1, @cashrec_Item2, @cashrec_Item3, ISNULL(@cashrec_Price1, 0), ISNULL(@cashrec_Price2, 0), ISNULL(@cashrec_Price3, 0), ISNULL(@cashrec_PriceHUF1, 0), ISNULL(@cashrec_PriceHUF2, 0), ISNULL(@cashrec_PriceHUF3, 0), ISNULL(@cashrec_pretence_UniId, 0), ISNULL(@cashrec_Printed, 0), ISNULL(@cashrec_Storno, 0), @cashrec_TransNumber, @cashrec_BankAccountNumber, @cashrec_TokenNumber, @cashrec_TokenMemberNumber, ISNULL(@cashrec_Delivered, 0), @cashrec_DeliveredDate, @cashrec_PositionNumber, @cashrec_TokenCardNumber, @cashrec_TokenLicenseNumber, @cashrec_BankReceiptNumber, @cashrec_BankReceiptDate, @cashrec_Comment, ISNULL(@cashrec_PriceBase, 0));
 SELECT istCashReceipt.* FROM istCashReceipt WHERE cashrec_UniId = SCOPE_IDENTITY()
+GO
+
+-- Travel classes of flight tickets (daldelorFlightTicket's list).
+CREATE TABLE dbo.istClass (
+    class_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    class_SysActive bit NOT NULL DEFAULT (1),
+    class_Name nvarchar(50)
+)
 GO
 
 -- Supplier invoices (daldelorSupplier, SupplierModel of the BSP generation). A new invoice's number is the
