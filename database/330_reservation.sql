@@ -983,3 +983,356 @@ CREATE PROCEDURE dbo.istTransportLineGroupSP_Delete
 AS
 UPDATE istTransportLineGroup SET translinegroup_SysActive = 0 WHERE (translinegroup_UniId = @Original_translinegroup_UniId)
 GO
+
+-- Accommodation types (the accommodation screen's type list).
+
+IF OBJECT_ID('dbo.istAccomType') IS NULL
+CREATE TABLE dbo.istAccomType (
+    acctype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    acctype_SysActive bit NOT NULL DEFAULT (1),
+    acctype_Name nvarchar(50)
+)
+GO
+
+-- Accommodation categories.
+
+IF OBJECT_ID('dbo.istAccomCategory') IS NULL
+CREATE TABLE dbo.istAccomCategory (
+    acccat_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    acccat_SysActive bit NOT NULL DEFAULT (1),
+    acccat_Name nvarchar(50)
+)
+GO
+
+-- Room types.
+
+IF OBJECT_ID('dbo.istRoomType') IS NULL
+CREATE TABLE dbo.istRoomType (
+    roomtype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    roomtype_SysActive bit NOT NULL DEFAULT (1),
+    roomtype_Name nvarchar(50),
+    roomtype_Code nvarchar(10),
+    roomtype_Bed int
+)
+GO
+
+-- Accommodation attribute types.
+
+IF OBJECT_ID('dbo.istAccomAttributeType') IS NULL
+CREATE TABLE dbo.istAccomAttributeType (
+    accomattype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    accomattype_SysActive bit NOT NULL DEFAULT (1),
+    accomattype_Name nvarchar(50)
+)
+GO
+
+-- Accommodations (daldelorAccomodation); the partner comes by its TechId.
+
+IF OBJECT_ID('dbo.istAccomodation') IS NULL
+CREATE TABLE dbo.istAccomodation (
+    accom_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    accom_SysActive bit NOT NULL DEFAULT (1),
+    accom_Name nvarchar(100),
+    accom_accomcat_UniId int,
+    accom_accomtype_UniId int,
+    accom_city_UniId int,
+    accom_client_TechId int,
+    accom_Code nvarchar(10),
+    accom_Comment nvarchar(1000),
+    accom_PostCode nvarchar(10),
+    accom_Address nvarchar(150),
+    accom_Phone nvarchar(50),
+    accom_DayGuarantee int,
+    accom_ts timestamp
+)
+GO
+
+CREATE PROCEDURE dbo.istAccomodationSP_Select
+AS
+SELECT istAccomodation.accom_UniId, istAccomodation.accom_SysActive, istAccomodation.accom_Name, istAccomodation.accom_accomcat_UniId, istAccomodation.accom_accomtype_UniId, istAccomodation.accom_city_UniId, istAccomodation.accom_client_TechId, istAccomodation.accom_Code, istAccomodation.accom_Comment, istAccomodation.accom_PostCode, istAccomodation.accom_Address, istAccomodation.accom_Phone, istAccomodation.accom_DayGuarantee, istAccomodation.accom_ts, istClient.client_Name
+FROM istAccomodation LEFT OUTER JOIN istClient ON istAccomodation.accom_client_TechId = istClient.client_TechId AND istClient.client_SysActive = 1
+WHERE istAccomodation.accom_SysActive = 1
+ORDER BY accom_Name
+GO
+
+CREATE PROCEDURE dbo.istAccomodationSP_Insert
+(
+    @accom_SysActive bit,
+    @accom_Name nvarchar(100),
+    @accom_accomcat_UniId int,
+    @accom_accomtype_UniId int,
+    @accom_city_UniId int,
+    @accom_client_TechId int,
+    @accom_Code nvarchar(10),
+    @accom_Comment nvarchar(1000),
+    @accom_Address nvarchar(150),
+    @accom_Phone nvarchar(50),
+    @accom_PostCode nvarchar(10),
+    @accom_DayGuarantee int
+)
+AS
+INSERT INTO istAccomodation (accom_SysActive, accom_Name, accom_accomcat_UniId, accom_accomtype_UniId, accom_city_UniId, accom_client_TechId, accom_Code, accom_Comment, accom_Address, accom_Phone, accom_PostCode, accom_DayGuarantee)
+VALUES (ISNULL(@accom_SysActive, 1), @accom_Name, @accom_accomcat_UniId, @accom_accomtype_UniId, @accom_city_UniId, @accom_client_TechId, @accom_Code, @accom_Comment, @accom_Address, @accom_Phone, @accom_PostCode, @accom_DayGuarantee);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istAccomodation.accom_UniId, istAccomodation.accom_SysActive, istAccomodation.accom_Name, istAccomodation.accom_accomcat_UniId, istAccomodation.accom_accomtype_UniId, istAccomodation.accom_city_UniId, istAccomodation.accom_client_TechId, istAccomodation.accom_Code, istAccomodation.accom_Comment, istAccomodation.accom_PostCode, istAccomodation.accom_Address, istAccomodation.accom_Phone, istAccomodation.accom_DayGuarantee, istAccomodation.accom_ts
+FROM istAccomodation
+WHERE (istAccomodation.accom_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istAccomodationSP_Update
+(
+    @accom_SysActive bit,
+    @accom_Name nvarchar(100),
+    @accom_accomcat_UniId int,
+    @accom_accomtype_UniId int,
+    @accom_city_UniId int,
+    @accom_client_TechId int,
+    @accom_Code nvarchar(10),
+    @accom_Comment nvarchar(1000),
+    @Original_accom_UniId int,
+    @accom_UniId int = NULL,
+    @accom_Address nvarchar(150),
+    @accom_Phone nvarchar(50),
+    @accom_PostCode nvarchar(10),
+    @accom_DayGuarantee int
+)
+AS
+UPDATE istAccomodation
+SET accom_SysActive = ISNULL(@accom_SysActive, 1),
+    accom_Name = @accom_Name,
+    accom_accomcat_UniId = @accom_accomcat_UniId,
+    accom_accomtype_UniId = @accom_accomtype_UniId,
+    accom_city_UniId = @accom_city_UniId,
+    accom_client_TechId = @accom_client_TechId,
+    accom_Code = @accom_Code,
+    accom_Comment = @accom_Comment,
+    accom_Address = @accom_Address,
+    accom_Phone = @accom_Phone,
+    accom_PostCode = @accom_PostCode,
+    accom_DayGuarantee = @accom_DayGuarantee
+WHERE (accom_UniId = @Original_accom_UniId);
+SELECT istAccomodation.accom_UniId, istAccomodation.accom_SysActive, istAccomodation.accom_Name, istAccomodation.accom_accomcat_UniId, istAccomodation.accom_accomtype_UniId, istAccomodation.accom_city_UniId, istAccomodation.accom_client_TechId, istAccomodation.accom_Code, istAccomodation.accom_Comment, istAccomodation.accom_PostCode, istAccomodation.accom_Address, istAccomodation.accom_Phone, istAccomodation.accom_DayGuarantee, istAccomodation.accom_ts
+FROM istAccomodation
+WHERE (istAccomodation.accom_UniId = @Original_accom_UniId)
+GO
+
+CREATE PROCEDURE dbo.istAccomodationSP_Delete
+(
+    @Original_accom_UniId int
+)
+AS
+UPDATE istAccomodation SET accom_SysActive = 0 WHERE (accom_UniId = @Original_accom_UniId)
+GO
+
+-- Room types of an accommodation.
+
+IF OBJECT_ID('dbo.istAccomRoomType') IS NULL
+CREATE TABLE dbo.istAccomRoomType (
+    accomroomtype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    accomroomtype_Accom_UniId int,
+    accomroomtype_RoomType_UniId int,
+    accomroomtype_Attribute nvarchar(50),
+    accomroomtype_Bed int,
+    accomroomtype_ExtraBed int,
+    accomroomtype_SysActive bit NOT NULL DEFAULT (1),
+    accomroomtype_DateHandler bit NOT NULL DEFAULT (0),
+    accomroomtype_ForeignAttribute nvarchar(50)
+)
+GO
+
+CREATE PROCEDURE dbo.istAccomRoomTypeSP_Select
+(
+    @accomroomtype_accom_UniId int
+)
+AS
+SELECT istAccomRoomType.accomroomtype_UniId, istAccomRoomType.accomroomtype_Accom_UniId, istAccomRoomType.accomroomtype_RoomType_UniId, istAccomRoomType.accomroomtype_Attribute, istRoomType.roomtype_Name, istAccomRoomType.accomroomtype_Bed, istAccomRoomType.accomroomtype_ExtraBed, istAccomRoomType.accomroomtype_SysActive, istAccomRoomType.accomroomtype_DateHandler
+FROM istAccomRoomType LEFT OUTER JOIN istRoomType ON istAccomRoomType.accomroomtype_RoomType_UniId = istRoomType.roomtype_UniId
+WHERE istAccomRoomType.accomroomtype_SysActive = 1 AND istAccomRoomType.accomroomtype_accom_UniId = @accomroomtype_accom_UniId
+ORDER BY roomtype_Name
+GO
+
+CREATE PROCEDURE dbo.istAccomRoomTypeSP_Insert
+(
+    @accomroomtype_Accom_UniId int,
+    @accomroomtype_RoomType_UniId int,
+    @accomroomtype_Attribute nvarchar(50),
+    @accomroomtype_Bed int,
+    @accomroomtype_ExtraBed int,
+    @accomroomtype_SysActive bit,
+    @accomroomtype_DateHandler bit,
+    @accomroomtype_ForeignAttribute nvarchar(50)
+)
+AS
+INSERT INTO istAccomRoomType (accomroomtype_Accom_UniId, accomroomtype_RoomType_UniId, accomroomtype_Attribute, accomroomtype_Bed, accomroomtype_ExtraBed, accomroomtype_SysActive, accomroomtype_DateHandler, accomroomtype_ForeignAttribute)
+VALUES (@accomroomtype_Accom_UniId, @accomroomtype_RoomType_UniId, @accomroomtype_Attribute, @accomroomtype_Bed, @accomroomtype_ExtraBed, ISNULL(@accomroomtype_SysActive, 1), @accomroomtype_DateHandler, @accomroomtype_ForeignAttribute);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istAccomRoomType.accomroomtype_UniId, istAccomRoomType.accomroomtype_Accom_UniId, istAccomRoomType.accomroomtype_RoomType_UniId, istAccomRoomType.accomroomtype_Attribute, istAccomRoomType.accomroomtype_Bed, istAccomRoomType.accomroomtype_ExtraBed, istAccomRoomType.accomroomtype_SysActive, istAccomRoomType.accomroomtype_DateHandler, istAccomRoomType.accomroomtype_ForeignAttribute
+FROM istAccomRoomType
+WHERE (istAccomRoomType.accomroomtype_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istAccomRoomTypeSP_Update
+(
+    @accomroomtype_Accom_UniId int,
+    @accomroomtype_RoomType_UniId int,
+    @Original_accomroomtype_UniId int,
+    @accomroomtype_UniId int = NULL,
+    @accomroomtype_Attribute nvarchar(50),
+    @accomroomtype_Bed int,
+    @accomroomtype_ExtraBed int,
+    @accomroomtype_SysActive bit,
+    @accomroomtype_DateHandler bit,
+    @accomroomtype_ForeignAttribute nvarchar(50)
+)
+AS
+UPDATE istAccomRoomType
+SET accomroomtype_Accom_UniId = @accomroomtype_Accom_UniId,
+    accomroomtype_RoomType_UniId = @accomroomtype_RoomType_UniId,
+    accomroomtype_Attribute = @accomroomtype_Attribute,
+    accomroomtype_Bed = @accomroomtype_Bed,
+    accomroomtype_ExtraBed = @accomroomtype_ExtraBed,
+    accomroomtype_SysActive = ISNULL(@accomroomtype_SysActive, 1),
+    accomroomtype_DateHandler = @accomroomtype_DateHandler,
+    accomroomtype_ForeignAttribute = @accomroomtype_ForeignAttribute
+WHERE (accomroomtype_UniId = @Original_accomroomtype_UniId);
+SELECT istAccomRoomType.accomroomtype_UniId, istAccomRoomType.accomroomtype_Accom_UniId, istAccomRoomType.accomroomtype_RoomType_UniId, istAccomRoomType.accomroomtype_Attribute, istAccomRoomType.accomroomtype_Bed, istAccomRoomType.accomroomtype_ExtraBed, istAccomRoomType.accomroomtype_SysActive, istAccomRoomType.accomroomtype_DateHandler, istAccomRoomType.accomroomtype_ForeignAttribute
+FROM istAccomRoomType
+WHERE (istAccomRoomType.accomroomtype_UniId = @Original_accomroomtype_UniId)
+GO
+
+CREATE PROCEDURE dbo.istAccomRoomTypeSP_Delete
+(
+    @Original_accomroomtype_UniId int
+)
+AS
+UPDATE istAccomRoomType SET accomroomtype_SysActive = 0 WHERE (accomroomtype_UniId = @Original_accomroomtype_UniId)
+GO
+
+-- Attributes of an accommodation.
+
+IF OBJECT_ID('dbo.istAccomAttribute') IS NULL
+CREATE TABLE dbo.istAccomAttribute (
+    accomattr_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    accomattr_SysActive bit NOT NULL DEFAULT (1),
+    accomattr_accom_UniId int,
+    accomattr_accomattype_UniId int,
+    accomattr_ts timestamp
+)
+GO
+
+CREATE PROCEDURE dbo.istAccomAttributeSP_Select
+(
+    @accomattr_accom_UniId int
+)
+AS
+SELECT istAccomAttribute.accomattr_UniId, istAccomAttribute.accomattr_SysActive, istAccomAttribute.accomattr_accom_UniId, istAccomAttribute.accomattr_accomattype_UniId, istAccomAttribute.accomattr_ts, istAccomAttributeType.accomattype_Name
+FROM istAccomAttribute LEFT OUTER JOIN istAccomAttributeType ON istAccomAttribute.accomattr_accomattype_UniId = istAccomAttributeType.accomattype_UniId
+WHERE istAccomAttribute.accomattr_SysActive = 1 AND istAccomAttribute.accomattr_accom_UniId = @accomattr_accom_UniId
+ORDER BY accomattype_Name
+GO
+
+CREATE PROCEDURE dbo.istAccomAttributeSP_Insert
+(
+    @accomattr_SysActive bit,
+    @accomattr_accom_UniId int,
+    @accomattr_accomattype_UniId int
+)
+AS
+INSERT INTO istAccomAttribute (accomattr_SysActive, accomattr_accom_UniId, accomattr_accomattype_UniId)
+VALUES (ISNULL(@accomattr_SysActive, 1), @accomattr_accom_UniId, @accomattr_accomattype_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istAccomAttribute.accomattr_UniId, istAccomAttribute.accomattr_SysActive, istAccomAttribute.accomattr_accom_UniId, istAccomAttribute.accomattr_accomattype_UniId, istAccomAttribute.accomattr_ts
+FROM istAccomAttribute
+WHERE (istAccomAttribute.accomattr_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istAccomAttributeSP_Update
+(
+    @accomattr_SysActive bit,
+    @accomattr_accom_UniId int,
+    @accomattr_accomattype_UniId int,
+    @Original_accomattr_UniId int,
+    @accomattr_UniId int = NULL
+)
+AS
+UPDATE istAccomAttribute
+SET accomattr_SysActive = ISNULL(@accomattr_SysActive, 1),
+    accomattr_accom_UniId = @accomattr_accom_UniId,
+    accomattr_accomattype_UniId = @accomattr_accomattype_UniId
+WHERE (accomattr_UniId = @Original_accomattr_UniId);
+SELECT istAccomAttribute.accomattr_UniId, istAccomAttribute.accomattr_SysActive, istAccomAttribute.accomattr_accom_UniId, istAccomAttribute.accomattr_accomattype_UniId, istAccomAttribute.accomattr_ts
+FROM istAccomAttribute
+WHERE (istAccomAttribute.accomattr_UniId = @Original_accomattr_UniId)
+GO
+
+CREATE PROCEDURE dbo.istAccomAttributeSP_Delete
+(
+    @Original_accomattr_UniId int
+)
+AS
+UPDATE istAccomAttribute SET accomattr_SysActive = 0 WHERE (accomattr_UniId = @Original_accomattr_UniId)
+GO
+
+-- Pictures of an accommodation.
+
+IF OBJECT_ID('dbo.istAccomodationPicture') IS NULL
+CREATE TABLE dbo.istAccomodationPicture (
+    accompic_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    accompic_Url nvarchar(1000),
+    accompic_accom_UniId int
+)
+GO
+
+CREATE PROCEDURE dbo.istAccomodationPictureSP_Select
+(
+    @accompic_accom_UniId int
+)
+AS
+SELECT istAccomodationPicture.accompic_UniId, istAccomodationPicture.accompic_Url
+FROM istAccomodationPicture
+WHERE istAccomodationPicture.accompic_SysActive = 1 AND istAccomodationPicture.accompic_accom_UniId = @accompic_accom_UniId
+ORDER BY accompic_Url
+GO
+
+CREATE PROCEDURE dbo.istAccomodationPictureSP_Insert
+(
+    @accompic_Url nvarchar(1000),
+    @accompic_accom_UniId int
+)
+AS
+INSERT INTO istAccomodationPicture (accompic_Url, accompic_accom_UniId)
+VALUES (@accompic_Url, @accompic_accom_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istAccomodationPicture.accompic_UniId, istAccomodationPicture.accompic_Url, istAccomodationPicture.accompic_accom_UniId
+FROM istAccomodationPicture
+WHERE (istAccomodationPicture.accompic_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istAccomodationPictureSP_Update
+(
+    @accompic_Url nvarchar(1000),
+    @Original_accompic_UniId int,
+    @accompic_UniId int = NULL,
+    @accompic_accom_UniId int
+)
+AS
+UPDATE istAccomodationPicture
+SET accompic_Url = @accompic_Url,
+    accompic_accom_UniId = @accompic_accom_UniId
+WHERE (accompic_UniId = @Original_accompic_UniId);
+SELECT istAccomodationPicture.accompic_UniId, istAccomodationPicture.accompic_Url, istAccomodationPicture.accompic_accom_UniId
+FROM istAccomodationPicture
+WHERE (istAccomodationPicture.accompic_UniId = @Original_accompic_UniId)
+GO
+
+CREATE PROCEDURE dbo.istAccomodationPictureSP_Delete
+(
+    @Original_accompic_UniId int
+)
+AS
+UPDATE istAccomodationPicture SET accompic_SysActive = 0 WHERE (accompic_UniId = @Original_accompic_UniId)
+GO

@@ -80,13 +80,13 @@ Partial Public Class AccomodationContDS
         
         Private columnaccomroomtype_UniId As Global.System.Data.DataColumn
         
+        Private columnroomtype_Name As Global.System.Data.DataColumn
+        
         Private columnaccomroomtype_Accom_UniId As Global.System.Data.DataColumn
         
         Private columnaccomroomtype_RoomType_UniId As Global.System.Data.DataColumn
         
         Private columnaccomroomtype_Attribute As Global.System.Data.DataColumn
-        
-        Private columnroomtype_Name As Global.System.Data.DataColumn
         
         Private columnaccomroomtype_Bed As Global.System.Data.DataColumn
         
@@ -131,6 +131,12 @@ Partial Public Class AccomodationContDS
             End Get
         End Property
         
+        Friend ReadOnly Property roomtype_NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnroomtype_Name
+            End Get
+        End Property
+        
         Friend ReadOnly Property accomroomtype_Accom_UniIdColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnaccomroomtype_Accom_UniId
@@ -146,12 +152,6 @@ Partial Public Class AccomodationContDS
         Friend ReadOnly Property accomroomtype_AttributeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnaccomroomtype_Attribute
-            End Get
-        End Property
-        
-        Friend ReadOnly Property roomtype_NameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnroomtype_Name
             End Get
         End Property
         
@@ -213,10 +213,10 @@ Partial Public Class AccomodationContDS
         
         Friend Sub InitVars()
             Me.columnaccomroomtype_UniId = MyBase.Columns("accomroomtype_UniId")
+            Me.columnroomtype_Name = MyBase.Columns("roomtype_Name")
             Me.columnaccomroomtype_Accom_UniId = MyBase.Columns("accomroomtype_Accom_UniId")
             Me.columnaccomroomtype_RoomType_UniId = MyBase.Columns("accomroomtype_RoomType_UniId")
             Me.columnaccomroomtype_Attribute = MyBase.Columns("accomroomtype_Attribute")
-            Me.columnroomtype_Name = MyBase.Columns("roomtype_Name")
             Me.columnaccomroomtype_Bed = MyBase.Columns("accomroomtype_Bed")
             Me.columnaccomroomtype_ExtraBed = MyBase.Columns("accomroomtype_ExtraBed")
             Me.columnaccomroomtype_SysActive = MyBase.Columns("accomroomtype_SysActive")
@@ -226,14 +226,14 @@ Partial Public Class AccomodationContDS
         Private Sub InitClass()
             Me.columnaccomroomtype_UniId = New Global.System.Data.DataColumn("accomroomtype_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomroomtype_UniId)
+            Me.columnroomtype_Name = New Global.System.Data.DataColumn("roomtype_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnroomtype_Name)
             Me.columnaccomroomtype_Accom_UniId = New Global.System.Data.DataColumn("accomroomtype_Accom_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomroomtype_Accom_UniId)
             Me.columnaccomroomtype_RoomType_UniId = New Global.System.Data.DataColumn("accomroomtype_RoomType_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomroomtype_RoomType_UniId)
             Me.columnaccomroomtype_Attribute = New Global.System.Data.DataColumn("accomroomtype_Attribute", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomroomtype_Attribute)
-            Me.columnroomtype_Name = New Global.System.Data.DataColumn("roomtype_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnroomtype_Name)
             Me.columnaccomroomtype_Bed = New Global.System.Data.DataColumn("accomroomtype_Bed", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomroomtype_Bed)
             Me.columnaccomroomtype_ExtraBed = New Global.System.Data.DataColumn("accomroomtype_ExtraBed", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -317,6 +317,19 @@ Partial Public Class AccomodationContDS
             End Set
         End Property
         
+        Public Property roomtype_Name() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableistAccomRoomType.roomtype_NameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistAccomRoomType.roomtype_NameColumn) = value
+            End Set
+        End Property
+        
         Public Property accomroomtype_Accom_UniId() As Integer
             Get
                 Try 
@@ -353,19 +366,6 @@ Partial Public Class AccomodationContDS
             End Get
             Set
                 Me(Me.tableistAccomRoomType.accomroomtype_AttributeColumn) = value
-            End Set
-        End Property
-        
-        Public Property roomtype_Name() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableistAccomRoomType.roomtype_NameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistAccomRoomType.roomtype_NameColumn) = value
             End Set
         End Property
         
@@ -429,6 +429,14 @@ Partial Public Class AccomodationContDS
             Me(Me.tableistAccomRoomType.accomroomtype_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
+        Public Function Isroomtype_NameNull() As Boolean
+            Return Me.IsNull(Me.tableistAccomRoomType.roomtype_NameColumn)
+        End Function
+        
+        Public Sub Setroomtype_NameNull()
+            Me(Me.tableistAccomRoomType.roomtype_NameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
         Public Function Isaccomroomtype_Accom_UniIdNull() As Boolean
             Return Me.IsNull(Me.tableistAccomRoomType.accomroomtype_Accom_UniIdColumn)
         End Function
@@ -451,14 +459,6 @@ Partial Public Class AccomodationContDS
         
         Public Sub Setaccomroomtype_AttributeNull()
             Me(Me.tableistAccomRoomType.accomroomtype_AttributeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        Public Function Isroomtype_NameNull() As Boolean
-            Return Me.IsNull(Me.tableistAccomRoomType.roomtype_NameColumn)
-        End Function
-        
-        Public Sub Setroomtype_NameNull()
-            Me(Me.tableistAccomRoomType.roomtype_NameColumn) = Global.System.Convert.DBNull
         End Sub
         
         Public Function Isaccomroomtype_BedNull() As Boolean
@@ -535,13 +535,11 @@ Partial Public Class AccomodationContDS
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private columnaccomcont_Free As Global.System.Data.DataColumn
-        
-        Private columnaccomcont_accomroomtype_UniId As Global.System.Data.DataColumn
-        
         Private columnaccomcont_UniId As Global.System.Data.DataColumn
         
         Private columnaccomcont_SysActive As Global.System.Data.DataColumn
+        
+        Private columnaccomcont_AccomRoomType_UniId As Global.System.Data.DataColumn
         
         Private columnaccomcont_Amount As Global.System.Data.DataColumn
         
@@ -573,6 +571,8 @@ Partial Public Class AccomodationContDS
         
         Private columnaccomcont_B2C As Global.System.Data.DataColumn
         
+        Private columnaccomcont_Free As Global.System.Data.DataColumn
+        
         Friend Sub New()
             MyBase.New("istAccomodationCont")
             Me.InitClass
@@ -602,18 +602,6 @@ Partial Public Class AccomodationContDS
             End Get
         End Property
         
-        Friend ReadOnly Property accomcont_FreeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnaccomcont_Free
-            End Get
-        End Property
-        
-        Friend ReadOnly Property accomcont_accomroomtype_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnaccomcont_accomroomtype_UniId
-            End Get
-        End Property
-        
         Friend ReadOnly Property accomcont_UniIdColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnaccomcont_UniId
@@ -623,6 +611,12 @@ Partial Public Class AccomodationContDS
         Friend ReadOnly Property accomcont_SysActiveColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnaccomcont_SysActive
+            End Get
+        End Property
+        
+        Friend ReadOnly Property accomcont_AccomRoomType_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaccomcont_AccomRoomType_UniId
             End Get
         End Property
         
@@ -716,6 +710,12 @@ Partial Public Class AccomodationContDS
             End Get
         End Property
         
+        Friend ReadOnly Property accomcont_FreeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaccomcont_Free
+            End Get
+        End Property
+        
         Public Default ReadOnly Property Item(ByVal index As Integer) As istAccomodationContRow
             Get
                 Return CType(Me.Rows(index),istAccomodationContRow)
@@ -753,10 +753,9 @@ Partial Public Class AccomodationContDS
         End Function
         
         Friend Sub InitVars()
-            Me.columnaccomcont_Free = MyBase.Columns("accomcont_Free")
-            Me.columnaccomcont_accomroomtype_UniId = MyBase.Columns("accomcont_accomroomtype_UniId")
             Me.columnaccomcont_UniId = MyBase.Columns("accomcont_UniId")
             Me.columnaccomcont_SysActive = MyBase.Columns("accomcont_SysActive")
+            Me.columnaccomcont_AccomRoomType_UniId = MyBase.Columns("accomcont_AccomRoomType_UniId")
             Me.columnaccomcont_Amount = MyBase.Columns("accomcont_Amount")
             Me.columnaccomcont_Booked = MyBase.Columns("accomcont_Booked")
             Me.columnaccomcont_Guarantee = MyBase.Columns("accomcont_Guarantee")
@@ -772,17 +771,16 @@ Partial Public Class AccomodationContDS
             Me.columnaccomcont_ts = MyBase.Columns("accomcont_ts")
             Me.columnaccomcont_B2B = MyBase.Columns("accomcont_B2B")
             Me.columnaccomcont_B2C = MyBase.Columns("accomcont_B2C")
+            Me.columnaccomcont_Free = MyBase.Columns("accomcont_Free")
         End Sub
         
         Private Sub InitClass()
-            Me.columnaccomcont_Free = New Global.System.Data.DataColumn("accomcont_Free", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnaccomcont_Free)
-            Me.columnaccomcont_accomroomtype_UniId = New Global.System.Data.DataColumn("accomcont_accomroomtype_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnaccomcont_accomroomtype_UniId)
             Me.columnaccomcont_UniId = New Global.System.Data.DataColumn("accomcont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomcont_UniId)
             Me.columnaccomcont_SysActive = New Global.System.Data.DataColumn("accomcont_SysActive", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomcont_SysActive)
+            Me.columnaccomcont_AccomRoomType_UniId = New Global.System.Data.DataColumn("accomcont_AccomRoomType_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaccomcont_AccomRoomType_UniId)
             Me.columnaccomcont_Amount = New Global.System.Data.DataColumn("accomcont_Amount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomcont_Amount)
             Me.columnaccomcont_Booked = New Global.System.Data.DataColumn("accomcont_Booked", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -807,12 +805,14 @@ Partial Public Class AccomodationContDS
             MyBase.Columns.Add(Me.columnaccomcont_IsCont)
             Me.columnaccomcont_IsRequest = New Global.System.Data.DataColumn("accomcont_IsRequest", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomcont_IsRequest)
-            Me.columnaccomcont_ts = New Global.System.Data.DataColumn("accomcont_ts", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnaccomcont_ts = New Global.System.Data.DataColumn("accomcont_ts", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomcont_ts)
             Me.columnaccomcont_B2B = New Global.System.Data.DataColumn("accomcont_B2B", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomcont_B2B)
             Me.columnaccomcont_B2C = New Global.System.Data.DataColumn("accomcont_B2C", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomcont_B2C)
+            Me.columnaccomcont_Free = New Global.System.Data.DataColumn("accomcont_Free", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaccomcont_Free)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnaccomcont_UniId}, true))
             Me.columnaccomcont_UniId.AutoIncrement = true
             Me.columnaccomcont_UniId.AllowDBNull = false
@@ -879,32 +879,6 @@ Partial Public Class AccomodationContDS
             Me.tableistAccomodationCont = CType(Me.Table,istAccomodationContDataTable)
         End Sub
         
-        Public Property accomcont_Free() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableistAccomodationCont.accomcont_FreeColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistAccomodationCont.accomcont_FreeColumn) = value
-            End Set
-        End Property
-        
-        Public Property accomcont_accomroomtype_UniId() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableistAccomodationCont.accomcont_accomroomtype_UniIdColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistAccomodationCont.accomcont_accomroomtype_UniIdColumn) = value
-            End Set
-        End Property
-        
         Public Property accomcont_UniId() As Integer
             Get
                 Return CType(Me(Me.tableistAccomodationCont.accomcont_UniIdColumn),Integer)
@@ -924,6 +898,19 @@ Partial Public Class AccomodationContDS
             End Get
             Set
                 Me(Me.tableistAccomodationCont.accomcont_SysActiveColumn) = value
+            End Set
+        End Property
+        
+        Public Property accomcont_AccomRoomType_UniId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistAccomodationCont.accomcont_AccomRoomType_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistAccomodationCont.accomcont_AccomRoomType_UniIdColumn) = value
             End Set
         End Property
         
@@ -1083,10 +1070,10 @@ Partial Public Class AccomodationContDS
             End Set
         End Property
         
-        Public Property accomcont_ts() As String
+        Public Property accomcont_ts() As Byte()
             Get
                 Try 
-                    Return CType(Me(Me.tableistAccomodationCont.accomcont_tsColumn),String)
+                    Return CType(Me(Me.tableistAccomodationCont.accomcont_tsColumn),Byte())
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -1122,21 +1109,18 @@ Partial Public Class AccomodationContDS
             End Set
         End Property
         
-        Public Function Isaccomcont_FreeNull() As Boolean
-            Return Me.IsNull(Me.tableistAccomodationCont.accomcont_FreeColumn)
-        End Function
-        
-        Public Sub Setaccomcont_FreeNull()
-            Me(Me.tableistAccomodationCont.accomcont_FreeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        Public Function Isaccomcont_accomroomtype_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistAccomodationCont.accomcont_accomroomtype_UniIdColumn)
-        End Function
-        
-        Public Sub Setaccomcont_accomroomtype_UniIdNull()
-            Me(Me.tableistAccomodationCont.accomcont_accomroomtype_UniIdColumn) = Global.System.Convert.DBNull
-        End Sub
+        Public Property accomcont_Free() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistAccomodationCont.accomcont_FreeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistAccomodationCont.accomcont_FreeColumn) = value
+            End Set
+        End Property
         
         Public Function Isaccomcont_SysActiveNull() As Boolean
             Return Me.IsNull(Me.tableistAccomodationCont.accomcont_SysActiveColumn)
@@ -1144,6 +1128,14 @@ Partial Public Class AccomodationContDS
         
         Public Sub Setaccomcont_SysActiveNull()
             Me(Me.tableistAccomodationCont.accomcont_SysActiveColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isaccomcont_AccomRoomType_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistAccomodationCont.accomcont_AccomRoomType_UniIdColumn)
+        End Function
+        
+        Public Sub Setaccomcont_AccomRoomType_UniIdNull()
+            Me(Me.tableistAccomodationCont.accomcont_AccomRoomType_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
         Public Function Isaccomcont_AmountNull() As Boolean
@@ -1264,6 +1256,14 @@ Partial Public Class AccomodationContDS
         
         Public Sub Setaccomcont_B2CNull()
             Me(Me.tableistAccomodationCont.accomcont_B2CColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isaccomcont_FreeNull() As Boolean
+            Return Me.IsNull(Me.tableistAccomodationCont.accomcont_FreeColumn)
+        End Function
+        
+        Public Sub Setaccomcont_FreeNull()
+            Me(Me.tableistAccomodationCont.accomcont_FreeColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class

@@ -307,7 +307,7 @@ Partial Public Class AccomodationDS
             MyBase.Columns.Add(Me.columnaccomattr_accom_UniId)
             Me.columnaccomattr_accomattype_UniId = New Global.System.Data.DataColumn("accomattr_accomattype_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomattr_accomattype_UniId)
-            Me.columnaccomattr_ts = New Global.System.Data.DataColumn("accomattr_ts", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnaccomattr_ts = New Global.System.Data.DataColumn("accomattr_ts", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomattr_ts)
             Me.columnaccomattype_Name = New Global.System.Data.DataColumn("accomattype_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomattype_Name)
@@ -416,10 +416,10 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
-        Public Property accomattr_ts() As String
+        Public Property accomattr_ts() As Byte()
             Get
                 Try 
-                    Return CType(Me(Me.tableistAccomAttribute.accomattr_tsColumn),String)
+                    Return CType(Me(Me.tableistAccomAttribute.accomattr_tsColumn),Byte())
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -1116,8 +1116,6 @@ Partial Public Class AccomodationDS
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private columnaccomcont_accomroomtype_UniId As Global.System.Data.DataColumn
-        
         Private columnaccom_UniId As Global.System.Data.DataColumn
         
         Private columnaccom_SysActive As Global.System.Data.DataColumn
@@ -1148,6 +1146,8 @@ Partial Public Class AccomodationDS
         
         Private columnclient_Name As Global.System.Data.DataColumn
         
+        Private columnaccomcont_accomroomtype_UniId As Global.System.Data.DataColumn
+        
         Friend Sub New()
             MyBase.New("istAccomodation")
             Me.InitClass
@@ -1174,12 +1174,6 @@ Partial Public Class AccomodationDS
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
-            End Get
-        End Property
-        
-        Friend ReadOnly Property accomcont_accomroomtype_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnaccomcont_accomroomtype_UniId
             End Get
         End Property
         
@@ -1273,6 +1267,12 @@ Partial Public Class AccomodationDS
             End Get
         End Property
         
+        Friend ReadOnly Property accomcont_accomroomtype_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaccomcont_accomroomtype_UniId
+            End Get
+        End Property
+        
         Public Default ReadOnly Property Item(ByVal index As Integer) As istAccomodationRow
             Get
                 Return CType(Me.Rows(index),istAccomodationRow)
@@ -1310,7 +1310,6 @@ Partial Public Class AccomodationDS
         End Function
         
         Friend Sub InitVars()
-            Me.columnaccomcont_accomroomtype_UniId = MyBase.Columns("accomcont_accomroomtype_UniId")
             Me.columnaccom_UniId = MyBase.Columns("accom_UniId")
             Me.columnaccom_SysActive = MyBase.Columns("accom_SysActive")
             Me.columnaccom_Name = MyBase.Columns("accom_Name")
@@ -1326,11 +1325,10 @@ Partial Public Class AccomodationDS
             Me.columnaccom_DayGuarantee = MyBase.Columns("accom_DayGuarantee")
             Me.columnaccom_ts = MyBase.Columns("accom_ts")
             Me.columnclient_Name = MyBase.Columns("client_Name")
+            Me.columnaccomcont_accomroomtype_UniId = MyBase.Columns("accomcont_accomroomtype_UniId")
         End Sub
         
         Private Sub InitClass()
-            Me.columnaccomcont_accomroomtype_UniId = New Global.System.Data.DataColumn("accomcont_accomroomtype_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnaccomcont_accomroomtype_UniId)
             Me.columnaccom_UniId = New Global.System.Data.DataColumn("accom_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccom_UniId)
             Me.columnaccom_SysActive = New Global.System.Data.DataColumn("accom_SysActive", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
@@ -1357,10 +1355,12 @@ Partial Public Class AccomodationDS
             MyBase.Columns.Add(Me.columnaccom_Phone)
             Me.columnaccom_DayGuarantee = New Global.System.Data.DataColumn("accom_DayGuarantee", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccom_DayGuarantee)
-            Me.columnaccom_ts = New Global.System.Data.DataColumn("accom_ts", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnaccom_ts = New Global.System.Data.DataColumn("accom_ts", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccom_ts)
             Me.columnclient_Name = New Global.System.Data.DataColumn("client_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnclient_Name)
+            Me.columnaccomcont_accomroomtype_UniId = New Global.System.Data.DataColumn("accomcont_accomroomtype_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaccomcont_accomroomtype_UniId)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnaccom_UniId}, true))
             Me.columnaccom_UniId.AutoIncrement = true
             Me.columnaccom_UniId.AllowDBNull = false
@@ -1426,19 +1426,6 @@ Partial Public Class AccomodationDS
             MyBase.New(rb)
             Me.tableistAccomodation = CType(Me.Table,istAccomodationDataTable)
         End Sub
-        
-        Public Property accomcont_accomroomtype_UniId() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableistAccomodation.accomcont_accomroomtype_UniIdColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistAccomodation.accomcont_accomroomtype_UniIdColumn) = value
-            End Set
-        End Property
         
         Public Property accom_UniId() As Integer
             Get
@@ -1605,10 +1592,10 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
-        Public Property accom_ts() As String
+        Public Property accom_ts() As Byte()
             Get
                 Try 
-                    Return CType(Me(Me.tableistAccomodation.accom_tsColumn),String)
+                    Return CType(Me(Me.tableistAccomodation.accom_tsColumn),Byte())
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -1631,13 +1618,18 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
-        Public Function Isaccomcont_accomroomtype_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistAccomodation.accomcont_accomroomtype_UniIdColumn)
-        End Function
-        
-        Public Sub Setaccomcont_accomroomtype_UniIdNull()
-            Me(Me.tableistAccomodation.accomcont_accomroomtype_UniIdColumn) = Global.System.Convert.DBNull
-        End Sub
+        Public Property accomcont_accomroomtype_UniId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistAccomodation.accomcont_accomroomtype_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistAccomodation.accomcont_accomroomtype_UniIdColumn) = value
+            End Set
+        End Property
         
         Public Function Isaccom_SysActiveNull() As Boolean
             Return Me.IsNull(Me.tableistAccomodation.accom_SysActiveColumn)
@@ -1749,6 +1741,14 @@ Partial Public Class AccomodationDS
         
         Public Sub Setclient_NameNull()
             Me(Me.tableistAccomodation.client_NameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isaccomcont_accomroomtype_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistAccomodation.accomcont_accomroomtype_UniIdColumn)
+        End Function
+        
+        Public Sub Setaccomcont_accomroomtype_UniIdNull()
+            Me(Me.tableistAccomodation.accomcont_accomroomtype_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class
@@ -2028,13 +2028,13 @@ Partial Public Class AccomodationDS
         
         Private columncity_UniId As Global.System.Data.DataColumn
         
-        Private columncont_UniId As Global.System.Data.DataColumn
-        
-        Private columncountry_UniId As Global.System.Data.DataColumn
+        Private columncity_Name As Global.System.Data.DataColumn
         
         Private columnregion_UniId As Global.System.Data.DataColumn
         
-        Private columncity_Name As Global.System.Data.DataColumn
+        Private columncountry_UniId As Global.System.Data.DataColumn
+        
+        Private columncont_UniId As Global.System.Data.DataColumn
         
         Friend Sub New()
             MyBase.New("istCity")
@@ -2071,15 +2071,9 @@ Partial Public Class AccomodationDS
             End Get
         End Property
         
-        Friend ReadOnly Property cont_UniIdColumn() As Global.System.Data.DataColumn
+        Friend ReadOnly Property city_NameColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columncont_UniId
-            End Get
-        End Property
-        
-        Friend ReadOnly Property country_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columncountry_UniId
+                Return Me.columncity_Name
             End Get
         End Property
         
@@ -2089,9 +2083,15 @@ Partial Public Class AccomodationDS
             End Get
         End Property
         
-        Friend ReadOnly Property city_NameColumn() As Global.System.Data.DataColumn
+        Friend ReadOnly Property country_UniIdColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columncity_Name
+                Return Me.columncountry_UniId
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cont_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncont_UniId
             End Get
         End Property
         
@@ -2129,23 +2129,23 @@ Partial Public Class AccomodationDS
         
         Friend Sub InitVars()
             Me.columncity_UniId = MyBase.Columns("city_UniId")
-            Me.columncont_UniId = MyBase.Columns("cont_UniId")
-            Me.columncountry_UniId = MyBase.Columns("country_UniId")
-            Me.columnregion_UniId = MyBase.Columns("region_UniId")
             Me.columncity_Name = MyBase.Columns("city_Name")
+            Me.columnregion_UniId = MyBase.Columns("region_UniId")
+            Me.columncountry_UniId = MyBase.Columns("country_UniId")
+            Me.columncont_UniId = MyBase.Columns("cont_UniId")
         End Sub
         
         Private Sub InitClass()
             Me.columncity_UniId = New Global.System.Data.DataColumn("city_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncity_UniId)
-            Me.columncont_UniId = New Global.System.Data.DataColumn("cont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columncont_UniId)
-            Me.columncountry_UniId = New Global.System.Data.DataColumn("country_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columncountry_UniId)
-            Me.columnregion_UniId = New Global.System.Data.DataColumn("region_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnregion_UniId)
             Me.columncity_Name = New Global.System.Data.DataColumn("city_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncity_Name)
+            Me.columnregion_UniId = New Global.System.Data.DataColumn("region_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnregion_UniId)
+            Me.columncountry_UniId = New Global.System.Data.DataColumn("country_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncountry_UniId)
+            Me.columncont_UniId = New Global.System.Data.DataColumn("cont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncont_UniId)
         End Sub
         
         Public Function NewistCityRow() As istCityRow
@@ -2221,29 +2221,16 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
-        Public Property cont_UniId() As Integer
+        Public Property city_Name() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableistCity.cont_UniIdColumn),Integer)
+                    Return CType(Me(Me.tableistCity.city_NameColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableistCity.cont_UniIdColumn) = value
-            End Set
-        End Property
-        
-        Public Property country_UniId() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableistCity.country_UniIdColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistCity.country_UniIdColumn) = value
+                Me(Me.tableistCity.city_NameColumn) = value
             End Set
         End Property
         
@@ -2260,16 +2247,29 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
-        Public Property city_Name() As String
+        Public Property country_UniId() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableistCity.city_NameColumn),String)
+                    Return CType(Me(Me.tableistCity.country_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableistCity.city_NameColumn) = value
+                Me(Me.tableistCity.country_UniIdColumn) = value
+            End Set
+        End Property
+        
+        Public Property cont_UniId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistCity.cont_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistCity.cont_UniIdColumn) = value
             End Set
         End Property
         
@@ -2281,20 +2281,12 @@ Partial Public Class AccomodationDS
             Me(Me.tableistCity.city_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
-        Public Function Iscont_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistCity.cont_UniIdColumn)
+        Public Function Iscity_NameNull() As Boolean
+            Return Me.IsNull(Me.tableistCity.city_NameColumn)
         End Function
         
-        Public Sub Setcont_UniIdNull()
-            Me(Me.tableistCity.cont_UniIdColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        Public Function Iscountry_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistCity.country_UniIdColumn)
-        End Function
-        
-        Public Sub Setcountry_UniIdNull()
-            Me(Me.tableistCity.country_UniIdColumn) = Global.System.Convert.DBNull
+        Public Sub Setcity_NameNull()
+            Me(Me.tableistCity.city_NameColumn) = Global.System.Convert.DBNull
         End Sub
         
         Public Function Isregion_UniIdNull() As Boolean
@@ -2305,12 +2297,20 @@ Partial Public Class AccomodationDS
             Me(Me.tableistCity.region_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
-        Public Function Iscity_NameNull() As Boolean
-            Return Me.IsNull(Me.tableistCity.city_NameColumn)
+        Public Function Iscountry_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistCity.country_UniIdColumn)
         End Function
         
-        Public Sub Setcity_NameNull()
-            Me(Me.tableistCity.city_NameColumn) = Global.System.Convert.DBNull
+        Public Sub Setcountry_UniIdNull()
+            Me(Me.tableistCity.country_UniIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Iscont_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistCity.cont_UniIdColumn)
+        End Function
+        
+        Public Sub Setcont_UniIdNull()
+            Me(Me.tableistCity.cont_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class
@@ -2590,9 +2590,9 @@ Partial Public Class AccomodationDS
         
         Private columncountry_UniId As Global.System.Data.DataColumn
         
-        Private columncont_UniId As Global.System.Data.DataColumn
-        
         Private columncountry_NameHUN As Global.System.Data.DataColumn
+        
+        Private columncont_UniId As Global.System.Data.DataColumn
         
         Friend Sub New()
             MyBase.New("istCountry")
@@ -2629,15 +2629,15 @@ Partial Public Class AccomodationDS
             End Get
         End Property
         
-        Friend ReadOnly Property cont_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columncont_UniId
-            End Get
-        End Property
-        
         Friend ReadOnly Property country_NameHUNColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncountry_NameHUN
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cont_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncont_UniId
             End Get
         End Property
         
@@ -2675,17 +2675,17 @@ Partial Public Class AccomodationDS
         
         Friend Sub InitVars()
             Me.columncountry_UniId = MyBase.Columns("country_UniId")
-            Me.columncont_UniId = MyBase.Columns("cont_UniId")
             Me.columncountry_NameHUN = MyBase.Columns("country_NameHUN")
+            Me.columncont_UniId = MyBase.Columns("cont_UniId")
         End Sub
         
         Private Sub InitClass()
             Me.columncountry_UniId = New Global.System.Data.DataColumn("country_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncountry_UniId)
-            Me.columncont_UniId = New Global.System.Data.DataColumn("cont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columncont_UniId)
             Me.columncountry_NameHUN = New Global.System.Data.DataColumn("country_NameHUN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncountry_NameHUN)
+            Me.columncont_UniId = New Global.System.Data.DataColumn("cont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncont_UniId)
         End Sub
         
         Public Function NewistCountryRow() As istCountryRow
@@ -2761,19 +2761,6 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
-        Public Property cont_UniId() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableistCountry.cont_UniIdColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistCountry.cont_UniIdColumn) = value
-            End Set
-        End Property
-        
         Public Property country_NameHUN() As String
             Get
                 Try 
@@ -2787,6 +2774,19 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
+        Public Property cont_UniId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistCountry.cont_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistCountry.cont_UniIdColumn) = value
+            End Set
+        End Property
+        
         Public Function Iscountry_UniIdNull() As Boolean
             Return Me.IsNull(Me.tableistCountry.country_UniIdColumn)
         End Function
@@ -2795,20 +2795,20 @@ Partial Public Class AccomodationDS
             Me(Me.tableistCountry.country_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
-        Public Function Iscont_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistCountry.cont_UniIdColumn)
-        End Function
-        
-        Public Sub Setcont_UniIdNull()
-            Me(Me.tableistCountry.cont_UniIdColumn) = Global.System.Convert.DBNull
-        End Sub
-        
         Public Function Iscountry_NameHUNNull() As Boolean
             Return Me.IsNull(Me.tableistCountry.country_NameHUNColumn)
         End Function
         
         Public Sub Setcountry_NameHUNNull()
             Me(Me.tableistCountry.country_NameHUNColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Iscont_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistCountry.cont_UniIdColumn)
+        End Function
+        
+        Public Sub Setcont_UniIdNull()
+            Me(Me.tableistCountry.cont_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class
@@ -2855,11 +2855,11 @@ Partial Public Class AccomodationDS
         
         Private columnregion_UniId As Global.System.Data.DataColumn
         
-        Private columncont_UniId As Global.System.Data.DataColumn
+        Private columnregion_Name As Global.System.Data.DataColumn
         
         Private columncountry_UniId As Global.System.Data.DataColumn
         
-        Private columnregion_Name As Global.System.Data.DataColumn
+        Private columncont_UniId As Global.System.Data.DataColumn
         
         Friend Sub New()
             MyBase.New("istRegion")
@@ -2896,9 +2896,9 @@ Partial Public Class AccomodationDS
             End Get
         End Property
         
-        Friend ReadOnly Property cont_UniIdColumn() As Global.System.Data.DataColumn
+        Friend ReadOnly Property region_NameColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columncont_UniId
+                Return Me.columnregion_Name
             End Get
         End Property
         
@@ -2908,9 +2908,9 @@ Partial Public Class AccomodationDS
             End Get
         End Property
         
-        Friend ReadOnly Property region_NameColumn() As Global.System.Data.DataColumn
+        Friend ReadOnly Property cont_UniIdColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnregion_Name
+                Return Me.columncont_UniId
             End Get
         End Property
         
@@ -2948,20 +2948,20 @@ Partial Public Class AccomodationDS
         
         Friend Sub InitVars()
             Me.columnregion_UniId = MyBase.Columns("region_UniId")
-            Me.columncont_UniId = MyBase.Columns("cont_UniId")
-            Me.columncountry_UniId = MyBase.Columns("country_UniId")
             Me.columnregion_Name = MyBase.Columns("region_Name")
+            Me.columncountry_UniId = MyBase.Columns("country_UniId")
+            Me.columncont_UniId = MyBase.Columns("cont_UniId")
         End Sub
         
         Private Sub InitClass()
             Me.columnregion_UniId = New Global.System.Data.DataColumn("region_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnregion_UniId)
-            Me.columncont_UniId = New Global.System.Data.DataColumn("cont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columncont_UniId)
-            Me.columncountry_UniId = New Global.System.Data.DataColumn("country_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columncountry_UniId)
             Me.columnregion_Name = New Global.System.Data.DataColumn("region_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnregion_Name)
+            Me.columncountry_UniId = New Global.System.Data.DataColumn("country_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncountry_UniId)
+            Me.columncont_UniId = New Global.System.Data.DataColumn("cont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncont_UniId)
         End Sub
         
         Public Function NewistRegionRow() As istRegionRow
@@ -3037,16 +3037,16 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
-        Public Property cont_UniId() As Integer
+        Public Property region_Name() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableistRegion.cont_UniIdColumn),Integer)
+                    Return CType(Me(Me.tableistRegion.region_NameColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableistRegion.cont_UniIdColumn) = value
+                Me(Me.tableistRegion.region_NameColumn) = value
             End Set
         End Property
         
@@ -3063,16 +3063,16 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
-        Public Property region_Name() As String
+        Public Property cont_UniId() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableistRegion.region_NameColumn),String)
+                    Return CType(Me(Me.tableistRegion.cont_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableistRegion.region_NameColumn) = value
+                Me(Me.tableistRegion.cont_UniIdColumn) = value
             End Set
         End Property
         
@@ -3084,12 +3084,12 @@ Partial Public Class AccomodationDS
             Me(Me.tableistRegion.region_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
-        Public Function Iscont_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistRegion.cont_UniIdColumn)
+        Public Function Isregion_NameNull() As Boolean
+            Return Me.IsNull(Me.tableistRegion.region_NameColumn)
         End Function
         
-        Public Sub Setcont_UniIdNull()
-            Me(Me.tableistRegion.cont_UniIdColumn) = Global.System.Convert.DBNull
+        Public Sub Setregion_NameNull()
+            Me(Me.tableistRegion.region_NameColumn) = Global.System.Convert.DBNull
         End Sub
         
         Public Function Iscountry_UniIdNull() As Boolean
@@ -3100,12 +3100,12 @@ Partial Public Class AccomodationDS
             Me(Me.tableistRegion.country_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
-        Public Function Isregion_NameNull() As Boolean
-            Return Me.IsNull(Me.tableistRegion.region_NameColumn)
+        Public Function Iscont_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistRegion.cont_UniIdColumn)
         End Function
         
-        Public Sub Setregion_NameNull()
-            Me(Me.tableistRegion.region_NameColumn) = Global.System.Convert.DBNull
+        Public Sub Setcont_UniIdNull()
+            Me(Me.tableistRegion.cont_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class
@@ -3154,6 +3154,8 @@ Partial Public Class AccomodationDS
         
         Private columnroomtype_Name As Global.System.Data.DataColumn
         
+        Private columnroomtype_Code As Global.System.Data.DataColumn
+        
         Private columnroomtype_Bed As Global.System.Data.DataColumn
         
         Friend Sub New()
@@ -3194,6 +3196,12 @@ Partial Public Class AccomodationDS
         Friend ReadOnly Property roomtype_NameColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnroomtype_Name
+            End Get
+        End Property
+        
+        Friend ReadOnly Property roomtype_CodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnroomtype_Code
             End Get
         End Property
         
@@ -3238,6 +3246,7 @@ Partial Public Class AccomodationDS
         Friend Sub InitVars()
             Me.columnroomtype_UniId = MyBase.Columns("roomtype_UniId")
             Me.columnroomtype_Name = MyBase.Columns("roomtype_Name")
+            Me.columnroomtype_Code = MyBase.Columns("roomtype_Code")
             Me.columnroomtype_Bed = MyBase.Columns("roomtype_Bed")
         End Sub
         
@@ -3246,6 +3255,8 @@ Partial Public Class AccomodationDS
             MyBase.Columns.Add(Me.columnroomtype_UniId)
             Me.columnroomtype_Name = New Global.System.Data.DataColumn("roomtype_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnroomtype_Name)
+            Me.columnroomtype_Code = New Global.System.Data.DataColumn("roomtype_Code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnroomtype_Code)
             Me.columnroomtype_Bed = New Global.System.Data.DataColumn("roomtype_Bed", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnroomtype_Bed)
         End Sub
@@ -3336,6 +3347,19 @@ Partial Public Class AccomodationDS
             End Set
         End Property
         
+        Public Property roomtype_Code() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableistRoomType.roomtype_CodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistRoomType.roomtype_CodeColumn) = value
+            End Set
+        End Property
+        
         Public Property roomtype_Bed() As Integer
             Get
                 Try 
@@ -3363,6 +3387,14 @@ Partial Public Class AccomodationDS
         
         Public Sub Setroomtype_NameNull()
             Me(Me.tableistRoomType.roomtype_NameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isroomtype_CodeNull() As Boolean
+            Return Me.IsNull(Me.tableistRoomType.roomtype_CodeColumn)
+        End Function
+        
+        Public Sub Setroomtype_CodeNull()
+            Me(Me.tableistRoomType.roomtype_CodeColumn) = Global.System.Convert.DBNull
         End Sub
         
         Public Function Isroomtype_BedNull() As Boolean

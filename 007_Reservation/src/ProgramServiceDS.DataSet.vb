@@ -2177,11 +2177,11 @@ Partial Public Class ProgramServiceDS
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private columnrealserv_Margin As Global.System.Data.DataColumn
-        
         Private columnrealserv_TechId As Global.System.Data.DataColumn
         
         Private columnrealserv_Name As Global.System.Data.DataColumn
+        
+        Private columnrealserv_Margin As Global.System.Data.DataColumn
         
         Private columnpretence_Package As Global.System.Data.DataColumn
         
@@ -2218,12 +2218,6 @@ Partial Public Class ProgramServiceDS
             End Get
         End Property
         
-        Friend ReadOnly Property realserv_MarginColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnrealserv_Margin
-            End Get
-        End Property
-        
         Friend ReadOnly Property realserv_TechIdColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnrealserv_TechId
@@ -2233,6 +2227,12 @@ Partial Public Class ProgramServiceDS
         Friend ReadOnly Property realserv_NameColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnrealserv_Name
+            End Get
+        End Property
+        
+        Friend ReadOnly Property realserv_MarginColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnrealserv_Margin
             End Get
         End Property
         
@@ -2287,21 +2287,21 @@ Partial Public Class ProgramServiceDS
         End Function
         
         Friend Sub InitVars()
-            Me.columnrealserv_Margin = MyBase.Columns("realserv_Margin")
             Me.columnrealserv_TechId = MyBase.Columns("realserv_TechId")
             Me.columnrealserv_Name = MyBase.Columns("realserv_Name")
+            Me.columnrealserv_Margin = MyBase.Columns("realserv_Margin")
             Me.columnpretence_Package = MyBase.Columns("pretence_Package")
             Me.columnvat_Multiply = MyBase.Columns("vat_Multiply")
             Me.columnFullName = MyBase.Columns("FullName")
         End Sub
         
         Private Sub InitClass()
-            Me.columnrealserv_Margin = New Global.System.Data.DataColumn("realserv_Margin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnrealserv_Margin)
             Me.columnrealserv_TechId = New Global.System.Data.DataColumn("realserv_TechId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnrealserv_TechId)
             Me.columnrealserv_Name = New Global.System.Data.DataColumn("realserv_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnrealserv_Name)
+            Me.columnrealserv_Margin = New Global.System.Data.DataColumn("realserv_Margin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnrealserv_Margin)
             Me.columnpretence_Package = New Global.System.Data.DataColumn("pretence_Package", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnpretence_Package)
             Me.columnvat_Multiply = New Global.System.Data.DataColumn("vat_Multiply", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -2370,19 +2370,6 @@ Partial Public Class ProgramServiceDS
             Me.tableistRealizeService = CType(Me.Table,istRealizeServiceDataTable)
         End Sub
         
-        Public Property realserv_Margin() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableistRealizeService.realserv_MarginColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistRealizeService.realserv_MarginColumn) = value
-            End Set
-        End Property
-        
         Public Property realserv_TechId() As Integer
             Get
                 Try 
@@ -2406,6 +2393,19 @@ Partial Public Class ProgramServiceDS
             End Get
             Set
                 Me(Me.tableistRealizeService.realserv_NameColumn) = value
+            End Set
+        End Property
+        
+        Public Property realserv_Margin() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableistRealizeService.realserv_MarginColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistRealizeService.realserv_MarginColumn) = value
             End Set
         End Property
         
@@ -2448,14 +2448,6 @@ Partial Public Class ProgramServiceDS
             End Set
         End Property
         
-        Public Function Isrealserv_MarginNull() As Boolean
-            Return Me.IsNull(Me.tableistRealizeService.realserv_MarginColumn)
-        End Function
-        
-        Public Sub Setrealserv_MarginNull()
-            Me(Me.tableistRealizeService.realserv_MarginColumn) = Global.System.Convert.DBNull
-        End Sub
-        
         Public Function Isrealserv_TechIdNull() As Boolean
             Return Me.IsNull(Me.tableistRealizeService.realserv_TechIdColumn)
         End Function
@@ -2470,6 +2462,14 @@ Partial Public Class ProgramServiceDS
         
         Public Sub Setrealserv_NameNull()
             Me(Me.tableistRealizeService.realserv_NameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isrealserv_MarginNull() As Boolean
+            Return Me.IsNull(Me.tableistRealizeService.realserv_MarginColumn)
+        End Function
+        
+        Public Sub Setrealserv_MarginNull()
+            Me(Me.tableistRealizeService.realserv_MarginColumn) = Global.System.Convert.DBNull
         End Sub
         
         Public Function Ispretence_PackageNull() As Boolean
@@ -2538,13 +2538,13 @@ Partial Public Class ProgramServiceDS
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private columnaccomroomtype_accom_UniId As Global.System.Data.DataColumn
-        
         Private columnaccomroomtype_UniId As Global.System.Data.DataColumn
         
         Private columnroomtype_Name As Global.System.Data.DataColumn
         
         Private columnroomtype_Code As Global.System.Data.DataColumn
+        
+        Private columnaccomroomtype_accom_UniId As Global.System.Data.DataColumn
         
         Friend Sub New()
             MyBase.New("istRoomType")
@@ -2575,12 +2575,6 @@ Partial Public Class ProgramServiceDS
             End Get
         End Property
         
-        Friend ReadOnly Property accomroomtype_accom_UniIdColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnaccomroomtype_accom_UniId
-            End Get
-        End Property
-        
         Friend ReadOnly Property accomroomtype_UniIdColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnaccomroomtype_UniId
@@ -2596,6 +2590,12 @@ Partial Public Class ProgramServiceDS
         Friend ReadOnly Property roomtype_CodeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnroomtype_Code
+            End Get
+        End Property
+        
+        Friend ReadOnly Property accomroomtype_accom_UniIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaccomroomtype_accom_UniId
             End Get
         End Property
         
@@ -2632,21 +2632,21 @@ Partial Public Class ProgramServiceDS
         End Function
         
         Friend Sub InitVars()
-            Me.columnaccomroomtype_accom_UniId = MyBase.Columns("accomroomtype_accom_UniId")
             Me.columnaccomroomtype_UniId = MyBase.Columns("accomroomtype_UniId")
             Me.columnroomtype_Name = MyBase.Columns("roomtype_Name")
             Me.columnroomtype_Code = MyBase.Columns("roomtype_Code")
+            Me.columnaccomroomtype_accom_UniId = MyBase.Columns("accomroomtype_accom_UniId")
         End Sub
         
         Private Sub InitClass()
-            Me.columnaccomroomtype_accom_UniId = New Global.System.Data.DataColumn("accomroomtype_accom_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnaccomroomtype_accom_UniId)
             Me.columnaccomroomtype_UniId = New Global.System.Data.DataColumn("accomroomtype_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomroomtype_UniId)
             Me.columnroomtype_Name = New Global.System.Data.DataColumn("roomtype_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnroomtype_Name)
             Me.columnroomtype_Code = New Global.System.Data.DataColumn("roomtype_Code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnroomtype_Code)
+            Me.columnaccomroomtype_accom_UniId = New Global.System.Data.DataColumn("accomroomtype_accom_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaccomroomtype_accom_UniId)
         End Sub
         
         Public Function NewistRoomTypeRow() As istRoomTypeRow
@@ -2709,19 +2709,6 @@ Partial Public Class ProgramServiceDS
             Me.tableistRoomType = CType(Me.Table,istRoomTypeDataTable)
         End Sub
         
-        Public Property accomroomtype_accom_UniId() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableistRoomType.accomroomtype_accom_UniIdColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableistRoomType.accomroomtype_accom_UniIdColumn) = value
-            End Set
-        End Property
-        
         Public Property accomroomtype_UniId() As Integer
             Get
                 Try 
@@ -2761,13 +2748,18 @@ Partial Public Class ProgramServiceDS
             End Set
         End Property
         
-        Public Function Isaccomroomtype_accom_UniIdNull() As Boolean
-            Return Me.IsNull(Me.tableistRoomType.accomroomtype_accom_UniIdColumn)
-        End Function
-        
-        Public Sub Setaccomroomtype_accom_UniIdNull()
-            Me(Me.tableistRoomType.accomroomtype_accom_UniIdColumn) = Global.System.Convert.DBNull
-        End Sub
+        Public Property accomroomtype_accom_UniId() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableistRoomType.accomroomtype_accom_UniIdColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableistRoomType.accomroomtype_accom_UniIdColumn) = value
+            End Set
+        End Property
         
         Public Function Isaccomroomtype_UniIdNull() As Boolean
             Return Me.IsNull(Me.tableistRoomType.accomroomtype_UniIdColumn)
@@ -2791,6 +2783,14 @@ Partial Public Class ProgramServiceDS
         
         Public Sub Setroomtype_CodeNull()
             Me(Me.tableistRoomType.roomtype_CodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        Public Function Isaccomroomtype_accom_UniIdNull() As Boolean
+            Return Me.IsNull(Me.tableistRoomType.accomroomtype_accom_UniIdColumn)
+        End Function
+        
+        Public Sub Setaccomroomtype_accom_UniIdNull()
+            Me(Me.tableistRoomType.accomroomtype_accom_UniIdColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class
@@ -2828,7 +2828,6 @@ Partial Public Class ProgramServiceDS
         Public Delegate Sub istRoomTypeRowChangeEventHandler(ByVal sender As Object, ByVal e As istRoomTypeRowChangeEvent)
 
     Partial Public Class istServicePriceDataTable
-        Private columnservprice_DateFrom As Global.System.Data.DataColumn
         Private columnservprice_UniId As Global.System.Data.DataColumn
         Private columnservprice_TechId As Global.System.Data.DataColumn
         Private columnservprice_SysActive As Global.System.Data.DataColumn
@@ -2848,6 +2847,7 @@ Partial Public Class ProgramServiceDS
         Private columnservprice_MarginPercent As Global.System.Data.DataColumn
         Private columnservprice_Brokerage As Global.System.Data.DataColumn
         Private columnservprice_BrokeragePercent As Global.System.Data.DataColumn
+        Private columnservprice_DateFrom As Global.System.Data.DataColumn
         Private columnservprice_DateTo As Global.System.Data.DataColumn
         Private columnservprice_Gross As Global.System.Data.DataColumn
         Private columnservprice_Net As Global.System.Data.DataColumn
@@ -2897,11 +2897,6 @@ Partial Public Class ProgramServiceDS
         Public ReadOnly Property Count() As Integer
             Get
                 Return Me.Rows.Count
-            End Get
-        End Property
-        Friend ReadOnly Property servprice_DateFromColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnservprice_DateFrom
             End Get
         End Property
         Friend ReadOnly Property servprice_UniIdColumn() As Global.System.Data.DataColumn
@@ -2997,6 +2992,11 @@ Partial Public Class ProgramServiceDS
         Friend ReadOnly Property servprice_BrokeragePercentColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnservprice_BrokeragePercent
+            End Get
+        End Property
+        Friend ReadOnly Property servprice_DateFromColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnservprice_DateFrom
             End Get
         End Property
         Friend ReadOnly Property servprice_DateToColumn() As Global.System.Data.DataColumn
