@@ -2074,6 +2074,29 @@ CREATE TABLE dbo.istClass (
 )
 GO
 
+-- Lines of the imported BSP (IATA billing) files (daldelorBSP; the supplier invoices the BSP generation
+-- makes from them are noted in bsp_supp_UniId).
+CREATE TABLE dbo.istBSP (
+    bsp_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    bsp_bsptranstype_UniId int,
+    bsp_FlightTicketNumber nvarchar(10),
+    bsp_AirlineCode nvarchar(3),
+    bsp_IATACode nvarchar(8),
+    bsp_PriceNet decimal(12,2) NOT NULL DEFAULT (0),
+    bsp_PriceGross decimal(12,2) NOT NULL DEFAULT (0),
+    bsp_QUALARAPriceGross decimal(12,2) NOT NULL DEFAULT (0),
+    bsp_Tax decimal(12,2) NOT NULL DEFAULT (0),
+    bsp_Commission decimal(12,2) NOT NULL DEFAULT (0),
+    bsp_CommissionRate decimal(12,2) NOT NULL DEFAULT (0),
+    bsp_MakeoutDate datetime,
+    bsp_QUALARA bit NOT NULL DEFAULT (0),
+    bsp_Month datetime,
+    bsp_CancelationPenalty decimal(12,2) NOT NULL DEFAULT (0),
+    bsp_Line nvarchar(400),
+    bsp_supp_UniId int NOT NULL DEFAULT (0)
+)
+GO
+
 -- Supplier invoices (daldelorSupplier, SupplierModel of the BSP generation). A new invoice's number is the
 -- code of its kind (@Prefix: 2 and 3 supplier invoices inland and foreign, 13 and 14 settlements; 2 when not
 -- given) with a running number of that kind, as the bookkeeping export selects them by their first digits.
