@@ -838,7 +838,8 @@ IF OBJECT_ID('dbo.istTransportType') IS NULL
 CREATE TABLE dbo.istTransportType (
     transtype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     transtype_SysActive bit NOT NULL DEFAULT (1),
-    transtype_Name nvarchar(50)
+    transtype_Name nvarchar(50),
+    transtype_Severally bit NOT NULL DEFAULT (0)
 )
 GO
 
@@ -1274,6 +1275,699 @@ CREATE PROCEDURE dbo.istAccomAttributeSP_Delete
 )
 AS
 UPDATE istAccomAttribute SET accomattr_SysActive = 0 WHERE (accomattr_UniId = @Original_accomattr_UniId)
+GO
+
+-- Bus types (the seating plans of the departures).
+
+IF OBJECT_ID('dbo.istBusType') IS NULL
+CREATE TABLE dbo.istBusType (
+    bustype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    bustype_SysActive bit NOT NULL DEFAULT (1),
+    bustype_Name nvarchar(50),
+    bustype_MaxSpace int,
+    bustype_lower_UniId int,
+    bustype_UpperDeck bit NOT NULL DEFAULT (0),
+    bustype_Rows int,
+    bustype_Cols int
+)
+GO
+
+-- Transport lines (daldelorTransportLine); the partner comes by its TechId.
+
+CREATE PROCEDURE dbo.istTransportLineSP_Select
+AS
+SELECT istTransportLine.transline_UniId, istTransportLine.transline_SysActive, istTransportLine.transline_transtype_UniId, istTransportLine.transline_client_TechId, istTransportLine.transline_Name, istTransportLine.transline_Number, istTransportLine.transline_Comment, istTransportLine.transline_UseStageCont, istTransportLine.transline_Caption, istClient.client_Name, istTransportLine.transline_Active
+FROM istTransportLine LEFT OUTER JOIN istClient ON istTransportLine.transline_client_TechId = istClient.client_TechId AND istClient.client_SysActive = 1
+WHERE istTransportLine.transline_SysActive = 1
+ORDER BY transline_Number
+GO
+
+CREATE PROCEDURE dbo.istTransportLineSP_Insert
+(
+    @transline_SysActive bit,
+    @transline_transtype_UniId int,
+    @transline_client_TechId int,
+    @transline_Name nvarchar(50),
+    @transline_Number nvarchar(20),
+    @transline_Comment nvarchar(500),
+    @transline_UseStageCont bit,
+    @transline_Active bit
+)
+AS
+INSERT INTO istTransportLine (transline_SysActive, transline_transtype_UniId, transline_client_TechId, transline_Name, transline_Number, transline_Comment, transline_UseStageCont, transline_Active)
+VALUES (ISNULL(@transline_SysActive, 1), @transline_transtype_UniId, @transline_client_TechId, @transline_Name, @transline_Number, @transline_Comment, @transline_UseStageCont, @transline_Active);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istTransportLine.transline_UniId, istTransportLine.transline_SysActive, istTransportLine.transline_transtype_UniId, istTransportLine.transline_client_TechId, istTransportLine.transline_Name, istTransportLine.transline_Number, istTransportLine.transline_Comment, istTransportLine.transline_UseStageCont, istTransportLine.transline_Caption, istTransportLine.transline_Active
+FROM istTransportLine
+WHERE (istTransportLine.transline_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istTransportLineSP_Update
+(
+    @transline_SysActive bit,
+    @transline_transtype_UniId int,
+    @transline_client_TechId int,
+    @transline_Name nvarchar(50),
+    @transline_Number nvarchar(20),
+    @transline_Comment nvarchar(500),
+    @Original_transline_UniId int,
+    @transline_UniId int = NULL,
+    @transline_UseStageCont int,
+    @transline_Active bit
+)
+AS
+UPDATE istTransportLine
+SET transline_SysActive = ISNULL(@transline_SysActive, 1),
+    transline_transtype_UniId = @transline_transtype_UniId,
+    transline_client_TechId = @transline_client_TechId,
+    transline_Name = @transline_Name,
+    transline_Number = @transline_Number,
+    transline_Comment = @transline_Comment,
+    transline_UseStageCont = @transline_UseStageCont,
+    transline_Active = @transline_Active
+WHERE (transline_UniId = @Original_transline_UniId);
+SELECT istTransportLine.transline_UniId, istTransportLine.transline_SysActive, istTransportLine.transline_transtype_UniId, istTransportLine.transline_client_TechId, istTransportLine.transline_Name, istTransportLine.transline_Number, istTransportLine.transline_Comment, istTransportLine.transline_UseStageCont, istTransportLine.transline_Caption, istTransportLine.transline_Active
+FROM istTransportLine
+WHERE (istTransportLine.transline_UniId = @Original_transline_UniId)
+GO
+
+CREATE PROCEDURE dbo.istTransportLineSP_Delete
+(
+    @Original_transline_UniId int
+)
+AS
+UPDATE istTransportLine SET transline_SysActive = 0 WHERE (transline_UniId = @Original_transline_UniId)
+GO
+
+-- Stations of a transport line.
+
+IF OBJECT_ID('dbo.istTransportStation') IS NULL
+CREATE TABLE dbo.istTransportStation (
+    transstation_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    transstation_SysActive bit NOT NULL DEFAULT (1),
+    transstation_transline_UniId int,
+    transstation_city_UniId int,
+    transstation_airport_UniId int,
+    transstation_Name nvarchar(200),
+    transstation_AppointmentTime nvarchar(200),
+    transstation_DepartureTime nvarchar(200),
+    transstation_ArriveTime nvarchar(200),
+    transstation_Number int
+)
+GO
+
+CREATE PROCEDURE dbo.istTransportStationSP_Select
+(
+    @transstation_transline_UniId int
+)
+AS
+SELECT istTransportStation.transstation_UniId, istTransportStation.transstation_SysActive, istTransportStation.transstation_transline_UniId, istTransportStation.transstation_city_UniId, istTransportStation.transstation_airport_UniId, istTransportStation.transstation_Name, istTransportStation.transstation_AppointmentTime, istTransportStation.transstation_DepartureTime, istTransportStation.transstation_ArriveTime, istTransportStation.transstation_Number
+FROM istTransportStation
+WHERE istTransportStation.transstation_SysActive = 1 AND istTransportStation.transstation_transline_UniId = @transstation_transline_UniId
+ORDER BY transstation_Number
+GO
+
+CREATE PROCEDURE dbo.istTransportStationSP_Insert
+(
+    @transstation_SysActive bit,
+    @transstation_transline_UniId int,
+    @transstation_city_UniId int,
+    @transstation_airport_UniId int,
+    @transstation_Name nvarchar(200),
+    @transstation_Number int
+)
+AS
+INSERT INTO istTransportStation (transstation_SysActive, transstation_transline_UniId, transstation_city_UniId, transstation_airport_UniId, transstation_Name, transstation_Number)
+VALUES (ISNULL(@transstation_SysActive, 1), @transstation_transline_UniId, @transstation_city_UniId, @transstation_airport_UniId, @transstation_Name, @transstation_Number);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istTransportStation.transstation_UniId, istTransportStation.transstation_SysActive, istTransportStation.transstation_transline_UniId, istTransportStation.transstation_city_UniId, istTransportStation.transstation_airport_UniId, istTransportStation.transstation_Name, istTransportStation.transstation_AppointmentTime, istTransportStation.transstation_DepartureTime, istTransportStation.transstation_ArriveTime, istTransportStation.transstation_Number
+FROM istTransportStation
+WHERE (istTransportStation.transstation_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istTransportStationSP_Update
+(
+    @transstation_SysActive bit,
+    @transstation_transline_UniId int,
+    @transstation_city_UniId int,
+    @transstation_airport_UniId int,
+    @transstation_Name nvarchar(200),
+    @Original_transstation_UniId int,
+    @transstation_UniId int = NULL,
+    @transstation_Number int
+)
+AS
+UPDATE istTransportStation
+SET transstation_SysActive = ISNULL(@transstation_SysActive, 1),
+    transstation_transline_UniId = @transstation_transline_UniId,
+    transstation_city_UniId = @transstation_city_UniId,
+    transstation_airport_UniId = @transstation_airport_UniId,
+    transstation_Name = @transstation_Name,
+    transstation_Number = @transstation_Number
+WHERE (transstation_UniId = @Original_transstation_UniId);
+SELECT istTransportStation.transstation_UniId, istTransportStation.transstation_SysActive, istTransportStation.transstation_transline_UniId, istTransportStation.transstation_city_UniId, istTransportStation.transstation_airport_UniId, istTransportStation.transstation_Name, istTransportStation.transstation_AppointmentTime, istTransportStation.transstation_DepartureTime, istTransportStation.transstation_ArriveTime, istTransportStation.transstation_Number
+FROM istTransportStation
+WHERE (istTransportStation.transstation_UniId = @Original_transstation_UniId)
+GO
+
+CREATE PROCEDURE dbo.istTransportStationSP_Delete
+(
+    @Original_transstation_UniId int
+)
+AS
+UPDATE istTransportStation SET transstation_SysActive = 0 WHERE (transstation_UniId = @Original_transstation_UniId)
+GO
+
+-- Departures (containers) of a transport line; the year setting of the main window limits them by date: type 1 from a date, type 2 between two dates, 0 all.
+
+IF OBJECT_ID('dbo.istTransportCont') IS NULL
+CREATE TABLE dbo.istTransportCont (
+    transcont_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    transcont_SysActive bit NOT NULL DEFAULT (1),
+    transcont_transline_UniId int,
+    transcont_bustype_UniId int,
+    transcont_DateTimeFrom datetime,
+    transcont_DateTimeTo datetime,
+    transcont_Amount int,
+    transcont_ts timestamp,
+    transcont_B2B int,
+    transcont_B2C int,
+    transcont_Active bit NOT NULL DEFAULT (0),
+    transcont_ttt_UniId int
+)
+GO
+
+CREATE PROCEDURE dbo.istTransportContSP_Select
+(
+    @transcont_transline_UniId int,
+    @DateFilterType int = 0,
+    @DateFrom datetime = NULL,
+    @DateTo datetime = NULL
+)
+AS
+SELECT istTransportCont.transcont_UniId, istTransportCont.transcont_SysActive, istTransportCont.transcont_transline_UniId, istTransportCont.transcont_bustype_UniId, istTransportCont.transcont_DateTimeFrom, istTransportCont.transcont_DateTimeTo, istTransportCont.transcont_Amount, istTransportCont.transcont_ts, istTransportCont.transcont_B2B, istTransportCont.transcont_B2C, istTransportCont.transcont_Active
+FROM istTransportCont
+WHERE istTransportCont.transcont_SysActive = 1 AND istTransportCont.transcont_transline_UniId = @transcont_transline_UniId AND (@DateFilterType = 0 OR (@DateFilterType = 1 AND istTransportCont.transcont_DateTimeFrom >= @DateFrom) OR (@DateFilterType = 2 AND istTransportCont.transcont_DateTimeFrom >= @DateFrom AND istTransportCont.transcont_DateTimeFrom <= @DateTo))
+ORDER BY transcont_DateTimeFrom
+GO
+
+CREATE PROCEDURE dbo.istTransportContSP_Insert
+(
+    @transcont_SysActive bit,
+    @transcont_transline_UniId int,
+    @transcont_bustype_UniId int,
+    @transcont_DateTimeFrom datetime,
+    @transcont_DateTimeTo datetime,
+    @transcont_Amount int,
+    @transcont_B2B int,
+    @transcont_B2C int,
+    @transcont_Active bit,
+    @transcont_ttt_UniId int
+)
+AS
+INSERT INTO istTransportCont (transcont_SysActive, transcont_transline_UniId, transcont_bustype_UniId, transcont_DateTimeFrom, transcont_DateTimeTo, transcont_Amount, transcont_B2B, transcont_B2C, transcont_Active, transcont_ttt_UniId)
+VALUES (ISNULL(@transcont_SysActive, 1), @transcont_transline_UniId, @transcont_bustype_UniId, @transcont_DateTimeFrom, @transcont_DateTimeTo, @transcont_Amount, @transcont_B2B, @transcont_B2C, @transcont_Active, @transcont_ttt_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istTransportCont.transcont_UniId, istTransportCont.transcont_SysActive, istTransportCont.transcont_transline_UniId, istTransportCont.transcont_bustype_UniId, istTransportCont.transcont_DateTimeFrom, istTransportCont.transcont_DateTimeTo, istTransportCont.transcont_Amount, istTransportCont.transcont_ts, istTransportCont.transcont_B2B, istTransportCont.transcont_B2C, istTransportCont.transcont_Active, istTransportCont.transcont_ttt_UniId
+FROM istTransportCont
+WHERE (istTransportCont.transcont_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istTransportContSP_Update
+(
+    @transcont_UniId int = NULL,
+    @transcont_SysActive bit,
+    @transcont_transline_UniId int,
+    @transcont_bustype_UniId int,
+    @transcont_DateTimeFrom datetime,
+    @transcont_DateTimeTo datetime,
+    @transcont_Amount int,
+    @transcont_B2B int,
+    @transcont_B2C int,
+    @Original_transcont_UniId int,
+    @transcont_Active bit,
+    @transcont_ttt_UniId int
+)
+AS
+UPDATE istTransportCont
+SET transcont_SysActive = ISNULL(@transcont_SysActive, 1),
+    transcont_transline_UniId = @transcont_transline_UniId,
+    transcont_bustype_UniId = @transcont_bustype_UniId,
+    transcont_DateTimeFrom = @transcont_DateTimeFrom,
+    transcont_DateTimeTo = @transcont_DateTimeTo,
+    transcont_Amount = @transcont_Amount,
+    transcont_B2B = @transcont_B2B,
+    transcont_B2C = @transcont_B2C,
+    transcont_Active = @transcont_Active,
+    transcont_ttt_UniId = @transcont_ttt_UniId
+WHERE (transcont_UniId = @Original_transcont_UniId);
+SELECT istTransportCont.transcont_UniId, istTransportCont.transcont_SysActive, istTransportCont.transcont_transline_UniId, istTransportCont.transcont_bustype_UniId, istTransportCont.transcont_DateTimeFrom, istTransportCont.transcont_DateTimeTo, istTransportCont.transcont_Amount, istTransportCont.transcont_ts, istTransportCont.transcont_B2B, istTransportCont.transcont_B2C, istTransportCont.transcont_Active, istTransportCont.transcont_ttt_UniId
+FROM istTransportCont
+WHERE (istTransportCont.transcont_UniId = @Original_transcont_UniId)
+GO
+
+CREATE PROCEDURE dbo.istTransportContSP_Delete
+(
+    @Original_transcont_UniId int
+)
+AS
+UPDATE istTransportCont SET transcont_SysActive = 0 WHERE (transcont_UniId = @Original_transcont_UniId)
+GO
+
+-- Stages between the stations of a line.
+
+IF OBJECT_ID('dbo.istTransportStage') IS NULL
+CREATE TABLE dbo.istTransportStage (
+    transstage_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    transstage_SysActive bit NOT NULL DEFAULT (1),
+    transstage_transstation_UniId_Departure int,
+    transstage_transstation_UniId_Arrival int,
+    transstage_Number int
+)
+GO
+
+CREATE PROCEDURE dbo.istTransportStageSP_Select
+(
+    @transstation_transline_UniId int
+)
+AS
+SELECT istTransportStage.transstage_UniId, istTransportStage.transstage_SysActive, istTransportStage.transstage_transstation_UniId_Departure, istTransportStage.transstage_transstation_UniId_Arrival, istTransportStage.transstage_Number
+FROM istTransportStage INNER JOIN istTransportStation ON istTransportStage.transstage_transstation_UniId_Departure = istTransportStation.transstation_UniId
+WHERE istTransportStage.transstage_SysActive = 1 AND istTransportStation.transstation_transline_UniId = @transstation_transline_UniId
+ORDER BY transstage_Number
+GO
+
+CREATE PROCEDURE dbo.istTransportStageSP_Insert
+(
+    @transstage_SysActive bit,
+    @transstage_transstation_UniId_Departure int,
+    @transstage_transstation_UniId_Arrival int,
+    @transstage_Number int
+)
+AS
+INSERT INTO istTransportStage (transstage_SysActive, transstage_transstation_UniId_Departure, transstage_transstation_UniId_Arrival, transstage_Number)
+VALUES (ISNULL(@transstage_SysActive, 1), @transstage_transstation_UniId_Departure, @transstage_transstation_UniId_Arrival, @transstage_Number);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istTransportStage.transstage_UniId, istTransportStage.transstage_SysActive, istTransportStage.transstage_transstation_UniId_Departure, istTransportStage.transstage_transstation_UniId_Arrival, istTransportStage.transstage_Number
+FROM istTransportStage
+WHERE (istTransportStage.transstage_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istTransportStageSP_Update
+(
+    @transstage_SysActive bit,
+    @transstage_transstation_UniId_Departure int,
+    @transstage_transstation_UniId_Arrival int,
+    @transstage_Number bit,
+    @Original_transstage_UniId int,
+    @transstage_UniId int = NULL
+)
+AS
+UPDATE istTransportStage
+SET transstage_SysActive = ISNULL(@transstage_SysActive, 1),
+    transstage_transstation_UniId_Departure = @transstage_transstation_UniId_Departure,
+    transstage_transstation_UniId_Arrival = @transstage_transstation_UniId_Arrival,
+    transstage_Number = @transstage_Number
+WHERE (transstage_UniId = @Original_transstage_UniId);
+SELECT istTransportStage.transstage_UniId, istTransportStage.transstage_SysActive, istTransportStage.transstage_transstation_UniId_Departure, istTransportStage.transstage_transstation_UniId_Arrival, istTransportStage.transstage_Number
+FROM istTransportStage
+WHERE (istTransportStage.transstage_UniId = @Original_transstage_UniId)
+GO
+
+CREATE PROCEDURE dbo.istTransportStageSP_Delete
+(
+    @Original_transstage_UniId int
+)
+AS
+UPDATE istTransportStage SET transstage_SysActive = 0 WHERE (transstage_UniId = @Original_transstage_UniId)
+GO
+
+-- Stages a longer stage covers.
+
+IF OBJECT_ID('dbo.istTransportStageGroup') IS NULL
+CREATE TABLE dbo.istTransportStageGroup (
+    transstagegroup_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    transstagegroup_SysActive bit NOT NULL DEFAULT (1),
+    transstagegroup_transstage_UniId_Main int,
+    transstagegroup_transstage_UniId_Sub int
+)
+GO
+
+CREATE PROCEDURE dbo.istTransportStageGroupSP_Select
+(
+    @transstation_transline_UniId int
+)
+AS
+SELECT istTransportStageGroup.transstagegroup_UniId, istTransportStageGroup.transstagegroup_SysActive, istTransportStageGroup.transstagegroup_transstage_UniId_Main, istTransportStageGroup.transstagegroup_transstage_UniId_Sub
+FROM istTransportStageGroup INNER JOIN istTransportStage ON istTransportStageGroup.transstagegroup_transstage_UniId_Main = istTransportStage.transstage_UniId INNER JOIN istTransportStation ON istTransportStage.transstage_transstation_UniId_Departure = istTransportStation.transstation_UniId
+WHERE istTransportStageGroup.transstagegroup_SysActive = 1 AND istTransportStation.transstation_transline_UniId = @transstation_transline_UniId
+ORDER BY transstagegroup_UniId
+GO
+
+CREATE PROCEDURE dbo.istTransportStageGroupSP_Insert
+(
+    @transstagegroup_SysActive bit,
+    @transstagegroup_transstage_UniId_Main int,
+    @transstagegroup_transstage_UniId_Sub int
+)
+AS
+INSERT INTO istTransportStageGroup (transstagegroup_SysActive, transstagegroup_transstage_UniId_Main, transstagegroup_transstage_UniId_Sub)
+VALUES (ISNULL(@transstagegroup_SysActive, 1), @transstagegroup_transstage_UniId_Main, @transstagegroup_transstage_UniId_Sub);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istTransportStageGroup.transstagegroup_UniId, istTransportStageGroup.transstagegroup_SysActive, istTransportStageGroup.transstagegroup_transstage_UniId_Main, istTransportStageGroup.transstagegroup_transstage_UniId_Sub
+FROM istTransportStageGroup
+WHERE (istTransportStageGroup.transstagegroup_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istTransportStageGroupSP_Update
+(
+    @transstagegroup_SysActive bit,
+    @transstagegroup_transstage_UniId_Main int,
+    @transstagegroup_transstage_UniId_Sub int,
+    @Original_transstagegroup_UniId int,
+    @transstagegroup_UniId int = NULL
+)
+AS
+UPDATE istTransportStageGroup
+SET transstagegroup_SysActive = ISNULL(@transstagegroup_SysActive, 1),
+    transstagegroup_transstage_UniId_Main = @transstagegroup_transstage_UniId_Main,
+    transstagegroup_transstage_UniId_Sub = @transstagegroup_transstage_UniId_Sub
+WHERE (transstagegroup_UniId = @Original_transstagegroup_UniId);
+SELECT istTransportStageGroup.transstagegroup_UniId, istTransportStageGroup.transstagegroup_SysActive, istTransportStageGroup.transstagegroup_transstage_UniId_Main, istTransportStageGroup.transstagegroup_transstage_UniId_Sub
+FROM istTransportStageGroup
+WHERE (istTransportStageGroup.transstagegroup_UniId = @Original_transstagegroup_UniId)
+GO
+
+CREATE PROCEDURE dbo.istTransportStageGroupSP_Delete
+(
+    @Original_transstagegroup_UniId int
+)
+AS
+UPDATE istTransportStageGroup SET transstagegroup_SysActive = 0 WHERE (transstagegroup_UniId = @Original_transstagegroup_UniId)
+GO
+
+-- Head counts per stage and departure.
+
+IF OBJECT_ID('dbo.istTransportHeadCount') IS NULL
+CREATE TABLE dbo.istTransportHeadCount (
+    transheadcount_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    transheadcount_SysActive bit NOT NULL DEFAULT (1),
+    transheadcount_transstage_UniId int,
+    transheadcount_transcont_UniId int,
+    transheadcount_Booked int,
+    transheadcount_Exist bit NOT NULL DEFAULT (0)
+)
+GO
+
+CREATE PROCEDURE dbo.istTransportHeadCountSP_Select
+(
+    @transcont_transline_UniId int
+)
+AS
+SELECT istTransportHeadCount.transheadcount_UniId, istTransportHeadCount.transheadcount_SysActive, istTransportHeadCount.transheadcount_transstage_UniId, istTransportHeadCount.transheadcount_transcont_UniId, istTransportHeadCount.transheadcount_Booked, istTransportHeadCount.transheadcount_Exist, istTransportCont.transcont_transline_UniId
+FROM istTransportHeadCount INNER JOIN istTransportCont ON istTransportHeadCount.transheadcount_transcont_UniId = istTransportCont.transcont_UniId
+WHERE istTransportHeadCount.transheadcount_SysActive = 1 AND istTransportCont.transcont_transline_UniId = @transcont_transline_UniId
+ORDER BY transheadcount_UniId
+GO
+
+CREATE PROCEDURE dbo.istTransportHeadCountSP_Insert
+(
+    @transheadcount_SysActive bit,
+    @transheadcount_transstage_UniId int,
+    @transheadcount_transcont_UniId int,
+    @transheadcount_Booked int
+)
+AS
+INSERT INTO istTransportHeadCount (transheadcount_SysActive, transheadcount_transstage_UniId, transheadcount_transcont_UniId, transheadcount_Booked)
+VALUES (ISNULL(@transheadcount_SysActive, 1), @transheadcount_transstage_UniId, @transheadcount_transcont_UniId, @transheadcount_Booked);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istTransportHeadCount.transheadcount_UniId, istTransportHeadCount.transheadcount_SysActive, istTransportHeadCount.transheadcount_transstage_UniId, istTransportHeadCount.transheadcount_transcont_UniId, istTransportHeadCount.transheadcount_Booked, istTransportHeadCount.transheadcount_Exist
+FROM istTransportHeadCount
+WHERE (istTransportHeadCount.transheadcount_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istTransportHeadCountSP_Update
+(
+    @transheadcount_SysActive bit,
+    @transheadcount_transstage_UniId int,
+    @transheadcount_transcont_UniId int,
+    @transheadcount_Booked int,
+    @Original_transheadcount_UniId int,
+    @transheadcount_UniId int = NULL
+)
+AS
+UPDATE istTransportHeadCount
+SET transheadcount_SysActive = ISNULL(@transheadcount_SysActive, 1),
+    transheadcount_transstage_UniId = @transheadcount_transstage_UniId,
+    transheadcount_transcont_UniId = @transheadcount_transcont_UniId,
+    transheadcount_Booked = @transheadcount_Booked
+WHERE (transheadcount_UniId = @Original_transheadcount_UniId);
+SELECT istTransportHeadCount.transheadcount_UniId, istTransportHeadCount.transheadcount_SysActive, istTransportHeadCount.transheadcount_transstage_UniId, istTransportHeadCount.transheadcount_transcont_UniId, istTransportHeadCount.transheadcount_Booked, istTransportHeadCount.transheadcount_Exist
+FROM istTransportHeadCount
+WHERE (istTransportHeadCount.transheadcount_UniId = @Original_transheadcount_UniId)
+GO
+
+CREATE PROCEDURE dbo.istTransportHeadCountSP_Delete
+(
+    @Original_transheadcount_UniId int
+)
+AS
+UPDATE istTransportHeadCount SET transheadcount_SysActive = 0 WHERE (transheadcount_UniId = @Original_transheadcount_UniId)
+GO
+
+-- Seats taken on the departures.
+
+IF OBJECT_ID('dbo.istSeat') IS NULL
+CREATE TABLE dbo.istSeat (
+    seat_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    seat_SysActive bit NOT NULL DEFAULT (1),
+    seat_resdetcont_UniId nvarchar(200),
+    seat_respass_UniId int,
+    seat_transstation_UniId nvarchar(200),
+    seat_ts timestamp,
+    seat_busmap_UniId int,
+    seat_headcont_UniId int,
+    seat_transheadcount_UniId nvarchar(200),
+    seat_transcont_UniId int,
+    seat_transstage_UniId int
+)
+GO
+
+CREATE PROCEDURE dbo.istSeatSP_Select
+AS
+SELECT istSeat.seat_UniId, istSeat.seat_SysActive, istSeat.seat_resdetcont_UniId, istSeat.seat_respass_UniId, istSeat.seat_transstation_UniId, istSeat.seat_ts, istSeat.seat_busmap_UniId, istSeat.seat_headcont_UniId, istSeat.seat_transheadcount_UniId
+FROM istSeat
+WHERE istSeat.seat_SysActive = 1
+ORDER BY seat_UniId
+GO
+
+CREATE PROCEDURE dbo.istSeatSP_Insert
+(
+    @seat_SysActive bit,
+    @seat_respass_UniId int,
+    @seat_busmap_UniId int,
+    @seat_headcont_UniId int,
+    @seat_transcont_UniId int,
+    @seat_transstage_UniId int
+)
+AS
+INSERT INTO istSeat (seat_SysActive, seat_respass_UniId, seat_busmap_UniId, seat_headcont_UniId, seat_transcont_UniId, seat_transstage_UniId)
+VALUES (ISNULL(@seat_SysActive, 1), @seat_respass_UniId, @seat_busmap_UniId, @seat_headcont_UniId, @seat_transcont_UniId, @seat_transstage_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istSeat.seat_UniId, istSeat.seat_SysActive, istSeat.seat_resdetcont_UniId, istSeat.seat_respass_UniId, istSeat.seat_transstation_UniId, istSeat.seat_ts, istSeat.seat_busmap_UniId, istSeat.seat_headcont_UniId, istSeat.seat_transheadcount_UniId, istSeat.seat_transcont_UniId, istSeat.seat_transstage_UniId
+FROM istSeat
+WHERE (istSeat.seat_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istSeatSP_Update
+(
+    @seat_SysActive bit,
+    @seat_respass_UniId int,
+    @seat_busmap_UniId int,
+    @Original_seat_UniId int,
+    @seat_UniId int = NULL,
+    @seat_headcont_UniId int,
+    @seat_transcont_UniId int,
+    @seat_transstage_UniId int
+)
+AS
+UPDATE istSeat
+SET seat_SysActive = ISNULL(@seat_SysActive, 1),
+    seat_respass_UniId = @seat_respass_UniId,
+    seat_busmap_UniId = @seat_busmap_UniId,
+    seat_headcont_UniId = @seat_headcont_UniId,
+    seat_transcont_UniId = @seat_transcont_UniId,
+    seat_transstage_UniId = @seat_transstage_UniId
+WHERE (seat_UniId = @Original_seat_UniId);
+SELECT istSeat.seat_UniId, istSeat.seat_SysActive, istSeat.seat_resdetcont_UniId, istSeat.seat_respass_UniId, istSeat.seat_transstation_UniId, istSeat.seat_ts, istSeat.seat_busmap_UniId, istSeat.seat_headcont_UniId, istSeat.seat_transheadcount_UniId, istSeat.seat_transcont_UniId, istSeat.seat_transstage_UniId
+FROM istSeat
+WHERE (istSeat.seat_UniId = @Original_seat_UniId)
+GO
+
+CREATE PROCEDURE dbo.istSeatSP_Delete
+(
+    @Original_seat_UniId int
+)
+AS
+UPDATE istSeat SET seat_SysActive = 0 WHERE (seat_UniId = @Original_seat_UniId)
+GO
+
+-- Timetables of a line.
+
+IF OBJECT_ID('dbo.istTransportTimeTable') IS NULL
+CREATE TABLE dbo.istTransportTimeTable (
+    ttt_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    ttt_Name nvarchar(50),
+    ttt_transline_UniId int,
+    ttt_transcont_UniId nvarchar(200),
+    ttt_SysActive bit NOT NULL DEFAULT (1),
+    ttt_ts datetime
+)
+GO
+
+CREATE PROCEDURE dbo.istTransportTimeTableSP_Select
+(
+    @ttt_transline_UniId int
+)
+AS
+SELECT istTransportTimeTable.ttt_UniId, istTransportTimeTable.ttt_Name, istTransportTimeTable.ttt_transline_UniId, istTransportTimeTable.ttt_transcont_UniId, istTransportTimeTable.ttt_SysActive, istTransportTimeTable.ttt_ts
+FROM istTransportTimeTable
+WHERE istTransportTimeTable.ttt_SysActive = 1 AND istTransportTimeTable.ttt_transline_UniId = @ttt_transline_UniId
+ORDER BY ttt_Name
+GO
+
+CREATE PROCEDURE dbo.istTransportTimeTableSP_Insert
+(
+    @ttt_Name nvarchar(50),
+    @ttt_transline_UniId int,
+    @ttt_SysActive bit,
+    @ttt_ts datetime
+)
+AS
+INSERT INTO istTransportTimeTable (ttt_Name, ttt_transline_UniId, ttt_SysActive, ttt_ts)
+VALUES (@ttt_Name, @ttt_transline_UniId, ISNULL(@ttt_SysActive, 1), @ttt_ts);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istTransportTimeTable.ttt_UniId, istTransportTimeTable.ttt_Name, istTransportTimeTable.ttt_transline_UniId, istTransportTimeTable.ttt_transcont_UniId, istTransportTimeTable.ttt_SysActive, istTransportTimeTable.ttt_ts
+FROM istTransportTimeTable
+WHERE (istTransportTimeTable.ttt_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istTransportTimeTableSP_Update
+(
+    @ttt_Name nvarchar(50),
+    @ttt_transline_UniId int,
+    @ttt_SysActive bit,
+    @ttt_ts datetime,
+    @Original_ttt_UniId int,
+    @ttt_UniId int = NULL
+)
+AS
+UPDATE istTransportTimeTable
+SET ttt_Name = @ttt_Name,
+    ttt_transline_UniId = @ttt_transline_UniId,
+    ttt_SysActive = ISNULL(@ttt_SysActive, 1),
+    ttt_ts = @ttt_ts
+WHERE (ttt_UniId = @Original_ttt_UniId);
+SELECT istTransportTimeTable.ttt_UniId, istTransportTimeTable.ttt_Name, istTransportTimeTable.ttt_transline_UniId, istTransportTimeTable.ttt_transcont_UniId, istTransportTimeTable.ttt_SysActive, istTransportTimeTable.ttt_ts
+FROM istTransportTimeTable
+WHERE (istTransportTimeTable.ttt_UniId = @Original_ttt_UniId)
+GO
+
+CREATE PROCEDURE dbo.istTransportTimeTableSP_Delete
+(
+    @Original_ttt_UniId int
+)
+AS
+UPDATE istTransportTimeTable SET ttt_SysActive = 0 WHERE (ttt_UniId = @Original_ttt_UniId)
+GO
+
+-- Station times of the timetables.
+
+IF OBJECT_ID('dbo.istTransportTimeTableDetail') IS NULL
+CREATE TABLE dbo.istTransportTimeTableDetail (
+    tttdet_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    tttdet_transstation_UniId int,
+    tttdet_AppointmentTime datetime,
+    tttdet_ArrivalTime datetime,
+    tttdet_DepartureTime datetime,
+    tttdet_ttt_UniId int,
+    tttdet_SysActive bit NOT NULL DEFAULT (1),
+    tttdet_ts datetime
+)
+GO
+
+CREATE PROCEDURE dbo.istTransportTimeTableDetalSP_Select
+(
+    @tttdet_transline_UniId int
+)
+AS
+SELECT istTransportTimeTableDetail.tttdet_UniId, istTransportTimeTableDetail.tttdet_transstation_UniId, istTransportTimeTableDetail.tttdet_AppointmentTime, istTransportTimeTableDetail.tttdet_ArrivalTime, istTransportTimeTableDetail.tttdet_DepartureTime, istTransportTimeTableDetail.tttdet_ttt_UniId, istTransportTimeTableDetail.tttdet_SysActive, istTransportTimeTableDetail.tttdet_ts
+FROM istTransportTimeTableDetail INNER JOIN istTransportTimeTable ON istTransportTimeTableDetail.tttdet_ttt_UniId = istTransportTimeTable.ttt_UniId
+WHERE istTransportTimeTableDetail.tttdet_SysActive = 1 AND istTransportTimeTable.ttt_transline_UniId = @tttdet_transline_UniId
+ORDER BY tttdet_UniId
+GO
+
+CREATE PROCEDURE dbo.istTransportTimeTableDetalSP_Insert
+(
+    @tttdet_transstation_UniId int,
+    @tttdet_AppointmentTime datetime,
+    @tttdet_ArrivalTime datetime,
+    @tttdet_DepartureTime datetime,
+    @tttdet_ttt_UniId int,
+    @tttdet_SysActive bit,
+    @tttdet_ts datetime
+)
+AS
+INSERT INTO istTransportTimeTableDetail (tttdet_transstation_UniId, tttdet_AppointmentTime, tttdet_ArrivalTime, tttdet_DepartureTime, tttdet_ttt_UniId, tttdet_SysActive, tttdet_ts)
+VALUES (@tttdet_transstation_UniId, @tttdet_AppointmentTime, @tttdet_ArrivalTime, @tttdet_DepartureTime, @tttdet_ttt_UniId, ISNULL(@tttdet_SysActive, 1), @tttdet_ts);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istTransportTimeTableDetail.tttdet_UniId, istTransportTimeTableDetail.tttdet_transstation_UniId, istTransportTimeTableDetail.tttdet_AppointmentTime, istTransportTimeTableDetail.tttdet_ArrivalTime, istTransportTimeTableDetail.tttdet_DepartureTime, istTransportTimeTableDetail.tttdet_ttt_UniId, istTransportTimeTableDetail.tttdet_SysActive, istTransportTimeTableDetail.tttdet_ts
+FROM istTransportTimeTableDetail
+WHERE (istTransportTimeTableDetail.tttdet_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istTransportTimeTableDetalSP_Update
+(
+    @tttdet_transstation_UniId int,
+    @tttdet_AppointmentTime datetime,
+    @tttdet_ArrivalTime datetime,
+    @tttdet_DepartureTime datetime,
+    @tttdet_ttt_UniId int,
+    @tttdet_SysActive bit,
+    @tttdet_ts datetime,
+    @Original_tttdet_UniId int,
+    @tttdet_UniId int = NULL
+)
+AS
+UPDATE istTransportTimeTableDetail
+SET tttdet_transstation_UniId = @tttdet_transstation_UniId,
+    tttdet_AppointmentTime = @tttdet_AppointmentTime,
+    tttdet_ArrivalTime = @tttdet_ArrivalTime,
+    tttdet_DepartureTime = @tttdet_DepartureTime,
+    tttdet_ttt_UniId = @tttdet_ttt_UniId,
+    tttdet_SysActive = ISNULL(@tttdet_SysActive, 1),
+    tttdet_ts = @tttdet_ts
+WHERE (tttdet_UniId = @Original_tttdet_UniId);
+SELECT istTransportTimeTableDetail.tttdet_UniId, istTransportTimeTableDetail.tttdet_transstation_UniId, istTransportTimeTableDetail.tttdet_AppointmentTime, istTransportTimeTableDetail.tttdet_ArrivalTime, istTransportTimeTableDetail.tttdet_DepartureTime, istTransportTimeTableDetail.tttdet_ttt_UniId, istTransportTimeTableDetail.tttdet_SysActive, istTransportTimeTableDetail.tttdet_ts
+FROM istTransportTimeTableDetail
+WHERE (istTransportTimeTableDetail.tttdet_UniId = @Original_tttdet_UniId)
+GO
+
+CREATE PROCEDURE dbo.istTransportTimeTableDetalSP_Delete
+(
+    @Original_tttdet_UniId int
+)
+AS
+UPDATE istTransportTimeTableDetail SET tttdet_SysActive = 0 WHERE (tttdet_UniId = @Original_tttdet_UniId)
 GO
 
 -- Pictures of an accommodation.

@@ -4143,7 +4143,7 @@ Partial Public Class TransportLineDS
             MyBase.Columns.Add(Me.columnttt_transcont_UniId)
             Me.columnttt_SysActive = New Global.System.Data.DataColumn("ttt_SysActive", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnttt_SysActive)
-            Me.columnttt_ts = New Global.System.Data.DataColumn("ttt_ts", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnttt_ts = New Global.System.Data.DataColumn("ttt_ts", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnttt_ts)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnttt_UniId}, true))
             Me.columnttt_UniId.AutoIncrement = true
@@ -4272,10 +4272,10 @@ Partial Public Class TransportLineDS
             End Set
         End Property
         
-        Public Property ttt_ts() As Byte()
+        Public Property ttt_ts() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableistTransportTimeTable.ttt_tsColumn),Byte())
+                    Return CType(Me(Me.tableistTransportTimeTable.ttt_tsColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
