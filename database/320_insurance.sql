@@ -222,7 +222,7 @@ SELECT istInsurancePolicy.ins_UniId, istInsurancePolicy.ins_user_TechId, istInsu
     orig.ins_Date AS orig_Date, orig.ins_DateFrom AS orig_DateFrom, orig.ins_DateTo AS orig_DateTo,
     istReservation.res_TechId, istReservation.res_Number
 FROM istInsurancePolicy
-    INNER JOIN istInsuranceProduct ON istInsuranceProduct.insprod_UniId = istInsurancePolicy.ins_insprod_UniId
+    LEFT OUTER JOIN istInsuranceProduct ON istInsuranceProduct.insprod_UniId = istInsurancePolicy.ins_insprod_UniId
     LEFT OUTER JOIN istCashReceipt ON istCashReceipt.cashrec_UniId = istInsurancePolicy.ins_cashrec_UniId
     LEFT OUTER JOIN istInsuranceInvoice ON istInsuranceInvoice.insinv_UniId = istInsurancePolicy.ins_insinv_UniId
     LEFT OUTER JOIN istInsurancePolicy orig ON orig.ins_Number = istInsurancePolicy.ins_LengthenNumber AND orig.ins_Lengthen = 1

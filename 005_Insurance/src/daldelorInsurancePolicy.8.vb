@@ -149,6 +149,9 @@ Partial Public Class daldelorInsurancePolicy
         Me.ParentTableCM.Current("ins_user_TechId") = CObj(Me.MdiParent).User_Logged.TechId
         Me.ParentTableCM.Current("ins_office_TechId") = CObj(Me.MdiParent).OfficeTechId_User
         Me.ParentTableCM.Current("ins_Manual") = Me.manual
+        ' The list shows this insurer's policies only (filter on insprod_insco_TechId), so the new
+        ' row carries the insurer too and stays in the list when its edit ends on saving.
+        Me.ParentTableCM.Current("insprod_insco_TechId") = insco_TechId
         ' Values written straight into the row reach the bound controls only after this refresh.
         Me.ParentTableCM.Refresh()
 
