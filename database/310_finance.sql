@@ -1872,9 +1872,9 @@ WHERE (ISNULL(@inv_UniId, 0) > 0 AND inv_UniId = @inv_UniId)
 ORDER BY inv_Number DESC
 GO
 
--- A new invoice's number: the code of its kind as the bookkeeping export reads it (4 and 5: invoices inland
--- and foreign, 0 and 1: advance invoices, then 6 and 7: payment requests, 8 and 9: recharge invoices) with a
--- running number of that kind.
+-- A new invoice's number: the code of its kind and a six-digit running number of that kind (VB and VK:
+-- invoices inland and foreign, EB and EK: advance invoices, as the bookkeeping export and the flight ticket
+-- screen read them; DB and DK: payment requests, TB and TK: recharge invoices).
 CREATE PROCEDURE dbo.istInvoiceSP_Insert
 (
     @inv_invtype_UniId int,
@@ -1895,12 +1895,11 @@ CREATE PROCEDURE dbo.istInvoiceSP_Insert
 )
 AS
 DECLARE @Prefix nvarchar(2)
-SET @Prefix = CASE ISNULL(@inv_invtype_UniId, 1) WHEN 2 THEN '0' WHEN 3 THEN '6' WHEN 4 THEN '8' ELSE '4' END
-IF ISNULL(@inv_curr_UniId, 1) <> 1
-    SET @Prefix = CAST(CAST(@Prefix AS int) + 1 AS nvarchar(2))
+SET @Prefix = CASE ISNULL(@inv_invtype_UniId, 1) WHEN 2 THEN 'E' WHEN 3 THEN 'D' WHEN 4 THEN 'T' ELSE 'V' END
+    + CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN 'B' ELSE 'K' END
 INSERT INTO istInvoice (inv_invtype_UniId, inv_client_UniId, inv_curr_UniId, inv_paymode_UniId, inv_office_UniId, inv_user_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CommentHeader)
 VALUES (@inv_invtype_UniId, ISNULL(@inv_client_UniId, 0), ISNULL(@inv_curr_UniId, 1), ISNULL(@inv_paymode_UniId, 1), @inv_office_UniId, @inv_user_UniId,
-        @Prefix + RIGHT('00000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 8),
+        @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
         @inv_Name, @inv_PostCode, @inv_City, @inv_Address, @inv_MakeOutDate, @inv_FulFilmentDate, @inv_DeadlineDate, ISNULL(@inv_Price, 0),
         CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN ISNULL(@inv_Price, 0) ELSE 0 END, @inv_CommentHeader);
 SELECT istInvoice.* FROM istInvoice WHERE inv_UniId = SCOPE_IDENTITY()
@@ -2098,8 +2097,8 @@ CREATE TABLE dbo.istBSP (
 GO
 
 -- Supplier invoices (daldelorSupplier, SupplierModel of the BSP generation). A new invoice's number is the
--- code of its kind (@Prefix: 2 and 3 supplier invoices inland and foreign, 13 and 14 settlements; 2 when not
--- given) with a running number of that kind, as the bookkeeping export selects them by their first digits.
+-- code of its kind (@Prefix: SB and SK supplier invoices inland and foreign, PB and PK settlements; SB when
+-- not given) and a six-digit running number of that kind, as the bookkeeping export selects them.
 CREATE PROCEDURE dbo.istSupplierSP_Insert
 (
     @supp_supptype_UniId int = NULL,
@@ -2162,8 +2161,8 @@ CREATE PROCEDURE dbo.istSupplierSP_Insert
 )
 AS
 DECLARE @Number nvarchar(13)
-SET @Prefix = ISNULL(@Prefix, '2')
-SET @Number = ISNULL(NULLIF(@supp_Number, ''), @Prefix + RIGHT('00000000' + CAST((SELECT COUNT(*) + 1 FROM istSupplier WHERE supp_Number LIKE @Prefix + '%') AS nvarchar(10)), 8))
+SET @Prefix = ISNULL(@Prefix, 'SB')
+SET @Number = ISNULL(NULLIF(@supp_Number, ''), @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istSupplier WHERE supp_Number LIKE @Prefix + '%') AS nvarchar(10)), 6))
 INSERT INTO istSupplier (supp_Number, supp_supptype_UniId, supp_paymode_UniId, supp_curr_UniId, supp_office_UniId, supp_user_UniId, supp_client_UniId, supp_res_TechId, supp_supp_UniId_Storno, supp_OriginalNumber, supp_Name, supp_PostCode, supp_City, supp_Address, supp_country_UniId, supp_MakeOutDate, supp_OriginalMakeOutDate, supp_FulFilmentDate, supp_DeadlineDate, supp_PaymentDate, supp_TripDateFrom, supp_TripDateTo, supp_Price, supp_PriceHUF, supp_CurrRateFulFill, supp_CurrRatePayment, supp_CommentHeader, supp_OriginalInvoicePdfFileName, supp_Package, supp_StornoDate, supp_Delivered, supp_DeliveredDate, supp_PositionNumber, supp_Generated, supp_Premium, supp_VATClosed, supp_office_TechId_Cost, supp_Verified, supp_pretence_UniId, supp_Detailed, supp_VAT_UniId, supp_NetPrice, supp_VATPrice, supp_PremiumPrice, supp_confirmed_user_TechId, supp_ConfirmedDate, supp_VATDate, supp_MainPassanger, supp_ContractPrice, supp_CustomerName, supp_CustomerPostCode, supp_CustomerCity, supp_CustomerAddress, supp_CustomerCountry_UniId, supp_Penalty, supp_fp_UniId)
 VALUES (@Number, ISNULL(@supp_supptype_UniId, 0), ISNULL(@supp_paymode_UniId, 0), ISNULL(@supp_curr_UniId, 0), ISNULL(@supp_office_UniId, 0), ISNULL(@supp_user_UniId, 0), ISNULL(@supp_client_UniId, 0), ISNULL(@supp_res_TechId, 0), ISNULL(@supp_supp_UniId_Storno, 0), @supp_OriginalNumber, @supp_Name, @supp_PostCode, @supp_City, @supp_Address, ISNULL(@supp_country_UniId, 0), @supp_MakeOutDate, @supp_OriginalMakeOutDate, @supp_FulFilmentDate, @supp_DeadlineDate, @supp_PaymentDate, @supp_TripDateFrom, @supp_TripDateTo, ISNULL(@supp_Price, 0), ISNULL(@supp_PriceHUF, 0), ISNULL(@supp_CurrRateFulFill, 0), ISNULL(@supp_CurrRatePayment, 0), @supp_CommentHeader, @supp_OriginalInvoicePdfFileName, ISNULL(@supp_Package, 0), @supp_StornoDate, ISNULL(@supp_Delivered, 0), @supp_DeliveredDate, @supp_PositionNumber, ISNULL(@supp_Generated, 0), ISNULL(@supp_Premium, 0), ISNULL(@supp_VATClosed, 0), ISNULL(@supp_office_TechId_Cost, 0), ISNULL(@supp_Verified, 0), ISNULL(@supp_pretence_UniId, 0), ISNULL(@supp_Detailed, 0), ISNULL(@supp_VAT_UniId, 0), ISNULL(@supp_NetPrice, 0), ISNULL(@supp_VATPrice, 0), ISNULL(@supp_PremiumPrice, 0), ISNULL(@supp_confirmed_user_TechId, 0), @supp_confirmedDate, @supp_vatDate, @supp_MainPassanger, ISNULL(@supp_ContractPrice, 0), @supp_CustomerName, @supp_CustomerPostCode, @supp_CustomerCity, @supp_CustomerAddress, ISNULL(@supp_CustomerCountry_UniId, 0), ISNULL(@supp_Penalty, 0), ISNULL(@supp_fp_UniId, 0));
 SELECT * FROM istSupplier WHERE supp_UniId = SCOPE_IDENTITY()

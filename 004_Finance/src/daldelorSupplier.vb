@@ -5,8 +5,8 @@ Imports CaltaVik
 ''' Supplier invoices and financial settlements (istSupplier) with their items (istSupplierDetail),
 ''' inland or foreign, as the main menu opens them; one invoice by id, or a new one that the
 ''' low-cost ticket screen fills in (SetClientFields, n_supp_Price). Their numbers begin with the
-''' code of their kind, as the bookkeeping export selects them (2 and 3: supplier invoices inland
-''' and foreign, 13 and 14: settlements). The form's name is what daldelorFinanceTool asks for.
+''' code of their kind, as the bookkeeping export selects them (SB and SK: supplier invoices inland
+''' and foreign, PB and PK: settlements). The form's name is what daldelorFinanceTool asks for.
 ''' </summary>
 Public Class daldelorSupplier
     Inherits CaltaVik.DataForm
@@ -39,7 +39,7 @@ Public Class daldelorSupplier
     Private _SupplierType As Enums.SupplierType
 
     ''' <summary>Number prefixes of the kinds, in the order of Enums.SupplierType.</summary>
-    Private Shared ReadOnly NumberPrefix() As String = {"2", "3", "13", "14"}
+    Private Shared ReadOnly NumberPrefix() As String = {"SB", "SK", "PB", "PK"}
 
     ''' <summary>Columns the insert and update procedures take.</summary>
     Private Const EditedColumns As String = "supp_supptype_UniId:Int supp_paymode_UniId:Int supp_curr_UniId:Int supp_office_UniId:Int supp_user_UniId:Int " & _
@@ -66,8 +66,8 @@ Public Class daldelorSupplier
         MyBase.New(supp_UniId, FormType)
         Dim Number As String = CStr(Globals.ExecuteScalar("SELECT ISNULL(supp_Number, '') FROM istSupplier WHERE supp_UniId=" & supp_UniId.ToString, Nothing, False) & "")
         _SupplierType = Enums.SupplierType.SupplierInterior
-        For i As Integer = NumberPrefix.Length - 1 To 0 Step -1
-            If Number.StartsWith(NumberPrefix(i)) Then _SupplierType = CType(i, Enums.SupplierType) : Exit For
+        For i As Integer = 0 To NumberPrefix.Length - 1
+            If Number.ToUpper.StartsWith(NumberPrefix(i)) Then _SupplierType = CType(i, Enums.SupplierType) : Exit For
         Next
         InitializeComponent()
     End Sub
