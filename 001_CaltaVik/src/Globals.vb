@@ -1363,7 +1363,7 @@ NEXT_CONTROL:
         Return retval
     End Function
 
-    Public Shared Function ClearErrorsRecursive(ByVal obj As Object, ByVal errorprov As ErrorProvider, ByVal OnlyVisible As Boolean, ByVal OnlyEnabled As Boolean) As Integer
+    Public Shared Function ClearErrorsRecursive(ByVal obj As Object, ByVal errorprov As ErrorProvider, Optional ByVal OnlyVisible As Boolean = False, Optional ByVal OnlyEnabled As Boolean = False) As Integer
         Dim retval As Integer = 0
         For Each c As Object In obj.Controls
             If ((Not OnlyVisible) Or c.visible) And ((Not OnlyEnabled) Or (c.enabled)) Then

@@ -9,6 +9,6 @@ Partial Class daldelorInsuranceInvoice
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
-    Friend WithEvents c_FoglalasSzam As System.Windows.Forms.TextBox
-    Friend WithEvents c_PoziSzam As System.Windows.Forms.TextBox
+    Friend WithEvents c_FoglalasSzam As NullValueTextBox
+    Friend WithEvents c_PoziSzam As NullValueTextBox
 End Class

@@ -112,7 +112,7 @@ Partial Public Class daldelorMain
         ' prefix check is case-sensitive.
         If sender.userdata.startswith("invoice:") Then
             ' The whole UserData string, prefix included, is passed to the invoice form.
-            Dim form As New Finance.daldelorInsuranceInvoice(sender.userdata)
+            Dim form As New Finance.daldelorInsuranceInvoice(CStr(sender.userdata))
             FormBirth(form, Nothing)
         Else
             ' Any UserData without the "invoice:" prefix opens the policy form in Browse mode.

@@ -14,13 +14,16 @@ Public Enum InvoiceType
     ' Names other screens use for the types above
     [Default] = CustomerInterior
     Invoice = CustomerInterior
+    Inv = CustomerInterior
     InlandCustomer = CustomerInterior
     ForeignCustomer = CustomerExterior
     Advance = AdvanceInterior
     AdvanceInvoice = AdvanceInterior
+    Szaml_Ek = AdvanceInterior
     InlandAdvance = AdvanceInterior
     ForeignAdvance = AdvanceExterior
     Paymentrequest = PaymentrequestInterior
+    Zbek = PaymentrequestInterior
     InlandPaymentRequest = PaymentrequestInterior
     ForeignPaymentRequest = PaymentrequestExterior
     InlandOppress = OppressInterior

@@ -16,8 +16,10 @@ Public Enum PaymentMode
     XAirplus = 12
     ' Names other screens use for the modes above
     K = Cash
+    Készpénz = Cash
     KeszpenzAtvetel = Cash
     Atutalas = Banktransfer
+    Átutalás = Banktransfer
     Transfer = Banktransfer
     Bankwire = Banktransfer
     Bankcard = CreditCard
@@ -32,8 +34,8 @@ Public Enum PaymentMode
     Walletpay = 15
     Employee = 16
     Token = 17
-    Lakoss = 18
-    OTP_Cafeteria_k = 19
+    Lakossági_utalvány = 18
+    OTP_Cafeteria_kártya = 19
     SzepKartya = 20
     CofidisEredeti = 21
     CofidisMasolat = 22
