@@ -5,6 +5,23 @@ Partial Public MustInherit Class BookkeepingSending
 
 #Region " Constants "
 
+	' The document types, as the models' AfterSaving and the error list number them.
+	Public Const ElolegSzamla As Integer = 0
+	Public Const ElolegSzamlaKulfoldi As Integer = 1
+	Public Const SzallitoiSzamla As Integer = 2
+	Public Const SzallitoiSzamlaKulfoldi As Integer = 3
+	Public Const VevoiSzamla As Integer = 4
+	Public Const VevoiSzamlaKulfoldi As Integer = 5
+	Public Const PenztarBevetel As Integer = 6
+	Public Const PenztarKiadas As Integer = 7
+	Public Const Bank As Integer = 8
+	Public Const HitelkartyasNormal As Integer = 9
+	Public Const HitelkartyasQualara As Integer = 10
+	Public Const HitelkartyasFapad As Integer = 11
+	Public Const BiztositasSzamla As Integer = 12
+	Public Const PenzugyiElszamolasBelfoldi As Integer = 13
+	Public Const PenzugyiElszamolasKulfoldi As Integer = 14
+
 
 	''' <summary>
 	''' Advance invoices are filtered by fulfilment date, while customer invoices use the make-out

@@ -26,8 +26,8 @@ Partial Public MustInherit Class BookkeepingSending
         dic = New Hashtable()
         ' Clearing first leaves the table holding only this load's suppliers instead of adding to
         ' earlier rows.
-        DS.isvBookkeeping_Supplier.Clear()
-        SupplierDA.Fill(DS.isvBookkeeping_Supplier)
+        CType(DS, BookkeepingDS).isvBookkeeping_Supplier.Clear()
+        SupplierDA.Fill(CType(DS, BookkeepingDS).isvBookkeeping_Supplier)
         ' A Nothing result means nothing is collected or logged, and the function returns False.
         drs = CheckBeforeSending(invType)
         ClosedElementsNumber(invType) = 0
@@ -180,13 +180,13 @@ Partial Public MustInherit Class BookkeepingSending
                 ' ErrorOccurance is read from the single config row by invoice type. Other types
                 ' keep the previous value.
                 If invType = 2 Then
-                    ErrorOccurance = DS.istBookKeepingConfig.Rows(0)("bookcfg_Supplier_T")
+                    ErrorOccurance = CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_Supplier_T")
                 ElseIf invType = 3 Then
-                    ErrorOccurance = DS.istBookKeepingConfig.Rows(0)("bookcfg_ExternalSupplier_T")
+                    ErrorOccurance = CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_ExternalSupplier_T")
                 ElseIf invType = 13 Then
-                    ErrorOccurance = DS.istBookKeepingConfig.Rows(0)("bookcfg_SettlementInterior_T")
+                    ErrorOccurance = CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_SettlementInterior_T")
                 ElseIf invType = 14 Then
-                    ErrorOccurance = DS.istBookKeepingConfig.Rows(0)("bookcfg_SettlementExterior_T")
+                    ErrorOccurance = CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_SettlementExterior_T")
                 End If
                 ' MALEV suppliers override the configured value, but only for type 2.
                 If Not IsDBNull(dr("client_KeepBookingClientCode")) AndAlso dr("client_KeepBookingClientCode") = KeepBookkingClientCode_MALEV AndAlso

@@ -329,7 +329,7 @@ Partial Public MustInherit Class BookkeepingSending
                 ' the line's net total or only the service fee.
                 If Me.OnlyRegFeeOnQUALARA AndAlso row("inv_paymode_UniId") = 5 Then     'számla elemeinek módosítása ha Hitelkártya a fizetési mód
                     If Me.IsInvoiceFromFlightTicket(CInt(row("inv_UniId"))) OrElse row("invdet_ft_UniId") <> 0 Then
-                        If Me.RegFeeHandling = BookingListDS.RegFeeHandlingTypes.OnListItem Then
+                        If Me.RegFeeHandling = RegFeeHandlingType.FTRegFeeToPrice Then
                             Me.osszegvat = row("invdet_NetPrice") * row("invdet_Amount")
                             Me.osszeg = Me.osszegvat
                             Me.FizetendoOsszegEuroAtszamitva = Me.osszegvat

@@ -21,8 +21,8 @@ Partial Public MustInherit Class BookkeepingSending
 
 
         ' Cleared before filling so rows from an earlier run do not stay in the table.
-        DS.isvBookkeeping_InsuranceInvoice.Clear()
-        InsuranceInvoiceDA.Fill(DS.isvBookkeeping_InsuranceInvoice)
+        CType(DS, BookkeepingDS).isvBookkeeping_InsuranceInvoice.Clear()
+        InsuranceInvoiceDA.Fill(CType(DS, BookkeepingDS).isvBookkeeping_InsuranceInvoice)
         Dim bookkeepingCustomer As Boolean = False
         arr = CheckBeforeSending(Type)
         ClosedElementsNumber((Type)) = 0

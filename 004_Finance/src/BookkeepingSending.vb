@@ -505,6 +505,19 @@ Partial Public MustInherit Class BookkeepingSending
         Me.New(DirName, Connection, DS, DateFrom, DateTo, 0)
     End Sub
 
+    Public Sub New(ByVal DirName As String, ByRef Connection As SqlConnection, ByRef DS As BookkeepingDS, ByVal DateFrom As Date, ByVal DateTo As Date, ByVal bookkeep_UniId As Integer)
+        MyBase.New(Connection)
+        Me.DS = DS
+        Me.dirName = DirName
+        Me.DateFrom = DateFrom
+        Me.DateTo = DateTo
+        Me.bookkeep_UniId = bookkeep_UniId
+        ClosedElements = New ArrayList
+        CreditedElements = New ArrayList
+        ClosedInsuranceElements = New ArrayList
+        ClosedElementsNumber = New Integer(16) {}
+    End Sub
+
 #End Region
 
 #Region "Methods"

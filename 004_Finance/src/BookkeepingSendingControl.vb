@@ -101,7 +101,7 @@ Public Class BookkeepingSendingControl
     Private Sub StartBookkeepingSending()
         View = New daldelorBookkeepingSending(Me)
         View.Text = "Könyvelés feladás"
-        CallForm.FormBirth(View, Nothing)
+        CType(CallForm, MainForm).FormBirth(View, Nothing)
         ' Must run after FormBirth, because the model reads the view's connection, dataset and
         ' date controls.
         InitModel()

@@ -14,6 +14,13 @@ Public Class BookkeepingSendingDradeBex
 
     Private OldSorszam(4) As Integer
 
+    ' The document being written: its number, header and line fields.
+    Private SorszamErtek, PaymodeId As Integer
+    Private VevoKod, Vevonev, Irsz, Telepules, Utca, FoglalasSzam, PoziciósSzam As String
+    Private Kiallitas, Hataridő As Date
+    Private AzonositoSzam, CikkSorszam, ÁFAAláVetTarkenység As String
+    Private NetAr, AFA1, AFA2, Kedvezmenyszazalek As Decimal
+
     Private InvoiceMainTableHeaders() As Column = New Column() {New Column("VSA"), _
      New Column("BSZ", "@"), _
      New Column("FIZMOD"), _

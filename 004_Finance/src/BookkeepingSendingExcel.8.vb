@@ -31,6 +31,8 @@ Partial Public Class BookkeepingSendingExcel
         Invoice = 1
         Supplier = 2
         CashReceipt = 3
+        BankRecord = 4
+        ChangeOwnerInventory = 5
     End Enum
 
     Private Sub DetailPriceCorrection(ByVal type As Integer, ByVal isLastItem As Boolean)
@@ -150,7 +152,7 @@ Partial Public Class BookkeepingSendingExcel
             i = 0
             For Each BookName As String In WorkbookNames
                 i += 1
-                Excel.Workbooks(i).SaveAs(Filename:=FileName & BookName & ".csv", FileFormat:=Excel.XlFileFormat.xlCSVMSDOS)
+                Excel.Workbooks(i).SaveAs(Filename:=FileName & BookName & ".csv", FileFormat:=Global.Excel.XlFileFormat.xlCSVMSDOS)
             Next
         Finally
             i = 0

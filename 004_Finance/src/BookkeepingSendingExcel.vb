@@ -21,6 +21,26 @@ Partial Public Class BookkeepingSendingExcel
     ''' </summary>
     Private TableRowIndex(3), SubTableRowIndex(3), OldSorszam(4) As Integer
 
+    ' The main row of the document being written (WriteMainTableData).
+    Private mSorszam As Integer
+    Private mSzamlaKelte, mTeljesitesDatuma, mNyomtatasDatuma, mFizetesiHatarido As Date
+    Private mSzallito, mNev, mCim, mFizetesMod, mPenzNem, mJogcim, mBeszerzesiIdoszak, mPenztarkod As String
+    Private mOsszesAfasorSK1, mOsszesAfasorSK2, mOsszesAfasorSK3 As String
+    Private mOsszeg, mAfaErtek, mAfaOsszeg, mVegOsszegFt, mNettoErtekForintban As Decimal
+
+    ' The detail rows (WriteSubTableData, WriteVat) and the ledger type of a cash receipt.
+    Private ag, bj, detailLM, kedveztarol, BSPVATCode As Decimal
+    Private dinsz, dall As String
+    Private cusName, supplierName, departmentName, ldgNumTypeName As String
+    Private AfaKulcs, AfaForintErtek, Marza As String
+    Private AfaAlapErtek As Decimal
+    Private customerCode, costCenter, material, billInfoNumber, locationOfIssue, rowNumber, fieldNumber1 As String
+    Private serviceCode As String = ""
+    Private taxContent, supplierPartnerCode, supplierCostCenter, IgazoltatniKey, jobNumber, TaxAccNum, supplier_KeepBookingCode As String
+    Private Azon, Azon2, Doc_No, toSubAccount1_, DogatoKodja, AdoszamSzerviz, Megjegyzes_vectra As String
+    Private KiallitasDatuma As Date
+    Private SzervizAfa, ApoliceAfa As Decimal
+
     Private InvoiceMainTableHeaders() As Column = { _
       New Column("Név"), _
       New Column("Sorszám", "@"), _

@@ -47,6 +47,12 @@ Public Class BookkeepingSendingKontir
 
     Private Fokonyviszam_Jellege As Char
 
+    Public Sub New(ByVal DirName As String, ByRef Connection As SqlClient.SqlConnection, ByRef DS As BookkeepingDS, ByVal DateFrom As Date, ByVal DateTo As Date)
+        MyBase.New(DirName, Connection, DS, DateFrom, DateTo)
+        ' One import file in the folder, relative to the current directory as the other models do.
+        FileName = IO.Directory.GetCurrentDirectory & "\" & DirName & "\kontir.txt"
+    End Sub
+
 
     ''' <summary>
     ''' Besides the returned type code, this sets Fokonyviszam_Jellege as a side effect. Any other

@@ -1,0 +1,131 @@
+Partial Public MustInherit Class BookkeepingSending
+
+#Region " Fields of the document being sent "
+
+    ' Supplier invoices (SaveSupplierDS)
+    Protected nSupp_UniId As Integer
+    Protected sPartnerName, lHID, lBooking, lPosition, lLedgerNum, lAfaKonto, sMegjegyzes, sPartnerKod, nev, sPlantCode As String
+    Protected lNetto, kiEgysegAr, kiAfaAr, kiNetAr, kiAFA, kiArHUF, NetPrice, VATPrice, VATPriceField As Decimal
+    Protected d1, d2, VegKiSzamlaAFA, FizetesiHatarido, TeljesitesDatuma, SzamlaSzamElmaradasaDatuma As Date
+    Protected kiPenznem, lBizChage, lire, ErrorOccurance, KiSzamlaAFA, sActualPosition, sActualReservation, sComment As String
+    Protected fizmod As Integer
+    Protected Partnerszamla, EMegjegyzes, ceCalsaroAfaKod, StCell As String
+    Protected Storno As Boolean
+    Protected FtPositionNumber As String
+
+    ' Customer invoices (SaveInvoiceDS)
+    Protected inv_UniId, invdet_UniId, inv_res_UniId, inv_paymode_UniId As Integer
+    Protected forrasazonosito, EloadoNev, Reservationszam, InvoicePositionNumber, makeoutdate As String
+    Protected Hataridm_dt, FelszolgaltatasiDatum, TeljesitesiIdoszakTol As Date
+    Protected ItemDescription, SzolgaltatasNev, PenznemNeve, VAT, AFAKod, ADOVizsgalatElokeszitesehezAdatok, XmlAdoEllenorzesNev As String
+    Protected Jogcim, LedgerNumber1, LedgerNumber2, PartnerKod As String
+    Protected netaosszeg, osszegvat, afaosszeg, ATC, fizetett_arfolyam, FizetendoOsszeg, FizetendoOsszegEuroAtszamitva As Decimal
+    Protected bKorrekcioSzamla As Boolean
+
+    ' Clients and realized services (SaveClient, HandleTaxAndRegFee, SaveInvoiceVat)
+    Protected ClientName, ClientData, Ledgernum_ServiceFee As String
+    Protected RealizeServiceIsTax, RealizeServiceIsRegFee As Boolean
+    Protected nettoKarton, bruttoKarton, DebitCreditSign, LastPriceVatvalue, LastPriceExVatvalue As Decimal
+
+    ' Insurance invoices and insurances (SaveInsuranceInvoiceDS, SaveInsurance)
+    Protected kod, teteldarab, penzugylogo, dev_szorzo As Decimal
+    Protected bizonylatszam, bizonylattipus, feltolto, ugyfelirszam, ugyfelvaros, ugyfelcim As String
+    Protected foglalasszam, elvhelynev, rendelesszam, kiegeszites, emeltszamlaszoveg, penznem, bizonylatsorszamtomb As String
+    Protected elungedelmezett, tetelnev, bank_nev, vevobizonylatszam As String
+    Protected teljesitesidatumtol, bizonylatkeszites, eseddat As Date
+    Protected bsp_netosszeg, bookkeeping_customer_price, nettobiztositas, netosszeg, attetnetosszeg As Decimal
+    Protected nemetfizetett_netosszeg, ossz_kedvezmeny_egysegarban, netto_alapdij_devizaban, netto_ugy_kezelesi_koltseg As Decimal
+    Protected bsp_md, bsp_storno_md As Boolean
+
+    ' The dates GetDate hands out per type
+    Protected advdate, invdate As Date
+
+    ' The Kontir record (BookkeepingSendingKontir)
+    Protected TeljesitesKti_Szamlatukorfokonyviszam, TeljesitesNagyKonyv_Szamlatukorfokonyviszam, Fokonyviszam_Afasszamla_Jele_Bizonylatszam As String
+    Protected TeljesitesAfasszamlaFokonyviSzam, AfaKonyv_Denatum, Hivatkozasiszam, Szamlaleiras, KulcsAfaEgyediAzonosito As String
+    Protected SzamlaLeiras_General, Bizonylat_PartnerNev As String
+    Protected SzamlaAfakulcs, SzamlaOsszeg_BruttoAfaval, SzamlaOsszeg_Netto, TeljesitesAfasszamlaAfaja As Decimal
+
+#End Region
+
+    ''' <summary>
+    ''' The kinds of documents sent, numbered as the type numbers the models switch on
+    ''' (BookkeepingSending.ElolegSzamla = 0 ... PenzugyiElszamolasKulfoldi = 14).
+    ''' </summary>
+    Protected Enum BookkeepingType
+        Advance_Interior = 0
+        Advance_Exterior = 1
+        Supplier_Interior = 2
+        Supplier_Exterior = 3
+        Customer_Interior = 4
+        Customer_Exterior = 5
+        CashReceipt_Incomes = 6
+        CashReceipt_Outgoing = 7
+        CashReceipt_Bank = 8
+        CashReceipt_Credit = 9
+        CashReceipt_QUALARACredit = 10
+        CashReceipt_FAPCredit = 11
+        InsuranceInvoice = 12
+        SettlementInterior = 13
+        SettlementExterior = 14
+    End Enum
+
+    ''' <summary>
+    ''' The steps of sending and closing, in the type numbers above; AdvanceInvoice and
+    ''' AnnualInvoice are InvoiceType.ElolegVisszavetel and FoglalasonSzereploBiztositas.
+    ''' </summary>
+    Protected Enum BookConst
+        ProviderInvoice = 0
+        ProviderCorrection = 1
+        SupplierInvoice = 2
+        SupplierCorrection = 3
+        CustomerInvoice = 4
+        CustomerCorrection = 5
+        Cash = 6
+        Giro = 7
+        CreditCard = 8
+        TravelCheck = 9
+        Insurance = 12
+        SupplierBonus = 13
+        SupplierBonusModify = 14
+        AdvanceInvoice = 15
+        AnnualInvoice = 16
+    End Enum
+
+    ''' <summary>The Kontir record kinds, in the type numbers above.</summary>
+    Protected Enum BookkeepingSendingType
+        Bejovo_Szamla_Szallito_Kovetkeles = 2
+        Bejovo_Szamla_Vevo_Tartozas = 3
+        Kimeno_Szamla_Eladoi_Kovetkeles = 4
+        Kimeno_Szamla_Eladoi_Tartozas = 5
+        Elemi_Szoveges_Bizonylat = 6
+        Ervenyesites = 7
+        Targyi_Eszkoz_Bizonylat = 8
+    End Enum
+
+End Class
+
+''' <summary>A document misses fields the export needs: its type, element id and the missing field names.</summary>
+Public Class BKSEmptyFieldException
+    Inherits Exception
+
+    Public ReadOnly Type As Integer
+    Public ReadOnly ElementId As Integer
+    Public ReadOnly Fields As ArrayList
+
+    Public Sub New(ByVal Type As Integer, ByVal ElementId As Integer, ByVal Fields As ArrayList)
+        MyBase.New("Hiányzó mezők: " & String.Join(", ", Fields.ToArray()))
+        Me.Type = Type
+        Me.ElementId = ElementId
+        Me.Fields = Fields
+    End Sub
+End Class
+
+''' <summary>A Likvid record could not be written in its fixed layout.</summary>
+Public Class BKSLikvidException
+    Inherits Exception
+
+    Public Sub New(ByVal Message As String)
+        MyBase.New(Message)
+    End Sub
+End Class
