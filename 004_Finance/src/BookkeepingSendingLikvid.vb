@@ -36,7 +36,41 @@ Public Class BookkeepingSendingLikvid
     Dim FK_TETEL_Afa_Sorszam As Integer
     Dim PU_BTET_Old_Id As Integer
 
+    ' The fields of the record being written.
+    Dim Id As Integer
+    Dim inverse_flag As Boolean
+    Dim szlaszamdat, teljdat, fizhatido, kiegdat, esed As Date
+    Dim szamlaszam, valnem, biz_megnev, megjegyz, postabankszamla, Megjelolt, megbizo_nev, kiegnyelv_G As String
+    Dim fizazon, befizazon, kifizazon, fiz_megnev, megnev, tetel_megnev, afa_szazalek, afakulcs, afakod_logist, loc_afakod As String
+    Dim megb As String = ""
+    Dim Afaert, afaert_Alap, Beszerzesier, osszerteke, postabankosszeg As Decimal
+
 #End Region
+
+    ''' <summary>
+    ''' The document kinds in the type numbers of BookkeepingSending: advance (kf), customer (ks)
+    ''' and supplier (as) invoices, cash receipts and settlements.
+    ''' </summary>
+    Private Enum RealizeType
+        kfreal = 0
+        kfsup = 1
+        asreal = 2
+        asadv = 3
+        ksreal = 4
+        kssup = 5
+        PaymentSup = 6
+        PaymentCust = 7
+        kate = 8
+        kete = 9
+        ladv = 10
+        lrec = 11
+        KH_Realize = 12
+    End Enum
+
+    Public Sub New(ByVal DirName As String, ByRef Connection As SqlClient.SqlConnection, ByRef DS As BookkeepingDS, ByVal DateFrom As Date, ByVal DateTo As Date)
+        MyBase.New(DirName, Connection, DS, DateFrom, DateTo)
+        FileName = IO.Directory.GetCurrentDirectory & "\" & DirName & "\likvid.txt"
+    End Sub
 
     Private Function GetAfaKey() As String
         ' In Visual Basic, comparing a string with Nothing treats "" as equal, so an empty rate

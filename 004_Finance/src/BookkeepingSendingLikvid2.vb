@@ -11,6 +11,11 @@ Public Class BookkeepingSendingLikvid2
     Private Const Verzio As String = "verzio"
     Private Const ErrorToLongLine As String = " sor hossza nem megfelelő!"
 
+    Public Sub New(ByVal DirName As String, ByRef Connection As SqlClient.SqlConnection, ByRef DS As BookkeepingDS, ByVal DateFrom As Date, ByVal DateTo As Date)
+        MyBase.New(DirName, Connection, DS, DateFrom, DateTo)
+        FileName = IO.Directory.GetCurrentDirectory & "\" & DirName & "\likvid.txt"
+    End Sub
+
     Public Enum FK_TETELType
         Afa
         Alap
