@@ -116,11 +116,8 @@ Public Class Range
             Select Case mKind
                 Case Kinds.Columns
                     Return New Range(mSheet, Kinds.Column, 0, CInt(RowIndex))
-                Case Kinds.Rows
-                    Return New Range(mSheet, Kinds.Cells, CInt(RowIndex), 0)
                 Case Else
-                    Return New Range(mSheet, Kinds.Cell, mRow + CInt(RowIndex) - If(mRow > 0, 1, 0),
-                                     mColumn + CInt(ColumnIndex) - If(mColumn > 0, 1, 0))
+                    Return New Range(mSheet, Kinds.Cell, CInt(RowIndex), CInt(ColumnIndex))
             End Select
         End Get
         Set(ByVal value As Object)
