@@ -49,7 +49,7 @@ Public Class DataForm
     Public ParentView As DataView
     Public SearchResult As DataTable
     Public ImageList As ImageList
-    Public ErrorProvider As ErrorProvider
+    Public ErrorProvider As DataFormErrorProvider
 
 #End Region
 
@@ -114,7 +114,7 @@ Public Class DataForm
         ParentView = New DataView
         SearchResult = New DataTable("Matches")
         ImageList = New ImageList(DataFormComponents)
-        ErrorProvider = New ErrorProvider
+        ErrorProvider = New DataFormErrorProvider
         ErrorProvider.ContainerControl = Me
         KeyPreview = True
     End Sub
