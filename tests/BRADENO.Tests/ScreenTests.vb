@@ -45,6 +45,8 @@ Public Class ScreenTests
         TheProgram.Press(f, NavigatorButtons.AddNewBTN)
         f.c_office_Name.Text = "Debreceni iroda"
         f.c_office_City.Text = "Debrecen"
+        ' A new office starts with no center; the screen asks for one (message 71) before it saves.
+        f.n_office_center_TechId.SelectedIndex = 0
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, f.FormState)
         Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istOffice WHERE office_Name = 'Debreceni iroda' AND office_SysActive = 1")))
