@@ -75,6 +75,8 @@ Public Class daldelorListForm
 
         CaltaVik.Globals.ExecuteReader("SELECT TOP 0 " + Me.Fields + " FROM " + Me.ListFormTable.Rows(0).Item("listform_Table"), Nothing, Me.DataTable, False, Nothing, -1)
         ParentView.Table = Me.DataTable
+        ' Mono: an empty grid that allows new rows edits a row it hasn't got when it gets the focus; this grid is read-only.
+        ParentView.AllowNew = False
 
         'Remove all columns from DataGrid
         DataGrid.TableStyles.Clear()
@@ -521,6 +523,8 @@ Public Class daldelorListForm
             'ADATOK FELTÖLTÉSE
             Me.DataTable.Rows.Clear()
             CaltaVik.DataReader.Execute(Me.ListFormTable.Rows(0).Item("listform_DefaultQuery").Replace("%FIELDS%", Fields), Me.DataTable)
+            ' Mono: the grid counts its rows only on a list reset, not on rows added one by one.
+            CType(BindingContext(ParentView), CurrencyManager).Refresh()
             Me.DataGrid.CaptionText = Me.ListFormTable.Rows(0).Item("listform_DefaultCaption") + " (" + DataTable.Rows.Count.ToString + " találat)"
 
             AutoSizeGrid()
@@ -749,6 +753,8 @@ Public Class daldelorListForm
             Query = Query.Replace("#", "<>").Trim
 
             CaltaVik.DataReader.Execute(Query, Me.DataTable)
+            ' Mono: the grid counts its rows only on a list reset, not on rows added one by one.
+            CType(BindingContext(ParentView), CurrencyManager).Refresh()
             Me.DataGrid.CaptionText = "A szűrés eredménye (" + Me.DataTable.Rows.Count.ToString + " találat)"
 
             'MÉRETIGAZÍTÁS
