@@ -678,10 +678,12 @@ Public Class DataForm
 #Region " Form events "
 
     ''' <summary>
-    ''' _InitializeDataForm runs before the Load handlers, so they find the tables loaded.
+    ''' The screen's messages are loaded first; _InitializeDataForm runs before the Load handlers, so
+    ''' they find the tables loaded.
     ''' </summary>
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         If Not DesignMode Then
+            LoadMessages(Me.GetType.Name, Connection)
             RaiseEvent _InitializeDataForm()
             If IsNothing(ParentTableCM) AndAlso Not IsNothing(ParentView.Table) Then MakeParentTableCM()
             Loaded = True

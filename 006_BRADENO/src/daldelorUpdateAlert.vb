@@ -17,13 +17,14 @@ Public Class daldelorUpdateAlert
 
     ''' <summary>
     ''' Writes the running version into version.txt in the program folder, where the updater reads
-    ''' it as the current version, and starts the updater from the same folder. The caller then
+    ''' it as the current version, and starts the updater from the same folder, through Shell as the
+    ''' updater starts this program. The caller then
     ''' ends the program.
     ''' </summary>
     Public Shared Sub InitiateUpdate()
         Dim dir As String = System.AppDomain.CurrentDomain.BaseDirectory
         File.WriteAllText(Path.Combine(dir, VersionFile), CaltaVik.Globals.Version.ToString & Environment.NewLine)
-        Process.Start(Path.Combine(dir, UpdaterProgram))
+        Shell(Path.Combine(dir, UpdaterProgram), AppWinStyle.NormalFocus)
     End Sub
 
     Private Sub UpdateBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateBTN.Click
