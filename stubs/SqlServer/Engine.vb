@@ -994,11 +994,11 @@ Public Class Engine
             End If
         Next
         ' SET options made inside a procedure end with it
-        Dim noCount = c.Session.NoCount
+        Dim noCount = c.Session.NoCount, fmtOnly = c.Session.FmtOnly
         Try
             ExecList(m.Body, c)
         Finally
-            c.Session.NoCount = noCount
+            c.Session.NoCount = noCount : c.Session.FmtOnly = fmtOnly
         End Try
         For Each kv In bound
             If kv.Value.IsOutput Then kv.Value.Value = c.Scope.Lookup(kv.Key.Name).Value : kv.Value.Type = kv.Key.Type
@@ -1028,9 +1028,15 @@ Public Class Engine
             If c.Scope.Lookup(d.Key) Is Nothing Then c.Scope.Declare(d.Key, d.Value)
         Next
         Dim script2 = Parse(stmt)
-        For Each b In script2.Batches
-            If ExecList(b.Statements, c) = Flow.ReturnNow Then Exit For
-        Next
+        ' SET options made inside the dynamic batch end with it, as in a procedure
+        Dim noCount = c.Session.NoCount, fmtOnly = c.Session.FmtOnly
+        Try
+            For Each b In script2.Batches
+                If ExecList(b.Statements, c) = Flow.ReturnNow Then Exit For
+            Next
+        Finally
+            c.Session.NoCount = noCount : c.Session.FmtOnly = fmtOnly
+        End Try
         For i = 2 To args.Count - 1
             Dim a = args(i)
             If a.IsOutput Then
