@@ -162,19 +162,22 @@ Public Class DataForm
             Return _FormState
         End Get
         Set(ByVal Value As Enums.FormStates)
-            Dim WasSearch As Boolean = (_FormState = Enums.FormStates.Search)
             _FormState = Value
             Select Case Value
                 Case Enums.FormStates.AddNew, Enums.FormStates.Modify
+                    ' A field tagged SEARCH alone (a name, a code) is one of the record's fields too.
+                    SaveSearchColors(Me)
+                    Globals.OpenCloseInput(Me, True, "SEARCH")
                     Globals.OpenCloseInput(Me, True, "INPUT")
                 Case Enums.FormStates.Search
                     SaveSearchColors(Me)
                     Globals.OpenCloseInput(Me, True, "SEARCH")
                 Case Enums.FormStates.Browse, Enums.FormStates.NoData
-                    If WasSearch Then Globals.OpenCloseInput(Me, False, "SEARCH")
+                    SaveSearchColors(Me)
+                    Globals.OpenCloseInput(Me, False, "SEARCH")
                     Globals.OpenCloseInput(Me, False, "INPUT")
             End Select
-            If WasSearch AndAlso Value <> Enums.FormStates.Search Then RestoreSearchColors()
+            If Value <> Enums.FormStates.Search Then RestoreSearchColors()
             RaiseEvent _FormStateChanged(Me, New EventArgs.FormStateChangedEventArg(Value))
             TellNavigator()
         End Set
@@ -410,6 +413,8 @@ Public Class DataForm
         Dim e As New CancelEventArgs(False)
         RaiseEvent _BeforeModify(Me, e)
         If e.Cancel Then Exit Sub
+        ' The row stays in edit, so that the list's sort moves it only when the whole edit is saved.
+        CType(ParentTableCM.Current, DataRowView).Row.BeginEdit()
         FormState = Enums.FormStates.Modify
         RaiseEvent _Modify()
     End Sub
@@ -446,6 +451,7 @@ Public Class DataForm
             If e.Cancel Then
                 Tran.Rollback()
                 If Not WasOpen Then Connection.Close()
+                If Not IsNothing(Row) Then Row.Row.BeginEdit()
                 Exit Sub
             End If
             Dim OldKey As Object = Nothing
@@ -773,6 +779,7 @@ Public Class DataForm
 
     ''' <summary>Takes what the bound controls show into the current row, then ends its edit.</summary>
     Private Sub EndEdit(ByVal CM As CurrencyManager)
+        If CM.Count > 0 AndAlso CM.Position >= 0 Then CType(CM.Current, DataRowView).Row.BeginEdit()
         For Each b As Binding In CM.Bindings
             b.WriteValue()
         Next

@@ -167,6 +167,23 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(DataRowState.Unchanged, CType(Screen.ParentTableCM.Current, DataRowView).Row.RowState)
         End Sub
 
+        ' 12.2: a rename that the list's sort moves writes into its own record only.
+        <Fact>
+        Public Sub RenameSavesOnlyItsOwnRecord()
+            Open()
+            Press(NavigatorEventTypes.Move, NavigatorButtons.BottomBTN)
+            Press(NavigatorEventTypes.Move, NavigatorButtons.TopBTN)
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+            Screen.tokentype_Name.Text = "Omega"
+            Screen.tokentype_Invoice.Checked = False
+            Screen.ValidateChildren()
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istTokenType WHERE tokentype_Name = 'Omega' AND tokentype_Invoice = 0")))
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istTokenType WHERE tokentype_Name = N'Béta utalvány'")))
+            Assert.Equal("Omega", CurrentName())
+        End Sub
+
         <Fact>
         Public Sub FailedSaveRollsBackAndKeepsTheRecordInEdit()
             Main = New CaltaVik.MainForm()
