@@ -94,6 +94,8 @@ Public Class DataForm
     Private SearchRowAdded As Boolean = False
     Private SearchPosition As Integer = 0
     Private SearchColors As New Hashtable
+    ''' <summary>The parent adapter's select parameters as they were at its last fill.</summary>
+    Private FilledWith As String = ""
 
     ''' <summary>One child table given by AddChildDataSource.</summary>
     Private Class ChildSource
@@ -234,6 +236,7 @@ Public Class DataForm
         ParentTableFilter = Filter
         If IsNothing(ParentView.Table) Then ParentView.Table = New DataTable
         FillTable(DA, ParentView.Table)
+        FilledWith = SelectParameters()
         ParentView.Sort = Sort
         ParentView.RowFilter = Filter
         MakeParentTableCM()
@@ -307,6 +310,7 @@ Public Class DataForm
         Try
             ParentView.Table.Clear()
             FillTable(ParentDA, ParentView.Table)
+            FilledWith = SelectParameters()
             ParentView.RowFilter = ParentTableFilter
             If IsNothing(ParentTableCM) Then MakeParentTableCM()
             ParentTableCM.Refresh()
@@ -691,6 +695,7 @@ Public Class DataForm
         If Not DesignMode Then
             LoadMessages(Me.GetType.Name, Connection)
             RaiseEvent _InitializeDataForm()
+            ReloadIfParametersSet()
             If IsNothing(ParentTableCM) AndAlso Not IsNothing(ParentView.Table) Then MakeParentTableCM()
             Loaded = True
             If Not IsNothing(ParentTableCM) AndAlso ParentTableCM.Count > 0 Then
@@ -708,6 +713,7 @@ Public Class DataForm
             PositionChanged()
         End If
         MyBase.OnLoad(e)
+        If Not DesignMode Then ReloadIfParametersSet()
         ' A form not opened for a given record may start on a new one.
         If Not DesignMode AndAlso TableStartPosition = Enums.StartPositions.NewRecord AndAlso _ID <= 0 Then DoAddNew()
     End Sub
@@ -785,6 +791,19 @@ Public Class DataForm
         Next
         CM.EndCurrentEdit()
     End Sub
+
+    ''' <summary>A screen may set the select parameters just after SetParentDataSource: the list is filled again with them.</summary>
+    Private Sub ReloadIfParametersSet()
+        If Not IsNothing(ParentDA) AndAlso SelectParameters() <> FilledWith Then Reload_ParentTable()
+    End Sub
+
+    Private Function SelectParameters() As String
+        Dim s As String = ""
+        For Each p As SqlParameter In ParentDA.SelectCommand.Parameters
+            s &= p.ParameterName & "=" & Convert.ToString(p.Value) & ";"
+        Next
+        Return s
+    End Function
 
     Private Sub TellNavigator()
         TellNavigator(_FormState)

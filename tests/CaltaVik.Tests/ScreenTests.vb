@@ -56,6 +56,17 @@ Namespace Global.CaltaVik.Tests
             P.Scalar("UPDATE istOffice SET office_SysActive = 0 WHERE office_Name = N'Szegedi iroda'")
         End Sub
 
+        ' 12.3: the screen sets its list's select parameter after SetParentDataSource.
+        <Fact>
+        Public Sub PartnersCommissionBandsAreListed()
+            For Each c As Integer In New Integer() {10, 15}
+                P.Scalar("INSERT INTO istBrokerageZone (brokzone_SysActive, brokzone_client_TechId, brokzone_Comission) VALUES (1, 7, @p0)", c)
+            Next
+            Dim f As Finance.daldelorBrokerageZone = Open(New Finance.daldelorBrokerageZone(7, FormTypes.Browse))
+            Assert.Equal(2, f.ParentTableCM.Count)
+            Assert.Equal(FormStates.Browse, f.FormState)
+        End Sub
+
     End Class
 
 End Namespace
