@@ -882,13 +882,16 @@ Public Class DataForm
         Next
     End Sub
 
-    ''' <summary>New detail rows take the parent's key once the parent has its own.</summary>
+    ''' <summary>
+    ''' New detail rows take the parent's key once the parent has its own; a typed DataSet starts
+    ''' their key at 0.
+    ''' </summary>
     Private Sub SetChildKeys(ByVal c As ChildSource, ByVal Parent As DataRowView, ByVal OldKey As Object)
         If Not Parent.Row.Table.Columns.Contains(c.ParentKey) OrElse Not c.Table.Columns.Contains(c.ChildKey) Then Exit Sub
         Dim NewKey As Object = Parent.Row.Item(c.ParentKey)
         For Each r As DataRow In c.Table.Rows
             If r.RowState = DataRowState.Added Then
-                If IsDBNull(r(c.ChildKey)) OrElse (Not IsNothing(OldKey) AndAlso r(c.ChildKey).Equals(OldKey)) Then r(c.ChildKey) = NewKey
+                If IsDBNull(r(c.ChildKey)) OrElse r(c.ChildKey).ToString = "0" OrElse (Not IsNothing(OldKey) AndAlso r(c.ChildKey).Equals(OldKey)) Then r(c.ChildKey) = NewKey
             End If
         Next
     End Sub

@@ -67,6 +67,23 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(FormStates.Browse, f.FormState)
         End Sub
 
+        ' 12.5: a detail row added to an existing record takes its key (the typed DataSet starts it at 0).
+        <Fact>
+        Public Sub BankAccountAddedToTheCentreStays()
+            Dim f As BRADENO.daldelorCenter = Open(Of BRADENO.daldelorCenter)("Center_Command")
+            Press(f, NavigatorButtons.ModifyBTN)
+            BRADENO.Tests.TheProgram.ShowTab(f.AddNewBTN)
+            f.AddNewBTN.PerformClick()
+            f.c_bankacc_BankName.Text = "Első Bank"
+            f.c_bankacc_AccountNumber.Text = "11111111-22222222"
+            f.ValidateChildren()
+            f.SaveBTN.PerformClick()
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istBankAccount WHERE bankacc_center_TechId = 1 AND bankacc_BankName = N'Első Bank'")))
+            f = Open(Of BRADENO.daldelorCenter)("Center_Command")
+            Assert.Equal(1, f.CenterDS1.istBankAccount.Rows.Count)
+        End Sub
+
     End Class
 
 End Namespace
