@@ -408,8 +408,10 @@ Public Class DataForm
             QuietPosition = False
         End Try
         ClearChildren()
-        RaiseEvent _AddNew()
+        ' The screen fills the new record in the adding state; then it counts as the record moved to.
         FormState = Enums.FormStates.AddNew
+        RaiseEvent _AddNew()
+        RaiseEvent _PositonChanged()
     End Sub
 
     Private Sub DoModify()

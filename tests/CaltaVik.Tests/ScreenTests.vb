@@ -84,6 +84,28 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(1, f.CenterDS1.istBankAccount.Rows.Count)
         End Sub
 
+        ' 12.6: a new record is in the adding state when _AddNew runs, and counts as a move.
+        <Fact>
+        Public Sub NewPermissionGroupSavesItsOwnRules()
+            Dim f As BRADENO.daldelorPermissions = Open(Of BRADENO.daldelorPermissions)("Permission_Command")
+            Assert.True(f.PermCLB.CheckedItems.Count > 0)
+            Press(f, NavigatorButtons.AddNewBTN)
+            Assert.Equal(0, f.PermCLB.CheckedItems.Count)
+            f.c_group_Name.Text = "Pénztárosok"
+            f.PermCLB.SetItemChecked(0, True)
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istGroupRule, istGroup WHERE grouprule_group_UniId = group_UniId AND group_Name = N'Pénztárosok'")))
+        End Sub
+
+        <Fact>
+        Public Sub NewDutyWeekLocksThePastDays()
+            Dim f As BRADENO.daldelorTimeTable = Open(Of BRADENO.daldelorTimeTable)("TimeTableBeosztas_Command")
+            Press(f, NavigatorButtons.AddNewBTN)
+            Assert.Equal(FormStates.AddNew, f.FormState)
+            Assert.Equal(Now.DayOfWeek = DayOfWeek.Sunday, f.d_1.Enabled)
+            Assert.True(f.d_7.Enabled)
+        End Sub
+
     End Class
 
 End Namespace
