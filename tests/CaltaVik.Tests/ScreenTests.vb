@@ -37,6 +37,11 @@ Namespace Global.CaltaVik.Tests
             Return f
         End Function
 
+        ''' <summary>A toolbar command that the main window keeps to itself (Friend).</summary>
+        Private Function Command(ByVal name As String) As C1.Win.C1Command.C1Command
+            Return CType(GetType(MainForm).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(P.Main, Nothing), C1.Win.C1Command.C1Command)
+        End Function
+
         Private Shared Sub Press(ByVal f As DataForm, ByVal button As NavigatorButtons)
             BRADENO.Tests.TheProgram.Press(f, button)
         End Sub
@@ -104,6 +109,35 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(FormStates.AddNew, f.FormState)
             Assert.Equal(Now.DayOfWeek = DayOfWeek.Sunday, f.d_1.Enabled)
             Assert.True(f.d_7.Enabled)
+        End Sub
+
+        ' 12.8: the menu opens the policy screen with FormTypes.Browse, an ordinary data screen.
+        <Fact>
+        Public Sub PolicyScreenOpensWithNewOn()
+            Dim f As Insurance.daldelorInsurancePolicy = Open(New Insurance.daldelorInsurancePolicy("auto:7", FormTypes.Browse))
+            Assert.Same(f, P.Main.WhichForm)
+            Assert.True(P.Main.AddNew_Command.Enabled)
+        End Sub
+
+        ' 12.8: the centre screen treats FormStates.Lookup as browsing: after a save its bank buttons are off.
+        <Fact>
+        Public Sub CentreBrowsesAfterItsSave()
+            Dim f As BRADENO.daldelorCenter = Open(Of BRADENO.daldelorCenter)("Center_Command")
+            Press(f, NavigatorButtons.ModifyBTN)
+            Assert.True(f.AddNewBTN.Enabled)
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.Browse, f.FormState)
+            Assert.False(f.AddNewBTN.Enabled)
+        End Sub
+
+        ' Issue 16.4: the transport group opens its line picker with FormTypes.New_Form and takes the line back by Paste.
+        <Fact>
+        Public Sub LinePickerOffersPaste()
+            P.Scalar("INSERT INTO istTokenType (tokentype_SysActive, tokentype_Name, tokentype_Invoice, tokentype_Active, tokentype_Own) VALUES (1, N'Üdülési csekk', 0, 1, 0)")
+            Dim f As New BRADENO.daldelorTokenType()
+            f.FormType = FormTypes.New_Form
+            Open(f)
+            Assert.True(Command("Paste_Command").Enabled)
         End Sub
 
     End Class

@@ -82,6 +82,7 @@ Public Enum FormStates
     stBrowsing = Browse
     vfBrowse = Browse
     prActive = Browse
+    Lookup = Browse
     Empty = NoData
     lsEmpty = NoData
     No_REC_EMPTY = NoData
@@ -102,7 +103,6 @@ Public Enum FormStates
     FnCopy = Copy
     Paste = 11
     Detail = 12
-    Lookup = 13
     [Select] = 14
     [ReadOnly] = 15
     Locked = [ReadOnly]

@@ -21,11 +21,12 @@ Public Enum FormTypes
     AccomodationReservation = InsertForm
     MaintForm = InsertForm
     Other = InsertForm
-    Browse = ShowForm
+    New_Form = InsertForm
     BrowseOnly = ShowForm
     View = ShowForm
     ShowFromPassenger = ShowForm
     Normal = DataFrom
+    Browse = DataFrom
     ClassicForm = DataFrom
     AutoForm = DataFrom
     Edit = DataFrom
@@ -33,7 +34,6 @@ Public Enum FormTypes
     Maintaince = DataFrom
     Masolat = DataFrom
     SearchForm = DataFrom
-    New_Form = DataFrom
     MasterDetail = DataFrom
     HasDataListBox = DataFrom
     daldelorFinanceTool = DataFrom
