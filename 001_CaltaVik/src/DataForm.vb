@@ -434,9 +434,10 @@ Public Class DataForm
         RaiseEvent _BeforeSaveing(Me, e)
         If e.Cancel Then Exit Sub
         Dim Row As DataRowView = Nothing
-        If ParentTableCM.Count > 0 AndAlso ParentTableCM.Position >= 0 Then Row = CType(ParentTableCM.Current, DataRowView)
+        ' A screen may have no data source: its save is its handlers' own.
+        If Not IsNothing(ParentTableCM) AndAlso ParentTableCM.Count > 0 AndAlso ParentTableCM.Position >= 0 Then Row = CType(ParentTableCM.Current, DataRowView)
         Try
-            EndEdit(ParentTableCM)
+            If Not IsNothing(ParentTableCM) Then EndEdit(ParentTableCM)
             For Each c As ChildSource In Children
                 EndEdit(CType(BindingContext(c.Table), CurrencyManager))
             Next
@@ -505,7 +506,8 @@ Public Class DataForm
 
         e.Transaction = Nothing
         RaiseEvent _Saved(Me, e)
-        If e.Cancel Then
+        If IsNothing(ParentView.Table) Then
+        ElseIf e.Cancel Then
             ParentView.Table.RejectChanges()
         Else
             ParentView.Table.AcceptChanges()

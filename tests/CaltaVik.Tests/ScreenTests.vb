@@ -140,6 +140,15 @@ Namespace Global.CaltaVik.Tests
             Assert.True(Command("Paste_Command").Enabled)
         End Sub
 
+        ' 12.9: a save sent to a screen with no data source does what its handlers do, with no error.
+        <Fact>
+        Public Sub SaveOnAScreenWithNoDataSource()
+            P.Click("RealaseNotes_Menu")
+            Dim f As BRADENO.daldelorReleaseNotes = P.Child(Of BRADENO.daldelorReleaseNotes)()
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.NoData, f.FormState)
+        End Sub
+
     End Class
 
 End Namespace
