@@ -244,11 +244,18 @@ Public Class DataForm
 
     ''' <summary>
     ''' Fills a lookup table. A placeholder row with EmptyText in column EmptyColumn (0 in the other
-    ''' number columns) goes first; EmptyColumn -1 means no placeholder.
+    ''' number columns) goes first; EmptyColumn -1 means no placeholder. A table that has its columns
+    ''' already takes the placeholder before the rows, so that a list bound to it stays on the
+    ''' placeholder and its change handlers see no choice while the screen is set up.
     ''' </summary>
     Public Sub AddAssistantView(ByVal SQL As String, ByVal Table As DataTable, ByVal EmptyText As String, ByVal EmptyColumn As Integer)
-        FillAssistant(SQL, Table)
-        If EmptyColumn < 0 OrElse EmptyColumn >= Table.Columns.Count Then Exit Sub
+        Dim Typed As Boolean = EmptyColumn < Table.Columns.Count
+        If Typed Then Table.Clear() Else FillAssistant(SQL, Table)
+        If EmptyColumn >= 0 AndAlso EmptyColumn < Table.Columns.Count Then AddPlaceholder(Table, EmptyText, EmptyColumn)
+        If Typed Then FillAssistant(SQL, Table, False)
+    End Sub
+
+    Private Sub AddPlaceholder(ByVal Table As DataTable, ByVal EmptyText As String, ByVal EmptyColumn As Integer)
         Dim Row As DataRow = Table.NewRow()
         For Each Col As DataColumn In Table.Columns
             If IsNumberType(Col.DataType) Then
@@ -906,8 +913,8 @@ Public Class DataForm
         DA.Fill(Table)
     End Sub
 
-    Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable)
-        Table.Clear()
+    Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable, Optional ByVal Clear As Boolean = True)
+        If Clear Then Table.Clear()
         Dim DA As New SqlDataAdapter(SQL, Connection)
         If Globals.DataAdapterTimeout > 0 Then DA.SelectCommand.CommandTimeout = Globals.DataAdapterTimeout
         DA.Fill(Table)

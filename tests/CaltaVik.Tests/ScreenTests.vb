@@ -149,6 +149,15 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(FormStates.NoData, f.FormState)
         End Sub
 
+        ' 12.11: the lookups that a screen fills first may use ParentTableCM in their change handlers.
+        <Fact>
+        Public Sub CashRegisterScreenOpens()
+            Dim f As Finance.daldelorCashRegister = Open(New Finance.daldelorCashRegister())
+            ' The screen's setup reaches its last step, SetParentDataSource.
+            Assert.NotNull(f.ParentTableCM)
+            Assert.Equal(0, CInt(CType(f.Controls.Find("cashreg_user_TechId", True)(0), ComboBox).SelectedValue))
+        End Sub
+
     End Class
 
 End Namespace
