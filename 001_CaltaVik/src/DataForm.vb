@@ -704,6 +704,7 @@ Public Class DataForm
     ''' </summary>
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         If Not DesignMode Then
+            FollowTheForm(Me)
             LoadMessages(Me.GetType.Name, Connection)
             RaiseEvent _InitializeDataForm()
             ReloadIfParametersSet()
@@ -783,13 +784,14 @@ Public Class DataForm
 #Region " Helpers "
 
     ''' <summary>
-    ''' Adds a row to ParentView. A check box bound to a new row shows it unticked, so the row starts
-    ''' False there.
+    ''' Adds a row to ParentView. A check box bound to a new row shows it unticked, and a number box
+    ''' 0, so the row starts False and 0 there.
     ''' </summary>
     Private Sub NewRow()
         For Each b As Binding In ParentTableCM.Bindings
             Dim Col As DataColumn = ParentView.Table.Columns(b.BindingMemberInfo.BindingField)
             If Not IsNothing(Col) AndAlso Col.DataType Is GetType(Boolean) AndAlso IsDBNull(Col.DefaultValue) Then Col.DefaultValue = False
+            If Not IsNothing(Col) AndAlso TypeOf b.Control Is NumericUpDown AndAlso IsNumberType(Col.DataType) AndAlso IsDBNull(Col.DefaultValue) Then Col.DefaultValue = 0
         Next
         ParentTableCM.AddNew()
     End Sub
@@ -1002,6 +1004,26 @@ Public Class DataForm
         Next
         Return s
     End Function
+
+    ''' <summary>
+    ''' Under Mono a number box bound in InitializeComponent keeps a binding context of its own, and
+    ''' with it a record of its own: every bound control follows the form's.
+    ''' </summary>
+    Private Sub FollowTheForm(ByVal Parent As Control)
+        For Each c As Control In Parent.Controls
+            For Each b As Binding In New ArrayList(c.DataBindings)
+                If b.BindingManagerBase IsNot BindingContext(b.DataSource, b.BindingMemberInfo.BindingPath) Then
+                    ' Mono's removed binding stays hooked to the control and to its own record.
+                    c.DataBindings.Remove(b)
+                    b.ControlUpdateMode = ControlUpdateMode.Never
+                    b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+                    c.BindingContext = BindingContext
+                    c.DataBindings.Add(b.PropertyName, b.DataSource, b.BindingMemberInfo.BindingMember)
+                End If
+            Next
+            FollowTheForm(c)
+        Next
+    End Sub
 
     Private Sub SaveSearchColors(ByVal Parent As Control)
         For Each c As Control In Parent.Controls

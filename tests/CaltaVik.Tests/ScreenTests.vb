@@ -42,6 +42,10 @@ Namespace Global.CaltaVik.Tests
             Return CType(GetType(MainForm).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(P.Main, Nothing), C1.Win.C1Command.C1Command)
         End Function
 
+        Private Shared Function Find(ByVal f As Form, ByVal name As String) As Control
+            Return f.Controls.Find(name, True)(0)
+        End Function
+
         Private Shared Sub Press(ByVal f As DataForm, ByVal button As NavigatorButtons)
             BRADENO.Tests.TheProgram.Press(f, button)
         End Sub
@@ -155,7 +159,22 @@ Namespace Global.CaltaVik.Tests
             Dim f As Finance.daldelorCashRegister = Open(New Finance.daldelorCashRegister())
             ' The screen's setup reaches its last step, SetParentDataSource.
             Assert.NotNull(f.ParentTableCM)
-            Assert.Equal(0, CInt(CType(f.Controls.Find("cashreg_user_TechId", True)(0), ComboBox).SelectedValue))
+            Assert.Equal(0, CInt(CType(Find(f, "cashreg_user_TechId"), ComboBox).SelectedValue))
+        End Sub
+
+        ' 12.12: number boxes bound in InitializeComponent follow the screen's current record.
+        <Fact>
+        Public Sub CurrencyRateIsSavedInItsNewRow()
+            P.Scalar("INSERT INTO istCurrencyRate (currrate_SysActive, currrate_curr_UniId, currrate_Date, currrate_Rate, currrate_Amount) VALUES (1, 1, GETDATE(), 1, 1)")
+            Dim f As Finance.daldelorCurrencyRate = Open(Of Finance.daldelorCurrencyRate)("CurrencyRate_Command")
+            Press(f, NavigatorButtons.AddNewBTN)
+            CType(Find(f, "currrate_curr_UniId"), ComboBox).SelectedValue = 2
+            CType(Find(f, "currrate_Rate"), NumericUpDown).Value = 390.5D
+            CType(Find(f, "currrate_Amount"), NumericUpDown).Value = 1
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.Browse, f.FormState)
+            Assert.Equal(390.5D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = 2")))
+            Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istCurrencyRate WHERE currrate_curr_UniId = 1 AND currrate_Rate = 390.5")))
         End Sub
 
     End Class
