@@ -26,6 +26,8 @@ Public NotInheritable Class SearchResultForm
 #Region "Form Processing"
     Private Sub SearchResult__InitializeDataForm() Handles Me._InitializeDataForm
         Me.SetNaviButtons(True, False, False, False, False, False, True)
+        ' Under Mono the grid takes the hits only once their column styles are set (Load).
+        SearchResultGrid.DataSource = Nothing
         ParentView.Table = ParentDataForm.SearchResult
         ParentView.Sort = ParentDataForm.ParentTableSort
     End Sub
@@ -80,6 +82,7 @@ Public NotInheritable Class SearchResultForm
             Next
         End With
         Me.SearchResultGrid.TableStyles.Add(DataGridTableStyle1)
+        SearchResultGrid.DataSource = ParentView
     End Sub
 
     Private Sub SearchResult_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing

@@ -226,6 +226,20 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(FormTypes.DataFrom, Screen.FormType)
         End Sub
 
+        ' 12.4: a hit picked in the result list moves the screen to its record.
+        <Fact>
+        Public Sub PickedSearchHitIsShown()
+            Open()
+            Screen.InitSearch(New String() {"ID", "Név"}, New String() {"tokentype_UniId", "tokentype_Name"}, New Short() {0, 200})
+            Press(NavigatorEventTypes.Search, NavigatorButtons.SearchBTN)
+            Press(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN)
+            Dim Grid As DataGrid = CType(Screen.SearchResultFrm.Controls.Find("SearchResultGrid", True)(0), DataGrid)
+            ' The list shows the hits by name: Alfa, then Béta.
+            Grid.CurrentCell = New DataGridCell(1, 1)
+            Application.DoEvents()
+            Assert.Equal("Béta utalvány", CurrentName())
+        End Sub
+
         <Fact>
         Public Sub SeekWithOneHitMovesToIt()
             Open()
