@@ -887,6 +887,17 @@ Public Class DataForm
         End If
         c.Table.Clear()
         FillTable(c.DA, c.Table)
+        ' Under Mono a list over the detail rows stays before the first row once they are filled again.
+        For Each e As Object In CType(BindingContext, ICollection)
+            Dim cm As CurrencyManager = TryCast(CType(e, DictionaryEntry).Value, CurrencyManager)
+            If Not IsNothing(cm) AndAlso TypeOf cm.List Is DataView AndAlso cm.Count > 0 AndAlso cm.Position < 0 Then
+                Try
+                    If CType(cm.List, DataView).Table Is c.Table Then cm.Position = 0
+                Catch ex As Exception
+                    ' Mono's DataGrid with no window yet refuses to follow; the position is set.
+                End Try
+            End If
+        Next
     End Sub
 
     Private Sub ClearChildren()

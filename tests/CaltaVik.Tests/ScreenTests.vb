@@ -177,6 +177,22 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istCurrencyRate WHERE currrate_curr_UniId = 1 AND currrate_Rate = 390.5")))
         End Sub
 
+        ' 12.7: the policy screen reads its insured persons' current row after every move.
+        <Fact>
+        Public Sub PolicyMovesWithItsInsuredPersons()
+            For Each Name As String In New String() {"Kovács Anna", "Nagy Béla"}
+                P.Scalar("INSERT INTO istInsurancePolicy (ins_SysActive, ins_user_TechId, ins_office_TechId, ins_insprod_UniId, ins_Number, ins_Date, ins_DateFrom, ins_DateTo, ins_ClientName, ins_Price, ins_PriceBase, ins_PrintCount, ins_PaybackNumber, ins_LengthenNumber) VALUES (1, 1, 1, 1, @p0, GETDATE(), GETDATE(), GETDATE(), @p0, 5000, 5000, 0, '', '')", Name)
+                P.Scalar("INSERT INTO istInsuranceDetail (insdet_ins_UniId, insdet_Name) VALUES (@@IDENTITY, @p0)", Name)
+            Next
+            Dim Reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
+            Dim f As Insurance.daldelorInsurancePolicy = Open(New Insurance.daldelorInsurancePolicy("auto:7", FormTypes.Browse))
+            Press(f, NavigatorButtons.BottomBTN)
+            Press(f, NavigatorButtons.TopBTN)
+            Dim Details As CurrencyManager = CType(f.GetType.GetProperty("DetailCM", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f, Nothing), CurrencyManager)
+            Assert.Equal(Reports, BRADENO.Tests.TheProgram.Errors.Count)
+            Assert.Equal(0, Details.Position)
+        End Sub
+
     End Class
 
 End Namespace
