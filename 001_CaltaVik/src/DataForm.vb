@@ -548,15 +548,16 @@ Public Class DataForm
     End Sub
 
     ''' <summary>
-    ''' Asks with the handler's text, then deletes the row, or writes it back as it stands for a
-    ''' logical delete (OperationTypes.Update), in a transaction.
+    ''' Asks with the handler's text (a handler that gives none has asked itself), then deletes the
+    ''' row, or writes it back as it stands for a logical delete (OperationTypes.Update), in a transaction.
     ''' </summary>
     Private Sub DoDelete()
         If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 Then Exit Sub
-        Dim e As New EventArgs.DeleteEventArg(False, "Biztosan törli a kiválasztott rekordot?")
+        Const Question As String = "Biztosan törli a kiválasztott rekordot?"
+        Dim e As New EventArgs.DeleteEventArg(False, Question)
         RaiseEvent _Delete(Me, e)
         If e.Cancel Then Exit Sub
-        If MsgBox(e.ConfirmMessage, MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, Text) <> MsgBoxResult.Yes Then
+        If (IsNothing(_DeleteEvent) OrElse e.ConfirmMessage <> Question) AndAlso MsgBox(e.ConfirmMessage, MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, Text) <> MsgBoxResult.Yes Then
             ParentTableCM.CancelCurrentEdit()
             ParentView.Table.RejectChanges()
             ParentTableCM.Refresh()
@@ -719,6 +720,10 @@ Public Class DataForm
                 QuietPosition = True
                 ParentTableCM.Position = i
                 QuietPosition = False
+                ' The lookups that the setup filled after the records show the record's values.
+                For Each b As Binding In ParentTableCM.Bindings
+                    b.ReadValue()
+                Next
                 LoadChildren()
             End If
             FormState = BrowseOrNoData()

@@ -193,6 +193,40 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(0, Details.Position)
         End Sub
 
+        ' 12.10: a screen that asks itself before a delete is not asked for again.
+        <Fact>
+        Public Sub MediumIsDeletedAfterOneQuestion()
+            P.Scalar("INSERT INTO istMedia (media_SysActive, media_Name) VALUES (1, N'Rádió')")
+            Dim f As Reservation.daldelorMedia = Open(New Reservation.daldelorMedia())
+            Dim Questions As Integer = 0
+            Dim t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each m As Form In Application.OpenForms
+                                       If m.GetType.Name = "MessageBoxForm" AndAlso m.Visible Then
+                                           Questions += 1
+                                           m.DialogResult = DialogResult.Yes
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            Press(f, NavigatorButtons.DeleteBTN)
+            t.Stop()
+            Assert.Equal(1, Questions)
+            Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istMedia WHERE media_SysActive = 1 AND media_Name = N'Rádió'")))
+        End Sub
+
+        ' 12.10: the lookups that the screen's setup fills after its records show the record's values.
+        <Fact>
+        Public Sub FirstCountryShowsItsContinent()
+            P.Scalar("INSERT INTO istContinent (cont_SysActive, cont_Name) VALUES (1, N'Afrika')")
+            P.Scalar("INSERT INTO istContinent (cont_SysActive, cont_Name) VALUES (1, N'Európa')")
+            P.Scalar("INSERT INTO istCountry (country_SysActive, country_NameHun, country_cont_UniId) SELECT 1, N'Ausztria', cont_UniId FROM istContinent WHERE cont_Name = N'Európa'")
+            Dim f As Reservation.daldelorCountry = Open(New Reservation.daldelorCountry())
+            Assert.Equal("Ausztria", CStr(f.ParentTableCM.Current("country_NameHun")))
+            Assert.Equal(f.ParentTableCM.Current("country_cont_UniId"), CType(Find(f, "ContinentCB"), ComboBox).SelectedValue)
+        End Sub
+
     End Class
 
 End Namespace
