@@ -1028,13 +1028,14 @@ Public Class DataForm
     Private Sub FollowTheForm(ByVal Parent As Control)
         For Each c As Control In Parent.Controls
             For Each b As Binding In New ArrayList(c.DataBindings)
-                If b.BindingManagerBase IsNot BindingContext(b.DataSource, b.BindingMemberInfo.BindingPath) Then
+                If Not IsNothing(b.BindingManagerBase) AndAlso b.BindingManagerBase IsNot BindingContext(b.DataSource, b.BindingMemberInfo.BindingPath) Then
+                    Dim Again As New Binding(b.PropertyName, b.DataSource, b.BindingMemberInfo.BindingMember, b.FormattingEnabled, b.DataSourceUpdateMode, b.NullValue, b.FormatString, b.FormatInfo)
                     ' Mono's removed binding stays hooked to the control and to its own record.
                     c.DataBindings.Remove(b)
                     b.ControlUpdateMode = ControlUpdateMode.Never
                     b.DataSourceUpdateMode = DataSourceUpdateMode.Never
                     c.BindingContext = BindingContext
-                    c.DataBindings.Add(b.PropertyName, b.DataSource, b.BindingMemberInfo.BindingMember)
+                    c.DataBindings.Add(Again)
                 End If
             Next
             FollowTheForm(c)
