@@ -360,12 +360,14 @@ GO
 
 CREATE PROCEDURE dbo.istTravelAgencySP_Select
 (
-    @FilterSQL nvarchar(300) = NULL
+    @FilterSQL nvarchar(300) = NULL,
+    @trag_Name nvarchar(200) = NULL
 )
 AS
-SELECT istTravelAgency.trag_UniId, istTravelAgency.trag_SysActive, istTravelAgency.trag_country_UniId, istTravelAgency.trag_Name, istTravelAgency.trag_Active, istTravelAgency.trag_TAXNumber, istTravelAgency.trag_BankName, istTravelAgency.trag_UID, istTravelAgency.trag_Organizer, istTravelAgency.trag_Reseller, istTravelAgency.trag_Selectable, istTravelAgency.trag_trag_UniId, istTravelAgency.trag_MITENIA, istTravelAgency.trag_center_UniId, istTravelAgency.trag_LicenceNumber, istTravelAgency.trag_cprogtype_UniId, istTravelAgency.trag_ForeignId
+SELECT istTravelAgency.trag_UniId, istTravelAgency.trag_SysActive, istTravelAgency.trag_country_UniId, istTravelAgency.trag_Name, istTravelAgency.trag_Active, istTravelAgency.trag_TAXNumber, istTravelAgency.trag_BankName, istTravelAgency.trag_UID, istTravelAgency.trag_Organizer, istTravelAgency.trag_Reseller, istTravelAgency.trag_Selectable, istTravelAgency.trag_trag_UniId, istTravelAgency.trag_MITENIA, istTravelAgency.trag_center_UniId, istTravelAgency.trag_LicenceNumber, istTravelAgency.trag_cprogtype_UniId, istTravelAgency.trag_ForeignId, istTravelAgency.trag_PCC
 FROM istTravelAgency
 WHERE istTravelAgency.trag_SysActive = 1
+  AND (@trag_Name IS NULL OR istTravelAgency.trag_Name LIKE @trag_Name + '%')
 ORDER BY trag_Name
 GO
 

@@ -1130,7 +1130,11 @@ Public Class daldelorListForm
         Dim StrSize As SizeF
         Dim Adding As Integer = 0
         For R As Integer = 0 To RowCounts - 1
-            StrSize = Gr.MeasureString(DataGrid.Item(R, col).ToString, DataGrid.Font, 500, StrFormat)
+            ' The width of the text as the column shows it, in the column's format (N2: 150,000.00).
+            Dim Text As String = DataGrid.Item(R, col).ToString
+            Dim Style As DataGridTextBoxColumn = TryCast(DataGrid.TableStyles(0).GridColumnStyles(col), DataGridTextBoxColumn)
+            If Not Style Is Nothing AndAlso Style.Format <> "" AndAlso TypeOf DataGrid.Item(R, col) Is IFormattable Then Text = CType(DataGrid.Item(R, col), IFormattable).ToString(Style.Format, Nothing)
+            StrSize = Gr.MeasureString(Text, DataGrid.Font, 500, StrFormat)
             If StrSize.Width > ColumnWidth Then
                 ColumnWidth = StrSize.Width
             End If

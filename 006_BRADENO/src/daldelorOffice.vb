@@ -121,6 +121,9 @@ Public Class daldelorOffice
     End Sub
     Private Sub daldelorOffice__AddNew() Handles Me._AddNew
         TravelAgencyBTN.Enabled = True
+        ' The centre box is closed: a new office belongs to the centre of the office the program runs in.
+        ParentTableCM.Current.Item("office_center_TechId") = daldelorMain.CenterTechID
+        ParentTableCM.Refresh()
         c_office_PostCode.Focus()
     End Sub
 
@@ -159,8 +162,8 @@ Public Class daldelorOffice
     Private Sub TravelAgencyBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TravelAgencyBTN.Click
         ' Agencies are limited to the travel agency of the first loaded center row and its child
         ' agencies. That row is the first by center_Name, not the center selected on the form.
-        Dim strWhere As String = "trag_Active=1 AND (trag_UniId=" + OfficeDS.istCenter.Rows(0)("center_trag_UniId") + _
-            " OR trag_trag_UniId=" + OfficeDS.istCenter.Rows(0)("center_trag_UniId") + ")"
+        Dim strWhere As String = "trag_Active=1 AND (trag_UniId=" & OfficeDS.istCenter.Rows(0)("center_trag_UniId") & _
+            " OR trag_trag_UniId=" & OfficeDS.istCenter.Rows(0)("center_trag_UniId") & ")"
         Dim f As New Finance.daldelorTravelAgency(strWhere, Enums.FormTypes.prPaste)
         Me.MdiParent.FormBirth(f, Me)
     End Sub
