@@ -26,7 +26,7 @@ Partial Public Class daldelorUpdateClient
     Dim act_tick, act_cross As PictureBox
     Dim ConnectionString As String
     Dim MyParams() As String = System.Environment.GetCommandLineArgs()
-    Dim MyDir As String = New System.IO.FileInfo(MyParams(0)).DirectoryName & "\"
+    Dim MyDir As String = New System.IO.FileInfo(MyParams(0)).DirectoryName & Path.DirectorySeparatorChar
     Dim Connection As SqlConnection
     Dim konfig As New BradeNoConfig(New BradeNoConfigDS)
     Dim UpdateURL As String

@@ -984,7 +984,7 @@ Public Class daldelorReport
 
             While ActualQuery.IndexOf("~") > -1
                 If ActualQuery.IndexOf("AND", ActualQuery.IndexOf("~") - 1) > -1 Then
-                    ActualQuery = ActualQuery.Insert(ActualQuery.IndexOf("AND", ActualQuery.IndexOf("~") - 1), "%'")
+                    ActualQuery = ActualQuery.Insert(ActualQuery.IndexOf("AND", ActualQuery.IndexOf("~") - 1) - 1, "%'")
                 Else
                     ActualQuery = ActualQuery.Insert(ActualQuery.Length - 1, "%'")
                 End If
@@ -1111,7 +1111,8 @@ Public Class daldelorReport
         Next
     End Sub
 
-    Private Sub daldelorReport_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+    ' OK comes back when the user returns to the window (Mono paints it only when something repaints it).
+    Private Sub daldelorReport_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Paint, MyBase.Activated
         If NodeTag <> "0" Then
             OKBTN.Enabled = True
         End If

@@ -44,6 +44,9 @@ Public Class daldelorUserReport
 
     Private Sub daldelorUserReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillTreeView()
+        ' Reports are added only while the list is modified, and an empty list offers no Modify:
+        ' with no favourite yet the screen opens modified, so the first one can be added and saved.
+        If ParentView.Count = 0 Then FormState = CaltaVik.Enums.FormStates.Update
     End Sub
 
     Private Sub FavoriteTV_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles FavoriteTV.AfterSelect

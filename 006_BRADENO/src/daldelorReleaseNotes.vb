@@ -21,8 +21,9 @@ Public Class daldelorReleaseNotes
 
     ''' <summary>
     ''' The file name is relative, so it is resolved against the current working directory.
+    ''' Mono raises no Invalidated when the window shows, so it loads when it is shown too.
     ''' </summary>
-    Private Sub daldelorReleaseNotes_Invalidated(ByVal sender As Object, ByVal e As System.Windows.Forms.InvalidateEventArgs) Handles Me.Invalidated
+    Private Sub daldelorReleaseNotes_Invalidated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Invalidated, Me.Shown
         Try
             RichTextBox1.LoadFile(filename)
             ' The timestamp is written only after the file loaded, because LoadFile throws

@@ -9,7 +9,9 @@ Public Class UpdaterTests
     Implements IClassFixture(Of SqlStandIn), IDisposable
 
     Private ReadOnly db As SqlStandIn
-    Private ReadOnly programDir As String = Path.Combine(Path.GetTempPath(), "updateclient-" & Guid.NewGuid.ToString("N"))
+    ' The updater finds its program folder from its command line, as when it is started from that folder:
+    ' here the folder of the test runner that sits beside the updater.
+    Private ReadOnly programDir As String = New FileInfo(Environment.GetCommandLineArgs()(0)).DirectoryName
     Private ReadOnly web As New HttpListener
     Private ReadOnly updateURL As String = "http://127.0.0.1:" & SqlStandIn.FreePort() & "/update/"
     Private requests As Integer
@@ -17,7 +19,6 @@ Public Class UpdaterTests
     Public Sub New(ByVal db As SqlStandIn)
         Me.db = db
         db.Execute("DELETE FROM istUpdate")
-        Directory.CreateDirectory(programDir)
         web.Prefixes.Add(updateURL)
         web.Start()
         web.BeginGetContext(AddressOf Serve, Nothing)
@@ -43,7 +44,7 @@ Public Class UpdaterTests
     End Sub
 
     ' A program folder as the updater finds it: bradeno.cfg written by its own BradeNoConfig, version.txt,
-    ' and the main program (here a script that leaves a mark when it is started).
+    ' and the main program (here a program that leaves a mark in the folder it is started from).
     Private Function NewUpdater(ByVal currentVersion As String) As daldelorUpdateClient
         Dim konfig As New BradeNoConfig(New BradeNoConfigDS)
         konfig.SQLHostname = "127.0.0.1"
@@ -57,16 +58,28 @@ Public Class UpdaterTests
         konfig.iServer_UpdateURL = updateURL
         File.WriteAllText(Path.Combine(programDir, "bradeno.cfg"), konfig.ToString())
         File.WriteAllText(Path.Combine(programDir, "version.txt"), currentVersion & Environment.NewLine)
-        Dim program As String = Path.Combine(programDir, "Nagy Utazás 3.exe")
-        File.WriteAllText(program, "#!/bin/sh" & vbLf & "touch """ & Path.Combine(programDir, "started") & """" & vbLf)
-        Process.Start("chmod", "+x """ & program & """").WaitForExit()
-
-        Dim updater As New daldelorUpdateClient
-        Dim dir As String = programDir & Path.DirectorySeparatorChar
-        GetType(daldelorUpdateClient).GetField("MyDir", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(updater, dir)
-        GetType(daldelorUpdateClient).GetField("NagyUtazasProgram", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(updater, program)
-        Return updater
+        WriteMarkingProgram(Path.Combine(programDir, "Nagy Utazás 3.exe"))
+        Return New daldelorUpdateClient
     End Function
+
+    ''' <summary>A program whose Main writes "started" into its own base folder (where the real one finds its DLLs).</summary>
+    Private Shared Sub WriteMarkingProgram(ByVal file As String)
+        Dim asm As Emit.AssemblyBuilder = AppDomain.CurrentDomain.DefineDynamicAssembly(New AssemblyName("MarkingProgram"), Emit.AssemblyBuilderAccess.Save, Path.GetTempPath())
+        Dim type As Emit.TypeBuilder = asm.DefineDynamicModule("MarkingProgram", "MarkingProgram.exe").DefineType("Program", TypeAttributes.Public)
+        Dim main As Emit.MethodBuilder = type.DefineMethod("Main", MethodAttributes.Public Or MethodAttributes.Static, GetType(Void), Type.EmptyTypes)
+        Dim il As Emit.ILGenerator = main.GetILGenerator()
+        il.Emit(Emit.OpCodes.Call, GetType(AppDomain).GetProperty("CurrentDomain").GetGetMethod())
+        il.Emit(Emit.OpCodes.Callvirt, GetType(AppDomain).GetProperty("BaseDirectory").GetGetMethod())
+        il.Emit(Emit.OpCodes.Ldstr, "started")
+        il.Emit(Emit.OpCodes.Call, GetType(Path).GetMethod("Combine", New Type() {GetType(String), GetType(String)}))
+        il.Emit(Emit.OpCodes.Ldstr, "x")
+        il.Emit(Emit.OpCodes.Call, GetType(File).GetMethod("WriteAllText", New Type() {GetType(String), GetType(String)}))
+        il.Emit(Emit.OpCodes.Ret)
+        type.CreateType()
+        asm.SetEntryPoint(main)
+        asm.Save("MarkingProgram.exe")
+        IO.File.Copy(Path.Combine(Path.GetTempPath(), "MarkingProgram.exe"), file, True)
+    End Sub
 
     Private Shared Sub RunStep(ByVal updater As daldelorUpdateClient, ByVal name As String)
         Try
@@ -116,6 +129,8 @@ Public Class UpdaterTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         web.Close()
-        Directory.Delete(programDir, True)
+        For Each name As String In New String() {"bradeno.cfg", "version.txt", "Nagy Utazás 3.exe", "started", "update.txt"}
+            File.Delete(Path.Combine(programDir, name))
+        Next
     End Sub
 End Class
