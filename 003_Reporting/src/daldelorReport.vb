@@ -717,6 +717,15 @@ Public Class daldelorReport
     End Sub
 
     Private Sub OKBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKBTN.Click
+        Try
+            RunReport()
+        Finally
+            ' OK is off while the report runs; it came back only on a repaint, which Mono doesn't raise here.
+            If NodeTag <> "0" Then OKBTN.Enabled = True
+        End Try
+    End Sub
+
+    Private Sub RunReport()
 
         If Not System.IO.File.Exists(Environment.CurrentDirectory & "\Reports\" & Reports_View(0)("rep_ReportFileName")) Then
             MsgBox("Nem találom a következő nyomtatványt: " & Reports_View(0)("rep_ReportFileName"), MsgBoxStyle.Exclamation, "Hiba")
@@ -1111,8 +1120,7 @@ Public Class daldelorReport
         Next
     End Sub
 
-    ' OK comes back when the user returns to the window (Mono paints it only when something repaints it).
-    Private Sub daldelorReport_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Paint, MyBase.Activated
+    Private Sub daldelorReport_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         If NodeTag <> "0" Then
             OKBTN.Enabled = True
         End If

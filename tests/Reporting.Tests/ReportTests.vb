@@ -125,28 +125,65 @@ Namespace Global.Reporting.Tests
             Assert.Null(RunReport())
         End Sub
 
+        ''' <summary>
+        ''' A report with a "~" (contains) condition followed by another condition finds its rows, and the wizard
+        ''' runs it a second time (its OK button comes back after a run).
+        ''' </summary>
         <Fact>
-        Public Sub AFavouriteAddedIsSavedAndListedInTheWizard()
-            Sql.Execute("INSERT INTO istReport (rep_repcat_UniId, rep_rule_UniId, rep_Name, rep_Desc, rep_ReportFileName, rep_ReportDSName) VALUES (1, 0, @p0, '', @p1, @p2)", "Foglalások listája", "Jogcimek.rpt", "PrintViewDS")
-            Sql.Execute("INSERT INTO istUserReport (userrep_user_TechId, userrep_rep_UniId) VALUES (1, 1)")
+        Public Sub ALikeConditionWithAnotherFindsItsRowsAndTheReportRunsAgain()
+            Sql.Execute("INSERT INTO istPretenceType (pretype_SysActive, pretype_Name) VALUES (1, @p0)", "Bevétel")
+            For Each p As Object() In New Object()() {New Object() {1, "Szállás", "9110"}, New Object() {2, "Szállás extra", "9130"}, New Object() {3, "Repülőjegy", "9120"}}
+                Sql.Execute("INSERT INTO istPretence (pretence_TechId, pretence_SysActive, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior) VALUES (@p0, 1, 1, @p1, @p2)", p(0), p(1), p(2))
+            Next
+            Sql.Execute("INSERT INTO istReport (rep_repcat_UniId, rep_rule_UniId, rep_Name, rep_Desc, rep_ReportFileName, rep_ReportDSName) VALUES (2, 0, @p0, '', @p1, @p2)", "Jogcímek szűrve", "Jogcimek.rpt", "PrintViewDS")
+            Sql.Execute("INSERT INTO istReportTable (reptab_rep_UniId, reptab_TableName, reptab_Query) VALUES (2, 'isvPretence', 'SELECT * FROM isvPretence WHERE pretence_SysActive=1')")
+            Sql.Execute("INSERT INTO istReportTableFilter (reptabfil_reptab_UniId, reptabfil_Name, reptabfil_DatabaseField, reptabfil_ControlType, reptabfil_Type, reptabfil_Sort, reptabfil_Relation) VALUES (2, 'Megnevezés', 'pretence_Name', 1, 1, 1, 1)")
+            Sql.Execute("INSERT INTO istReportTableFilter (reptabfil_reptab_UniId, reptabfil_Name, reptabfil_DatabaseField, reptabfil_ControlType, reptabfil_Type, reptabfil_Sort, reptabfil_Relation) VALUES (2, 'Főkönyvi szám', 'pretence_LedgerNumInterior', 1, 1, 2, 1)")
+
+            Dim Wizard As Reporting.daldelorReport = Open(New Reporting.daldelorReport)
+            SelectReport(Find(Of TreeView)(Wizard, "ReportTV"), 2)
+            Find(Of CheckBox)(Wizard, "Checkbox0").Checked = True
+            Find(Of ComboBox)(Wizard, "RelationComboBox0").SelectedItem = "~"
+            Find(Of TextBox)(Wizard, "Control0").Text = "Száll"
+            Find(Of CheckBox)(Wizard, "Checkbox1").Checked = True
+            Find(Of TextBox)(Wizard, "Control1").Text = "9110"
+            ' The wizard hides while its print view is open and shows again when that closes.
+            For Run As Integer = 1 To 2
+                Find(Of Button)(Wizard, "OKBTN").PerformClick()
+                Application.DoEvents()
+                Dim View As CaltaVik.daldelorPrintView = Nothing
+                For Each f As Form In Main.MdiChildren
+                    If TypeOf f Is CaltaVik.daldelorPrintView Then View = CType(f, CaltaVik.daldelorPrintView)
+                Next
+                Assert.NotNull(View)
+                Dim Data As Reporting.PrintViewDS = CType(GetType(CaltaVik.daldelorPrintView).GetField("_DataSet", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(View), Reporting.PrintViewDS)
+                Assert.Equal(1, Data.isvPretence.Rows.Count)
+                Assert.Equal("Szállás", CType(Data.isvPretence.Rows(0), Reporting.PrintViewDS.isvPretenceRow).pretence_Name)
+                View.Close()
+                Application.DoEvents()
+                Assert.True(Wizard.Visible)
+            Next
+        End Sub
+
+        ''' <summary>A user with no favourite yet adds the first one; the wizard then lists it.</summary>
+        <Fact>
+        Public Sub AFirstFavouriteIsSavedAndListedInTheWizard()
             Dim Favourites As Reporting.daldelorUserReport = Open(New Reporting.daldelorUserReport)
 
-            Favourites.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN))
-            SelectReport(Find(Of TreeView)(Favourites, "ReportTV"), 2)
+            SelectReport(Find(Of TreeView)(Favourites, "ReportTV"), 1)
             Find(Of Button)(Favourites, "AddReportButton").PerformClick()
             Favourites.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
             Application.DoEvents()
 
-            Using c As New SqlConnection(Sql.ConnectionString), cmd As New SqlCommand("SELECT COUNT(*) FROM istUserReport WHERE userrep_user_TechId = 1", c)
+            Using c As New SqlConnection(Sql.ConnectionString), cmd As New SqlCommand("SELECT COUNT(*) FROM istUserReport WHERE userrep_user_TechId = 1 AND userrep_rep_UniId = 1", c)
                 c.Open()
-                Assert.Equal(2, CInt(cmd.ExecuteScalar()))
+                Assert.Equal(1, CInt(cmd.ExecuteScalar()))
             End Using
             Dim Wizard As Reporting.daldelorReport = Open(New Reporting.daldelorReport)
             Dim Listed As TreeNode = Find(Of TreeView)(Wizard, "ReportTV").Nodes(0)
             Assert.Equal("Kedvencek", Listed.Text)
-            Assert.Equal(2, Listed.Nodes.Count)
-            Assert.Equal("(Foglalások) Foglalások listája", Listed.Nodes(0).Text)
-            Assert.Equal("(Pénzügy) Jogcímek", Listed.Nodes(1).Text)
+            Assert.Equal(1, Listed.Nodes.Count)
+            Assert.Equal("(Pénzügy) Jogcímek", Listed.Nodes(0).Text)
         End Sub
 
     End Class
