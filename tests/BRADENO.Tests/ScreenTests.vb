@@ -38,21 +38,25 @@ Public Class ScreenTests
         Assert.Equal("+36 1 555 0101", f.c_center_Telephone.Text)
     End Sub
 
+    ''' <summary>A new office imported from a travel agency (Importálás) is saved with the program's centre.</summary>
     <Fact>
-    Public Sub NewOfficeIsSaved()
+    Public Sub NewOfficeImportedFromATravelAgencyIsSaved()
+        P.Scalar("INSERT INTO istTravelAgency (trag_Name, trag_trag_UniId, trag_Active, trag_UID, trag_PCC) VALUES (@p0, 0, 1, 'DE001', 'DEB1')", "Debreceni Utazási Iroda")
         Dim f As daldelorOffice = Open(Of daldelorOffice)("Office_Command")
         Assert.Equal("Központi iroda", CStr(f.ParentTableCM.Current("office_Name")))
         TheProgram.Press(f, NavigatorButtons.AddNewBTN)
-        f.c_office_Name.Text = "Debreceni iroda"
-        f.c_office_City.Text = "Debrecen"
-        ' A new office starts with no center; the screen asks for one (message 71) before it saves.
-        f.n_office_center_TechId.SelectedIndex = 0
+        f.TravelAgencyBTN.PerformClick()
+        Application.DoEvents()
+        Dim agencies As Finance.daldelorTravelAgency = P.Child(Of Finance.daldelorTravelAgency)()
+        Assert.NotNull(agencies)
+        Assert.Equal("Debreceni Utazási Iroda", CStr(agencies.ParentTableCM.Current("trag_Name")))
+        agencies.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Close, NavigatorButtons.InsertBTN))
+        Application.DoEvents()
+        Assert.Equal("Debreceni Utazási Iroda", f.c_office_Name.Text)
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, f.FormState)
-        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istOffice WHERE office_Name = 'Debreceni iroda' AND office_SysActive = 1")))
-        f = Open(Of daldelorOffice)("Office_Command")
-        Assert.Equal(2, f.ParentTableCM.Count)
-        P.Scalar("UPDATE istOffice SET office_SysActive = 0 WHERE office_Name = 'Debreceni iroda'")
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istOffice WHERE office_Name = @p0 AND office_PCC = 'DEB1' AND office_center_TechId = 1 AND office_SysActive = 1", "Debreceni Utazási Iroda")))
+        P.Scalar("UPDATE istOffice SET office_SysActive = 0 WHERE office_PCC = 'DEB1'")
     End Sub
 
     <Fact>
@@ -100,11 +104,14 @@ Public Class ScreenTests
         f.center_FTinvoiceNumber.Checked = True
         TheProgram.ShowTab(f.center_FPinvoiceNumber)
         f.center_FPinvoiceNumber.Checked = True
+        TheProgram.ShowTab(f.Kedv2RB)
+        f.Kedv2RB.Checked = True
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, f.FormState)
         Assert.Equal(7, CInt(P.Scalar("SELECT center_EventLogMonth FROM istCenter WHERE center_TechId = 1")))
         f = Open(Of daldelorSetFinance)("SetFinance_MenuItem")
         Assert.Equal(7, CInt(f.center_EventLogMonth.Value))
+        Assert.True(f.Kedv2RB.Checked)
     End Sub
 
     <Fact>
@@ -174,13 +181,52 @@ Public Class ScreenTests
         Assert.True(f.ParentView.Count > 0)
     End Sub
 
+    ''' <summary>A double-click on a list row opens that record's screen (istListForm's assembly and form).</summary>
+    <Fact>
+    Public Sub ListRowsOpenTheirInvoiceAndReservation()
+        Dim inv As Integer = CInt(P.Scalar("INSERT INTO istInvoice (inv_center_UniId, inv_invtype_UniId, inv_curr_UniId, inv_office_UniId, inv_Number, inv_Name, inv_MakeOutDate, inv_Price) VALUES (1, 1, 1, 1, 'VB000001', 'Kovács Anna', GETDATE(), 150000); SELECT @@IDENTITY"))
+        Dim res As Integer = CInt(P.Scalar("INSERT INTO istReservation (res_SysActive, res_office_TechId, res_Number, res_ClientName, res_BookingDate, res_Price, res_Adult, res_Child, res_Several) VALUES (1, 1, 'F-100', 'Kovács Anna', GETDATE(), 150000, 2, 0, 0); SELECT @@IDENTITY"))
+        For Each row As Object() In New Object()() {New Object() {1, "inv_Number", "VB000001", GetType(Finance.daldelorInvoice), "inv_UniId", inv}, _
+                                                   New Object() {4, "res_Number", "F-100", GetType(Reservation.daldelorReservation), "res_UniId", res}}
+            P.CloseChildren()
+            Dim list As New daldelorListForm(CInt(row(0)))
+            P.Main.FormBirth(list, Nothing)
+            Application.DoEvents()
+            CType(list.FilterPanel.Controls.Find("Checkbox0", True)(0), CheckBox).Checked = True
+            list.FilterPanel.Controls.Find("Control0", True)(0).Text = CStr(row(2))
+            GetType(daldelorListForm).GetMethod("FillDataGrid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, Nothing)
+            Assert.Equal(1, list.ParentView.Count)
+            If CInt(row(0)) = 4 Then
+                ' The price column is as wide as the price it shows (150,000.00), so it is not cut.
+                Using g As Drawing.Graphics = list.DataGrid.CreateGraphics()
+                    Dim shown As Single = g.MeasureString(150000D.ToString("N2"), list.DataGrid.Font, 500, New Drawing.StringFormat(Drawing.StringFormat.GenericTypographic)).Width
+                    Assert.True(list.DataGrid.TableStyles(0).GridColumnStyles("res_Price").Width >= CInt(shown))
+                End Using
+            End If
+            ' The user double-clicks the row: the list loads the screen's assembly from the program's folder.
+            Dim folder As String = IO.Directory.GetCurrentDirectory()
+            IO.Directory.SetCurrentDirectory(IO.Path.GetDirectoryName(GetType(daldelorMain).Assembly.Location))
+            Try
+                Cursor.Position = list.PointToScreen(New Drawing.Point(list.DataGrid.Left + 60, list.DataGrid.Top + 60))
+                GetType(daldelorListForm).GetMethod("DataGrid_DoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, New Object() {list.DataGrid, System.EventArgs.Empty})
+            Finally
+                IO.Directory.SetCurrentDirectory(folder)
+            End Try
+            Application.DoEvents()
+            Dim opened As DataForm = Nothing
+            For Each f As Form In P.Main.MdiChildren
+                If f.GetType Is CType(row(3), Type) Then opened = CType(f, DataForm)
+            Next
+            Assert.NotNull(opened)
+            Assert.Equal(CInt(row(5)), CInt(opened.ParentTableCM.Current(CStr(row(4)))))
+        Next
+    End Sub
+
     <Fact>
     Public Sub ReleaseNotesAreShownAndStampTheUser()
         IO.File.WriteAllText(IO.Path.Combine(P.Folder, "release_notes.rtf"), "{\rtf1 Új verzió}")
         P.Scalar("UPDATE istUser SET user_RelnotesTimestamp = NULL WHERE user_TechId = 1")
         Dim f As daldelorReleaseNotes = Open(Of daldelorReleaseNotes)("RealaseNotes_Menu")
-        f.Invalidate()
-        Application.DoEvents()
         Assert.Contains("Új verzió", f.RichTextBox1.Text)
         Assert.False(IsDBNull(P.Scalar("SELECT user_RelnotesTimestamp FROM istUser WHERE user_TechId = 1")))
     End Sub
