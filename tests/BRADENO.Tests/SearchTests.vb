@@ -43,6 +43,25 @@ Public Class SearchTests
         Assert.Equal(FormStates.Browse, f.FormState)
     End Sub
 
+    ''' <summary>Travel agencies (Finance's screen, behind the module licence, opened directly): a search by name.</summary>
+    <Fact>
+    Public Sub TravelAgencySearchByNameFindsTheAgency()
+        P.Sql.Execute("INSERT INTO istTravelAgency (trag_Name, trag_trag_UniId, trag_Active, trag_PCC) VALUES (@p0, 0, 1, 'SZG1')", "Szegedi Utazási Iroda")
+        P.Sql.Execute("INSERT INTO istTravelAgency (trag_Name, trag_trag_UniId, trag_Active, trag_PCC) VALUES (@p0, 0, 1, 'BUD1')", "Budai Utazási Iroda")
+        P.CloseChildren()
+        Dim f As New Finance.daldelorTravelAgency()
+        P.Main.FormBirth(f, Nothing)
+        Application.DoEvents()
+
+        Press(f, NavigatorButtons.SearchBTN)
+        f.Controls.Find("c_trag_Name", True)(0).Text = "Szeg"
+        Press(f, NavigatorButtons.SeekBTN)
+
+        Assert.Equal(1, f.SearchResult.Rows.Count)
+        Assert.Equal("SZG1", CStr(f.SearchResult.Rows(0)("trag_PCC")))
+        Assert.Equal("Szegedi Utazási Iroda", CStr(f.ParentTableCM.Current("trag_Name")))
+    End Sub
+
 End Class
 
 End Namespace
