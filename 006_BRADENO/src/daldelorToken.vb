@@ -13,6 +13,12 @@ Public Class daldelorToken
         InitializeComponent()
     End Sub
 
+    ''' <summary>One voucher issue by its id, as the voucher list opens a voucher's issue.</summary>
+    Public Sub New(ByVal token_UniId As Integer, ByVal FormType As CaltaVik.Enums.FormTypes)
+        MyBase.New(token_UniId, FormType)
+        InitializeComponent()
+    End Sub
+
     Private Sub daldelorToken__InitializeDataForm() Handles MyBase._InitializeDataForm
         Me.SetNaviButtons(True, True, True, False, False, False, True)
         Me.AddAssistantView("SELECT tokenstat_UniId, tokenstat_Name FROM istTokenStatus ORDER BY tokenstat_UniId", Me.TokenDS1.istTokenStatus, "", -1)

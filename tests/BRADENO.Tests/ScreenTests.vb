@@ -183,11 +183,16 @@ Public Class ScreenTests
 
     ''' <summary>A double-click on a list row opens that record's screen (istListForm's assembly and form).</summary>
     <Fact>
-    Public Sub ListRowsOpenTheirInvoiceAndReservation()
+    Public Sub ListRowsOpenTheirInvoiceReservationAndVoucher()
         Dim inv As Integer = CInt(P.Scalar("INSERT INTO istInvoice (inv_center_UniId, inv_invtype_UniId, inv_curr_UniId, inv_office_UniId, inv_Number, inv_Name, inv_MakeOutDate, inv_Price) VALUES (1, 1, 1, 1, 'VB000001', 'Kovács Anna', GETDATE(), 150000); SELECT @@IDENTITY"))
         Dim res As Integer = CInt(P.Scalar("INSERT INTO istReservation (res_SysActive, res_office_TechId, res_Number, res_ClientName, res_BookingDate, res_Price, res_Adult, res_Child, res_Several) VALUES (1, 1, 'F-100', 'Kovács Anna', GETDATE(), 150000, 2, 0, 0); SELECT @@IDENTITY"))
+        Dim token As Integer = CInt(P.Scalar("INSERT INTO istToken (token_Name) VALUES ('Téli akció'); SELECT @@IDENTITY"))
+        P.Scalar("INSERT INTO istTokenDetail (tokendet_token_UniId, tokendet_office_TechId, tokendet_Number, tokendet_Price) VALUES (@p0, 1, 'T-0001', 5000)", token)
+        ' The voucher list opens the main program's own screen, whose classes the tests build into their assembly.
+        P.Scalar("UPDATE istListForm SET listform_AssemblyName = @p0 WHERE listform_UniId = 5", IO.Path.GetFileName(GetType(daldelorMain).Assembly.Location))
         For Each row As Object() In New Object()() {New Object() {1, "inv_Number", "VB000001", GetType(Finance.daldelorInvoice), "inv_UniId", inv}, _
-                                                   New Object() {4, "res_Number", "F-100", GetType(Reservation.daldelorReservation), "res_UniId", res}}
+                                                   New Object() {4, "res_Number", "F-100", GetType(Reservation.daldelorReservation), "res_UniId", res}, _
+                                                   New Object() {5, "tokendet_Number", "T-0001", GetType(daldelorToken), "token_UniId", token}}
             P.CloseChildren()
             Dim list As New daldelorListForm(CInt(row(0)))
             P.Main.FormBirth(list, Nothing)
