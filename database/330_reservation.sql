@@ -786,7 +786,7 @@ GO
 
 CREATE PROCEDURE dbo.istHeadCountSP_Select
 AS
-SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name
+SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name, istHeadCount.headcount_program_UniId
 FROM istHeadCount
 WHERE istHeadCount.headcount_SysActive = 1
 ORDER BY headcount_Name
@@ -795,14 +795,15 @@ GO
 CREATE PROCEDURE dbo.istHeadCountSP_Insert
 (
     @headcount_SysActive bit,
-    @headcount_Name nvarchar(50)
+    @headcount_Name nvarchar(50),
+    @headcount_program_UniId int = NULL
 )
 AS
-INSERT INTO istHeadCount (headcount_SysActive, headcount_Name)
-VALUES (ISNULL(@headcount_SysActive, 1), @headcount_Name);
+INSERT INTO istHeadCount (headcount_SysActive, headcount_Name, headcount_program_UniId)
+VALUES (ISNULL(@headcount_SysActive, 1), @headcount_Name, @headcount_program_UniId);
 DECLARE @NewId int
 SET @NewId = SCOPE_IDENTITY()
-SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name
+SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name, istHeadCount.headcount_program_UniId
 FROM istHeadCount
 WHERE (istHeadCount.headcount_UniId = @NewId)
 GO
@@ -811,15 +812,17 @@ CREATE PROCEDURE dbo.istHeadCountSP_Update
 (
     @headcount_SysActive bit,
     @headcount_Name nvarchar(50),
+    @headcount_program_UniId int = NULL,
     @Original_headcount_UniId int,
     @headcount_UniId int = NULL
 )
 AS
 UPDATE istHeadCount
 SET headcount_SysActive = ISNULL(@headcount_SysActive, 1),
-    headcount_Name = @headcount_Name
+    headcount_Name = @headcount_Name,
+    headcount_program_UniId = @headcount_program_UniId
 WHERE (headcount_UniId = @Original_headcount_UniId);
-SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name
+SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name, istHeadCount.headcount_program_UniId
 FROM istHeadCount
 WHERE (istHeadCount.headcount_UniId = @Original_headcount_UniId)
 GO
@@ -2029,4 +2032,990 @@ CREATE PROCEDURE dbo.istAccomodationPictureSP_Delete
 )
 AS
 UPDATE istAccomodationPicture SET accompic_SysActive = 0 WHERE (accompic_UniId = @Original_accompic_UniId)
+GO
+
+-- Programmes (daldelorProgram, Program.vb): the languages and programme types of its lists, the
+-- programmes with their countries and pictures.
+
+IF OBJECT_ID('dbo.istLanguage') IS NULL
+CREATE TABLE dbo.istLanguage (
+    lang_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    lang_SysActive bit NOT NULL DEFAULT (1),
+    lang_Name nvarchar(50),
+    lang_Active bit NOT NULL DEFAULT (1)
+)
+GO
+
+IF OBJECT_ID('dbo.istProgramType') IS NULL
+CREATE TABLE dbo.istProgramType (
+    progtype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    progtype_SysActive bit NOT NULL DEFAULT (1),
+    progtype_Name nvarchar(50)
+)
+GO
+
+
+IF OBJECT_ID('dbo.istProgram') IS NULL
+CREATE TABLE dbo.istProgram (
+    prog_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    prog_SysActive bit NOT NULL DEFAULT (1),
+    prog_Name nvarchar(50),
+    prog_progtype_UniId int,
+    prog_catalog_UniId int,
+    prog_B2B bit,
+    prog_B2C bit,
+    prog_Code nvarchar(10),
+    prog_WebHomePage nvarchar(100),
+    prog_Comment nvarchar(max),
+    prog_Organizer_UniId int,
+    prog_Service nvarchar(1000),
+    prog_TurnHandler bit,
+    prog_Active bit,
+    prog_AllowMoreTurn bit,
+    prog_Roundtour bit,
+    prog_reg_UniId int
+)
+GO
+
+CREATE PROCEDURE dbo.istProgramSP_Select
+AS
+SELECT istProgram.prog_UniId, istProgram.prog_SysActive, istProgram.prog_Name, istProgram.prog_progtype_UniId, istProgram.prog_catalog_UniId, istProgram.prog_B2B, istProgram.prog_B2C, istProgram.prog_Code, istProgram.prog_WebHomePage, istProgram.prog_Comment, istProgram.prog_Organizer_UniId, istProgram.prog_Service, istProgram.prog_TurnHandler, istProgram.prog_Active, istProgram.prog_AllowMoreTurn, istProgram.prog_Roundtour, istProgram.prog_reg_UniId
+FROM istProgram
+WHERE istProgram.prog_SysActive = 1
+ORDER BY prog_Name
+GO
+
+CREATE PROCEDURE dbo.istProgramSP_Insert
+(
+    @prog_SysActive bit = NULL,
+    @prog_Name nvarchar(50) = NULL,
+    @prog_progtype_UniId int = NULL,
+    @prog_catalog_UniId int = NULL,
+    @prog_B2B bit = NULL,
+    @prog_B2C bit = NULL,
+    @prog_Code nvarchar(10) = NULL,
+    @prog_WebHomePage nvarchar(100) = NULL,
+    @prog_Comment nvarchar(max) = NULL,
+    @prog_organizer_UniId int = NULL,
+    @prog_Service nvarchar(1000) = NULL,
+    @prog_TurnHandler bit = NULL,
+    @prog_Active bit = NULL,
+    @prog_AllowMoreTurn bit = NULL,
+    @prog_RoundTour bit = NULL
+)
+AS
+INSERT INTO istProgram (prog_SysActive, prog_Name, prog_progtype_UniId, prog_catalog_UniId, prog_B2B, prog_B2C, prog_Code, prog_WebHomePage, prog_Comment, prog_Organizer_UniId, prog_Service, prog_TurnHandler, prog_Active, prog_AllowMoreTurn, prog_Roundtour)
+VALUES (ISNULL(@prog_SysActive, 1), @prog_Name, @prog_progtype_UniId, @prog_catalog_UniId, @prog_B2B, @prog_B2C, @prog_Code, @prog_WebHomePage, @prog_Comment, @prog_organizer_UniId, @prog_Service, @prog_TurnHandler, @prog_Active, @prog_AllowMoreTurn, @prog_RoundTour);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istProgram.prog_UniId, istProgram.prog_SysActive, istProgram.prog_Name, istProgram.prog_progtype_UniId, istProgram.prog_catalog_UniId, istProgram.prog_B2B, istProgram.prog_B2C, istProgram.prog_Code, istProgram.prog_WebHomePage, istProgram.prog_Comment, istProgram.prog_Organizer_UniId, istProgram.prog_Service, istProgram.prog_TurnHandler, istProgram.prog_Active, istProgram.prog_AllowMoreTurn, istProgram.prog_Roundtour, istProgram.prog_reg_UniId
+FROM istProgram
+WHERE (istProgram.prog_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istProgramSP_Update
+(
+    @prog_SysActive bit = NULL,
+    @prog_Name nvarchar(50) = NULL,
+    @prog_progtype_UniId int = NULL,
+    @prog_catalog_UniId int = NULL,
+    @prog_B2B bit = NULL,
+    @prog_B2C bit = NULL,
+    @prog_Code nvarchar(10) = NULL,
+    @prog_WebHomePage nvarchar(100) = NULL,
+    @prog_Comment nvarchar(max) = NULL,
+    @Original_prog_UniId int = NULL,
+    @prog_UniId int = NULL,
+    @prog_organizer_UniId int = NULL,
+    @prog_Service nvarchar(1000) = NULL,
+    @prog_TurnHandler bit = NULL,
+    @prog_Active bit = NULL,
+    @prog_AllowMoreTurn bit = NULL,
+    @prog_Roundtour bit = NULL
+)
+AS
+UPDATE istProgram
+SET prog_SysActive = ISNULL(@prog_SysActive, 1),
+    prog_Name = @prog_Name,
+    prog_progtype_UniId = @prog_progtype_UniId,
+    prog_catalog_UniId = @prog_catalog_UniId,
+    prog_B2B = @prog_B2B,
+    prog_B2C = @prog_B2C,
+    prog_Code = @prog_Code,
+    prog_WebHomePage = @prog_WebHomePage,
+    prog_Comment = @prog_Comment,
+    prog_Organizer_UniId = @prog_organizer_UniId,
+    prog_Service = @prog_Service,
+    prog_TurnHandler = @prog_TurnHandler,
+    prog_Active = @prog_Active,
+    prog_AllowMoreTurn = @prog_AllowMoreTurn,
+    prog_Roundtour = @prog_Roundtour
+WHERE (prog_UniId = @Original_prog_UniId);
+SELECT istProgram.prog_UniId, istProgram.prog_SysActive, istProgram.prog_Name, istProgram.prog_progtype_UniId, istProgram.prog_catalog_UniId, istProgram.prog_B2B, istProgram.prog_B2C, istProgram.prog_Code, istProgram.prog_WebHomePage, istProgram.prog_Comment, istProgram.prog_Organizer_UniId, istProgram.prog_Service, istProgram.prog_TurnHandler, istProgram.prog_Active, istProgram.prog_AllowMoreTurn, istProgram.prog_Roundtour, istProgram.prog_reg_UniId
+FROM istProgram
+WHERE (istProgram.prog_UniId = @Original_prog_UniId)
+GO
+
+CREATE PROCEDURE dbo.istProgramSP_Delete
+(
+    @Original_prog_UniId int
+)
+AS
+UPDATE istProgram SET prog_SysActive = 0 WHERE (prog_UniId = @Original_prog_UniId)
+GO
+
+IF OBJECT_ID('dbo.istProgramCountry') IS NULL
+CREATE TABLE dbo.istProgramCountry (
+    progcountry_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    progcountry_SysActive int NOT NULL DEFAULT (1),
+    progcountry_prog_UniId int,
+    progcountry_country_UniId int
+)
+GO
+
+CREATE PROCEDURE dbo.istProgramCountrySP_Select
+(
+    @progcountry_prog_UniId int = NULL
+)
+AS
+SELECT istProgramCountry.progcountry_UniId, istProgramCountry.progcountry_SysActive, istProgramCountry.progcountry_prog_UniId, istProgramCountry.progcountry_country_UniId, istCountry.country_NameHun
+FROM istProgramCountry LEFT OUTER JOIN istCountry ON istProgramCountry.progcountry_country_UniId = istCountry.country_UniId
+WHERE istProgramCountry.progcountry_SysActive = 1 AND (@progcountry_prog_UniId IS NULL OR istProgramCountry.progcountry_prog_UniId = @progcountry_prog_UniId)
+GO
+
+CREATE PROCEDURE dbo.istProgramCountrySP_Insert
+(
+    @progcountry_SysActive int = NULL,
+    @progcountry_prog_UniId int = NULL,
+    @progcountry_country_UniId int = NULL
+)
+AS
+INSERT INTO istProgramCountry (progcountry_SysActive, progcountry_prog_UniId, progcountry_country_UniId)
+VALUES (ISNULL(@progcountry_SysActive, 1), @progcountry_prog_UniId, @progcountry_country_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istProgramCountry.progcountry_UniId, istProgramCountry.progcountry_SysActive, istProgramCountry.progcountry_prog_UniId, istProgramCountry.progcountry_country_UniId, istCountry.country_NameHun
+FROM istProgramCountry LEFT OUTER JOIN istCountry ON istProgramCountry.progcountry_country_UniId = istCountry.country_UniId
+WHERE (istProgramCountry.progcountry_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istProgramCountrySP_Update
+(
+    @progcountry_SysActive int = NULL,
+    @progcountry_prog_UniId int = NULL,
+    @progcountry_country_UniId int = NULL,
+    @Original_progcountry_UniId int = NULL,
+    @progcountry_UniId int = NULL
+)
+AS
+UPDATE istProgramCountry
+SET progcountry_SysActive = ISNULL(@progcountry_SysActive, 1),
+    progcountry_prog_UniId = @progcountry_prog_UniId,
+    progcountry_country_UniId = @progcountry_country_UniId
+WHERE (progcountry_UniId = @Original_progcountry_UniId);
+SELECT istProgramCountry.progcountry_UniId, istProgramCountry.progcountry_SysActive, istProgramCountry.progcountry_prog_UniId, istProgramCountry.progcountry_country_UniId, istCountry.country_NameHun
+FROM istProgramCountry LEFT OUTER JOIN istCountry ON istProgramCountry.progcountry_country_UniId = istCountry.country_UniId
+WHERE (istProgramCountry.progcountry_UniId = @Original_progcountry_UniId)
+GO
+
+CREATE PROCEDURE dbo.istProgramCountrySP_Delete
+(
+    @Original_progcountry_UniId int
+)
+AS
+UPDATE istProgramCountry SET progcountry_SysActive = 0 WHERE (progcountry_UniId = @Original_progcountry_UniId)
+GO
+
+IF OBJECT_ID('dbo.istProgramPicture') IS NULL
+CREATE TABLE dbo.istProgramPicture (
+    progpic_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    progpic_prog_UniId int,
+    progpic_Url nvarchar(1000)
+)
+GO
+
+CREATE PROCEDURE dbo.istProgramPictureSP_Select
+(
+    @progpic_prog_UniId int = NULL
+)
+AS
+SELECT istProgramPicture.progpic_UniId, istProgramPicture.progpic_prog_UniId, istProgramPicture.progpic_Url
+FROM istProgramPicture
+WHERE (@progpic_prog_UniId IS NULL OR istProgramPicture.progpic_prog_UniId = @progpic_prog_UniId)
+GO
+
+CREATE PROCEDURE dbo.istProgramPictureSP_Insert
+(
+    @progpic_prog_UniId int = NULL,
+    @progpic_Url nvarchar(1000) = NULL
+)
+AS
+INSERT INTO istProgramPicture (progpic_prog_UniId, progpic_Url)
+VALUES (@progpic_prog_UniId, @progpic_Url);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istProgramPicture.progpic_UniId, istProgramPicture.progpic_prog_UniId, istProgramPicture.progpic_Url
+FROM istProgramPicture
+WHERE (istProgramPicture.progpic_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istProgramPictureSP_Update
+(
+    @progpic_prog_UniId int = NULL,
+    @progpic_Url nvarchar(1000) = NULL,
+    @Original_progpic_UniId int = NULL,
+    @progpic_UniId int = NULL
+)
+AS
+UPDATE istProgramPicture
+SET progpic_prog_UniId = @progpic_prog_UniId,
+    progpic_Url = @progpic_Url
+WHERE (progpic_UniId = @Original_progpic_UniId);
+SELECT istProgramPicture.progpic_UniId, istProgramPicture.progpic_prog_UniId, istProgramPicture.progpic_Url
+FROM istProgramPicture
+WHERE (istProgramPicture.progpic_UniId = @Original_progpic_UniId)
+GO
+
+CREATE PROCEDURE dbo.istProgramPictureSP_Delete
+(
+    @Original_progpic_UniId int
+)
+AS
+DELETE FROM istProgramPicture WHERE (progpic_UniId = @Original_progpic_UniId)
+GO
+
+IF OBJECT_ID('dbo.istProgramService') IS NULL
+CREATE TABLE dbo.istProgramService (
+    progserv_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    progserv_SysActive bit NOT NULL DEFAULT (1),
+    progserv_prog_UniId int,
+    progserv_accomroomtype_UniId int,
+    progserv_servtype_UniId int,
+    progserv_realizeservice_TechId int,
+    progserv_client_TechId int,
+    progserv_accom_UniId int,
+    progserv_Required bit,
+    progserv_Name nvarchar(200),
+    progserv_ForeignName nvarchar(200),
+    progserv_Comment nvarchar(500),
+    progserv_B2B bit,
+    progserv_B2C bit,
+    progserv_Insured bit,
+    progserv_Invoiceable bit,
+    progserv_MoreTurn bit,
+    progserv_transgroup_UniId int,
+    progserv_transdirection_UniId int,
+    progserv_supply_UniId int,
+    progserv_Group nvarchar(10),
+    progserv_SubGroup nvarchar(10),
+    progserv_NonGroup nvarchar(10),
+    progserv_headcount_UniId int,
+    progserv_MID int,
+    progserv_ts datetime
+)
+GO
+
+CREATE PROCEDURE dbo.istProgramServiceSP_Select
+(
+    @progserv_prog_UniId int = NULL
+)
+AS
+SELECT istProgramService.progserv_UniId, istProgramService.progserv_SysActive, istProgramService.progserv_prog_UniId, istProgramService.progserv_accomroomtype_UniId, istProgramService.progserv_servtype_UniId, istProgramService.progserv_realizeservice_TechId, istProgramService.progserv_client_TechId, istProgramService.progserv_accom_UniId, istProgramService.progserv_transgroup_UniId, istProgramService.progserv_transdirection_UniId, istProgramService.progserv_supply_UniId, istProgramService.progserv_Required, istProgramService.progserv_Name, istProgramService.progserv_ForeignName, istProgramService.progserv_Comment, istProgramService.progserv_B2B, istProgramService.progserv_B2C, istProgramService.progserv_Insured, istProgramService.progserv_Invoiceable, istProgramService.progserv_MoreTurn, istProgramService.progserv_ts, istProgramService.progserv_Group, istProgramService.progserv_SubGroup, istProgramService.progserv_NonGroup, istProgramService.progserv_headcount_UniId, accom_Name, accom_Code, client_Name, city_Name, istCity.city_UniId, istProgramService.progserv_MID
+FROM istProgramService LEFT OUTER JOIN istAccomodation ON istProgramService.progserv_accom_UniId = istAccomodation.accom_UniId LEFT OUTER JOIN istCity ON istAccomodation.accom_city_UniId = istCity.city_UniId LEFT OUTER JOIN istClient ON istProgramService.progserv_client_TechId = istClient.client_TechId AND istClient.client_SysActive = 1
+WHERE istProgramService.progserv_SysActive = 1 AND (@progserv_prog_UniId IS NULL OR istProgramService.progserv_prog_UniId = @progserv_prog_UniId)
+ORDER BY progserv_Name
+GO
+
+CREATE PROCEDURE dbo.istProgramServiceSP_Insert
+(
+    @progserv_SysActive bit = NULL,
+    @progserv_prog_UniId int = NULL,
+    @progserv_accomroomtype_UniId int = NULL,
+    @progserv_servtype_UniId int = NULL,
+    @progserv_realizeservice_TechId int = NULL,
+    @progserv_client_TechId int = NULL,
+    @progserv_accom_UniId int = NULL,
+    @progserv_Required bit = NULL,
+    @progserv_Name nvarchar(200) = NULL,
+    @progserv_ForeignName nvarchar(200) = NULL,
+    @progserv_Comment nvarchar(500) = NULL,
+    @progserv_B2B bit = NULL,
+    @progserv_B2C bit = NULL,
+    @progserv_Insured bit = NULL,
+    @progserv_Invoiceable bit = NULL,
+    @progserv_MoreTurn bit = NULL,
+    @progserv_transgroup_UniId int = NULL,
+    @progserv_transdirection_UniId int = NULL,
+    @progserv_supply_UniId int = NULL,
+    @progserv_Group nvarchar(10) = NULL,
+    @progserv_SubGroup nvarchar(10) = NULL,
+    @progserv_NonGroup nvarchar(10) = NULL,
+    @progserv_headcount_UniId int = NULL
+)
+AS
+INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_accomroomtype_UniId, progserv_servtype_UniId, progserv_realizeservice_TechId, progserv_client_TechId, progserv_accom_UniId, progserv_Required, progserv_Name, progserv_ForeignName, progserv_Comment, progserv_B2B, progserv_B2C, progserv_Insured, progserv_Invoiceable, progserv_MoreTurn, progserv_transgroup_UniId, progserv_transdirection_UniId, progserv_supply_UniId, progserv_Group, progserv_SubGroup, progserv_NonGroup, progserv_headcount_UniId)
+VALUES (ISNULL(@progserv_SysActive, 1), @progserv_prog_UniId, @progserv_accomroomtype_UniId, @progserv_servtype_UniId, @progserv_realizeservice_TechId, @progserv_client_TechId, @progserv_accom_UniId, @progserv_Required, @progserv_Name, @progserv_ForeignName, @progserv_Comment, @progserv_B2B, @progserv_B2C, @progserv_Insured, @progserv_Invoiceable, @progserv_MoreTurn, @progserv_transgroup_UniId, @progserv_transdirection_UniId, @progserv_supply_UniId, @progserv_Group, @progserv_SubGroup, @progserv_NonGroup, @progserv_headcount_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+UPDATE istProgramService SET progserv_MID = @NewId, progserv_ts = GETDATE() WHERE progserv_UniId = @NewId
+SELECT istProgramService.progserv_UniId, istProgramService.progserv_SysActive, istProgramService.progserv_prog_UniId, istProgramService.progserv_accomroomtype_UniId, istProgramService.progserv_servtype_UniId, istProgramService.progserv_realizeservice_TechId, istProgramService.progserv_client_TechId, istProgramService.progserv_accom_UniId, istProgramService.progserv_transgroup_UniId, istProgramService.progserv_transdirection_UniId, istProgramService.progserv_supply_UniId, istProgramService.progserv_Required, istProgramService.progserv_Name, istProgramService.progserv_ForeignName, istProgramService.progserv_Comment, istProgramService.progserv_B2B, istProgramService.progserv_B2C, istProgramService.progserv_Insured, istProgramService.progserv_Invoiceable, istProgramService.progserv_MoreTurn, istProgramService.progserv_ts, istProgramService.progserv_Group, istProgramService.progserv_SubGroup, istProgramService.progserv_NonGroup, istProgramService.progserv_headcount_UniId, accom_Name, accom_Code, client_Name, city_Name, istCity.city_UniId, istProgramService.progserv_MID
+FROM istProgramService LEFT OUTER JOIN istAccomodation ON istProgramService.progserv_accom_UniId = istAccomodation.accom_UniId LEFT OUTER JOIN istCity ON istAccomodation.accom_city_UniId = istCity.city_UniId LEFT OUTER JOIN istClient ON istProgramService.progserv_client_TechId = istClient.client_TechId AND istClient.client_SysActive = 1
+WHERE (istProgramService.progserv_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istProgramServiceSP_Update
+(
+    @progserv_SysActive bit = NULL,
+    @progserv_prog_UniId int = NULL,
+    @progserv_accomroomtype_UniId int = NULL,
+    @progserv_servtype_UniId int = NULL,
+    @progserv_realizeservice_TechId int = NULL,
+    @progserv_client_TechId int = NULL,
+    @progserv_accom_UniId int = NULL,
+    @progserv_Required bit = NULL,
+    @progserv_Name nvarchar(200) = NULL,
+    @progserv_ForeignName nvarchar(200) = NULL,
+    @progserv_Comment nvarchar(500) = NULL,
+    @progserv_B2B bit = NULL,
+    @progserv_B2C bit = NULL,
+    @progserv_Insured bit = NULL,
+    @progserv_Invoiceable bit = NULL,
+    @progserv_MoreTurn bit = NULL,
+    @progserv_transgroup_UniId int = NULL,
+    @progserv_transdirection_UniId int = NULL,
+    @Original_progserv_UniId int = NULL,
+    @progserv_UniId int = NULL,
+    @progserv_supply_UniId int = NULL,
+    @progserv_Group nvarchar(10) = NULL,
+    @progserv_SubGroup nvarchar(10) = NULL,
+    @progserv_NonGroup nvarchar(10) = NULL,
+    @progserv_headcount_UniId int = NULL,
+    @progserv_MID int = NULL,
+    @updateAll bit = NULL
+)
+AS
+UPDATE istProgramService
+SET progserv_SysActive = ISNULL(@progserv_SysActive, 1),
+    progserv_prog_UniId = @progserv_prog_UniId,
+    progserv_accomroomtype_UniId = @progserv_accomroomtype_UniId,
+    progserv_servtype_UniId = @progserv_servtype_UniId,
+    progserv_realizeservice_TechId = @progserv_realizeservice_TechId,
+    progserv_client_TechId = @progserv_client_TechId,
+    progserv_accom_UniId = @progserv_accom_UniId,
+    progserv_Required = @progserv_Required,
+    progserv_Name = @progserv_Name,
+    progserv_ForeignName = @progserv_ForeignName,
+    progserv_Comment = @progserv_Comment,
+    progserv_B2B = @progserv_B2B,
+    progserv_B2C = @progserv_B2C,
+    progserv_Insured = @progserv_Insured,
+    progserv_Invoiceable = @progserv_Invoiceable,
+    progserv_MoreTurn = @progserv_MoreTurn,
+    progserv_transgroup_UniId = @progserv_transgroup_UniId,
+    progserv_transdirection_UniId = @progserv_transdirection_UniId,
+    progserv_supply_UniId = @progserv_supply_UniId,
+    progserv_Group = @progserv_Group,
+    progserv_SubGroup = @progserv_SubGroup,
+    progserv_NonGroup = @progserv_NonGroup,
+    progserv_headcount_UniId = @progserv_headcount_UniId,
+    progserv_MID = ISNULL(@progserv_MID, @Original_progserv_UniId),
+    progserv_ts = GETDATE()
+WHERE (progserv_UniId = @Original_progserv_UniId);
+-- @updateAll: the same service of the other programmes in the group (progserv_MID) takes the change too
+IF @updateAll = 1 AND @progserv_MID IS NOT NULL
+BEGIN
+UPDATE istProgramService
+SET progserv_accomroomtype_UniId = @progserv_accomroomtype_UniId,
+    progserv_servtype_UniId = @progserv_servtype_UniId,
+    progserv_realizeservice_TechId = @progserv_realizeservice_TechId,
+    progserv_client_TechId = @progserv_client_TechId,
+    progserv_accom_UniId = @progserv_accom_UniId,
+    progserv_Required = @progserv_Required,
+    progserv_Name = @progserv_Name,
+    progserv_ForeignName = @progserv_ForeignName,
+    progserv_Comment = @progserv_Comment,
+    progserv_B2B = @progserv_B2B,
+    progserv_B2C = @progserv_B2C,
+    progserv_Insured = @progserv_Insured,
+    progserv_Invoiceable = @progserv_Invoiceable,
+    progserv_MoreTurn = @progserv_MoreTurn,
+    progserv_transgroup_UniId = @progserv_transgroup_UniId,
+    progserv_transdirection_UniId = @progserv_transdirection_UniId,
+    progserv_supply_UniId = @progserv_supply_UniId,
+    progserv_Group = @progserv_Group,
+    progserv_SubGroup = @progserv_SubGroup,
+    progserv_NonGroup = @progserv_NonGroup,
+    progserv_headcount_UniId = @progserv_headcount_UniId,
+    progserv_ts = GETDATE()
+WHERE progserv_MID = @progserv_MID AND progserv_SysActive = 1 AND progserv_UniId <> @Original_progserv_UniId
+END
+SELECT istProgramService.progserv_UniId, istProgramService.progserv_SysActive, istProgramService.progserv_prog_UniId, istProgramService.progserv_accomroomtype_UniId, istProgramService.progserv_servtype_UniId, istProgramService.progserv_realizeservice_TechId, istProgramService.progserv_client_TechId, istProgramService.progserv_accom_UniId, istProgramService.progserv_transgroup_UniId, istProgramService.progserv_transdirection_UniId, istProgramService.progserv_supply_UniId, istProgramService.progserv_Required, istProgramService.progserv_Name, istProgramService.progserv_ForeignName, istProgramService.progserv_Comment, istProgramService.progserv_B2B, istProgramService.progserv_B2C, istProgramService.progserv_Insured, istProgramService.progserv_Invoiceable, istProgramService.progserv_MoreTurn, istProgramService.progserv_ts, istProgramService.progserv_Group, istProgramService.progserv_SubGroup, istProgramService.progserv_NonGroup, istProgramService.progserv_headcount_UniId, accom_Name, accom_Code, client_Name, city_Name, istCity.city_UniId, istProgramService.progserv_MID
+FROM istProgramService LEFT OUTER JOIN istAccomodation ON istProgramService.progserv_accom_UniId = istAccomodation.accom_UniId LEFT OUTER JOIN istCity ON istAccomodation.accom_city_UniId = istCity.city_UniId LEFT OUTER JOIN istClient ON istProgramService.progserv_client_TechId = istClient.client_TechId AND istClient.client_SysActive = 1
+WHERE (istProgramService.progserv_UniId = @Original_progserv_UniId)
+GO
+
+CREATE PROCEDURE dbo.istProgramServiceSP_Delete
+(
+    @Original_progserv_UniId int,
+    @deleteAll bit = NULL
+)
+AS
+DECLARE @MID int
+SELECT @MID = progserv_MID FROM istProgramService WHERE progserv_UniId = @Original_progserv_UniId
+UPDATE istProgramService SET progserv_SysActive = 0 WHERE (progserv_UniId = @Original_progserv_UniId)
+-- @deleteAll: the whole group goes (the multiplier's copies of the service in the other programmes)
+IF @deleteAll = 1 AND @MID IS NOT NULL
+BEGIN
+UPDATE istProgramService SET progserv_SysActive = 0 WHERE progserv_MID = @MID
+END
+GO
+
+IF OBJECT_ID('dbo.istServicePrice') IS NULL
+CREATE TABLE dbo.istServicePrice (
+    servprice_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    servprice_TechId int,
+    servprice_SysActive bit NOT NULL DEFAULT (1),
+    servprice_brokzonename_UniId int,
+    servprice_progserv_UniId int,
+    servprice_supplycurr_UniId int,
+    servprice_supplyunittype_UniId int,
+    servprice_pricecurr_UniId int,
+    servprice_priceunittype_UniId int,
+    servprice_servrule_UniId int,
+    servprice_SupplyPrice money,
+    servprice_SupplyPriceCurrencyRate money,
+    servprice_PriceGross money,
+    servprice_PriceNet money,
+    servprice_PriceVat money,
+    servprice_Margin money,
+    servprice_MarginPercent money,
+    servprice_Brokerage money,
+    servprice_BrokeragePercent money,
+    servprice_DateFrom datetime,
+    servprice_DateTo datetime,
+    servprice_Gross bit,
+    servprice_Net bit,
+    servprice_MarginPrecentBit bit,
+    servprice_BrokeragePercentBit bit,
+    servprice_B2B bit,
+    servprice_B2C bit,
+    servprice_PricePercent int,
+    servprice_PricePercentBit bit,
+    servprice_Supply bit,
+    servprice_ExtensionFrom int,
+    servprice_ExtensionTo int,
+    servprice_Monday bit,
+    servprice_Tuesday bit,
+    servprice_Wednesday bit,
+    servprice_Thursday bit,
+    servprice_Friday bit,
+    servprice_Saturday bit,
+    servprice_Sunday bit,
+    servprice_Name nvarchar(100),
+    servprice_AgeFrom int,
+    servprice_AgeTo int,
+    servprice_MID int
+)
+GO
+
+CREATE PROCEDURE dbo.istServicePriceSP_Select
+(
+    @servprice_progserv_UniId int = NULL,
+    @DateFilterType int = NULL,
+    @DateFrom datetime = NULL,
+    @DateTo datetime = NULL
+)
+AS
+SELECT istServicePrice.servprice_UniId, istServicePrice.servprice_TechId, istServicePrice.servprice_SysActive, istServicePrice.servprice_brokzonename_UniId, istServicePrice.servprice_progserv_UniId, istServicePrice.servprice_supplycurr_UniId, istServicePrice.servprice_supplyunittype_UniId, istServicePrice.servprice_pricecurr_UniId, istServicePrice.servprice_priceunittype_UniId, istServicePrice.servprice_servrule_UniId, istServicePrice.servprice_SupplyPrice, istServicePrice.servprice_SupplyPriceCurrencyRate, istServicePrice.servprice_PriceGross, istServicePrice.servprice_PriceNet, istServicePrice.servprice_PriceVat, istServicePrice.servprice_Margin, istServicePrice.servprice_MarginPercent, istServicePrice.servprice_Brokerage, istServicePrice.servprice_BrokeragePercent, istServicePrice.servprice_DateFrom, istServicePrice.servprice_DateTo, istServicePrice.servprice_Gross, istServicePrice.servprice_Net, istServicePrice.servprice_MarginPrecentBit, istServicePrice.servprice_BrokeragePercentBit, istServicePrice.servprice_B2B, istServicePrice.servprice_B2C, istServicePrice.servprice_PricePercent, istServicePrice.servprice_PricePercentBit, istServicePrice.servprice_Supply, istServicePrice.servprice_ExtensionFrom, istServicePrice.servprice_ExtensionTo, istServicePrice.servprice_Monday, istServicePrice.servprice_Tuesday, istServicePrice.servprice_Wednesday, istServicePrice.servprice_Thursday, istServicePrice.servprice_Friday, istServicePrice.servprice_Saturday, istServicePrice.servprice_Sunday, servrule_Name, istServicePrice.servprice_Name, istServicePrice.servprice_AgeFrom, istServicePrice.servprice_AgeTo, istServicePrice.servprice_MID
+FROM istServicePrice LEFT OUTER JOIN istServiceRule ON istServicePrice.servprice_servrule_UniId = istServiceRule.servrule_UniId
+WHERE istServicePrice.servprice_SysActive = 1 AND (@servprice_progserv_UniId IS NULL OR istServicePrice.servprice_progserv_UniId = @servprice_progserv_UniId) AND (ISNULL(@DateFilterType, 0) = 0 OR (@DateFilterType = 1 AND istServicePrice.servprice_DateTo >= @DateFrom) OR (@DateFilterType = 2 AND istServicePrice.servprice_DateTo >= @DateFrom AND istServicePrice.servprice_DateFrom <= @DateTo))
+ORDER BY servprice_DateFrom
+GO
+
+CREATE PROCEDURE dbo.istServicePriceSP_Insert
+(
+    @servprice_TechId int = NULL,
+    @servprice_SysActive bit = NULL,
+    @servprice_brokzonename_UniId int = NULL,
+    @servprice_progserv_UniId int = NULL,
+    @servprice_supplycurr_UniId int = NULL,
+    @servprice_supplyunittype_UniId int = NULL,
+    @servprice_pricecurr_UniId int = NULL,
+    @servprice_priceunittype_UniId int = NULL,
+    @servprice_servrule_UniId int = NULL,
+    @servprice_SupplyPrice money = NULL,
+    @servprice_SupplyPriceCurrencyRate money = NULL,
+    @servprice_PriceGross money = NULL,
+    @servprice_PriceNet money = NULL,
+    @servprice_PriceVat money = NULL,
+    @servprice_Margin money = NULL,
+    @servprice_MarginPercent money = NULL,
+    @servprice_Brokerage money = NULL,
+    @servprice_BrokeragePercent money = NULL,
+    @servprice_DateFrom datetime = NULL,
+    @servprice_DateTo datetime = NULL,
+    @servprice_Gross bit = NULL,
+    @servprice_Net bit = NULL,
+    @servprice_MarginPrecentBit bit = NULL,
+    @servprice_BrokeragePercentBit bit = NULL,
+    @servprice_B2B bit = NULL,
+    @servprice_B2C bit = NULL,
+    @servprice_PricePercent int = NULL,
+    @servprice_PricePercentBit bit = NULL,
+    @servprice_Supply bit = NULL,
+    @servprice_ExtensionFrom int = NULL,
+    @servprice_ExtensionTo int = NULL,
+    @servprice_Monday bit = NULL,
+    @servprice_Tuesday bit = NULL,
+    @servprice_Wednesday bit = NULL,
+    @servprice_Thursday bit = NULL,
+    @servprice_Friday bit = NULL,
+    @servprice_Saturday bit = NULL,
+    @servprice_Sunday bit = NULL,
+    @servprice_Name nvarchar(100) = NULL,
+    @servprice_AgeFrom int = NULL,
+    @servprice_AgeTo int = NULL,
+    @gecizes int = NULL
+)
+AS
+INSERT INTO istServicePrice (servprice_TechId, servprice_SysActive, servprice_brokzonename_UniId, servprice_progserv_UniId, servprice_supplycurr_UniId, servprice_supplyunittype_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_servrule_UniId, servprice_SupplyPrice, servprice_SupplyPriceCurrencyRate, servprice_PriceGross, servprice_PriceNet, servprice_PriceVat, servprice_Margin, servprice_MarginPercent, servprice_Brokerage, servprice_BrokeragePercent, servprice_DateFrom, servprice_DateTo, servprice_Gross, servprice_Net, servprice_MarginPrecentBit, servprice_BrokeragePercentBit, servprice_B2B, servprice_B2C, servprice_PricePercent, servprice_PricePercentBit, servprice_Supply, servprice_ExtensionFrom, servprice_ExtensionTo, servprice_Monday, servprice_Tuesday, servprice_Wednesday, servprice_Thursday, servprice_Friday, servprice_Saturday, servprice_Sunday, servprice_Name, servprice_AgeFrom, servprice_AgeTo)
+VALUES (@servprice_TechId, ISNULL(@servprice_SysActive, 1), @servprice_brokzonename_UniId, ISNULL(@gecizes, @servprice_progserv_UniId), @servprice_supplycurr_UniId, @servprice_supplyunittype_UniId, @servprice_pricecurr_UniId, @servprice_priceunittype_UniId, @servprice_servrule_UniId, @servprice_SupplyPrice, @servprice_SupplyPriceCurrencyRate, @servprice_PriceGross, @servprice_PriceNet, @servprice_PriceVat, @servprice_Margin, @servprice_MarginPercent, @servprice_Brokerage, @servprice_BrokeragePercent, @servprice_DateFrom, @servprice_DateTo, @servprice_Gross, @servprice_Net, @servprice_MarginPrecentBit, @servprice_BrokeragePercentBit, @servprice_B2B, @servprice_B2C, @servprice_PricePercent, @servprice_PricePercentBit, @servprice_Supply, @servprice_ExtensionFrom, @servprice_ExtensionTo, @servprice_Monday, @servprice_Tuesday, @servprice_Wednesday, @servprice_Thursday, @servprice_Friday, @servprice_Saturday, @servprice_Sunday, @servprice_Name, @servprice_AgeFrom, @servprice_AgeTo);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istServicePrice.servprice_UniId, istServicePrice.servprice_TechId, istServicePrice.servprice_SysActive, istServicePrice.servprice_brokzonename_UniId, istServicePrice.servprice_progserv_UniId, istServicePrice.servprice_supplycurr_UniId, istServicePrice.servprice_supplyunittype_UniId, istServicePrice.servprice_pricecurr_UniId, istServicePrice.servprice_priceunittype_UniId, istServicePrice.servprice_servrule_UniId, istServicePrice.servprice_SupplyPrice, istServicePrice.servprice_SupplyPriceCurrencyRate, istServicePrice.servprice_PriceGross, istServicePrice.servprice_PriceNet, istServicePrice.servprice_PriceVat, istServicePrice.servprice_Margin, istServicePrice.servprice_MarginPercent, istServicePrice.servprice_Brokerage, istServicePrice.servprice_BrokeragePercent, istServicePrice.servprice_DateFrom, istServicePrice.servprice_DateTo, istServicePrice.servprice_Gross, istServicePrice.servprice_Net, istServicePrice.servprice_MarginPrecentBit, istServicePrice.servprice_BrokeragePercentBit, istServicePrice.servprice_B2B, istServicePrice.servprice_B2C, istServicePrice.servprice_PricePercent, istServicePrice.servprice_PricePercentBit, istServicePrice.servprice_Supply, istServicePrice.servprice_ExtensionFrom, istServicePrice.servprice_ExtensionTo, istServicePrice.servprice_Monday, istServicePrice.servprice_Tuesday, istServicePrice.servprice_Wednesday, istServicePrice.servprice_Thursday, istServicePrice.servprice_Friday, istServicePrice.servprice_Saturday, istServicePrice.servprice_Sunday, servrule_Name, istServicePrice.servprice_Name, istServicePrice.servprice_AgeFrom, istServicePrice.servprice_AgeTo, istServicePrice.servprice_MID
+FROM istServicePrice LEFT OUTER JOIN istServiceRule ON istServicePrice.servprice_servrule_UniId = istServiceRule.servrule_UniId
+WHERE (istServicePrice.servprice_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istServicePriceSP_Update
+(
+    @servprice_TechId int = NULL,
+    @servprice_SysActive bit = NULL,
+    @servprice_brokzonename_UniId int = NULL,
+    @servprice_progserv_UniId int = NULL,
+    @servprice_supplycurr_UniId int = NULL,
+    @servprice_supplyunittype_UniId int = NULL,
+    @servprice_pricecurr_UniId int = NULL,
+    @servprice_priceunittype_UniId int = NULL,
+    @servprice_servrule_UniId int = NULL,
+    @servprice_SupplyPrice money = NULL,
+    @servprice_SupplyPriceCurrencyRate money = NULL,
+    @servprice_PriceGross money = NULL,
+    @servprice_PriceNet money = NULL,
+    @servprice_PriceVat money = NULL,
+    @servprice_Margin money = NULL,
+    @servprice_MarginPercent money = NULL,
+    @servprice_Brokerage money = NULL,
+    @servprice_BrokeragePercent money = NULL,
+    @servprice_DateFrom datetime = NULL,
+    @servprice_DateTo datetime = NULL,
+    @servprice_Gross bit = NULL,
+    @servprice_Net bit = NULL,
+    @servprice_MarginPrecentBit bit = NULL,
+    @servprice_BrokeragePercentBit bit = NULL,
+    @servprice_B2B bit = NULL,
+    @servprice_B2C bit = NULL,
+    @servprice_PricePercent int = NULL,
+    @Original_servprice_UniId int = NULL,
+    @servprice_UniId int = NULL,
+    @servprice_PricePercentBit bit = NULL,
+    @servprice_Supply bit = NULL,
+    @servprice_ExtensionFrom int = NULL,
+    @servprice_ExtensionTo int = NULL,
+    @servprice_Monday bit = NULL,
+    @servprice_Tuesday bit = NULL,
+    @servprice_Wednesday bit = NULL,
+    @servprice_Thursday bit = NULL,
+    @servprice_Friday bit = NULL,
+    @servprice_Saturday bit = NULL,
+    @servprice_Sunday bit = NULL,
+    @servprice_Name nvarchar(100) = NULL,
+    @servprice_AgeFrom int = NULL,
+    @servprice_AgeTo int = NULL,
+    @servprice_MID int = NULL
+)
+AS
+UPDATE istServicePrice
+SET servprice_TechId = @servprice_TechId,
+    servprice_SysActive = ISNULL(@servprice_SysActive, 1),
+    servprice_brokzonename_UniId = @servprice_brokzonename_UniId,
+    servprice_progserv_UniId = @servprice_progserv_UniId,
+    servprice_supplycurr_UniId = @servprice_supplycurr_UniId,
+    servprice_supplyunittype_UniId = @servprice_supplyunittype_UniId,
+    servprice_pricecurr_UniId = @servprice_pricecurr_UniId,
+    servprice_priceunittype_UniId = @servprice_priceunittype_UniId,
+    servprice_servrule_UniId = @servprice_servrule_UniId,
+    servprice_SupplyPrice = @servprice_SupplyPrice,
+    servprice_SupplyPriceCurrencyRate = @servprice_SupplyPriceCurrencyRate,
+    servprice_PriceGross = @servprice_PriceGross,
+    servprice_PriceNet = @servprice_PriceNet,
+    servprice_PriceVat = @servprice_PriceVat,
+    servprice_Margin = @servprice_Margin,
+    servprice_MarginPercent = @servprice_MarginPercent,
+    servprice_Brokerage = @servprice_Brokerage,
+    servprice_BrokeragePercent = @servprice_BrokeragePercent,
+    servprice_DateFrom = @servprice_DateFrom,
+    servprice_DateTo = @servprice_DateTo,
+    servprice_Gross = @servprice_Gross,
+    servprice_Net = @servprice_Net,
+    servprice_MarginPrecentBit = @servprice_MarginPrecentBit,
+    servprice_BrokeragePercentBit = @servprice_BrokeragePercentBit,
+    servprice_B2B = @servprice_B2B,
+    servprice_B2C = @servprice_B2C,
+    servprice_PricePercent = @servprice_PricePercent,
+    servprice_PricePercentBit = @servprice_PricePercentBit,
+    servprice_Supply = @servprice_Supply,
+    servprice_ExtensionFrom = @servprice_ExtensionFrom,
+    servprice_ExtensionTo = @servprice_ExtensionTo,
+    servprice_Monday = @servprice_Monday,
+    servprice_Tuesday = @servprice_Tuesday,
+    servprice_Wednesday = @servprice_Wednesday,
+    servprice_Thursday = @servprice_Thursday,
+    servprice_Friday = @servprice_Friday,
+    servprice_Saturday = @servprice_Saturday,
+    servprice_Sunday = @servprice_Sunday,
+    servprice_Name = @servprice_Name,
+    servprice_AgeFrom = @servprice_AgeFrom,
+    servprice_AgeTo = @servprice_AgeTo,
+    servprice_MID = @servprice_MID
+WHERE (servprice_UniId = @Original_servprice_UniId);
+SELECT istServicePrice.servprice_UniId, istServicePrice.servprice_TechId, istServicePrice.servprice_SysActive, istServicePrice.servprice_brokzonename_UniId, istServicePrice.servprice_progserv_UniId, istServicePrice.servprice_supplycurr_UniId, istServicePrice.servprice_supplyunittype_UniId, istServicePrice.servprice_pricecurr_UniId, istServicePrice.servprice_priceunittype_UniId, istServicePrice.servprice_servrule_UniId, istServicePrice.servprice_SupplyPrice, istServicePrice.servprice_SupplyPriceCurrencyRate, istServicePrice.servprice_PriceGross, istServicePrice.servprice_PriceNet, istServicePrice.servprice_PriceVat, istServicePrice.servprice_Margin, istServicePrice.servprice_MarginPercent, istServicePrice.servprice_Brokerage, istServicePrice.servprice_BrokeragePercent, istServicePrice.servprice_DateFrom, istServicePrice.servprice_DateTo, istServicePrice.servprice_Gross, istServicePrice.servprice_Net, istServicePrice.servprice_MarginPrecentBit, istServicePrice.servprice_BrokeragePercentBit, istServicePrice.servprice_B2B, istServicePrice.servprice_B2C, istServicePrice.servprice_PricePercent, istServicePrice.servprice_PricePercentBit, istServicePrice.servprice_Supply, istServicePrice.servprice_ExtensionFrom, istServicePrice.servprice_ExtensionTo, istServicePrice.servprice_Monday, istServicePrice.servprice_Tuesday, istServicePrice.servprice_Wednesday, istServicePrice.servprice_Thursday, istServicePrice.servprice_Friday, istServicePrice.servprice_Saturday, istServicePrice.servprice_Sunday, servrule_Name, istServicePrice.servprice_Name, istServicePrice.servprice_AgeFrom, istServicePrice.servprice_AgeTo, istServicePrice.servprice_MID
+FROM istServicePrice LEFT OUTER JOIN istServiceRule ON istServicePrice.servprice_servrule_UniId = istServiceRule.servrule_UniId
+WHERE (istServicePrice.servprice_UniId = @Original_servprice_UniId)
+GO
+
+CREATE PROCEDURE dbo.istServicePriceSP_Delete
+(
+    @Original_servprice_UniId int
+)
+AS
+UPDATE istServicePrice SET servprice_SysActive = 0 WHERE (servprice_UniId = @Original_servprice_UniId)
+GO
+
+
+-- Services and prices of a programme (daldelorProgramService): the service types a programme type
+-- offers, boards, price rules, units and transport directions.
+
+IF OBJECT_ID('dbo.istServiceType') IS NULL
+CREATE TABLE dbo.istServiceType (
+    servtype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    servtype_SysActive bit NOT NULL DEFAULT (1),
+    servtype_Name nvarchar(50),
+    servtype_Supplier bit NOT NULL DEFAULT (0),
+    servtype_Accomodation bit NOT NULL DEFAULT (0),
+    servtype_RoomType bit NOT NULL DEFAULT (0),
+    servtype_Supply bit NOT NULL DEFAULT (0),
+    servtype_Transport bit NOT NULL DEFAULT (0),
+    servtype_HeadCount bit NOT NULL DEFAULT (0),
+    servtype_Invoiceable bit NOT NULL DEFAULT (0),
+    servtype_StornoInsurance bit NOT NULL DEFAULT (0)
+)
+GO
+
+IF OBJECT_ID('dbo.istProgramServiceType') IS NULL
+CREATE TABLE dbo.istProgramServiceType (
+    progservtype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    progservtype_SysActive bit NOT NULL DEFAULT (1),
+    progservtype_progtype_UniId int,
+    progservtype_servtype_UniId int
+)
+GO
+
+IF OBJECT_ID('dbo.istSupply') IS NULL
+CREATE TABLE dbo.istSupply (
+    supply_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    supply_SysActive bit NOT NULL DEFAULT (1),
+    supply_NameHun nvarchar(50)
+)
+GO
+
+IF OBJECT_ID('dbo.istServiceRule') IS NULL
+CREATE TABLE dbo.istServiceRule (
+    servrule_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    servrule_SysActive bit NOT NULL DEFAULT (1),
+    servrule_Name nvarchar(100),
+    servrule_Day bit NOT NULL DEFAULT (0),
+    servrule_WeekDays bit NOT NULL DEFAULT (0),
+    servrule_servruletype_UniId int,
+    servrule_Age bit NOT NULL DEFAULT (0),
+    servrule_ExtraBed bit NOT NULL DEFAULT (0),
+    servrule_MainBed bit NOT NULL DEFAULT (0)
+)
+GO
+
+IF OBJECT_ID('dbo.istUnitType') IS NULL
+CREATE TABLE dbo.istUnitType (
+    unittype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    unittype_SysActive bit NOT NULL DEFAULT (1),
+    unittype_Name nvarchar(50),
+    unittype_Person bit NOT NULL DEFAULT (0),
+    unittype_Unit bit NOT NULL DEFAULT (0)
+)
+GO
+
+IF OBJECT_ID('dbo.istTransportDirection') IS NULL
+CREATE TABLE dbo.istTransportDirection (
+    transdirection_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    transdirection_SysActive bit NOT NULL DEFAULT (1),
+    transdirection_Name nvarchar(50)
+)
+GO
+
+
+-- The multiplier (daldelorProgramServiceMultiplier) copies a service with its prices to another
+-- programme: @set is the SET list the copy takes (e.g. "progserv_ts=GETDATE(), progserv_prog_UniId=42");
+-- the copy stays in the original's group (progserv_MID).
+CREATE PROCEDURE dbo.istProgramServiceSP_Duplicate
+(
+    @progserv_Original_UniId int,
+    @set nvarchar(4000)
+)
+AS
+INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_accomroomtype_UniId, progserv_servtype_UniId, progserv_realizeservice_TechId, progserv_client_TechId, progserv_accom_UniId, progserv_Required, progserv_Name, progserv_ForeignName, progserv_Comment, progserv_B2B, progserv_B2C, progserv_Insured, progserv_Invoiceable, progserv_MoreTurn, progserv_transgroup_UniId, progserv_transdirection_UniId, progserv_supply_UniId, progserv_Group, progserv_SubGroup, progserv_NonGroup, progserv_headcount_UniId, progserv_MID)
+SELECT progserv_SysActive, progserv_prog_UniId, progserv_accomroomtype_UniId, progserv_servtype_UniId, progserv_realizeservice_TechId, progserv_client_TechId, progserv_accom_UniId, progserv_Required, progserv_Name, progserv_ForeignName, progserv_Comment, progserv_B2B, progserv_B2C, progserv_Insured, progserv_Invoiceable, progserv_MoreTurn, progserv_transgroup_UniId, progserv_transdirection_UniId, progserv_supply_UniId, progserv_Group, progserv_SubGroup, progserv_NonGroup, progserv_headcount_UniId, ISNULL(progserv_MID, progserv_UniId)
+FROM istProgramService
+WHERE progserv_UniId = @progserv_Original_UniId;
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+DECLARE @sql nvarchar(4000)
+SET @sql = 'UPDATE istProgramService SET ' + @set + ' WHERE progserv_UniId = ' + CAST(@NewId AS nvarchar(10))
+EXEC (@sql)
+INSERT INTO istServicePrice (servprice_TechId, servprice_SysActive, servprice_brokzonename_UniId, servprice_progserv_UniId, servprice_supplycurr_UniId, servprice_supplyunittype_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_servrule_UniId, servprice_SupplyPrice, servprice_SupplyPriceCurrencyRate, servprice_PriceGross, servprice_PriceNet, servprice_PriceVat, servprice_Margin, servprice_MarginPercent, servprice_Brokerage, servprice_BrokeragePercent, servprice_DateFrom, servprice_DateTo, servprice_Gross, servprice_Net, servprice_MarginPrecentBit, servprice_BrokeragePercentBit, servprice_B2B, servprice_B2C, servprice_PricePercent, servprice_PricePercentBit, servprice_Supply, servprice_ExtensionFrom, servprice_ExtensionTo, servprice_Monday, servprice_Tuesday, servprice_Wednesday, servprice_Thursday, servprice_Friday, servprice_Saturday, servprice_Sunday, servprice_Name, servprice_AgeFrom, servprice_AgeTo, servprice_MID)
+SELECT servprice_TechId, servprice_SysActive, servprice_brokzonename_UniId, @NewId, servprice_supplycurr_UniId, servprice_supplyunittype_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_servrule_UniId, servprice_SupplyPrice, servprice_SupplyPriceCurrencyRate, servprice_PriceGross, servprice_PriceNet, servprice_PriceVat, servprice_Margin, servprice_MarginPercent, servprice_Brokerage, servprice_BrokeragePercent, servprice_DateFrom, servprice_DateTo, servprice_Gross, servprice_Net, servprice_MarginPrecentBit, servprice_BrokeragePercentBit, servprice_B2B, servprice_B2C, servprice_PricePercent, servprice_PricePercentBit, servprice_Supply, servprice_ExtensionFrom, servprice_ExtensionTo, servprice_Monday, servprice_Tuesday, servprice_Wednesday, servprice_Thursday, servprice_Friday, servprice_Saturday, servprice_Sunday, servprice_Name, servprice_AgeFrom, servprice_AgeTo, servprice_MID
+FROM istServicePrice
+WHERE servprice_progserv_UniId = @progserv_Original_UniId AND servprice_SysActive = 1
+GO
+
+
+IF OBJECT_ID('dbo.istAccomodationCont') IS NULL
+CREATE TABLE dbo.istAccomodationCont (
+    accomcont_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    accomcont_SysActive bit NOT NULL DEFAULT (1),
+    accomcont_AccomRoomType_UniId int,
+    accomcont_Amount int,
+    accomcont_Booked int,
+    accomcont_Guarantee bit,
+    accomcont_Date datetime,
+    accomcont_DateGuarantee datetime,
+    accomcont_Active bit,
+    accomcont_Request int,
+    accomcont_Requested int,
+    accomcont_Deleted int,
+    accomcont_GaveBack int,
+    accomcont_IsRequest bit,
+    accomcont_IsCont bit,
+    accomcont_B2B int,
+    accomcont_B2C int,
+    accomcont_ts timestamp
+)
+GO
+
+CREATE PROCEDURE dbo.istAccomodationContSP_Select
+(
+    @accomroomtype_accom_UniId int = NULL,
+    @DateFilterType int = NULL,
+    @DateFrom datetime = NULL,
+    @DateTo datetime = NULL
+)
+AS
+SELECT istAccomodationCont.accomcont_UniId, istAccomodationCont.accomcont_SysActive, istAccomodationCont.accomcont_AccomRoomType_UniId, istAccomodationCont.accomcont_Amount, istAccomodationCont.accomcont_Booked, istAccomodationCont.accomcont_Guarantee, istAccomodationCont.accomcont_Active, istAccomodationCont.accomcont_Date, istAccomodationCont.accomcont_DateGuarantee, istAccomodationCont.accomcont_Request, istAccomodationCont.accomcont_Requested, istAccomodationCont.accomcont_Deleted, istAccomodationCont.accomcont_GaveBack, istAccomodationCont.accomcont_IsCont, istAccomodationCont.accomcont_IsRequest, istAccomodationCont.accomcont_ts, istAccomodationCont.accomcont_B2B, istAccomodationCont.accomcont_B2C, istAccomodationCont.accomcont_Amount - ISNULL(istAccomodationCont.accomcont_Booked, 0) AS accomcont_Free
+FROM istAccomodationCont INNER JOIN istAccomRoomType ON istAccomodationCont.accomcont_AccomRoomType_UniId = istAccomRoomType.accomroomtype_UniId
+WHERE istAccomodationCont.accomcont_SysActive = 1 AND istAccomRoomType.accomroomtype_Accom_UniId = @accomroomtype_accom_UniId AND (ISNULL(@DateFilterType, 0) = 0 OR (@DateFilterType = 1 AND istAccomodationCont.accomcont_Date >= @DateFrom) OR (@DateFilterType = 2 AND istAccomodationCont.accomcont_Date >= @DateFrom AND istAccomodationCont.accomcont_Date <= @DateTo))
+ORDER BY accomcont_Date
+GO
+
+CREATE PROCEDURE dbo.istAccomodationContSP_Insert
+(
+    @accomcont_SysActive bit = NULL,
+    @accomcont_AccomRoomType_UniId int = NULL,
+    @accomcont_Amount int = NULL,
+    @accomcont_Booked int = NULL,
+    @accomcont_Guarantee bit = NULL,
+    @accomcont_Date datetime = NULL,
+    @accomcont_DateGuarantee datetime = NULL,
+    @accomcont_Active bit = NULL,
+    @accomcont_Request int = NULL,
+    @accomcont_Requested int = NULL,
+    @accomcont_Deleted int = NULL,
+    @accomcont_GaveBack int = NULL,
+    @accomcont_IsRequest bit = NULL,
+    @accomcont_IsCont bit = NULL,
+    @accomcont_B2B int = NULL,
+    @accomcont_B2C int = NULL
+)
+AS
+INSERT INTO istAccomodationCont (accomcont_SysActive, accomcont_AccomRoomType_UniId, accomcont_Amount, accomcont_Booked, accomcont_Guarantee, accomcont_Date, accomcont_DateGuarantee, accomcont_Active, accomcont_Request, accomcont_Requested, accomcont_Deleted, accomcont_GaveBack, accomcont_IsRequest, accomcont_IsCont, accomcont_B2B, accomcont_B2C)
+VALUES (ISNULL(@accomcont_SysActive, 1), @accomcont_AccomRoomType_UniId, @accomcont_Amount, @accomcont_Booked, @accomcont_Guarantee, @accomcont_Date, @accomcont_DateGuarantee, @accomcont_Active, @accomcont_Request, @accomcont_Requested, @accomcont_Deleted, @accomcont_GaveBack, @accomcont_IsRequest, @accomcont_IsCont, @accomcont_B2B, @accomcont_B2C);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istAccomodationCont.accomcont_UniId, istAccomodationCont.accomcont_SysActive, istAccomodationCont.accomcont_AccomRoomType_UniId, istAccomodationCont.accomcont_Amount, istAccomodationCont.accomcont_Booked, istAccomodationCont.accomcont_Guarantee, istAccomodationCont.accomcont_Active, istAccomodationCont.accomcont_Date, istAccomodationCont.accomcont_DateGuarantee, istAccomodationCont.accomcont_Request, istAccomodationCont.accomcont_Requested, istAccomodationCont.accomcont_Deleted, istAccomodationCont.accomcont_GaveBack, istAccomodationCont.accomcont_IsCont, istAccomodationCont.accomcont_IsRequest, istAccomodationCont.accomcont_ts, istAccomodationCont.accomcont_B2B, istAccomodationCont.accomcont_B2C, istAccomodationCont.accomcont_Amount - ISNULL(istAccomodationCont.accomcont_Booked, 0) AS accomcont_Free
+FROM istAccomodationCont INNER JOIN istAccomRoomType ON istAccomodationCont.accomcont_AccomRoomType_UniId = istAccomRoomType.accomroomtype_UniId
+WHERE (istAccomodationCont.accomcont_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istAccomodationContSP_Update
+(
+    @accomcont_SysActive bit = NULL,
+    @accomcont_AccomRoomType_UniId int = NULL,
+    @accomcont_Amount int = NULL,
+    @accomcont_Booked int = NULL,
+    @accomcont_Guarantee bit = NULL,
+    @accomcont_Date datetime = NULL,
+    @accomcont_DateGuarantee datetime = NULL,
+    @Original_accomcont_UniId int = NULL,
+    @accomcont_UniId int = NULL,
+    @accomcont_Active bit = NULL,
+    @accomcont_Request int = NULL,
+    @accomcont_Requested int = NULL,
+    @accomcont_Deleted int = NULL,
+    @accomcont_GaveBack int = NULL,
+    @accomcont_IsRequest bit = NULL,
+    @accomcont_IsCont bit = NULL,
+    @accomcont_B2B int = NULL,
+    @accomcont_B2C int = NULL
+)
+AS
+UPDATE istAccomodationCont
+SET accomcont_SysActive = ISNULL(@accomcont_SysActive, 1),
+    accomcont_AccomRoomType_UniId = @accomcont_AccomRoomType_UniId,
+    accomcont_Amount = @accomcont_Amount,
+    accomcont_Booked = @accomcont_Booked,
+    accomcont_Guarantee = @accomcont_Guarantee,
+    accomcont_Date = @accomcont_Date,
+    accomcont_DateGuarantee = @accomcont_DateGuarantee,
+    accomcont_Active = @accomcont_Active,
+    accomcont_Request = @accomcont_Request,
+    accomcont_Requested = @accomcont_Requested,
+    accomcont_Deleted = @accomcont_Deleted,
+    accomcont_GaveBack = @accomcont_GaveBack,
+    accomcont_IsRequest = @accomcont_IsRequest,
+    accomcont_IsCont = @accomcont_IsCont,
+    accomcont_B2B = @accomcont_B2B,
+    accomcont_B2C = @accomcont_B2C
+WHERE (accomcont_UniId = @Original_accomcont_UniId);
+SELECT istAccomodationCont.accomcont_UniId, istAccomodationCont.accomcont_SysActive, istAccomodationCont.accomcont_AccomRoomType_UniId, istAccomodationCont.accomcont_Amount, istAccomodationCont.accomcont_Booked, istAccomodationCont.accomcont_Guarantee, istAccomodationCont.accomcont_Active, istAccomodationCont.accomcont_Date, istAccomodationCont.accomcont_DateGuarantee, istAccomodationCont.accomcont_Request, istAccomodationCont.accomcont_Requested, istAccomodationCont.accomcont_Deleted, istAccomodationCont.accomcont_GaveBack, istAccomodationCont.accomcont_IsCont, istAccomodationCont.accomcont_IsRequest, istAccomodationCont.accomcont_ts, istAccomodationCont.accomcont_B2B, istAccomodationCont.accomcont_B2C, istAccomodationCont.accomcont_Amount - ISNULL(istAccomodationCont.accomcont_Booked, 0) AS accomcont_Free
+FROM istAccomodationCont INNER JOIN istAccomRoomType ON istAccomodationCont.accomcont_AccomRoomType_UniId = istAccomRoomType.accomroomtype_UniId
+WHERE (istAccomodationCont.accomcont_UniId = @Original_accomcont_UniId)
+GO
+
+CREATE PROCEDURE dbo.istAccomodationContSP_Delete
+(
+    @Original_accomcont_UniId int
+)
+AS
+UPDATE istAccomodationCont SET accomcont_SysActive = 0 WHERE (accomcont_UniId = @Original_accomcont_UniId)
+GO
+
+
+-- Head-count contingents (daldelorHeadCount): the periods of a programme's head-count contingent, each
+-- with the places it holds and those booked (the service picker and the seating read them).
+
+IF OBJECT_ID('dbo.istHeadCountCont') IS NULL
+CREATE TABLE dbo.istHeadCountCont (
+    headcont_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    headcont_SysActive bit NOT NULL DEFAULT (1),
+    headcont_headcount_UniId int,
+    headcont_DateFrom datetime,
+    headcont_DateTo datetime,
+    headcont_Headcount int,
+    headcont_Booked int NOT NULL DEFAULT (0),
+    headcont_bustype_UniId int
+)
+GO
+
+CREATE PROCEDURE dbo.istHeadCountContSP_Select
+(
+    @headcont_headcount_UniId int = NULL
+)
+AS
+SELECT istHeadCountCont.headcont_UniId, istHeadCountCont.headcont_SysActive, istHeadCountCont.headcont_headcount_UniId, istHeadCountCont.headcont_DateFrom, istHeadCountCont.headcont_DateTo, istHeadCountCont.headcont_Headcount, istHeadCountCont.headcont_Booked, istHeadCountCont.headcont_bustype_UniId
+FROM istHeadCountCont
+WHERE istHeadCountCont.headcont_SysActive = 1 AND (@headcont_headcount_UniId IS NULL OR istHeadCountCont.headcont_headcount_UniId = @headcont_headcount_UniId)
+ORDER BY headcont_DateFrom
+GO
+
+CREATE PROCEDURE dbo.istHeadCountContSP_Insert
+(
+    @headcont_SysActive bit = NULL,
+    @headcont_headcount_UniId int = NULL,
+    @headcont_DateFrom datetime = NULL,
+    @headcont_DateTo datetime = NULL,
+    @headcont_Headcount int = NULL,
+    @headcont_Booked int = NULL,
+    @headcont_bustype_UniId int = NULL
+)
+AS
+INSERT INTO istHeadCountCont (headcont_SysActive, headcont_headcount_UniId, headcont_DateFrom, headcont_DateTo, headcont_Headcount, headcont_Booked, headcont_bustype_UniId)
+VALUES (ISNULL(@headcont_SysActive, 1), @headcont_headcount_UniId, @headcont_DateFrom, @headcont_DateTo, @headcont_Headcount, ISNULL(@headcont_Booked, 0), @headcont_bustype_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istHeadCountCont.headcont_UniId, istHeadCountCont.headcont_SysActive, istHeadCountCont.headcont_headcount_UniId, istHeadCountCont.headcont_DateFrom, istHeadCountCont.headcont_DateTo, istHeadCountCont.headcont_Headcount, istHeadCountCont.headcont_Booked, istHeadCountCont.headcont_bustype_UniId
+FROM istHeadCountCont
+WHERE (istHeadCountCont.headcont_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istHeadCountContSP_Update
+(
+    @headcont_SysActive bit = NULL,
+    @headcont_headcount_UniId int = NULL,
+    @headcont_DateFrom datetime = NULL,
+    @headcont_DateTo datetime = NULL,
+    @headcont_Headcount int = NULL,
+    @headcont_Booked int = NULL,
+    @headcont_bustype_UniId int = NULL,
+    @Original_headcont_UniId int,
+    @headcont_UniId int = NULL
+)
+AS
+UPDATE istHeadCountCont
+SET headcont_SysActive = ISNULL(@headcont_SysActive, 1),
+    headcont_headcount_UniId = @headcont_headcount_UniId,
+    headcont_DateFrom = @headcont_DateFrom,
+    headcont_DateTo = @headcont_DateTo,
+    headcont_Headcount = @headcont_Headcount,
+    headcont_Booked = ISNULL(@headcont_Booked, 0),
+    headcont_bustype_UniId = @headcont_bustype_UniId
+WHERE (headcont_UniId = @Original_headcont_UniId);
+SELECT istHeadCountCont.headcont_UniId, istHeadCountCont.headcont_SysActive, istHeadCountCont.headcont_headcount_UniId, istHeadCountCont.headcont_DateFrom, istHeadCountCont.headcont_DateTo, istHeadCountCont.headcont_Headcount, istHeadCountCont.headcont_Booked, istHeadCountCont.headcont_bustype_UniId
+FROM istHeadCountCont
+WHERE (istHeadCountCont.headcont_UniId = @Original_headcont_UniId)
+GO
+
+CREATE PROCEDURE dbo.istHeadCountContSP_Delete
+(
+    @Original_headcont_UniId int
+)
+AS
+UPDATE istHeadCountCont SET headcont_SysActive = 0 WHERE (headcont_UniId = @Original_headcont_UniId)
+GO
+
+-- Reference data the reservation screens list and the code names by id: programme languages and types,
+-- the service types each programme type offers (6: the custom service with its own check,
+-- daldelorProgramService.2.vb:241), boards, price rules (1: the base price the reservation counts by
+-- person), units and transport directions.
+INSERT INTO istLanguage (lang_Name) VALUES ('magyar')
+INSERT INTO istLanguage (lang_Name) VALUES ('német')
+INSERT INTO istLanguage (lang_Name) VALUES ('angol')
+INSERT INTO istProgramType (progtype_Name) VALUES ('Üdülés')
+INSERT INTO istProgramType (progtype_Name) VALUES ('Körutazás')
+INSERT INTO istServiceType (servtype_Name, servtype_Supplier, servtype_Accomodation, servtype_RoomType, servtype_Supply, servtype_Invoiceable, servtype_StornoInsurance) VALUES ('Szállás', 1, 1, 1, 1, 1, 1)
+INSERT INTO istServiceType (servtype_Name, servtype_Transport, servtype_Invoiceable, servtype_StornoInsurance) VALUES ('Utazás', 1, 1, 1)
+INSERT INTO istServiceType (servtype_Name, servtype_Supplier, servtype_Invoiceable) VALUES ('Program', 1, 1)
+INSERT INTO istServiceType (servtype_Name, servtype_Invoiceable) VALUES ('Biztosítás', 1)
+INSERT INTO istServiceType (servtype_Name, servtype_HeadCount, servtype_Invoiceable) VALUES ('Létszám kontingens', 1, 1)
+INSERT INTO istServiceType (servtype_Name, servtype_Invoiceable) VALUES ('Egyedi', 1)
+INSERT INTO istProgramServiceType (progservtype_progtype_UniId, progservtype_servtype_UniId) SELECT progtype_UniId, servtype_UniId FROM istProgramType, istServiceType
+INSERT INTO istSupply (supply_NameHun) VALUES ('Ellátás nélkül')
+INSERT INTO istSupply (supply_NameHun) VALUES ('Reggeli')
+INSERT INTO istSupply (supply_NameHun) VALUES ('Félpanzió')
+INSERT INTO istSupply (supply_NameHun) VALUES ('Teljes ellátás')
+INSERT INTO istServiceRule (servrule_Name, servrule_servruletype_UniId, servrule_MainBed) VALUES ('Alapár', 5, 1)
+INSERT INTO istServiceRule (servrule_Name, servrule_servruletype_UniId, servrule_Age, servrule_ExtraBed) VALUES ('Gyermek pótágyon', 2, 1, 1)
+INSERT INTO istServiceRule (servrule_Name, servrule_servruletype_UniId, servrule_Day, servrule_WeekDays) VALUES ('Hosszabbítás', 1, 1, 1)
+INSERT INTO istUnitType (unittype_Name, unittype_Person) VALUES ('fő', 1)
+INSERT INTO istUnitType (unittype_Name, unittype_Unit) VALUES ('szoba', 1)
+INSERT INTO istUnitType (unittype_Name) VALUES ('éj')
+INSERT INTO istTransportDirection (transdirection_Name) VALUES ('Oda')
+INSERT INTO istTransportDirection (transdirection_Name) VALUES ('Vissza')
+INSERT INTO istTransportDirection (transdirection_Name) VALUES ('Oda-vissza')
 GO
