@@ -197,7 +197,7 @@ AS
 SELECT istPassengerRequiredField.passreqfield_UniId, istPassengerRequiredField.passreqfield_SysActive, istPassengerRequiredField.passreqfield_Name, istPassengerRequiredField.passreqfield_Value
 FROM istPassengerRequiredField
 WHERE istPassengerRequiredField.passreqfield_SysActive = 1
-ORDER BY passreqfield_Name
+ORDER BY passreqfield_UniId
 GO
 
 CREATE PROCEDURE dbo.istPassengerRequiredFieldSP_Insert
@@ -259,7 +259,7 @@ AS
 SELECT istClientRequiredField.clientreqfield_UniId, istClientRequiredField.clientreqfield_SysActive, istClientRequiredField.clientreqfield_Name, istClientRequiredField.clientreqfield_Value
 FROM istClientRequiredField
 WHERE istClientRequiredField.clientreqfield_SysActive = 1
-ORDER BY clientreqfield_Name
+ORDER BY clientreqfield_UniId
 GO
 
 CREATE PROCEDURE dbo.istClientRequiredFieldSP_Insert
@@ -2707,8 +2707,10 @@ CREATE TABLE dbo.istServiceType (
     servtype_Supply bit NOT NULL DEFAULT (0),
     servtype_Transport bit NOT NULL DEFAULT (0),
     servtype_HeadCount bit NOT NULL DEFAULT (0),
+    servtype_StornoInsurance bit NOT NULL DEFAULT (0),
     servtype_Invoiceable bit NOT NULL DEFAULT (0),
-    servtype_StornoInsurance bit NOT NULL DEFAULT (0)
+    servtype_Order int NOT NULL DEFAULT (0),
+    servtype_ForeignName nvarchar(50)
 )
 GO
 
@@ -3018,4 +3020,101 @@ INSERT INTO istUnitType (unittype_Name) VALUES ('éj')
 INSERT INTO istTransportDirection (transdirection_Name) VALUES ('Oda')
 INSERT INTO istTransportDirection (transdirection_Name) VALUES ('Vissza')
 INSERT INTO istTransportDirection (transdirection_Name) VALUES ('Oda-vissza')
+GO
+
+-- Reference data the master-data screens list and pick from (issue: nothing could be chosen): catalog,
+-- transport, bus, accommodation, room and attribute types, the geography with airports and airlines, the
+-- required passenger and partner fields in the order the passenger and partner screens check them by
+-- position (daldelorPassenger.3.vb:139, daldelorClient.5.vb:210) and the position-number parts the
+-- reservation search builds the number from (daldelorReservationSearch.4.vb:366).
+INSERT INTO istCatalogType (cattype_Name) VALUES ('Nyári')
+INSERT INTO istCatalogType (cattype_Name) VALUES ('Téli')
+INSERT INTO istCatalogType (cattype_Name) VALUES ('Egész éves')
+INSERT INTO istTransportType (transtype_Name, transtype_Severally) VALUES ('Autóbusz', 0)
+INSERT INTO istTransportType (transtype_Name, transtype_Severally) VALUES ('Repülőgép', 1)
+INSERT INTO istTransportType (transtype_Name, transtype_Severally) VALUES ('Vonat', 0)
+INSERT INTO istBusType (bustype_Name, bustype_MaxSpace, bustype_UpperDeck, bustype_Rows, bustype_Cols) VALUES ('49 személyes autóbusz', 49, 0, 13, 4)
+INSERT INTO istAccomType (acctype_Name) VALUES ('Szálloda')
+INSERT INTO istAccomType (acctype_Name) VALUES ('Apartman')
+INSERT INTO istAccomType (acctype_Name) VALUES ('Panzió')
+INSERT INTO istAccomCategory (acccat_Name) VALUES ('2*')
+INSERT INTO istAccomCategory (acccat_Name) VALUES ('3*')
+INSERT INTO istAccomCategory (acccat_Name) VALUES ('4*')
+INSERT INTO istAccomCategory (acccat_Name) VALUES ('5*')
+INSERT INTO istRoomType (roomtype_Name, roomtype_Code, roomtype_Bed) VALUES ('Egyágyas szoba', 'SGL', 1)
+INSERT INTO istRoomType (roomtype_Name, roomtype_Code, roomtype_Bed) VALUES ('Kétágyas szoba', 'DBL', 2)
+INSERT INTO istRoomType (roomtype_Name, roomtype_Code, roomtype_Bed) VALUES ('Háromágyas szoba', 'TRP', 3)
+INSERT INTO istAccomAttributeType (accomattype_Name) VALUES ('Medence')
+INSERT INTO istAccomAttributeType (accomattype_Name) VALUES ('Légkondicionálás')
+INSERT INTO istAccomAttributeType (accomattype_Name) VALUES ('Tengerparti')
+INSERT INTO istContinent (cont_Name) VALUES ('Európa')
+INSERT INTO istContinent (cont_Name) VALUES ('Ázsia')
+INSERT INTO istContinent (cont_Name) VALUES ('Afrika')
+INSERT INTO istContinent (cont_Name) VALUES ('Amerika')
+INSERT INTO istContinent (cont_Name) VALUES ('Ausztrália')
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Magyarország', 1, 1, '36', 1, 'HU', 1)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Ausztria', 1, 1, '43', 0, 'AT', 2)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Horvátország', 1, 1, '385', 0, 'HR', 2)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Olaszország', 1, 1, '39', 0, 'IT', 2)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Görögország', 1, 1, '30', 0, 'GR', 2)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Törökország', 2, 0, '90', 0, 'TR', 3)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Egyiptom', 3, 0, '20', 0, 'EG', 3)
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Közép-Magyarország', 1, 'KM')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Balaton', 1, 'BAL')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Bécs és környéke', 2, 'W')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Dalmácia', 3, 'DAL')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Toszkána', 4, 'TOS')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Kréta', 5, 'KRE')
+INSERT INTO istCountyHUN (countyhun_Name) VALUES ('Budapest')
+INSERT INTO istCountyHUN (countyhun_Name) VALUES ('Somogy')
+INSERT INTO istCountyHUN (countyhun_Name) VALUES ('Hajdú-Bihar')
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Budapest', 1, 'BUD', '1051', 1, 1)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Siófok', 1, NULL, '8600', 2, 2)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Debrecen', 1, 'DEB', '4024', 3, NULL)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Bécs', 0, 'VIE', NULL, NULL, 3)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Split', 0, 'SPU', NULL, NULL, 4)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Firenze', 0, 'FLR', NULL, NULL, 5)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Heraklion', 0, 'HER', NULL, NULL, 6)
+INSERT INTO istAirport (airport_city_UniId, airport_Name, airport_Code, airport_Important) VALUES (1, 'Budapest Liszt Ferenc', 'BUD', 1)
+INSERT INTO istAirport (airport_city_UniId, airport_Name, airport_Code, airport_Important) VALUES (4, 'Wien-Schwechat', 'VIE', 1)
+INSERT INTO istAirport (airport_city_UniId, airport_Name, airport_Code, airport_Important) VALUES (5, 'Split', 'SPU', 0)
+INSERT INTO istAirport (airport_city_UniId, airport_Name, airport_Code, airport_Important) VALUES (7, 'Heraklion', 'HER', 0)
+INSERT INTO istAirline (airline_Name, airline_BSPCode, airline_QUALARACode, airline_Important) VALUES ('Wizz Air', 'W6', 'W6', 1)
+INSERT INTO istAirline (airline_Name, airline_BSPCode, airline_QUALARACode, airline_Important) VALUES ('Ryanair', 'FR', 'FR', 1)
+INSERT INTO istAirline (airline_Name, airline_BSPCode, airline_QUALARACode, airline_Important) VALUES ('Lufthansa', '220', 'LH', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Név', 1)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Születési dátum', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Nem', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Anyja neve', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Igazolvány száma', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Igazolvány kelte és lejárata', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Média', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Lakcím', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Állandó lakcím', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Számlázási cím', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Postacím', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Otthoni telefon', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Munkahelyi telefon', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Mobiltelefon', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Fax', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Név', 1)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Kapcsolattartó neve', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Kapcsolattartó telefonszáma', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Székhely', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Postacím', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Számlázási cím', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Telefon', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Fax', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Mobiltelefon', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('E-mail', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Honlap', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Bankszámlaszám', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Adószám', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Megjegyzés', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Légitársaság kódja', 0)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Szervező', 1, 1)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Katalógus', 1, 2)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Program', 1, 3)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Utazás kezdete', 1, 4)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Utazás vége', 0, 5)
 GO

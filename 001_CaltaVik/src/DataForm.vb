@@ -811,6 +811,8 @@ Public Class DataForm
     ''' <summary>A move by a bound list or by code also counts as a change of record.</summary>
     Private Sub ParentTableCM_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         If Loaded AndAlso Not QuietPosition AndAlso (_FormState = Enums.FormStates.Browse Or _FormState = Enums.FormStates.NoData) Then
+            ' Mono's CurrencyManager reports a change on every Refresh too: the same record is no move.
+            If ParentTableCM.Position >= 0 AndAlso ParentTableCM.Position < ParentTableCM.Count AndAlso CType(ParentTableCM.Current, DataRowView).Row Is PositionRow Then Exit Sub
             PositionChanged()
         End If
     End Sub
@@ -825,13 +827,27 @@ Public Class DataForm
         PositionChanged()
     End Sub
 
+    ''' <summary>
+    ''' Set while a change of record is handled: Mono's CurrencyManager reports a position change on every
+    ''' Refresh, which a screen's handler may call; that one is no new record.
+    ''' </summary>
+    Private InPositionChanged As Boolean
+    Private PositionRow As DataRow
+
     Private Sub PositionChanged()
+        If InPositionChanged Then Exit Sub
         If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 OrElse ParentTableCM.Position < 0 Then
             ClearChildren()
             Exit Sub
         End If
-        LoadChildren()
-        RaiseEvent _PositonChanged()
+        PositionRow = CType(ParentTableCM.Current, DataRowView).Row
+        InPositionChanged = True
+        Try
+            LoadChildren()
+            RaiseEvent _PositonChanged()
+        Finally
+            InPositionChanged = False
+        End Try
     End Sub
 
     Private Sub LoadChildren()
@@ -882,6 +898,8 @@ Public Class DataForm
 
     Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable)
         Table.Clear()
+        ' An empty SQL leaves the list to the screen (it fills it later): only the empty row is added.
+        If SQL = "" Then Exit Sub
         Dim DA As New SqlDataAdapter(SQL, Connection)
         If Globals.DataAdapterTimeout > 0 Then DA.SelectCommand.CommandTimeout = Globals.DataAdapterTimeout
         DA.Fill(Table)

@@ -1323,6 +1323,9 @@ Partial Public Class ProgramServiceDS
         End Sub
         
         Private Sub InitClass()
+            ' An id and the letter or number the list shows and the service keeps (ValueMember "Name").
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Id", GetType(Integer)))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Name", GetType(String)))
         End Sub
         
         Public Function NewistGroupRow() As istGroupRow
@@ -1725,6 +1728,9 @@ Partial Public Class ProgramServiceDS
         End Sub
         
         Private Sub InitClass()
+            ' An id and the letter or number the list shows and the service keeps (ValueMember "Name").
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Id", GetType(Integer)))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Name", GetType(String)))
         End Sub
         
         Public Function NewistNonGroupRow() As istNonGroupRow
@@ -3695,6 +3701,9 @@ Partial Public Class ProgramServiceDS
         Private Sub InitClass()
             Me.columnservtype_UniId = New Global.System.Data.DataColumn("servtype_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnservtype_UniId)
+            ' The list's empty row gives its values in the order of istServiceType.*: id, SysActive, name, flags.
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("servtype_SysActive", GetType(Boolean)))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("servtype_Name", GetType(String)))
             Me.columnservtype_Supplier = New Global.System.Data.DataColumn("servtype_Supplier", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnservtype_Supplier)
             Me.columnservtype_Accomodation = New Global.System.Data.DataColumn("servtype_Accomodation", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)

@@ -25,16 +25,16 @@ Partial Public Class daldelorAccomodationCont
                 AccomodationContDA.SelectCommand.Parameters("@DateFilterType").Value = 1
                 ' DateAndTime.Now is written out because the private field Now hides the bare name
                 ' inside this class.
-                AccomodationContDA.SelectCommand.Parameters("@DateFrom").Value = Date2SqlStr(DateAndTime.Now.Date)
+                AccomodationContDA.SelectCommand.Parameters("@DateFrom").Value = CDate(DateAndTime.Now.Date)
                 AccomodationContDA.SelectCommand.Parameters("@DateTo").Value = "01/01/1900"
             Case 4  ' Valahonnan
                 AccomodationContDA.SelectCommand.Parameters("@DateFilterType").Value = 1
-                AccomodationContDA.SelectCommand.Parameters("@DateFrom").Value = Date2SqlStr(CObj(MdiParent).ReservationFrom)
+                AccomodationContDA.SelectCommand.Parameters("@DateFrom").Value = CDate(CObj(MdiParent).ReservationFrom)
                 AccomodationContDA.SelectCommand.Parameters("@DateTo").Value = "01/01/1900"
             Case 3  ' Valahonnan - Valahovà
                 AccomodationContDA.SelectCommand.Parameters("@DateFilterType").Value = 2
-                AccomodationContDA.SelectCommand.Parameters("@DateFrom").Value = Date2SqlStr(CObj(MdiParent).ReservationFrom)
-                AccomodationContDA.SelectCommand.Parameters("@DateTo").Value = Date2SqlStr(CObj(MdiParent).ReservationTo)
+                AccomodationContDA.SelectCommand.Parameters("@DateFrom").Value = CDate(CObj(MdiParent).ReservationFrom)
+                AccomodationContDA.SelectCommand.Parameters("@DateTo").Value = CDate(CObj(MdiParent).ReservationTo)
             Case 5  ' Aktuális év
                 AccomodationContDA.SelectCommand.Parameters("@DateFilterType").Value = 2
                 ' For year Y this gives the range 01/01/Y to 12/31/Y in month/day/year order.

@@ -93,16 +93,16 @@ Partial Public Class daldelorProgramService
                 ServicePriceDA.SelectCommand.Parameters("@DateTo").Value = "01/01/1900"
             Case isMDIContainer.enumYearType.Aktuális
                 ServicePriceDA.SelectCommand.Parameters("@DateFilterType").Value = 1
-                ServicePriceDA.SelectCommand.Parameters("@DateFrom").Value = Date2SqlStr(Now.Date)
+                ServicePriceDA.SelectCommand.Parameters("@DateFrom").Value = CDate(Now.Date)
                 ServicePriceDA.SelectCommand.Parameters("@DateTo").Value = "01/01/1900"
             Case isMDIContainer.enumYearType.Egyévesek
                 ServicePriceDA.SelectCommand.Parameters("@DateFilterType").Value = 1
-                ServicePriceDA.SelectCommand.Parameters("@DateFrom").Value = Date2SqlStr(MdiParent.ReservationFrom)
+                ServicePriceDA.SelectCommand.Parameters("@DateFrom").Value = CDate(MdiParent.ReservationFrom)
                 ServicePriceDA.SelectCommand.Parameters("@DateTo").Value = "01/01/1900"
             Case isMDIContainer.enumYearType.Készlet
                 ServicePriceDA.SelectCommand.Parameters("@DateFilterType").Value = 2
-                ServicePriceDA.SelectCommand.Parameters("@DateFrom").Value = Date2SqlStr(MdiParent.ReservationFrom)
-                ServicePriceDA.SelectCommand.Parameters("@DateTo").Value = Date2SqlStr(MdiParent.ReservationTo)
+                ServicePriceDA.SelectCommand.Parameters("@DateFrom").Value = CDate(MdiParent.ReservationFrom)
+                ServicePriceDA.SelectCommand.Parameters("@DateTo").Value = CDate(MdiParent.ReservationTo)
             Case isMDIContainer.enumYearType.Statisztikai
                 ServicePriceDA.SelectCommand.Parameters("@DateFilterType").Value = 2
                 ' A year Y gives the month/day strings "01/01/Y" and "12/31/Y", covering the whole

@@ -123,18 +123,18 @@ Partial Public Class daldelorTransportLine
 
             Case 1
                 TransContDA.SelectCommand.Parameters("@DateFilterType").Value = 1
-                TransContDA.SelectCommand.Parameters("@DateFrom").Value = Date2SqlStr(DateAndTime.Now.Date)
+                TransContDA.SelectCommand.Parameters("@DateFrom").Value = CDate(DateAndTime.Now.Date)
                 TransContDA.SelectCommand.Parameters("@DateTo").Value = "01/01/1900"
 
             Case 4 ' Ezutan
                 TransContDA.SelectCommand.Parameters("@DateFilterType").Value = 1
-                TransContDA.SelectCommand.Parameters("@DateFrom").Value = Date2SqlStr(MdiParent.ReservationFrom)
+                TransContDA.SelectCommand.Parameters("@DateFrom").Value = CDate(MdiParent.ReservationFrom)
                 TransContDA.SelectCommand.Parameters("@DateTo").Value = "01/01/1900"
 
             Case 3 ' Idoszak
                 TransContDA.SelectCommand.Parameters("@DateFilterType").Value = 2
-                TransContDA.SelectCommand.Parameters("@DateFrom").Value = Date2SqlStr(MdiParent.ReservationFrom)
-                TransContDA.SelectCommand.Parameters("@DateTo").Value = Date2SqlStr(MdiParent.ReservationTo)
+                TransContDA.SelectCommand.Parameters("@DateFrom").Value = CDate(MdiParent.ReservationFrom)
+                TransContDA.SelectCommand.Parameters("@DateTo").Value = CDate(MdiParent.ReservationTo)
 
             Case 5
                 TransContDA.SelectCommand.Parameters("@DateFilterType").Value = 2

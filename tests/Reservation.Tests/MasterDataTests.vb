@@ -6,7 +6,7 @@ Imports Xunit
 ''' the code typed (the @where condition of istAirportSP_Select).
 ''' </summary>
 <Collection("Globals")>
-Public Class MasterDataTests
+Partial Public Class MasterDataTests
     Implements IDisposable
 
     Private ReadOnly Sql As New SqlStandIn()
@@ -23,7 +23,49 @@ Public Class MasterDataTests
             Screen.Close()
             Screen.Dispose()
         End If
+        If Not IsNothing(Host) Then Host.Dispose()
         Sql.Dispose()
+    End Sub
+
+    Private Host As ReservationHost
+
+    ''' <summary>Opens the screen in the main window, as the menu handlers do (FormBirth).</summary>
+    Private Sub Birth(ByVal f As DataForm)
+        If IsNothing(Host) Then
+            Host = New ReservationHost
+            Host.Show()
+        End If
+        Screen = f
+        Host.FormBirth(f, Nothing)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Answers the next message box (or error window) with Button, from inside its modal loop.</summary>
+    Private Sub Answer(ByVal Button As DialogResult)
+        Dim t As New Timer
+        t.Interval = 100
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.GetType.Name = "MessageBoxForm" OrElse TypeOf f Is CaltaVik.ErrorForm Then
+                                       t.Stop()
+                                       f.DialogResult = Button
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    Private Function Scalar(ByVal Query As String) As Object
+        Using c As New SqlClient.SqlConnection(Sql.ConnectionString), cmd As New SqlClient.SqlCommand(Query, c)
+            c.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Sub Click(ByVal Name As String)
+        CType(Field(Name), Button).PerformClick()
+        Application.DoEvents()
     End Sub
 
     Private Sub Open(ByVal f As DataForm)
@@ -57,10 +99,9 @@ Public Class MasterDataTests
 
     <Fact>
     Public Sub AirportListNarrowsByTheCodeTyped()
-        Sql.Execute("INSERT INTO istAirport (airport_SysActive, airport_Name, airport_Code, airport_Important) VALUES (1, @p0, @p1, 1)", "Budapest Liszt Ferenc", "BUD")
         Sql.Execute("INSERT INTO istAirport (airport_SysActive, airport_Name, airport_Code, airport_Important) VALUES (1, @p0, @p1, 1)", "Debrecen", "DEB")
         Open(New Reservation.daldelorAirport)
-        Assert.Equal(2, Screen.ParentView.Count)
+        Assert.Equal(CInt(Scalar("SELECT COUNT(*) FROM istAirport")), Screen.ParentView.Count)
         Field("c_airport_Code").Text = "DE"
         Application.DoEvents()
         Assert.Equal(1, Screen.ParentView.Count)

@@ -1,0 +1,14 @@
+''' <summary>
+''' The main window the reservation screens open in: CaltaVik's MainForm with the reservation period
+''' and centre settings that the screens read from their MdiParent (as BRADENO's main window holds them).
+''' </summary>
+Public Class ReservationHost
+    Inherits CaltaVik.MainForm
+
+    ''' <summary>2: no date filter on prices, contingents and departures.</summary>
+    Public ReservationYearType As Integer = 2
+    Public ReservationFrom As Date = Today
+    Public ReservationTo As Date = Today
+    Public ReservationYear As Integer = Today.Year
+    Public CenterTechID As Integer = 1
+End Class
