@@ -1977,7 +1977,8 @@ GO
 CREATE TABLE dbo.istProfileType (
     profiletype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     profiletype_SysActive bit NOT NULL DEFAULT (1),
-    profiletype_Name nvarchar(50)
+    profiletype_Name nvarchar(50),
+    profiletype_Discount bit NOT NULL DEFAULT (0)
 )
 GO
 

@@ -112,7 +112,7 @@ Partial Class daldelorMedia
         Me.SqlUpdateCommand1.CommandText = "[istMediaSP_Update]"
         Me.SqlUpdateCommand1.CommandType = System.Data.CommandType.StoredProcedure
         Me.SqlUpdateCommand1.Connection = Me.Connection
-        Me.SqlUpdateCommand1.Parameters.Add(New System.Data.SqlClient.SqlParameter("@RETURN_VALUE", System.Data.SqlDbType.Int, 4, System.Data.ParameterDirection.ReturnValue, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Current, "media_UniId"))
+        Me.SqlUpdateCommand1.Parameters.Add(New System.Data.SqlClient.SqlParameter("@RETURN_VALUE", System.Data.SqlDbType.Int, 4, System.Data.ParameterDirection.ReturnValue, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Current, Nothing))
         Me.SqlUpdateCommand1.Parameters.Add(New System.Data.SqlClient.SqlParameter("@media_SysActive", System.Data.SqlDbType.Bit, 1, "media_SysActive"))
         Me.SqlUpdateCommand1.Parameters.Add(New System.Data.SqlClient.SqlParameter("@media_Name", System.Data.SqlDbType.NVarChar, 50, "media_Name"))
         Me.SqlUpdateCommand1.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_media_UniId", System.Data.SqlDbType.Int, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "media_UniId", System.Data.DataRowVersion.Original, Nothing))

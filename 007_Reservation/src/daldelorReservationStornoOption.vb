@@ -21,6 +21,9 @@ Public Class daldelorReservationStornoOption
     Private Sub daldelorReservationStornoOption__InitializeDataForm() Handles Me._InitializeDataForm
         SetNaviButtons(True, True, True, True, False, False, True)
         SetParentDataSource(ReservationStornooptionDA, "resstopt_From", "")
+        ' Mono: a grid on the record's own list follows its AddNew to a row it hasn't drawn (and an empty one
+        ' edits a cell it hasn't got on the focus), so it shows the tiers through a view of its own that adds none.
+        Grid.DataSource = New DataView(ParentView.Table, "", ParentView.Sort, DataViewRowState.CurrentRows) With {.AllowNew = False}
     End Sub
 
 
@@ -38,6 +41,7 @@ Public Class daldelorReservationStornoOption
             ' Column 0 is the zero-width resstopt_UniId column, so the cursor sits on the hidden
             ' key.
             Grid.CurrentCell = New DataGridCell(Grid.CurrentRowIndex, 0)
+            If FormState = FormStates.Browse Then ParentTableCM.Position = Grid.CurrentRowIndex
         End If
     End Sub
 
@@ -52,11 +56,20 @@ Public Class daldelorReservationStornoOption
         If Me.ParentTableCM.Count > 0 Then
             ' Skipped on an empty table, since there is no row 0 to select.
             Grid.Select(0)
+            Grid.CurrentCell = New DataGridCell(Grid.CurrentRowIndex, 0)
         End If
-        Grid.CurrentCell = New DataGridCell(Grid.CurrentRowIndex, 0)
     End Sub
 
     Private Sub daldelorReservationStornoOption__Save(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles Me._Save
+        ' A tier needs both of its bounds (the errors are cleared on cancel and state change).
+        For Each Bound As C1TextBox In New C1TextBox() {resstopt_From, resstopt_To}
+            If IsDBNull(ParentTableCM.Current.Item(Bound.Name)) Then
+                Me.ErrorProvider.SetError(Bound, "Adja meg a sáv határát.")
+                e.Cancel = True
+            Else
+                Me.ErrorProvider.SetError(Bound, "")
+            End If
+        Next
 
     End Sub
 

@@ -2,10 +2,12 @@ Imports Xunit
 
 Partial Public Class MasterDataTests
 
-    ''' <summary>Types Text into the field and leaves it, as a user does: its binding takes the value.</summary>
+    ''' <summary>Types Value into the field (Nothing: as it stands) and leaves it, as a user does: its binding takes the value.</summary>
     Private Sub Enter(ByVal Name As String, ByVal Value As Object)
         Dim c As Control = Field(Name)
-        If TypeOf c Is ComboBox Then
+        If Value Is Nothing Then
+            ' The field was set already: only leave it.
+        ElseIf TypeOf c Is ComboBox Then
             CType(c, ComboBox).SelectedValue = Value
         ElseIf TypeOf c Is C1.Win.C1Input.C1TextBox Then
             CType(c, C1.Win.C1Input.C1TextBox).Value = Value

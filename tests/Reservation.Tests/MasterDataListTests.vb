@@ -1,0 +1,85 @@
+Imports Xunit
+
+Partial Public Class MasterDataTests
+
+    <Fact>
+    Public Sub CatalogWithLogoIsSaved()
+        Birth(New Reservation.daldelorCatalog)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_catalog_Name", "Nyár 2027")
+        Enter("c_catalog_Code", "NY27")
+        Enter("n_catalog_cattype_UniId", 1)
+        Enter("catalog_DateFrom", New Date(2027, 1, 1))
+        Enter("catalog_DateTo", New Date(2027, 12, 31))
+        ' The logo as the Insert command puts it in after its file dialog.
+        Dim Logo As PictureBox = CType(Field("catalog_Image"), PictureBox)
+        Logo.Image = New Drawing.Bitmap(16, 16)
+        For Each b As Binding In Logo.DataBindings
+            b.WriteValue()
+        Next
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istCatalog WHERE catalog_Name = 'Nyár 2027' AND catalog_cattype_UniId = 1 AND catalog_Image IS NOT NULL")))
+    End Sub
+
+    <Fact>
+    Public Sub ProfileTypeWithDiscountIsSaved()
+        Open(New Reservation.daldelorProfileType)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_profiletype_name", "Nyugdíjas")
+        CType(Field("profiltype_discount"), CheckBox).Checked = True
+        Enter("profiltype_discount", Nothing)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istProfileType WHERE profiletype_Name = 'Nyugdíjas' AND profiletype_Discount = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub MediumIsModified()
+        Sql.Execute("INSERT INTO istMedia (media_SysActive, media_Name) VALUES (1, @p0)", "Rádió")
+        Open(New Reservation.daldelorMedia)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        Enter("c_media_Name", "Televízió")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal("Televízió", CStr(Scalar("SELECT media_Name FROM istMedia")))
+    End Sub
+
+    <Fact>
+    Public Sub TwoCancellationTiersAreSavedAndAnEmptyOneIsRefused()
+        Open(New Reservation.daldelorReservationStornoOption)
+        For Each Tier As Integer() In New Integer()() {New Integer() {0, 10, 10}, New Integer() {11, 30, 50}}
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+            Enter("resstopt_From", Tier(0))
+            Enter("resstopt_To", Tier(1))
+            CType(Field("resstopt_Percent"), NumericUpDown).Value = Tier(2)
+            Enter("resstopt_Percent", Nothing)
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.Browse, Screen.FormState)
+        Next
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istReservationStornoOption WHERE (resstopt_From = 0 AND resstopt_To = 10) OR (resstopt_From = 11 AND resstopt_To = 30)")))
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.NotEqual(FormStates.Browse, Screen.FormState)
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istReservationStornoOption WHERE resstopt_SysActive = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub RequiredFieldsAndPositionNumberPartsAreSaved()
+        For Each s As Object() In New Object()() {New Object() {New Reservation.daldelorPassengerRequiredField, "PassengerRequiredFieldList", "SELECT passreqfield_Value FROM istPassengerRequiredField WHERE passreqfield_Name = 'Anyja neve'"}, _
+                                                  New Object() {New Reservation.daldelorClientRequiredField, "ClientRequiredFieldList", "SELECT clientreqfield_Value FROM istClientRequiredField WHERE clientreqfield_UniId = 4"}, _
+                                                  New Object() {New Reservation.daldelorPositionNumberOption, "PositionNumberOptionList", "SELECT posnumop_Value FROM istPositionNumberOption WHERE posnumop_UniId = 4"}}
+            Open(CType(s(0), DataForm))
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+            Dim List As CheckedListBox = CType(Field(CStr(s(1))), CheckedListBox)
+            List.SetItemChecked(3, Not List.GetItemChecked(3))
+            Dim Expected As Boolean = List.GetItemChecked(3)
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+            Assert.Equal(Expected, CBool(Scalar(CStr(s(2)))))
+            Screen.NoConfirmOnClose = True
+            Screen.Close()
+            Screen = Nothing
+        Next
+    End Sub
+
+End Class
