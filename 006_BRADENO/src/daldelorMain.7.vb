@@ -151,8 +151,9 @@ Partial Public Class daldelorMain
     End Sub
 
     Private Sub TravelIn_Command_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles TravelIn_Command.Click
-        Dim nt As New MiteniaComm
+        Dim nt As MiteniaComm
         Try
+            nt = New MiteniaComm
             ' The MiteniaComm instance must log in before the reservation form is created. The form
             ' then receives that logged-in instance.
             If nt.Login() Then

@@ -1,0 +1,650 @@
+-- 340_reservation_booking.sql: the reservation itself (daldelorReservation and its pieces, nu3b2bParser,
+-- the seating plan, the insurance from a reservation): its lines, contingent lines, turns and passengers
+-- with their procedures, the functions the reservation's finance and search call, the lookup lists they
+-- read, and the invoice made from a reservation. Runs after 330_reservation.sql, whose master data
+-- (programmes, services, prices, contingents, transport) these read.
+
+-- The reservation list (istListForm 4) opens a reservation by reflection.
+UPDATE istListForm SET listform_AssemblyName = 'Reservation', listform_FormName = 'Reservation.daldelorReservation' WHERE listform_UniId = 4
+GO
+
+-- Lookup lists of the reservation screens.
+IF OBJECT_ID('dbo.istUnitType') IS NULL
+CREATE TABLE dbo.istUnitType (
+    unittype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    unittype_SysActive bit NOT NULL DEFAULT (1),
+    unittype_Name nvarchar(50),
+    unittype_Unit bit NOT NULL DEFAULT (0),
+    unittype_Person bit NOT NULL DEFAULT (0),
+    unittype_Night bit NOT NULL DEFAULT (0),
+    unittype_Day bit NOT NULL DEFAULT (0),
+    unittype_Trip bit NOT NULL DEFAULT (0),
+    unittype_Turn bit NOT NULL DEFAULT (0)
+)
+GO
+
+IF (SELECT COUNT(*) FROM istUnitType) = 0
+INSERT INTO istUnitType (unittype_Name, unittype_Unit, unittype_Person, unittype_Night, unittype_Trip) VALUES ('fő/éj', 0, 1, 1, 0), ('fő/út', 0, 1, 0, 1), ('szoba/éj', 1, 0, 1, 0)
+GO
+
+IF OBJECT_ID('dbo.istDateInterval') IS NULL
+CREATE TABLE dbo.istDateInterval (
+    dateint_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    dateint_SysActive bit NOT NULL DEFAULT (1),
+    dateint_Name nvarchar(50),
+    dateint_Value int
+)
+GO
+
+IF (SELECT COUNT(*) FROM istDateInterval) = 0
+INSERT INTO istDateInterval (dateint_Name, dateint_Value) VALUES ('1 hét', 7), ('2 hét', 14)
+GO
+
+IF OBJECT_ID('dbo.istTransportDirection') IS NULL
+CREATE TABLE dbo.istTransportDirection (
+    transdirection_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    transdirection_SysActive bit NOT NULL DEFAULT (1),
+    transdirection_Name nvarchar(50)
+)
+GO
+
+IF (SELECT COUNT(*) FROM istTransportDirection) = 0
+INSERT INTO istTransportDirection (transdirection_Name) VALUES ('Oda'), ('Vissza'), ('Oda-vissza')
+GO
+
+-- Kinds of supplier invoices (the reservation's finance grid).
+IF OBJECT_ID('dbo.istSupplierType') IS NULL
+CREATE TABLE dbo.istSupplierType (
+    supptype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    supptype_SysActive bit NOT NULL DEFAULT (1),
+    supptype_Name nvarchar(50)
+)
+GO
+
+IF (SELECT COUNT(*) FROM istSupplierType) = 0
+INSERT INTO istSupplierType (supptype_Name) VALUES ('Szállítói számla')
+GO
+
+-- The insurance invoices of a reservation as its finance grid lists them.
+ALTER TABLE istInsuranceInvoice ADD insinv_MakeOutDate datetime, insinv_Price decimal(12,2), insinv_curr_UniId int, insinv_res_TechId int, insinv_SysActive bit NOT NULL DEFAULT (1)
+GO
+
+-- A reservation's service lines, the contingents they take (transport seats, rooms, head counts), its
+-- turns, its passengers and which turns each passenger travels in.
+CREATE TABLE dbo.istReservationDetail (
+    resdet_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    resdet_SysActive bit NOT NULL DEFAULT (1),
+    resdet_res_TechId int,
+    resdet_progserv_UniId int,
+    resdet_accom_UniId int,
+    resdet_transgroup_UniId int,
+    resdet_client_TechId int,
+    resdet_unittype_UniId int,
+    resdet_realizeservice_TechId int,
+    resdet_Name nvarchar(200),
+    resdet_ForeignName nvarchar(200),
+    resdet_PriceGross decimal(12,2),
+    resdet_Margin decimal(12,2),
+    resdet_PriceVAT decimal(12,2),
+    resdet_Brokerage decimal(12,2),
+    resdet_Discount decimal(12,2),
+    resdet_Person int,
+    resdet_Amount int,
+    resdet_PriceSum decimal(12,2),
+    resdet_DateFrom datetime,
+    resdet_DateTo datetime,
+    resdet_DiscountPercent decimal(12,2),
+    resdet_DiscountPercentBit bit NOT NULL DEFAULT (0),
+    resdet_BrokeragePercent decimal(12,2),
+    resdet_BrokeragePercentBit bit NOT NULL DEFAULT (0),
+    resdet_SupplyPrice decimal(12,2),
+    resdet_servprice_UniId int,
+    resdet_Invoiceable bit NOT NULL DEFAULT (1),
+    resdet_Insured bit NOT NULL DEFAULT (0),
+    resdet_Generated bit NOT NULL DEFAULT (0),
+    resdet_supply_UniId int,
+    resdet_Room int,
+    resdet_accomroomtype_UniId int,
+    resdet_resturn_UniId int,
+    resdet_supplycurr_UniId int
+)
+GO
+
+CREATE TABLE dbo.istReservationDetailCont (
+    resdetcont_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    resdetcont_SysActive bit NOT NULL DEFAULT (1),
+    resdetcont_resdet_UniId int,
+    resdetcont_transcont_UniId int,
+    resdetcont_transstage_UniId int,
+    resdetcont_HeadCount int,
+    resdetcont_accomcont_UniId int,
+    resdetcont_Amount int,
+    resdetcont_headcont_UniId int,
+    resdetcont_Request int,
+    resdetcont_Requested int,
+    resdetcont_Deleted int NOT NULL DEFAULT (0)
+)
+GO
+
+CREATE TABLE dbo.istReservationTurn (
+    resturn_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    resturn_SysActive bit NOT NULL DEFAULT (1),
+    resturn_res_TechId int,
+    resturn_Name nvarchar(100),
+    resturn_DateFrom datetime,
+    resturn_DateTo datetime,
+    resturn_HeadCount int
+)
+GO
+
+CREATE TABLE dbo.istReservationPassenger (
+    respass_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    respass_SysActive bit NOT NULL DEFAULT (1),
+    respass_pass_TechId int,
+    respass_res_TechId int,
+    respass_Name nvarchar(200),
+    respass_DateOfBirth datetime,
+    respass_Child bit NOT NULL DEFAULT (0),
+    respass_Main bit NOT NULL DEFAULT (0),
+    respass_mister_UniId int,
+    respass_accom_UniId int,
+    respass_insdet_UniId int
+)
+GO
+
+CREATE TABLE dbo.istReservationPassengerTurn (
+    respassturn_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    respassturn_SysActive bit NOT NULL DEFAULT (1),
+    respassturn_res_TechId int,
+    respassturn_respass_UniId int,
+    respassturn_resturn_UniId int,
+    respassturn_accom_UniId int,
+    respassturn_roomtype_UniId int,
+    respassturn_supply_UniId int,
+    respassturn_transtype_UniId int
+)
+GO
+
+-- The reservation: a new one gets its TechId (its key), its number (a running number of six digits)
+-- and hands back its row; office and user come from the screen.
+CREATE PROCEDURE dbo.istReservationSP_Select
+(
+    @res_TechId int = 0,
+    @res_Number nvarchar(200) = NULL,
+    @res_PositionNumber nvarchar(200) = NULL,
+    @res_ClientName nvarchar(200) = NULL
+)
+AS
+SELECT istReservation.* FROM istReservation
+WHERE res_SysActive = 1 AND (ISNULL(@res_TechId, 0) = 0 OR res_TechId = @res_TechId)
+    AND (@res_Number IS NULL OR res_Number LIKE @res_Number + '%')
+    AND (@res_PositionNumber IS NULL OR res_PositionNumber LIKE @res_PositionNumber + '%')
+    AND (@res_ClientName IS NULL OR res_ClientName LIKE '%' + @res_ClientName + '%')
+ORDER BY res_BookingDate DESC
+GO
+
+CREATE PROCEDURE dbo.istReservationSP_Insert
+(
+    @res_SysActive bit = 1, @res_TechId int = 0, @res_client_TechId_TourOperator int = NULL, @res_client_TechId_Sales int = NULL,
+    @res_user_TechId int = NULL, @res_office_TechId int = NULL, @res_curr_UniId int = NULL, @res_client_TechId int = NULL,
+    @res_resstat_UniId int = NULL, @res_restype_UniId int = NULL, @res_program_UniId int = NULL, @res_catalog_UniId int = NULL,
+    @res_transtype_UniId int = NULL, @res_Number nvarchar(200) = NULL, @res_NumberSales nvarchar(200) = NULL,
+    @res_PositionNumber nvarchar(200) = NULL, @res_DateFrom datetime = NULL, @res_DateTo datetime = NULL,
+    @res_BookingDate datetime = NULL, @res_ConditionalDate datetime = NULL, @res_DeadlineDate datetime = NULL,
+    @res_Adult tinyint = NULL, @res_Child tinyint = NULL, @res_Infant tinyint = NULL, @res_Comment nvarchar(200) = NULL,
+    @res_Price decimal(12,2) = NULL, @res_Margin decimal(12,2) = NULL, @res_Brokerage decimal(12,2) = NULL,
+    @res_Discount decimal(12,2) = NULL, @res_ContractPrinted bit = NULL, @res_VoucherPrinted bit = NULL,
+    @res_OrderFormPrinted bit = NULL, @res_TravCondPrinted bit = NULL, @res_TravelTicketPrinted bit = NULL,
+    @res_ClientName nvarchar(200) = NULL, @res_ClientPostCode nvarchar(200) = NULL, @res_ClientCity nvarchar(200) = NULL,
+    @res_ClientAddress nvarchar(200) = NULL, @res_ClientCountry_UniId int = NULL, @res_ClientPhone nvarchar(200) = NULL,
+    @res_ClientMobile nvarchar(200) = NULL, @res_ClientFax nvarchar(200) = NULL, @res_ClientMail nvarchar(200) = NULL,
+    @res_Program nvarchar(200) = NULL, @res_ConfirmationPrinted bit = NULL, @res_SubNumber nvarchar(200) = NULL,
+    @res_admin_TechId int = NULL, @res_orgstatus_UniId int = NULL, @res_Several bit = NULL, @res_Accomodation nvarchar(200) = NULL,
+    @res_ResellerAgent bit = NULL, @res_ResellerConsignee bit = NULL, @res_media_UniId int = NULL,
+    @res_StornoInsurance bit = NULL, @res_OnlyTransport bit = NULL, @res_StornoDate datetime = NULL, @res_region_UniId int = NULL
+)
+AS
+INSERT INTO istReservation (res_SysActive, res_client_TechId_TourOperator, res_client_TechId_Sales, res_user_TechId, res_office_TechId, res_curr_UniId, res_client_TechId, res_resstat_UniId, res_restype_UniId, res_program_UniId, res_catalog_UniId, res_transtype_UniId, res_Number, res_NumberSales, res_PositionNumber, res_DateFrom, res_DateTo, res_BookingDate, res_ConditionalDate, res_DeadlineDate, res_Adult, res_Child, res_Infant, res_Comment, res_Price, res_Margin, res_Brokerage, res_Discount, res_ContractPrinted, res_VoucherPrinted, res_OrderFormPrinted, res_TravCondPrinted, res_TravelTicketPrinted, res_ClientName, res_ClientPostCode, res_ClientCity, res_ClientAddress, res_ClientCountry_UniId, res_ClientPhone, res_ClientMobile, res_ClientFax, res_ClientMail, res_Program, res_ConfirmationPrinted, res_SubNumber, res_admin_TechId, res_orgstatus_UniId, res_Several, res_Accomodation, res_ResellerAgent, res_ResellerConsignee, res_media_UniId, res_StornoInsurance, res_OnlyTransport, res_StornoDate, res_region_UniId)
+VALUES (ISNULL(@res_SysActive, 1), @res_client_TechId_TourOperator, @res_client_TechId_Sales, @res_user_TechId, @res_office_TechId, ISNULL(@res_curr_UniId, 1), @res_client_TechId, ISNULL(@res_resstat_UniId, 1), @res_restype_UniId, @res_program_UniId, @res_catalog_UniId, @res_transtype_UniId,
+    ISNULL(NULLIF(@res_Number, ''), RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istReservation) AS nvarchar(10)), 6)),
+    @res_NumberSales, @res_PositionNumber, @res_DateFrom, @res_DateTo, ISNULL(@res_BookingDate, GETDATE()), @res_ConditionalDate, @res_DeadlineDate, ISNULL(@res_Adult, 0), ISNULL(@res_Child, 0), ISNULL(@res_Infant, 0), @res_Comment, ISNULL(@res_Price, 0), ISNULL(@res_Margin, 0), ISNULL(@res_Brokerage, 0), ISNULL(@res_Discount, 0), ISNULL(@res_ContractPrinted, 0), ISNULL(@res_VoucherPrinted, 0), ISNULL(@res_OrderFormPrinted, 0), ISNULL(@res_TravCondPrinted, 0), ISNULL(@res_TravelTicketPrinted, 0), @res_ClientName, @res_ClientPostCode, @res_ClientCity, @res_ClientAddress, @res_ClientCountry_UniId, @res_ClientPhone, @res_ClientMobile, @res_ClientFax, @res_ClientMail, @res_Program, ISNULL(@res_ConfirmationPrinted, 0), @res_SubNumber, @res_admin_TechId, @res_orgstatus_UniId, ISNULL(@res_Several, 0), @res_Accomodation, ISNULL(@res_ResellerAgent, 0), ISNULL(@res_ResellerConsignee, 0), @res_media_UniId, ISNULL(@res_StornoInsurance, 0), ISNULL(@res_OnlyTransport, 0), @res_StornoDate, @res_region_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+UPDATE istReservation SET res_TechId = @NewId WHERE res_UniId = @NewId
+SELECT istReservation.* FROM istReservation WHERE res_UniId = @NewId
+GO
+
+CREATE PROCEDURE dbo.istReservationSP_Update
+(
+    @Original_res_UniId int, @res_client_TechId_TourOperator int = NULL, @res_client_TechId_Sales int = NULL,
+    @res_curr_UniId int = NULL, @res_client_TechId int = NULL, @res_resstat_UniId int = NULL, @res_restype_UniId int = NULL,
+    @res_program_UniId int = NULL, @res_catalog_UniId int = NULL, @res_transtype_UniId int = NULL,
+    @res_NumberSales nvarchar(200) = NULL, @res_PositionNumber nvarchar(200) = NULL, @res_DateFrom datetime = NULL,
+    @res_DateTo datetime = NULL, @res_BookingDate datetime = NULL, @res_ConditionalDate datetime = NULL,
+    @res_DeadlineDate datetime = NULL, @res_Adult tinyint = NULL, @res_Child tinyint = NULL, @res_Infant tinyint = NULL,
+    @res_Comment nvarchar(200) = NULL, @res_Price decimal(12,2) = NULL, @res_Margin decimal(12,2) = NULL,
+    @res_Brokerage decimal(12,2) = NULL, @res_Discount decimal(12,2) = NULL, @res_VoucherPrinted bit = NULL,
+    @res_ClientName nvarchar(200) = NULL, @res_ClientPostCode nvarchar(200) = NULL, @res_ClientCity nvarchar(200) = NULL,
+    @res_ClientAddress nvarchar(200) = NULL, @res_ClientPhone nvarchar(200) = NULL, @res_ClientMail nvarchar(200) = NULL,
+    @res_Program nvarchar(200) = NULL, @res_Accomodation nvarchar(200) = NULL, @res_ResellerAgent bit = NULL,
+    @res_media_UniId int = NULL, @res_StornoInsurance bit = NULL, @res_OnlyTransport bit = NULL,
+    @res_StornoDate datetime = NULL, @res_region_UniId int = NULL
+)
+AS
+UPDATE istReservation
+SET res_client_TechId_TourOperator = @res_client_TechId_TourOperator, res_client_TechId_Sales = @res_client_TechId_Sales,
+    res_curr_UniId = ISNULL(@res_curr_UniId, 1), res_client_TechId = @res_client_TechId, res_resstat_UniId = ISNULL(@res_resstat_UniId, 1),
+    res_restype_UniId = @res_restype_UniId, res_program_UniId = @res_program_UniId, res_catalog_UniId = @res_catalog_UniId,
+    res_transtype_UniId = @res_transtype_UniId, res_NumberSales = @res_NumberSales, res_PositionNumber = @res_PositionNumber,
+    res_DateFrom = @res_DateFrom, res_DateTo = @res_DateTo, res_BookingDate = @res_BookingDate, res_ConditionalDate = @res_ConditionalDate,
+    res_DeadlineDate = @res_DeadlineDate, res_Adult = ISNULL(@res_Adult, 0), res_Child = ISNULL(@res_Child, 0), res_Infant = ISNULL(@res_Infant, 0),
+    res_Comment = @res_Comment, res_Price = ISNULL(@res_Price, 0), res_Margin = ISNULL(@res_Margin, 0), res_Brokerage = ISNULL(@res_Brokerage, 0),
+    res_Discount = ISNULL(@res_Discount, 0), res_VoucherPrinted = ISNULL(@res_VoucherPrinted, 0), res_ClientName = @res_ClientName,
+    res_ClientPostCode = @res_ClientPostCode, res_ClientCity = @res_ClientCity, res_ClientAddress = @res_ClientAddress,
+    res_ClientPhone = @res_ClientPhone, res_ClientMail = @res_ClientMail, res_Program = @res_Program, res_Accomodation = @res_Accomodation,
+    res_ResellerAgent = ISNULL(@res_ResellerAgent, 0), res_media_UniId = @res_media_UniId, res_StornoInsurance = ISNULL(@res_StornoInsurance, 0),
+    res_OnlyTransport = ISNULL(@res_OnlyTransport, 0), res_StornoDate = @res_StornoDate, res_region_UniId = @res_region_UniId
+WHERE res_UniId = @Original_res_UniId;
+SELECT istReservation.* FROM istReservation WHERE res_UniId = @Original_res_UniId
+GO
+
+CREATE PROCEDURE dbo.istReservationSP_Delete
+(
+    @Original_res_UniId int
+)
+AS
+UPDATE istReservation SET res_SysActive = 0 WHERE res_UniId = @Original_res_UniId
+GO
+
+-- The service lines of a reservation, with the names the reservation's grid shows.
+CREATE PROCEDURE dbo.istReservationDetailSP_Select
+(
+    @resdet_res_TechId int
+)
+AS
+SELECT istReservationDetail.*, istAccomodation.accom_Name, istAccomodation.accom_Code, istAccomodation.accom_PostCode, istAccomodation.accom_Address,
+    istAccomodation.accom_Phone, istClient.client_Name, istUnitType.unittype_Name, istUnitType.unittype_Unit, istUnitType.unittype_Person,
+    istReservationTurn.resturn_Name, istTransportGroup.transgroup_Name, istAccomRoomType.accomroomtype_Bed, istAccomRoomType.accomroomtype_ExtraBed
+FROM istReservationDetail
+    LEFT OUTER JOIN istAccomodation ON istAccomodation.accom_UniId = istReservationDetail.resdet_accom_UniId
+    LEFT OUTER JOIN istClient ON istClient.client_TechId = istReservationDetail.resdet_client_TechId AND istClient.client_SysActive = 1
+    LEFT OUTER JOIN istUnitType ON istUnitType.unittype_UniId = istReservationDetail.resdet_unittype_UniId
+    LEFT OUTER JOIN istReservationTurn ON istReservationTurn.resturn_UniId = istReservationDetail.resdet_resturn_UniId
+    LEFT OUTER JOIN istTransportGroup ON istTransportGroup.transgroup_UniId = istReservationDetail.resdet_transgroup_UniId
+    LEFT OUTER JOIN istAccomRoomType ON istAccomRoomType.accomroomtype_UniId = istReservationDetail.resdet_accomroomtype_UniId
+WHERE resdet_SysActive = 1 AND resdet_res_TechId = @resdet_res_TechId
+ORDER BY resdet_UniId
+GO
+
+CREATE PROCEDURE dbo.istReservationDetailSP_Insert
+(
+    @resdet_SysActive bit = 1, @resdet_res_TechId int, @resdet_progserv_UniId int = NULL, @resdet_accom_UniId int = NULL,
+    @resdet_transgroup_UniId int = NULL, @resdet_client_TechId int = NULL, @resdet_unittype_UniId int = NULL,
+    @resdet_realizeservice_TechId int = NULL, @resdet_Name nvarchar(200) = NULL, @resdet_ForeignName nvarchar(200) = NULL,
+    @resdet_PriceGross decimal(12,2) = NULL, @resdet_Margin decimal(12,2) = NULL, @resdet_PriceVAT decimal(12,2) = NULL,
+    @resdet_Brokerage decimal(12,2) = NULL, @resdet_Discount decimal(12,2) = NULL, @resdet_Person int = NULL, @resdet_Amount int = NULL,
+    @resdet_PriceSum decimal(12,2) = NULL, @resdet_DateFrom datetime = NULL, @resdet_DateTo datetime = NULL,
+    @resdet_DiscountPercent decimal(12,2) = NULL, @resdet_DiscountPercentBit bit = NULL, @resdet_BrokeragePercent decimal(12,2) = NULL,
+    @resdet_BrokeragePercentBit bit = NULL, @resdet_SupplyPrice decimal(12,2) = NULL, @resdet_servprice_UniId int = NULL,
+    @resdet_Invoiceable bit = NULL, @resdet_Insured bit = NULL, @resdet_Generated bit = NULL, @resdet_supply_UniId int = NULL,
+    @resdet_Room int = NULL, @resdet_accomroomtype_UniId int = NULL, @resdet_resturn_UniId int = NULL, @resdet_supplycurr_UniId int = NULL
+)
+AS
+INSERT INTO istReservationDetail (resdet_SysActive, resdet_res_TechId, resdet_progserv_UniId, resdet_accom_UniId, resdet_transgroup_UniId, resdet_client_TechId, resdet_unittype_UniId, resdet_realizeservice_TechId, resdet_Name, resdet_ForeignName, resdet_PriceGross, resdet_Margin, resdet_PriceVAT, resdet_Brokerage, resdet_Discount, resdet_Person, resdet_Amount, resdet_PriceSum, resdet_DateFrom, resdet_DateTo, resdet_DiscountPercent, resdet_DiscountPercentBit, resdet_BrokeragePercent, resdet_BrokeragePercentBit, resdet_SupplyPrice, resdet_servprice_UniId, resdet_Invoiceable, resdet_Insured, resdet_Generated, resdet_supply_UniId, resdet_Room, resdet_accomroomtype_UniId, resdet_resturn_UniId, resdet_supplycurr_UniId)
+VALUES (ISNULL(@resdet_SysActive, 1), @resdet_res_TechId, @resdet_progserv_UniId, @resdet_accom_UniId, @resdet_transgroup_UniId, @resdet_client_TechId, @resdet_unittype_UniId, @resdet_realizeservice_TechId, @resdet_Name, @resdet_ForeignName, ISNULL(@resdet_PriceGross, 0), ISNULL(@resdet_Margin, 0), ISNULL(@resdet_PriceVAT, 0), ISNULL(@resdet_Brokerage, 0), ISNULL(@resdet_Discount, 0), ISNULL(@resdet_Person, 0), ISNULL(@resdet_Amount, 0), ISNULL(@resdet_PriceSum, 0), @resdet_DateFrom, @resdet_DateTo, ISNULL(@resdet_DiscountPercent, 0), ISNULL(@resdet_DiscountPercentBit, 0), ISNULL(@resdet_BrokeragePercent, 0), ISNULL(@resdet_BrokeragePercentBit, 0), ISNULL(@resdet_SupplyPrice, 0), @resdet_servprice_UniId, ISNULL(@resdet_Invoiceable, 1), ISNULL(@resdet_Insured, 0), ISNULL(@resdet_Generated, 0), @resdet_supply_UniId, @resdet_Room, @resdet_accomroomtype_UniId, @resdet_resturn_UniId, @resdet_supplycurr_UniId);
+SELECT istReservationDetail.* FROM istReservationDetail WHERE resdet_UniId = SCOPE_IDENTITY()
+GO
+
+CREATE PROCEDURE dbo.istReservationDetailSP_Update
+(
+    @Original_resdet_UniId int, @resdet_SysActive bit = 1, @resdet_res_TechId int, @resdet_progserv_UniId int = NULL,
+    @resdet_accom_UniId int = NULL, @resdet_transgroup_UniId int = NULL, @resdet_client_TechId int = NULL,
+    @resdet_unittype_UniId int = NULL, @resdet_realizeservice_TechId int = NULL, @resdet_Name nvarchar(200) = NULL,
+    @resdet_ForeignName nvarchar(200) = NULL, @resdet_PriceGross decimal(12,2) = NULL, @resdet_Margin decimal(12,2) = NULL,
+    @resdet_PriceVAT decimal(12,2) = NULL, @resdet_Brokerage decimal(12,2) = NULL, @resdet_Discount decimal(12,2) = NULL,
+    @resdet_Person int = NULL, @resdet_Amount int = NULL, @resdet_PriceSum decimal(12,2) = NULL, @resdet_DateFrom datetime = NULL,
+    @resdet_DateTo datetime = NULL, @resdet_SupplyPrice decimal(12,2) = NULL, @resdet_Invoiceable bit = NULL,
+    @resdet_Insured bit = NULL, @resdet_accomroomtype_UniId int = NULL, @resdet_resturn_UniId int = NULL
+)
+AS
+UPDATE istReservationDetail
+SET resdet_SysActive = ISNULL(@resdet_SysActive, 1), resdet_res_TechId = @resdet_res_TechId, resdet_progserv_UniId = @resdet_progserv_UniId,
+    resdet_accom_UniId = @resdet_accom_UniId, resdet_transgroup_UniId = @resdet_transgroup_UniId, resdet_client_TechId = @resdet_client_TechId,
+    resdet_unittype_UniId = @resdet_unittype_UniId, resdet_realizeservice_TechId = @resdet_realizeservice_TechId, resdet_Name = @resdet_Name,
+    resdet_ForeignName = @resdet_ForeignName, resdet_PriceGross = ISNULL(@resdet_PriceGross, 0), resdet_Margin = ISNULL(@resdet_Margin, 0),
+    resdet_PriceVAT = ISNULL(@resdet_PriceVAT, 0), resdet_Brokerage = ISNULL(@resdet_Brokerage, 0), resdet_Discount = ISNULL(@resdet_Discount, 0),
+    resdet_Person = ISNULL(@resdet_Person, 0), resdet_Amount = ISNULL(@resdet_Amount, 0), resdet_PriceSum = ISNULL(@resdet_PriceSum, 0),
+    resdet_DateFrom = @resdet_DateFrom, resdet_DateTo = @resdet_DateTo, resdet_SupplyPrice = ISNULL(@resdet_SupplyPrice, 0),
+    resdet_Invoiceable = ISNULL(@resdet_Invoiceable, 1), resdet_Insured = ISNULL(@resdet_Insured, 0),
+    resdet_accomroomtype_UniId = @resdet_accomroomtype_UniId, resdet_resturn_UniId = @resdet_resturn_UniId
+WHERE resdet_UniId = @Original_resdet_UniId;
+SELECT istReservationDetail.* FROM istReservationDetail WHERE resdet_UniId = @Original_resdet_UniId
+GO
+
+CREATE PROCEDURE dbo.istReservationDetailSP_Delete
+(
+    @Original_resdet_UniId int
+)
+AS
+UPDATE istReservationDetail SET resdet_SysActive = 0 WHERE resdet_UniId = @Original_resdet_UniId
+UPDATE istReservationDetailCont SET resdetcont_SysActive = 0 WHERE resdetcont_resdet_UniId = @Original_resdet_UniId
+GO
+
+-- The contingent lines: the seat of a transport departure, the room of an accommodation day or a head
+-- count; @resdetcont_CheckCont is the caller's request that the contingent be checked (the booked
+-- rooms are counted from these lines).
+CREATE PROCEDURE dbo.istReservationDetailContSP_Select
+(
+    @resdet_res_TechId int
+)
+AS
+SELECT istReservationDetailCont.*, istReservationDetail.resdet_res_TechId
+FROM istReservationDetailCont INNER JOIN istReservationDetail ON istReservationDetail.resdet_UniId = istReservationDetailCont.resdetcont_resdet_UniId
+WHERE resdetcont_SysActive = 1 AND resdet_SysActive = 1 AND resdet_res_TechId = @resdet_res_TechId
+GO
+
+CREATE PROCEDURE dbo.istReservationDetailContSP_Insert
+(
+    @resdetcont_SysActive bit = 1, @resdetcont_resdet_UniId int, @resdetcont_transcont_UniId int = NULL,
+    @resdetcont_transstage_UniId int = NULL, @resdetcont_HeadCount int = NULL, @resdetcont_accomcont_UniId int = NULL,
+    @resdetcont_Amount int = NULL, @resdetcont_headcont_UniId int = NULL, @resdetcont_Requested int = NULL,
+    @resdetcont_Request int = NULL, @resdetcont_CheckCont bit = 1
+)
+AS
+INSERT INTO istReservationDetailCont (resdetcont_SysActive, resdetcont_resdet_UniId, resdetcont_transcont_UniId, resdetcont_transstage_UniId, resdetcont_HeadCount, resdetcont_accomcont_UniId, resdetcont_Amount, resdetcont_headcont_UniId, resdetcont_Requested, resdetcont_Request)
+VALUES (ISNULL(@resdetcont_SysActive, 1), @resdetcont_resdet_UniId, ISNULL(@resdetcont_transcont_UniId, 0), ISNULL(@resdetcont_transstage_UniId, 0), ISNULL(@resdetcont_HeadCount, 0), ISNULL(@resdetcont_accomcont_UniId, 0), ISNULL(@resdetcont_Amount, 0), ISNULL(@resdetcont_headcont_UniId, 0), ISNULL(@resdetcont_Requested, 0), ISNULL(@resdetcont_Request, 0));
+SELECT istReservationDetailCont.* FROM istReservationDetailCont WHERE resdetcont_UniId = SCOPE_IDENTITY()
+GO
+
+CREATE PROCEDURE dbo.istReservationDetailContSP_Update
+(
+    @Original_resdetcont_UniId int, @resdetcont_UniId int = NULL, @resdetcont_SysActive bit = 1, @resdetcont_resdet_UniId int,
+    @resdetcont_transcont_UniId int = NULL, @resdetcont_transstage_UniId int = NULL, @resdetcont_HeadCount int = NULL,
+    @resdetcont_accomcont_UniId int = NULL, @resdetcont_Amount int = NULL, @resdetcont_headcont_UniId int = NULL,
+    @resdetcont_Requested int = NULL, @resdetcont_Request int = NULL, @resdetcont_Deleted int = 0, @resdetcont_CheckCont bit = 1
+)
+AS
+UPDATE istReservationDetailCont
+SET resdetcont_SysActive = ISNULL(@resdetcont_SysActive, 1), resdetcont_resdet_UniId = @resdetcont_resdet_UniId,
+    resdetcont_transcont_UniId = ISNULL(@resdetcont_transcont_UniId, 0), resdetcont_transstage_UniId = ISNULL(@resdetcont_transstage_UniId, 0),
+    resdetcont_HeadCount = ISNULL(@resdetcont_HeadCount, 0), resdetcont_accomcont_UniId = ISNULL(@resdetcont_accomcont_UniId, 0),
+    resdetcont_Amount = ISNULL(@resdetcont_Amount, 0), resdetcont_headcont_UniId = ISNULL(@resdetcont_headcont_UniId, 0),
+    resdetcont_Requested = ISNULL(@resdetcont_Requested, 0), resdetcont_Request = ISNULL(@resdetcont_Request, 0),
+    resdetcont_Deleted = ISNULL(@resdetcont_Deleted, 0)
+WHERE resdetcont_UniId = @Original_resdetcont_UniId;
+SELECT istReservationDetailCont.* FROM istReservationDetailCont WHERE resdetcont_UniId = @Original_resdetcont_UniId
+GO
+
+CREATE PROCEDURE dbo.istReservationDetailContSP_Delete
+(
+    @Original_resdetcont_UniId int,
+    @resdetcont_CheckCont bit = 1
+)
+AS
+UPDATE istReservationDetailCont SET resdetcont_SysActive = 0 WHERE resdetcont_UniId = @Original_resdetcont_UniId
+GO
+
+CREATE PROCEDURE dbo.istReservationTurnSP_Select
+(
+    @resturn_res_TechId int
+)
+AS
+SELECT istReservationTurn.* FROM istReservationTurn WHERE resturn_SysActive = 1 AND resturn_res_TechId = @resturn_res_TechId ORDER BY resturn_DateFrom
+GO
+
+CREATE PROCEDURE dbo.istReservationTurnSP_Insert
+(
+    @resturn_SysActive bit = 1, @resturn_res_TechId int, @resturn_Name nvarchar(100) = NULL, @resturn_DateFrom datetime = NULL,
+    @resturn_DateTo datetime = NULL, @resturn_HeadCount int = NULL
+)
+AS
+INSERT INTO istReservationTurn (resturn_SysActive, resturn_res_TechId, resturn_Name, resturn_DateFrom, resturn_DateTo, resturn_HeadCount)
+VALUES (ISNULL(@resturn_SysActive, 1), @resturn_res_TechId, @resturn_Name, @resturn_DateFrom, @resturn_DateTo, ISNULL(@resturn_HeadCount, 0));
+SELECT istReservationTurn.* FROM istReservationTurn WHERE resturn_UniId = SCOPE_IDENTITY()
+GO
+
+CREATE PROCEDURE dbo.istReservationTurnSP_Update
+(
+    @Original_resturn_UniId int, @resturn_SysActive bit = 1, @resturn_res_TechId int, @resturn_Name nvarchar(100) = NULL,
+    @resturn_DateFrom datetime = NULL, @resturn_DateTo datetime = NULL, @resturn_HeadCount int = NULL
+)
+AS
+UPDATE istReservationTurn
+SET resturn_SysActive = ISNULL(@resturn_SysActive, 1), resturn_res_TechId = @resturn_res_TechId, resturn_Name = @resturn_Name,
+    resturn_DateFrom = @resturn_DateFrom, resturn_DateTo = @resturn_DateTo, resturn_HeadCount = ISNULL(@resturn_HeadCount, 0)
+WHERE resturn_UniId = @Original_resturn_UniId;
+SELECT istReservationTurn.* FROM istReservationTurn WHERE resturn_UniId = @Original_resturn_UniId
+GO
+
+CREATE PROCEDURE dbo.istReservationTurnSP_Delete
+(
+    @Original_resturn_UniId int
+)
+AS
+UPDATE istReservationTurn SET resturn_SysActive = 0 WHERE resturn_UniId = @Original_resturn_UniId
+GO
+
+-- The passengers of a reservation; the insurance from a reservation lists those with no policy yet
+-- (ins_UniId is NULL).
+CREATE PROCEDURE dbo.istReservationPassengerSP_Select
+(
+    @respass_res_TechId int
+)
+AS
+SELECT istReservationPassenger.*, istInsuranceDetail.insdet_ins_UniId AS ins_UniId
+FROM istReservationPassenger
+    LEFT OUTER JOIN istInsuranceDetail ON istInsuranceDetail.insdet_UniId = istReservationPassenger.respass_insdet_UniId
+WHERE respass_SysActive = 1 AND respass_res_TechId = @respass_res_TechId
+ORDER BY respass_UniId
+GO
+
+CREATE PROCEDURE dbo.istReservationPassengerSP_Insert
+(
+    @respass_SysActive bit = 1, @respass_pass_TechId int = NULL, @respass_res_TechId int, @respass_Name nvarchar(200) = NULL,
+    @respass_DateOfBirth datetime = NULL, @respass_Child bit = NULL, @respass_Main bit = NULL, @respass_mister_UniId int = NULL,
+    @respass_accom_UniId int = NULL, @respass_insdet_UniId int = NULL
+)
+AS
+INSERT INTO istReservationPassenger (respass_SysActive, respass_pass_TechId, respass_res_TechId, respass_Name, respass_DateOfBirth, respass_Child, respass_Main, respass_mister_UniId, respass_accom_UniId, respass_insdet_UniId)
+VALUES (ISNULL(@respass_SysActive, 1), ISNULL(@respass_pass_TechId, 0), @respass_res_TechId, @respass_Name, @respass_DateOfBirth, ISNULL(@respass_Child, 0), ISNULL(@respass_Main, 0), @respass_mister_UniId, @respass_accom_UniId, NULLIF(@respass_insdet_UniId, 0));
+SELECT istReservationPassenger.* FROM istReservationPassenger WHERE respass_UniId = SCOPE_IDENTITY()
+GO
+
+CREATE PROCEDURE dbo.istReservationPassengerSP_Update
+(
+    @Original_respass_UniId int, @respass_SysActive bit = 1, @respass_pass_TechId int = NULL, @respass_res_TechId int,
+    @respass_Name nvarchar(200) = NULL, @respass_DateOfBirth datetime = NULL, @respass_Child bit = NULL, @respass_Main bit = NULL,
+    @respass_mister_UniId int = NULL, @respass_accom_UniId int = NULL, @respass_insdet_UniId int = NULL
+)
+AS
+UPDATE istReservationPassenger
+SET respass_SysActive = ISNULL(@respass_SysActive, 1), respass_pass_TechId = ISNULL(@respass_pass_TechId, 0), respass_res_TechId = @respass_res_TechId,
+    respass_Name = @respass_Name, respass_DateOfBirth = @respass_DateOfBirth, respass_Child = ISNULL(@respass_Child, 0),
+    respass_Main = ISNULL(@respass_Main, 0), respass_mister_UniId = @respass_mister_UniId, respass_accom_UniId = @respass_accom_UniId,
+    respass_insdet_UniId = ISNULL(NULLIF(@respass_insdet_UniId, 0), respass_insdet_UniId)
+WHERE respass_UniId = @Original_respass_UniId;
+SELECT istReservationPassenger.* FROM istReservationPassenger WHERE respass_UniId = @Original_respass_UniId
+GO
+
+CREATE PROCEDURE dbo.istReservationPassengerSP_Delete
+(
+    @Original_respass_UniId int
+)
+AS
+UPDATE istReservationPassenger SET respass_SysActive = 0 WHERE respass_UniId = @Original_respass_UniId
+UPDATE istReservationPassengerTurn SET respassturn_SysActive = 0 WHERE respassturn_respass_UniId = @Original_respass_UniId
+GO
+
+CREATE PROCEDURE dbo.istReservationPassengerTurnSP_Select
+(
+    @respassturn_res_TechId int
+)
+AS
+SELECT istReservationPassengerTurn.* FROM istReservationPassengerTurn WHERE respassturn_SysActive = 1 AND respassturn_res_TechId = @respassturn_res_TechId
+GO
+
+CREATE PROCEDURE dbo.istReservationPassengerTurnSP_Insert
+(
+    @respassturn_SysActive bit = 1, @respassturn_res_TechId int, @respassturn_respass_UniId int, @respassturn_resturn_UniId int,
+    @respassturn_accom_UniId int = NULL, @respassturn_roomtype_UniId int = NULL, @respassturn_supply_UniId int = NULL,
+    @respassturn_transtype_UniId int = NULL
+)
+AS
+INSERT INTO istReservationPassengerTurn (respassturn_SysActive, respassturn_res_TechId, respassturn_respass_UniId, respassturn_resturn_UniId, respassturn_accom_UniId, respassturn_roomtype_UniId, respassturn_supply_UniId, respassturn_transtype_UniId)
+VALUES (ISNULL(@respassturn_SysActive, 1), @respassturn_res_TechId, @respassturn_respass_UniId, @respassturn_resturn_UniId, @respassturn_accom_UniId, @respassturn_roomtype_UniId, @respassturn_supply_UniId, @respassturn_transtype_UniId);
+SELECT istReservationPassengerTurn.* FROM istReservationPassengerTurn WHERE respassturn_UniId = SCOPE_IDENTITY()
+GO
+
+CREATE PROCEDURE dbo.istReservationPassengerTurnSP_Delete
+(
+    @Original_respassturn_UniId int
+)
+AS
+UPDATE istReservationPassengerTurn SET respassturn_SysActive = 0 WHERE respassturn_UniId = @Original_respassturn_UniId
+GO
+
+-- The kind of a reservation for its finance (ReservationClass.ReservationTypes): a reseller booking as
+-- agent is an agency booking (4), whose brokerage comes off what is paid and invoiced; any other is 1.
+CREATE FUNCTION dbo.GetReservationType (@res_TechId int)
+RETURNS smallint
+AS
+BEGIN
+    RETURN CASE WHEN (SELECT COUNT(*) FROM istReservation WHERE res_TechId = @res_TechId AND res_SysActive = 1 AND res_ResellerAgent = 1) > 0 THEN 4 ELSE 1 END
+END
+GO
+
+-- Whether the invoice of a reservation may be forced to its computed type (the payment tool): only
+-- while no invoice stands for it.
+CREATE FUNCTION dbo.IsReservationOppressable (@res_TechId int)
+RETURNS bit
+AS
+BEGIN
+    RETURN CASE WHEN (SELECT COUNT(*) FROM istInvoice WHERE inv_res_TechId = @res_TechId AND ISNULL(inv_inv_UniId_Storno, 0) = 0) = 0 THEN 1 ELSE 0 END
+END
+GO
+
+-- What may be invoiced of a reservation: its invoiceable lines less its discount, and less its
+-- brokerage when it is an agency booking.
+CREATE FUNCTION dbo.GetInvoiceableSum (@res_TechId int)
+RETURNS decimal(12,2)
+AS
+BEGIN
+    RETURN ISNULL((SELECT SUM(resdet_PriceSum) FROM istReservationDetail WHERE resdet_res_TechId = @res_TechId AND resdet_SysActive = 1 AND resdet_Invoiceable = 1), 0)
+        - ISNULL((SELECT res_Discount + CASE WHEN res_ResellerAgent = 1 THEN res_Brokerage ELSE 0 END FROM istReservation WHERE res_TechId = @res_TechId AND res_SysActive = 1), 0)
+END
+GO
+
+-- The transport stages as the reservation search looks for a departure: each stage of a line with its
+-- departure, the stations' airports and the departure's time.
+CREATE VIEW dbo.isvTransportStage
+AS
+SELECT istTransportCont.transcont_UniId, istTransportStage.transstage_UniId, istTransportLine.transline_UniId,
+    istTransportCont.transcont_DateTimeFrom, istTransportCont.transcont_DateTimeTo, istTransportCont.transcont_Amount,
+    dep.transstation_airport_UniId AS airport_UniId_Departure, arr.transstation_airport_UniId AS airport_UniId_Arrival
+FROM istTransportStage
+    INNER JOIN istTransportStation dep ON dep.transstation_UniId = istTransportStage.transstage_transstation_UniId_Departure
+    INNER JOIN istTransportStation arr ON arr.transstation_UniId = istTransportStage.transstage_transstation_UniId_Arrival
+    INNER JOIN istTransportLine ON istTransportLine.transline_UniId = dep.transstation_transline_UniId
+    INNER JOIN istTransportCont ON istTransportCont.transcont_transline_UniId = istTransportLine.transline_UniId
+WHERE istTransportStage.transstage_SysActive = 1 AND istTransportLine.transline_SysActive = 1 AND istTransportCont.transcont_SysActive = 1
+GO
+
+-- Whether a departure still has @HeadCount free seats on a stage: its seats less the heads booked on it.
+CREATE FUNCTION dbo.CheckTransCont (@HeadCount int, @transstage_UniId int, @transcont_UniId int)
+RETURNS bit
+AS
+BEGIN
+    RETURN CASE WHEN ISNULL((SELECT transcont_Amount FROM istTransportCont WHERE transcont_UniId = @transcont_UniId), 0)
+        - ISNULL((SELECT SUM(resdetcont_HeadCount) FROM istReservationDetailCont WHERE resdetcont_SysActive = 1 AND resdetcont_transcont_UniId = @transcont_UniId AND resdetcont_transstage_UniId = @transstage_UniId), 0)
+        >= @HeadCount THEN 1 ELSE 0 END
+END
+GO
+
+-- The services of programmes with a price for the dates asked (the reservation search and the service
+-- picker); 0 in a filter means any. The picker asks for one programme's services.
+CREATE PROCEDURE dbo.GetService
+(
+    @DateFrom datetime, @DateTo datetime, @Organizer_TechId int = 0, @Country_UniId int = 0, @Region_UniId int = 0,
+    @City_UniId int = 0, @Program_UniId int = 0, @Accom_UniId int = 0, @AccomCat_UniId int = 0, @AccomType_UniId int = 0,
+    @TransType_UniId int = 0, @TransDirection_UniId int = 0, @HeadCount int = 0, @PriceInterval_UniId int = 0,
+    @ServiceFilterType int = 0, @DateFilterType int = 0
+)
+AS
+SELECT istProgramService.progserv_UniId, istProgramService.progserv_Name, istProgramService.progserv_client_TechId, istProgramService.progserv_transgroup_UniId,
+    istProgramService.progserv_Required, istProgramService.progserv_realizeservice_TechId, istProgramService.progserv_Invoiceable, istProgramService.progserv_Insured,
+    istProgramService.progserv_supply_UniId, istProgramService.progserv_headcount_UniId, istProgramService.progserv_Group, istProgramService.progserv_SubGroup,
+    istProgramService.progserv_NonGroup, istProgramService.progserv_accom_UniId AS accom_UniId, istProgramService.progserv_accomroomtype_UniId AS accomroomtype_UniId,
+    istServicePrice.servprice_UniId, istServicePrice.servprice_DateFrom, istServicePrice.servprice_DateTo, istServicePrice.servprice_PriceGross,
+    istServicePrice.servprice_Margin, istServicePrice.servprice_PriceVat AS servprice_PriceVAT, istServicePrice.servprice_SupplyPrice,
+    istServicePrice.servprice_supplycurr_UniId, istServicePrice.servprice_pricecurr_UniId, istServicePrice.servprice_PricePercentBit,
+    istServicePrice.servprice_PricePercent, istServicePrice.servprice_brokzonename_UniId, istServicePrice.servprice_Brokerage AS servprice_brokerage,
+    istServicePrice.servprice_BrokeragePercentBit AS servprice_brokeragepercentbit, istServicePrice.servprice_BrokeragePercent AS servprice_brokeragepercent,
+    istServicePrice.servprice_Monday, istServicePrice.servprice_Tuesday, istServicePrice.servprice_Wednesday, istServicePrice.servprice_Thursday,
+    istServicePrice.servprice_Friday, istServicePrice.servprice_Saturday, istServicePrice.servprice_Sunday, istServicePrice.servprice_ExtensionFrom,
+    istServicePrice.servprice_ExtensionTo, istServiceRule.servrule_UniId, istServiceRule.servrule_Name, istServiceRule.servrule_servruletype_UniId,
+    istUnitType.unittype_UniId, istUnitType.unittype_Name, istUnitType.unittype_Night, istUnitType.unittype_Unit, istUnitType.unittype_Day,
+    istUnitType.unittype_Trip, istUnitType.unittype_Person, istUnitType.unittype_Turn,
+    istAccomodation.accom_Name, istAccomodation.accom_Code, istAccomRoomType.accomroomtype_Bed, istAccomRoomType.accomroomtype_ExtraBed,
+    istAccomRoomType.accomroomtype_DateHandler, istClient.client_Name, istTransportGroup.transgroup_Name,
+    0 AS SumPrice, 0 AS Amount, @HeadCount AS HeadCount
+FROM istProgramService
+    INNER JOIN istProgram ON istProgram.prog_UniId = istProgramService.progserv_prog_UniId AND istProgram.prog_SysActive = 1
+    INNER JOIN istServicePrice ON istServicePrice.servprice_progserv_UniId = istProgramService.progserv_UniId AND istServicePrice.servprice_SysActive = 1
+    LEFT OUTER JOIN istServiceRule ON istServiceRule.servrule_UniId = istServicePrice.servprice_servrule_UniId
+    LEFT OUTER JOIN istUnitType ON istUnitType.unittype_UniId = istServicePrice.servprice_priceunittype_UniId
+    LEFT OUTER JOIN istAccomodation ON istAccomodation.accom_UniId = istProgramService.progserv_accom_UniId
+    LEFT OUTER JOIN istAccomRoomType ON istAccomRoomType.accomroomtype_UniId = istProgramService.progserv_accomroomtype_UniId
+    LEFT OUTER JOIN istClient ON istClient.client_TechId = istProgramService.progserv_client_TechId AND istClient.client_SysActive = 1
+    LEFT OUTER JOIN istTransportGroup ON istTransportGroup.transgroup_UniId = istProgramService.progserv_transgroup_UniId
+WHERE istProgramService.progserv_SysActive = 1
+    AND istServicePrice.servprice_DateFrom <= @DateTo AND istServicePrice.servprice_DateTo >= @DateFrom
+    AND (ISNULL(@Program_UniId, 0) = 0 OR istProgram.prog_UniId = @Program_UniId)
+    AND (ISNULL(@Organizer_TechId, 0) = 0 OR istProgram.prog_client_TechId = @Organizer_TechId)
+    AND (ISNULL(@Accom_UniId, 0) = 0 OR istProgramService.progserv_accom_UniId = @Accom_UniId)
+    AND (ISNULL(@AccomCat_UniId, 0) = 0 OR istAccomodation.accom_accomcat_UniId = @AccomCat_UniId)
+    AND (ISNULL(@AccomType_UniId, 0) = 0 OR istAccomodation.accom_accomtype_UniId = @AccomType_UniId)
+    AND (ISNULL(@City_UniId, 0) = 0 OR istAccomodation.accom_city_UniId = @City_UniId)
+    AND (ISNULL(@TransDirection_UniId, 0) = 0 OR ISNULL(istProgramService.progserv_transdirection_UniId, 0) IN (0, @TransDirection_UniId))
+ORDER BY istProgramService.progserv_Required DESC, istProgramService.progserv_Name, istServicePrice.servprice_DateFrom
+GO
+
+-- The optional programmes of a programme (its services not required) with their price for the dates.
+CREATE PROCEDURE dbo.GetFacultativeProgram
+(
+    @Program_UniId int, @DateFrom datetime, @DateTo datetime
+)
+AS
+SELECT istProgramService.progserv_UniId, istProgramService.progserv_Name, 0 AS progserv_Amount,
+    istServicePrice.servprice_priceunittype_UniId AS unittype_UniId, istServicePrice.servprice_PriceGross,
+    istServicePrice.servprice_PriceVat AS servprice_PriceVAT, istServicePrice.servprice_Margin, istServicePrice.servprice_Brokerage
+FROM istProgramService
+    INNER JOIN istServicePrice ON istServicePrice.servprice_progserv_UniId = istProgramService.progserv_UniId AND istServicePrice.servprice_SysActive = 1
+WHERE istProgramService.progserv_SysActive = 1 AND istProgramService.progserv_Required = 0 AND istProgramService.progserv_prog_UniId = @Program_UniId
+    AND istServicePrice.servprice_DateFrom <= @DateTo AND istServicePrice.servprice_DateTo >= @DateFrom
+ORDER BY istProgramService.progserv_Name
+GO
+
+-- The invoice of a reservation (the payment tool, the batch invoicing): it is made out today to the
+-- reservation's sales client at the address given, in the reservation's currency, for @inv_Price, and
+-- its new key is handed back. Its number follows istInvoiceSP_Insert's.
+CREATE PROCEDURE dbo.istGenerateInvoiceFromReservation
+(
+    @inv_office_UniId int, @inv_user_UniId int, @inv_center_UniId int = NULL, @inv_paymode_UniId int, @inv_invtype_UniId int,
+    @inv_Price decimal(12,2), @res_UniId int, @clientsales_Name nvarchar(200) = NULL, @clientsales_PostCode nvarchar(200) = NULL,
+    @clientsales_City nvarchar(200) = NULL, @clientsales_address nvarchar(200) = NULL, @clientsales_country_UniId int = NULL,
+    @FulFilmentDate datetime = NULL
+)
+AS
+DECLARE @curr int
+DECLARE @Prefix nvarchar(2)
+SET @curr = (SELECT ISNULL(res_curr_UniId, 1) FROM istReservation WHERE res_UniId = @res_UniId)
+SET @Prefix = CASE ISNULL(@inv_invtype_UniId, 1) WHEN 2 THEN 'E' WHEN 3 THEN 'D' WHEN 4 THEN 'T' ELSE 'V' END
+    + CASE WHEN ISNULL(@curr, 1) = 1 THEN 'B' ELSE 'K' END
+INSERT INTO istInvoice (inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId, inv_office_UniId, inv_center_UniId, inv_user_UniId, inv_client_UniId, inv_res_TechId, inv_res_UniId, inv_inv_UniId_Storno, inv_country_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_TripDateFrom, inv_TripDateTo, inv_Price, inv_PriceHUF, inv_PositionNumber, inv_ReservationNumber, inv_Generated)
+SELECT @inv_invtype_UniId, @inv_paymode_UniId, ISNULL(@curr, 1), @inv_office_UniId, @inv_center_UniId, @inv_user_UniId, res_client_TechId_Sales, res_TechId, res_UniId, 0, @clientsales_country_UniId,
+    @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
+    @clientsales_Name, @clientsales_PostCode, @clientsales_City, @clientsales_address, GETDATE(), ISNULL(@FulFilmentDate, GETDATE()), ISNULL(@FulFilmentDate, GETDATE()),
+    res_DateFrom, res_DateTo, @inv_Price, CASE WHEN ISNULL(@curr, 1) = 1 THEN @inv_Price ELSE 0 END, res_PositionNumber, res_Number, 1
+FROM istReservation WHERE res_UniId = @res_UniId;
+SELECT SCOPE_IDENTITY()
+GO
