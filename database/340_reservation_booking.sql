@@ -5,7 +5,14 @@
 -- (programmes, services, prices, contingents, transport) these read.
 
 -- The reservation list (istListForm 4) opens a reservation by reflection.
-UPDATE istListForm SET listform_AssemblyName = 'Reservation', listform_FormName = 'Reservation.daldelorReservation' WHERE listform_UniId = 4
+UPDATE istListForm SET listform_AssemblyName = 'Reservation.dll', listform_FormName = 'Reservation.daldelorReservation' WHERE listform_UniId = 4
+GO
+
+-- The reservation screen's checks.
+SET IDENTITY_INSERT dbo.istMessage ON
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (3401, 'daldelorReservation', 'A foglaláshoz ügyfelet kell választani!', 'The reservation needs a client!', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (3402, 'daldelorReservation', 'Az utazás kezdete és vége kötelező, a vége nem lehet a kezdete előtt!', 'The travel dates are required, and the end cannot be before the start!', '')
+SET IDENTITY_INSERT dbo.istMessage OFF
 GO
 
 -- Lookup lists of the reservation screens.
@@ -169,14 +176,14 @@ GO
 -- and hands back its row; office and user come from the screen.
 CREATE PROCEDURE dbo.istReservationSP_Select
 (
-    @res_TechId int = 0,
+    @res_UniId int = 0,
     @res_Number nvarchar(200) = NULL,
     @res_PositionNumber nvarchar(200) = NULL,
     @res_ClientName nvarchar(200) = NULL
 )
 AS
 SELECT istReservation.* FROM istReservation
-WHERE res_SysActive = 1 AND (ISNULL(@res_TechId, 0) = 0 OR res_TechId = @res_TechId)
+WHERE res_SysActive = 1 AND (ISNULL(@res_UniId, 0) = 0 OR res_UniId = @res_UniId)
     AND (@res_Number IS NULL OR res_Number LIKE @res_Number + '%')
     AND (@res_PositionNumber IS NULL OR res_PositionNumber LIKE @res_PositionNumber + '%')
     AND (@res_ClientName IS NULL OR res_ClientName LIKE '%' + @res_ClientName + '%')
@@ -205,7 +212,7 @@ CREATE PROCEDURE dbo.istReservationSP_Insert
 )
 AS
 INSERT INTO istReservation (res_SysActive, res_client_TechId_TourOperator, res_client_TechId_Sales, res_user_TechId, res_office_TechId, res_curr_UniId, res_client_TechId, res_resstat_UniId, res_restype_UniId, res_program_UniId, res_catalog_UniId, res_transtype_UniId, res_Number, res_NumberSales, res_PositionNumber, res_DateFrom, res_DateTo, res_BookingDate, res_ConditionalDate, res_DeadlineDate, res_Adult, res_Child, res_Infant, res_Comment, res_Price, res_Margin, res_Brokerage, res_Discount, res_ContractPrinted, res_VoucherPrinted, res_OrderFormPrinted, res_TravCondPrinted, res_TravelTicketPrinted, res_ClientName, res_ClientPostCode, res_ClientCity, res_ClientAddress, res_ClientCountry_UniId, res_ClientPhone, res_ClientMobile, res_ClientFax, res_ClientMail, res_Program, res_ConfirmationPrinted, res_SubNumber, res_admin_TechId, res_orgstatus_UniId, res_Several, res_Accomodation, res_ResellerAgent, res_ResellerConsignee, res_media_UniId, res_StornoInsurance, res_OnlyTransport, res_StornoDate, res_region_UniId)
-VALUES (ISNULL(@res_SysActive, 1), @res_client_TechId_TourOperator, @res_client_TechId_Sales, @res_user_TechId, @res_office_TechId, ISNULL(@res_curr_UniId, 1), @res_client_TechId, ISNULL(@res_resstat_UniId, 1), @res_restype_UniId, @res_program_UniId, @res_catalog_UniId, @res_transtype_UniId,
+VALUES (ISNULL(@res_SysActive, 1), ISNULL(@res_client_TechId_TourOperator, 0), ISNULL(@res_client_TechId_Sales, 0), @res_user_TechId, @res_office_TechId, ISNULL(@res_curr_UniId, 1), @res_client_TechId, ISNULL(@res_resstat_UniId, 1), @res_restype_UniId, @res_program_UniId, @res_catalog_UniId, @res_transtype_UniId,
     ISNULL(NULLIF(@res_Number, ''), RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istReservation) AS nvarchar(10)), 6)),
     @res_NumberSales, @res_PositionNumber, @res_DateFrom, @res_DateTo, ISNULL(@res_BookingDate, GETDATE()), @res_ConditionalDate, @res_DeadlineDate, ISNULL(@res_Adult, 0), ISNULL(@res_Child, 0), ISNULL(@res_Infant, 0), @res_Comment, ISNULL(@res_Price, 0), ISNULL(@res_Margin, 0), ISNULL(@res_Brokerage, 0), ISNULL(@res_Discount, 0), ISNULL(@res_ContractPrinted, 0), ISNULL(@res_VoucherPrinted, 0), ISNULL(@res_OrderFormPrinted, 0), ISNULL(@res_TravCondPrinted, 0), ISNULL(@res_TravelTicketPrinted, 0), @res_ClientName, @res_ClientPostCode, @res_ClientCity, @res_ClientAddress, @res_ClientCountry_UniId, @res_ClientPhone, @res_ClientMobile, @res_ClientFax, @res_ClientMail, @res_Program, ISNULL(@res_ConfirmationPrinted, 0), @res_SubNumber, @res_admin_TechId, @res_orgstatus_UniId, ISNULL(@res_Several, 0), @res_Accomodation, ISNULL(@res_ResellerAgent, 0), ISNULL(@res_ResellerConsignee, 0), @res_media_UniId, ISNULL(@res_StornoInsurance, 0), ISNULL(@res_OnlyTransport, 0), @res_StornoDate, @res_region_UniId);
 DECLARE @NewId int
@@ -232,7 +239,7 @@ CREATE PROCEDURE dbo.istReservationSP_Update
 )
 AS
 UPDATE istReservation
-SET res_client_TechId_TourOperator = @res_client_TechId_TourOperator, res_client_TechId_Sales = @res_client_TechId_Sales,
+SET res_client_TechId_TourOperator = ISNULL(@res_client_TechId_TourOperator, 0), res_client_TechId_Sales = ISNULL(@res_client_TechId_Sales, 0),
     res_curr_UniId = ISNULL(@res_curr_UniId, 1), res_client_TechId = @res_client_TechId, res_resstat_UniId = ISNULL(@res_resstat_UniId, 1),
     res_restype_UniId = @res_restype_UniId, res_program_UniId = @res_program_UniId, res_catalog_UniId = @res_catalog_UniId,
     res_transtype_UniId = @res_transtype_UniId, res_NumberSales = @res_NumberSales, res_PositionNumber = @res_PositionNumber,

@@ -2010,6 +2010,26 @@ Partial Public Class ReservationDS
         End Sub
         
         Private Sub InitClass()
+            MyBase.Columns.Add("respass_UniId", GetType(Integer))
+            MyBase.Columns.Add("respass_SysActive", GetType(Boolean))
+            MyBase.Columns.Add("respass_pass_TechId", GetType(Integer))
+            MyBase.Columns.Add("respass_res_TechId", GetType(Integer))
+            MyBase.Columns.Add("respass_Name", GetType(String))
+            MyBase.Columns.Add("respass_DateOfBirth", GetType(Date))
+            MyBase.Columns.Add("respass_Child", GetType(Boolean))
+            MyBase.Columns.Add("respass_Main", GetType(Boolean))
+            MyBase.Columns.Add("respass_mister_UniId", GetType(Integer))
+            MyBase.Columns.Add("respass_accom_UniId", GetType(Integer))
+            MyBase.Columns.Add("respass_insdet_UniId", GetType(Integer))
+            MyBase.Columns.Add("ins_UniId", GetType(Integer))
+            With MyBase.Columns("respass_UniId")
+                .AutoIncrement = True
+                .AutoIncrementSeed = -1
+                .AutoIncrementStep = -1
+            End With
+            MyBase.Columns("respass_SysActive").DefaultValue = True
+            MyBase.Columns("respass_Child").DefaultValue = False
+            MyBase.Columns("respass_Main").DefaultValue = False
         End Sub
         
         Public Function NewistReservationPassengerRow() As istReservationPassengerRow
@@ -7542,6 +7562,9 @@ Partial Public Class ReservationDS
             MyBase.Columns.Add(Me.columnresturn_res_TechId)
             Me.columnresturn_UniId = New Global.System.Data.DataColumn("resturn_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresturn_UniId)
+            Me.columnresturn_UniId.AutoIncrement = True
+            Me.columnresturn_UniId.AutoIncrementSeed = -1
+            Me.columnresturn_UniId.AutoIncrementStep = -1
             Me.columnresturn_UniId_DataSet = New Global.System.Data.DataColumn("resturn_UniId_DataSet", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresturn_UniId_DataSet)
         End Sub
@@ -7880,6 +7903,12 @@ Partial Public Class ReservationDS
             MyBase.Columns.Add(Me.columnrespassturn_resturn_UniId)
             Me.columnrespassturn_respass_UniId = New Global.System.Data.DataColumn("respassturn_respass_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnrespassturn_respass_UniId)
+            MyBase.Columns.Add("respassturn_UniId", GetType(Integer))
+            MyBase.Columns.Add("respassturn_SysActive", GetType(Boolean))
+            MyBase.Columns.Add("respassturn_res_TechId", GetType(Integer))
+            MyBase.Columns("respassturn_UniId").AutoIncrement = True
+            MyBase.Columns("respassturn_UniId").AutoIncrementSeed = -1
+            MyBase.Columns("respassturn_UniId").AutoIncrementStep = -1
         End Sub
         
         Public Function NewistReservationPassengerTurnRow() As istReservationPassengerTurnRow

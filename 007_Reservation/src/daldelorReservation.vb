@@ -2,98 +2,168 @@ Imports System.Data.SqlClient
 
 ''' <summary>
 ''' The reservation record. The main menu opens it by kind (1 own/interior, 2 taken from Mitenia,
-''' 3 B2C, 4 B2B); the passenger screen and the list form open one reservation by its id. The
-''' search screen fills a new reservation's header and detail rows here.
+''' 3 B2C, 4 B2B) on a new record; the passenger screen and the list form open one reservation by its
+''' id. The search and booking screens fill a new reservation's header and detail rows here. Its lines,
+''' contingent lines, turns, passengers and passenger turns are saved with it in one transaction.
 ''' </summary>
-Public Class daldelorReservation
-    Inherits CaltaVik.DataForm
-
-    Friend WithEvents ReservationDS As ReservationDS
-    Friend WithEvents ReservationDA As SqlDataAdapter
-    Friend WithEvents ReservationGrid As System.Windows.Forms.DataGrid
-    Friend WithEvents res_client_TechId_TourOperator As System.Windows.Forms.ComboBox
-    Friend WithEvents ReservationDetailContView As System.Data.DataView
+Partial Public Class daldelorReservation
 
     Private _ReservationKind As Integer
     Private _MiteniaComm As CaltaVik.MiteniaComm
     Private _ResDays As Integer
 
+    ''' <summary>A new reservation of the given kind; the screen starts on a new record.</summary>
     Public Sub New(ByVal ReservationKind As Integer)
         MyBase.New()
         _ReservationKind = ReservationKind
         InitializeComponent()
+        TableStartPosition = CaltaVik.Enums.StartPositions.NewRecord
     End Sub
 
+    ''' <summary>One reservation by its key (the reservation list, the passenger screen).</summary>
     Public Sub New(ByVal res_UniId As Integer, ByVal FormType As CaltaVik.Enums.FormTypes)
         MyBase.New(res_UniId, FormType)
         InitializeComponent()
     End Sub
 
-    Private Sub InitializeComponent()
-        Me.ReservationDS = New ReservationDS
-        Me.ReservationDA = New SqlDataAdapter
-        Me.ReservationGrid = New System.Windows.Forms.DataGrid
-        Me.res_client_TechId_TourOperator = New System.Windows.Forms.ComboBox
-        Me.ReservationDetailContView = New System.Data.DataView
-        CType(Me.ReservationGrid, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SuspendLayout()
-        '
-        'ParentView
-        '
-        Me.ParentView.Table = Me.ReservationDS.istReservation
-        '
-        'ReservationDA
-        '
-        Me.ReservationDA.SelectCommand = New SqlCommand("SELECT * FROM istReservation WHERE res_SysActive = 1 AND (@res_UniId = 0 OR res_UniId = @res_UniId)")
-        Me.ReservationDA.SelectCommand.Parameters.Add(New SqlParameter("@res_UniId", SqlDbType.Int, 4))
-        '
-        'ReservationDetailContView
-        '
-        Me.ReservationDetailContView.Table = Me.ReservationDS.istReservationDetailCont
-        '
-        'res_client_TechId_TourOperator
-        '
-        Me.res_client_TechId_TourOperator.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ParentView, "res_client_TechId_TourOperator"))
-        Me.res_client_TechId_TourOperator.DataSource = Me.ReservationDS.istClient
-        Me.res_client_TechId_TourOperator.DisplayMember = "client_Name"
-        Me.res_client_TechId_TourOperator.Dock = System.Windows.Forms.DockStyle.Top
-        Me.res_client_TechId_TourOperator.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.res_client_TechId_TourOperator.Name = "res_client_TechId_TourOperator"
-        Me.res_client_TechId_TourOperator.TabIndex = 0
-        Me.res_client_TechId_TourOperator.Tag = "INPUT"
-        Me.res_client_TechId_TourOperator.ValueMember = "client_TechId"
-        '
-        'ReservationGrid
-        '
-        Me.ReservationGrid.DataSource = Me.ParentView
-        Me.ReservationGrid.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ReservationGrid.Name = "ReservationGrid"
-        Me.ReservationGrid.ReadOnly = True
-        Me.ReservationGrid.TabIndex = 1
-        Me.ReservationGrid.TabStop = False
-        '
-        'daldelorReservation
-        '
-        Me.ClientSize = New System.Drawing.Size(760, 420)
-        Me.Controls.Add(Me.ReservationGrid)
-        Me.Controls.Add(Me.res_client_TechId_TourOperator)
-        Me.Name = "daldelorReservation"
-        Me.Text = "Foglalás"
-        CType(Me.ReservationGrid, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ResumeLayout(False)
+    ''' <summary>A stored procedure whose parameters take the columns of their names (Original_: the key as loaded).</summary>
+    Private Shared Function SpCommand(ByVal Name As String, ByVal ParamArray Columns() As String) As SqlCommand
+        Dim Cmd As New SqlCommand(Name)
+        Cmd.CommandType = CommandType.StoredProcedure
+        For Each c As String In Columns
+            Dim p As New SqlParameter()
+            p.ParameterName = "@" & c
+            p.SourceColumn = c.Replace("Original_", "")
+            If c.StartsWith("Original_") Then p.SourceVersion = DataRowVersion.Original
+            Cmd.Parameters.Add(p)
+        Next
+        Return Cmd
+    End Function
+
+    ''' <summary>The select (by the parent's key), insert, update and delete procedures of one reservation table.</summary>
+    Private Shared Sub SetAdapter(ByVal DA As SqlDataAdapter, ByVal Table As String, ByVal ParentKey As String, ByVal Key As String, ByVal ParamArray Columns() As String)
+        DA.SelectCommand = SpCommand(Table & "SP_Select", ParentKey)
+        DA.InsertCommand = SpCommand(Table & "SP_Insert", Columns)
+        Dim UpdateColumns As New ArrayList(Columns)
+        UpdateColumns.Add("Original_" & Key)
+        DA.UpdateCommand = SpCommand(Table & "SP_Update", CType(UpdateColumns.ToArray(GetType(String)), String()))
+        DA.DeleteCommand = SpCommand(Table & "SP_Delete", "Original_" & Key)
     End Sub
 
     Private Sub daldelorReservation__InitializeDataForm() Handles MyBase._InitializeDataForm
-        ReservationDA.SelectCommand.Parameters("@res_UniId").Value = ID
-        ReservationDA.SelectCommand.Connection = Connection
-        Dim Builder As New SqlCommandBuilder(ReservationDA)
-        ReservationDA.InsertCommand = Builder.GetInsertCommand()
-        ReservationDA.UpdateCommand = Builder.GetUpdateCommand()
-        ReservationDA.DeleteCommand = Builder.GetDeleteCommand()
-        SetNaviButtons(True, True, True, True, False, False, True)
+        SetAdapter(ReservationDA, "istReservation", "res_UniId", "res_UniId", "res_client_TechId_TourOperator", "res_client_TechId_Sales", "res_curr_UniId", "res_client_TechId", "res_resstat_UniId", "res_restype_UniId", "res_program_UniId", "res_catalog_UniId", "res_transtype_UniId", "res_NumberSales", "res_PositionNumber", "res_DateFrom", "res_DateTo", "res_BookingDate", "res_ConditionalDate", "res_DeadlineDate", "res_Adult", "res_Child", "res_Infant", "res_Comment", "res_Price", "res_Margin", "res_Brokerage", "res_Discount", "res_VoucherPrinted", "res_ClientName", "res_ClientPostCode", "res_ClientCity", "res_ClientAddress", "res_ClientPhone", "res_ClientMail", "res_Program", "res_Accomodation", "res_ResellerAgent", "res_media_UniId", "res_StornoInsurance", "res_OnlyTransport", "res_StornoDate")
+        ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_user_TechId", SqlDbType.Int, 4, "res_user_TechId"))
+        ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_office_TechId", SqlDbType.Int, 4, "res_office_TechId"))
+        ReservationDA.SelectCommand.Parameters("@res_UniId").Value = IIf(ID > 0, ID, -1)
+        SetAdapter(ResDetDA, "istReservationDetail", "resdet_res_TechId", "resdet_UniId", "resdet_res_TechId", "resdet_progserv_UniId", "resdet_accom_UniId", "resdet_transgroup_UniId", "resdet_client_TechId", "resdet_unittype_UniId", "resdet_realizeservice_TechId", "resdet_Name", "resdet_ForeignName", "resdet_PriceGross", "resdet_Margin", "resdet_PriceVAT", "resdet_Brokerage", "resdet_Discount", "resdet_Person", "resdet_Amount", "resdet_PriceSum", "resdet_DateFrom", "resdet_DateTo", "resdet_SupplyPrice", "resdet_Invoiceable", "resdet_Insured", "resdet_accomroomtype_UniId", "resdet_resturn_UniId")
+        SetAdapter(ResDetContDA, "istReservationDetailCont", "resdet_res_TechId", "resdetcont_UniId", "resdetcont_resdet_UniId", "resdetcont_transcont_UniId", "resdetcont_transstage_UniId", "resdetcont_HeadCount", "resdetcont_accomcont_UniId", "resdetcont_Amount", "resdetcont_headcont_UniId", "resdetcont_Requested", "resdetcont_Request")
+        SetAdapter(ResTurnDA, "istReservationTurn", "resturn_res_TechId", "resturn_UniId", "resturn_res_TechId", "resturn_Name", "resturn_DateFrom", "resturn_DateTo")
+        SetAdapter(ResPassDA, "istReservationPassenger", "respass_res_TechId", "respass_UniId", "respass_pass_TechId", "respass_res_TechId", "respass_Name", "respass_DateOfBirth", "respass_Child", "respass_Main", "respass_mister_UniId", "respass_accom_UniId")
+        SetAdapter(ResPassTurnDA, "istReservationPassengerTurn", "respassturn_res_TechId", "respassturn_UniId", "respassturn_res_TechId", "respassturn_respass_UniId", "respassturn_resturn_UniId")
+        SetNaviButtons(True, True, True, True, True, True, True)
         AddAssistantView("SELECT client_UniId, client_TechId, client_Name, client_trag_UniId FROM istClient WHERE client_SysActive = 1 AND client_Organizer = 1 ORDER BY client_Name", ReservationDS.istClient, "", -1)
+        AddAssistantView("SELECT client_TechId, client_Name FROM istClient WHERE client_SysActive = 1 ORDER BY client_Name", SalesClientTable, "", 1)
+        AddAssistantView("SELECT prog_UniId, prog_Name, prog_Code, prog_catalog_UniId FROM istProgram WHERE prog_SysActive = 1 ORDER BY prog_Name", ReservationDS.istProgram, "", -1)
+        AddAssistantView("SELECT curr_UniId, curr_Name FROM istCurrency WHERE curr_SysActive = 1 ORDER BY curr_UniId", ReservationDS.istCurrency, "", -1)
+        With ReservationDS.istReservation
+            .res_BookingDateColumn.DefaultValue = Today
+            .res_curr_UniIdColumn.DefaultValue = 1
+            .res_AdultColumn.DefaultValue = 0
+            .res_ChildColumn.DefaultValue = 0
+            .res_InfantColumn.DefaultValue = 0
+            .res_PriceColumn.DefaultValue = 0
+            .res_resstat_UniIdColumn.DefaultValue = 1
+            .res_restype_UniIdColumn.DefaultValue = _ReservationKind
+        End With
         SetParentDataSource(ReservationDA, "res_UniId", "")
-        ReservationDS.istReservation.res_BookingDateColumn.DefaultValue = Today
+        AddChildDataSource(ReservationDS.istReservationTurn, ResTurnDA, "res_TechId", "resturn_res_TechId", False)
+        AddChildDataSource(ReservationDS.istReservationDetail, ResDetDA, "res_TechId", "resdet_res_TechId", False)
+        AddChildDataSource(ReservationDS.istReservationDetailCont, ResDetContDA, "res_TechId", "resdet_res_TechId", False)
+        AddChildDataSource(ReservationDS.istReservationPassenger, ResPassDA, "res_TechId", "respass_res_TechId", False)
+        AddChildDataSource(ReservationDS.istReservationPassengerTurn, ResPassTurnDA, "res_TechId", "respassturn_res_TechId", False)
+        InitSearch(New String() {"Azonosító", "Foglalásszám", "Pozíciószám", "Ügyfél"}, New String() {"res_UniId", "res_Number", "res_PositionNumber", "res_ClientName"}, New Short() {0, 100, 150, 200})
+        FinanceGrid.PrintViewTable = New Finance.FinanceInfoDS().FinanceTable
+    End Sub
+
+    ''' <summary>The finance grid shows the current reservation's documents.</summary>
+    Private Sub daldelorReservation__PositonChanged() Handles MyBase._PositonChanged
+        If ParentTableCM.Position < 0 OrElse IsDBNull(ParentTableCM.Current("res_TechId")) Then Exit Sub
+        FinanceGrid.ParentId = CInt(ParentTableCM.Current("res_TechId"))
+        FinanceGrid.RefreshGrid()
+    End Sub
+
+    ''' <summary>A reservation needs its client (partner) and its dates.</summary>
+    Private Sub daldelorReservation__BeforeSaveing(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._BeforeSaveing
+        Me.BindingContext(ParentView).EndCurrentEdit()
+        ErrorProvider.SetError(res_client_TechId_Sales, "")
+        ErrorProvider.SetError(res_DateFrom, "")
+        If IsDBNull(ParentTableCM.Current("res_client_TechId_Sales")) OrElse CInt(ParentTableCM.Current("res_client_TechId_Sales")) = 0 Then
+            ErrorProvider.SetError(res_client_TechId_Sales, GetMessage(3401))
+            MsgBox(GetMessage(3401), MsgBoxStyle.Exclamation, Text)
+            e.Cancel = True
+        ElseIf IsDBNull(ParentTableCM.Current("res_DateFrom")) OrElse IsDBNull(ParentTableCM.Current("res_DateTo")) OrElse ParentTableCM.Current("res_DateTo") < ParentTableCM.Current("res_DateFrom") Then
+            ErrorProvider.SetError(res_DateFrom, GetMessage(3402))
+            MsgBox(GetMessage(3402), MsgBoxStyle.Exclamation, Text)
+            e.Cancel = True
+        End If
+    End Sub
+
+    ''' <summary>A new reservation is the office's and the user's who make it.</summary>
+    Private Sub daldelorReservation__Save(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Save
+        If FormState = CaltaVik.Enums.FormStates.AddNew AndAlso Not IsNothing(MdiParent) Then
+            ParentTableCM.Current("res_office_TechId") = MdiParent.OfficeTechID_Client
+            ParentTableCM.Current("res_user_TechId") = MdiParent.User_View.TechId
+            ParentTableCM.EndCurrentEdit()
+        End If
+        SumPrice()
+        ParentTableCM.EndCurrentEdit()
+    End Sub
+
+    ''' <summary>
+    ''' In the parent's transaction, once the reservation has its key: its turns, lines, contingent lines,
+    ''' passengers and passenger turns, each new row taking the new keys of the rows it belongs to.
+    ''' </summary>
+    Private Sub daldelorReservation__Saveing(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Saveing
+        Dim ResTechId As Integer = CInt(ParentTableCM.Current("res_TechId"))
+        Dim TurnKeys As Hashtable = SaveRows(ResTurnDA, ReservationDS.istReservationTurn, "resturn_UniId", e.Transaction, "resturn_res_TechId", ResTechId)
+        Dim DetKeys As Hashtable = SaveRows(ResDetDA, ReservationDS.istReservationDetail, "resdet_UniId", e.Transaction, "resdet_res_TechId", ResTechId, "resdet_resturn_UniId", TurnKeys)
+        SaveRows(ResDetContDA, ReservationDS.istReservationDetailCont, "resdetcont_UniId", e.Transaction, "resdet_res_TechId", ResTechId, "resdetcont_resdet_UniId", DetKeys)
+        Dim PassKeys As Hashtable = SaveRows(ResPassDA, ReservationDS.istReservationPassenger, "respass_UniId", e.Transaction, "respass_res_TechId", ResTechId)
+        SaveRows(ResPassTurnDA, ReservationDS.istReservationPassengerTurn, "respassturn_UniId", e.Transaction, "respassturn_res_TechId", ResTechId, "respassturn_respass_UniId", PassKeys, "respassturn_resturn_UniId", TurnKeys)
+    End Sub
+
+    ''' <summary>
+    ''' Writes a table's changes in Tran. New rows first take the reservation's key and the new keys of
+    ''' the rows they point to (column, old key -> new key pairs); the new keys are handed back.
+    ''' </summary>
+    Private Function SaveRows(ByVal DA As SqlDataAdapter, ByVal Table As DataTable, ByVal Key As String, ByVal Tran As SqlTransaction, ByVal ResKey As String, ByVal ResTechId As Integer, ByVal ParamArray Links() As Object) As Hashtable
+        Dim NewRows As New ArrayList
+        For Each Row As DataRow In Table.Rows
+            If Row.RowState = DataRowState.Added Then
+                If Table.Columns.Contains(ResKey) Then Row(ResKey) = ResTechId
+                For i As Integer = 0 To Links.Length - 1 Step 2
+                    Dim Map As Hashtable = Links(i + 1)
+                    If Not IsDBNull(Row(Links(i))) AndAlso Map.ContainsKey(Row(Links(i))) Then Row(Links(i)) = Map(Row(Links(i)))
+                Next
+                NewRows.Add(New Object() {Row(Key), Row})
+            End If
+        Next
+        For Each Cmd As SqlCommand In New SqlCommand() {DA.InsertCommand, DA.UpdateCommand, DA.DeleteCommand}
+            Cmd.Connection = Tran.Connection
+            Cmd.Transaction = Tran
+        Next
+        DA.AcceptChangesDuringUpdate = False
+        DA.Update(Table)
+        Dim Keys As New Hashtable
+        For Each Pair As Object() In NewRows
+            Keys(Pair(0)) = CType(Pair(1), DataRow)(Key)
+        Next
+        Return Keys
+    End Function
+
+    ''' <summary>The rows saved with the reservation are taken as they are now in the database.</summary>
+    Private Sub daldelorReservation__Saved(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Saved
+        ReservationDS.AcceptChanges()
     End Sub
 
     ''' <summary>The logged-in Mitenia link of a reservation taken from Mitenia; Nothing otherwise.</summary>

@@ -1,0 +1,170 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Text.RegularExpressions
+Imports Xunit
+
+Namespace Global.BRADENO.Tests
+
+' The reservation screen as the main menu opens it (behind the module licence, by its menu handler), with
+' the program's main window as its parent: a reservation with its lines and passengers saved, found in the
+' reservation list, opened from there and saved again; an empty reservation refused. Compiled into
+' BRADENO.Tests, which holds the main program.
+<Collection("program")>
+Public Class ReservationTests
+    Implements IDisposable
+
+    Private ReadOnly P As TheProgram
+
+    Public Sub New(ByVal p As TheProgram)
+        Me.P = p
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        P.CloseChildren()
+    End Sub
+
+    Private Function NewReservation() As Reservation.daldelorReservation
+        P.CloseChildren()
+        P.Click("Interior_Command")
+        Dim f As Reservation.daldelorReservation = P.Child(Of Reservation.daldelorReservation)()
+        Assert.NotNull(f)
+        Assert.Equal(FormStates.AddNew, f.FormState)
+        Return f
+    End Function
+
+    Private Shared Function Field(ByVal f As DataForm, ByVal Name As String) As Control
+        Return f.Controls.Find(Name, True)(0)
+    End Function
+
+    Private Shared Function DS(ByVal f As DataForm) As Reservation.ReservationDS
+        Return CType(f.ParentView.Table.DataSet, Reservation.ReservationDS)
+    End Function
+
+    <Fact>
+    Public Sub ReservationIsSavedWithItsLinesFoundInTheListOpenedAndSavedAgain()
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name) VALUES (901, 1, @p0)", "Napfény Utazási Iroda")
+        Dim client As Integer = 901
+        Dim f As Reservation.daldelorReservation = NewReservation()
+        CType(Field(f, "res_client_TechId_Sales"), ComboBox).SelectedValue = client
+        CType(Field(f, "res_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = New Date(2027, 7, 1)
+        CType(Field(f, "res_DateTo"), C1.Win.C1Input.C1DateEdit).Value = New Date(2027, 7, 8)
+        Field(f, "res_Adult").Text = "2"
+        Field(f, "res_ClientName").Text = "Kiss Péter"
+        Dim Turn As DataRow = DS(f).istReservationTurn.NewRow()
+        Turn("resturn_Name") = "1. turnus" : Turn("resturn_DateFrom") = New Date(2027, 7, 1) : Turn("resturn_DateTo") = New Date(2027, 7, 8)
+        DS(f).istReservationTurn.Rows.Add(Turn)
+        For Each Line As Object() In New Object()() {New Object() {"Hotel Napfény, kétágyas szoba", 7, 20000D}, New Object() {"Autóbusz oda-vissza", 1, 15000D}}
+            Dim Det As Reservation.ReservationDS.istReservationDetailRow = DS(f).istReservationDetail.NewistReservationDetailRow()
+            Det.resdet_Name = Line(0) : Det.resdet_Person = 2 : Det.resdet_Amount = Line(1) : Det.resdet_PriceGross = Line(2)
+            Det.resdet_resturn_UniId = Turn("resturn_UniId")
+            DS(f).istReservationDetail.Rows.Add(Det)
+            Dim Cont As Reservation.ReservationDS.istReservationDetailContRow = DS(f).istReservationDetailCont.NewistReservationDetailContRow()
+            Cont.resdetcont_resdet_UniId = Det.resdet_UniId : Cont.resdetcont_HeadCount = 2
+            DS(f).istReservationDetailCont.Rows.Add(Cont)
+        Next
+        For Each Name As String In New String() {"Kiss Péter", "Kiss Anna"}
+            Dim Pass As DataRow = DS(f).istReservationPassenger.NewRow()
+            Pass("respass_Name") = Name
+            DS(f).istReservationPassenger.Rows.Add(Pass)
+            Dim PassTurn As DataRow = DS(f).istReservationPassengerTurn.NewRow()
+            PassTurn("respassturn_respass_UniId") = Pass("respass_UniId") : PassTurn("respassturn_resturn_UniId") = Turn("resturn_UniId")
+            DS(f).istReservationPassengerTurn.Rows.Add(PassTurn)
+        Next
+        f.SetPrices()
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, f.FormState)
+
+        Dim Id As Integer = CInt(P.Scalar("SELECT MAX(res_UniId) FROM istReservation"))
+        Assert.Equal(Id, CInt(f.ParentTableCM.Current("res_UniId")))
+        Assert.Equal(Id, CInt(P.Scalar("SELECT res_TechId FROM istReservation WHERE res_UniId = @p0", Id)))
+        Assert.NotEqual("", CStr(P.Scalar("SELECT res_Number FROM istReservation WHERE res_UniId = @p0", Id)))
+        Assert.Equal(daldelorMain.OfficeTechID_Client, CInt(P.Scalar("SELECT res_office_TechId FROM istReservation WHERE res_UniId = @p0", Id)))
+        Assert.Equal(daldelorMain.User_View.TechId, CInt(P.Scalar("SELECT res_user_TechId FROM istReservation WHERE res_UniId = @p0", Id)))
+        Assert.Equal(2 * 7 * 20000D + 2 * 15000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_UniId = @p0", Id)))
+        Dim TurnId As Integer = CInt(P.Scalar("SELECT resturn_UniId FROM istReservationTurn WHERE resturn_res_TechId = @p0", Id))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetail WHERE resdet_res_TechId = @p0 AND resdet_resturn_UniId = @p1", Id, TurnId)))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetailCont, istReservationDetail WHERE resdetcont_resdet_UniId = resdet_UniId AND resdet_res_TechId = @p0", Id)))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationPassengerTurn, istReservationPassenger WHERE respassturn_respass_UniId = respass_UniId AND respass_res_TechId = @p0 AND respassturn_resturn_UniId = @p1", Id, TurnId)))
+
+        ' The reservation list of the office shows it; a double-click on its row opens it (the list loads
+        ' the module from beside the program).
+        P.CloseChildren()
+        File.Copy(GetType(Reservation.daldelorReservation).Assembly.Location, Path.Combine(P.Folder, "Reservation.dll"), True)
+        P.Click("ReservationRegister_Command")
+        Dim List As daldelorListForm = P.Child(Of daldelorListForm)()
+        Dim Grid As DataGrid = List.DataGrid
+        CType(List.Controls.Find("Checkbox1", True)(0), CheckBox).Checked = True
+        List.Controls.Find("Control1", True)(0).Text = "Kiss Péter"
+        GetType(daldelorListForm).GetMethod("FillDataGrid", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(List, Nothing)
+        Dim Row As Integer = -1
+        Dim Rows As CurrencyManager = CType(Grid.BindingContext(Grid.DataSource, Grid.DataMember), CurrencyManager)
+        For i As Integer = 0 To Rows.Count - 1
+            If CInt(Grid.Item(i, 0)) = Id Then Row = i
+        Next
+        Assert.True(Row >= 0)
+        Grid.CurrentRowIndex = Row
+        Cursor.Position = List.PointToScreen(New Point(Grid.Left + 60, Grid.Top + 60))
+        GetType(daldelorListForm).GetMethod("DataGrid_DoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(List, New Object() {Grid, System.EventArgs.Empty})
+        Application.DoEvents()
+        f = P.Child(Of Reservation.daldelorReservation)()
+        Assert.Equal("Kiss Péter", Field(f, "res_ClientName").Text)
+        Assert.Equal(2, DS(f).istReservationPassenger.Rows.Count)
+        Assert.Equal(2, DS(f).istReservationDetail.Rows.Count)
+
+        TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        Field(f, "res_Comment").Text = "Tengerre néző szoba"
+        DS(f).istReservationPassenger.Rows(1).Delete()
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, f.FormState)
+        Assert.Equal("Tengerre néző szoba", CStr(P.Scalar("SELECT res_Comment FROM istReservation WHERE res_UniId = @p0", Id)))
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationPassenger WHERE respass_SysActive = 1 AND respass_res_TechId = @p0", Id)))
+    End Sub
+
+    <Fact>
+    Public Sub ReservationWithoutClientIsRefusedWithTheScreensMessage()
+        Dim Before As Integer = CInt(P.Scalar("SELECT COUNT(*) FROM istReservation"))
+        Dim f As Reservation.daldelorReservation = NewReservation()
+        TheProgram.Confirm()
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(CStr(P.Scalar("SELECT mess_NameHUN FROM istMessage WHERE mess_UniId = 3401")), f.ErrorProvider.GetError(Field(f, "res_client_TechId_Sales")))
+        Assert.Equal(FormStates.AddNew, f.FormState)
+        Assert.Equal(Before, CInt(P.Scalar("SELECT COUNT(*) FROM istReservation")))
+    End Sub
+
+    ''' <summary>
+    ''' Every table, view, procedure and function that the SQL of the reservation module (and of the finance
+    ''' and insurance code that works from a reservation) names is made by a script of database/.
+    ''' </summary>
+    <Fact>
+    Public Sub EveryObjectTheReservationSqlNamesIsCreated()
+        Dim Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(ReservationTests).Assembly.Location), "..", "..", "..", ".."))
+        Dim Created As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        For Each f As String In Directory.GetFiles(Path.Combine(Root, "database"), "*.sql")
+            For Each m As Match In Regex.Matches(File.ReadAllText(f), "(?i)create\s+(?:table|view|procedure|proc|function)\s+(?:dbo\.)?\[?(\w+)")
+                Created.Add(m.Groups(1).Value)
+            Next
+        Next
+        Dim Files As New List(Of String)(Directory.GetFiles(Path.Combine(Root, "007_Reservation", "src"), "*.vb"))
+        For Each f As String In New String() {"004_Finance/src/FinanceTool2.3.vb", "005_Insurance/src/daldelorInsuranceFromReservation.vb", "005_Insurance/src/daldelorInsuranceFromReservation.Designer.vb", "005_Insurance/src/GenerateCancellationInvoice.vb", "001_CaltaVik/src/ReservationClass.vb"}
+            Files.Add(Path.Combine(Root, f))
+        Next
+        Dim Missing As New SortedSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        For Each f As String In Files
+            For Each Literal As Match In Regex.Matches(File.ReadAllText(f), """((?:[^""\n]|"""")*)""")
+                Dim Sql As String = Literal.Groups(1).Value
+                If Not Regex.IsMatch(Sql, "(?i)\b(select|exec|update|insert|delete|from|join)\b|^\[?\w+SP_\w+\]?$|^\[?dbo\]?\.") Then Continue For
+                For Each Name As Match In Regex.Matches(Sql, "(?<![\w@.'])\[?((?:ist|isv)\w+|dbo\]?\.\[?\w+)\]?(?=\s*(?:\(|\s|$|,|\.|\)|\]|;))")
+                    Dim n As String = Regex.Replace(Name.Groups(1).Value, "^dbo\]?\.\[?", "")
+                    If Not Created.Contains(n) Then Missing.Add(n & " (" & Path.GetFileName(f) & ")")
+                Next
+                For Each Proc As Match In Regex.Matches(Sql, "(?i)\bEXEC(?:UTE)?\s+\[?(\w+)")
+                    If Not Created.Contains(Proc.Groups(1).Value) Then Missing.Add(Proc.Groups(1).Value & " (" & Path.GetFileName(f) & ")")
+                Next
+            Next
+        Next
+        Assert.True(Missing.Count = 0, String.Join(", ", Missing))
+    End Sub
+
+End Class
+
+End Namespace
