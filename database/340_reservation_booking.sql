@@ -16,22 +16,9 @@ SET IDENTITY_INSERT dbo.istMessage OFF
 GO
 
 -- Lookup lists of the reservation screens.
-IF OBJECT_ID('dbo.istUnitType') IS NULL
-CREATE TABLE dbo.istUnitType (
-    unittype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    unittype_SysActive bit NOT NULL DEFAULT (1),
-    unittype_Name nvarchar(50),
-    unittype_Unit bit NOT NULL DEFAULT (0),
-    unittype_Person bit NOT NULL DEFAULT (0),
-    unittype_Night bit NOT NULL DEFAULT (0),
-    unittype_Day bit NOT NULL DEFAULT (0),
-    unittype_Trip bit NOT NULL DEFAULT (0),
-    unittype_Turn bit NOT NULL DEFAULT (0)
-)
-GO
-
-IF (SELECT COUNT(*) FROM istUnitType) = 0
-INSERT INTO istUnitType (unittype_Name, unittype_Unit, unittype_Person, unittype_Night, unittype_Trip) VALUES ('fő/éj', 0, 1, 1, 0), ('fő/út', 0, 1, 0, 1), ('szoba/éj', 1, 0, 1, 0)
+-- The units of 330_reservation.sql also say whether a price counts nights, days, the trip or the turn
+-- (the reservation's line prices, the search and the booking wizard read them).
+ALTER TABLE istUnitType ADD unittype_Night bit NOT NULL DEFAULT (0), unittype_Day bit NOT NULL DEFAULT (0), unittype_Trip bit NOT NULL DEFAULT (0), unittype_Turn bit NOT NULL DEFAULT (0)
 GO
 
 IF OBJECT_ID('dbo.istDateInterval') IS NULL
@@ -45,18 +32,6 @@ GO
 
 IF (SELECT COUNT(*) FROM istDateInterval) = 0
 INSERT INTO istDateInterval (dateint_Name, dateint_Value) VALUES ('1 hét', 7), ('2 hét', 14)
-GO
-
-IF OBJECT_ID('dbo.istTransportDirection') IS NULL
-CREATE TABLE dbo.istTransportDirection (
-    transdirection_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    transdirection_SysActive bit NOT NULL DEFAULT (1),
-    transdirection_Name nvarchar(50)
-)
-GO
-
-IF (SELECT COUNT(*) FROM istTransportDirection) = 0
-INSERT INTO istTransportDirection (transdirection_Name) VALUES ('Oda'), ('Vissza'), ('Oda-vissza')
 GO
 
 -- Kinds of supplier invoices (the reservation's finance grid).
@@ -502,6 +477,17 @@ VALUES (ISNULL(@respassturn_SysActive, 1), @respassturn_res_TechId, @respassturn
 SELECT istReservationPassengerTurn.* FROM istReservationPassengerTurn WHERE respassturn_UniId = SCOPE_IDENTITY()
 GO
 
+CREATE PROCEDURE dbo.istReservationPassengerTurnSP_Update
+(
+    @Original_respassturn_UniId int, @respassturn_res_TechId int, @respassturn_respass_UniId int, @respassturn_resturn_UniId int
+)
+AS
+UPDATE istReservationPassengerTurn
+SET respassturn_res_TechId = @respassturn_res_TechId, respassturn_respass_UniId = @respassturn_respass_UniId, respassturn_resturn_UniId = @respassturn_resturn_UniId
+WHERE respassturn_UniId = @Original_respassturn_UniId;
+SELECT istReservationPassengerTurn.* FROM istReservationPassengerTurn WHERE respassturn_UniId = @Original_respassturn_UniId
+GO
+
 CREATE PROCEDURE dbo.istReservationPassengerTurnSP_Delete
 (
     @Original_respassturn_UniId int
@@ -606,7 +592,7 @@ FROM istProgramService
 WHERE istProgramService.progserv_SysActive = 1
     AND istServicePrice.servprice_DateFrom <= @DateTo AND istServicePrice.servprice_DateTo >= @DateFrom
     AND (ISNULL(@Program_UniId, 0) = 0 OR istProgram.prog_UniId = @Program_UniId)
-    AND (ISNULL(@Organizer_TechId, 0) = 0 OR istProgram.prog_client_TechId = @Organizer_TechId)
+    AND (ISNULL(@Organizer_TechId, 0) = 0 OR istProgram.prog_Organizer_UniId = @Organizer_TechId)
     AND (ISNULL(@Accom_UniId, 0) = 0 OR istProgramService.progserv_accom_UniId = @Accom_UniId)
     AND (ISNULL(@AccomCat_UniId, 0) = 0 OR istAccomodation.accom_accomcat_UniId = @AccomCat_UniId)
     AND (ISNULL(@AccomType_UniId, 0) = 0 OR istAccomodation.accom_accomtype_UniId = @AccomType_UniId)
