@@ -166,6 +166,164 @@ Partial Public Class daldelorReservation
         ReservationDS.AcceptChanges()
     End Sub
 
+#Region " The pieces opened from the reservation "
+
+    ''' <summary>The current reservation's key; 0 while it is not saved yet.</summary>
+    Private ReadOnly Property ResTechId() As Integer
+        Get
+            If IsNothing(ParentTableCM) OrElse ParentTableCM.Position < 0 OrElse IsDBNull(ParentTableCM.Current("res_TechId")) Then Return 0
+            Return CInt(ParentTableCM.Current("res_TechId"))
+        End Get
+    End Property
+
+    Private Function ResDate(ByVal Column As String) As Date
+        If IsDBNull(ParentTableCM.Current(Column)) Then Return Today
+        Return CDate(ParentTableCM.Current(Column))
+    End Function
+
+    Private Function ProgramName() As String
+        Dim Rows() As DataRow = ReservationDS.istProgram.Select("prog_UniId = " & IIf(IsDBNull(ParentTableCM.Current("res_program_UniId")), "0", ParentTableCM.Current("res_program_UniId").ToString))
+        If Rows.Length = 0 Then Return ""
+        Return Rows(0)("prog_Name").ToString
+    End Function
+
+    ''' <summary>The reservation is open for editing while the pieces change its rows.</summary>
+    Private Sub StartEdit()
+        If FormState <> CaltaVik.Enums.FormStates.AddNew AndAlso FormState <> CaltaVik.Enums.FormStates.Modify Then
+            NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(CaltaVik.Enums.NavigatorEventTypes.Edit, CaltaVik.Enums.NavigatorButtons.ModifyBTN))
+        End If
+    End Sub
+
+    ''' <summary>The programme's services for the reservation's dates, chosen into its lines.</summary>
+    Private Sub ServiceBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ServiceBTN.Click
+        StartEdit()
+        Dim Frm As New daldelorService(Me)
+        Frm.ShowDialog()
+        SetPrices()
+    End Sub
+
+    ''' <summary>The current line in its own editor.</summary>
+    Private Sub ResDetBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResDetBTN.Click
+        Dim ResDetCM As CurrencyManager = CType(BindingContext(ReservationDS.istReservationDetail), CurrencyManager)
+        If ResDetCM.Count = 0 Then Exit Sub
+        StartEdit()
+        Dim Frm As New daldelorReservationService(ResDetCM, CBool(IIf(IsDBNull(ParentTableCM.Current("res_Several")), False, ParentTableCM.Current("res_Several"))), CaltaVik.Enums.FormStates.Modify, CInt(ParentTableCM.Current("res_curr_UniId")), CInt(IIf(IsDBNull(ParentTableCM.Current("res_program_UniId")), 0, ParentTableCM.Current("res_program_UniId"))), ResDate("res_DateFrom"), ResDate("res_DateTo"), res_client_TechId_Sales.Text)
+        MdiParent.FormBirth(Frm, Me)
+    End Sub
+
+    ''' <summary>The bus seating of the current transport line.</summary>
+    Private Sub SeatingBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeatingBTN.Click
+        If ResTechId = 0 Then Exit Sub
+        Dim ResDetCM As CurrencyManager = CType(BindingContext(ReservationDS.istReservationDetail), CurrencyManager)
+        Dim resdet_UniId As Integer = 0
+        If ResDetCM.Count > 0 Then resdet_UniId = CInt(ResDetCM.Current("resdet_UniId"))
+        Dim Frm As New daldelorSeating(ResTechId, resdet_UniId, ResDate("res_DateFrom"), ResDate("res_DateTo"), ProgramName())
+        MdiParent.FormBirth(Frm, Me)
+    End Sub
+
+    ''' <summary>The programme's optional programmes, with the heads going on each, as lines.</summary>
+    Private Sub FacultativeBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FacultativeBTN.Click
+        If IsDBNull(ParentTableCM.Current("res_program_UniId")) Then Exit Sub
+        StartEdit()
+        Dim Frm As New daldelorFacultativeProgram(CInt(ParentTableCM.Current("res_program_UniId")), ResDate("res_DateFrom"), ResDate("res_DateTo"), ReservationDS.istReservationDetail)
+        Frm.ShowDialog()
+        SetPrices()
+    End Sub
+
+    ''' <summary>The passengers' birth dates, given in their order.</summary>
+    Private Sub BirthDateBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BirthDateBTN.Click
+        StartEdit()
+        Dim BirthDS As New ReservationBookingDS
+        Dim Passengers As New ArrayList
+        For Each Row As DataRow In ReservationDS.istReservationPassenger.Rows
+            If Row.RowState <> DataRowState.Deleted Then
+                Passengers.Add(Row)
+                If Not IsDBNull(Row("respass_DateOfBirth")) Then
+                    Dim DateRow As ReservationBookingDS.BirthDateRow = BirthDS.BirthDate.NewBirthDateRow
+                    DateRow.birthdate_Date = CDate(Row("respass_DateOfBirth"))
+                    DateRow.birthdate_Used = False
+                    DateRow.birthdate_Year = CalculateAge(Today, DateRow.birthdate_Date)
+                    BirthDS.BirthDate.Rows.Add(DateRow)
+                End If
+            End If
+        Next
+        BirthDS.BirthDate.AcceptChanges()
+        Dim Frm As New daldelorSetBirthDate(BirthDS)
+        Frm.ShowDialog()
+        For i As Integer = 0 To Passengers.Count - 1
+            If i < BirthDS.BirthDate.Rows.Count Then CType(Passengers(i), DataRow)("respass_DateOfBirth") = BirthDS.BirthDate.Rows(i)("birthdate_Date")
+        Next
+    End Sub
+
+    ''' <summary>Payment for the saved reservation: a cash receipt, and its invoice where asked.</summary>
+    Private Sub PaymentBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaymentBTN.Click
+        If ResTechId = 0 Then Exit Sub
+        Dim Frm As New FinanceTool2Reservation(New CaltaVik.ReservationClass(ResTechId, Connection))
+        Frm.AfterPayed = New Finance.FinanceTool2.AfterPayedDelegate(AddressOf AfterPayed)
+        MdiParent.FormBirth(Frm, Me)
+    End Sub
+
+    Private Sub AfterPayed(ByVal cashrec_uniid As Integer, ByVal inv_uniid As Integer, ByVal CurrencyRate As Decimal, ByVal PaymentDate As System.DateTime)
+        FinanceGrid.RefreshGrid()
+    End Sub
+
+    ''' <summary>Insurance policies for the saved reservation's passengers.</summary>
+    Private Sub InsuranceBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsuranceBTN.Click
+        If ResTechId = 0 Then Exit Sub
+        Dim Frm As New Insurance.daldelorInsuranceFromReservation(CaltaVik.Enums.FormTypes.SubForm, New CaltaVik.ReservationClass(ResTechId, Connection), ReservationDS)
+        MdiParent.FormBirth(Frm, Me)
+    End Sub
+
+    ''' <summary>
+    ''' Cancellation: the fee by the cancellation terms (the percent of the price for the days left before
+    ''' departure), settled in the storno finance; the reservation is cancelled (status 6) with its date
+    ''' and fee, and a cancellation insurance line gets its invoice.
+    ''' </summary>
+    Private Sub StornoBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StornoBTN.Click
+        If ResTechId = 0 OrElse FormState <> CaltaVik.Enums.FormStates.Browse Then Exit Sub
+        If MsgBox("Biztosan lemondja a foglalást?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, Text) <> MsgBoxResult.Yes Then Exit Sub
+        Dim Days As Integer = CInt(DateDiff(DateInterval.Day, Today, ResDate("res_DateFrom")))
+        Dim Percent As Object = ExecuteScalar("SELECT MAX(resstopt_Percent) FROM istReservationStornoOption WHERE resstopt_SysActive = 1 AND resstopt_From <= " & Days.ToString & " AND resstopt_To >= " & Days.ToString, Connection, False)
+        Dim Price As Decimal = CDec(IIf(IsDBNull(ParentTableCM.Current("res_Price")), 0, ParentTableCM.Current("res_Price")))
+        Dim Fee As Decimal = Math.Round(Price * CDec(IIf(IsDBNull(Percent) OrElse IsNothing(Percent), 0, Percent)) / 100, 2)
+        Dim OfficeTechId As Integer = MdiParent.OfficeTechID_Client
+        Dim CenterTechId As Integer = CInt(ExecuteScalar("SELECT ISNULL(MAX(office_center_TechId), 0) FROM istOffice WHERE office_TechId = " & OfficeTechId.ToString, Connection, False))
+        Dim Finance As New Finance.daldelorReservationStornoFinance(MdiParent.User_View.TechId, OfficeTechId, CenterTechId, ResTechId, CDbl(Fee))
+        Finance.ShowDialog()
+        StartEdit()
+        ParentTableCM.Current("res_resstat_UniId") = 6
+        ParentTableCM.Current("res_StornoDate") = Today
+        ParentTableCM.Current("res_Penalty") = Fee.ToString
+        NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(CaltaVik.Enums.NavigatorEventTypes.Edit, CaltaVik.Enums.NavigatorButtons.SaveBTN))
+        If CBool(IIf(IsDBNull(ParentTableCM.Current("res_StornoInsurance")), False, ParentTableCM.Current("res_StornoInsurance"))) AndAlso IsNothing(Insurance.GenerateCancellationInvoice.GetInvoiceByReservation(ResTechId)) Then
+            Dim insco As Object = ExecuteScalar("SELECT MIN(insco_TechId) FROM istInsuranceCompany WHERE insco_SysActive = 1", Connection, False)
+            Try
+                Dim Invoice As New Insurance.GenerateCancellationInvoice(CInt(IIf(IsDBNull(insco), 0, insco)), Me, CType(MdiParent, CaltaVik.MainForm), Connection)
+                Invoice.GenerateFromReservation(ResTechId)
+            Catch ex As Insurance.GenerateCancellationInvoice.NoCancellationOnReservationException
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>The voucher of the saved reservation, printed; the reservation records that it was.</summary>
+    Private Sub VoucherBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VoucherBTN.Click
+        If ResTechId = 0 Then Exit Sub
+        Dim Voucher As New Magyar_Voucher
+        Voucher.SetDataSource(ReservationDS)
+        Voucher.SetParameterValue("Verzio", CaltaVik.Globals.Version.ToString, "")
+        Voucher.SetParameterValue("Partner", res_client_TechId_Sales.Text, "")
+        Voucher.SetParameterValue("SubNumber", ParentTableCM.Current("res_Number").ToString, "")
+        Voucher.SetParameterValue("DateFrom", ResDate("res_DateFrom").ToShortDateString, "")
+        Voucher.SetParameterValue("DateTo", ResDate("res_DateTo").ToShortDateString, "")
+        Voucher.SetParameterValue("ClientTechId", ParentTableCM.Current("res_client_TechId_Sales").ToString, "Magyar_VoucherSzolgaltatasok.rpt")
+        Voucher.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, IO.Path.Combine(IO.Path.GetTempPath(), "Voucher_" & ParentTableCM.Current("res_Number").ToString & ".pdf"))
+        ExecuteNonQurey("UPDATE istReservation SET res_VoucherPrinted = 1 WHERE res_TechId = " & ResTechId.ToString, Connection, False)
+        ParentTableCM.Current("res_VoucherPrinted") = True
+        CType(ParentTableCM.Current, DataRowView).Row.AcceptChanges()
+    End Sub
+
+#End Region
+
     ''' <summary>The logged-in Mitenia link of a reservation taken from Mitenia; Nothing otherwise.</summary>
     Public Property MiteniaComm() As CaltaVik.MiteniaComm
         Get
