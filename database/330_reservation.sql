@@ -3118,3 +3118,84 @@ INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Num
 INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Utazás kezdete', 1, 4)
 INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Utazás vége', 0, 5)
 GO
+
+-- One-off bus tickets (daldelorUniqueTicket): one per reservation, made the first time the list shows the
+-- reservation (the screen adds none); @need_filter = 1 (opened from the menu) lists the trips not yet over.
+IF OBJECT_ID('dbo.istUniqueTicket') IS NULL
+CREATE TABLE dbo.istUniqueTicket (
+    uniticket_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    uniticket_SysActive bit NOT NULL DEFAULT (1),
+    uniticket_res_TechId int,
+    uniticket_Destination nvarchar(50),
+    uniticket_leave_transstation_UniId int NOT NULL DEFAULT (0),
+    uniticket_LeaveMeetingTime datetime,
+    uniticket_LeaveTime datetime,
+    uniticket_return_transstation_UniId int NOT NULL DEFAULT (0),
+    uniticket_ReturnMeetingTime datetime,
+    uniticket_ReturnTime datetime,
+    uniticket_ReturnDate datetime
+)
+GO
+
+CREATE PROCEDURE dbo.istUniqueTicketSP_Select
+(
+    @need_filter bit = 1
+)
+AS
+INSERT INTO istUniqueTicket (uniticket_res_TechId, uniticket_Destination, uniticket_ReturnDate)
+SELECT res_TechId, LEFT(res_Program, 50), res_DateTo
+FROM istReservation
+WHERE res_SysActive = 1 AND res_resstat_UniId <> 6
+    AND res_TechId NOT IN (SELECT uniticket_res_TechId FROM istUniqueTicket);
+SELECT istUniqueTicket.uniticket_UniId, istUniqueTicket.uniticket_res_TechId, istReservation.res_PositionNumber AS uniticket_PositionNumber,
+    istUniqueTicket.uniticket_Destination, CONVERT(nvarchar(10), istReservation.res_DateFrom, 102) AS uniticket_Departure,
+    CONVERT(nvarchar(10), istReservation.res_DateTo, 102) AS uniticket_Arrival,
+    LeaveCity.city_Name + ISNULL(', ' + NULLIF(Leave.transstation_Name, ''), '') AS uniticket_LeavePoint, istUniqueTicket.uniticket_leave_transstation_UniId,
+    istUniqueTicket.uniticket_LeaveMeetingTime, istUniqueTicket.uniticket_LeaveTime,
+    ReturnCity.city_Name + ISNULL(', ' + NULLIF(Back.transstation_Name, ''), '') AS uniticket_ReturnPoint, istUniqueTicket.uniticket_return_transstation_UniId,
+    istUniqueTicket.uniticket_ReturnMeetingTime, istUniqueTicket.uniticket_ReturnTime, istUniqueTicket.uniticket_ReturnDate,
+    istReservation.res_Adult AS uniticket_Adult, istReservation.res_Child AS uniticket_Child, istReservation.res_Infant AS uniticket_Infant
+FROM istUniqueTicket INNER JOIN istReservation ON istUniqueTicket.uniticket_res_TechId = istReservation.res_TechId AND istReservation.res_SysActive = 1
+    LEFT OUTER JOIN istTransportStation Leave ON istUniqueTicket.uniticket_leave_transstation_UniId = Leave.transstation_UniId
+    LEFT OUTER JOIN istCity LeaveCity ON Leave.transstation_city_UniId = LeaveCity.city_UniId
+    LEFT OUTER JOIN istTransportStation Back ON istUniqueTicket.uniticket_return_transstation_UniId = Back.transstation_UniId
+    LEFT OUTER JOIN istCity ReturnCity ON Back.transstation_city_UniId = ReturnCity.city_UniId
+WHERE istUniqueTicket.uniticket_SysActive = 1 AND (ISNULL(@need_filter, 1) = 0 OR istReservation.res_DateTo >= CAST(CONVERT(nvarchar(10), GETDATE(), 102) AS datetime))
+ORDER BY istUniqueTicket.uniticket_res_TechId
+GO
+
+CREATE PROCEDURE dbo.istUniqueTicketSP_Update
+(
+    @uniticket_res_TechId int = NULL,
+    @uniticket_leave_transstation_UniId int = NULL,
+    @uniticket_LeaveMeetingTime datetime = NULL,
+    @uniticket_LeaveTime datetime = NULL,
+    @uniticket_return_transstation_UniId int = NULL,
+    @uniticket_ReturnMeetingTime datetime = NULL,
+    @uniticket_ReturnTime datetime = NULL,
+    @uniticket_Destination nvarchar(50) = NULL,
+    @Original_uniticket_UniId int,
+    @uniticket_UniId int = NULL,
+    @uniticket_ReturnDate datetime = NULL
+)
+AS
+UPDATE istUniqueTicket
+SET uniticket_res_TechId = @uniticket_res_TechId,
+    uniticket_leave_transstation_UniId = ISNULL(@uniticket_leave_transstation_UniId, 0),
+    uniticket_LeaveMeetingTime = @uniticket_LeaveMeetingTime,
+    uniticket_LeaveTime = @uniticket_LeaveTime,
+    uniticket_return_transstation_UniId = ISNULL(@uniticket_return_transstation_UniId, 0),
+    uniticket_ReturnMeetingTime = @uniticket_ReturnMeetingTime,
+    uniticket_ReturnTime = @uniticket_ReturnTime,
+    uniticket_Destination = @uniticket_Destination,
+    uniticket_ReturnDate = @uniticket_ReturnDate
+WHERE (uniticket_UniId = @Original_uniticket_UniId)
+GO
+
+CREATE PROCEDURE dbo.istUniqueTicketSP_Delete
+(
+    @Original_uniticket_UniId int
+)
+AS
+UPDATE istUniqueTicket SET uniticket_SysActive = 0 WHERE (uniticket_UniId = @Original_uniticket_UniId)
+GO

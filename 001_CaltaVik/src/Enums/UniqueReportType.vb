@@ -1,6 +1,8 @@
 Namespace Enums
 ''' <summary>
-''' Order is 0 and Request is 4, following declaration order.
+''' The one-off documents of the main menu, Order 0 to Request 4 in declaration order. The menu
+''' handlers' names stand for the document their entry names: PurchaseOrder for the order form
+''' ("Megrendelőlap"), Schedule for the voucher, IncentiveCommercialProposal for the request.
 ''' </summary>
 Public Enum UniqueReportType
     Order
@@ -8,8 +10,8 @@ Public Enum UniqueReportType
     Voucher
     Confirmation
     Request
-    PurchaseOrder = Order
-    Schedule = 5
-    IncentiveCommercialProposal = 6
+    PurchaseOrder = OrderForm
+    Schedule = Voucher
+    IncentiveCommercialProposal = Request
 End Enum
 End Namespace

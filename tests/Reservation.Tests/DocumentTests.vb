@@ -1,0 +1,28 @@
+Imports Xunit
+
+Partial Public Class MasterDataTests
+
+    ''' <summary>A reservation with two passengers for the one-off documents and the bus ticket.</summary>
+    Private Sub AddReservation()
+        Sql.Execute("INSERT INTO istReservation (res_TechId, res_SysActive, res_resstat_UniId, res_Number, res_PositionNumber, res_Program, res_DateFrom, res_DateTo, res_Adult, res_Child, res_Infant) VALUES (7, 1, 1, @p0, @p1, @p2, @p3, @p4, 2, 0, 0)", "F-0007", "BUD-270701", "Bécsi hétvége", New Date(2099, 7, 1), New Date(2099, 7, 3))
+        For Each Name As String In New String() {"Kiss Anna", "Kiss Béla"}
+            Sql.Execute("INSERT INTO istReservationPassenger (respass_SysActive, respass_res_TechId, respass_Name) VALUES (1, 7, @p0)", Name)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub BusTicketIsMadeSavedAndShownInThePrintView()
+        AddReservation()
+        Birth(New Reservation.daldelorUniqueTicket(0, FormTypes.Insert))
+        Assert.Equal(1, Screen.ParentTableCM.Count)
+        Assert.Equal(2, CType(Field("PassangerListBox"), ListBox).Items.Count)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        Enter("uniticket_Destination", "Bécs, Práter")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal("Bécs, Práter", CStr(Scalar("SELECT uniticket_Destination FROM istUniqueTicket WHERE uniticket_res_TechId = 7")))
+        Press(NavigatorEventTypes.Print, NavigatorButtons.Birth)
+        Assert.IsType(Of CaltaVik.daldelorPrintView)(Host.WhichForm)
+    End Sub
+
+End Class
