@@ -3199,3 +3199,505 @@ CREATE PROCEDURE dbo.istUniqueTicketSP_Delete
 AS
 UPDATE istUniqueTicket SET uniticket_SysActive = 0 WHERE (uniticket_UniId = @Original_uniticket_UniId)
 GO
+
+-- Low-cost flight bookings (daldelorFapadTicket): the booking with its booker and invoice data, fares,
+-- passengers and segments.
+IF OBJECT_ID('dbo.istFapadTicket') IS NULL
+CREATE TABLE dbo.istFapadTicket (
+    fp_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    fp_SysActive bit NOT NULL DEFAULT (1),
+    fp_paymode_UniId int,
+    fp_TrId nvarchar(30),
+    fp_Auth nvarchar(20),
+    fp_Approve nvarchar(20),
+    fp_airline_UniId int,
+    fp_BookDate datetime,
+    fp_curr_UniId int,
+    fp_GTotal money,
+    fp_TAX money,
+    fp_ServiceFee money,
+    fp_ForeignGTotal money,
+    fp_curr_UniId_Foreign int,
+    fp_Route nvarchar(200),
+    fp_Comment nvarchar(1000),
+    fp_Segments int,
+    fp_ImportDate datetime,
+    fp_NotInvoice bit,
+    fp_RecordLocator nvarchar(20),
+    fp_Reference nvarchar(20),
+    fp_LCC nvarchar(20),
+    fp_Way bit,
+    fp_LTkDay datetime,
+    fp_office_TechId int,
+    fp_ElectronicTicket bit,
+    fp_BookerName nvarchar(50),
+    fp_BookerZip nvarchar(10),
+    fp_BookerCity nvarchar(30),
+    fp_BookerAddress nvarchar(50),
+    fp_BookerPhone nvarchar(20),
+    fp_BookerCell nvarchar(20),
+    fp_BookerFax nvarchar(20),
+    fp_BookerEmail nvarchar(30),
+    fp_InvoiceName nvarchar(50),
+    fp_InvoiceZip nvarchar(10),
+    fp_InvoiceCity nvarchar(30),
+    fp_InvoiceAddress nvarchar(50),
+    fp_InvoicePhone nvarchar(20),
+    fp_InvoiceCell nvarchar(20),
+    fp_InvoiceFax nvarchar(20),
+    fp_InvoiceBill bit
+)
+GO
+
+-- The booking list (isvFapadTicket): a booking with its customer invoice (inv_UniId 0: not invoiced yet,
+-- which the list shows unless 'Számlázottakat is' is ticked) and its supplier invoice (not a storno one).
+ALTER TABLE dbo.istInvoiceDetail ADD invdet_fp_UniId int NOT NULL DEFAULT (0)
+GO
+
+CREATE VIEW dbo.isvFapadTicket
+AS
+SELECT istFapadTicket.fp_UniId, istFapadTicket.fp_SysActive, istFapadTicket.fp_paymode_UniId, istFapadTicket.fp_TrId, istFapadTicket.fp_Auth, istFapadTicket.fp_Approve, istFapadTicket.fp_airline_UniId, istFapadTicket.fp_BookDate, istFapadTicket.fp_curr_UniId, istFapadTicket.fp_GTotal, istFapadTicket.fp_TAX, istFapadTicket.fp_ServiceFee, istFapadTicket.fp_ForeignGTotal, istFapadTicket.fp_curr_UniId_Foreign, istFapadTicket.fp_Route, istFapadTicket.fp_Comment, istFapadTicket.fp_Segments, istFapadTicket.fp_ImportDate, istFapadTicket.fp_NotInvoice, istFapadTicket.fp_RecordLocator, istFapadTicket.fp_Reference, istFapadTicket.fp_LCC, istFapadTicket.fp_Way, istFapadTicket.fp_LTkDay, istFapadTicket.fp_office_TechId, istFapadTicket.fp_ElectronicTicket, istFapadTicket.fp_BookerName, istFapadTicket.fp_BookerZip, istFapadTicket.fp_BookerCity, istFapadTicket.fp_BookerAddress, istFapadTicket.fp_BookerPhone, istFapadTicket.fp_BookerCell, istFapadTicket.fp_BookerFax, istFapadTicket.fp_BookerEmail, istFapadTicket.fp_InvoiceName, istFapadTicket.fp_InvoiceZip, istFapadTicket.fp_InvoiceCity, istFapadTicket.fp_InvoiceAddress, istFapadTicket.fp_InvoicePhone, istFapadTicket.fp_InvoiceCell, istFapadTicket.fp_InvoiceFax, istFapadTicket.fp_InvoiceBill,
+    CAST(0 AS bit) AS selected, ISNULL(istInvoice.inv_UniId, 0) AS inv_UniId, istInvoice.inv_Number, istInvoice.inv_MakeOutDate,
+    ISNULL(istSupplier.supp_UniId, 0) AS supp_UniId, istSupplier.supp_Number, istSupplier.supp_MakeOutDate
+FROM istFapadTicket
+    LEFT OUTER JOIN istInvoice ON istInvoice.inv_UniId = (SELECT MAX(invdet_inv_UniId) FROM istInvoiceDetail WHERE invdet_fp_UniId = istFapadTicket.fp_UniId)
+    LEFT OUTER JOIN istSupplier ON istSupplier.supp_UniId = (SELECT MAX(supp_UniId) FROM istSupplier WHERE supp_fp_UniId = istFapadTicket.fp_UniId AND supp_supp_UniId_Storno = 0)
+WHERE istFapadTicket.fp_SysActive = 1
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSP_Select
+(
+    @InvoicedToo bit = NULL
+)
+AS
+SELECT * FROM isvFapadTicket
+WHERE (ISNULL(@InvoicedToo, 0) = 1 OR inv_UniId = 0)
+ORDER BY fp_BookDate DESC
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSP_Insert
+(
+    @fp_SysActive bit = NULL,
+    @fp_paymode_UniId int = NULL,
+    @fp_TrId nvarchar(30) = NULL,
+    @fp_Auth nvarchar(20) = NULL,
+    @fp_Approve nvarchar(20) = NULL,
+    @fp_airline_UniId int = NULL,
+    @fp_BookDate datetime = NULL,
+    @fp_curr_UniId int = NULL,
+    @fp_GTotal money = NULL,
+    @fp_TAX money = NULL,
+    @fp_ServiceFee money = NULL,
+    @fp_ForeignGTotal money = NULL,
+    @fp_curr_UniId_Foreign int = NULL,
+    @fp_Route nvarchar(200) = NULL,
+    @fp_Comment nvarchar(1000) = NULL,
+    @fp_Segments int = NULL,
+    @fp_ImportDate datetime = NULL,
+    @fp_NotInvoice bit = NULL,
+    @fp_RecordLocator nvarchar(20) = NULL,
+    @fp_Reference nvarchar(20) = NULL,
+    @fp_LCC nvarchar(20) = NULL,
+    @fp_Way bit = NULL,
+    @fp_LTkDay datetime = NULL,
+    @fp_office_TechId int = NULL,
+    @fp_ElectronicTicket bit = NULL,
+    @fp_BookerName nvarchar(50) = NULL,
+    @fp_BookerZip nvarchar(10) = NULL,
+    @fp_BookerCity nvarchar(30) = NULL,
+    @fp_BookerAddress nvarchar(50) = NULL,
+    @fp_BookerPhone nvarchar(20) = NULL,
+    @fp_BookerCell nvarchar(20) = NULL,
+    @fp_BookerFax nvarchar(20) = NULL,
+    @fp_BookerEmail nvarchar(30) = NULL,
+    @fp_InvoiceName nvarchar(50) = NULL,
+    @fp_InvoiceZip nvarchar(10) = NULL,
+    @fp_InvoiceCity nvarchar(30) = NULL,
+    @fp_InvoiceAddress nvarchar(50) = NULL,
+    @fp_InvoicePhone nvarchar(20) = NULL,
+    @fp_InvoiceCell nvarchar(20) = NULL,
+    @fp_InvoiceFax nvarchar(20) = NULL,
+    @fp_InvoiceBill bit = NULL
+)
+AS
+INSERT INTO istFapadTicket (fp_SysActive, fp_paymode_UniId, fp_TrId, fp_Auth, fp_Approve, fp_airline_UniId, fp_BookDate, fp_curr_UniId, fp_GTotal, fp_TAX, fp_ServiceFee, fp_ForeignGTotal, fp_curr_UniId_Foreign, fp_Route, fp_Comment, fp_Segments, fp_ImportDate, fp_NotInvoice, fp_RecordLocator, fp_Reference, fp_LCC, fp_Way, fp_LTkDay, fp_office_TechId, fp_ElectronicTicket, fp_BookerName, fp_BookerZip, fp_BookerCity, fp_BookerAddress, fp_BookerPhone, fp_BookerCell, fp_BookerFax, fp_BookerEmail, fp_InvoiceName, fp_InvoiceZip, fp_InvoiceCity, fp_InvoiceAddress, fp_InvoicePhone, fp_InvoiceCell, fp_InvoiceFax, fp_InvoiceBill)
+VALUES (ISNULL(@fp_SysActive, 1), @fp_paymode_UniId, @fp_TrId, @fp_Auth, @fp_Approve, @fp_airline_UniId, @fp_BookDate, @fp_curr_UniId, @fp_GTotal, @fp_TAX, @fp_ServiceFee, @fp_ForeignGTotal, @fp_curr_UniId_Foreign, @fp_Route, @fp_Comment, @fp_Segments, @fp_ImportDate, @fp_NotInvoice, @fp_RecordLocator, @fp_Reference, @fp_LCC, @fp_Way, @fp_LTkDay, @fp_office_TechId, @fp_ElectronicTicket, @fp_BookerName, @fp_BookerZip, @fp_BookerCity, @fp_BookerAddress, @fp_BookerPhone, @fp_BookerCell, @fp_BookerFax, @fp_BookerEmail, @fp_InvoiceName, @fp_InvoiceZip, @fp_InvoiceCity, @fp_InvoiceAddress, @fp_InvoicePhone, @fp_InvoiceCell, @fp_InvoiceFax, @fp_InvoiceBill);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT * FROM isvFapadTicket WHERE (fp_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSP_Update
+(
+    @fp_SysActive bit = NULL,
+    @fp_paymode_UniId int = NULL,
+    @fp_TrId nvarchar(30) = NULL,
+    @fp_Auth nvarchar(20) = NULL,
+    @fp_Approve nvarchar(20) = NULL,
+    @fp_airline_UniId int = NULL,
+    @fp_BookDate datetime = NULL,
+    @fp_curr_UniId int = NULL,
+    @fp_GTotal money = NULL,
+    @fp_TAX money = NULL,
+    @fp_ServiceFee money = NULL,
+    @fp_ForeignGTotal money = NULL,
+    @fp_curr_UniId_Foreign int = NULL,
+    @fp_Route nvarchar(200) = NULL,
+    @fp_Comment nvarchar(1000) = NULL,
+    @fp_Segments int = NULL,
+    @fp_ImportDate datetime = NULL,
+    @fp_NotInvoice bit = NULL,
+    @fp_RecordLocator nvarchar(20) = NULL,
+    @fp_Reference nvarchar(20) = NULL,
+    @fp_LCC nvarchar(20) = NULL,
+    @fp_Way bit = NULL,
+    @fp_LTkDay datetime = NULL,
+    @fp_office_TechId int = NULL,
+    @fp_ElectronicTicket bit = NULL,
+    @fp_BookerName nvarchar(50) = NULL,
+    @fp_BookerZip nvarchar(10) = NULL,
+    @fp_BookerCity nvarchar(30) = NULL,
+    @fp_BookerAddress nvarchar(50) = NULL,
+    @fp_BookerPhone nvarchar(20) = NULL,
+    @fp_BookerCell nvarchar(20) = NULL,
+    @fp_BookerFax nvarchar(20) = NULL,
+    @fp_BookerEmail nvarchar(30) = NULL,
+    @fp_InvoiceName nvarchar(50) = NULL,
+    @fp_InvoiceZip nvarchar(10) = NULL,
+    @fp_InvoiceCity nvarchar(30) = NULL,
+    @fp_InvoiceAddress nvarchar(50) = NULL,
+    @fp_InvoicePhone nvarchar(20) = NULL,
+    @fp_InvoiceCell nvarchar(20) = NULL,
+    @fp_InvoiceFax nvarchar(20) = NULL,
+    @fp_InvoiceBill bit = NULL,
+    @Original_fp_UniId int = NULL,
+    @fp_UniId int = NULL
+)
+AS
+UPDATE istFapadTicket
+SET fp_SysActive = ISNULL(@fp_SysActive, 1),
+    fp_paymode_UniId = @fp_paymode_UniId,
+    fp_TrId = @fp_TrId,
+    fp_Auth = @fp_Auth,
+    fp_Approve = @fp_Approve,
+    fp_airline_UniId = @fp_airline_UniId,
+    fp_BookDate = @fp_BookDate,
+    fp_curr_UniId = @fp_curr_UniId,
+    fp_GTotal = @fp_GTotal,
+    fp_TAX = @fp_TAX,
+    fp_ServiceFee = @fp_ServiceFee,
+    fp_ForeignGTotal = @fp_ForeignGTotal,
+    fp_curr_UniId_Foreign = @fp_curr_UniId_Foreign,
+    fp_Route = @fp_Route,
+    fp_Comment = @fp_Comment,
+    fp_Segments = @fp_Segments,
+    fp_ImportDate = @fp_ImportDate,
+    fp_NotInvoice = @fp_NotInvoice,
+    fp_RecordLocator = @fp_RecordLocator,
+    fp_Reference = @fp_Reference,
+    fp_LCC = @fp_LCC,
+    fp_Way = @fp_Way,
+    fp_LTkDay = @fp_LTkDay,
+    fp_office_TechId = @fp_office_TechId,
+    fp_ElectronicTicket = @fp_ElectronicTicket,
+    fp_BookerName = @fp_BookerName,
+    fp_BookerZip = @fp_BookerZip,
+    fp_BookerCity = @fp_BookerCity,
+    fp_BookerAddress = @fp_BookerAddress,
+    fp_BookerPhone = @fp_BookerPhone,
+    fp_BookerCell = @fp_BookerCell,
+    fp_BookerFax = @fp_BookerFax,
+    fp_BookerEmail = @fp_BookerEmail,
+    fp_InvoiceName = @fp_InvoiceName,
+    fp_InvoiceZip = @fp_InvoiceZip,
+    fp_InvoiceCity = @fp_InvoiceCity,
+    fp_InvoiceAddress = @fp_InvoiceAddress,
+    fp_InvoicePhone = @fp_InvoicePhone,
+    fp_InvoiceCell = @fp_InvoiceCell,
+    fp_InvoiceFax = @fp_InvoiceFax,
+    fp_InvoiceBill = @fp_InvoiceBill
+WHERE (fp_UniId = @Original_fp_UniId);
+SELECT * FROM isvFapadTicket WHERE (fp_UniId = @Original_fp_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSP_Delete
+(
+    @Original_fp_UniId int
+)
+AS
+UPDATE istFapadTicket SET fp_SysActive = 0 WHERE (fp_UniId = @Original_fp_UniId)
+GO
+
+IF OBJECT_ID('dbo.istFapadTicketFare') IS NULL
+CREATE TABLE dbo.istFapadTicketFare (
+    fpfare_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    fpfare_fp_UniId int,
+    fpfare_Type nvarchar(1),
+    fpfare_Num tinyint,
+    fpfare_BaseFare money,
+    fpfare_DFare money,
+    fpfare_Tax money,
+    fpfare_Total money,
+    fpfare_ServiceFee money
+)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketFareSP_Select
+(
+    @fpfare_fp_UniId int = NULL
+)
+AS
+SELECT istFapadTicketFare.fpfare_UniId, istFapadTicketFare.fpfare_fp_UniId, istFapadTicketFare.fpfare_Type, istFapadTicketFare.fpfare_Num, istFapadTicketFare.fpfare_BaseFare, istFapadTicketFare.fpfare_DFare, istFapadTicketFare.fpfare_Tax, istFapadTicketFare.fpfare_Total, istFapadTicketFare.fpfare_ServiceFee
+FROM istFapadTicketFare
+WHERE (@fpfare_fp_UniId IS NULL OR istFapadTicketFare.fpfare_fp_UniId = @fpfare_fp_UniId)
+ORDER BY fpfare_Num
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketFareSP_Insert
+(
+    @fpfare_fp_UniId int = NULL,
+    @fpfare_Type nvarchar(1) = NULL,
+    @fpfare_Num tinyint = NULL,
+    @fpfare_BaseFare money = NULL,
+    @fpfare_DFare money = NULL,
+    @fpfare_Tax money = NULL,
+    @fpfare_Total money = NULL,
+    @fpfare_ServiceFee money = NULL
+)
+AS
+INSERT INTO istFapadTicketFare (fpfare_fp_UniId, fpfare_Type, fpfare_Num, fpfare_BaseFare, fpfare_DFare, fpfare_Tax, fpfare_Total, fpfare_ServiceFee)
+VALUES (@fpfare_fp_UniId, @fpfare_Type, @fpfare_Num, @fpfare_BaseFare, @fpfare_DFare, @fpfare_Tax, @fpfare_Total, @fpfare_ServiceFee);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istFapadTicketFare.fpfare_UniId, istFapadTicketFare.fpfare_fp_UniId, istFapadTicketFare.fpfare_Type, istFapadTicketFare.fpfare_Num, istFapadTicketFare.fpfare_BaseFare, istFapadTicketFare.fpfare_DFare, istFapadTicketFare.fpfare_Tax, istFapadTicketFare.fpfare_Total, istFapadTicketFare.fpfare_ServiceFee
+FROM istFapadTicketFare
+WHERE (istFapadTicketFare.fpfare_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketFareSP_Update
+(
+    @fpfare_fp_UniId int = NULL,
+    @fpfare_Type nvarchar(1) = NULL,
+    @fpfare_Num tinyint = NULL,
+    @fpfare_BaseFare money = NULL,
+    @fpfare_DFare money = NULL,
+    @fpfare_Tax money = NULL,
+    @fpfare_Total money = NULL,
+    @fpfare_ServiceFee money = NULL,
+    @Original_fpfare_UniId int = NULL,
+    @fpfare_UniId int = NULL
+)
+AS
+UPDATE istFapadTicketFare
+SET fpfare_fp_UniId = @fpfare_fp_UniId,
+    fpfare_Type = @fpfare_Type,
+    fpfare_Num = @fpfare_Num,
+    fpfare_BaseFare = @fpfare_BaseFare,
+    fpfare_DFare = @fpfare_DFare,
+    fpfare_Tax = @fpfare_Tax,
+    fpfare_Total = @fpfare_Total,
+    fpfare_ServiceFee = @fpfare_ServiceFee
+WHERE (fpfare_UniId = @Original_fpfare_UniId);
+SELECT istFapadTicketFare.fpfare_UniId, istFapadTicketFare.fpfare_fp_UniId, istFapadTicketFare.fpfare_Type, istFapadTicketFare.fpfare_Num, istFapadTicketFare.fpfare_BaseFare, istFapadTicketFare.fpfare_DFare, istFapadTicketFare.fpfare_Tax, istFapadTicketFare.fpfare_Total, istFapadTicketFare.fpfare_ServiceFee
+FROM istFapadTicketFare
+WHERE (istFapadTicketFare.fpfare_UniId = @Original_fpfare_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketFareSP_Delete
+(
+    @Original_fpfare_UniId int
+)
+AS
+DELETE FROM istFapadTicketFare WHERE (fpfare_UniId = @Original_fpfare_UniId)
+GO
+
+IF OBJECT_ID('dbo.istFapadTicketPassenger') IS NULL
+CREATE TABLE dbo.istFapadTicketPassenger (
+    fppass_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    fppass_fp_UniId int,
+    fppass_Type nvarchar(1),
+    fppass_mister_UniId int,
+    fppass_Name nvarchar(50),
+    fppass_BirthDate datetime,
+    fppass_PasspNum nvarchar(12),
+    fppass_PasspType nvarchar(10),
+    fppass_PasspValid datetime,
+    fppass_PasspCountry nvarchar(20),
+    fppass_PasspNation nvarchar(20)
+)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketPassengerSP_Select
+(
+    @fppass_fp_UniId int = NULL
+)
+AS
+SELECT istFapadTicketPassenger.fppass_UniId, istFapadTicketPassenger.fppass_fp_UniId, istFapadTicketPassenger.fppass_Type, istFapadTicketPassenger.fppass_mister_UniId, istFapadTicketPassenger.fppass_Name, istFapadTicketPassenger.fppass_BirthDate, istFapadTicketPassenger.fppass_PasspNum, istFapadTicketPassenger.fppass_PasspType, istFapadTicketPassenger.fppass_PasspValid, istFapadTicketPassenger.fppass_PasspCountry, istFapadTicketPassenger.fppass_PasspNation
+FROM istFapadTicketPassenger
+WHERE (@fppass_fp_UniId IS NULL OR istFapadTicketPassenger.fppass_fp_UniId = @fppass_fp_UniId)
+ORDER BY fppass_UniId
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketPassengerSP_Insert
+(
+    @fppass_fp_UniId int = NULL,
+    @fppass_Type nvarchar(1) = NULL,
+    @fppass_mister_UniId int = NULL,
+    @fppass_Name nvarchar(50) = NULL,
+    @fppass_BirthDate datetime = NULL,
+    @fppass_PasspNum nvarchar(12) = NULL,
+    @fppass_PasspType nvarchar(10) = NULL,
+    @fppass_PasspValid datetime = NULL,
+    @fppass_PasspCountry nvarchar(20) = NULL,
+    @fppass_PasspNation nvarchar(20) = NULL
+)
+AS
+INSERT INTO istFapadTicketPassenger (fppass_fp_UniId, fppass_Type, fppass_mister_UniId, fppass_Name, fppass_BirthDate, fppass_PasspNum, fppass_PasspType, fppass_PasspValid, fppass_PasspCountry, fppass_PasspNation)
+VALUES (@fppass_fp_UniId, @fppass_Type, @fppass_mister_UniId, @fppass_Name, @fppass_BirthDate, @fppass_PasspNum, @fppass_PasspType, @fppass_PasspValid, @fppass_PasspCountry, @fppass_PasspNation);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istFapadTicketPassenger.fppass_UniId, istFapadTicketPassenger.fppass_fp_UniId, istFapadTicketPassenger.fppass_Type, istFapadTicketPassenger.fppass_mister_UniId, istFapadTicketPassenger.fppass_Name, istFapadTicketPassenger.fppass_BirthDate, istFapadTicketPassenger.fppass_PasspNum, istFapadTicketPassenger.fppass_PasspType, istFapadTicketPassenger.fppass_PasspValid, istFapadTicketPassenger.fppass_PasspCountry, istFapadTicketPassenger.fppass_PasspNation
+FROM istFapadTicketPassenger
+WHERE (istFapadTicketPassenger.fppass_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketPassengerSP_Update
+(
+    @fppass_fp_UniId int = NULL,
+    @fppass_Type nvarchar(1) = NULL,
+    @fppass_mister_UniId int = NULL,
+    @fppass_Name nvarchar(50) = NULL,
+    @fppass_BirthDate datetime = NULL,
+    @fppass_PasspNum nvarchar(12) = NULL,
+    @fppass_PasspType nvarchar(10) = NULL,
+    @fppass_PasspValid datetime = NULL,
+    @fppass_PasspCountry nvarchar(20) = NULL,
+    @fppass_PasspNation nvarchar(20) = NULL,
+    @Original_fppass_UniId int = NULL,
+    @fppass_UniId int = NULL
+)
+AS
+UPDATE istFapadTicketPassenger
+SET fppass_fp_UniId = @fppass_fp_UniId,
+    fppass_Type = @fppass_Type,
+    fppass_mister_UniId = @fppass_mister_UniId,
+    fppass_Name = @fppass_Name,
+    fppass_BirthDate = @fppass_BirthDate,
+    fppass_PasspNum = @fppass_PasspNum,
+    fppass_PasspType = @fppass_PasspType,
+    fppass_PasspValid = @fppass_PasspValid,
+    fppass_PasspCountry = @fppass_PasspCountry,
+    fppass_PasspNation = @fppass_PasspNation
+WHERE (fppass_UniId = @Original_fppass_UniId);
+SELECT istFapadTicketPassenger.fppass_UniId, istFapadTicketPassenger.fppass_fp_UniId, istFapadTicketPassenger.fppass_Type, istFapadTicketPassenger.fppass_mister_UniId, istFapadTicketPassenger.fppass_Name, istFapadTicketPassenger.fppass_BirthDate, istFapadTicketPassenger.fppass_PasspNum, istFapadTicketPassenger.fppass_PasspType, istFapadTicketPassenger.fppass_PasspValid, istFapadTicketPassenger.fppass_PasspCountry, istFapadTicketPassenger.fppass_PasspNation
+FROM istFapadTicketPassenger
+WHERE (istFapadTicketPassenger.fppass_UniId = @Original_fppass_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketPassengerSP_Delete
+(
+    @Original_fppass_UniId int
+)
+AS
+DELETE FROM istFapadTicketPassenger WHERE (fppass_UniId = @Original_fppass_UniId)
+GO
+
+IF OBJECT_ID('dbo.istFapadTicketSegment') IS NULL
+CREATE TABLE dbo.istFapadTicketSegment (
+    fpseg_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    fpseg_fp_UniId int,
+    fpseg_departureairport_UniId int,
+    fpseg_arrivalairport_UniId int,
+    fpseg_Class nvarchar(1),
+    fpseg_airline_UniId int,
+    fpseg_Date datetime,
+    fpseg_DepartureDate datetime,
+    fpseg_ArrivalDate datetime,
+    fpseg_Stops smallint,
+    fpseg_DepartureTerminal nvarchar(10),
+    fpseg_ArrivalTerminal nvarchar(10),
+    fpseg_Plane nvarchar(20)
+)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSegmentSP_Select
+(
+    @fpseg_fp_UniId int = NULL
+)
+AS
+SELECT istFapadTicketSegment.fpseg_UniId, istFapadTicketSegment.fpseg_fp_UniId, istFapadTicketSegment.fpseg_departureairport_UniId, istFapadTicketSegment.fpseg_arrivalairport_UniId, istFapadTicketSegment.fpseg_Class, istFapadTicketSegment.fpseg_airline_UniId, istFapadTicketSegment.fpseg_Date, istFapadTicketSegment.fpseg_DepartureDate, istFapadTicketSegment.fpseg_ArrivalDate, istFapadTicketSegment.fpseg_Stops, istFapadTicketSegment.fpseg_DepartureTerminal, istFapadTicketSegment.fpseg_ArrivalTerminal, istFapadTicketSegment.fpseg_Plane
+FROM istFapadTicketSegment
+WHERE (@fpseg_fp_UniId IS NULL OR istFapadTicketSegment.fpseg_fp_UniId = @fpseg_fp_UniId)
+ORDER BY fpseg_DepartureDate
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSegmentSP_Insert
+(
+    @fpseg_fp_UniId int = NULL,
+    @fpseg_departureairport_UniId int = NULL,
+    @fpseg_arrivalairport_UniId int = NULL,
+    @fpseg_Class nvarchar(1) = NULL,
+    @fpseg_airline_UniId int = NULL,
+    @fpseg_Date datetime = NULL,
+    @fpseg_DepartureDate datetime = NULL,
+    @fpseg_ArrivalDate datetime = NULL,
+    @fpseg_Stops smallint = NULL,
+    @fpseg_DepartureTerminal nvarchar(10) = NULL,
+    @fpseg_ArrivalTerminal nvarchar(10) = NULL,
+    @fpseg_Plane nvarchar(20) = NULL
+)
+AS
+INSERT INTO istFapadTicketSegment (fpseg_fp_UniId, fpseg_departureairport_UniId, fpseg_arrivalairport_UniId, fpseg_Class, fpseg_airline_UniId, fpseg_Date, fpseg_DepartureDate, fpseg_ArrivalDate, fpseg_Stops, fpseg_DepartureTerminal, fpseg_ArrivalTerminal, fpseg_Plane)
+VALUES (@fpseg_fp_UniId, @fpseg_departureairport_UniId, @fpseg_arrivalairport_UniId, @fpseg_Class, @fpseg_airline_UniId, @fpseg_Date, @fpseg_DepartureDate, @fpseg_ArrivalDate, @fpseg_Stops, @fpseg_DepartureTerminal, @fpseg_ArrivalTerminal, @fpseg_Plane);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istFapadTicketSegment.fpseg_UniId, istFapadTicketSegment.fpseg_fp_UniId, istFapadTicketSegment.fpseg_departureairport_UniId, istFapadTicketSegment.fpseg_arrivalairport_UniId, istFapadTicketSegment.fpseg_Class, istFapadTicketSegment.fpseg_airline_UniId, istFapadTicketSegment.fpseg_Date, istFapadTicketSegment.fpseg_DepartureDate, istFapadTicketSegment.fpseg_ArrivalDate, istFapadTicketSegment.fpseg_Stops, istFapadTicketSegment.fpseg_DepartureTerminal, istFapadTicketSegment.fpseg_ArrivalTerminal, istFapadTicketSegment.fpseg_Plane
+FROM istFapadTicketSegment
+WHERE (istFapadTicketSegment.fpseg_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSegmentSP_Update
+(
+    @fpseg_fp_UniId int = NULL,
+    @fpseg_departureairport_UniId int = NULL,
+    @fpseg_arrivalairport_UniId int = NULL,
+    @fpseg_Class nvarchar(1) = NULL,
+    @fpseg_airline_UniId int = NULL,
+    @fpseg_Date datetime = NULL,
+    @fpseg_DepartureDate datetime = NULL,
+    @fpseg_ArrivalDate datetime = NULL,
+    @fpseg_Stops smallint = NULL,
+    @fpseg_DepartureTerminal nvarchar(10) = NULL,
+    @fpseg_ArrivalTerminal nvarchar(10) = NULL,
+    @Original_fpseg_UniId int = NULL,
+    @fpseg_UniId int = NULL,
+    @fpseg_Plane nvarchar(20) = NULL
+)
+AS
+UPDATE istFapadTicketSegment
+SET fpseg_fp_UniId = @fpseg_fp_UniId,
+    fpseg_departureairport_UniId = @fpseg_departureairport_UniId,
+    fpseg_arrivalairport_UniId = @fpseg_arrivalairport_UniId,
+    fpseg_Class = @fpseg_Class,
+    fpseg_airline_UniId = @fpseg_airline_UniId,
+    fpseg_Date = @fpseg_Date,
+    fpseg_DepartureDate = @fpseg_DepartureDate,
+    fpseg_ArrivalDate = @fpseg_ArrivalDate,
+    fpseg_Stops = @fpseg_Stops,
+    fpseg_DepartureTerminal = @fpseg_DepartureTerminal,
+    fpseg_ArrivalTerminal = @fpseg_ArrivalTerminal,
+    fpseg_Plane = @fpseg_Plane
+WHERE (fpseg_UniId = @Original_fpseg_UniId);
+SELECT istFapadTicketSegment.fpseg_UniId, istFapadTicketSegment.fpseg_fp_UniId, istFapadTicketSegment.fpseg_departureairport_UniId, istFapadTicketSegment.fpseg_arrivalairport_UniId, istFapadTicketSegment.fpseg_Class, istFapadTicketSegment.fpseg_airline_UniId, istFapadTicketSegment.fpseg_Date, istFapadTicketSegment.fpseg_DepartureDate, istFapadTicketSegment.fpseg_ArrivalDate, istFapadTicketSegment.fpseg_Stops, istFapadTicketSegment.fpseg_DepartureTerminal, istFapadTicketSegment.fpseg_ArrivalTerminal, istFapadTicketSegment.fpseg_Plane
+FROM istFapadTicketSegment
+WHERE (istFapadTicketSegment.fpseg_UniId = @Original_fpseg_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSegmentSP_Delete
+(
+    @Original_fpseg_UniId int
+)
+AS
+DELETE FROM istFapadTicketSegment WHERE (fpseg_UniId = @Original_fpseg_UniId)
+GO
+

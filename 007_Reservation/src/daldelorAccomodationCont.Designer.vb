@@ -280,6 +280,8 @@ Partial Public Class daldelorAccomodationCont
         Me.AccomContGrid.SelectionForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(225, Byte), Integer))
         Me.AccomContGrid.Size = CType(resources.GetObject("AccomContGrid.Size"), System.Drawing.Size)
         Me.AccomContGrid.TabIndex = CType(resources.GetObject("AccomContGrid.TabIndex"), Integer)
+        ' Named before it is added: two unnamed styles in one grid collide.
+        Me.AccomContStyle.MappingName = "istAccomodationCont"
         Me.AccomContGrid.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.AccomContStyle, Me.AccomRequestStyle})
         Me.AccomContGrid.Tag = "CONTROL"
         Me.ToolTip1.SetToolTip(Me.AccomContGrid, resources.GetString("AccomContGrid.ToolTip"))

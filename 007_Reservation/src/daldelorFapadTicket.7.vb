@@ -523,6 +523,8 @@ Partial Public Class daldelorFapadTicket
         Me.DataGrid1.RowHeaderWidth = 15
         Me.DataGrid1.Size = New System.Drawing.Size(594, 96)
         Me.DataGrid1.TabIndex = 37
+        ' Named before it is added: two unnamed styles in one grid collide.
+        Me.DataGridTableStyle5.MappingName = "isvFapadTicket"
         Me.DataGrid1.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle1, Me.DataGridTableStyle5})
         Me.DataGrid1.Tag = "CONTROL"
         Me.DataGridTableStyle1.AllowSorting = False

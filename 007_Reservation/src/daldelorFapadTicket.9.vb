@@ -268,20 +268,20 @@ Partial Public Class daldelorFapadTicket
 
 #Region " Segments "
 
-    Private Sub AddNewBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddNewBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewBTN.Click
         Me.SegmentCM.AddNew()
         Me.SegmentTabpageState = CaltaVik.Enums.FormStates.ADDNEW
         OpenInputSegments()
         UpdateSegmentCommandButtons()
     End Sub
 
-    Private Sub ModifyBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ModifyBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModifyBTN.Click
         Me.SegmentTabpageState = CaltaVik.Enums.FormStates.MODIFY
         OpenInputSegments()
         UpdateSegmentCommandButtons()
     End Sub
 
-    Private Sub DeleteBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteBTN.Click
         If MsgBox("Törölhető a szegmens?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Me.Text) = MsgBoxResult.Yes Then
             ' Delete is only enabled when Position > -1, so there is always a current row to
             ' remove. The route is rebuilt right after so it reflects the remaining segments.
@@ -291,7 +291,7 @@ Partial Public Class daldelorFapadTicket
         End If
     End Sub
 
-    Private Sub SaveBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveBTN.Click
         Try
             ClearErrorsRecursive(Me.SegmentTabPage, ErrorProvider, False, False)
             ' An id of 0 counts as no selection for airports and airline. On any failure the input
@@ -321,7 +321,7 @@ Partial Public Class daldelorFapadTicket
     End Sub
 
 
-    Private Sub CancelBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CancelBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelBTN.Click
         ' Cancelling a row started with AddNew discards it. Cancelling a modify restores the
         ' previous values.
         SegmentCM.CancelCurrentEdit()
@@ -385,20 +385,20 @@ Partial Public Class daldelorFapadTicket
         UpdatePassengerCommandButtons()
     End Sub
 
-    Private Sub ModifyPassengerBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ModifyPassengerBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModifyPassengerBTN.Click
         Me.PassengerTabpageState = CaltaVik.Enums.FormStates.MODIFY
         OpenInputPassenger()
         UpdatePassengerCommandButtons()
     End Sub
 
-    Private Sub DeletePassengerBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeletePassengerBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeletePassengerBTN.Click
         If MsgBox("Törölhető az utas?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Me.Text) = MsgBoxResult.Yes Then
             PassengerCM.RemoveAt(PassengerCM.Position)
             UpdatePassengerCommandButtons()
         End If
     End Sub
 
-    Private Sub SavePassengerBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SavePassengerBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SavePassengerBTN.Click
         Try
             ClearErrorsRecursive(Me.PassengerTabPage, ErrorProvider, False, False)
             ' The passenger name is the only required field. On failure the row stays in edit.

@@ -25,4 +25,13 @@ Partial Public Class MasterDataTests
         Assert.IsType(Of CaltaVik.daldelorPrintView)(Host.WhichForm)
     End Sub
 
+
+    <Fact>
+    Public Sub LowCostBookingScreenIsBuilt()
+        ' Its two grid table styles no longer collide under Mono (the list's is named before it is added).
+        Using F As New Reservation.daldelorFapadTicket(FormTypes.Insert)
+            Assert.Equal(2, CType(F.Controls.Find("DataGrid1", True)(0), DataGrid).TableStyles.Count)
+        End Using
+    End Sub
+
 End Class

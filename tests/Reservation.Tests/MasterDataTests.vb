@@ -34,10 +34,34 @@ Partial Public Class MasterDataTests
         If IsNothing(Host) Then
             Host = New ReservationHost
             Host.Show()
+            Watch()
         End If
         Screen = f
         Host.FormBirth(f, Nothing)
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Closes every message box and error window that a step leaves open (with OK), and writes its text out.</summary>
+    Private Sub Watch()
+        Dim t As New Timer
+        t.Interval = 300
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.GetType.Name = "MessageBoxForm" OrElse TypeOf f Is CaltaVik.ErrorForm Then
+                                       Dim Text As String = f.Text
+                                       For Each c As Control In f.Controls
+                                           Text &= " | " & c.Text
+                                       Next
+                                       For Each fi As Reflection.FieldInfo In f.GetType.GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                           If fi.FieldType Is GetType(String) Then Text &= " | " & CStr(fi.GetValue(f))
+                                       Next
+                                       Console.Error.WriteLine("DIALOG " & Text)
+                                       f.DialogResult = DialogResult.OK
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
     End Sub
 
     ''' <summary>Answers the next message box (or error window) with Button, from inside its modal loop.</summary>
