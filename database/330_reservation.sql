@@ -3701,3 +3701,220 @@ AS
 DELETE FROM istFapadTicketSegment WHERE (fpseg_UniId = @Original_fpseg_UniId)
 GO
 
+
+-- One-off documents (daldelorUniqueReport): order, order form, voucher, confirmation and request
+-- (unirep_unireptype_UniId, the UniqueReportType), each with its addressee, passenger, counts and
+-- services, numbered by type and year.
+IF OBJECT_ID('dbo.istUniqueReport') IS NULL
+CREATE TABLE dbo.istUniqueReport (
+    unirep_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    unirep_SysActive bit NOT NULL DEFAULT (1),
+    unirep_unireptype_UniId int,
+    unirep_resstat_UniId int,
+    unirep_user_TechId int,
+    unirep_office_TechId int,
+    unirep_res_TechId int,
+    unirep_country_UniId int,
+    unirep_PassCountry_UniId int,
+    unirep_language_UniId int,
+    unirep_pass_UniId int,
+    unirep_client_UniId int,
+    unirep_Number nvarchar(20),
+    unirep_ProgramName nvarchar(100),
+    unirep_TripFrom datetime,
+    unirep_TripTo datetime,
+    unirep_PositionNumber nvarchar(50),
+    unirep_Name nvarchar(100),
+    unirep_PostCode nvarchar(10),
+    unirep_City nvarchar(50),
+    unirep_Address nvarchar(100),
+    unirep_Email nvarchar(100),
+    unirep_Headcount tinyint,
+    unirep_Comment nvarchar(max),
+    unirep_Date datetime,
+    unirep_Printed bit NOT NULL DEFAULT (0),
+    unirep_PassName nvarchar(100),
+    unirep_PassPostCode nvarchar(10),
+    unirep_PassCity nvarchar(50),
+    unirep_PassAddress nvarchar(100),
+    unirep_PassEmail nvarchar(100),
+    unirep_Fax nvarchar(50),
+    unirep_PassFax nvarchar(50),
+    unirep_Telephone nvarchar(50),
+    unirep_PassTelephone nvarchar(50),
+    unirep_ChildCount tinyint,
+    unirep_Infantcount tinyint,
+    unirep_Services nvarchar(max),
+    unirep_ReservationNumber nvarchar(50),
+    unirep_ClientAgent_TechId int
+)
+GO
+
+CREATE PROCEDURE dbo.istUniqueReportSP_Select
+(
+    @unirep_unireptype_UniId int = NULL,
+    @unirep_Name nvarchar(100) = NULL
+)
+AS
+SELECT istUniqueReport.unirep_UniId, istUniqueReport.unirep_SysActive, istUniqueReport.unirep_unireptype_UniId, istUniqueReport.unirep_resstat_UniId, istUniqueReport.unirep_user_TechId, istUniqueReport.unirep_office_TechId, istUniqueReport.unirep_res_TechId, istUniqueReport.unirep_country_UniId, istUniqueReport.unirep_PassCountry_UniId, istUniqueReport.unirep_language_UniId, istUniqueReport.unirep_pass_UniId, istUniqueReport.unirep_client_UniId, istUniqueReport.unirep_Number, istUniqueReport.unirep_ProgramName, istUniqueReport.unirep_TripFrom, istUniqueReport.unirep_TripTo, istUniqueReport.unirep_PositionNumber, istUniqueReport.unirep_Name, istUniqueReport.unirep_PostCode, istUniqueReport.unirep_City, istUniqueReport.unirep_Address, istUniqueReport.unirep_Email, istUniqueReport.unirep_Headcount, istUniqueReport.unirep_Comment, istUniqueReport.unirep_Date, istUniqueReport.unirep_Printed, istUniqueReport.unirep_PassName, istUniqueReport.unirep_PassPostCode, istUniqueReport.unirep_PassCity, istUniqueReport.unirep_PassAddress, istUniqueReport.unirep_PassEmail, istUniqueReport.unirep_Fax, istUniqueReport.unirep_PassFax, istUniqueReport.unirep_Telephone, istUniqueReport.unirep_PassTelephone, istUniqueReport.unirep_ChildCount, istUniqueReport.unirep_Infantcount, istUniqueReport.unirep_Services, istUniqueReport.unirep_ReservationNumber, istUniqueReport.unirep_ClientAgent_TechId,
+    istReservation.res_Number, (SELECT MAX(center_DutyNumber) FROM istCenter WHERE center_SysActive = 1) AS Ugyeletitel
+FROM istUniqueReport LEFT OUTER JOIN istReservation ON istUniqueReport.unirep_res_TechId = istReservation.res_TechId
+WHERE istUniqueReport.unirep_SysActive = 1 AND (@unirep_unireptype_UniId IS NULL OR istUniqueReport.unirep_unireptype_UniId = @unirep_unireptype_UniId)
+    AND (@unirep_Name IS NULL OR istUniqueReport.unirep_Name LIKE '%' + @unirep_Name + '%')
+ORDER BY istUniqueReport.unirep_UniId DESC
+GO
+
+CREATE PROCEDURE dbo.istUniqueReportSP_Insert
+(
+    @unirep_SysActive bit = NULL,
+    @unirep_unireptype_UniId int = NULL,
+    @unirep_resstat_UniId int = NULL,
+    @unirep_user_TechId int = NULL,
+    @unirep_office_TechId int = NULL,
+    @unirep_res_TechId int = NULL,
+    @unirep_country_UniId int = NULL,
+    @unirep_PassCountry_UniId int = NULL,
+    @unirep_language_UniId int = NULL,
+    @unirep_pass_UniId int = NULL,
+    @unirep_client_UniId int = NULL,
+    @unirep_Number nvarchar(20) = NULL,
+    @unirep_ProgramName nvarchar(100) = NULL,
+    @unirep_TripFrom datetime = NULL,
+    @unirep_TripTo datetime = NULL,
+    @unirep_PositionNumber nvarchar(50) = NULL,
+    @unirep_Name nvarchar(100) = NULL,
+    @unirep_PostCode nvarchar(10) = NULL,
+    @unirep_City nvarchar(50) = NULL,
+    @unirep_Address nvarchar(100) = NULL,
+    @unirep_Email nvarchar(100) = NULL,
+    @unirep_Headcount tinyint = NULL,
+    @unirep_Comment nvarchar(max) = NULL,
+    @unirep_Date datetime = NULL,
+    @unirep_Printed bit = NULL,
+    @unirep_PassName nvarchar(100) = NULL,
+    @unirep_PassPostCode nvarchar(10) = NULL,
+    @unirep_PassCity nvarchar(50) = NULL,
+    @unirep_PassAddress nvarchar(100) = NULL,
+    @unirep_PassEmail nvarchar(100) = NULL,
+    @unirep_Fax nvarchar(50) = NULL,
+    @unirep_PassFax nvarchar(50) = NULL,
+    @unirep_Telephone nvarchar(50) = NULL,
+    @unirep_PassTelephone nvarchar(50) = NULL,
+    @unirep_ChildCount tinyint = NULL,
+    @unirep_Infantcount tinyint = NULL,
+    @unirep_Services nvarchar(max) = NULL,
+    @unirep_ReservationNumber nvarchar(50) = NULL,
+    @unirep_ClientAgent_TechId int = NULL
+)
+AS
+-- The number: the type's letter, the year and a running count within them (e.g. M-2027/0001).
+DECLARE @Prefix nvarchar(10)
+SET @Prefix = SUBSTRING('MLVKA', ISNULL(@unirep_unireptype_UniId, 0) + 1, 1) + '-' + CAST(YEAR(GETDATE()) AS nvarchar(4)) + '/'
+INSERT INTO istUniqueReport (unirep_SysActive, unirep_unireptype_UniId, unirep_resstat_UniId, unirep_user_TechId, unirep_office_TechId, unirep_res_TechId, unirep_country_UniId, unirep_PassCountry_UniId, unirep_language_UniId, unirep_pass_UniId, unirep_client_UniId, unirep_Number, unirep_ProgramName, unirep_TripFrom, unirep_TripTo, unirep_PositionNumber, unirep_Name, unirep_PostCode, unirep_City, unirep_Address, unirep_Email, unirep_Headcount, unirep_Comment, unirep_Date, unirep_Printed, unirep_PassName, unirep_PassPostCode, unirep_PassCity, unirep_PassAddress, unirep_PassEmail, unirep_Fax, unirep_PassFax, unirep_Telephone, unirep_PassTelephone, unirep_ChildCount, unirep_Infantcount, unirep_Services, unirep_ReservationNumber, unirep_ClientAgent_TechId)
+VALUES (ISNULL(@unirep_SysActive, 1), @unirep_unireptype_UniId, @unirep_resstat_UniId, @unirep_user_TechId, @unirep_office_TechId, @unirep_res_TechId, @unirep_country_UniId, @unirep_PassCountry_UniId, @unirep_language_UniId, @unirep_pass_UniId, @unirep_client_UniId, @Prefix + RIGHT('0000' + CAST((SELECT COUNT(*) + 1 FROM istUniqueReport WHERE unirep_Number LIKE @Prefix + '%') AS nvarchar(10)), 4), @unirep_ProgramName, @unirep_TripFrom, @unirep_TripTo, @unirep_PositionNumber, @unirep_Name, @unirep_PostCode, @unirep_City, @unirep_Address, @unirep_Email, @unirep_Headcount, @unirep_Comment, ISNULL(@unirep_Date, GETDATE()), ISNULL(@unirep_Printed, 0), @unirep_PassName, @unirep_PassPostCode, @unirep_PassCity, @unirep_PassAddress, @unirep_PassEmail, @unirep_Fax, @unirep_PassFax, @unirep_Telephone, @unirep_PassTelephone, @unirep_ChildCount, @unirep_Infantcount, @unirep_Services, @unirep_ReservationNumber, @unirep_ClientAgent_TechId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istUniqueReport.unirep_UniId, istUniqueReport.unirep_SysActive, istUniqueReport.unirep_unireptype_UniId, istUniqueReport.unirep_resstat_UniId, istUniqueReport.unirep_user_TechId, istUniqueReport.unirep_office_TechId, istUniqueReport.unirep_res_TechId, istUniqueReport.unirep_country_UniId, istUniqueReport.unirep_PassCountry_UniId, istUniqueReport.unirep_language_UniId, istUniqueReport.unirep_pass_UniId, istUniqueReport.unirep_client_UniId, istUniqueReport.unirep_Number, istUniqueReport.unirep_ProgramName, istUniqueReport.unirep_TripFrom, istUniqueReport.unirep_TripTo, istUniqueReport.unirep_PositionNumber, istUniqueReport.unirep_Name, istUniqueReport.unirep_PostCode, istUniqueReport.unirep_City, istUniqueReport.unirep_Address, istUniqueReport.unirep_Email, istUniqueReport.unirep_Headcount, istUniqueReport.unirep_Comment, istUniqueReport.unirep_Date, istUniqueReport.unirep_Printed, istUniqueReport.unirep_PassName, istUniqueReport.unirep_PassPostCode, istUniqueReport.unirep_PassCity, istUniqueReport.unirep_PassAddress, istUniqueReport.unirep_PassEmail, istUniqueReport.unirep_Fax, istUniqueReport.unirep_PassFax, istUniqueReport.unirep_Telephone, istUniqueReport.unirep_PassTelephone, istUniqueReport.unirep_ChildCount, istUniqueReport.unirep_Infantcount, istUniqueReport.unirep_Services, istUniqueReport.unirep_ReservationNumber, istUniqueReport.unirep_ClientAgent_TechId,
+    istReservation.res_Number, (SELECT MAX(center_DutyNumber) FROM istCenter WHERE center_SysActive = 1) AS Ugyeletitel
+FROM istUniqueReport LEFT OUTER JOIN istReservation ON istUniqueReport.unirep_res_TechId = istReservation.res_TechId
+WHERE (istUniqueReport.unirep_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istUniqueReportSP_Update
+(
+    @unirep_SysActive bit = NULL,
+    @unirep_unireptype_UniId int = NULL,
+    @unirep_resstat_UniId int = NULL,
+    @unirep_user_TechId int = NULL,
+    @unirep_office_TechId int = NULL,
+    @unirep_res_TechId int = NULL,
+    @unirep_country_UniId int = NULL,
+    @unirep_PassCountry_UniId int = NULL,
+    @unirep_language_UniId int = NULL,
+    @unirep_pass_UniId int = NULL,
+    @unirep_client_UniId int = NULL,
+    @unirep_Number nvarchar(20) = NULL,
+    @unirep_ProgramName nvarchar(100) = NULL,
+    @unirep_TripFrom datetime = NULL,
+    @unirep_TripTo datetime = NULL,
+    @unirep_PositionNumber nvarchar(50) = NULL,
+    @unirep_Name nvarchar(100) = NULL,
+    @unirep_PostCode nvarchar(10) = NULL,
+    @unirep_City nvarchar(50) = NULL,
+    @unirep_Address nvarchar(100) = NULL,
+    @unirep_Email nvarchar(100) = NULL,
+    @unirep_Headcount tinyint = NULL,
+    @unirep_Comment nvarchar(max) = NULL,
+    @unirep_Date datetime = NULL,
+    @unirep_Printed bit = NULL,
+    @unirep_PassName nvarchar(100) = NULL,
+    @unirep_PassPostCode nvarchar(10) = NULL,
+    @unirep_PassCity nvarchar(50) = NULL,
+    @unirep_PassAddress nvarchar(100) = NULL,
+    @unirep_PassEmail nvarchar(100) = NULL,
+    @unirep_Fax nvarchar(50) = NULL,
+    @unirep_PassFax nvarchar(50) = NULL,
+    @unirep_Telephone nvarchar(50) = NULL,
+    @unirep_PassTelephone nvarchar(50) = NULL,
+    @unirep_ChildCount tinyint = NULL,
+    @unirep_Infantcount tinyint = NULL,
+    @unirep_Services nvarchar(max) = NULL,
+    @unirep_ReservationNumber nvarchar(50) = NULL,
+    @unirep_ClientAgent_TechId int = NULL,
+    @Original_unirep_UniId int,
+    @unirep_UniId int = NULL
+)
+AS
+UPDATE istUniqueReport
+SET unirep_SysActive = ISNULL(@unirep_SysActive, 1),
+    unirep_unireptype_UniId = @unirep_unireptype_UniId,
+    unirep_resstat_UniId = @unirep_resstat_UniId,
+    unirep_user_TechId = @unirep_user_TechId,
+    unirep_office_TechId = @unirep_office_TechId,
+    unirep_res_TechId = @unirep_res_TechId,
+    unirep_country_UniId = @unirep_country_UniId,
+    unirep_PassCountry_UniId = @unirep_PassCountry_UniId,
+    unirep_language_UniId = @unirep_language_UniId,
+    unirep_pass_UniId = @unirep_pass_UniId,
+    unirep_client_UniId = @unirep_client_UniId,
+    unirep_ProgramName = @unirep_ProgramName,
+    unirep_TripFrom = @unirep_TripFrom,
+    unirep_TripTo = @unirep_TripTo,
+    unirep_PositionNumber = @unirep_PositionNumber,
+    unirep_Name = @unirep_Name,
+    unirep_PostCode = @unirep_PostCode,
+    unirep_City = @unirep_City,
+    unirep_Address = @unirep_Address,
+    unirep_Email = @unirep_Email,
+    unirep_Headcount = @unirep_Headcount,
+    unirep_Comment = @unirep_Comment,
+    unirep_Date = @unirep_Date,
+    unirep_Printed = ISNULL(@unirep_Printed, 0),
+    unirep_PassName = @unirep_PassName,
+    unirep_PassPostCode = @unirep_PassPostCode,
+    unirep_PassCity = @unirep_PassCity,
+    unirep_PassAddress = @unirep_PassAddress,
+    unirep_PassEmail = @unirep_PassEmail,
+    unirep_Fax = @unirep_Fax,
+    unirep_PassFax = @unirep_PassFax,
+    unirep_Telephone = @unirep_Telephone,
+    unirep_PassTelephone = @unirep_PassTelephone,
+    unirep_ChildCount = @unirep_ChildCount,
+    unirep_Infantcount = @unirep_Infantcount,
+    unirep_Services = @unirep_Services,
+    unirep_ReservationNumber = @unirep_ReservationNumber,
+    unirep_ClientAgent_TechId = @unirep_ClientAgent_TechId
+WHERE (unirep_UniId = @Original_unirep_UniId);
+SELECT istUniqueReport.unirep_UniId, istUniqueReport.unirep_SysActive, istUniqueReport.unirep_unireptype_UniId, istUniqueReport.unirep_resstat_UniId, istUniqueReport.unirep_user_TechId, istUniqueReport.unirep_office_TechId, istUniqueReport.unirep_res_TechId, istUniqueReport.unirep_country_UniId, istUniqueReport.unirep_PassCountry_UniId, istUniqueReport.unirep_language_UniId, istUniqueReport.unirep_pass_UniId, istUniqueReport.unirep_client_UniId, istUniqueReport.unirep_Number, istUniqueReport.unirep_ProgramName, istUniqueReport.unirep_TripFrom, istUniqueReport.unirep_TripTo, istUniqueReport.unirep_PositionNumber, istUniqueReport.unirep_Name, istUniqueReport.unirep_PostCode, istUniqueReport.unirep_City, istUniqueReport.unirep_Address, istUniqueReport.unirep_Email, istUniqueReport.unirep_Headcount, istUniqueReport.unirep_Comment, istUniqueReport.unirep_Date, istUniqueReport.unirep_Printed, istUniqueReport.unirep_PassName, istUniqueReport.unirep_PassPostCode, istUniqueReport.unirep_PassCity, istUniqueReport.unirep_PassAddress, istUniqueReport.unirep_PassEmail, istUniqueReport.unirep_Fax, istUniqueReport.unirep_PassFax, istUniqueReport.unirep_Telephone, istUniqueReport.unirep_PassTelephone, istUniqueReport.unirep_ChildCount, istUniqueReport.unirep_Infantcount, istUniqueReport.unirep_Services, istUniqueReport.unirep_ReservationNumber, istUniqueReport.unirep_ClientAgent_TechId,
+    istReservation.res_Number, (SELECT MAX(center_DutyNumber) FROM istCenter WHERE center_SysActive = 1) AS Ugyeletitel
+FROM istUniqueReport LEFT OUTER JOIN istReservation ON istUniqueReport.unirep_res_TechId = istReservation.res_TechId
+WHERE (istUniqueReport.unirep_UniId = @Original_unirep_UniId)
+GO
+
+CREATE PROCEDURE dbo.istUniqueReportSP_Delete
+(
+    @Original_unirep_UniId int
+)
+AS
+UPDATE istUniqueReport SET unirep_SysActive = 0 WHERE (unirep_UniId = @Original_unirep_UniId)
+GO
