@@ -63,3 +63,38 @@ Partial Public Class MasterDataTests
     End Sub
 
 End Class
+
+Partial Public Class MasterDataTests
+
+    <Fact>
+    Public Sub HeadCountContingentWithTwoPeriodsIsReadByTheProgrammesService()
+        Sql.Execute("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code, prog_progtype_UniId, prog_catalog_UniId, prog_Active, prog_TurnHandler) VALUES (1, @p0, @p1, 1, 1, 1, 1)", "Balatoni hét", "BAL")
+        Birth(New Reservation.daldelorHeadCount)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_headcount_Name", "Nyári buszok")
+        Enter("n_headcount_program_UniId", 1)
+        For Each Period As Date In New Date() {New Date(2027, 7, 1), New Date(2027, 7, 8)}
+            CType(Field("headcont_DateFrom"), DateTimePicker).Value = Period
+            CType(Field("headcont_DateTo"), DateTimePicker).Value = Period.AddDays(7)
+            CType(Field("headcont_Headcount"), NumericUpDown).Value = 45
+            Click("AddPeriodBTN")
+        Next
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istHeadCountCont, istHeadCount WHERE headcont_headcount_UniId = headcount_UniId AND headcount_program_UniId = 1 AND headcont_Headcount = 45")))
+        ' The programme's service screen offers it; the service picker reads a period's free places.
+        Dim Programme As New DataTable
+        Using c As New SqlClient.SqlConnection(Sql.ConnectionString), DA As New SqlClient.SqlDataAdapter("SELECT * FROM istProgram", c)
+            DA.Fill(Programme)
+        End Using
+        Birth(New Reservation.daldelorProgramService(Programme.DefaultView(0)))
+        Dim HeadCounts As ComboBox = CType(Field("n_progserv_headcount_UniId"), ComboBox)
+        Dim Names As New List(Of String)
+        For Each Item As Object In HeadCounts.Items
+            Names.Add(HeadCounts.GetItemText(Item))
+        Next
+        Assert.Contains("Nyári buszok", Names)
+        Assert.Equal(45, CInt(Scalar("SELECT headcont_Headcount - headcont_Booked FROM istHeadCountCont WHERE headcont_DateFrom = '7/8/2027' AND headcont_DateTo = '7/15/2027' AND headcont_headcount_UniId = 1")))
+    End Sub
+
+End Class
