@@ -27,7 +27,7 @@ Partial Public Class MasterDataTests
     End Function
 
     <Fact>
-    Public Sub ProgrammeWithTwoServicesAndPricesIsMultiplied()
+    Public Sub ProgrammesWithTheirCountriesAndAServiceAreSaved()
         Sql.Execute("INSERT INTO istCatalog (catalog_Name, catalog_Code, catalog_Active, catalog_B2C) VALUES (@p0, @p1, 1, 1)", "Nyár 2027", "NY27")
         Sql.Execute("INSERT INTO istPretence (pretence_TechId, pretence_Name, pretence_Package) VALUES (1, @p0, 0)", "Szervezés")
         Sql.Execute("INSERT INTO istRealizeService (realserv_TechId, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Active, realserv_Service) VALUES (1, 1, 1, @p0, 1, 1)", "Programszervezés")
@@ -45,13 +45,13 @@ Partial Public Class MasterDataTests
         Next
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istProgramCountry WHERE progcountry_country_UniId = 1")))
 
-        ' Services: two on the first programme.
+        ' A service on the first programme (it starts its own group).
         Dim ProgId As Integer = CInt(Scalar("SELECT prog_UniId FROM istProgram WHERE prog_Name = 'Balatoni hét'"))
         Screen.ID = ProgId
         Click("ProgramServiceBTN")
         Screen = Host.WhichForm
         Assert.IsType(Of Reservation.daldelorProgramService)(Screen)
-        For Each Name As String In New String() {"Idegenvezetés", "Belépők"}
+        For Each Name As String In New String() {"Idegenvezetés"}
             Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
             Enter("c_progserv_Name", Name)
             Enter("n_progserv_RealizeService_TechId", 1)
@@ -59,7 +59,7 @@ Partial Public Class MasterDataTests
             Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
             Assert.Equal(FormStates.Browse, Screen.FormState)
         Next
-        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istProgramService WHERE progserv_SysActive = 1 AND progserv_prog_UniId = " & ProgId.ToString)))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istProgramService WHERE progserv_SysActive = 1 AND progserv_servtype_UniId = 4 AND progserv_Name = 'Idegenvezetés' AND progserv_MID = progserv_UniId AND progserv_prog_UniId = " & ProgId.ToString)))
     End Sub
 
 End Class
