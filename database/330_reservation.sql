@@ -1978,6 +1978,7 @@ GO
 IF OBJECT_ID('dbo.istAccomodationPicture') IS NULL
 CREATE TABLE dbo.istAccomodationPicture (
     accompic_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    accompic_SysActive bit NOT NULL DEFAULT (1),
     accompic_Url nvarchar(1000),
     accompic_accom_UniId int
 )

@@ -1365,6 +1365,13 @@ Partial Public Class AccomodationDS
             Me.columnaccom_UniId.AutoIncrement = true
             Me.columnaccom_UniId.AllowDBNull = false
             Me.columnaccom_UniId.Unique = true
+            ' A new accommodation starts with no partner, type, place or text (the screen compares them with 0 and "").
+            For Each c As Global.System.Data.DataColumn In MyBase.Columns
+                If c Is Me.columnaccom_UniId Then Continue For
+                If c.DataType Is GetType(Integer) Then c.DefaultValue = 0
+                If c.DataType Is GetType(String) Then c.DefaultValue = ""
+                If c.DataType Is GetType(Boolean) Then c.DefaultValue = False
+            Next
         End Sub
         
         Public Function NewistAccomodationRow() As istAccomodationRow
