@@ -517,10 +517,15 @@ CREATE TABLE dbo.istAirline (
 GO
 
 CREATE PROCEDURE dbo.istAirlineSP_Select
+(
+    @airline_QUALARACode nvarchar(10) = NULL,
+    @airline_BSPCode nvarchar(10) = NULL,
+    @airline_Name nvarchar(100) = NULL
+)
 AS
 SELECT istAirline.airline_UniId, istAirline.airline_SysActive, istAirline.airline_Name, istAirline.airline_BSPCode, istAirline.airline_QUALARACode, istAirline.airline_Important
 FROM istAirline
-WHERE istAirline.airline_SysActive = 1
+WHERE istAirline.airline_SysActive = 1 AND (@airline_QUALARACode IS NULL OR istAirline.airline_QUALARACode LIKE @airline_QUALARACode + '%') AND (@airline_BSPCode IS NULL OR istAirline.airline_BSPCode LIKE @airline_BSPCode + '%') AND (@airline_Name IS NULL OR istAirline.airline_Name LIKE @airline_Name + '%')
 ORDER BY airline_Name
 GO
 
@@ -727,10 +732,13 @@ ALTER TABLE dbo.istCountry ADD country_curr_UniId int
 GO
 
 CREATE PROCEDURE dbo.istCountrySP_Select
+(
+    @country_NameHun nvarchar(100) = NULL
+)
 AS
 SELECT istCountry.country_UniId, istCountry.country_SysActive, istCountry.country_NameHun, istCountry.country_cont_UniId, istCountry.country_EU, istCountry.country_TelPrefix, istCountry.country_IsHungary, istCountry.country_Code, istCountry.country_curr_UniId
 FROM istCountry
-WHERE istCountry.country_SysActive = 1
+WHERE istCountry.country_SysActive = 1 AND (@country_NameHun IS NULL OR istCountry.country_NameHun LIKE @country_NameHun + '%')
 ORDER BY country_NameHun
 GO
 
@@ -748,10 +756,13 @@ CREATE TABLE dbo.istRegion (
 GO
 
 CREATE PROCEDURE dbo.istRegionSP_Select
+(
+    @region_Name nvarchar(100) = NULL
+)
 AS
 SELECT istRegion.region_UniId, istRegion.region_SysActive, istRegion.region_mitenia_UniId, istRegion.region_Name, istRegion.region_country_UniId, istRegion.region_Code
 FROM istRegion
-WHERE istRegion.region_SysActive = 1
+WHERE istRegion.region_SysActive = 1 AND (@region_Name IS NULL OR istRegion.region_Name LIKE @region_Name + '%')
 ORDER BY region_Name
 GO
 
@@ -766,10 +777,14 @@ CREATE TABLE dbo.istCountyHUN (
 GO
 
 CREATE PROCEDURE dbo.istCitySP_Select
+(
+    @city_Postcode nvarchar(10) = NULL,
+    @city_Name nvarchar(100) = NULL
+)
 AS
 SELECT istCity.city_UniId, istCity.city_SysActive, istCity.city_Name, istCity.city_PostCode, istCity.city_region_UniId, istCity.city_county_UniId, istCity.city_Hungarian, istCity.city_IATA, istRegion.region_country_UniId AS country_UniId
 FROM istCity LEFT OUTER JOIN istRegion ON istCity.city_region_UniId = istRegion.region_UniId
-WHERE istCity.city_SysActive = 1
+WHERE istCity.city_SysActive = 1 AND (@city_Postcode IS NULL OR istCity.city_Postcode LIKE @city_Postcode + '%') AND (@city_Name IS NULL OR istCity.city_Name LIKE @city_Name + '%')
 ORDER BY city_Name
 GO
 
@@ -1052,10 +1067,14 @@ CREATE TABLE dbo.istAccomodation (
 GO
 
 CREATE PROCEDURE dbo.istAccomodationSP_Select
+(
+    @accom_Code nvarchar(20) = NULL,
+    @accom_Name nvarchar(100) = NULL
+)
 AS
 SELECT istAccomodation.accom_UniId, istAccomodation.accom_SysActive, istAccomodation.accom_Name, istAccomodation.accom_accomcat_UniId, istAccomodation.accom_accomtype_UniId, istAccomodation.accom_city_UniId, istAccomodation.accom_client_TechId, istAccomodation.accom_Code, istAccomodation.accom_Comment, istAccomodation.accom_PostCode, istAccomodation.accom_Address, istAccomodation.accom_Phone, istAccomodation.accom_DayGuarantee, istAccomodation.accom_ts, istClient.client_Name
 FROM istAccomodation LEFT OUTER JOIN istClient ON istAccomodation.accom_client_TechId = istClient.client_TechId AND istClient.client_SysActive = 1
-WHERE istAccomodation.accom_SysActive = 1
+WHERE istAccomodation.accom_SysActive = 1 AND (@accom_Code IS NULL OR istAccomodation.accom_Code LIKE @accom_Code + '%') AND (@accom_Name IS NULL OR istAccomodation.accom_Name LIKE @accom_Name + '%')
 ORDER BY accom_Name
 GO
 
@@ -1298,10 +1317,14 @@ GO
 -- Transport lines (daldelorTransportLine); the partner comes by its TechId.
 
 CREATE PROCEDURE dbo.istTransportLineSP_Select
+(
+    @transline_Name nvarchar(100) = NULL,
+    @transline_Number nvarchar(50) = NULL
+)
 AS
 SELECT istTransportLine.transline_UniId, istTransportLine.transline_SysActive, istTransportLine.transline_transtype_UniId, istTransportLine.transline_client_TechId, istTransportLine.transline_Name, istTransportLine.transline_Number, istTransportLine.transline_Comment, istTransportLine.transline_UseStageCont, istTransportLine.transline_Caption, istClient.client_Name, istTransportLine.transline_Active
 FROM istTransportLine LEFT OUTER JOIN istClient ON istTransportLine.transline_client_TechId = istClient.client_TechId AND istClient.client_SysActive = 1
-WHERE istTransportLine.transline_SysActive = 1
+WHERE istTransportLine.transline_SysActive = 1 AND (@transline_Name IS NULL OR istTransportLine.transline_Name LIKE @transline_Name + '%') AND (@transline_Number IS NULL OR istTransportLine.transline_Number LIKE @transline_Number + '%')
 ORDER BY transline_Number
 GO
 
@@ -3268,11 +3291,15 @@ GO
 
 CREATE PROCEDURE dbo.istFapadTicketSP_Select
 (
-    @InvoicedToo bit = NULL
+    @InvoicedToo bit = NULL,
+    @fp_Reference nvarchar(50) = NULL,
+    @fp_RecordLocator nvarchar(50) = NULL,
+    @fp_LCC nvarchar(50) = NULL
 )
 AS
 SELECT * FROM isvFapadTicket
 WHERE (ISNULL(@InvoicedToo, 0) = 1 OR inv_UniId = 0)
+    AND (@fp_Reference IS NULL OR fp_Reference LIKE @fp_Reference + '%') AND (@fp_RecordLocator IS NULL OR fp_RecordLocator LIKE @fp_RecordLocator + '%') AND (@fp_LCC IS NULL OR fp_LCC LIKE @fp_LCC + '%')
 ORDER BY fp_BookDate DESC
 GO
 
@@ -3761,7 +3788,7 @@ SELECT istUniqueReport.unirep_UniId, istUniqueReport.unirep_SysActive, istUnique
     istReservation.res_Number, (SELECT MAX(center_DutyNumber) FROM istCenter WHERE center_SysActive = 1) AS Ugyeletitel
 FROM istUniqueReport LEFT OUTER JOIN istReservation ON istUniqueReport.unirep_res_TechId = istReservation.res_TechId
 WHERE istUniqueReport.unirep_SysActive = 1 AND (@unirep_unireptype_UniId IS NULL OR istUniqueReport.unirep_unireptype_UniId = @unirep_unireptype_UniId)
-    AND (@unirep_Name IS NULL OR istUniqueReport.unirep_Name LIKE '%' + @unirep_Name + '%')
+    AND (@unirep_Name IS NULL OR istUniqueReport.unirep_Name LIKE @unirep_Name + '%')
 ORDER BY istUniqueReport.unirep_UniId DESC
 GO
 

@@ -82,4 +82,31 @@ Partial Public Class MasterDataTests
         Next
     End Sub
 
+
+    <Fact>
+    Public Sub GeographyIsListedSearchedAndAirlinesModified()
+        ' Countries, regions and cities come seeded; a search by name finds its record.
+        For Each s As Object() In New Object()() {New Object() {New Reservation.daldelorCountry, "c_country_NameHun", "Horvát", "country_NameHun", "Horvátország"}, _
+                                                  New Object() {New Reservation.daldelorRegion, "c_region_Name", "Dalm", "region_Name", "Dalmácia"}, _
+                                                  New Object() {New Reservation.daldelorCity, "c_city_Name", "Siófo", "city_Name", "Siófok"}, _
+                                                  New Object() {New Reservation.daldelorAirline, "c_airline_Name", "Ryan", "airline_Name", "Ryanair"}}
+            Birth(CType(s(0), DataForm))
+            Assert.True(Screen.ParentView.Count > 1)
+            Press(NavigatorEventTypes.Search, NavigatorButtons.SearchBTN)
+            Field(CStr(s(1))).Text = CStr(s(2))
+            Press(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN)
+            Assert.Equal(CStr(s(4)), CStr(Screen.ParentTableCM.Current(CStr(s(3)))))
+            If Not TypeOf s(0) Is Reservation.daldelorAirline Then
+                Screen.NoConfirmOnClose = True
+                Screen.Close()
+            End If
+        Next
+        ' The airline found is modified: it is no more among the important ones.
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        CType(Field("airline_important"), CheckBox).Checked = False
+        Enter("airline_important", Nothing)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.False(CBool(Scalar("SELECT airline_Important FROM istAirline WHERE airline_Name = 'Ryanair'")))
+    End Sub
+
 End Class
