@@ -46,9 +46,9 @@ Public Class daldelorUniqueReport
         Me.SuspendLayout()
         Me.Name = "daldelorUniqueReport"
         Me.Text = Titles(CInt(_ReportType))
-        Me.ClientSize = New Drawing.Size(640, 560)
+        Me.ClientSize = New Drawing.Size(640, 680)
         ParentView.Table = UniqueReportDS.istUniqueReport
-        UniqueReportList.SetBounds(8, 8, 180, 540)
+        UniqueReportList.SetBounds(8, 8, 180, 664)
         UniqueReportList.Name = "UniqueReportList"
         UniqueReportList.DataSource = ParentView
         UniqueReportList.DisplayMember = "unirep_Number"
