@@ -34,6 +34,31 @@ IF (SELECT COUNT(*) FROM istDateInterval) = 0
 INSERT INTO istDateInterval (dateint_Name, dateint_Value) VALUES ('1 hét', 7), ('2 hét', 14)
 GO
 
+-- Payment modes by the payment tool that offers them (FinanceTool2's GetPaymodeGroup); the reservation's
+-- payment tool is group 3: cash, bank transfer and credit card.
+IF OBJECT_ID('dbo.istPaymentModeGroup') IS NULL
+CREATE TABLE dbo.istPaymentModeGroup (
+    paymodegroup_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    paymodegroup_paymode_UniId int,
+    paymodegroup_paygroup_UniId int
+)
+GO
+
+INSERT INTO istPaymentModeGroup (paymodegroup_paymode_UniId, paymodegroup_paygroup_UniId) VALUES (1, 3), (2, 3), (4, 3)
+GO
+
+-- The value in HUF of one unit of a currency on a day (the payment tool's rates): the last rate given for
+-- that day or before (@Date, else @Now); HUF itself is 1.
+CREATE FUNCTION dbo.GetCurrencyFulFillment (@curr_UniId int, @Date datetime, @Now datetime)
+RETURNS decimal(12,4)
+AS
+BEGIN
+    IF @curr_UniId = 1 RETURN 1
+    RETURN ISNULL((SELECT TOP 1 currrate_Rate / CASE WHEN ISNULL(currrate_Amount, 0) = 0 THEN 1 ELSE currrate_Amount END FROM istCurrencyRate
+        WHERE currrate_SysActive = 1 AND currrate_curr_UniId = @curr_UniId AND currrate_Date <= ISNULL(@Date, @Now) ORDER BY currrate_Date DESC), 0)
+END
+GO
+
 -- Kinds of supplier invoices (the reservation's finance grid).
 IF OBJECT_ID('dbo.istSupplierType') IS NULL
 CREATE TABLE dbo.istSupplierType (

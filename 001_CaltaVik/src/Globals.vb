@@ -1347,7 +1347,8 @@ NEXT_CONTROL:
     ' DEPRECATED!!!
     Public Shared Function GetObjectErrorCounter(ByVal obj As Object, ByVal errorprov As ErrorProvider, ByVal blink As Boolean, ByVal OnlyVisible As Boolean, ByVal OnlyEnabled As Boolean) As Integer
         Dim retval As Integer = 0
-        For Each c As Object In obj.Controls
+        ' A copy: under Mono, asking the provider about a control adds its error icon window beside it.
+        For Each c As Object In New ArrayList(CType(obj.Controls, ICollection))
             If ((Not OnlyVisible) Or c.visible) And ((Not OnlyEnabled) Or (c.enabled)) Then
                 retval += GetObjectErrorCounter(c, errorprov, blink, OnlyVisible, OnlyEnabled)
                 If errorprov.GetError(c).Length > 0 Then
@@ -1365,7 +1366,8 @@ NEXT_CONTROL:
 
     Public Shared Function ClearErrorsRecursive(ByVal obj As Object, ByVal errorprov As ErrorProvider, Optional ByVal OnlyVisible As Boolean = False, Optional ByVal OnlyEnabled As Boolean = False) As Integer
         Dim retval As Integer = 0
-        For Each c As Object In obj.Controls
+        ' A copy: under Mono, asking the provider about a control adds its error icon window beside it.
+        For Each c As Object In New ArrayList(CType(obj.Controls, ICollection))
             If ((Not OnlyVisible) Or c.visible) And ((Not OnlyEnabled) Or (c.enabled)) Then
                 retval += ClearErrorsRecursive(c, errorprov, OnlyVisible, OnlyEnabled)
                 If errorprov.GetError(c).Length > 0 Then

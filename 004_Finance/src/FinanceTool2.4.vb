@@ -166,6 +166,8 @@ Partial Public Class FinanceTool2
 #Region "Form feltöltés"
 
     Private Sub SetDefaultValuesCommon()
+        ' The price base is the list's first currency, as a bound list starts on Windows (Mono leaves it unselected).
+        If Currency_PriceBase.SelectedIndex < 0 AndAlso Currency_PriceBase.Items.Count > 0 Then Currency_PriceBase.SelectedIndex = 0
         PriceSum.Value = GetPriceSum()
         Payed.Value = GetPayed()
         ' A negative remainder means the paid amount exceeds the total.

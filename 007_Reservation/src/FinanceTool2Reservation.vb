@@ -251,6 +251,8 @@ Public Class FinanceTool2Reservation
     End Function
 
     Protected Overrides Sub inv_invtype_UniId_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inv_invtype_UniId.SelectedIndexChanged
+        ' The list of invoice types is filled before the tool has read its centre: nothing to count yet.
+        If IsNothing(CenterRow) Then Exit Sub
         Invoiceable.Value = GetInvoiceableSum()
         Invoiced.Value = MyReservation.InvoicedSum(inv_invtype_UniId.SelectedValue)
         If inv_invtype_UniId.SelectedValue = 3 Then
