@@ -196,11 +196,62 @@ CREATE TABLE dbo.istCountry (
 )
 GO
 
-IF OBJECT_ID('dbo.istInsuranceInvoice') IS NULL
+-- The insurance invoices (Finance's daldelorInsuranceInvoice) and their lines, one line a policy.
 CREATE TABLE dbo.istInsuranceInvoice (
     insinv_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    insinv_Number nvarchar(50)
+    insinv_SysActive bit NOT NULL DEFAULT (1),
+    insinv_Name nvarchar(50),
+    insinv_Postcode nvarchar(4),
+    insinv_City nvarchar(50),
+    insinv_Address nvarchar(100),
+    insinv_country_UniId int,
+    insinv_MakeOutDate datetime,
+    insinv_FulfilmentDateFrom datetime,
+    insinv_FulfilmentDateTo datetime,
+    insinv_DeadlineDate datetime,
+    insinv_PaymentDate datetime,
+    insinv_StornoDate datetime,
+    insinv_Printed bit NOT NULL DEFAULT (0),
+    insinv_PrintCount int NOT NULL DEFAULT (0),
+    insinv_Storno bit NOT NULL DEFAULT (0),
+    insinv_Comment nvarchar(250),
+    insinv_StornoNumber nvarchar(8) NOT NULL DEFAULT (''),
+    insinv_Number nvarchar(8),
+    insinv_office_TechId int,
+    insinv_user_TechId int,
+    insinv_payment_UniId int,
+    insinv_Price decimal(12,2) NOT NULL DEFAULT (0),
+    insinv_insco_TechId int,
+    insinv_Paid bit NOT NULL DEFAULT (0),
+    insinv_curr_UniId int NOT NULL DEFAULT (1),
+    insinv_Delivered bit NOT NULL DEFAULT (0),
+    insinv_DeliveredDate datetime,
+    insinv_res_TechId int NOT NULL DEFAULT (0)
 )
+GO
+
+CREATE TABLE dbo.istInsuranceInvoiceDetail (
+    insinvdet_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    insinvdet_TechId int,
+    insinvdet_SysActive bit NOT NULL DEFAULT (1),
+    insinvdet_insinv_UniId int,
+    insinvdet_InsNumber nvarchar(8),
+    insinvdet_Price decimal(12,2) NOT NULL DEFAULT (0),
+    insinvdet_Amount int NOT NULL DEFAULT (1),
+    insinvdet_Name nvarchar(50),
+    insinvdet_SumPrice decimal(12,2) NOT NULL DEFAULT (0),
+    insinvdet_Constant nvarchar(10),
+    insinvdet_ins_UniId int
+)
+GO
+
+-- The policy numbers of an insurer: the range inscardrange_NumberFrom..inscardrange_NumberTo, of which
+-- inscardrange_NumberNext is the next one to give (istInsurancePolicySP_Insert).
+ALTER TABLE dbo.istInsuranceCardRange ADD inscardrange_NumberFrom int
+GO
+ALTER TABLE dbo.istInsuranceCardRange ADD inscardrange_NumberTo int
+GO
+ALTER TABLE dbo.istInsuranceCardRange ADD inscardrange_NumberNext int
 GO
 
 IF OBJECT_ID('dbo.istCashReceipt') IS NULL
@@ -234,24 +285,29 @@ GO
 
 -- daldelorInsurancePolicy, daldelorInsuranceInvoiceSelect: the policies of one insurer; @ins_Manual 0/1, or -1
 -- for both; @FilterSQL is a condition fragment built by the screen (" AND ins_Price>0 ..."). The rows come in
--- one page: @MaxRowsInPage and @CurrentPage are taken and not used.
+-- one page: @MaxRowsInPage and @CurrentPage are taken and not used. The search (DataForm's seek) sends the
+-- screen's SEARCH fields, @ins_Number and @ins_ClientName, matched from their beginning.
 CREATE PROCEDURE dbo.istInsurancePolicySP_Select
 (
     @MaxRowsInPage int = NULL,
     @CurrentPage int = NULL,
-    @insco_TechId int,
+    @insco_TechId int = NULL,
     @ins_Manual int = -1,
-    @FilterSQL nvarchar(4000) = NULL
+    @FilterSQL nvarchar(4000) = NULL,
+    @ins_Number nvarchar(8) = NULL,
+    @ins_ClientName nvarchar(100) = NULL
 )
 AS
 DECLARE @sql nvarchar(4000)
-SET @sql = 'SELECT * FROM isvInsurancePolicy WHERE insprod_insco_TechId = ' + CAST(@insco_TechId AS nvarchar(20))
+SET @sql = 'SELECT * FROM isvInsurancePolicy WHERE (@insco_TechId IS NULL OR insprod_insco_TechId = @insco_TechId)'
+    + ' AND (@ins_Number IS NULL OR ins_Number LIKE @ins_Number + ''%'') AND (@ins_ClientName IS NULL OR ins_ClientName LIKE @ins_ClientName + ''%'')'
 IF ISNULL(@ins_Manual, -1) <> -1
     SET @sql = @sql + ' AND ins_Manual = ' + CAST(@ins_Manual AS nvarchar(20))
 SET @sql = @sql + ISNULL(@FilterSQL, '') + ' ORDER BY ins_Date, ins_UniId'
-EXEC (@sql)
+EXEC sp_executesql @sql, N'@insco_TechId int, @ins_Number nvarchar(8), @ins_ClientName nvarchar(100)', @insco_TechId, @ins_Number, @ins_ClientName
 GO
 
+-- An automatic policy without a number takes the next one of its insurer's card range, eight digits.
 CREATE PROCEDURE dbo.istInsurancePolicySP_Insert
 (
     @ins_user_TechId int,
@@ -301,8 +357,23 @@ CREATE PROCEDURE dbo.istInsurancePolicySP_Insert
     @ins_Imported nvarchar(10)
 )
 AS
+DECLARE @Next int
+IF ISNULL(@ins_Number, '') = '' AND ISNULL(@ins_Manual, 0) = 0
+BEGIN
+    SET @Next = (SELECT MIN(inscardrange_NumberNext) FROM istInsuranceCardRange, istInsuranceProduct
+        WHERE insprod_UniId = @ins_insprod_UniId AND inscardrange_insco_TechId = insprod_insco_TechId AND inscardrange_SysActive = 1
+        AND inscardrange_NumberNext <= inscardrange_NumberTo
+        AND (inscardrange_DateFrom <= GETDATE() OR inscardrange_DateFrom IS NULL) AND (GETDATE() <= inscardrange_DateTo OR inscardrange_DateTo IS NULL))
+    IF @Next IS NOT NULL
+    BEGIN
+        UPDATE istInsuranceCardRange SET inscardrange_NumberNext = @Next + 1
+        WHERE inscardrange_NumberNext = @Next AND inscardrange_SysActive = 1
+            AND inscardrange_insco_TechId = (SELECT insprod_insco_TechId FROM istInsuranceProduct WHERE insprod_UniId = @ins_insprod_UniId)
+        SET @ins_Number = RIGHT('00000000' + CAST(@Next AS nvarchar(8)), 8)
+    END
+END
 INSERT INTO istInsurancePolicy (ins_user_TechId, ins_office_TechId, ins_insprod_UniId, ins_client_TechId, ins_pass_TechId, ins_PaybackNumber, ins_insinv_UniId, ins_cashrec_UniId, ins_LengthenNumber, ins_Number, ins_Date, ins_DateFrom, ins_DateTo, ins_ClientName, ins_ClientPostCode, ins_ClientCity, ins_ClientAddress, ins_ClientCountry_UniId, ins_Manual, ins_Price, ins_PriceBase, ins_Comment, ins_Storno, ins_Printed, ins_PrintCount, ins_SheetNumber, ins_GeoDateFrom, ins_GeoDateTo, ins_Strength, ins_Strength65, ins_Group, ins_Destination, ins_Lengthen, ins_PositionNumber, ins_geo_UniId, ins_CarPlate, ins_TrafficPutDate, ins_Paybacked, ins_TravelDateFrom, ins_TravelDateTo, ins_FlightNumber, ins_FlightTicketNumber, ins_CancelDateFrom, ins_CancelDateTo, ins_Imported)
-VALUES (@ins_user_TechId, @ins_office_TechId, @ins_insprod_UniId, @ins_client_TechId, @ins_pass_TechId, @ins_PaybackNumber, @ins_insinv_UniId, @ins_cashrec_UniId, @ins_LengthenNumber, @ins_Number, @ins_Date, @ins_DateFrom, @ins_DateTo, @ins_ClientName, @ins_ClientPostCode, @ins_ClientCity, @ins_ClientAddress, @ins_ClientCountry_UniId, ISNULL(@ins_Manual, 0), @ins_Price, @ins_PriceBase, @ins_Comment, ISNULL(@ins_Storno, 0), ISNULL(@ins_Printed, 0), @ins_PrintCount, @ins_SheetNumber, @ins_GeoDateFrom, @ins_GeoDateTo, @ins_Strength, @ins_Strength65, ISNULL(@ins_Group, 0), @ins_Destination, ISNULL(@ins_Lengthen, 0), @ins_PositionNumber, @ins_geo_UniId, @ins_CarPlate, @ins_TrafficPutDate, ISNULL(@ins_Paybacked, 0), @ins_TravelDateFrom, @ins_TravelDateTo, @ins_FlightNumber, @ins_FlightTicketNumber, @ins_CancelDateFrom, @ins_CancelDateTo, @ins_Imported);
+VALUES (@ins_user_TechId, @ins_office_TechId, @ins_insprod_UniId, @ins_client_TechId, @ins_pass_TechId, ISNULL(@ins_PaybackNumber, ''), ISNULL(@ins_insinv_UniId, 0), ISNULL(@ins_cashrec_UniId, 0), ISNULL(@ins_LengthenNumber, ''), @ins_Number, @ins_Date, @ins_DateFrom, @ins_DateTo, @ins_ClientName, @ins_ClientPostCode, @ins_ClientCity, @ins_ClientAddress, @ins_ClientCountry_UniId, ISNULL(@ins_Manual, 0), @ins_Price, @ins_PriceBase, @ins_Comment, ISNULL(@ins_Storno, 0), ISNULL(@ins_Printed, 0), @ins_PrintCount, @ins_SheetNumber, @ins_GeoDateFrom, @ins_GeoDateTo, @ins_Strength, @ins_Strength65, ISNULL(@ins_Group, 0), @ins_Destination, ISNULL(@ins_Lengthen, 0), @ins_PositionNumber, @ins_geo_UniId, @ins_CarPlate, @ins_TrafficPutDate, ISNULL(@ins_Paybacked, 0), @ins_TravelDateFrom, @ins_TravelDateTo, @ins_FlightNumber, @ins_FlightTicketNumber, @ins_CancelDateFrom, @ins_CancelDateTo, @ins_Imported);
 DECLARE @NewId int
 SET @NewId = SCOPE_IDENTITY()
 SELECT * FROM isvInsurancePolicy
@@ -594,6 +665,241 @@ UPDATE istInsuranceAdditionDetail SET insadddet_Price = insadddet_Price * @Multi
 SELECT @NewId
 GO
 
+-- daldelorInsuranceInvoice: the invoices of one insurer, with the reservation's number and position number
+-- (FoglalasSzam, PoziSzam) and the year of issue (KiallitasEv) the screen sorts by; 0 for @FinanceYear or
+-- @office_TechId means any.
+CREATE PROCEDURE dbo.istInsuranceInvoiceSP_Select
+(
+    @FinanceYear int = 0,
+    @insco_TechId int,
+    @office_TechId int = 0
+)
+AS
+SELECT istInsuranceInvoice.insinv_UniId, istInsuranceInvoice.insinv_SysActive, istInsuranceInvoice.insinv_Name, istInsuranceInvoice.insinv_Postcode, istInsuranceInvoice.insinv_City, istInsuranceInvoice.insinv_Address, istInsuranceInvoice.insinv_country_UniId, istInsuranceInvoice.insinv_MakeOutDate, istInsuranceInvoice.insinv_FulfilmentDateFrom, istInsuranceInvoice.insinv_FulfilmentDateTo, istInsuranceInvoice.insinv_DeadlineDate, istInsuranceInvoice.insinv_PaymentDate, istInsuranceInvoice.insinv_StornoDate, istInsuranceInvoice.insinv_Printed, istInsuranceInvoice.insinv_PrintCount, istInsuranceInvoice.insinv_Storno, istInsuranceInvoice.insinv_Comment, istInsuranceInvoice.insinv_StornoNumber, istInsuranceInvoice.insinv_Number, istInsuranceInvoice.insinv_office_TechId, istInsuranceInvoice.insinv_user_TechId, istInsuranceInvoice.insinv_payment_UniId, istInsuranceInvoice.insinv_Price, istInsuranceInvoice.insinv_insco_TechId, istInsuranceInvoice.insinv_Paid, istInsuranceInvoice.insinv_curr_UniId, istInsuranceInvoice.insinv_Delivered, istInsuranceInvoice.insinv_DeliveredDate, istInsuranceInvoice.insinv_res_TechId,
+    istReservation.res_Number AS FoglalasSzam, istReservation.res_PositionNumber AS PoziSzam, YEAR(istInsuranceInvoice.insinv_MakeOutDate) AS KiallitasEv
+FROM istInsuranceInvoice
+    LEFT OUTER JOIN istReservation ON istReservation.res_TechId = istInsuranceInvoice.insinv_res_TechId AND istReservation.res_SysActive = 1 AND istInsuranceInvoice.insinv_res_TechId <> 0
+WHERE istInsuranceInvoice.insinv_SysActive = 1 AND istInsuranceInvoice.insinv_insco_TechId = @insco_TechId
+    AND (ISNULL(@FinanceYear, 0) = 0 OR YEAR(istInsuranceInvoice.insinv_MakeOutDate) = @FinanceYear)
+    AND (ISNULL(@office_TechId, 0) = 0 OR istInsuranceInvoice.insinv_office_TechId = @office_TechId)
+ORDER BY istInsuranceInvoice.insinv_Number
+GO
+
+-- A new invoice without a number takes the next one, eight digits.
+CREATE PROCEDURE dbo.istInsuranceInvoiceSP_Insert
+(
+    @insinv_SysActive bit,
+    @insinv_Name nvarchar(50),
+    @insinv_Postcode nvarchar(4),
+    @insinv_City nvarchar(50),
+    @insinv_Address nvarchar(100),
+    @insinv_country_UniId int,
+    @insinv_MakeOutDate datetime,
+    @insinv_FulfilmentDateFrom datetime,
+    @insinv_FulfilmentDateTo datetime,
+    @insinv_DeadlineDate datetime,
+    @insinv_PaymentDate datetime,
+    @insinv_StornoDate datetime,
+    @insinv_Printed bit,
+    @insinv_PrintCount int,
+    @insinv_Storno bit,
+    @insinv_Comment nvarchar(250),
+    @insinv_StornoNumber nvarchar(8),
+    @insinv_Number nvarchar(8),
+    @insinv_office_TechId int,
+    @insinv_user_TechId int,
+    @insinv_payment_UniId int,
+    @insinv_Price decimal(12,2),
+    @insinv_insco_TechId int,
+    @insinv_Paid bit,
+    @insinv_curr_UniId int,
+    @insinv_Delivered bit,
+    @insinv_DeliveredDate datetime,
+    @insinv_res_TechId int
+)
+AS
+IF ISNULL(@insinv_Number, '') = ''
+    SET @insinv_Number = RIGHT('00000000' + CAST((SELECT COUNT(*) FROM istInsuranceInvoice) + 1 AS nvarchar(8)), 8)
+INSERT INTO istInsuranceInvoice (insinv_SysActive, insinv_Name, insinv_Postcode, insinv_City, insinv_Address, insinv_country_UniId, insinv_MakeOutDate, insinv_FulfilmentDateFrom, insinv_FulfilmentDateTo, insinv_DeadlineDate, insinv_PaymentDate, insinv_StornoDate, insinv_Printed, insinv_PrintCount, insinv_Storno, insinv_Comment, insinv_StornoNumber, insinv_Number, insinv_office_TechId, insinv_user_TechId, insinv_payment_UniId, insinv_Price, insinv_insco_TechId, insinv_Paid, insinv_curr_UniId, insinv_Delivered, insinv_DeliveredDate, insinv_res_TechId)
+VALUES (ISNULL(@insinv_SysActive, 1), @insinv_Name, @insinv_Postcode, @insinv_City, @insinv_Address, @insinv_country_UniId, ISNULL(@insinv_MakeOutDate, GETDATE()), @insinv_FulfilmentDateFrom, @insinv_FulfilmentDateTo, @insinv_DeadlineDate, @insinv_PaymentDate, @insinv_StornoDate, ISNULL(@insinv_Printed, 0), ISNULL(@insinv_PrintCount, 0), ISNULL(@insinv_Storno, 0), @insinv_Comment, ISNULL(@insinv_StornoNumber, ''), @insinv_Number, @insinv_office_TechId, @insinv_user_TechId, @insinv_payment_UniId, ISNULL(@insinv_Price, 0), @insinv_insco_TechId, ISNULL(@insinv_Paid, 0), ISNULL(@insinv_curr_UniId, 1), ISNULL(@insinv_Delivered, 0), @insinv_DeliveredDate, ISNULL(@insinv_res_TechId, 0));
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istInsuranceInvoice.insinv_UniId, istInsuranceInvoice.insinv_SysActive, istInsuranceInvoice.insinv_Name, istInsuranceInvoice.insinv_Postcode, istInsuranceInvoice.insinv_City, istInsuranceInvoice.insinv_Address, istInsuranceInvoice.insinv_country_UniId, istInsuranceInvoice.insinv_MakeOutDate, istInsuranceInvoice.insinv_FulfilmentDateFrom, istInsuranceInvoice.insinv_FulfilmentDateTo, istInsuranceInvoice.insinv_DeadlineDate, istInsuranceInvoice.insinv_PaymentDate, istInsuranceInvoice.insinv_StornoDate, istInsuranceInvoice.insinv_Printed, istInsuranceInvoice.insinv_PrintCount, istInsuranceInvoice.insinv_Storno, istInsuranceInvoice.insinv_Comment, istInsuranceInvoice.insinv_StornoNumber, istInsuranceInvoice.insinv_Number, istInsuranceInvoice.insinv_office_TechId, istInsuranceInvoice.insinv_user_TechId, istInsuranceInvoice.insinv_payment_UniId, istInsuranceInvoice.insinv_Price, istInsuranceInvoice.insinv_insco_TechId, istInsuranceInvoice.insinv_Paid, istInsuranceInvoice.insinv_curr_UniId, istInsuranceInvoice.insinv_Delivered, istInsuranceInvoice.insinv_DeliveredDate, istInsuranceInvoice.insinv_res_TechId,
+    istReservation.res_Number AS FoglalasSzam, istReservation.res_PositionNumber AS PoziSzam, YEAR(istInsuranceInvoice.insinv_MakeOutDate) AS KiallitasEv
+FROM istInsuranceInvoice
+    LEFT OUTER JOIN istReservation ON istReservation.res_TechId = istInsuranceInvoice.insinv_res_TechId AND istReservation.res_SysActive = 1 AND istInsuranceInvoice.insinv_res_TechId <> 0
+WHERE istInsuranceInvoice.insinv_UniId = @NewId
+GO
+
+CREATE PROCEDURE dbo.istInsuranceInvoiceSP_Update
+(
+    @insinv_SysActive bit,
+    @insinv_Name nvarchar(50),
+    @insinv_Postcode nvarchar(4),
+    @insinv_City nvarchar(50),
+    @insinv_Address nvarchar(100),
+    @insinv_country_UniId int,
+    @insinv_MakeOutDate datetime,
+    @insinv_FulfilmentDateFrom datetime,
+    @insinv_FulfilmentDateTo datetime,
+    @insinv_DeadlineDate datetime,
+    @insinv_PaymentDate datetime,
+    @insinv_StornoDate datetime,
+    @insinv_Printed bit,
+    @insinv_PrintCount int,
+    @insinv_Storno bit,
+    @insinv_Comment nvarchar(250),
+    @insinv_StornoNumber nvarchar(8),
+    @insinv_Number nvarchar(8),
+    @insinv_office_TechId int,
+    @insinv_user_TechId int,
+    @insinv_payment_UniId int,
+    @insinv_Price decimal(12,2),
+    @insinv_insco_TechId int,
+    @insinv_Paid bit,
+    @insinv_curr_UniId int,
+    @insinv_Delivered bit,
+    @insinv_DeliveredDate datetime,
+    @insinv_res_TechId int,
+    @Original_insinv_UniId int,
+    @insinv_UniId int = NULL
+)
+AS
+UPDATE istInsuranceInvoice SET
+    insinv_SysActive = ISNULL(@insinv_SysActive, 1),
+    insinv_Name = @insinv_Name,
+    insinv_Postcode = @insinv_Postcode,
+    insinv_City = @insinv_City,
+    insinv_Address = @insinv_Address,
+    insinv_country_UniId = @insinv_country_UniId,
+    insinv_MakeOutDate = ISNULL(@insinv_MakeOutDate, GETDATE()),
+    insinv_FulfilmentDateFrom = @insinv_FulfilmentDateFrom,
+    insinv_FulfilmentDateTo = @insinv_FulfilmentDateTo,
+    insinv_DeadlineDate = @insinv_DeadlineDate,
+    insinv_PaymentDate = @insinv_PaymentDate,
+    insinv_StornoDate = @insinv_StornoDate,
+    insinv_Printed = ISNULL(@insinv_Printed, 0),
+    insinv_PrintCount = ISNULL(@insinv_PrintCount, 0),
+    insinv_Storno = ISNULL(@insinv_Storno, 0),
+    insinv_Comment = @insinv_Comment,
+    insinv_StornoNumber = ISNULL(@insinv_StornoNumber, ''),
+    insinv_Number = @insinv_Number,
+    insinv_office_TechId = @insinv_office_TechId,
+    insinv_user_TechId = @insinv_user_TechId,
+    insinv_payment_UniId = @insinv_payment_UniId,
+    insinv_Price = ISNULL(@insinv_Price, 0),
+    insinv_insco_TechId = @insinv_insco_TechId,
+    insinv_Paid = ISNULL(@insinv_Paid, 0),
+    insinv_curr_UniId = ISNULL(@insinv_curr_UniId, 1),
+    insinv_Delivered = ISNULL(@insinv_Delivered, 0),
+    insinv_DeliveredDate = @insinv_DeliveredDate,
+    insinv_res_TechId = ISNULL(@insinv_res_TechId, 0)
+WHERE (insinv_UniId = @Original_insinv_UniId);
+SELECT istInsuranceInvoice.insinv_UniId, istInsuranceInvoice.insinv_SysActive, istInsuranceInvoice.insinv_Name, istInsuranceInvoice.insinv_Postcode, istInsuranceInvoice.insinv_City, istInsuranceInvoice.insinv_Address, istInsuranceInvoice.insinv_country_UniId, istInsuranceInvoice.insinv_MakeOutDate, istInsuranceInvoice.insinv_FulfilmentDateFrom, istInsuranceInvoice.insinv_FulfilmentDateTo, istInsuranceInvoice.insinv_DeadlineDate, istInsuranceInvoice.insinv_PaymentDate, istInsuranceInvoice.insinv_StornoDate, istInsuranceInvoice.insinv_Printed, istInsuranceInvoice.insinv_PrintCount, istInsuranceInvoice.insinv_Storno, istInsuranceInvoice.insinv_Comment, istInsuranceInvoice.insinv_StornoNumber, istInsuranceInvoice.insinv_Number, istInsuranceInvoice.insinv_office_TechId, istInsuranceInvoice.insinv_user_TechId, istInsuranceInvoice.insinv_payment_UniId, istInsuranceInvoice.insinv_Price, istInsuranceInvoice.insinv_insco_TechId, istInsuranceInvoice.insinv_Paid, istInsuranceInvoice.insinv_curr_UniId, istInsuranceInvoice.insinv_Delivered, istInsuranceInvoice.insinv_DeliveredDate, istInsuranceInvoice.insinv_res_TechId,
+    istReservation.res_Number AS FoglalasSzam, istReservation.res_PositionNumber AS PoziSzam, YEAR(istInsuranceInvoice.insinv_MakeOutDate) AS KiallitasEv
+FROM istInsuranceInvoice
+    LEFT OUTER JOIN istReservation ON istReservation.res_TechId = istInsuranceInvoice.insinv_res_TechId AND istReservation.res_SysActive = 1 AND istInsuranceInvoice.insinv_res_TechId <> 0
+WHERE istInsuranceInvoice.insinv_UniId = @Original_insinv_UniId
+GO
+
+-- Storno of an invoice: the invoice is marked stornoed (insinv_Storno); a storno invoice with its own number,
+-- the original's number as insinv_StornoNumber, today's date and the negated amounts and lines takes its
+-- place, and the policies of the invoice are free to be invoiced again. Returns the storno invoice's id.
+CREATE PROCEDURE dbo.istInsuranceInvoiceSP_Delete
+(
+    @Original_insinv_UniId int
+)
+AS
+DECLARE @NewId int
+DECLARE @Number nvarchar(8)
+SET @Number = RIGHT('00000000' + CAST((SELECT COUNT(*) FROM istInsuranceInvoice) + 1 AS nvarchar(8)), 8)
+INSERT INTO istInsuranceInvoice (insinv_SysActive, insinv_Name, insinv_Postcode, insinv_City, insinv_Address, insinv_country_UniId, insinv_MakeOutDate, insinv_FulfilmentDateFrom, insinv_FulfilmentDateTo, insinv_DeadlineDate, insinv_PaymentDate, insinv_StornoDate, insinv_Printed, insinv_PrintCount, insinv_Storno, insinv_Comment, insinv_StornoNumber, insinv_Number, insinv_office_TechId, insinv_user_TechId, insinv_payment_UniId, insinv_Price, insinv_insco_TechId, insinv_Paid, insinv_curr_UniId, insinv_Delivered, insinv_DeliveredDate, insinv_res_TechId)
+SELECT insinv_SysActive, insinv_Name, insinv_Postcode, insinv_City, insinv_Address, insinv_country_UniId, GETDATE(), insinv_FulfilmentDateFrom, insinv_FulfilmentDateTo, insinv_DeadlineDate, NULL, GETDATE(), 0, 0, insinv_Storno, insinv_Comment, insinv_Number, @Number, insinv_office_TechId, insinv_user_TechId, insinv_payment_UniId, -insinv_Price, insinv_insco_TechId, 0, insinv_curr_UniId, insinv_Delivered, insinv_DeliveredDate, insinv_res_TechId
+FROM istInsuranceInvoice WHERE insinv_UniId = @Original_insinv_UniId
+SET @NewId = SCOPE_IDENTITY()
+INSERT INTO istInsuranceInvoiceDetail (insinvdet_TechId, insinvdet_SysActive, insinvdet_insinv_UniId, insinvdet_InsNumber, insinvdet_Price, insinvdet_Amount, insinvdet_Name, insinvdet_SumPrice, insinvdet_Constant, insinvdet_ins_UniId)
+SELECT insinvdet_TechId, insinvdet_SysActive, @NewId, insinvdet_InsNumber, -insinvdet_Price, insinvdet_Amount, insinvdet_Name, -insinvdet_SumPrice, insinvdet_Constant, insinvdet_ins_UniId
+FROM istInsuranceInvoiceDetail WHERE insinvdet_insinv_UniId = @Original_insinv_UniId
+UPDATE istInsurancePolicy SET ins_insinv_UniId = 0 WHERE ins_insinv_UniId = @Original_insinv_UniId
+UPDATE istInsuranceInvoice SET insinv_Storno = 1 WHERE insinv_UniId = @Original_insinv_UniId
+SELECT @NewId
+GO
+
+CREATE PROCEDURE dbo.istInsuranceInvoiceDetailSP_Select
+(
+    @insinvdet_insinv_UniId int
+)
+AS
+SELECT insinvdet_UniId, insinvdet_TechId, insinvdet_SysActive, insinvdet_insinv_UniId, insinvdet_InsNumber, insinvdet_Price, insinvdet_Amount, insinvdet_Name, insinvdet_SumPrice, insinvdet_Constant, insinvdet_ins_UniId
+FROM istInsuranceInvoiceDetail
+WHERE insinvdet_insinv_UniId = @insinvdet_insinv_UniId AND insinvdet_SysActive = 1
+ORDER BY insinvdet_UniId
+GO
+
+CREATE PROCEDURE dbo.istInsuranceInvoiceDetailSP_Insert
+(
+    @insinvdet_TechId int,
+    @insinvdet_SysActive bit,
+    @insinvdet_insinv_UniId int,
+    @insinvdet_InsNumber nvarchar(8),
+    @insinvdet_Price decimal(12,2),
+    @insinvdet_Amount int,
+    @insinvdet_Name nvarchar(50),
+    @insinvdet_SumPrice decimal(12,2),
+    @insinvdet_Constant nvarchar(10),
+    @insinvdet_ins_UniId int
+)
+AS
+INSERT INTO istInsuranceInvoiceDetail (insinvdet_TechId, insinvdet_SysActive, insinvdet_insinv_UniId, insinvdet_InsNumber, insinvdet_Price, insinvdet_Amount, insinvdet_Name, insinvdet_SumPrice, insinvdet_Constant, insinvdet_ins_UniId)
+VALUES (@insinvdet_TechId, ISNULL(@insinvdet_SysActive, 1), @insinvdet_insinv_UniId, @insinvdet_InsNumber, ISNULL(@insinvdet_Price, 0), ISNULL(@insinvdet_Amount, 1), @insinvdet_Name, ISNULL(@insinvdet_SumPrice, 0), @insinvdet_Constant, @insinvdet_ins_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT insinvdet_UniId, insinvdet_TechId, insinvdet_SysActive, insinvdet_insinv_UniId, insinvdet_InsNumber, insinvdet_Price, insinvdet_Amount, insinvdet_Name, insinvdet_SumPrice, insinvdet_Constant, insinvdet_ins_UniId
+FROM istInsuranceInvoiceDetail
+WHERE insinvdet_UniId = @NewId
+GO
+
+CREATE PROCEDURE dbo.istInsuranceInvoiceDetailSP_Update
+(
+    @insinvdet_TechId int,
+    @insinvdet_SysActive bit,
+    @insinvdet_insinv_UniId int,
+    @insinvdet_InsNumber nvarchar(8),
+    @insinvdet_Price decimal(12,2),
+    @insinvdet_Amount int,
+    @insinvdet_Name nvarchar(50),
+    @insinvdet_SumPrice decimal(12,2),
+    @insinvdet_Constant nvarchar(10),
+    @insinvdet_ins_UniId int,
+    @Original_insinvdet_UniId int,
+    @insinvdet_UniId int = NULL
+)
+AS
+UPDATE istInsuranceInvoiceDetail SET
+    insinvdet_TechId = @insinvdet_TechId,
+    insinvdet_SysActive = ISNULL(@insinvdet_SysActive, 1),
+    insinvdet_insinv_UniId = @insinvdet_insinv_UniId,
+    insinvdet_InsNumber = @insinvdet_InsNumber,
+    insinvdet_Price = ISNULL(@insinvdet_Price, 0),
+    insinvdet_Amount = ISNULL(@insinvdet_Amount, 1),
+    insinvdet_Name = @insinvdet_Name,
+    insinvdet_SumPrice = ISNULL(@insinvdet_SumPrice, 0),
+    insinvdet_Constant = @insinvdet_Constant,
+    insinvdet_ins_UniId = @insinvdet_ins_UniId
+WHERE (insinvdet_UniId = @Original_insinvdet_UniId);
+SELECT insinvdet_UniId, insinvdet_TechId, insinvdet_SysActive, insinvdet_insinv_UniId, insinvdet_InsNumber, insinvdet_Price, insinvdet_Amount, insinvdet_Name, insinvdet_SumPrice, insinvdet_Constant, insinvdet_ins_UniId
+FROM istInsuranceInvoiceDetail
+WHERE insinvdet_UniId = @Original_insinvdet_UniId
+GO
+
+CREATE PROCEDURE dbo.istInsuranceInvoiceDetailSP_Delete
+(
+    @Original_insinvdet_UniId int
+)
+AS
+DELETE FROM istInsuranceInvoiceDetail WHERE (insinvdet_UniId = @Original_insinvdet_UniId)
+GO
+
 -- Seed: one insurer with one geographic zone and one machine ("auto") product priced by the day, so the
 -- insurance menus and the policy screen have something to offer.
 INSERT INTO istInsuranceCompany (insco_TechId, insco_SysActive, insco_Name, insco_CompanyName, insco_Active, insco_InvoiceEnabled, insco_InvoiceStorno)
@@ -606,4 +912,8 @@ VALUES (1, 7, 1, 'Utasbiztosítás Európa', '100', 1, 0, 0, 1, 10, 1, 365, 0, 9
 GO
 INSERT INTO istInsurancePrice (insprice_SysActive, insprice_insprod_UniId, insprice_DateFrom, insprice_DateTo, insprice_Fix, insprice_Daily, insprice_MinAge, insprice_MaxAge, insprice_MinimumDays, insprice_MaximumDays, insprice_Price)
 VALUES (1, 1, '1/1/2000', '12/31/2099', 0, 1, 0, 99, 1, 365, 500)
+GO
+-- Its policy numbers: 10000001..10999999.
+INSERT INTO istInsuranceCardRange (inscardrange_SysActive, inscardrange_DateFrom, inscardrange_DateTo, inscardrange_insco_TechId, inscardrange_NumberFrom, inscardrange_NumberTo, inscardrange_NumberNext)
+VALUES (1, '1/1/2000', '12/31/2099', 7, 10000001, 10999999, 10000001)
 GO

@@ -48,8 +48,9 @@ Public Enum NavigatorButtons
     ExportBTN = PrintToFileBTN
     SendToExcel = PrintToFileBTN
     nvPrintToFile = PrintToFileBTN
+    ' The insurance policy's print preview
+    BirthdayBTN = PrintViewBTN
     ' Buttons of their own
-    BirthdayBTN = 18
     GenerateCancellation = 19
 End Enum
 End Namespace

@@ -7,6 +7,7 @@ Public Enum Company
     Atlasz = 9
     Winterthur = 10
     Norrivik = 11
-    AviationPartner = 12
+    ' The policy screen prints EUB's policies (BiztositasEUB.rpt) under this name
+    AviationPartner = EUB
 End Enum
 End Namespace
