@@ -72,10 +72,6 @@ IF (SELECT COUNT(*) FROM istSupplierType) = 0
 INSERT INTO istSupplierType (supptype_Name) VALUES ('Szállítói számla')
 GO
 
--- The insurance invoices of a reservation as its finance grid lists them.
-ALTER TABLE istInsuranceInvoice ADD insinv_MakeOutDate datetime, insinv_Price decimal(12,2), insinv_curr_UniId int, insinv_res_TechId int, insinv_SysActive bit NOT NULL DEFAULT (1)
-GO
-
 -- A reservation's service lines, the contingents they take (transport seats, rooms, head counts), its
 -- turns, its passengers and which turns each passenger travels in.
 CREATE TABLE dbo.istReservationDetail (
@@ -208,13 +204,14 @@ CREATE PROCEDURE dbo.istReservationSP_Insert
     @res_Program nvarchar(200) = NULL, @res_ConfirmationPrinted bit = NULL, @res_SubNumber nvarchar(200) = NULL,
     @res_admin_TechId int = NULL, @res_orgstatus_UniId int = NULL, @res_Several bit = NULL, @res_Accomodation nvarchar(200) = NULL,
     @res_ResellerAgent bit = NULL, @res_ResellerConsignee bit = NULL, @res_media_UniId int = NULL,
-    @res_StornoInsurance bit = NULL, @res_OnlyTransport bit = NULL, @res_StornoDate datetime = NULL, @res_region_UniId int = NULL
+    @res_StornoInsurance bit = NULL, @res_OnlyTransport bit = NULL, @res_StornoDate datetime = NULL, @res_region_UniId int = NULL,
+    @res_Penalty nvarchar(200) = NULL
 )
 AS
-INSERT INTO istReservation (res_SysActive, res_client_TechId_TourOperator, res_client_TechId_Sales, res_user_TechId, res_office_TechId, res_curr_UniId, res_client_TechId, res_resstat_UniId, res_restype_UniId, res_program_UniId, res_catalog_UniId, res_transtype_UniId, res_Number, res_NumberSales, res_PositionNumber, res_DateFrom, res_DateTo, res_BookingDate, res_ConditionalDate, res_DeadlineDate, res_Adult, res_Child, res_Infant, res_Comment, res_Price, res_Margin, res_Brokerage, res_Discount, res_ContractPrinted, res_VoucherPrinted, res_OrderFormPrinted, res_TravCondPrinted, res_TravelTicketPrinted, res_ClientName, res_ClientPostCode, res_ClientCity, res_ClientAddress, res_ClientCountry_UniId, res_ClientPhone, res_ClientMobile, res_ClientFax, res_ClientMail, res_Program, res_ConfirmationPrinted, res_SubNumber, res_admin_TechId, res_orgstatus_UniId, res_Several, res_Accomodation, res_ResellerAgent, res_ResellerConsignee, res_media_UniId, res_StornoInsurance, res_OnlyTransport, res_StornoDate, res_region_UniId)
+INSERT INTO istReservation (res_SysActive, res_client_TechId_TourOperator, res_client_TechId_Sales, res_user_TechId, res_office_TechId, res_curr_UniId, res_client_TechId, res_resstat_UniId, res_restype_UniId, res_program_UniId, res_catalog_UniId, res_transtype_UniId, res_Number, res_NumberSales, res_PositionNumber, res_DateFrom, res_DateTo, res_BookingDate, res_ConditionalDate, res_DeadlineDate, res_Adult, res_Child, res_Infant, res_Comment, res_Price, res_Margin, res_Brokerage, res_Discount, res_ContractPrinted, res_VoucherPrinted, res_OrderFormPrinted, res_TravCondPrinted, res_TravelTicketPrinted, res_ClientName, res_ClientPostCode, res_ClientCity, res_ClientAddress, res_ClientCountry_UniId, res_ClientPhone, res_ClientMobile, res_ClientFax, res_ClientMail, res_Program, res_ConfirmationPrinted, res_SubNumber, res_admin_TechId, res_orgstatus_UniId, res_Several, res_Accomodation, res_ResellerAgent, res_ResellerConsignee, res_media_UniId, res_StornoInsurance, res_OnlyTransport, res_StornoDate, res_region_UniId, res_Penalty)
 VALUES (ISNULL(@res_SysActive, 1), ISNULL(@res_client_TechId_TourOperator, 0), ISNULL(@res_client_TechId_Sales, 0), @res_user_TechId, @res_office_TechId, ISNULL(@res_curr_UniId, 1), @res_client_TechId, ISNULL(@res_resstat_UniId, 1), @res_restype_UniId, @res_program_UniId, @res_catalog_UniId, @res_transtype_UniId,
     ISNULL(NULLIF(@res_Number, ''), RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istReservation) AS nvarchar(10)), 6)),
-    @res_NumberSales, @res_PositionNumber, @res_DateFrom, @res_DateTo, ISNULL(@res_BookingDate, GETDATE()), @res_ConditionalDate, @res_DeadlineDate, ISNULL(@res_Adult, 0), ISNULL(@res_Child, 0), ISNULL(@res_Infant, 0), @res_Comment, ISNULL(@res_Price, 0), ISNULL(@res_Margin, 0), ISNULL(@res_Brokerage, 0), ISNULL(@res_Discount, 0), ISNULL(@res_ContractPrinted, 0), ISNULL(@res_VoucherPrinted, 0), ISNULL(@res_OrderFormPrinted, 0), ISNULL(@res_TravCondPrinted, 0), ISNULL(@res_TravelTicketPrinted, 0), @res_ClientName, @res_ClientPostCode, @res_ClientCity, @res_ClientAddress, @res_ClientCountry_UniId, @res_ClientPhone, @res_ClientMobile, @res_ClientFax, @res_ClientMail, @res_Program, ISNULL(@res_ConfirmationPrinted, 0), @res_SubNumber, @res_admin_TechId, @res_orgstatus_UniId, ISNULL(@res_Several, 0), @res_Accomodation, ISNULL(@res_ResellerAgent, 0), ISNULL(@res_ResellerConsignee, 0), @res_media_UniId, ISNULL(@res_StornoInsurance, 0), ISNULL(@res_OnlyTransport, 0), @res_StornoDate, @res_region_UniId);
+    @res_NumberSales, @res_PositionNumber, @res_DateFrom, @res_DateTo, ISNULL(@res_BookingDate, GETDATE()), @res_ConditionalDate, @res_DeadlineDate, ISNULL(@res_Adult, 0), ISNULL(@res_Child, 0), ISNULL(@res_Infant, 0), @res_Comment, ISNULL(@res_Price, 0), ISNULL(@res_Margin, 0), ISNULL(@res_Brokerage, 0), ISNULL(@res_Discount, 0), ISNULL(@res_ContractPrinted, 0), ISNULL(@res_VoucherPrinted, 0), ISNULL(@res_OrderFormPrinted, 0), ISNULL(@res_TravCondPrinted, 0), ISNULL(@res_TravelTicketPrinted, 0), @res_ClientName, @res_ClientPostCode, @res_ClientCity, @res_ClientAddress, @res_ClientCountry_UniId, @res_ClientPhone, @res_ClientMobile, @res_ClientFax, @res_ClientMail, @res_Program, ISNULL(@res_ConfirmationPrinted, 0), @res_SubNumber, @res_admin_TechId, @res_orgstatus_UniId, ISNULL(@res_Several, 0), @res_Accomodation, ISNULL(@res_ResellerAgent, 0), ISNULL(@res_ResellerConsignee, 0), @res_media_UniId, ISNULL(@res_StornoInsurance, 0), ISNULL(@res_OnlyTransport, 0), @res_StornoDate, @res_region_UniId, @res_Penalty);
 DECLARE @NewId int
 SET @NewId = SCOPE_IDENTITY()
 UPDATE istReservation SET res_TechId = @NewId WHERE res_UniId = @NewId
@@ -235,7 +232,7 @@ CREATE PROCEDURE dbo.istReservationSP_Update
     @res_ClientAddress nvarchar(200) = NULL, @res_ClientPhone nvarchar(200) = NULL, @res_ClientMail nvarchar(200) = NULL,
     @res_Program nvarchar(200) = NULL, @res_Accomodation nvarchar(200) = NULL, @res_ResellerAgent bit = NULL,
     @res_media_UniId int = NULL, @res_StornoInsurance bit = NULL, @res_OnlyTransport bit = NULL,
-    @res_StornoDate datetime = NULL, @res_region_UniId int = NULL
+    @res_StornoDate datetime = NULL, @res_region_UniId int = NULL, @res_Penalty nvarchar(200) = NULL
 )
 AS
 UPDATE istReservation
@@ -250,7 +247,7 @@ SET res_client_TechId_TourOperator = ISNULL(@res_client_TechId_TourOperator, 0),
     res_ClientPostCode = @res_ClientPostCode, res_ClientCity = @res_ClientCity, res_ClientAddress = @res_ClientAddress,
     res_ClientPhone = @res_ClientPhone, res_ClientMail = @res_ClientMail, res_Program = @res_Program, res_Accomodation = @res_Accomodation,
     res_ResellerAgent = ISNULL(@res_ResellerAgent, 0), res_media_UniId = @res_media_UniId, res_StornoInsurance = ISNULL(@res_StornoInsurance, 0),
-    res_OnlyTransport = ISNULL(@res_OnlyTransport, 0), res_StornoDate = @res_StornoDate, res_region_UniId = @res_region_UniId
+    res_OnlyTransport = ISNULL(@res_OnlyTransport, 0), res_StornoDate = @res_StornoDate, res_region_UniId = @res_region_UniId, res_Penalty = @res_Penalty
 WHERE res_UniId = @Original_res_UniId;
 SELECT istReservation.* FROM istReservation WHERE res_UniId = @Original_res_UniId
 GO
@@ -633,8 +630,9 @@ CREATE PROCEDURE dbo.GetFacultativeProgram
 )
 AS
 SELECT istProgramService.progserv_UniId, istProgramService.progserv_Name, 0 AS progserv_Amount,
-    istServicePrice.servprice_priceunittype_UniId AS unittype_UniId, istServicePrice.servprice_PriceGross,
-    istServicePrice.servprice_PriceVat AS servprice_PriceVAT, istServicePrice.servprice_Margin, istServicePrice.servprice_Brokerage
+    istServicePrice.servprice_priceunittype_UniId AS unittype_UniId, ISNULL(istServicePrice.servprice_PriceGross, 0) AS servprice_PriceGross,
+    ISNULL(istServicePrice.servprice_PriceVat, 0) AS servprice_PriceVAT, ISNULL(istServicePrice.servprice_Margin, 0) AS servprice_Margin,
+    ISNULL(istServicePrice.servprice_Brokerage, 0) AS servprice_Brokerage
 FROM istProgramService
     INNER JOIN istServicePrice ON istServicePrice.servprice_progserv_UniId = istProgramService.progserv_UniId AND istServicePrice.servprice_SysActive = 1
 WHERE istProgramService.progserv_SysActive = 1 AND istProgramService.progserv_Required = 0 AND istProgramService.progserv_prog_UniId = @Program_UniId

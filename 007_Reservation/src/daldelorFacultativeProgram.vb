@@ -39,6 +39,8 @@ Public Class daldelorFacultativeProgram
         ' Fills istService, which FacultativeProgramsView wraps, so the loop below must run after
         ' this call.
         Globals.ExecuteReader(sqlQuery, Nothing, FacultativeProgramDS.istService, False, Nothing, -1)
+        ' Mono: the grid counts its rows only on a list reset, not on rows added one by one.
+        CType(BindingContext(FacultativeProgramsView), CurrencyManager).Refresh()
 
         '-- Amennyiben a foglalási részletek között már szerepel az adott 
         '-- fakultatív program, úgy töltse be annak létszámát!

@@ -17,6 +17,8 @@ Public Class ReservationTests
 
     Public Sub New(ByVal p As TheProgram)
         Me.P = p
+        ' As Main sets it once the configuration is read (the payment tool loads only then).
+        CaltaVik.Globals.RunTime = True
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -32,7 +34,7 @@ Public Class ReservationTests
         Return f
     End Function
 
-    Private Shared Function Field(ByVal f As DataForm, ByVal Name As String) As Control
+    Private Shared Function Field(ByVal f As Control, ByVal Name As String) As Control
         Return f.Controls.Find(Name, True)(0)
     End Function
 
@@ -129,6 +131,112 @@ Public Class ReservationTests
         Assert.Equal(CStr(P.Scalar("SELECT mess_NameHUN FROM istMessage WHERE mess_UniId = 3401")), f.ErrorProvider.GetError(Field(f, "res_client_TechId_Sales")))
         Assert.Equal(FormStates.AddNew, f.FormState)
         Assert.Equal(Before, CInt(P.Scalar("SELECT COUNT(*) FROM istReservation")))
+    End Sub
+
+    ''' <summary>A reservation of two passengers and two lines, saved from the screen as the user saves it.</summary>
+    Private Function SavedReservation() As Reservation.daldelorReservation
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name) VALUES (911, 1, @p0)", "Szabó Éva")
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Organizer, client_trag_UniId) VALUES (912, 1, @p0, 1, 1)", "Balaton Tours")
+        Dim f As Reservation.daldelorReservation = NewReservation()
+        CType(Field(f, "res_client_TechId_Sales"), ComboBox).SelectedValue = 911
+        CType(Field(f, "res_client_TechId_TourOperator"), ComboBox).SelectedValue = 912
+        CType(Field(f, "res_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(20)
+        CType(Field(f, "res_DateTo"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(27)
+        Field(f, "res_ClientName").Text = "Szabó Éva"
+        For Each Name As String In New String() {"Szabó Éva", "Szabó Ádám"}
+            Dim Pass As DataRow = DS(f).istReservationPassenger.NewRow()
+            Pass("respass_Name") = Name
+            DS(f).istReservationPassenger.Rows.Add(Pass)
+        Next
+        Dim Det As Reservation.ReservationDS.istReservationDetailRow = DS(f).istReservationDetail.NewistReservationDetailRow()
+        Det.resdet_Name = "Hotel Napfény" : Det.resdet_Person = 2 : Det.resdet_Amount = 7 : Det.resdet_PriceGross = 10000D
+        DS(f).istReservationDetail.Rows.Add(Det)
+        f.SetPrices()
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, f.FormState)
+        Return f
+    End Function
+
+    Private Shared Sub ClickOn(ByVal f As Form, ByVal Name As String)
+        CType(Field(f, Name), Button).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub PaymentMakesACashReceiptThatTheFinanceGridShows()
+        Dim f As Reservation.daldelorReservation = SavedReservation()
+        Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+        ClickOn(f, "PaymentBTN")
+        Dim Tool As Reservation.FinanceTool2Reservation = P.Child(Of Reservation.FinanceTool2Reservation)()
+        CType(Field(Tool, "PayCheckBox"), CheckBox).Checked = True
+        ClickOn(Tool, "CashReceiptBTN")
+        Assert.Equal(140000D, CDec(P.Scalar("SELECT SUM(cashrec_PriceSum) FROM istCashReceipt WHERE cashrec_res_TechId = @p0", Res)))
+        Dim Finance As Reservation.FinanceInfoGridReservation = CType(Field(f, "FinanceGrid"), Reservation.FinanceInfoGridReservation)
+        Assert.Equal(1, Finance.PrintViewTable.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub VoucherIsPrintedAndRecorded()
+        Dim f As Reservation.daldelorReservation = SavedReservation()
+        ClickOn(f, "VoucherBTN")
+        Dim Number As String = CStr(f.ParentTableCM.Current("res_Number"))
+        Assert.True(IO.File.Exists(IO.Path.Combine(IO.Path.GetTempPath(), "Voucher_" & Number & ".pdf")))
+        Assert.True(CBool(P.Scalar("SELECT res_VoucherPrinted FROM istReservation WHERE res_Number = @p0", Number)))
+    End Sub
+
+    <Fact>
+    Public Sub BirthDatesGivenGoToThePassengers()
+        Dim f As Reservation.daldelorReservation = SavedReservation()
+        TheProgram.WhenShown("daldelorSetBirthDate", Sub(d)
+                                                         For Each Born As Date In New Date() {New Date(1975, 5, 6), New Date(2015, 8, 9)}
+                                                             CType(Field(d, "BirthDate"), C1.Win.C1Input.C1DateEdit).Value = Born
+                                                             ClickOn(d, "AddBtn")
+                                                         Next
+                                                         d.Close()
+                                                     End Sub)
+        ClickOn(f, "BirthDateBTN")
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(New Date(2015, 8, 9), CDate(P.Scalar("SELECT respass_DateOfBirth FROM istReservationPassenger WHERE respass_Name = @p0", "Szabó Ádám")))
+    End Sub
+
+    <Fact>
+    Public Sub OptionalProgrammeChosenBecomesALine()
+        P.Scalar("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code) VALUES (1, @p0, 'BAL')", "Balatoni hét")
+        Dim Prog As Integer = CInt(P.Scalar("SELECT MAX(prog_UniId) FROM istProgram"))
+        P.Scalar("INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_Name, progserv_Required) VALUES (1, @p0, @p1, 0)", Prog, "Tihanyi hajókirándulás")
+        Dim Serv As Integer = CInt(P.Scalar("SELECT MAX(progserv_UniId) FROM istProgramService"))
+        P.Scalar("INSERT INTO istServicePrice (servprice_SysActive, servprice_progserv_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_DateFrom, servprice_DateTo) VALUES (1, @p0, 1, 6000, @p1, @p2)", Serv, Today, Today.AddDays(60))
+        Dim f As Reservation.daldelorReservation = SavedReservation()
+        TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        f.ParentTableCM.Current("res_program_UniId") = Prog
+        TheProgram.WhenShown("daldelorFacultativeProgram", Sub(d)
+                                                               Dim Grid As DataGrid = CType(Field(d, "ServicePriceGrid"), DataGrid)
+                                                               CType(Grid.DataSource, DataView)(0)("progserv_Amount") = 2
+                                                               ClickOn(d, "OkBtn")
+                                                           End Sub)
+        ClickOn(f, "FacultativeBTN")
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(12000D, CDec(P.Scalar("SELECT resdet_PriceSum FROM istReservationDetail WHERE resdet_progserv_UniId = @p0", Serv)))
+    End Sub
+
+    <Fact>
+    Public Sub InsuranceOpensForTheReservationsPassengers()
+        Dim f As Reservation.daldelorReservation = SavedReservation()
+        ClickOn(f, "InsuranceBTN")
+        Dim Ins As Insurance.daldelorInsuranceFromReservation = P.Child(Of Insurance.daldelorInsuranceFromReservation)()
+        Assert.Equal(2, Ins.ParentTableCM.Count)
+    End Sub
+
+    <Fact>
+    Public Sub CancellationTakesTheFeeOfTheCancellationTerms()
+        P.Scalar("INSERT INTO istReservationStornoOption (resstopt_SysActive, resstopt_From, resstopt_To, resstopt_Percent) VALUES (1, 0, 30, 20)")
+        Dim f As Reservation.daldelorReservation = SavedReservation()
+        Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+        TheProgram.WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes)
+        TheProgram.WhenShown("daldelorReservationStornoFinance", Sub(d) d.Close())
+        ClickOn(f, "StornoBTN")
+        Assert.Equal(6, CInt(P.Scalar("SELECT res_resstat_UniId FROM istReservation WHERE res_TechId = @p0", Res)))
+        Assert.Equal("28000.00", CStr(P.Scalar("SELECT res_Penalty FROM istReservation WHERE res_TechId = @p0", Res)))
     End Sub
 
     ''' <summary>
