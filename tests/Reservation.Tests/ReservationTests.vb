@@ -196,7 +196,9 @@ Public Class ReservationTests
                                                      End Sub)
         ClickOn(f, "BirthDateBTN")
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
-        Assert.Equal(New Date(2015, 8, 9), CDate(P.Scalar("SELECT respass_DateOfBirth FROM istReservationPassenger WHERE respass_Name = @p0", "Szabó Ádám")))
+        Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+        Assert.Equal(New Date(1975, 5, 6), CDate(P.Scalar("SELECT MIN(respass_DateOfBirth) FROM istReservationPassenger WHERE respass_res_TechId = @p0", Res)))
+        Assert.Equal(New Date(2015, 8, 9), CDate(P.Scalar("SELECT MAX(respass_DateOfBirth) FROM istReservationPassenger WHERE respass_res_TechId = @p0", Res)))
     End Sub
 
     <Fact>
