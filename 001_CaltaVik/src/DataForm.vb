@@ -548,15 +548,16 @@ Public Class DataForm
     End Sub
 
     ''' <summary>
-    ''' Asks with the handler's text, then deletes the row, or writes it back as it stands for a
-    ''' logical delete (OperationTypes.Update), in a transaction.
+    ''' Asks with the handler's text (a handler that gives none has asked itself), then deletes the
+    ''' row, or writes it back as it stands for a logical delete (OperationTypes.Update), in a transaction.
     ''' </summary>
     Private Sub DoDelete()
         If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 Then Exit Sub
-        Dim e As New EventArgs.DeleteEventArg(False, "Biztosan törli a kiválasztott rekordot?")
+        Const Question As String = "Biztosan törli a kiválasztott rekordot?"
+        Dim e As New EventArgs.DeleteEventArg(False, Question)
         RaiseEvent _Delete(Me, e)
         If e.Cancel Then Exit Sub
-        If MsgBox(e.ConfirmMessage, MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, Text) <> MsgBoxResult.Yes Then
+        If (IsNothing(_DeleteEvent) OrElse e.ConfirmMessage <> Question) AndAlso MsgBox(e.ConfirmMessage, MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, Text) <> MsgBoxResult.Yes Then
             ParentTableCM.CancelCurrentEdit()
             ParentView.Table.RejectChanges()
             ParentTableCM.Refresh()
@@ -704,6 +705,7 @@ Public Class DataForm
     ''' </summary>
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         If Not DesignMode Then
+            FollowTheForm(Me)
             LoadMessages(Me.GetType.Name, Connection)
             RaiseEvent _InitializeDataForm()
             ReloadIfParametersSet()
@@ -718,6 +720,10 @@ Public Class DataForm
                 QuietPosition = True
                 ParentTableCM.Position = i
                 QuietPosition = False
+                ' The lookups that the setup filled after the records show the record's values.
+                For Each b As Binding In ParentTableCM.Bindings
+                    b.ReadValue()
+                Next
                 LoadChildren()
             End If
             FormState = BrowseOrNoData()
@@ -783,13 +789,14 @@ Public Class DataForm
 #Region " Helpers "
 
     ''' <summary>
-    ''' Adds a row to ParentView. A check box bound to a new row shows it unticked, so the row starts
-    ''' False there.
+    ''' Adds a row to ParentView. A check box bound to a new row shows it unticked, and a number box
+    ''' 0, so the row starts False and 0 there.
     ''' </summary>
     Private Sub NewRow()
         For Each b As Binding In ParentTableCM.Bindings
             Dim Col As DataColumn = ParentView.Table.Columns(b.BindingMemberInfo.BindingField)
             If Not IsNothing(Col) AndAlso Col.DataType Is GetType(Boolean) AndAlso IsDBNull(Col.DefaultValue) Then Col.DefaultValue = False
+            If Not IsNothing(Col) AndAlso TypeOf b.Control Is NumericUpDown AndAlso IsNumberType(Col.DataType) AndAlso IsDBNull(Col.DefaultValue) Then Col.DefaultValue = 0
         Next
         ParentTableCM.AddNew()
     End Sub
@@ -901,6 +908,17 @@ Public Class DataForm
         End If
         c.Table.Clear()
         FillTable(c.DA, c.Table)
+        ' Under Mono a list over the detail rows stays before the first row once they are filled again.
+        For Each e As Object In CType(BindingContext, ICollection)
+            Dim cm As CurrencyManager = TryCast(CType(e, DictionaryEntry).Value, CurrencyManager)
+            If Not IsNothing(cm) AndAlso TypeOf cm.List Is DataView AndAlso cm.Count > 0 AndAlso cm.Position < 0 Then
+                Try
+                    If CType(cm.List, DataView).Table Is c.Table Then cm.Position = 0
+                Catch ex As Exception
+                    ' Mono's DataGrid with no window yet refuses to follow; the position is set.
+                End Try
+            End If
+        Next
     End Sub
 
     Private Sub ClearChildren()
@@ -1020,6 +1038,27 @@ Public Class DataForm
         Next
         Return s
     End Function
+
+    ''' <summary>
+    ''' Under Mono a number box bound in InitializeComponent keeps a binding context of its own, and
+    ''' with it a record of its own: every bound control follows the form's.
+    ''' </summary>
+    Private Sub FollowTheForm(ByVal Parent As Control)
+        For Each c As Control In Parent.Controls
+            For Each b As Binding In New ArrayList(c.DataBindings)
+                If Not IsNothing(b.BindingManagerBase) AndAlso b.BindingManagerBase IsNot BindingContext(b.DataSource, b.BindingMemberInfo.BindingPath) Then
+                    Dim Again As New Binding(b.PropertyName, b.DataSource, b.BindingMemberInfo.BindingMember, b.FormattingEnabled, b.DataSourceUpdateMode, b.NullValue, b.FormatString, b.FormatInfo)
+                    ' Mono's removed binding stays hooked to the control and to its own record.
+                    c.DataBindings.Remove(b)
+                    b.ControlUpdateMode = ControlUpdateMode.Never
+                    b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+                    c.BindingContext = BindingContext
+                    c.DataBindings.Add(Again)
+                End If
+            Next
+            FollowTheForm(c)
+        Next
+    End Sub
 
     Private Sub SaveSearchColors(ByVal Parent As Control)
         For Each c As Control In Parent.Controls
