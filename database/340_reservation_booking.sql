@@ -664,3 +664,171 @@ SELECT @inv_invtype_UniId, @inv_paymode_UniId, ISNULL(@curr, 1), @inv_office_Uni
 FROM istReservation WHERE res_UniId = @res_UniId;
 SELECT SCOPE_IDENTITY()
 GO
+
+-- The seats of a bus type, by row and column (the seating plan).
+CREATE TABLE dbo.istBusMap (
+    busmap_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    busmap_SysActive bit NOT NULL DEFAULT (1),
+    busmap_bustype_UniId int,
+    busmap_Row int,
+    busmap_Col int,
+    busmap_Name nvarchar(20)
+)
+GO
+
+-- The departures of the transport lines by stage as the service picker offers them: the line, its group
+-- and type, the stage's cities, the departure (Indulas), the seats and the heads booked on the stage.
+CREATE VIEW dbo.isvTransportCont
+AS
+SELECT istTransportHeadCount.transheadcount_UniId, istTransportCont.transcont_UniId, istTransportStage.transstage_UniId,
+    istTransportLine.transline_UniId, istTransportType.transtype_UniId, istTransportLine.transline_Number AS Jaratszam,
+    istTransportLine.transline_Name, istTransportType.transtype_Name, istTransportLine.transline_Active,
+    depcity.city_Name AS city_Name_StageDeparture, arrcity.city_Name AS city_Name_StageArrival,
+    depcity.city_UniId AS city_UniId_StageDeparture, arrcity.city_UniId AS city_UniId_StageArrival,
+    istTransportCont.transcont_DateTimeFrom AS Indulas, istTransportCont.transcont_DateTimeFrom, istTransportCont.transcont_DateTimeTo,
+    istTransportCont.transcont_Amount, istTransportCont.transcont_B2B, istTransportCont.transcont_B2C,
+    istTransportCont.transcont_Amount - ISNULL(istTransportHeadCount.transheadcount_Booked, 0) AS transcont_Free,
+    ISNULL(istTransportHeadCount.transheadcount_Booked, 0) AS transheadcount_Booked, 0 AS transheadcount_Conditional,
+    istTransportStage.transstage_Number, istTransportGroup.transgroup_UniId, istTransportGroup.transgroup_Name
+FROM istTransportCont
+    INNER JOIN istTransportLine ON istTransportLine.transline_UniId = istTransportCont.transcont_transline_UniId AND istTransportLine.transline_SysActive = 1
+    INNER JOIN istTransportStation dep ON dep.transstation_transline_UniId = istTransportLine.transline_UniId AND dep.transstation_SysActive = 1
+    INNER JOIN istTransportStage ON istTransportStage.transstage_transstation_UniId_Departure = dep.transstation_UniId AND istTransportStage.transstage_SysActive = 1
+    INNER JOIN istTransportStation arr ON arr.transstation_UniId = istTransportStage.transstage_transstation_UniId_Arrival
+    INNER JOIN istTransportLineGroup ON istTransportLineGroup.translinegroup_transline_UniId = istTransportLine.transline_UniId AND istTransportLineGroup.translinegroup_SysActive = 1
+    INNER JOIN istTransportGroup ON istTransportGroup.transgroup_UniId = istTransportLineGroup.translinegroup_transgroup_UniId AND istTransportGroup.transgroup_SysActive = 1
+    LEFT OUTER JOIN istTransportType ON istTransportType.transtype_UniId = istTransportLine.transline_transtype_UniId
+    LEFT OUTER JOIN istCity depcity ON depcity.city_UniId = dep.transstation_city_UniId
+    LEFT OUTER JOIN istCity arrcity ON arrcity.city_UniId = arr.transstation_city_UniId
+    LEFT OUTER JOIN istTransportHeadCount ON istTransportHeadCount.transheadcount_transcont_UniId = istTransportCont.transcont_UniId
+        AND istTransportHeadCount.transheadcount_transstage_UniId = istTransportStage.transstage_UniId AND istTransportHeadCount.transheadcount_SysActive = 1
+WHERE istTransportCont.transcont_SysActive = 1
+GO
+
+-- The free rooms of a room type for a stay (the service picker): 'X' when a night of it has no room
+-- contingent, else the fewest rooms free on any night.
+CREATE FUNCTION dbo.GetAccomCont (@DateFrom datetime, @DateTo datetime, @accomroomtype_UniId int)
+RETURNS nvarchar(20)
+AS
+BEGIN
+    IF (SELECT COUNT(DISTINCT accomcont_Date) FROM istAccomodationCont WHERE accomcont_SysActive = 1 AND accomcont_AccomRoomType_UniId = @accomroomtype_UniId
+        AND accomcont_Date >= @DateFrom AND accomcont_Date < @DateTo) < DATEDIFF(day, @DateFrom, @DateTo)
+        RETURN 'X'
+    RETURN CAST(ISNULL((SELECT MIN(accomcont_Amount - ISNULL(accomcont_Booked, 0)) FROM istAccomodationCont WHERE accomcont_SysActive = 1
+        AND accomcont_AccomRoomType_UniId = @accomroomtype_UniId AND accomcont_Date >= @DateFrom AND accomcont_Date < @DateTo), 0) AS nvarchar(20))
+END
+GO
+
+-- The booking wizard: a programme's required services with their prices for a stay, for its room type
+-- and its transport lines there and back (0: none).
+CREATE PROCEDURE dbo.GetCurrentService
+(
+    @prog_UniId int, @accomroomtype_UniId int, @transline_UniId_There int, @transline_UniId_Back int, @DateFrom datetime, @DateTo datetime
+)
+AS
+SELECT istProgramService.progserv_UniId, istProgramService.progserv_Name, ISNULL(istServicePrice.servprice_PriceGross, 0) AS servprice_PriceGross,
+    ISNULL(istServicePrice.servprice_Margin, 0) AS servprice_Margin, ISNULL(istServicePrice.servprice_Brokerage, 0) AS servprice_Brokerage,
+    ISNULL(istServicePrice.servprice_PriceVat, 0) AS servprice_PriceVAT, istServicePrice.servprice_servrule_UniId, istServicePrice.servprice_PricePercentBit,
+    istServicePrice.servprice_PricePercent, istServiceRule.servrule_servruletype_UniId, istUnitType.unittype_UniId, istUnitType.unittype_Unit,
+    istUnitType.unittype_Person, istUnitType.unittype_Night, istUnitType.unittype_Day, istUnitType.unittype_Trip, istUnitType.unittype_Name,
+    istServicePrice.servprice_DateFrom, istServicePrice.servprice_DateTo
+FROM istProgramService
+    INNER JOIN istServicePrice ON istServicePrice.servprice_progserv_UniId = istProgramService.progserv_UniId AND istServicePrice.servprice_SysActive = 1
+    LEFT OUTER JOIN istServiceRule ON istServiceRule.servrule_UniId = istServicePrice.servprice_servrule_UniId
+    LEFT OUTER JOIN istUnitType ON istUnitType.unittype_UniId = istServicePrice.servprice_priceunittype_UniId
+WHERE istProgramService.progserv_SysActive = 1 AND istProgramService.progserv_Required = 1 AND istProgramService.progserv_prog_UniId = @prog_UniId
+    AND istServicePrice.servprice_DateFrom <= @DateTo AND istServicePrice.servprice_DateTo >= @DateFrom
+    AND ((@accomroomtype_UniId > 0 AND istProgramService.progserv_accomroomtype_UniId = @accomroomtype_UniId)
+        OR istProgramService.progserv_transgroup_UniId IN (SELECT translinegroup_transgroup_UniId FROM istTransportLineGroup
+            WHERE translinegroup_SysActive = 1 AND translinegroup_transline_UniId IN (@transline_UniId_There, @transline_UniId_Back)))
+ORDER BY istServicePrice.servprice_DateFrom
+GO
+
+-- The booking wizard's departures there and back: the departures in the window of the lines in the
+-- programme's transport groups (of the transport type asked, 0: any) with their free seats.
+CREATE PROCEDURE dbo.GetTransportCont_There
+(
+    @prog_UniId int, @transtype_UniId int, @transdirection int, @DateFrom datetime, @DateTo datetime, @curr_UniId int, @Accomodation bit
+)
+AS
+SELECT istTransportCont.transcont_UniId, istTransportCont.transcont_DateTimeFrom, istTransportCont.transcont_DateTimeTo, istTransportLine.transline_UniId,
+    istTransportLine.transline_Number, istTransportLine.transline_Name, istTransportLine.transline_There, istTransportLine.transline_Back,
+    istTransportCont.transcont_Amount - ISNULL((SELECT SUM(resdetcont_HeadCount) FROM istReservationDetailCont WHERE resdetcont_SysActive = 1 AND resdetcont_transcont_UniId = istTransportCont.transcont_UniId), 0) AS transcont_FreeSpace,
+    CAST(0 AS bit) AS transcont_Selected
+FROM istTransportCont
+    INNER JOIN istTransportLine ON istTransportLine.transline_UniId = istTransportCont.transcont_transline_UniId AND istTransportLine.transline_SysActive = 1
+WHERE istTransportCont.transcont_SysActive = 1 AND istTransportLine.transline_There = 1
+    AND istTransportCont.transcont_DateTimeFrom >= @DateFrom AND istTransportCont.transcont_DateTimeFrom < DATEADD(day, 1, @DateTo)
+    AND (ISNULL(@transtype_UniId, 0) = 0 OR istTransportLine.transline_transtype_UniId = @transtype_UniId)
+    AND istTransportLine.transline_UniId IN (SELECT translinegroup_transline_UniId FROM istTransportLineGroup, istProgramService
+        WHERE translinegroup_SysActive = 1 AND translinegroup_transgroup_UniId = progserv_transgroup_UniId AND progserv_SysActive = 1 AND progserv_prog_UniId = @prog_UniId)
+ORDER BY istTransportCont.transcont_DateTimeFrom
+GO
+
+CREATE PROCEDURE dbo.GetTransportCont_Back
+(
+    @prog_UniId int, @transtype_UniId int, @transdirection int, @DateFrom datetime, @DateTo datetime, @curr_UniId int, @Accomodation bit
+)
+AS
+SELECT istTransportCont.transcont_UniId, istTransportCont.transcont_DateTimeFrom, istTransportCont.transcont_DateTimeTo, istTransportLine.transline_UniId,
+    istTransportLine.transline_Number, istTransportLine.transline_Name, istTransportLine.transline_There, istTransportLine.transline_Back,
+    istTransportCont.transcont_Amount - ISNULL((SELECT SUM(resdetcont_HeadCount) FROM istReservationDetailCont WHERE resdetcont_SysActive = 1 AND resdetcont_transcont_UniId = istTransportCont.transcont_UniId), 0) AS transcont_FreeSpace,
+    CAST(0 AS bit) AS transcont_Selected
+FROM istTransportCont
+    INNER JOIN istTransportLine ON istTransportLine.transline_UniId = istTransportCont.transcont_transline_UniId AND istTransportLine.transline_SysActive = 1
+WHERE istTransportCont.transcont_SysActive = 1 AND istTransportLine.transline_Back = 1
+    AND istTransportCont.transcont_DateTimeFrom >= @DateFrom AND istTransportCont.transcont_DateTimeFrom < DATEADD(day, 1, @DateTo)
+    AND (ISNULL(@transtype_UniId, 0) = 0 OR istTransportLine.transline_transtype_UniId = @transtype_UniId)
+    AND istTransportLine.transline_UniId IN (SELECT translinegroup_transline_UniId FROM istTransportLineGroup, istProgramService
+        WHERE translinegroup_SysActive = 1 AND translinegroup_transgroup_UniId = progserv_transgroup_UniId AND progserv_SysActive = 1 AND progserv_prog_UniId = @prog_UniId)
+ORDER BY istTransportCont.transcont_DateTimeFrom
+GO
+
+-- The booking wizard's accommodations: those of the programme's services with a price for the stay.
+CREATE PROCEDURE dbo.GetAccomodation
+(
+    @prog_UniId int, @DateFrom datetime, @DateTo datetime, @curr_UniId int
+)
+AS
+SELECT DISTINCT istAccomodation.accom_UniId, istAccomodation.accom_Name, istAccomodation.accom_Code, istAccomodation.accom_accomcat_UniId,
+    istAccomodation.accom_accomtype_UniId, istAccomodation.accom_city_UniId
+FROM istAccomodation
+    INNER JOIN istProgramService ON istProgramService.progserv_accom_UniId = istAccomodation.accom_UniId AND istProgramService.progserv_SysActive = 1
+    INNER JOIN istServicePrice ON istServicePrice.servprice_progserv_UniId = istProgramService.progserv_UniId AND istServicePrice.servprice_SysActive = 1
+WHERE istAccomodation.accom_SysActive = 1 AND istProgramService.progserv_prog_UniId = @prog_UniId
+    AND istServicePrice.servprice_DateFrom <= @DateTo AND istServicePrice.servprice_DateTo >= @DateFrom
+ORDER BY istAccomodation.accom_Name
+GO
+
+-- The booking wizard's rooms: each room type of the programme's accommodations with its room contingent
+-- for the stay (the fewest rooms free on a night, the first night's contingent as its key).
+CREATE PROCEDURE dbo.GetAccomodationCont
+(
+    @prog_UniId int, @DateFrom datetime, @DateTo datetime, @transdirection int
+)
+AS
+SELECT MIN(istAccomodationCont.accomcont_UniId) AS accomcont_UniId, istAccomRoomType.accomroomtype_Accom_UniId AS accomroomtype_accom_UniId,
+    istRoomType.roomtype_Name, @DateFrom AS accomcont_DateFrom, @DateTo AS accomcont_DateTo,
+    MIN(istAccomodationCont.accomcont_Amount - ISNULL(istAccomodationCont.accomcont_Booked, 0)) AS accomcont_Free,
+    MIN(istAccomodationCont.accomcont_Amount) AS accomcont_Amount, istAccomRoomType.accomroomtype_UniId,
+    istAccomRoomType.accomroomtype_Bed, istAccomRoomType.accomroomtype_ExtraBed, MIN(istAccomodationCont.accomcont_DateGuarantee) AS accomcont_DateGuarantee,
+    CAST(0 AS bit) AS accomcont_Selected, 0 AS Adult, 0 AS Child
+FROM istAccomodationCont
+    INNER JOIN istAccomRoomType ON istAccomRoomType.accomroomtype_UniId = istAccomodationCont.accomcont_AccomRoomType_UniId AND istAccomRoomType.accomroomtype_SysActive = 1
+    LEFT OUTER JOIN istRoomType ON istRoomType.roomtype_UniId = istAccomRoomType.accomroomtype_RoomType_UniId
+WHERE istAccomodationCont.accomcont_SysActive = 1 AND istAccomodationCont.accomcont_Date >= @DateFrom AND istAccomodationCont.accomcont_Date < @DateTo
+    AND istAccomRoomType.accomroomtype_UniId IN (SELECT progserv_accomroomtype_UniId FROM istProgramService WHERE progserv_SysActive = 1 AND progserv_prog_UniId = @prog_UniId)
+GROUP BY istAccomRoomType.accomroomtype_Accom_UniId, istRoomType.roomtype_Name, istAccomRoomType.accomroomtype_UniId, istAccomRoomType.accomroomtype_Bed, istAccomRoomType.accomroomtype_ExtraBed
+GO
+
+-- Whether a voucher number may be paid with (the payment tool): it exists, is not redeemed (5) or
+-- invalid (4), and has not expired.
+CREATE PROCEDURE dbo.istTokenDetailSP_Validate
+(
+    @tokendet_Number nvarchar(50)
+)
+AS
+SELECT COUNT(*) FROM istTokenDetail
+WHERE tokendet_Number = @tokendet_Number AND ISNULL(tokendet_tokenstat_UniId, 0) NOT IN (4, 5)
+    AND (tokendet_Validity IS NULL OR tokendet_Validity >= CAST(CONVERT(nvarchar(30), GETDATE(), 102) AS datetime))
+GO
