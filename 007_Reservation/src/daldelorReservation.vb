@@ -63,8 +63,9 @@ Partial Public Class daldelorReservation
         SetNaviButtons(True, True, True, True, True, True, True)
         AddAssistantView("SELECT client_UniId, client_TechId, client_Name, client_trag_UniId FROM istClient WHERE client_SysActive = 1 AND client_Organizer = 1 ORDER BY client_Name", ReservationDS.istClient, "", -1)
         AddAssistantView("SELECT client_TechId, client_Name FROM istClient WHERE client_SysActive = 1 ORDER BY client_Name", SalesClientTable, "", 1)
-        AddAssistantView("SELECT prog_UniId, prog_Name, prog_Code, prog_catalog_UniId FROM istProgram WHERE prog_SysActive = 1 ORDER BY prog_Name", ReservationDS.istProgram, "", -1)
+        AddAssistantView("SELECT * FROM istProgram WHERE prog_SysActive = 1 ORDER BY prog_Name", ReservationDS.istProgram, "", -1)
         AddAssistantView("SELECT curr_UniId, curr_Name FROM istCurrency WHERE curr_SysActive = 1 ORDER BY curr_UniId", ReservationDS.istCurrency, "", -1)
+        AddAssistantView("SELECT dateint_UniId, dateint_Name, dateint_Value FROM istDateInterval WHERE dateint_SysActive = 1 ORDER BY dateint_Value", ReservationDS.istDateInterval, "", -1)
         With ReservationDS.istReservation
             .res_BookingDateColumn.DefaultValue = Today
             .res_curr_UniIdColumn.DefaultValue = 1

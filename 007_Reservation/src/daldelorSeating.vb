@@ -1169,7 +1169,8 @@ Public Class daldelorSeating
     ''' including every activation of the form.
     ''' </summary>
     Private Sub SetTbBusSeatState()
-        If seatType = TSeatType.transport Then
+        ' The seat tables are made at the end of the setup; a trip list filled before has nothing to show yet.
+        If seatType = TSeatType.transport AndAlso Not IsNothing(Me.SeatingDS.Tables("BusSeat")) Then
             Me.SeatingDS.Tables("BusSeat").Clear()
             Me.SeatingDS.Tables("BusSeatUpper").Clear()
 

@@ -123,9 +123,21 @@ Partial Public Class daldelorService
     Public Sub New(ByVal Reservation As daldelorReservation)
         MyBase.New()
         InitializeComponent()
+        NoImageBeyondList(Me)
         ChangeDataSource(Reservation)
         InitForm()
     End Sub
 #End Region
+
+    ''' <summary>
+    ''' A button whose image index lies beyond the screen's (blank) image list shows no image, as on
+    ''' Windows; Mono would fail to paint it.
+    ''' </summary>
+    Private Shared Sub NoImageBeyondList(ByVal Parent As Control)
+        For Each c As Control In Parent.Controls
+            If TypeOf c Is ButtonBase AndAlso Not IsNothing(CType(c, ButtonBase).ImageList) AndAlso CType(c, ButtonBase).ImageIndex >= CType(c, ButtonBase).ImageList.Images.Count Then CType(c, ButtonBase).ImageIndex = -1
+            NoImageBeyondList(c)
+        Next
+    End Sub
 
 End Class
