@@ -2289,3 +2289,45 @@ WHERE supp_UniId = @Original_supp_UniId;
 SELECT * FROM istSupplier WHERE supp_UniId = @Original_supp_UniId
 GO
 
+
+-- The VAT summary of a customer invoice: one row a VAT rate with the net and VAT amounts of its items
+-- (the invoice screen writes it on save; the e-invoice, the print and the bookkeeping export read it).
+CREATE TABLE dbo.istInvoiceVAT (
+    invvat_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    invvat_inv_UniId int,
+    invvat_vat_UniId int,
+    invvat_NetPrice decimal(12,2),
+    invvat_VATPrice decimal(12,2)
+)
+GO
+
+-- Adds the amounts to the invoice's row of that VAT rate, or makes the row (Base.2.vb's correction).
+CREATE PROCEDURE dbo.istInvoiceVATCheckFromSP_Insert
+(
+    @invvat_inv_UniId int,
+    @invvat_vat_UniId int,
+    @invvat_NetPrice decimal(12,2),
+    @invvat_VATPrice decimal(12,2)
+)
+AS
+IF EXISTS (SELECT invvat_UniId FROM istInvoiceVAT WHERE invvat_inv_UniId = @invvat_inv_UniId AND invvat_vat_UniId = @invvat_vat_UniId)
+    UPDATE istInvoiceVAT SET invvat_NetPrice = invvat_NetPrice + @invvat_NetPrice, invvat_VATPrice = invvat_VATPrice + @invvat_VATPrice
+    WHERE invvat_inv_UniId = @invvat_inv_UniId AND invvat_vat_UniId = @invvat_vat_UniId
+ELSE
+    INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice)
+    VALUES (@invvat_inv_UniId, @invvat_vat_UniId, @invvat_NetPrice, @invvat_VATPrice)
+GO
+
+-- The VAT rate in force on a date: where istVATChange moves the rate's TechId to another from a date on,
+-- the newest row of the new rate from that date, else the rate itself (as Globals.GetVATUniId).
+CREATE FUNCTION dbo.GetVATUniId (@vat_UniId int, @Date datetime)
+RETURNS int
+AS
+BEGIN
+    DECLARE @ChangeDate datetime, @To int
+    SELECT TOP 1 @ChangeDate = vatchange_Date, @To = vatchange_vat_TechId_To
+    FROM istVATChange, istVAT WHERE vatchange_vat_TechId_From = vat_TechId AND vat_UniId = @vat_UniId
+    IF @ChangeDate IS NULL OR @Date < @ChangeDate RETURN @vat_UniId
+    RETURN (SELECT TOP 1 vat_UniId FROM istVAT WHERE vat_TechId = @To ORDER BY vat_UniId DESC)
+END
+GO
