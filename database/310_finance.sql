@@ -1839,7 +1839,11 @@ CREATE TABLE dbo.istInvoiceDetail (
     invdet_Name nvarchar(200),
     invdet_Amount decimal(12,2),
     invdet_NetPrice decimal(12,2),
-    invdet_GrossPrice decimal(12,2)
+    invdet_GrossPrice decimal(12,2),
+    invdet_stock_UniId int,
+    invdet_ft_UniId int NOT NULL DEFAULT (0),
+    invdet_NetPriceHUF decimal(12,2),
+    invdet_GrossPriceHUF decimal(12,2)
 )
 GO
 
@@ -1891,14 +1895,16 @@ CREATE PROCEDURE dbo.istInvoiceSP_Insert
     @inv_FulFilmentDate datetime = NULL,
     @inv_DeadlineDate datetime = NULL,
     @inv_Price money = NULL,
-    @inv_CommentHeader nvarchar(200) = NULL
+    @inv_CommentHeader nvarchar(200) = NULL,
+    @inv_center_UniId int = NULL,
+    @inv_res_TechId int = NULL
 )
 AS
 DECLARE @Prefix nvarchar(2)
 SET @Prefix = CASE ISNULL(@inv_invtype_UniId, 1) WHEN 2 THEN 'E' WHEN 3 THEN 'D' WHEN 4 THEN 'T' ELSE 'V' END
     + CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN 'B' ELSE 'K' END
-INSERT INTO istInvoice (inv_invtype_UniId, inv_client_UniId, inv_curr_UniId, inv_paymode_UniId, inv_office_UniId, inv_user_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CommentHeader)
-VALUES (@inv_invtype_UniId, ISNULL(@inv_client_UniId, 0), ISNULL(@inv_curr_UniId, 1), ISNULL(@inv_paymode_UniId, 1), @inv_office_UniId, @inv_user_UniId,
+INSERT INTO istInvoice (inv_invtype_UniId, inv_center_UniId, inv_res_TechId, inv_inv_UniId_Storno, inv_client_UniId, inv_curr_UniId, inv_paymode_UniId, inv_office_UniId, inv_user_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CommentHeader)
+VALUES (@inv_invtype_UniId, @inv_center_UniId, ISNULL(@inv_res_TechId, 0), 0, ISNULL(@inv_client_UniId, 0), ISNULL(@inv_curr_UniId, 1), ISNULL(@inv_paymode_UniId, 1), @inv_office_UniId, @inv_user_UniId,
         @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
         @inv_Name, @inv_PostCode, @inv_City, @inv_Address, @inv_MakeOutDate, @inv_FulFilmentDate, @inv_DeadlineDate, ISNULL(@inv_Price, 0),
         CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN ISNULL(@inv_Price, 0) ELSE 0 END, @inv_CommentHeader);
@@ -1922,6 +1928,8 @@ CREATE PROCEDURE dbo.istInvoiceSP_Update
     @inv_DeadlineDate datetime = NULL,
     @inv_Price money = NULL,
     @inv_CommentHeader nvarchar(200) = NULL,
+    @inv_center_UniId int = NULL,
+    @inv_res_TechId int = NULL,
     @Original_inv_UniId int
 )
 AS
@@ -1938,7 +1946,9 @@ SET inv_client_UniId = ISNULL(@inv_client_UniId, 0),
     inv_DeadlineDate = @inv_DeadlineDate,
     inv_Price = ISNULL(@inv_Price, 0),
     inv_PriceHUF = CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN ISNULL(@inv_Price, 0) ELSE inv_PriceHUF END,
-    inv_CommentHeader = @inv_CommentHeader
+    inv_CommentHeader = @inv_CommentHeader,
+    inv_center_UniId = ISNULL(@inv_center_UniId, inv_center_UniId),
+    inv_res_TechId = ISNULL(@inv_res_TechId, inv_res_TechId)
 WHERE inv_UniId = @Original_inv_UniId;
 SELECT istInvoice.* FROM istInvoice WHERE inv_UniId = @Original_inv_UniId
 GO
@@ -2330,4 +2340,43 @@ BEGIN
     IF @ChangeDate IS NULL OR @Date < @ChangeDate RETURN @vat_UniId
     RETURN (SELECT TOP 1 vat_UniId FROM istVAT WHERE vat_TechId = @To ORDER BY vat_UniId DESC)
 END
+GO
+
+-- Storno of a customer invoice: a copy with a new number of its series, today's dates and the amounts of
+-- its items and VAT negated; the two point at each other (inv_inv_UniId_Storno) and the original gets its
+-- storno date. The user, office and centre of the copy are the given ones, or the original's where 0.
+-- Returns the storno invoice's id.
+CREATE PROCEDURE dbo.istInvoiceSP_Delete
+(
+    @inv_UniId int,
+    @user_UniId int = 0,
+    @office_UniId int = 0,
+    @center_UniId int = 0,
+    @FlightTicket bit = 0
+)
+AS
+DECLARE @Prefix nvarchar(2), @New int
+SELECT @Prefix = LEFT(inv_Number, 2) FROM istInvoice WHERE inv_UniId = @inv_UniId
+INSERT INTO istInvoice (inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId, inv_office_UniId, inv_center_UniId, inv_user_UniId, inv_client_UniId,
+    inv_res_TechId, inv_inv_UniId_Storno, inv_country_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address,
+    inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CurrRateFulFill, inv_CommentHeader, inv_CommentFooter,
+    inv_StornoDate, inv_Generated, inv_ReservationNumber, inv_bankacc_UniId)
+SELECT inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId,
+    CASE WHEN ISNULL(@office_UniId, 0) = 0 THEN inv_office_UniId ELSE @office_UniId END,
+    CASE WHEN ISNULL(@center_UniId, 0) = 0 THEN inv_center_UniId ELSE @center_UniId END,
+    CASE WHEN ISNULL(@user_UniId, 0) = 0 THEN inv_user_UniId ELSE @user_UniId END,
+    inv_client_UniId, inv_res_TechId, @inv_UniId, inv_country_UniId,
+    @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
+    inv_Name, inv_PostCode, inv_City, inv_Address, dbo.GetDateOnly(GETDATE()), dbo.GetDateOnly(GETDATE()), dbo.GetDateOnly(GETDATE()),
+    -inv_Price, -inv_PriceHUF, inv_CurrRateFulFill, inv_CommentHeader, 'Sztornózott számla: ' + inv_Number, GETDATE(), 1,
+    inv_ReservationNumber, inv_bankacc_UniId
+FROM istInvoice WHERE inv_UniId = @inv_UniId
+SET @New = SCOPE_IDENTITY()
+INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice, invdet_stock_UniId, invdet_ft_UniId, invdet_NetPriceHUF, invdet_GrossPriceHUF)
+SELECT @New, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, -invdet_Amount, -invdet_NetPrice, -invdet_GrossPrice, invdet_stock_UniId, invdet_ft_UniId, -invdet_NetPriceHUF, -invdet_GrossPriceHUF
+FROM istInvoiceDetail WHERE invdet_inv_UniId = @inv_UniId
+INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice)
+SELECT @New, invvat_vat_UniId, -invvat_NetPrice, -invvat_VATPrice FROM istInvoiceVAT WHERE invvat_inv_UniId = @inv_UniId
+UPDATE istInvoice SET inv_inv_UniId_Storno = @New, inv_StornoDate = GETDATE() WHERE inv_UniId = @inv_UniId
+SELECT @New
 GO

@@ -890,9 +890,15 @@ Public Class DataForm
             End If
         Next
         DA.AcceptChangesDuringUpdate = False
+        ' The commands that a SqlCommandBuilder makes for the adapter join the transaction too.
+        Dim JoinTran As SqlRowUpdatingEventHandler = Sub(s As Object, ev As SqlRowUpdatingEventArgs)
+                                                         If Not IsNothing(ev.Command) Then ev.Command.Transaction = Tran
+                                                     End Sub
+        AddHandler DA.RowUpdating, JoinTran
         Try
             DA.Update(Table)
         Finally
+            RemoveHandler DA.RowUpdating, JoinTran
             If Not IsNothing(DA.SelectCommand) Then DA.SelectCommand.Transaction = Nothing
         End Try
     End Sub

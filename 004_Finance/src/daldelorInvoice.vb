@@ -205,8 +205,17 @@ Public Class daldelorInvoice
             Cmd.Parameters.Add(New SqlParameter("@inv_DeadlineDate", SqlDbType.DateTime, 8, "inv_DeadlineDate"))
             Cmd.Parameters.Add(New SqlParameter("@inv_Price", SqlDbType.Money, 8, "inv_Price"))
             Cmd.Parameters.Add(New SqlParameter("@inv_CommentHeader", SqlDbType.NVarChar, 200, "inv_CommentHeader"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_center_UniId", SqlDbType.Int, 4, "inv_center_UniId"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_res_TechId", SqlDbType.Int, 4, "inv_res_TechId"))
         Next
         Me.InvoiceDA.UpdateCommand.Parameters.Add(New SqlParameter("@Original_inv_UniId", SqlDbType.Int, 4, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "inv_UniId", DataRowVersion.Original, Nothing))
+        ' Delete is the storno: a negated copy of the invoice, made by the user of the screen.
+        Me.InvoiceDA.DeleteCommand = New SqlCommand("[istInvoiceSP_Delete]", Me.Connection)
+        Me.InvoiceDA.DeleteCommand.CommandType = CommandType.StoredProcedure
+        Me.InvoiceDA.DeleteCommand.Parameters.Add(New SqlParameter("@inv_UniId", SqlDbType.Int, 4, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "inv_UniId", DataRowVersion.Original, Nothing))
+        Me.InvoiceDA.DeleteCommand.Parameters.Add(New SqlParameter("@user_UniId", SqlDbType.Int, 4))
+        Me.InvoiceDA.DeleteCommand.Parameters.Add(New SqlParameter("@office_UniId", SqlDbType.Int, 4))
+        Me.InvoiceDA.DeleteCommand.Parameters.Add(New SqlParameter("@center_UniId", SqlDbType.Int, 4))
         '
         'InvoiceDetailDA
         '
@@ -229,7 +238,7 @@ Public Class daldelorInvoice
     End Sub
 
     Private Sub daldelorInvoice__InitializeDataForm() Handles MyBase._InitializeDataForm
-        SetNaviButtons(True, True, True, False, False, True, True)
+        SetNaviButtons(True, True, True, True, False, True, "Sztornó")
         AddAssistantView("SELECT client_UniId, client_TechId, client_Name, client_TAXNumber FROM istClient WHERE client_SysActive = 1 AND client_Client = 1 ORDER BY client_Name", InvoiceDS1.istClient, "--- Üres ---", 2)
         AddAssistantView("SELECT curr_UniId, curr_Name FROM istCurrency WHERE curr_SysActive = 1 ORDER BY curr_UniId", InvoiceDS1.istCurrency, "", -1)
         AddAssistantView("SELECT paymode_UniId, paymode_NameHun FROM istPaymentMode WHERE paymode_SysActive = 1 ORDER BY paymode_NameHun", InvoiceDS1.istPaymentMode, "", -1)
@@ -243,6 +252,8 @@ Public Class daldelorInvoice
             DetailView.RowFilter = "invdet_inv_UniId = 0"
         Else
             DetailView.RowFilter = "invdet_inv_UniId = " & ParentTableCM.Current("inv_UniId").ToString
+            ' Items added in the grid belong to the current invoice (and stay in its view).
+            InvoiceDS1.istInvoiceDetail.invdet_inv_UniIdColumn.DefaultValue = ParentTableCM.Current("inv_UniId")
         End If
     End Sub
 
@@ -257,6 +268,42 @@ Public Class daldelorInvoice
         ParentTableCM.Current("inv_Price") = 0
         ParentTableCM.Current("inv_office_UniId") = CType(MdiParent, Object).OfficeTechID_Client
         ParentTableCM.Current("inv_user_UniId") = CType(MdiParent, Object).User_View.UniId
+        ParentTableCM.Current("inv_center_UniId") = CenterUniId()
+        ' The bound date boxes take the dates now, so that saving doesn't write their empty values back.
+        ParentTableCM.Refresh()
+        daldelorInvoice__PositonChanged()
+    End Sub
+
+    Private Function CenterUniId() As Integer
+        Return CInt(Globals.ExecuteScalar("SELECT center_UniId FROM istCenter WHERE center_SysActive = 1 AND center_TechId = " & CType(MdiParent, Object).CenterTechID.ToString, Nothing, False))
+    End Function
+
+    Private Sub daldelorInvoice__Saveing(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Saveing
+        ' The VAT summary of the saved items, one row a rate, in the save's transaction.
+        Dim Cmd As New SqlCommand("DELETE FROM istInvoiceVAT WHERE invvat_inv_UniId = @inv_UniId; " & _
+            "INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice) " & _
+            "SELECT invdet_inv_UniId, invdet_vat_UniId, SUM(invdet_NetPrice), SUM(invdet_GrossPrice - invdet_NetPrice) FROM istInvoiceDetail " & _
+            "WHERE invdet_inv_UniId = @inv_UniId GROUP BY invdet_inv_UniId, invdet_vat_UniId", e.Transaction.Connection, e.Transaction)
+        Cmd.Parameters.Add("@inv_UniId", SqlDbType.Int).Value = ParentTableCM.Current("inv_UniId")
+        Cmd.ExecuteNonQuery()
+    End Sub
+
+    Private Sub daldelorInvoice__Delete(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.DeleteEventArg) Handles MyBase._Delete
+        ' An invoice that is a storno or has one can't be cancelled again.
+        If CInt(ParentTableCM.Current("inv_inv_UniId_Storno")) <> 0 Then
+            MsgBox("A számla már sztornózva van.", MsgBoxStyle.Exclamation, Text)
+            e.Cancel = True
+            Exit Sub
+        End If
+        e.ConfirmMessage = "Biztosan sztornózza a számlát?"
+        InvoiceDA.DeleteCommand.Parameters("@user_UniId").Value = CType(MdiParent, Object).User_View.UniId
+        InvoiceDA.DeleteCommand.Parameters("@office_UniId").Value = CType(MdiParent, Object).OfficeTechID_Client
+        InvoiceDA.DeleteCommand.Parameters("@center_UniId").Value = CenterUniId()
+    End Sub
+
+    Private Sub daldelorInvoice__Deleted(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.DeleteEventArg) Handles MyBase._Deleted
+        ' The cancelled invoice stays, beside its storno.
+        Reload_ParentTable()
     End Sub
 
     Private Sub inv_client_UniId_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles inv_client_UniId.SelectionChangeCommitted
