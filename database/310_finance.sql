@@ -2020,6 +2020,8 @@ GO
 -- A cash receipt (daldelorCashReceipt, the payment tools, the insurance policy screen): the parameters in
 -- the order of the screen's columns, as the callers that pass them by position expect. A receipt without a
 -- number gets its register's prefix and the register's next running number; without a date, today.
+-- The amounts come in the order of the positional callers (the insurance policy's receipt): PriceSum,
+-- PricePayed, PriceBase, PriceSumHUF; the other callers name them.
 CREATE PROCEDURE dbo.istCashReceiptSP_Insert
 (
     @cashrec_SysActive bit = NULL,
@@ -2037,6 +2039,7 @@ CREATE PROCEDURE dbo.istCashReceiptSP_Insert
     @cashrec_curr_UniId int = NULL,
     @cashrec_PriceSum decimal(12,2) = NULL,
     @cashrec_PricePayed decimal(12,2) = NULL,
+    @cashrec_PriceBase decimal(12,2) = NULL,
     @cashrec_PriceSumHUF decimal(12,2) = NULL,
     @cashrec_Item1 nvarchar(100) = NULL,
     @cashrec_Item2 nvarchar(100) = NULL,
@@ -2061,8 +2064,7 @@ CREATE PROCEDURE dbo.istCashReceiptSP_Insert
     @cashrec_TokenLicenseNumber nvarchar(8) = NULL,
     @cashrec_BankReceiptNumber nvarchar(50) = NULL,
     @cashrec_BankReceiptDate datetime = NULL,
-    @cashrec_Comment nvarchar(500) = NULL,
-    @cashrec_PriceBase decimal(12,2) = NULL
+    @cashrec_Comment nvarchar(500) = NULL
 )
 AS
 DECLARE @Number nvarchar(10)
@@ -2379,4 +2381,18 @@ INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, 
 SELECT @New, invvat_vat_UniId, -invvat_NetPrice, -invvat_VATPrice FROM istInvoiceVAT WHERE invvat_inv_UniId = @inv_UniId
 UPDATE istInvoice SET inv_inv_UniId_Storno = @New, inv_StornoDate = GETDATE() WHERE inv_UniId = @inv_UniId
 SELECT @New
+GO
+
+-- The payment modes that each payment tool offers (FinanceTool2.GetPaymodeGroup: 1 customer invoices,
+-- 2 supplier invoices, 3 reservations, 4 insurance invoices).
+CREATE TABLE dbo.istPaymentModeGroup (
+    paymodegroup_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    paymodegroup_paygroup_UniId int,
+    paymodegroup_paymode_UniId int
+)
+GO
+INSERT INTO istPaymentModeGroup (paymodegroup_paygroup_UniId, paymodegroup_paymode_UniId) SELECT 1, paymode_UniId FROM istPaymentMode
+INSERT INTO istPaymentModeGroup (paymodegroup_paygroup_UniId, paymodegroup_paymode_UniId) SELECT 2, paymode_UniId FROM istPaymentMode
+INSERT INTO istPaymentModeGroup (paymodegroup_paygroup_UniId, paymodegroup_paymode_UniId) SELECT 3, paymode_UniId FROM istPaymentMode
+INSERT INTO istPaymentModeGroup (paymodegroup_paygroup_UniId, paymodegroup_paymode_UniId) SELECT 4, paymode_UniId FROM istPaymentMode
 GO

@@ -26,6 +26,7 @@ Public Class daldelorInvoice
     Friend WithEvents inv_paymode_UniId As System.Windows.Forms.ComboBox
     Friend WithEvents c_inv_CommentHeader As System.Windows.Forms.TextBox
     Friend WithEvents n_inv_Price As System.Windows.Forms.TextBox
+    Friend WithEvents PayInBTN As System.Windows.Forms.Button
     Friend WithEvents InvoiceDS1 As Finance.InvoiceDS
     Friend WithEvents InvoiceDA As System.Data.SqlClient.SqlDataAdapter
     Friend WithEvents InvoiceDetailDA As System.Data.SqlClient.SqlDataAdapter
@@ -90,6 +91,7 @@ Public Class daldelorInvoice
         Me.inv_paymode_UniId = New System.Windows.Forms.ComboBox
         Me.c_inv_CommentHeader = New System.Windows.Forms.TextBox
         Me.n_inv_Price = New System.Windows.Forms.TextBox
+        Me.PayInBTN = New System.Windows.Forms.Button
         Me.InvoiceDA = New System.Data.SqlClient.SqlDataAdapter
         Me.InvoiceDetailDA = New System.Data.SqlClient.SqlDataAdapter
         CType(Me.InvoiceGrid, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -141,6 +143,9 @@ Public Class daldelorInvoice
         Place(Me.n_inv_Price, "n_inv_Price", 472, 136, 120, "CONTROL")
         Me.n_inv_Price.ReadOnly = True
         Me.n_inv_Price.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Place(Me.PayInBTN, "PayInBTN", 600, 134, 100, "CONTROL")
+        Me.PayInBTN.Text = "Befizetés"
+        Me.PayInBTN.Height = 24
         For Each d As C1.Win.C1Input.C1DateEdit In New C1.Win.C1Input.C1DateEdit() {Me.d_inv_MakeOutDate, Me.d_inv_FulFilmentDate, Me.d_inv_DeadlineDate}
             d.FormatType = C1.Win.C1Input.FormatTypeEnum.ShortDate
         Next
@@ -264,6 +269,13 @@ Public Class daldelorInvoice
         ParentTableCM.Current("inv_FulFilmentDate") = Today
         ParentTableCM.Current("inv_DeadlineDate") = Today.AddDays(8)
         ParentTableCM.Current("inv_curr_UniId") = 1
+        ' A foreign invoice is in the first currency other than HUF, as its list shows those only.
+        If CInt(_InvoiceType) Mod 2 = 1 Then
+            For Each r As DataRow In InvoiceDS1.istCurrency.Select("curr_UniId <> 1", "curr_UniId")
+                ParentTableCM.Current("inv_curr_UniId") = r("curr_UniId")
+                Exit For
+            Next
+        End If
         ParentTableCM.Current("inv_paymode_UniId") = 1
         ParentTableCM.Current("inv_Price") = 0
         ParentTableCM.Current("inv_office_UniId") = CType(MdiParent, Object).OfficeTechID_Client
@@ -328,6 +340,24 @@ Public Class daldelorInvoice
         ParentTableCM.Current("inv_Price") = Total
     End Sub
 
+    ''' <summary>The payment of the saved invoice by a cash receipt (FinanceTool2Invoice).</summary>
+    Private Sub PayInBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PayInBTN.Click
+        If ParentTableCM Is Nothing OrElse ParentTableCM.Count = 0 OrElse CInt(ParentTableCM.Current("inv_UniId")) <= 0 Then Exit Sub
+        Dim frm As New FinanceTool2Invoice(New CaltaVik.InvoiceClass(CInt(ParentTableCM.Current("inv_UniId")), Connection))
+        frm.AfterPayed = New FinanceTool2.AfterPayedDelegate(AddressOf AfterPayed)
+        CType(MdiParent, Object).FormBirth(frm, Me)
+    End Sub
+
+    Private Sub AfterPayed(ByVal cashrec_uniid As Integer, ByVal inv_uniid As Integer, ByVal CurrencyRate As Decimal, ByVal PaymentDate As System.DateTime)
+        Dim Cmd As New SqlCommand("UPDATE istInvoice SET inv_PaymentDate = @PaymentDate WHERE inv_UniId = @inv_UniId", New SqlConnection(Globals.ConnectionString))
+        Cmd.Parameters.Add("@PaymentDate", SqlDbType.DateTime).Value = PaymentDate
+        Cmd.Parameters.Add("@inv_UniId", SqlDbType.Int).Value = ParentTableCM.Current("inv_UniId")
+        Cmd.Connection.Open()
+        Cmd.ExecuteNonQuery()
+        Cmd.Connection.Close()
+        Reload_ParentTable()
+    End Sub
+
     ''' <summary>
     ''' Prints (or exports, with the argument's button) the current invoice on Szamla.rpt and marks
     ''' it printed. Also called by daldelorGenerateInvoice for each generated invoice; Nothing prints
@@ -336,6 +366,9 @@ Public Class daldelorInvoice
     Public Sub daldelorInvoice__Print(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.PrintEventArg) Handles MyBase._Print
         If ParentTableCM Is Nothing OrElse ParentTableCM.Count = 0 Then Exit Sub
         Dim inv_UniId As Integer = CInt(ParentTableCM.Current("inv_UniId"))
+        ' The invoice's VAT summary goes on the print beside its items.
+        InvoiceDS1.istInvoiceVAT.Clear()
+        Globals.ExecuteReader("SELECT * FROM istInvoiceVAT WHERE invvat_inv_UniId = " & inv_UniId.ToString, Connection, InvoiceDS1.istInvoiceVAT)
         Dim PV As New daldelorPrintView("Szamla.rpt", InvoiceDS1, "{istInvoice.inv_UniId} = " & inv_UniId.ToString, New String() {}, New String() {}, _
             "UPDATE istInvoice SET inv_Printed = 1, inv_PrintCount = ISNULL(inv_PrintCount, 0) + 1 WHERE inv_UniId = " & inv_UniId.ToString, inv_UniId)
         If IsNothing(e) Then

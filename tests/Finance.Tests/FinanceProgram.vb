@@ -64,7 +64,7 @@ Namespace Global.Finance.Tests
                     If f.GetType.Name = "ErrorForm" Then
                         CType(f.Controls.Find("OkButton", True)(0), Button).PerformClick()
                     Else
-                        f.DialogResult = DialogResult.OK
+                        f.DialogResult = DialogResult.Yes
                     End If
                     Exit For
                 End If
@@ -80,6 +80,14 @@ Namespace Global.Finance.Tests
             Main.FormBirth(Screen, Nothing)
             Application.DoEvents()
             Return Screen
+        End Function
+
+        ''' <summary>The open screen of type T, as the last action opened it.</summary>
+        Public Function Child(Of T As Form)() As T
+            For Each f As Form In Main.MdiChildren
+                If TypeOf f Is T Then Return CType(f, T)
+            Next
+            Return Nothing
         End Function
 
         Public Shared Sub Press(ByVal Screen As CaltaVik.DataForm, ByVal Button As NavigatorButtons)

@@ -34,16 +34,51 @@ Namespace Global.Finance.Tests
             r.EndEdit()
         End Sub
 
+        ''' <summary>Issue 11: both items of the invoice reach the database through the screen's SqlCommandBuilder.</summary>
         <Fact>
-        Public Sub InvoiceWithTwoItemsIsSavedWithItsVAT()
+        Public Sub InvoiceOfEachKindIsSavedWithTwoItemsAndItsVAT()
+            Dim Prefixes() As String = {"VB", "VK", "EB", "EK", "DB", "DK", "TB", "TK"}
+            For Kind As Integer = 0 To 7
+                Dim Screen As Finance.daldelorInvoice = NewInvoice(CType(Kind, CaltaVik.Enums.InvoiceType))
+                Dim id As Integer = CInt(Screen.ParentTableCM.Current("inv_UniId"))
+                Assert.True(id > 0, Prefixes(Kind))
+                Assert.StartsWith(Prefixes(Kind), CStr(P.Scalar("SELECT inv_Number FROM istInvoice WHERE inv_UniId = " & id)))
+                Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoiceDetail WHERE invdet_inv_UniId = " & id)))
+                Assert.Equal(3370D, CDec(P.Scalar("SELECT inv_Price FROM istInvoice WHERE inv_UniId = " & id)))
+                Assert.Equal(270D, CDec(P.Scalar("SELECT invvat_VATPrice FROM istInvoiceVAT WHERE invvat_vat_UniId = 1 AND invvat_inv_UniId = " & id)))
+                Assert.Equal(100D, CDec(P.Scalar("SELECT invvat_VATPrice FROM istInvoiceVAT WHERE invvat_vat_UniId = 2 AND invvat_inv_UniId = " & id)))
+            Next
+        End Sub
+
+        <Fact>
+        Public Sub InvoiceIsShownPaidByACashReceiptAndCancelled()
             Dim Screen As Finance.daldelorInvoice = NewInvoice(CaltaVik.Enums.InvoiceType.InlandCustomer)
             Dim id As Integer = CInt(Screen.ParentTableCM.Current("inv_UniId"))
 
-            Assert.True(id > 0)
-            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoiceDetail WHERE invdet_inv_UniId = " & id)))
-            Assert.Equal(3370D, CDec(P.Scalar("SELECT inv_Price FROM istInvoice WHERE inv_UniId = " & id)))
-            Assert.Equal(270D, CDec(P.Scalar("SELECT invvat_VATPrice FROM istInvoiceVAT WHERE invvat_vat_UniId = 1 AND invvat_inv_UniId = " & id)))
-            Assert.Equal(100D, CDec(P.Scalar("SELECT invvat_VATPrice FROM istInvoiceVAT WHERE invvat_vat_UniId = 2 AND invvat_inv_UniId = " & id)))
+            Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
+            Application.DoEvents()
+            Assert.NotNull(P.Child(Of CaltaVik.daldelorPrintView)())
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoiceVAT WHERE invvat_inv_UniId = " & id)))
+
+            P.Child(Of CaltaVik.daldelorPrintView)().Close()
+            Application.DoEvents()
+            CType(FinanceProgram.Member(Screen, "PayInBTN"), Button).PerformClick()
+            Application.DoEvents()
+            Dim Pay As Finance.FinanceTool2Invoice = P.Child(Of Finance.FinanceTool2Invoice)()
+            CType(FinanceProgram.Member(Pay, "CashReceiptBTN"), Button).PerformClick()
+            Application.DoEvents()
+            Assert.Equal(3370D, CDec(P.Scalar("SELECT SUM(cashrec_PriceSum) FROM istCashReceipt WHERE cashrec_inv_UniId = " & id)))
+            Assert.False(IsDBNull(P.Scalar("SELECT inv_PaymentDate FROM istInvoice WHERE inv_UniId = " & id)))
+
+            For Each f As Form In P.Main.MdiChildren
+                Console.WriteLine("child " & f.GetType.Name & f.Visible)
+            Next
+            Screen.ParentTableCM.Position = Screen.ParentView.Find(CObj(id))
+            FinanceProgram.Press(Screen, NavigatorButtons.DeleteBTN)
+            Dim Storno As Object = P.Scalar("SELECT inv_UniId FROM istInvoice WHERE inv_inv_UniId_Storno = " & id)
+            Assert.Equal(CInt(Storno), CInt(P.Scalar("SELECT inv_inv_UniId_Storno FROM istInvoice WHERE inv_UniId = " & id)))
+            Assert.Equal(-3370D, CDec(P.Scalar("SELECT inv_Price FROM istInvoice WHERE inv_UniId = " & CInt(Storno))))
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoiceDetail WHERE invdet_GrossPrice < 0 AND invdet_inv_UniId = " & CInt(Storno))))
         End Sub
 
     End Class
