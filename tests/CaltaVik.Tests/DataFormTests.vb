@@ -167,6 +167,23 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(DataRowState.Unchanged, CType(Screen.ParentTableCM.Current, DataRowView).Row.RowState)
         End Sub
 
+        ' 12.2: a rename that the list's sort moves writes into its own record only.
+        <Fact>
+        Public Sub RenameSavesOnlyItsOwnRecord()
+            Open()
+            Press(NavigatorEventTypes.Move, NavigatorButtons.BottomBTN)
+            Press(NavigatorEventTypes.Move, NavigatorButtons.TopBTN)
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+            Screen.tokentype_Name.Text = "Omega"
+            Screen.tokentype_Invoice.Checked = False
+            Screen.ValidateChildren()
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istTokenType WHERE tokentype_Name = 'Omega' AND tokentype_Invoice = 0")))
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istTokenType WHERE tokentype_Name = N'Béta utalvány'")))
+            Assert.Equal("Omega", CurrentName())
+        End Sub
+
         <Fact>
         Public Sub FailedSaveRollsBackAndKeepsTheRecordInEdit()
             Main = New CaltaVik.MainForm()
@@ -207,6 +224,20 @@ Namespace Global.CaltaVik.Tests
             Application.DoEvents()
             Assert.Null(Screen.SearchResultFrm)
             Assert.Equal(FormTypes.DataFrom, Screen.FormType)
+        End Sub
+
+        ' 12.4: a hit picked in the result list moves the screen to its record.
+        <Fact>
+        Public Sub PickedSearchHitIsShown()
+            Open()
+            Screen.InitSearch(New String() {"ID", "Név"}, New String() {"tokentype_UniId", "tokentype_Name"}, New Short() {0, 200})
+            Press(NavigatorEventTypes.Search, NavigatorButtons.SearchBTN)
+            Press(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN)
+            Dim Grid As DataGrid = CType(Screen.SearchResultFrm.Controls.Find("SearchResultGrid", True)(0), DataGrid)
+            ' The list shows the hits by name: Alfa, then Béta.
+            Grid.CurrentCell = New DataGridCell(1, 1)
+            Application.DoEvents()
+            Assert.Equal("Béta utalvány", CurrentName())
         End Sub
 
         <Fact>
