@@ -197,7 +197,7 @@ AS
 SELECT istPassengerRequiredField.passreqfield_UniId, istPassengerRequiredField.passreqfield_SysActive, istPassengerRequiredField.passreqfield_Name, istPassengerRequiredField.passreqfield_Value
 FROM istPassengerRequiredField
 WHERE istPassengerRequiredField.passreqfield_SysActive = 1
-ORDER BY passreqfield_Name
+ORDER BY passreqfield_UniId
 GO
 
 CREATE PROCEDURE dbo.istPassengerRequiredFieldSP_Insert
@@ -259,7 +259,7 @@ AS
 SELECT istClientRequiredField.clientreqfield_UniId, istClientRequiredField.clientreqfield_SysActive, istClientRequiredField.clientreqfield_Name, istClientRequiredField.clientreqfield_Value
 FROM istClientRequiredField
 WHERE istClientRequiredField.clientreqfield_SysActive = 1
-ORDER BY clientreqfield_Name
+ORDER BY clientreqfield_UniId
 GO
 
 CREATE PROCEDURE dbo.istClientRequiredFieldSP_Insert
@@ -2707,8 +2707,10 @@ CREATE TABLE dbo.istServiceType (
     servtype_Supply bit NOT NULL DEFAULT (0),
     servtype_Transport bit NOT NULL DEFAULT (0),
     servtype_HeadCount bit NOT NULL DEFAULT (0),
+    servtype_StornoInsurance bit NOT NULL DEFAULT (0),
     servtype_Invoiceable bit NOT NULL DEFAULT (0),
-    servtype_StornoInsurance bit NOT NULL DEFAULT (0)
+    servtype_Order int NOT NULL DEFAULT (0),
+    servtype_ForeignName nvarchar(50)
 )
 GO
 
@@ -3019,3 +3021,683 @@ INSERT INTO istTransportDirection (transdirection_Name) VALUES ('Oda')
 INSERT INTO istTransportDirection (transdirection_Name) VALUES ('Vissza')
 INSERT INTO istTransportDirection (transdirection_Name) VALUES ('Oda-vissza')
 GO
+
+-- Reference data the master-data screens list and pick from (issue: nothing could be chosen): catalog,
+-- transport, bus, accommodation, room and attribute types, the geography with airports and airlines, the
+-- required passenger and partner fields in the order the passenger and partner screens check them by
+-- position (daldelorPassenger.3.vb:139, daldelorClient.5.vb:210) and the position-number parts the
+-- reservation search builds the number from (daldelorReservationSearch.4.vb:366).
+INSERT INTO istCatalogType (cattype_Name) VALUES ('Nyári')
+INSERT INTO istCatalogType (cattype_Name) VALUES ('Téli')
+INSERT INTO istCatalogType (cattype_Name) VALUES ('Egész éves')
+INSERT INTO istTransportType (transtype_Name, transtype_Severally) VALUES ('Autóbusz', 0)
+INSERT INTO istTransportType (transtype_Name, transtype_Severally) VALUES ('Repülőgép', 1)
+INSERT INTO istTransportType (transtype_Name, transtype_Severally) VALUES ('Vonat', 0)
+INSERT INTO istBusType (bustype_Name, bustype_MaxSpace, bustype_UpperDeck, bustype_Rows, bustype_Cols) VALUES ('49 személyes autóbusz', 49, 0, 13, 4)
+INSERT INTO istAccomType (acctype_Name) VALUES ('Szálloda')
+INSERT INTO istAccomType (acctype_Name) VALUES ('Apartman')
+INSERT INTO istAccomType (acctype_Name) VALUES ('Panzió')
+INSERT INTO istAccomCategory (acccat_Name) VALUES ('2*')
+INSERT INTO istAccomCategory (acccat_Name) VALUES ('3*')
+INSERT INTO istAccomCategory (acccat_Name) VALUES ('4*')
+INSERT INTO istAccomCategory (acccat_Name) VALUES ('5*')
+INSERT INTO istRoomType (roomtype_Name, roomtype_Code, roomtype_Bed) VALUES ('Egyágyas szoba', 'SGL', 1)
+INSERT INTO istRoomType (roomtype_Name, roomtype_Code, roomtype_Bed) VALUES ('Kétágyas szoba', 'DBL', 2)
+INSERT INTO istRoomType (roomtype_Name, roomtype_Code, roomtype_Bed) VALUES ('Háromágyas szoba', 'TRP', 3)
+INSERT INTO istAccomAttributeType (accomattype_Name) VALUES ('Medence')
+INSERT INTO istAccomAttributeType (accomattype_Name) VALUES ('Légkondicionálás')
+INSERT INTO istAccomAttributeType (accomattype_Name) VALUES ('Tengerparti')
+INSERT INTO istContinent (cont_Name) VALUES ('Európa')
+INSERT INTO istContinent (cont_Name) VALUES ('Ázsia')
+INSERT INTO istContinent (cont_Name) VALUES ('Afrika')
+INSERT INTO istContinent (cont_Name) VALUES ('Amerika')
+INSERT INTO istContinent (cont_Name) VALUES ('Ausztrália')
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Magyarország', 1, 1, '36', 1, 'HU', 1)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Ausztria', 1, 1, '43', 0, 'AT', 2)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Horvátország', 1, 1, '385', 0, 'HR', 2)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Olaszország', 1, 1, '39', 0, 'IT', 2)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Görögország', 1, 1, '30', 0, 'GR', 2)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Törökország', 2, 0, '90', 0, 'TR', 3)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Egyiptom', 3, 0, '20', 0, 'EG', 3)
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Közép-Magyarország', 1, 'KM')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Balaton', 1, 'BAL')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Bécs és környéke', 2, 'W')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Dalmácia', 3, 'DAL')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Toszkána', 4, 'TOS')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Kréta', 5, 'KRE')
+INSERT INTO istCountyHUN (countyhun_Name) VALUES ('Budapest')
+INSERT INTO istCountyHUN (countyhun_Name) VALUES ('Somogy')
+INSERT INTO istCountyHUN (countyhun_Name) VALUES ('Hajdú-Bihar')
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Budapest', 1, 'BUD', '1051', 1, 1)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Siófok', 1, NULL, '8600', 2, 2)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Debrecen', 1, 'DEB', '4024', 3, NULL)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Bécs', 0, 'VIE', NULL, NULL, 3)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Split', 0, 'SPU', NULL, NULL, 4)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Firenze', 0, 'FLR', NULL, NULL, 5)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Heraklion', 0, 'HER', NULL, NULL, 6)
+INSERT INTO istAirport (airport_city_UniId, airport_Name, airport_Code, airport_Important) VALUES (1, 'Budapest Liszt Ferenc', 'BUD', 1)
+INSERT INTO istAirport (airport_city_UniId, airport_Name, airport_Code, airport_Important) VALUES (4, 'Wien-Schwechat', 'VIE', 1)
+INSERT INTO istAirport (airport_city_UniId, airport_Name, airport_Code, airport_Important) VALUES (5, 'Split', 'SPU', 0)
+INSERT INTO istAirport (airport_city_UniId, airport_Name, airport_Code, airport_Important) VALUES (7, 'Heraklion', 'HER', 0)
+INSERT INTO istAirline (airline_Name, airline_BSPCode, airline_QUALARACode, airline_Important) VALUES ('Wizz Air', 'W6', 'W6', 1)
+INSERT INTO istAirline (airline_Name, airline_BSPCode, airline_QUALARACode, airline_Important) VALUES ('Ryanair', 'FR', 'FR', 1)
+INSERT INTO istAirline (airline_Name, airline_BSPCode, airline_QUALARACode, airline_Important) VALUES ('Lufthansa', '220', 'LH', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Név', 1)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Születési dátum', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Nem', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Anyja neve', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Igazolvány száma', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Igazolvány kelte és lejárata', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Média', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Lakcím', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Állandó lakcím', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Számlázási cím', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Postacím', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Otthoni telefon', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Munkahelyi telefon', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Mobiltelefon', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Fax', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Név', 1)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Kapcsolattartó neve', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Kapcsolattartó telefonszáma', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Székhely', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Postacím', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Számlázási cím', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Telefon', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Fax', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Mobiltelefon', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('E-mail', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Honlap', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Bankszámlaszám', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Adószám', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Megjegyzés', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Légitársaság kódja', 0)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Szervező', 1, 1)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Katalógus', 1, 2)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Program', 1, 3)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Utazás kezdete', 1, 4)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Utazás vége', 0, 5)
+GO
+
+-- One-off bus tickets (daldelorUniqueTicket): one per reservation, made the first time the list shows the
+-- reservation (the screen adds none); @need_filter = 1 (opened from the menu) lists the trips not yet over.
+IF OBJECT_ID('dbo.istUniqueTicket') IS NULL
+CREATE TABLE dbo.istUniqueTicket (
+    uniticket_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    uniticket_SysActive bit NOT NULL DEFAULT (1),
+    uniticket_res_TechId int,
+    uniticket_Destination nvarchar(50),
+    uniticket_leave_transstation_UniId int NOT NULL DEFAULT (0),
+    uniticket_LeaveMeetingTime datetime,
+    uniticket_LeaveTime datetime,
+    uniticket_return_transstation_UniId int NOT NULL DEFAULT (0),
+    uniticket_ReturnMeetingTime datetime,
+    uniticket_ReturnTime datetime,
+    uniticket_ReturnDate datetime
+)
+GO
+
+CREATE PROCEDURE dbo.istUniqueTicketSP_Select
+(
+    @need_filter bit = 1
+)
+AS
+INSERT INTO istUniqueTicket (uniticket_res_TechId, uniticket_Destination, uniticket_ReturnDate)
+SELECT res_TechId, LEFT(res_Program, 50), res_DateTo
+FROM istReservation
+WHERE res_SysActive = 1 AND res_resstat_UniId <> 6
+    AND res_TechId NOT IN (SELECT uniticket_res_TechId FROM istUniqueTicket);
+SELECT istUniqueTicket.uniticket_UniId, istUniqueTicket.uniticket_res_TechId, istReservation.res_PositionNumber AS uniticket_PositionNumber,
+    istUniqueTicket.uniticket_Destination, CONVERT(nvarchar(10), istReservation.res_DateFrom, 102) AS uniticket_Departure,
+    CONVERT(nvarchar(10), istReservation.res_DateTo, 102) AS uniticket_Arrival,
+    LeaveCity.city_Name + ISNULL(', ' + NULLIF(Leave.transstation_Name, ''), '') AS uniticket_LeavePoint, istUniqueTicket.uniticket_leave_transstation_UniId,
+    istUniqueTicket.uniticket_LeaveMeetingTime, istUniqueTicket.uniticket_LeaveTime,
+    ReturnCity.city_Name + ISNULL(', ' + NULLIF(Back.transstation_Name, ''), '') AS uniticket_ReturnPoint, istUniqueTicket.uniticket_return_transstation_UniId,
+    istUniqueTicket.uniticket_ReturnMeetingTime, istUniqueTicket.uniticket_ReturnTime, istUniqueTicket.uniticket_ReturnDate,
+    istReservation.res_Adult AS uniticket_Adult, istReservation.res_Child AS uniticket_Child, istReservation.res_Infant AS uniticket_Infant
+FROM istUniqueTicket INNER JOIN istReservation ON istUniqueTicket.uniticket_res_TechId = istReservation.res_TechId AND istReservation.res_SysActive = 1
+    LEFT OUTER JOIN istTransportStation Leave ON istUniqueTicket.uniticket_leave_transstation_UniId = Leave.transstation_UniId
+    LEFT OUTER JOIN istCity LeaveCity ON Leave.transstation_city_UniId = LeaveCity.city_UniId
+    LEFT OUTER JOIN istTransportStation Back ON istUniqueTicket.uniticket_return_transstation_UniId = Back.transstation_UniId
+    LEFT OUTER JOIN istCity ReturnCity ON Back.transstation_city_UniId = ReturnCity.city_UniId
+WHERE istUniqueTicket.uniticket_SysActive = 1 AND (ISNULL(@need_filter, 1) = 0 OR istReservation.res_DateTo >= CAST(CONVERT(nvarchar(10), GETDATE(), 102) AS datetime))
+ORDER BY istUniqueTicket.uniticket_res_TechId
+GO
+
+CREATE PROCEDURE dbo.istUniqueTicketSP_Update
+(
+    @uniticket_res_TechId int = NULL,
+    @uniticket_leave_transstation_UniId int = NULL,
+    @uniticket_LeaveMeetingTime datetime = NULL,
+    @uniticket_LeaveTime datetime = NULL,
+    @uniticket_return_transstation_UniId int = NULL,
+    @uniticket_ReturnMeetingTime datetime = NULL,
+    @uniticket_ReturnTime datetime = NULL,
+    @uniticket_Destination nvarchar(50) = NULL,
+    @Original_uniticket_UniId int,
+    @uniticket_UniId int = NULL,
+    @uniticket_ReturnDate datetime = NULL
+)
+AS
+UPDATE istUniqueTicket
+SET uniticket_res_TechId = @uniticket_res_TechId,
+    uniticket_leave_transstation_UniId = ISNULL(@uniticket_leave_transstation_UniId, 0),
+    uniticket_LeaveMeetingTime = @uniticket_LeaveMeetingTime,
+    uniticket_LeaveTime = @uniticket_LeaveTime,
+    uniticket_return_transstation_UniId = ISNULL(@uniticket_return_transstation_UniId, 0),
+    uniticket_ReturnMeetingTime = @uniticket_ReturnMeetingTime,
+    uniticket_ReturnTime = @uniticket_ReturnTime,
+    uniticket_Destination = @uniticket_Destination,
+    uniticket_ReturnDate = @uniticket_ReturnDate
+WHERE (uniticket_UniId = @Original_uniticket_UniId)
+GO
+
+CREATE PROCEDURE dbo.istUniqueTicketSP_Delete
+(
+    @Original_uniticket_UniId int
+)
+AS
+UPDATE istUniqueTicket SET uniticket_SysActive = 0 WHERE (uniticket_UniId = @Original_uniticket_UniId)
+GO
+
+-- Low-cost flight bookings (daldelorFapadTicket): the booking with its booker and invoice data, fares,
+-- passengers and segments.
+IF OBJECT_ID('dbo.istFapadTicket') IS NULL
+CREATE TABLE dbo.istFapadTicket (
+    fp_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    fp_SysActive bit NOT NULL DEFAULT (1),
+    fp_paymode_UniId int,
+    fp_TrId nvarchar(30),
+    fp_Auth nvarchar(20),
+    fp_Approve nvarchar(20),
+    fp_airline_UniId int,
+    fp_BookDate datetime,
+    fp_curr_UniId int,
+    fp_GTotal money,
+    fp_TAX money,
+    fp_ServiceFee money,
+    fp_ForeignGTotal money,
+    fp_curr_UniId_Foreign int,
+    fp_Route nvarchar(200),
+    fp_Comment nvarchar(1000),
+    fp_Segments int,
+    fp_ImportDate datetime,
+    fp_NotInvoice bit,
+    fp_RecordLocator nvarchar(20),
+    fp_Reference nvarchar(20),
+    fp_LCC nvarchar(20),
+    fp_Way bit,
+    fp_LTkDay datetime,
+    fp_office_TechId int,
+    fp_ElectronicTicket bit,
+    fp_BookerName nvarchar(50),
+    fp_BookerZip nvarchar(10),
+    fp_BookerCity nvarchar(30),
+    fp_BookerAddress nvarchar(50),
+    fp_BookerPhone nvarchar(20),
+    fp_BookerCell nvarchar(20),
+    fp_BookerFax nvarchar(20),
+    fp_BookerEmail nvarchar(30),
+    fp_InvoiceName nvarchar(50),
+    fp_InvoiceZip nvarchar(10),
+    fp_InvoiceCity nvarchar(30),
+    fp_InvoiceAddress nvarchar(50),
+    fp_InvoicePhone nvarchar(20),
+    fp_InvoiceCell nvarchar(20),
+    fp_InvoiceFax nvarchar(20),
+    fp_InvoiceBill bit
+)
+GO
+
+-- The booking list (isvFapadTicket): a booking with its customer invoice (inv_UniId 0: not invoiced yet,
+-- which the list shows unless 'Számlázottakat is' is ticked) and its supplier invoice (not a storno one).
+ALTER TABLE dbo.istInvoiceDetail ADD invdet_fp_UniId int NOT NULL DEFAULT (0)
+GO
+
+CREATE VIEW dbo.isvFapadTicket
+AS
+SELECT istFapadTicket.fp_UniId, istFapadTicket.fp_SysActive, istFapadTicket.fp_paymode_UniId, istFapadTicket.fp_TrId, istFapadTicket.fp_Auth, istFapadTicket.fp_Approve, istFapadTicket.fp_airline_UniId, istFapadTicket.fp_BookDate, istFapadTicket.fp_curr_UniId, istFapadTicket.fp_GTotal, istFapadTicket.fp_TAX, istFapadTicket.fp_ServiceFee, istFapadTicket.fp_ForeignGTotal, istFapadTicket.fp_curr_UniId_Foreign, istFapadTicket.fp_Route, istFapadTicket.fp_Comment, istFapadTicket.fp_Segments, istFapadTicket.fp_ImportDate, istFapadTicket.fp_NotInvoice, istFapadTicket.fp_RecordLocator, istFapadTicket.fp_Reference, istFapadTicket.fp_LCC, istFapadTicket.fp_Way, istFapadTicket.fp_LTkDay, istFapadTicket.fp_office_TechId, istFapadTicket.fp_ElectronicTicket, istFapadTicket.fp_BookerName, istFapadTicket.fp_BookerZip, istFapadTicket.fp_BookerCity, istFapadTicket.fp_BookerAddress, istFapadTicket.fp_BookerPhone, istFapadTicket.fp_BookerCell, istFapadTicket.fp_BookerFax, istFapadTicket.fp_BookerEmail, istFapadTicket.fp_InvoiceName, istFapadTicket.fp_InvoiceZip, istFapadTicket.fp_InvoiceCity, istFapadTicket.fp_InvoiceAddress, istFapadTicket.fp_InvoicePhone, istFapadTicket.fp_InvoiceCell, istFapadTicket.fp_InvoiceFax, istFapadTicket.fp_InvoiceBill,
+    CAST(0 AS bit) AS selected, ISNULL(istInvoice.inv_UniId, 0) AS inv_UniId, istInvoice.inv_Number, istInvoice.inv_MakeOutDate,
+    ISNULL(istSupplier.supp_UniId, 0) AS supp_UniId, istSupplier.supp_Number, istSupplier.supp_MakeOutDate
+FROM istFapadTicket
+    LEFT OUTER JOIN istInvoice ON istInvoice.inv_UniId = (SELECT MAX(invdet_inv_UniId) FROM istInvoiceDetail WHERE invdet_fp_UniId = istFapadTicket.fp_UniId)
+    LEFT OUTER JOIN istSupplier ON istSupplier.supp_UniId = (SELECT MAX(supp_UniId) FROM istSupplier WHERE supp_fp_UniId = istFapadTicket.fp_UniId AND supp_supp_UniId_Storno = 0)
+WHERE istFapadTicket.fp_SysActive = 1
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSP_Select
+(
+    @InvoicedToo bit = NULL
+)
+AS
+SELECT * FROM isvFapadTicket
+WHERE (ISNULL(@InvoicedToo, 0) = 1 OR inv_UniId = 0)
+ORDER BY fp_BookDate DESC
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSP_Insert
+(
+    @fp_SysActive bit = NULL,
+    @fp_paymode_UniId int = NULL,
+    @fp_TrId nvarchar(30) = NULL,
+    @fp_Auth nvarchar(20) = NULL,
+    @fp_Approve nvarchar(20) = NULL,
+    @fp_airline_UniId int = NULL,
+    @fp_BookDate datetime = NULL,
+    @fp_curr_UniId int = NULL,
+    @fp_GTotal money = NULL,
+    @fp_TAX money = NULL,
+    @fp_ServiceFee money = NULL,
+    @fp_ForeignGTotal money = NULL,
+    @fp_curr_UniId_Foreign int = NULL,
+    @fp_Route nvarchar(200) = NULL,
+    @fp_Comment nvarchar(1000) = NULL,
+    @fp_Segments int = NULL,
+    @fp_ImportDate datetime = NULL,
+    @fp_NotInvoice bit = NULL,
+    @fp_RecordLocator nvarchar(20) = NULL,
+    @fp_Reference nvarchar(20) = NULL,
+    @fp_LCC nvarchar(20) = NULL,
+    @fp_Way bit = NULL,
+    @fp_LTkDay datetime = NULL,
+    @fp_office_TechId int = NULL,
+    @fp_ElectronicTicket bit = NULL,
+    @fp_BookerName nvarchar(50) = NULL,
+    @fp_BookerZip nvarchar(10) = NULL,
+    @fp_BookerCity nvarchar(30) = NULL,
+    @fp_BookerAddress nvarchar(50) = NULL,
+    @fp_BookerPhone nvarchar(20) = NULL,
+    @fp_BookerCell nvarchar(20) = NULL,
+    @fp_BookerFax nvarchar(20) = NULL,
+    @fp_BookerEmail nvarchar(30) = NULL,
+    @fp_InvoiceName nvarchar(50) = NULL,
+    @fp_InvoiceZip nvarchar(10) = NULL,
+    @fp_InvoiceCity nvarchar(30) = NULL,
+    @fp_InvoiceAddress nvarchar(50) = NULL,
+    @fp_InvoicePhone nvarchar(20) = NULL,
+    @fp_InvoiceCell nvarchar(20) = NULL,
+    @fp_InvoiceFax nvarchar(20) = NULL,
+    @fp_InvoiceBill bit = NULL
+)
+AS
+INSERT INTO istFapadTicket (fp_SysActive, fp_paymode_UniId, fp_TrId, fp_Auth, fp_Approve, fp_airline_UniId, fp_BookDate, fp_curr_UniId, fp_GTotal, fp_TAX, fp_ServiceFee, fp_ForeignGTotal, fp_curr_UniId_Foreign, fp_Route, fp_Comment, fp_Segments, fp_ImportDate, fp_NotInvoice, fp_RecordLocator, fp_Reference, fp_LCC, fp_Way, fp_LTkDay, fp_office_TechId, fp_ElectronicTicket, fp_BookerName, fp_BookerZip, fp_BookerCity, fp_BookerAddress, fp_BookerPhone, fp_BookerCell, fp_BookerFax, fp_BookerEmail, fp_InvoiceName, fp_InvoiceZip, fp_InvoiceCity, fp_InvoiceAddress, fp_InvoicePhone, fp_InvoiceCell, fp_InvoiceFax, fp_InvoiceBill)
+VALUES (ISNULL(@fp_SysActive, 1), @fp_paymode_UniId, @fp_TrId, @fp_Auth, @fp_Approve, @fp_airline_UniId, @fp_BookDate, @fp_curr_UniId, @fp_GTotal, @fp_TAX, @fp_ServiceFee, @fp_ForeignGTotal, @fp_curr_UniId_Foreign, @fp_Route, @fp_Comment, @fp_Segments, @fp_ImportDate, @fp_NotInvoice, @fp_RecordLocator, @fp_Reference, @fp_LCC, @fp_Way, @fp_LTkDay, @fp_office_TechId, @fp_ElectronicTicket, @fp_BookerName, @fp_BookerZip, @fp_BookerCity, @fp_BookerAddress, @fp_BookerPhone, @fp_BookerCell, @fp_BookerFax, @fp_BookerEmail, @fp_InvoiceName, @fp_InvoiceZip, @fp_InvoiceCity, @fp_InvoiceAddress, @fp_InvoicePhone, @fp_InvoiceCell, @fp_InvoiceFax, @fp_InvoiceBill);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT * FROM isvFapadTicket WHERE (fp_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSP_Update
+(
+    @fp_SysActive bit = NULL,
+    @fp_paymode_UniId int = NULL,
+    @fp_TrId nvarchar(30) = NULL,
+    @fp_Auth nvarchar(20) = NULL,
+    @fp_Approve nvarchar(20) = NULL,
+    @fp_airline_UniId int = NULL,
+    @fp_BookDate datetime = NULL,
+    @fp_curr_UniId int = NULL,
+    @fp_GTotal money = NULL,
+    @fp_TAX money = NULL,
+    @fp_ServiceFee money = NULL,
+    @fp_ForeignGTotal money = NULL,
+    @fp_curr_UniId_Foreign int = NULL,
+    @fp_Route nvarchar(200) = NULL,
+    @fp_Comment nvarchar(1000) = NULL,
+    @fp_Segments int = NULL,
+    @fp_ImportDate datetime = NULL,
+    @fp_NotInvoice bit = NULL,
+    @fp_RecordLocator nvarchar(20) = NULL,
+    @fp_Reference nvarchar(20) = NULL,
+    @fp_LCC nvarchar(20) = NULL,
+    @fp_Way bit = NULL,
+    @fp_LTkDay datetime = NULL,
+    @fp_office_TechId int = NULL,
+    @fp_ElectronicTicket bit = NULL,
+    @fp_BookerName nvarchar(50) = NULL,
+    @fp_BookerZip nvarchar(10) = NULL,
+    @fp_BookerCity nvarchar(30) = NULL,
+    @fp_BookerAddress nvarchar(50) = NULL,
+    @fp_BookerPhone nvarchar(20) = NULL,
+    @fp_BookerCell nvarchar(20) = NULL,
+    @fp_BookerFax nvarchar(20) = NULL,
+    @fp_BookerEmail nvarchar(30) = NULL,
+    @fp_InvoiceName nvarchar(50) = NULL,
+    @fp_InvoiceZip nvarchar(10) = NULL,
+    @fp_InvoiceCity nvarchar(30) = NULL,
+    @fp_InvoiceAddress nvarchar(50) = NULL,
+    @fp_InvoicePhone nvarchar(20) = NULL,
+    @fp_InvoiceCell nvarchar(20) = NULL,
+    @fp_InvoiceFax nvarchar(20) = NULL,
+    @fp_InvoiceBill bit = NULL,
+    @Original_fp_UniId int = NULL,
+    @fp_UniId int = NULL
+)
+AS
+UPDATE istFapadTicket
+SET fp_SysActive = ISNULL(@fp_SysActive, 1),
+    fp_paymode_UniId = @fp_paymode_UniId,
+    fp_TrId = @fp_TrId,
+    fp_Auth = @fp_Auth,
+    fp_Approve = @fp_Approve,
+    fp_airline_UniId = @fp_airline_UniId,
+    fp_BookDate = @fp_BookDate,
+    fp_curr_UniId = @fp_curr_UniId,
+    fp_GTotal = @fp_GTotal,
+    fp_TAX = @fp_TAX,
+    fp_ServiceFee = @fp_ServiceFee,
+    fp_ForeignGTotal = @fp_ForeignGTotal,
+    fp_curr_UniId_Foreign = @fp_curr_UniId_Foreign,
+    fp_Route = @fp_Route,
+    fp_Comment = @fp_Comment,
+    fp_Segments = @fp_Segments,
+    fp_ImportDate = @fp_ImportDate,
+    fp_NotInvoice = @fp_NotInvoice,
+    fp_RecordLocator = @fp_RecordLocator,
+    fp_Reference = @fp_Reference,
+    fp_LCC = @fp_LCC,
+    fp_Way = @fp_Way,
+    fp_LTkDay = @fp_LTkDay,
+    fp_office_TechId = @fp_office_TechId,
+    fp_ElectronicTicket = @fp_ElectronicTicket,
+    fp_BookerName = @fp_BookerName,
+    fp_BookerZip = @fp_BookerZip,
+    fp_BookerCity = @fp_BookerCity,
+    fp_BookerAddress = @fp_BookerAddress,
+    fp_BookerPhone = @fp_BookerPhone,
+    fp_BookerCell = @fp_BookerCell,
+    fp_BookerFax = @fp_BookerFax,
+    fp_BookerEmail = @fp_BookerEmail,
+    fp_InvoiceName = @fp_InvoiceName,
+    fp_InvoiceZip = @fp_InvoiceZip,
+    fp_InvoiceCity = @fp_InvoiceCity,
+    fp_InvoiceAddress = @fp_InvoiceAddress,
+    fp_InvoicePhone = @fp_InvoicePhone,
+    fp_InvoiceCell = @fp_InvoiceCell,
+    fp_InvoiceFax = @fp_InvoiceFax,
+    fp_InvoiceBill = @fp_InvoiceBill
+WHERE (fp_UniId = @Original_fp_UniId);
+SELECT * FROM isvFapadTicket WHERE (fp_UniId = @Original_fp_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSP_Delete
+(
+    @Original_fp_UniId int
+)
+AS
+UPDATE istFapadTicket SET fp_SysActive = 0 WHERE (fp_UniId = @Original_fp_UniId)
+GO
+
+IF OBJECT_ID('dbo.istFapadTicketFare') IS NULL
+CREATE TABLE dbo.istFapadTicketFare (
+    fpfare_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    fpfare_fp_UniId int,
+    fpfare_Type nvarchar(1),
+    fpfare_Num tinyint,
+    fpfare_BaseFare money,
+    fpfare_DFare money,
+    fpfare_Tax money,
+    fpfare_Total money,
+    fpfare_ServiceFee money
+)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketFareSP_Select
+(
+    @fpfare_fp_UniId int = NULL
+)
+AS
+SELECT istFapadTicketFare.fpfare_UniId, istFapadTicketFare.fpfare_fp_UniId, istFapadTicketFare.fpfare_Type, istFapadTicketFare.fpfare_Num, istFapadTicketFare.fpfare_BaseFare, istFapadTicketFare.fpfare_DFare, istFapadTicketFare.fpfare_Tax, istFapadTicketFare.fpfare_Total, istFapadTicketFare.fpfare_ServiceFee
+FROM istFapadTicketFare
+WHERE (@fpfare_fp_UniId IS NULL OR istFapadTicketFare.fpfare_fp_UniId = @fpfare_fp_UniId)
+ORDER BY fpfare_Num
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketFareSP_Insert
+(
+    @fpfare_fp_UniId int = NULL,
+    @fpfare_Type nvarchar(1) = NULL,
+    @fpfare_Num tinyint = NULL,
+    @fpfare_BaseFare money = NULL,
+    @fpfare_DFare money = NULL,
+    @fpfare_Tax money = NULL,
+    @fpfare_Total money = NULL,
+    @fpfare_ServiceFee money = NULL
+)
+AS
+INSERT INTO istFapadTicketFare (fpfare_fp_UniId, fpfare_Type, fpfare_Num, fpfare_BaseFare, fpfare_DFare, fpfare_Tax, fpfare_Total, fpfare_ServiceFee)
+VALUES (@fpfare_fp_UniId, @fpfare_Type, @fpfare_Num, @fpfare_BaseFare, @fpfare_DFare, @fpfare_Tax, @fpfare_Total, @fpfare_ServiceFee);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istFapadTicketFare.fpfare_UniId, istFapadTicketFare.fpfare_fp_UniId, istFapadTicketFare.fpfare_Type, istFapadTicketFare.fpfare_Num, istFapadTicketFare.fpfare_BaseFare, istFapadTicketFare.fpfare_DFare, istFapadTicketFare.fpfare_Tax, istFapadTicketFare.fpfare_Total, istFapadTicketFare.fpfare_ServiceFee
+FROM istFapadTicketFare
+WHERE (istFapadTicketFare.fpfare_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketFareSP_Update
+(
+    @fpfare_fp_UniId int = NULL,
+    @fpfare_Type nvarchar(1) = NULL,
+    @fpfare_Num tinyint = NULL,
+    @fpfare_BaseFare money = NULL,
+    @fpfare_DFare money = NULL,
+    @fpfare_Tax money = NULL,
+    @fpfare_Total money = NULL,
+    @fpfare_ServiceFee money = NULL,
+    @Original_fpfare_UniId int = NULL,
+    @fpfare_UniId int = NULL
+)
+AS
+UPDATE istFapadTicketFare
+SET fpfare_fp_UniId = @fpfare_fp_UniId,
+    fpfare_Type = @fpfare_Type,
+    fpfare_Num = @fpfare_Num,
+    fpfare_BaseFare = @fpfare_BaseFare,
+    fpfare_DFare = @fpfare_DFare,
+    fpfare_Tax = @fpfare_Tax,
+    fpfare_Total = @fpfare_Total,
+    fpfare_ServiceFee = @fpfare_ServiceFee
+WHERE (fpfare_UniId = @Original_fpfare_UniId);
+SELECT istFapadTicketFare.fpfare_UniId, istFapadTicketFare.fpfare_fp_UniId, istFapadTicketFare.fpfare_Type, istFapadTicketFare.fpfare_Num, istFapadTicketFare.fpfare_BaseFare, istFapadTicketFare.fpfare_DFare, istFapadTicketFare.fpfare_Tax, istFapadTicketFare.fpfare_Total, istFapadTicketFare.fpfare_ServiceFee
+FROM istFapadTicketFare
+WHERE (istFapadTicketFare.fpfare_UniId = @Original_fpfare_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketFareSP_Delete
+(
+    @Original_fpfare_UniId int
+)
+AS
+DELETE FROM istFapadTicketFare WHERE (fpfare_UniId = @Original_fpfare_UniId)
+GO
+
+IF OBJECT_ID('dbo.istFapadTicketPassenger') IS NULL
+CREATE TABLE dbo.istFapadTicketPassenger (
+    fppass_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    fppass_fp_UniId int,
+    fppass_Type nvarchar(1),
+    fppass_mister_UniId int,
+    fppass_Name nvarchar(50),
+    fppass_BirthDate datetime,
+    fppass_PasspNum nvarchar(12),
+    fppass_PasspType nvarchar(10),
+    fppass_PasspValid datetime,
+    fppass_PasspCountry nvarchar(20),
+    fppass_PasspNation nvarchar(20)
+)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketPassengerSP_Select
+(
+    @fppass_fp_UniId int = NULL
+)
+AS
+SELECT istFapadTicketPassenger.fppass_UniId, istFapadTicketPassenger.fppass_fp_UniId, istFapadTicketPassenger.fppass_Type, istFapadTicketPassenger.fppass_mister_UniId, istFapadTicketPassenger.fppass_Name, istFapadTicketPassenger.fppass_BirthDate, istFapadTicketPassenger.fppass_PasspNum, istFapadTicketPassenger.fppass_PasspType, istFapadTicketPassenger.fppass_PasspValid, istFapadTicketPassenger.fppass_PasspCountry, istFapadTicketPassenger.fppass_PasspNation
+FROM istFapadTicketPassenger
+WHERE (@fppass_fp_UniId IS NULL OR istFapadTicketPassenger.fppass_fp_UniId = @fppass_fp_UniId)
+ORDER BY fppass_UniId
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketPassengerSP_Insert
+(
+    @fppass_fp_UniId int = NULL,
+    @fppass_Type nvarchar(1) = NULL,
+    @fppass_mister_UniId int = NULL,
+    @fppass_Name nvarchar(50) = NULL,
+    @fppass_BirthDate datetime = NULL,
+    @fppass_PasspNum nvarchar(12) = NULL,
+    @fppass_PasspType nvarchar(10) = NULL,
+    @fppass_PasspValid datetime = NULL,
+    @fppass_PasspCountry nvarchar(20) = NULL,
+    @fppass_PasspNation nvarchar(20) = NULL
+)
+AS
+INSERT INTO istFapadTicketPassenger (fppass_fp_UniId, fppass_Type, fppass_mister_UniId, fppass_Name, fppass_BirthDate, fppass_PasspNum, fppass_PasspType, fppass_PasspValid, fppass_PasspCountry, fppass_PasspNation)
+VALUES (@fppass_fp_UniId, @fppass_Type, @fppass_mister_UniId, @fppass_Name, @fppass_BirthDate, @fppass_PasspNum, @fppass_PasspType, @fppass_PasspValid, @fppass_PasspCountry, @fppass_PasspNation);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istFapadTicketPassenger.fppass_UniId, istFapadTicketPassenger.fppass_fp_UniId, istFapadTicketPassenger.fppass_Type, istFapadTicketPassenger.fppass_mister_UniId, istFapadTicketPassenger.fppass_Name, istFapadTicketPassenger.fppass_BirthDate, istFapadTicketPassenger.fppass_PasspNum, istFapadTicketPassenger.fppass_PasspType, istFapadTicketPassenger.fppass_PasspValid, istFapadTicketPassenger.fppass_PasspCountry, istFapadTicketPassenger.fppass_PasspNation
+FROM istFapadTicketPassenger
+WHERE (istFapadTicketPassenger.fppass_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketPassengerSP_Update
+(
+    @fppass_fp_UniId int = NULL,
+    @fppass_Type nvarchar(1) = NULL,
+    @fppass_mister_UniId int = NULL,
+    @fppass_Name nvarchar(50) = NULL,
+    @fppass_BirthDate datetime = NULL,
+    @fppass_PasspNum nvarchar(12) = NULL,
+    @fppass_PasspType nvarchar(10) = NULL,
+    @fppass_PasspValid datetime = NULL,
+    @fppass_PasspCountry nvarchar(20) = NULL,
+    @fppass_PasspNation nvarchar(20) = NULL,
+    @Original_fppass_UniId int = NULL,
+    @fppass_UniId int = NULL
+)
+AS
+UPDATE istFapadTicketPassenger
+SET fppass_fp_UniId = @fppass_fp_UniId,
+    fppass_Type = @fppass_Type,
+    fppass_mister_UniId = @fppass_mister_UniId,
+    fppass_Name = @fppass_Name,
+    fppass_BirthDate = @fppass_BirthDate,
+    fppass_PasspNum = @fppass_PasspNum,
+    fppass_PasspType = @fppass_PasspType,
+    fppass_PasspValid = @fppass_PasspValid,
+    fppass_PasspCountry = @fppass_PasspCountry,
+    fppass_PasspNation = @fppass_PasspNation
+WHERE (fppass_UniId = @Original_fppass_UniId);
+SELECT istFapadTicketPassenger.fppass_UniId, istFapadTicketPassenger.fppass_fp_UniId, istFapadTicketPassenger.fppass_Type, istFapadTicketPassenger.fppass_mister_UniId, istFapadTicketPassenger.fppass_Name, istFapadTicketPassenger.fppass_BirthDate, istFapadTicketPassenger.fppass_PasspNum, istFapadTicketPassenger.fppass_PasspType, istFapadTicketPassenger.fppass_PasspValid, istFapadTicketPassenger.fppass_PasspCountry, istFapadTicketPassenger.fppass_PasspNation
+FROM istFapadTicketPassenger
+WHERE (istFapadTicketPassenger.fppass_UniId = @Original_fppass_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketPassengerSP_Delete
+(
+    @Original_fppass_UniId int
+)
+AS
+DELETE FROM istFapadTicketPassenger WHERE (fppass_UniId = @Original_fppass_UniId)
+GO
+
+IF OBJECT_ID('dbo.istFapadTicketSegment') IS NULL
+CREATE TABLE dbo.istFapadTicketSegment (
+    fpseg_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    fpseg_fp_UniId int,
+    fpseg_departureairport_UniId int,
+    fpseg_arrivalairport_UniId int,
+    fpseg_Class nvarchar(1),
+    fpseg_airline_UniId int,
+    fpseg_Date datetime,
+    fpseg_DepartureDate datetime,
+    fpseg_ArrivalDate datetime,
+    fpseg_Stops smallint,
+    fpseg_DepartureTerminal nvarchar(10),
+    fpseg_ArrivalTerminal nvarchar(10),
+    fpseg_Plane nvarchar(20)
+)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSegmentSP_Select
+(
+    @fpseg_fp_UniId int = NULL
+)
+AS
+SELECT istFapadTicketSegment.fpseg_UniId, istFapadTicketSegment.fpseg_fp_UniId, istFapadTicketSegment.fpseg_departureairport_UniId, istFapadTicketSegment.fpseg_arrivalairport_UniId, istFapadTicketSegment.fpseg_Class, istFapadTicketSegment.fpseg_airline_UniId, istFapadTicketSegment.fpseg_Date, istFapadTicketSegment.fpseg_DepartureDate, istFapadTicketSegment.fpseg_ArrivalDate, istFapadTicketSegment.fpseg_Stops, istFapadTicketSegment.fpseg_DepartureTerminal, istFapadTicketSegment.fpseg_ArrivalTerminal, istFapadTicketSegment.fpseg_Plane
+FROM istFapadTicketSegment
+WHERE (@fpseg_fp_UniId IS NULL OR istFapadTicketSegment.fpseg_fp_UniId = @fpseg_fp_UniId)
+ORDER BY fpseg_DepartureDate
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSegmentSP_Insert
+(
+    @fpseg_fp_UniId int = NULL,
+    @fpseg_departureairport_UniId int = NULL,
+    @fpseg_arrivalairport_UniId int = NULL,
+    @fpseg_Class nvarchar(1) = NULL,
+    @fpseg_airline_UniId int = NULL,
+    @fpseg_Date datetime = NULL,
+    @fpseg_DepartureDate datetime = NULL,
+    @fpseg_ArrivalDate datetime = NULL,
+    @fpseg_Stops smallint = NULL,
+    @fpseg_DepartureTerminal nvarchar(10) = NULL,
+    @fpseg_ArrivalTerminal nvarchar(10) = NULL,
+    @fpseg_Plane nvarchar(20) = NULL
+)
+AS
+INSERT INTO istFapadTicketSegment (fpseg_fp_UniId, fpseg_departureairport_UniId, fpseg_arrivalairport_UniId, fpseg_Class, fpseg_airline_UniId, fpseg_Date, fpseg_DepartureDate, fpseg_ArrivalDate, fpseg_Stops, fpseg_DepartureTerminal, fpseg_ArrivalTerminal, fpseg_Plane)
+VALUES (@fpseg_fp_UniId, @fpseg_departureairport_UniId, @fpseg_arrivalairport_UniId, @fpseg_Class, @fpseg_airline_UniId, @fpseg_Date, @fpseg_DepartureDate, @fpseg_ArrivalDate, @fpseg_Stops, @fpseg_DepartureTerminal, @fpseg_ArrivalTerminal, @fpseg_Plane);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istFapadTicketSegment.fpseg_UniId, istFapadTicketSegment.fpseg_fp_UniId, istFapadTicketSegment.fpseg_departureairport_UniId, istFapadTicketSegment.fpseg_arrivalairport_UniId, istFapadTicketSegment.fpseg_Class, istFapadTicketSegment.fpseg_airline_UniId, istFapadTicketSegment.fpseg_Date, istFapadTicketSegment.fpseg_DepartureDate, istFapadTicketSegment.fpseg_ArrivalDate, istFapadTicketSegment.fpseg_Stops, istFapadTicketSegment.fpseg_DepartureTerminal, istFapadTicketSegment.fpseg_ArrivalTerminal, istFapadTicketSegment.fpseg_Plane
+FROM istFapadTicketSegment
+WHERE (istFapadTicketSegment.fpseg_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSegmentSP_Update
+(
+    @fpseg_fp_UniId int = NULL,
+    @fpseg_departureairport_UniId int = NULL,
+    @fpseg_arrivalairport_UniId int = NULL,
+    @fpseg_Class nvarchar(1) = NULL,
+    @fpseg_airline_UniId int = NULL,
+    @fpseg_Date datetime = NULL,
+    @fpseg_DepartureDate datetime = NULL,
+    @fpseg_ArrivalDate datetime = NULL,
+    @fpseg_Stops smallint = NULL,
+    @fpseg_DepartureTerminal nvarchar(10) = NULL,
+    @fpseg_ArrivalTerminal nvarchar(10) = NULL,
+    @Original_fpseg_UniId int = NULL,
+    @fpseg_UniId int = NULL,
+    @fpseg_Plane nvarchar(20) = NULL
+)
+AS
+UPDATE istFapadTicketSegment
+SET fpseg_fp_UniId = @fpseg_fp_UniId,
+    fpseg_departureairport_UniId = @fpseg_departureairport_UniId,
+    fpseg_arrivalairport_UniId = @fpseg_arrivalairport_UniId,
+    fpseg_Class = @fpseg_Class,
+    fpseg_airline_UniId = @fpseg_airline_UniId,
+    fpseg_Date = @fpseg_Date,
+    fpseg_DepartureDate = @fpseg_DepartureDate,
+    fpseg_ArrivalDate = @fpseg_ArrivalDate,
+    fpseg_Stops = @fpseg_Stops,
+    fpseg_DepartureTerminal = @fpseg_DepartureTerminal,
+    fpseg_ArrivalTerminal = @fpseg_ArrivalTerminal,
+    fpseg_Plane = @fpseg_Plane
+WHERE (fpseg_UniId = @Original_fpseg_UniId);
+SELECT istFapadTicketSegment.fpseg_UniId, istFapadTicketSegment.fpseg_fp_UniId, istFapadTicketSegment.fpseg_departureairport_UniId, istFapadTicketSegment.fpseg_arrivalairport_UniId, istFapadTicketSegment.fpseg_Class, istFapadTicketSegment.fpseg_airline_UniId, istFapadTicketSegment.fpseg_Date, istFapadTicketSegment.fpseg_DepartureDate, istFapadTicketSegment.fpseg_ArrivalDate, istFapadTicketSegment.fpseg_Stops, istFapadTicketSegment.fpseg_DepartureTerminal, istFapadTicketSegment.fpseg_ArrivalTerminal, istFapadTicketSegment.fpseg_Plane
+FROM istFapadTicketSegment
+WHERE (istFapadTicketSegment.fpseg_UniId = @Original_fpseg_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSegmentSP_Delete
+(
+    @Original_fpseg_UniId int
+)
+AS
+DELETE FROM istFapadTicketSegment WHERE (fpseg_UniId = @Original_fpseg_UniId)
+GO
+

@@ -548,15 +548,16 @@ Public Class DataForm
     End Sub
 
     ''' <summary>
-    ''' Asks with the handler's text, then deletes the row, or writes it back as it stands for a
-    ''' logical delete (OperationTypes.Update), in a transaction.
+    ''' Asks with the handler's text (a handler that gives none has asked itself), then deletes the
+    ''' row, or writes it back as it stands for a logical delete (OperationTypes.Update), in a transaction.
     ''' </summary>
     Private Sub DoDelete()
         If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 Then Exit Sub
-        Dim e As New EventArgs.DeleteEventArg(False, "Biztosan törli a kiválasztott rekordot?")
+        Const Question As String = "Biztosan törli a kiválasztott rekordot?"
+        Dim e As New EventArgs.DeleteEventArg(False, Question)
         RaiseEvent _Delete(Me, e)
         If e.Cancel Then Exit Sub
-        If MsgBox(e.ConfirmMessage, MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, Text) <> MsgBoxResult.Yes Then
+        If (IsNothing(_DeleteEvent) OrElse e.ConfirmMessage <> Question) AndAlso MsgBox(e.ConfirmMessage, MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, Text) <> MsgBoxResult.Yes Then
             ParentTableCM.CancelCurrentEdit()
             ParentView.Table.RejectChanges()
             ParentTableCM.Refresh()
@@ -719,6 +720,10 @@ Public Class DataForm
                 QuietPosition = True
                 ParentTableCM.Position = i
                 QuietPosition = False
+                ' The lookups that the setup filled after the records show the record's values.
+                For Each b As Binding In ParentTableCM.Bindings
+                    b.ReadValue()
+                Next
                 LoadChildren()
             End If
             FormState = BrowseOrNoData()
@@ -843,6 +848,8 @@ Public Class DataForm
     ''' <summary>A move by a bound list or by code also counts as a change of record.</summary>
     Private Sub ParentTableCM_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         If Loaded AndAlso Not QuietPosition AndAlso (_FormState = Enums.FormStates.Browse Or _FormState = Enums.FormStates.NoData) Then
+            ' Mono's CurrencyManager reports a change on every Refresh too: the same record is no move.
+            If ParentTableCM.Position >= 0 AndAlso ParentTableCM.Position < ParentTableCM.Count AndAlso CType(ParentTableCM.Current, DataRowView).Row Is PositionRow Then Exit Sub
             PositionChanged()
         End If
     End Sub
@@ -857,13 +864,27 @@ Public Class DataForm
         PositionChanged()
     End Sub
 
+    ''' <summary>
+    ''' Set while a change of record is handled: Mono's CurrencyManager reports a position change on every
+    ''' Refresh, which a screen's handler may call; that one is no new record.
+    ''' </summary>
+    Private InPositionChanged As Boolean
+    Private PositionRow As DataRow
+
     Private Sub PositionChanged()
+        If InPositionChanged Then Exit Sub
         If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 OrElse ParentTableCM.Position < 0 Then
             ClearChildren()
             Exit Sub
         End If
-        LoadChildren()
-        RaiseEvent _PositonChanged()
+        PositionRow = CType(ParentTableCM.Current, DataRowView).Row
+        InPositionChanged = True
+        Try
+            LoadChildren()
+            RaiseEvent _PositonChanged()
+        Finally
+            InPositionChanged = False
+        End Try
     End Sub
 
     Private Sub LoadChildren()
@@ -887,6 +908,17 @@ Public Class DataForm
         End If
         c.Table.Clear()
         FillTable(c.DA, c.Table)
+        ' Under Mono a list over the detail rows stays before the first row once they are filled again.
+        For Each e As Object In CType(BindingContext, ICollection)
+            Dim cm As CurrencyManager = TryCast(CType(e, DictionaryEntry).Value, CurrencyManager)
+            If Not IsNothing(cm) AndAlso TypeOf cm.List Is DataView AndAlso cm.Count > 0 AndAlso cm.Position < 0 Then
+                Try
+                    If CType(cm.List, DataView).Table Is c.Table Then cm.Position = 0
+                Catch ex As Exception
+                    ' Mono's DataGrid with no window yet refuses to follow; the position is set.
+                End Try
+            End If
+        Next
     End Sub
 
     Private Sub ClearChildren()
@@ -917,6 +949,8 @@ Public Class DataForm
 
     Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable, Optional ByVal Clear As Boolean = True)
         If Clear Then Table.Clear()
+        ' An empty SQL leaves the list to the screen (it fills it later): only the empty row is added.
+        If SQL = "" Then Exit Sub
         Dim DA As New SqlDataAdapter(SQL, Connection)
         If Globals.DataAdapterTimeout > 0 Then DA.SelectCommand.CommandTimeout = Globals.DataAdapterTimeout
         DA.Fill(Table)
@@ -1018,13 +1052,14 @@ Public Class DataForm
     Private Sub FollowTheForm(ByVal Parent As Control)
         For Each c As Control In Parent.Controls
             For Each b As Binding In New ArrayList(c.DataBindings)
-                If b.BindingManagerBase IsNot BindingContext(b.DataSource, b.BindingMemberInfo.BindingPath) Then
+                If Not IsNothing(b.BindingManagerBase) AndAlso b.BindingManagerBase IsNot BindingContext(b.DataSource, b.BindingMemberInfo.BindingPath) Then
+                    Dim Again As New Binding(b.PropertyName, b.DataSource, b.BindingMemberInfo.BindingMember, b.FormattingEnabled, b.DataSourceUpdateMode, b.NullValue, b.FormatString, b.FormatInfo)
                     ' Mono's removed binding stays hooked to the control and to its own record.
                     c.DataBindings.Remove(b)
                     b.ControlUpdateMode = ControlUpdateMode.Never
                     b.DataSourceUpdateMode = DataSourceUpdateMode.Never
                     c.BindingContext = BindingContext
-                    c.DataBindings.Add(b.PropertyName, b.DataSource, b.BindingMemberInfo.BindingMember)
+                    c.DataBindings.Add(Again)
                 End If
             Next
             FollowTheForm(c)
