@@ -224,7 +224,7 @@ Public Class daldelorInvoice
         '
         'InvoiceDetailDA
         '
-        Me.InvoiceDetailDA.SelectCommand = New SqlCommand("SELECT * FROM istInvoiceDetail WHERE invdet_inv_UniId = @invdet_inv_UniId", Me.Connection)
+        Me.InvoiceDetailDA.SelectCommand = New SqlCommand("SELECT invdet_UniId, invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice FROM istInvoiceDetail WHERE invdet_inv_UniId = @invdet_inv_UniId", Me.Connection)
         Me.InvoiceDetailDA.SelectCommand.Parameters.Add(New SqlParameter("@invdet_inv_UniId", SqlDbType.Int, 4))
         Dim DetailBuilder As New SqlCommandBuilder(Me.InvoiceDetailDA)
         '

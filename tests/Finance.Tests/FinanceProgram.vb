@@ -39,6 +39,7 @@ Namespace Global.Finance.Tests
             File.WriteAllText(Path.Combine(Folder, "bradeno.cfg"), konfig.ToString())
             Directory.SetCurrentDirectory(Folder)
             CaltaVik.Globals.Version = GetType(BRADENO.daldelorMain).Assembly.GetName.Version
+            CaltaVik.Globals.RunTime = True
             Shared_("ReadConfig", New BRADENO.Splash)
             BRADENO.daldelorMain.konfig.autologin_Login = "admin"
             BRADENO.daldelorMain.konfig.autologin_Password = "admin"
@@ -46,6 +47,11 @@ Namespace Global.Finance.Tests
             Main = New BRADENO.daldelorMain
             Main.spl = New BRADENO.Splash
             Main.Show()
+            Application.DoEvents()
+            ' The release notes that the program shows at its start are closed, as the user does.
+            For Each f As Form In Main.MdiChildren
+                If f.GetType.Name = "daldelorReleaseNotes" Then f.Close()
+            Next
             Application.DoEvents()
         End Sub
 

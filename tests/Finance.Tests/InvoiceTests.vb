@@ -70,9 +70,6 @@ Namespace Global.Finance.Tests
             Assert.Equal(3370D, CDec(P.Scalar("SELECT SUM(cashrec_PriceSum) FROM istCashReceipt WHERE cashrec_inv_UniId = " & id)))
             Assert.False(IsDBNull(P.Scalar("SELECT inv_PaymentDate FROM istInvoice WHERE inv_UniId = " & id)))
 
-            For Each f As Form In P.Main.MdiChildren
-                Console.WriteLine("child " & f.GetType.Name & f.Visible)
-            Next
             Screen.ParentTableCM.Position = Screen.ParentView.Find(CObj(id))
             FinanceProgram.Press(Screen, NavigatorButtons.DeleteBTN)
             Dim Storno As Object = P.Scalar("SELECT inv_UniId FROM istInvoice WHERE inv_inv_UniId_Storno = " & id)
