@@ -1166,12 +1166,13 @@ FROM istCashReceipt
 WHERE (istCashReceipt.cashrec_UniId = @Original_cashrec_UniId)
 GO
 
+-- The storno of a receipt: it stays, marked cancelled (the screens tell cancelled ones by cashrec_Storno).
 CREATE PROCEDURE dbo.istCashReceiptSP_Delete
 (
     @Original_cashrec_UniId int
 )
 AS
-UPDATE istCashReceipt SET cashrec_SysActive = 0 WHERE (cashrec_UniId = @Original_cashrec_UniId)
+UPDATE istCashReceipt SET cashrec_Storno = 1 WHERE (cashrec_UniId = @Original_cashrec_UniId)
 GO
 
 -- Scheduled flight tickets (daldelorFlightTicket): the screen builds its filter (@FilterSQL: CRS source, office,
@@ -2396,4 +2397,15 @@ INSERT INTO istPaymentModeGroup (paymodegroup_paygroup_UniId, paymodegroup_paymo
 INSERT INTO istPaymentModeGroup (paymodegroup_paygroup_UniId, paymodegroup_paymode_UniId) SELECT 2, paymode_UniId FROM istPaymentMode
 INSERT INTO istPaymentModeGroup (paymodegroup_paygroup_UniId, paymodegroup_paymode_UniId) SELECT 3, paymode_UniId FROM istPaymentMode
 INSERT INTO istPaymentModeGroup (paymodegroup_paygroup_UniId, paymodegroup_paymode_UniId) SELECT 4, paymode_UniId FROM istPaymentMode
+GO
+
+-- A cancelled receipt gives back the voucher it redeemed: the voucher is issued again (status 3) with no
+-- reservation or payment date.
+CREATE PROCEDURE dbo.istCashReceiptTokenSP_Delete
+(
+    @cashrec_UniId int
+)
+AS
+UPDATE istTokenDetail SET tokendet_tokenstat_UniId = 3, tokendet_ReservationNumber = NULL, tokendet_PayDate = NULL
+WHERE tokendet_tokenstat_UniId = 5 AND tokendet_Number IN (SELECT cashrec_TokenNumber FROM istCashReceipt WHERE cashrec_UniId = @cashrec_UniId AND cashrec_TokenNumber <> '')
 GO

@@ -238,7 +238,12 @@ Public Class DataForm
         FillTable(DA, ParentView.Table)
         FilledWith = SelectParameters()
         ParentView.Sort = Sort
-        ParentView.RowFilter = Filter
+        ' A filter written in T-SQL (YEAR(...)) is the select's own condition, which its rows already meet.
+        Try
+            ParentView.RowFilter = Filter
+        Catch ex As Exception When TypeOf ex Is EvaluateException OrElse TypeOf ex Is SyntaxErrorException
+            ParentTableFilter = ""
+        End Try
         MakeParentTableCM()
     End Sub
 
