@@ -1166,12 +1166,13 @@ FROM istCashReceipt
 WHERE (istCashReceipt.cashrec_UniId = @Original_cashrec_UniId)
 GO
 
+-- The storno of a receipt: it stays, marked cancelled (the screens tell cancelled ones by cashrec_Storno).
 CREATE PROCEDURE dbo.istCashReceiptSP_Delete
 (
     @Original_cashrec_UniId int
 )
 AS
-UPDATE istCashReceipt SET cashrec_SysActive = 0 WHERE (cashrec_UniId = @Original_cashrec_UniId)
+UPDATE istCashReceipt SET cashrec_Storno = 1 WHERE (cashrec_UniId = @Original_cashrec_UniId)
 GO
 
 -- Scheduled flight tickets (daldelorFlightTicket): the screen builds its filter (@FilterSQL: CRS source, office,
@@ -1839,7 +1840,11 @@ CREATE TABLE dbo.istInvoiceDetail (
     invdet_Name nvarchar(200),
     invdet_Amount decimal(12,2),
     invdet_NetPrice decimal(12,2),
-    invdet_GrossPrice decimal(12,2)
+    invdet_GrossPrice decimal(12,2),
+    invdet_stock_UniId int,
+    invdet_ft_UniId int NOT NULL DEFAULT (0),
+    invdet_NetPriceHUF decimal(12,2),
+    invdet_GrossPriceHUF decimal(12,2)
 )
 GO
 
@@ -1891,14 +1896,16 @@ CREATE PROCEDURE dbo.istInvoiceSP_Insert
     @inv_FulFilmentDate datetime = NULL,
     @inv_DeadlineDate datetime = NULL,
     @inv_Price money = NULL,
-    @inv_CommentHeader nvarchar(200) = NULL
+    @inv_CommentHeader nvarchar(200) = NULL,
+    @inv_center_UniId int = NULL,
+    @inv_res_TechId int = NULL
 )
 AS
 DECLARE @Prefix nvarchar(2)
 SET @Prefix = CASE ISNULL(@inv_invtype_UniId, 1) WHEN 2 THEN 'E' WHEN 3 THEN 'D' WHEN 4 THEN 'T' ELSE 'V' END
     + CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN 'B' ELSE 'K' END
-INSERT INTO istInvoice (inv_invtype_UniId, inv_client_UniId, inv_curr_UniId, inv_paymode_UniId, inv_office_UniId, inv_user_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CommentHeader)
-VALUES (@inv_invtype_UniId, ISNULL(@inv_client_UniId, 0), ISNULL(@inv_curr_UniId, 1), ISNULL(@inv_paymode_UniId, 1), @inv_office_UniId, @inv_user_UniId,
+INSERT INTO istInvoice (inv_invtype_UniId, inv_center_UniId, inv_res_TechId, inv_inv_UniId_Storno, inv_client_UniId, inv_curr_UniId, inv_paymode_UniId, inv_office_UniId, inv_user_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CommentHeader)
+VALUES (@inv_invtype_UniId, @inv_center_UniId, ISNULL(@inv_res_TechId, 0), 0, ISNULL(@inv_client_UniId, 0), ISNULL(@inv_curr_UniId, 1), ISNULL(@inv_paymode_UniId, 1), @inv_office_UniId, @inv_user_UniId,
         @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
         @inv_Name, @inv_PostCode, @inv_City, @inv_Address, @inv_MakeOutDate, @inv_FulFilmentDate, @inv_DeadlineDate, ISNULL(@inv_Price, 0),
         CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN ISNULL(@inv_Price, 0) ELSE 0 END, @inv_CommentHeader);
@@ -1922,6 +1929,8 @@ CREATE PROCEDURE dbo.istInvoiceSP_Update
     @inv_DeadlineDate datetime = NULL,
     @inv_Price money = NULL,
     @inv_CommentHeader nvarchar(200) = NULL,
+    @inv_center_UniId int = NULL,
+    @inv_res_TechId int = NULL,
     @Original_inv_UniId int
 )
 AS
@@ -1938,7 +1947,9 @@ SET inv_client_UniId = ISNULL(@inv_client_UniId, 0),
     inv_DeadlineDate = @inv_DeadlineDate,
     inv_Price = ISNULL(@inv_Price, 0),
     inv_PriceHUF = CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN ISNULL(@inv_Price, 0) ELSE inv_PriceHUF END,
-    inv_CommentHeader = @inv_CommentHeader
+    inv_CommentHeader = @inv_CommentHeader,
+    inv_center_UniId = ISNULL(@inv_center_UniId, inv_center_UniId),
+    inv_res_TechId = ISNULL(@inv_res_TechId, inv_res_TechId)
 WHERE inv_UniId = @Original_inv_UniId;
 SELECT istInvoice.* FROM istInvoice WHERE inv_UniId = @Original_inv_UniId
 GO
@@ -2011,6 +2022,8 @@ GO
 -- A cash receipt (daldelorCashReceipt, the payment tools, the insurance policy screen): the parameters in
 -- the order of the screen's columns, as the callers that pass them by position expect. A receipt without a
 -- number gets its register's prefix and the register's next running number; without a date, today.
+-- The amounts come in the order of the positional callers (the insurance policy's receipt): PriceSum,
+-- PricePayed, PriceBase, PriceSumHUF; the other callers name them.
 CREATE PROCEDURE dbo.istCashReceiptSP_Insert
 (
     @cashrec_SysActive bit = NULL,
@@ -2028,6 +2041,7 @@ CREATE PROCEDURE dbo.istCashReceiptSP_Insert
     @cashrec_curr_UniId int = NULL,
     @cashrec_PriceSum decimal(12,2) = NULL,
     @cashrec_PricePayed decimal(12,2) = NULL,
+    @cashrec_PriceBase decimal(12,2) = NULL,
     @cashrec_PriceSumHUF decimal(12,2) = NULL,
     @cashrec_Item1 nvarchar(100) = NULL,
     @cashrec_Item2 nvarchar(100) = NULL,
@@ -2052,8 +2066,7 @@ CREATE PROCEDURE dbo.istCashReceiptSP_Insert
     @cashrec_TokenLicenseNumber nvarchar(8) = NULL,
     @cashrec_BankReceiptNumber nvarchar(50) = NULL,
     @cashrec_BankReceiptDate datetime = NULL,
-    @cashrec_Comment nvarchar(500) = NULL,
-    @cashrec_PriceBase decimal(12,2) = NULL
+    @cashrec_Comment nvarchar(500) = NULL
 )
 AS
 DECLARE @Number nvarchar(10)
@@ -2290,3 +2303,109 @@ WHERE supp_UniId = @Original_supp_UniId;
 SELECT * FROM istSupplier WHERE supp_UniId = @Original_supp_UniId
 GO
 
+
+-- The VAT summary of a customer invoice: one row a VAT rate with the net and VAT amounts of its items
+-- (the invoice screen writes it on save; the e-invoice, the print and the bookkeeping export read it).
+CREATE TABLE dbo.istInvoiceVAT (
+    invvat_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    invvat_inv_UniId int,
+    invvat_vat_UniId int,
+    invvat_NetPrice decimal(12,2),
+    invvat_VATPrice decimal(12,2)
+)
+GO
+
+-- Adds the amounts to the invoice's row of that VAT rate, or makes the row (Base.2.vb's correction).
+CREATE PROCEDURE dbo.istInvoiceVATCheckFromSP_Insert
+(
+    @invvat_inv_UniId int,
+    @invvat_vat_UniId int,
+    @invvat_NetPrice decimal(12,2),
+    @invvat_VATPrice decimal(12,2)
+)
+AS
+IF EXISTS (SELECT invvat_UniId FROM istInvoiceVAT WHERE invvat_inv_UniId = @invvat_inv_UniId AND invvat_vat_UniId = @invvat_vat_UniId)
+    UPDATE istInvoiceVAT SET invvat_NetPrice = invvat_NetPrice + @invvat_NetPrice, invvat_VATPrice = invvat_VATPrice + @invvat_VATPrice
+    WHERE invvat_inv_UniId = @invvat_inv_UniId AND invvat_vat_UniId = @invvat_vat_UniId
+ELSE
+    INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice)
+    VALUES (@invvat_inv_UniId, @invvat_vat_UniId, @invvat_NetPrice, @invvat_VATPrice)
+GO
+
+-- The VAT rate in force on a date: where istVATChange moves the rate's TechId to another from a date on,
+-- the newest row of the new rate from that date, else the rate itself (as Globals.GetVATUniId).
+CREATE FUNCTION dbo.GetVATUniId (@vat_UniId int, @Date datetime)
+RETURNS int
+AS
+BEGIN
+    DECLARE @ChangeDate datetime, @To int
+    SELECT TOP 1 @ChangeDate = vatchange_Date, @To = vatchange_vat_TechId_To
+    FROM istVATChange, istVAT WHERE vatchange_vat_TechId_From = vat_TechId AND vat_UniId = @vat_UniId
+    IF @ChangeDate IS NULL OR @Date < @ChangeDate RETURN @vat_UniId
+    RETURN (SELECT TOP 1 vat_UniId FROM istVAT WHERE vat_TechId = @To ORDER BY vat_UniId DESC)
+END
+GO
+
+-- Storno of a customer invoice: a copy with a new number of its series, today's dates and the amounts of
+-- its items and VAT negated; the two point at each other (inv_inv_UniId_Storno) and the original gets its
+-- storno date. The user, office and centre of the copy are the given ones, or the original's where 0.
+-- Returns the storno invoice's id.
+CREATE PROCEDURE dbo.istInvoiceSP_Delete
+(
+    @inv_UniId int,
+    @user_UniId int = 0,
+    @office_UniId int = 0,
+    @center_UniId int = 0,
+    @FlightTicket bit = 0
+)
+AS
+DECLARE @Prefix nvarchar(2), @New int
+SELECT @Prefix = LEFT(inv_Number, 2) FROM istInvoice WHERE inv_UniId = @inv_UniId
+INSERT INTO istInvoice (inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId, inv_office_UniId, inv_center_UniId, inv_user_UniId, inv_client_UniId,
+    inv_res_TechId, inv_inv_UniId_Storno, inv_country_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address,
+    inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CurrRateFulFill, inv_CommentHeader, inv_CommentFooter,
+    inv_StornoDate, inv_Generated, inv_ReservationNumber, inv_bankacc_UniId)
+SELECT inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId,
+    CASE WHEN ISNULL(@office_UniId, 0) = 0 THEN inv_office_UniId ELSE @office_UniId END,
+    CASE WHEN ISNULL(@center_UniId, 0) = 0 THEN inv_center_UniId ELSE @center_UniId END,
+    CASE WHEN ISNULL(@user_UniId, 0) = 0 THEN inv_user_UniId ELSE @user_UniId END,
+    inv_client_UniId, inv_res_TechId, @inv_UniId, inv_country_UniId,
+    @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
+    inv_Name, inv_PostCode, inv_City, inv_Address, dbo.GetDateOnly(GETDATE()), dbo.GetDateOnly(GETDATE()), dbo.GetDateOnly(GETDATE()),
+    -inv_Price, -inv_PriceHUF, inv_CurrRateFulFill, inv_CommentHeader, 'Sztornózott számla: ' + inv_Number, GETDATE(), 1,
+    inv_ReservationNumber, inv_bankacc_UniId
+FROM istInvoice WHERE inv_UniId = @inv_UniId
+SET @New = SCOPE_IDENTITY()
+INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice, invdet_stock_UniId, invdet_ft_UniId, invdet_NetPriceHUF, invdet_GrossPriceHUF)
+SELECT @New, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, -invdet_Amount, -invdet_NetPrice, -invdet_GrossPrice, invdet_stock_UniId, invdet_ft_UniId, -invdet_NetPriceHUF, -invdet_GrossPriceHUF
+FROM istInvoiceDetail WHERE invdet_inv_UniId = @inv_UniId
+INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice)
+SELECT @New, invvat_vat_UniId, -invvat_NetPrice, -invvat_VATPrice FROM istInvoiceVAT WHERE invvat_inv_UniId = @inv_UniId
+UPDATE istInvoice SET inv_inv_UniId_Storno = @New, inv_StornoDate = GETDATE() WHERE inv_UniId = @inv_UniId
+SELECT @New
+GO
+
+-- The payment modes that each payment tool offers (FinanceTool2.GetPaymodeGroup: 1 customer invoices,
+-- 2 supplier invoices, 3 reservations, 4 insurance invoices).
+CREATE TABLE dbo.istPaymentModeGroup (
+    paymodegroup_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    paymodegroup_paygroup_UniId int,
+    paymodegroup_paymode_UniId int
+)
+GO
+INSERT INTO istPaymentModeGroup (paymodegroup_paygroup_UniId, paymodegroup_paymode_UniId) SELECT 1, paymode_UniId FROM istPaymentMode
+INSERT INTO istPaymentModeGroup (paymodegroup_paygroup_UniId, paymodegroup_paymode_UniId) SELECT 2, paymode_UniId FROM istPaymentMode
+INSERT INTO istPaymentModeGroup (paymodegroup_paygroup_UniId, paymodegroup_paymode_UniId) SELECT 3, paymode_UniId FROM istPaymentMode
+INSERT INTO istPaymentModeGroup (paymodegroup_paygroup_UniId, paymodegroup_paymode_UniId) SELECT 4, paymode_UniId FROM istPaymentMode
+GO
+
+-- A cancelled receipt gives back the voucher it redeemed: the voucher is issued again (status 3) with no
+-- reservation or payment date.
+CREATE PROCEDURE dbo.istCashReceiptTokenSP_Delete
+(
+    @cashrec_UniId int
+)
+AS
+UPDATE istTokenDetail SET tokendet_tokenstat_UniId = 3, tokendet_ReservationNumber = NULL, tokendet_PayDate = NULL
+WHERE tokendet_tokenstat_UniId = 5 AND tokendet_Number IN (SELECT cashrec_TokenNumber FROM istCashReceipt WHERE cashrec_UniId = @cashrec_UniId AND cashrec_TokenNumber <> '')
+GO

@@ -238,7 +238,12 @@ Public Class DataForm
         FillTable(DA, ParentView.Table)
         FilledWith = SelectParameters()
         ParentView.Sort = Sort
-        ParentView.RowFilter = Filter
+        ' A filter written in T-SQL (YEAR(...)) is the select's own condition, which its rows already meet.
+        Try
+            ParentView.RowFilter = Filter
+        Catch ex As Exception When TypeOf ex Is EvaluateException OrElse TypeOf ex Is SyntaxErrorException
+            ParentTableFilter = ""
+        End Try
         MakeParentTableCM()
     End Sub
 
@@ -966,9 +971,15 @@ Public Class DataForm
             End If
         Next
         DA.AcceptChangesDuringUpdate = False
+        ' The commands that a SqlCommandBuilder makes for the adapter join the transaction too.
+        Dim JoinTran As SqlRowUpdatingEventHandler = Sub(s As Object, ev As SqlRowUpdatingEventArgs)
+                                                         If Not IsNothing(ev.Command) Then ev.Command.Transaction = Tran
+                                                     End Sub
+        AddHandler DA.RowUpdating, JoinTran
         Try
             DA.Update(Table)
         Finally
+            RemoveHandler DA.RowUpdating, JoinTran
             If Not IsNothing(DA.SelectCommand) Then DA.SelectCommand.Transaction = Nothing
         End Try
     End Sub
