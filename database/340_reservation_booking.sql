@@ -34,19 +34,6 @@ IF (SELECT COUNT(*) FROM istDateInterval) = 0
 INSERT INTO istDateInterval (dateint_Name, dateint_Value) VALUES ('1 hét', 7), ('2 hét', 14)
 GO
 
--- Payment modes by the payment tool that offers them (FinanceTool2's GetPaymodeGroup); the reservation's
--- payment tool is group 3: cash, bank transfer and credit card.
-IF OBJECT_ID('dbo.istPaymentModeGroup') IS NULL
-CREATE TABLE dbo.istPaymentModeGroup (
-    paymodegroup_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    paymodegroup_paymode_UniId int,
-    paymodegroup_paygroup_UniId int
-)
-GO
-
-INSERT INTO istPaymentModeGroup (paymodegroup_paymode_UniId, paymodegroup_paygroup_UniId) VALUES (1, 3), (2, 3), (4, 3)
-GO
-
 -- The value in HUF of one unit of a currency on a day (the payment tool's rates): the last rate given for
 -- that day or before (@Date, else @Now); HUF itself is 1.
 CREATE FUNCTION dbo.GetCurrencyFulFillment (@curr_UniId int, @Date datetime, @Now datetime)
