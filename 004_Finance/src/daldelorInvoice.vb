@@ -26,6 +26,7 @@ Public Class daldelorInvoice
     Friend WithEvents inv_paymode_UniId As System.Windows.Forms.ComboBox
     Friend WithEvents c_inv_CommentHeader As System.Windows.Forms.TextBox
     Friend WithEvents n_inv_Price As System.Windows.Forms.TextBox
+    Friend WithEvents PayInBTN As System.Windows.Forms.Button
     Friend WithEvents InvoiceDS1 As Finance.InvoiceDS
     Friend WithEvents InvoiceDA As System.Data.SqlClient.SqlDataAdapter
     Friend WithEvents InvoiceDetailDA As System.Data.SqlClient.SqlDataAdapter
@@ -90,6 +91,7 @@ Public Class daldelorInvoice
         Me.inv_paymode_UniId = New System.Windows.Forms.ComboBox
         Me.c_inv_CommentHeader = New System.Windows.Forms.TextBox
         Me.n_inv_Price = New System.Windows.Forms.TextBox
+        Me.PayInBTN = New System.Windows.Forms.Button
         Me.InvoiceDA = New System.Data.SqlClient.SqlDataAdapter
         Me.InvoiceDetailDA = New System.Data.SqlClient.SqlDataAdapter
         CType(Me.InvoiceGrid, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -141,6 +143,9 @@ Public Class daldelorInvoice
         Place(Me.n_inv_Price, "n_inv_Price", 472, 136, 120, "CONTROL")
         Me.n_inv_Price.ReadOnly = True
         Me.n_inv_Price.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Place(Me.PayInBTN, "PayInBTN", 600, 134, 100, "CONTROL")
+        Me.PayInBTN.Text = "Befizetés"
+        Me.PayInBTN.Height = 24
         For Each d As C1.Win.C1Input.C1DateEdit In New C1.Win.C1Input.C1DateEdit() {Me.d_inv_MakeOutDate, Me.d_inv_FulFilmentDate, Me.d_inv_DeadlineDate}
             d.FormatType = C1.Win.C1Input.FormatTypeEnum.ShortDate
         Next
@@ -205,12 +210,21 @@ Public Class daldelorInvoice
             Cmd.Parameters.Add(New SqlParameter("@inv_DeadlineDate", SqlDbType.DateTime, 8, "inv_DeadlineDate"))
             Cmd.Parameters.Add(New SqlParameter("@inv_Price", SqlDbType.Money, 8, "inv_Price"))
             Cmd.Parameters.Add(New SqlParameter("@inv_CommentHeader", SqlDbType.NVarChar, 200, "inv_CommentHeader"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_center_UniId", SqlDbType.Int, 4, "inv_center_UniId"))
+            Cmd.Parameters.Add(New SqlParameter("@inv_res_TechId", SqlDbType.Int, 4, "inv_res_TechId"))
         Next
         Me.InvoiceDA.UpdateCommand.Parameters.Add(New SqlParameter("@Original_inv_UniId", SqlDbType.Int, 4, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "inv_UniId", DataRowVersion.Original, Nothing))
+        ' Delete is the storno: a negated copy of the invoice, made by the user of the screen.
+        Me.InvoiceDA.DeleteCommand = New SqlCommand("[istInvoiceSP_Delete]", Me.Connection)
+        Me.InvoiceDA.DeleteCommand.CommandType = CommandType.StoredProcedure
+        Me.InvoiceDA.DeleteCommand.Parameters.Add(New SqlParameter("@inv_UniId", SqlDbType.Int, 4, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "inv_UniId", DataRowVersion.Original, Nothing))
+        Me.InvoiceDA.DeleteCommand.Parameters.Add(New SqlParameter("@user_UniId", SqlDbType.Int, 4))
+        Me.InvoiceDA.DeleteCommand.Parameters.Add(New SqlParameter("@office_UniId", SqlDbType.Int, 4))
+        Me.InvoiceDA.DeleteCommand.Parameters.Add(New SqlParameter("@center_UniId", SqlDbType.Int, 4))
         '
         'InvoiceDetailDA
         '
-        Me.InvoiceDetailDA.SelectCommand = New SqlCommand("SELECT * FROM istInvoiceDetail WHERE invdet_inv_UniId = @invdet_inv_UniId", Me.Connection)
+        Me.InvoiceDetailDA.SelectCommand = New SqlCommand("SELECT invdet_UniId, invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice FROM istInvoiceDetail WHERE invdet_inv_UniId = @invdet_inv_UniId", Me.Connection)
         Me.InvoiceDetailDA.SelectCommand.Parameters.Add(New SqlParameter("@invdet_inv_UniId", SqlDbType.Int, 4))
         Dim DetailBuilder As New SqlCommandBuilder(Me.InvoiceDetailDA)
         '
@@ -229,7 +243,7 @@ Public Class daldelorInvoice
     End Sub
 
     Private Sub daldelorInvoice__InitializeDataForm() Handles MyBase._InitializeDataForm
-        SetNaviButtons(True, True, True, False, False, True, True)
+        SetNaviButtons(True, True, True, True, False, True, "Sztornó")
         AddAssistantView("SELECT client_UniId, client_TechId, client_Name, client_TAXNumber FROM istClient WHERE client_SysActive = 1 AND client_Client = 1 ORDER BY client_Name", InvoiceDS1.istClient, "--- Üres ---", 2)
         AddAssistantView("SELECT curr_UniId, curr_Name FROM istCurrency WHERE curr_SysActive = 1 ORDER BY curr_UniId", InvoiceDS1.istCurrency, "", -1)
         AddAssistantView("SELECT paymode_UniId, paymode_NameHun FROM istPaymentMode WHERE paymode_SysActive = 1 ORDER BY paymode_NameHun", InvoiceDS1.istPaymentMode, "", -1)
@@ -243,6 +257,8 @@ Public Class daldelorInvoice
             DetailView.RowFilter = "invdet_inv_UniId = 0"
         Else
             DetailView.RowFilter = "invdet_inv_UniId = " & ParentTableCM.Current("inv_UniId").ToString
+            ' Items added in the grid belong to the current invoice (and stay in its view).
+            InvoiceDS1.istInvoiceDetail.invdet_inv_UniIdColumn.DefaultValue = ParentTableCM.Current("inv_UniId")
         End If
     End Sub
 
@@ -253,10 +269,53 @@ Public Class daldelorInvoice
         ParentTableCM.Current("inv_FulFilmentDate") = Today
         ParentTableCM.Current("inv_DeadlineDate") = Today.AddDays(8)
         ParentTableCM.Current("inv_curr_UniId") = 1
+        ' A foreign invoice is in the first currency other than HUF, as its list shows those only.
+        If CInt(_InvoiceType) Mod 2 = 1 Then
+            For Each r As DataRow In InvoiceDS1.istCurrency.Select("curr_UniId <> 1", "curr_UniId")
+                ParentTableCM.Current("inv_curr_UniId") = r("curr_UniId")
+                Exit For
+            Next
+        End If
         ParentTableCM.Current("inv_paymode_UniId") = 1
         ParentTableCM.Current("inv_Price") = 0
         ParentTableCM.Current("inv_office_UniId") = CType(MdiParent, Object).OfficeTechID_Client
         ParentTableCM.Current("inv_user_UniId") = CType(MdiParent, Object).User_View.UniId
+        ParentTableCM.Current("inv_center_UniId") = CenterUniId()
+        ' The bound date boxes take the dates now, so that saving doesn't write their empty values back.
+        ParentTableCM.Refresh()
+        daldelorInvoice__PositonChanged()
+    End Sub
+
+    Private Function CenterUniId() As Integer
+        Return CInt(Globals.ExecuteScalar("SELECT center_UniId FROM istCenter WHERE center_SysActive = 1 AND center_TechId = " & CType(MdiParent, Object).CenterTechID.ToString, Nothing, False))
+    End Function
+
+    Private Sub daldelorInvoice__Saveing(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Saveing
+        ' The VAT summary of the saved items, one row a rate, in the save's transaction.
+        Dim Cmd As New SqlCommand("DELETE FROM istInvoiceVAT WHERE invvat_inv_UniId = @inv_UniId; " & _
+            "INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice) " & _
+            "SELECT invdet_inv_UniId, invdet_vat_UniId, SUM(invdet_NetPrice), SUM(invdet_GrossPrice - invdet_NetPrice) FROM istInvoiceDetail " & _
+            "WHERE invdet_inv_UniId = @inv_UniId GROUP BY invdet_inv_UniId, invdet_vat_UniId", e.Transaction.Connection, e.Transaction)
+        Cmd.Parameters.Add("@inv_UniId", SqlDbType.Int).Value = ParentTableCM.Current("inv_UniId")
+        Cmd.ExecuteNonQuery()
+    End Sub
+
+    Private Sub daldelorInvoice__Delete(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.DeleteEventArg) Handles MyBase._Delete
+        ' An invoice that is a storno or has one can't be cancelled again.
+        If CInt(ParentTableCM.Current("inv_inv_UniId_Storno")) <> 0 Then
+            MsgBox("A számla már sztornózva van.", MsgBoxStyle.Exclamation, Text)
+            e.Cancel = True
+            Exit Sub
+        End If
+        e.ConfirmMessage = "Biztosan sztornózza a számlát?"
+        InvoiceDA.DeleteCommand.Parameters("@user_UniId").Value = CType(MdiParent, Object).User_View.UniId
+        InvoiceDA.DeleteCommand.Parameters("@office_UniId").Value = CType(MdiParent, Object).OfficeTechID_Client
+        InvoiceDA.DeleteCommand.Parameters("@center_UniId").Value = CenterUniId()
+    End Sub
+
+    Private Sub daldelorInvoice__Deleted(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.DeleteEventArg) Handles MyBase._Deleted
+        ' The cancelled invoice stays, beside its storno.
+        Reload_ParentTable()
     End Sub
 
     Private Sub inv_client_UniId_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles inv_client_UniId.SelectionChangeCommitted
@@ -281,6 +340,24 @@ Public Class daldelorInvoice
         ParentTableCM.Current("inv_Price") = Total
     End Sub
 
+    ''' <summary>The payment of the saved invoice by a cash receipt (FinanceTool2Invoice).</summary>
+    Private Sub PayInBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PayInBTN.Click
+        If ParentTableCM Is Nothing OrElse ParentTableCM.Count = 0 OrElse CInt(ParentTableCM.Current("inv_UniId")) <= 0 Then Exit Sub
+        Dim frm As New FinanceTool2Invoice(New CaltaVik.InvoiceClass(CInt(ParentTableCM.Current("inv_UniId")), Connection))
+        frm.AfterPayed = New FinanceTool2.AfterPayedDelegate(AddressOf AfterPayed)
+        CType(MdiParent, Object).FormBirth(frm, Me)
+    End Sub
+
+    Private Sub AfterPayed(ByVal cashrec_uniid As Integer, ByVal inv_uniid As Integer, ByVal CurrencyRate As Decimal, ByVal PaymentDate As System.DateTime)
+        Dim Cmd As New SqlCommand("UPDATE istInvoice SET inv_PaymentDate = @PaymentDate WHERE inv_UniId = @inv_UniId", New SqlConnection(Globals.ConnectionString))
+        Cmd.Parameters.Add("@PaymentDate", SqlDbType.DateTime).Value = PaymentDate
+        Cmd.Parameters.Add("@inv_UniId", SqlDbType.Int).Value = ParentTableCM.Current("inv_UniId")
+        Cmd.Connection.Open()
+        Cmd.ExecuteNonQuery()
+        Cmd.Connection.Close()
+        Reload_ParentTable()
+    End Sub
+
     ''' <summary>
     ''' Prints (or exports, with the argument's button) the current invoice on Szamla.rpt and marks
     ''' it printed. Also called by daldelorGenerateInvoice for each generated invoice; Nothing prints
@@ -289,6 +366,9 @@ Public Class daldelorInvoice
     Public Sub daldelorInvoice__Print(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.PrintEventArg) Handles MyBase._Print
         If ParentTableCM Is Nothing OrElse ParentTableCM.Count = 0 Then Exit Sub
         Dim inv_UniId As Integer = CInt(ParentTableCM.Current("inv_UniId"))
+        ' The invoice's VAT summary goes on the print beside its items.
+        InvoiceDS1.istInvoiceVAT.Clear()
+        Globals.ExecuteReader("SELECT * FROM istInvoiceVAT WHERE invvat_inv_UniId = " & inv_UniId.ToString, Connection, InvoiceDS1.istInvoiceVAT)
         Dim PV As New daldelorPrintView("Szamla.rpt", InvoiceDS1, "{istInvoice.inv_UniId} = " & inv_UniId.ToString, New String() {}, New String() {}, _
             "UPDATE istInvoice SET inv_Printed = 1, inv_PrintCount = ISNULL(inv_PrintCount, 0) + 1 WHERE inv_UniId = " & inv_UniId.ToString, inv_UniId)
         If IsNothing(e) Then

@@ -1,0 +1,100 @@
+Imports Xunit
+
+Partial Public Class MasterDataTests
+
+    ''' <summary>Types Value into the field (Nothing: as it stands) and leaves it, as a user does: its binding takes the value.</summary>
+    Private Sub Enter(ByVal Name As String, ByVal Value As Object)
+        Dim c As Control = Field(Name)
+        If Value Is Nothing Then
+            ' The field was set already: only leave it.
+        ElseIf TypeOf c Is ComboBox Then
+            CType(c, ComboBox).SelectedValue = Value
+        ElseIf TypeOf c Is C1.Win.C1Input.C1TextBox Then
+            CType(c, C1.Win.C1Input.C1TextBox).Value = Value
+        ElseIf TypeOf c Is C1.Win.C1Input.C1DateEdit Then
+            CType(c, C1.Win.C1Input.C1DateEdit).Value = Value
+        Else
+            c.Text = CStr(Value)
+        End If
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+        Application.DoEvents()
+    End Sub
+
+    Private Function Combo(ByVal Name As String) As ComboBox
+        Return CType(Field(Name), ComboBox)
+    End Function
+
+    <Fact>
+    Public Sub ProgrammesWithTheirCountriesAndAServiceAreSaved()
+        Sql.Execute("INSERT INTO istCatalog (catalog_Name, catalog_Code, catalog_Active, catalog_B2C) VALUES (@p0, @p1, 1, 1)", "Nyár 2027", "NY27")
+        Sql.Execute("INSERT INTO istPretence (pretence_TechId, pretence_Name, pretence_Package) VALUES (1, @p0, 0)", "Szervezés")
+        Sql.Execute("INSERT INTO istRealizeService (realserv_TechId, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Active, realserv_Service) VALUES (1, 1, 1, @p0, 1, 1)", "Programszervezés")
+        Birth(New Reservation.daldelorProgram)
+        For Each Name As String In New String() {"Balatoni hét", "Dalmát körút"}
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+            Enter("c_prog_Name", Name)
+            Enter("c_prog_Code", Name.Substring(0, 3))
+            Enter("n_prog_progtype_UniId", 1)
+            Enter("n_prog_catalog_UniId", 1)
+            Combo("n_progcountry_country_UniId").SelectedValue = 1
+            Click("ProgCountry_AddNewBTN")
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.Browse, Screen.FormState)
+        Next
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istProgramCountry WHERE progcountry_country_UniId = 1")))
+
+        ' A service on the first programme (it starts its own group).
+        Dim ProgId As Integer = CInt(Scalar("SELECT prog_UniId FROM istProgram WHERE prog_Name = 'Balatoni hét'"))
+        Screen.ID = ProgId
+        Click("ProgramServiceBTN")
+        Screen = Host.WhichForm
+        Assert.IsType(Of Reservation.daldelorProgramService)(Screen)
+        For Each Name As String In New String() {"Idegenvezetés"}
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+            Enter("c_progserv_Name", Name)
+            Enter("n_progserv_RealizeService_TechId", 1)
+            Enter("n_progserv_ServType_UniId", 4)
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.Browse, Screen.FormState)
+        Next
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istProgramService WHERE progserv_SysActive = 1 AND progserv_servtype_UniId = 4 AND progserv_Name = 'Idegenvezetés' AND progserv_MID = progserv_UniId AND progserv_prog_UniId = " & ProgId.ToString)))
+    End Sub
+
+End Class
+
+Partial Public Class MasterDataTests
+
+    <Fact>
+    Public Sub HeadCountContingentWithTwoPeriodsIsReadByTheProgrammesService()
+        Sql.Execute("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code, prog_progtype_UniId, prog_catalog_UniId, prog_Active, prog_TurnHandler) VALUES (1, @p0, @p1, 1, 1, 1, 1)", "Balatoni hét", "BAL")
+        Birth(New Reservation.daldelorHeadCount)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_headcount_Name", "Nyári buszok")
+        Enter("n_headcount_program_UniId", 1)
+        For Each Period As Date In New Date() {New Date(2027, 7, 1), New Date(2027, 7, 8)}
+            CType(Field("headcont_DateFrom"), DateTimePicker).Value = Period
+            CType(Field("headcont_DateTo"), DateTimePicker).Value = Period.AddDays(7)
+            CType(Field("headcont_Headcount"), NumericUpDown).Value = 45
+            Click("AddPeriodBTN")
+        Next
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istHeadCountCont, istHeadCount WHERE headcont_headcount_UniId = headcount_UniId AND headcount_program_UniId = 1 AND headcont_Headcount = 45")))
+        ' The programme's service screen offers it; the service picker reads a period's free places.
+        Dim Programme As New DataTable
+        Using c As New SqlClient.SqlConnection(Sql.ConnectionString), DA As New SqlClient.SqlDataAdapter("SELECT * FROM istProgram", c)
+            DA.Fill(Programme)
+        End Using
+        Birth(New Reservation.daldelorProgramService(Programme.DefaultView(0)))
+        Dim HeadCounts As ComboBox = CType(Field("n_progserv_headcount_UniId"), ComboBox)
+        Dim Names As New List(Of String)
+        For Each Item As Object In HeadCounts.Items
+            Names.Add(HeadCounts.GetItemText(Item))
+        Next
+        Assert.Contains("Nyári buszok", Names)
+        Assert.Equal(45, CInt(Scalar("SELECT headcont_Headcount - headcont_Booked FROM istHeadCountCont WHERE headcont_DateFrom = '7/8/2027' AND headcont_DateTo = '7/15/2027' AND headcont_headcount_UniId = 1")))
+    End Sub
+
+End Class
