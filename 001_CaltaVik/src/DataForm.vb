@@ -244,11 +244,18 @@ Public Class DataForm
 
     ''' <summary>
     ''' Fills a lookup table. A placeholder row with EmptyText in column EmptyColumn (0 in the other
-    ''' number columns) goes first; EmptyColumn -1 means no placeholder.
+    ''' number columns) goes first; EmptyColumn -1 means no placeholder. A table that has its columns
+    ''' already takes the placeholder before the rows, so that a list bound to it stays on the
+    ''' placeholder and its change handlers see no choice while the screen is set up.
     ''' </summary>
     Public Sub AddAssistantView(ByVal SQL As String, ByVal Table As DataTable, ByVal EmptyText As String, ByVal EmptyColumn As Integer)
-        FillAssistant(SQL, Table)
-        If EmptyColumn < 0 OrElse EmptyColumn >= Table.Columns.Count Then Exit Sub
+        Dim Typed As Boolean = EmptyColumn < Table.Columns.Count
+        If Typed Then Table.Clear() Else FillAssistant(SQL, Table)
+        If EmptyColumn >= 0 AndAlso EmptyColumn < Table.Columns.Count Then AddPlaceholder(Table, EmptyText, EmptyColumn)
+        If Typed Then FillAssistant(SQL, Table, False)
+    End Sub
+
+    Private Sub AddPlaceholder(ByVal Table As DataTable, ByVal EmptyText As String, ByVal EmptyColumn As Integer)
         Dim Row As DataRow = Table.NewRow()
         For Each Col As DataColumn In Table.Columns
             If IsNumberType(Col.DataType) Then
@@ -408,8 +415,10 @@ Public Class DataForm
             QuietPosition = False
         End Try
         ClearChildren()
-        RaiseEvent _AddNew()
+        ' The screen fills the new record in the adding state; then it counts as the record moved to.
         FormState = Enums.FormStates.AddNew
+        RaiseEvent _AddNew()
+        RaiseEvent _PositonChanged()
     End Sub
 
     Private Sub DoModify()
@@ -432,9 +441,10 @@ Public Class DataForm
         RaiseEvent _BeforeSaveing(Me, e)
         If e.Cancel Then Exit Sub
         Dim Row As DataRowView = Nothing
-        If ParentTableCM.Count > 0 AndAlso ParentTableCM.Position >= 0 Then Row = CType(ParentTableCM.Current, DataRowView)
+        ' A screen may have no data source: its save is its handlers' own.
+        If Not IsNothing(ParentTableCM) AndAlso ParentTableCM.Count > 0 AndAlso ParentTableCM.Position >= 0 Then Row = CType(ParentTableCM.Current, DataRowView)
         Try
-            EndEdit(ParentTableCM)
+            If Not IsNothing(ParentTableCM) Then EndEdit(ParentTableCM)
             For Each c As ChildSource In Children
                 EndEdit(CType(BindingContext(c.Table), CurrencyManager))
             Next
@@ -503,7 +513,8 @@ Public Class DataForm
 
         e.Transaction = Nothing
         RaiseEvent _Saved(Me, e)
-        If e.Cancel Then
+        If IsNothing(ParentView.Table) Then
+        ElseIf e.Cancel Then
             ParentView.Table.RejectChanges()
         Else
             ParentView.Table.AcceptChanges()
@@ -902,8 +913,8 @@ Public Class DataForm
         DA.Fill(Table)
     End Sub
 
-    Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable)
-        Table.Clear()
+    Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable, Optional ByVal Clear As Boolean = True)
+        If Clear Then Table.Clear()
         Dim DA As New SqlDataAdapter(SQL, Connection)
         If Globals.DataAdapterTimeout > 0 Then DA.SelectCommand.CommandTimeout = Globals.DataAdapterTimeout
         DA.Fill(Table)
