@@ -99,6 +99,9 @@ Partial Public Class StockDS
         Private columnstockown_Amount As Global.System.Data.DataColumn
         Private columnstock_Name As Global.System.Data.DataColumn
         Private columnAmount As Global.System.Data.DataColumn
+        Private columnstockmove_stockmovetype_UniId As Global.System.Data.DataColumn
+        Private columnstockmove_Amount As Global.System.Data.DataColumn
+        Private columnstockmove_Comment As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -201,6 +204,9 @@ Partial Public Class StockDS
             Me.columnstockown_Amount = MyBase.Columns("stockown_Amount")
             Me.columnstock_Name = MyBase.Columns("stock_Name")
             Me.columnAmount = MyBase.Columns("Amount")
+            Me.columnstockmove_stockmovetype_UniId = MyBase.Columns("stockmove_stockmovetype_UniId")
+            Me.columnstockmove_Amount = MyBase.Columns("stockmove_Amount")
+            Me.columnstockmove_Comment = MyBase.Columns("stockmove_Comment")
         End Sub
 
         Private Sub InitClass()
@@ -218,6 +224,13 @@ Partial Public Class StockDS
             MyBase.Columns.Add(Me.columnstock_Name)
             Me.columnAmount = New Global.System.Data.DataColumn("Amount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmount)
+            Me.columnstockmove_stockmovetype_UniId = New Global.System.Data.DataColumn("stockmove_stockmovetype_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstockmove_stockmovetype_UniId)
+            Me.columnstockmove_Amount = New Global.System.Data.DataColumn("stockmove_Amount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstockmove_Amount)
+            Me.columnstockmove_Amount.DefaultValue = CType(0, Integer)
+            Me.columnstockmove_Comment = New Global.System.Data.DataColumn("stockmove_Comment", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstockmove_Comment)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnstockown_UniId}, true))
             Me.columnstockown_UniId.AutoIncrement = true
             Me.columnstockown_UniId.AutoIncrementSeed = -1

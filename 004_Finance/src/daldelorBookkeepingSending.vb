@@ -31,7 +31,7 @@ Public Class daldelorBookkeepingSending
 
 Private Sub daldelorBookkeepingSending_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     ErrorProvider.SetError(btnStart, "")
-    ' Late bound: the MDI parent must expose BKSDateFrom and BKSDateTo, or this fails at run time.
+    ' Late bound: the MDI parent keeps the dates of the last run.
     C1DEFrom.Value = CObj(MdiParent).BKSDateFrom
     C1DETo.Value = CObj(MdiParent).BKSDateTo
     C1DEFrom.Select()

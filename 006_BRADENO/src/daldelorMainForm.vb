@@ -28,8 +28,8 @@ Partial Public Class daldelorMain
     Private CashRegCreditCardDiscountAirline_Datatable As New DataTable
     Private CashRegBank_Datatable As New DataTable
     Private CenterTable As New DataTable
-    Private BKSDateFrom As Date = Today
-    Private BKSDateTo As Date = Today
+    Public BKSDateFrom As Date = Today
+    Public BKSDateTo As Date = Today
 
 #Region "Program Run"
 
