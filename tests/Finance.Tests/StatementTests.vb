@@ -34,9 +34,16 @@ Public Class StatementTests
         P.CloseChildren()
     End Sub
 
-    Private Function Open(Of T As DataForm)(ByVal command As String) As T
+    ''' <summary>Opens the screen through the handler of the menu command (by default the command's name with _Click).</summary>
+    Private Function Open(Of T As DataForm)(ByVal command As String, Optional ByVal handler As String = Nothing) As T
         P.CloseChildren()
-        P.Click(command)
+        Dim cmd As Object = GetType(BRADENO.daldelorMain).GetProperty(command, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(P.Main, Nothing)
+        Try
+            GetType(BRADENO.daldelorMain).GetMethod(If(handler, command & "_Click"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(P.Main, New Object() {cmd, Nothing})
+        Catch ex As Reflection.TargetInvocationException
+            Throw ex.InnerException
+        End Try
+        Application.DoEvents()
         Dim f As T = P.Child(Of T)()
         Assert.NotNull(f)
         Return f
@@ -69,6 +76,83 @@ Public Class StatementTests
         Dim list As daldelorStockMove = Open(Of daldelorStockMove)("StockMove_Command")
         Assert.Equal(2, list.ParentTableCM.Count)
         Assert.Equal(-2, CInt(P.Scalar("SELECT SUM(stockmove_Amount * stockmovetype_Sign) FROM istStockMove, istStockMoveType WHERE stockmovetype_UniId = stockmove_stockmovetype_UniId")) - 5)
+    End Sub
+
+    ''' <summary>A cash receipt of a register, as the payment tools write it (EXEC istCashReceiptSP_Insert).</summary>
+    Private Sub Receipt(ByVal register As Integer, ByVal day As Date, ByVal amount As Decimal, Optional ByVal invoice As Integer = 0, Optional ByVal supplier As Integer = 0)
+        P.Scalar("EXEC istCashReceiptSP_Insert @cashrec_cashreg_UniId=@p0, @cashrec_office_TechId=1, @cashrec_user_TechId=1, @cashrec_Date=@p1, @cashrec_PriceSum=@p2, @cashrec_PriceSumHUF=@p2, @cashrec_inv_UniId=@p3, @cashrec_supp_UniId=@p4", register, day, amount, invoice, supplier)
+    End Sub
+
+    <Fact>
+    Public Sub CashStatementIsMadeWithItsOpeningAndClosingBalance()
+        P.Scalar("DELETE FROM istCashReceipt; DELETE FROM istCashStatement")
+        Receipt(1, Today.AddDays(-20), 1000)
+        Receipt(1, Today.AddDays(-3), 500)
+        Receipt(2, Today.AddDays(-2), 200)
+        Dim f As daldelorCashStatement = Open(Of daldelorCashStatement)("CashStatement_Command", "CashStatement_Command_Click_1")
+        Press(f, NavigatorButtons.AddNewBTN)
+        C(f, "cashstat_DateFrom").Value = Today.AddDays(-7)
+        C(f, "cashstat_DateTo").Value = Today
+        Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal({"A pénztárjelentés elkészült."}, Shown.ToArray())
+        Assert.Equal(String.Format("{0}/1", Today.Year), CStr(f.ParentTableCM.Current("cashstat_Number")))
+
+        f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.Print))
+        Application.DoEvents()
+        Dim lines As DataTable = CType(f.GetType.GetProperty("CashStatementDS", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f, Nothing), DataSet).Tables("isvCashStatement")
+        Assert.Equal(2, lines.Rows.Count)
+        Assert.Equal(1000D, CDec(lines.Rows(0)("Nyitoegyenleg")))
+        Assert.Equal(1300D, CDec(lines.Rows(0)("Zaroegyenleg")))
+        Assert.Equal(500D, CDec(lines.Compute("SUM(Bevetel)", "")))
+        Assert.Equal(200D, CDec(lines.Compute("SUM(Kiadas)", "")))
+        Assert.NotNull(P.Child(Of CaltaVik.daldelorPrintView)())
+    End Sub
+
+    <Fact>
+    Public Sub CashStatementOverlappingAnotherIsRefused()
+        P.Scalar("DELETE FROM istCashStatement")
+        Dim f As daldelorCashStatement = Open(Of daldelorCashStatement)("CashStatement_Command", "CashStatement_Command_Click_1")
+        For Each first As Integer In {-10, -5}
+            Press(f, NavigatorButtons.AddNewBTN)
+            C(f, "cashstat_DateFrom").Value = Today.AddDays(first)
+            C(f, "cashstat_DateTo").Value = Today.AddDays(first + 6)
+            Press(f, NavigatorButtons.SaveBTN)
+        Next
+        Assert.Equal({"A pénztárjelentés elkészült.", "Erre az időszakra már van pénztárjelentés!"}, Shown.ToArray())
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istCashStatement")))
+    End Sub
+
+    <Fact>
+    Public Sub CashFlowShowsWhatInvoicesStillExpectAndTheRegistersHold()
+        P.Scalar("DELETE FROM istCashReceipt; DELETE FROM istInvoice; DELETE FROM istSupplier")
+        Dim invoice As Integer = CInt(P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=1, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_Price=10000", Today.AddDays(-5)))
+        P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=2, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_Name='Nagy Béla', @inv_MakeOutDate=@p0, @inv_Price=3000", Today.AddDays(-5))
+        Dim supplier As Integer = CInt(P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_Name='Hotel Kft.', @supp_MakeOutDate=@p0, @supp_Price=6000", Today.AddDays(-4)))
+        Receipt(1, Today.AddDays(-3), 4000, invoice:=invoice)
+        Receipt(2, Today.AddDays(-2), 1000, supplier:=supplier)
+        Dim f As daldelorCashFlow = Open(Of daldelorCashFlow)("CashFlow_Command")
+        CType(C(f, "btRefresh"), Button).PerformClick()
+        Application.DoEvents()
+        Assert.Equal(6000D, CDec(C(f, "tbCustomer").Value))
+        Assert.Equal(3000D, CDec(C(f, "tbAdvance").Value))
+        Assert.Equal(-5000D, CDec(C(f, "tbSupplier").Value))
+        Assert.Equal(3000D, CDec(C(f, "tbCashReceipt").Value))
+        Assert.Equal(7000D, CDec(C(f, "tbSummary").Value))
+    End Sub
+
+    <Fact>
+    Public Sub PostCostingShowsTheIncomeAndCostOfEachReservation()
+        P.Scalar("DELETE FROM istInvoice; DELETE FROM istSupplier")
+        P.Scalar("INSERT INTO istReservation (res_TechId, res_Number, res_DateFrom, res_DateTo, res_ClientName, res_user_TechId, res_curr_UniId, res_program_UniId) VALUES (9001, 'F-9001', @p0, @p1, 'Kiss Anna', 1, 1, 0)", Today, Today.AddDays(7))
+        P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=1, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_Price=120000; UPDATE istInvoice SET inv_res_TechId = 9001", Today)
+        P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_Name='Hotel Kft.', @supp_MakeOutDate=@p0, @supp_Price=90000; UPDATE istSupplier SET supp_res_TechId = 9001", Today)
+        Dim f As daldelorPostCosting = Open(Of daldelorPostCosting)("PostCosting_Command")
+        C(f, "DateFrom").Value = Today.AddDays(-1)
+        C(f, "DateTo").Value = Today.AddDays(1)
+        CType(C(f, "OKBTN"), Button).PerformClick()
+        Application.DoEvents()
+        Assert.Equal(30000D, CDec(P.Scalar("SELECT postcost_Margin FROM istPostCosting WHERE postcost_res_Number = 'F-9001'")))
+        Assert.NotNull(P.Child(Of CaltaVik.daldelorPrintView)())
     End Sub
 
 End Class
