@@ -94,6 +94,8 @@ Public Class DataForm
     Private SearchRowAdded As Boolean = False
     Private SearchPosition As Integer = 0
     Private SearchColors As New Hashtable
+    ''' <summary>The parent adapter's select parameters as they were at its last fill.</summary>
+    Private FilledWith As String = ""
 
     ''' <summary>One child table given by AddChildDataSource.</summary>
     Private Class ChildSource
@@ -162,19 +164,22 @@ Public Class DataForm
             Return _FormState
         End Get
         Set(ByVal Value As Enums.FormStates)
-            Dim WasSearch As Boolean = (_FormState = Enums.FormStates.Search)
             _FormState = Value
             Select Case Value
                 Case Enums.FormStates.AddNew, Enums.FormStates.Modify
+                    ' A field tagged SEARCH alone (a name, a code) is one of the record's fields too.
+                    SaveSearchColors(Me)
+                    Globals.OpenCloseInput(Me, True, "SEARCH")
                     Globals.OpenCloseInput(Me, True, "INPUT")
                 Case Enums.FormStates.Search
                     SaveSearchColors(Me)
                     Globals.OpenCloseInput(Me, True, "SEARCH")
                 Case Enums.FormStates.Browse, Enums.FormStates.NoData
-                    If WasSearch Then Globals.OpenCloseInput(Me, False, "SEARCH")
+                    SaveSearchColors(Me)
+                    Globals.OpenCloseInput(Me, False, "SEARCH")
                     Globals.OpenCloseInput(Me, False, "INPUT")
             End Select
-            If WasSearch AndAlso Value <> Enums.FormStates.Search Then RestoreSearchColors()
+            If Value <> Enums.FormStates.Search Then RestoreSearchColors()
             RaiseEvent _FormStateChanged(Me, New EventArgs.FormStateChangedEventArg(Value))
             TellNavigator()
         End Set
@@ -231,6 +236,7 @@ Public Class DataForm
         ParentTableFilter = Filter
         If IsNothing(ParentView.Table) Then ParentView.Table = New DataTable
         FillTable(DA, ParentView.Table)
+        FilledWith = SelectParameters()
         ParentView.Sort = Sort
         ParentView.RowFilter = Filter
         MakeParentTableCM()
@@ -238,11 +244,18 @@ Public Class DataForm
 
     ''' <summary>
     ''' Fills a lookup table. A placeholder row with EmptyText in column EmptyColumn (0 in the other
-    ''' number columns) goes first; EmptyColumn -1 means no placeholder.
+    ''' number columns) goes first; EmptyColumn -1 means no placeholder. A table that has its columns
+    ''' already takes the placeholder before the rows, so that a list bound to it stays on the
+    ''' placeholder and its change handlers see no choice while the screen is set up.
     ''' </summary>
     Public Sub AddAssistantView(ByVal SQL As String, ByVal Table As DataTable, ByVal EmptyText As String, ByVal EmptyColumn As Integer)
-        FillAssistant(SQL, Table)
-        If EmptyColumn < 0 OrElse EmptyColumn >= Table.Columns.Count Then Exit Sub
+        Dim Typed As Boolean = EmptyColumn < Table.Columns.Count
+        If Typed Then Table.Clear() Else FillAssistant(SQL, Table)
+        If EmptyColumn >= 0 AndAlso EmptyColumn < Table.Columns.Count Then AddPlaceholder(Table, EmptyText, EmptyColumn)
+        If Typed Then FillAssistant(SQL, Table, False)
+    End Sub
+
+    Private Sub AddPlaceholder(ByVal Table As DataTable, ByVal EmptyText As String, ByVal EmptyColumn As Integer)
         Dim Row As DataRow = Table.NewRow()
         For Each Col As DataColumn In Table.Columns
             If IsNumberType(Col.DataType) Then
@@ -304,6 +317,7 @@ Public Class DataForm
         Try
             ParentView.Table.Clear()
             FillTable(ParentDA, ParentView.Table)
+            FilledWith = SelectParameters()
             ParentView.RowFilter = ParentTableFilter
             If IsNothing(ParentTableCM) Then MakeParentTableCM()
             ParentTableCM.Refresh()
@@ -401,8 +415,10 @@ Public Class DataForm
             QuietPosition = False
         End Try
         ClearChildren()
-        RaiseEvent _AddNew()
+        ' The screen fills the new record in the adding state; then it counts as the record moved to.
         FormState = Enums.FormStates.AddNew
+        RaiseEvent _AddNew()
+        RaiseEvent _PositonChanged()
     End Sub
 
     Private Sub DoModify()
@@ -410,6 +426,8 @@ Public Class DataForm
         Dim e As New CancelEventArgs(False)
         RaiseEvent _BeforeModify(Me, e)
         If e.Cancel Then Exit Sub
+        ' The row stays in edit, so that the list's sort moves it only when the whole edit is saved.
+        CType(ParentTableCM.Current, DataRowView).Row.BeginEdit()
         FormState = Enums.FormStates.Modify
         RaiseEvent _Modify()
     End Sub
@@ -423,9 +441,10 @@ Public Class DataForm
         RaiseEvent _BeforeSaveing(Me, e)
         If e.Cancel Then Exit Sub
         Dim Row As DataRowView = Nothing
-        If ParentTableCM.Count > 0 AndAlso ParentTableCM.Position >= 0 Then Row = CType(ParentTableCM.Current, DataRowView)
+        ' A screen may have no data source: its save is its handlers' own.
+        If Not IsNothing(ParentTableCM) AndAlso ParentTableCM.Count > 0 AndAlso ParentTableCM.Position >= 0 Then Row = CType(ParentTableCM.Current, DataRowView)
         Try
-            EndEdit(ParentTableCM)
+            If Not IsNothing(ParentTableCM) Then EndEdit(ParentTableCM)
             For Each c As ChildSource In Children
                 EndEdit(CType(BindingContext(c.Table), CurrencyManager))
             Next
@@ -446,6 +465,7 @@ Public Class DataForm
             If e.Cancel Then
                 Tran.Rollback()
                 If Not WasOpen Then Connection.Close()
+                If Not IsNothing(Row) Then Row.Row.BeginEdit()
                 Exit Sub
             End If
             Dim OldKey As Object = Nothing
@@ -493,7 +513,8 @@ Public Class DataForm
 
         e.Transaction = Nothing
         RaiseEvent _Saved(Me, e)
-        If e.Cancel Then
+        If IsNothing(ParentView.Table) Then
+        ElseIf e.Cancel Then
             ParentView.Table.RejectChanges()
         Else
             ParentView.Table.AcceptChanges()
@@ -685,6 +706,7 @@ Public Class DataForm
         If Not DesignMode Then
             LoadMessages(Me.GetType.Name, Connection)
             RaiseEvent _InitializeDataForm()
+            ReloadIfParametersSet()
             If IsNothing(ParentTableCM) AndAlso Not IsNothing(ParentView.Table) Then MakeParentTableCM()
             Loaded = True
             If Not IsNothing(ParentTableCM) AndAlso ParentTableCM.Count > 0 Then
@@ -702,6 +724,7 @@ Public Class DataForm
             PositionChanged()
         End If
         MyBase.OnLoad(e)
+        If Not DesignMode Then ReloadIfParametersSet()
         ' A form not opened for a given record may start on a new one.
         If Not DesignMode AndAlso TableStartPosition = Enums.StartPositions.NewRecord AndAlso _ID <= 0 Then DoAddNew()
     End Sub
@@ -773,11 +796,25 @@ Public Class DataForm
 
     ''' <summary>Takes what the bound controls show into the current row, then ends its edit.</summary>
     Private Sub EndEdit(ByVal CM As CurrencyManager)
+        If CM.Count > 0 AndAlso CM.Position >= 0 Then CType(CM.Current, DataRowView).Row.BeginEdit()
         For Each b As Binding In CM.Bindings
             b.WriteValue()
         Next
         CM.EndCurrentEdit()
     End Sub
+
+    ''' <summary>A screen may set the select parameters just after SetParentDataSource: the list is filled again with them.</summary>
+    Private Sub ReloadIfParametersSet()
+        If Not IsNothing(ParentDA) AndAlso SelectParameters() <> FilledWith Then Reload_ParentTable()
+    End Sub
+
+    Private Function SelectParameters() As String
+        Dim s As String = ""
+        For Each p As SqlParameter In ParentDA.SelectCommand.Parameters
+            s &= p.ParameterName & "=" & Convert.ToString(p.Value) & ";"
+        Next
+        Return s
+    End Function
 
     Private Sub TellNavigator()
         TellNavigator(_FormState)
@@ -856,13 +893,16 @@ Public Class DataForm
         Next
     End Sub
 
-    ''' <summary>New detail rows take the parent's key once the parent has its own.</summary>
+    ''' <summary>
+    ''' New detail rows take the parent's key once the parent has its own; a typed DataSet starts
+    ''' their key at 0.
+    ''' </summary>
     Private Sub SetChildKeys(ByVal c As ChildSource, ByVal Parent As DataRowView, ByVal OldKey As Object)
         If Not Parent.Row.Table.Columns.Contains(c.ParentKey) OrElse Not c.Table.Columns.Contains(c.ChildKey) Then Exit Sub
         Dim NewKey As Object = Parent.Row.Item(c.ParentKey)
         For Each r As DataRow In c.Table.Rows
             If r.RowState = DataRowState.Added Then
-                If IsDBNull(r(c.ChildKey)) OrElse (Not IsNothing(OldKey) AndAlso r(c.ChildKey).Equals(OldKey)) Then r(c.ChildKey) = NewKey
+                If IsDBNull(r(c.ChildKey)) OrElse r(c.ChildKey).ToString = "0" OrElse (Not IsNothing(OldKey) AndAlso r(c.ChildKey).Equals(OldKey)) Then r(c.ChildKey) = NewKey
             End If
         Next
     End Sub
@@ -873,8 +913,8 @@ Public Class DataForm
         DA.Fill(Table)
     End Sub
 
-    Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable)
-        Table.Clear()
+    Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable, Optional ByVal Clear As Boolean = True)
+        If Clear Then Table.Clear()
         Dim DA As New SqlDataAdapter(SQL, Connection)
         If Globals.DataAdapterTimeout > 0 Then DA.SelectCommand.CommandTimeout = Globals.DataAdapterTimeout
         DA.Fill(Table)

@@ -1,0 +1,163 @@
+Imports Xunit
+
+Namespace Global.CaltaVik.Tests
+
+    ''' <summary>
+    ''' The shared data-screen behaviour (DataForm) as the program's own screens use it: each screen is
+    ''' opened from its menu command (or as its menu handler opens it) in the running program.
+    ''' </summary>
+    <Collection("program")>
+    Public Class ScreenTests
+        Implements IDisposable
+
+        Private ReadOnly P As BRADENO.Tests.TheProgram
+
+        Public Sub New(ByVal p As BRADENO.Tests.TheProgram)
+            Me.P = p
+            ' The DataForm tests point the shared connection at their own stand-in.
+            Globals.ConnectionString = p.Sql.ConnectionString
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            P.CloseChildren()
+        End Sub
+
+        Private Function Open(Of T As DataForm)(ByVal command As String) As T
+            P.CloseChildren()
+            P.Click(command)
+            Dim f As T = P.Child(Of T)()
+            Assert.NotNull(f)
+            Return f
+        End Function
+
+        Private Function Open(Of T As DataForm)(ByVal f As T) As T
+            P.CloseChildren()
+            P.Main.FormBirth(f, Nothing)
+            Application.DoEvents()
+            Return f
+        End Function
+
+        ''' <summary>A toolbar command that the main window keeps to itself (Friend).</summary>
+        Private Function Command(ByVal name As String) As C1.Win.C1Command.C1Command
+            Return CType(GetType(MainForm).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(P.Main, Nothing), C1.Win.C1Command.C1Command)
+        End Function
+
+        Private Shared Sub Press(ByVal f As DataForm, ByVal button As NavigatorButtons)
+            BRADENO.Tests.TheProgram.Press(f, button)
+        End Sub
+
+        ' 12.1: a field tagged for search alone (the office's name) opens for input too.
+        <Fact>
+        Public Sub NewOfficeIsSavedWithItsName()
+            Dim f As BRADENO.daldelorOffice = Open(Of BRADENO.daldelorOffice)("Office_Command")
+            Press(f, NavigatorButtons.AddNewBTN)
+            Assert.True(f.c_office_Name.Enabled)
+            f.c_office_Name.Text = "Szegedi iroda"
+            f.n_office_center_TechId.SelectedIndex = 0
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.Browse, f.FormState)
+            Assert.False(f.c_office_Name.Enabled)
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istOffice WHERE office_Name = N'Szegedi iroda' AND office_center_TechId = 1")))
+            P.Scalar("UPDATE istOffice SET office_SysActive = 0 WHERE office_Name = N'Szegedi iroda'")
+        End Sub
+
+        ' 12.3: the screen sets its list's select parameter after SetParentDataSource.
+        <Fact>
+        Public Sub PartnersCommissionBandsAreListed()
+            For Each c As Integer In New Integer() {10, 15}
+                P.Scalar("INSERT INTO istBrokerageZone (brokzone_SysActive, brokzone_client_TechId, brokzone_Comission) VALUES (1, 7, @p0)", c)
+            Next
+            Dim f As Finance.daldelorBrokerageZone = Open(New Finance.daldelorBrokerageZone(7, FormTypes.Browse))
+            Assert.Equal(2, f.ParentTableCM.Count)
+            Assert.Equal(FormStates.Browse, f.FormState)
+        End Sub
+
+        ' 12.5: a detail row added to an existing record takes its key (the typed DataSet starts it at 0).
+        <Fact>
+        Public Sub BankAccountAddedToTheCentreStays()
+            Dim f As BRADENO.daldelorCenter = Open(Of BRADENO.daldelorCenter)("Center_Command")
+            Press(f, NavigatorButtons.ModifyBTN)
+            BRADENO.Tests.TheProgram.ShowTab(f.AddNewBTN)
+            f.AddNewBTN.PerformClick()
+            f.c_bankacc_BankName.Text = "Első Bank"
+            f.c_bankacc_AccountNumber.Text = "11111111-22222222"
+            f.ValidateChildren()
+            f.SaveBTN.PerformClick()
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istBankAccount WHERE bankacc_center_TechId = 1 AND bankacc_BankName = N'Első Bank'")))
+            f = Open(Of BRADENO.daldelorCenter)("Center_Command")
+            Assert.Equal(1, f.CenterDS1.istBankAccount.Rows.Count)
+        End Sub
+
+        ' 12.6: a new record is in the adding state when _AddNew runs, and counts as a move.
+        <Fact>
+        Public Sub NewPermissionGroupSavesItsOwnRules()
+            Dim f As BRADENO.daldelorPermissions = Open(Of BRADENO.daldelorPermissions)("Permission_Command")
+            Assert.True(f.PermCLB.CheckedItems.Count > 0)
+            Press(f, NavigatorButtons.AddNewBTN)
+            Assert.Equal(0, f.PermCLB.CheckedItems.Count)
+            f.c_group_Name.Text = "Pénztárosok"
+            f.PermCLB.SetItemChecked(0, True)
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istGroupRule, istGroup WHERE grouprule_group_UniId = group_UniId AND group_Name = N'Pénztárosok'")))
+        End Sub
+
+        <Fact>
+        Public Sub NewDutyWeekLocksThePastDays()
+            Dim f As BRADENO.daldelorTimeTable = Open(Of BRADENO.daldelorTimeTable)("TimeTableBeosztas_Command")
+            Press(f, NavigatorButtons.AddNewBTN)
+            Assert.Equal(FormStates.AddNew, f.FormState)
+            Assert.Equal(Now.DayOfWeek = DayOfWeek.Sunday, f.d_1.Enabled)
+            Assert.True(f.d_7.Enabled)
+        End Sub
+
+        ' 12.8: the menu opens the policy screen with FormTypes.Browse, an ordinary data screen.
+        <Fact>
+        Public Sub PolicyScreenOpensWithNewOn()
+            Dim f As Insurance.daldelorInsurancePolicy = Open(New Insurance.daldelorInsurancePolicy("auto:7", FormTypes.Browse))
+            Assert.Same(f, P.Main.WhichForm)
+            Assert.True(P.Main.AddNew_Command.Enabled)
+        End Sub
+
+        ' 12.8: the centre screen treats FormStates.Lookup as browsing: after a save its bank buttons are off.
+        <Fact>
+        Public Sub CentreBrowsesAfterItsSave()
+            Dim f As BRADENO.daldelorCenter = Open(Of BRADENO.daldelorCenter)("Center_Command")
+            Press(f, NavigatorButtons.ModifyBTN)
+            Assert.True(f.AddNewBTN.Enabled)
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.Browse, f.FormState)
+            Assert.False(f.AddNewBTN.Enabled)
+        End Sub
+
+        ' Issue 16.4: the transport group opens its line picker with FormTypes.New_Form and takes the line back by Paste.
+        <Fact>
+        Public Sub LinePickerOffersPaste()
+            P.Scalar("INSERT INTO istTokenType (tokentype_SysActive, tokentype_Name, tokentype_Invoice, tokentype_Active, tokentype_Own) VALUES (1, N'Üdülési csekk', 0, 1, 0)")
+            Dim f As New BRADENO.daldelorTokenType()
+            f.FormType = FormTypes.New_Form
+            Open(f)
+            Assert.True(Command("Paste_Command").Enabled)
+        End Sub
+
+        ' 12.9: a save sent to a screen with no data source does what its handlers do, with no error.
+        <Fact>
+        Public Sub SaveOnAScreenWithNoDataSource()
+            P.Click("RealaseNotes_Menu")
+            Dim f As BRADENO.daldelorReleaseNotes = P.Child(Of BRADENO.daldelorReleaseNotes)()
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.NoData, f.FormState)
+        End Sub
+
+        ' 12.11: the lookups that a screen fills first may use ParentTableCM in their change handlers.
+        <Fact>
+        Public Sub CashRegisterScreenOpens()
+            Dim f As Finance.daldelorCashRegister = Open(New Finance.daldelorCashRegister())
+            ' The screen's setup reaches its last step, SetParentDataSource.
+            Assert.NotNull(f.ParentTableCM)
+            Assert.Equal(0, CInt(CType(f.Controls.Find("cashreg_user_TechId", True)(0), ComboBox).SelectedValue))
+        End Sub
+
+    End Class
+
+End Namespace
