@@ -121,10 +121,13 @@ GO
 -- Pretences (daldelorPretence).
 
 CREATE PROCEDURE dbo.istPretenceSP_Select
+(
+    @pretence_Name nvarchar(200) = NULL
+)
 AS
 SELECT istPretence.pretence_UniId, istPretence.pretence_TechId, istPretence.pretence_SysActive, istPretence.pretence_pretencetype_UniId, istPretence.pretence_Name, istPretence.pretence_LedgerNumInterior, istPretence.pretence_LedgerNumEU, istPretence.pretence_LedgerNumNonEU, istPretence.pretence_LedgerNumVAT, istPretence.pretence_CenterView, istPretence.pretence_PlantCode, istPretence.pretence_Package
 FROM istPretence
-WHERE istPretence.pretence_SysActive = 1
+WHERE istPretence.pretence_SysActive = 1 AND (@pretence_Name IS NULL OR istPretence.pretence_Name LIKE @pretence_Name + '%')
 ORDER BY pretence_Name
 GO
 
@@ -262,7 +265,8 @@ GO
 
 CREATE PROCEDURE dbo.istCashRegisterSP_Select
 AS
-SELECT istCashRegister.cashreg_UniId, istCashRegister.cashreg_SysActive, istCashRegister.cashreg_center_TechId, istCashRegister.cashreg_office_TechId, istCashRegister.cashreg_user_TechId, istCashRegister.cashreg_curr_UniId, istCashRegister.cashreg_cashregtype_UniId, istCashRegister.cashreg_Name, istCashRegister.cashreg_InOut, istCashRegister.cashreg_Prefix
+SELECT istCashRegister.cashreg_UniId, istCashRegister.cashreg_SysActive, istCashRegister.cashreg_center_TechId, istCashRegister.cashreg_office_TechId, istCashRegister.cashreg_user_TechId, istCashRegister.cashreg_curr_UniId, istCashRegister.cashreg_cashregtype_UniId, istCashRegister.cashreg_Name, istCashRegister.cashreg_InOut, istCashRegister.cashreg_Prefix,
+    istCashRegister.cashreg_BookKeeping, istCashRegister.cashreg_T, istCashRegister.cashreg_K, istCashRegister.cashreg_Number_T, istCashRegister.cashreg_Number_K, istCashRegister.cashreg_bankacc_UniId, istCashRegister.cashreg_RegisterBook, istCashRegister.cashreg_ReadOnly, istCashRegister.cashreg_NumberBegin
 FROM istCashRegister
 WHERE istCashRegister.cashreg_SysActive = 1
 ORDER BY cashreg_Name
@@ -294,7 +298,8 @@ INSERT INTO istCashRegister (cashreg_SysActive, cashreg_center_TechId, cashreg_o
 VALUES (ISNULL(@cashreg_SysActive, 1), @cashreg_center_TechId, @cashreg_office_TechId, @cashreg_user_TechId, @cashreg_curr_UniId, @cashreg_cashregtype_UniId, @cashreg_Name, ISNULL(@cashreg_InOut, 0), @cashreg_Prefix, ISNULL(@cashreg_BookKeeping, 0), ISNULL(@cashreg_T, 0), ISNULL(@cashreg_K, 0), @cashreg_Number_T, @cashreg_Number_K, @cashreg_bankacc_UniId, @cashreg_RegisterBook, ISNULL(@cashreg_ReadOnly, 0), @cashreg_NumberBegin);
 DECLARE @NewId int
 SET @NewId = SCOPE_IDENTITY()
-SELECT istCashRegister.cashreg_UniId, istCashRegister.cashreg_SysActive, istCashRegister.cashreg_center_TechId, istCashRegister.cashreg_office_TechId, istCashRegister.cashreg_user_TechId, istCashRegister.cashreg_curr_UniId, istCashRegister.cashreg_cashregtype_UniId, istCashRegister.cashreg_Name, istCashRegister.cashreg_InOut, istCashRegister.cashreg_Prefix
+SELECT istCashRegister.cashreg_UniId, istCashRegister.cashreg_SysActive, istCashRegister.cashreg_center_TechId, istCashRegister.cashreg_office_TechId, istCashRegister.cashreg_user_TechId, istCashRegister.cashreg_curr_UniId, istCashRegister.cashreg_cashregtype_UniId, istCashRegister.cashreg_Name, istCashRegister.cashreg_InOut, istCashRegister.cashreg_Prefix,
+    istCashRegister.cashreg_BookKeeping, istCashRegister.cashreg_T, istCashRegister.cashreg_K, istCashRegister.cashreg_Number_T, istCashRegister.cashreg_Number_K, istCashRegister.cashreg_bankacc_UniId, istCashRegister.cashreg_RegisterBook, istCashRegister.cashreg_ReadOnly, istCashRegister.cashreg_NumberBegin
 FROM istCashRegister
 WHERE (istCashRegister.cashreg_UniId = @NewId)
 GO
@@ -343,7 +348,8 @@ SET cashreg_SysActive = ISNULL(@cashreg_SysActive, 1),
     cashreg_ReadOnly = ISNULL(@cashreg_ReadOnly, 0),
     cashreg_NumberBegin = @cashreg_NumberBegin
 WHERE (cashreg_UniId = @Original_cashreg_UniId);
-SELECT istCashRegister.cashreg_UniId, istCashRegister.cashreg_SysActive, istCashRegister.cashreg_center_TechId, istCashRegister.cashreg_office_TechId, istCashRegister.cashreg_user_TechId, istCashRegister.cashreg_curr_UniId, istCashRegister.cashreg_cashregtype_UniId, istCashRegister.cashreg_Name, istCashRegister.cashreg_InOut, istCashRegister.cashreg_Prefix
+SELECT istCashRegister.cashreg_UniId, istCashRegister.cashreg_SysActive, istCashRegister.cashreg_center_TechId, istCashRegister.cashreg_office_TechId, istCashRegister.cashreg_user_TechId, istCashRegister.cashreg_curr_UniId, istCashRegister.cashreg_cashregtype_UniId, istCashRegister.cashreg_Name, istCashRegister.cashreg_InOut, istCashRegister.cashreg_Prefix,
+    istCashRegister.cashreg_BookKeeping, istCashRegister.cashreg_T, istCashRegister.cashreg_K, istCashRegister.cashreg_Number_T, istCashRegister.cashreg_Number_K, istCashRegister.cashreg_bankacc_UniId, istCashRegister.cashreg_RegisterBook, istCashRegister.cashreg_ReadOnly, istCashRegister.cashreg_NumberBegin
 FROM istCashRegister
 WHERE (istCashRegister.cashreg_UniId = @Original_cashreg_UniId)
 GO
@@ -908,11 +914,14 @@ GO
 -- comes with it.
 
 CREATE PROCEDURE dbo.istRealizeServiceSP_Select
+(
+    @realserv_Name nvarchar(50) = NULL
+)
 AS
 SELECT ISNULL(istRealizeService.realserv_Code, '') + ' ' + ISNULL(istRealizeService.realserv_Name, '') AS FullName, istRealizeService.*, vatchange_Date, vatchange_vat_TechId_To
 FROM istRealizeService
 LEFT OUTER JOIN istVATChange ON vatchange_vat_TechId_From = realserv_vat_TechId
-WHERE istRealizeService.realserv_SysActive = 1
+WHERE istRealizeService.realserv_SysActive = 1 AND (@realserv_Name IS NULL OR istRealizeService.realserv_Name LIKE @realserv_Name + '%')
 ORDER BY realserv_Name
 GO
 
@@ -1730,10 +1739,13 @@ CREATE TABLE dbo.istStockMove (
 GO
 
 CREATE PROCEDURE dbo.istStockSP_Select
+(
+    @stock_Name nvarchar(50) = NULL
+)
 AS
 SELECT istStock.stock_UniId, istStock.stock_TechId, istStock.stock_SysActive, istStock.stock_Name, istStock.stock_Price
 FROM istStock
-WHERE istStock.stock_SysActive = 1
+WHERE istStock.stock_SysActive = 1 AND (@stock_Name IS NULL OR istStock.stock_Name LIKE @stock_Name + '%')
 ORDER BY stock_Name
 GO
 

@@ -28,17 +28,21 @@ BEGIN
 END
 GO
 
--- The statements of a register pair; one page of all (@MaxRowsInPage and @CurrentPage are taken and not used).
+-- The statements of a register pair (all pairs' when not given), or the search by number; one page of all
+-- (@MaxRowsInPage and @CurrentPage are taken and not used).
 CREATE PROCEDURE dbo.istCashStatement_Select
 (
     @cashstat_cashregcashin_UniId int = NULL,
     @cashstat_cashregcashout_UniId int = NULL,
     @MaxRowsInPage int = NULL,
-    @CurrentPage int = NULL
+    @CurrentPage int = NULL,
+    @cashstat_Number varchar(50) = NULL
 )
 AS
 SELECT istCashStatement.* FROM istCashStatement
-WHERE cashstat_cashregcashin_UniId = @cashstat_cashregcashin_UniId AND cashstat_cashregcashout_UniId = @cashstat_cashregcashout_UniId
+WHERE (@cashstat_cashregcashin_UniId IS NULL OR cashstat_cashregcashin_UniId = @cashstat_cashregcashin_UniId)
+  AND (@cashstat_cashregcashout_UniId IS NULL OR cashstat_cashregcashout_UniId = @cashstat_cashregcashout_UniId)
+  AND (@cashstat_Number IS NULL OR cashstat_Number LIKE @cashstat_Number + '%')
 ORDER BY cashstat_Number
 GO
 
@@ -249,4 +253,39 @@ INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) SELECT 39, 'daldelorCashStatement', 'Ez a sorszám már foglalt!', 'This number is taken!', '' WHERE (SELECT COUNT(*) FROM istMessage WHERE mess_UniId = 39) = 0
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) SELECT 40, 'daldelorCashStatement', 'Adja meg az időszak kezdetét és végét!', 'Give the first and last day of the period!', '' WHERE (SELECT COUNT(*) FROM istMessage WHERE mess_UniId = 40) = 0
 SET IDENTITY_INSERT dbo.istMessage OFF
+GO
+
+-- A currency's rate of today from the import of the published rates (daldelorCurrencyRate): today's active row of
+-- the currency takes the new rate, or a row dated today is added.
+CREATE PROCEDURE dbo.istCurrencyRateCheckSP_Insert
+(
+    @currrate_curr_UniId int,
+    @currrate_Rate decimal(12,4),
+    @currrate_Amount int = 1
+)
+AS
+DECLARE @Today datetime
+SET @Today = dbo.GetDateOnly(GETDATE())
+IF EXISTS (SELECT 1 FROM istCurrencyRate WHERE currrate_SysActive = 1 AND currrate_curr_UniId = @currrate_curr_UniId AND currrate_Date = @Today)
+    UPDATE istCurrencyRate SET currrate_Rate = @currrate_Rate, currrate_Amount = @currrate_Amount
+    WHERE currrate_SysActive = 1 AND currrate_curr_UniId = @currrate_curr_UniId AND currrate_Date = @Today
+ELSE
+    INSERT INTO istCurrencyRate (currrate_SysActive, currrate_curr_UniId, currrate_Date, currrate_Rate, currrate_Amount)
+    VALUES (1, @currrate_curr_UniId, @Today, @currrate_Rate, @currrate_Amount)
+GO
+
+-- The pretence types that the screens filter by (daldelorPretence's tree): 1 invoice items (daldelorRealizeService),
+-- 2 supplier invoices (the BSP pretences of daldelorSetFinance), and those of the cash receipts by register
+-- (daldelorCashReceipt): 3 cash in, 4 cash out, 5 bank, 6 voucher, 7 credit card, 9 QUALARA card, 10 low-cost card.
+SET IDENTITY_INSERT dbo.istPretenceType ON
+INSERT INTO istPretenceType (pretype_UniId, pretype_SysActive, pretype_Name) VALUES (1, 1, 'Számlaelemek')
+INSERT INTO istPretenceType (pretype_UniId, pretype_SysActive, pretype_Name) VALUES (2, 1, 'Szállítói számlák')
+INSERT INTO istPretenceType (pretype_UniId, pretype_SysActive, pretype_Name) VALUES (3, 1, 'Pénztár bevétel')
+INSERT INTO istPretenceType (pretype_UniId, pretype_SysActive, pretype_Name) VALUES (4, 1, 'Pénztár kiadás')
+INSERT INTO istPretenceType (pretype_UniId, pretype_SysActive, pretype_Name) VALUES (5, 1, 'Bank')
+INSERT INTO istPretenceType (pretype_UniId, pretype_SysActive, pretype_Name) VALUES (6, 1, 'Utalvány')
+INSERT INTO istPretenceType (pretype_UniId, pretype_SysActive, pretype_Name) VALUES (7, 1, 'Hitelkártya')
+INSERT INTO istPretenceType (pretype_UniId, pretype_SysActive, pretype_Name) VALUES (9, 1, 'Hitelkártya QUALARA')
+INSERT INTO istPretenceType (pretype_UniId, pretype_SysActive, pretype_Name) VALUES (10, 1, 'Hitelkártya fapad')
+SET IDENTITY_INSERT dbo.istPretenceType OFF
 GO

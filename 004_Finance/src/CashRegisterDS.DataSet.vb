@@ -144,6 +144,15 @@ Partial Public Class CashRegisterDS
         Private columncashreg_Name As Global.System.Data.DataColumn
         Private columncashreg_InOut As Global.System.Data.DataColumn
         Private columncashreg_Prefix As Global.System.Data.DataColumn
+        Private columncashreg_BookKeeping As Global.System.Data.DataColumn
+        Private columncashreg_T As Global.System.Data.DataColumn
+        Private columncashreg_K As Global.System.Data.DataColumn
+        Private columncashreg_Number_T As Global.System.Data.DataColumn
+        Private columncashreg_Number_K As Global.System.Data.DataColumn
+        Private columncashreg_bankacc_UniId As Global.System.Data.DataColumn
+        Private columncashreg_RegisterBook As Global.System.Data.DataColumn
+        Private columncashreg_ReadOnly As Global.System.Data.DataColumn
+        Private columncashreg_NumberBegin As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -267,6 +276,15 @@ Partial Public Class CashRegisterDS
             Me.columncashreg_Name = MyBase.Columns("cashreg_Name")
             Me.columncashreg_InOut = MyBase.Columns("cashreg_InOut")
             Me.columncashreg_Prefix = MyBase.Columns("cashreg_Prefix")
+            Me.columncashreg_BookKeeping = MyBase.Columns("cashreg_BookKeeping")
+            Me.columncashreg_T = MyBase.Columns("cashreg_T")
+            Me.columncashreg_K = MyBase.Columns("cashreg_K")
+            Me.columncashreg_Number_T = MyBase.Columns("cashreg_Number_T")
+            Me.columncashreg_Number_K = MyBase.Columns("cashreg_Number_K")
+            Me.columncashreg_bankacc_UniId = MyBase.Columns("cashreg_bankacc_UniId")
+            Me.columncashreg_RegisterBook = MyBase.Columns("cashreg_RegisterBook")
+            Me.columncashreg_ReadOnly = MyBase.Columns("cashreg_ReadOnly")
+            Me.columncashreg_NumberBegin = MyBase.Columns("cashreg_NumberBegin")
         End Sub
 
         Private Sub InitClass()
@@ -274,6 +292,7 @@ Partial Public Class CashRegisterDS
             MyBase.Columns.Add(Me.columncashreg_UniId)
             Me.columncashreg_SysActive = New Global.System.Data.DataColumn("cashreg_SysActive", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncashreg_SysActive)
+            Me.columncashreg_SysActive.DefaultValue = CType(true, Boolean)
             Me.columncashreg_center_TechId = New Global.System.Data.DataColumn("cashreg_center_TechId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncashreg_center_TechId)
             Me.columncashreg_office_TechId = New Global.System.Data.DataColumn("cashreg_office_TechId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -288,8 +307,31 @@ Partial Public Class CashRegisterDS
             MyBase.Columns.Add(Me.columncashreg_Name)
             Me.columncashreg_InOut = New Global.System.Data.DataColumn("cashreg_InOut", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncashreg_InOut)
+            Me.columncashreg_InOut.DefaultValue = CType(true, Boolean)
             Me.columncashreg_Prefix = New Global.System.Data.DataColumn("cashreg_Prefix", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncashreg_Prefix)
+            Me.columncashreg_BookKeeping = New Global.System.Data.DataColumn("cashreg_BookKeeping", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncashreg_BookKeeping)
+            Me.columncashreg_BookKeeping.DefaultValue = CType(false, Boolean)
+            Me.columncashreg_T = New Global.System.Data.DataColumn("cashreg_T", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncashreg_T)
+            Me.columncashreg_T.DefaultValue = CType(false, Boolean)
+            Me.columncashreg_K = New Global.System.Data.DataColumn("cashreg_K", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncashreg_K)
+            Me.columncashreg_K.DefaultValue = CType(false, Boolean)
+            Me.columncashreg_Number_T = New Global.System.Data.DataColumn("cashreg_Number_T", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncashreg_Number_T)
+            Me.columncashreg_Number_K = New Global.System.Data.DataColumn("cashreg_Number_K", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncashreg_Number_K)
+            Me.columncashreg_bankacc_UniId = New Global.System.Data.DataColumn("cashreg_bankacc_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncashreg_bankacc_UniId)
+            Me.columncashreg_RegisterBook = New Global.System.Data.DataColumn("cashreg_RegisterBook", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncashreg_RegisterBook)
+            Me.columncashreg_ReadOnly = New Global.System.Data.DataColumn("cashreg_ReadOnly", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncashreg_ReadOnly)
+            Me.columncashreg_ReadOnly.DefaultValue = CType(false, Boolean)
+            Me.columncashreg_NumberBegin = New Global.System.Data.DataColumn("cashreg_NumberBegin", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncashreg_NumberBegin)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columncashreg_UniId}, true))
             Me.columncashreg_UniId.AutoIncrement = true
             Me.columncashreg_UniId.AutoIncrementSeed = -1

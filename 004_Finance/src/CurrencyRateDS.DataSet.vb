@@ -182,6 +182,7 @@ Partial Public Class CurrencyRateDS
             MyBase.Columns.Add(Me.columncurrrate_SysActive)
             Me.columncurrrate_curr_UniId = New Global.System.Data.DataColumn("currrate_curr_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncurrrate_curr_UniId)
+            Me.columncurrrate_curr_UniId.DefaultValue = CType(0, Integer)
             Me.columncurrrate_Date = New Global.System.Data.DataColumn("currrate_Date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncurrrate_Date)
             Me.columncurrrate_Rate = New Global.System.Data.DataColumn("currrate_Rate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)

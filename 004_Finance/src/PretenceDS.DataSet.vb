@@ -222,6 +222,7 @@ Partial Public Class PretenceDS
             MyBase.Columns.Add(Me.columnpretence_TechId)
             Me.columnpretence_SysActive = New Global.System.Data.DataColumn("pretence_SysActive", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnpretence_SysActive)
+            Me.columnpretence_SysActive.DefaultValue = CType(true, Boolean)
             Me.columnpretence_pretencetype_UniId = New Global.System.Data.DataColumn("pretence_pretencetype_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnpretence_pretencetype_UniId)
             Me.columnpretence_Name = New Global.System.Data.DataColumn("pretence_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)

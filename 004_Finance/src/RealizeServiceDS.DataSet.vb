@@ -102,6 +102,9 @@ Partial Public Class RealizeServiceDS
         Private columnrealserv_realservtype_UniId As Global.System.Data.DataColumn
         Private columnvatchange_Date As Global.System.Data.DataColumn
         Private columnvatchange_vat_TechId_To As Global.System.Data.DataColumn
+        Private columnUnitNetPrice As Global.System.Data.DataColumn
+        Private columnUnitGrossPrice As Global.System.Data.DataColumn
+        Private columnQuantity As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -323,6 +326,9 @@ Partial Public Class RealizeServiceDS
             Me.columnrealserv_realservtype_UniId = MyBase.Columns("realserv_realservtype_UniId")
             Me.columnvatchange_Date = MyBase.Columns("vatchange_Date")
             Me.columnvatchange_vat_TechId_To = MyBase.Columns("vatchange_vat_TechId_To")
+            Me.columnUnitNetPrice = MyBase.Columns("UnitNetPrice")
+            Me.columnUnitGrossPrice = MyBase.Columns("UnitGrossPrice")
+            Me.columnQuantity = MyBase.Columns("Quantity")
         End Sub
 
         Private Sub InitClass()
@@ -374,6 +380,15 @@ Partial Public Class RealizeServiceDS
             MyBase.Columns.Add(Me.columnvatchange_Date)
             Me.columnvatchange_vat_TechId_To = New Global.System.Data.DataColumn("vatchange_vat_TechId_To", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvatchange_vat_TechId_To)
+            Me.columnUnitNetPrice = New Global.System.Data.DataColumn("UnitNetPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitNetPrice)
+            Me.columnUnitNetPrice.DefaultValue = CType(0, Decimal)
+            Me.columnUnitGrossPrice = New Global.System.Data.DataColumn("UnitGrossPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitGrossPrice)
+            Me.columnUnitGrossPrice.DefaultValue = CType(0, Decimal)
+            Me.columnQuantity = New Global.System.Data.DataColumn("Quantity", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQuantity)
+            Me.columnQuantity.DefaultValue = CType(1, Decimal)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnrealserv_UniId}, true))
             Me.columnrealserv_UniId.AutoIncrement = true
             Me.columnrealserv_UniId.AutoIncrementSeed = -1

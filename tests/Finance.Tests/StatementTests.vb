@@ -155,6 +155,100 @@ Public Class StatementTests
         Assert.NotNull(P.Child(Of CaltaVik.daldelorPrintView)())
     End Sub
 
+    Private Shared Sub Search(ByVal f As DataForm, ByVal field As String, ByVal text As String)
+        f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, NavigatorButtons.SearchBTN))
+        Application.DoEvents()
+        C(f, field).Text = text
+        f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN))
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub TwoInvoiceItemsAreSavedAndMovedBetween()
+        P.Scalar("INSERT INTO istPretence (pretence_TechId, pretence_pretencetype_UniId, pretence_Name) VALUES (501, 1, 'Szállás')")
+        Dim f As daldelorRealizeService = Open(Of daldelorRealizeService)("RealizeService_Command")
+        For Each name As String In {"Apartman", "Buszjegy"}
+            Press(f, NavigatorButtons.AddNewBTN)
+            C(f, "c_realserv_Name").Text = name
+            C(f, "realserv_pretence_TechId").SelectedValue = 501
+            C(f, "realserv_vat_TechId").SelectedValue = 1
+            C(f, "c_realserv_Code").Text = "6305"
+            C(f, "c_realserv_Sign").Text = "db"
+            C(f, "realserv_Interior").Checked = True
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.Browse, f.FormState)
+        Next
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istRealizeService WHERE realserv_SysActive = 1 AND realserv_Name IN ('Apartman', 'Buszjegy')")))
+        Press(f, NavigatorButtons.TopBTN)
+        Assert.Equal("Apartman", C(f, "c_realserv_Name").Text)
+        Press(f, NavigatorButtons.DownBTN)
+        Assert.Equal("Buszjegy", C(f, "c_realserv_Name").Text)
+        Assert.Empty(Shown)
+        Assert.Empty(BRADENO.Tests.TheProgram.Errors)
+
+        Search(f, "c_realserv_Name", "Busz")
+        Assert.Equal(1, f.SearchResult.Rows.Count)
+        Assert.Equal("Buszjegy", CStr(f.ParentTableCM.Current("realserv_Name")))
+    End Sub
+
+    <Fact>
+    Public Sub CashRegisterIsMade()
+        Dim f As daldelorCashRegister = Open(Of daldelorCashRegister)("CashRegister_Command")
+        Press(f, NavigatorButtons.AddNewBTN)
+        C(f, "cashreg_Name").Text = "Valutapénztár"
+        C(f, "cashreg_paymode_UniId").SelectedValue = 1
+        C(f, "cashreg_curr_UniId").SelectedValue = 1
+        C(f, "cashreg_Prefix").Text = "V"
+        Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, f.FormState)
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istCashRegister WHERE cashreg_SysActive = 1 AND cashreg_Name = 'Valutapénztár' AND cashreg_Prefix = 'V'")))
+        Assert.Empty(BRADENO.Tests.TheProgram.Errors)
+    End Sub
+
+    <Fact>
+    Public Sub CurrencyRateIsSavedOnItsOwnRow()
+        P.Scalar("INSERT INTO istCurrency (curr_SysActive, curr_Name) VALUES (1, 'EUR')")
+        Dim eur As Integer = CInt(P.Scalar("SELECT curr_UniId FROM istCurrency WHERE curr_Name = 'EUR'"))
+        Dim f As daldelorCurrencyRate = Open(Of daldelorCurrencyRate)("CurrencyRate_Command")
+        Press(f, NavigatorButtons.AddNewBTN)
+        C(f, "currrate_curr_UniId").SelectedValue = eur
+        C(f, "currrate_Rate").Value = 395.5D
+        C(f, "currrate_Amount").Value = 1D
+        Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(395.5D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = @p0", eur)))
+        Assert.Equal(1D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub ImportedRateReplacesTodaysRateOfTheCurrency()
+        P.Scalar("INSERT INTO istCurrency (curr_SysActive, curr_Name) VALUES (1, 'CHF')")
+        Dim chf As Integer = CInt(P.Scalar("SELECT curr_UniId FROM istCurrency WHERE curr_Name = 'CHF'"))
+        P.Scalar("EXEC istCurrencyRateCheckSP_Insert @currrate_curr_UniId=@p0, @currrate_Rate=410.2, @currrate_Amount=1", chf)
+        P.Scalar("EXEC istCurrencyRateCheckSP_Insert @currrate_curr_UniId=@p0, @currrate_Rate=411.7, @currrate_Amount=1", chf)
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istCurrencyRate WHERE currrate_curr_UniId = @p0", chf)))
+        Assert.Equal(411.7D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = @p0", chf)))
+    End Sub
+
+    <Fact>
+    Public Sub PretenceIsAddedUnderItsTypeAndFound()
+        Dim f As daldelorPretence = Open(Of daldelorPretence)("Pretence_Command")
+        Dim tree As TreeView = CType(C(f, "PretenceTreeView"), TreeView)
+        Dim bank As TreeNode = Nothing
+        For Each n As TreeNode In tree.Nodes
+            If n.Text = "Bank" Then bank = n
+        Next
+        tree.SelectedNode = bank
+        Press(f, NavigatorButtons.AddNewBTN)
+        C(f, "c_pretence_Name").Text = "Bankköltség"
+        Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, f.FormState)
+        Assert.Equal(5, CInt(P.Scalar("SELECT pretence_pretencetype_UniId FROM istPretence WHERE pretence_SysActive = 1 AND pretence_Name = 'Bankköltség'")))
+        Assert.Equal(1, f.ParentView.Count)
+
+        Search(f, "c_pretence_Name", "Bankk")
+        Assert.Equal(1, f.SearchResult.Rows.Count)
+    End Sub
+
 End Class
 
 End Namespace
