@@ -208,7 +208,7 @@ GO
 
 -- @Type: 1 package, 2 non-package, 3 both (inv_Package, supp_Package); @Premium 1 takes the incoming commission
 -- invoices (supp_Premium) among the costs; @progtype_UniId and @prog_UniId 0 are no filter; @PositionNumber with
--- @FilterType '=' (equal), '~' (like) or '#' (no filter). @EUType, @country_UniId and @region_UniId are taken
+-- @FilterType '=' (equal), '~' (like) or '#' (no filter; nor is an empty number). @EUType, @country_UniId and @region_UniId are taken
 -- and not used.
 CREATE PROCEDURE dbo.istPostCostingSP_Insert
 (
@@ -239,7 +239,7 @@ FROM (
     WHERE res_SysActive = 1 AND res_DateFrom >= dbo.GetDateOnly(@DateFrom) AND res_DateFrom < DATEADD(day, 1, dbo.GetDateOnly(@DateTo))
       AND (ISNULL(@progtype_UniId, 0) = 0 OR prog_progtype_UniId = @progtype_UniId)
       AND (ISNULL(@prog_UniId, 0) = 0 OR res_program_UniId = @prog_UniId)
-      AND (@FilterType = '#' OR (@FilterType = '=' AND res_PositionNumber = @PositionNumber) OR (@FilterType = '~' AND res_PositionNumber LIKE @PositionNumber))
+      AND (@FilterType = '#' OR ISNULL(@PositionNumber, '') = '' OR (@FilterType = '=' AND res_PositionNumber = @PositionNumber) OR (@FilterType = '~' AND res_PositionNumber LIKE @PositionNumber))
 ) AS costing
 WHERE Income <> 0 OR Cost <> 0
 GO
