@@ -1673,7 +1673,8 @@ CREATE TABLE dbo.istBookKeepingConfig (
     bookcfg_SupplierOutFlightTicketNumber nvarchar(50),
     bookcfg_SupplierOutTaxNumber nvarchar(50),
     bookcfg_AdvanceCredit bit NOT NULL DEFAULT (0),
-    bookcfg_InsuranceOnReservation bit NOT NULL DEFAULT (0)
+    bookcfg_InsuranceOnReservation bit NOT NULL DEFAULT (0),
+    bookcfg_OnlyRegFeeOnQUALARA bit NOT NULL DEFAULT (0)
 )
 GO
 

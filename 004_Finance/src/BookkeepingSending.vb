@@ -516,6 +516,7 @@ Partial Public MustInherit Class BookkeepingSending
         CreditedElements = New ArrayList
         ClosedInsuranceElements = New ArrayList
         ClosedElementsNumber = New Integer(16) {}
+        DeliveredElements = DS.istDeliveredElements
     End Sub
 
 #End Region
