@@ -289,3 +289,117 @@ INSERT INTO istPretenceType (pretype_UniId, pretype_SysActive, pretype_Name) VAL
 INSERT INTO istPretenceType (pretype_UniId, pretype_SysActive, pretype_Name) VALUES (10, 1, 'Hitelkártya fapad')
 SET IDENTITY_INSERT dbo.istPretenceType OFF
 GO
+
+-- The bookkeeping export (BookkeepingSending): the elements of the last runs that are marked delivered but not yet
+-- closed (de_TableName istInvoice, istSupplier, istCashReceipt, istInsuranceInvoice, CreditedAdvance, Insurance);
+-- the closing sets the element's own delivered flag and removes its row. A delivered element is left out of the
+-- next run (the isvBookkeeping_* views).
+CREATE TABLE dbo.istDeliveredElements (
+    de_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    de_Element_UniId int,
+    de_TableName nvarchar(50),
+    de_DeliveredDate datetime
+)
+GO
+
+CREATE PROCEDURE dbo.istDeliveredElementsSP_Select
+AS
+SELECT de_UniId, de_Element_UniId, de_TableName, de_DeliveredDate FROM istDeliveredElements ORDER BY de_UniId
+GO
+
+CREATE PROCEDURE dbo.istDeliveredElementsSP_Insert
+(
+    @de_Element_UniId int,
+    @de_TableName nvarchar(50),
+    @de_DeliveredDate datetime
+)
+AS
+INSERT INTO istDeliveredElements (de_Element_UniId, de_TableName, de_DeliveredDate) VALUES (@de_Element_UniId, @de_TableName, @de_DeliveredDate);
+SELECT de_UniId, de_Element_UniId, de_TableName, de_DeliveredDate FROM istDeliveredElements WHERE de_UniId = SCOPE_IDENTITY()
+GO
+
+CREATE PROCEDURE dbo.istDeliveredElementsSP_Update
+(
+    @de_Element_UniId int,
+    @de_TableName nvarchar(50),
+    @de_DeliveredDate datetime,
+    @Original_de_UniId int,
+    @de_UniId int = NULL
+)
+AS
+UPDATE istDeliveredElements SET de_Element_UniId = @de_Element_UniId, de_TableName = @de_TableName, de_DeliveredDate = @de_DeliveredDate
+WHERE de_UniId = @Original_de_UniId;
+SELECT de_UniId, de_Element_UniId, de_TableName, de_DeliveredDate FROM istDeliveredElements WHERE de_UniId = @Original_de_UniId
+GO
+
+CREATE PROCEDURE dbo.istDeliveredElementsSP_Delete
+(
+    @Original_de_UniId int
+)
+AS
+DELETE FROM istDeliveredElements WHERE de_UniId = @Original_de_UniId
+GO
+
+-- The reservation insurance lines (istReservationDetail) that the annual closing has booked.
+CREATE TABLE dbo.istClosedInsurance (
+    closedins_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    closedins_resdet_UniId int,
+    closedins_Date datetime
+)
+GO
+
+-- The customer invoices to export, one row an invoice line, with its invoice item, pretence, VAT, currency and
+-- latest rate, the client and payment mode, and the type of the register that took the invoice's payment.
+CREATE VIEW dbo.isvBookkeeping_Invoice
+AS
+SELECT istInvoice.*, istRealizeService.*,
+    invdet_UniId, invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice,
+    invdet_NetPrice * CASE WHEN inv_curr_UniId = 1 THEN 1 ELSE ISNULL(NULLIF(inv_CurrRateFulFill, 0), 1) END AS invdet_NetPriceHUF,
+    invdet_GrossPrice * CASE WHEN inv_curr_UniId = 1 THEN 1 ELSE ISNULL(NULLIF(inv_CurrRateFulFill, 0), 1) END AS invdet_GrossPriceHUF,
+    0 AS invdet_stock_UniId, 0 AS invdet_ft_UniId, 0 AS invdet_fp_UniId,
+    istPretence.*, istVAT.*, istCurrency.*, istCurrencyRate.*, istClient.*, inv_paymode_UniId AS paymode_UniId, paymode_NameHun, inv_office_UniId AS office_TechId,
+    (SELECT MIN(cashreg_cashregtype_UniId) FROM istCashReceipt INNER JOIN istCashRegister ON cashreg_UniId = cashrec_cashreg_UniId
+     WHERE cashrec_SysActive = 1 AND cashrec_inv_UniId = inv_UniId) AS cashreg_cashregtype_UniId
+FROM istInvoice
+LEFT OUTER JOIN istInvoiceDetail ON invdet_inv_UniId = inv_UniId
+LEFT OUTER JOIN istRealizeService ON realserv_UniId = invdet_realserv_UniId
+LEFT OUTER JOIN istPretence ON pretence_TechId = realserv_pretence_TechId AND pretence_SysActive = 1
+LEFT OUTER JOIN istVAT ON vat_UniId = invdet_vat_UniId
+LEFT OUTER JOIN istCurrency ON curr_UniId = inv_curr_UniId
+LEFT OUTER JOIN istCurrencyRate ON currrate_UniId = (SELECT MAX(currrate_UniId) FROM istCurrencyRate WHERE currrate_SysActive = 1 AND currrate_curr_UniId = inv_curr_UniId)
+LEFT OUTER JOIN istClient ON client_UniId = inv_client_UniId
+LEFT OUTER JOIN istPaymentMode ON paymode_UniId = inv_paymode_UniId
+WHERE inv_UniId NOT IN (SELECT de_Element_UniId FROM istDeliveredElements WHERE de_TableName = 'istInvoice')
+GO
+
+-- The advance invoices to credit (BookkeepingSending's InvoiceCreditedDA): the invoice lines as above, with the
+-- pretence's type.
+CREATE VIEW dbo.isvBookkeeping_InvoiceCredited
+AS
+SELECT isvBookkeeping_Invoice.*, pretence_Name AS Megnevezes, pretype_Name AS Tipus, pretype_UniId, pretype_SysActive, pretype_Name
+FROM isvBookkeeping_Invoice
+LEFT OUTER JOIN istPretenceType ON pretype_UniId = pretence_pretencetype_UniId
+WHERE inv_UniId NOT IN (SELECT de_Element_UniId FROM istDeliveredElements WHERE de_TableName = 'CreditedAdvance')
+GO
+
+-- The supplier invoices and settlements to export, one row a VAT line, with the reservation, pretence, VAT (AFAKulcs
+-- the rate as a fraction, AfaAzon its name), currency and latest rate, supplier, country and payment mode.
+CREATE VIEW dbo.isvBookkeeping_Supplier
+AS
+SELECT istSupplier.*, istCurrency.*, istReservation.*, istPretence.*, istCurrencyRate.*, istVAT.*, istClient.*, istCountry.*, supp_paymode_UniId AS paymode_UniId,
+    suppdet_UniId, suppdet_supp_UniId, suppdet_PositionNumber, suppdet_VAT_UniId, suppdet_NetPrice, suppdet_VATPrice, suppdet_Comment, suppdet_ReservationNumber,
+    CASE WHEN vat_Multiply >= 1 THEN vat_Multiply - 1 ELSE vat_Multiply END AS AFAKulcs, vat_Name AS AfaAzon, supp_office_TechId_Cost AS office_TechId,
+    (SELECT MIN(cashreg_cashregtype_UniId) FROM istCashReceipt INNER JOIN istCashRegister ON cashreg_UniId = cashrec_cashreg_UniId
+     WHERE cashrec_SysActive = 1 AND cashrec_supp_UniId = supp_UniId) AS cashreg_cashregtype_UniId
+FROM istSupplier
+LEFT OUTER JOIN istSupplierDetail ON suppdet_supp_UniId = supp_UniId
+LEFT OUTER JOIN istCurrency ON curr_UniId = supp_curr_UniId
+LEFT OUTER JOIN istReservation ON res_TechId = supp_res_TechId AND res_SysActive = 1
+LEFT OUTER JOIN istPretence ON pretence_UniId = supp_pretence_UniId
+LEFT OUTER JOIN istCurrencyRate ON currrate_UniId = (SELECT MAX(currrate_UniId) FROM istCurrencyRate WHERE currrate_SysActive = 1 AND currrate_curr_UniId = supp_curr_UniId)
+LEFT OUTER JOIN istVAT ON vat_UniId = ISNULL(suppdet_VAT_UniId, supp_VAT_UniId)
+LEFT OUTER JOIN istClient ON client_UniId = supp_client_UniId
+LEFT OUTER JOIN istCountry ON country_UniId = supp_country_UniId
+LEFT OUTER JOIN istPaymentMode ON paymode_UniId = supp_paymode_UniId
+WHERE supp_UniId NOT IN (SELECT de_Element_UniId FROM istDeliveredElements WHERE de_TableName = 'istSupplier')
+GO

@@ -223,8 +223,8 @@ Partial Public MustInherit Class BookkeepingSending
     Private Sub InitErrorListFile()
         ' The file is removed at the start of a run, so the error list holds only this run's
         ' problems.
-        If System.IO.File.Exists(Me.dirName & "\hibalista.txt") Then
-            System.IO.File.Delete(Me.dirName & "\hibalista.txt")
+        If System.IO.File.Exists(IO.Path.Combine(Me.dirName, "hibalista.txt")) Then
+            System.IO.File.Delete(IO.Path.Combine(Me.dirName, "hibalista.txt"))
         End If
     End Sub
     ' Magyar
@@ -234,8 +234,8 @@ Partial Public MustInherit Class BookkeepingSending
     Private Sub CreateErrorListFile()
         ' The file is created on the first error only, so a run without errors leaves no error
         ' list. The header is written once per run.
-        If Not System.IO.File.Exists(Me.dirName & "\hibalista.txt") Then
-            Me.swErrorList = System.IO.File.CreateText(Me.dirName & "\hibalista.txt")
+        If Not System.IO.File.Exists(IO.Path.Combine(Me.dirName, "hibalista.txt")) Then
+            Me.swErrorList = System.IO.File.CreateText(IO.Path.Combine(Me.dirName, "hibalista.txt"))
             swErrorList.WriteLine("######################################################")
             swErrorList.WriteLine("#                                                    #")
             swErrorList.WriteLine("#        Nagy Utazás 3 könyvelésfeladás modul        #")
@@ -301,7 +301,7 @@ Partial Public MustInherit Class BookkeepingSending
     Private Sub CloseErrorListFile()
         ' The writer exists only if an error was written, and the file test keeps Close from
         ' being called on Nothing.
-        If System.IO.File.Exists(Me.dirName & "\hibalista.txt") Then
+        If System.IO.File.Exists(IO.Path.Combine(Me.dirName, "hibalista.txt")) Then
             swErrorList.Close()
         End If
     End Sub

@@ -280,7 +280,7 @@ Public Class BookkeepingSendingControl
                         ' to the earlier prompt.
                         If IsErrorListExist() Then
                             If ErrorExists Then
-                                FormErrorList = New daldelorBookkeepingSendingErrorList(Me, dirName & "\" & "hibalista.txt")
+                                FormErrorList = New daldelorBookkeepingSendingErrorList(Me, IO.Path.Combine(dirName, "hibalista.txt"))
                                 FormErrorList.MdiParent = View.MdiParent
                                 FormErrorList.Show()
                             End If
@@ -338,9 +338,9 @@ Public Class BookkeepingSendingControl
     End Function
 
     Private Function IsErrorListExist() As Boolean
-        ' The path is relative: "Likvid\hibalista.txt" is resolved against the current working
+        ' The path is relative: "Likvid/hibalista.txt" is resolved against the current working
         ' directory, the same path the error list form opens.
-        Return System.IO.File.Exists(dirName & "\" & "hibalista.txt")
+        Return System.IO.File.Exists(IO.Path.Combine(dirName, "hibalista.txt"))
     End Function
 #End Region
 

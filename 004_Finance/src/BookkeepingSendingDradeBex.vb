@@ -92,7 +92,7 @@ Public Class BookkeepingSendingDradeBex
 
         ' Relative to the process's current directory; the trailing backslash lets workbook names
         ' be appended directly.
-        FileName = IO.Directory.GetCurrentDirectory & "\" & DirName & "\"
+        FileName = IO.Path.Combine(IO.Directory.GetCurrentDirectory, DirName) & IO.Path.DirectorySeparatorChar
 
         ' Only invoice headers are registered; WriteInvoiceTableHeader reads item 0 of each list.
         MainTableHeaders.Add(InvoiceMainTableHeaders)

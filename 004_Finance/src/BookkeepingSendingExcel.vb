@@ -170,7 +170,7 @@ Partial Public Class BookkeepingSendingExcel
         Dim Month As String = CaltaVik.Globals.FillNumberWithZero(DateTo.Month, 2)
         ' The path is resolved against the process's current directory, not the executable's
         ' folder. It ends with a backslash so file names can be appended directly.
-        FileName = System.IO.Directory.GetCurrentDirectory & "\" & DirName & "\"
+        FileName = System.IO.Path.Combine(IO.Directory.GetCurrentDirectory, DirName) & IO.Path.DirectorySeparatorChar
 
         ' The order of these Add calls fixes the indices: 0 is invoice, 1 is supplier and 2 is
         ' cash receipt. The header writers read them by those numbers.

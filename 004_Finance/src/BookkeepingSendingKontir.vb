@@ -50,7 +50,7 @@ Public Class BookkeepingSendingKontir
     Public Sub New(ByVal DirName As String, ByRef Connection As SqlClient.SqlConnection, ByRef DS As BookkeepingDS, ByVal DateFrom As Date, ByVal DateTo As Date)
         MyBase.New(DirName, Connection, DS, DateFrom, DateTo)
         ' One import file in the folder, relative to the current directory as the other models do.
-        FileName = IO.Directory.GetCurrentDirectory & "\" & DirName & "\kontir.txt"
+        FileName = IO.Path.Combine(IO.Directory.GetCurrentDirectory, DirName, "kontir.txt")
     End Sub
 
 

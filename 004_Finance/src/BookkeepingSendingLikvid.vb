@@ -69,7 +69,7 @@ Public Class BookkeepingSendingLikvid
 
     Public Sub New(ByVal DirName As String, ByRef Connection As SqlClient.SqlConnection, ByRef DS As BookkeepingDS, ByVal DateFrom As Date, ByVal DateTo As Date)
         MyBase.New(DirName, Connection, DS, DateFrom, DateTo)
-        FileName = IO.Directory.GetCurrentDirectory & "\" & DirName & "\likvid.txt"
+        FileName = IO.Path.Combine(IO.Directory.GetCurrentDirectory, DirName, "likvid.txt")
     End Sub
 
     Private Function GetAfaKey() As String
