@@ -437,17 +437,13 @@ Partial Public MustInherit Class BookkeepingSending
     Private InvoiceCreditedDA As SqlDataAdapter
     Private DeliveredElementsDA As SqlDataAdapter
 
-    Protected Partnernev, Sorszam As String
-    Protected Osszeg As Decimal
     Protected Megjegyzes, Afakulcsnev As String
     Protected Teljesites, Datum As DateTime
     Protected NettoErtek As Decimal
-    Protected FokonyviSzam, AFAAzon As String
+    Protected AFAAzon As String
     Protected AfaErtek, BruttoErtek, OsszegHUF As Decimal
-    Protected Valutanem As String
-    Protected Arfolyam As Decimal
-    Protected Kulcsszo, PartnerAzonosito, Partnerirsz, Partnervaros, Partnerutca, Penztarkod As String
-    Protected FokonyviSzam2, Partneradoszam, Partneradoszam2, AdoszamEU, AdoszamHU, Partnercim, Megnevezes1, Megnevezes2, Partnerume, Mennyiseg As String
+    Protected Kulcsszo, Partnerirsz, Partnervaros, Partnerutca, Penztarkod As String
+    Protected Partneradoszam, Partneradoszam2, AdoszamEU, AdoszamHU, Partnercim, Megnevezes1, Megnevezes2, Partnerume, Mennyiseg As String
     Protected Egysegar As Decimal
     Protected AFAFokonyviszam As String
     Protected AfaSzazalek, BizonylatOsszeg, CheckOkSld As Decimal

@@ -4,10 +4,10 @@ Partial Public MustInherit Class BookkeepingSending
 
     ' Supplier invoices (SaveSupplierDS)
     Protected nSupp_UniId As Integer
-    Protected sPartnerName, lHID, lBooking, lPosition, lLedgerNum, lAfaKonto, sMegjegyzes, sPartnerKod, nev, sPlantCode As String
-    Protected lNetto, kiEgysegAr, kiAfaAr, kiNetAr, kiAFA, kiArHUF, NetPrice, VATPrice, VATPriceField As Decimal
+    Protected lBooking, lPosition, lAfaKonto, sMegjegyzes, nev, sPlantCode As String
+    Protected kiEgysegAr, kiAfaAr, kiNetAr, kiArHUF, NetPrice, VATPrice, VATPriceField As Decimal
     Protected d1, d2, VegKiSzamlaAFA, FizetesiHatarido, TeljesitesDatuma, SzamlaSzamElmaradasaDatuma As Date
-    Protected kiPenznem, lBizChage, lire, ErrorOccurance, KiSzamlaAFA, sActualPosition, sActualReservation, sComment As String
+    Protected lBizChage, lire, KiSzamlaAFA, sActualPosition, sActualReservation, sComment As String
     Protected fizmod As Integer
     Protected Partnerszamla, EMegjegyzes, ceCalsaroAfaKod, StCell As String
     Protected Storno As Boolean
@@ -17,9 +17,9 @@ Partial Public MustInherit Class BookkeepingSending
     Protected inv_UniId, invdet_UniId, inv_res_UniId, inv_paymode_UniId As Integer
     Protected forrasazonosito, EloadoNev, Reservationszam, InvoicePositionNumber, makeoutdate As String
     Protected Hataridm_dt, FelszolgaltatasiDatum, TeljesitesiIdoszakTol As Date
-    Protected ItemDescription, SzolgaltatasNev, PenznemNeve, VAT, AFAKod, ADOVizsgalatElokeszitesehezAdatok, XmlAdoEllenorzesNev As String
-    Protected Jogcim, LedgerNumber1, LedgerNumber2, PartnerKod As String
-    Protected netaosszeg, osszegvat, afaosszeg, ATC, fizetett_arfolyam, FizetendoOsszeg, FizetendoOsszegEuroAtszamitva As Decimal
+    Protected ItemDescription, SzolgaltatasNev, VAT, AFAKod, ADOVizsgalatElokeszitesehezAdatok, XmlAdoEllenorzesNev As String
+    Protected LedgerNumber2 As String
+    Protected netaosszeg, afaosszeg, ATC, FizetendoOsszeg, FizetendoOsszegEuroAtszamitva As Decimal
     Protected bKorrekcioSzamla As Boolean
 
     ' Clients and realized services (SaveClient, HandleTaxAndRegFee, SaveInvoiceVat)
@@ -47,6 +47,213 @@ Partial Public MustInherit Class BookkeepingSending
     Protected SzamlaAfakulcs, SzamlaOsszeg_BruttoAfaval, SzamlaOsszeg_Netto, TeljesitesAfasszamlaAfaja As Decimal
 
 #End Region
+
+#Region " The same fields under the names of the checks and the document routines "
+
+    ' CheckErrors and the Likvid fields (Partnernev, Sorszam...), the supplier routine (sPartnerName, lHID...) and the
+    ' invoice routine (PenznemNeve, LedgerNumber1...) name the columns that the cash receipt routine and the
+    ' export files hold as a, b, c, k, w, p, q and s: each name is that column.
+
+    Protected Property Partnernev() As String
+        Get
+            Return a
+        End Get
+        Set(ByVal value As String)
+            a = value
+        End Set
+    End Property
+
+    Protected Property sPartnerName() As String
+        Get
+            Return a
+        End Get
+        Set(ByVal value As String)
+            a = value
+        End Set
+    End Property
+
+    Protected Property Sorszam() As String
+        Get
+            Return b
+        End Get
+        Set(ByVal value As String)
+            b = value
+        End Set
+    End Property
+
+    Protected Property lHID() As String
+        Get
+            Return b
+        End Get
+        Set(ByVal value As String)
+            b = value
+        End Set
+    End Property
+
+    Protected Property Osszeg() As Decimal
+        Get
+            Return c
+        End Get
+        Set(ByVal value As Decimal)
+            c = value
+        End Set
+    End Property
+
+    Protected Property lNetto() As Decimal
+        Get
+            Return c
+        End Get
+        Set(ByVal value As Decimal)
+            c = value
+        End Set
+    End Property
+
+    Protected Property osszegvat() As Decimal
+        Get
+            Return c
+        End Get
+        Set(ByVal value As Decimal)
+            c = value
+        End Set
+    End Property
+
+    Protected Property FokonyviSzam() As String
+        Get
+            Return k
+        End Get
+        Set(ByVal value As String)
+            k = value
+        End Set
+    End Property
+
+    Protected Property lLedgerNum() As String
+        Get
+            Return k
+        End Get
+        Set(ByVal value As String)
+            k = value
+        End Set
+    End Property
+
+    Protected Property LedgerNumber1() As String
+        Get
+            Return k
+        End Get
+        Set(ByVal value As String)
+            k = value
+        End Set
+    End Property
+
+    Protected Property FokonyviSzam2() As String
+        Get
+            Return w
+        End Get
+        Set(ByVal value As String)
+            w = value
+        End Set
+    End Property
+
+    Protected Property ErrorOccurance() As String
+        Get
+            Return w
+        End Get
+        Set(ByVal value As String)
+            w = value
+        End Set
+    End Property
+
+    Protected Property Jogcim() As String
+        Get
+            Return w
+        End Get
+        Set(ByVal value As String)
+            w = value
+        End Set
+    End Property
+
+    Protected Property Valutanem() As String
+        Get
+            Return p
+        End Get
+        Set(ByVal value As String)
+            p = value
+        End Set
+    End Property
+
+    Protected Property kiPenznem() As String
+        Get
+            Return p
+        End Get
+        Set(ByVal value As String)
+            p = value
+        End Set
+    End Property
+
+    Protected Property PenznemNeve() As String
+        Get
+            Return p
+        End Get
+        Set(ByVal value As String)
+            p = value
+        End Set
+    End Property
+
+    Protected Property Arfolyam() As Decimal
+        Get
+            Return q
+        End Get
+        Set(ByVal value As Decimal)
+            q = value
+        End Set
+    End Property
+
+    Protected Property kiAFA() As Decimal
+        Get
+            Return q
+        End Get
+        Set(ByVal value As Decimal)
+            q = value
+        End Set
+    End Property
+
+    Protected Property fizetett_arfolyam() As Decimal
+        Get
+            Return q
+        End Get
+        Set(ByVal value As Decimal)
+            q = value
+        End Set
+    End Property
+
+    Protected Property PartnerAzonosito() As String
+        Get
+            Return s
+        End Get
+        Set(ByVal value As String)
+            s = value
+        End Set
+    End Property
+
+    Protected Property sPartnerKod() As String
+        Get
+            Return s
+        End Get
+        Set(ByVal value As String)
+            s = value
+        End Set
+    End Property
+
+    Protected Property PartnerKod() As String
+        Get
+            Return s
+        End Get
+        Set(ByVal value As String)
+            s = value
+        End Set
+    End Property
+
+#End Region
+
 
     ''' <summary>
     ''' The kinds of documents sent, numbered as the type numbers the models switch on

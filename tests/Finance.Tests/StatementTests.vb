@@ -21,7 +21,9 @@ Public Class StatementTests
                                    For Each f As Form In Application.OpenForms
                                        If f.GetType.Name = "MessageBoxForm" AndAlso f.Visible Then
                                            Shown.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                                           f.DialogResult = DialogResult.OK
+                                           ' A question is answered Yes.
+                                           Dim buttons As Reflection.FieldInfo = Array.Find(f.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance), Function(x) x.FieldType Is GetType(MessageBoxButtons))
+                                           f.DialogResult = If(CType(buttons.GetValue(f), MessageBoxButtons) = MessageBoxButtons.YesNo, DialogResult.Yes, DialogResult.OK)
                                            Exit For
                                        End If
                                    Next
@@ -80,7 +82,7 @@ Public Class StatementTests
 
     ''' <summary>A cash receipt of a register, as the payment tools write it (EXEC istCashReceiptSP_Insert).</summary>
     Private Sub Receipt(ByVal register As Integer, ByVal day As Date, ByVal amount As Decimal, Optional ByVal invoice As Integer = 0, Optional ByVal supplier As Integer = 0)
-        P.Scalar("EXEC istCashReceiptSP_Insert @cashrec_cashreg_UniId=@p0, @cashrec_office_TechId=1, @cashrec_user_TechId=1, @cashrec_Date=@p1, @cashrec_PriceSum=@p2, @cashrec_PriceSumHUF=@p2, @cashrec_inv_UniId=@p3, @cashrec_supp_UniId=@p4", register, day, amount, invoice, supplier)
+        P.Scalar("EXEC istCashReceiptSP_Insert @cashrec_cashreg_UniId=@p0, @cashrec_office_TechId=1, @cashrec_user_TechId=1, @cashrec_Name=N'Kiss Anna', @cashrec_PositionNumber='', @cashrec_Item1=N'Befizetés', @cashrec_Date=@p1, @cashrec_PriceSum=@p2, @cashrec_PriceSumHUF=@p2, @cashrec_inv_UniId=@p3, @cashrec_supp_UniId=@p4", register, day, amount, invoice, supplier)
     End Sub
 
     <Fact>
@@ -257,24 +259,28 @@ Public Class StatementTests
         Next
         IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BookkeepingSending.ini"), "BookkeepingSending.ini", True)
         P.Scalar("DELETE FROM istCashReceipt; DELETE FROM istInvoice; DELETE FROM istInvoiceDetail; DELETE FROM istSupplier; DELETE FROM istDeliveredElements")
-        P.Scalar("UPDATE istBookKeepingConfig SET bookcfg_Customer = 1, bookcfg_Supplier = 1, bookcfg_CloseAfter = 1, bookcfg_Customer_T = '311', bookcfg_ExternalCustomer_T = '312', bookcfg_Supplier_T = '454', bookcfg_ExternalSupplier_T = '455', bookcfg_CustomerRegisterBook = 'VB', bookcfg_SupplierRegisterBook = 'SB'; UPDATE istCashRegister SET cashreg_BookKeeping = 1")
+        P.Scalar("UPDATE istBookKeepingConfig SET bookcfg_Customer = 1, bookcfg_Supplier = 1, bookcfg_CloseAfter = 1, bookcfg_Customer_T = '311', bookcfg_ExternalCustomer_T = '312', bookcfg_Supplier_T = '454', bookcfg_ExternalSupplier_T = '455', bookcfg_CustomerRegisterBook = 'VB', bookcfg_SupplierRegisterBook = 'SB'; UPDATE istCashRegister SET cashreg_BookKeeping = 1, cashreg_Number_T = '3811', cashreg_Number_K = '3811'")
         P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Code, client_KeepBookingClientCode, client_ClientBookingCode, client_SupplierBookingCode, client_Client, client_Supplier) VALUES (801, 1, 'Kiss Anna', 'K001', 'K001', 'K001', 'K001', 1, 1)")
         P.Scalar("INSERT INTO istPretence (pretence_TechId, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior, pretence_LedgerNumEU, pretence_LedgerNumNonEU, pretence_LedgerNumVAT) VALUES (601, 1, 'Szállás', '9111', '9112', '9113', '467')")
         P.Scalar("INSERT INTO istRealizeService (realserv_TechId, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Interior) VALUES (701, 601, 1, 'Apartman', 1)")
         Dim client As Integer = CInt(P.Scalar("SELECT client_UniId FROM istClient WHERE client_TechId = 801"))
+        Dim inv As Integer
         For Each price As Integer In {12700, 25400}
-            Dim inv As Integer = CInt(P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=1, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_client_UniId=@p2, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_FulFilmentDate=@p0, @inv_DeadlineDate=@p0, @inv_Price=@p1", Today, price, client))
+            inv = CInt(P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=1, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_client_UniId=@p2, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_FulFilmentDate=@p0, @inv_DeadlineDate=@p0, @inv_Price=@p1", Today, price, client))
             P.Scalar("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice) SELECT @p0, realserv_UniId, 1, 'Apartman', 1, @p1 / 1.27, @p1 FROM istRealizeService WHERE realserv_TechId = 701", inv, price)
         Next
         P.Scalar("UPDATE istInvoice SET inv_inv_UniId_Storno = 0, inv_inv_UniId_Correction = 0, inv_inv_UniId_Advance = 0, inv_res_TechId = 0")
         Dim supplier As Integer = CInt(P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_paymode_UniId=2, @supp_client_UniId=@p1, @supp_Name='Kiss Anna', @supp_OriginalNumber='H-1', @supp_MakeOutDate=@p0, @supp_FulFilmentDate=@p0, @supp_DeadlineDate=@p0, @supp_Price=6350, @supp_NetPrice=5000, @supp_VATPrice=1350, @supp_VAT_UniId=1", Today, client))
         P.Scalar("UPDATE istSupplier SET supp_PositionNumber = 'P-1', supp_OriginalMakeOutDate = @p0, supp_CurrRateFulFill = 1, supp_pretence_UniId = (SELECT pretence_UniId FROM istPretence WHERE pretence_TechId = 601)", Today)
-        Receipt(1, Today, 12700)
+        Receipt(1, Today, 25400, invoice:=inv)
 
-        For Each bookkeeper As Integer In {1, 6, 7, 9}
+        Dim folders As New Dictionary(Of Integer, String) From {{1, "Likvid"}, {6, "Kontir"}, {7, "Likvid"}, {9, "DradeBex"}}
+        For Each bookkeeper As Integer In folders.Keys
             P.Scalar("UPDATE istCenter SET center_bookkeeper_UniId = @p0; DELETE FROM istDeliveredElements", bookkeeper)
             For Each run As Integer In {1, 2}
-                Shown.Clear()
+                For Each old As String In IO.Directory.GetFiles(folders(bookkeeper))
+                    IO.File.Delete(old)
+                Next
                 P.CloseChildren()
                 P.Click("BookkeepingSending_Command")
                 Dim f As daldelorBookkeepingSending = P.Child(Of daldelorBookkeepingSending)()
@@ -282,9 +288,11 @@ Public Class StatementTests
                 C(f, "C1DETo").Value = Today
                 CType(C(f, "btnStart"), Button).PerformClick()
                 Application.DoEvents()
-                Console.WriteLine("DBG " & bookkeeper & "/" & run & ": " & String.Join(" | ", Shown) & " || " & String.Join(" | ", BRADENO.Tests.TheProgram.Errors) & " err=" & f.ErrorProvider.GetError(C(f, "btnStart")))
+                Assert.NotEmpty(Array.FindAll(IO.Directory.GetFiles(folders(bookkeeper)), Function(n) Not n.EndsWith("hibalista.txt")))
             Next
-            Assert.Equal(4, CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements")))
+            ' The two invoices and the receipt paying one are delivered once: the second run leaves them out.
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements WHERE de_TableName = 'istInvoice'")))
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements WHERE de_TableName = 'istCashReceipt'")))
         Next
     End Sub
 
