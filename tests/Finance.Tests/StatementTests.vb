@@ -68,6 +68,7 @@ Public Class StatementTests
             Press(f, NavigatorButtons.AddNewBTN)
             C(f, "n_stockmove_stockmovetype_id").SelectedValue = move(0)
             C(f, "stockmove_Amount").Focus()
+            Application.DoEvents()
             C(f, "stockmove_Amount").Value = move(1)
             Press(f, NavigatorButtons.SaveBTN)
             Assert.Equal(FormStates.Browse, f.FormState)
@@ -246,7 +247,7 @@ Public Class StatementTests
         Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, f.FormState)
         Assert.Equal(5, CInt(P.Scalar("SELECT pretence_pretencetype_UniId FROM istPretence WHERE pretence_SysActive = 1 AND pretence_Name = 'Bankköltség'")))
-        Assert.Equal(1, f.ParentView.Count)
+        Assert.Equal("Bankköltség", CStr(f.ParentTableCM.Current("pretence_Name")))
 
         Search(f, "c_pretence_Name", "Bankk")
         Assert.Equal(1, f.SearchResult.Rows.Count)
@@ -262,12 +263,12 @@ Public Class StatementTests
         P.Scalar("UPDATE istBookKeepingConfig SET bookcfg_Customer = 1, bookcfg_Supplier = 1, bookcfg_CloseAfter = 1, bookcfg_Customer_T = '311', bookcfg_ExternalCustomer_T = '312', bookcfg_Supplier_T = '454', bookcfg_ExternalSupplier_T = '455', bookcfg_CustomerRegisterBook = 'VB', bookcfg_SupplierRegisterBook = 'SB'; UPDATE istCashRegister SET cashreg_BookKeeping = 1, cashreg_Number_T = '3811', cashreg_Number_K = '3811'")
         P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Code, client_KeepBookingClientCode, client_ClientBookingCode, client_SupplierBookingCode, client_Client, client_Supplier) VALUES (801, 1, 'Kiss Anna', 'K001', 'K001', 'K001', 'K001', 1, 1)")
         P.Scalar("INSERT INTO istPretence (pretence_TechId, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior, pretence_LedgerNumEU, pretence_LedgerNumNonEU, pretence_LedgerNumVAT) VALUES (601, 1, 'Szállás', '9111', '9112', '9113', '467')")
-        P.Scalar("INSERT INTO istRealizeService (realserv_TechId, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Interior) VALUES (701, 601, 1, 'Apartman', 1)")
+        P.Scalar("INSERT INTO istRealizeService (realserv_TechId, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Interior) VALUES (701, 601, 1, 'Szállásdíj', 1)")
         Dim client As Integer = CInt(P.Scalar("SELECT client_UniId FROM istClient WHERE client_TechId = 801"))
         Dim inv As Integer
         For Each price As Integer In {12700, 25400}
             inv = CInt(P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=1, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_client_UniId=@p2, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_FulFilmentDate=@p0, @inv_DeadlineDate=@p0, @inv_Price=@p1", Today, price, client))
-            P.Scalar("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice) SELECT @p0, realserv_UniId, 1, 'Apartman', 1, @p1 / 1.27, @p1 FROM istRealizeService WHERE realserv_TechId = 701", inv, price)
+            P.Scalar("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice) SELECT @p0, realserv_UniId, 1, 'Szállásdíj', 1, @p1 / 1.27, @p1 FROM istRealizeService WHERE realserv_TechId = 701", inv, price)
         Next
         P.Scalar("UPDATE istInvoice SET inv_inv_UniId_Storno = 0, inv_inv_UniId_Correction = 0, inv_inv_UniId_Advance = 0, inv_res_TechId = 0")
         Dim supplier As Integer = CInt(P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_paymode_UniId=2, @supp_client_UniId=@p1, @supp_Name='Kiss Anna', @supp_OriginalNumber='H-1', @supp_MakeOutDate=@p0, @supp_FulFilmentDate=@p0, @supp_DeadlineDate=@p0, @supp_Price=6350, @supp_NetPrice=5000, @supp_VATPrice=1350, @supp_VAT_UniId=1", Today, client))
