@@ -41,17 +41,16 @@ Partial Public MustInherit Class BookkeepingSending
     Protected advdate, invdate As Date
 
     ' The Kontir record (BookkeepingSendingKontir)
-    Protected TeljesitesKti_Szamlatukorfokonyviszam, TeljesitesNagyKonyv_Szamlatukorfokonyviszam, Fokonyviszam_Afasszamla_Jele_Bizonylatszam As String
     Protected TeljesitesAfasszamlaFokonyviSzam, AfaKonyv_Denatum, Hivatkozasiszam, Szamlaleiras, KulcsAfaEgyediAzonosito As String
-    Protected SzamlaLeiras_General, Bizonylat_PartnerNev As String
-    Protected SzamlaAfakulcs, SzamlaOsszeg_BruttoAfaval, SzamlaOsszeg_Netto, TeljesitesAfasszamlaAfaja As Decimal
+    Protected SzamlaLeiras_General As String
+    Protected SzamlaAfakulcs, SzamlaOsszeg_Netto, TeljesitesAfasszamlaAfaja As Decimal
 
 #End Region
 
 #Region " The same fields under the names of the checks and the document routines "
 
     ' CheckErrors and the Likvid fields (Partnernev, Sorszam...), the supplier routine (sPartnerName, lHID...) and the
-    ' invoice routine (PenznemNeve, LedgerNumber1...) name the columns that the cash receipt routine and the
+    ' invoice routine (PenznemNeve, LedgerNumber1...) and the Kontir record (Bizonylat_PartnerNev...) name the columns that the cash receipt routine and the
     ' export files hold as a, b, c, k, w, p, q and s: each name is that column.
 
     Protected Property Partnernev() As String
@@ -249,6 +248,51 @@ Partial Public MustInherit Class BookkeepingSending
         End Get
         Set(ByVal value As String)
             s = value
+        End Set
+    End Property
+
+    Protected Property Bizonylat_PartnerNev() As String
+        Get
+            Return a
+        End Get
+        Set(ByVal value As String)
+            a = value
+        End Set
+    End Property
+
+    Protected Property Fokonyviszam_Afasszamla_Jele_Bizonylatszam() As String
+        Get
+            Return b
+        End Get
+        Set(ByVal value As String)
+            b = value
+        End Set
+    End Property
+
+    Protected Property SzamlaOsszeg_BruttoAfaval() As Decimal
+        Get
+            Return c
+        End Get
+        Set(ByVal value As Decimal)
+            c = value
+        End Set
+    End Property
+
+    Protected Property TeljesitesKti_Szamlatukorfokonyviszam() As String
+        Get
+            Return k
+        End Get
+        Set(ByVal value As String)
+            k = value
+        End Set
+    End Property
+
+    Protected Property TeljesitesNagyKonyv_Szamlatukorfokonyviszam() As String
+        Get
+            Return w
+        End Get
+        Set(ByVal value As String)
+            w = value
         End Set
     End Property
 
