@@ -354,9 +354,7 @@ CREATE VIEW dbo.isvBookkeeping_Invoice
 AS
 SELECT istInvoice.*, istRealizeService.*,
     invdet_UniId, invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice,
-    invdet_NetPrice * CASE WHEN inv_curr_UniId = 1 THEN 1 ELSE ISNULL(NULLIF(inv_CurrRateFulFill, 0), 1) END AS invdet_NetPriceHUF,
-    invdet_GrossPrice * CASE WHEN inv_curr_UniId = 1 THEN 1 ELSE ISNULL(NULLIF(inv_CurrRateFulFill, 0), 1) END AS invdet_GrossPriceHUF,
-    0 AS invdet_stock_UniId, 0 AS invdet_ft_UniId, 0 AS invdet_fp_UniId,
+    invdet_NetPriceHUF, invdet_GrossPriceHUF, invdet_stock_UniId, ISNULL(invdet_ft_UniId, 0) AS invdet_ft_UniId, 0 AS invdet_fp_UniId,
     istPretence.*, istVAT.*, istCurrency.*, istCurrencyRate.*, istClient.*, inv_paymode_UniId AS paymode_UniId, paymode_NameHun, inv_office_UniId AS office_TechId,
     (SELECT MIN(cashreg_cashregtype_UniId) FROM istCashReceipt INNER JOIN istCashRegister ON cashreg_UniId = cashrec_cashreg_UniId
      WHERE cashrec_SysActive = 1 AND cashrec_inv_UniId = inv_UniId) AS cashreg_cashregtype_UniId
