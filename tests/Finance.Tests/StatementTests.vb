@@ -1,0 +1,302 @@
+Imports Xunit
+
+Namespace Global.Finance.Tests
+
+' The finance screens of stock, statements, the bookkeeping export and the finance lists, opened from the
+' main window's menu commands as the user opens them, against the SQL Server stand-in.
+<Collection("program")>
+Public Class StatementTests
+    Implements IDisposable
+
+    Private ReadOnly P As BRADENO.Tests.TheProgram
+
+    ''' <summary>The texts of the message boxes that the screens showed, each answered with OK.</summary>
+    Private ReadOnly Shown As New List(Of String)
+    Private ReadOnly Watch As New Timer
+
+    Public Sub New(ByVal p As BRADENO.Tests.TheProgram)
+        Me.P = p
+        Watch.Interval = 150
+        AddHandler Watch.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.GetType.Name = "MessageBoxForm" AndAlso f.Visible Then
+                                           Shown.Add(CStr(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                           ' A question is answered Yes.
+                                           Dim buttons As Reflection.FieldInfo = Array.Find(f.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance), Function(x) x.FieldType Is GetType(MessageBoxButtons))
+                                           f.DialogResult = If(CType(buttons.GetValue(f), MessageBoxButtons) = MessageBoxButtons.YesNo, DialogResult.Yes, DialogResult.OK)
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        Watch.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Watch.Stop()
+        P.CloseChildren()
+    End Sub
+
+    ''' <summary>Opens the screen through the handler of the menu command (by default the command's name with _Click).</summary>
+    Private Function Open(Of T As DataForm)(ByVal command As String, Optional ByVal handler As String = Nothing) As T
+        P.CloseChildren()
+        Dim cmd As Object = GetType(BRADENO.daldelorMain).GetProperty(command, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(P.Main, Nothing)
+        Try
+            GetType(BRADENO.daldelorMain).GetMethod(If(handler, command & "_Click"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(P.Main, New Object() {cmd, Nothing})
+        Catch ex As Reflection.TargetInvocationException
+            Throw ex.InnerException
+        End Try
+        Application.DoEvents()
+        Dim f As T = P.Child(Of T)()
+        Assert.NotNull(f)
+        Return f
+    End Function
+
+    Private Shared Sub Press(ByVal f As DataForm, ByVal button As NavigatorButtons)
+        BRADENO.Tests.TheProgram.Press(f, button)
+    End Sub
+
+    ''' <summary>The screen's control of that name (the designer's fields are Friend to the module).</summary>
+    Private Shared Function C(ByVal f As Form, ByVal name As String) As Object
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    <Fact>
+    Public Sub StockIsReceivedAndIssuedAndTheMovesAreListed()
+        P.Scalar("INSERT INTO istStock (stock_TechId, stock_Name, stock_Price) VALUES (NULL, 'Utalvány', 500); UPDATE istStock SET stock_TechId = stock_UniId")
+        Dim f As daldelorStockOwn = Open(Of daldelorStockOwn)("Stock_Command")
+        For Each move As Integer() In {New Integer() {1, 5}, New Integer() {2, 2}}
+            Press(f, NavigatorButtons.AddNewBTN)
+            C(f, "n_stockmove_stockmovetype_id").SelectedValue = move(0)
+            C(f, "stockmove_Amount").Focus()
+            Application.DoEvents()
+            C(f, "stockmove_Amount").Value = move(1)
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.Browse, f.FormState)
+        Next
+        Assert.Equal(3, CInt(P.Scalar("SELECT stockown_Amount FROM istStockOwn WHERE stockown_office_TechId = 1")))
+        Assert.Equal(3, CInt(f.ParentTableCM.Current("stockown_Amount")))
+        Assert.Empty(Shown)
+        Dim list As daldelorStockMove = Open(Of daldelorStockMove)("StockMove_Command")
+        Assert.Equal(2, list.ParentTableCM.Count)
+        Assert.Equal(-2, CInt(P.Scalar("SELECT SUM(stockmove_Amount * stockmovetype_Sign) FROM istStockMove, istStockMoveType WHERE stockmovetype_UniId = stockmove_stockmovetype_UniId")) - 5)
+    End Sub
+
+    ''' <summary>A cash receipt of a register, as the payment tools write it (EXEC istCashReceiptSP_Insert).</summary>
+    Private Sub Receipt(ByVal register As Integer, ByVal day As Date, ByVal amount As Decimal, Optional ByVal invoice As Integer = 0, Optional ByVal supplier As Integer = 0)
+        P.Scalar("EXEC istCashReceiptSP_Insert @cashrec_cashreg_UniId=@p0, @cashrec_office_TechId=1, @cashrec_user_TechId=1, @cashrec_Name=N'Kiss Anna', @cashrec_PositionNumber='', @cashrec_Item1=N'Befizetés', @cashrec_Date=@p1, @cashrec_PriceSum=@p2, @cashrec_PriceSumHUF=@p2, @cashrec_inv_UniId=@p3, @cashrec_supp_UniId=@p4", register, day, amount, invoice, supplier)
+    End Sub
+
+    <Fact>
+    Public Sub CashStatementIsMadeWithItsOpeningAndClosingBalance()
+        P.Scalar("DELETE FROM istCashReceipt; DELETE FROM istCashStatement")
+        Receipt(1, Today.AddDays(-20), 1000)
+        Receipt(1, Today.AddDays(-3), 500)
+        Receipt(2, Today.AddDays(-2), 200)
+        Dim f As daldelorCashStatement = Open(Of daldelorCashStatement)("CashStatement_Command", "CashStatement_Command_Click_1")
+        Press(f, NavigatorButtons.AddNewBTN)
+        C(f, "cashstat_DateFrom").Value = Today.AddDays(-7)
+        C(f, "cashstat_DateTo").Value = Today
+        Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal({"A pénztárjelentés elkészült."}, Shown.ToArray())
+        Assert.Equal(String.Format("{0}/1", Today.Year), CStr(f.ParentTableCM.Current("cashstat_Number")))
+
+        f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.Print))
+        Application.DoEvents()
+        Dim lines As DataTable = CType(f.GetType.GetProperty("CashStatementDS", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f, Nothing), DataSet).Tables("isvCashStatement")
+        Assert.Equal(2, lines.Rows.Count)
+        Assert.Equal(1000D, CDec(lines.Rows(0)("Nyitoegyenleg")))
+        Assert.Equal(1300D, CDec(lines.Rows(0)("Zaroegyenleg")))
+        Assert.Equal(500D, CDec(lines.Compute("SUM(Bevetel)", "")))
+        Assert.Equal(200D, CDec(lines.Compute("SUM(Kiadas)", "")))
+        Assert.NotNull(P.Child(Of CaltaVik.daldelorPrintView)())
+    End Sub
+
+    <Fact>
+    Public Sub CashStatementOverlappingAnotherIsRefused()
+        P.Scalar("DELETE FROM istCashStatement")
+        Dim f As daldelorCashStatement = Open(Of daldelorCashStatement)("CashStatement_Command", "CashStatement_Command_Click_1")
+        For Each first As Integer In {-10, -5}
+            Press(f, NavigatorButtons.AddNewBTN)
+            C(f, "cashstat_DateFrom").Value = Today.AddDays(first)
+            C(f, "cashstat_DateTo").Value = Today.AddDays(first + 6)
+            Press(f, NavigatorButtons.SaveBTN)
+        Next
+        Assert.Equal({"A pénztárjelentés elkészült.", "Erre az időszakra már van pénztárjelentés!"}, Shown.ToArray())
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istCashStatement")))
+    End Sub
+
+    <Fact>
+    Public Sub CashFlowShowsWhatInvoicesStillExpectAndTheRegistersHold()
+        P.Scalar("DELETE FROM istCashReceipt; DELETE FROM istInvoice; DELETE FROM istSupplier")
+        Dim invoice As Integer = CInt(P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=1, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_Price=10000", Today.AddDays(-5)))
+        P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=2, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_Name='Nagy Béla', @inv_MakeOutDate=@p0, @inv_Price=3000", Today.AddDays(-5))
+        P.Scalar("UPDATE istInvoice SET inv_inv_UniId_Storno = 0, inv_inv_UniId_Correction = 0, inv_inv_UniId_Advance = 0, inv_res_TechId = 0")
+        Dim supplier As Integer = CInt(P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_Name='Hotel Kft.', @supp_MakeOutDate=@p0, @supp_Price=6000", Today.AddDays(-4)))
+        Receipt(1, Today.AddDays(-3), 4000, invoice:=invoice)
+        Receipt(2, Today.AddDays(-2), 1000, supplier:=supplier)
+        Dim f As daldelorCashFlow = Open(Of daldelorCashFlow)("CashFlow_Command")
+        CType(C(f, "btRefresh"), Button).PerformClick()
+        Application.DoEvents()
+        Assert.Equal(6000D, CDec(C(f, "tbCustomer").Value))
+        Assert.Equal(3000D, CDec(C(f, "tbAdvance").Value))
+        Assert.Equal(-5000D, CDec(C(f, "tbSupplier").Value))
+        Assert.Equal(3000D, CDec(C(f, "tbCashReceipt").Value))
+        Assert.Equal(7000D, CDec(C(f, "tbSummary").Value))
+    End Sub
+
+    <Fact>
+    Public Sub PostCostingShowsTheIncomeAndCostOfEachReservation()
+        P.Scalar("DELETE FROM istInvoice; DELETE FROM istSupplier")
+        P.Scalar("INSERT INTO istReservation (res_TechId, res_Number, res_DateFrom, res_DateTo, res_ClientName, res_user_TechId, res_curr_UniId, res_program_UniId) VALUES (9001, 'F-9001', @p0, @p1, 'Kiss Anna', 1, 1, 0)", Today, Today.AddDays(7))
+        P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=1, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_Price=120000; UPDATE istInvoice SET inv_res_TechId = 9001", Today)
+        P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_Name='Hotel Kft.', @supp_MakeOutDate=@p0, @supp_Price=90000; UPDATE istSupplier SET supp_res_TechId = 9001", Today)
+        Dim f As daldelorPostCosting = Open(Of daldelorPostCosting)("PostCosting_Command")
+        C(f, "DateFrom").Value = Today.AddDays(-1)
+        C(f, "DateTo").Value = Today.AddDays(1)
+        CType(C(f, "OKBTN"), Button).PerformClick()
+        Application.DoEvents()
+        Assert.Equal(30000D, CDec(P.Scalar("SELECT postcost_Margin FROM istPostCosting WHERE postcost_res_Number = 'F-9001'")))
+        Assert.NotNull(P.Child(Of CaltaVik.daldelorPrintView)())
+    End Sub
+
+    Private Shared Sub Search(ByVal f As DataForm, ByVal field As String, ByVal text As String)
+        f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, NavigatorButtons.SearchBTN))
+        Application.DoEvents()
+        C(f, field).Text = text
+        f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN))
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub TwoInvoiceItemsAreSavedAndMovedBetween()
+        P.Scalar("INSERT INTO istPretence (pretence_TechId, pretence_pretencetype_UniId, pretence_Name) VALUES (501, 1, 'Szállás')")
+        Dim f As daldelorRealizeService = Open(Of daldelorRealizeService)("RealizeService_Command")
+        For Each name As String In {"Apartman", "Buszjegy"}
+            Press(f, NavigatorButtons.AddNewBTN)
+            C(f, "c_realserv_Name").Text = name
+            C(f, "realserv_pretence_TechId").SelectedValue = 501
+            C(f, "realserv_vat_TechId").SelectedValue = 1
+            C(f, "c_realserv_Code").Text = "6305"
+            C(f, "c_realserv_Sign").Text = "db"
+            C(f, "realserv_Interior").Checked = True
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.Browse, f.FormState)
+        Next
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istRealizeService WHERE realserv_SysActive = 1 AND realserv_Name IN ('Apartman', 'Buszjegy')")))
+        Press(f, NavigatorButtons.TopBTN)
+        Assert.Equal("Apartman", C(f, "c_realserv_Name").Text)
+        Press(f, NavigatorButtons.DownBTN)
+        Assert.Equal("Buszjegy", C(f, "c_realserv_Name").Text)
+        Assert.Empty(Shown)
+        Assert.Empty(BRADENO.Tests.TheProgram.Errors)
+
+        Search(f, "c_realserv_Name", "Busz")
+        Assert.Equal(1, f.SearchResult.Rows.Count)
+        Assert.Equal("Buszjegy", CStr(f.ParentTableCM.Current("realserv_Name")))
+    End Sub
+
+    <Fact>
+    Public Sub CashRegisterIsMade()
+        Dim f As daldelorCashRegister = Open(Of daldelorCashRegister)("CashRegister_Command")
+        Press(f, NavigatorButtons.AddNewBTN)
+        C(f, "cashreg_Name").Text = "Valutapénztár"
+        C(f, "cashreg_paymode_UniId").SelectedValue = 1
+        C(f, "cashreg_curr_UniId").SelectedValue = 1
+        C(f, "cashreg_Prefix").Text = "V"
+        Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, f.FormState)
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istCashRegister WHERE cashreg_SysActive = 1 AND cashreg_Name = 'Valutapénztár' AND cashreg_Prefix = 'V'")))
+        Assert.Empty(BRADENO.Tests.TheProgram.Errors)
+    End Sub
+
+    <Fact>
+    Public Sub CurrencyRateIsSavedOnItsOwnRow()
+        P.Scalar("INSERT INTO istCurrency (curr_SysActive, curr_Name) VALUES (1, 'EUR')")
+        Dim eur As Integer = CInt(P.Scalar("SELECT curr_UniId FROM istCurrency WHERE curr_Name = 'EUR'"))
+        Dim f As daldelorCurrencyRate = Open(Of daldelorCurrencyRate)("CurrencyRate_Command")
+        Press(f, NavigatorButtons.AddNewBTN)
+        C(f, "currrate_curr_UniId").SelectedValue = eur
+        C(f, "currrate_Rate").Value = 395.5D
+        C(f, "currrate_Amount").Value = 1D
+        Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(395.5D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = @p0", eur)))
+        Assert.Equal(1D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub ImportedRateReplacesTodaysRateOfTheCurrency()
+        P.Scalar("INSERT INTO istCurrency (curr_SysActive, curr_Name) VALUES (1, 'CHF')")
+        Dim chf As Integer = CInt(P.Scalar("SELECT curr_UniId FROM istCurrency WHERE curr_Name = 'CHF'"))
+        P.Scalar("EXEC istCurrencyRateCheckSP_Insert @currrate_curr_UniId=@p0, @currrate_Rate=410.2, @currrate_Amount=1", chf)
+        P.Scalar("EXEC istCurrencyRateCheckSP_Insert @currrate_curr_UniId=@p0, @currrate_Rate=411.7, @currrate_Amount=1", chf)
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istCurrencyRate WHERE currrate_curr_UniId = @p0", chf)))
+        Assert.Equal(411.7D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = @p0", chf)))
+    End Sub
+
+    <Fact>
+    Public Sub PretenceIsAddedUnderItsTypeAndFound()
+        Dim f As daldelorPretence = Open(Of daldelorPretence)("Pretence_Command")
+        Dim tree As TreeView = CType(C(f, "PretenceTreeView"), TreeView)
+        Dim bank As TreeNode = Nothing
+        For Each n As TreeNode In tree.Nodes
+            If n.Text = "Bank" Then bank = n
+        Next
+        tree.SelectedNode = bank
+        Press(f, NavigatorButtons.AddNewBTN)
+        C(f, "c_pretence_Name").Text = "Bankköltség"
+        Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, f.FormState)
+        Assert.Equal(5, CInt(P.Scalar("SELECT pretence_pretencetype_UniId FROM istPretence WHERE pretence_SysActive = 1 AND pretence_Name = 'Bankköltség'")))
+        Assert.Equal("Bankköltség", CStr(f.ParentTableCM.Current("pretence_Name")))
+
+        Search(f, "c_pretence_Name", "Bankk")
+        Assert.Equal(1, f.SearchResult.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub BookkeepingExportWritesItsFileAndLeavesTheDeliveredOut()
+        For Each folder As String In {"Likvid", "Kontir", "DradeBex"}
+            IO.Directory.CreateDirectory(folder)
+        Next
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BookkeepingSending.ini"), "BookkeepingSending.ini", True)
+        P.Scalar("DELETE FROM istCashReceipt; DELETE FROM istInvoice; DELETE FROM istInvoiceDetail; DELETE FROM istSupplier; DELETE FROM istDeliveredElements")
+        P.Scalar("UPDATE istBookKeepingConfig SET bookcfg_Customer = 1, bookcfg_Supplier = 1, bookcfg_CloseAfter = 1, bookcfg_Customer_T = '311', bookcfg_ExternalCustomer_T = '312', bookcfg_Supplier_T = '454', bookcfg_ExternalSupplier_T = '455', bookcfg_CustomerRegisterBook = 'VB', bookcfg_SupplierRegisterBook = 'SB'; UPDATE istCashRegister SET cashreg_BookKeeping = 1, cashreg_Number_T = '3811', cashreg_Number_K = '3811'")
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Code, client_KeepBookingClientCode, client_ClientBookingCode, client_SupplierBookingCode, client_Client, client_Supplier) VALUES (801, 1, 'Kiss Anna', 'K001', 'K001', 'K001', 'K001', 1, 1)")
+        P.Scalar("INSERT INTO istPretence (pretence_TechId, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior, pretence_LedgerNumEU, pretence_LedgerNumNonEU, pretence_LedgerNumVAT) VALUES (601, 1, 'Szállás', '9111', '9112', '9113', '467')")
+        P.Scalar("INSERT INTO istRealizeService (realserv_TechId, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Interior) VALUES (701, 601, 1, 'Szállásdíj', 1)")
+        Dim client As Integer = CInt(P.Scalar("SELECT client_UniId FROM istClient WHERE client_TechId = 801"))
+        Dim inv As Integer
+        For Each price As Integer In {12700, 25400}
+            inv = CInt(P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=1, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_client_UniId=@p2, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_FulFilmentDate=@p0, @inv_DeadlineDate=@p0, @inv_Price=@p1", Today, price, client))
+            P.Scalar("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice) SELECT @p0, realserv_UniId, 1, 'Szállásdíj', 1, @p1 / 1.27, @p1 FROM istRealizeService WHERE realserv_TechId = 701", inv, price)
+        Next
+        P.Scalar("UPDATE istInvoice SET inv_inv_UniId_Storno = 0, inv_inv_UniId_Correction = 0, inv_inv_UniId_Advance = 0, inv_res_TechId = 0")
+        Dim supplier As Integer = CInt(P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_paymode_UniId=2, @supp_client_UniId=@p1, @supp_Name='Kiss Anna', @supp_OriginalNumber='H-1', @supp_MakeOutDate=@p0, @supp_FulFilmentDate=@p0, @supp_DeadlineDate=@p0, @supp_Price=6350, @supp_NetPrice=5000, @supp_VATPrice=1350, @supp_VAT_UniId=1", Today, client))
+        P.Scalar("UPDATE istSupplier SET supp_PositionNumber = 'P-1', supp_OriginalMakeOutDate = @p0, supp_CurrRateFulFill = 1, supp_pretence_UniId = (SELECT pretence_UniId FROM istPretence WHERE pretence_TechId = 601)", Today)
+        Receipt(1, Today, 25400, invoice:=inv)
+
+        Dim folders As New Dictionary(Of Integer, String) From {{1, "Likvid"}, {6, "Kontir"}, {7, "Likvid"}, {9, "DradeBex"}}
+        For Each bookkeeper As Integer In folders.Keys
+            P.Scalar("UPDATE istCenter SET center_bookkeeper_UniId = @p0; DELETE FROM istDeliveredElements", bookkeeper)
+            For Each run As Integer In {1, 2}
+                For Each old As String In IO.Directory.GetFiles(folders(bookkeeper))
+                    IO.File.Delete(old)
+                Next
+                P.CloseChildren()
+                P.Click("BookkeepingSending_Command")
+                Dim f As daldelorBookkeepingSending = P.Child(Of daldelorBookkeepingSending)()
+                C(f, "C1DEFrom").Value = Today.AddDays(-1)
+                C(f, "C1DETo").Value = Today
+                CType(C(f, "btnStart"), Button).PerformClick()
+                Application.DoEvents()
+                Assert.NotEmpty(Array.FindAll(IO.Directory.GetFiles(folders(bookkeeper)), Function(n) Not n.EndsWith("hibalista.txt")))
+            Next
+            ' The two invoices and the receipt paying one are delivered once: the second run leaves them out.
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements WHERE de_TableName = 'istInvoice'")))
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements WHERE de_TableName = 'istCashReceipt'")))
+        Next
+    End Sub
+
+End Class
+
+End Namespace
