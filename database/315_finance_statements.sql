@@ -244,17 +244,6 @@ FROM (
 WHERE Income <> 0 OR Cost <> 0
 GO
 
--- The messages of the cash statement's save (daldelorCashStatement._Saved, by its @ErrorCode), where the seed
--- holds none yet.
-SET IDENTITY_INSERT dbo.istMessage ON
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) SELECT 36, 'daldelorCashStatement', 'A pénztárjelentés elkészült.', 'The cash statement is saved.', '' WHERE (SELECT COUNT(*) FROM istMessage WHERE mess_UniId = 36) = 0
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) SELECT 37, 'daldelorCashStatement', 'Erre az időszakra már van pénztárjelentés!', 'A cash statement already covers this period!', '' WHERE (SELECT COUNT(*) FROM istMessage WHERE mess_UniId = 37) = 0
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) SELECT 38, 'daldelorCashStatement', 'Az időszak kezdete későbbi, mint a vége!', 'The period begins after it ends!', '' WHERE (SELECT COUNT(*) FROM istMessage WHERE mess_UniId = 38) = 0
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) SELECT 39, 'daldelorCashStatement', 'Ez a sorszám már foglalt!', 'This number is taken!', '' WHERE (SELECT COUNT(*) FROM istMessage WHERE mess_UniId = 39) = 0
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) SELECT 40, 'daldelorCashStatement', 'Adja meg az időszak kezdetét és végét!', 'Give the first and last day of the period!', '' WHERE (SELECT COUNT(*) FROM istMessage WHERE mess_UniId = 40) = 0
-SET IDENTITY_INSERT dbo.istMessage OFF
-GO
-
 -- A currency's rate of today from the import of the published rates (daldelorCurrencyRate): today's active row of
 -- the currency takes the new rate, or a row dated today is added.
 CREATE PROCEDURE dbo.istCurrencyRateCheckSP_Insert

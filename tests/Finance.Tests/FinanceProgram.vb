@@ -37,6 +37,8 @@ Namespace Global.Finance.Tests
             konfig.Internet_Time = False
             konfig.OfficeID = 1
             File.WriteAllText(Path.Combine(Folder, "bradeno.cfg"), konfig.ToString())
+            ' The release notes that ship beside the program, shown at the first start.
+            File.WriteAllText(Path.Combine(Folder, "release_notes.rtf"), "{\rtf1 QuaveVo 3}")
             Directory.SetCurrentDirectory(Folder)
             CaltaVik.Globals.Version = GetType(BRADENO.daldelorMain).Assembly.GetName.Version
             CaltaVik.Globals.RunTime = True
