@@ -24,12 +24,12 @@ Partial Public Class daldelorInsuranceInvoice
                 MdiParent.OfficeTechId_View
         End If
 
-        ' Same rule as the office filter: YEAR(insinv_MakeOutDate) is only used when a finance
-        ' year is set and no single record is opened.
+        ' Same rule as the office filter: the year of issue (KiallitasEv, the year of
+        ' insinv_MakeOutDate) is only used when a finance year is set and no single record is opened.
         If MdiParent.FinanceYear = 0 Or ID > 0 Then
             InsuranceInvoiceDA.SelectCommand.Parameters("@FinanceYear").Value = 0
         Else
-            SearchCriteria = SearchCriteria & "YEAR(insinv_MakeOutDate)=" & _
+            SearchCriteria = SearchCriteria & "KiallitasEv=" & _
                 MdiParent.FinanceYear.ToString & " AND "
             InsuranceInvoiceDA.SelectCommand.Parameters("@FinanceYear").Value = _
                 MdiParent.FinanceYear

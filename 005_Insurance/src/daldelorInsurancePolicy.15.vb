@@ -253,6 +253,9 @@ Partial Public Class daldelorInsurancePolicy
                         drITZ(col) = ParentTableCM.Current(col.ColumnName)
                 End Select
             Next
+            ' The screen is in edit before the new record becomes current, so the move doesn't run
+            ' the browsing of a stored policy (which looks up an original already lengthened).
+            FormState = FormStates.Edit
             InsurancePolicyDS1.isvInsurancePolicy.Rows.Add(drITZ)
             'End Add New Record
             ParentTableCM.Position = ParentTableCM.Count - 1
@@ -264,8 +267,9 @@ Partial Public Class daldelorInsurancePolicy
                 Dim NewRow2 As DataRow = InsurancePolicyDS1.istInsuranceDetail.NewRow()
                 Dim col3 As DataColumn
                 For Each col3 In InsurancePolicyDS1.istInsuranceDetail.Columns
-                    ' insdet_UniId is skipped so each copied detail row gets a new key.
-                    If col3.ColumnName <> "insdet_UniId" Then NewRow2(col3) = DetailNewRow(col3.ColumnName)
+                    ' insdet_UniId and insdet_ins_UniId are skipped so each copied detail row gets a
+                    ' new key and belongs to the new policy once it is saved.
+                    If col3.ColumnName <> "insdet_UniId" And col3.ColumnName <> "insdet_ins_UniId" Then NewRow2(col3) = DetailNewRow(col3.ColumnName)
                 Next
                 InsurancePolicyDS1.istInsuranceDetail.Rows.Add(NewRow2)
             Next
@@ -288,7 +292,6 @@ Partial Public Class daldelorInsurancePolicy
                 CalculateFinalPrice()
             Catch Exc As InsuranceException
             End Try
-            FormState = FormStates.Edit
             daldelorInsurancePolicy__Modify()
             ins_DateTo.Focus()
         End If
