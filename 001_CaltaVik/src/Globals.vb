@@ -1350,7 +1350,7 @@ NEXT_CONTROL:
         For Each c As Object In obj.Controls
             If ((Not OnlyVisible) Or c.visible) And ((Not OnlyEnabled) Or (c.enabled)) Then
                 retval += GetObjectErrorCounter(c, errorprov, blink, OnlyVisible, OnlyEnabled)
-                If errorprov.GetError(c).Length > 0 Then
+                If Not TypeOf c Is TabPage AndAlso errorprov.GetError(c).Length > 0 Then
                     If blink Then
                         Dim tmp As String = errorprov.GetError(c)
                         errorprov.SetError(c, "")
@@ -1365,10 +1365,12 @@ NEXT_CONTROL:
 
     Public Shared Function ClearErrorsRecursive(ByVal obj As Object, ByVal errorprov As ErrorProvider, Optional ByVal OnlyVisible As Boolean = False, Optional ByVal OnlyEnabled As Boolean = False) As Integer
         Dim retval As Integer = 0
-        For Each c As Object In obj.Controls
+        ' A copy of the list: under Mono, asking for a control's error adds the provider's icon window
+        ' beside it, which would be asked again without end (and a tab control takes no such window).
+        For Each c As Object In New ArrayList(CType(obj.Controls, ICollection))
             If ((Not OnlyVisible) Or c.visible) And ((Not OnlyEnabled) Or (c.enabled)) Then
                 retval += ClearErrorsRecursive(c, errorprov, OnlyVisible, OnlyEnabled)
-                If errorprov.GetError(c).Length > 0 Then
+                If Not TypeOf c Is TabPage AndAlso errorprov.GetError(c).Length > 0 Then
                     errorprov.SetError(c, "")
                     retval += 1
                 End If

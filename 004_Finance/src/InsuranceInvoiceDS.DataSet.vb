@@ -494,6 +494,10 @@ Partial Public Class InsuranceInvoiceDS
             Me.columninsinv_UniId.AutoIncrementStep = -1
             Me.columninsinv_UniId.AllowDBNull = false
             Me.columninsinv_UniId.Unique = true
+            Me.columninsinv_Printed.DefaultValue = CType(false, Boolean)
+            Me.columninsinv_PrintCount.DefaultValue = CType(0, Integer)
+            Me.columninsinv_Storno.DefaultValue = CType(false, Boolean)
+            Me.columninsinv_Price.DefaultValue = CType(0D, Decimal)
         End Sub
 
         Public Function NewisvInsuranceInvoiceRow() As isvInsuranceInvoiceRow
