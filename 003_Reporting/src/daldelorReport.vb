@@ -717,6 +717,15 @@ Public Class daldelorReport
     End Sub
 
     Private Sub OKBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKBTN.Click
+        Try
+            RunReport()
+        Finally
+            ' OK is off while the report runs; it came back only on a repaint, which Mono doesn't raise here.
+            If NodeTag <> "0" Then OKBTN.Enabled = True
+        End Try
+    End Sub
+
+    Private Sub RunReport()
 
         If Not System.IO.File.Exists(Environment.CurrentDirectory & "\Reports\" & Reports_View(0)("rep_ReportFileName")) Then
             MsgBox("Nem találom a következő nyomtatványt: " & Reports_View(0)("rep_ReportFileName"), MsgBoxStyle.Exclamation, "Hiba")
@@ -984,7 +993,7 @@ Public Class daldelorReport
 
             While ActualQuery.IndexOf("~") > -1
                 If ActualQuery.IndexOf("AND", ActualQuery.IndexOf("~") - 1) > -1 Then
-                    ActualQuery = ActualQuery.Insert(ActualQuery.IndexOf("AND", ActualQuery.IndexOf("~") - 1), "%'")
+                    ActualQuery = ActualQuery.Insert(ActualQuery.IndexOf("AND", ActualQuery.IndexOf("~") - 1) - 1, "%'")
                 Else
                     ActualQuery = ActualQuery.Insert(ActualQuery.Length - 1, "%'")
                 End If
