@@ -197,7 +197,7 @@ AS
 SELECT istPassengerRequiredField.passreqfield_UniId, istPassengerRequiredField.passreqfield_SysActive, istPassengerRequiredField.passreqfield_Name, istPassengerRequiredField.passreqfield_Value
 FROM istPassengerRequiredField
 WHERE istPassengerRequiredField.passreqfield_SysActive = 1
-ORDER BY passreqfield_Name
+ORDER BY passreqfield_UniId
 GO
 
 CREATE PROCEDURE dbo.istPassengerRequiredFieldSP_Insert
@@ -259,7 +259,7 @@ AS
 SELECT istClientRequiredField.clientreqfield_UniId, istClientRequiredField.clientreqfield_SysActive, istClientRequiredField.clientreqfield_Name, istClientRequiredField.clientreqfield_Value
 FROM istClientRequiredField
 WHERE istClientRequiredField.clientreqfield_SysActive = 1
-ORDER BY clientreqfield_Name
+ORDER BY clientreqfield_UniId
 GO
 
 CREATE PROCEDURE dbo.istClientRequiredFieldSP_Insert
@@ -786,7 +786,7 @@ GO
 
 CREATE PROCEDURE dbo.istHeadCountSP_Select
 AS
-SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name
+SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name, istHeadCount.headcount_program_UniId
 FROM istHeadCount
 WHERE istHeadCount.headcount_SysActive = 1
 ORDER BY headcount_Name
@@ -795,14 +795,15 @@ GO
 CREATE PROCEDURE dbo.istHeadCountSP_Insert
 (
     @headcount_SysActive bit,
-    @headcount_Name nvarchar(50)
+    @headcount_Name nvarchar(50),
+    @headcount_program_UniId int = NULL
 )
 AS
-INSERT INTO istHeadCount (headcount_SysActive, headcount_Name)
-VALUES (ISNULL(@headcount_SysActive, 1), @headcount_Name);
+INSERT INTO istHeadCount (headcount_SysActive, headcount_Name, headcount_program_UniId)
+VALUES (ISNULL(@headcount_SysActive, 1), @headcount_Name, @headcount_program_UniId);
 DECLARE @NewId int
 SET @NewId = SCOPE_IDENTITY()
-SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name
+SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name, istHeadCount.headcount_program_UniId
 FROM istHeadCount
 WHERE (istHeadCount.headcount_UniId = @NewId)
 GO
@@ -811,15 +812,17 @@ CREATE PROCEDURE dbo.istHeadCountSP_Update
 (
     @headcount_SysActive bit,
     @headcount_Name nvarchar(50),
+    @headcount_program_UniId int = NULL,
     @Original_headcount_UniId int,
     @headcount_UniId int = NULL
 )
 AS
 UPDATE istHeadCount
 SET headcount_SysActive = ISNULL(@headcount_SysActive, 1),
-    headcount_Name = @headcount_Name
+    headcount_Name = @headcount_Name,
+    headcount_program_UniId = @headcount_program_UniId
 WHERE (headcount_UniId = @Original_headcount_UniId);
-SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name
+SELECT istHeadCount.headcount_UniId, istHeadCount.headcount_SysActive, istHeadCount.headcount_Name, istHeadCount.headcount_program_UniId
 FROM istHeadCount
 WHERE (istHeadCount.headcount_UniId = @Original_headcount_UniId)
 GO
@@ -2030,3 +2033,1671 @@ CREATE PROCEDURE dbo.istAccomodationPictureSP_Delete
 AS
 UPDATE istAccomodationPicture SET accompic_SysActive = 0 WHERE (accompic_UniId = @Original_accompic_UniId)
 GO
+
+-- Programmes (daldelorProgram, Program.vb): the languages and programme types of its lists, the
+-- programmes with their countries and pictures.
+
+IF OBJECT_ID('dbo.istLanguage') IS NULL
+CREATE TABLE dbo.istLanguage (
+    lang_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    lang_SysActive bit NOT NULL DEFAULT (1),
+    lang_Name nvarchar(50),
+    lang_Active bit NOT NULL DEFAULT (1)
+)
+GO
+
+IF OBJECT_ID('dbo.istProgramType') IS NULL
+CREATE TABLE dbo.istProgramType (
+    progtype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    progtype_SysActive bit NOT NULL DEFAULT (1),
+    progtype_Name nvarchar(50)
+)
+GO
+
+
+IF OBJECT_ID('dbo.istProgram') IS NULL
+CREATE TABLE dbo.istProgram (
+    prog_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    prog_SysActive bit NOT NULL DEFAULT (1),
+    prog_Name nvarchar(50),
+    prog_progtype_UniId int,
+    prog_catalog_UniId int,
+    prog_B2B bit,
+    prog_B2C bit,
+    prog_Code nvarchar(10),
+    prog_WebHomePage nvarchar(100),
+    prog_Comment nvarchar(max),
+    prog_Organizer_UniId int,
+    prog_Service nvarchar(1000),
+    prog_TurnHandler bit,
+    prog_Active bit,
+    prog_AllowMoreTurn bit,
+    prog_Roundtour bit,
+    prog_reg_UniId int
+)
+GO
+
+CREATE PROCEDURE dbo.istProgramSP_Select
+AS
+SELECT istProgram.prog_UniId, istProgram.prog_SysActive, istProgram.prog_Name, istProgram.prog_progtype_UniId, istProgram.prog_catalog_UniId, istProgram.prog_B2B, istProgram.prog_B2C, istProgram.prog_Code, istProgram.prog_WebHomePage, istProgram.prog_Comment, istProgram.prog_Organizer_UniId, istProgram.prog_Service, istProgram.prog_TurnHandler, istProgram.prog_Active, istProgram.prog_AllowMoreTurn, istProgram.prog_Roundtour, istProgram.prog_reg_UniId
+FROM istProgram
+WHERE istProgram.prog_SysActive = 1
+ORDER BY prog_Name
+GO
+
+CREATE PROCEDURE dbo.istProgramSP_Insert
+(
+    @prog_SysActive bit = NULL,
+    @prog_Name nvarchar(50) = NULL,
+    @prog_progtype_UniId int = NULL,
+    @prog_catalog_UniId int = NULL,
+    @prog_B2B bit = NULL,
+    @prog_B2C bit = NULL,
+    @prog_Code nvarchar(10) = NULL,
+    @prog_WebHomePage nvarchar(100) = NULL,
+    @prog_Comment nvarchar(max) = NULL,
+    @prog_organizer_UniId int = NULL,
+    @prog_Service nvarchar(1000) = NULL,
+    @prog_TurnHandler bit = NULL,
+    @prog_Active bit = NULL,
+    @prog_AllowMoreTurn bit = NULL,
+    @prog_RoundTour bit = NULL
+)
+AS
+INSERT INTO istProgram (prog_SysActive, prog_Name, prog_progtype_UniId, prog_catalog_UniId, prog_B2B, prog_B2C, prog_Code, prog_WebHomePage, prog_Comment, prog_Organizer_UniId, prog_Service, prog_TurnHandler, prog_Active, prog_AllowMoreTurn, prog_Roundtour)
+VALUES (ISNULL(@prog_SysActive, 1), @prog_Name, @prog_progtype_UniId, @prog_catalog_UniId, @prog_B2B, @prog_B2C, @prog_Code, @prog_WebHomePage, @prog_Comment, @prog_organizer_UniId, @prog_Service, @prog_TurnHandler, @prog_Active, @prog_AllowMoreTurn, @prog_RoundTour);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istProgram.prog_UniId, istProgram.prog_SysActive, istProgram.prog_Name, istProgram.prog_progtype_UniId, istProgram.prog_catalog_UniId, istProgram.prog_B2B, istProgram.prog_B2C, istProgram.prog_Code, istProgram.prog_WebHomePage, istProgram.prog_Comment, istProgram.prog_Organizer_UniId, istProgram.prog_Service, istProgram.prog_TurnHandler, istProgram.prog_Active, istProgram.prog_AllowMoreTurn, istProgram.prog_Roundtour, istProgram.prog_reg_UniId
+FROM istProgram
+WHERE (istProgram.prog_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istProgramSP_Update
+(
+    @prog_SysActive bit = NULL,
+    @prog_Name nvarchar(50) = NULL,
+    @prog_progtype_UniId int = NULL,
+    @prog_catalog_UniId int = NULL,
+    @prog_B2B bit = NULL,
+    @prog_B2C bit = NULL,
+    @prog_Code nvarchar(10) = NULL,
+    @prog_WebHomePage nvarchar(100) = NULL,
+    @prog_Comment nvarchar(max) = NULL,
+    @Original_prog_UniId int = NULL,
+    @prog_UniId int = NULL,
+    @prog_organizer_UniId int = NULL,
+    @prog_Service nvarchar(1000) = NULL,
+    @prog_TurnHandler bit = NULL,
+    @prog_Active bit = NULL,
+    @prog_AllowMoreTurn bit = NULL,
+    @prog_Roundtour bit = NULL
+)
+AS
+UPDATE istProgram
+SET prog_SysActive = ISNULL(@prog_SysActive, 1),
+    prog_Name = @prog_Name,
+    prog_progtype_UniId = @prog_progtype_UniId,
+    prog_catalog_UniId = @prog_catalog_UniId,
+    prog_B2B = @prog_B2B,
+    prog_B2C = @prog_B2C,
+    prog_Code = @prog_Code,
+    prog_WebHomePage = @prog_WebHomePage,
+    prog_Comment = @prog_Comment,
+    prog_Organizer_UniId = @prog_organizer_UniId,
+    prog_Service = @prog_Service,
+    prog_TurnHandler = @prog_TurnHandler,
+    prog_Active = @prog_Active,
+    prog_AllowMoreTurn = @prog_AllowMoreTurn,
+    prog_Roundtour = @prog_Roundtour
+WHERE (prog_UniId = @Original_prog_UniId);
+SELECT istProgram.prog_UniId, istProgram.prog_SysActive, istProgram.prog_Name, istProgram.prog_progtype_UniId, istProgram.prog_catalog_UniId, istProgram.prog_B2B, istProgram.prog_B2C, istProgram.prog_Code, istProgram.prog_WebHomePage, istProgram.prog_Comment, istProgram.prog_Organizer_UniId, istProgram.prog_Service, istProgram.prog_TurnHandler, istProgram.prog_Active, istProgram.prog_AllowMoreTurn, istProgram.prog_Roundtour, istProgram.prog_reg_UniId
+FROM istProgram
+WHERE (istProgram.prog_UniId = @Original_prog_UniId)
+GO
+
+CREATE PROCEDURE dbo.istProgramSP_Delete
+(
+    @Original_prog_UniId int
+)
+AS
+UPDATE istProgram SET prog_SysActive = 0 WHERE (prog_UniId = @Original_prog_UniId)
+GO
+
+IF OBJECT_ID('dbo.istProgramCountry') IS NULL
+CREATE TABLE dbo.istProgramCountry (
+    progcountry_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    progcountry_SysActive int NOT NULL DEFAULT (1),
+    progcountry_prog_UniId int,
+    progcountry_country_UniId int
+)
+GO
+
+CREATE PROCEDURE dbo.istProgramCountrySP_Select
+(
+    @progcountry_prog_UniId int = NULL
+)
+AS
+SELECT istProgramCountry.progcountry_UniId, istProgramCountry.progcountry_SysActive, istProgramCountry.progcountry_prog_UniId, istProgramCountry.progcountry_country_UniId, istCountry.country_NameHun
+FROM istProgramCountry LEFT OUTER JOIN istCountry ON istProgramCountry.progcountry_country_UniId = istCountry.country_UniId
+WHERE istProgramCountry.progcountry_SysActive = 1 AND (@progcountry_prog_UniId IS NULL OR istProgramCountry.progcountry_prog_UniId = @progcountry_prog_UniId)
+GO
+
+CREATE PROCEDURE dbo.istProgramCountrySP_Insert
+(
+    @progcountry_SysActive int = NULL,
+    @progcountry_prog_UniId int = NULL,
+    @progcountry_country_UniId int = NULL
+)
+AS
+INSERT INTO istProgramCountry (progcountry_SysActive, progcountry_prog_UniId, progcountry_country_UniId)
+VALUES (ISNULL(@progcountry_SysActive, 1), @progcountry_prog_UniId, @progcountry_country_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istProgramCountry.progcountry_UniId, istProgramCountry.progcountry_SysActive, istProgramCountry.progcountry_prog_UniId, istProgramCountry.progcountry_country_UniId, istCountry.country_NameHun
+FROM istProgramCountry LEFT OUTER JOIN istCountry ON istProgramCountry.progcountry_country_UniId = istCountry.country_UniId
+WHERE (istProgramCountry.progcountry_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istProgramCountrySP_Update
+(
+    @progcountry_SysActive int = NULL,
+    @progcountry_prog_UniId int = NULL,
+    @progcountry_country_UniId int = NULL,
+    @Original_progcountry_UniId int = NULL,
+    @progcountry_UniId int = NULL
+)
+AS
+UPDATE istProgramCountry
+SET progcountry_SysActive = ISNULL(@progcountry_SysActive, 1),
+    progcountry_prog_UniId = @progcountry_prog_UniId,
+    progcountry_country_UniId = @progcountry_country_UniId
+WHERE (progcountry_UniId = @Original_progcountry_UniId);
+SELECT istProgramCountry.progcountry_UniId, istProgramCountry.progcountry_SysActive, istProgramCountry.progcountry_prog_UniId, istProgramCountry.progcountry_country_UniId, istCountry.country_NameHun
+FROM istProgramCountry LEFT OUTER JOIN istCountry ON istProgramCountry.progcountry_country_UniId = istCountry.country_UniId
+WHERE (istProgramCountry.progcountry_UniId = @Original_progcountry_UniId)
+GO
+
+CREATE PROCEDURE dbo.istProgramCountrySP_Delete
+(
+    @Original_progcountry_UniId int
+)
+AS
+UPDATE istProgramCountry SET progcountry_SysActive = 0 WHERE (progcountry_UniId = @Original_progcountry_UniId)
+GO
+
+IF OBJECT_ID('dbo.istProgramPicture') IS NULL
+CREATE TABLE dbo.istProgramPicture (
+    progpic_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    progpic_prog_UniId int,
+    progpic_Url nvarchar(1000)
+)
+GO
+
+CREATE PROCEDURE dbo.istProgramPictureSP_Select
+(
+    @progpic_prog_UniId int = NULL
+)
+AS
+SELECT istProgramPicture.progpic_UniId, istProgramPicture.progpic_prog_UniId, istProgramPicture.progpic_Url
+FROM istProgramPicture
+WHERE (@progpic_prog_UniId IS NULL OR istProgramPicture.progpic_prog_UniId = @progpic_prog_UniId)
+GO
+
+CREATE PROCEDURE dbo.istProgramPictureSP_Insert
+(
+    @progpic_prog_UniId int = NULL,
+    @progpic_Url nvarchar(1000) = NULL
+)
+AS
+INSERT INTO istProgramPicture (progpic_prog_UniId, progpic_Url)
+VALUES (@progpic_prog_UniId, @progpic_Url);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istProgramPicture.progpic_UniId, istProgramPicture.progpic_prog_UniId, istProgramPicture.progpic_Url
+FROM istProgramPicture
+WHERE (istProgramPicture.progpic_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istProgramPictureSP_Update
+(
+    @progpic_prog_UniId int = NULL,
+    @progpic_Url nvarchar(1000) = NULL,
+    @Original_progpic_UniId int = NULL,
+    @progpic_UniId int = NULL
+)
+AS
+UPDATE istProgramPicture
+SET progpic_prog_UniId = @progpic_prog_UniId,
+    progpic_Url = @progpic_Url
+WHERE (progpic_UniId = @Original_progpic_UniId);
+SELECT istProgramPicture.progpic_UniId, istProgramPicture.progpic_prog_UniId, istProgramPicture.progpic_Url
+FROM istProgramPicture
+WHERE (istProgramPicture.progpic_UniId = @Original_progpic_UniId)
+GO
+
+CREATE PROCEDURE dbo.istProgramPictureSP_Delete
+(
+    @Original_progpic_UniId int
+)
+AS
+DELETE FROM istProgramPicture WHERE (progpic_UniId = @Original_progpic_UniId)
+GO
+
+IF OBJECT_ID('dbo.istProgramService') IS NULL
+CREATE TABLE dbo.istProgramService (
+    progserv_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    progserv_SysActive bit NOT NULL DEFAULT (1),
+    progserv_prog_UniId int,
+    progserv_accomroomtype_UniId int,
+    progserv_servtype_UniId int,
+    progserv_realizeservice_TechId int,
+    progserv_client_TechId int,
+    progserv_accom_UniId int,
+    progserv_Required bit,
+    progserv_Name nvarchar(200),
+    progserv_ForeignName nvarchar(200),
+    progserv_Comment nvarchar(500),
+    progserv_B2B bit,
+    progserv_B2C bit,
+    progserv_Insured bit,
+    progserv_Invoiceable bit,
+    progserv_MoreTurn bit,
+    progserv_transgroup_UniId int,
+    progserv_transdirection_UniId int,
+    progserv_supply_UniId int,
+    progserv_Group nvarchar(10),
+    progserv_SubGroup nvarchar(10),
+    progserv_NonGroup nvarchar(10),
+    progserv_headcount_UniId int,
+    progserv_MID int,
+    progserv_ts datetime
+)
+GO
+
+CREATE PROCEDURE dbo.istProgramServiceSP_Select
+(
+    @progserv_prog_UniId int = NULL
+)
+AS
+SELECT istProgramService.progserv_UniId, istProgramService.progserv_SysActive, istProgramService.progserv_prog_UniId, istProgramService.progserv_accomroomtype_UniId, istProgramService.progserv_servtype_UniId, istProgramService.progserv_realizeservice_TechId, istProgramService.progserv_client_TechId, istProgramService.progserv_accom_UniId, istProgramService.progserv_transgroup_UniId, istProgramService.progserv_transdirection_UniId, istProgramService.progserv_supply_UniId, istProgramService.progserv_Required, istProgramService.progserv_Name, istProgramService.progserv_ForeignName, istProgramService.progserv_Comment, istProgramService.progserv_B2B, istProgramService.progserv_B2C, istProgramService.progserv_Insured, istProgramService.progserv_Invoiceable, istProgramService.progserv_MoreTurn, istProgramService.progserv_ts, istProgramService.progserv_Group, istProgramService.progserv_SubGroup, istProgramService.progserv_NonGroup, istProgramService.progserv_headcount_UniId, accom_Name, accom_Code, client_Name, city_Name, istCity.city_UniId, istProgramService.progserv_MID
+FROM istProgramService LEFT OUTER JOIN istAccomodation ON istProgramService.progserv_accom_UniId = istAccomodation.accom_UniId LEFT OUTER JOIN istCity ON istAccomodation.accom_city_UniId = istCity.city_UniId LEFT OUTER JOIN istClient ON istProgramService.progserv_client_TechId = istClient.client_TechId AND istClient.client_SysActive = 1
+WHERE istProgramService.progserv_SysActive = 1 AND (@progserv_prog_UniId IS NULL OR istProgramService.progserv_prog_UniId = @progserv_prog_UniId)
+ORDER BY progserv_Name
+GO
+
+CREATE PROCEDURE dbo.istProgramServiceSP_Insert
+(
+    @progserv_SysActive bit = NULL,
+    @progserv_prog_UniId int = NULL,
+    @progserv_accomroomtype_UniId int = NULL,
+    @progserv_servtype_UniId int = NULL,
+    @progserv_realizeservice_TechId int = NULL,
+    @progserv_client_TechId int = NULL,
+    @progserv_accom_UniId int = NULL,
+    @progserv_Required bit = NULL,
+    @progserv_Name nvarchar(200) = NULL,
+    @progserv_ForeignName nvarchar(200) = NULL,
+    @progserv_Comment nvarchar(500) = NULL,
+    @progserv_B2B bit = NULL,
+    @progserv_B2C bit = NULL,
+    @progserv_Insured bit = NULL,
+    @progserv_Invoiceable bit = NULL,
+    @progserv_MoreTurn bit = NULL,
+    @progserv_transgroup_UniId int = NULL,
+    @progserv_transdirection_UniId int = NULL,
+    @progserv_supply_UniId int = NULL,
+    @progserv_Group nvarchar(10) = NULL,
+    @progserv_SubGroup nvarchar(10) = NULL,
+    @progserv_NonGroup nvarchar(10) = NULL,
+    @progserv_headcount_UniId int = NULL
+)
+AS
+INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_accomroomtype_UniId, progserv_servtype_UniId, progserv_realizeservice_TechId, progserv_client_TechId, progserv_accom_UniId, progserv_Required, progserv_Name, progserv_ForeignName, progserv_Comment, progserv_B2B, progserv_B2C, progserv_Insured, progserv_Invoiceable, progserv_MoreTurn, progserv_transgroup_UniId, progserv_transdirection_UniId, progserv_supply_UniId, progserv_Group, progserv_SubGroup, progserv_NonGroup, progserv_headcount_UniId)
+VALUES (ISNULL(@progserv_SysActive, 1), @progserv_prog_UniId, @progserv_accomroomtype_UniId, @progserv_servtype_UniId, @progserv_realizeservice_TechId, @progserv_client_TechId, @progserv_accom_UniId, @progserv_Required, @progserv_Name, @progserv_ForeignName, @progserv_Comment, @progserv_B2B, @progserv_B2C, @progserv_Insured, @progserv_Invoiceable, @progserv_MoreTurn, @progserv_transgroup_UniId, @progserv_transdirection_UniId, @progserv_supply_UniId, @progserv_Group, @progserv_SubGroup, @progserv_NonGroup, @progserv_headcount_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+UPDATE istProgramService SET progserv_MID = @NewId, progserv_ts = GETDATE() WHERE progserv_UniId = @NewId
+SELECT istProgramService.progserv_UniId, istProgramService.progserv_SysActive, istProgramService.progserv_prog_UniId, istProgramService.progserv_accomroomtype_UniId, istProgramService.progserv_servtype_UniId, istProgramService.progserv_realizeservice_TechId, istProgramService.progserv_client_TechId, istProgramService.progserv_accom_UniId, istProgramService.progserv_transgroup_UniId, istProgramService.progserv_transdirection_UniId, istProgramService.progserv_supply_UniId, istProgramService.progserv_Required, istProgramService.progserv_Name, istProgramService.progserv_ForeignName, istProgramService.progserv_Comment, istProgramService.progserv_B2B, istProgramService.progserv_B2C, istProgramService.progserv_Insured, istProgramService.progserv_Invoiceable, istProgramService.progserv_MoreTurn, istProgramService.progserv_ts, istProgramService.progserv_Group, istProgramService.progserv_SubGroup, istProgramService.progserv_NonGroup, istProgramService.progserv_headcount_UniId, accom_Name, accom_Code, client_Name, city_Name, istCity.city_UniId, istProgramService.progserv_MID
+FROM istProgramService LEFT OUTER JOIN istAccomodation ON istProgramService.progserv_accom_UniId = istAccomodation.accom_UniId LEFT OUTER JOIN istCity ON istAccomodation.accom_city_UniId = istCity.city_UniId LEFT OUTER JOIN istClient ON istProgramService.progserv_client_TechId = istClient.client_TechId AND istClient.client_SysActive = 1
+WHERE (istProgramService.progserv_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istProgramServiceSP_Update
+(
+    @progserv_SysActive bit = NULL,
+    @progserv_prog_UniId int = NULL,
+    @progserv_accomroomtype_UniId int = NULL,
+    @progserv_servtype_UniId int = NULL,
+    @progserv_realizeservice_TechId int = NULL,
+    @progserv_client_TechId int = NULL,
+    @progserv_accom_UniId int = NULL,
+    @progserv_Required bit = NULL,
+    @progserv_Name nvarchar(200) = NULL,
+    @progserv_ForeignName nvarchar(200) = NULL,
+    @progserv_Comment nvarchar(500) = NULL,
+    @progserv_B2B bit = NULL,
+    @progserv_B2C bit = NULL,
+    @progserv_Insured bit = NULL,
+    @progserv_Invoiceable bit = NULL,
+    @progserv_MoreTurn bit = NULL,
+    @progserv_transgroup_UniId int = NULL,
+    @progserv_transdirection_UniId int = NULL,
+    @Original_progserv_UniId int = NULL,
+    @progserv_UniId int = NULL,
+    @progserv_supply_UniId int = NULL,
+    @progserv_Group nvarchar(10) = NULL,
+    @progserv_SubGroup nvarchar(10) = NULL,
+    @progserv_NonGroup nvarchar(10) = NULL,
+    @progserv_headcount_UniId int = NULL,
+    @progserv_MID int = NULL,
+    @updateAll bit = NULL
+)
+AS
+UPDATE istProgramService
+SET progserv_SysActive = ISNULL(@progserv_SysActive, 1),
+    progserv_prog_UniId = @progserv_prog_UniId,
+    progserv_accomroomtype_UniId = @progserv_accomroomtype_UniId,
+    progserv_servtype_UniId = @progserv_servtype_UniId,
+    progserv_realizeservice_TechId = @progserv_realizeservice_TechId,
+    progserv_client_TechId = @progserv_client_TechId,
+    progserv_accom_UniId = @progserv_accom_UniId,
+    progserv_Required = @progserv_Required,
+    progserv_Name = @progserv_Name,
+    progserv_ForeignName = @progserv_ForeignName,
+    progserv_Comment = @progserv_Comment,
+    progserv_B2B = @progserv_B2B,
+    progserv_B2C = @progserv_B2C,
+    progserv_Insured = @progserv_Insured,
+    progserv_Invoiceable = @progserv_Invoiceable,
+    progserv_MoreTurn = @progserv_MoreTurn,
+    progserv_transgroup_UniId = @progserv_transgroup_UniId,
+    progserv_transdirection_UniId = @progserv_transdirection_UniId,
+    progserv_supply_UniId = @progserv_supply_UniId,
+    progserv_Group = @progserv_Group,
+    progserv_SubGroup = @progserv_SubGroup,
+    progserv_NonGroup = @progserv_NonGroup,
+    progserv_headcount_UniId = @progserv_headcount_UniId,
+    progserv_MID = ISNULL(@progserv_MID, @Original_progserv_UniId),
+    progserv_ts = GETDATE()
+WHERE (progserv_UniId = @Original_progserv_UniId);
+-- @updateAll: the same service of the other programmes in the group (progserv_MID) takes the change too
+IF @updateAll = 1 AND @progserv_MID IS NOT NULL
+BEGIN
+UPDATE istProgramService
+SET progserv_accomroomtype_UniId = @progserv_accomroomtype_UniId,
+    progserv_servtype_UniId = @progserv_servtype_UniId,
+    progserv_realizeservice_TechId = @progserv_realizeservice_TechId,
+    progserv_client_TechId = @progserv_client_TechId,
+    progserv_accom_UniId = @progserv_accom_UniId,
+    progserv_Required = @progserv_Required,
+    progserv_Name = @progserv_Name,
+    progserv_ForeignName = @progserv_ForeignName,
+    progserv_Comment = @progserv_Comment,
+    progserv_B2B = @progserv_B2B,
+    progserv_B2C = @progserv_B2C,
+    progserv_Insured = @progserv_Insured,
+    progserv_Invoiceable = @progserv_Invoiceable,
+    progserv_MoreTurn = @progserv_MoreTurn,
+    progserv_transgroup_UniId = @progserv_transgroup_UniId,
+    progserv_transdirection_UniId = @progserv_transdirection_UniId,
+    progserv_supply_UniId = @progserv_supply_UniId,
+    progserv_Group = @progserv_Group,
+    progserv_SubGroup = @progserv_SubGroup,
+    progserv_NonGroup = @progserv_NonGroup,
+    progserv_headcount_UniId = @progserv_headcount_UniId,
+    progserv_ts = GETDATE()
+WHERE progserv_MID = @progserv_MID AND progserv_SysActive = 1 AND progserv_UniId <> @Original_progserv_UniId
+END
+SELECT istProgramService.progserv_UniId, istProgramService.progserv_SysActive, istProgramService.progserv_prog_UniId, istProgramService.progserv_accomroomtype_UniId, istProgramService.progserv_servtype_UniId, istProgramService.progserv_realizeservice_TechId, istProgramService.progserv_client_TechId, istProgramService.progserv_accom_UniId, istProgramService.progserv_transgroup_UniId, istProgramService.progserv_transdirection_UniId, istProgramService.progserv_supply_UniId, istProgramService.progserv_Required, istProgramService.progserv_Name, istProgramService.progserv_ForeignName, istProgramService.progserv_Comment, istProgramService.progserv_B2B, istProgramService.progserv_B2C, istProgramService.progserv_Insured, istProgramService.progserv_Invoiceable, istProgramService.progserv_MoreTurn, istProgramService.progserv_ts, istProgramService.progserv_Group, istProgramService.progserv_SubGroup, istProgramService.progserv_NonGroup, istProgramService.progserv_headcount_UniId, accom_Name, accom_Code, client_Name, city_Name, istCity.city_UniId, istProgramService.progserv_MID
+FROM istProgramService LEFT OUTER JOIN istAccomodation ON istProgramService.progserv_accom_UniId = istAccomodation.accom_UniId LEFT OUTER JOIN istCity ON istAccomodation.accom_city_UniId = istCity.city_UniId LEFT OUTER JOIN istClient ON istProgramService.progserv_client_TechId = istClient.client_TechId AND istClient.client_SysActive = 1
+WHERE (istProgramService.progserv_UniId = @Original_progserv_UniId)
+GO
+
+CREATE PROCEDURE dbo.istProgramServiceSP_Delete
+(
+    @Original_progserv_UniId int,
+    @deleteAll bit = NULL
+)
+AS
+DECLARE @MID int
+SELECT @MID = progserv_MID FROM istProgramService WHERE progserv_UniId = @Original_progserv_UniId
+UPDATE istProgramService SET progserv_SysActive = 0 WHERE (progserv_UniId = @Original_progserv_UniId)
+-- @deleteAll: the whole group goes (the multiplier's copies of the service in the other programmes)
+IF @deleteAll = 1 AND @MID IS NOT NULL
+BEGIN
+UPDATE istProgramService SET progserv_SysActive = 0 WHERE progserv_MID = @MID
+END
+GO
+
+IF OBJECT_ID('dbo.istServicePrice') IS NULL
+CREATE TABLE dbo.istServicePrice (
+    servprice_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    servprice_TechId int,
+    servprice_SysActive bit NOT NULL DEFAULT (1),
+    servprice_brokzonename_UniId int,
+    servprice_progserv_UniId int,
+    servprice_supplycurr_UniId int,
+    servprice_supplyunittype_UniId int,
+    servprice_pricecurr_UniId int,
+    servprice_priceunittype_UniId int,
+    servprice_servrule_UniId int,
+    servprice_SupplyPrice money,
+    servprice_SupplyPriceCurrencyRate money,
+    servprice_PriceGross money,
+    servprice_PriceNet money,
+    servprice_PriceVat money,
+    servprice_Margin money,
+    servprice_MarginPercent money,
+    servprice_Brokerage money,
+    servprice_BrokeragePercent money,
+    servprice_DateFrom datetime,
+    servprice_DateTo datetime,
+    servprice_Gross bit,
+    servprice_Net bit,
+    servprice_MarginPrecentBit bit,
+    servprice_BrokeragePercentBit bit,
+    servprice_B2B bit,
+    servprice_B2C bit,
+    servprice_PricePercent int,
+    servprice_PricePercentBit bit,
+    servprice_Supply bit,
+    servprice_ExtensionFrom int,
+    servprice_ExtensionTo int,
+    servprice_Monday bit,
+    servprice_Tuesday bit,
+    servprice_Wednesday bit,
+    servprice_Thursday bit,
+    servprice_Friday bit,
+    servprice_Saturday bit,
+    servprice_Sunday bit,
+    servprice_Name nvarchar(100),
+    servprice_AgeFrom int,
+    servprice_AgeTo int,
+    servprice_MID int
+)
+GO
+
+CREATE PROCEDURE dbo.istServicePriceSP_Select
+(
+    @servprice_progserv_UniId int = NULL,
+    @DateFilterType int = NULL,
+    @DateFrom datetime = NULL,
+    @DateTo datetime = NULL
+)
+AS
+SELECT istServicePrice.servprice_UniId, istServicePrice.servprice_TechId, istServicePrice.servprice_SysActive, istServicePrice.servprice_brokzonename_UniId, istServicePrice.servprice_progserv_UniId, istServicePrice.servprice_supplycurr_UniId, istServicePrice.servprice_supplyunittype_UniId, istServicePrice.servprice_pricecurr_UniId, istServicePrice.servprice_priceunittype_UniId, istServicePrice.servprice_servrule_UniId, istServicePrice.servprice_SupplyPrice, istServicePrice.servprice_SupplyPriceCurrencyRate, istServicePrice.servprice_PriceGross, istServicePrice.servprice_PriceNet, istServicePrice.servprice_PriceVat, istServicePrice.servprice_Margin, istServicePrice.servprice_MarginPercent, istServicePrice.servprice_Brokerage, istServicePrice.servprice_BrokeragePercent, istServicePrice.servprice_DateFrom, istServicePrice.servprice_DateTo, istServicePrice.servprice_Gross, istServicePrice.servprice_Net, istServicePrice.servprice_MarginPrecentBit, istServicePrice.servprice_BrokeragePercentBit, istServicePrice.servprice_B2B, istServicePrice.servprice_B2C, istServicePrice.servprice_PricePercent, istServicePrice.servprice_PricePercentBit, istServicePrice.servprice_Supply, istServicePrice.servprice_ExtensionFrom, istServicePrice.servprice_ExtensionTo, istServicePrice.servprice_Monday, istServicePrice.servprice_Tuesday, istServicePrice.servprice_Wednesday, istServicePrice.servprice_Thursday, istServicePrice.servprice_Friday, istServicePrice.servprice_Saturday, istServicePrice.servprice_Sunday, servrule_Name, istServicePrice.servprice_Name, istServicePrice.servprice_AgeFrom, istServicePrice.servprice_AgeTo, istServicePrice.servprice_MID
+FROM istServicePrice LEFT OUTER JOIN istServiceRule ON istServicePrice.servprice_servrule_UniId = istServiceRule.servrule_UniId
+WHERE istServicePrice.servprice_SysActive = 1 AND (@servprice_progserv_UniId IS NULL OR istServicePrice.servprice_progserv_UniId = @servprice_progserv_UniId) AND (ISNULL(@DateFilterType, 0) = 0 OR (@DateFilterType = 1 AND istServicePrice.servprice_DateTo >= @DateFrom) OR (@DateFilterType = 2 AND istServicePrice.servprice_DateTo >= @DateFrom AND istServicePrice.servprice_DateFrom <= @DateTo))
+ORDER BY servprice_DateFrom
+GO
+
+CREATE PROCEDURE dbo.istServicePriceSP_Insert
+(
+    @servprice_TechId int = NULL,
+    @servprice_SysActive bit = NULL,
+    @servprice_brokzonename_UniId int = NULL,
+    @servprice_progserv_UniId int = NULL,
+    @servprice_supplycurr_UniId int = NULL,
+    @servprice_supplyunittype_UniId int = NULL,
+    @servprice_pricecurr_UniId int = NULL,
+    @servprice_priceunittype_UniId int = NULL,
+    @servprice_servrule_UniId int = NULL,
+    @servprice_SupplyPrice money = NULL,
+    @servprice_SupplyPriceCurrencyRate money = NULL,
+    @servprice_PriceGross money = NULL,
+    @servprice_PriceNet money = NULL,
+    @servprice_PriceVat money = NULL,
+    @servprice_Margin money = NULL,
+    @servprice_MarginPercent money = NULL,
+    @servprice_Brokerage money = NULL,
+    @servprice_BrokeragePercent money = NULL,
+    @servprice_DateFrom datetime = NULL,
+    @servprice_DateTo datetime = NULL,
+    @servprice_Gross bit = NULL,
+    @servprice_Net bit = NULL,
+    @servprice_MarginPrecentBit bit = NULL,
+    @servprice_BrokeragePercentBit bit = NULL,
+    @servprice_B2B bit = NULL,
+    @servprice_B2C bit = NULL,
+    @servprice_PricePercent int = NULL,
+    @servprice_PricePercentBit bit = NULL,
+    @servprice_Supply bit = NULL,
+    @servprice_ExtensionFrom int = NULL,
+    @servprice_ExtensionTo int = NULL,
+    @servprice_Monday bit = NULL,
+    @servprice_Tuesday bit = NULL,
+    @servprice_Wednesday bit = NULL,
+    @servprice_Thursday bit = NULL,
+    @servprice_Friday bit = NULL,
+    @servprice_Saturday bit = NULL,
+    @servprice_Sunday bit = NULL,
+    @servprice_Name nvarchar(100) = NULL,
+    @servprice_AgeFrom int = NULL,
+    @servprice_AgeTo int = NULL,
+    @gecizes int = NULL
+)
+AS
+INSERT INTO istServicePrice (servprice_TechId, servprice_SysActive, servprice_brokzonename_UniId, servprice_progserv_UniId, servprice_supplycurr_UniId, servprice_supplyunittype_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_servrule_UniId, servprice_SupplyPrice, servprice_SupplyPriceCurrencyRate, servprice_PriceGross, servprice_PriceNet, servprice_PriceVat, servprice_Margin, servprice_MarginPercent, servprice_Brokerage, servprice_BrokeragePercent, servprice_DateFrom, servprice_DateTo, servprice_Gross, servprice_Net, servprice_MarginPrecentBit, servprice_BrokeragePercentBit, servprice_B2B, servprice_B2C, servprice_PricePercent, servprice_PricePercentBit, servprice_Supply, servprice_ExtensionFrom, servprice_ExtensionTo, servprice_Monday, servprice_Tuesday, servprice_Wednesday, servprice_Thursday, servprice_Friday, servprice_Saturday, servprice_Sunday, servprice_Name, servprice_AgeFrom, servprice_AgeTo)
+VALUES (@servprice_TechId, ISNULL(@servprice_SysActive, 1), @servprice_brokzonename_UniId, ISNULL(@gecizes, @servprice_progserv_UniId), @servprice_supplycurr_UniId, @servprice_supplyunittype_UniId, @servprice_pricecurr_UniId, @servprice_priceunittype_UniId, @servprice_servrule_UniId, @servprice_SupplyPrice, @servprice_SupplyPriceCurrencyRate, @servprice_PriceGross, @servprice_PriceNet, @servprice_PriceVat, @servprice_Margin, @servprice_MarginPercent, @servprice_Brokerage, @servprice_BrokeragePercent, @servprice_DateFrom, @servprice_DateTo, @servprice_Gross, @servprice_Net, @servprice_MarginPrecentBit, @servprice_BrokeragePercentBit, @servprice_B2B, @servprice_B2C, @servprice_PricePercent, @servprice_PricePercentBit, @servprice_Supply, @servprice_ExtensionFrom, @servprice_ExtensionTo, @servprice_Monday, @servprice_Tuesday, @servprice_Wednesday, @servprice_Thursday, @servprice_Friday, @servprice_Saturday, @servprice_Sunday, @servprice_Name, @servprice_AgeFrom, @servprice_AgeTo);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istServicePrice.servprice_UniId, istServicePrice.servprice_TechId, istServicePrice.servprice_SysActive, istServicePrice.servprice_brokzonename_UniId, istServicePrice.servprice_progserv_UniId, istServicePrice.servprice_supplycurr_UniId, istServicePrice.servprice_supplyunittype_UniId, istServicePrice.servprice_pricecurr_UniId, istServicePrice.servprice_priceunittype_UniId, istServicePrice.servprice_servrule_UniId, istServicePrice.servprice_SupplyPrice, istServicePrice.servprice_SupplyPriceCurrencyRate, istServicePrice.servprice_PriceGross, istServicePrice.servprice_PriceNet, istServicePrice.servprice_PriceVat, istServicePrice.servprice_Margin, istServicePrice.servprice_MarginPercent, istServicePrice.servprice_Brokerage, istServicePrice.servprice_BrokeragePercent, istServicePrice.servprice_DateFrom, istServicePrice.servprice_DateTo, istServicePrice.servprice_Gross, istServicePrice.servprice_Net, istServicePrice.servprice_MarginPrecentBit, istServicePrice.servprice_BrokeragePercentBit, istServicePrice.servprice_B2B, istServicePrice.servprice_B2C, istServicePrice.servprice_PricePercent, istServicePrice.servprice_PricePercentBit, istServicePrice.servprice_Supply, istServicePrice.servprice_ExtensionFrom, istServicePrice.servprice_ExtensionTo, istServicePrice.servprice_Monday, istServicePrice.servprice_Tuesday, istServicePrice.servprice_Wednesday, istServicePrice.servprice_Thursday, istServicePrice.servprice_Friday, istServicePrice.servprice_Saturday, istServicePrice.servprice_Sunday, servrule_Name, istServicePrice.servprice_Name, istServicePrice.servprice_AgeFrom, istServicePrice.servprice_AgeTo, istServicePrice.servprice_MID
+FROM istServicePrice LEFT OUTER JOIN istServiceRule ON istServicePrice.servprice_servrule_UniId = istServiceRule.servrule_UniId
+WHERE (istServicePrice.servprice_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istServicePriceSP_Update
+(
+    @servprice_TechId int = NULL,
+    @servprice_SysActive bit = NULL,
+    @servprice_brokzonename_UniId int = NULL,
+    @servprice_progserv_UniId int = NULL,
+    @servprice_supplycurr_UniId int = NULL,
+    @servprice_supplyunittype_UniId int = NULL,
+    @servprice_pricecurr_UniId int = NULL,
+    @servprice_priceunittype_UniId int = NULL,
+    @servprice_servrule_UniId int = NULL,
+    @servprice_SupplyPrice money = NULL,
+    @servprice_SupplyPriceCurrencyRate money = NULL,
+    @servprice_PriceGross money = NULL,
+    @servprice_PriceNet money = NULL,
+    @servprice_PriceVat money = NULL,
+    @servprice_Margin money = NULL,
+    @servprice_MarginPercent money = NULL,
+    @servprice_Brokerage money = NULL,
+    @servprice_BrokeragePercent money = NULL,
+    @servprice_DateFrom datetime = NULL,
+    @servprice_DateTo datetime = NULL,
+    @servprice_Gross bit = NULL,
+    @servprice_Net bit = NULL,
+    @servprice_MarginPrecentBit bit = NULL,
+    @servprice_BrokeragePercentBit bit = NULL,
+    @servprice_B2B bit = NULL,
+    @servprice_B2C bit = NULL,
+    @servprice_PricePercent int = NULL,
+    @Original_servprice_UniId int = NULL,
+    @servprice_UniId int = NULL,
+    @servprice_PricePercentBit bit = NULL,
+    @servprice_Supply bit = NULL,
+    @servprice_ExtensionFrom int = NULL,
+    @servprice_ExtensionTo int = NULL,
+    @servprice_Monday bit = NULL,
+    @servprice_Tuesday bit = NULL,
+    @servprice_Wednesday bit = NULL,
+    @servprice_Thursday bit = NULL,
+    @servprice_Friday bit = NULL,
+    @servprice_Saturday bit = NULL,
+    @servprice_Sunday bit = NULL,
+    @servprice_Name nvarchar(100) = NULL,
+    @servprice_AgeFrom int = NULL,
+    @servprice_AgeTo int = NULL,
+    @servprice_MID int = NULL
+)
+AS
+UPDATE istServicePrice
+SET servprice_TechId = @servprice_TechId,
+    servprice_SysActive = ISNULL(@servprice_SysActive, 1),
+    servprice_brokzonename_UniId = @servprice_brokzonename_UniId,
+    servprice_progserv_UniId = @servprice_progserv_UniId,
+    servprice_supplycurr_UniId = @servprice_supplycurr_UniId,
+    servprice_supplyunittype_UniId = @servprice_supplyunittype_UniId,
+    servprice_pricecurr_UniId = @servprice_pricecurr_UniId,
+    servprice_priceunittype_UniId = @servprice_priceunittype_UniId,
+    servprice_servrule_UniId = @servprice_servrule_UniId,
+    servprice_SupplyPrice = @servprice_SupplyPrice,
+    servprice_SupplyPriceCurrencyRate = @servprice_SupplyPriceCurrencyRate,
+    servprice_PriceGross = @servprice_PriceGross,
+    servprice_PriceNet = @servprice_PriceNet,
+    servprice_PriceVat = @servprice_PriceVat,
+    servprice_Margin = @servprice_Margin,
+    servprice_MarginPercent = @servprice_MarginPercent,
+    servprice_Brokerage = @servprice_Brokerage,
+    servprice_BrokeragePercent = @servprice_BrokeragePercent,
+    servprice_DateFrom = @servprice_DateFrom,
+    servprice_DateTo = @servprice_DateTo,
+    servprice_Gross = @servprice_Gross,
+    servprice_Net = @servprice_Net,
+    servprice_MarginPrecentBit = @servprice_MarginPrecentBit,
+    servprice_BrokeragePercentBit = @servprice_BrokeragePercentBit,
+    servprice_B2B = @servprice_B2B,
+    servprice_B2C = @servprice_B2C,
+    servprice_PricePercent = @servprice_PricePercent,
+    servprice_PricePercentBit = @servprice_PricePercentBit,
+    servprice_Supply = @servprice_Supply,
+    servprice_ExtensionFrom = @servprice_ExtensionFrom,
+    servprice_ExtensionTo = @servprice_ExtensionTo,
+    servprice_Monday = @servprice_Monday,
+    servprice_Tuesday = @servprice_Tuesday,
+    servprice_Wednesday = @servprice_Wednesday,
+    servprice_Thursday = @servprice_Thursday,
+    servprice_Friday = @servprice_Friday,
+    servprice_Saturday = @servprice_Saturday,
+    servprice_Sunday = @servprice_Sunday,
+    servprice_Name = @servprice_Name,
+    servprice_AgeFrom = @servprice_AgeFrom,
+    servprice_AgeTo = @servprice_AgeTo,
+    servprice_MID = @servprice_MID
+WHERE (servprice_UniId = @Original_servprice_UniId);
+SELECT istServicePrice.servprice_UniId, istServicePrice.servprice_TechId, istServicePrice.servprice_SysActive, istServicePrice.servprice_brokzonename_UniId, istServicePrice.servprice_progserv_UniId, istServicePrice.servprice_supplycurr_UniId, istServicePrice.servprice_supplyunittype_UniId, istServicePrice.servprice_pricecurr_UniId, istServicePrice.servprice_priceunittype_UniId, istServicePrice.servprice_servrule_UniId, istServicePrice.servprice_SupplyPrice, istServicePrice.servprice_SupplyPriceCurrencyRate, istServicePrice.servprice_PriceGross, istServicePrice.servprice_PriceNet, istServicePrice.servprice_PriceVat, istServicePrice.servprice_Margin, istServicePrice.servprice_MarginPercent, istServicePrice.servprice_Brokerage, istServicePrice.servprice_BrokeragePercent, istServicePrice.servprice_DateFrom, istServicePrice.servprice_DateTo, istServicePrice.servprice_Gross, istServicePrice.servprice_Net, istServicePrice.servprice_MarginPrecentBit, istServicePrice.servprice_BrokeragePercentBit, istServicePrice.servprice_B2B, istServicePrice.servprice_B2C, istServicePrice.servprice_PricePercent, istServicePrice.servprice_PricePercentBit, istServicePrice.servprice_Supply, istServicePrice.servprice_ExtensionFrom, istServicePrice.servprice_ExtensionTo, istServicePrice.servprice_Monday, istServicePrice.servprice_Tuesday, istServicePrice.servprice_Wednesday, istServicePrice.servprice_Thursday, istServicePrice.servprice_Friday, istServicePrice.servprice_Saturday, istServicePrice.servprice_Sunday, servrule_Name, istServicePrice.servprice_Name, istServicePrice.servprice_AgeFrom, istServicePrice.servprice_AgeTo, istServicePrice.servprice_MID
+FROM istServicePrice LEFT OUTER JOIN istServiceRule ON istServicePrice.servprice_servrule_UniId = istServiceRule.servrule_UniId
+WHERE (istServicePrice.servprice_UniId = @Original_servprice_UniId)
+GO
+
+CREATE PROCEDURE dbo.istServicePriceSP_Delete
+(
+    @Original_servprice_UniId int
+)
+AS
+UPDATE istServicePrice SET servprice_SysActive = 0 WHERE (servprice_UniId = @Original_servprice_UniId)
+GO
+
+
+-- Services and prices of a programme (daldelorProgramService): the service types a programme type
+-- offers, boards, price rules, units and transport directions.
+
+IF OBJECT_ID('dbo.istServiceType') IS NULL
+CREATE TABLE dbo.istServiceType (
+    servtype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    servtype_SysActive bit NOT NULL DEFAULT (1),
+    servtype_Name nvarchar(50),
+    servtype_Supplier bit NOT NULL DEFAULT (0),
+    servtype_Accomodation bit NOT NULL DEFAULT (0),
+    servtype_RoomType bit NOT NULL DEFAULT (0),
+    servtype_Supply bit NOT NULL DEFAULT (0),
+    servtype_Transport bit NOT NULL DEFAULT (0),
+    servtype_HeadCount bit NOT NULL DEFAULT (0),
+    servtype_StornoInsurance bit NOT NULL DEFAULT (0),
+    servtype_Invoiceable bit NOT NULL DEFAULT (0),
+    servtype_Order int NOT NULL DEFAULT (0),
+    servtype_ForeignName nvarchar(50)
+)
+GO
+
+IF OBJECT_ID('dbo.istProgramServiceType') IS NULL
+CREATE TABLE dbo.istProgramServiceType (
+    progservtype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    progservtype_SysActive bit NOT NULL DEFAULT (1),
+    progservtype_progtype_UniId int,
+    progservtype_servtype_UniId int
+)
+GO
+
+IF OBJECT_ID('dbo.istSupply') IS NULL
+CREATE TABLE dbo.istSupply (
+    supply_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    supply_SysActive bit NOT NULL DEFAULT (1),
+    supply_NameHun nvarchar(50)
+)
+GO
+
+IF OBJECT_ID('dbo.istServiceRule') IS NULL
+CREATE TABLE dbo.istServiceRule (
+    servrule_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    servrule_SysActive bit NOT NULL DEFAULT (1),
+    servrule_Name nvarchar(100),
+    servrule_Day bit NOT NULL DEFAULT (0),
+    servrule_WeekDays bit NOT NULL DEFAULT (0),
+    servrule_servruletype_UniId int,
+    servrule_Age bit NOT NULL DEFAULT (0),
+    servrule_ExtraBed bit NOT NULL DEFAULT (0),
+    servrule_MainBed bit NOT NULL DEFAULT (0)
+)
+GO
+
+IF OBJECT_ID('dbo.istUnitType') IS NULL
+CREATE TABLE dbo.istUnitType (
+    unittype_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    unittype_SysActive bit NOT NULL DEFAULT (1),
+    unittype_Name nvarchar(50),
+    unittype_Person bit NOT NULL DEFAULT (0),
+    unittype_Unit bit NOT NULL DEFAULT (0)
+)
+GO
+
+IF OBJECT_ID('dbo.istTransportDirection') IS NULL
+CREATE TABLE dbo.istTransportDirection (
+    transdirection_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    transdirection_SysActive bit NOT NULL DEFAULT (1),
+    transdirection_Name nvarchar(50)
+)
+GO
+
+
+-- The multiplier (daldelorProgramServiceMultiplier) copies a service with its prices to another
+-- programme: @set is the SET list the copy takes (e.g. "progserv_ts=GETDATE(), progserv_prog_UniId=42");
+-- the copy stays in the original's group (progserv_MID).
+CREATE PROCEDURE dbo.istProgramServiceSP_Duplicate
+(
+    @progserv_Original_UniId int,
+    @set nvarchar(4000)
+)
+AS
+INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_accomroomtype_UniId, progserv_servtype_UniId, progserv_realizeservice_TechId, progserv_client_TechId, progserv_accom_UniId, progserv_Required, progserv_Name, progserv_ForeignName, progserv_Comment, progserv_B2B, progserv_B2C, progserv_Insured, progserv_Invoiceable, progserv_MoreTurn, progserv_transgroup_UniId, progserv_transdirection_UniId, progserv_supply_UniId, progserv_Group, progserv_SubGroup, progserv_NonGroup, progserv_headcount_UniId, progserv_MID)
+SELECT progserv_SysActive, progserv_prog_UniId, progserv_accomroomtype_UniId, progserv_servtype_UniId, progserv_realizeservice_TechId, progserv_client_TechId, progserv_accom_UniId, progserv_Required, progserv_Name, progserv_ForeignName, progserv_Comment, progserv_B2B, progserv_B2C, progserv_Insured, progserv_Invoiceable, progserv_MoreTurn, progserv_transgroup_UniId, progserv_transdirection_UniId, progserv_supply_UniId, progserv_Group, progserv_SubGroup, progserv_NonGroup, progserv_headcount_UniId, ISNULL(progserv_MID, progserv_UniId)
+FROM istProgramService
+WHERE progserv_UniId = @progserv_Original_UniId;
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+DECLARE @sql nvarchar(4000)
+SET @sql = 'UPDATE istProgramService SET ' + @set + ' WHERE progserv_UniId = ' + CAST(@NewId AS nvarchar(10))
+EXEC (@sql)
+INSERT INTO istServicePrice (servprice_TechId, servprice_SysActive, servprice_brokzonename_UniId, servprice_progserv_UniId, servprice_supplycurr_UniId, servprice_supplyunittype_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_servrule_UniId, servprice_SupplyPrice, servprice_SupplyPriceCurrencyRate, servprice_PriceGross, servprice_PriceNet, servprice_PriceVat, servprice_Margin, servprice_MarginPercent, servprice_Brokerage, servprice_BrokeragePercent, servprice_DateFrom, servprice_DateTo, servprice_Gross, servprice_Net, servprice_MarginPrecentBit, servprice_BrokeragePercentBit, servprice_B2B, servprice_B2C, servprice_PricePercent, servprice_PricePercentBit, servprice_Supply, servprice_ExtensionFrom, servprice_ExtensionTo, servprice_Monday, servprice_Tuesday, servprice_Wednesday, servprice_Thursday, servprice_Friday, servprice_Saturday, servprice_Sunday, servprice_Name, servprice_AgeFrom, servprice_AgeTo, servprice_MID)
+SELECT servprice_TechId, servprice_SysActive, servprice_brokzonename_UniId, @NewId, servprice_supplycurr_UniId, servprice_supplyunittype_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_servrule_UniId, servprice_SupplyPrice, servprice_SupplyPriceCurrencyRate, servprice_PriceGross, servprice_PriceNet, servprice_PriceVat, servprice_Margin, servprice_MarginPercent, servprice_Brokerage, servprice_BrokeragePercent, servprice_DateFrom, servprice_DateTo, servprice_Gross, servprice_Net, servprice_MarginPrecentBit, servprice_BrokeragePercentBit, servprice_B2B, servprice_B2C, servprice_PricePercent, servprice_PricePercentBit, servprice_Supply, servprice_ExtensionFrom, servprice_ExtensionTo, servprice_Monday, servprice_Tuesday, servprice_Wednesday, servprice_Thursday, servprice_Friday, servprice_Saturday, servprice_Sunday, servprice_Name, servprice_AgeFrom, servprice_AgeTo, servprice_MID
+FROM istServicePrice
+WHERE servprice_progserv_UniId = @progserv_Original_UniId AND servprice_SysActive = 1
+GO
+
+
+IF OBJECT_ID('dbo.istAccomodationCont') IS NULL
+CREATE TABLE dbo.istAccomodationCont (
+    accomcont_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    accomcont_SysActive bit NOT NULL DEFAULT (1),
+    accomcont_AccomRoomType_UniId int,
+    accomcont_Amount int,
+    accomcont_Booked int,
+    accomcont_Guarantee bit,
+    accomcont_Date datetime,
+    accomcont_DateGuarantee datetime,
+    accomcont_Active bit,
+    accomcont_Request int,
+    accomcont_Requested int,
+    accomcont_Deleted int,
+    accomcont_GaveBack int,
+    accomcont_IsRequest bit,
+    accomcont_IsCont bit,
+    accomcont_B2B int,
+    accomcont_B2C int,
+    accomcont_ts timestamp
+)
+GO
+
+CREATE PROCEDURE dbo.istAccomodationContSP_Select
+(
+    @accomroomtype_accom_UniId int = NULL,
+    @DateFilterType int = NULL,
+    @DateFrom datetime = NULL,
+    @DateTo datetime = NULL
+)
+AS
+SELECT istAccomodationCont.accomcont_UniId, istAccomodationCont.accomcont_SysActive, istAccomodationCont.accomcont_AccomRoomType_UniId, istAccomodationCont.accomcont_Amount, istAccomodationCont.accomcont_Booked, istAccomodationCont.accomcont_Guarantee, istAccomodationCont.accomcont_Active, istAccomodationCont.accomcont_Date, istAccomodationCont.accomcont_DateGuarantee, istAccomodationCont.accomcont_Request, istAccomodationCont.accomcont_Requested, istAccomodationCont.accomcont_Deleted, istAccomodationCont.accomcont_GaveBack, istAccomodationCont.accomcont_IsCont, istAccomodationCont.accomcont_IsRequest, istAccomodationCont.accomcont_ts, istAccomodationCont.accomcont_B2B, istAccomodationCont.accomcont_B2C, istAccomodationCont.accomcont_Amount - ISNULL(istAccomodationCont.accomcont_Booked, 0) AS accomcont_Free
+FROM istAccomodationCont INNER JOIN istAccomRoomType ON istAccomodationCont.accomcont_AccomRoomType_UniId = istAccomRoomType.accomroomtype_UniId
+WHERE istAccomodationCont.accomcont_SysActive = 1 AND istAccomRoomType.accomroomtype_Accom_UniId = @accomroomtype_accom_UniId AND (ISNULL(@DateFilterType, 0) = 0 OR (@DateFilterType = 1 AND istAccomodationCont.accomcont_Date >= @DateFrom) OR (@DateFilterType = 2 AND istAccomodationCont.accomcont_Date >= @DateFrom AND istAccomodationCont.accomcont_Date <= @DateTo))
+ORDER BY accomcont_Date
+GO
+
+CREATE PROCEDURE dbo.istAccomodationContSP_Insert
+(
+    @accomcont_SysActive bit = NULL,
+    @accomcont_AccomRoomType_UniId int = NULL,
+    @accomcont_Amount int = NULL,
+    @accomcont_Booked int = NULL,
+    @accomcont_Guarantee bit = NULL,
+    @accomcont_Date datetime = NULL,
+    @accomcont_DateGuarantee datetime = NULL,
+    @accomcont_Active bit = NULL,
+    @accomcont_Request int = NULL,
+    @accomcont_Requested int = NULL,
+    @accomcont_Deleted int = NULL,
+    @accomcont_GaveBack int = NULL,
+    @accomcont_IsRequest bit = NULL,
+    @accomcont_IsCont bit = NULL,
+    @accomcont_B2B int = NULL,
+    @accomcont_B2C int = NULL
+)
+AS
+INSERT INTO istAccomodationCont (accomcont_SysActive, accomcont_AccomRoomType_UniId, accomcont_Amount, accomcont_Booked, accomcont_Guarantee, accomcont_Date, accomcont_DateGuarantee, accomcont_Active, accomcont_Request, accomcont_Requested, accomcont_Deleted, accomcont_GaveBack, accomcont_IsRequest, accomcont_IsCont, accomcont_B2B, accomcont_B2C)
+VALUES (ISNULL(@accomcont_SysActive, 1), @accomcont_AccomRoomType_UniId, @accomcont_Amount, @accomcont_Booked, @accomcont_Guarantee, @accomcont_Date, @accomcont_DateGuarantee, @accomcont_Active, @accomcont_Request, @accomcont_Requested, @accomcont_Deleted, @accomcont_GaveBack, @accomcont_IsRequest, @accomcont_IsCont, @accomcont_B2B, @accomcont_B2C);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istAccomodationCont.accomcont_UniId, istAccomodationCont.accomcont_SysActive, istAccomodationCont.accomcont_AccomRoomType_UniId, istAccomodationCont.accomcont_Amount, istAccomodationCont.accomcont_Booked, istAccomodationCont.accomcont_Guarantee, istAccomodationCont.accomcont_Active, istAccomodationCont.accomcont_Date, istAccomodationCont.accomcont_DateGuarantee, istAccomodationCont.accomcont_Request, istAccomodationCont.accomcont_Requested, istAccomodationCont.accomcont_Deleted, istAccomodationCont.accomcont_GaveBack, istAccomodationCont.accomcont_IsCont, istAccomodationCont.accomcont_IsRequest, istAccomodationCont.accomcont_ts, istAccomodationCont.accomcont_B2B, istAccomodationCont.accomcont_B2C, istAccomodationCont.accomcont_Amount - ISNULL(istAccomodationCont.accomcont_Booked, 0) AS accomcont_Free
+FROM istAccomodationCont INNER JOIN istAccomRoomType ON istAccomodationCont.accomcont_AccomRoomType_UniId = istAccomRoomType.accomroomtype_UniId
+WHERE (istAccomodationCont.accomcont_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istAccomodationContSP_Update
+(
+    @accomcont_SysActive bit = NULL,
+    @accomcont_AccomRoomType_UniId int = NULL,
+    @accomcont_Amount int = NULL,
+    @accomcont_Booked int = NULL,
+    @accomcont_Guarantee bit = NULL,
+    @accomcont_Date datetime = NULL,
+    @accomcont_DateGuarantee datetime = NULL,
+    @Original_accomcont_UniId int = NULL,
+    @accomcont_UniId int = NULL,
+    @accomcont_Active bit = NULL,
+    @accomcont_Request int = NULL,
+    @accomcont_Requested int = NULL,
+    @accomcont_Deleted int = NULL,
+    @accomcont_GaveBack int = NULL,
+    @accomcont_IsRequest bit = NULL,
+    @accomcont_IsCont bit = NULL,
+    @accomcont_B2B int = NULL,
+    @accomcont_B2C int = NULL
+)
+AS
+UPDATE istAccomodationCont
+SET accomcont_SysActive = ISNULL(@accomcont_SysActive, 1),
+    accomcont_AccomRoomType_UniId = @accomcont_AccomRoomType_UniId,
+    accomcont_Amount = @accomcont_Amount,
+    accomcont_Booked = @accomcont_Booked,
+    accomcont_Guarantee = @accomcont_Guarantee,
+    accomcont_Date = @accomcont_Date,
+    accomcont_DateGuarantee = @accomcont_DateGuarantee,
+    accomcont_Active = @accomcont_Active,
+    accomcont_Request = @accomcont_Request,
+    accomcont_Requested = @accomcont_Requested,
+    accomcont_Deleted = @accomcont_Deleted,
+    accomcont_GaveBack = @accomcont_GaveBack,
+    accomcont_IsRequest = @accomcont_IsRequest,
+    accomcont_IsCont = @accomcont_IsCont,
+    accomcont_B2B = @accomcont_B2B,
+    accomcont_B2C = @accomcont_B2C
+WHERE (accomcont_UniId = @Original_accomcont_UniId);
+SELECT istAccomodationCont.accomcont_UniId, istAccomodationCont.accomcont_SysActive, istAccomodationCont.accomcont_AccomRoomType_UniId, istAccomodationCont.accomcont_Amount, istAccomodationCont.accomcont_Booked, istAccomodationCont.accomcont_Guarantee, istAccomodationCont.accomcont_Active, istAccomodationCont.accomcont_Date, istAccomodationCont.accomcont_DateGuarantee, istAccomodationCont.accomcont_Request, istAccomodationCont.accomcont_Requested, istAccomodationCont.accomcont_Deleted, istAccomodationCont.accomcont_GaveBack, istAccomodationCont.accomcont_IsCont, istAccomodationCont.accomcont_IsRequest, istAccomodationCont.accomcont_ts, istAccomodationCont.accomcont_B2B, istAccomodationCont.accomcont_B2C, istAccomodationCont.accomcont_Amount - ISNULL(istAccomodationCont.accomcont_Booked, 0) AS accomcont_Free
+FROM istAccomodationCont INNER JOIN istAccomRoomType ON istAccomodationCont.accomcont_AccomRoomType_UniId = istAccomRoomType.accomroomtype_UniId
+WHERE (istAccomodationCont.accomcont_UniId = @Original_accomcont_UniId)
+GO
+
+CREATE PROCEDURE dbo.istAccomodationContSP_Delete
+(
+    @Original_accomcont_UniId int
+)
+AS
+UPDATE istAccomodationCont SET accomcont_SysActive = 0 WHERE (accomcont_UniId = @Original_accomcont_UniId)
+GO
+
+
+-- Head-count contingents (daldelorHeadCount): the periods of a programme's head-count contingent, each
+-- with the places it holds and those booked (the service picker and the seating read them).
+
+IF OBJECT_ID('dbo.istHeadCountCont') IS NULL
+CREATE TABLE dbo.istHeadCountCont (
+    headcont_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    headcont_SysActive bit NOT NULL DEFAULT (1),
+    headcont_headcount_UniId int,
+    headcont_DateFrom datetime,
+    headcont_DateTo datetime,
+    headcont_Headcount int,
+    headcont_Booked int NOT NULL DEFAULT (0),
+    headcont_bustype_UniId int
+)
+GO
+
+CREATE PROCEDURE dbo.istHeadCountContSP_Select
+(
+    @headcont_headcount_UniId int = NULL
+)
+AS
+SELECT istHeadCountCont.headcont_UniId, istHeadCountCont.headcont_SysActive, istHeadCountCont.headcont_headcount_UniId, istHeadCountCont.headcont_DateFrom, istHeadCountCont.headcont_DateTo, istHeadCountCont.headcont_Headcount, istHeadCountCont.headcont_Booked, istHeadCountCont.headcont_bustype_UniId
+FROM istHeadCountCont
+WHERE istHeadCountCont.headcont_SysActive = 1 AND (@headcont_headcount_UniId IS NULL OR istHeadCountCont.headcont_headcount_UniId = @headcont_headcount_UniId)
+ORDER BY headcont_DateFrom
+GO
+
+CREATE PROCEDURE dbo.istHeadCountContSP_Insert
+(
+    @headcont_SysActive bit = NULL,
+    @headcont_headcount_UniId int = NULL,
+    @headcont_DateFrom datetime = NULL,
+    @headcont_DateTo datetime = NULL,
+    @headcont_Headcount int = NULL,
+    @headcont_Booked int = NULL,
+    @headcont_bustype_UniId int = NULL
+)
+AS
+INSERT INTO istHeadCountCont (headcont_SysActive, headcont_headcount_UniId, headcont_DateFrom, headcont_DateTo, headcont_Headcount, headcont_Booked, headcont_bustype_UniId)
+VALUES (ISNULL(@headcont_SysActive, 1), @headcont_headcount_UniId, @headcont_DateFrom, @headcont_DateTo, @headcont_Headcount, ISNULL(@headcont_Booked, 0), @headcont_bustype_UniId);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istHeadCountCont.headcont_UniId, istHeadCountCont.headcont_SysActive, istHeadCountCont.headcont_headcount_UniId, istHeadCountCont.headcont_DateFrom, istHeadCountCont.headcont_DateTo, istHeadCountCont.headcont_Headcount, istHeadCountCont.headcont_Booked, istHeadCountCont.headcont_bustype_UniId
+FROM istHeadCountCont
+WHERE (istHeadCountCont.headcont_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istHeadCountContSP_Update
+(
+    @headcont_SysActive bit = NULL,
+    @headcont_headcount_UniId int = NULL,
+    @headcont_DateFrom datetime = NULL,
+    @headcont_DateTo datetime = NULL,
+    @headcont_Headcount int = NULL,
+    @headcont_Booked int = NULL,
+    @headcont_bustype_UniId int = NULL,
+    @Original_headcont_UniId int,
+    @headcont_UniId int = NULL
+)
+AS
+UPDATE istHeadCountCont
+SET headcont_SysActive = ISNULL(@headcont_SysActive, 1),
+    headcont_headcount_UniId = @headcont_headcount_UniId,
+    headcont_DateFrom = @headcont_DateFrom,
+    headcont_DateTo = @headcont_DateTo,
+    headcont_Headcount = @headcont_Headcount,
+    headcont_Booked = ISNULL(@headcont_Booked, 0),
+    headcont_bustype_UniId = @headcont_bustype_UniId
+WHERE (headcont_UniId = @Original_headcont_UniId);
+SELECT istHeadCountCont.headcont_UniId, istHeadCountCont.headcont_SysActive, istHeadCountCont.headcont_headcount_UniId, istHeadCountCont.headcont_DateFrom, istHeadCountCont.headcont_DateTo, istHeadCountCont.headcont_Headcount, istHeadCountCont.headcont_Booked, istHeadCountCont.headcont_bustype_UniId
+FROM istHeadCountCont
+WHERE (istHeadCountCont.headcont_UniId = @Original_headcont_UniId)
+GO
+
+CREATE PROCEDURE dbo.istHeadCountContSP_Delete
+(
+    @Original_headcont_UniId int
+)
+AS
+UPDATE istHeadCountCont SET headcont_SysActive = 0 WHERE (headcont_UniId = @Original_headcont_UniId)
+GO
+
+-- Reference data the reservation screens list and the code names by id: programme languages and types,
+-- the service types each programme type offers (6: the custom service with its own check,
+-- daldelorProgramService.2.vb:241), boards, price rules (1: the base price the reservation counts by
+-- person), units and transport directions.
+INSERT INTO istLanguage (lang_Name) VALUES ('magyar')
+INSERT INTO istLanguage (lang_Name) VALUES ('német')
+INSERT INTO istLanguage (lang_Name) VALUES ('angol')
+INSERT INTO istProgramType (progtype_Name) VALUES ('Üdülés')
+INSERT INTO istProgramType (progtype_Name) VALUES ('Körutazás')
+INSERT INTO istServiceType (servtype_Name, servtype_Supplier, servtype_Accomodation, servtype_RoomType, servtype_Supply, servtype_Invoiceable, servtype_StornoInsurance) VALUES ('Szállás', 1, 1, 1, 1, 1, 1)
+INSERT INTO istServiceType (servtype_Name, servtype_Transport, servtype_Invoiceable, servtype_StornoInsurance) VALUES ('Utazás', 1, 1, 1)
+INSERT INTO istServiceType (servtype_Name, servtype_Supplier, servtype_Invoiceable) VALUES ('Program', 1, 1)
+INSERT INTO istServiceType (servtype_Name, servtype_Invoiceable) VALUES ('Biztosítás', 1)
+INSERT INTO istServiceType (servtype_Name, servtype_HeadCount, servtype_Invoiceable) VALUES ('Létszám kontingens', 1, 1)
+INSERT INTO istServiceType (servtype_Name, servtype_Invoiceable) VALUES ('Egyedi', 1)
+INSERT INTO istProgramServiceType (progservtype_progtype_UniId, progservtype_servtype_UniId) SELECT progtype_UniId, servtype_UniId FROM istProgramType, istServiceType
+INSERT INTO istSupply (supply_NameHun) VALUES ('Ellátás nélkül')
+INSERT INTO istSupply (supply_NameHun) VALUES ('Reggeli')
+INSERT INTO istSupply (supply_NameHun) VALUES ('Félpanzió')
+INSERT INTO istSupply (supply_NameHun) VALUES ('Teljes ellátás')
+INSERT INTO istServiceRule (servrule_Name, servrule_servruletype_UniId, servrule_MainBed) VALUES ('Alapár', 5, 1)
+INSERT INTO istServiceRule (servrule_Name, servrule_servruletype_UniId, servrule_Age, servrule_ExtraBed) VALUES ('Gyermek pótágyon', 2, 1, 1)
+INSERT INTO istServiceRule (servrule_Name, servrule_servruletype_UniId, servrule_Day, servrule_WeekDays) VALUES ('Hosszabbítás', 1, 1, 1)
+INSERT INTO istUnitType (unittype_Name, unittype_Person) VALUES ('fő', 1)
+INSERT INTO istUnitType (unittype_Name, unittype_Unit) VALUES ('szoba', 1)
+INSERT INTO istUnitType (unittype_Name) VALUES ('éj')
+INSERT INTO istTransportDirection (transdirection_Name) VALUES ('Oda')
+INSERT INTO istTransportDirection (transdirection_Name) VALUES ('Vissza')
+INSERT INTO istTransportDirection (transdirection_Name) VALUES ('Oda-vissza')
+GO
+
+-- Reference data the master-data screens list and pick from (issue: nothing could be chosen): catalog,
+-- transport, bus, accommodation, room and attribute types, the geography with airports and airlines, the
+-- required passenger and partner fields in the order the passenger and partner screens check them by
+-- position (daldelorPassenger.3.vb:139, daldelorClient.5.vb:210) and the position-number parts the
+-- reservation search builds the number from (daldelorReservationSearch.4.vb:366).
+INSERT INTO istCatalogType (cattype_Name) VALUES ('Nyári')
+INSERT INTO istCatalogType (cattype_Name) VALUES ('Téli')
+INSERT INTO istCatalogType (cattype_Name) VALUES ('Egész éves')
+INSERT INTO istTransportType (transtype_Name, transtype_Severally) VALUES ('Autóbusz', 0)
+INSERT INTO istTransportType (transtype_Name, transtype_Severally) VALUES ('Repülőgép', 1)
+INSERT INTO istTransportType (transtype_Name, transtype_Severally) VALUES ('Vonat', 0)
+INSERT INTO istBusType (bustype_Name, bustype_MaxSpace, bustype_UpperDeck, bustype_Rows, bustype_Cols) VALUES ('49 személyes autóbusz', 49, 0, 13, 4)
+INSERT INTO istAccomType (acctype_Name) VALUES ('Szálloda')
+INSERT INTO istAccomType (acctype_Name) VALUES ('Apartman')
+INSERT INTO istAccomType (acctype_Name) VALUES ('Panzió')
+INSERT INTO istAccomCategory (acccat_Name) VALUES ('2*')
+INSERT INTO istAccomCategory (acccat_Name) VALUES ('3*')
+INSERT INTO istAccomCategory (acccat_Name) VALUES ('4*')
+INSERT INTO istAccomCategory (acccat_Name) VALUES ('5*')
+INSERT INTO istRoomType (roomtype_Name, roomtype_Code, roomtype_Bed) VALUES ('Egyágyas szoba', 'SGL', 1)
+INSERT INTO istRoomType (roomtype_Name, roomtype_Code, roomtype_Bed) VALUES ('Kétágyas szoba', 'DBL', 2)
+INSERT INTO istRoomType (roomtype_Name, roomtype_Code, roomtype_Bed) VALUES ('Háromágyas szoba', 'TRP', 3)
+INSERT INTO istAccomAttributeType (accomattype_Name) VALUES ('Medence')
+INSERT INTO istAccomAttributeType (accomattype_Name) VALUES ('Légkondicionálás')
+INSERT INTO istAccomAttributeType (accomattype_Name) VALUES ('Tengerparti')
+INSERT INTO istContinent (cont_Name) VALUES ('Európa')
+INSERT INTO istContinent (cont_Name) VALUES ('Ázsia')
+INSERT INTO istContinent (cont_Name) VALUES ('Afrika')
+INSERT INTO istContinent (cont_Name) VALUES ('Amerika')
+INSERT INTO istContinent (cont_Name) VALUES ('Ausztrália')
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Magyarország', 1, 1, '36', 1, 'HU', 1)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Ausztria', 1, 1, '43', 0, 'AT', 2)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Horvátország', 1, 1, '385', 0, 'HR', 2)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Olaszország', 1, 1, '39', 0, 'IT', 2)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Görögország', 1, 1, '30', 0, 'GR', 2)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Törökország', 2, 0, '90', 0, 'TR', 3)
+INSERT INTO istCountry (country_NameHun, country_cont_UniId, country_EU, country_TelPrefix, country_IsHungary, country_Code, country_curr_UniId) VALUES ('Egyiptom', 3, 0, '20', 0, 'EG', 3)
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Közép-Magyarország', 1, 'KM')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Balaton', 1, 'BAL')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Bécs és környéke', 2, 'W')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Dalmácia', 3, 'DAL')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Toszkána', 4, 'TOS')
+INSERT INTO istRegion (region_Name, region_country_UniId, region_Code) VALUES ('Kréta', 5, 'KRE')
+INSERT INTO istCountyHUN (countyhun_Name) VALUES ('Budapest')
+INSERT INTO istCountyHUN (countyhun_Name) VALUES ('Somogy')
+INSERT INTO istCountyHUN (countyhun_Name) VALUES ('Hajdú-Bihar')
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Budapest', 1, 'BUD', '1051', 1, 1)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Siófok', 1, NULL, '8600', 2, 2)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Debrecen', 1, 'DEB', '4024', 3, NULL)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Bécs', 0, 'VIE', NULL, NULL, 3)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Split', 0, 'SPU', NULL, NULL, 4)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Firenze', 0, 'FLR', NULL, NULL, 5)
+INSERT INTO istCity (city_Name, city_Hungarian, city_IATA, city_PostCode, city_county_UniId, city_region_UniId) VALUES ('Heraklion', 0, 'HER', NULL, NULL, 6)
+INSERT INTO istAirport (airport_city_UniId, airport_Name, airport_Code, airport_Important) VALUES (1, 'Budapest Liszt Ferenc', 'BUD', 1)
+INSERT INTO istAirport (airport_city_UniId, airport_Name, airport_Code, airport_Important) VALUES (4, 'Wien-Schwechat', 'VIE', 1)
+INSERT INTO istAirport (airport_city_UniId, airport_Name, airport_Code, airport_Important) VALUES (5, 'Split', 'SPU', 0)
+INSERT INTO istAirport (airport_city_UniId, airport_Name, airport_Code, airport_Important) VALUES (7, 'Heraklion', 'HER', 0)
+INSERT INTO istAirline (airline_Name, airline_BSPCode, airline_QUALARACode, airline_Important) VALUES ('Wizz Air', 'W6', 'W6', 1)
+INSERT INTO istAirline (airline_Name, airline_BSPCode, airline_QUALARACode, airline_Important) VALUES ('Ryanair', 'FR', 'FR', 1)
+INSERT INTO istAirline (airline_Name, airline_BSPCode, airline_QUALARACode, airline_Important) VALUES ('Lufthansa', '220', 'LH', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Név', 1)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Születési dátum', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Nem', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Anyja neve', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Igazolvány száma', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Igazolvány kelte és lejárata', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Média', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Lakcím', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Állandó lakcím', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Számlázási cím', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Postacím', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Otthoni telefon', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Munkahelyi telefon', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Mobiltelefon', 0)
+INSERT INTO istPassengerRequiredField (passreqfield_Name, passreqfield_Value) VALUES ('Fax', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Név', 1)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Kapcsolattartó neve', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Kapcsolattartó telefonszáma', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Székhely', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Postacím', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Számlázási cím', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Telefon', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Fax', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Mobiltelefon', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('E-mail', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Honlap', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Bankszámlaszám', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Adószám', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Megjegyzés', 0)
+INSERT INTO istClientRequiredField (clientreqfield_Name, clientreqfield_Value) VALUES ('Légitársaság kódja', 0)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Szervező', 1, 1)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Katalógus', 1, 2)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Program', 1, 3)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Utazás kezdete', 1, 4)
+INSERT INTO istPositionNumberOption (posnumop_Name, posnumop_Value, posnumop_Number) VALUES ('Utazás vége', 0, 5)
+GO
+
+-- One-off bus tickets (daldelorUniqueTicket): one per reservation, made the first time the list shows the
+-- reservation (the screen adds none); @need_filter = 1 (opened from the menu) lists the trips not yet over.
+IF OBJECT_ID('dbo.istUniqueTicket') IS NULL
+CREATE TABLE dbo.istUniqueTicket (
+    uniticket_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    uniticket_SysActive bit NOT NULL DEFAULT (1),
+    uniticket_res_TechId int,
+    uniticket_Destination nvarchar(50),
+    uniticket_leave_transstation_UniId int NOT NULL DEFAULT (0),
+    uniticket_LeaveMeetingTime datetime,
+    uniticket_LeaveTime datetime,
+    uniticket_return_transstation_UniId int NOT NULL DEFAULT (0),
+    uniticket_ReturnMeetingTime datetime,
+    uniticket_ReturnTime datetime,
+    uniticket_ReturnDate datetime
+)
+GO
+
+CREATE PROCEDURE dbo.istUniqueTicketSP_Select
+(
+    @need_filter bit = 1
+)
+AS
+INSERT INTO istUniqueTicket (uniticket_res_TechId, uniticket_Destination, uniticket_ReturnDate)
+SELECT res_TechId, LEFT(res_Program, 50), res_DateTo
+FROM istReservation
+WHERE res_SysActive = 1 AND res_resstat_UniId <> 6
+    AND res_TechId NOT IN (SELECT uniticket_res_TechId FROM istUniqueTicket);
+SELECT istUniqueTicket.uniticket_UniId, istUniqueTicket.uniticket_res_TechId, istReservation.res_PositionNumber AS uniticket_PositionNumber,
+    istUniqueTicket.uniticket_Destination, CONVERT(nvarchar(10), istReservation.res_DateFrom, 102) AS uniticket_Departure,
+    CONVERT(nvarchar(10), istReservation.res_DateTo, 102) AS uniticket_Arrival,
+    LeaveCity.city_Name + ISNULL(', ' + NULLIF(Leave.transstation_Name, ''), '') AS uniticket_LeavePoint, istUniqueTicket.uniticket_leave_transstation_UniId,
+    istUniqueTicket.uniticket_LeaveMeetingTime, istUniqueTicket.uniticket_LeaveTime,
+    ReturnCity.city_Name + ISNULL(', ' + NULLIF(Back.transstation_Name, ''), '') AS uniticket_ReturnPoint, istUniqueTicket.uniticket_return_transstation_UniId,
+    istUniqueTicket.uniticket_ReturnMeetingTime, istUniqueTicket.uniticket_ReturnTime, istUniqueTicket.uniticket_ReturnDate,
+    istReservation.res_Adult AS uniticket_Adult, istReservation.res_Child AS uniticket_Child, istReservation.res_Infant AS uniticket_Infant
+FROM istUniqueTicket INNER JOIN istReservation ON istUniqueTicket.uniticket_res_TechId = istReservation.res_TechId AND istReservation.res_SysActive = 1
+    LEFT OUTER JOIN istTransportStation Leave ON istUniqueTicket.uniticket_leave_transstation_UniId = Leave.transstation_UniId
+    LEFT OUTER JOIN istCity LeaveCity ON Leave.transstation_city_UniId = LeaveCity.city_UniId
+    LEFT OUTER JOIN istTransportStation Back ON istUniqueTicket.uniticket_return_transstation_UniId = Back.transstation_UniId
+    LEFT OUTER JOIN istCity ReturnCity ON Back.transstation_city_UniId = ReturnCity.city_UniId
+WHERE istUniqueTicket.uniticket_SysActive = 1 AND (ISNULL(@need_filter, 1) = 0 OR istReservation.res_DateTo >= CAST(CONVERT(nvarchar(10), GETDATE(), 102) AS datetime))
+ORDER BY istUniqueTicket.uniticket_res_TechId
+GO
+
+CREATE PROCEDURE dbo.istUniqueTicketSP_Update
+(
+    @uniticket_res_TechId int = NULL,
+    @uniticket_leave_transstation_UniId int = NULL,
+    @uniticket_LeaveMeetingTime datetime = NULL,
+    @uniticket_LeaveTime datetime = NULL,
+    @uniticket_return_transstation_UniId int = NULL,
+    @uniticket_ReturnMeetingTime datetime = NULL,
+    @uniticket_ReturnTime datetime = NULL,
+    @uniticket_Destination nvarchar(50) = NULL,
+    @Original_uniticket_UniId int,
+    @uniticket_UniId int = NULL,
+    @uniticket_ReturnDate datetime = NULL
+)
+AS
+UPDATE istUniqueTicket
+SET uniticket_res_TechId = @uniticket_res_TechId,
+    uniticket_leave_transstation_UniId = ISNULL(@uniticket_leave_transstation_UniId, 0),
+    uniticket_LeaveMeetingTime = @uniticket_LeaveMeetingTime,
+    uniticket_LeaveTime = @uniticket_LeaveTime,
+    uniticket_return_transstation_UniId = ISNULL(@uniticket_return_transstation_UniId, 0),
+    uniticket_ReturnMeetingTime = @uniticket_ReturnMeetingTime,
+    uniticket_ReturnTime = @uniticket_ReturnTime,
+    uniticket_Destination = @uniticket_Destination,
+    uniticket_ReturnDate = @uniticket_ReturnDate
+WHERE (uniticket_UniId = @Original_uniticket_UniId)
+GO
+
+CREATE PROCEDURE dbo.istUniqueTicketSP_Delete
+(
+    @Original_uniticket_UniId int
+)
+AS
+UPDATE istUniqueTicket SET uniticket_SysActive = 0 WHERE (uniticket_UniId = @Original_uniticket_UniId)
+GO
+
+-- Low-cost flight bookings (daldelorFapadTicket): the booking with its booker and invoice data, fares,
+-- passengers and segments.
+IF OBJECT_ID('dbo.istFapadTicket') IS NULL
+CREATE TABLE dbo.istFapadTicket (
+    fp_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    fp_SysActive bit NOT NULL DEFAULT (1),
+    fp_paymode_UniId int,
+    fp_TrId nvarchar(30),
+    fp_Auth nvarchar(20),
+    fp_Approve nvarchar(20),
+    fp_airline_UniId int,
+    fp_BookDate datetime,
+    fp_curr_UniId int,
+    fp_GTotal money,
+    fp_TAX money,
+    fp_ServiceFee money,
+    fp_ForeignGTotal money,
+    fp_curr_UniId_Foreign int,
+    fp_Route nvarchar(200),
+    fp_Comment nvarchar(1000),
+    fp_Segments int,
+    fp_ImportDate datetime,
+    fp_NotInvoice bit,
+    fp_RecordLocator nvarchar(20),
+    fp_Reference nvarchar(20),
+    fp_LCC nvarchar(20),
+    fp_Way bit,
+    fp_LTkDay datetime,
+    fp_office_TechId int,
+    fp_ElectronicTicket bit,
+    fp_BookerName nvarchar(50),
+    fp_BookerZip nvarchar(10),
+    fp_BookerCity nvarchar(30),
+    fp_BookerAddress nvarchar(50),
+    fp_BookerPhone nvarchar(20),
+    fp_BookerCell nvarchar(20),
+    fp_BookerFax nvarchar(20),
+    fp_BookerEmail nvarchar(30),
+    fp_InvoiceName nvarchar(50),
+    fp_InvoiceZip nvarchar(10),
+    fp_InvoiceCity nvarchar(30),
+    fp_InvoiceAddress nvarchar(50),
+    fp_InvoicePhone nvarchar(20),
+    fp_InvoiceCell nvarchar(20),
+    fp_InvoiceFax nvarchar(20),
+    fp_InvoiceBill bit
+)
+GO
+
+-- The booking list (isvFapadTicket): a booking with its customer invoice (inv_UniId 0: not invoiced yet,
+-- which the list shows unless 'Számlázottakat is' is ticked) and its supplier invoice (not a storno one).
+ALTER TABLE dbo.istInvoiceDetail ADD invdet_fp_UniId int NOT NULL DEFAULT (0)
+GO
+
+CREATE VIEW dbo.isvFapadTicket
+AS
+SELECT istFapadTicket.fp_UniId, istFapadTicket.fp_SysActive, istFapadTicket.fp_paymode_UniId, istFapadTicket.fp_TrId, istFapadTicket.fp_Auth, istFapadTicket.fp_Approve, istFapadTicket.fp_airline_UniId, istFapadTicket.fp_BookDate, istFapadTicket.fp_curr_UniId, istFapadTicket.fp_GTotal, istFapadTicket.fp_TAX, istFapadTicket.fp_ServiceFee, istFapadTicket.fp_ForeignGTotal, istFapadTicket.fp_curr_UniId_Foreign, istFapadTicket.fp_Route, istFapadTicket.fp_Comment, istFapadTicket.fp_Segments, istFapadTicket.fp_ImportDate, istFapadTicket.fp_NotInvoice, istFapadTicket.fp_RecordLocator, istFapadTicket.fp_Reference, istFapadTicket.fp_LCC, istFapadTicket.fp_Way, istFapadTicket.fp_LTkDay, istFapadTicket.fp_office_TechId, istFapadTicket.fp_ElectronicTicket, istFapadTicket.fp_BookerName, istFapadTicket.fp_BookerZip, istFapadTicket.fp_BookerCity, istFapadTicket.fp_BookerAddress, istFapadTicket.fp_BookerPhone, istFapadTicket.fp_BookerCell, istFapadTicket.fp_BookerFax, istFapadTicket.fp_BookerEmail, istFapadTicket.fp_InvoiceName, istFapadTicket.fp_InvoiceZip, istFapadTicket.fp_InvoiceCity, istFapadTicket.fp_InvoiceAddress, istFapadTicket.fp_InvoicePhone, istFapadTicket.fp_InvoiceCell, istFapadTicket.fp_InvoiceFax, istFapadTicket.fp_InvoiceBill,
+    CAST(0 AS bit) AS selected, ISNULL(istInvoice.inv_UniId, 0) AS inv_UniId, istInvoice.inv_Number, istInvoice.inv_MakeOutDate,
+    ISNULL(istSupplier.supp_UniId, 0) AS supp_UniId, istSupplier.supp_Number, istSupplier.supp_MakeOutDate
+FROM istFapadTicket
+    LEFT OUTER JOIN istInvoice ON istInvoice.inv_UniId = (SELECT MAX(invdet_inv_UniId) FROM istInvoiceDetail WHERE invdet_fp_UniId = istFapadTicket.fp_UniId)
+    LEFT OUTER JOIN istSupplier ON istSupplier.supp_UniId = (SELECT MAX(supp_UniId) FROM istSupplier WHERE supp_fp_UniId = istFapadTicket.fp_UniId AND supp_supp_UniId_Storno = 0)
+WHERE istFapadTicket.fp_SysActive = 1
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSP_Select
+(
+    @InvoicedToo bit = NULL
+)
+AS
+SELECT * FROM isvFapadTicket
+WHERE (ISNULL(@InvoicedToo, 0) = 1 OR inv_UniId = 0)
+ORDER BY fp_BookDate DESC
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSP_Insert
+(
+    @fp_SysActive bit = NULL,
+    @fp_paymode_UniId int = NULL,
+    @fp_TrId nvarchar(30) = NULL,
+    @fp_Auth nvarchar(20) = NULL,
+    @fp_Approve nvarchar(20) = NULL,
+    @fp_airline_UniId int = NULL,
+    @fp_BookDate datetime = NULL,
+    @fp_curr_UniId int = NULL,
+    @fp_GTotal money = NULL,
+    @fp_TAX money = NULL,
+    @fp_ServiceFee money = NULL,
+    @fp_ForeignGTotal money = NULL,
+    @fp_curr_UniId_Foreign int = NULL,
+    @fp_Route nvarchar(200) = NULL,
+    @fp_Comment nvarchar(1000) = NULL,
+    @fp_Segments int = NULL,
+    @fp_ImportDate datetime = NULL,
+    @fp_NotInvoice bit = NULL,
+    @fp_RecordLocator nvarchar(20) = NULL,
+    @fp_Reference nvarchar(20) = NULL,
+    @fp_LCC nvarchar(20) = NULL,
+    @fp_Way bit = NULL,
+    @fp_LTkDay datetime = NULL,
+    @fp_office_TechId int = NULL,
+    @fp_ElectronicTicket bit = NULL,
+    @fp_BookerName nvarchar(50) = NULL,
+    @fp_BookerZip nvarchar(10) = NULL,
+    @fp_BookerCity nvarchar(30) = NULL,
+    @fp_BookerAddress nvarchar(50) = NULL,
+    @fp_BookerPhone nvarchar(20) = NULL,
+    @fp_BookerCell nvarchar(20) = NULL,
+    @fp_BookerFax nvarchar(20) = NULL,
+    @fp_BookerEmail nvarchar(30) = NULL,
+    @fp_InvoiceName nvarchar(50) = NULL,
+    @fp_InvoiceZip nvarchar(10) = NULL,
+    @fp_InvoiceCity nvarchar(30) = NULL,
+    @fp_InvoiceAddress nvarchar(50) = NULL,
+    @fp_InvoicePhone nvarchar(20) = NULL,
+    @fp_InvoiceCell nvarchar(20) = NULL,
+    @fp_InvoiceFax nvarchar(20) = NULL,
+    @fp_InvoiceBill bit = NULL
+)
+AS
+INSERT INTO istFapadTicket (fp_SysActive, fp_paymode_UniId, fp_TrId, fp_Auth, fp_Approve, fp_airline_UniId, fp_BookDate, fp_curr_UniId, fp_GTotal, fp_TAX, fp_ServiceFee, fp_ForeignGTotal, fp_curr_UniId_Foreign, fp_Route, fp_Comment, fp_Segments, fp_ImportDate, fp_NotInvoice, fp_RecordLocator, fp_Reference, fp_LCC, fp_Way, fp_LTkDay, fp_office_TechId, fp_ElectronicTicket, fp_BookerName, fp_BookerZip, fp_BookerCity, fp_BookerAddress, fp_BookerPhone, fp_BookerCell, fp_BookerFax, fp_BookerEmail, fp_InvoiceName, fp_InvoiceZip, fp_InvoiceCity, fp_InvoiceAddress, fp_InvoicePhone, fp_InvoiceCell, fp_InvoiceFax, fp_InvoiceBill)
+VALUES (ISNULL(@fp_SysActive, 1), @fp_paymode_UniId, @fp_TrId, @fp_Auth, @fp_Approve, @fp_airline_UniId, @fp_BookDate, @fp_curr_UniId, @fp_GTotal, @fp_TAX, @fp_ServiceFee, @fp_ForeignGTotal, @fp_curr_UniId_Foreign, @fp_Route, @fp_Comment, @fp_Segments, @fp_ImportDate, @fp_NotInvoice, @fp_RecordLocator, @fp_Reference, @fp_LCC, @fp_Way, @fp_LTkDay, @fp_office_TechId, @fp_ElectronicTicket, @fp_BookerName, @fp_BookerZip, @fp_BookerCity, @fp_BookerAddress, @fp_BookerPhone, @fp_BookerCell, @fp_BookerFax, @fp_BookerEmail, @fp_InvoiceName, @fp_InvoiceZip, @fp_InvoiceCity, @fp_InvoiceAddress, @fp_InvoicePhone, @fp_InvoiceCell, @fp_InvoiceFax, @fp_InvoiceBill);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT * FROM isvFapadTicket WHERE (fp_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSP_Update
+(
+    @fp_SysActive bit = NULL,
+    @fp_paymode_UniId int = NULL,
+    @fp_TrId nvarchar(30) = NULL,
+    @fp_Auth nvarchar(20) = NULL,
+    @fp_Approve nvarchar(20) = NULL,
+    @fp_airline_UniId int = NULL,
+    @fp_BookDate datetime = NULL,
+    @fp_curr_UniId int = NULL,
+    @fp_GTotal money = NULL,
+    @fp_TAX money = NULL,
+    @fp_ServiceFee money = NULL,
+    @fp_ForeignGTotal money = NULL,
+    @fp_curr_UniId_Foreign int = NULL,
+    @fp_Route nvarchar(200) = NULL,
+    @fp_Comment nvarchar(1000) = NULL,
+    @fp_Segments int = NULL,
+    @fp_ImportDate datetime = NULL,
+    @fp_NotInvoice bit = NULL,
+    @fp_RecordLocator nvarchar(20) = NULL,
+    @fp_Reference nvarchar(20) = NULL,
+    @fp_LCC nvarchar(20) = NULL,
+    @fp_Way bit = NULL,
+    @fp_LTkDay datetime = NULL,
+    @fp_office_TechId int = NULL,
+    @fp_ElectronicTicket bit = NULL,
+    @fp_BookerName nvarchar(50) = NULL,
+    @fp_BookerZip nvarchar(10) = NULL,
+    @fp_BookerCity nvarchar(30) = NULL,
+    @fp_BookerAddress nvarchar(50) = NULL,
+    @fp_BookerPhone nvarchar(20) = NULL,
+    @fp_BookerCell nvarchar(20) = NULL,
+    @fp_BookerFax nvarchar(20) = NULL,
+    @fp_BookerEmail nvarchar(30) = NULL,
+    @fp_InvoiceName nvarchar(50) = NULL,
+    @fp_InvoiceZip nvarchar(10) = NULL,
+    @fp_InvoiceCity nvarchar(30) = NULL,
+    @fp_InvoiceAddress nvarchar(50) = NULL,
+    @fp_InvoicePhone nvarchar(20) = NULL,
+    @fp_InvoiceCell nvarchar(20) = NULL,
+    @fp_InvoiceFax nvarchar(20) = NULL,
+    @fp_InvoiceBill bit = NULL,
+    @Original_fp_UniId int = NULL,
+    @fp_UniId int = NULL
+)
+AS
+UPDATE istFapadTicket
+SET fp_SysActive = ISNULL(@fp_SysActive, 1),
+    fp_paymode_UniId = @fp_paymode_UniId,
+    fp_TrId = @fp_TrId,
+    fp_Auth = @fp_Auth,
+    fp_Approve = @fp_Approve,
+    fp_airline_UniId = @fp_airline_UniId,
+    fp_BookDate = @fp_BookDate,
+    fp_curr_UniId = @fp_curr_UniId,
+    fp_GTotal = @fp_GTotal,
+    fp_TAX = @fp_TAX,
+    fp_ServiceFee = @fp_ServiceFee,
+    fp_ForeignGTotal = @fp_ForeignGTotal,
+    fp_curr_UniId_Foreign = @fp_curr_UniId_Foreign,
+    fp_Route = @fp_Route,
+    fp_Comment = @fp_Comment,
+    fp_Segments = @fp_Segments,
+    fp_ImportDate = @fp_ImportDate,
+    fp_NotInvoice = @fp_NotInvoice,
+    fp_RecordLocator = @fp_RecordLocator,
+    fp_Reference = @fp_Reference,
+    fp_LCC = @fp_LCC,
+    fp_Way = @fp_Way,
+    fp_LTkDay = @fp_LTkDay,
+    fp_office_TechId = @fp_office_TechId,
+    fp_ElectronicTicket = @fp_ElectronicTicket,
+    fp_BookerName = @fp_BookerName,
+    fp_BookerZip = @fp_BookerZip,
+    fp_BookerCity = @fp_BookerCity,
+    fp_BookerAddress = @fp_BookerAddress,
+    fp_BookerPhone = @fp_BookerPhone,
+    fp_BookerCell = @fp_BookerCell,
+    fp_BookerFax = @fp_BookerFax,
+    fp_BookerEmail = @fp_BookerEmail,
+    fp_InvoiceName = @fp_InvoiceName,
+    fp_InvoiceZip = @fp_InvoiceZip,
+    fp_InvoiceCity = @fp_InvoiceCity,
+    fp_InvoiceAddress = @fp_InvoiceAddress,
+    fp_InvoicePhone = @fp_InvoicePhone,
+    fp_InvoiceCell = @fp_InvoiceCell,
+    fp_InvoiceFax = @fp_InvoiceFax,
+    fp_InvoiceBill = @fp_InvoiceBill
+WHERE (fp_UniId = @Original_fp_UniId);
+SELECT * FROM isvFapadTicket WHERE (fp_UniId = @Original_fp_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSP_Delete
+(
+    @Original_fp_UniId int
+)
+AS
+UPDATE istFapadTicket SET fp_SysActive = 0 WHERE (fp_UniId = @Original_fp_UniId)
+GO
+
+IF OBJECT_ID('dbo.istFapadTicketFare') IS NULL
+CREATE TABLE dbo.istFapadTicketFare (
+    fpfare_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    fpfare_fp_UniId int,
+    fpfare_Type nvarchar(1),
+    fpfare_Num tinyint,
+    fpfare_BaseFare money,
+    fpfare_DFare money,
+    fpfare_Tax money,
+    fpfare_Total money,
+    fpfare_ServiceFee money
+)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketFareSP_Select
+(
+    @fpfare_fp_UniId int = NULL
+)
+AS
+SELECT istFapadTicketFare.fpfare_UniId, istFapadTicketFare.fpfare_fp_UniId, istFapadTicketFare.fpfare_Type, istFapadTicketFare.fpfare_Num, istFapadTicketFare.fpfare_BaseFare, istFapadTicketFare.fpfare_DFare, istFapadTicketFare.fpfare_Tax, istFapadTicketFare.fpfare_Total, istFapadTicketFare.fpfare_ServiceFee
+FROM istFapadTicketFare
+WHERE (@fpfare_fp_UniId IS NULL OR istFapadTicketFare.fpfare_fp_UniId = @fpfare_fp_UniId)
+ORDER BY fpfare_Num
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketFareSP_Insert
+(
+    @fpfare_fp_UniId int = NULL,
+    @fpfare_Type nvarchar(1) = NULL,
+    @fpfare_Num tinyint = NULL,
+    @fpfare_BaseFare money = NULL,
+    @fpfare_DFare money = NULL,
+    @fpfare_Tax money = NULL,
+    @fpfare_Total money = NULL,
+    @fpfare_ServiceFee money = NULL
+)
+AS
+INSERT INTO istFapadTicketFare (fpfare_fp_UniId, fpfare_Type, fpfare_Num, fpfare_BaseFare, fpfare_DFare, fpfare_Tax, fpfare_Total, fpfare_ServiceFee)
+VALUES (@fpfare_fp_UniId, @fpfare_Type, @fpfare_Num, @fpfare_BaseFare, @fpfare_DFare, @fpfare_Tax, @fpfare_Total, @fpfare_ServiceFee);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istFapadTicketFare.fpfare_UniId, istFapadTicketFare.fpfare_fp_UniId, istFapadTicketFare.fpfare_Type, istFapadTicketFare.fpfare_Num, istFapadTicketFare.fpfare_BaseFare, istFapadTicketFare.fpfare_DFare, istFapadTicketFare.fpfare_Tax, istFapadTicketFare.fpfare_Total, istFapadTicketFare.fpfare_ServiceFee
+FROM istFapadTicketFare
+WHERE (istFapadTicketFare.fpfare_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketFareSP_Update
+(
+    @fpfare_fp_UniId int = NULL,
+    @fpfare_Type nvarchar(1) = NULL,
+    @fpfare_Num tinyint = NULL,
+    @fpfare_BaseFare money = NULL,
+    @fpfare_DFare money = NULL,
+    @fpfare_Tax money = NULL,
+    @fpfare_Total money = NULL,
+    @fpfare_ServiceFee money = NULL,
+    @Original_fpfare_UniId int = NULL,
+    @fpfare_UniId int = NULL
+)
+AS
+UPDATE istFapadTicketFare
+SET fpfare_fp_UniId = @fpfare_fp_UniId,
+    fpfare_Type = @fpfare_Type,
+    fpfare_Num = @fpfare_Num,
+    fpfare_BaseFare = @fpfare_BaseFare,
+    fpfare_DFare = @fpfare_DFare,
+    fpfare_Tax = @fpfare_Tax,
+    fpfare_Total = @fpfare_Total,
+    fpfare_ServiceFee = @fpfare_ServiceFee
+WHERE (fpfare_UniId = @Original_fpfare_UniId);
+SELECT istFapadTicketFare.fpfare_UniId, istFapadTicketFare.fpfare_fp_UniId, istFapadTicketFare.fpfare_Type, istFapadTicketFare.fpfare_Num, istFapadTicketFare.fpfare_BaseFare, istFapadTicketFare.fpfare_DFare, istFapadTicketFare.fpfare_Tax, istFapadTicketFare.fpfare_Total, istFapadTicketFare.fpfare_ServiceFee
+FROM istFapadTicketFare
+WHERE (istFapadTicketFare.fpfare_UniId = @Original_fpfare_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketFareSP_Delete
+(
+    @Original_fpfare_UniId int
+)
+AS
+DELETE FROM istFapadTicketFare WHERE (fpfare_UniId = @Original_fpfare_UniId)
+GO
+
+IF OBJECT_ID('dbo.istFapadTicketPassenger') IS NULL
+CREATE TABLE dbo.istFapadTicketPassenger (
+    fppass_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    fppass_fp_UniId int,
+    fppass_Type nvarchar(1),
+    fppass_mister_UniId int,
+    fppass_Name nvarchar(50),
+    fppass_BirthDate datetime,
+    fppass_PasspNum nvarchar(12),
+    fppass_PasspType nvarchar(10),
+    fppass_PasspValid datetime,
+    fppass_PasspCountry nvarchar(20),
+    fppass_PasspNation nvarchar(20)
+)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketPassengerSP_Select
+(
+    @fppass_fp_UniId int = NULL
+)
+AS
+SELECT istFapadTicketPassenger.fppass_UniId, istFapadTicketPassenger.fppass_fp_UniId, istFapadTicketPassenger.fppass_Type, istFapadTicketPassenger.fppass_mister_UniId, istFapadTicketPassenger.fppass_Name, istFapadTicketPassenger.fppass_BirthDate, istFapadTicketPassenger.fppass_PasspNum, istFapadTicketPassenger.fppass_PasspType, istFapadTicketPassenger.fppass_PasspValid, istFapadTicketPassenger.fppass_PasspCountry, istFapadTicketPassenger.fppass_PasspNation
+FROM istFapadTicketPassenger
+WHERE (@fppass_fp_UniId IS NULL OR istFapadTicketPassenger.fppass_fp_UniId = @fppass_fp_UniId)
+ORDER BY fppass_UniId
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketPassengerSP_Insert
+(
+    @fppass_fp_UniId int = NULL,
+    @fppass_Type nvarchar(1) = NULL,
+    @fppass_mister_UniId int = NULL,
+    @fppass_Name nvarchar(50) = NULL,
+    @fppass_BirthDate datetime = NULL,
+    @fppass_PasspNum nvarchar(12) = NULL,
+    @fppass_PasspType nvarchar(10) = NULL,
+    @fppass_PasspValid datetime = NULL,
+    @fppass_PasspCountry nvarchar(20) = NULL,
+    @fppass_PasspNation nvarchar(20) = NULL
+)
+AS
+INSERT INTO istFapadTicketPassenger (fppass_fp_UniId, fppass_Type, fppass_mister_UniId, fppass_Name, fppass_BirthDate, fppass_PasspNum, fppass_PasspType, fppass_PasspValid, fppass_PasspCountry, fppass_PasspNation)
+VALUES (@fppass_fp_UniId, @fppass_Type, @fppass_mister_UniId, @fppass_Name, @fppass_BirthDate, @fppass_PasspNum, @fppass_PasspType, @fppass_PasspValid, @fppass_PasspCountry, @fppass_PasspNation);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istFapadTicketPassenger.fppass_UniId, istFapadTicketPassenger.fppass_fp_UniId, istFapadTicketPassenger.fppass_Type, istFapadTicketPassenger.fppass_mister_UniId, istFapadTicketPassenger.fppass_Name, istFapadTicketPassenger.fppass_BirthDate, istFapadTicketPassenger.fppass_PasspNum, istFapadTicketPassenger.fppass_PasspType, istFapadTicketPassenger.fppass_PasspValid, istFapadTicketPassenger.fppass_PasspCountry, istFapadTicketPassenger.fppass_PasspNation
+FROM istFapadTicketPassenger
+WHERE (istFapadTicketPassenger.fppass_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketPassengerSP_Update
+(
+    @fppass_fp_UniId int = NULL,
+    @fppass_Type nvarchar(1) = NULL,
+    @fppass_mister_UniId int = NULL,
+    @fppass_Name nvarchar(50) = NULL,
+    @fppass_BirthDate datetime = NULL,
+    @fppass_PasspNum nvarchar(12) = NULL,
+    @fppass_PasspType nvarchar(10) = NULL,
+    @fppass_PasspValid datetime = NULL,
+    @fppass_PasspCountry nvarchar(20) = NULL,
+    @fppass_PasspNation nvarchar(20) = NULL,
+    @Original_fppass_UniId int = NULL,
+    @fppass_UniId int = NULL
+)
+AS
+UPDATE istFapadTicketPassenger
+SET fppass_fp_UniId = @fppass_fp_UniId,
+    fppass_Type = @fppass_Type,
+    fppass_mister_UniId = @fppass_mister_UniId,
+    fppass_Name = @fppass_Name,
+    fppass_BirthDate = @fppass_BirthDate,
+    fppass_PasspNum = @fppass_PasspNum,
+    fppass_PasspType = @fppass_PasspType,
+    fppass_PasspValid = @fppass_PasspValid,
+    fppass_PasspCountry = @fppass_PasspCountry,
+    fppass_PasspNation = @fppass_PasspNation
+WHERE (fppass_UniId = @Original_fppass_UniId);
+SELECT istFapadTicketPassenger.fppass_UniId, istFapadTicketPassenger.fppass_fp_UniId, istFapadTicketPassenger.fppass_Type, istFapadTicketPassenger.fppass_mister_UniId, istFapadTicketPassenger.fppass_Name, istFapadTicketPassenger.fppass_BirthDate, istFapadTicketPassenger.fppass_PasspNum, istFapadTicketPassenger.fppass_PasspType, istFapadTicketPassenger.fppass_PasspValid, istFapadTicketPassenger.fppass_PasspCountry, istFapadTicketPassenger.fppass_PasspNation
+FROM istFapadTicketPassenger
+WHERE (istFapadTicketPassenger.fppass_UniId = @Original_fppass_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketPassengerSP_Delete
+(
+    @Original_fppass_UniId int
+)
+AS
+DELETE FROM istFapadTicketPassenger WHERE (fppass_UniId = @Original_fppass_UniId)
+GO
+
+IF OBJECT_ID('dbo.istFapadTicketSegment') IS NULL
+CREATE TABLE dbo.istFapadTicketSegment (
+    fpseg_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    fpseg_fp_UniId int,
+    fpseg_departureairport_UniId int,
+    fpseg_arrivalairport_UniId int,
+    fpseg_Class nvarchar(1),
+    fpseg_airline_UniId int,
+    fpseg_Date datetime,
+    fpseg_DepartureDate datetime,
+    fpseg_ArrivalDate datetime,
+    fpseg_Stops smallint,
+    fpseg_DepartureTerminal nvarchar(10),
+    fpseg_ArrivalTerminal nvarchar(10),
+    fpseg_Plane nvarchar(20)
+)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSegmentSP_Select
+(
+    @fpseg_fp_UniId int = NULL
+)
+AS
+SELECT istFapadTicketSegment.fpseg_UniId, istFapadTicketSegment.fpseg_fp_UniId, istFapadTicketSegment.fpseg_departureairport_UniId, istFapadTicketSegment.fpseg_arrivalairport_UniId, istFapadTicketSegment.fpseg_Class, istFapadTicketSegment.fpseg_airline_UniId, istFapadTicketSegment.fpseg_Date, istFapadTicketSegment.fpseg_DepartureDate, istFapadTicketSegment.fpseg_ArrivalDate, istFapadTicketSegment.fpseg_Stops, istFapadTicketSegment.fpseg_DepartureTerminal, istFapadTicketSegment.fpseg_ArrivalTerminal, istFapadTicketSegment.fpseg_Plane
+FROM istFapadTicketSegment
+WHERE (@fpseg_fp_UniId IS NULL OR istFapadTicketSegment.fpseg_fp_UniId = @fpseg_fp_UniId)
+ORDER BY fpseg_DepartureDate
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSegmentSP_Insert
+(
+    @fpseg_fp_UniId int = NULL,
+    @fpseg_departureairport_UniId int = NULL,
+    @fpseg_arrivalairport_UniId int = NULL,
+    @fpseg_Class nvarchar(1) = NULL,
+    @fpseg_airline_UniId int = NULL,
+    @fpseg_Date datetime = NULL,
+    @fpseg_DepartureDate datetime = NULL,
+    @fpseg_ArrivalDate datetime = NULL,
+    @fpseg_Stops smallint = NULL,
+    @fpseg_DepartureTerminal nvarchar(10) = NULL,
+    @fpseg_ArrivalTerminal nvarchar(10) = NULL,
+    @fpseg_Plane nvarchar(20) = NULL
+)
+AS
+INSERT INTO istFapadTicketSegment (fpseg_fp_UniId, fpseg_departureairport_UniId, fpseg_arrivalairport_UniId, fpseg_Class, fpseg_airline_UniId, fpseg_Date, fpseg_DepartureDate, fpseg_ArrivalDate, fpseg_Stops, fpseg_DepartureTerminal, fpseg_ArrivalTerminal, fpseg_Plane)
+VALUES (@fpseg_fp_UniId, @fpseg_departureairport_UniId, @fpseg_arrivalairport_UniId, @fpseg_Class, @fpseg_airline_UniId, @fpseg_Date, @fpseg_DepartureDate, @fpseg_ArrivalDate, @fpseg_Stops, @fpseg_DepartureTerminal, @fpseg_ArrivalTerminal, @fpseg_Plane);
+DECLARE @NewId int
+SET @NewId = SCOPE_IDENTITY()
+SELECT istFapadTicketSegment.fpseg_UniId, istFapadTicketSegment.fpseg_fp_UniId, istFapadTicketSegment.fpseg_departureairport_UniId, istFapadTicketSegment.fpseg_arrivalairport_UniId, istFapadTicketSegment.fpseg_Class, istFapadTicketSegment.fpseg_airline_UniId, istFapadTicketSegment.fpseg_Date, istFapadTicketSegment.fpseg_DepartureDate, istFapadTicketSegment.fpseg_ArrivalDate, istFapadTicketSegment.fpseg_Stops, istFapadTicketSegment.fpseg_DepartureTerminal, istFapadTicketSegment.fpseg_ArrivalTerminal, istFapadTicketSegment.fpseg_Plane
+FROM istFapadTicketSegment
+WHERE (istFapadTicketSegment.fpseg_UniId = @NewId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSegmentSP_Update
+(
+    @fpseg_fp_UniId int = NULL,
+    @fpseg_departureairport_UniId int = NULL,
+    @fpseg_arrivalairport_UniId int = NULL,
+    @fpseg_Class nvarchar(1) = NULL,
+    @fpseg_airline_UniId int = NULL,
+    @fpseg_Date datetime = NULL,
+    @fpseg_DepartureDate datetime = NULL,
+    @fpseg_ArrivalDate datetime = NULL,
+    @fpseg_Stops smallint = NULL,
+    @fpseg_DepartureTerminal nvarchar(10) = NULL,
+    @fpseg_ArrivalTerminal nvarchar(10) = NULL,
+    @Original_fpseg_UniId int = NULL,
+    @fpseg_UniId int = NULL,
+    @fpseg_Plane nvarchar(20) = NULL
+)
+AS
+UPDATE istFapadTicketSegment
+SET fpseg_fp_UniId = @fpseg_fp_UniId,
+    fpseg_departureairport_UniId = @fpseg_departureairport_UniId,
+    fpseg_arrivalairport_UniId = @fpseg_arrivalairport_UniId,
+    fpseg_Class = @fpseg_Class,
+    fpseg_airline_UniId = @fpseg_airline_UniId,
+    fpseg_Date = @fpseg_Date,
+    fpseg_DepartureDate = @fpseg_DepartureDate,
+    fpseg_ArrivalDate = @fpseg_ArrivalDate,
+    fpseg_Stops = @fpseg_Stops,
+    fpseg_DepartureTerminal = @fpseg_DepartureTerminal,
+    fpseg_ArrivalTerminal = @fpseg_ArrivalTerminal,
+    fpseg_Plane = @fpseg_Plane
+WHERE (fpseg_UniId = @Original_fpseg_UniId);
+SELECT istFapadTicketSegment.fpseg_UniId, istFapadTicketSegment.fpseg_fp_UniId, istFapadTicketSegment.fpseg_departureairport_UniId, istFapadTicketSegment.fpseg_arrivalairport_UniId, istFapadTicketSegment.fpseg_Class, istFapadTicketSegment.fpseg_airline_UniId, istFapadTicketSegment.fpseg_Date, istFapadTicketSegment.fpseg_DepartureDate, istFapadTicketSegment.fpseg_ArrivalDate, istFapadTicketSegment.fpseg_Stops, istFapadTicketSegment.fpseg_DepartureTerminal, istFapadTicketSegment.fpseg_ArrivalTerminal, istFapadTicketSegment.fpseg_Plane
+FROM istFapadTicketSegment
+WHERE (istFapadTicketSegment.fpseg_UniId = @Original_fpseg_UniId)
+GO
+
+CREATE PROCEDURE dbo.istFapadTicketSegmentSP_Delete
+(
+    @Original_fpseg_UniId int
+)
+AS
+DELETE FROM istFapadTicketSegment WHERE (fpseg_UniId = @Original_fpseg_UniId)
+GO
+

@@ -238,7 +238,12 @@ Public Class DataForm
         FillTable(DA, ParentView.Table)
         FilledWith = SelectParameters()
         ParentView.Sort = Sort
-        ParentView.RowFilter = Filter
+        ' A filter written in T-SQL (YEAR(...)) is the select's own condition, which its rows already meet.
+        Try
+            ParentView.RowFilter = Filter
+        Catch ex As Exception When TypeOf ex Is EvaluateException OrElse TypeOf ex Is SyntaxErrorException
+            ParentTableFilter = ""
+        End Try
         MakeParentTableCM()
     End Sub
 
@@ -848,6 +853,8 @@ Public Class DataForm
     ''' <summary>A move by a bound list or by code also counts as a change of record.</summary>
     Private Sub ParentTableCM_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         If Loaded AndAlso Not QuietPosition AndAlso (_FormState = Enums.FormStates.Browse Or _FormState = Enums.FormStates.NoData) Then
+            ' Mono's CurrencyManager reports a change on every Refresh too: the same record is no move.
+            If ParentTableCM.Position >= 0 AndAlso ParentTableCM.Position < ParentTableCM.Count AndAlso CType(ParentTableCM.Current, DataRowView).Row Is PositionRow Then Exit Sub
             PositionChanged()
         End If
     End Sub
@@ -862,13 +869,27 @@ Public Class DataForm
         PositionChanged()
     End Sub
 
+    ''' <summary>
+    ''' Set while a change of record is handled: Mono's CurrencyManager reports a position change on every
+    ''' Refresh, which a screen's handler may call; that one is no new record.
+    ''' </summary>
+    Private InPositionChanged As Boolean
+    Private PositionRow As DataRow
+
     Private Sub PositionChanged()
+        If InPositionChanged Then Exit Sub
         If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 OrElse ParentTableCM.Position < 0 Then
             ClearChildren()
             Exit Sub
         End If
-        LoadChildren()
-        RaiseEvent _PositonChanged()
+        PositionRow = CType(ParentTableCM.Current, DataRowView).Row
+        InPositionChanged = True
+        Try
+            LoadChildren()
+            RaiseEvent _PositonChanged()
+        Finally
+            InPositionChanged = False
+        End Try
     End Sub
 
     Private Sub LoadChildren()
@@ -933,6 +954,8 @@ Public Class DataForm
 
     Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable, Optional ByVal Clear As Boolean = True)
         If Clear Then Table.Clear()
+        ' An empty SQL leaves the list to the screen (it fills it later): only the empty row is added.
+        If SQL = "" Then Exit Sub
         Dim DA As New SqlDataAdapter(SQL, Connection)
         If Globals.DataAdapterTimeout > 0 Then DA.SelectCommand.CommandTimeout = Globals.DataAdapterTimeout
         DA.Fill(Table)
@@ -948,9 +971,15 @@ Public Class DataForm
             End If
         Next
         DA.AcceptChangesDuringUpdate = False
+        ' The commands that a SqlCommandBuilder makes for the adapter join the transaction too.
+        Dim JoinTran As SqlRowUpdatingEventHandler = Sub(s As Object, ev As SqlRowUpdatingEventArgs)
+                                                         If Not IsNothing(ev.Command) Then ev.Command.Transaction = Tran
+                                                     End Sub
+        AddHandler DA.RowUpdating, JoinTran
         Try
             DA.Update(Table)
         Finally
+            RemoveHandler DA.RowUpdating, JoinTran
             If Not IsNothing(DA.SelectCommand) Then DA.SelectCommand.Transaction = Nothing
         End Try
     End Sub
