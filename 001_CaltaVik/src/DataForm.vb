@@ -412,7 +412,8 @@ Public Class DataForm
     End Sub
 
     Private Sub DoAddNew()
-        If IsNothing(ParentTableCM) Then Exit Sub
+        ' A screen that starts on a new record (StartPositions.NewRecord) stays on it when asked for one.
+        If IsNothing(ParentTableCM) OrElse _FormState = Enums.FormStates.AddNew Then Exit Sub
         QuietPosition = True
         Try
             NewRow()

@@ -336,6 +336,9 @@ Partial Public Class daldelorInsuranceInvoice
     '------------------------------------------------------------------------------
     Private Sub daldelorInsuranceInvoice_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ClearErrors()
+        ' Under Mono a grid on a tab page not shown yet has no window, and a line added to its list
+        ' (the invoice selection adds its policies) can't become its current cell without one.
+        Dim DetailGridWindow As IntPtr = DetailGrid.Handle
         ' CByte limits the copy count to 0..255, which the Byte loop in printing relies on.
         _InvoiceIssueNr = CByte(CaltaVik.Globals.ExecuteScalar("SELECT center_InsuranceInvoiceCopy FROM istCenter WHERE center_sysactive=1 AND center_TechId=" & MdiParent.CenterTechID.ToString, Connection, False))
         ' Select(...)(0) throws if no active company row matches insco_TechId.

@@ -135,7 +135,7 @@ Public Class daldelorInsuranceInvoiceSelect
                 .Current.Item("insinv_res_TechId") = Me.MainPolicyRow.Item("res_TechId")
             End If
         End With
-        Me.ParentTableCM.Refresh()
+        Me.frm.ParentTableCM.Refresh()
         ' The invoice form's save check is turned off only for this generated save, then
         ' turned back on.
         Me.frm.AllSaveCheckDisabled = True
