@@ -349,7 +349,7 @@ Partial Public Class daldelorInsuranceInvoice
     '------------------------------------------------------------------------------
     ' Esedékesség beállítása
     '------------------------------------------------------------------------------
-    Private Sub insinv_payment_UniId_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub insinv_payment_UniId_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles insinv_payment_UniId.Validated
         ' Payment mode 2 sets the deadline to 8 days after the make-out date, for example made out
         ' on the 10th gives a deadline on the 18th. Other modes leave the deadline unchanged.
         If ParentTableCM.Current("insinv_payment_UniId") = 2 Then

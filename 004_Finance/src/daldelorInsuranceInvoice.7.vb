@@ -35,7 +35,7 @@ Partial Public Class daldelorInsuranceInvoice
       ClearErrorsRecursive(DetailTabPage, ErrorProvider, False, False)
    End Sub
 
-   Private Sub AddNewDetailBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub AddNewDetailBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddNewDetailBTN.Click
       DetailCM.AddNew()
 
       DetailCM.Current("insinvdet_Name") = "Utasbiztosítás"
@@ -47,7 +47,7 @@ Partial Public Class daldelorInsuranceInvoice
       insinvdet_InsNumber.Focus()
    End Sub
 
-   Private Sub SaveDetailBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub SaveDetailBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveDetailBTN.Click
       ValidateDetailData()
       ' Saving stops while any control on the item tab still carries an error.
       If GetObjectErrorCounter(DetailTabPage, ErrorProvider, False, True, True) > 0 Then Return
@@ -61,7 +61,7 @@ Partial Public Class daldelorInsuranceInvoice
       CalculateInvoicePrice()
    End Sub
 
-   Private Sub CancelDetailBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub CancelDetailBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelDetailBTN.Click
 
       Select Case InsuranceDetailState
          Case FormStates.Insert
@@ -79,12 +79,12 @@ Partial Public Class daldelorInsuranceInvoice
       ClearDetailErrors()
    End Sub
 
-   Private Sub ModifyDetailBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub ModifyDetailBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ModifyDetailBTN.Click
       InsuranceDetailState = FormStates.Edit
       setDetailButtonsMode(True)
    End Sub
 
-   Private Sub DeleteDetailBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub DeleteDetailBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteDetailBTN.Click
       If MsgBox(GetMessage(441), MsgBoxStyle.YesNo, GetMessage(442)) = MsgBoxResult.Yes Then
          DetailCM.RemoveAt(DetailCM.Position)
          CalculateInvoicePrice()
@@ -93,7 +93,7 @@ Partial Public Class daldelorInsuranceInvoice
       initDetailButtons()
    End Sub
 
-   Private Sub insinvdet_Price_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub insinvdet_Price_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles insinvdet_Price.Validated
       ErrorProvider.SetError(insinvdet_Price, "")
       ' Only zero is rejected here. A negative unit price passes.
       If DetailCM.Current("insinvdet_Price") = 0 Then _
@@ -101,7 +101,7 @@ Partial Public Class daldelorInsuranceInvoice
       CalculateDetailPrice()
    End Sub
 
-   Private Sub insinvdet_Amount_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub insinvdet_Amount_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles insinvdet_Amount.Validated
       ErrorProvider.SetError(insinvdet_Amount, "")
       If DetailCM.Current("insinvdet_Amount") <= 0 Then _
          ErrorProvider.SetError(insinvdet_Amount, "A mennyiség nem lehet kisebb vagy egyenlő 0-val.")
@@ -116,7 +116,7 @@ Partial Public Class daldelorInsuranceInvoice
       ClearErrorsRecursive(Me, ErrorProvider, False, False)
    End Sub
 
-   Private Sub c_insinv_Name_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub c_insinv_Name_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles c_insinv_Name.Validated
       ErrorProvider.SetError(c_insinv_Name, "")
       If ParentTableCM.Position > -1 Then
          If ParentTableCM.Current("insinv_Name") = "" Then _
@@ -124,7 +124,7 @@ Partial Public Class daldelorInsuranceInvoice
       End If
    End Sub
 
-   Private Sub insinv_PostCode_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub insinv_PostCode_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles insinv_PostCode.Validated
       Try
          ' If no city has this post code, indexing the empty result throws and the city is left
          ' unchanged.
@@ -139,25 +139,25 @@ Partial Public Class daldelorInsuranceInvoice
          ErrorProvider.SetError(insinv_PostCode, "Kötelező mező.")
    End Sub
 
-   Private Sub insinv_Address_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub insinv_Address_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles insinv_Address.Validated
       ErrorProvider.SetError(insinv_Address, "")
       If ParentTableCM.Current("insinv_Address") = "" Then _
          ErrorProvider.SetError(insinv_Address, "Kötelező mező.")
    End Sub
 
-   Private Sub insinv_country_UniId_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub insinv_country_UniId_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles insinv_country_UniId.Validated
       ErrorProvider.SetError(insinv_country_UniId, "")
       If ParentTableCM.Current("insinv_country_UniId") = 0 Then _
          ErrorProvider.SetError(insinv_country_UniId, "Kötelező mező.")
    End Sub
 
-   Private Sub insinv_FulfillmentDateFrom_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub insinv_FulfillmentDateFrom_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles insinv_FulfillmentDateFrom.Validated
       ' Both dates are checked in the end-date handler, so the error always shows on the end-date
       ' control.
       insinv_FulfillmentDateTo_Validated(Me, Nothing)
    End Sub
 
-   Private Sub insinv_FulfillmentDateTo_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub insinv_FulfillmentDateTo_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles insinv_FulfillmentDateTo.Validated
 
       ErrorProvider.SetError(insinv_FulfillmentDateTo, "")
 
@@ -176,7 +176,7 @@ Partial Public Class daldelorInsuranceInvoice
 
 #End Region
 
-   Private Sub insinvdet_InsNumber_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub insinvdet_InsNumber_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles insinvdet_InsNumber.Validated
       ErrorProvider.SetError(insinvdet_InsNumber, "")
       If DetailCM.Current("insinvdet_InsNumber") = "" Then _
          ErrorProvider.SetError(insinvdet_InsNumber, "Kötelező mező.")
@@ -219,7 +219,7 @@ Partial Public Class daldelorInsuranceInvoice
       daldelorInsuranceInvoice__PositonChanged()
    End Sub
 
-   Private Sub PayInBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub PayInBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PayInBTN.Click
       Dim frm As New FinanceTool2Insurance(New CaltaVik.InsuranceInvoiceClass(ParentTableCM.Current("insinv_UniId"), Connection))
       frm.AfterPayed = New FinanceTool2.AfterPayedDelegate(AddressOf AfterPayed)
       MdiParent.FormBirth(frm, Me)

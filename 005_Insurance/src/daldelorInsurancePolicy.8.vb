@@ -155,6 +155,8 @@ Partial Public Class daldelorInsurancePolicy
         ' Values written straight into the row reach the bound controls only after this refresh.
         Me.ParentTableCM.Refresh()
 
+        ' A new policy extends none, whichever policy was shown before it.
+        Me.lengthen_uniid = 0
         Me.initDetailButtons()
         ' Without this, add-ons ticked on the previously shown policy would carry over into the
         ' new one.

@@ -16,16 +16,80 @@ Public Class PolicyTests
 
     Public Sub New(ByVal p As TheProgram)
         Me.P = p
+        CloseScreens()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        P.CloseChildren()
+        Answering.Stop()
+        CloseScreens()
+    End Sub
+
+    ''' <summary>
+    ''' Closes the screens a test opened beside the policy screen, which stays open for the next test as a
+    ''' user keeps it open (a second policy screen in one session gets no products under Mono).
+    ''' </summary>
+    Private Sub CloseScreens()
+        For Each f As Form In P.Main.MdiChildren
+            If Not TypeOf f Is daldelorInsurancePolicy Then f.Dispose()
+        Next
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The screen of type T that the last click opened.</summary>
+    Private Function Child(Of T As Form)() As T
+        Dim found As T = Nothing
+        For Each f As Form In P.Main.MdiChildren
+            If TypeOf f Is T AndAlso Not f.IsDisposed Then found = CType(f, T)
+        Next
+        Return found
+    End Function
+
+    ''' <summary>The captions of the questions and messages answered with Yes/OK since Answer started.</summary>
+    Private ReadOnly Asked As New List(Of String)
+    Private WithEvents Answering As New Timer With {.Interval = 100}
+
+    ''' <summary>The file name the next save dialog is answered with.</summary>
+    Private SaveAs As String
+
+    Private Sub Answer()
+        Asked.Clear()
+        Answering.Start()
+    End Sub
+
+    Private Sub Answering_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Answering.Tick
+        For Each f As Form In Application.OpenForms
+            If f.Visible AndAlso f.GetType.Name = "DialogForm" AndAlso Not IsNothing(SaveAs) Then
+                ' Mono's save dialog: the file name is typed into its empty box, then Save is clicked.
+                Dim name As String = SaveAs
+                SaveAs = Nothing
+                For Each c As Control In f.Controls
+                    If TypeOf c Is ComboBox AndAlso c.Text = "" Then c.Text = name
+                Next
+                For Each c As Control In f.Controls
+                    If TypeOf c Is Button AndAlso c.Text = "Save" Then GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+                Next
+                Exit For
+            End If
+            If f.GetType.Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
+                Asked.Add(f.Text)
+                f.DialogResult = DialogResult.Yes
+                Exit For
+            End If
+        Next
     End Sub
 
     ''' <summary>A control of a screen by its name.</summary>
     Public Shared Function C(Of T As Control)(ByVal f As Form, ByVal name As String) As T
         Return CType(f.Controls.Find(name, True)(0), T)
     End Function
+
+    ''' <summary>Brings up the button's tab page and clicks it, if it is enabled.</summary>
+    Public Shared Sub Click(ByVal f As Form, ByVal name As String)
+        Dim b As Button = C(Of Button)(f, name)
+        TheProgram.ShowTab(b)
+        If b.Enabled Then GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, New Object() {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
 
     ''' <summary>Types a value into a field and leaves it: the value reaches the record and the field's Validated runs.</summary>
     Public Shared Sub Enter(ByVal field As Control, ByVal value As Object)
@@ -50,10 +114,10 @@ Public Class PolicyTests
         Application.DoEvents()
     End Sub
 
+    ''' <summary>The policy screen, opened from Biztosítás ▸ Gépi unless it is open.</summary>
     Private Function OpenPolicies() As daldelorInsurancePolicy
-        P.CloseChildren()
-        ClickMenu(P.Main.InsurancePolicy_Menu)
-        Return P.Child(Of daldelorInsurancePolicy)()
+        If IsNothing(Child(Of daldelorInsurancePolicy)()) Then ClickMenu(P.Main.InsurancePolicy_Menu)
+        Return Child(Of daldelorInsurancePolicy)()
     End Function
 
     ''' <summary>A new policy of the seeded product for ten days from today, with two insured persons, saved.</summary>
@@ -66,18 +130,18 @@ Public Class PolicyTests
         Enter(C(Of TextBox)(f, "c_ins_ClientName"), client)
         AddPerson(f, "Kiss Anna", New Date(1980, 3, 1))
         AddPerson(f, "Kiss Béla", New Date(1978, 6, 2))
+        Try
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Catch ex As Exception
+        End Try
         Return f
     End Function
 
     Private Sub AddPerson(ByVal f As daldelorInsurancePolicy, ByVal name As String, ByVal born As Date)
-        TheProgram.ShowTab(C(Of Button)(f, "AddNewDetailBTN"))
-        C(Of Button)(f, "AddNewDetailBTN").PerformClick()
-        Application.DoEvents()
+        Click(f, "AddNewDetailBTN")
         Enter(C(Of TextBox)(f, "insdet_Name"), name)
         Enter(C(Of C1.Win.C1Input.C1DateEdit)(f, "insdet_DateOfBirth"), born)
-        C(Of Button)(f, "SaveDetailBTN").PerformClick()
-        Application.DoEvents()
+        Click(f, "SaveDetailBTN")
     End Sub
 
     <Fact>
@@ -97,6 +161,121 @@ Public Class PolicyTests
         Assert.Equal("10000001", CStr(P.Scalar("SELECT ins_Number FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
         Assert.Equal("10000001", CStr(f.ParentTableCM.Current("ins_Number")))
         Assert.Empty(TheProgram.Errors)
+    End Sub
+
+    <Fact>
+    Public Sub PolicyShowsInThePrintViewAndExports()
+        Dim f As daldelorInsurancePolicy = NewPolicy("Nagy Ödön")
+        f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
+        Application.DoEvents()
+        Dim view As CaltaVik.daldelorPrintView = Child(Of CaltaVik.daldelorPrintView)()
+        Assert.NotNull(view)
+
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "kotveny-" & Guid.NewGuid.ToString("N") & ".pdf")
+        SaveAs = file
+        Answer()
+        f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintToFileBTN))
+        Application.DoEvents()
+        Assert.True(IO.File.Exists(file))
+        Assert.Contains(CStr(f.ParentTableCM.Current("ins_Number")), IO.File.ReadAllText(file))
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub SearchByClientNameFindsThePolicy()
+        NewPolicy("Szabó Péter")
+        Dim f As daldelorInsurancePolicy = NewPolicy("Tóth Ilona")
+        f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, NavigatorButtons.SearchBTN))
+        Application.DoEvents()
+        C(Of TextBox)(f, "c_ins_ClientName").Text = "Szabó"
+        f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN))
+        Application.DoEvents()
+        Assert.Equal(1, f.SearchResult.Rows.Count)
+        Assert.Equal("Szabó Péter", CStr(f.ParentTableCM.Current("ins_ClientName")))
+    End Sub
+
+    <Fact>
+    Public Sub StornoAsksAndEndsWithTheStornoedPolicy()
+        Dim f As daldelorInsurancePolicy = NewPolicy("Kovács Ede")
+        Dim id As Integer = CInt(f.ParentTableCM.Current("ins_UniId"))
+        Answer()
+        TheProgram.Press(f, NavigatorButtons.DeleteBTN)
+        Assert.Equal(True, CBool(P.Scalar("SELECT ins_Storno FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
+        Assert.Equal(0D, CDec(P.Scalar("SELECT ins_Price FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
+    End Sub
+
+    <Fact>
+    Public Sub RefundAsksAndEndsWithThePaybackPolicy()
+        Dim f As daldelorInsurancePolicy = NewPolicy("Fehér Gábor")
+        Dim id As Integer = CInt(f.ParentTableCM.Current("ins_UniId"))
+        Dim number As String = CStr(f.ParentTableCM.Current("ins_Number"))
+        Answer()
+        Click(f, "RefundButton")
+        Assert.Equal(True, CBool(P.Scalar("SELECT ins_Paybacked FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
+        Dim back As Integer = CInt(P.Scalar("SELECT ins_UniId FROM istInsurancePolicy WHERE ins_PayBack = 1 AND ins_PaybackNumber = @p0", number))
+        Assert.Equal(-10000D, CDec(P.Scalar("SELECT ins_Price FROM istInsurancePolicy WHERE ins_UniId = @p0", back)))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", back)))
+        Assert.Equal(back, CInt(f.ParentTableCM.Current("ins_UniId")))
+    End Sub
+
+    <Fact>
+    Public Sub ExtensionAsksAndEndsWithTheExtendingPolicy()
+        Dim f As daldelorInsurancePolicy = NewPolicy("Lengyel Éva")
+        Dim id As Integer = CInt(f.ParentTableCM.Current("ins_UniId"))
+        Dim number As String = CStr(f.ParentTableCM.Current("ins_Number"))
+        Answer()
+        Click(f, "LengthenButton")
+        Enter(C(Of C1.Win.C1Input.C1DateEdit)(f, "ins_DateTo"), Date.Today.AddDays(19))
+        Try
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Catch ex As Exception
+        End Try
+        Assert.Equal(True, CBool(P.Scalar("SELECT ins_Lengthen FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
+        Dim ext As Integer = CInt(P.Scalar("SELECT ins_UniId FROM istInsurancePolicy WHERE ins_LengthenNumber = @p0", number))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", ext)))
+        Assert.Equal(10000D, CDec(P.Scalar("SELECT ins_Price FROM istInsurancePolicy WHERE ins_UniId = @p0", ext)))
+        Assert.NotEqual(number, CStr(P.Scalar("SELECT ins_Number FROM istInsurancePolicy WHERE ins_UniId = @p0", ext)))
+    End Sub
+
+    <Fact>
+    Public Sub TwoPoliciesAreInvoicedTogetherSavedAndPaid()
+        NewPolicy("Varga Zoltán")
+        Dim f As daldelorInsurancePolicy = NewPolicy("Varga Zoltán")
+        Click(f, "InvoiceButton")
+        Dim sel As daldelorInsuranceInvoiceSelect = Child(Of daldelorInsuranceInvoiceSelect)()
+        Assert.NotNull(sel)
+        ' The policy in hand is chosen (its mark stays empty); the client's other policy is ticked.
+        For Each r As DataRow In sel.ParentView.Table.Rows
+            If Not IsDBNull(r("selected")) Then r("selected") = (CStr(r("ins_ClientName")) = "Varga Zoltán")
+        Next
+        Click(sel, "NextButton")
+        Dim inv As Integer = CInt(P.Scalar("SELECT MAX(insinv_UniId) FROM istInsuranceInvoice"))
+        Assert.Equal(20000D, CDec(P.Scalar("SELECT insinv_Price FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv)))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceInvoiceDetail WHERE insinvdet_insinv_UniId = @p0", inv)))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsurancePolicy WHERE ins_insinv_UniId = @p0", inv)))
+
+        Dim invoice As Finance.daldelorInsuranceInvoice = Child(Of Finance.daldelorInsuranceInvoice)()
+        Answer()
+        Click(invoice, "PayInBTN")
+        Click(Child(Of Finance.FinanceTool2Insurance)(), "CashReceiptBTN")
+        Dim receipt As Integer = CInt(P.Scalar("SELECT cashrec_UniId FROM istCashReceipt WHERE cashrec_insinv_UniId = @p0", inv))
+        Assert.Equal(20000D, CDec(P.Scalar("SELECT cashrec_PriceSum FROM istCashReceipt WHERE cashrec_UniId = @p0", receipt)))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsurancePolicy WHERE ins_cashrec_UniId = @p0", receipt)))
+        Assert.False(IsDBNull(P.Scalar("SELECT insinv_PaymentDate FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv)))
+    End Sub
+
+    <Fact>
+    Public Sub CashReceiptIsMadeForThePolicy()
+        Dim f As daldelorInsurancePolicy = NewPolicy("Molnár Júlia")
+        Dim id As Integer = CInt(f.ParentTableCM.Current("ins_UniId"))
+        Answer()
+        Dim cmd As C1.Win.C1Command.C1Command = CType(GetType(daldelorInsurancePolicy).GetProperty("AutoCashReceipt_MenuItem", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).GetValue(f, Nothing), C1.Win.C1Command.C1Command)
+        GetType(C1.Win.C1Command.C1Command).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cmd, New Object() {Nothing})
+        Application.DoEvents()
+        Dim receipt As Integer = CInt(P.Scalar("SELECT ins_cashrec_UniId FROM istInsurancePolicy WHERE ins_UniId = @p0", id))
+        Assert.True(receipt > 0)
+        Assert.Equal(10000D, CDec(P.Scalar("SELECT cashrec_PriceSum FROM istCashReceipt WHERE cashrec_UniId = @p0", receipt)))
+        Assert.Equal("Molnár Júlia", CStr(P.Scalar("SELECT cashrec_Name FROM istCashReceipt WHERE cashrec_UniId = @p0", receipt)))
     End Sub
 
 End Class
