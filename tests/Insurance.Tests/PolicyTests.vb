@@ -16,6 +16,8 @@ Public Class PolicyTests
 
     Public Sub New(ByVal p As TheProgram)
         Me.P = p
+        ' As Main sets it once the program runs (the payment tool loads only then).
+        CaltaVik.Globals.RunTime = True
         CloseScreens()
     End Sub
 
@@ -200,6 +202,7 @@ Public Class PolicyTests
         Dim id As Integer = CInt(f.ParentTableCM.Current("ins_UniId"))
         Answer()
         TheProgram.Press(f, NavigatorButtons.DeleteBTN)
+        Assert.Single(Asked)
         Assert.Equal(True, CBool(P.Scalar("SELECT ins_Storno FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
         Assert.Equal(0D, CDec(P.Scalar("SELECT ins_Price FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
     End Sub
@@ -211,6 +214,7 @@ Public Class PolicyTests
         Dim number As String = CStr(f.ParentTableCM.Current("ins_Number"))
         Answer()
         Click(f, "RefundButton")
+        Assert.Single(Asked)
         Assert.Equal(True, CBool(P.Scalar("SELECT ins_Paybacked FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
         Dim back As Integer = CInt(P.Scalar("SELECT ins_UniId FROM istInsurancePolicy WHERE ins_PayBack = 1 AND ins_PaybackNumber = @p0", number))
         Assert.Equal(-10000D, CDec(P.Scalar("SELECT ins_Price FROM istInsurancePolicy WHERE ins_UniId = @p0", back)))
@@ -225,6 +229,7 @@ Public Class PolicyTests
         Dim number As String = CStr(f.ParentTableCM.Current("ins_Number"))
         Answer()
         Click(f, "LengthenButton")
+        Assert.Single(Asked)
         Enter(C(Of C1.Win.C1Input.C1DateEdit)(f, "ins_DateTo"), Date.Today.AddDays(19))
         Try
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
@@ -257,7 +262,8 @@ Public Class PolicyTests
         Dim invoice As Finance.daldelorInsuranceInvoice = Child(Of Finance.daldelorInsuranceInvoice)()
         Answer()
         Click(invoice, "PayInBTN")
-        Click(Child(Of Finance.FinanceTool2Insurance)(), "CashReceiptBTN")
+        Dim pay As Finance.FinanceTool2Insurance = Child(Of Finance.FinanceTool2Insurance)()
+        Click(pay, "CashReceiptBTN")
         Dim receipt As Integer = CInt(P.Scalar("SELECT cashrec_UniId FROM istCashReceipt WHERE cashrec_insinv_UniId = @p0", inv))
         Assert.Equal(20000D, CDec(P.Scalar("SELECT cashrec_PriceSum FROM istCashReceipt WHERE cashrec_UniId = @p0", receipt)))
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsurancePolicy WHERE ins_cashrec_UniId = @p0", receipt)))
