@@ -160,8 +160,11 @@ Public Class PolicyTests
         Dim id As Integer = CInt(P.Scalar("SELECT MAX(ins_UniId) FROM istInsurancePolicy WHERE ins_ClientName = @p0", "Kiss Anna"))
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", id)))
         Assert.Equal(10000D, CDec(P.Scalar("SELECT ins_Price FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
-        Assert.Equal("10000001", CStr(P.Scalar("SELECT ins_Number FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
-        Assert.Equal("10000001", CStr(f.ParentTableCM.Current("ins_Number")))
+        ' The card range's last number given, eight digits.
+        Dim number As String = (CInt(P.Scalar("SELECT inscardrange_NumberNext FROM istInsuranceCardRange WHERE inscardrange_insco_TechId = 7")) - 1).ToString("00000000")
+        Assert.InRange(CInt(number), 10000001, 10999999)
+        Assert.Equal(number, CStr(P.Scalar("SELECT ins_Number FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
+        Assert.Equal(number, CStr(f.ParentTableCM.Current("ins_Number")))
         Assert.Empty(TheProgram.Errors)
     End Sub
 
@@ -268,6 +271,29 @@ Public Class PolicyTests
         Assert.Equal(20000D, CDec(P.Scalar("SELECT cashrec_PriceSum FROM istCashReceipt WHERE cashrec_UniId = @p0", receipt)))
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsurancePolicy WHERE ins_cashrec_UniId = @p0", receipt)))
         Assert.False(IsDBNull(P.Scalar("SELECT insinv_PaymentDate FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv)))
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceStornoGivesTheNegatedInvoiceAndFreesItsPolicies()
+        Dim f As daldelorInsurancePolicy = NewPolicy("Balogh Ferenc")
+        Dim id As Integer = CInt(f.ParentTableCM.Current("ins_UniId"))
+        Click(f, "InvoiceButton")
+        Dim sel As daldelorInsuranceInvoiceSelect = Child(Of daldelorInsuranceInvoiceSelect)()
+        For Each r As DataRow In sel.ParentView.Table.Rows
+            If Not IsDBNull(r("selected")) Then r("selected") = False
+        Next
+        Click(sel, "NextButton")
+        Dim inv As Integer = CInt(P.Scalar("SELECT ins_insinv_UniId FROM istInsurancePolicy WHERE ins_UniId = @p0", id))
+        Dim number As String = CStr(P.Scalar("SELECT insinv_Number FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv))
+
+        Answer()
+        TheProgram.Press(Child(Of Finance.daldelorInsuranceInvoice)(), NavigatorButtons.DeleteBTN)
+        Assert.NotEmpty(Asked)
+        Assert.Equal(True, CBool(P.Scalar("SELECT insinv_Storno FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv)))
+        Dim storno As Integer = CInt(P.Scalar("SELECT insinv_UniId FROM istInsuranceInvoice WHERE insinv_StornoNumber = @p0", number))
+        Assert.Equal(-10000D, CDec(P.Scalar("SELECT insinv_Price FROM istInsuranceInvoice WHERE insinv_UniId = @p0", storno)))
+        Assert.Equal(-10000D, CDec(P.Scalar("SELECT SUM(insinvdet_SumPrice) FROM istInsuranceInvoiceDetail WHERE insinvdet_insinv_UniId = @p0", storno)))
+        Assert.Equal(0, CInt(P.Scalar("SELECT ins_insinv_UniId FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
     End Sub
 
     <Fact>
