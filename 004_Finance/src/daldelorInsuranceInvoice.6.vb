@@ -24,12 +24,12 @@ Partial Public Class daldelorInsuranceInvoice
                 MdiParent.OfficeTechId_View
         End If
 
-        ' Same rule as the office filter: YEAR(insinv_MakeOutDate) is only used when a finance
-        ' year is set and no single record is opened.
+        ' Same rule as the office filter: the year of issue (KiallitasEv, the year of
+        ' insinv_MakeOutDate) is only used when a finance year is set and no single record is opened.
         If MdiParent.FinanceYear = 0 Or ID > 0 Then
             InsuranceInvoiceDA.SelectCommand.Parameters("@FinanceYear").Value = 0
         Else
-            SearchCriteria = SearchCriteria & "YEAR(insinv_MakeOutDate)=" & _
+            SearchCriteria = SearchCriteria & "KiallitasEv=" & _
                 MdiParent.FinanceYear.ToString & " AND "
             InsuranceInvoiceDA.SelectCommand.Parameters("@FinanceYear").Value = _
                 MdiParent.FinanceYear
@@ -336,6 +336,9 @@ Partial Public Class daldelorInsuranceInvoice
     '------------------------------------------------------------------------------
     Private Sub daldelorInsuranceInvoice_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ClearErrors()
+        ' Under Mono a grid on a tab page not shown yet has no window, and a line added to its list
+        ' (the invoice selection adds its policies) can't become its current cell without one.
+        Dim DetailGridWindow As IntPtr = DetailGrid.Handle
         ' CByte limits the copy count to 0..255, which the Byte loop in printing relies on.
         _InvoiceIssueNr = CByte(CaltaVik.Globals.ExecuteScalar("SELECT center_InsuranceInvoiceCopy FROM istCenter WHERE center_sysactive=1 AND center_TechId=" & MdiParent.CenterTechID.ToString, Connection, False))
         ' Select(...)(0) throws if no active company row matches insco_TechId.
@@ -346,7 +349,7 @@ Partial Public Class daldelorInsuranceInvoice
     '------------------------------------------------------------------------------
     ' Esedékesség beállítása
     '------------------------------------------------------------------------------
-    Private Sub insinv_payment_UniId_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub insinv_payment_UniId_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles insinv_payment_UniId.Validated
         ' Payment mode 2 sets the deadline to 8 days after the make-out date, for example made out
         ' on the 10th gives a deadline on the 18th. Other modes leave the deadline unchanged.
         If ParentTableCM.Current("insinv_payment_UniId") = 2 Then
