@@ -210,11 +210,11 @@ Partial Public Class daldelorInsurancePolicy
             Me.DeleteDetailBTN.Visible = True
             ' A nonzero lengthen_uniid disables adding, modifying and deleting details.
             If lengthen_uniid = 0 Then
-                ' Details can't be added while the policy itself is still a new, unsaved record.
-                Me.AddNewDetailBTN.Enabled = (FormState <> FormStates.NewRecord)
+                ' Insured persons are added to a new policy too: its save asks for at least one.
+                Me.AddNewDetailBTN.Enabled = True
                 If DetailCM.Count > 0 Then
-                    Me.ModifyDetailBTN.Enabled = (FormState <> FormStates.NewRecord)
-                    Me.DeleteDetailBTN.Enabled = (FormState <> FormStates.NewRecord)
+                    Me.ModifyDetailBTN.Enabled = True
+                    Me.DeleteDetailBTN.Enabled = True
                 Else
                     Me.ModifyDetailBTN.Enabled = False
                     Me.DeleteDetailBTN.Enabled = False
