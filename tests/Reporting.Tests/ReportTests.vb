@@ -105,7 +105,6 @@ Namespace Global.Reporting.Tests
 
         <Fact>
         Public Sub TheChosenReportOpensInThePrintViewWithItsData()
-            Sql.Execute("INSERT INTO istPretenceType (pretype_SysActive, pretype_Name) VALUES (1, @p0)", "Bevétel")
             Sql.Execute("INSERT INTO istPretence (pretence_TechId, pretence_SysActive, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior) VALUES (1, 1, 1, @p0, @p1)", "Szállás", "9110")
             Sql.Execute("INSERT INTO istPretence (pretence_TechId, pretence_SysActive, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior) VALUES (2, 0, 1, @p0, @p1)", "Régi", "9100")
             Sql.Execute("INSERT INTO istPretence (pretence_TechId, pretence_SysActive, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior) VALUES (3, 1, 1, @p0, @p1)", "Repülőjegy", "9120")
@@ -117,7 +116,8 @@ Namespace Global.Reporting.Tests
             Dim Data As Reporting.PrintViewDS = CType(GetType(CaltaVik.daldelorPrintView).GetField("_DataSet", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(View), Reporting.PrintViewDS)
             Assert.Equal(2, Data.isvPretence.Rows.Count)
             Assert.Equal("Repülőjegy", CType(Data.isvPretence.Rows(0), Reporting.PrintViewDS.isvPretenceRow).pretence_Name)
-            Assert.Equal("Bevétel", CType(Data.isvPretence.Rows(1), Reporting.PrintViewDS.isvPretenceRow).Tipus)
+            ' pretence type 1 of the seed
+            Assert.Equal("Számlaelemek", CType(Data.isvPretence.Rows(1), Reporting.PrintViewDS.isvPretenceRow).Tipus)
         End Sub
 
         <Fact>
@@ -131,7 +131,6 @@ Namespace Global.Reporting.Tests
         ''' </summary>
         <Fact>
         Public Sub ALikeConditionWithAnotherFindsItsRowsAndTheReportRunsAgain()
-            Sql.Execute("INSERT INTO istPretenceType (pretype_SysActive, pretype_Name) VALUES (1, @p0)", "Bevétel")
             For Each p As Object() In New Object()() {New Object() {1, "Szállás", "9110"}, New Object() {2, "Szállás extra", "9130"}, New Object() {3, "Repülőjegy", "9120"}}
                 Sql.Execute("INSERT INTO istPretence (pretence_TechId, pretence_SysActive, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior) VALUES (@p0, 1, 1, @p1, @p2)", p(0), p(1), p(2))
             Next
