@@ -636,6 +636,18 @@ Partial Public Class ClientDS
             Me.columnclient_UniId.AutoIncrementStep = -1
             Me.columnclient_UniId.AllowDBNull = false
             Me.columnclient_UniId.Unique = true
+            ' A new partner starts empty, not null: the screens compare and measure its values.
+            For Each c As Global.System.Data.DataColumn In MyBase.Columns
+                If c Is Me.columnclient_UniId Then Continue For
+                If c.DataType Is GetType(String) Then
+                    c.DefaultValue = ""
+                ElseIf c.DataType Is GetType(Boolean) Then
+                    c.DefaultValue = False
+                ElseIf c.DataType Is GetType(Integer) OrElse c.DataType Is GetType(Decimal) OrElse c.DataType Is GetType(Short) Then
+                    c.DefaultValue = Global.System.Convert.ChangeType(0, c.DataType)
+                End If
+            Next
+            Me.columnclient_SysActive.DefaultValue = True
         End Sub
 
         Public Function NewistClientRow() As istClientRow
