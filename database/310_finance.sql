@@ -1904,8 +1904,8 @@ AS
 DECLARE @Prefix nvarchar(2)
 SET @Prefix = CASE ISNULL(@inv_invtype_UniId, 1) WHEN 2 THEN 'E' WHEN 3 THEN 'D' WHEN 4 THEN 'T' ELSE 'V' END
     + CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN 'B' ELSE 'K' END
-INSERT INTO istInvoice (inv_invtype_UniId, inv_center_UniId, inv_res_TechId, inv_inv_UniId_Storno, inv_client_UniId, inv_curr_UniId, inv_paymode_UniId, inv_office_UniId, inv_user_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CommentHeader)
-VALUES (@inv_invtype_UniId, @inv_center_UniId, ISNULL(@inv_res_TechId, 0), 0, ISNULL(@inv_client_UniId, 0), ISNULL(@inv_curr_UniId, 1), ISNULL(@inv_paymode_UniId, 1), @inv_office_UniId, @inv_user_UniId,
+INSERT INTO istInvoice (inv_invtype_UniId, inv_center_UniId, inv_res_TechId, inv_inv_UniId_Storno, inv_inv_UniId_Correction, inv_client_UniId_Agent, inv_country_UniId, inv_bankacc_UniId, inv_lang_UniId, inv_client_UniId, inv_curr_UniId, inv_paymode_UniId, inv_office_UniId, inv_user_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CommentHeader)
+VALUES (@inv_invtype_UniId, @inv_center_UniId, ISNULL(@inv_res_TechId, 0), 0, 0, 0, 1, 0, 1, ISNULL(@inv_client_UniId, 0), ISNULL(@inv_curr_UniId, 1), ISNULL(@inv_paymode_UniId, 1), @inv_office_UniId, @inv_user_UniId,
         @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
         @inv_Name, @inv_PostCode, @inv_City, @inv_Address, @inv_MakeOutDate, @inv_FulFilmentDate, @inv_DeadlineDate, ISNULL(@inv_Price, 0),
         CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN ISNULL(@inv_Price, 0) ELSE 0 END, @inv_CommentHeader);
@@ -2408,4 +2408,28 @@ CREATE PROCEDURE dbo.istCashReceiptTokenSP_Delete
 AS
 UPDATE istTokenDetail SET tokendet_tokenstat_UniId = 3, tokendet_ReservationNumber = NULL, tokendet_PayDate = NULL
 WHERE tokendet_tokenstat_UniId = 5 AND tokendet_Number IN (SELECT cashrec_TokenNumber FROM istCashReceipt WHERE cashrec_UniId = @cashrec_UniId AND cashrec_TokenNumber <> '')
+GO
+
+-- Customer invoices with their currency's name and the sum paid on them by receipts that are not cancelled
+-- (Fizetve: the payment reminders list those whose deadline has passed and that are not paid in full).
+CREATE VIEW dbo.isvInvoice
+AS
+SELECT istInvoice.*, curr_Name,
+    Fizetve = ISNULL((SELECT SUM(cashrec_PriceBase) FROM istCashReceipt WHERE cashrec_inv_UniId = inv_UniId AND cashrec_SysActive = 1 AND cashrec_Storno = 0), 0)
+FROM istInvoice LEFT OUTER JOIN istCurrency ON curr_UniId = inv_curr_UniId
+GO
+
+-- 1 when an active flight ticket of that number is on a customer invoice (the BSP supplier invoices take
+-- those lines).
+CREATE FUNCTION dbo.IsFlightTicketInvoiced (@ft_Number nvarchar(50))
+RETURNS bit
+AS
+BEGIN
+    IF EXISTS (SELECT ft_UniId FROM istFlightTicket WHERE ft_Number = @ft_Number AND ft_SysActive = 1 AND ISNULL(ft_inv_UniId, 0) > 0) RETURN 1
+    RETURN 0
+END
+GO
+
+-- The centre's letterhead logo on the payment reminder: an empty picture until one is given.
+UPDATE istCenter SET center_CompanyLogo = 0x WHERE center_CompanyLogo IS NULL
 GO

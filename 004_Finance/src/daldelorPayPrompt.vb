@@ -21,7 +21,6 @@ Public Class daldelorPayPrompt
     End Sub
 
     Private Sub daldelorPayPrompt__InitializeDataForm() Handles MyBase._InitializeDataForm
-        SetParentDataSource(Me.PayPromptDA, "inv_Deadlinedate")
         SetNaviButtons(False, False, False, False, False, True, True)
 
         ' These ids are the inv_invtype_UniId values used in the WHERE clauses below.
@@ -48,6 +47,7 @@ Public Class daldelorPayPrompt
             PayPromptDA.SelectCommand.CommandText = _
                         "SELECT inv_UniId, inv_Number, inv_MakeOutDate, inv_Name, inv_Price, curr_Name, Fizetve, inv_DeadlineDate FROM isvInvoice WHERE inv_inv_UniId_Storno=0 AND inv_deadlinedate<GETDATE() AND inv_invtype_UniId=" & invtype_UniId & " AND Fizetve<inv_Price"
         End If
+        SetParentDataSource(Me.PayPromptDA, "inv_Deadlinedate")
 
         ExecuteReader("SELECT client_TechId, client_Name FROM istClient WHERE client_sysactive=1 AND client_Client=1 ORDER BY client_Name", , PayPromptDS.istClient)
         Dim NV_Client As PayPromptDS.istClientRow
