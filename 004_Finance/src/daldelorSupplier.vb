@@ -239,6 +239,8 @@ Public Class daldelorSupplier
             DetailView.RowFilter = "suppdet_supp_UniId = 0"
         Else
             DetailView.RowFilter = "suppdet_supp_UniId = " & ParentTableCM.Current("supp_UniId").ToString
+            ' Items added in the grid belong to the current invoice (and stay in its view).
+            SupplierDS1.istSupplierDetail.Columns("suppdet_supp_UniId").DefaultValue = ParentTableCM.Current("supp_UniId")
         End If
     End Sub
 
@@ -252,6 +254,9 @@ Public Class daldelorSupplier
         ParentTableCM.Current("supp_paymode_UniId") = 1
         ParentTableCM.Current("supp_office_UniId") = CType(MdiParent, Object).OfficeTechID_Client
         ParentTableCM.Current("supp_user_UniId") = CType(MdiParent, Object).User_View.UniId
+        ' The bound date boxes take the dates now, so that saving doesn't write their empty values back.
+        ParentTableCM.Refresh()
+        daldelorSupplier__PositonChanged()
     End Sub
 
     ''' <summary>

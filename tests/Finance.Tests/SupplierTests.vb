@@ -1,0 +1,47 @@
+Imports Xunit
+
+Namespace Global.Finance.Tests
+
+    ''' <summary>Supplier invoices (Pénzügy ▸ Szállítói számlák) in the started program.</summary>
+    <Collection("Globals")>
+    Public Class SupplierTests
+        Implements IDisposable
+
+        Private ReadOnly P As New FinanceProgram()
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            P.Dispose()
+        End Sub
+
+        <Fact>
+        Public Sub SupplierInvoiceWithTwoItemsIsSavedChangedAndSavedAgain()
+            Dim Screen As Finance.daldelorSupplier = P.Open(New Finance.daldelorSupplier(CaltaVik.Enums.SupplierType.InlandSupplier))
+            FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+            FinanceProgram.Member(Screen, "c_supp_Name").Text = "Szállító Kft."
+            FinanceProgram.Member(Screen, "n_supp_Price").Text = "3370"
+            For Each Net As Decimal In New Decimal() {1000D, 2000D}
+                Dim r As DataRowView = CType(FinanceProgram.Member(Screen, "DetailView"), DataView).AddNew()
+                r("suppdet_VAT_UniId") = 1
+                r("suppdet_NetPrice") = Net
+                r("suppdet_VATPrice") = Net * 0.27D
+                r.EndEdit()
+            Next
+            FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+            Dim id As Integer = CInt(Screen.ParentTableCM.Current("supp_UniId"))
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplierDetail WHERE suppdet_supp_UniId = " & id)))
+            Assert.Equal(Today, CDate(P.Scalar("SELECT supp_MakeOutDate FROM istSupplier WHERE supp_UniId = " & id)).Date)
+            Assert.False(IsDBNull(P.Scalar("SELECT supp_DeadlineDate FROM istSupplier WHERE supp_UniId = " & id)))
+
+            FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
+            FinanceProgram.Member(Screen, "c_supp_Name").Text = "Szállító Zrt."
+            Dim Item As DataRowView = CType(FinanceProgram.Member(Screen, "DetailView"), DataView)(0)
+            Item("suppdet_Comment") = "javítva"
+            Item.EndEdit()
+            FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+            Assert.Equal("Szállító Zrt.", CStr(P.Scalar("SELECT supp_Name FROM istSupplier WHERE supp_UniId = " & id)))
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplierDetail WHERE suppdet_Comment = N'javítva' AND suppdet_supp_UniId = " & id)))
+        End Sub
+
+    End Class
+
+End Namespace
