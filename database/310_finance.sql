@@ -2433,3 +2433,59 @@ GO
 -- The centre's letterhead logo on the payment reminder: an empty picture until one is given.
 UPDATE istCenter SET center_CompanyLogo = 0x WHERE center_CompanyLogo IS NULL
 GO
+
+-- Vouchers of a cancelled reservation (daldelorReservationStornoFinance): a copy of the voucher, whose
+-- items are made again with istTokenDetailSP_Insert, and the receipt of the new voucher's value in the
+-- chosen register. Each returns the new row's id.
+CREATE PROCEDURE dbo.istTokenSP_Duplicate
+(
+    @token_UniId int
+)
+AS
+INSERT INTO istToken (token_Name, token_cashrec_UniId, token_inv_UniId)
+SELECT token_Name, token_cashrec_UniId, token_inv_UniId FROM istToken WHERE token_UniId = @token_UniId
+SELECT SCOPE_IDENTITY()
+GO
+
+CREATE PROCEDURE dbo.istTokenDetailSP_Insert
+(
+    @tokendet_token_UniId int,
+    @tokendet_office_TechId int = NULL,
+    @tokendet_Number nvarchar(50) = NULL,
+    @tokendet_Price decimal(12,2) = NULL,
+    @tokendet_Sheet nvarchar(10) = NULL,
+    @tokendet_Validity datetime = NULL,
+    @tokendet_ReservationNumber nvarchar(50) = NULL,
+    @tokendet_PayDate datetime = NULL,
+    @tokendet_tokenstat_UniId int = NULL,
+    @tokendet_Comment nvarchar(500) = NULL,
+    @tokendet_Code nvarchar(50) = NULL
+)
+AS
+INSERT INTO istTokenDetail (tokendet_token_UniId, tokendet_office_TechId, tokendet_Number, tokendet_Price, tokendet_Sheet, tokendet_Validity, tokendet_ReservationNumber, tokendet_PayDate, tokendet_tokenstat_UniId, tokendet_Comment, tokendet_Code)
+VALUES (@tokendet_token_UniId, @tokendet_office_TechId, @tokendet_Number, ISNULL(@tokendet_Price, 0), CAST(NULLIF(@tokendet_Sheet, '') AS int), @tokendet_Validity, @tokendet_ReservationNumber, @tokendet_PayDate, NULLIF(@tokendet_tokenstat_UniId, 0), @tokendet_Comment, @tokendet_Code)
+SELECT SCOPE_IDENTITY()
+GO
+
+CREATE PROCEDURE dbo.istGenerateTokenReceiptSP
+(
+    @token_UniId int,
+    @CashIn_UniId int,
+    @OfficeTechID_Client int,
+    @User_View_TechId int,
+    @token_inv_UniId int = 0,
+    @token_Name nvarchar(200) = '',
+    @SumPrice decimal(12,2) = 0
+)
+AS
+DECLARE @Number nvarchar(10), @New int
+SELECT @Number = ISNULL(cashreg_Prefix, '') + CAST((SELECT COUNT(*) + 1 FROM istCashReceipt WHERE cashrec_cashreg_UniId = @CashIn_UniId) AS nvarchar(10))
+FROM istCashRegister WHERE cashreg_UniId = @CashIn_UniId
+INSERT INTO istCashReceipt (cashrec_SysActive, cashrec_cashreg_UniId, cashrec_office_TechId, cashrec_user_TechId, cashrec_res_TechId, cashrec_inv_UniId, cashrec_supp_UniId, cashrec_insinv_UniId, cashrec_tokentype_TechId, cashrec_Number, cashrec_Date, cashrec_Name, cashrec_curr_UniId, cashrec_PriceSum, cashrec_PricePayed, cashrec_PriceBase, cashrec_PriceSumHUF, cashrec_Item1, cashrec_Price1, cashrec_PriceHUF1, cashrec_Printed, cashrec_Storno, cashrec_Delivered)
+SELECT 1, @CashIn_UniId, @OfficeTechID_Client, @User_View_TechId, 0, ISNULL(NULLIF(@token_inv_UniId, 0), token_inv_UniId), 0, 0, 0, @Number, GETDATE(), @token_Name, 1, @SumPrice, @SumPrice, @SumPrice, @SumPrice,
+    'Utalvány: ' + ISNULL(@token_Name, ''), @SumPrice, @SumPrice, 0, 0, 0
+FROM istToken WHERE token_UniId = @token_UniId
+SET @New = SCOPE_IDENTITY()
+UPDATE istToken SET token_cashrec_UniId = @New WHERE token_UniId = @token_UniId
+SELECT @New
+GO
