@@ -197,6 +197,9 @@ Partial Public Class FlightTicketDS
             MyBase.Columns.Add(Me.columnft_GroupName)
             Me.columnft_PriceHUF = New Global.System.Data.DataColumn("ft_PriceHUF", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnft_PriceHUF)
+            ' The number and date of the invoice the ticket is on, shown on the ticket's page.
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("inv_Number", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("inv_MakeOutDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
             Me.columnft_client_TechId = New Global.System.Data.DataColumn("ft_client_TechId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnft_client_TechId)
             Me.columnft_PositionNumber = New Global.System.Data.DataColumn("ft_PositionNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)

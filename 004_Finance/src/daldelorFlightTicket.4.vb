@@ -52,7 +52,7 @@ Partial Public Class daldelorFlightTicket
 
     End Sub
 
-    Private Sub daldelorFlightTicket__InitializeDataForm()
+    Private Sub daldelorFlightTicket__InitializeDataForm() Handles MyBase._InitializeDataForm
 
         'change labels for child lists
         InitSearch(New String() {"ID", "Repjegy szám", "Utas név", "Kiállítás dátuma"}, _
@@ -140,7 +140,7 @@ Partial Public Class daldelorFlightTicket
 
     End Sub
 
-    Private Sub daldelorFlightTicket__PositionChanged()
+    Private Sub daldelorFlightTicket__PositionChanged() Handles MyBase._PositonChanged
         Dim taxDR As DataTable
         ' If no invoice row is found for the linked id, the invoice fields keep their previous
         ' values.
@@ -169,7 +169,7 @@ Partial Public Class daldelorFlightTicket
         UpdateOriginLabel()
     End Sub
 
-    Private Sub daldelorFlightTicket__FormStateChanged(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.FormStateChangedEventArg)
+    Private Sub daldelorFlightTicket__FormStateChanged(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.FormStateChangedEventArg) Handles MyBase._FormStateChanged
         ' Only the standalone form controls AllowNew, and it is on only while adding a record.
         If _CallForm Is Nothing Then
             If e.FormState = FormStates.AddNew Then
@@ -219,7 +219,7 @@ Partial Public Class daldelorFlightTicket
         SetAdditionalCommandButtons()
     End Sub
 
-    Private Sub daldelorFlightTicket__AddNew()
+    Private Sub daldelorFlightTicket__AddNew() Handles MyBase._AddNew
         inv_Number.Text = ""
         inv_MakeOutDate.Value = DBNull.Value
 
@@ -235,7 +235,7 @@ Partial Public Class daldelorFlightTicket
         c_ft_Number.Focus()
     End Sub
 
-    Private Sub daldelorFlightTicket__Modify()
+    Private Sub daldelorFlightTicket__Modify() Handles MyBase._Modify
         If ParentTableCM.Current("ft_user_TechId") = 0 Then
             ParentTableCM.Current("ft_user_TechId") = MdiParent.User_View.TechId
         End If
@@ -277,16 +277,16 @@ Partial Public Class daldelorFlightTicket
 
     End Sub
 
-    Private Sub daldelorFlightTicket__Delete(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.DeleteEventArg)
+    Private Sub daldelorFlightTicket__Delete(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.DeleteEventArg) Handles MyBase._Delete
         e.ConfirmMessage = GetMessage(343)
     End Sub
 
-    Private Sub daldelorFlightTicket__Deleted(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.DeleteEventArg)
+    Private Sub daldelorFlightTicket__Deleted(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.DeleteEventArg) Handles MyBase._Deleted
         ' Binding is resumed only while rows remain after the delete.
         If ParentTableCM.Count > 0 Then ParentTableCM.ResumeBinding()
     End Sub
 
-    Private Sub daldelorFlightTicket__Save(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg)
+    Private Sub daldelorFlightTicket__Save(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Save
         Dim type As String
 
         If ParentTableCM.Current("ft_Number") = "" Then
@@ -330,12 +330,12 @@ Partial Public Class daldelorFlightTicket
 
     End Sub
 
-    Private Sub daldelorFlightTicket__BeforeSearch()
+    Private Sub daldelorFlightTicket__BeforeSearch() Handles MyBase._BeforeSearch
         ' The grid is unbound while searching and bound again in the empty form state.
         FlightTicketGrid.DataSource = Nothing
     End Sub
 
-    Private Sub daldelorFlightTicket_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub daldelorFlightTicket_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ClearErrors(True, False, False)
     End Sub
 

@@ -70,7 +70,7 @@ Namespace Global.Finance.Tests
                     If f.GetType.Name = "ErrorForm" Then
                         CType(f.Controls.Find("OkButton", True)(0), Button).PerformClick()
                     Else
-                        f.DialogResult = DialogResult.Yes
+                        f.DialogResult = IIf(f.GetType.Name = "MessageBoxForm", DialogResult.Yes, DialogResult.OK)
                     End If
                     Exit For
                 End If
