@@ -2500,12 +2500,13 @@ CREATE PROCEDURE dbo.istFlightTicketSP_Duplicate
     @set nvarchar(2000) = ''
 )
 AS
-DECLARE @New int
+DECLARE @New int, @Sql nvarchar(4000)
 INSERT INTO istFlightTicket (ft_SysActive, ft_Type, ft_airlines_UniId, ft_inv_UniId, ft_user_TechId, ft_office_TechId, ft_MakeOutDate, ft_Number, ft_Price, ft_Discount, ft_DiscountPercent, ft_TAX, ft_TAXExtra, ft_PassangerName, ft_PassangerType, ft_Route, ft_destcountry_UniId, ft_Distance, ft_Comment, ft_ExtraPrice, ft_cashrecdet_TechId, ft_Segments, ft_ImportFile, ft_ImportDate, ft_curr_UniId, ft_qualara_UniId, ft_paymode_UniId, ft_NotInvoice, ft_ExchangeType, ft_RegistrationFee, ft_class_UniId, ft_DepartureDate, ft_RecordLocator, ft_TransactionNumber, ft_TourCode, ft_ElectronicTicket, ft_ConnectingNumber, ft_Discount2, ft_Discount2Percent, ft_ManualPricing, ft_GlobalFares, ft_STP, ft_ExchangeNumber, ft_bookinguser_TechId, ft_bookingoffice_TechId, ft_PriceExtra, ft_HandlingFee, ft_FreeText, ft_GroupName, ft_PriceHUF, ft_client_TechId, ft_PositionNumber, ft_MISRC, ft_SellPrice, ft_ComissionPercent, ft_curr_Name, ft_Class, ft_Regfee)
 SELECT ft_SysActive, ft_Type, ft_airlines_UniId, ft_inv_UniId, ft_user_TechId, ft_office_TechId, ft_MakeOutDate, ft_Number, ft_Price, ft_Discount, ft_DiscountPercent, ft_TAX, ft_TAXExtra, ft_PassangerName, ft_PassangerType, ft_Route, ft_destcountry_UniId, ft_Distance, ft_Comment, ft_ExtraPrice, ft_cashrecdet_TechId, ft_Segments, ft_ImportFile, ft_ImportDate, ft_curr_UniId, ft_qualara_UniId, ft_paymode_UniId, ft_NotInvoice, ft_ExchangeType, ft_RegistrationFee, ft_class_UniId, ft_DepartureDate, ft_RecordLocator, ft_TransactionNumber, ft_TourCode, ft_ElectronicTicket, ft_ConnectingNumber, ft_Discount2, ft_Discount2Percent, ft_ManualPricing, ft_GlobalFares, ft_STP, ft_ExchangeNumber, ft_bookinguser_TechId, ft_bookingoffice_TechId, ft_PriceExtra, ft_HandlingFee, ft_FreeText, ft_GroupName, ft_PriceHUF, ft_client_TechId, ft_PositionNumber, ft_MISRC, ft_SellPrice, ft_ComissionPercent, ft_curr_Name, ft_Class, ft_Regfee FROM istFlightTicket WHERE ft_UniId = @ft_UniId
 SET @New = SCOPE_IDENTITY()
 UPDATE istFlightTicket SET ft_SysActive = @ft_SysActive, ft_inv_UniId = @ft_inv_UniId WHERE ft_UniId = @New
+SET @Sql = 'UPDATE istFlightTicket SET ' + @set + ' WHERE ft_UniId = ' + CAST(@New AS nvarchar(20))
 IF @set <> ''
-    EXEC ('UPDATE istFlightTicket SET ' + @set + ' WHERE ft_UniId = ' + CAST(@New AS nvarchar(20)))
+    EXEC (@Sql)
 SELECT @New
 GO

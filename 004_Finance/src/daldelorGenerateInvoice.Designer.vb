@@ -137,6 +137,8 @@ Partial Class daldelorGenerateInvoice
         Me.ReservationGrid.RowHeadersVisible = False
         Me.ReservationGrid.Size = New System.Drawing.Size(760, 256)
         Me.ReservationGrid.TabIndex = 1
+        ' Named before it is added: two unnamed styles in one grid collide.
+        Me.DataGridTableStyle1.MappingName = "isvReservation"
         Me.ReservationGrid.TableStyles.AddRange(New System.Windows.Forms.DataGridTableStyle() {Me.DataGridTableStyle1, Me.DataGridTableStyle2})
         '
         'ReservationView

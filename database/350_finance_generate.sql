@@ -1,0 +1,44 @@
+-- 350_finance_generate.sql: what the automatic (advance) invoice generation lists (daldelorGenerateInvoice);
+-- after the reservation scripts, whose tables it reads.
+
+-- Reservations with their programme, currency and customer (the generation screen's first fill).
+CREATE VIEW dbo.isvReservation
+AS
+SELECT res_UniId, res_TechId, res_Number, res_DateFrom, res_DateTo, prog_Name, res_Price, curr_Name, res_PositionNumber,
+    client_Name = res_ClientName, user_TechId = res_user_TechId
+FROM istReservation
+LEFT OUTER JOIN istProgram ON prog_UniId = res_program_UniId
+LEFT OUTER JOIN istCurrency ON curr_UniId = res_curr_UniId
+WHERE res_SysActive = 1
+GO
+
+-- Reservations to invoice: active, not cancelled (status 6, 7), whose trip has ended, with no customer
+-- invoice that is not cancelled.
+CREATE PROCEDURE dbo.AutomaticInvoiceGenerateTest
+AS
+SELECT res_UniId, Generate = CAST(0 AS bit), res_Number, res_DateFrom, res_DateTo, prog_Name, res_Price, Szamlazando = res_Price, curr_Name,
+    res_PositionNumber, client_Name = res_ClientName, respass_Name = res_ClientName, user_TechId = res_user_TechId
+FROM istReservation
+LEFT OUTER JOIN istProgram ON prog_UniId = res_program_UniId
+LEFT OUTER JOIN istCurrency ON curr_UniId = res_curr_UniId
+WHERE res_SysActive = 1 AND ISNULL(res_resstat_UniId, 0) NOT IN (6, 7) AND res_DateTo < GETDATE()
+  AND (SELECT COUNT(*) FROM istInvoice WHERE inv_res_TechId = res_TechId AND inv_invtype_UniId = 1 AND ISNULL(inv_inv_UniId_Storno, 0) = 0) = 0
+ORDER BY res_Number
+GO
+
+-- Reservations to give an advance invoice: active, not cancelled, paid by receipts that are not cancelled,
+-- with no advance invoice yet; inv_PaymentDate is the last payment's date.
+CREATE PROCEDURE dbo.AutomaticAdvanceGenerateTest
+AS
+SELECT res_UniId, Generate = CAST(0 AS bit), res_Number, res_DateFrom, res_DateTo, prog_Name, res_Price,
+    Szamlazando = (SELECT SUM(cashrec_PriceBase) FROM istCashReceipt WHERE cashrec_res_TechId = res_TechId AND cashrec_Storno = 0 AND cashrec_SysActive = 1),
+    curr_Name, res_PositionNumber, client_Name = res_ClientName, respass_Name = res_ClientName, user_TechId = res_user_TechId,
+    inv_PaymentDate = (SELECT MAX(cashrec_Date) FROM istCashReceipt WHERE cashrec_res_TechId = res_TechId AND cashrec_Storno = 0 AND cashrec_SysActive = 1)
+FROM istReservation
+LEFT OUTER JOIN istProgram ON prog_UniId = res_program_UniId
+LEFT OUTER JOIN istCurrency ON curr_UniId = res_curr_UniId
+WHERE res_SysActive = 1 AND ISNULL(res_resstat_UniId, 0) NOT IN (6, 7)
+  AND (SELECT COUNT(*) FROM istCashReceipt WHERE cashrec_res_TechId = res_TechId AND cashrec_Storno = 0 AND cashrec_SysActive = 1) > 0
+  AND (SELECT COUNT(*) FROM istInvoice WHERE inv_res_TechId = res_TechId AND inv_invtype_UniId = 2 AND ISNULL(inv_inv_UniId_Storno, 0) = 0) = 0
+ORDER BY res_Number
+GO
