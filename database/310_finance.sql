@@ -589,7 +589,7 @@ CREATE PROCEDURE dbo.istPassengerSP_Select
     @CurrentPage int = NULL
 )
 AS
-SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, client_Name
+SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, istPassenger.pass_client_TechId_Transfered, client_Name
 FROM istPassenger
 LEFT OUTER JOIN istClient ON client_TechId = pass_Client_TechId AND client_SysActive = 1
 WHERE istPassenger.pass_SysActive = 1
@@ -635,7 +635,7 @@ VALUES (@pass_TechId, ISNULL(@pass_SysActive, 1), @pass_Office_TechId, @pass_Use
 DECLARE @NewId int
 SET @NewId = SCOPE_IDENTITY()
 UPDATE istPassenger SET pass_TechId = pass_UniId WHERE pass_UniId = @NewId AND ISNULL(pass_TechId, 0) = 0;
-SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, client_Name
+SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, istPassenger.pass_client_TechId_Transfered, client_Name
 FROM istPassenger
 LEFT OUTER JOIN istClient ON client_TechId = pass_Client_TechId AND client_SysActive = 1
 WHERE (istPassenger.pass_UniId = @NewId)
@@ -709,7 +709,7 @@ SET pass_TechId = @pass_TechId,
     pass_prefix_UniId = @pass_prefix_UniId,
     pass_client_TechId_Transfered = @pass_client_TechId_Transfered
 WHERE (pass_UniId = @Original_pass_UniId);
-SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, client_Name
+SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, istPassenger.pass_client_TechId_Transfered, client_Name
 FROM istPassenger
 LEFT OUTER JOIN istClient ON client_TechId = pass_Client_TechId AND client_SysActive = 1
 WHERE (istPassenger.pass_UniId = @Original_pass_UniId)
@@ -2509,4 +2509,20 @@ SET @Sql = 'UPDATE istFlightTicket SET ' + @set + ' WHERE ft_UniId = ' + CAST(@N
 IF @set <> ''
     EXEC (@Sql)
 SELECT @New
+GO
+
+-- A passenger moved into the customers (the passenger screen's save): a customer with the passenger's
+-- name, office and user, and the passenger keeps its key.
+CREATE PROCEDURE dbo.istTransferPassangerToClient
+(
+    @TechId int
+)
+AS
+DECLARE @New int
+INSERT INTO istClient (client_SysActive, client_office_TechId, client_user_TechId, client_Name, client_CompressedName, client_Date, client_Active, client_Client, client_Supplier)
+SELECT 1, pass_Office_TechId, pass_User_TechId, pass_Name, pass_CompressedName, GETDATE(), 1, 1, 0
+FROM istPassenger WHERE pass_TechId = @TechId AND pass_SysActive = 1
+SET @New = SCOPE_IDENTITY()
+UPDATE istClient SET client_TechId = client_UniId WHERE client_UniId = @New
+UPDATE istPassenger SET pass_client_TechId_Transfered = @New WHERE pass_TechId = @TechId AND pass_SysActive = 1
 GO

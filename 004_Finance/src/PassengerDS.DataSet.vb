@@ -554,8 +554,13 @@ Partial Public Class PassengerDS
             MyBase.Columns.Add(Me.columnpass_Comment)
             Me.columnpass_DateOfBirth = New Global.System.Data.DataColumn("pass_DateOfBirth", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnpass_DateOfBirth)
-            Me.columnpass_Etiquette = New Global.System.Data.DataColumn("pass_Etiquette", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnpass_Etiquette = New Global.System.Data.DataColumn("pass_Etiquette", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnpass_Etiquette.DefaultValue = False
             MyBase.Columns.Add(Me.columnpass_Etiquette)
+            ' The customer the passenger was moved into (0 while not moved).
+            Dim Transfered As New Global.System.Data.DataColumn("pass_client_TechId_Transfered", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Transfered.DefaultValue = 0
+            MyBase.Columns.Add(Transfered)
             Me.columnpass_Date = New Global.System.Data.DataColumn("pass_Date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnpass_Date)
             Me.columnpass_Sex = New Global.System.Data.DataColumn("pass_Sex", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -590,6 +595,10 @@ Partial Public Class PassengerDS
             Me.columnpass_UniId.AutoIncrementStep = -1
             Me.columnpass_UniId.AllowDBNull = false
             Me.columnpass_UniId.Unique = true
+            ' A new passenger is active (the screen lists the active ones) and has no flags set.
+            Me.columnpass_SysActive.DefaultValue = True
+            Me.columnpass_Child.DefaultValue = False
+            Me.columnpass_Banned.DefaultValue = False
         End Sub
 
         Public Function NewistPassengerRow() As istPassengerRow
