@@ -760,6 +760,12 @@ Public Class DataForm
         MyBase.OnClosing(e)
     End Sub
 
+    ''' <summary>With no record there is nothing to check: closing the screen (which validates its fields first) runs no field handlers.</summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        If Not IsNothing(ParentTableCM) AndAlso ParentTableCM.Count = 0 Then Return True
+        Return MyBase.ValidateChildren()
+    End Function
+
     ''' <summary>The main window forgets this form and the calling form comes back.</summary>
     Protected Overrides Sub OnClosed(ByVal e As System.EventArgs)
         MyBase.OnClosed(e)

@@ -28,6 +28,17 @@ Namespace Global.Finance.Tests
             Assert.True(CBool(P.Scalar("SELECT cashrec_Storno FROM istCashReceipt WHERE cashrec_UniId = " & id)))
         End Sub
 
+        <Fact>
+        Public Sub ScreenWithAnEmptyListIsClosed()
+            Dim Screen As Finance.daldelorCashReceipt = P.Open(New Finance.daldelorCashReceipt(1))
+            Assert.Equal(0, Screen.ParentTableCM.Count)
+            FinanceProgram.Member(Screen, "c_cashrec_TransNumber").Focus()
+            Application.DoEvents()
+            Screen.Close()
+            Application.DoEvents()
+            Assert.True(Screen.IsDisposed OrElse Not Screen.Visible)
+        End Sub
+
     End Class
 
 End Namespace
