@@ -1861,18 +1861,20 @@ CREATE TABLE dbo.istSupplierDetail (
 GO
 
 -- Customer invoices of one kind (inv_invtype_UniId; inland ones in HUF, foreign ones in other currencies),
--- or one invoice by its id.
+-- one invoice by its id, or those whose name holds the searched text (the screen's search field).
 CREATE PROCEDURE dbo.istInvoiceSP_Select
 (
     @inv_invtype_UniId int = NULL,
     @Interior bit = NULL,
-    @inv_UniId int = NULL
+    @inv_UniId int = NULL,
+    @inv_Name nvarchar(200) = NULL
 )
 AS
 SELECT istInvoice.*
 FROM istInvoice
 WHERE (ISNULL(@inv_UniId, 0) > 0 AND inv_UniId = @inv_UniId)
-   OR (ISNULL(@inv_UniId, 0) = 0 AND inv_invtype_UniId = @inv_invtype_UniId
+   OR (@inv_Name IS NOT NULL AND inv_Name LIKE '%' + @inv_Name + '%')
+   OR (ISNULL(@inv_UniId, 0) = 0 AND @inv_Name IS NULL AND inv_invtype_UniId = @inv_invtype_UniId
        AND ((ISNULL(@Interior, 1) = 1 AND inv_curr_UniId = 1) OR (ISNULL(@Interior, 1) = 0 AND inv_curr_UniId <> 1)))
 ORDER BY inv_Number DESC
 GO

@@ -115,6 +115,7 @@ Public Class daldelorInvoice
         '
         Me.HeaderPanel.Dock = System.Windows.Forms.DockStyle.Top
         Me.HeaderPanel.Name = "HeaderPanel"
+        Me.HeaderPanel.Tag = "CONTAINER"
         Me.HeaderPanel.Size = New System.Drawing.Size(760, 160)
         AddLabel("Sorszám", 8, 8)
         Place(Me.c_inv_Number, "c_inv_Number", 100, 8, 140, "CONTROL")
@@ -243,7 +244,7 @@ Public Class daldelorInvoice
     End Sub
 
     Private Sub daldelorInvoice__InitializeDataForm() Handles MyBase._InitializeDataForm
-        SetNaviButtons(True, True, True, True, False, True, "Sztornó")
+        SetNaviButtons(True, True, True, True, True, True, "Sztornó")
         AddAssistantView("SELECT client_UniId, client_TechId, client_Name, client_TAXNumber FROM istClient WHERE client_SysActive = 1 AND client_Client = 1 ORDER BY client_Name", InvoiceDS1.istClient, "--- Üres ---", 2)
         AddAssistantView("SELECT curr_UniId, curr_Name FROM istCurrency WHERE curr_SysActive = 1 ORDER BY curr_UniId", InvoiceDS1.istCurrency, "", -1)
         AddAssistantView("SELECT paymode_UniId, paymode_NameHun FROM istPaymentMode WHERE paymode_SysActive = 1 ORDER BY paymode_NameHun", InvoiceDS1.istPaymentMode, "", -1)

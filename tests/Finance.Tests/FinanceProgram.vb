@@ -98,7 +98,8 @@ Namespace Global.Finance.Tests
 
         Public Shared Sub Press(ByVal Screen As CaltaVik.DataForm, ByVal Button As NavigatorButtons)
             If Button = NavigatorButtons.SaveBTN Then Screen.ValidateChildren(ValidationConstraints.None)
-            Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, Button))
+            Dim Type As NavigatorEventTypes = IIf(Button = NavigatorButtons.SearchBTN Or Button = NavigatorButtons.SeekBTN, NavigatorEventTypes.Search, NavigatorEventTypes.Edit)
+            Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(Type, Button))
             Application.DoEvents()
         End Sub
 

@@ -78,6 +78,18 @@ Namespace Global.Finance.Tests
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoiceDetail WHERE invdet_GrossPrice < 0 AND invdet_inv_UniId = " & CInt(Storno))))
         End Sub
 
+        <Fact>
+        Public Sub InvoiceIsFoundByItsName()
+            Dim Screen As Finance.daldelorInvoice = NewInvoice(CaltaVik.Enums.InvoiceType.InlandCustomer)
+            Dim id As Integer = CInt(Screen.ParentTableCM.Current("inv_UniId"))
+            FinanceProgram.Press(Screen, NavigatorButtons.SearchBTN)
+            FinanceProgram.Member(Screen, "c_inv_Name").Text = "Kovács"
+            FinanceProgram.Press(Screen, NavigatorButtons.SeekBTN)
+
+            Assert.Equal(1, Screen.SearchResult.Rows.Count)
+            Assert.Equal(id, CInt(Screen.ParentTableCM.Current("inv_UniId")))
+        End Sub
+
     End Class
 
 End Namespace
