@@ -16,7 +16,7 @@ GO
 -- invoice that is not cancelled.
 CREATE PROCEDURE dbo.AutomaticInvoiceGenerateTest
 AS
-SELECT res_UniId, Generate = CAST(0 AS bit), res_Number, res_DateFrom, res_DateTo, prog_Name, res_Price, Szamlazando = res_Price, curr_Name,
+SELECT res_UniId, res_TechId, Generate = CAST(0 AS bit), res_Number, res_DateFrom, res_DateTo, prog_Name, res_Price, Szamlazando = res_Price, curr_Name,
     res_PositionNumber, client_Name = res_ClientName, respass_Name = res_ClientName, user_TechId = res_user_TechId
 FROM istReservation
 LEFT OUTER JOIN istProgram ON prog_UniId = res_program_UniId
@@ -30,7 +30,7 @@ GO
 -- with no advance invoice yet; inv_PaymentDate is the last payment's date.
 CREATE PROCEDURE dbo.AutomaticAdvanceGenerateTest
 AS
-SELECT res_UniId, Generate = CAST(0 AS bit), res_Number, res_DateFrom, res_DateTo, prog_Name, res_Price,
+SELECT res_UniId, res_TechId, Generate = CAST(0 AS bit), res_Number, res_DateFrom, res_DateTo, prog_Name, res_Price,
     Szamlazando = (SELECT SUM(cashrec_PriceBase) FROM istCashReceipt WHERE cashrec_res_TechId = res_TechId AND cashrec_Storno = 0 AND cashrec_SysActive = 1),
     curr_Name, res_PositionNumber, client_Name = res_ClientName, respass_Name = res_ClientName, user_TechId = res_user_TechId,
     inv_PaymentDate = (SELECT MAX(cashrec_Date) FROM istCashReceipt WHERE cashrec_res_TechId = res_TechId AND cashrec_Storno = 0 AND cashrec_SysActive = 1)

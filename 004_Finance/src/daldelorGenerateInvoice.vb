@@ -54,6 +54,8 @@ Public Class daldelorGenerateInvoice
                 ReservationGrid.TableStyles(1).MappingName = "isvReservation"
                 Label1.Text = "Fizetés dátuma:"
         End Select
+        ' The list shows what the kind's query finds.
+        Reload_ParentTable()
         ProgressBar1.Visible = False
 
         'Dátumok beállítása

@@ -17,6 +17,8 @@ Namespace Global.Finance.Tests
 
         ''' <summary>The error reports and messages that the program showed, each answered as the user would go on.</summary>
         Public ReadOnly Shown As New List(Of String)
+        ''' <summary>The answers to the next message boxes, in order (else Yes).</summary>
+        Public ReadOnly Replies As New Queue(Of DialogResult)
         Private ReadOnly Watch As New Timer
 
         Public Sub New()
@@ -70,7 +72,11 @@ Namespace Global.Finance.Tests
                     If f.GetType.Name = "ErrorForm" Then
                         CType(f.Controls.Find("OkButton", True)(0), Button).PerformClick()
                     Else
-                        f.DialogResult = IIf(f.GetType.Name = "MessageBoxForm", DialogResult.Yes, DialogResult.OK)
+                        If f.GetType.Name = "MessageBoxForm" AndAlso Replies.Count > 0 Then
+                            f.DialogResult = Replies.Dequeue()
+                        Else
+                            f.DialogResult = IIf(f.GetType.Name = "MessageBoxForm", DialogResult.Yes, DialogResult.OK)
+                        End If
                     End If
                     Exit For
                 End If
