@@ -371,17 +371,24 @@ GO
 
 -- Partners (daldelorClient): the screen adds its partner kind to the filter (@FilterSQL, AND ...).
 
+-- Partners of a kind (@ClientType 1 customers, 2 suppliers) with the screen's filter; the search fields
+-- (name, code, PCC) narrow them.
 CREATE PROCEDURE dbo.istClientSP_Select
 (
     @MaxRowsInPage int = NULL,
     @CurrentPage int = NULL,
     @ClientType int = NULL,
-    @FilterSQL nvarchar(300) = NULL
+    @FilterSQL nvarchar(300) = NULL,
+    @client_Name nvarchar(100) = NULL,
+    @Client_code nvarchar(10) = NULL,
+    @client_PCC nvarchar(10) = NULL
 )
 AS
 DECLARE @sql nvarchar(4000)
-SET @sql = N'SELECT istClient.* FROM istClient WHERE istClient.client_SysActive = 1 '  + CASE @ClientType WHEN 1 THEN N' AND client_Client = 1 ' WHEN 2 THEN N' AND client_Supplier = 1 ' ELSE N'' END + ISNULL(@FilterSQL, N'') + N' ORDER BY client_Name'
-EXEC sp_executesql @sql
+SET @sql = N'SELECT istClient.* FROM istClient WHERE istClient.client_SysActive = 1 '  + CASE @ClientType WHEN 1 THEN N' AND client_Client = 1 ' WHEN 2 THEN N' AND client_Supplier = 1 ' ELSE N'' END + ISNULL(@FilterSQL, N'')
+    + N' AND (@Name IS NULL OR client_Name LIKE ''%'' + @Name + ''%'') AND (@Code IS NULL OR client_Code LIKE @Code + ''%'') AND (@PCC IS NULL OR client_PCC = @PCC)'
+    + N' ORDER BY client_Name'
+EXEC sp_executesql @sql, N'@Name nvarchar(100), @Code nvarchar(10), @PCC nvarchar(10)', @client_Name, @Client_code, @client_PCC
 GO
 
 CREATE PROCEDURE dbo.istClientSP_Insert

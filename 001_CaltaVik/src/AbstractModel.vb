@@ -249,6 +249,8 @@ Public MustInherit Class AbstractModel
         MoveBeforeFirst()
         'Update miatt
         If Me.GenerateSqlCommands Then
+            ' The builder reads the select's schema on the connection, inside its open transaction if any.
+            Me.DataAdapter.SelectCommand.Transaction = Transaction
             Dim cb As SqlCommandBuilder = New SqlCommandBuilder(Me.DataAdapter)
             Me.DataAdapter.InsertCommand = cb.GetInsertCommand()
             Me.DataAdapter.UpdateCommand = cb.GetUpdateCommand()

@@ -56,6 +56,8 @@ Public Class daldelorBSPGenerator
                     btGenerate.Enabled = True
                 Case "GetSupplierTable"
                     Me.Cursor = Cursors.Default
+                    ' The supplier invoices that the model makes go into the screen's table.
+                    result = SupplierDS.istSupplier
                 Case "Error"
                     ' Set before Close so Closing skips the cancel prompt.
                     isError = True
