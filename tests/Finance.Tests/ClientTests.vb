@@ -31,6 +31,23 @@ Namespace Global.Finance.Tests
             Next
         End Sub
 
+        <Fact>
+        Public Sub PartnerIsFoundByName()
+            Dim Screen As Finance.daldelorClient = P.Open(New Finance.daldelorClient(CaltaVik.Enums.ClientType.Partner))
+            For Each Name As String In New String() {"Kovács Kft.", "Nagy Bt."}
+                FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+                FinanceProgram.Member(Screen, "c_client_Name").Text = Name
+                FinanceProgram.Member(Screen, "client_Client").Checked = True
+                FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+            Next
+            FinanceProgram.Press(Screen, NavigatorButtons.SearchBTN)
+            FinanceProgram.Member(Screen, "c_client_Name").Text = "Kovács"
+            FinanceProgram.Press(Screen, NavigatorButtons.SeekBTN)
+
+            Assert.Equal(1, Screen.SearchResult.Rows.Count)
+            Assert.Equal("Kovács Kft.", CStr(Screen.ParentTableCM.Current("client_Name")))
+        End Sub
+
     End Class
 
 End Namespace
