@@ -593,13 +593,21 @@ GO
 CREATE PROCEDURE dbo.istPassengerSP_Select
 (
     @MaxRowsInPage int = NULL,
-    @CurrentPage int = NULL
+    @CurrentPage int = NULL,
+    @pass_Name nvarchar(100) = NULL,
+    @pass_MembershipCard nvarchar(50) = NULL,
+    @pass_CertNumber nvarchar(50) = NULL,
+    @pass_MotherName nvarchar(100) = NULL,
+    @pass_DateOfBirth datetime = NULL
 )
 AS
 SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, istPassenger.pass_client_TechId_Transfered, client_Name
 FROM istPassenger
 LEFT OUTER JOIN istClient ON client_TechId = pass_Client_TechId AND client_SysActive = 1
 WHERE istPassenger.pass_SysActive = 1
+  AND (@pass_Name IS NULL OR pass_Name LIKE '%' + @pass_Name + '%') AND (@pass_MembershipCard IS NULL OR pass_MembershipCard = @pass_MembershipCard)
+  AND (@pass_CertNumber IS NULL OR pass_CertNumber = @pass_CertNumber) AND (@pass_MotherName IS NULL OR pass_MotherName LIKE '%' + @pass_MotherName + '%')
+  AND (@pass_DateOfBirth IS NULL OR pass_DateOfBirth = @pass_DateOfBirth)
 ORDER BY pass_Name
 GO
 
@@ -1069,12 +1077,20 @@ CREATE PROCEDURE dbo.istCashReceiptSP_Select
     @CurrentPage int = NULL,
     @CashRegister_UniId int = NULL,
     @office_TechId int = NULL,
-    @FinanceYear int = NULL
+    @FinanceYear int = NULL,
+    @cashrec_Number nvarchar(10) = NULL,
+    @cashrec_Name nvarchar(50) = NULL,
+    @cashrec_TransNumber nvarchar(20) = NULL,
+    @cashrec_BankAccountNumber nvarchar(20) = NULL,
+    @cashrec_PriceSum decimal(12,2) = NULL
 )
 AS
 SELECT istCashReceipt.*
 FROM istCashReceipt
-WHERE istCashReceipt.cashrec_SysActive = 1 AND istCashReceipt.cashrec_cashreg_UniId = @CashRegister_UniId AND (ISNULL(@FinanceYear, 0) = 0 OR YEAR(istCashReceipt.cashrec_Date) = @FinanceYear)
+WHERE istCashReceipt.cashrec_SysActive = 1 AND (@CashRegister_UniId IS NULL OR istCashReceipt.cashrec_cashreg_UniId = @CashRegister_UniId)
+  AND (@cashrec_Number IS NULL OR cashrec_Number = @cashrec_Number) AND (@cashrec_Name IS NULL OR cashrec_Name LIKE '%' + @cashrec_Name + '%')
+  AND (@cashrec_TransNumber IS NULL OR cashrec_TransNumber = @cashrec_TransNumber) AND (@cashrec_BankAccountNumber IS NULL OR cashrec_BankAccountNumber = @cashrec_BankAccountNumber)
+  AND (@cashrec_PriceSum IS NULL OR cashrec_PriceSum = @cashrec_PriceSum) AND (ISNULL(@FinanceYear, 0) = 0 OR YEAR(istCashReceipt.cashrec_Date) = @FinanceYear)
 ORDER BY cashrec_Number
 GO
 
