@@ -2551,3 +2551,61 @@ SET @New = SCOPE_IDENTITY()
 UPDATE istClient SET client_TechId = client_UniId WHERE client_UniId = @New
 UPDATE istPassenger SET pass_client_TechId_Transfered = @New WHERE pass_TechId = @TechId AND pass_SysActive = 1
 GO
+
+-- The storno or copy of a receipt (the reservation's cancellation, the flight ticket's refund): a new receipt
+-- in the same register with the next number and today's date, its amounts negated when @negative, and the
+-- changes of @set (column=value pairs) applied. Returns the new receipt's id.
+CREATE PROCEDURE dbo.istCashReceiptSP_Duplicate
+(
+    @cashrec_UniId int,
+    @negative bit = 0,
+    @set nvarchar(2000) = ''
+)
+AS
+DECLARE @New int, @Number nvarchar(10), @Sql nvarchar(4000)
+SELECT @Number = ISNULL(cashreg_Prefix, '') + CAST((SELECT COUNT(*) + 1 FROM istCashReceipt WHERE cashrec_cashreg_UniId = cashreg_UniId) AS nvarchar(10))
+FROM istCashRegister, istCashReceipt WHERE cashreg_UniId = cashrec_cashreg_UniId AND cashrec_UniId = @cashrec_UniId
+INSERT INTO istCashReceipt (cashrec_SysActive, cashrec_cashreg_UniId, cashrec_office_TechId, cashrec_user_TechId, cashrec_res_TechId, cashrec_inv_TechId, cashrec_supp_TechId, cashrec_insinv_TechId, cashrec_tokentype_TechId, cashrec_Number, cashrec_Date, cashrec_Name, cashrec_curr_UniId, cashrec_PriceSum, cashrec_CurrencyRate, cashrec_PriceSumHUF, cashrec_Item1, cashrec_Item2, cashrec_Item3, cashrec_Price1, cashrec_Price2, cashrec_Price3, cashrec_PriceHUF1, cashrec_PriceHUF2, cashrec_PriceHUF3, cashrec_pretence_UniId, cashrec_Printed, cashrec_Storno, cashrec_TransNumber, cashrec_BankAccountNumber, cashrec_TokenNumber, cashrec_TokenMemberNumber, cashrec_Delivered, cashrec_DeliveredDate, cashrec_PositionNumber, cashrec_TokenCardNumber, cashrec_TokenLicenseNumber, cashrec_BankReceiptNumber, cashrec_BankReceiptDate, cashrec_Comment, cashrec_inv_UniId, cashrec_supp_UniId, cashrec_insinv_UniId, cashrec_PricePayed, cashrec_PriceBase)
+SELECT cashrec_SysActive, cashrec_cashreg_UniId, cashrec_office_TechId, cashrec_user_TechId, cashrec_res_TechId, cashrec_inv_TechId, cashrec_supp_TechId, cashrec_insinv_TechId, cashrec_tokentype_TechId, @Number, GETDATE(), cashrec_Name, cashrec_curr_UniId, CASE WHEN @negative = 1 THEN -cashrec_PriceSum ELSE cashrec_PriceSum END, cashrec_CurrencyRate, CASE WHEN @negative = 1 THEN -cashrec_PriceSumHUF ELSE cashrec_PriceSumHUF END, cashrec_Item1, cashrec_Item2, cashrec_Item3, CASE WHEN @negative = 1 THEN -cashrec_Price1 ELSE cashrec_Price1 END, CASE WHEN @negative = 1 THEN -cashrec_Price2 ELSE cashrec_Price2 END, CASE WHEN @negative = 1 THEN -cashrec_Price3 ELSE cashrec_Price3 END, CASE WHEN @negative = 1 THEN -cashrec_PriceHUF1 ELSE cashrec_PriceHUF1 END, CASE WHEN @negative = 1 THEN -cashrec_PriceHUF2 ELSE cashrec_PriceHUF2 END, CASE WHEN @negative = 1 THEN -cashrec_PriceHUF3 ELSE cashrec_PriceHUF3 END, cashrec_pretence_UniId, 0, 0, cashrec_TransNumber, cashrec_BankAccountNumber, cashrec_TokenNumber, cashrec_TokenMemberNumber, 0, NULL, cashrec_PositionNumber, cashrec_TokenCardNumber, cashrec_TokenLicenseNumber, cashrec_BankReceiptNumber, cashrec_BankReceiptDate, cashrec_Comment, cashrec_inv_UniId, cashrec_supp_UniId, cashrec_insinv_UniId, CASE WHEN @negative = 1 THEN -cashrec_PricePayed ELSE cashrec_PricePayed END, CASE WHEN @negative = 1 THEN -cashrec_PriceBase ELSE cashrec_PriceBase END FROM istCashReceipt WHERE cashrec_UniId = @cashrec_UniId
+SET @New = SCOPE_IDENTITY()
+SET @Sql = 'UPDATE istCashReceipt SET ' + @set + ' WHERE cashrec_UniId = ' + CAST(@New AS nvarchar(20))
+IF @set <> ''
+    EXEC (@Sql)
+SELECT @New
+GO
+
+-- A flight ticket taken off its invoice (the ticket's void or refund): a correction invoice of the same
+-- kind with the ticket's items negated; the new ticket of a refund points at it. Returns its id.
+CREATE PROCEDURE dbo.istInvoiceFlightTicketSP_Delete
+(
+    @inv_UniId int,
+    @ft_UniId int,
+    @ft_UniId_New int = 0,
+    @Price decimal(12,2) = NULL,
+    @TAX decimal(12,2) = NULL,
+    @RegFee decimal(12,2) = NULL,
+    @HandlingFee decimal(12,2) = NULL,
+    @Discount decimal(12,2) = NULL
+)
+AS
+DECLARE @New int, @Prefix nvarchar(2)
+SELECT @Prefix = LEFT(inv_Number, 2) FROM istInvoice WHERE inv_UniId = @inv_UniId
+INSERT INTO istInvoice (inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId, inv_office_UniId, inv_center_UniId, inv_user_UniId, inv_client_UniId,
+    inv_res_TechId, inv_inv_UniId_Storno, inv_inv_UniId_Correction, inv_country_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address,
+    inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CommentFooter, inv_Generated)
+SELECT inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId, inv_office_UniId, inv_center_UniId, inv_user_UniId, inv_client_UniId,
+    inv_res_TechId, 0, @inv_UniId, inv_country_UniId,
+    @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
+    inv_Name, inv_PostCode, inv_City, inv_Address, dbo.GetDateOnly(GETDATE()), dbo.GetDateOnly(GETDATE()), dbo.GetDateOnly(GETDATE()),
+    -(SELECT ISNULL(SUM(invdet_GrossPrice), 0) FROM istInvoiceDetail WHERE invdet_inv_UniId = @inv_UniId AND invdet_ft_UniId = @ft_UniId), 0,
+    'Helyesbített számla: ' + inv_Number, 1
+FROM istInvoice WHERE inv_UniId = @inv_UniId
+SET @New = SCOPE_IDENTITY()
+INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice, invdet_ft_UniId)
+SELECT @New, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, -invdet_Amount, -invdet_NetPrice, -invdet_GrossPrice, invdet_ft_UniId
+FROM istInvoiceDetail WHERE invdet_inv_UniId = @inv_UniId AND invdet_ft_UniId = @ft_UniId
+UPDATE istInvoice SET inv_inv_UniId_Correction = @New WHERE inv_UniId = @inv_UniId
+IF ISNULL(@ft_UniId_New, 0) <> 0 AND @ft_UniId_New <> @ft_UniId
+    UPDATE istFlightTicket SET ft_inv_UniId = @New WHERE ft_UniId = @ft_UniId_New
+SELECT @New
+GO
