@@ -1,5 +1,5 @@
--- 350_finance_generate.sql: what the automatic (advance) invoice generation lists (daldelorGenerateInvoice);
--- after the reservation scripts, whose tables it reads.
+-- 350_finance_generate.sql: what the automatic (advance) invoice generation lists (daldelorGenerateInvoice) and the
+-- kinds of supplier invoices; after the reservation scripts, whose tables it reads.
 
 -- Reservations with their programme, currency and customer (the generation screen's first fill).
 CREATE VIEW dbo.isvReservation
@@ -41,4 +41,9 @@ WHERE res_SysActive = 1 AND ISNULL(res_resstat_UniId, 0) NOT IN (6, 7)
   AND (SELECT COUNT(*) FROM istCashReceipt WHERE cashrec_res_TechId = res_TechId AND cashrec_Storno = 0 AND cashrec_SysActive = 1) > 0
   AND (SELECT COUNT(*) FROM istInvoice WHERE inv_res_TechId = res_TechId AND inv_invtype_UniId = 2 AND ISNULL(inv_inv_UniId_Storno, 0) = 0) = 0
 ORDER BY res_Number
+GO
+
+-- The kinds of supplier invoices the supplier screen makes: 1 supplier invoice, 2 financial settlement.
+IF (SELECT COUNT(*) FROM istSupplierType WHERE supptype_UniId = 2) = 0
+INSERT INTO istSupplierType (supptype_Name) VALUES (N'Pénzügyi elszámolás')
 GO

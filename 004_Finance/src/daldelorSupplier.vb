@@ -28,6 +28,7 @@ Public Class daldelorSupplier
     Friend WithEvents supp_paymode_UniId As System.Windows.Forms.ComboBox
     Friend WithEvents c_supp_CommentHeader As System.Windows.Forms.TextBox
     Public WithEvents n_supp_Price As System.Windows.Forms.TextBox
+    Friend WithEvents PayOutBTN As System.Windows.Forms.Button
     Friend WithEvents SupplierDS1 As Finance.SupplierDS
     Friend WithEvents ClientTable As System.Data.DataTable
     Friend WithEvents CurrencyTable As System.Data.DataTable
@@ -174,6 +175,12 @@ Public Class daldelorSupplier
         Place(Me.supp_paymode_UniId, "supp_paymode_UniId", 472, 112, 180, "INPUT", "SelectedValue", "supp_paymode_UniId")
         AddLabel("Végösszeg", 380, 138)
         Place(Me.n_supp_Price, "n_supp_Price", 472, 136, 120, "INPUT", "Text", "supp_Price")
+        Me.PayOutBTN = New System.Windows.Forms.Button
+        Me.PayOutBTN.Name = "PayOutBTN"
+        Me.PayOutBTN.Text = "Kifizetés"
+        Me.PayOutBTN.Location = New System.Drawing.Point(600, 134)
+        Me.PayOutBTN.Size = New System.Drawing.Size(100, 24)
+        HeaderPanel.Controls.Add(Me.PayOutBTN)
         Me.n_supp_Price.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         For Each d As C1.Win.C1Input.C1DateEdit In New C1.Win.C1Input.C1DateEdit() {Me.d_supp_MakeOutDate, Me.d_supp_FulFilmentDate, Me.d_supp_DeadlineDate}
             d.FormatType = C1.Win.C1Input.FormatTypeEnum.ShortDate
@@ -251,6 +258,8 @@ Public Class daldelorSupplier
         ParentTableCM.Current("supp_FulFilmentDate") = Today
         ParentTableCM.Current("supp_DeadlineDate") = Today.AddDays(8)
         ParentTableCM.Current("supp_curr_UniId") = 1
+        ' Its kind (istSupplierType): 1 supplier invoice, 2 financial settlement.
+        ParentTableCM.Current("supp_supptype_UniId") = CInt(_SupplierType) \ 2 + 1
         ParentTableCM.Current("supp_paymode_UniId") = 1
         ParentTableCM.Current("supp_office_UniId") = CType(MdiParent, Object).OfficeTechID_Client
         ParentTableCM.Current("supp_user_UniId") = CType(MdiParent, Object).User_View.UniId
@@ -276,6 +285,13 @@ Public Class daldelorSupplier
         If Not IsNothing(supp_client_UniId.SelectedValue) AndAlso CInt(supp_client_UniId.SelectedValue) > 0 Then
             c_supp_Name.Text = supp_client_UniId.Text
         End If
+    End Sub
+
+    ''' <summary>The payment of the saved supplier invoice by a cash receipt (FinanceTool2Supplier).</summary>
+    Private Sub PayOutBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PayOutBTN.Click
+        If ParentTableCM Is Nothing OrElse ParentTableCM.Count = 0 OrElse CInt(ParentTableCM.Current("supp_UniId")) <= 0 Then Exit Sub
+        Dim frm As New FinanceTool2Supplier(New CaltaVik.SupplierClass(CInt(ParentTableCM.Current("supp_UniId")), Connection))
+        CType(MdiParent, Object).FormBirth(frm, Me)
     End Sub
 
     Private Sub daldelorSupplier__Save(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Save

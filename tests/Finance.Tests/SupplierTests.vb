@@ -40,6 +40,14 @@ Namespace Global.Finance.Tests
             FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
             Assert.Equal("Szállító Zrt.", CStr(P.Scalar("SELECT supp_Name FROM istSupplier WHERE supp_UniId = " & id)))
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplierDetail WHERE suppdet_Comment = N'javítva' AND suppdet_supp_UniId = " & id)))
+
+            ' Paid out by a cash receipt.
+            CType(FinanceProgram.Member(Screen, "PayOutBTN"), Button).PerformClick()
+            Application.DoEvents()
+            Dim Pay As Finance.FinanceTool2Supplier = P.Child(Of Finance.FinanceTool2Supplier)()
+            CType(FinanceProgram.Member(Pay, "CashReceiptBTN"), Button).PerformClick()
+            Application.DoEvents()
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istCashReceipt WHERE cashrec_supp_UniId = " & id)))
         End Sub
 
     End Class
