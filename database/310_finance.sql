@@ -379,64 +379,71 @@ GO
 
 -- Partners (daldelorClient): the screen adds its partner kind to the filter (@FilterSQL, AND ...).
 
+-- Partners of a kind (@ClientType 1 customers, 2 suppliers) with the screen's filter; the search fields
+-- (name, code, PCC) narrow them.
 CREATE PROCEDURE dbo.istClientSP_Select
 (
     @MaxRowsInPage int = NULL,
     @CurrentPage int = NULL,
     @ClientType int = NULL,
-    @FilterSQL nvarchar(300) = NULL
+    @FilterSQL nvarchar(300) = NULL,
+    @client_Name nvarchar(100) = NULL,
+    @Client_code nvarchar(10) = NULL,
+    @client_PCC nvarchar(10) = NULL
 )
 AS
 DECLARE @sql nvarchar(4000)
-SET @sql = N'SELECT istClient.* FROM istClient WHERE istClient.client_SysActive = 1 '  + CASE @ClientType WHEN 1 THEN N' AND client_Client = 1 ' WHEN 2 THEN N' AND client_Supplier = 1 ' ELSE N'' END + ISNULL(@FilterSQL, N'') + N' ORDER BY client_Name'
-EXEC sp_executesql @sql
+SET @sql = N'SELECT istClient.* FROM istClient WHERE istClient.client_SysActive = 1 '  + CASE @ClientType WHEN 1 THEN N' AND client_Client = 1 ' WHEN 2 THEN N' AND client_Supplier = 1 ' ELSE N'' END + ISNULL(@FilterSQL, N'')
+    + N' AND (@Name IS NULL OR client_Name LIKE ''%'' + @Name + ''%'') AND (@Code IS NULL OR client_Code LIKE @Code + ''%'') AND (@PCC IS NULL OR client_PCC = @PCC)'
+    + N' ORDER BY client_Name'
+EXEC sp_executesql @sql, N'@Name nvarchar(100), @Code nvarchar(10), @PCC nvarchar(10)', @client_Name, @Client_code, @client_PCC
 GO
 
 CREATE PROCEDURE dbo.istClientSP_Insert
 (
-    @client_TechId int,
-    @client_SysActive bit,
-    @client_office_TechId int,
-    @client_user_TechId int,
-    @client_clienttype_UniId int,
-    @client_country_UniId int,
-    @client_Name nvarchar(100),
-    @client_CompressedName nvarchar(100),
-    @client_Code nvarchar(10),
-    @client_Date datetime,
-    @client_KeepBookingClientCode nvarchar(20),
-    @client_Active bit,
-    @client_TAXNumber nvarchar(50),
-    @client_BankName nvarchar(50),
-    @client_Client bit,
-    @client_Supplier bit,
-    @client_ClientBookingCode nvarchar(10),
-    @client_SupplierBookingCode nvarchar(10),
-    @client_Organizer bit,
-    @client_Reseller bit,
-    @client_OrganizerAgent bit,
-    @client_OrganizerConsignee bit,
-    @client_ResellerAgent bit,
-    @client_ResellerConsignee bit,
-    @client_Representation bit,
-    @client_client_TechId int,
-    @client_Comment nvarchar(1000),
-    @client_trag_UniId int,
-    @client_B2C int,
-    @client_B2B int,
-    @client_OrganizerMixed bit,
-    @client_ResellerMixed bit,
-    @client_ContactName nvarchar(200),
-    @client_ContactPhone nvarchar(100),
-    @client_Delivered bit,
-    @client_airline_BSPCode nvarchar(3),
-    @client_PCC nvarchar(10),
-    @client_CustomDeadline bit,
-    @client_CustomDeadlineDays int,
-    @client_Guide nvarchar(100),
-    @client_airline_UniId int,
-    @clienttype_SysActive bit,
-    @clienttype_Name nvarchar(50)
+    @client_TechId int = NULL,
+    @client_SysActive bit = NULL,
+    @client_office_TechId int = NULL,
+    @client_user_TechId int = NULL,
+    @client_clienttype_UniId int = NULL,
+    @client_country_UniId int = NULL,
+    @client_Name nvarchar(100) = NULL,
+    @client_CompressedName nvarchar(100) = NULL,
+    @client_Code nvarchar(10) = NULL,
+    @client_Date datetime = NULL,
+    @client_KeepBookingClientCode nvarchar(20) = NULL,
+    @client_Active bit = NULL,
+    @client_TAXNumber nvarchar(50) = NULL,
+    @client_BankName nvarchar(50) = NULL,
+    @client_Client bit = NULL,
+    @client_Supplier bit = NULL,
+    @client_ClientBookingCode nvarchar(10) = NULL,
+    @client_SupplierBookingCode nvarchar(10) = NULL,
+    @client_Organizer bit = NULL,
+    @client_Reseller bit = NULL,
+    @client_OrganizerAgent bit = NULL,
+    @client_OrganizerConsignee bit = NULL,
+    @client_ResellerAgent bit = NULL,
+    @client_ResellerConsignee bit = NULL,
+    @client_Representation bit = NULL,
+    @client_client_TechId int = NULL,
+    @client_Comment nvarchar(1000) = NULL,
+    @client_trag_UniId int = NULL,
+    @client_B2C int = NULL,
+    @client_B2B int = NULL,
+    @client_OrganizerMixed bit = NULL,
+    @client_ResellerMixed bit = NULL,
+    @client_ContactName nvarchar(200) = NULL,
+    @client_ContactPhone nvarchar(100) = NULL,
+    @client_Delivered bit = NULL,
+    @client_airline_BSPCode nvarchar(3) = NULL,
+    @client_PCC nvarchar(10) = NULL,
+    @client_CustomDeadline bit = NULL,
+    @client_CustomDeadlineDays int = NULL,
+    @client_Guide nvarchar(100) = NULL,
+    @client_airline_UniId int = NULL,
+    @clienttype_SysActive bit = NULL,
+    @clienttype_Name nvarchar(50) = NULL
 )
 AS
 INSERT INTO istClient (client_TechId, client_SysActive, client_office_TechId, client_user_TechId, client_clienttype_UniId, client_country_UniId, client_Name, client_CompressedName, client_Code, client_Date, client_KeepBookingClientCode, client_Active, client_TAXNumber, client_BankName, client_Client, client_Supplier, client_ClientBookingCode, client_SupplierBookingCode, client_Organizer, client_Reseller, client_OrganizerAgent, client_OrganizerConsignee, client_ResellerAgent, client_ResellerConsignee, client_Representation, client_client_TechId, client_Comment, client_trag_UniId, client_B2C, client_B2B, client_OrganizerMixed, client_ResellerMixed, client_ContactName, client_ContactPhone, client_Delivered, client_airline_BSPCode, client_PCC, client_CustomDeadline, client_CustomDeadlineDays, client_Guide, client_airline_UniId)
@@ -451,53 +458,53 @@ GO
 
 CREATE PROCEDURE dbo.istClientSP_Update
 (
-    @client_TechId int,
-    @client_SysActive bit,
-    @client_office_TechId int,
-    @client_user_TechId int,
-    @client_clienttype_UniId int,
-    @client_country_UniId int,
-    @client_Name nvarchar(100),
-    @client_CompressedName nvarchar(100),
-    @client_Code nvarchar(10),
-    @client_Date datetime,
-    @client_KeepBookingClientCode nvarchar(20),
-    @client_Active bit,
-    @client_TAXNumber nvarchar(50),
-    @client_BankName nvarchar(50),
-    @client_Client bit,
-    @client_Supplier bit,
-    @client_ClientBookingCode nvarchar(10),
-    @client_SupplierBookingCode nvarchar(10),
-    @client_Organizer bit,
-    @client_Reseller bit,
-    @client_OrganizerAgent bit,
-    @client_OrganizerConsignee bit,
-    @client_ResellerAgent bit,
-    @client_ResellerConsignee bit,
-    @client_Representation bit,
-    @Original_client_UniId int,
+    @client_TechId int = NULL,
+    @client_SysActive bit = NULL,
+    @client_office_TechId int = NULL,
+    @client_user_TechId int = NULL,
+    @client_clienttype_UniId int = NULL,
+    @client_country_UniId int = NULL,
+    @client_Name nvarchar(100) = NULL,
+    @client_CompressedName nvarchar(100) = NULL,
+    @client_Code nvarchar(10) = NULL,
+    @client_Date datetime = NULL,
+    @client_KeepBookingClientCode nvarchar(20) = NULL,
+    @client_Active bit = NULL,
+    @client_TAXNumber nvarchar(50) = NULL,
+    @client_BankName nvarchar(50) = NULL,
+    @client_Client bit = NULL,
+    @client_Supplier bit = NULL,
+    @client_ClientBookingCode nvarchar(10) = NULL,
+    @client_SupplierBookingCode nvarchar(10) = NULL,
+    @client_Organizer bit = NULL,
+    @client_Reseller bit = NULL,
+    @client_OrganizerAgent bit = NULL,
+    @client_OrganizerConsignee bit = NULL,
+    @client_ResellerAgent bit = NULL,
+    @client_ResellerConsignee bit = NULL,
+    @client_Representation bit = NULL,
+    @Original_client_UniId int = NULL,
     @client_UniId int = NULL,
-    @client_client_TechId int,
-    @client_Comment nvarchar(1000),
-    @client_trag_UniId int,
-    @client_B2C int,
-    @client_B2B int,
-    @client_OrganizerMixed bit,
-    @client_ResellerMIxed bit,
-    @client_ContactName nvarchar(200),
-    @client_ContactPhone nvarchar(100),
-    @client_Delivered bit,
-    @client_airline_BSPCode nvarchar(3),
-    @client_PCC nvarchar(10),
-    @client_CustomDeadline bit,
-    @client_CustomDeadlineDays int,
-    @client_Guide nvarchar(100),
-    @client_airline_UniId int,
-    @clienttype_SysActive bit,
-    @clienttype_Name nvarchar(50),
-    @Original_clienttype_UniId int,
-    @clienttype_UniId int
+    @client_client_TechId int = NULL,
+    @client_Comment nvarchar(1000) = NULL,
+    @client_trag_UniId int = NULL,
+    @client_B2C int = NULL,
+    @client_B2B int = NULL,
+    @client_OrganizerMixed bit = NULL,
+    @client_ResellerMIxed bit = NULL,
+    @client_ContactName nvarchar(200) = NULL,
+    @client_ContactPhone nvarchar(100) = NULL,
+    @client_Delivered bit = NULL,
+    @client_airline_BSPCode nvarchar(3) = NULL,
+    @client_PCC nvarchar(10) = NULL,
+    @client_CustomDeadline bit = NULL,
+    @client_CustomDeadlineDays int = NULL,
+    @client_Guide nvarchar(100) = NULL,
+    @client_airline_UniId int = NULL,
+    @clienttype_SysActive bit = NULL,
+    @clienttype_Name nvarchar(50) = NULL,
+    @Original_clienttype_UniId int = NULL,
+    @clienttype_UniId int = NULL
 )
 AS
 UPDATE istClient
@@ -547,8 +554,8 @@ GO
 
 CREATE PROCEDURE dbo.istClientSP_Delete
 (
-    @Original_client_UniId int,
-    @Original_clienttype_UniId int
+    @Original_client_UniId int = NULL,
+    @Original_clienttype_UniId int = NULL
 )
 AS
 UPDATE istClient SET client_SysActive = 0 WHERE (client_UniId = @Original_client_UniId)
@@ -594,13 +601,21 @@ GO
 CREATE PROCEDURE dbo.istPassengerSP_Select
 (
     @MaxRowsInPage int = NULL,
-    @CurrentPage int = NULL
+    @CurrentPage int = NULL,
+    @pass_Name nvarchar(100) = NULL,
+    @pass_MembershipCard nvarchar(50) = NULL,
+    @pass_CertNumber nvarchar(50) = NULL,
+    @pass_MotherName nvarchar(100) = NULL,
+    @pass_DateOfBirth datetime = NULL
 )
 AS
-SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, client_Name
+SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, istPassenger.pass_client_TechId_Transfered, client_Name
 FROM istPassenger
 LEFT OUTER JOIN istClient ON client_TechId = pass_Client_TechId AND client_SysActive = 1
 WHERE istPassenger.pass_SysActive = 1
+  AND (@pass_Name IS NULL OR pass_Name LIKE '%' + @pass_Name + '%') AND (@pass_MembershipCard IS NULL OR pass_MembershipCard = @pass_MembershipCard)
+  AND (@pass_CertNumber IS NULL OR pass_CertNumber = @pass_CertNumber) AND (@pass_MotherName IS NULL OR pass_MotherName LIKE '%' + @pass_MotherName + '%')
+  AND (@pass_DateOfBirth IS NULL OR pass_DateOfBirth = @pass_DateOfBirth)
 ORDER BY pass_Name
 GO
 
@@ -643,7 +658,7 @@ VALUES (@pass_TechId, ISNULL(@pass_SysActive, 1), @pass_Office_TechId, @pass_Use
 DECLARE @NewId int
 SET @NewId = SCOPE_IDENTITY()
 UPDATE istPassenger SET pass_TechId = pass_UniId WHERE pass_UniId = @NewId AND ISNULL(pass_TechId, 0) = 0;
-SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, client_Name
+SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, istPassenger.pass_client_TechId_Transfered, client_Name
 FROM istPassenger
 LEFT OUTER JOIN istClient ON client_TechId = pass_Client_TechId AND client_SysActive = 1
 WHERE (istPassenger.pass_UniId = @NewId)
@@ -717,7 +732,7 @@ SET pass_TechId = @pass_TechId,
     pass_prefix_UniId = @pass_prefix_UniId,
     pass_client_TechId_Transfered = @pass_client_TechId_Transfered
 WHERE (pass_UniId = @Original_pass_UniId);
-SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, client_Name
+SELECT istPassenger.pass_UniId, istPassenger.pass_TechId, istPassenger.pass_SysActive, istPassenger.pass_Office_TechId, istPassenger.pass_User_TechId, istPassenger.pass_Code, istPassenger.pass_FirstName, istPassenger.pass_LastName, istPassenger.pass_MotherName, istPassenger.pass_Name, istPassenger.pass_CompressedName, istPassenger.pass_CertNumber, istPassenger.pass_CertFillOutDate, istPassenger.pass_CertExpDate, istPassenger.pass_Comment, istPassenger.pass_DateOfBirth, istPassenger.pass_Etiquette, istPassenger.pass_Date, istPassenger.pass_Sex, istPassenger.pass_Mister_UniId, istPassenger.pass_MembershipCard, istPassenger.pass_Media_UniId, istPassenger.pass_Child, istPassenger.pass_Banned, istPassenger.pass_FirstTripDate, istPassenger.pass_LastTripDate, istPassenger.pass_TripCount, istPassenger.pass_Client_TechId, istPassenger.pass_Price, istPassenger.pass_prefix_UniId, istPassenger.pass_client_TechId_Transfered, client_Name
 FROM istPassenger
 LEFT OUTER JOIN istClient ON client_TechId = pass_Client_TechId AND client_SysActive = 1
 WHERE (istPassenger.pass_UniId = @Original_pass_UniId)
@@ -1073,12 +1088,20 @@ CREATE PROCEDURE dbo.istCashReceiptSP_Select
     @CurrentPage int = NULL,
     @CashRegister_UniId int = NULL,
     @office_TechId int = NULL,
-    @FinanceYear int = NULL
+    @FinanceYear int = NULL,
+    @cashrec_Number nvarchar(10) = NULL,
+    @cashrec_Name nvarchar(50) = NULL,
+    @cashrec_TransNumber nvarchar(20) = NULL,
+    @cashrec_BankAccountNumber nvarchar(20) = NULL,
+    @cashrec_PriceSum decimal(12,2) = NULL
 )
 AS
 SELECT istCashReceipt.*
 FROM istCashReceipt
-WHERE istCashReceipt.cashrec_SysActive = 1 AND istCashReceipt.cashrec_cashreg_UniId = @CashRegister_UniId AND (ISNULL(@FinanceYear, 0) = 0 OR YEAR(istCashReceipt.cashrec_Date) = @FinanceYear)
+WHERE istCashReceipt.cashrec_SysActive = 1 AND (@CashRegister_UniId IS NULL OR istCashReceipt.cashrec_cashreg_UniId = @CashRegister_UniId)
+  AND (@cashrec_Number IS NULL OR cashrec_Number = @cashrec_Number) AND (@cashrec_Name IS NULL OR cashrec_Name LIKE '%' + @cashrec_Name + '%')
+  AND (@cashrec_TransNumber IS NULL OR cashrec_TransNumber = @cashrec_TransNumber) AND (@cashrec_BankAccountNumber IS NULL OR cashrec_BankAccountNumber = @cashrec_BankAccountNumber)
+  AND (@cashrec_PriceSum IS NULL OR cashrec_PriceSum = @cashrec_PriceSum) AND (ISNULL(@FinanceYear, 0) = 0 OR YEAR(istCashReceipt.cashrec_Date) = @FinanceYear)
 ORDER BY cashrec_Number
 GO
 
@@ -1876,18 +1899,20 @@ CREATE TABLE dbo.istSupplierDetail (
 GO
 
 -- Customer invoices of one kind (inv_invtype_UniId; inland ones in HUF, foreign ones in other currencies),
--- or one invoice by its id.
+-- one invoice by its id, or those whose name holds the searched text (the screen's search field).
 CREATE PROCEDURE dbo.istInvoiceSP_Select
 (
     @inv_invtype_UniId int = NULL,
     @Interior bit = NULL,
-    @inv_UniId int = NULL
+    @inv_UniId int = NULL,
+    @inv_Name nvarchar(200) = NULL
 )
 AS
 SELECT istInvoice.*
 FROM istInvoice
 WHERE (ISNULL(@inv_UniId, 0) > 0 AND inv_UniId = @inv_UniId)
-   OR (ISNULL(@inv_UniId, 0) = 0 AND inv_invtype_UniId = @inv_invtype_UniId
+   OR (@inv_Name IS NOT NULL AND inv_Name LIKE '%' + @inv_Name + '%')
+   OR (ISNULL(@inv_UniId, 0) = 0 AND @inv_Name IS NULL AND inv_invtype_UniId = @inv_invtype_UniId
        AND ((ISNULL(@Interior, 1) = 1 AND inv_curr_UniId = 1) OR (ISNULL(@Interior, 1) = 0 AND inv_curr_UniId <> 1)))
 ORDER BY inv_Number DESC
 GO
@@ -1919,8 +1944,8 @@ AS
 DECLARE @Prefix nvarchar(2)
 SET @Prefix = CASE ISNULL(@inv_invtype_UniId, 1) WHEN 2 THEN 'E' WHEN 3 THEN 'D' WHEN 4 THEN 'T' ELSE 'V' END
     + CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN 'B' ELSE 'K' END
-INSERT INTO istInvoice (inv_invtype_UniId, inv_center_UniId, inv_res_TechId, inv_inv_UniId_Storno, inv_client_UniId, inv_curr_UniId, inv_paymode_UniId, inv_office_UniId, inv_user_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CommentHeader)
-VALUES (@inv_invtype_UniId, @inv_center_UniId, ISNULL(@inv_res_TechId, 0), 0, ISNULL(@inv_client_UniId, 0), ISNULL(@inv_curr_UniId, 1), ISNULL(@inv_paymode_UniId, 1), @inv_office_UniId, @inv_user_UniId,
+INSERT INTO istInvoice (inv_invtype_UniId, inv_center_UniId, inv_res_TechId, inv_inv_UniId_Storno, inv_inv_UniId_Correction, inv_client_UniId_Agent, inv_country_UniId, inv_bankacc_UniId, inv_lang_UniId, inv_client_UniId, inv_curr_UniId, inv_paymode_UniId, inv_office_UniId, inv_user_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CommentHeader)
+VALUES (@inv_invtype_UniId, @inv_center_UniId, ISNULL(@inv_res_TechId, 0), 0, 0, 0, 1, 0, 1, ISNULL(@inv_client_UniId, 0), ISNULL(@inv_curr_UniId, 1), ISNULL(@inv_paymode_UniId, 1), @inv_office_UniId, @inv_user_UniId,
         @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
         @inv_Name, @inv_PostCode, @inv_City, @inv_Address, @inv_MakeOutDate, @inv_FulFilmentDate, @inv_DeadlineDate, ISNULL(@inv_Price, 0),
         CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN ISNULL(@inv_Price, 0) ELSE 0 END, @inv_CommentHeader);
@@ -2193,7 +2218,7 @@ DECLARE @Number nvarchar(13)
 SET @Prefix = ISNULL(@Prefix, 'SB')
 SET @Number = ISNULL(NULLIF(@supp_Number, ''), @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istSupplier WHERE supp_Number LIKE @Prefix + '%') AS nvarchar(10)), 6))
 INSERT INTO istSupplier (supp_Number, supp_supptype_UniId, supp_paymode_UniId, supp_curr_UniId, supp_office_UniId, supp_user_UniId, supp_client_UniId, supp_res_TechId, supp_supp_UniId_Storno, supp_OriginalNumber, supp_Name, supp_PostCode, supp_City, supp_Address, supp_country_UniId, supp_MakeOutDate, supp_OriginalMakeOutDate, supp_FulFilmentDate, supp_DeadlineDate, supp_PaymentDate, supp_TripDateFrom, supp_TripDateTo, supp_Price, supp_PriceHUF, supp_CurrRateFulFill, supp_CurrRatePayment, supp_CommentHeader, supp_OriginalInvoicePdfFileName, supp_Package, supp_StornoDate, supp_Delivered, supp_DeliveredDate, supp_PositionNumber, supp_Generated, supp_Premium, supp_VATClosed, supp_office_TechId_Cost, supp_Verified, supp_pretence_UniId, supp_Detailed, supp_VAT_UniId, supp_NetPrice, supp_VATPrice, supp_PremiumPrice, supp_confirmed_user_TechId, supp_ConfirmedDate, supp_VATDate, supp_MainPassanger, supp_ContractPrice, supp_CustomerName, supp_CustomerPostCode, supp_CustomerCity, supp_CustomerAddress, supp_CustomerCountry_UniId, supp_Penalty, supp_fp_UniId)
-VALUES (@Number, ISNULL(@supp_supptype_UniId, 0), ISNULL(@supp_paymode_UniId, 0), ISNULL(@supp_curr_UniId, 0), ISNULL(@supp_office_UniId, 0), ISNULL(@supp_user_UniId, 0), ISNULL(@supp_client_UniId, 0), ISNULL(@supp_res_TechId, 0), ISNULL(@supp_supp_UniId_Storno, 0), @supp_OriginalNumber, @supp_Name, @supp_PostCode, @supp_City, @supp_Address, ISNULL(@supp_country_UniId, 0), @supp_MakeOutDate, @supp_OriginalMakeOutDate, @supp_FulFilmentDate, @supp_DeadlineDate, @supp_PaymentDate, @supp_TripDateFrom, @supp_TripDateTo, ISNULL(@supp_Price, 0), ISNULL(@supp_PriceHUF, 0), ISNULL(@supp_CurrRateFulFill, 0), ISNULL(@supp_CurrRatePayment, 0), @supp_CommentHeader, @supp_OriginalInvoicePdfFileName, ISNULL(@supp_Package, 0), @supp_StornoDate, ISNULL(@supp_Delivered, 0), @supp_DeliveredDate, @supp_PositionNumber, ISNULL(@supp_Generated, 0), ISNULL(@supp_Premium, 0), ISNULL(@supp_VATClosed, 0), ISNULL(@supp_office_TechId_Cost, 0), ISNULL(@supp_Verified, 0), ISNULL(@supp_pretence_UniId, 0), ISNULL(@supp_Detailed, 0), ISNULL(@supp_VAT_UniId, 0), ISNULL(@supp_NetPrice, 0), ISNULL(@supp_VATPrice, 0), ISNULL(@supp_PremiumPrice, 0), ISNULL(@supp_confirmed_user_TechId, 0), @supp_confirmedDate, @supp_vatDate, @supp_MainPassanger, ISNULL(@supp_ContractPrice, 0), @supp_CustomerName, @supp_CustomerPostCode, @supp_CustomerCity, @supp_CustomerAddress, ISNULL(@supp_CustomerCountry_UniId, 0), ISNULL(@supp_Penalty, 0), ISNULL(@supp_fp_UniId, 0));
+VALUES (@Number, ISNULL(@supp_supptype_UniId, 0), ISNULL(@supp_paymode_UniId, 0), ISNULL(@supp_curr_UniId, 0), ISNULL(@supp_office_UniId, 0), ISNULL(@supp_user_UniId, 0), ISNULL(@supp_client_UniId, 0), ISNULL(@supp_res_TechId, 0), ISNULL(@supp_supp_UniId_Storno, 0), @supp_OriginalNumber, @supp_Name, @supp_PostCode, @supp_City, @supp_Address, ISNULL(@supp_country_UniId, 0), @supp_MakeOutDate, @supp_OriginalMakeOutDate, @supp_FulFilmentDate, @supp_DeadlineDate, @supp_PaymentDate, @supp_TripDateFrom, @supp_TripDateTo, ISNULL(@supp_Price, 0), ISNULL(@supp_PriceHUF, 0), ISNULL(@supp_CurrRateFulFill, 0), ISNULL(@supp_CurrRatePayment, 0), @supp_CommentHeader, @supp_OriginalInvoicePdfFileName, ISNULL(@supp_Package, 0), @supp_StornoDate, ISNULL(@supp_Delivered, 0), @supp_DeliveredDate, ISNULL(@supp_PositionNumber, ''), ISNULL(@supp_Generated, 0), ISNULL(@supp_Premium, 0), ISNULL(@supp_VATClosed, 0), ISNULL(@supp_office_TechId_Cost, 0), ISNULL(@supp_Verified, 0), ISNULL(@supp_pretence_UniId, 0), ISNULL(@supp_Detailed, 0), ISNULL(@supp_VAT_UniId, 0), ISNULL(@supp_NetPrice, 0), ISNULL(@supp_VATPrice, 0), ISNULL(@supp_PremiumPrice, 0), ISNULL(@supp_confirmed_user_TechId, 0), @supp_confirmedDate, @supp_vatDate, @supp_MainPassanger, ISNULL(@supp_ContractPrice, 0), @supp_CustomerName, @supp_CustomerPostCode, @supp_CustomerCity, @supp_CustomerAddress, ISNULL(@supp_CustomerCountry_UniId, 0), ISNULL(@supp_Penalty, 0), ISNULL(@supp_fp_UniId, 0));
 SELECT * FROM istSupplier WHERE supp_UniId = SCOPE_IDENTITY()
 GO
 
@@ -2423,4 +2448,179 @@ CREATE PROCEDURE dbo.istCashReceiptTokenSP_Delete
 AS
 UPDATE istTokenDetail SET tokendet_tokenstat_UniId = 3, tokendet_ReservationNumber = NULL, tokendet_PayDate = NULL
 WHERE tokendet_tokenstat_UniId = 5 AND tokendet_Number IN (SELECT cashrec_TokenNumber FROM istCashReceipt WHERE cashrec_UniId = @cashrec_UniId AND cashrec_TokenNumber <> '')
+GO
+
+-- Customer invoices with their currency's name and the sum paid on them by receipts that are not cancelled
+-- (Fizetve: the payment reminders list those whose deadline has passed and that are not paid in full).
+CREATE VIEW dbo.isvInvoice
+AS
+SELECT istInvoice.*, curr_Name,
+    Fizetve = ISNULL((SELECT SUM(cashrec_PriceBase) FROM istCashReceipt WHERE cashrec_inv_UniId = inv_UniId AND cashrec_SysActive = 1 AND cashrec_Storno = 0), 0)
+FROM istInvoice LEFT OUTER JOIN istCurrency ON curr_UniId = inv_curr_UniId
+GO
+
+-- 1 when an active flight ticket of that number is on a customer invoice (the BSP supplier invoices take
+-- those lines).
+CREATE FUNCTION dbo.IsFlightTicketInvoiced (@ft_Number nvarchar(50))
+RETURNS bit
+AS
+BEGIN
+    IF EXISTS (SELECT ft_UniId FROM istFlightTicket WHERE ft_Number = @ft_Number AND ft_SysActive = 1 AND ISNULL(ft_inv_UniId, 0) > 0) RETURN 1
+    RETURN 0
+END
+GO
+
+-- The centre's letterhead logo on the payment reminder: an empty picture until one is given.
+UPDATE istCenter SET center_CompanyLogo = 0x WHERE center_CompanyLogo IS NULL
+GO
+
+-- Vouchers of a cancelled reservation (daldelorReservationStornoFinance): a copy of the voucher, whose
+-- items are made again with istTokenDetailSP_Insert, and the receipt of the new voucher's value in the
+-- chosen register. Each returns the new row's id.
+CREATE PROCEDURE dbo.istTokenSP_Duplicate
+(
+    @token_UniId int
+)
+AS
+INSERT INTO istToken (token_Name, token_cashrec_UniId, token_inv_UniId)
+SELECT token_Name, token_cashrec_UniId, token_inv_UniId FROM istToken WHERE token_UniId = @token_UniId
+SELECT SCOPE_IDENTITY()
+GO
+
+CREATE PROCEDURE dbo.istTokenDetailSP_Insert
+(
+    @tokendet_token_UniId int,
+    @tokendet_office_TechId int = NULL,
+    @tokendet_Number nvarchar(50) = NULL,
+    @tokendet_Price decimal(12,2) = NULL,
+    @tokendet_Sheet nvarchar(10) = NULL,
+    @tokendet_Validity datetime = NULL,
+    @tokendet_ReservationNumber nvarchar(50) = NULL,
+    @tokendet_PayDate datetime = NULL,
+    @tokendet_tokenstat_UniId int = NULL,
+    @tokendet_Comment nvarchar(500) = NULL,
+    @tokendet_Code nvarchar(50) = NULL
+)
+AS
+INSERT INTO istTokenDetail (tokendet_token_UniId, tokendet_office_TechId, tokendet_Number, tokendet_Price, tokendet_Sheet, tokendet_Validity, tokendet_ReservationNumber, tokendet_PayDate, tokendet_tokenstat_UniId, tokendet_Comment, tokendet_Code)
+VALUES (@tokendet_token_UniId, @tokendet_office_TechId, @tokendet_Number, ISNULL(@tokendet_Price, 0), CAST(NULLIF(@tokendet_Sheet, '') AS int), @tokendet_Validity, @tokendet_ReservationNumber, @tokendet_PayDate, NULLIF(@tokendet_tokenstat_UniId, 0), @tokendet_Comment, @tokendet_Code)
+SELECT SCOPE_IDENTITY()
+GO
+
+CREATE PROCEDURE dbo.istGenerateTokenReceiptSP
+(
+    @token_UniId int,
+    @CashIn_UniId int,
+    @OfficeTechID_Client int,
+    @User_View_TechId int,
+    @token_inv_UniId int = 0,
+    @token_Name nvarchar(200) = '',
+    @SumPrice decimal(12,2) = 0
+)
+AS
+DECLARE @Number nvarchar(10), @New int
+SELECT @Number = ISNULL(cashreg_Prefix, '') + CAST((SELECT COUNT(*) + 1 FROM istCashReceipt WHERE cashrec_cashreg_UniId = @CashIn_UniId) AS nvarchar(10))
+FROM istCashRegister WHERE cashreg_UniId = @CashIn_UniId
+INSERT INTO istCashReceipt (cashrec_SysActive, cashrec_cashreg_UniId, cashrec_office_TechId, cashrec_user_TechId, cashrec_res_TechId, cashrec_inv_UniId, cashrec_supp_UniId, cashrec_insinv_UniId, cashrec_tokentype_TechId, cashrec_Number, cashrec_Date, cashrec_Name, cashrec_curr_UniId, cashrec_PriceSum, cashrec_PricePayed, cashrec_PriceBase, cashrec_PriceSumHUF, cashrec_Item1, cashrec_Price1, cashrec_PriceHUF1, cashrec_Printed, cashrec_Storno, cashrec_Delivered)
+SELECT 1, @CashIn_UniId, @OfficeTechID_Client, @User_View_TechId, 0, ISNULL(NULLIF(@token_inv_UniId, 0), token_inv_UniId), 0, 0, 0, @Number, GETDATE(), @token_Name, 1, @SumPrice, @SumPrice, @SumPrice, @SumPrice,
+    'Utalvány: ' + ISNULL(@token_Name, ''), @SumPrice, @SumPrice, 0, 0, 0
+FROM istToken WHERE token_UniId = @token_UniId
+SET @New = SCOPE_IDENTITY()
+UPDATE istToken SET token_cashrec_UniId = @New WHERE token_UniId = @token_UniId
+SELECT @New
+GO
+
+-- A refunded ticket's new row (daldelorFlightTicket's refund): a copy of the ticket with its SysActive and
+-- invoice as given and the changes of @set (column=value pairs) applied. Returns the new ticket's id.
+CREATE PROCEDURE dbo.istFlightTicketSP_Duplicate
+(
+    @ft_UniId int,
+    @ft_SysActive bit = 1,
+    @ft_inv_UniId int = 0,
+    @set nvarchar(2000) = ''
+)
+AS
+DECLARE @New int, @Sql nvarchar(4000)
+INSERT INTO istFlightTicket (ft_SysActive, ft_Type, ft_airlines_UniId, ft_inv_UniId, ft_user_TechId, ft_office_TechId, ft_MakeOutDate, ft_Number, ft_Price, ft_Discount, ft_DiscountPercent, ft_TAX, ft_TAXExtra, ft_PassangerName, ft_PassangerType, ft_Route, ft_destcountry_UniId, ft_Distance, ft_Comment, ft_ExtraPrice, ft_cashrecdet_TechId, ft_Segments, ft_ImportFile, ft_ImportDate, ft_curr_UniId, ft_qualara_UniId, ft_paymode_UniId, ft_NotInvoice, ft_ExchangeType, ft_RegistrationFee, ft_class_UniId, ft_DepartureDate, ft_RecordLocator, ft_TransactionNumber, ft_TourCode, ft_ElectronicTicket, ft_ConnectingNumber, ft_Discount2, ft_Discount2Percent, ft_ManualPricing, ft_GlobalFares, ft_STP, ft_ExchangeNumber, ft_bookinguser_TechId, ft_bookingoffice_TechId, ft_PriceExtra, ft_HandlingFee, ft_FreeText, ft_GroupName, ft_PriceHUF, ft_client_TechId, ft_PositionNumber, ft_MISRC, ft_SellPrice, ft_ComissionPercent, ft_curr_Name, ft_Class, ft_Regfee)
+SELECT ft_SysActive, ft_Type, ft_airlines_UniId, ft_inv_UniId, ft_user_TechId, ft_office_TechId, ft_MakeOutDate, ft_Number, ft_Price, ft_Discount, ft_DiscountPercent, ft_TAX, ft_TAXExtra, ft_PassangerName, ft_PassangerType, ft_Route, ft_destcountry_UniId, ft_Distance, ft_Comment, ft_ExtraPrice, ft_cashrecdet_TechId, ft_Segments, ft_ImportFile, ft_ImportDate, ft_curr_UniId, ft_qualara_UniId, ft_paymode_UniId, ft_NotInvoice, ft_ExchangeType, ft_RegistrationFee, ft_class_UniId, ft_DepartureDate, ft_RecordLocator, ft_TransactionNumber, ft_TourCode, ft_ElectronicTicket, ft_ConnectingNumber, ft_Discount2, ft_Discount2Percent, ft_ManualPricing, ft_GlobalFares, ft_STP, ft_ExchangeNumber, ft_bookinguser_TechId, ft_bookingoffice_TechId, ft_PriceExtra, ft_HandlingFee, ft_FreeText, ft_GroupName, ft_PriceHUF, ft_client_TechId, ft_PositionNumber, ft_MISRC, ft_SellPrice, ft_ComissionPercent, ft_curr_Name, ft_Class, ft_Regfee FROM istFlightTicket WHERE ft_UniId = @ft_UniId
+SET @New = SCOPE_IDENTITY()
+UPDATE istFlightTicket SET ft_SysActive = @ft_SysActive, ft_inv_UniId = @ft_inv_UniId WHERE ft_UniId = @New
+SET @Sql = 'UPDATE istFlightTicket SET ' + @set + ' WHERE ft_UniId = ' + CAST(@New AS nvarchar(20))
+IF @set <> ''
+    EXEC (@Sql)
+SELECT @New
+GO
+
+-- A passenger moved into the customers (the passenger screen's save): a customer with the passenger's
+-- name, office and user, and the passenger keeps its key.
+CREATE PROCEDURE dbo.istTransferPassangerToClient
+(
+    @TechId int
+)
+AS
+DECLARE @New int
+INSERT INTO istClient (client_SysActive, client_office_TechId, client_user_TechId, client_Name, client_CompressedName, client_Date, client_Active, client_Client, client_Supplier)
+SELECT 1, pass_Office_TechId, pass_User_TechId, pass_Name, pass_CompressedName, GETDATE(), 1, 1, 0
+FROM istPassenger WHERE pass_TechId = @TechId AND pass_SysActive = 1
+SET @New = SCOPE_IDENTITY()
+UPDATE istClient SET client_TechId = client_UniId WHERE client_UniId = @New
+UPDATE istPassenger SET pass_client_TechId_Transfered = @New WHERE pass_TechId = @TechId AND pass_SysActive = 1
+GO
+
+-- The storno or copy of a receipt (the reservation's cancellation, the flight ticket's refund): a new receipt
+-- in the same register with the next number and today's date, its amounts negated when @negative, and the
+-- changes of @set (column=value pairs) applied. Returns the new receipt's id.
+CREATE PROCEDURE dbo.istCashReceiptSP_Duplicate
+(
+    @cashrec_UniId int,
+    @negative bit = 0,
+    @set nvarchar(2000) = ''
+)
+AS
+DECLARE @New int, @Number nvarchar(10), @Sql nvarchar(4000)
+SELECT @Number = ISNULL(cashreg_Prefix, '') + CAST((SELECT COUNT(*) + 1 FROM istCashReceipt WHERE cashrec_cashreg_UniId = cashreg_UniId) AS nvarchar(10))
+FROM istCashRegister, istCashReceipt WHERE cashreg_UniId = cashrec_cashreg_UniId AND cashrec_UniId = @cashrec_UniId
+INSERT INTO istCashReceipt (cashrec_SysActive, cashrec_cashreg_UniId, cashrec_office_TechId, cashrec_user_TechId, cashrec_res_TechId, cashrec_inv_TechId, cashrec_supp_TechId, cashrec_insinv_TechId, cashrec_tokentype_TechId, cashrec_Number, cashrec_Date, cashrec_Name, cashrec_curr_UniId, cashrec_PriceSum, cashrec_CurrencyRate, cashrec_PriceSumHUF, cashrec_Item1, cashrec_Item2, cashrec_Item3, cashrec_Price1, cashrec_Price2, cashrec_Price3, cashrec_PriceHUF1, cashrec_PriceHUF2, cashrec_PriceHUF3, cashrec_pretence_UniId, cashrec_Printed, cashrec_Storno, cashrec_TransNumber, cashrec_BankAccountNumber, cashrec_TokenNumber, cashrec_TokenMemberNumber, cashrec_Delivered, cashrec_DeliveredDate, cashrec_PositionNumber, cashrec_TokenCardNumber, cashrec_TokenLicenseNumber, cashrec_BankReceiptNumber, cashrec_BankReceiptDate, cashrec_Comment, cashrec_inv_UniId, cashrec_supp_UniId, cashrec_insinv_UniId, cashrec_PricePayed, cashrec_PriceBase)
+SELECT cashrec_SysActive, cashrec_cashreg_UniId, cashrec_office_TechId, cashrec_user_TechId, cashrec_res_TechId, cashrec_inv_TechId, cashrec_supp_TechId, cashrec_insinv_TechId, cashrec_tokentype_TechId, @Number, GETDATE(), cashrec_Name, cashrec_curr_UniId, CASE WHEN @negative = 1 THEN -cashrec_PriceSum ELSE cashrec_PriceSum END, cashrec_CurrencyRate, CASE WHEN @negative = 1 THEN -cashrec_PriceSumHUF ELSE cashrec_PriceSumHUF END, cashrec_Item1, cashrec_Item2, cashrec_Item3, CASE WHEN @negative = 1 THEN -cashrec_Price1 ELSE cashrec_Price1 END, CASE WHEN @negative = 1 THEN -cashrec_Price2 ELSE cashrec_Price2 END, CASE WHEN @negative = 1 THEN -cashrec_Price3 ELSE cashrec_Price3 END, CASE WHEN @negative = 1 THEN -cashrec_PriceHUF1 ELSE cashrec_PriceHUF1 END, CASE WHEN @negative = 1 THEN -cashrec_PriceHUF2 ELSE cashrec_PriceHUF2 END, CASE WHEN @negative = 1 THEN -cashrec_PriceHUF3 ELSE cashrec_PriceHUF3 END, cashrec_pretence_UniId, 0, 0, cashrec_TransNumber, cashrec_BankAccountNumber, cashrec_TokenNumber, cashrec_TokenMemberNumber, 0, NULL, cashrec_PositionNumber, cashrec_TokenCardNumber, cashrec_TokenLicenseNumber, cashrec_BankReceiptNumber, cashrec_BankReceiptDate, cashrec_Comment, cashrec_inv_UniId, cashrec_supp_UniId, cashrec_insinv_UniId, CASE WHEN @negative = 1 THEN -cashrec_PricePayed ELSE cashrec_PricePayed END, CASE WHEN @negative = 1 THEN -cashrec_PriceBase ELSE cashrec_PriceBase END FROM istCashReceipt WHERE cashrec_UniId = @cashrec_UniId
+SET @New = SCOPE_IDENTITY()
+SET @Sql = 'UPDATE istCashReceipt SET ' + @set + ' WHERE cashrec_UniId = ' + CAST(@New AS nvarchar(20))
+IF @set <> ''
+    EXEC (@Sql)
+SELECT @New
+GO
+
+-- A flight ticket taken off its invoice (the ticket's void or refund): a correction invoice of the same
+-- kind with the ticket's items negated; the new ticket of a refund points at it. Returns its id.
+CREATE PROCEDURE dbo.istInvoiceFlightTicketSP_Delete
+(
+    @inv_UniId int,
+    @ft_UniId int,
+    @ft_UniId_New int = 0,
+    @Price decimal(12,2) = NULL,
+    @TAX decimal(12,2) = NULL,
+    @RegFee decimal(12,2) = NULL,
+    @HandlingFee decimal(12,2) = NULL,
+    @Discount decimal(12,2) = NULL
+)
+AS
+DECLARE @New int, @Prefix nvarchar(2)
+SELECT @Prefix = LEFT(inv_Number, 2) FROM istInvoice WHERE inv_UniId = @inv_UniId
+INSERT INTO istInvoice (inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId, inv_office_UniId, inv_center_UniId, inv_user_UniId, inv_client_UniId,
+    inv_res_TechId, inv_inv_UniId_Storno, inv_inv_UniId_Correction, inv_country_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address,
+    inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CommentFooter, inv_Generated)
+SELECT inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId, inv_office_UniId, inv_center_UniId, inv_user_UniId, inv_client_UniId,
+    inv_res_TechId, 0, @inv_UniId, inv_country_UniId,
+    @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
+    inv_Name, inv_PostCode, inv_City, inv_Address, dbo.GetDateOnly(GETDATE()), dbo.GetDateOnly(GETDATE()), dbo.GetDateOnly(GETDATE()),
+    -(SELECT ISNULL(SUM(invdet_GrossPrice), 0) FROM istInvoiceDetail WHERE invdet_inv_UniId = @inv_UniId AND invdet_ft_UniId = @ft_UniId), 0,
+    'Helyesbített számla: ' + inv_Number, 1
+FROM istInvoice WHERE inv_UniId = @inv_UniId
+SET @New = SCOPE_IDENTITY()
+INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice, invdet_ft_UniId)
+SELECT @New, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, -invdet_Amount, -invdet_NetPrice, -invdet_GrossPrice, invdet_ft_UniId
+FROM istInvoiceDetail WHERE invdet_inv_UniId = @inv_UniId AND invdet_ft_UniId = @ft_UniId
+UPDATE istInvoice SET inv_inv_UniId_Correction = @New WHERE inv_UniId = @inv_UniId
+IF ISNULL(@ft_UniId_New, 0) <> 0 AND @ft_UniId_New <> @ft_UniId
+    UPDATE istFlightTicket SET ft_inv_UniId = @New WHERE ft_UniId = @ft_UniId_New
+SELECT @New
 GO

@@ -17,6 +17,8 @@ Namespace Global.Finance.Tests
 
         ''' <summary>The error reports and messages that the program showed, each answered as the user would go on.</summary>
         Public ReadOnly Shown As New List(Of String)
+        ''' <summary>The answers to the next message boxes, in order (else Yes).</summary>
+        Public ReadOnly Replies As New Queue(Of DialogResult)
         Private ReadOnly Watch As New Timer
 
         Public Sub New()
@@ -72,7 +74,11 @@ Namespace Global.Finance.Tests
                     If f.GetType.Name = "ErrorForm" Then
                         CType(f.Controls.Find("OkButton", True)(0), Button).PerformClick()
                     Else
-                        f.DialogResult = DialogResult.Yes
+                        If f.GetType.Name = "MessageBoxForm" AndAlso Replies.Count > 0 Then
+                            f.DialogResult = Replies.Dequeue()
+                        Else
+                            f.DialogResult = IIf(f.GetType.Name = "MessageBoxForm", DialogResult.Yes, DialogResult.OK)
+                        End If
                     End If
                     Exit For
                 End If
@@ -100,7 +106,8 @@ Namespace Global.Finance.Tests
 
         Public Shared Sub Press(ByVal Screen As CaltaVik.DataForm, ByVal Button As NavigatorButtons)
             If Button = NavigatorButtons.SaveBTN Then Screen.ValidateChildren(ValidationConstraints.None)
-            Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, Button))
+            Dim Type As NavigatorEventTypes = IIf(Button = NavigatorButtons.SearchBTN Or Button = NavigatorButtons.SeekBTN, NavigatorEventTypes.Search, NavigatorEventTypes.Edit)
+            Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(Type, Button))
             Application.DoEvents()
         End Sub
 
