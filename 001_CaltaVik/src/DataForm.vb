@@ -420,9 +420,16 @@ Public Class DataForm
             QuietPosition = False
         End Try
         ClearChildren()
+        Dim Added As DataRow = CType(ParentTableCM.Current, DataRowView).Row
         ' The screen fills the new record in the adding state; then it counts as the record moved to.
         FormState = Enums.FormStates.AddNew
         RaiseEvent _AddNew()
+        ' A handler that ends the new row's edit lets the sort move it, and Mono's position stays behind:
+        ' the row is found again and stays in edit, as a modified one, until it is saved.
+        If Added.RowState = DataRowState.Added Then
+            Reposition(Added)
+            Added.BeginEdit()
+        End If
         RaiseEvent _PositonChanged()
     End Sub
 

@@ -3315,13 +3315,13 @@ Partial Public Class ProgramServiceDS
             MyBase.Columns.Add(Me.columnservrule_UniId)
             Me.columnservrule_Name = New Global.System.Data.DataColumn("servrule_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnservrule_Name)
-            Me.columnservrule_Day = New Global.System.Data.DataColumn("servrule_Day", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnservrule_Day = New Global.System.Data.DataColumn("servrule_Day", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnservrule_Day)
-            Me.columnservrule_WeekDays = New Global.System.Data.DataColumn("servrule_WeekDays", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnservrule_WeekDays = New Global.System.Data.DataColumn("servrule_WeekDays", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnservrule_WeekDays)
             Me.columnservrule_servruletype_UniId = New Global.System.Data.DataColumn("servrule_servruletype_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnservrule_servruletype_UniId)
-            Me.columnservrule_Age = New Global.System.Data.DataColumn("servrule_Age", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnservrule_Age = New Global.System.Data.DataColumn("servrule_Age", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnservrule_Age)
         End Sub
         
@@ -3411,10 +3411,10 @@ Partial Public Class ProgramServiceDS
             End Set
         End Property
         
-        Public Property servrule_Day() As String
+        Public Property servrule_Day() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableistServiceRule.servrule_DayColumn),String)
+                    Return CType(Me(Me.tableistServiceRule.servrule_DayColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -3424,10 +3424,10 @@ Partial Public Class ProgramServiceDS
             End Set
         End Property
         
-        Public Property servrule_WeekDays() As String
+        Public Property servrule_WeekDays() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableistServiceRule.servrule_WeekDaysColumn),String)
+                    Return CType(Me(Me.tableistServiceRule.servrule_WeekDaysColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -3450,10 +3450,10 @@ Partial Public Class ProgramServiceDS
             End Set
         End Property
         
-        Public Property servrule_Age() As String
+        Public Property servrule_Age() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableistServiceRule.servrule_AgeColumn),String)
+                    Return CType(Me(Me.tableistServiceRule.servrule_AgeColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try

@@ -98,3 +98,76 @@ Partial Public Class MasterDataTests
     End Sub
 
 End Class
+
+Partial Public Class MasterDataTests
+
+    <Fact>
+    Public Sub ProgrammeWithTwoServicesAndTheirPricesIsMultiplied()
+        Sql.Execute("INSERT INTO istPretence (pretence_TechId, pretence_Name, pretence_Package) VALUES (1, @p0, 0)", "Szervezés")
+        Sql.Execute("INSERT INTO istRealizeService (realserv_TechId, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Active, realserv_Service) VALUES (1, 1, 1, @p0, 1, 1)", "Programszervezés")
+        For Each Name As String In New String() {"Balatoni hét", "Dalmát körút"}
+            Sql.Execute("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code, prog_progtype_UniId, prog_catalog_UniId, prog_Active, prog_TurnHandler, prog_B2B, prog_B2C, prog_AllowMoreTurn, prog_Roundtour, prog_Organizer_UniId, prog_reg_UniId) VALUES (1, @p0, @p1, 1, 1, 1, 1, 0, 1, 0, 0, 0, 0)", Name, Name.Substring(0, 3))
+        Next
+        Birth(New Reservation.daldelorProgram)
+        Screen.ID = 1
+        Click("ProgramServiceBTN")
+        Screen = Host.WhichForm
+        Dim Prices As Decimal() = {12000D, 8500D}
+        For i As Integer = 0 To 1
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+            Enter("c_progserv_Name", New String() {"Idegenvezetés", "Múzeumbelépő"}(i))
+            Enter("n_progserv_RealizeService_TechId", 1)
+            Enter("n_progserv_ServType_UniId", 4)
+            CType(Field("ProgramService_TabControl"), TabControl).SelectedTab = CType(Field("ServicePrice_TabPage"), TabPage)
+            Click("AddNewBTN")
+            Enter("n_servprice_priceunittype_UniId", 1)
+            Enter("n_servprice_PriceGross", Prices(i))
+            ' The price is kept with its own button (which takes the focus), the service with the toolbar.
+            Field("SaveBTN").Focus()
+            Click("SaveBTN")
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.Browse, Screen.FormState)
+        Next
+        ' The first service is offered to the other programme.
+        Screen.ID = CInt(Scalar("SELECT progserv_UniId FROM istProgramService WHERE progserv_Name = 'Idegenvezetés'"))
+        Dim t As New Timer
+        t.Interval = 200
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If TypeOf f Is Reservation.daldelorProgramServiceMultiplier Then
+                                       t.Stop()
+                                       Dim List As CheckedListBox = CType(f.Controls.Find("ProgramCheckedList", True)(0), CheckedListBox)
+                                       For n As Integer = 0 To List.Items.Count - 1
+                                           List.SetItemChecked(n, True)
+                                       Next
+                                       CType(f.Controls.Find("okBtn", True)(0), Button).PerformClick()
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        CType(Field("ProgramService_TabControl"), TabControl).SelectedTab = CType(Field("ProgramService_TabPage"), TabPage)
+        Click("ServiceMultiplierButton")
+        For Each Programme As Integer In New Integer() {1, 2}
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istServicePrice, istProgramService WHERE servprice_progserv_UniId = progserv_UniId AND progserv_SysActive = 1 AND progserv_Name = 'Idegenvezetés' AND servprice_PriceGross = 12000 AND progserv_prog_UniId = " & Programme)))
+        Next
+        ' Found again: the first programme's services show with their prices after reopening.
+        Screen.NoConfirmOnClose = True
+        Screen.Close()
+        Birth(New Reservation.daldelorProgram)
+        Screen.ID = 1
+        Click("ProgramServiceBTN")
+        Screen = Host.WhichForm
+        Dim Found As New List(Of Decimal)
+        For n As Integer = 0 To Screen.ParentTableCM.Count - 1
+            Screen.ID = CInt(Screen.ParentView(n)("progserv_UniId"))
+            Dim PriceList As DataGrid = CType(Field("ServicePriceGrid"), DataGrid)
+            For Each r As DataRowView In CType(PriceList.DataSource, DataView)
+                Found.Add(CDec(r("servprice_PriceGross")))
+            Next
+        Next
+        Found.Sort()
+        Assert.Equal(New Decimal() {8500D, 12000D}, Found.ToArray)
+    End Sub
+
+End Class
