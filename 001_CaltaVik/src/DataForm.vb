@@ -767,6 +767,26 @@ Public Class DataForm
         MyBase.OnClosing(e)
     End Sub
 
+    ''' <summary>
+    ''' Mono's Close (WM_CLOSE) validates every field of the window, whose handlers then read detail
+    ''' records that aren't there; as on Windows, only the field being left is validated then.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        If InClose Then Return Validate()
+        Return MyBase.ValidateChildren()
+    End Function
+
+    Private InClose As Boolean
+
+    Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
+        InClose = (m.Msg = &H10)
+        Try
+            MyBase.WndProc(m)
+        Finally
+            InClose = False
+        End Try
+    End Sub
+
     ''' <summary>The main window forgets this form and the calling form comes back.</summary>
     Protected Overrides Sub OnClosed(ByVal e As System.EventArgs)
         MyBase.OnClosed(e)
