@@ -170,6 +170,30 @@ Partial Public Class MasterDataTests
         Assert.Equal(New Decimal() {8500D, 12000D}, Found.ToArray)
     End Sub
 
+    <Fact>
+    Public Sub PriceWithoutAUnitIsNotKept()
+        Sql.Execute("INSERT INTO istPretence (pretence_TechId, pretence_Name, pretence_Package) VALUES (1, @p0, 0)", "Szervezés")
+        Sql.Execute("INSERT INTO istRealizeService (realserv_TechId, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Active, realserv_Service) VALUES (1, 1, 1, @p0, 1, 1)", "Programszervezés")
+        Sql.Execute("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code, prog_progtype_UniId, prog_catalog_UniId, prog_Active, prog_TurnHandler, prog_B2B, prog_B2C, prog_AllowMoreTurn, prog_Roundtour, prog_Organizer_UniId, prog_reg_UniId) VALUES (1, @p0, 'BAL', 1, 1, 1, 1, 0, 1, 0, 0, 0, 0)", "Balatoni hét")
+        Birth(New Reservation.daldelorProgram)
+        Screen.ID = 1
+        Click("ProgramServiceBTN")
+        Screen = Host.WhichForm
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_progserv_Name", "Idegenvezetés")
+        Enter("n_progserv_RealizeService_TechId", 1)
+        Enter("n_progserv_ServType_UniId", 4)
+        CType(Field("ProgramService_TabControl"), TabControl).SelectedTab = CType(Field("ServicePrice_TabPage"), TabPage)
+        Click("AddNewBTN")
+        Enter("n_servprice_priceunittype_UniId", 0)
+        Enter("n_servprice_PriceGross", 12000D)
+        Field("SaveBTN").Focus()
+        Click("SaveBTN")
+        ' The price stays open with its message until a unit is chosen.
+        Assert.True(Field("SaveBTN").Visible)
+        Assert.NotEqual("", Screen.ErrorProvider.GetError(Field("n_servprice_PriceGross")))
+    End Sub
+
 End Class
 
 Partial Public Class MasterDataTests
