@@ -421,9 +421,16 @@ Public Class DataForm
             QuietPosition = False
         End Try
         ClearChildren()
+        Dim Added As DataRow = CType(ParentTableCM.Current, DataRowView).Row
         ' The screen fills the new record in the adding state; then it counts as the record moved to.
         FormState = Enums.FormStates.AddNew
         RaiseEvent _AddNew()
+        ' A handler that ends the new row's edit lets the sort move it, and Mono's position stays behind:
+        ' the row is found again and stays in edit, as a modified one, until it is saved.
+        If Added.RowState = DataRowState.Added Then
+            Reposition(Added)
+            Added.BeginEdit()
+        End If
         RaiseEvent _PositonChanged()
     End Sub
 
@@ -761,11 +768,27 @@ Public Class DataForm
         MyBase.OnClosing(e)
     End Sub
 
-    ''' <summary>With no record there is nothing to check: closing the screen (which validates its fields first) runs no field handlers.</summary>
+    ''' <summary>
+    ''' With no record there is nothing to check: closing the screen (which validates its fields first) runs no
+    ''' field handlers. Mono's Close (WM_CLOSE) validates every field of the window, whose handlers then read
+    ''' detail records that aren't there; as on Windows, only the field being left is validated then.
+    ''' </summary>
     Public Overrides Function ValidateChildren() As Boolean
         If Not IsNothing(ParentTableCM) AndAlso ParentTableCM.Count = 0 Then Return True
+        If InClose Then Return Validate()
         Return MyBase.ValidateChildren()
     End Function
+
+    Private InClose As Boolean
+
+    Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
+        InClose = (m.Msg = &H10)
+        Try
+            MyBase.WndProc(m)
+        Finally
+            InClose = False
+        End Try
+    End Sub
 
     ''' <summary>The main window forgets this form and the calling form comes back.</summary>
     Protected Overrides Sub OnClosed(ByVal e As System.EventArgs)
