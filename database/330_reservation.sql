@@ -1299,8 +1299,9 @@ GO
 
 CREATE PROCEDURE dbo.istTransportLineSP_Select
 AS
-SELECT istTransportLine.transline_UniId, istTransportLine.transline_SysActive, istTransportLine.transline_transtype_UniId, istTransportLine.transline_client_TechId, istTransportLine.transline_Name, istTransportLine.transline_Number, istTransportLine.transline_Comment, istTransportLine.transline_UseStageCont, istTransportLine.transline_Caption, istClient.client_Name, istTransportLine.transline_Active
+SELECT istTransportLine.transline_UniId, istTransportLine.transline_SysActive, istTransportLine.transline_transtype_UniId, istTransportLine.transline_client_TechId, istTransportLine.transline_Name, istTransportLine.transline_Number, istTransportLine.transline_Comment, istTransportLine.transline_UseStageCont, istTransportLine.transline_Caption, istClient.client_Name, istTransportLine.transline_Active, istTransportType.transtype_Name
 FROM istTransportLine LEFT OUTER JOIN istClient ON istTransportLine.transline_client_TechId = istClient.client_TechId AND istClient.client_SysActive = 1
+    LEFT OUTER JOIN istTransportType ON istTransportLine.transline_transtype_UniId = istTransportType.transtype_UniId
 WHERE istTransportLine.transline_SysActive = 1
 ORDER BY transline_Number
 GO
@@ -1385,8 +1386,10 @@ CREATE PROCEDURE dbo.istTransportStationSP_Select
     @transstation_transline_UniId int
 )
 AS
-SELECT istTransportStation.transstation_UniId, istTransportStation.transstation_SysActive, istTransportStation.transstation_transline_UniId, istTransportStation.transstation_city_UniId, istTransportStation.transstation_airport_UniId, istTransportStation.transstation_Name, istTransportStation.transstation_AppointmentTime, istTransportStation.transstation_DepartureTime, istTransportStation.transstation_ArriveTime, istTransportStation.transstation_Number
-FROM istTransportStation
+SELECT istTransportStation.transstation_UniId, istTransportStation.transstation_SysActive, istTransportStation.transstation_transline_UniId, istTransportStation.transstation_city_UniId, istTransportStation.transstation_airport_UniId, istTransportStation.transstation_Name, istTransportStation.transstation_AppointmentTime, istTransportStation.transstation_DepartureTime, istTransportStation.transstation_ArriveTime, istTransportStation.transstation_Number,
+    istCity.city_Name, ISNULL(istAirport.airport_Name, '') AS airport_Name, istTransportStation.transstation_UniId AS Original_transstation_UniId
+FROM istTransportStation LEFT OUTER JOIN istCity ON istTransportStation.transstation_city_UniId = istCity.city_UniId
+    LEFT OUTER JOIN istAirport ON istTransportStation.transstation_airport_UniId = istAirport.airport_UniId
 WHERE istTransportStation.transstation_SysActive = 1 AND istTransportStation.transstation_transline_UniId = @transstation_transline_UniId
 ORDER BY transstation_Number
 GO
@@ -1971,6 +1974,26 @@ CREATE PROCEDURE dbo.istTransportTimeTableDetalSP_Delete
 )
 AS
 UPDATE istTransportTimeTableDetail SET tttdet_SysActive = 0 WHERE (tttdet_UniId = @Original_tttdet_UniId)
+GO
+
+-- The transport line screen's checks and questions.
+SET IDENTITY_INSERT dbo.istMessage ON
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (88, 'daldelorTransportLine', 'A járatszám nem lehet üres!', 'The line number cannot be empty!', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (146, 'daldelorTransportLine', 'Az indulás férőhelyeinek száma nem lehet nulla!', 'The departure needs its number of seats!', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (154, 'daldelorTransportLine', 'Törli a kijelölt indulásokat?', 'Delete the marked departures?', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (156, 'daldelorTransportLine', 'Törli az állomást?', 'Delete the station?', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (188, 'daldelorTransportLine', 'A járat neve nem lehet üres!', 'The line name cannot be empty!', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (189, 'daldelorTransportLine', 'Válassza ki a közlekedés típusát!', 'Choose the transport type!', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (191, 'daldelorTransportLine', 'Az indulás ideje egy másik indulással fedi egymást!', 'The departure overlaps another departure!', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (195, 'daldelorTransportLine', 'Törli a járatot?', 'Delete the line?', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (216, 'daldelorTransportLine', 'Az indulás idejének az érkezés előtt kell lennie!', 'The departure must come before the arrival!', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (241, 'daldelorTransportLine', 'Válasszon partnert!', 'Choose a partner!', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (324, 'daldelorTransportLine', 'Válasszon repülőteret!', 'Choose an airport!', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (325, 'daldelorTransportLine', 'Válasszon települést!', 'Choose a city!', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (327, 'daldelorTransportLine', 'Egy járatnak legalább két állomása van!', 'A line needs at least two stations!', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (328, 'daldelorTransportLine', 'Adjon meg legalább egy indulást!', 'Enter at least one departure!', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (479, 'daldelorTransportLine', 'Az állomás nem törölhető, mert a szakaszaira már van foglalás!', 'The station cannot be deleted: its stages are booked!', '')
+SET IDENTITY_INSERT dbo.istMessage OFF
 GO
 
 -- Pictures of an accommodation.
@@ -3030,8 +3053,8 @@ GO
 INSERT INTO istCatalogType (cattype_Name) VALUES ('Nyári')
 INSERT INTO istCatalogType (cattype_Name) VALUES ('Téli')
 INSERT INTO istCatalogType (cattype_Name) VALUES ('Egész éves')
+INSERT INTO istTransportType (transtype_Name, transtype_Severally) VALUES ('Repülőgép', 0)
 INSERT INTO istTransportType (transtype_Name, transtype_Severally) VALUES ('Autóbusz', 0)
-INSERT INTO istTransportType (transtype_Name, transtype_Severally) VALUES ('Repülőgép', 1)
 INSERT INTO istTransportType (transtype_Name, transtype_Severally) VALUES ('Vonat', 0)
 INSERT INTO istBusType (bustype_Name, bustype_MaxSpace, bustype_UpperDeck, bustype_Rows, bustype_Cols) VALUES ('49 személyes autóbusz', 49, 0, 13, 4)
 INSERT INTO istAccomType (acctype_Name) VALUES ('Szálloda')

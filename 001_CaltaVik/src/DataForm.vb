@@ -471,11 +471,10 @@ Public Class DataForm
             Dim OldKey As Object = Nothing
             If Not IsNothing(Row) Then OldKey = Row.Row.Item(KeyColumn)
             UpdateTable(ParentDA, ParentView.Table, Tran)
+            ' Every detail table takes the new key; the screen saves those it doesn't leave to the form.
             For Each c As ChildSource In Children
-                If c.AutoSave Then
-                    If Not IsNothing(Row) Then SetChildKeys(c, Row, OldKey)
-                    UpdateTable(c.DA, c.Table, Tran)
-                End If
+                If Not IsNothing(Row) Then SetChildKeys(c, Row, OldKey)
+                If c.AutoSave Then UpdateTable(c.DA, c.Table, Tran)
             Next
             RaiseEvent _Saveing(Me, e)
             If e.Cancel Then
@@ -794,9 +793,9 @@ Public Class DataForm
         ParentTableCM.AddNew()
     End Sub
 
-    ''' <summary>Takes what the bound controls show into the current row, then ends its edit.</summary>
+    ''' <summary>Takes what the bound controls show into the current row, then ends its edit; a row no control shows stays as it is.</summary>
     Private Sub EndEdit(ByVal CM As CurrencyManager)
-        If CM.Count > 0 AndAlso CM.Position >= 0 Then CType(CM.Current, DataRowView).Row.BeginEdit()
+        If CM.Bindings.Count > 0 AndAlso CM.Count > 0 AndAlso CM.Position >= 0 Then CType(CM.Current, DataRowView).Row.BeginEdit()
         For Each b As Binding In CM.Bindings
             b.WriteValue()
         Next

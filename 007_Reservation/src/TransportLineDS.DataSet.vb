@@ -1580,6 +1580,8 @@ Partial Public Class TransportLineDS
             MyBase.Columns.Add(Me.columnseat_transheadcount_UniId)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnseat_UniId}, true))
             Me.columnseat_UniId.AutoIncrement = true
+            Me.columnseat_UniId.AutoIncrementSeed = -1
+            Me.columnseat_UniId.AutoIncrementStep = -1
             Me.columnseat_UniId.AllowDBNull = false
             Me.columnseat_UniId.Unique = true
         End Sub
@@ -2398,6 +2400,16 @@ Partial Public Class TransportLineDS
             MyBase.Columns.Add(Me.columntransline_Active)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columntransline_UniId}, true))
             Me.columntransline_UniId.AutoIncrement = true
+            Me.columntransline_UniId.AutoIncrementSeed = -1
+            Me.columntransline_UniId.AutoIncrementStep = -1
+            Me.columntransline_SysActive.DefaultValue = True
+            Me.columntransline_transtype_UniId.DefaultValue = 0
+            Me.columntransline_client_TechId.DefaultValue = 0
+            Me.columntransline_Name.DefaultValue = ""
+            Me.columntransline_Number.DefaultValue = ""
+            Me.columntransline_UseStageCont.DefaultValue = False
+            Me.columntransline_Active.DefaultValue = True
+            MyBase.Columns.Add("transtype_Name", GetType(String))
             Me.columntransline_UniId.AllowDBNull = false
             Me.columntransline_UniId.Unique = true
         End Sub
@@ -2847,6 +2859,10 @@ Partial Public Class TransportLineDS
             MyBase.Columns.Add(Me.columntransstagegroup_Exist)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columntransstagegroup_UniId}, true))
             Me.columntransstagegroup_UniId.AutoIncrement = true
+            Me.columntransstagegroup_UniId.AutoIncrementSeed = -1
+            Me.columntransstagegroup_UniId.AutoIncrementStep = -1
+            Me.columntransstagegroup_SysActive.DefaultValue = True
+            Me.columntransstagegroup_Exist.DefaultValue = False
             Me.columntransstagegroup_UniId.AllowDBNull = false
             Me.columntransstagegroup_UniId.Unique = true
         End Sub
@@ -3181,6 +3197,11 @@ Partial Public Class TransportLineDS
             MyBase.Columns.Add(Me.columntransstage_Exist)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columntransstage_UniId}, true))
             Me.columntransstage_UniId.AutoIncrement = true
+            Me.columntransstage_UniId.AutoIncrementSeed = -1
+            Me.columntransstage_UniId.AutoIncrementStep = -1
+            Me.columntransstage_SysActive.DefaultValue = True
+            Me.columntransstage_Number.DefaultValue = 0
+            Me.columntransstage_Exist.DefaultValue = False
             Me.columntransstage_UniId.AllowDBNull = false
             Me.columntransstage_UniId.Unique = true
         End Sub
@@ -3580,6 +3601,16 @@ Partial Public Class TransportLineDS
             MyBase.Columns.Add(Me.columntransstation_Number)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columntransstation_UniId}, true))
             Me.columntransstation_UniId.AutoIncrement = true
+            Me.columntransstation_UniId.AutoIncrementSeed = -1
+            Me.columntransstation_UniId.AutoIncrementStep = -1
+            Me.columntransstation_SysActive.DefaultValue = True
+            Me.columntransstation_city_UniId.DefaultValue = 0
+            Me.columntransstation_airport_UniId.DefaultValue = 0
+            Me.columntransstation_Name.DefaultValue = ""
+            Me.columntransstation_Number.DefaultValue = 0
+            MyBase.Columns.Add("city_Name", GetType(String))
+            MyBase.Columns.Add("airport_Name", GetType(String))
+            MyBase.Columns.Add("Original_transstation_UniId", GetType(Integer))
             Me.columntransstation_UniId.AllowDBNull = false
             Me.columntransstation_UniId.Unique = true
         End Sub
@@ -4147,6 +4178,11 @@ Partial Public Class TransportLineDS
             MyBase.Columns.Add(Me.columnttt_ts)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnttt_UniId}, true))
             Me.columnttt_UniId.AutoIncrement = true
+            Me.columnttt_UniId.AutoIncrementSeed = -1
+            Me.columnttt_UniId.AutoIncrementStep = -1
+            Me.columnttt_SysActive.DefaultValue = True
+            Me.columnttt_transline_UniId.DefaultValue = 0
+            MyBase.Columns.Add("Original_ttt_UniId", GetType(Integer))
             Me.columnttt_UniId.AllowDBNull = false
             Me.columnttt_UniId.Unique = true
         End Sub

@@ -238,7 +238,9 @@ Partial Public Class daldelorTransportLine
         Me.TransportLineDS.istTransportStageGroup.AcceptChanges()
 
 
-        ' Timetables are saved after stages, after the stage tables are settled.
+        ' Timetables are saved after stages, after the stage tables are settled. The form has sent the
+        ' departures already (AutoSave): what is left to send of them is the timetable keys set below.
+        Me.TransportLineDS.istTransportCont.AcceptChanges()
         SaveTransTimeTable(e)
 
         SaveTransTimeTableDetail(e)

@@ -1,4 +1,4 @@
-Imports System.ComponentModel
+﻿Imports System.ComponentModel
 Imports C1.Win.C1Input
 Partial Public Class daldelorTransportLine
     Inherits CaltaVik.DataForm
@@ -54,6 +54,9 @@ Partial Public Class daldelorTransportLine
     ''' since an empty Select result throws on (0).
     ''' </summary>
     Private Sub TransStationCM_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TransStationCM.PositionChanged
+        ' Mono workaround: Mono's CurrencyManager reports the move while the list is being filled,
+        ' before the city list shows the station's city.
+        If IsNothing(n_transstation_city_UniId.SelectedValue) Then Exit Sub
         If TransStation_State = CaltaVik.Enums.FormStates.Normal And TransStationCM.Count > 0 Then
             Dim rowCity As TransportLineDS.istCityRow = CType(Me.TransportLineDS.istCity.Select("city_UniId = " & n_transstation_city_UniId.SelectedValue.ToString)(0), TransportLineDS.istCityRow)
             ' State is Normal here, so the region handler leaves the city and airport filters
@@ -95,7 +98,8 @@ Partial Public Class daldelorTransportLine
         transcont_DateTimeFrom.Value = Now.Date
         transcont_DateTimeTo.Value = Now.Date
         TransCont_State = CaltaVik.Enums.FormStates.Inserting
-        TransContView.AllowNew = False
+        ' Mono workaround: Mono's DataView rebuilds its rows when AllowNew changes and drops the row
+        ' being added, so AllowNew closes when the input closes (CloseInputCont).
     End Sub
 
     'Modify Btn Click
@@ -271,6 +275,7 @@ Partial Public Class daldelorTransportLine
             Me.TransStation_DeleteBTN.Enabled = True
         End If
         CaltaVik.Globals.OpenCloseInput(Me.TransCont_TabPage, False, "INPUT", "CONTROL")
+        TransContView.AllowNew = False
     End Sub
 
 

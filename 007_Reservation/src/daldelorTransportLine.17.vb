@@ -220,6 +220,8 @@ Partial Public Class daldelorTransportLine
 
         ' Detail rows refer to stations by the key recorded before saving. Only detail rows
         ' visible through the current filter are remapped here.
+        ' The timetable's new key moved its details out of the filter, which follows it again here.
+        Me.RefreshDgTimeTableDetail()
         For Each dvrTransTimeTableDetailView As DataRowView In Me.TransTimeTableDetailView
             Dim aTransStation() As DataRow = Me.TransportLineDS.istTransportStation.Select("Original_transstation_UniId=" & dvrTransTimeTableDetailView("tttdet_transstation_UniId"))
             For Each dtrCurrent As DataRow In aTransStation
@@ -328,9 +330,19 @@ Partial Public Class daldelorTransportLine
     Private Sub TransTimeTable_DeleteBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransTimeTable_DeleteBTN.Click
         DeleteTransTimeTable()
     End Sub
+    ' Mono workaround: Mono's CurrencyManager reports a position change on every reset of its list,
+    ' and the view refreshes below reset it, so a change that comes while one is handled is left.
+    Private InTimeTablePositionChanged As Boolean
+
     Private Sub transTimeTable_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles transTimeTableCM.PositionChanged
-        RefreshDgTimeTableDetail()
-        RefreshTransTimeTableView()
-        AddDefaultTransTimeTableRow()
+        If InTimeTablePositionChanged Then Exit Sub
+        InTimeTablePositionChanged = True
+        Try
+            RefreshDgTimeTableDetail()
+            RefreshTransTimeTableView()
+            AddDefaultTransTimeTableRow()
+        Finally
+            InTimeTablePositionChanged = False
+        End Try
     End Sub
 End Class

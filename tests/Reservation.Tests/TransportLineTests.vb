@@ -1,0 +1,90 @@
+Imports Xunit
+
+Partial Public Class MasterDataTests
+
+    ''' <summary>
+    ''' Opens the transport line screen under the main program's own period setting (year type 1:
+    ''' departures from today) and adds a line with its number, name, type and partner.
+    ''' </summary>
+    Private Sub NewTransportLine(ByVal Number As String)
+        If IsNothing(Host) Then
+            Host = New ReservationHost
+            Host.ReservationYearType = 1
+            Host.Show()
+        End If
+        If IsNothing(Screen) OrElse Screen.IsDisposed Then Birth(New Reservation.daldelorTransportLine)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_transline_Number", Number)
+        Enter("c_transline_Name", "Budapest - Siófok " & Number)
+        Enter("n_transline_transtype_UniId", 2)
+        Dim Client As New DataTable
+        Client.Columns.Add("client_TechId", GetType(Integer))
+        Client.Columns.Add("client_Name", GetType(String))
+        Client.Rows.Add(1, "Balaton Busz Kft.")
+        Screen.Pasted(Me, New CaltaVik.EventArgs.InsertEventArg(False, Client.DefaultView(0), Nothing, True))
+    End Sub
+
+    ''' <summary>Shows the tab page that holds the button, as the user does, and clicks it.</summary>
+    Private Sub ClickOnTab(ByVal Name As String)
+        Dim c As Control = Field(Name)
+        While Not TypeOf c Is TabPage
+            c = c.Parent
+        End While
+        CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+        Application.DoEvents()
+        Click(Name)
+    End Sub
+
+    Private Sub AddStation(ByVal Region As Integer, ByVal City As Integer)
+        ClickOnTab("TransStation_AddNewBTN")
+        Enter("n_transstation_country_UniId", 1)
+        Enter("n_transstation_region_UniId", Region)
+        Enter("n_transstation_city_UniId", City)
+        ClickOnTab("TransStation_SaveBTN")
+    End Sub
+
+    Private Sub AddTimeTableAndDeparture()
+        ClickOnTab("TransTimeTable_AddNewBTN")
+        Enter("tbTtt_Name", "Nyári menetrend")
+        ClickOnTab("TransTimeTable_SaveBTN")
+        ClickOnTab("TransCont_AddNewBTN")
+        Enter("transcont_DateTimeFrom", Today.AddDays(7).AddHours(8))
+        Enter("transcont_DateTimeTo", Today.AddDays(7).AddHours(11))
+        Enter("transcont_Amount", 49)
+        Enter("n_transcont_bustype_UniId", 1)
+        Combo("cbTtt_UniId").SelectedIndex = Combo("cbTtt_UniId").Items.Count - 1
+        Enter("cbTtt_UniId", Nothing)
+        ClickOnTab("TransCont_SaveBTN")
+    End Sub
+
+    Private Function Count(ByVal Table As String, ByVal Where As String) As Integer
+        Return CInt(Scalar("SELECT COUNT(*) FROM " & Table & " WHERE " & Where))
+    End Function
+
+    <Fact>
+    Public Sub TransportLineWithStationsDepartureAndTimetableIsSavedAndFoundAgain()
+        Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Active, client_Supplier) VALUES (1, 1, @p0, 1, 1)", "Balaton Busz Kft.")
+        NewTransportLine("101")
+        AddStation(1, 1)
+        AddStation(2, 2)
+        AddTimeTableAndDeparture()
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+
+        Dim Line As Integer = CInt(Scalar("SELECT transline_UniId FROM istTransportLine WHERE transline_Number = '101'"))
+        Dim OfLine As String = " = " & Line.ToString
+        Assert.Equal(2, Count("istTransportStation", "transstation_SysActive = 1 AND transstation_transline_UniId" & OfLine))
+        Assert.Equal(1, Count("istTransportStage", "transstage_SysActive = 1"))
+        ' The departure runs by the line's timetable, whose station times name the line's stations.
+        Assert.Equal(1, Count("istTransportCont INNER JOIN istTransportTimeTable ON transcont_ttt_UniId = ttt_UniId", "ttt_transline_UniId" & OfLine & " AND transcont_Amount = 49"))
+        Assert.Equal(2, Count("istTransportTimeTableDetail INNER JOIN istTransportStation ON tttdet_transstation_UniId = transstation_UniId", "transstation_transline_UniId" & OfLine))
+
+        Screen.NoConfirmOnClose = True
+        Screen.Close()
+        Birth(New Reservation.daldelorTransportLine)
+        Assert.Equal("101", CStr(Screen.ParentTableCM.Current("transline_Number")))
+        Dim Stations As DataGrid = CType(Field("TransStationGrid"), DataGrid)
+        Assert.Equal(2, Stations.BindingContext(Stations.DataSource, Stations.DataMember).Count)
+    End Sub
+
+End Class
