@@ -176,6 +176,8 @@ Public Class TransportGroup
             MyBase.Columns.Add(Me.columntransgroup_Name)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columntransgroup_UniId}, true))
             Me.columntransgroup_UniId.AutoIncrement = true
+            Me.columntransgroup_UniId.AutoIncrementSeed = -1
+            Me.columntransgroup_UniId.AutoIncrementStep = -1
             Me.columntransgroup_UniId.AllowDBNull = false
             Me.columntransgroup_UniId.Unique = true
         End Sub
@@ -435,6 +437,8 @@ Public Class TransportGroup
             MyBase.Columns.Add(Me.columntransline_Active)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columntranslinegroup_UniId}, true))
             Me.columntranslinegroup_UniId.AutoIncrement = true
+            Me.columntranslinegroup_UniId.AutoIncrementSeed = -1
+            Me.columntranslinegroup_UniId.AutoIncrementStep = -1
             Me.columntranslinegroup_UniId.AllowDBNull = false
             Me.columntranslinegroup_UniId.Unique = true
         End Sub

@@ -279,6 +279,12 @@ Partial Public Class daldelorTransportLine
     End Sub
 
 
+    ' Mono workaround: Mono validates every field when the window closes, and these fields expect a
+    ' departure being edited; closing leaves them as they are.
+    Public Overrides Function ValidateChildren() As Boolean
+        Return True
+    End Function
+
     ''' <summary>
     ''' A From later than To pulls To up to From, which Save still rejects until To is moved later.
     ''' The error is cleared only when the row neither overlaps nor has From &gt;= To.

@@ -87,4 +87,27 @@ Partial Public Class MasterDataTests
         Assert.Equal(2, Stations.BindingContext(Stations.DataSource, Stations.DataMember).Count)
     End Sub
 
+    <Fact>
+    Public Sub TransportGroupGetsTwoLines()
+        For Each Number As String In New String() {"201", "202"}
+            Sql.Execute("INSERT INTO istTransportLine (transline_transtype_UniId, transline_Name, transline_Number) VALUES (2, @p0, @p1)", "Busz " & Number, Number)
+        Next
+        Birth(New Reservation.daldelorTransportGroup)
+        Dim Group As DataForm = Screen
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_transgroup_Name", "Balatoni buszok")
+        For Each Line As Integer In New Integer() {0, 1}
+            ' The group opens the line list as a picker; its Paste hands the line chosen back.
+            Click("TransCont_AddNewBTN")
+            Screen = Host.WhichForm
+            Assert.IsType(Of Reservation.daldelorTransportLine)(Screen)
+            Screen.ParentTableCM.Position = Line
+            Press(NavigatorEventTypes.Close, NavigatorButtons.InsertBTN)
+            Screen = Group
+        Next
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(2, Count("istTransportLineGroup INNER JOIN istTransportGroup ON translinegroup_transgroup_UniId = transgroup_UniId", "translinegroup_SysActive = 1 AND transgroup_Name = 'Balatoni buszok'"))
+    End Sub
+
 End Class
