@@ -110,4 +110,27 @@ Partial Public Class MasterDataTests
         Assert.Equal(2, Count("istTransportLineGroup INNER JOIN istTransportGroup ON translinegroup_transgroup_UniId = transgroup_UniId", "translinegroup_SysActive = 1 AND transgroup_Name = 'Balatoni buszok'"))
     End Sub
 
+    <Fact>
+    Public Sub LineWithOneStationIsRefused()
+        Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Active, client_Supplier) VALUES (1, 1, @p0, 1, 1)", "Balaton Busz Kft.")
+        NewTransportLine("102")
+        AddStation(1, 1)
+        AddTimeTableAndDeparture()
+        Answer(DialogResult.OK)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.AddNew, Screen.FormState)
+        Assert.Equal(0, Count("istTransportLine", "transline_Number = '102'"))
+    End Sub
+
+    <Fact>
+    Public Sub DepartureSeatsLeftBelowZeroAreTakenAsNone()
+        NewTransportLine("103")
+        ClickOnTab("TransCont_AddNewBTN")
+        Dim Seats As C1.Win.C1Input.C1NumericEdit = CType(Field("transcont_Amount"), C1.Win.C1Input.C1NumericEdit)
+        Seats.Value = -5
+        ' Leaving the field keeps it within the interval of its resources.
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Seats, New Object() {EventArgs.Empty})
+        Assert.Equal(0, CInt(Seats.Value))
+    End Sub
+
 End Class
