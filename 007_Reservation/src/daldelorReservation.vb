@@ -51,7 +51,7 @@ Partial Public Class daldelorReservation
     End Sub
 
     Private Sub daldelorReservation__InitializeDataForm() Handles MyBase._InitializeDataForm
-        SetAdapter(ReservationDA, "istReservation", "res_UniId", "res_UniId", "res_client_TechId_TourOperator", "res_client_TechId_Sales", "res_curr_UniId", "res_client_TechId", "res_resstat_UniId", "res_restype_UniId", "res_program_UniId", "res_catalog_UniId", "res_transtype_UniId", "res_NumberSales", "res_PositionNumber", "res_DateFrom", "res_DateTo", "res_BookingDate", "res_ConditionalDate", "res_DeadlineDate", "res_Adult", "res_Child", "res_Infant", "res_Comment", "res_Price", "res_Margin", "res_Brokerage", "res_Discount", "res_VoucherPrinted", "res_ClientName", "res_ClientPostCode", "res_ClientCity", "res_ClientAddress", "res_ClientPhone", "res_ClientMail", "res_Program", "res_Accomodation", "res_ResellerAgent", "res_media_UniId", "res_StornoInsurance", "res_OnlyTransport", "res_StornoDate")
+        SetAdapter(ReservationDA, "istReservation", "res_UniId", "res_UniId", "res_client_TechId_TourOperator", "res_client_TechId_Sales", "res_curr_UniId", "res_client_TechId", "res_resstat_UniId", "res_restype_UniId", "res_program_UniId", "res_catalog_UniId", "res_transtype_UniId", "res_NumberSales", "res_PositionNumber", "res_DateFrom", "res_DateTo", "res_BookingDate", "res_ConditionalDate", "res_DeadlineDate", "res_Adult", "res_Child", "res_Infant", "res_Comment", "res_Price", "res_Margin", "res_Brokerage", "res_Discount", "res_VoucherPrinted", "res_ClientName", "res_ClientPostCode", "res_ClientCity", "res_ClientAddress", "res_ClientPhone", "res_ClientMail", "res_Program", "res_Accomodation", "res_ResellerAgent", "res_media_UniId", "res_StornoInsurance", "res_OnlyTransport", "res_StornoDate", "res_Penalty")
         ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_user_TechId", SqlDbType.Int, 4, "res_user_TechId"))
         ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_office_TechId", SqlDbType.Int, 4, "res_office_TechId"))
         ReservationDA.SelectCommand.Parameters("@res_UniId").Value = IIf(ID > 0, ID, -1)
@@ -63,8 +63,9 @@ Partial Public Class daldelorReservation
         SetNaviButtons(True, True, True, True, True, True, True)
         AddAssistantView("SELECT client_UniId, client_TechId, client_Name, client_trag_UniId FROM istClient WHERE client_SysActive = 1 AND client_Organizer = 1 ORDER BY client_Name", ReservationDS.istClient, "", -1)
         AddAssistantView("SELECT client_TechId, client_Name FROM istClient WHERE client_SysActive = 1 ORDER BY client_Name", SalesClientTable, "", 1)
-        AddAssistantView("SELECT prog_UniId, prog_Name, prog_Code, prog_catalog_UniId FROM istProgram WHERE prog_SysActive = 1 ORDER BY prog_Name", ReservationDS.istProgram, "", -1)
+        AddAssistantView("SELECT * FROM istProgram WHERE prog_SysActive = 1 ORDER BY prog_Name", ReservationDS.istProgram, "", -1)
         AddAssistantView("SELECT curr_UniId, curr_Name FROM istCurrency WHERE curr_SysActive = 1 ORDER BY curr_UniId", ReservationDS.istCurrency, "", -1)
+        AddAssistantView("SELECT dateint_UniId, dateint_Name, dateint_Value FROM istDateInterval WHERE dateint_SysActive = 1 ORDER BY dateint_Value", ReservationDS.istDateInterval, "", -1)
         With ReservationDS.istReservation
             .res_BookingDateColumn.DefaultValue = Today
             .res_curr_UniIdColumn.DefaultValue = 1
