@@ -97,6 +97,10 @@ Partial Public Class daldelorTransportLine
         ' user has to move one of them.
         transcont_DateTimeFrom.Value = Now.Date
         transcont_DateTimeTo.Value = Now.Date
+        ' Mono workaround: a value set in code isn't written back when the field is left, so the new
+        ' departure takes the dates as well.
+        TransContCM.Current("transcont_DateTimeFrom") = Now.Date
+        TransContCM.Current("transcont_DateTimeTo") = Now.Date
         TransCont_State = CaltaVik.Enums.FormStates.Inserting
         ' Mono workaround: Mono's DataView rebuilds its rows when AllowNew changes and drops the row
         ' being added, so AllowNew closes when the input closes (CloseInputCont).
