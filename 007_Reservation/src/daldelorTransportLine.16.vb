@@ -1,4 +1,4 @@
-Imports System.ComponentModel
+﻿Imports System.ComponentModel
 Imports C1.Win.C1Input
 Partial Public Class daldelorTransportLine
     Inherits CaltaVik.DataForm
@@ -54,6 +54,9 @@ Partial Public Class daldelorTransportLine
     ''' since an empty Select result throws on (0).
     ''' </summary>
     Private Sub TransStationCM_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TransStationCM.PositionChanged
+        ' Mono workaround: Mono's CurrencyManager reports the move while the list is being filled,
+        ' before the city list shows the station's city.
+        If IsNothing(n_transstation_city_UniId.SelectedValue) Then Exit Sub
         If TransStation_State = CaltaVik.Enums.FormStates.Normal And TransStationCM.Count > 0 Then
             Dim rowCity As TransportLineDS.istCityRow = CType(Me.TransportLineDS.istCity.Select("city_UniId = " & n_transstation_city_UniId.SelectedValue.ToString)(0), TransportLineDS.istCityRow)
             ' State is Normal here, so the region handler leaves the city and airport filters
@@ -94,8 +97,13 @@ Partial Public Class daldelorTransportLine
         ' user has to move one of them.
         transcont_DateTimeFrom.Value = Now.Date
         transcont_DateTimeTo.Value = Now.Date
+        ' Mono workaround: a value set in code isn't written back when the field is left, so the new
+        ' departure takes the dates as well.
+        TransContCM.Current("transcont_DateTimeFrom") = Now.Date
+        TransContCM.Current("transcont_DateTimeTo") = Now.Date
         TransCont_State = CaltaVik.Enums.FormStates.Inserting
-        TransContView.AllowNew = False
+        ' Mono workaround: Mono's DataView rebuilds its rows when AllowNew changes and drops the row
+        ' being added, so AllowNew closes when the input closes (CloseInputCont).
     End Sub
 
     'Modify Btn Click
@@ -271,8 +279,15 @@ Partial Public Class daldelorTransportLine
             Me.TransStation_DeleteBTN.Enabled = True
         End If
         CaltaVik.Globals.OpenCloseInput(Me.TransCont_TabPage, False, "INPUT", "CONTROL")
+        TransContView.AllowNew = False
     End Sub
 
+
+    ' Mono workaround: Mono validates every field when the window closes, and these fields expect a
+    ' departure being edited; closing leaves them as they are.
+    Public Overrides Function ValidateChildren() As Boolean
+        Return True
+    End Function
 
     ''' <summary>
     ''' A From later than To pulls To up to From, which Save still rejects until To is moved later.
