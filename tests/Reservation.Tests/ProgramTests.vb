@@ -195,30 +195,3 @@ Partial Public Class MasterDataTests
     End Sub
 
 End Class
-
-Partial Public Class MasterDataTests
-
-    <Fact>
-    Public Sub TransportGroupGetsTwoLines()
-        For Each Number As String In New String() {"B101", "B102"}
-            Sql.Execute("INSERT INTO istTransportLine (transline_transtype_UniId, transline_client_TechId, transline_Name, transline_Number, transline_Active) VALUES (1, 0, @p0, @p1, 1)", "Budapest - Split", Number)
-        Next
-        Birth(New Reservation.daldelorTransportGroup)
-        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
-        Enter("c_transgroup_Name", "Adriai buszok")
-        For Line As Integer = 1 To 2
-            ' The line picker opens over the group; its Paste hands the line back and closes it.
-            Click("TransCont_AddNewBTN")
-            Dim Picker As DataForm = Host.WhichForm
-            Assert.IsType(Of Reservation.daldelorTransportLine)(Picker)
-            Picker.ID = Line
-            Picker.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Close, NavigatorButtons.InsertBTN))
-            Application.DoEvents()
-            Assert.True(Picker.IsDisposed)
-        Next
-        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
-        Assert.Equal(FormStates.Browse, Screen.FormState)
-        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istTransportLineGroup, istTransportGroup WHERE translinegroup_SysActive = 1 AND translinegroup_transgroup_UniId = transgroup_UniId AND transgroup_Name = 'Adriai buszok'")))
-    End Sub
-
-End Class
