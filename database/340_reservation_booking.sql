@@ -562,6 +562,18 @@ BEGIN
 END
 GO
 
+-- What a price rule asks of the heads it is given for (the service picker's rule checks).
+ALTER TABLE dbo.istServiceRule ADD servrule_AdultNumber int NOT NULL DEFAULT (0)
+GO
+ALTER TABLE dbo.istServiceRule ADD servrule_ChildNumber int NOT NULL DEFAULT (0)
+GO
+ALTER TABLE dbo.istServiceRule ADD servrule_ChildCounter int NOT NULL DEFAULT (0)
+GO
+ALTER TABLE dbo.istServiceRule ADD servrule_EachBedWithParent bit NOT NULL DEFAULT (0)
+GO
+ALTER TABLE dbo.istServiceRule ADD servrule_Other bit NOT NULL DEFAULT (0)
+GO
+
 -- The services of programmes with a price for the dates asked (the reservation search and the service
 -- picker); 0 in a filter means any. The picker asks for one programme's services.
 CREATE PROCEDURE dbo.GetService
@@ -572,22 +584,28 @@ CREATE PROCEDURE dbo.GetService
     @ServiceFilterType int = 0, @DateFilterType int = 0
 )
 AS
-SELECT istProgramService.progserv_UniId, istProgramService.progserv_Name, istProgramService.progserv_client_TechId, istProgramService.progserv_transgroup_UniId,
-    istProgramService.progserv_Required, istProgramService.progserv_realizeservice_TechId, istProgramService.progserv_Invoiceable, istProgramService.progserv_Insured,
-    istProgramService.progserv_supply_UniId, istProgramService.progserv_headcount_UniId, istProgramService.progserv_Group, istProgramService.progserv_SubGroup,
-    istProgramService.progserv_NonGroup, istProgramService.progserv_accom_UniId AS accom_UniId, istProgramService.progserv_accomroomtype_UniId AS accomroomtype_UniId,
+SELECT istProgramService.progserv_UniId, istProgramService.progserv_Name, ISNULL(istProgramService.progserv_client_TechId, 0) AS progserv_client_TechId, ISNULL(istProgramService.progserv_transgroup_UniId, 0) AS progserv_transgroup_UniId,
+    ISNULL(istProgramService.progserv_Required, 0) AS progserv_Required, ISNULL(istProgramService.progserv_realizeservice_TechId, 0) AS progserv_realizeservice_TechId, ISNULL(istProgramService.progserv_Invoiceable, 0) AS progserv_Invoiceable, ISNULL(istProgramService.progserv_Insured, 0) AS progserv_Insured,
+    ISNULL(istProgramService.progserv_supply_UniId, 0) AS progserv_supply_UniId, ISNULL(istProgramService.progserv_headcount_UniId, 0) AS progserv_headcount_UniId, ISNULL(istProgramService.progserv_Group, 0) AS progserv_Group, ISNULL(istProgramService.progserv_SubGroup, 0) AS progserv_SubGroup,
+    ISNULL(istProgramService.progserv_NonGroup, 0) AS progserv_NonGroup, ISNULL(istProgramService.progserv_accom_UniId, 0) AS accom_UniId, ISNULL(istProgramService.progserv_accomroomtype_UniId, 0) AS accomroomtype_UniId,
     istServicePrice.servprice_UniId, istServicePrice.servprice_DateFrom, istServicePrice.servprice_DateTo, istServicePrice.servprice_PriceGross,
-    istServicePrice.servprice_Margin, istServicePrice.servprice_PriceVat AS servprice_PriceVAT, istServicePrice.servprice_SupplyPrice,
-    istServicePrice.servprice_supplycurr_UniId, istServicePrice.servprice_pricecurr_UniId, istServicePrice.servprice_PricePercentBit,
-    istServicePrice.servprice_PricePercent, istServicePrice.servprice_brokzonename_UniId, istServicePrice.servprice_Brokerage AS servprice_brokerage,
-    istServicePrice.servprice_BrokeragePercentBit AS servprice_brokeragepercentbit, istServicePrice.servprice_BrokeragePercent AS servprice_brokeragepercent,
-    istServicePrice.servprice_Monday, istServicePrice.servprice_Tuesday, istServicePrice.servprice_Wednesday, istServicePrice.servprice_Thursday,
-    istServicePrice.servprice_Friday, istServicePrice.servprice_Saturday, istServicePrice.servprice_Sunday, istServicePrice.servprice_ExtensionFrom,
-    istServicePrice.servprice_ExtensionTo, istServiceRule.servrule_UniId, istServiceRule.servrule_Name, istServiceRule.servrule_servruletype_UniId,
-    istUnitType.unittype_UniId, istUnitType.unittype_Name, istUnitType.unittype_Night, istUnitType.unittype_Unit, istUnitType.unittype_Day,
-    istUnitType.unittype_Trip, istUnitType.unittype_Person, istUnitType.unittype_Turn,
-    istAccomodation.accom_Name, istAccomodation.accom_Code, istAccomRoomType.accomroomtype_Bed, istAccomRoomType.accomroomtype_ExtraBed,
-    istAccomRoomType.accomroomtype_DateHandler, istClient.client_Name, istTransportGroup.transgroup_Name,
+    ISNULL(istServicePrice.servprice_Margin, 0) AS servprice_Margin, ISNULL(istServicePrice.servprice_PriceVat, 0) AS servprice_PriceVAT, ISNULL(istServicePrice.servprice_SupplyPrice, 0) AS servprice_SupplyPrice,
+    ISNULL(istServicePrice.servprice_supplycurr_UniId, 0) AS servprice_supplycurr_UniId, istServicePrice.servprice_pricecurr_UniId, ISNULL(istServicePrice.servprice_PricePercentBit, 0) AS servprice_PricePercentBit,
+    ISNULL(istServicePrice.servprice_PricePercent, 0) AS servprice_PricePercent, ISNULL(istServicePrice.servprice_brokzonename_UniId, 0) AS servprice_brokzonename_UniId, ISNULL(istServicePrice.servprice_Brokerage, 0) AS servprice_brokerage,
+    ISNULL(istServicePrice.servprice_BrokeragePercentBit, 0) AS servprice_brokeragepercentbit, ISNULL(istServicePrice.servprice_BrokeragePercent, 0) AS servprice_brokeragepercent,
+    ISNULL(istServicePrice.servprice_Monday, 0) AS servprice_Monday, ISNULL(istServicePrice.servprice_Tuesday, 0) AS servprice_Tuesday, ISNULL(istServicePrice.servprice_Wednesday, 0) AS servprice_Wednesday, ISNULL(istServicePrice.servprice_Thursday, 0) AS servprice_Thursday,
+    ISNULL(istServicePrice.servprice_Friday, 0) AS servprice_Friday, ISNULL(istServicePrice.servprice_Saturday, 0) AS servprice_Saturday, ISNULL(istServicePrice.servprice_Sunday, 0) AS servprice_Sunday, ISNULL(istServicePrice.servprice_ExtensionFrom, 0) AS servprice_ExtensionFrom,
+    ISNULL(istServicePrice.servprice_ExtensionTo, 0) AS servprice_ExtensionTo, istServiceRule.servrule_UniId, istServiceRule.servrule_Name, istServiceRule.servrule_servruletype_UniId,
+    istServiceRule.servrule_Day, istServiceRule.servrule_WeekDays, istServiceRule.servrule_ExtraBed, istServiceRule.servrule_MainBed,
+    istServiceRule.servrule_AdultNumber, istServiceRule.servrule_ChildNumber, istServiceRule.servrule_ChildCounter,
+    istServiceRule.servrule_EachBedWithParent, istServiceRule.servrule_Other,
+    CASE WHEN ISNULL(istProgramService.progserv_accomroomtype_UniId, 0) > 0 THEN 'I' ELSE '' END AS accomcont_Free,
+    CASE WHEN ISNULL(istProgramService.progserv_headcount_UniId, 0) > 0 THEN 'I' ELSE '' END AS headcount_Free,
+    istUnitType.unittype_UniId, istUnitType.unittype_Name, ISNULL(istUnitType.unittype_Night, 0) AS unittype_Night, ISNULL(istUnitType.unittype_Unit, 0) AS unittype_Unit, ISNULL(istUnitType.unittype_Day, 0) AS unittype_Day,
+    ISNULL(istUnitType.unittype_Trip, 0) AS unittype_Trip, ISNULL(istUnitType.unittype_Person, 0) AS unittype_Person, ISNULL(istUnitType.unittype_Turn, 0) AS unittype_Turn,
+    ISNULL(istAccomodation.accom_Name, '') AS accom_Name, ISNULL(istAccomodation.accom_Code, '') AS accom_Code, ISNULL(istAccomRoomType.accomroomtype_Bed, 0) AS accomroomtype_Bed, ISNULL(istAccomRoomType.accomroomtype_ExtraBed, 0) AS accomroomtype_ExtraBed,
+    ISNULL(istAccomRoomType.accomroomtype_DateHandler, 0) AS accomroomtype_DateHandler, ISNULL(istClient.client_Name, '') AS client_Name, ISNULL(istTransportGroup.transgroup_Name, '') AS transgroup_Name,
+    ISNULL(istRoomType.roomtype_Name, '') AS roomtype_Name, ISNULL(istSupply.supply_NameHun, '') AS supply_Name,
     0 AS SumPrice, 0 AS Amount, @HeadCount AS HeadCount
 FROM istProgramService
     INNER JOIN istProgram ON istProgram.prog_UniId = istProgramService.progserv_prog_UniId AND istProgram.prog_SysActive = 1
@@ -598,6 +616,8 @@ FROM istProgramService
     LEFT OUTER JOIN istAccomRoomType ON istAccomRoomType.accomroomtype_UniId = istProgramService.progserv_accomroomtype_UniId
     LEFT OUTER JOIN istClient ON istClient.client_TechId = istProgramService.progserv_client_TechId AND istClient.client_SysActive = 1
     LEFT OUTER JOIN istTransportGroup ON istTransportGroup.transgroup_UniId = istProgramService.progserv_transgroup_UniId
+    LEFT OUTER JOIN istRoomType ON istRoomType.roomtype_UniId = istAccomRoomType.accomroomtype_RoomType_UniId
+    LEFT OUTER JOIN istSupply ON istSupply.supply_UniId = istProgramService.progserv_supply_UniId
 WHERE istProgramService.progserv_SysActive = 1
     AND istServicePrice.servprice_DateFrom <= @DateTo AND istServicePrice.servprice_DateTo >= @DateFrom
     AND (ISNULL(@Program_UniId, 0) = 0 OR istProgram.prog_UniId = @Program_UniId)

@@ -100,6 +100,7 @@ Partial Public Class daldelorService
             ' dataset.
             ReservationDS.istProgramService.AcceptChanges()
         End If
+        RebindGrids() ' Mono
         ' If the saved id is not among the reloaded rows, the position stays wherever the reload
         ' left it.
         If SavedID <> 0 Then

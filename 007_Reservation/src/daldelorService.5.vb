@@ -340,7 +340,7 @@ Partial Public Class daldelorService
         SetNaviButtons(False, False, False, False, False, False, False)
     End Sub
 
-    Private Sub daldelorService_Closing(ByVal sender As Object, ByVal e As CancelEventArgs)
+    Private Sub daldelorService_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles MyBase.Closing
         ' The window title acts as the mode switch, so changing these texts changes the close
         ' behaviour.
         If Me.Text = "Szolgáltatások" And (ReservationDetailView.Count > 0 Or ResTurnView.Count > 0) Then
@@ -378,7 +378,7 @@ Partial Public Class daldelorService
         SetServPriceViewFilter()
     End Sub
 
-    Private Sub ResDetGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ResDetGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ResDetGrid.CurrentCellChanged
         ValidateResDetGridColumns()
     End Sub
 

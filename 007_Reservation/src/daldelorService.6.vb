@@ -12,15 +12,15 @@ Partial Public Class daldelorService
         ResTurnCM.Position = ResTurnCM.Count - 1 ' เลื่อน CurrencyMangaer ไปยัง record สุดท้าย
     End Sub
 
-    Private Sub AddServiceBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AddServiceBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddServiceBTN.Click
         AddService()
     End Sub
 
-    Private Sub OkBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OkBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OkBTN.Click
         Me.Close()
     End Sub
 
-    Private Sub DeleteServiceBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DeleteServiceBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteServiceBTN.Click
         DeleteService()
     End Sub
 
@@ -71,11 +71,11 @@ Partial Public Class daldelorService
         End If
     End Sub
 
-    Private Sub ResDetGrid_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ResDetGrid_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResDetGrid.GotFocus
         ActivateResDetGridColumns(Nothing)
     End Sub
 
-    Private Sub ResDetGrid_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ResDetGrid_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResDetGrid.Leave
         ValidateResDetGridColumns()
     End Sub
 

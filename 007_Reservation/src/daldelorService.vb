@@ -125,9 +125,22 @@ Partial Public Class daldelorService
         InitializeComponent()
         NoImageBeyondList(Me)
         ChangeDataSource(Reservation)
+        RebindGrids()
         InitForm()
     End Sub
 #End Region
+
+    ''' <summary>
+    ''' Mono's grids keep the lists that their views had when they were bound (before ChangeDataSource gave
+    ''' the views their tables, before a reload filled them), and show no rows: they are bound again.
+    ''' </summary>
+    Private Sub RebindGrids()
+        For Each Grid As DataGrid In New DataGrid() {ServPriceGrid, ProgServGrid, ResDetGrid, TurnGrid, TransStageGrid}
+            Dim Source As Object = Grid.DataSource
+            Grid.DataSource = Nothing
+            Grid.SetDataBinding(Source, "")
+        Next
+    End Sub
 
     ''' <summary>
     ''' A button whose image index lies beyond the screen's (blank) image list shows no image, as on

@@ -222,6 +222,49 @@ Public Class ReservationTests
     End Sub
 
     <Fact>
+    Public Sub TwoServicesChosenThroughThePickerArePricedAndSaved()
+        P.Scalar("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code, prog_TurnHandler) VALUES (1, @p0, 'HEV', 0)", "Hévízi hét")
+        Dim Prog As Integer = CInt(P.Scalar("SELECT MAX(prog_UniId) FROM istProgram"))
+        For Each Serv As Object() In New Object()() {New Object() {"Hotel Napfény, kétágyas szoba", 20000D}, New Object() {"Autóbusz oda-vissza", 15000D}}
+            P.Scalar("INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_Name, progserv_Required) VALUES (1, @p0, @p1, 1)", Prog, Serv(0))
+            P.Scalar("INSERT INTO istServicePrice (servprice_SysActive, servprice_progserv_UniId, servprice_servrule_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_DateFrom, servprice_DateTo) VALUES (1, (SELECT MAX(progserv_UniId) FROM istProgramService), 1, 1, 1, @p0, @p1, @p2)", Serv(1), Today, Today.AddDays(60))
+        Next
+        Dim f As Reservation.daldelorReservation = SavedReservation()
+        Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+        TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        f.ParentTableCM.Current("res_program_UniId") = Prog
+        Dim Shown As Integer = -1
+        TheProgram.WhenShown("daldelorService", Sub(d)
+                                                    CType(Field(d, "search_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(20)
+                                                    CType(Field(d, "search_DateTo"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(27)
+                                                    ClickOn(d, "RefreshBTN")
+                                                    Dim Base As DataGrid = CType(Field(d, "ProgServGrid"), DataGrid)
+                                                    Shown = CType(Base.BindingContext(Base.DataSource, Base.DataMember), CurrencyManager).Count
+                                                    For i As Integer = 0 To Shown - 1
+                                                        Base.CurrentRowIndex = i
+                                                        Dim Prices As DataGrid = CType(Field(d, "ServPriceGrid"), DataGrid)
+                                                        Dim Price As DataRowView = CType(Prices.DataSource, DataView)(0)
+                                                        Price("Selected") = 1 : Price.EndEdit()
+                                                        ClickOn(d, "AddServiceBTN")
+                                                    Next
+                                                    ' Two heads on each line, typed in the grid's person column (the fourth)
+                                                    Dim Lines As DataGrid = CType(Field(d, "ResDetGrid"), DataGrid)
+                                                    For i As Integer = 0 To 1
+                                                        Lines.CurrentCell = New DataGridCell(i, 3)
+                                                        Dim Line As DataRowView = CType(Lines.DataSource, DataView)(i)
+                                                        Line("resdet_Person") = 2 : Line.EndEdit()
+                                                        Lines.CurrentCell = New DataGridCell(i, 0)
+                                                    Next
+                                                    ClickOn(d, "OkBTN")
+                                                End Sub)
+        ClickOn(f, "ServiceBTN")
+        Assert.Equal(2, Shown)
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetail, istProgramService WHERE resdet_progserv_UniId = progserv_UniId AND progserv_prog_UniId = @p0 AND resdet_res_TechId = @p1", Prog, Res)))
+        Assert.Equal(140000D + 2 * 20000D + 2 * 15000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
+    End Sub
+
+    <Fact>
     Public Sub InsuranceOpensForTheReservationsPassengers()
         Dim f As Reservation.daldelorReservation = SavedReservation()
         ClickOn(f, "InsuranceBTN")
