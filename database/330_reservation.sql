@@ -1288,7 +1288,7 @@ CREATE TABLE dbo.istBusType (
     bustype_SysActive bit NOT NULL DEFAULT (1),
     bustype_Name nvarchar(50),
     bustype_MaxSpace int,
-    bustype_lower_UniId int,
+    bustype_lower_UniId int DEFAULT (0),
     bustype_UpperDeck bit NOT NULL DEFAULT (0),
     bustype_Rows int,
     bustype_Cols int

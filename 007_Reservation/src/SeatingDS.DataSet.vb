@@ -3708,6 +3708,8 @@ Partial Public Class SeatingDS
             Me.columnseat_UniId.AllowDBNull = false
             Me.columnseat_UniId.Unique = true
             Me.columnseat_UniId.AutoIncrement = true
+            Me.columnseat_UniId.AutoIncrementSeed = -1
+            Me.columnseat_UniId.AutoIncrementStep = -1
         End Sub
         Public Function NewistSeatRow() As istSeatRow
             Return CType(Me.NewRow,istSeatRow)

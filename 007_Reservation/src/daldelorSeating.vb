@@ -1189,6 +1189,16 @@ Public Class daldelorSeating
     ''' Stage-based lines exclude one station from the From list, matched by transstation_Number
     ''' against the last row of the From view. Other lines get a single departure station.
     ''' </summary>
+    ''' <summary>
+    ''' Mono leaves a bound list unselected when its view is filled or filtered again; Windows stands it
+    ''' on the first row, as the code here expects.
+    ''' </summary>
+    Private Shared Sub SelectFirstRow(ByVal ParamArray Lists() As ComboBox)
+        For Each List As ComboBox In Lists
+            If List.SelectedIndex < 0 AndAlso List.Items.Count > 0 Then List.SelectedIndex = 0
+        Next
+    End Sub
+
     Private Sub FilterTransportStationFromView()
         Dim transstation_UniIdTo As Integer
 
@@ -1205,6 +1215,7 @@ Public Class daldelorSeating
             Me.TransportStationToView.Sort = "transstation_Number ASC"
             Me.TransportStationFromView.RowFilter = "transstation_transline_UniId=" & Me.cbTransline_Name.SelectedValue & " AND transstation_UniId=" & Me.TransportStationFromView(0)("transstation_UniId")
         End If
+        SelectFirstRow(cbTransstation_NameFrom) ' Mono
 
     End Sub
 
@@ -1230,6 +1241,7 @@ Public Class daldelorSeating
                 Me.TransportStationToView.Sort = "transstation_Number DESC"
                 Me.TransportStationToView.RowFilter = "transstation_transline_UniId=" & Me.cbTransline_Name.SelectedValue & " AND transstation_UniId=" & Me.TransportStationToView(0)("transstation_UniId")
             End If
+            SelectFirstRow(cbTransstation_NameTo) ' Mono
         End If
     End Sub
 
@@ -1240,6 +1252,7 @@ Public Class daldelorSeating
     ''' </summary>
     Private Sub FilterTransportContView()
         Me.TransportContView.RowFilter = "transcont_transline_UniId=" & CType(Me.cbTransline_Name.SelectedItem, System.Data.DataRowView)("transline_UniId")
+        SelectFirstRow(cbTransCont) ' Mono
         Me.FillSeat()
         Me.cbTransstation_NameTo.SelectedIndex = Me.TransportStationToView.Count - 1
     End Sub
@@ -1281,6 +1294,12 @@ Public Class daldelorSeating
             sql = sql.Replace("@bustype_UniId", Me.Bustype_lower_UniId)
             Me.AddAssistantView(sql, Me.SeatingDS.istBusMapUpper, 0, -1, -1, "--- Üres ---")
         End If
+        ' Mono: the seat lists show the seats only when bound again.
+        For Each List As ComboBox In New ComboBox() {cbBusmap_Name, cbUpperBusmap_Name}
+            Dim Source As Object = List.DataSource, Display As String = List.DisplayMember, Value As String = List.ValueMember
+            List.DataSource = Nothing
+            List.DataSource = Source : List.DisplayMember = Display : List.ValueMember = Value
+        Next
     End Sub
 
     ''' <summary>
@@ -1446,6 +1465,7 @@ Public Class daldelorSeating
             Me.SeatingDS.Tables.Add("busSeatUpperId")
 
 
+            SelectFirstRow(cbBusType_Name, cbTransline_Name, cbTransCont, cbTransstation_NameFrom, cbTransstation_NameTo) ' Mono
             Me.CreateBusMap()
             Me.FillBusSeat()
 

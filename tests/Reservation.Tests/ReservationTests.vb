@@ -265,6 +265,42 @@ Public Class ReservationTests
     End Sub
 
     <Fact>
+    Public Sub SeatsOfTheBookedBusGoToThePassengers()
+        P.Scalar("INSERT INTO istCity (city_SysActive, city_Name) VALUES (1, 'Budapest')")
+        P.Scalar("INSERT INTO istCity (city_SysActive, city_Name) VALUES (1, 'Hévíz')")
+        Dim City As Integer = CInt(P.Scalar("SELECT MAX(city_UniId) FROM istCity"))
+        P.Scalar("INSERT INTO istBusType (bustype_SysActive, bustype_Name, bustype_MaxSpace, bustype_UpperDeck, bustype_Rows, bustype_Cols) VALUES (1, 'Ikarus 256', 4, 0, 2, 2)")
+        Dim Bus As Integer = CInt(P.Scalar("SELECT MAX(bustype_UniId) FROM istBusType"))
+        For Each Seat As Integer() In New Integer()() {New Integer() {0, 0}, New Integer() {0, 1}, New Integer() {1, 0}, New Integer() {1, 1}}
+            P.Scalar("INSERT INTO istBusMap (busmap_bustype_UniId, busmap_Row, busmap_Col, busmap_Name) VALUES (@p0, @p1, @p2, @p3)", Bus, Seat(0), Seat(1), CStr(Seat(0) * 2 + Seat(1) + 1))
+        Next
+        P.Scalar("INSERT INTO istTransportLine (transline_SysActive, transline_transtype_UniId, transline_Name, transline_Number) VALUES (1, 2, 'Budapest - Hévíz', 'H1')")
+        Dim Line As Integer = CInt(P.Scalar("SELECT MAX(transline_UniId) FROM istTransportLine"))
+        P.Scalar("INSERT INTO istTransportStation (transstation_SysActive, transstation_transline_UniId, transstation_city_UniId, transstation_Name, transstation_Number) VALUES (1, @p0, @p1, 'Népliget', 1)", Line, City - 1)
+        P.Scalar("INSERT INTO istTransportStation (transstation_SysActive, transstation_transline_UniId, transstation_city_UniId, transstation_Name, transstation_Number) VALUES (1, @p0, @p1, 'Buszpályaudvar', 2)", Line, City)
+        Dim Station As Integer = CInt(P.Scalar("SELECT MAX(transstation_UniId) FROM istTransportStation"))
+        P.Scalar("INSERT INTO istTransportStage (transstage_SysActive, transstage_transstation_UniId_Departure, transstage_transstation_UniId_Arrival, transstage_Number) VALUES (1, @p0, @p1, 1)", Station - 1, Station)
+        Dim Stage As Integer = CInt(P.Scalar("SELECT MAX(transstage_UniId) FROM istTransportStage"))
+        P.Scalar("INSERT INTO istTransportStageGroup (transstagegroup_transstage_UniId_Main, transstagegroup_transstage_UniId_Sub) VALUES (@p0, @p0)", Stage)
+        P.Scalar("INSERT INTO istTransportCont (transcont_SysActive, transcont_transline_UniId, transcont_bustype_UniId, transcont_DateTimeFrom, transcont_DateTimeTo, transcont_Amount) VALUES (1, @p0, @p1, @p2, @p3, 4)", Line, Bus, Today.AddDays(20), Today.AddDays(20).AddHours(3))
+        Dim Departure As Integer = CInt(P.Scalar("SELECT MAX(transcont_UniId) FROM istTransportCont"))
+        Dim f As Reservation.daldelorReservation = SavedReservation()
+        Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+        P.Scalar("INSERT INTO istReservationDetailCont (resdetcont_SysActive, resdetcont_resdet_UniId, resdetcont_transcont_UniId, resdetcont_transstage_UniId, resdetcont_HeadCount) SELECT 1, resdet_UniId, @p0, @p1, 2 FROM istReservationDetail WHERE resdet_res_TechId = @p2", Departure, Stage, Res)
+        ClickOn(f, "SeatingBTN")
+        Dim d As Reservation.daldelorSeating = P.Child(Of Reservation.daldelorSeating)()
+        TheProgram.Press(d, NavigatorButtons.ModifyBTN)
+        Dim Passenger As ComboBox = CType(Field(d, "cbRespass_Name"), ComboBox)
+        Dim Seats As ComboBox = CType(Field(d, "cbBusmap_Name"), ComboBox)
+        For i As Integer = 0 To 1
+            Passenger.SelectedIndex = i
+            Seats.SelectedIndex = i + 1
+        Next
+        TheProgram.Press(d, NavigatorButtons.SaveBTN)
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(DISTINCT seat_respass_UniId) FROM istSeat, istReservationPassenger WHERE seat_SysActive = 1 AND seat_respass_UniId = respass_UniId AND respass_res_TechId = @p0 AND seat_transcont_UniId = @p1", Res, Departure)))
+    End Sub
+
+    <Fact>
     Public Sub InsuranceOpensForTheReservationsPassengers()
         Dim f As Reservation.daldelorReservation = SavedReservation()
         ClickOn(f, "InsuranceBTN")
