@@ -562,6 +562,10 @@ BEGIN
 END
 GO
 
+-- The programme's id at the central reservation web service (the fetch mode asks its services by it).
+ALTER TABLE dbo.istProgram ADD prog_UniId_TO int
+GO
+
 -- What a price rule asks of the heads it is given for (the service picker's rule checks).
 ALTER TABLE dbo.istServiceRule ADD servrule_AdultNumber int NOT NULL DEFAULT (0)
 GO

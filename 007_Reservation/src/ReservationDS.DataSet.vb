@@ -7567,6 +7567,7 @@ Partial Public Class ReservationDS
             Me.columnresturn_UniId.AutoIncrementStep = -1
             Me.columnresturn_UniId_DataSet = New Global.System.Data.DataColumn("resturn_UniId_DataSet", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresturn_UniId_DataSet)
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("resturn_HeadCount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element) With {.DefaultValue = 0})
         End Sub
         
         Public Function NewistReservationTurnRow() As istReservationTurnRow

@@ -125,12 +125,45 @@ Partial Public Class daldelorReservation
     ''' passengers and passenger turns, each new row taking the new keys of the rows it belongs to.
     ''' </summary>
     Private Sub daldelorReservation__Saveing(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Saveing
+        If Not SendToMitenia() Then e.Cancel = True : Exit Sub
         Dim ResTechId As Integer = CInt(ParentTableCM.Current("res_TechId"))
         Dim TurnKeys As Hashtable = SaveRows(ResTurnDA, ReservationDS.istReservationTurn, "resturn_UniId", e.Transaction, "resturn_res_TechId", ResTechId)
         Dim DetKeys As Hashtable = SaveRows(ResDetDA, ReservationDS.istReservationDetail, "resdet_UniId", e.Transaction, "resdet_res_TechId", ResTechId, "resdet_resturn_UniId", TurnKeys)
         SaveRows(ResDetContDA, ReservationDS.istReservationDetailCont, "resdetcont_UniId", e.Transaction, "resdet_res_TechId", ResTechId, "resdetcont_resdet_UniId", DetKeys)
         Dim PassKeys As Hashtable = SaveRows(ResPassDA, ReservationDS.istReservationPassenger, "respass_UniId", e.Transaction, "respass_res_TechId", ResTechId)
         SaveRows(ResPassTurnDA, ReservationDS.istReservationPassengerTurn, "respassturn_UniId", e.Transaction, "respassturn_res_TechId", ResTechId, "respassturn_respass_UniId", PassKeys, "respassturn_resturn_UniId", TurnKeys)
+    End Sub
+
+    ''' <summary>
+    ''' A reservation taken from Mitenia sends its new rows (in ReservationXML's shape) to the central
+    ''' service, which books their contingents; what the service refuses is shown, and nothing is saved.
+    ''' </summary>
+    Private Function SendToMitenia() As Boolean
+        If IsNothing(_MiteniaComm) Then Return True
+        Dim Xml As New ReservationXML
+        Xml.EnforceConstraints = False
+        CopyRows(Xml.istReservation, CType(ParentTableCM.Current, DataRowView).Row)
+        For Each Table As DataTable In New DataTable() {ReservationDS.istReservationTurn, ReservationDS.istReservationDetail, ReservationDS.istReservationDetailCont, ReservationDS.istReservationPassenger, ReservationDS.istReservationPassengerTurn}
+            Dim Added As DataTable = Table.GetChanges(DataRowState.Added)
+            If Not IsNothing(Added) Then CopyRows(Xml.Tables(Table.TableName), Added.Select())
+        Next
+        Dim Answer As DataSet = _MiteniaComm.ReservationSending(New Hashtable From {{"trag_UniId", ReservationDS.istClient.Select("client_TechId = " & res_client_TechId_TourOperator.SelectedValue.ToString)(0)("client_trag_UniId")}, {"ResevationXML", Xml.GetXml()}})
+        If IsNothing(Answer) Then Return False
+        For Each Refused As DataRow In Answer.Tables("Error").Rows
+            MsgBox(Refused(0).ToString, MsgBoxStyle.Exclamation, Text)
+        Next
+        Return Answer.Tables("Error").Rows.Count = 0
+    End Function
+
+    ''' <summary>The rows' values of the target's columns, as new rows of the target.</summary>
+    Private Shared Sub CopyRows(ByVal Target As DataTable, ByVal ParamArray Rows() As DataRow)
+        For Each Row As DataRow In Rows
+            Dim Copy As DataRow = Target.NewRow()
+            For Each Column As DataColumn In Target.Columns
+                If Row.Table.Columns.Contains(Column.ColumnName) Then Copy(Column) = Row(Column.ColumnName)
+            Next
+            Target.Rows.Add(Copy)
+        Next
     End Sub
 
     ''' <summary>

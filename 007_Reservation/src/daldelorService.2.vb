@@ -66,6 +66,7 @@ Partial Public Class daldelorService
         Me.ReservationDS.Dispose()
         Me.ReservationDS = Reservation.ReservationDS
         Me.Reservation = Reservation
+        Me.miteniaComm = Reservation.MiteniaComm
     End Sub
 
     Private Sub InitForm()

@@ -20,6 +20,7 @@ Partial Public Class daldelorService
         ' selected again after the reload. 0 means there is nothing to restore.
         If ProgramServiceView.Count > 0 Then SavedID = ProgServCM.Current.Item("servprice_UniId")
         ReservationDS.istProgramService.Rows.Clear()
+        RebindGrids() ' Mono: the grids would paint the cleared rows while the web service is asked
         'A szűrési feltételeket meghatározzuk
         Dim ServFilterType As Byte
         Dim DateFilterType As Byte
@@ -88,6 +89,8 @@ Partial Public Class daldelorService
             Dim j As Integer
             ' Values are copied by the column names of the local table, so every local column must
             ' exist in the returned table. Extra returned columns are ignored.
+            ' Mono: the rows are loaded as a Fill loads them, or the views' events reach the grids half-way.
+            ReservationDS.istProgramService.BeginLoadData()
             For i = 0 To ds.Tables("istProgramService").Rows.Count - 1
                 nrow = ReservationDS.istProgramService.NewistProgramServiceRow
                 For j = 0 To ReservationDS.istProgramService.Columns.Count - 1
@@ -96,6 +99,7 @@ Partial Public Class daldelorService
                 Next
                 ReservationDS.istProgramService.Rows.Add(nrow)
             Next
+            ReservationDS.istProgramService.EndLoadData()
             ' Marks the copied rows as unchanged so they do not count as pending additions of the
             ' dataset.
             ReservationDS.istProgramService.AcceptChanges()

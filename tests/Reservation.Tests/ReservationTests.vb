@@ -25,9 +25,9 @@ Public Class ReservationTests
         P.CloseChildren()
     End Sub
 
-    Private Function NewReservation() As Reservation.daldelorReservation
+    Private Function NewReservation(Optional ByVal Command As String = "Interior_Command") As Reservation.daldelorReservation
         P.CloseChildren()
-        P.Click("Interior_Command")
+        P.Click(Command)
         Dim f As Reservation.daldelorReservation = P.Child(Of Reservation.daldelorReservation)()
         Assert.NotNull(f)
         Assert.Equal(FormStates.AddNew, f.FormState)
@@ -134,10 +134,10 @@ Public Class ReservationTests
     End Sub
 
     ''' <summary>A reservation of two passengers and two lines, saved from the screen as the user saves it.</summary>
-    Private Function SavedReservation() As Reservation.daldelorReservation
+    Private Function SavedReservation(Optional ByVal Command As String = "Interior_Command") As Reservation.daldelorReservation
         P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name) VALUES (911, 1, @p0)", "Szabó Éva")
         P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Organizer, client_trag_UniId) VALUES (912, 1, @p0, 1, 1)", "Balaton Tours")
-        Dim f As Reservation.daldelorReservation = NewReservation()
+        Dim f As Reservation.daldelorReservation = NewReservation(Command)
         CType(Field(f, "res_client_TechId_Sales"), ComboBox).SelectedValue = 911
         CType(Field(f, "res_client_TechId_TourOperator"), ComboBox).SelectedValue = 912
         CType(Field(f, "res_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(20)
@@ -298,6 +298,59 @@ Public Class ReservationTests
         Next
         TheProgram.Press(d, NavigatorButtons.SaveBTN)
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(DISTINCT seat_respass_UniId) FROM istSeat, istReservationPassenger WHERE seat_SysActive = 1 AND seat_respass_UniId = respass_UniId AND respass_res_TechId = @p0 AND seat_transcont_UniId = @p1", Res, Departure)))
+    End Sub
+
+    <Fact>
+    Public Sub FetchedReservationIsSentToTheCentralServiceWithItsContingents()
+        Dim Port As Integer = SqlStandIn.FreePort()
+        Dim State As String = Path.Combine(P.Folder, "mitenia.xml")
+        Dim Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(ReservationTests).Assembly.Location), "..", "..", "..", ".."))
+        Dim Info As New ProcessStartInfo("dotnet", """" & Path.Combine(Root, "stubs", "Mitenia", "bin", "Debug", "Mitenia.dll") & """ " & Port & " """ & State & """")
+        Info.UseShellExecute = False
+        Using Service As Process = Process.Start(Info)
+            Try
+                Dim Until As Date = Now.AddSeconds(30)
+                Do Until File.Exists(State) OrElse Now > Until
+                    Threading.Thread.Sleep(200)
+                Loop
+                Threading.Thread.Sleep(500)
+                P.Scalar("UPDATE istCenter SET center_NUraIP = @p0, center_NALogin = @p1, center_NAPassword = @p2", "http://127.0.0.1:" & Port & "/", CaltaVik.Globals.GetDolphyHash("minta"), CaltaVik.Globals.GetDolphyHash("mitenia"))
+                P.Scalar("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code, prog_TurnHandler, prog_UniId_TO) VALUES (1, @p0, 'SIO', 0, 1)", "Siófoki hét")
+                Dim Prog As Integer = CInt(P.Scalar("SELECT MAX(prog_UniId) FROM istProgram"))
+                Dim f As Reservation.daldelorReservation = SavedReservation("TravelIn_Command")
+                Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+                TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+                f.ParentTableCM.Current("res_program_UniId") = Prog
+                TheProgram.WhenShown("daldelorService", Sub(d)
+                                                            CType(Field(d, "search_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = #7/3/2027#
+                                                            CType(Field(d, "search_DateTo"), C1.Win.C1Input.C1DateEdit).Value = #7/10/2027#
+                                                            ClickOn(d, "RefreshBTN")
+                                                            Dim Base As DataGrid = CType(Field(d, "ProgServGrid"), DataGrid)
+                                                            For i As Integer = 0 To CType(Base.BindingContext(Base.DataSource, Base.DataMember), CurrencyManager).Count - 1
+                                                                Base.CurrentRowIndex = i
+                                                                Dim Price As DataRowView = CType(CType(Field(d, "ServPriceGrid"), DataGrid).DataSource, DataView)(0)
+                                                                Price("Selected") = 1 : Price.EndEdit()
+                                                                ClickOn(d, "AddServiceBTN")
+                                                            Next
+                                                            ClickOn(d, "OkBTN")
+                                                            ' The transport panel: two seats on the first stage of the bus there
+                                                            Dim Stage As DataRowView = CType(CType(Field(d, "TransStageGrid"), DataGrid).DataSource, DataView)(0)
+                                                            Stage("Person") = 2 : Stage.EndEdit()
+                                                            ClickOn(d, "OkBTN")
+                                                        End Sub)
+                ClickOn(f, "ServiceBTN")
+                TheProgram.Press(f, NavigatorButtons.SaveBTN)
+                Assert.Equal(FormStates.Browse, f.FormState)
+                Dim Held As New DataSet()
+                Held.ReadXml(State)
+                Dim Sent As String = CStr(Held.Tables("SentReservation").Rows(Held.Tables("SentReservation").Rows.Count - 1)("sent_Xml"))
+                Assert.Contains("<res_UniId>" & Res & "</res_UniId>", Sent)
+                Assert.Contains("<resdetcont_accomcont_UniId>", Sent)
+                Assert.Contains("<resdetcont_transcont_UniId>", Sent)
+            Finally
+                If Not Service.HasExited Then Service.Kill()
+            End Try
+        End Using
     End Sub
 
     <Fact>
