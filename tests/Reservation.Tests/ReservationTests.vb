@@ -25,9 +25,9 @@ Public Class ReservationTests
         P.CloseChildren()
     End Sub
 
-    Private Function NewReservation() As Reservation.daldelorReservation
+    Private Function NewReservation(Optional ByVal Command As String = "Interior_Command") As Reservation.daldelorReservation
         P.CloseChildren()
-        P.Click("Interior_Command")
+        P.Click(Command)
         Dim f As Reservation.daldelorReservation = P.Child(Of Reservation.daldelorReservation)()
         Assert.NotNull(f)
         Assert.Equal(FormStates.AddNew, f.FormState)
@@ -134,10 +134,10 @@ Public Class ReservationTests
     End Sub
 
     ''' <summary>A reservation of two passengers and two lines, saved from the screen as the user saves it.</summary>
-    Private Function SavedReservation() As Reservation.daldelorReservation
+    Private Function SavedReservation(Optional ByVal Command As String = "Interior_Command") As Reservation.daldelorReservation
         P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name) VALUES (911, 1, @p0)", "Szabó Éva")
         P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Organizer, client_trag_UniId) VALUES (912, 1, @p0, 1, 1)", "Balaton Tours")
-        Dim f As Reservation.daldelorReservation = NewReservation()
+        Dim f As Reservation.daldelorReservation = NewReservation(Command)
         CType(Field(f, "res_client_TechId_Sales"), ComboBox).SelectedValue = 911
         CType(Field(f, "res_client_TechId_TourOperator"), ComboBox).SelectedValue = 912
         CType(Field(f, "res_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(20)
@@ -219,6 +219,138 @@ Public Class ReservationTests
         ClickOn(f, "FacultativeBTN")
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(12000D, CDec(P.Scalar("SELECT resdet_PriceSum FROM istReservationDetail WHERE resdet_progserv_UniId = @p0", Serv)))
+    End Sub
+
+    <Fact>
+    Public Sub TwoServicesChosenThroughThePickerArePricedAndSaved()
+        P.Scalar("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code, prog_TurnHandler) VALUES (1, @p0, 'HEV', 0)", "Hévízi hét")
+        Dim Prog As Integer = CInt(P.Scalar("SELECT MAX(prog_UniId) FROM istProgram"))
+        For Each Serv As Object() In New Object()() {New Object() {"Hotel Napfény, kétágyas szoba", 20000D}, New Object() {"Autóbusz oda-vissza", 15000D}}
+            P.Scalar("INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_Name, progserv_Required) VALUES (1, @p0, @p1, 1)", Prog, Serv(0))
+            P.Scalar("INSERT INTO istServicePrice (servprice_SysActive, servprice_progserv_UniId, servprice_servrule_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_DateFrom, servprice_DateTo) VALUES (1, (SELECT MAX(progserv_UniId) FROM istProgramService), 1, 1, 1, @p0, @p1, @p2)", Serv(1), Today, Today.AddDays(60))
+        Next
+        Dim f As Reservation.daldelorReservation = SavedReservation()
+        Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+        TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        f.ParentTableCM.Current("res_program_UniId") = Prog
+        Dim Shown As Integer = -1
+        TheProgram.WhenShown("daldelorService", Sub(d)
+                                                    CType(Field(d, "search_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(20)
+                                                    CType(Field(d, "search_DateTo"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(27)
+                                                    ClickOn(d, "RefreshBTN")
+                                                    Dim Base As DataGrid = CType(Field(d, "ProgServGrid"), DataGrid)
+                                                    Shown = CType(Base.BindingContext(Base.DataSource, Base.DataMember), CurrencyManager).Count
+                                                    For i As Integer = 0 To Shown - 1
+                                                        Base.CurrentRowIndex = i
+                                                        Dim Prices As DataGrid = CType(Field(d, "ServPriceGrid"), DataGrid)
+                                                        Dim Price As DataRowView = CType(Prices.DataSource, DataView)(0)
+                                                        Price("Selected") = 1 : Price.EndEdit()
+                                                        ClickOn(d, "AddServiceBTN")
+                                                    Next
+                                                    ' Two heads on each line, typed in the grid's person column (the fourth)
+                                                    Dim Lines As DataGrid = CType(Field(d, "ResDetGrid"), DataGrid)
+                                                    For i As Integer = 0 To 1
+                                                        Lines.CurrentCell = New DataGridCell(i, 3)
+                                                        Dim Line As DataRowView = CType(Lines.DataSource, DataView)(i)
+                                                        Line("resdet_Person") = 2 : Line.EndEdit()
+                                                        Lines.CurrentCell = New DataGridCell(i, 0)
+                                                    Next
+                                                    ClickOn(d, "OkBTN")
+                                                End Sub)
+        ClickOn(f, "ServiceBTN")
+        Assert.Equal(2, Shown)
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetail, istProgramService WHERE resdet_progserv_UniId = progserv_UniId AND progserv_prog_UniId = @p0 AND resdet_res_TechId = @p1", Prog, Res)))
+        Assert.Equal(140000D + 2 * 20000D + 2 * 15000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
+    End Sub
+
+    <Fact>
+    Public Sub SeatsOfTheBookedBusGoToThePassengers()
+        P.Scalar("INSERT INTO istCity (city_SysActive, city_Name) VALUES (1, 'Budapest')")
+        P.Scalar("INSERT INTO istCity (city_SysActive, city_Name) VALUES (1, 'Hévíz')")
+        Dim City As Integer = CInt(P.Scalar("SELECT MAX(city_UniId) FROM istCity"))
+        P.Scalar("INSERT INTO istBusType (bustype_SysActive, bustype_Name, bustype_MaxSpace, bustype_UpperDeck, bustype_Rows, bustype_Cols) VALUES (1, 'Ikarus 256', 4, 0, 2, 2)")
+        Dim Bus As Integer = CInt(P.Scalar("SELECT MAX(bustype_UniId) FROM istBusType"))
+        For Each Seat As Integer() In New Integer()() {New Integer() {0, 0}, New Integer() {0, 1}, New Integer() {1, 0}, New Integer() {1, 1}}
+            P.Scalar("INSERT INTO istBusMap (busmap_bustype_UniId, busmap_Row, busmap_Col, busmap_Name) VALUES (@p0, @p1, @p2, @p3)", Bus, Seat(0), Seat(1), CStr(Seat(0) * 2 + Seat(1) + 1))
+        Next
+        P.Scalar("INSERT INTO istTransportLine (transline_SysActive, transline_transtype_UniId, transline_Name, transline_Number) VALUES (1, 2, 'Budapest - Hévíz', 'H1')")
+        Dim Line As Integer = CInt(P.Scalar("SELECT MAX(transline_UniId) FROM istTransportLine"))
+        P.Scalar("INSERT INTO istTransportStation (transstation_SysActive, transstation_transline_UniId, transstation_city_UniId, transstation_Name, transstation_Number) VALUES (1, @p0, @p1, 'Népliget', 1)", Line, City - 1)
+        P.Scalar("INSERT INTO istTransportStation (transstation_SysActive, transstation_transline_UniId, transstation_city_UniId, transstation_Name, transstation_Number) VALUES (1, @p0, @p1, 'Buszpályaudvar', 2)", Line, City)
+        Dim Station As Integer = CInt(P.Scalar("SELECT MAX(transstation_UniId) FROM istTransportStation"))
+        P.Scalar("INSERT INTO istTransportStage (transstage_SysActive, transstage_transstation_UniId_Departure, transstage_transstation_UniId_Arrival, transstage_Number) VALUES (1, @p0, @p1, 1)", Station - 1, Station)
+        Dim Stage As Integer = CInt(P.Scalar("SELECT MAX(transstage_UniId) FROM istTransportStage"))
+        P.Scalar("INSERT INTO istTransportStageGroup (transstagegroup_transstage_UniId_Main, transstagegroup_transstage_UniId_Sub) VALUES (@p0, @p0)", Stage)
+        P.Scalar("INSERT INTO istTransportCont (transcont_SysActive, transcont_transline_UniId, transcont_bustype_UniId, transcont_DateTimeFrom, transcont_DateTimeTo, transcont_Amount) VALUES (1, @p0, @p1, @p2, @p3, 4)", Line, Bus, Today.AddDays(20), Today.AddDays(20).AddHours(3))
+        Dim Departure As Integer = CInt(P.Scalar("SELECT MAX(transcont_UniId) FROM istTransportCont"))
+        Dim f As Reservation.daldelorReservation = SavedReservation()
+        Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+        P.Scalar("INSERT INTO istReservationDetailCont (resdetcont_SysActive, resdetcont_resdet_UniId, resdetcont_transcont_UniId, resdetcont_transstage_UniId, resdetcont_HeadCount) SELECT 1, resdet_UniId, @p0, @p1, 2 FROM istReservationDetail WHERE resdet_res_TechId = @p2", Departure, Stage, Res)
+        ClickOn(f, "SeatingBTN")
+        Dim d As Reservation.daldelorSeating = P.Child(Of Reservation.daldelorSeating)()
+        TheProgram.Press(d, NavigatorButtons.ModifyBTN)
+        Dim Passenger As ComboBox = CType(Field(d, "cbRespass_Name"), ComboBox)
+        Dim Seats As ComboBox = CType(Field(d, "cbBusmap_Name"), ComboBox)
+        For i As Integer = 0 To 1
+            Passenger.SelectedIndex = i
+            Seats.SelectedIndex = i + 1
+        Next
+        TheProgram.Press(d, NavigatorButtons.SaveBTN)
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(DISTINCT seat_respass_UniId) FROM istSeat, istReservationPassenger WHERE seat_SysActive = 1 AND seat_respass_UniId = respass_UniId AND respass_res_TechId = @p0 AND seat_transcont_UniId = @p1", Res, Departure)))
+    End Sub
+
+    <Fact>
+    Public Sub FetchedReservationIsSentToTheCentralServiceWithItsContingents()
+        Dim Port As Integer = SqlStandIn.FreePort()
+        Dim State As String = Path.Combine(P.Folder, "mitenia.xml")
+        Dim Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(ReservationTests).Assembly.Location), "..", "..", "..", ".."))
+        Dim Info As New ProcessStartInfo("dotnet", """" & Path.Combine(Root, "stubs", "Mitenia", "bin", "Debug", "Mitenia.dll") & """ " & Port & " """ & State & """")
+        Info.UseShellExecute = False
+        Using Service As Process = Process.Start(Info)
+            Try
+                Dim Until As Date = Now.AddSeconds(30)
+                Do Until File.Exists(State) OrElse Now > Until
+                    Threading.Thread.Sleep(200)
+                Loop
+                Threading.Thread.Sleep(500)
+                P.Scalar("UPDATE istCenter SET center_NUraIP = @p0, center_NALogin = @p1, center_NAPassword = @p2", "http://127.0.0.1:" & Port & "/", CaltaVik.Globals.GetDolphyHash("minta"), CaltaVik.Globals.GetDolphyHash("mitenia"))
+                P.Scalar("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code, prog_TurnHandler, prog_UniId_TO) VALUES (1, @p0, 'SIO', 0, 1)", "Siófoki hét")
+                Dim Prog As Integer = CInt(P.Scalar("SELECT MAX(prog_UniId) FROM istProgram"))
+                Dim f As Reservation.daldelorReservation = SavedReservation("TravelIn_Command")
+                Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+                TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+                f.ParentTableCM.Current("res_program_UniId") = Prog
+                TheProgram.WhenShown("daldelorService", Sub(d)
+                                                            CType(Field(d, "search_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = #7/3/2027#
+                                                            CType(Field(d, "search_DateTo"), C1.Win.C1Input.C1DateEdit).Value = #7/10/2027#
+                                                            ClickOn(d, "RefreshBTN")
+                                                            Dim Base As DataGrid = CType(Field(d, "ProgServGrid"), DataGrid)
+                                                            For i As Integer = 0 To CType(Base.BindingContext(Base.DataSource, Base.DataMember), CurrencyManager).Count - 1
+                                                                Base.CurrentRowIndex = i
+                                                                Dim Price As DataRowView = CType(CType(Field(d, "ServPriceGrid"), DataGrid).DataSource, DataView)(0)
+                                                                Price("Selected") = 1 : Price.EndEdit()
+                                                                ClickOn(d, "AddServiceBTN")
+                                                            Next
+                                                            ClickOn(d, "OkBTN")
+                                                            ' The transport panel: two seats on the first stage of the bus there
+                                                            Dim Stage As DataRowView = CType(CType(Field(d, "TransStageGrid"), DataGrid).DataSource, DataView)(0)
+                                                            Stage("Person") = 2 : Stage.EndEdit()
+                                                            ClickOn(d, "OkBTN")
+                                                        End Sub)
+                ClickOn(f, "ServiceBTN")
+                TheProgram.Press(f, NavigatorButtons.SaveBTN)
+                Assert.Equal(FormStates.Browse, f.FormState)
+                Dim Held As New DataSet()
+                Held.ReadXml(State)
+                Dim Sent As String = CStr(Held.Tables("SentReservation").Rows(Held.Tables("SentReservation").Rows.Count - 1)("sent_Xml"))
+                Assert.Contains("<res_UniId>" & Res & "</res_UniId>", Sent)
+                Assert.Contains("<resdetcont_accomcont_UniId>", Sent)
+                Assert.Contains("<resdetcont_transcont_UniId>", Sent)
+            Finally
+                If Not Service.HasExited Then Service.Kill()
+            End Try
+        End Using
     End Sub
 
     <Fact>
