@@ -2624,3 +2624,11 @@ IF ISNULL(@ft_UniId_New, 0) <> 0 AND @ft_UniId_New <> @ft_UniId
     UPDATE istFlightTicket SET ft_inv_UniId = @New WHERE ft_UniId = @ft_UniId_New
 SELECT @New
 GO
+
+-- issue 19: cash registers of each kind
+INSERT INTO istCashRegister (cashreg_SysActive, cashreg_center_TechId, cashreg_office_TechId, cashreg_user_TechId, cashreg_curr_UniId, cashreg_cashregtype_UniId, cashreg_paymode_UniId, cashreg_Name, cashreg_InOut, cashreg_in_UniId, cashreg_Prefix, cashreg_RegisterBook, cashreg_NumberBegin) VALUES (1, 1, 1, 0, 1, 2, 2, N'Bank', 1, 0, N'BA', N'', 1)
+INSERT INTO istCashRegister (cashreg_SysActive, cashreg_center_TechId, cashreg_office_TechId, cashreg_user_TechId, cashreg_curr_UniId, cashreg_cashregtype_UniId, cashreg_paymode_UniId, cashreg_Name, cashreg_InOut, cashreg_in_UniId, cashreg_Prefix, cashreg_RegisterBook, cashreg_NumberBegin) VALUES (1, 1, 1, 0, 1, 3, 1, N'Utalvány', 1, 0, N'U', N'', 1)
+INSERT INTO istCashRegister (cashreg_SysActive, cashreg_center_TechId, cashreg_office_TechId, cashreg_user_TechId, cashreg_curr_UniId, cashreg_cashregtype_UniId, cashreg_paymode_UniId, cashreg_Name, cashreg_InOut, cashreg_in_UniId, cashreg_Prefix, cashreg_RegisterBook, cashreg_NumberBegin) VALUES (1, 1, 1, 0, 1, 4, 4, N'Hitelkártya', 1, 0, N'H', N'', 1)
+INSERT INTO istCashRegister (cashreg_SysActive, cashreg_center_TechId, cashreg_office_TechId, cashreg_user_TechId, cashreg_curr_UniId, cashreg_cashregtype_UniId, cashreg_paymode_UniId, cashreg_Name, cashreg_InOut, cashreg_in_UniId, cashreg_Prefix, cashreg_RegisterBook, cashreg_NumberBegin) VALUES (1, 1, 1, 0, 1, 5, 5, N'QUALARA hitelkártya', 1, 0, N'Q', N'', 1)
+INSERT INTO istCashRegister (cashreg_SysActive, cashreg_center_TechId, cashreg_office_TechId, cashreg_user_TechId, cashreg_curr_UniId, cashreg_cashregtype_UniId, cashreg_paymode_UniId, cashreg_Name, cashreg_InOut, cashreg_in_UniId, cashreg_Prefix, cashreg_RegisterBook, cashreg_NumberBegin) VALUES (1, 1, 1, 0, 1, 9, 9, N'Hitelkártya kedvezmény', 1, 0, N'L', N'', 1)
+GO

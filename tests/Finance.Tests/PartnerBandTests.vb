@@ -1,0 +1,50 @@
+Imports Xunit
+
+Namespace Global.Finance.Tests
+
+    ''' <summary>Leftovers of issue 19: commission bands of a partner, a passenger's profiles, receipts of each register kind.</summary>
+    <Collection("Globals")>
+    Public Class PartnerBandTests
+        Implements IDisposable
+
+        Private ReadOnly P As New FinanceProgram()
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            P.Dispose()
+        End Sub
+
+        <Fact>
+        Public Sub ReceiptOfEachKindIsMadeInTheCurrentYear()
+            For Each Kind As Integer In New Integer() {2, 3, 4, 5, 9}
+                Dim Register As Integer = CInt(P.Scalar("SELECT MIN(cashreg_UniId) FROM istCashRegister WHERE cashreg_InOut = 1 AND cashreg_cashregtype_UniId = " & Kind))
+                Dim Screen As Finance.daldelorCashReceipt = P.Open(New Finance.daldelorCashReceipt(Register))
+                FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+                FinanceProgram.Member(Screen, "c_cashrec_Name").Text = "Nagy Éva " & Kind
+                FinanceProgram.Member(Screen, "c_cashrec_Item1").Text = "Előleg"
+                FinanceProgram.Member(Screen, "cashrec_Price1").Value = 5000D
+                If Kind = 2 Then Type_(Screen, "cashrec_BankReceiptNumber", "B-1")
+                If Kind > 3 Then
+                    Type_(Screen, "c_cashrec_BankAccountNumber", "11700000-12345678")
+                    Type_(Screen, "c_cashrec_TransNumber", "T-" & Kind)
+                End If
+                FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+                Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istCashReceipt WHERE cashrec_cashreg_UniId = " & Register & " AND cashrec_Name = N'Nagy Éva " & Kind & "' AND YEAR(cashrec_Date) = YEAR(GETDATE())")))
+                Screen.NoConfirmOnClose = True
+                Screen.Close()
+            Next
+        End Sub
+
+        ''' <summary>Types a text into a bound box and leaves it, as the user does.</summary>
+        Private Shared Sub Type_(ByVal Screen As Object, ByVal Name As String, ByVal Text As String)
+            Dim Box As Control = FinanceProgram.Member(Screen, Name)
+            Dim Page As Control = Box.Parent
+            While Not TypeOf Page Is TabPage : Page = Page.Parent : End While
+            CType(Page.Parent, TabControl).SelectedTab = Page
+            Application.DoEvents()
+            Box.Text = Text
+            Box.DataBindings("Text").WriteValue()
+        End Sub
+
+    End Class
+
+End Namespace
