@@ -760,8 +760,8 @@ CREATE PROCEDURE dbo.istProfileSP_Select
     @prof_pass_TechId int = NULL
 )
 AS
-SELECT istProfile.prof_pass_TechId, istProfile.prof_profiletype_UniId, istProfile.prof_Date, istProfile.prof_Comment
-FROM istProfile
+SELECT istProfile.prof_pass_TechId, istProfile.prof_profiletype_UniId, istProfile.prof_Date, istProfile.prof_Comment, istProfileType.profiletype_Name
+FROM istProfile LEFT OUTER JOIN istProfileType ON istProfileType.profiletype_UniId = istProfile.prof_profiletype_UniId
 WHERE istProfile.prof_pass_TechId = @prof_pass_TechId
 GO
 

@@ -1365,6 +1365,7 @@ Partial Public Class PassengerDS
             MyBase.Columns.Add(Me.columnprof_Date)
             Me.columnprof_Comment = New Global.System.Data.DataColumn("prof_Comment", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnprof_Comment)
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("profiletype_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element))
         End Sub
 
         Public Function NewistProfileRow() As istProfileRow

@@ -14,6 +14,28 @@ Namespace Global.Finance.Tests
         End Sub
 
         <Fact>
+        Public Sub PassengerWithTwoProfilesListsItsBookings()
+            P.Scalar("EXEC istProfileTypeSP_Insert @profiletype_SysActive = 1, @profiletype_Name = N'Diák', @profiletype_Discount = 1")
+            P.Scalar("EXEC istProfileTypeSP_Insert @profiletype_SysActive = 1, @profiletype_Name = N'Nyugdíjas', @profiletype_Discount = 1")
+            Dim Screen As Finance.daldelorPassenger = P.Open(New Finance.daldelorPassenger())
+            FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+            FinanceProgram.Member(Screen, "c_pass_LastName").Text = "Szabó"
+            FinanceProgram.Member(Screen, "c_pass_FirstName").Text = "Anna"
+            For Each Index As Integer In New Integer() {1, 2}
+                Click_(Screen, "AddNewProfileBTN")
+                Dim Kind As ComboBox = FinanceProgram.Member(Screen, "prof_profiletype_UniId")
+                Kind.SelectedIndex = Index
+                Kind.DataBindings("SelectedValue").WriteValue()
+                Click_(Screen, "SaveProfileBTN")
+            Next
+            FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istProfile, istPassenger WHERE prof_pass_TechId = pass_TechId AND prof_profiletype_UniId > 0 AND pass_Name = N'Anna Szabó'")))
+
+            Click_(Screen, "LoadReservationsBTN")
+            Assert.Equal(0, FinanceProgram.Member(Screen, "PassengerDS").istInfo.Rows.Count)
+        End Sub
+
+        <Fact>
         Public Sub ReceiptOfEachKindIsMadeInTheCurrentYear()
             For Each Kind As Integer In New Integer() {2, 3, 4, 5, 9}
                 Dim Register As Integer = CInt(P.Scalar("SELECT MIN(cashreg_UniId) FROM istCashRegister WHERE cashreg_InOut = 1 AND cashreg_cashregtype_UniId = " & Kind))
@@ -34,13 +56,24 @@ Namespace Global.Finance.Tests
             Next
         End Sub
 
-        ''' <summary>Types a text into a bound box and leaves it, as the user does.</summary>
-        Private Shared Sub Type_(ByVal Screen As Object, ByVal Name As String, ByVal Text As String)
+        ''' <summary>Shows the tab page of a control, as the user does before using it.</summary>
+        Private Shared Function Show_(ByVal Screen As Object, ByVal Name As String) As Control
             Dim Box As Control = FinanceProgram.Member(Screen, Name)
             Dim Page As Control = Box.Parent
             While Not TypeOf Page Is TabPage : Page = Page.Parent : End While
             CType(Page.Parent, TabControl).SelectedTab = Page
             Application.DoEvents()
+            Return Box
+        End Function
+
+        Private Shared Sub Click_(ByVal Screen As Object, ByVal Name As String)
+            CType(Show_(Screen, Name), Button).PerformClick()
+            Application.DoEvents()
+        End Sub
+
+        ''' <summary>Types a text into a bound box and leaves it, as the user does.</summary>
+        Private Shared Sub Type_(ByVal Screen As Object, ByVal Name As String, ByVal Text As String)
+            Dim Box As Control = Show_(Screen, Name)
             Box.Text = Text
             Box.DataBindings("Text").WriteValue()
         End Sub
