@@ -14,6 +14,36 @@ Namespace Global.Finance.Tests
         End Sub
 
         <Fact>
+        Public Sub PartnerOfATravelAgencyGetsTwoCommissionBands()
+            P.Scalar("INSERT INTO istTravelAgency (trag_Name, trag_Country_UniId) VALUES (N'Kék Utazási Iroda', 1)")
+            Dim Agency As Integer = CInt(P.Scalar("SELECT MAX(trag_UniId) FROM istTravelAgency"))
+            P.Scalar("EXEC istBrokerageZoneNameSP_Insert @brokzonename_SysActive = 1, @brokzonename_Name = N'Alap'")
+            P.Scalar("EXEC istBrokerageZoneNameSP_Insert @brokzonename_SysActive = 1, @brokzonename_Name = N'Kiemelt'")
+            Dim Screen As Finance.daldelorClient = P.Open(New Finance.daldelorClient(CaltaVik.Enums.ClientType.Partner))
+            FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+            ' As pasting the travel agency in links it: a reseller agent and customer.
+            Screen.ParentTableCM.Current("client_trag_UniId") = Agency
+            For Each Box As String In New String() {"client_Client", "client_Reseller", "client_ResellerAgent"}
+                Screen.ParentTableCM.Current(Box) = True
+            Next
+            Screen.ParentTableCM.Refresh()
+            FinanceProgram.Member(Screen, "c_client_Name").Text = "Kék Utazási Iroda"
+            FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+            Dim Client As Integer = CInt(P.Scalar("SELECT client_TechId FROM istClient WHERE client_SysActive = 1 AND client_trag_UniId = " & Agency))
+
+            Click_(Screen, "BrokerageZoneBTN")
+            Dim Bands As Finance.daldelorBrokerageZone = P.Child(Of Finance.daldelorBrokerageZone)()
+            For Each Index As Integer In New Integer() {1, 2}
+                FinanceProgram.Press(Bands, NavigatorButtons.AddNewBTN)
+                FinanceProgram.Member(Bands, "n_brokzone_brokzonename_UniId").SelectedIndex = Index
+                FinanceProgram.Member(Bands, "brokzone_comission").Value = 5D * Index
+                FinanceProgram.Press(Bands, NavigatorButtons.SaveBTN)
+            Next
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istBrokerageZone WHERE brokzone_SysActive = 1 AND brokzone_brokzonename_UniId > 0 AND brokzone_client_TechId = " & Client)))
+            Assert.Equal(2, Bands.ParentTableCM.Count)
+        End Sub
+
+        <Fact>
         Public Sub PassengerWithTwoProfilesListsItsBookings()
             P.Scalar("EXEC istProfileTypeSP_Insert @profiletype_SysActive = 1, @profiletype_Name = N'Diák', @profiletype_Discount = 1")
             P.Scalar("EXEC istProfileTypeSP_Insert @profiletype_SysActive = 1, @profiletype_Name = N'Nyugdíjas', @profiletype_Discount = 1")
@@ -60,8 +90,8 @@ Namespace Global.Finance.Tests
         Private Shared Function Show_(ByVal Screen As Object, ByVal Name As String) As Control
             Dim Box As Control = FinanceProgram.Member(Screen, Name)
             Dim Page As Control = Box.Parent
-            While Not TypeOf Page Is TabPage : Page = Page.Parent : End While
-            CType(Page.Parent, TabControl).SelectedTab = Page
+            While Page IsNot Nothing AndAlso Not TypeOf Page Is TabPage : Page = Page.Parent : End While
+            If Page IsNot Nothing Then CType(Page.Parent, TabControl).SelectedTab = Page
             Application.DoEvents()
             Return Box
         End Function
