@@ -61,8 +61,11 @@ Namespace Global.Finance.Tests
             FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istProfile, istPassenger WHERE prof_pass_TechId = pass_TechId AND prof_profiletype_UniId > 0 AND pass_Name = N'Anna Szabó'")))
 
+            Dim Passenger As Integer = CInt(P.Scalar("SELECT pass_TechId FROM istPassenger WHERE pass_Name = N'Anna Szabó'"))
+            P.Scalar("INSERT INTO istProgram (prog_Name) VALUES (N'Balaton'); INSERT INTO istReservation (res_TechId, res_Number, res_curr_UniId, res_program_UniId) VALUES (900, N'R-900', 1, (SELECT MAX(prog_UniId) FROM istProgram)); INSERT INTO istReservationPassenger (respass_pass_TechId, respass_res_TechId) VALUES (" & Passenger & ", 900)")
             Click_(Screen, "LoadReservationsBTN")
-            Assert.Equal(0, FinanceProgram.Member(Screen, "PassengerDS").istInfo.Rows.Count)
+            Assert.Empty(P.Shown)
+            Assert.Equal(1, FinanceProgram.Member(Screen, "PassengerDS").istInfo.Rows.Count)
         End Sub
 
         <Fact>
