@@ -760,8 +760,8 @@ CREATE PROCEDURE dbo.istProfileSP_Select
     @prof_pass_TechId int = NULL
 )
 AS
-SELECT istProfile.prof_pass_TechId, istProfile.prof_profiletype_UniId, istProfile.prof_Date, istProfile.prof_Comment
-FROM istProfile
+SELECT istProfile.prof_pass_TechId, istProfile.prof_profiletype_UniId, istProfile.prof_Date, istProfile.prof_Comment, istProfileType.profiletype_Name
+FROM istProfile LEFT OUTER JOIN istProfileType ON istProfileType.profiletype_UniId = istProfile.prof_profiletype_UniId
 WHERE istProfile.prof_pass_TechId = @prof_pass_TechId
 GO
 
@@ -2623,4 +2623,12 @@ UPDATE istInvoice SET inv_inv_UniId_Correction = @New WHERE inv_UniId = @inv_Uni
 IF ISNULL(@ft_UniId_New, 0) <> 0 AND @ft_UniId_New <> @ft_UniId
     UPDATE istFlightTicket SET ft_inv_UniId = @New WHERE ft_UniId = @ft_UniId_New
 SELECT @New
+GO
+
+-- issue 19: cash registers of each kind
+INSERT INTO istCashRegister (cashreg_SysActive, cashreg_center_TechId, cashreg_office_TechId, cashreg_user_TechId, cashreg_curr_UniId, cashreg_cashregtype_UniId, cashreg_paymode_UniId, cashreg_Name, cashreg_InOut, cashreg_in_UniId, cashreg_Prefix, cashreg_RegisterBook, cashreg_NumberBegin) VALUES (1, 1, 1, 0, 1, 2, 2, N'Bank', 1, 0, N'BA', N'', 1)
+INSERT INTO istCashRegister (cashreg_SysActive, cashreg_center_TechId, cashreg_office_TechId, cashreg_user_TechId, cashreg_curr_UniId, cashreg_cashregtype_UniId, cashreg_paymode_UniId, cashreg_Name, cashreg_InOut, cashreg_in_UniId, cashreg_Prefix, cashreg_RegisterBook, cashreg_NumberBegin) VALUES (1, 1, 1, 0, 1, 3, 1, N'Utalvány', 1, 0, N'U', N'', 1)
+INSERT INTO istCashRegister (cashreg_SysActive, cashreg_center_TechId, cashreg_office_TechId, cashreg_user_TechId, cashreg_curr_UniId, cashreg_cashregtype_UniId, cashreg_paymode_UniId, cashreg_Name, cashreg_InOut, cashreg_in_UniId, cashreg_Prefix, cashreg_RegisterBook, cashreg_NumberBegin) VALUES (1, 1, 1, 0, 1, 4, 4, N'Hitelkártya', 1, 0, N'H', N'', 1)
+INSERT INTO istCashRegister (cashreg_SysActive, cashreg_center_TechId, cashreg_office_TechId, cashreg_user_TechId, cashreg_curr_UniId, cashreg_cashregtype_UniId, cashreg_paymode_UniId, cashreg_Name, cashreg_InOut, cashreg_in_UniId, cashreg_Prefix, cashreg_RegisterBook, cashreg_NumberBegin) VALUES (1, 1, 1, 0, 1, 5, 5, N'QUALARA hitelkártya', 1, 0, N'Q', N'', 1)
+INSERT INTO istCashRegister (cashreg_SysActive, cashreg_center_TechId, cashreg_office_TechId, cashreg_user_TechId, cashreg_curr_UniId, cashreg_cashregtype_UniId, cashreg_paymode_UniId, cashreg_Name, cashreg_InOut, cashreg_in_UniId, cashreg_Prefix, cashreg_RegisterBook, cashreg_NumberBegin) VALUES (1, 1, 1, 0, 1, 9, 9, N'Hitelkártya kedvezmény', 1, 0, N'L', N'', 1)
 GO
