@@ -817,6 +817,12 @@ Partial Public Class AccomodationContDS
             Me.columnaccomcont_UniId.AutoIncrement = true
             Me.columnaccomcont_UniId.AllowDBNull = false
             Me.columnaccomcont_UniId.Unique = true
+            ' A new day starts with no rooms, bookings or flags (the screen and the bulk modify compare them).
+            For Each c As Global.System.Data.DataColumn In MyBase.Columns
+                If c Is Me.columnaccomcont_UniId OrElse c Is Me.columnaccomcont_SysActive Then Continue For
+                If c.DataType Is GetType(Integer) Then c.DefaultValue = 0
+                If c.DataType Is GetType(Boolean) Then c.DefaultValue = False
+            Next
         End Sub
         
         Public Function NewistAccomodationContRow() As istAccomodationContRow

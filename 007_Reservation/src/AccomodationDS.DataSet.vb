@@ -1367,7 +1367,7 @@ Partial Public Class AccomodationDS
             Me.columnaccom_UniId.Unique = true
             ' A new accommodation starts with no partner, type, place or text (the screen compares them with 0 and "").
             For Each c As Global.System.Data.DataColumn In MyBase.Columns
-                If c Is Me.columnaccom_UniId Then Continue For
+                If c Is Me.columnaccom_UniId OrElse c Is Me.columnaccom_SysActive Then Continue For
                 If c.DataType Is GetType(Integer) Then c.DefaultValue = 0
                 If c.DataType Is GetType(String) Then c.DefaultValue = ""
                 If c.DataType Is GetType(Boolean) Then c.DefaultValue = False

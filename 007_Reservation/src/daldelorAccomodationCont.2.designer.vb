@@ -302,6 +302,7 @@ Partial Public Class daldelorAccomodationCont
         Me.n_accomcont_accomroomtype_UniId.Visible = CType(resources.GetObject("n_accomcont_accomroomtype_UniId.Visible"), Boolean)
         Me.AccomodationContDS.DataSetName = "AccomodationContDS"
         Me.AccomodationContDS.Locale = New System.Globalization.CultureInfo("hu-HU")
+        Me.ParentView.Table = Me.AccomodationContDS.istAccomodationCont
         Me.Label12.AccessibleDescription = resources.GetString("Label12.AccessibleDescription")
         Me.Label12.AccessibleName = resources.GetString("Label12.AccessibleName")
         Me.Label12.Anchor = CType(resources.GetObject("Label12.Anchor"), System.Windows.Forms.AnchorStyles)

@@ -47,7 +47,7 @@ Partial Public Class daldelorAccomodationCont
     Private Sub daldelorAccomodationCont_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         c_accom_Name.Text = AccomodationRow("accom_Name")
         c_accom_Code.Text = AccomodationRow("accom_Code")
-        n_accomcont_accomroomtype_UniId.SelectedValue = AccomRoomTypeID
+        n_accomcont_AccomRoomType_UniId.SelectedValue = AccomRoomTypeID
         ' The handler is called directly so the row filter is set at load even if SelectedValue
         ' does not change.
         n_accroomtype_roomtype_UniId_SelectedValueChanged(Me, Nothing)
@@ -75,16 +75,17 @@ Partial Public Class daldelorAccomodationCont
                 OpenCloseInput(ContGB, False, "INPUT", "CONTROL")
                 accomcont_DateGuarantee.Enabled = False
                 AccomContGrid.Enabled = True
-                n_accomcont_accomroomtype_UniId.Focus()
+                n_accomcont_AccomRoomType_UniId.Focus()
 
         End Select
     End Sub
 
-    Private Sub n_accroomtype_roomtype_UniId_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles n_accomcont_accomroomtype_UniId.SelectedValueChanged
-        If Not IsNothing(n_accomcont_accomroomtype_UniId.SelectedValue) Then
+    Private Sub n_accroomtype_roomtype_UniId_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles n_accomcont_AccomRoomType_UniId.SelectedValueChanged
+        If Not IsNothing(n_accomcont_AccomRoomType_UniId.SelectedValue) Then
             ' The grid shows only the selected room type's rows; the filter text is reread after a
             ' modify/delete dialog.
-            ParentView.RowFilter = "accomcont_accomroomtype_UniId = " & n_accomcont_accomroomtype_UniId.SelectedValue.ToString
+            ' Mono: the table's hu-HU locale finds no column by another case ("cc"), so names keep the table's own case.
+            ParentView.RowFilter = "accomcont_AccomRoomType_UniId = " & n_accomcont_AccomRoomType_UniId.SelectedValue.ToString
             If FormState = CaltaVik.Enums.FormStates.NormalValue Then
                 ' The state is only reassigned when it is already NormalValue, so a room type
                 ' change never leaves a new or modified record.
@@ -101,7 +102,7 @@ Partial Public Class daldelorAccomodationCont
 
         ' The new row takes the selected room type so it still passes the room type row filter and
         ' stays visible.
-        ParentTableCM.Current("accomcont_accomroomtype_UniId") = n_accomcont_accomroomtype_UniId.SelectedValue
+        ParentTableCM.Current("accomcont_AccomRoomType_UniId") = n_accomcont_AccomRoomType_UniId.SelectedValue
     End Sub
 
     Private Sub accomcont_Guarantee_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles accomcont_Guarantee.CheckedChanged
@@ -142,7 +143,7 @@ Partial Public Class daldelorAccomodationCont
 
     Private Sub daldelorAccomodationCont__Save(ByVal Sender As System.Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles Me._Save
         'Ugyanaz az időpont ugyanaz a szálláshely nem szerepelhet többször
-        If AccomodationContDS.istAccomodationCont.Select("accomcont_UniId <> " & ParentTableCM.Current("accomcont_UniId").ToString & " AND accomcont_accomroomtype_UniId = " & ParentTableCM.Current("accomcont_accomroomtype_UniId").ToString & " AND accomcont_Date = " & Date2SqlStr(ParentTableCM.Current("accomcont_Date"))).Length > 0 Then
+        If AccomodationContDS.istAccomodationCont.Select("accomcont_UniId <> " & ParentTableCM.Current("accomcont_UniId").ToString & " AND accomcont_AccomRoomType_UniId = " & ParentTableCM.Current("accomcont_AccomRoomType_UniId").ToString & " AND accomcont_Date = " & Date2SqlStr(ParentTableCM.Current("accomcont_Date"))).Length > 0 Then
             ErrorProvider.SetError(accomcont_Date, GetMessage(197))
             e.Cancel = True
         End If
@@ -198,9 +199,9 @@ Partial Public Class daldelorAccomodationCont
             If Modify.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
                 Reload_ParentTable()
                 ' This pulls the room type id back out of the filter text built in the
-                ' SelectedValueChanged handler, e.g. "accomcont_accomroomtype_UniId = 5" gives
+                ' SelectedValueChanged handler, e.g. "accomcont_AccomRoomType_UniId = 5" gives
                 ' "5", so both places must keep the same wording.
-                n_accomcont_accomroomtype_UniId.SelectedValue = ParentView.RowFilter.Replace("accomcont_accomroomtype_UniId = ", "")
+                n_accomcont_AccomRoomType_UniId.SelectedValue = ParentView.RowFilter.Replace("accomcont_AccomRoomType_UniId = ", "")
             End If
         End If
     End Sub
@@ -305,7 +306,7 @@ Partial Public Class daldelorAccomodationCont
 
     Private Sub accomcont_Date_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles accomcont_Date.Validating
         'Ugyanaz az időpont ugyanaz a szálláshely nem szerepelhet többször
-        If AccomodationContDS.istAccomodationCont.Select("accomcont_UniId <> " & ParentTableCM.Current("accomcont_UniId").ToString & " AND accomcont_accomroomtype_UniId = " & ParentTableCM.Current("accomcont_accomroomtype_UniId").ToString & " AND accomcont_Date = " & Date2SqlStr(ParentTableCM.Current("accomcont_Date"))).Length > 0 Then
+        If AccomodationContDS.istAccomodationCont.Select("accomcont_UniId <> " & ParentTableCM.Current("accomcont_UniId").ToString & " AND accomcont_AccomRoomType_UniId = " & ParentTableCM.Current("accomcont_AccomRoomType_UniId").ToString & " AND accomcont_Date = " & Date2SqlStr(ParentTableCM.Current("accomcont_Date"))).Length > 0 Then
             ErrorProvider.SetError(accomcont_Date, GetMessage(197))
             e.Cancel = True
         End If

@@ -65,7 +65,7 @@ Public Class daldelorModDel
                         isttmp.accomcont_DateGuarantee = isttmp.accomcont_Date.AddDays((-1) * Me.AccomCont.AccomodationRow("accom_DayGuarantee"))
                         ' A day that already has a row for this room type in the loaded table is
                         ' skipped, not overwritten, so Multiply only fills gaps.
-                        If Me.AccomCont.AccomodationContDS.istAccomodationCont.Select("accomcont_accomroomtype_UniId = " + Me.AccomCont.ParentTableCM.Current("accomcont_AccomRoomType_UniId").ToString + " AND accomcont_Date = " + CaltaVik.Globals.Date2SqlStr(isttmp.accomcont_Date)).Length = 0 Then
+                        If Me.AccomCont.AccomodationContDS.istAccomodationCont.Select("accomcont_AccomRoomType_UniId = " + Me.AccomCont.ParentTableCM.Current("accomcont_AccomRoomType_UniId").ToString + " AND accomcont_Date = " + CaltaVik.Globals.Date2SqlStr(isttmp.accomcont_Date)).Length = 0 Then
                             Me.AccomCont.AccomodationContDS.istAccomodationCont.Rows.Add(isttmp)
                         End If
                     Next
@@ -120,7 +120,7 @@ Public Class daldelorModDel
                         "SET" + sqlStr.Substring(1) + _
                         " WHERE accomcont_Date >= " + CaltaVik.Globals.Date2SqlStr(Me.DateFrom.Value) + _
                         " AND accomcont_Date <= " + CaltaVik.Globals.Date2SqlStr(Me.DateTo.Value) + _
-                        " AND accomcont_accomroomtype_UniId = " + Me.AccomCont.ParentTableCM.Current("accomcont_accomroomtype_UniId").ToString
+                        " AND accomcont_AccomRoomType_UniId = " + Me.AccomCont.ParentTableCM.Current("accomcont_AccomRoomType_UniId").ToString
 
                     If Me.Edit_Cont.Checked Then
                         ' Only days whose booked count does not exceed the new amount are changed.
@@ -148,7 +148,7 @@ Public Class daldelorModDel
                         ", accomcont_ts = GETDATE()" + _
                         " WHERE accomcont_Date >= " + CaltaVik.Globals.Date2SqlStr(Me.DateFrom.Value) + _
                         " AND accomcont_Date <= " + CaltaVik.Globals.Date2SqlStr(Me.DateTo.Value) + _
-                        " AND accomcont_accomroomtype_UniId = " + Me.AccomCont.ParentTableCM.Current("accomcont_accomroomtype_UniId").ToString + _
+                        " AND accomcont_AccomRoomType_UniId = " + Me.AccomCont.ParentTableCM.Current("accomcont_AccomRoomType_UniId").ToString + _
                         " AND accomcont_Booked = 0"
 
                     CaltaVik.Globals.ExecuteNonQurey(sqlStr, Nothing, False)

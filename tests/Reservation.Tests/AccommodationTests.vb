@@ -1,0 +1,105 @@
+Imports Xunit
+
+Partial Public Class MasterDataTests
+
+    ''' <summary>Adds a room type through the screen's room-type buttons, as a user does.</summary>
+    Private Sub AddRoomType(ByVal RoomType As Integer, ByVal DateHandler As Boolean)
+        CType(Field("TabControl1"), TabControl).SelectedTab = CType(Field("AccomRoomType_TabPage"), TabPage)
+        Application.DoEvents()
+        Click("AddNewRoomTypeBTN")
+        Enter("n_accroomtype_roomtype_UniId", RoomType)
+        CType(Field("accomroomtype_DateHandler"), CheckBox).Checked = DateHandler
+        Enter("accomroomtype_DateHandler", Nothing)
+        Click("SaveRoomTypeBTN")
+    End Sub
+
+    Private Function FindAccommodationNode(ByVal Nodes As TreeNodeCollection) As TreeNode
+        For Each n As TreeNode In Nodes
+            If n.GetType.Name = "AccomodationTreeNode" Then Return n
+            Dim Found As TreeNode = FindAccommodationNode(n.Nodes)
+            If Not IsNothing(Found) Then Return Found
+        Next
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub AccommodationWithTwoRoomTypesAndAContingentIsBulkModified()
+        Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Supplier, client_Active) VALUES (100, 1, @p0, 1, 1)", "Hotel Kft.")
+        Birth(New Reservation.daldelorAccomodation)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_accom_Name", "Hotel Aranyhíd")
+        Enter("c_accom_Code", "ARH")
+        Enter("n_accom_accomtype_UniId", 1)
+        Enter("n_accom_accomcat_UniId", 2)
+        Enter("n_accom_cont_UniId", 1)
+        Enter("n_accom_country_UniId", 1)
+        Enter("n_accom_region_UniId", 1)
+        Enter("n_accom_city_UniId", 1)
+        Dim Partner As DataTable = New DataTable
+        Partner.Columns.Add("client_TechId", GetType(Integer))
+        Partner.Columns.Add("client_Name", GetType(String))
+        Partner.Rows.Add(100, "Hotel Kft.")
+        Screen.Pasted(Screen, New CaltaVik.EventArgs.InsertEventArg(False, Partner.DefaultView(0), Nothing, False))
+        AddRoomType(1, True)
+        AddRoomType(2, True)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istAccomRoomType WHERE accomroomtype_SysActive = 1")))
+
+        ' The contingent of the first room type: one day, then bulk-modified to an amount of 7.
+        Click("ContBTN")
+        Screen = Host.WhichForm
+        Assert.IsType(Of Reservation.daldelorAccomodationCont)(Screen)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("accomcont_Date", New Date(2027, 7, 1))
+        CType(Field("accomcont_IsCont"), CheckBox).Checked = True
+        Enter("accomcont_IsCont", Nothing)
+        Enter("accomcont_Amount", 5)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(5, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont")))
+        ' The bulk dialog is modal: a timer fills it in (modify: contingent amount 7) and answers its question with Yes.
+        Dim Filled As Boolean = False
+        Dim t As New Timer
+        t.Interval = 20
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.GetType.Name = "MessageBoxForm" Then
+                                       t.Stop()
+                                       f.DialogResult = DialogResult.Yes
+                                       Exit For
+                                   ElseIf TypeOf f Is Reservation.daldelorModDel AndAlso f.Visible AndAlso Not Filled Then
+                                       Filled = True
+                                       CType(f.Controls.Find("Action", True)(0), ComboBox).SelectedIndex = 2
+                                       CType(f.Controls.Find("Edit_Cont", True)(0), CheckBox).Checked = True
+                                       CType(f.Controls.Find("Cont", True)(0), CheckBox).Checked = True
+                                       CType(f.Controls.Find("Amount", True)(0), Object).Value = 7
+                                       Dim Ok As Button = CType(f.Controls.Find("OkBTN", True)(0), Button)
+                                       f.BeginInvoke(New MethodInvoker(AddressOf Ok.PerformClick))
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Click("ModDelBTN")
+        Assert.Equal(7, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont")))
+        Assert.Equal(7, CInt(Screen.ParentTableCM.Current("accomcont_Amount")))
+
+        ' Reopened, the accommodation is picked in its tree, with both room types and the modified contingent.
+        For Each f As Form In Host.MdiChildren
+            CType(f, DataForm).NoConfirmOnClose = True
+            f.Close()
+        Next
+        Birth(New Reservation.daldelorAccomodation)
+        Dim Tree As TreeView = CType(Field("AccomTV"), TreeView)
+        Tree.SelectedNode = FindAccommodationNode(Tree.Nodes)
+        Application.DoEvents()
+        Assert.Equal("Hotel Aranyhíd", CStr(Screen.ParentTableCM.Current("accom_Name")))
+        Assert.Equal(2, CType(CType(Field("AccomRoomTypeGrid"), DataGrid).DataSource, DataView).Count)
+        Click("ContBTN")
+        Screen = Host.WhichForm
+        Assert.Equal(1, Screen.ParentTableCM.Count)
+        Assert.Equal(7, CInt(Screen.ParentTableCM.Current("accomcont_Amount")))
+    End Sub
+
+End Class
