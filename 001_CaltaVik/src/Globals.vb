@@ -1370,7 +1370,8 @@ NEXT_CONTROL:
         For Each c As Object In New ArrayList(CType(obj.Controls, ICollection))
             If ((Not OnlyVisible) Or c.visible) And ((Not OnlyEnabled) Or (c.enabled)) Then
                 retval += ClearErrorsRecursive(c, errorprov, OnlyVisible, OnlyEnabled)
-                If errorprov.GetError(c).Length > 0 Then
+                ' Mono: a tab page carries no error (its icon window can't join the TabControl).
+                If Not TypeOf c Is TabPage AndAlso errorprov.GetError(c).Length > 0 Then
                     errorprov.SetError(c, "")
                     retval += 1
                 End If

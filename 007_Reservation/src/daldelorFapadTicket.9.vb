@@ -221,6 +221,10 @@ Partial Public Class daldelorFapadTicket
     End Sub
 
     Private Sub daldelorFapadTicket_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono: a DataGrid on a tab page not shown yet refuses a current cell (AddNew) until it has its window.
+        For Each Grid As DataGrid In New DataGrid() {DataGrid1, SegmentsGrid, PassengerGrid, FareGrid}
+            Grid.Handle.ToString()
+        Next
 
         ClearErrorsRecursive(Me, ErrorProvider, False, False)
         SegmentTabpageState = CaltaVik.Enums.FormStates.BROWSE

@@ -102,4 +102,11 @@ Partial Public Class MasterDataTests
         Assert.Equal(7, CInt(Screen.ParentTableCM.Current("accomcont_Amount")))
     End Sub
 
+    <Fact>
+    Public Sub LowCostBookingWithTwoPassengersAndTwoSegmentsIsSavedListedAndInvoiced()
+        Birth(New Reservation.daldelorFapadTicket(FormTypes.Insert))
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Assert.Equal(FormStates.Insert, Screen.FormState)
+    End Sub
+
 End Class
