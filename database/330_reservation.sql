@@ -3653,8 +3653,8 @@ CREATE PROCEDURE dbo.istFapadTicketSegmentSP_Select
     @fpseg_fp_UniId int = NULL
 )
 AS
-SELECT istFapadTicketSegment.fpseg_UniId, istFapadTicketSegment.fpseg_fp_UniId, istFapadTicketSegment.fpseg_departureairport_UniId, istFapadTicketSegment.fpseg_arrivalairport_UniId, istFapadTicketSegment.fpseg_Class, istFapadTicketSegment.fpseg_airline_UniId, istFapadTicketSegment.fpseg_Date, istFapadTicketSegment.fpseg_DepartureDate, istFapadTicketSegment.fpseg_ArrivalDate, istFapadTicketSegment.fpseg_Stops, istFapadTicketSegment.fpseg_DepartureTerminal, istFapadTicketSegment.fpseg_ArrivalTerminal, istFapadTicketSegment.fpseg_Plane
-FROM istFapadTicketSegment
+SELECT istFapadTicketSegment.fpseg_UniId, istFapadTicketSegment.fpseg_fp_UniId, istFapadTicketSegment.fpseg_departureairport_UniId, istFapadTicketSegment.fpseg_arrivalairport_UniId, istFapadTicketSegment.fpseg_Class, istFapadTicketSegment.fpseg_airline_UniId, istFapadTicketSegment.fpseg_Date, istFapadTicketSegment.fpseg_DepartureDate, istFapadTicketSegment.fpseg_ArrivalDate, istFapadTicketSegment.fpseg_Stops, istFapadTicketSegment.fpseg_DepartureTerminal, istFapadTicketSegment.fpseg_ArrivalTerminal, istFapadTicketSegment.fpseg_Plane, dep.airport_Code AS departureairport_Code, arr.airport_Code AS arrivalairport_Code
+FROM istFapadTicketSegment LEFT OUTER JOIN istAirport dep ON dep.airport_UniId = istFapadTicketSegment.fpseg_departureairport_UniId LEFT OUTER JOIN istAirport arr ON arr.airport_UniId = istFapadTicketSegment.fpseg_arrivalairport_UniId
 WHERE (@fpseg_fp_UniId IS NULL OR istFapadTicketSegment.fpseg_fp_UniId = @fpseg_fp_UniId)
 ORDER BY fpseg_DepartureDate
 GO

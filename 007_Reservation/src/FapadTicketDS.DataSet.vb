@@ -1451,8 +1451,17 @@ Partial Public Class FapadTicketDS
             MyBase.Columns.Add(Me.columnfpfare_ServiceFee)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnfpfare_UniId}, true))
             Me.columnfpfare_UniId.AutoIncrement = true
+            ' New lines count down from -1, clear of the keys the database gives.
+            Me.columnfpfare_UniId.AutoIncrementSeed = -1
+            Me.columnfpfare_UniId.AutoIncrementStep = -1
             Me.columnfpfare_UniId.AllowDBNull = false
             Me.columnfpfare_UniId.Unique = true
+            ' A new line starts empty, with no amounts or places (the screen compares and adds them).
+            For Each c As Global.System.Data.DataColumn In MyBase.Columns
+                If c Is Me.columnfpfare_UniId OrElse c.ColumnName.EndsWith("_SysActive") Then Continue For
+                If c.DataType Is GetType(Integer) OrElse c.DataType Is GetType(Decimal) Then c.DefaultValue = 0
+                If c.DataType Is GetType(String) Then c.DefaultValue = ""
+            Next
         End Sub
         
         Public Function NewistFapadTicketFareRow() As istFapadTicketFareRow
@@ -1924,8 +1933,17 @@ Partial Public Class FapadTicketDS
             MyBase.Columns.Add(Me.columnfppass_PasspNation)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnfppass_UniId}, true))
             Me.columnfppass_UniId.AutoIncrement = true
+            ' New lines count down from -1, clear of the keys the database gives.
+            Me.columnfppass_UniId.AutoIncrementSeed = -1
+            Me.columnfppass_UniId.AutoIncrementStep = -1
             Me.columnfppass_UniId.AllowDBNull = false
             Me.columnfppass_UniId.Unique = true
+            ' A new line starts empty, with no amounts or places (the screen compares and adds them).
+            For Each c As Global.System.Data.DataColumn In MyBase.Columns
+                If c Is Me.columnfppass_UniId OrElse c.ColumnName.EndsWith("_SysActive") Then Continue For
+                If c.DataType Is GetType(Integer) OrElse c.DataType Is GetType(Decimal) Then c.DefaultValue = 0
+                If c.DataType Is GetType(String) Then c.DefaultValue = ""
+            Next
         End Sub
         
         Public Function NewistFapadTicketPassengerRow() As istFapadTicketPassengerRow
@@ -2448,10 +2466,22 @@ Partial Public Class FapadTicketDS
             MyBase.Columns.Add(Me.columnfpseg_DepartureTerminal)
             Me.columnfpseg_ArrivalTerminal = New Global.System.Data.DataColumn("fpseg_ArrivalTerminal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfpseg_ArrivalTerminal)
+            ' The airports' codes, which the segment list shows and the route is built from.
+            MyBase.Columns.Add("departureairport_Code", GetType(String))
+            MyBase.Columns.Add("arrivalairport_Code", GetType(String))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnfpseg_UniId}, true))
             Me.columnfpseg_UniId.AutoIncrement = true
+            ' New lines count down from -1, clear of the keys the database gives.
+            Me.columnfpseg_UniId.AutoIncrementSeed = -1
+            Me.columnfpseg_UniId.AutoIncrementStep = -1
             Me.columnfpseg_UniId.AllowDBNull = false
             Me.columnfpseg_UniId.Unique = true
+            ' A new line starts empty, with no amounts or places (the screen compares and adds them).
+            For Each c As Global.System.Data.DataColumn In MyBase.Columns
+                If c Is Me.columnfpseg_UniId OrElse c.ColumnName.EndsWith("_SysActive") Then Continue For
+                If c.DataType Is GetType(Integer) OrElse c.DataType Is GetType(Decimal) Then c.DefaultValue = 0
+                If c.DataType Is GetType(String) Then c.DefaultValue = ""
+            Next
         End Sub
         
         Public Function NewistFapadTicketSegmentRow() As istFapadTicketSegmentRow

@@ -106,7 +106,39 @@ Partial Public Class MasterDataTests
     Public Sub LowCostBookingWithTwoPassengersAndTwoSegmentsIsSavedListedAndInvoiced()
         Birth(New Reservation.daldelorFapadTicket(FormTypes.Insert))
         Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
-        Assert.Equal(FormStates.Insert, Screen.FormState)
+        Enter("c_fp_LCC", "W6")
+        Enter("fp_BookDate", New Date(2027, 6, 1))
+        Enter("fp_BookerName", "Kiss Anna")
+        For Each Name As String In New String() {"Kiss Anna", "Kiss Béla"}
+            Tab("PassengerTabPage")
+            Click("AddNewPassengerBTN")
+            Enter("fppass_Name", Name)
+            Click("SavePassengerBTN")
+        Next
+        For Each Way As Integer() In New Integer()() {New Integer() {1, 2}, New Integer() {2, 1}}
+            Tab("SegmentTabPage")
+            Click("AddNewBTN")
+            Enter("fpseg_departureairport_UniId", Way(0))
+            Enter("fpseg_arrivalairport_UniId", Way(1))
+            Enter("fpseg_airline_UniId", 1)
+            Enter("fpseg_Date", New Date(2027, 7, Way(0)))
+            Enter("fpseg_Class", "Y")
+            Click("SaveBTN")
+        Next
+        Tab("FareTabPage")
+        Click("AddNewFareBTN")
+        Enter("fpfare_BaseFare", 20000)
+        Click("SaveFareBTN")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketPassenger")))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketSegment")))
+    End Sub
+
+    Private Sub Tab(ByVal Page As String)
+        Dim p As TabPage = CType(Field(Page), TabPage)
+        CType(p.Parent, TabControl).SelectedTab = p
+        Application.DoEvents()
     End Sub
 
 End Class
