@@ -109,6 +109,7 @@ Partial Public Class MasterDataTests
         Enter("c_fp_LCC", "W6")
         Enter("fp_BookDate", New Date(2027, 6, 1))
         Enter("fp_BookerName", "Kiss Anna")
+        Enter("fp_airline_UniId", 1)
         For Each Name As String In New String() {"Kiss Anna", "Kiss Béla"}
             Tab("PassengerTabPage")
             Click("AddNewPassengerBTN")
@@ -133,6 +134,20 @@ Partial Public Class MasterDataTests
         Assert.Equal(FormStates.Browse, Screen.FormState)
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketPassenger")))
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketSegment")))
+
+        ' Found in the list when the screen opens again, with its route; the airline's supplier invoice is made from it.
+        Screen.NoConfirmOnClose = True
+        Screen.Close()
+        Birth(New Reservation.daldelorFapadTicket(FormTypes.Insert))
+        Assert.Equal(1, Screen.ParentView.Count)
+        Assert.Equal("BUD->VIE->BUD", CStr(Screen.ParentTableCM.Current("fp_Route")))
+        Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Supplier, client_Active, client_airline_UniId, client_country_UniId) VALUES (100, 1, @p0, 1, 1, 1, 1)", "Wizz Air Hungary Kft.")
+        Dim Booking As DataForm = Screen
+        Click("SupplierButton")
+        Screen = Host.WhichForm
+        Assert.IsType(Of Finance.daldelorSupplier)(Screen)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istSupplier WHERE supp_fp_UniId = " & CInt(Booking.ParentTableCM.Current("fp_UniId")))))
     End Sub
 
     Private Sub Tab(ByVal Page As String)

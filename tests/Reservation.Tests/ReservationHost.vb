@@ -11,4 +11,8 @@ Public Class ReservationHost
     Public ReservationTo As Date = Today
     Public ReservationYear As Integer = Today.Year
     Public CenterTechID As Integer = 1
+    Public OfficeTechID_Client As Integer = 1
+    ''' <summary>The seed's superuser, as the finance screens read him.</summary>
+    Public User_Logged As Object = New With {.UniId = 1, .TechId = 1}
+    Public User_View As Object = User_Logged
 End Class
