@@ -96,10 +96,13 @@ Partial Public Class MasterDataTests
         Application.DoEvents()
         Assert.Equal("Hotel Aranyhíd", CStr(Screen.ParentTableCM.Current("accom_Name")))
         Assert.Equal(2, CType(CType(Field("AccomRoomTypeGrid"), DataGrid).DataSource, DataView).Count)
+        ' The lists show them (their columns map the table's).
+        Assert.Equal("Kétágyas szoba", CStr(CType(Field("AccomRoomTypeGrid"), DataGrid)(1, 0)))
         Click("ContBTN")
         Screen = Host.WhichForm
         Assert.Equal(1, Screen.ParentTableCM.Count)
         Assert.Equal(7, CInt(Screen.ParentTableCM.Current("accomcont_Amount")))
+        Assert.Equal(7, CInt(CType(Field("AccomContGrid"), DataGrid)(0, 1)))
     End Sub
 
     <Fact>
