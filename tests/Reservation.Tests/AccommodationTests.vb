@@ -159,4 +159,42 @@ Partial Public Class MasterDataTests
         Application.DoEvents()
     End Sub
 
+    <Fact>
+    Public Sub ContingentRefusesASecondDayOnTheSameDate()
+        Sql.Execute("INSERT INTO istAccomRoomType (accomroomtype_Accom_UniId, accomroomtype_RoomType_UniId, accomroomtype_Attribute, accomroomtype_Bed, accomroomtype_ExtraBed, accomroomtype_DateHandler) VALUES (1, 1, '', 1, 0, 1)")
+        Sql.Execute("INSERT INTO istAccomodationCont (accomcont_AccomRoomType_UniId, accomcont_Amount, accomcont_Booked, accomcont_Date, accomcont_IsCont, accomcont_IsRequest, accomcont_Active, accomcont_Guarantee, accomcont_Request, accomcont_Requested, accomcont_Deleted, accomcont_GaveBack, accomcont_B2B, accomcont_B2C) VALUES (1, 5, 0, @p0, 1, 0, 1, 0, 0, 0, 0, 0, 0, 0)", New Date(2027, 7, 1))
+        Dim Accommodation As New DataTable
+        For Each Name As String In New String() {"accom_UniId", "accom_Name", "accom_Code", "accom_DayGuarantee"}
+            Accommodation.Columns.Add(Name)
+        Next
+        Accommodation.Rows.Add(1, "Hotel Aranyhíd", "ARH", 0)
+        Birth(New Reservation.daldelorAccomodationCont(Accommodation.DefaultView(0), 1))
+        Assert.Equal(1, Screen.ParentView.Count)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("accomcont_Date", New Date(2027, 7, 1))
+        CType(Field("accomcont_IsCont"), CheckBox).Checked = True
+        Enter("accomcont_IsCont", Nothing)
+        Enter("accomcont_Amount", 3)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.NotEqual(FormStates.Browse, Screen.FormState)
+        Assert.Equal(CaltaVik.Globals.GetMessage(197), Screen.ErrorProvider.GetError(Field("accomcont_Date")))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istAccomodationCont")))
+    End Sub
+
+    <Fact>
+    Public Sub LowCostBookingWithoutPassengersIsRefusedOnItsTabs()
+        Birth(New Reservation.daldelorFapadTicket(FormTypes.Insert))
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_fp_LCC", "W6")
+        Enter("fp_BookDate", New Date(2027, 6, 1))
+        Tab("FareTabPage")
+        Click("AddNewFareBTN")
+        Enter("fpfare_BaseFare", 20000)
+        Click("SaveFareBTN")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Insert, Screen.FormState)
+        Assert.Equal("Utas(ok) felvitele kötelező.", Screen.ErrorProvider.GetError(Field("TabControl1")))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicket")))
+    End Sub
+
 End Class
