@@ -1,0 +1,200 @@
+Imports Xunit
+
+Partial Public Class MasterDataTests
+
+    ''' <summary>Adds a room type through the screen's room-type buttons, as a user does.</summary>
+    Private Sub AddRoomType(ByVal RoomType As Integer, ByVal DateHandler As Boolean)
+        CType(Field("TabControl1"), TabControl).SelectedTab = CType(Field("AccomRoomType_TabPage"), TabPage)
+        Application.DoEvents()
+        Click("AddNewRoomTypeBTN")
+        Enter("n_accroomtype_roomtype_UniId", RoomType)
+        CType(Field("accomroomtype_DateHandler"), CheckBox).Checked = DateHandler
+        Enter("accomroomtype_DateHandler", Nothing)
+        Click("SaveRoomTypeBTN")
+    End Sub
+
+    Private Function FindAccommodationNode(ByVal Nodes As TreeNodeCollection) As TreeNode
+        For Each n As TreeNode In Nodes
+            If n.GetType.Name = "AccomodationTreeNode" Then Return n
+            Dim Found As TreeNode = FindAccommodationNode(n.Nodes)
+            If Not IsNothing(Found) Then Return Found
+        Next
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub AccommodationWithTwoRoomTypesAndAContingentIsBulkModified()
+        Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Supplier, client_Active) VALUES (100, 1, @p0, 1, 1)", "Hotel Kft.")
+        Birth(New Reservation.daldelorAccomodation)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_accom_Name", "Hotel Aranyhíd")
+        Enter("c_accom_Code", "ARH")
+        Enter("n_accom_accomtype_UniId", 1)
+        Enter("n_accom_accomcat_UniId", 2)
+        Enter("n_accom_cont_UniId", 1)
+        Enter("n_accom_country_UniId", 1)
+        Enter("n_accom_region_UniId", 1)
+        Enter("n_accom_city_UniId", 1)
+        Dim Partner As DataTable = New DataTable
+        Partner.Columns.Add("client_TechId", GetType(Integer))
+        Partner.Columns.Add("client_Name", GetType(String))
+        Partner.Rows.Add(100, "Hotel Kft.")
+        Screen.Pasted(Screen, New CaltaVik.EventArgs.InsertEventArg(False, Partner.DefaultView(0), Nothing, False))
+        AddRoomType(1, True)
+        AddRoomType(2, True)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istAccomRoomType WHERE accomroomtype_SysActive = 1")))
+
+        ' The contingent of the first room type: one day, then bulk-modified to an amount of 7.
+        Click("ContBTN")
+        Screen = Host.WhichForm
+        Assert.IsType(Of Reservation.daldelorAccomodationCont)(Screen)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("accomcont_Date", New Date(2027, 7, 1))
+        CType(Field("accomcont_IsCont"), CheckBox).Checked = True
+        Enter("accomcont_IsCont", Nothing)
+        Enter("accomcont_Amount", 5)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(5, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont")))
+        ' The bulk dialog is modal: a timer fills it in (modify: contingent amount 7) and answers its question with Yes.
+        Dim Filled As Boolean = False
+        Dim t As New Timer
+        t.Interval = 20
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.GetType.Name = "MessageBoxForm" Then
+                                       t.Stop()
+                                       f.DialogResult = DialogResult.Yes
+                                       Exit For
+                                   ElseIf TypeOf f Is Reservation.daldelorModDel AndAlso f.Visible AndAlso Not Filled Then
+                                       Filled = True
+                                       CType(f.Controls.Find("Action", True)(0), ComboBox).SelectedIndex = 2
+                                       CType(f.Controls.Find("Edit_Cont", True)(0), CheckBox).Checked = True
+                                       CType(f.Controls.Find("Cont", True)(0), CheckBox).Checked = True
+                                       CType(f.Controls.Find("Amount", True)(0), Object).Value = 7
+                                       Dim Ok As Button = CType(f.Controls.Find("OkBTN", True)(0), Button)
+                                       f.BeginInvoke(New MethodInvoker(AddressOf Ok.PerformClick))
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Click("ModDelBTN")
+        Assert.Equal(7, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont")))
+        Assert.Equal(7, CInt(Screen.ParentTableCM.Current("accomcont_Amount")))
+
+        ' Reopened, the accommodation is picked in its tree, with both room types and the modified contingent.
+        For Each f As Form In Host.MdiChildren
+            CType(f, DataForm).NoConfirmOnClose = True
+            f.Close()
+        Next
+        Birth(New Reservation.daldelorAccomodation)
+        Dim Tree As TreeView = CType(Field("AccomTV"), TreeView)
+        Tree.SelectedNode = FindAccommodationNode(Tree.Nodes)
+        Application.DoEvents()
+        Assert.Equal("Hotel Aranyhíd", CStr(Screen.ParentTableCM.Current("accom_Name")))
+        Assert.Equal(2, CType(CType(Field("AccomRoomTypeGrid"), DataGrid).DataSource, DataView).Count)
+        ' The lists show them (their columns map the table's).
+        Assert.Equal("Kétágyas szoba", CStr(CType(Field("AccomRoomTypeGrid"), DataGrid)(1, 0)))
+        Click("ContBTN")
+        Screen = Host.WhichForm
+        Assert.Equal(1, Screen.ParentTableCM.Count)
+        Assert.Equal(7, CInt(Screen.ParentTableCM.Current("accomcont_Amount")))
+        Assert.Equal(7, CInt(CType(Field("AccomContGrid"), DataGrid)(0, 1)))
+    End Sub
+
+    <Fact>
+    Public Sub LowCostBookingWithTwoPassengersAndTwoSegmentsIsSavedListedAndInvoiced()
+        Birth(New Reservation.daldelorFapadTicket(FormTypes.Insert))
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_fp_LCC", "W6")
+        Enter("fp_BookDate", New Date(2027, 6, 1))
+        Enter("fp_BookerName", "Kiss Anna")
+        Enter("fp_airline_UniId", 1)
+        For Each Name As String In New String() {"Kiss Anna", "Kiss Béla"}
+            Tab("PassengerTabPage")
+            Click("AddNewPassengerBTN")
+            Enter("fppass_Name", Name)
+            Click("SavePassengerBTN")
+        Next
+        For Each Way As Integer() In New Integer()() {New Integer() {1, 2}, New Integer() {2, 1}}
+            Tab("SegmentTabPage")
+            Click("AddNewBTN")
+            Enter("fpseg_departureairport_UniId", Way(0))
+            Enter("fpseg_arrivalairport_UniId", Way(1))
+            Enter("fpseg_airline_UniId", 1)
+            Enter("fpseg_Date", New Date(2027, 7, Way(0)))
+            Enter("fpseg_Class", "Y")
+            Click("SaveBTN")
+        Next
+        Tab("FareTabPage")
+        Click("AddNewFareBTN")
+        Enter("fpfare_BaseFare", 20000)
+        Click("SaveFareBTN")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketPassenger")))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketSegment")))
+
+        ' Found in the list when the screen opens again, with its route; the airline's supplier invoice is made from it.
+        Screen.NoConfirmOnClose = True
+        Screen.Close()
+        Birth(New Reservation.daldelorFapadTicket(FormTypes.Insert))
+        Assert.Equal(1, Screen.ParentView.Count)
+        Assert.Equal("BUD->VIE->BUD", CStr(Screen.ParentTableCM.Current("fp_Route")))
+        Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Supplier, client_Active, client_airline_UniId, client_country_UniId) VALUES (100, 1, @p0, 1, 1, 1, 1)", "Wizz Air Hungary Kft.")
+        Dim Booking As DataForm = Screen
+        Click("SupplierButton")
+        Screen = Host.WhichForm
+        Assert.IsType(Of Finance.daldelorSupplier)(Screen)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istSupplier WHERE supp_fp_UniId = " & CInt(Booking.ParentTableCM.Current("fp_UniId")))))
+    End Sub
+
+    Private Sub Tab(ByVal Page As String)
+        Dim p As TabPage = CType(Field(Page), TabPage)
+        CType(p.Parent, TabControl).SelectedTab = p
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub ContingentRefusesASecondDayOnTheSameDate()
+        Sql.Execute("INSERT INTO istAccomRoomType (accomroomtype_Accom_UniId, accomroomtype_RoomType_UniId, accomroomtype_Attribute, accomroomtype_Bed, accomroomtype_ExtraBed, accomroomtype_DateHandler) VALUES (1, 1, '', 1, 0, 1)")
+        Sql.Execute("INSERT INTO istAccomodationCont (accomcont_AccomRoomType_UniId, accomcont_Amount, accomcont_Booked, accomcont_Date, accomcont_IsCont, accomcont_IsRequest, accomcont_Active, accomcont_Guarantee, accomcont_Request, accomcont_Requested, accomcont_Deleted, accomcont_GaveBack, accomcont_B2B, accomcont_B2C) VALUES (1, 5, 0, @p0, 1, 0, 1, 0, 0, 0, 0, 0, 0, 0)", New Date(2027, 7, 1))
+        Dim Accommodation As New DataTable
+        For Each Name As String In New String() {"accom_UniId", "accom_Name", "accom_Code", "accom_DayGuarantee"}
+            Accommodation.Columns.Add(Name)
+        Next
+        Accommodation.Rows.Add(1, "Hotel Aranyhíd", "ARH", 0)
+        Birth(New Reservation.daldelorAccomodationCont(Accommodation.DefaultView(0), 1))
+        Assert.Equal(1, Screen.ParentView.Count)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("accomcont_Date", New Date(2027, 7, 1))
+        CType(Field("accomcont_IsCont"), CheckBox).Checked = True
+        Enter("accomcont_IsCont", Nothing)
+        Enter("accomcont_Amount", 3)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.NotEqual(FormStates.Browse, Screen.FormState)
+        Assert.Equal(CaltaVik.Globals.GetMessage(197), Screen.ErrorProvider.GetError(Field("accomcont_Date")))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istAccomodationCont")))
+    End Sub
+
+    <Fact>
+    Public Sub LowCostBookingWithoutPassengersIsRefusedOnItsTabs()
+        Birth(New Reservation.daldelorFapadTicket(FormTypes.Insert))
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_fp_LCC", "W6")
+        Enter("fp_BookDate", New Date(2027, 6, 1))
+        Tab("FareTabPage")
+        Click("AddNewFareBTN")
+        Enter("fpfare_BaseFare", 20000)
+        Click("SaveFareBTN")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Insert, Screen.FormState)
+        Assert.Equal("Utas(ok) felvitele kötelező.", Screen.ErrorProvider.GetError(Field("TabControl1")))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicket")))
+    End Sub
+
+End Class
