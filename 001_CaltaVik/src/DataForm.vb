@@ -449,7 +449,8 @@ Public Class DataForm
         ' A screen may have no data source: its save is its handlers' own.
         If Not IsNothing(ParentTableCM) AndAlso ParentTableCM.Count > 0 AndAlso ParentTableCM.Position >= 0 Then Row = CType(ParentTableCM.Current, DataRowView)
         Try
-            If Not IsNothing(ParentTableCM) Then EndEdit(ParentTableCM)
+            ' The record takes what the fields show but stays out of the table until _Save has checked it.
+            If Not IsNothing(ParentTableCM) Then EndEdit(ParentTableCM, True)
             For Each c As ChildSource In Children
                 EndEdit(CType(BindingContext(c.Table), CurrencyManager))
             Next
@@ -457,8 +458,6 @@ Public Class DataForm
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, Text)
             Exit Sub
         End Try
-        ' The record stays current wherever the sort has put it.
-        If Not IsNothing(Row) Then Reposition(Row.Row)
 
         Dim WasOpen As Boolean = (Connection.State = ConnectionState.Open)
         Dim Tran As SqlTransaction = Nothing
@@ -470,9 +469,11 @@ Public Class DataForm
             If e.Cancel Then
                 Tran.Rollback()
                 If Not WasOpen Then Connection.Close()
-                If Not IsNothing(Row) Then Row.Row.BeginEdit()
                 Exit Sub
             End If
+            If Not IsNothing(ParentTableCM) Then ParentTableCM.EndCurrentEdit()
+            ' The record stays current wherever the sort has put it.
+            If Not IsNothing(Row) Then Reposition(Row.Row)
             Dim OldKey As Object = Nothing
             If Not IsNothing(Row) Then OldKey = Row.Row.Item(KeyColumn)
             UpdateTable(ParentDA, ParentView.Table, Tran)
@@ -806,13 +807,13 @@ Public Class DataForm
         ParentTableCM.AddNew()
     End Sub
 
-    ''' <summary>Takes what the bound controls show into the current row, then ends its edit.</summary>
-    Private Sub EndEdit(ByVal CM As CurrencyManager)
+    ''' <summary>Takes what the bound controls show into the current row, then ends its edit unless it is kept.</summary>
+    Private Sub EndEdit(ByVal CM As CurrencyManager, Optional ByVal KeepEdit As Boolean = False)
         If CM.Count > 0 AndAlso CM.Position >= 0 Then CType(CM.Current, DataRowView).Row.BeginEdit()
         For Each b As Binding In CM.Bindings
             b.WriteValue()
         Next
-        CM.EndCurrentEdit()
+        If Not KeepEdit Then CM.EndCurrentEdit()
     End Sub
 
     ''' <summary>A screen may set the select parameters just after SetParentDataSource: the list is filled again with them.</summary>

@@ -231,12 +231,11 @@ Partial Public Class StockDS
             Me.columnstockmove_Amount.DefaultValue = CType(0, Integer)
             Me.columnstockmove_Comment = New Global.System.Data.DataColumn("stockmove_Comment", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnstockmove_Comment)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnstockown_UniId}, true))
+            ' The insert gives back the item's one row, which the stale local row still holds until the screen's _Saved drops it.
             Me.columnstockown_UniId.AutoIncrement = true
             Me.columnstockown_UniId.AutoIncrementSeed = -1
             Me.columnstockown_UniId.AutoIncrementStep = -1
             Me.columnstockown_UniId.AllowDBNull = false
-            Me.columnstockown_UniId.Unique = true
         End Sub
 
         Public Function NewistStockOwnRow() As istStockOwnRow

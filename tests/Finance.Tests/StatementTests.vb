@@ -70,6 +70,8 @@ Public Class StatementTests
             C(f, "stockmove_Amount").Focus()
             Application.DoEvents()
             C(f, "stockmove_Amount").Value = move(1)
+            ' The amount is left, as the user tabs on (Mono counts the box focused while it shows the next new record).
+            C(f, "c_stockmove_comment").Focus()
             Press(f, NavigatorButtons.SaveBTN)
             Assert.Equal(FormStates.Browse, f.FormState)
         Next
