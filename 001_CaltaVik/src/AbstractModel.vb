@@ -253,6 +253,12 @@ Public MustInherit Class AbstractModel
             Me.DataAdapter.SelectCommand.Transaction = Transaction
             Dim cb As SqlCommandBuilder = New SqlCommandBuilder(Me.DataAdapter)
             Me.DataAdapter.InsertCommand = cb.GetInsertCommand()
+            ' The key that the database gives a new row is read back into it, so that a later update finds the row.
+            If Table.PrimaryKey.Length = 1 AndAlso Table.PrimaryKey(0).AutoIncrement Then
+                Me.DataAdapter.InsertCommand = cb.GetInsertCommand().Clone()
+                Me.DataAdapter.InsertCommand.CommandText &= "; SELECT @@IDENTITY AS " & Table.PrimaryKey(0).ColumnName
+                Me.DataAdapter.InsertCommand.UpdatedRowSource = UpdateRowSource.FirstReturnedRecord
+            End If
             Me.DataAdapter.UpdateCommand = cb.GetUpdateCommand()
             Me.DataAdapter.DeleteCommand = cb.GetDeleteCommand()
         End If
