@@ -298,6 +298,9 @@ Partial Public Class daldelorFlightTicket
     End Sub
 
     Private Sub UpdateCountedFields()
+        ' Mono workaround: Mono pushes the bound values while SetParentDataSource first sorts the
+        ' list, before ParentTableCM is made; the total then waits for the list.
+        If IsNothing(ParentTableCM) Then Exit Sub
         If ParentTableCM.Position > -1 Then
             'Összesítő mezők feltöltése
             If ParentTableCM.Current("ft_curr_UniId") = 1 Then
