@@ -13,15 +13,33 @@ Namespace Global.Finance.Tests
             P.Dispose()
         End Sub
 
+        ''' <summary>An issued Galileo ticket, not invoiced, and the screen opened as its menu item does.</summary>
+        Private Function OpenWithTicket() As Finance.daldelorFlightTicket
+            P.Scalar("INSERT INTO istFlightTicket (ft_Type, ft_Number, ft_PassangerName, ft_Route, ft_qualara_UniId, ft_curr_UniId, ft_inv_UniId, ft_office_TechId, ft_MakeOutDate, ft_ExchangeNumber, " &
+                     "ft_Price, ft_PriceExtra, ft_PriceHUF, ft_TAX, ft_TAXExtra, ft_RegistrationFee, ft_HandlingFee, ft_Discount, ft_DiscountPercent, ft_Discount2) " &
+                     "VALUES ('N', N'1234567890', N'KOVACS/JANOS', N'BUD-LHR', 1, 1, 0, 1, GETDATE(), N'', 100, 0, 100, 20, 0, 0, 0, 0, 0, 0)")
+            Return P.Open(New Finance.daldelorFlightTicket(CaltaVik.Enums.SupportedQUALARA.Galileo))
+        End Function
+
         <Fact>
         Public Sub SeededTicketShowsInItsList()
-            P.Scalar("INSERT INTO istFlightTicket (ft_Type, ft_Number, ft_PassangerName, ft_Route, ft_qualara_UniId, ft_curr_UniId, ft_inv_UniId, ft_office_TechId, ft_Price, ft_TAX, ft_MakeOutDate, ft_ExchangeNumber) VALUES ('N', N'1234567890', N'KOVACS/JANOS', N'BUD-LHR', 1, 1, 0, 1, 100, 20, GETDATE(), N'')")
-            Dim Screen As Finance.daldelorFlightTicket = P.Open(New Finance.daldelorFlightTicket(CaltaVik.Enums.SupportedQUALARA.Galileo))
+            Dim Screen As Finance.daldelorFlightTicket = OpenWithTicket()
 
-            Dim View As DataView = Screen.ParentView
-            Assert.Equal(1, View.Count)
-            Assert.Equal("1234567890", CStr(View(0)("ft_Number")))
+            Assert.Equal(1, Screen.ParentView.Count)
+            Assert.Equal("1234567890", CStr(Screen.ParentView(0)("ft_Number")))
             Assert.Empty(P.Shown)
+        End Sub
+
+        <Fact>
+        Public Sub TicketIsRefunded()
+            Dim Screen As Finance.daldelorFlightTicket = OpenWithTicket()
+            Dim B As Button = CType(FinanceProgram.Member(Screen, "RefundButton"), Button)
+            B.PerformClick()
+            Application.DoEvents()
+
+            Assert.Equal("R", CStr(P.Scalar("SELECT ft_Type FROM istFlightTicket WHERE ft_SysActive = 0 AND ft_Number = N'1234567890'")))
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicket WHERE ft_SysActive = 1 AND ft_Type = 'N' AND ft_Number = N'1234567890'")))
+            Assert.DoesNotContain(P.Shown, Function(s) s.StartsWith("ErrorForm"))
         End Sub
 
     End Class

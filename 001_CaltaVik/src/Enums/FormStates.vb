@@ -83,6 +83,7 @@ Public Enum FormStates
     vfBrowse = Browse
     prActive = Browse
     Lookup = Browse
+    None = Browse
     Empty = NoData
     lsEmpty = NoData
     No_REC_EMPTY = NoData
@@ -94,7 +95,6 @@ Public Enum FormStates
     DETAILINPUT = EditChildTable
     ' States of their own, which the screens set and test themselves
     Undefined = 9
-    None = Undefined
     [Nothing] = Undefined
     StateUndefined = Undefined
     Unknown = Undefined
