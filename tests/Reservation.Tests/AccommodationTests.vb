@@ -58,13 +58,13 @@ Partial Public Class MasterDataTests
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, Screen.FormState)
         Assert.Equal(5, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont")))
-        ' The bulk dialog is modal: a timer fills it in (modify: contingent amount 7) and answers its question with Yes.
+        ' The bulk dialog is modal: a timer fills it in (modify: contingent amount 7) and answers its question, once shown, with Yes.
         Dim Filled As Boolean = False
         Dim t As New Timer
         t.Interval = 20
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
-                                   If f.GetType.Name = "MessageBoxForm" Then
+                                   If f.GetType.Name = "MessageBoxForm" AndAlso f.Visible Then
                                        t.Stop()
                                        f.DialogResult = DialogResult.Yes
                                        Exit For
