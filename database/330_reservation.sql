@@ -1999,26 +1999,6 @@ AS
 UPDATE istTransportTimeTableDetail SET tttdet_SysActive = 0 WHERE (tttdet_UniId = @Original_tttdet_UniId)
 GO
 
--- The transport line screen's checks and questions.
-SET IDENTITY_INSERT dbo.istMessage ON
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (88, 'daldelorTransportLine', 'A járatszám nem lehet üres!', 'The line number cannot be empty!', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (146, 'daldelorTransportLine', 'Az indulás férőhelyeinek száma nem lehet nulla!', 'The departure needs its number of seats!', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (154, 'daldelorTransportLine', 'Törli a kijelölt indulásokat?', 'Delete the marked departures?', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (156, 'daldelorTransportLine', 'Törli az állomást?', 'Delete the station?', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (188, 'daldelorTransportLine', 'A járat neve nem lehet üres!', 'The line name cannot be empty!', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (189, 'daldelorTransportLine', 'Válassza ki a közlekedés típusát!', 'Choose the transport type!', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (191, 'daldelorTransportLine', 'Az indulás ideje egy másik indulással fedi egymást!', 'The departure overlaps another departure!', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (195, 'daldelorTransportLine', 'Törli a járatot?', 'Delete the line?', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (216, 'daldelorTransportLine', 'Az indulás idejének az érkezés előtt kell lennie!', 'The departure must come before the arrival!', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (241, 'daldelorTransportLine', 'Válasszon partnert!', 'Choose a partner!', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (324, 'daldelorTransportLine', 'Válasszon repülőteret!', 'Choose an airport!', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (325, 'daldelorTransportLine', 'Válasszon települést!', 'Choose a city!', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (327, 'daldelorTransportLine', 'Egy járatnak legalább két állomása van!', 'A line needs at least two stations!', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (328, 'daldelorTransportLine', 'Adjon meg legalább egy indulást!', 'Enter at least one departure!', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (479, 'daldelorTransportLine', 'Az állomás nem törölhető, mert a szakaszaira már van foglalás!', 'The station cannot be deleted: its stages are booked!', '')
-SET IDENTITY_INSERT dbo.istMessage OFF
-GO
-
 -- Pictures of an accommodation.
 
 IF OBJECT_ID('dbo.istAccomodationPicture') IS NULL
