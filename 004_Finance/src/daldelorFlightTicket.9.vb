@@ -12,6 +12,8 @@ Partial Public Class daldelorFlightTicket
         MyBase.New()
         Me.QUALARA = QUALARA
         InitializeComponent()
+        ' The type lists are set before the data is bound (_InitializeDataForm), so each box shows its ticket's value.
+        InitializeManualCombos()
     End Sub
 
     ''' <summary>

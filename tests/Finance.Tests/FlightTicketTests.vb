@@ -42,6 +42,31 @@ Namespace Global.Finance.Tests
             Assert.DoesNotContain(P.Shown, Function(s) s.StartsWith("ErrorForm"))
         End Sub
 
+        ''' <summary>Issue 27.4: an imported and a typed ticket, stored with neither import file nor exchange number, are modified and saved; one is refunded.</summary>
+        <Fact>
+        Public Sub ImportedAndTypedTicketsAreModified()
+            For Each Ticket As String In New String() {"2222222222", "3333333333"}
+                P.Scalar("INSERT INTO istFlightTicket (ft_Type, ft_Number, ft_PassangerName, ft_Route, ft_qualara_UniId, ft_curr_UniId, ft_inv_UniId, ft_office_TechId, ft_user_TechId, ft_airlines_UniId, ft_MakeOutDate, " &
+                         "ft_Price, ft_PriceExtra, ft_PriceHUF, ft_TAX, ft_TAXExtra, ft_RegistrationFee, ft_HandlingFee, ft_Discount, ft_DiscountPercent, ft_Discount2) " &
+                         "VALUES ('N', N'" & Ticket & "', N'KOVACS/JANOS', N'BUD-LHR', 1, 1, 0, 1, 1, 1, GETDATE(), 100, 0, 100, 20, 0, 0, 0, 0, 0, 0)")
+            Next
+            P.Scalar("UPDATE istFlightTicket SET ft_ImportFile = N'AIR0001.AIR' WHERE ft_Number = N'2222222222'")
+            Dim Screen As Finance.daldelorFlightTicket = P.Open(New Finance.daldelorFlightTicket(CaltaVik.Enums.SupportedQUALARA.Galileo))
+            For i As Integer = 0 To 1
+                Screen.ParentTableCM.Position = i
+                FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
+                FinanceProgram.Member(Screen, "c_ft_Comment").Text = "Módosítva"
+                ' Saved from the toolbar as the user does (the tax page's fields, with no tax, are not left).
+                Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
+            Next
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicket WHERE ft_Type = 'N' AND ft_Comment = N'Módosítva'")))
+
+            CType(FinanceProgram.Member(Screen, "RefundButton"), Button).PerformClick()
+            Application.DoEvents()
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicket WHERE ft_SysActive = 0 AND ft_Type = 'R'")))
+            Assert.DoesNotContain(P.Shown, Function(m) m.StartsWith("ErrorForm"))
+        End Sub
+
     End Class
 
 End Namespace
