@@ -297,9 +297,12 @@ Public Class daldelorInvoice
             "INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice) " & _
             "SELECT invdet_inv_UniId, invdet_vat_UniId, SUM(invdet_NetPrice), SUM(invdet_GrossPrice - invdet_NetPrice) FROM istInvoiceDetail " & _
             "WHERE invdet_inv_UniId = @inv_UniId GROUP BY invdet_inv_UniId, invdet_vat_UniId", e.Transaction.Connection, e.Transaction)
-        Cmd.Parameters.Add("@inv_UniId", SqlDbType.Int).Value = ParentTableCM.Current("inv_UniId")
+        Cmd.Parameters.Add("@inv_UniId", SqlDbType.Int).Value = SavedRow("inv_UniId")
         Cmd.ExecuteNonQuery()
     End Sub
+
+    ''' <summary>The invoice being saved (_Save), wherever the list's sort puts it before _Saveing.</summary>
+    Private SavedRow As DataRow
 
     Private Sub daldelorInvoice__Delete(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.DeleteEventArg) Handles MyBase._Delete
         ' An invoice that is a storno or has one can't be cancelled again.
@@ -339,6 +342,7 @@ Public Class daldelorInvoice
             If Not IsDBNull(r("invdet_GrossPrice")) Then Total += CDec(r("invdet_GrossPrice"))
         Next
         ParentTableCM.Current("inv_Price") = Total
+        SavedRow = CType(ParentTableCM.Current, DataRowView).Row
     End Sub
 
     ''' <summary>The payment of the saved invoice by a cash receipt (FinanceTool2Invoice).</summary>

@@ -90,6 +90,24 @@ Namespace Global.Finance.Tests
             Assert.Equal(id, CInt(Screen.ParentTableCM.Current("inv_UniId")))
         End Sub
 
+        ''' <summary>Issue 27.2: two invoices saved one after the other on one screen each get their VAT rows, and so does the storno of one (negated).</summary>
+        <Fact>
+        Public Sub TwoInvoicesOnOneScreenAndAStornoHaveTheirVAT()
+            Dim Screen As Finance.daldelorInvoice = NewInvoice(CaltaVik.Enums.InvoiceType.InlandCustomer)
+            FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+            FinanceProgram.Member(Screen, "c_inv_Name").Text = "Nagy Bt."
+            AddItem(Screen, "Szállás", 1, 1000, 1270)
+            FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+            For Each Name As String In New String() {"Kovács Kft.", "Nagy Bt."}
+                Assert.Equal(270D, CDec(P.Scalar("SELECT SUM(invvat_VATPrice) FROM istInvoiceVAT, istInvoice WHERE invvat_vat_UniId = 1 AND invvat_inv_UniId = inv_UniId AND inv_Name = N'" & Name & "'")))
+            Next
+
+            Dim id As Integer = CInt(P.Scalar("SELECT inv_UniId FROM istInvoice WHERE inv_Name = N'Nagy Bt.'"))
+            Screen.ParentTableCM.Position = Screen.ParentView.Find(CObj(id))
+            FinanceProgram.Press(Screen, NavigatorButtons.DeleteBTN)
+            Assert.Equal(-270D, CDec(P.Scalar("SELECT invvat_VATPrice FROM istInvoiceVAT, istInvoice WHERE invvat_inv_UniId = inv_UniId AND inv_inv_UniId_Storno = " & id & " AND inv_UniId <> " & id)))
+        End Sub
+
     End Class
 
 End Namespace
