@@ -152,8 +152,8 @@ Public Class MainForm
                     ' PrintView is never enabled on a PrintForm, which is already a preview.
                     PrintView_Command.Enabled = _WhichForm._PrintingPNL And Not DataSourceIsEmpty And _AllowPrinting And Not WhichForm.FormType = Enums.FormTypes.PrintForm
                     SaveToFile_Command.Enabled = _WhichForm._PrintingPNL And Not DataSourceIsEmpty And _AllowPrinting
-                    ' Paste needs an InsertForm with data and ignores the Allow flags.
-                    Paste_Command.Enabled = Not DataSourceIsEmpty And _WhichForm.FormType = Enums.FormTypes.InsertForm
+                    ' Paste needs an InsertForm (or a list opened to hand its ticked rows to its parent) with data and ignores the Allow flags.
+                    Paste_Command.Enabled = Not DataSourceIsEmpty And (_WhichForm.FormType = Enums.FormTypes.InsertForm Or _WhichForm.FormType = Enums.FormTypes.AS_CHILD_EDIT_PARENT)
                     Close_Command.Enabled = _WhichForm._Closing
                 End If
                 ' Same as the editing states, except Close stays enabled so the user can leave a

@@ -126,7 +126,7 @@ Partial Public Class daldelorFlightTicket
 
     End Sub
 
-    Private Sub daldelorFlightTicket__Copy(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.InsertEventArg)
+    Private Sub daldelorFlightTicket__Copy(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.InsertEventArg) Handles MyBase._Copy
         ' The selected tickets go to the caller through UserData. With none selected, the copy is
         ' cancelled.
         Dim selRows As DataRow() = FlightTicketDS1.istFlightTicket.Select("selected=1")
@@ -339,13 +339,13 @@ Partial Public Class daldelorFlightTicket
         ClearErrors(True, False, False)
     End Sub
 
-    Private Sub FilterOnBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FilterOnBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FilterOnBTN.Click
         ' The filter is applied only if at least one ticket is selected, so the grid is never
         ' filtered down to nothing.
         If FlightTicketDS1.istFlightTicket.Select("selected=1").Length > 0 Then ParentView.RowFilter = "selected=1"
     End Sub
 
-    Private Sub FilterOffBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FilterOffBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FilterOffBTN.Click
         ParentView.RowFilter = ""
     End Sub
 

@@ -31,6 +31,9 @@ Public Class daldelorInvoice
     Friend WithEvents InvoiceDA As System.Data.SqlClient.SqlDataAdapter
     Friend WithEvents InvoiceDetailDA As System.Data.SqlClient.SqlDataAdapter
     Friend WithEvents DetailView As System.Data.DataView
+    Friend WithEvents FlightTicketBTN As System.Windows.Forms.Button
+    Friend WithEvents FapadTicketBTN As System.Windows.Forms.Button
+    Friend WithEvents FlightTicketMenu As System.Windows.Forms.ContextMenuStrip
 
     Private _InvoiceType As Enums.InvoiceType
     Private _invtype_UniId As Integer
@@ -92,6 +95,9 @@ Public Class daldelorInvoice
         Me.c_inv_CommentHeader = New System.Windows.Forms.TextBox
         Me.n_inv_Price = New System.Windows.Forms.TextBox
         Me.PayInBTN = New System.Windows.Forms.Button
+        Me.FlightTicketBTN = New System.Windows.Forms.Button
+        Me.FapadTicketBTN = New System.Windows.Forms.Button
+        Me.FlightTicketMenu = New System.Windows.Forms.ContextMenuStrip
         Me.InvoiceDA = New System.Data.SqlClient.SqlDataAdapter
         Me.InvoiceDetailDA = New System.Data.SqlClient.SqlDataAdapter
         CType(Me.InvoiceGrid, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -147,6 +153,11 @@ Public Class daldelorInvoice
         Place(Me.PayInBTN, "PayInBTN", 600, 134, 100, "CONTROL")
         Me.PayInBTN.Text = "Befizetés"
         Me.PayInBTN.Height = 24
+        ' The flight tickets and low-cost bookings that become items of the invoice being edited.
+        Place(Me.FlightTicketBTN, "FlightTicketBTN", 600, 6, 130, "INPUT")
+        Me.FlightTicketBTN.Text = "Repülőjegyek"
+        Place(Me.FapadTicketBTN, "FapadTicketBTN", 600, 32, 130, "INPUT")
+        Me.FapadTicketBTN.Text = "Fapados jegyek"
         For Each d As C1.Win.C1Input.C1DateEdit In New C1.Win.C1Input.C1DateEdit() {Me.d_inv_MakeOutDate, Me.d_inv_FulFilmentDate, Me.d_inv_DeadlineDate}
             d.FormatType = C1.Win.C1Input.FormatTypeEnum.ShortDate
         Next
@@ -225,7 +236,10 @@ Public Class daldelorInvoice
         '
         'InvoiceDetailDA
         '
-        Me.InvoiceDetailDA.SelectCommand = New SqlCommand("SELECT invdet_UniId, invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice FROM istInvoiceDetail WHERE invdet_inv_UniId = @invdet_inv_UniId", Me.Connection)
+        Me.InvoiceDetailDA.SelectCommand = New SqlCommand("SELECT invdet_UniId, invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice, invdet_ft_UniId, invdet_fp_UniId FROM istInvoiceDetail WHERE invdet_inv_UniId = @invdet_inv_UniId", Me.Connection)
+        ' The flight ticket or low-cost booking an item was made of (0: none).
+        Me.InvoiceDS1.istInvoiceDetail.Columns.Add("invdet_ft_UniId", GetType(Integer)).DefaultValue = 0
+        Me.InvoiceDS1.istInvoiceDetail.Columns.Add("invdet_fp_UniId", GetType(Integer)).DefaultValue = 0
         Me.InvoiceDetailDA.SelectCommand.Parameters.Add(New SqlParameter("@invdet_inv_UniId", SqlDbType.Int, 4))
         Dim DetailBuilder As New SqlCommandBuilder(Me.InvoiceDetailDA)
         '
@@ -296,7 +310,8 @@ Public Class daldelorInvoice
         Dim Cmd As New SqlCommand("DELETE FROM istInvoiceVAT WHERE invvat_inv_UniId = @inv_UniId; " & _
             "INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice) " & _
             "SELECT invdet_inv_UniId, invdet_vat_UniId, SUM(invdet_NetPrice), SUM(invdet_GrossPrice - invdet_NetPrice) FROM istInvoiceDetail " & _
-            "WHERE invdet_inv_UniId = @inv_UniId GROUP BY invdet_inv_UniId, invdet_vat_UniId", e.Transaction.Connection, e.Transaction)
+            "WHERE invdet_inv_UniId = @inv_UniId GROUP BY invdet_inv_UniId, invdet_vat_UniId; " & _
+            "UPDATE istFlightTicket SET ft_inv_UniId = @inv_UniId WHERE ft_UniId IN (SELECT invdet_ft_UniId FROM istInvoiceDetail WHERE invdet_inv_UniId = @inv_UniId)", e.Transaction.Connection, e.Transaction)
         Cmd.Parameters.Add("@inv_UniId", SqlDbType.Int).Value = SavedRow("inv_UniId")
         Cmd.ExecuteNonQuery()
     End Sub
@@ -344,6 +359,140 @@ Public Class daldelorInvoice
         ParentTableCM.Current("inv_Price") = Total
         SavedRow = CType(ParentTableCM.Current, DataRowView).Row
     End Sub
+
+    ''' <summary>The CRS sources that have tickets, as the main menu's Repülőjegyek lists them.</summary>
+    Private Sub FlightTicketBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FlightTicketBTN.Click
+        FlightTicketMenu.Items.Clear()
+        For Each r As DataRow In Globals.ExecuteReader("SELECT qualara_UniId, qualara_Name FROM istQUALARA WHERE qualara_UniId IN (SELECT ft_qualara_UniId FROM istFlightTicket) ORDER BY qualara_Name").Rows
+            FlightTicketMenu.Items.Add(CStr(r("qualara_Name")), Nothing, AddressOf FlightTicketMenu_Click).Tag = r("qualara_UniId")
+        Next
+        FlightTicketMenu.Show(FlightTicketBTN, New System.Drawing.Point(0, FlightTicketBTN.Height))
+    End Sub
+
+    ''' <summary>The source's tickets not invoiced yet, in the ticket screen's invoice mode: the ticked ones come back by Paste.</summary>
+    Private Sub FlightTicketMenu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim F As New daldelorFlightTicket(CType(CInt(sender.Tag), Enums.SupportedQUALARA))
+        F._CallForm = Me
+        F.FormType = Enums.FormTypes.InsertForm
+        F.Text = "Repülőjegy - Menetrendszerinti - " & sender.Text
+        CType(MdiParent, Object).FormBirth(F, Me)
+    End Sub
+
+    ''' <summary>The low-cost bookings not invoiced yet, in their screen's mode for its parent (made by name, as daldelorClient makes the airline screen).</summary>
+    Private Sub FapadTicketBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FapadTicketBTN.Click
+        Dim F As CaltaVik.DataForm = CType(System.Reflection.Assembly.Load("Reservation").CreateInstance("Reservation.daldelorFapadTicket", False, System.Reflection.BindingFlags.Default, Nothing, New Object() {Enums.FormTypes.AS_CHILD_EDIT_PARENT}, Nothing, Nothing), CaltaVik.DataForm)
+        F.Text = FapadTicketBTN.Text
+        CType(MdiParent, Object).FormBirth(F, Me)
+    End Sub
+
+    ''' <summary>
+    ''' The ticked flight tickets or low-cost bookings become the invoice's items. What their names show is the
+    ''' centre's choice (center_FTinvoice*/center_FPinvoice*; the options dialog's boxes bear their names); the
+    ''' dialog asks when the centre says so or has chosen nothing.
+    ''' </summary>
+    Private Sub daldelorInvoice__Paste(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.InsertEventArg) Handles MyBase._Paste
+        If Not TypeOf e.UserData Is DataRow() Then Exit Sub
+        Dim Center As DataRow = Globals.ExecuteReader("SELECT * FROM istCenter WHERE center_SysActive = 1 AND center_TechId = " & CType(MdiParent, Object).CenterTechID.ToString).Rows(0)
+        Dim Flight As Boolean = (Sender.GetType.Name = "daldelorFlightTicket")
+        Dim Options As System.Windows.Forms.Form = IIf(Flight, New daldelorSetFlightTicketInvoice, New daldelorSetFapadTicketInvoice)
+        Dim Chosen As Boolean = False
+        For Each c As System.Windows.Forms.Control In Options.Controls
+            If TypeOf c Is System.Windows.Forms.CheckBox AndAlso Center.Table.Columns.Contains(c.Name) Then
+                CType(c, System.Windows.Forms.CheckBox).Checked = CBool(Center(c.Name))
+                Chosen = Chosen Or CBool(Center(c.Name))
+            End If
+        Next
+        If CBool(Center(IIf(Flight, "center_FTinvoiceAsk", "center_FPinvoiceAsk"))) Or Not Chosen Then
+            If Options.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
+                e.Cancel = True
+                Exit Sub
+            End If
+        End If
+        Dim Shown As New Hashtable(StringComparer.OrdinalIgnoreCase)
+        For Each c As System.Windows.Forms.Control In Options.Controls
+            If TypeOf c Is System.Windows.Forms.CheckBox Then Shown(c.Name) = CType(c, System.Windows.Forms.CheckBox).Checked
+        Next
+        For Each r As DataRow In CType(e.UserData, DataRow())
+            If Flight Then AddFlightTicketItems(r, Center, Shown) Else AddFapadTicketItems(r, Center, Shown)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A ticket's price, tax, fees and discount in forints (as the ticket screen totals them); the fees and the
+    ''' discount go where the centre puts them, as the ticket's refund does.
+    ''' </summary>
+    Private Sub AddFlightTicketItems(ByVal r As DataRow, ByVal Center As DataRow, ByVal Shown As Hashtable)
+        Dim Price As Decimal = IIf(Globals.DBNull2Zero(r("ft_curr_UniId")) = 1, Globals.DBNull2Zero(r("ft_Price")) + Globals.DBNull2Zero(r("ft_PriceExtra")), Globals.DBNull2Zero(r("ft_PriceHUF")))
+        Dim Tax As Decimal = Globals.DBNull2Zero(r("ft_TAX")) + Globals.DBNull2Zero(r("ft_TAXExtra"))
+        Dim RegFee As Decimal = Globals.DBNull2Zero(r("ft_RegistrationFee"))
+        Dim Handling As Decimal = Globals.DBNull2Zero(r("ft_HandlingFee"))
+        Dim Discount As Decimal = Globals.DBNull2Zero(r("ft_Discount2"))
+        If CBool(Center("center_FTRegFeeToPrice")) Then
+            Price += RegFee + Handling : RegFee = 0 : Handling = 0
+        ElseIf CBool(Center("center_FTRegFeeToTAX")) Then
+            Tax += RegFee + Handling : RegFee = 0 : Handling = 0
+        End If
+        If CBool(Center("center_FTDiscountToPrice")) Then
+            Price -= Discount : Discount = 0
+        End If
+        Dim Text As String = ""
+        If Shown("center_FTinvoiceNumber") Then Text &= " " & Str_(r("ft_Number"))
+        If Shown("center_FTinvoicePassanger") Then Text &= " " & Str_(r("ft_PassangerName"))
+        If Shown("center_FTInvoiceAirline") Then Text &= " " & Str_(Globals.ExecuteScalar("SELECT airline_QUALARACode FROM istAirline WHERE airline_UniId = " & CInt(Globals.DBNull2Zero(r("ft_airlines_UniId"))).ToString, Nothing, False))
+        If Shown("center_FTInvoiceRoute") Then Text &= " " & Str_(r("ft_Route"))
+        If Shown("center_FTInvoiceComment") Then Text &= " " & Str_(r("ft_Comment"))
+        Dim Service As Boolean = Shown("center_FTinvoiceRealizeService")
+        Dim Pretence As Boolean = Shown("center_FTinvoicePretence")
+        AddItem(Center("center_ftpricerealserv_TechId"), Price, Text, Service, Pretence, "invdet_ft_UniId", r("ft_UniId"))
+        AddItem(Center("center_fttaxrealserv_TechId"), Tax, Text, Service, Pretence, "invdet_ft_UniId", r("ft_UniId"))
+        AddItem(Center("center_ftregfeerealserv_TechId"), RegFee, Text, Service, Pretence, "invdet_ft_UniId", r("ft_UniId"))
+        AddItem(Center("center_fthandlingfeerealserv_TechId"), Handling, Text, Service, Pretence, "invdet_ft_UniId", r("ft_UniId"))
+        AddItem(Center("center_ftdiscountrealserv_TechId"), -Discount, Text, Service, Pretence, "invdet_ft_UniId", r("ft_UniId"))
+    End Sub
+
+    ''' <summary>A low-cost booking's grand total as one item.</summary>
+    Private Sub AddFapadTicketItems(ByVal r As DataRow, ByVal Center As DataRow, ByVal Shown As Hashtable)
+        Dim Text As String = ""
+        If Shown("center_FPinvoiceNumber") Then Text &= " " & Str_(r("fp_LCC"))
+        If Shown("center_FPinvoicePassanger") Then
+            For Each p As DataRow In Globals.ExecuteReader("SELECT fppass_Name FROM istFapadTicketPassenger WHERE fppass_fp_UniId = " & CInt(r("fp_UniId")).ToString & " ORDER BY fppass_UniId").Rows
+                Text &= " " & Str_(p("fppass_Name"))
+            Next
+        End If
+        If Shown("center_FPinvoiceAirline") Then Text &= " " & Str_(Globals.ExecuteScalar("SELECT airline_Name FROM istAirline WHERE airline_UniId = " & CInt(Globals.DBNull2Zero(r("fp_airline_UniId"))).ToString, Nothing, False))
+        If Shown("center_FPinvoiceRoute") Then Text &= " " & Str_(r("fp_Route"))
+        AddItem(Center("center_fprealserv_TechId"), Globals.DBNull2Zero(r("fp_GTotal")), Text, Shown("center_FPinvoiceRealizeService"), False, "invdet_fp_UniId", r("fp_UniId"))
+    End Sub
+
+    ''' <summary>An item of the invoice (none for 0) of a centre's invoice item (Számlaelem), with its VAT in force today.</summary>
+    Private Sub AddItem(ByVal realserv_TechId As Object, ByVal Gross As Decimal, ByVal Text As String, ByVal ShowService As Boolean, ByVal ShowPretence As Boolean, ByVal Column As String, ByVal Id As Object)
+        If Gross = 0 Then Exit Sub
+        Dim Item As DataRowView = DetailView.AddNew()
+        Item("invdet_Amount") = 1
+        Item("invdet_GrossPrice") = Gross
+        Item("invdet_NetPrice") = Gross
+        Item(Column) = Id
+        Dim s As DataTable = Globals.ExecuteReader("SELECT realserv_UniId, realserv_Name, pretence_Name, vat_UniId FROM istRealizeService LEFT OUTER JOIN istPretence ON pretence_TechId = realserv_pretence_TechId LEFT OUTER JOIN istVAT ON vat_TechId = realserv_vat_TechId WHERE realserv_SysActive = 1 AND realserv_TechId = " & CInt(Globals.DBNull2Zero(realserv_TechId)).ToString)
+        If s.Rows.Count > 0 Then
+            Item("invdet_realserv_UniId") = s.Rows(0)("realserv_UniId")
+            If ShowService Then Text = Str_(s.Rows(0)("realserv_Name")) & Text
+            If ShowPretence Then Text = Str_(s.Rows(0)("pretence_Name")) & " " & Text
+            If Not IsDBNull(s.Rows(0)("vat_UniId")) Then
+                Dim vat As DataRow = Globals.ExecuteReader("SELECT vat_UniId, vat_Multiply FROM istVAT WHERE vat_UniId = dbo.GetVATUniId(" & CInt(s.Rows(0)("vat_UniId")).ToString & ", GETDATE())").Rows(0)
+                Item("invdet_vat_UniId") = vat("vat_UniId")
+                ' The multiplier is kept as 1.27 or as 0.27 (daldelorRealizeService, the bookkeeping views).
+                Dim m As Decimal = Globals.DBNull2Zero(vat("vat_Multiply"))
+                Item("invdet_NetPrice") = Math.Round(Gross / IIf(m >= 1, m, 1 + m), 2)
+            End If
+        End If
+        Item("invdet_Name") = Text.Trim
+        Item.EndEdit()
+    End Sub
+
+    Private Shared Function Str_(ByVal Value As Object) As String
+        If IsNothing(Value) OrElse IsDBNull(Value) Then Return ""
+        Return CStr(Value)
+    End Function
 
     ''' <summary>The payment of the saved invoice by a cash receipt (FinanceTool2Invoice).</summary>
     Private Sub PayInBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PayInBTN.Click

@@ -267,6 +267,9 @@ Partial Public Class daldelorFapadTicket
     End Sub
 
     Private Sub InvoicedTooBTN_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles InvoicedTooBTN.CheckedChanged
+        ' The filter and the query's parameter follow the box together, as the screen sets them when it opens.
+        ParentTableFilter = IIf(InvoicedTooBTN.Checked, "", "inv_UniId=0")
+        Me.FapadTicketDA.SelectCommand.Parameters("@InvoicedToo").Value = IIf(InvoicedTooBTN.Checked, 1, 0)
         Reload_ParentTable()
     End Sub
 

@@ -108,6 +108,71 @@ Namespace Global.Finance.Tests
             Assert.Equal(-270D, CDec(P.Scalar("SELECT invvat_VATPrice FROM istInvoiceVAT, istInvoice WHERE invvat_inv_UniId = inv_UniId AND inv_inv_UniId_Storno = " & id & " AND inv_UniId <> " & id)))
         End Sub
 
+        ''' <summary>
+        ''' Issue 27.3: on a new invoice the user opens the uninvoiced flight tickets (then the low-cost bookings),
+        ''' ticks two and hands them on: they become the invoice's items as the centre's options say, and each is
+        ''' marked with its invoice (a booking's Számla: button opens it).
+        ''' </summary>
+        <Fact>
+        Public Sub TicketsAndLowCostBookingsBecomeInvoiceItems()
+            P.Scalar("INSERT INTO istRealizeService (realserv_TechId, realserv_SysActive, realserv_vat_TechId, realserv_Name) VALUES (901, 1, 1, N'Repülőjegy'); " &
+                     "INSERT INTO istRealizeService (realserv_TechId, realserv_SysActive, realserv_vat_TechId, realserv_Name) VALUES (902, 1, 5, N'Illeték'); " &
+                     "UPDATE istCenter SET center_ftpricerealserv_TechId = 901, center_fttaxrealserv_TechId = 902, center_fprealserv_TechId = 901, " &
+                     "center_FTinvoiceNumber = 1, center_FTinvoicePassanger = 1, center_FPinvoiceNumber = 1, center_FPinvoiceRoute = 1")
+            For Each n As String In New String() {"1111111111", "2222222222"}
+                P.Scalar("INSERT INTO istFlightTicket (ft_Type, ft_Number, ft_PassangerName, ft_qualara_UniId, ft_curr_UniId, ft_inv_UniId, ft_office_TechId, ft_MakeOutDate, ft_Price, ft_PriceHUF, ft_TAX) " &
+                         "VALUES ('N', N'" & n & "', N'KOVACS/JANOS', 1, 1, 0, 1, GETDATE(), 12700, 12700, 3000)")
+                P.Scalar("INSERT INTO istFapadTicket (fp_LCC, fp_BookDate, fp_curr_UniId, fp_GTotal, fp_Route, fp_airline_UniId, fp_Way, fp_ElectronicTicket, fp_NotInvoice, fp_InvoiceBill, fp_paymode_UniId, fp_office_TechId, fp_curr_UniId_Foreign, fp_ForeignGTotal, fp_TAX, fp_ServiceFee, fp_Segments, fp_LTkDay, fp_ImportDate) " &
+                         "VALUES (N'L" & n.Substring(0, 5) & "', GETDATE(), 1, 25400, N'BUD-LTN', 1, 0, 0, 0, 0, 1, 1, 1, 0, 0, 0, 0, GETDATE(), GETDATE())")
+            Next
+
+            Dim Ids As New List(Of Integer)
+            For Each Kind As String In New String() {"FlightTicketBTN", "FapadTicketBTN"}
+                Dim Screen As Finance.daldelorInvoice = P.Open(New Finance.daldelorInvoice(CaltaVik.Enums.InvoiceType.InlandCustomer))
+                FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+                FinanceProgram.Member(Screen, "c_inv_Name").Text = "Kovács János"
+                CType(FinanceProgram.Member(Screen, Kind), Button).PerformClick()
+                Application.DoEvents()
+                If Kind = "FlightTicketBTN" Then
+                    CType(FinanceProgram.Member(Screen, "FlightTicketMenu"), ContextMenuStrip).Items(0).PerformClick()
+                    Application.DoEvents()
+                End If
+                Dim List As CaltaVik.DataForm = CType(Array.Find(P.Main.MdiChildren, Function(f) f.GetType.Name.EndsWith("Ticket")), CaltaVik.DataForm)
+                Assert.Equal(2, List.ParentView.Count)
+                For Each r As DataRowView In List.ParentView
+                    r("selected") = True
+                    r.EndEdit()
+                Next
+                ' The toolbar's Paste.
+                Assert.True(FinanceProgram.Member(P.Main, "Paste_Command").Enabled, Kind)
+                List.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Close, NavigatorButtons.InsertBTN))
+                Application.DoEvents()
+                FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+                Ids.Add(CInt(Screen.ParentTableCM.Current("inv_UniId")))
+                Screen.Close()
+            Next
+
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicket WHERE ft_inv_UniId = " & Ids(0))))
+            Assert.Equal(31400D, CDec(P.Scalar("SELECT inv_Price FROM istInvoice WHERE inv_UniId = " & Ids(0))))
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoiceDetail WHERE invdet_inv_UniId = " & Ids(0) & " AND invdet_NetPrice = 10000 AND invdet_Name = N'1111111111 KOVACS/JANOS'")))
+            Assert.Equal(5400D, CDec(P.Scalar("SELECT invvat_VATPrice FROM istInvoiceVAT WHERE invvat_vat_UniId = 1 AND invvat_inv_UniId = " & Ids(0))))
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM isvFapadTicket WHERE inv_UniId = " & Ids(1))))
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoiceDetail WHERE invdet_inv_UniId = " & Ids(1) & " AND invdet_Name = N'L11111 BUD-LTN'")))
+            Assert.DoesNotContain(P.Shown, Function(m) m.StartsWith("ErrorForm"))
+
+            ' Neither lists as uninvoiced any more; the booking's "Számla:" button opens its invoice.
+            Assert.Equal(0, P.Open(New Finance.daldelorFlightTicket(CaltaVik.Enums.SupportedQUALARA.Galileo)).ParentView.Count)
+            Dim Bookings As CaltaVik.DataForm = CType(System.Reflection.Assembly.Load("Reservation").CreateInstance("Reservation.daldelorFapadTicket", False, System.Reflection.BindingFlags.Default, Nothing, New Object() {CaltaVik.Enums.FormTypes.Insert}, Nothing, Nothing), CaltaVik.DataForm)
+            P.Open(Bookings)
+            Assert.Equal(0, Bookings.ParentView.Count)
+            FinanceProgram.Member(Bookings, "InvoicedTooBTN").Checked = True
+            Application.DoEvents()
+            CType(FinanceProgram.Member(Bookings, "InvoiceBTN"), Button).PerformClick()
+            Application.DoEvents()
+            Dim Invoice As Finance.daldelorInvoice = P.Child(Of Finance.daldelorInvoice)()
+            Assert.Equal(Ids(1), CInt(Invoice.ParentTableCM.Current("inv_UniId")))
+        End Sub
+
     End Class
 
 End Namespace
