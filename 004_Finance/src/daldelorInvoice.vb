@@ -156,8 +156,10 @@ Public Class daldelorInvoice
         ' The flight tickets and low-cost bookings that become items of the invoice being edited.
         Place(Me.FlightTicketBTN, "FlightTicketBTN", 600, 6, 130, "INPUT")
         Me.FlightTicketBTN.Text = "Repülőjegyek"
-        Place(Me.FapadTicketBTN, "FapadTicketBTN", 600, 32, 130, "INPUT")
+        Me.FlightTicketBTN.Height = 24
+        Place(Me.FapadTicketBTN, "FapadTicketBTN", 600, 34, 130, "INPUT")
         Me.FapadTicketBTN.Text = "Fapados jegyek"
+        Me.FapadTicketBTN.Height = 24
         For Each d As C1.Win.C1Input.C1DateEdit In New C1.Win.C1Input.C1DateEdit() {Me.d_inv_MakeOutDate, Me.d_inv_FulFilmentDate, Me.d_inv_DeadlineDate}
             d.FormatType = C1.Win.C1Input.FormatTypeEnum.ShortDate
         Next
