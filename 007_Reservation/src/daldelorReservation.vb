@@ -195,9 +195,13 @@ Partial Public Class daldelorReservation
         Return Keys
     End Function
 
-    ''' <summary>The rows saved with the reservation are taken as they are now in the database.</summary>
+    ''' <summary>
+    ''' The rows saved with the reservation are taken as they are now in the database; the screen is now
+    ''' the saved reservation's, so a reload (when a piece opened from it closes) selects it by its key.
+    ''' </summary>
     Private Sub daldelorReservation__Saved(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Saved
         ReservationDS.AcceptChanges()
+        If ResTechId > 0 Then ReservationDA.SelectCommand.Parameters("@res_UniId").Value = ParentTableCM.Current("res_UniId")
     End Sub
 
 #Region " The pieces opened from the reservation "

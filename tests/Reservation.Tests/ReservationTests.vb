@@ -264,8 +264,8 @@ Public Class ReservationTests
         Assert.Equal(140000D + 2 * 20000D + 2 * 15000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
     End Sub
 
-    <Fact>
-    Public Sub SeatsOfTheBookedBusGoToThePassengers()
+    ''' <summary>A saved reservation whose lines go on a bus departure of four seats (the departure's key is handed back).</summary>
+    Private Function ReservationOnABus(ByRef Departure As Integer) As Reservation.daldelorReservation
         P.Scalar("INSERT INTO istCity (city_SysActive, city_Name) VALUES (1, 'Budapest')")
         P.Scalar("INSERT INTO istCity (city_SysActive, city_Name) VALUES (1, 'Hévíz')")
         Dim City As Integer = CInt(P.Scalar("SELECT MAX(city_UniId) FROM istCity"))
@@ -283,10 +283,17 @@ Public Class ReservationTests
         Dim Stage As Integer = CInt(P.Scalar("SELECT MAX(transstage_UniId) FROM istTransportStage"))
         P.Scalar("INSERT INTO istTransportStageGroup (transstagegroup_transstage_UniId_Main, transstagegroup_transstage_UniId_Sub) VALUES (@p0, @p0)", Stage)
         P.Scalar("INSERT INTO istTransportCont (transcont_SysActive, transcont_transline_UniId, transcont_bustype_UniId, transcont_DateTimeFrom, transcont_DateTimeTo, transcont_Amount) VALUES (1, @p0, @p1, @p2, @p3, 4)", Line, Bus, Today.AddDays(20), Today.AddDays(20).AddHours(3))
-        Dim Departure As Integer = CInt(P.Scalar("SELECT MAX(transcont_UniId) FROM istTransportCont"))
+        Departure = CInt(P.Scalar("SELECT MAX(transcont_UniId) FROM istTransportCont"))
         Dim f As Reservation.daldelorReservation = SavedReservation()
+        P.Scalar("INSERT INTO istReservationDetailCont (resdetcont_SysActive, resdetcont_resdet_UniId, resdetcont_transcont_UniId, resdetcont_transstage_UniId, resdetcont_HeadCount) SELECT 1, resdet_UniId, @p0, @p1, 2 FROM istReservationDetail WHERE resdet_res_TechId = @p2", Departure, Stage, f.ParentTableCM.Current("res_TechId"))
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub SeatsOfTheBookedBusGoToThePassengers()
+        Dim Departure As Integer
+        Dim f As Reservation.daldelorReservation = ReservationOnABus(Departure)
         Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
-        P.Scalar("INSERT INTO istReservationDetailCont (resdetcont_SysActive, resdetcont_resdet_UniId, resdetcont_transcont_UniId, resdetcont_transstage_UniId, resdetcont_HeadCount) SELECT 1, resdet_UniId, @p0, @p1, 2 FROM istReservationDetail WHERE resdet_res_TechId = @p2", Departure, Stage, Res)
         ClickOn(f, "SeatingBTN")
         Dim d As Reservation.daldelorSeating = P.Child(Of Reservation.daldelorSeating)()
         TheProgram.Press(d, NavigatorButtons.ModifyBTN)
@@ -371,6 +378,35 @@ Public Class ReservationTests
         ClickOn(f, "StornoBTN")
         Assert.Equal(6, CInt(P.Scalar("SELECT res_resstat_UniId FROM istReservation WHERE res_TechId = @p0", Res)))
         Assert.Equal("28000.00", CStr(P.Scalar("SELECT res_Penalty FROM istReservation WHERE res_TechId = @p0", Res)))
+    End Sub
+
+    ''' <summary>A reservation saved on a screen opened new stays on it while its pieces run and close, one after the other.</summary>
+    <Fact>
+    Public Sub NewReservationStaysWhileItsPiecesRunOneAfterTheOther()
+        Dim f As Reservation.daldelorReservation = ReservationOnABus(0)
+        Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+        For Each Piece As String In New String() {"SeatingBTN", "PaymentBTN", "InsuranceBTN"}
+            ClickOn(f, Piece)
+            Dim d As Form = P.Main.ActiveMdiChild
+            Assert.NotSame(f, d)
+            If Piece = "PaymentBTN" Then
+                CType(Field(d, "PayCheckBox"), CheckBox).Checked = True
+                ClickOn(d, "CashReceiptBTN")
+            End If
+            If Piece = "InsuranceBTN" Then Assert.Equal(2, CType(d, DataForm).ParentTableCM.Count)
+            CType(d, DataForm).NoConfirmOnClose = True
+            d.Close()
+            Application.DoEvents()
+            Assert.Equal(1, f.ParentTableCM.Count)
+            Assert.Equal(Res, CInt(f.ParentTableCM.Current("res_TechId")))
+        Next
+        Assert.Equal(140000D, CDec(P.Scalar("SELECT SUM(cashrec_PriceSum) FROM istCashReceipt WHERE cashrec_res_TechId = @p0", Res)))
+        ClickOn(f, "VoucherBTN")
+        Assert.True(CBool(P.Scalar("SELECT res_VoucherPrinted FROM istReservation WHERE res_TechId = @p0", Res)))
+        TheProgram.WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes)
+        TheProgram.WhenShown("daldelorReservationStornoFinance", Sub(d) d.Close())
+        ClickOn(f, "StornoBTN")
+        Assert.Equal(6, CInt(P.Scalar("SELECT res_resstat_UniId FROM istReservation WHERE res_TechId = @p0", Res)))
     End Sub
 
     ''' <summary>
