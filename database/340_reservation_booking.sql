@@ -216,7 +216,7 @@ CREATE PROCEDURE dbo.istReservationSP_Update
     @res_Comment nvarchar(200) = NULL, @res_Price decimal(12,2) = NULL, @res_Margin decimal(12,2) = NULL,
     @res_Brokerage decimal(12,2) = NULL, @res_Discount decimal(12,2) = NULL, @res_VoucherPrinted bit = NULL,
     @res_ClientName nvarchar(200) = NULL, @res_ClientPostCode nvarchar(200) = NULL, @res_ClientCity nvarchar(200) = NULL,
-    @res_ClientAddress nvarchar(200) = NULL, @res_ClientPhone nvarchar(200) = NULL, @res_ClientMail nvarchar(200) = NULL,
+    @res_ClientAddress nvarchar(200) = NULL, @res_ClientCountry_UniId int = NULL, @res_ClientPhone nvarchar(200) = NULL, @res_ClientMail nvarchar(200) = NULL,
     @res_Program nvarchar(200) = NULL, @res_Accomodation nvarchar(200) = NULL, @res_ResellerAgent bit = NULL,
     @res_media_UniId int = NULL, @res_StornoInsurance bit = NULL, @res_OnlyTransport bit = NULL,
     @res_StornoDate datetime = NULL, @res_region_UniId int = NULL, @res_Penalty nvarchar(200) = NULL
@@ -231,7 +231,7 @@ SET res_client_TechId_TourOperator = ISNULL(@res_client_TechId_TourOperator, 0),
     res_DeadlineDate = @res_DeadlineDate, res_Adult = ISNULL(@res_Adult, 0), res_Child = ISNULL(@res_Child, 0), res_Infant = ISNULL(@res_Infant, 0),
     res_Comment = @res_Comment, res_Price = ISNULL(@res_Price, 0), res_Margin = ISNULL(@res_Margin, 0), res_Brokerage = ISNULL(@res_Brokerage, 0),
     res_Discount = ISNULL(@res_Discount, 0), res_VoucherPrinted = ISNULL(@res_VoucherPrinted, 0), res_ClientName = @res_ClientName,
-    res_ClientPostCode = @res_ClientPostCode, res_ClientCity = @res_ClientCity, res_ClientAddress = @res_ClientAddress,
+    res_ClientPostCode = @res_ClientPostCode, res_ClientCity = @res_ClientCity, res_ClientAddress = @res_ClientAddress, res_ClientCountry_UniId = @res_ClientCountry_UniId,
     res_ClientPhone = @res_ClientPhone, res_ClientMail = @res_ClientMail, res_Program = @res_Program, res_Accomodation = @res_Accomodation,
     res_ResellerAgent = ISNULL(@res_ResellerAgent, 0), res_media_UniId = @res_media_UniId, res_StornoInsurance = ISNULL(@res_StornoInsurance, 0),
     res_OnlyTransport = ISNULL(@res_OnlyTransport, 0), res_StornoDate = @res_StornoDate, res_region_UniId = @res_region_UniId, res_Penalty = @res_Penalty

@@ -46,6 +46,7 @@ Partial Class daldelorReservation
     Friend WithEvents res_ClientName As System.Windows.Forms.TextBox
     Friend WithEvents L_res_Comment As System.Windows.Forms.Label
     Friend WithEvents res_Comment As System.Windows.Forms.TextBox
+    Friend WithEvents res_StornoInsurance As System.Windows.Forms.CheckBox
     Friend WithEvents ServiceBTN As System.Windows.Forms.Button
     Friend WithEvents ResDetBTN As System.Windows.Forms.Button
     Friend WithEvents SeatingBTN As System.Windows.Forms.Button
@@ -126,6 +127,7 @@ Partial Class daldelorReservation
         Me.res_ClientName = New System.Windows.Forms.TextBox
         Me.L_res_Comment = New System.Windows.Forms.Label
         Me.res_Comment = New System.Windows.Forms.TextBox
+        Me.res_StornoInsurance = New System.Windows.Forms.CheckBox
         Me.ServiceBTN = New System.Windows.Forms.Button
         Me.ResDetBTN = New System.Windows.Forms.Button
         Me.SeatingBTN = New System.Windows.Forms.Button
@@ -176,6 +178,7 @@ Partial Class daldelorReservation
         '
         Me.SalesClientTable.Columns.Add("client_TechId", GetType(Integer))
         Me.SalesClientTable.Columns.Add("client_Name", GetType(String))
+        Me.SalesClientTable.Columns.Add("client_country_UniId", GetType(Integer))
         '
         'L_res_Number
         '
@@ -437,9 +440,19 @@ Partial Class daldelorReservation
         Me.res_Comment.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ParentView, "res_Comment"))
         Me.res_Comment.Location = New System.Drawing.Point(10, 162)
         Me.res_Comment.Name = "res_Comment"
-        Me.res_Comment.Size = New System.Drawing.Size(730, 21)
+        Me.res_Comment.Size = New System.Drawing.Size(570, 21)
         Me.res_Comment.TabIndex = 14
         Me.res_Comment.Tag = "INPUT"
+        '
+        'res_StornoInsurance
+        '
+        Me.res_StornoInsurance.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ParentView, "res_StornoInsurance"))
+        Me.res_StornoInsurance.Location = New System.Drawing.Point(590, 162)
+        Me.res_StornoInsurance.Name = "res_StornoInsurance"
+        Me.res_StornoInsurance.Size = New System.Drawing.Size(150, 21)
+        Me.res_StornoInsurance.TabIndex = 14
+        Me.res_StornoInsurance.Tag = "INPUT"
+        Me.res_StornoInsurance.Text = "Útlemondási biztosítás"
         '
         'ServiceBTN
         '
@@ -713,6 +726,7 @@ Partial Class daldelorReservation
         Me.HeaderPNL.Controls.Add(Me.res_ClientName)
         Me.HeaderPNL.Controls.Add(Me.L_res_Comment)
         Me.HeaderPNL.Controls.Add(Me.res_Comment)
+        Me.HeaderPNL.Controls.Add(Me.res_StornoInsurance)
         Me.HeaderPNL.Controls.Add(Me.ServiceBTN)
         Me.HeaderPNL.Controls.Add(Me.ResDetBTN)
         Me.HeaderPNL.Controls.Add(Me.SeatingBTN)

@@ -51,7 +51,7 @@ Partial Public Class daldelorReservation
     End Sub
 
     Private Sub daldelorReservation__InitializeDataForm() Handles MyBase._InitializeDataForm
-        SetAdapter(ReservationDA, "istReservation", "res_UniId", "res_UniId", "res_client_TechId_TourOperator", "res_client_TechId_Sales", "res_curr_UniId", "res_client_TechId", "res_resstat_UniId", "res_restype_UniId", "res_program_UniId", "res_catalog_UniId", "res_transtype_UniId", "res_NumberSales", "res_PositionNumber", "res_DateFrom", "res_DateTo", "res_BookingDate", "res_ConditionalDate", "res_DeadlineDate", "res_Adult", "res_Child", "res_Infant", "res_Comment", "res_Price", "res_Margin", "res_Brokerage", "res_Discount", "res_VoucherPrinted", "res_ClientName", "res_ClientPostCode", "res_ClientCity", "res_ClientAddress", "res_ClientPhone", "res_ClientMail", "res_Program", "res_Accomodation", "res_ResellerAgent", "res_media_UniId", "res_StornoInsurance", "res_OnlyTransport", "res_StornoDate", "res_Penalty")
+        SetAdapter(ReservationDA, "istReservation", "res_UniId", "res_UniId", "res_client_TechId_TourOperator", "res_client_TechId_Sales", "res_curr_UniId", "res_client_TechId", "res_resstat_UniId", "res_restype_UniId", "res_program_UniId", "res_catalog_UniId", "res_transtype_UniId", "res_NumberSales", "res_PositionNumber", "res_DateFrom", "res_DateTo", "res_BookingDate", "res_ConditionalDate", "res_DeadlineDate", "res_Adult", "res_Child", "res_Infant", "res_Comment", "res_Price", "res_Margin", "res_Brokerage", "res_Discount", "res_VoucherPrinted", "res_ClientName", "res_ClientPostCode", "res_ClientCity", "res_ClientAddress", "res_ClientCountry_UniId", "res_ClientPhone", "res_ClientMail", "res_Program", "res_Accomodation", "res_ResellerAgent", "res_media_UniId", "res_StornoInsurance", "res_OnlyTransport", "res_StornoDate", "res_Penalty")
         ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_user_TechId", SqlDbType.Int, 4, "res_user_TechId"))
         ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_office_TechId", SqlDbType.Int, 4, "res_office_TechId"))
         ReservationDA.SelectCommand.Parameters("@res_UniId").Value = IIf(ID > 0, ID, -1)
@@ -62,7 +62,7 @@ Partial Public Class daldelorReservation
         SetAdapter(ResPassTurnDA, "istReservationPassengerTurn", "respassturn_res_TechId", "respassturn_UniId", "respassturn_res_TechId", "respassturn_respass_UniId", "respassturn_resturn_UniId")
         SetNaviButtons(True, True, True, True, True, True, True)
         AddAssistantView("SELECT client_UniId, client_TechId, client_Name, client_trag_UniId FROM istClient WHERE client_SysActive = 1 AND client_Organizer = 1 ORDER BY client_Name", ReservationDS.istClient, "", -1)
-        AddAssistantView("SELECT client_TechId, client_Name FROM istClient WHERE client_SysActive = 1 ORDER BY client_Name", SalesClientTable, "", 1)
+        AddAssistantView("SELECT client_TechId, client_Name, client_country_UniId FROM istClient WHERE client_SysActive = 1 ORDER BY client_Name", SalesClientTable, "", 1)
         AddAssistantView("SELECT * FROM istProgram WHERE prog_SysActive = 1 ORDER BY prog_Name", ReservationDS.istProgram, "", -1)
         AddAssistantView("SELECT curr_UniId, curr_Name FROM istCurrency WHERE curr_SysActive = 1 ORDER BY curr_UniId", ReservationDS.istCurrency, "", -1)
         AddAssistantView("SELECT dateint_UniId, dateint_Name, dateint_Value FROM istDateInterval WHERE dateint_SysActive = 1 ORDER BY dateint_Value", ReservationDS.istDateInterval, "", -1)
@@ -109,8 +109,10 @@ Partial Public Class daldelorReservation
         End If
     End Sub
 
-    ''' <summary>A new reservation is the office's and the user's who make it.</summary>
+    ''' <summary>A new reservation is the office's and the user's who make it; the client's country is its partner's.</summary>
     Private Sub daldelorReservation__Save(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Save
+        Dim Partner() As DataRow = SalesClientTable.Select("client_TechId = " & CInt(ParentTableCM.Current("res_client_TechId_Sales")))
+        If Partner.Length > 0 Then ParentTableCM.Current("res_ClientCountry_UniId") = Partner(0)("client_country_UniId")
         If FormState = CaltaVik.Enums.FormStates.AddNew AndAlso Not IsNothing(MdiParent) Then
             ParentTableCM.Current("res_office_TechId") = MdiParent.OfficeTechID_Client
             ParentTableCM.Current("res_user_TechId") = MdiParent.User_View.TechId

@@ -135,7 +135,7 @@ Public Class ReservationTests
 
     ''' <summary>A reservation of two passengers and two lines, saved from the screen as the user saves it.</summary>
     Private Function SavedReservation(Optional ByVal Command As String = "Interior_Command") As Reservation.daldelorReservation
-        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name) VALUES (911, 1, @p0)", "Szabó Éva")
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_country_UniId) VALUES (911, 1, @p0, 2)", "Szabó Éva")
         P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Organizer, client_trag_UniId) VALUES (912, 1, @p0, 1, 1)", "Balaton Tours")
         Dim f As Reservation.daldelorReservation = NewReservation(Command)
         CType(Field(f, "res_client_TechId_Sales"), ComboBox).SelectedValue = 911
@@ -407,6 +407,22 @@ Public Class ReservationTests
         TheProgram.WhenShown("daldelorReservationStornoFinance", Sub(d) d.Close())
         ClickOn(f, "StornoBTN")
         Assert.Equal(6, CInt(P.Scalar("SELECT res_resstat_UniId FROM istReservation WHERE res_TechId = @p0", Res)))
+    End Sub
+
+    ''' <summary>The reservation takes its partner's country as the client's, and the cancellation-insurance tick of its check box.</summary>
+    <Fact>
+    Public Sub ClientsCountryAndCancellationInsuranceAreSetFromTheScreen()
+        Dim f As Reservation.daldelorReservation = SavedReservation()
+        Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+        Assert.Equal(2, New CaltaVik.ReservationClass(Res, f.Connection).ClientCountryUniId)
+        TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        Dim Storno As CheckBox = CType(Field(f, "res_StornoInsurance"), CheckBox)
+        Assert.False(Storno.Checked)
+        Storno.Checked = True
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.True(CBool(P.Scalar("SELECT res_StornoInsurance FROM istReservation WHERE res_TechId = @p0", Res)))
+        f.Reload_ParentTable()
+        Assert.True(Storno.Checked)
     End Sub
 
     ''' <summary>
