@@ -22,7 +22,7 @@ Partial Public Class MasterDataTests
         Return Nothing
     End Function
 
-    <Fact(Skip:="Under Mono the bulk dialog's question in a nested modal loop is sometimes never answered, and the run hangs")>
+    <Fact>
     Public Sub AccommodationWithTwoRoomTypesAndAContingentIsBulkModified()
         Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Supplier, client_Active) VALUES (100, 1, @p0, 1, 1)", "Hotel Kft.")
         Birth(New Reservation.daldelorAccomodation)
@@ -58,16 +58,20 @@ Partial Public Class MasterDataTests
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, Screen.FormState)
         Assert.Equal(5, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont")))
-        ' The bulk dialog is modal: a timer fills it in (modify: contingent amount 7) and answers its question, once shown, with Yes.
+        ' The bulk dialog is modal: a timer fills it in (modify: contingent amount 7) and answers its question,
+        ' once shown, with Yes (the watcher, which would answer it with OK, waits meanwhile). Should the dialog
+        ' still be open after 30 s, it is cancelled, so the test fails rather than hangs.
         Dim Filled As Boolean = False
+        Dim Clock As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
         Dim t As New Timer
-        t.Interval = 20
+        t.Interval = 50
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
-                                   If f.GetType.Name = "MessageBoxForm" AndAlso f.Visible Then
-                                       t.Stop()
-                                       f.DialogResult = DialogResult.Yes
+                                   If (f.GetType.Name = "MessageBoxForm" OrElse TypeOf f Is CaltaVik.ErrorForm) AndAlso f.Visible Then
+                                       f.DialogResult = IIf(Clock.Elapsed.TotalSeconds < 30, DialogResult.Yes, DialogResult.No)
                                        Exit For
+                                   ElseIf TypeOf f Is Reservation.daldelorModDel AndAlso f.Visible AndAlso Clock.Elapsed.TotalSeconds >= 30 Then
+                                       f.DialogResult = DialogResult.Cancel
                                    ElseIf TypeOf f Is Reservation.daldelorModDel AndAlso f.Visible AndAlso Not Filled Then
                                        Filled = True
                                        CType(f.Controls.Find("Action", True)(0), ComboBox).SelectedIndex = 2
@@ -80,8 +84,11 @@ Partial Public Class MasterDataTests
                                    End If
                                Next
                            End Sub
+        Watcher.Stop()
         t.Start()
         Click("ModDelBTN")
+        t.Stop()
+        Watcher.Start()
         Assert.Equal(7, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont")))
         Assert.Equal(7, CInt(Screen.ParentTableCM.Current("accomcont_Amount")))
 

@@ -41,9 +41,12 @@ Partial Public Class MasterDataTests
         Application.DoEvents()
     End Sub
 
+    Private Watcher As Timer
+
     ''' <summary>Closes every message box and error window that a step leaves open (with OK), and writes its text out.</summary>
     Private Sub Watch()
         Dim t As New Timer
+        Watcher = t
         t.Interval = 300
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
