@@ -59,8 +59,8 @@ Partial Public Class MasterDataTests
         Assert.Equal(FormStates.Browse, Screen.FormState)
         Assert.Equal(5, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont")))
         ' The bulk dialog is modal: a timer fills it in (modify: contingent amount 7) and answers its question,
-        ' once shown, with Yes (the watcher, which would answer it with OK, waits meanwhile). Should the dialog
-        ' still be open after 30 s, it is cancelled, so the test fails rather than hangs.
+        ' once shown, with Yes (the watcher, which would answer it with OK, waits meanwhile; those of earlier
+        ' tests are gone with them). A dialog still open after 30 s is cancelled: the test fails, not hangs.
         Dim Filled As Boolean = False
         Dim Clock As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
         Dim t As New Timer

@@ -23,6 +23,7 @@ Partial Public Class MasterDataTests
             Screen.Close()
             Screen.Dispose()
         End If
+        If Not IsNothing(Watcher) Then Watcher.Dispose()
         If Not IsNothing(Host) Then Host.Dispose()
         Sql.Dispose()
     End Sub
