@@ -439,8 +439,8 @@ Public Class DataForm
         Dim e As New CancelEventArgs(False)
         RaiseEvent _BeforeModify(Me, e)
         If e.Cancel Then Exit Sub
-        ' The row stays in edit, so that the list's sort moves it only when the whole edit is saved.
-        CType(ParentTableCM.Current, DataRowView).Row.BeginEdit()
+        ' A row that fields show stays in edit, so that the list's sort moves it only when the whole edit is saved.
+        If ParentTableCM.Bindings.Count > 0 Then CType(ParentTableCM.Current, DataRowView).Row.BeginEdit()
         FormState = Enums.FormStates.Modify
         RaiseEvent _Modify()
     End Sub

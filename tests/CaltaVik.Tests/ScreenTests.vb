@@ -227,6 +227,23 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(f.ParentTableCM.Current("country_cont_UniId"), CType(Find(f, "ContinentCB"), ComboBox).SelectedValue)
         End Sub
 
+        ' 25.1: a screen whose list (the parent) has no update command saves its detail rows.
+        <Fact>
+        Public Sub ListScreenColumnsAreSaved()
+            Dim f As Finance.daldelorListFormSettings = Open(Of Finance.daldelorListFormSettings)("ListFormSettings_Command")
+            Dim Hidden As Integer = CType(Find(f, "AvailColumnsListBox"), ListBox).Items.Count
+            Dim Reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
+            Press(f, NavigatorButtons.ModifyBTN)
+            For i As Integer = 1 To 2
+                CType(Find(f, "VisibleColumnsListBox"), ListBox).SelectedIndex = 0
+                CType(Find(f, "RemoveColumnBTN"), Button).PerformClick()
+            Next
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(Reports, BRADENO.Tests.TheProgram.Errors.Count)
+            f = Open(Of Finance.daldelorListFormSettings)("ListFormSettings_Command")
+            Assert.Equal(Hidden + 2, CType(Find(f, "AvailColumnsListBox"), ListBox).Items.Count)
+        End Sub
+
     End Class
 
 End Namespace
