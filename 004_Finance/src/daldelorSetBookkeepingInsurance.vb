@@ -180,7 +180,9 @@ Public Class daldelorSetBookkeepingInsurance
             e.Cancel = True
             Exit Sub
         End If
-        If ConfigTable.Select("bookcfgins_insco_TechId=" & CInt(bookcfgins_insco_TechId.SelectedValue).ToString).Length > 1 Then
+        ' The record being saved is not in its table as typed (a new one not at all): the insurer's other rows count.
+        Dim Own As Object = ParentTableCM.Current("bookcfgins_UniId")
+        If ConfigTable.Select("bookcfgins_insco_TechId=" & CInt(bookcfgins_insco_TechId.SelectedValue).ToString & " AND bookcfgins_UniId <> " & IIf(IsDBNull(Own), 0, Own).ToString).Length > 0 Then
             Me.ErrorProvider.SetError(bookcfgins_insco_TechId, Globals.GetMessage(29))
             e.Cancel = True
             Exit Sub

@@ -244,6 +244,23 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(Hidden + 2, CType(Find(f, "AvailColumnsListBox"), ListBox).Items.Count)
         End Sub
 
+        ' 25.2: a second row for the same insurer is refused with the screen's message (the stock screen's
+        ' check for an item's own row stands in Finance.Tests' stock test).
+        <Fact>
+        Public Sub SecondBookkeepingRowOfAnInsurerIsRefused()
+            Dim f As Finance.daldelorSetBookkeepingInsurance = Open(Of Finance.daldelorSetBookkeepingInsurance)("SetBookkeepingInsurance")
+            Dim Insurer As ComboBox = CType(Find(f, "bookcfgins_insco_TechId"), ComboBox)
+            For Each Ledger As String In New String() {"381", "382"}
+                Press(f, NavigatorButtons.AddNewBTN)
+                Insurer.SelectedValue = 7
+                Find(f, "c_bookcfgins_LedgerNum_K").Text = Ledger
+                Press(f, NavigatorButtons.SaveBTN)
+            Next
+            Assert.Equal(FormStates.AddNew, f.FormState)
+            Assert.Equal(GetMessage(29), f.ErrorProvider.GetError(Insurer))
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istBookkeepingConfigInsurance WHERE bookcfgins_insco_TechId = 7")))
+        End Sub
+
     End Class
 
 End Namespace
