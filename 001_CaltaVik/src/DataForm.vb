@@ -561,16 +561,27 @@ Public Class DataForm
     End Sub
 
     ''' <summary>
-    ''' Asks with the handler's text (a handler that gives none has asked itself), then deletes the
-    ''' row, or writes it back as it stands for a logical delete (OperationTypes.Update), in a transaction.
+    ''' Asks with the handler's text (a handler that gives none and has shown a box, waiting for the user, has
+    ''' asked itself), then deletes the row, or writes it back as it stands for a logical delete
+    ''' (OperationTypes.Update), in a transaction.
     ''' </summary>
     Private Sub DoDelete()
         If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 Then Exit Sub
         Const Question As String = "Biztosan törli a kiválasztott rekordot?"
         Dim e As New EventArgs.DeleteEventArg(False, Question)
-        RaiseEvent _Delete(Me, e)
+        ' A box waits for the user in a modal loop: Mono's loop reports Idle, .NET's message box EnterThreadModal.
+        Dim Asked As Boolean = False
+        Dim Waited As EventHandler = Sub(s As Object, ev As System.EventArgs) Asked = True
+        AddHandler Application.Idle, Waited
+        AddHandler Application.EnterThreadModal, Waited
+        Try
+            RaiseEvent _Delete(Me, e)
+        Finally
+            RemoveHandler Application.Idle, Waited
+            RemoveHandler Application.EnterThreadModal, Waited
+        End Try
         If e.Cancel Then Exit Sub
-        If (IsNothing(_DeleteEvent) OrElse e.ConfirmMessage <> Question) AndAlso MsgBox(e.ConfirmMessage, MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, Text) <> MsgBoxResult.Yes Then
+        If (Not Asked OrElse e.ConfirmMessage <> Question) AndAlso MsgBox(e.ConfirmMessage, MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, Text) <> MsgBoxResult.Yes Then
             ParentTableCM.CancelCurrentEdit()
             ParentView.Table.RejectChanges()
             ParentTableCM.Refresh()

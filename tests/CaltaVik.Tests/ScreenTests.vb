@@ -261,6 +261,34 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istBookkeepingConfigInsurance WHERE bookcfgins_insco_TechId = 7")))
         End Sub
 
+        ''' <summary>How many message boxes showed while act ran, each answered Yes.</summary>
+        Private Shared Function Boxes(ByVal act As Action) As Integer
+            Dim n As Integer = 0
+            Dim t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each m As Form In Application.OpenForms
+                                       If m.GetType.Name = "MessageBoxForm" AndAlso m.Visible Then
+                                           n += 1
+                                           m.DialogResult = DialogResult.Yes
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            act()
+            t.Stop()
+            Return n
+        End Function
+
+        ' 25.3: a screen whose delete handler only checks references gets the framework's question.
+        <Fact>
+        Public Sub TransportGroupIsDeletedAfterOneQuestion()
+            P.Scalar("INSERT INTO istTransportGroup (transgroup_SysActive, transgroup_Name) VALUES (1, 'Dunai hajók')")
+            Dim f As Reservation.daldelorTransportGroup = Open(New Reservation.daldelorTransportGroup)
+            Assert.Equal(1, Boxes(Sub() Press(f, NavigatorButtons.DeleteBTN)))
+            Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istTransportGroup WHERE transgroup_SysActive = 1 AND transgroup_Name = 'Dunai hajók'")))
+        End Sub
+
     End Class
 
 End Namespace
