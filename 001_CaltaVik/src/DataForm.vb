@@ -1040,7 +1040,7 @@ Public Class DataForm
         Return KeyColumnOf(ParentView.Table)
     End Function
 
-    Private Function KeyColumnOf(ByVal Table As DataTable) As String
+    Friend Function KeyColumnOf(ByVal Table As DataTable) As String
         If Table.PrimaryKey.Length = 1 AndAlso Table.Columns.Contains(Table.PrimaryKey(0).ColumnName) Then Return Table.PrimaryKey(0).ColumnName
         If ColumnPrefix <> "" AndAlso Table.Columns.Contains(ColumnPrefix & "_UniId") Then Return ColumnPrefix & "_UniId"
         If Not IsNothing(ParentView.Table) AndAlso ParentView.Table.PrimaryKey.Length = 1 AndAlso Table.Columns.Contains(ParentView.Table.PrimaryKey(0).ColumnName) Then Return ParentView.Table.PrimaryKey(0).ColumnName

@@ -100,9 +100,8 @@ Public NotInheritable Class SearchResultForm
         ' The parent is reloaded only when the row really changes; CurrentRow starts at -1 so the
         ' first selection always loads.
         If CurrentRow <> SearchResultGrid.CurrentRowIndex Then
-            ' The key column is the prefix plus "_UniId", so prefix "Abc" reads column
-            ' "Abc_UniId".
-            ParentDataForm.ID = ParentDataForm.SearchResult.Rows(SearchResultGrid.CurrentRowIndex).Item(ParentDataForm.ColumnPrefix & "_UniId")
+            ' The grid shows the hits sorted (ParentView); the key column is found as for a single hit.
+            ParentDataForm.ID = ParentView(SearchResultGrid.CurrentRowIndex).Item(ParentDataForm.KeyColumnOf(ParentView.Table))
             CurrentRow = SearchResultGrid.CurrentRowIndex
         End If
     End Sub

@@ -289,6 +289,22 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istTransportGroup WHERE transgroup_SysActive = 1 AND transgroup_Name = 'Dunai hajók'")))
         End Sub
 
+        ' 25.4: a hit picked in the result list of a screen with no InitSearch opens its own record.
+        <Fact>
+        Public Sub PickedPermissionGroupIsOpened()
+            Dim f As BRADENO.daldelorPermissions = Open(Of BRADENO.daldelorPermissions)("Permission_Command")
+            Press(f, NavigatorButtons.SearchBTN)
+            f.NavigatorEvents(New EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN))
+            Application.DoEvents()
+            Dim Hits As SearchResultForm = f.SearchResultFrm
+            Dim Grid As DataGrid = CType(Find(Hits, "SearchResultGrid"), DataGrid)
+            For Each i As Integer In New Integer() {2, 1}
+                Grid.CurrentCell = New DataGridCell(i, 0)
+                Application.DoEvents()
+                Assert.Equal(Hits.ParentView(i)("group_Name"), f.ParentTableCM.Current("group_Name"))
+            Next
+        End Sub
+
     End Class
 
 End Namespace
