@@ -414,11 +414,23 @@ Public Class DataForm
     Private Sub DoAddNew()
         ' A screen that starts on a new record (StartPositions.NewRecord) stays on it when asked for one.
         If IsNothing(ParentTableCM) OrElse _FormState = Enums.FormStates.AddNew Then Exit Sub
+        ' A list shows the new record's choice once _AddNew has given it: the empty new row would take its choice
+        ' away while the screen's handlers still stand on the record left (a list it leaves is then shown the new row).
+        Dim Lists As New Hashtable
+        For Each b As Binding In ParentTableCM.Bindings
+            If TypeOf b.Control Is ListControl AndAlso b.PropertyName = "SelectedValue" AndAlso b.ControlUpdateMode = ControlUpdateMode.OnPropertyChanged Then
+                Lists(b) = CType(b.Control, ListControl).SelectedValue
+                b.ControlUpdateMode = ControlUpdateMode.Never
+            End If
+        Next
         QuietPosition = True
         Try
             NewRow()
         Finally
             QuietPosition = False
+            For Each b As Binding In Lists.Keys
+                b.ControlUpdateMode = ControlUpdateMode.OnPropertyChanged
+            Next
         End Try
         ClearChildren()
         Dim Added As DataRow = CType(ParentTableCM.Current, DataRowView).Row
@@ -431,6 +443,9 @@ Public Class DataForm
             Reposition(Added)
             Added.BeginEdit()
         End If
+        For Each b As Binding In Lists.Keys
+            If Equals(CType(b.Control, ListControl).SelectedValue, Lists(b)) Then b.ReadValue()
+        Next
         RaiseEvent _PositonChanged()
     End Sub
 

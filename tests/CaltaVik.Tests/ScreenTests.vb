@@ -305,6 +305,21 @@ Namespace Global.CaltaVik.Tests
             Next
         End Sub
 
+        ' 25.5: two cash receipts entered one after the other on one open screen.
+        <Fact>
+        Public Sub TwoReceiptsOneAfterTheOther()
+            Dim f As Finance.daldelorCashReceipt = Open(New Finance.daldelorCashReceipt(1))
+            For Each Name As String In New String() {"Tóth Ede", "Varga Ida"}
+                Press(f, NavigatorButtons.AddNewBTN)
+                Find(f, "c_cashrec_Name").Text = Name
+                Find(f, "c_cashrec_Item1").Text = "Előleg"
+                CType(Find(f, "cashrec_Price1"), Object).Value = 2000D
+                Press(f, NavigatorButtons.SaveBTN)
+                Assert.Equal(FormStates.Browse, f.FormState)
+            Next
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istCashReceipt WHERE cashrec_Name IN (N'Tóth Ede', N'Varga Ida')")))
+        End Sub
+
     End Class
 
 End Namespace
