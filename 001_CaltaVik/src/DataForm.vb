@@ -414,11 +414,23 @@ Public Class DataForm
     Private Sub DoAddNew()
         ' A screen that starts on a new record (StartPositions.NewRecord) stays on it when asked for one.
         If IsNothing(ParentTableCM) OrElse _FormState = Enums.FormStates.AddNew Then Exit Sub
+        ' A list shows the new record's choice once _AddNew has given it: the empty new row would take its choice
+        ' away while the screen's handlers still stand on the record left (a list it leaves is then shown the new row).
+        Dim Lists As New Hashtable
+        For Each b As Binding In ParentTableCM.Bindings
+            If TypeOf b.Control Is ListControl AndAlso b.PropertyName = "SelectedValue" AndAlso b.ControlUpdateMode = ControlUpdateMode.OnPropertyChanged Then
+                Lists(b) = CType(b.Control, ListControl).SelectedValue
+                b.ControlUpdateMode = ControlUpdateMode.Never
+            End If
+        Next
         QuietPosition = True
         Try
             NewRow()
         Finally
             QuietPosition = False
+            For Each b As Binding In Lists.Keys
+                b.ControlUpdateMode = ControlUpdateMode.OnPropertyChanged
+            Next
         End Try
         ClearChildren()
         Dim Added As DataRow = CType(ParentTableCM.Current, DataRowView).Row
@@ -431,6 +443,9 @@ Public Class DataForm
             Reposition(Added)
             Added.BeginEdit()
         End If
+        For Each b As Binding In Lists.Keys
+            If Equals(CType(b.Control, ListControl).SelectedValue, Lists(b)) Then b.ReadValue()
+        Next
         RaiseEvent _PositonChanged()
     End Sub
 
@@ -439,8 +454,8 @@ Public Class DataForm
         Dim e As New CancelEventArgs(False)
         RaiseEvent _BeforeModify(Me, e)
         If e.Cancel Then Exit Sub
-        ' The row stays in edit, so that the list's sort moves it only when the whole edit is saved.
-        CType(ParentTableCM.Current, DataRowView).Row.BeginEdit()
+        ' A row that fields show stays in edit, so that the list's sort moves it only when the whole edit is saved.
+        If ParentTableCM.Bindings.Count > 0 Then CType(ParentTableCM.Current, DataRowView).Row.BeginEdit()
         FormState = Enums.FormStates.Modify
         RaiseEvent _Modify()
     End Sub
@@ -561,16 +576,27 @@ Public Class DataForm
     End Sub
 
     ''' <summary>
-    ''' Asks with the handler's text (a handler that gives none has asked itself), then deletes the
-    ''' row, or writes it back as it stands for a logical delete (OperationTypes.Update), in a transaction.
+    ''' Asks with the handler's text (a handler that gives none and has shown a box, waiting for the user, has
+    ''' asked itself), then deletes the row, or writes it back as it stands for a logical delete
+    ''' (OperationTypes.Update), in a transaction.
     ''' </summary>
     Private Sub DoDelete()
         If IsNothing(ParentTableCM) OrElse ParentTableCM.Count = 0 Then Exit Sub
         Const Question As String = "Biztosan törli a kiválasztott rekordot?"
         Dim e As New EventArgs.DeleteEventArg(False, Question)
-        RaiseEvent _Delete(Me, e)
+        ' A box waits for the user in a modal loop: Mono's loop reports Idle, .NET's message box EnterThreadModal.
+        Dim Asked As Boolean = False
+        Dim Waited As EventHandler = Sub(s As Object, ev As System.EventArgs) Asked = True
+        AddHandler Application.Idle, Waited
+        AddHandler Application.EnterThreadModal, Waited
+        Try
+            RaiseEvent _Delete(Me, e)
+        Finally
+            RemoveHandler Application.Idle, Waited
+            RemoveHandler Application.EnterThreadModal, Waited
+        End Try
         If e.Cancel Then Exit Sub
-        If (IsNothing(_DeleteEvent) OrElse e.ConfirmMessage <> Question) AndAlso MsgBox(e.ConfirmMessage, MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, Text) <> MsgBoxResult.Yes Then
+        If (Not Asked OrElse e.ConfirmMessage <> Question) AndAlso MsgBox(e.ConfirmMessage, MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, Text) <> MsgBoxResult.Yes Then
             ParentTableCM.CancelCurrentEdit()
             ParentView.Table.RejectChanges()
             ParentTableCM.Refresh()
@@ -1029,7 +1055,7 @@ Public Class DataForm
         Return KeyColumnOf(ParentView.Table)
     End Function
 
-    Private Function KeyColumnOf(ByVal Table As DataTable) As String
+    Friend Function KeyColumnOf(ByVal Table As DataTable) As String
         If Table.PrimaryKey.Length = 1 AndAlso Table.Columns.Contains(Table.PrimaryKey(0).ColumnName) Then Return Table.PrimaryKey(0).ColumnName
         If ColumnPrefix <> "" AndAlso Table.Columns.Contains(ColumnPrefix & "_UniId") Then Return ColumnPrefix & "_UniId"
         If Not IsNothing(ParentView.Table) AndAlso ParentView.Table.PrimaryKey.Length = 1 AndAlso Table.Columns.Contains(ParentView.Table.PrimaryKey(0).ColumnName) Then Return ParentView.Table.PrimaryKey(0).ColumnName

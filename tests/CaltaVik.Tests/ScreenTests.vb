@@ -227,6 +227,99 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(f.ParentTableCM.Current("country_cont_UniId"), CType(Find(f, "ContinentCB"), ComboBox).SelectedValue)
         End Sub
 
+        ' 25.1: a screen whose list (the parent) has no update command saves its detail rows.
+        <Fact>
+        Public Sub ListScreenColumnsAreSaved()
+            Dim f As Finance.daldelorListFormSettings = Open(Of Finance.daldelorListFormSettings)("ListFormSettings_Command")
+            Dim Hidden As Integer = CType(Find(f, "AvailColumnsListBox"), ListBox).Items.Count
+            Dim Reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
+            Press(f, NavigatorButtons.ModifyBTN)
+            For i As Integer = 1 To 2
+                CType(Find(f, "VisibleColumnsListBox"), ListBox).SelectedIndex = 0
+                CType(Find(f, "RemoveColumnBTN"), Button).PerformClick()
+            Next
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(Reports, BRADENO.Tests.TheProgram.Errors.Count)
+            f = Open(Of Finance.daldelorListFormSettings)("ListFormSettings_Command")
+            Assert.Equal(Hidden + 2, CType(Find(f, "AvailColumnsListBox"), ListBox).Items.Count)
+        End Sub
+
+        ' 25.2: a second row for the same insurer is refused with the screen's message (the stock screen's
+        ' check for an item's own row stands in Finance.Tests' stock test).
+        <Fact>
+        Public Sub SecondBookkeepingRowOfAnInsurerIsRefused()
+            Dim f As Finance.daldelorSetBookkeepingInsurance = Open(Of Finance.daldelorSetBookkeepingInsurance)("SetBookkeepingInsurance")
+            Dim Insurer As ComboBox = CType(Find(f, "bookcfgins_insco_TechId"), ComboBox)
+            For Each Ledger As String In New String() {"381", "382"}
+                Press(f, NavigatorButtons.AddNewBTN)
+                Insurer.SelectedValue = 7
+                Find(f, "c_bookcfgins_LedgerNum_K").Text = Ledger
+                Press(f, NavigatorButtons.SaveBTN)
+            Next
+            Assert.Equal(FormStates.AddNew, f.FormState)
+            Assert.Equal(GetMessage(29), f.ErrorProvider.GetError(Insurer))
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istBookkeepingConfigInsurance WHERE bookcfgins_insco_TechId = 7")))
+        End Sub
+
+        ''' <summary>How many message boxes showed while act ran, each answered Yes.</summary>
+        Private Shared Function Boxes(ByVal act As Action) As Integer
+            Dim n As Integer = 0
+            Dim t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each m As Form In Application.OpenForms
+                                       If m.GetType.Name = "MessageBoxForm" AndAlso m.Visible Then
+                                           n += 1
+                                           m.DialogResult = DialogResult.Yes
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            act()
+            t.Stop()
+            Return n
+        End Function
+
+        ' 25.3: a screen whose delete handler only checks references gets the framework's question.
+        <Fact>
+        Public Sub TransportGroupIsDeletedAfterOneQuestion()
+            P.Scalar("INSERT INTO istTransportGroup (transgroup_SysActive, transgroup_Name) VALUES (1, 'Dunai hajók')")
+            Dim f As Reservation.daldelorTransportGroup = Open(New Reservation.daldelorTransportGroup)
+            Assert.Equal(1, Boxes(Sub() Press(f, NavigatorButtons.DeleteBTN)))
+            Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istTransportGroup WHERE transgroup_SysActive = 1 AND transgroup_Name = 'Dunai hajók'")))
+        End Sub
+
+        ' 25.4: a hit picked in the result list of a screen with no InitSearch opens its own record.
+        <Fact>
+        Public Sub PickedPermissionGroupIsOpened()
+            Dim f As BRADENO.daldelorPermissions = Open(Of BRADENO.daldelorPermissions)("Permission_Command")
+            Press(f, NavigatorButtons.SearchBTN)
+            f.NavigatorEvents(New EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN))
+            Application.DoEvents()
+            Dim Hits As SearchResultForm = f.SearchResultFrm
+            Dim Grid As DataGrid = CType(Find(Hits, "SearchResultGrid"), DataGrid)
+            For Each i As Integer In New Integer() {2, 1}
+                Grid.CurrentCell = New DataGridCell(i, 0)
+                Application.DoEvents()
+                Assert.Equal(Hits.ParentView(i)("group_Name"), f.ParentTableCM.Current("group_Name"))
+            Next
+        End Sub
+
+        ' 25.5: two cash receipts entered one after the other on one open screen.
+        <Fact>
+        Public Sub TwoReceiptsOneAfterTheOther()
+            Dim f As Finance.daldelorCashReceipt = Open(New Finance.daldelorCashReceipt(1))
+            For Each Name As String In New String() {"Tóth Ede", "Varga Ida"}
+                Press(f, NavigatorButtons.AddNewBTN)
+                Find(f, "c_cashrec_Name").Text = Name
+                Find(f, "c_cashrec_Item1").Text = "Előleg"
+                CType(Find(f, "cashrec_Price1"), Object).Value = 2000D
+                Press(f, NavigatorButtons.SaveBTN)
+                Assert.Equal(FormStates.Browse, f.FormState)
+            Next
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istCashReceipt WHERE cashrec_Name IN (N'Tóth Ede', N'Varga Ida')")))
+        End Sub
+
     End Class
 
 End Namespace
