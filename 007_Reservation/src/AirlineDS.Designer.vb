@@ -276,9 +276,6 @@ Public Class AirlineDS
             Me.columnairline_UniId.ReadOnly = true
             Me.columnairline_UniId.Unique = true
             Me.columnairline_SysActive.ReadOnly = true
-            Me.columnairline_Name.ReadOnly = true
-            Me.columnairline_BSPCode.ReadOnly = true
-            Me.columnairline_QUALARACode.ReadOnly = true
         End Sub
         
         Public Function NewistAirlineRow() As istAirlineRow

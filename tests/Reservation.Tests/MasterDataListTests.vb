@@ -101,12 +101,14 @@ Partial Public Class MasterDataTests
                 Screen.Close()
             End If
         Next
-        ' The airline found is modified: it is no more among the important ones.
+        ' The airline found is modified: renamed, and no more among the important ones.
         Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        Enter("c_airline_Name", "Ryanair DAC")
         CType(Field("airline_important"), CheckBox).Checked = False
         Enter("airline_important", Nothing)
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
-        Assert.False(CBool(Scalar("SELECT airline_Important FROM istAirline WHERE airline_Name = 'Ryanair'")))
+        Assert.False(CBool(Scalar("SELECT airline_Important FROM istAirline WHERE airline_QUALARACode = 'FR'")))
+        Assert.Equal("Ryanair DAC", CStr(Scalar("SELECT airline_Name FROM istAirline WHERE airline_QUALARACode = 'FR'")))
     End Sub
 
 End Class
