@@ -554,6 +554,9 @@ Partial Public Class daldelorFapadTicket
 #Region " FillDefaultValues "
 
     Private Sub FillDefaultValues()
+        ' A new booking is the office's it is booked in.
+        Me.ParentTableCM.Current("fp_office_TechId") = CInt(CType(MdiParent, Object).OfficeTechID_Client)
+        Me.ParentTableCM.Refresh()
     End Sub
 
 #End Region

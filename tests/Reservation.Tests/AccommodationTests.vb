@@ -137,6 +137,7 @@ Partial Public Class MasterDataTests
         Assert.Equal(FormStates.Browse, Screen.FormState)
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketPassenger")))
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketSegment")))
+        Assert.Equal(Host.OfficeTechID_Client, CInt(Scalar("SELECT fp_office_TechId FROM istFapadTicket")))
 
         ' Found in the list when the screen opens again, with its route; the airline's supplier invoice is made from it.
         Screen.NoConfirmOnClose = True
