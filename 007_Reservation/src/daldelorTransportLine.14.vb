@@ -258,6 +258,8 @@ Partial Public Class daldelorTransportLine
     ''' one pass. Any failure cancels the save.
     ''' </summary>
     Private Sub daldelorTransportLine__Save(ByVal Sender As System.Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles Me._Save
+        ' The departure last shown stays in edit; ended, it takes the line's key with the others.
+        TransContCM.EndCurrentEdit()
 
         If ParentTableCM.Current("transline_Number") = "" Then
             ErrorProvider.SetError(c_transline_Number, CaltaVik.Globals.GetMessage(88))

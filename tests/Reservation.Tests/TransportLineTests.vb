@@ -47,9 +47,13 @@ Partial Public Class MasterDataTests
         ClickOnTab("TransTimeTable_AddNewBTN")
         Enter("tbTtt_Name", "Nyári menetrend")
         ClickOnTab("TransTimeTable_SaveBTN")
+        AddDeparture(7)
+    End Sub
+
+    Private Sub AddDeparture(ByVal Days As Integer)
         ClickOnTab("TransCont_AddNewBTN")
-        Enter("transcont_DateTimeFrom", Today.AddDays(7).AddHours(8))
-        Enter("transcont_DateTimeTo", Today.AddDays(7).AddHours(11))
+        Enter("transcont_DateTimeFrom", Today.AddDays(Days).AddHours(8))
+        Enter("transcont_DateTimeTo", Today.AddDays(Days).AddHours(11))
         Enter("transcont_Amount", 49)
         Enter("n_transcont_bustype_UniId", 1)
         Combo("cbTtt_UniId").SelectedIndex = Combo("cbTtt_UniId").Items.Count - 1
@@ -85,6 +89,25 @@ Partial Public Class MasterDataTests
         Assert.Equal("101", CStr(Screen.ParentTableCM.Current("transline_Number")))
         Dim Stations As DataGrid = CType(Field("TransStationGrid"), DataGrid)
         Assert.Equal(2, Stations.BindingContext(Stations.DataSource, Stations.DataMember).Count)
+    End Sub
+
+    <Fact>
+    Public Sub TwoDeparturesOfANewLineAreSavedWithItsKey()
+        Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Active, client_Supplier) VALUES (1, 1, @p0, 1, 1)", "Balaton Busz Kft.")
+        NewTransportLine("104")
+        AddStation(1, 1)
+        AddStation(2, 2)
+        AddTimeTableAndDeparture()
+        AddDeparture(14)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Dim Line As Integer = CInt(Scalar("SELECT transline_UniId FROM istTransportLine WHERE transline_Number = '104'"))
+        Assert.Equal(2, Count("istTransportCont", "transcont_transline_UniId = " & Line.ToString))
+        Screen.NoConfirmOnClose = True
+        Screen.Close()
+        Birth(New Reservation.daldelorTransportLine)
+        Dim Departures As DataGrid = CType(Field("TransContGrid"), DataGrid)
+        Assert.Equal(2, Departures.BindingContext(Departures.DataSource, Departures.DataMember).Count)
     End Sub
 
     <Fact>
