@@ -92,7 +92,9 @@ Public Class daldelorReservationStornoOption
 
     Private Sub resstopt_Percent_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles resstopt_Percent.Leave
         ' Copies the spinner's value into the current row when focus leaves it, so the row holds
-        ' the shown percentage before a save.
+        ' the shown percentage before a save. Under Mono the Value may not hold the typed text yet: it
+        ' takes it first, within the spinner's bounds.
+        If IsNumeric(resstopt_Percent.Text) Then resstopt_Percent.Value = Math.Min(Math.Max(CDec(resstopt_Percent.Text), resstopt_Percent.Minimum), resstopt_Percent.Maximum)
         ParentTableCM.Current.Item("resstopt_Percent") = resstopt_Percent.Value
     End Sub
 

@@ -46,22 +46,23 @@ Partial Public Class MasterDataTests
     End Sub
 
     <Fact>
-    Public Sub TwoCancellationTiersAreSavedAndAnEmptyOneIsRefused()
+    Public Sub ThreeTypedCancellationTiersAreSavedAndAnEmptyOneIsRefused()
         Open(New Reservation.daldelorReservationStornoOption)
-        For Each Tier As Integer() In New Integer()() {New Integer() {0, 10, 10}, New Integer() {11, 30, 50}}
+        For Each Tier As Integer() In New Integer()() {New Integer() {0, 10, 100}, New Integer() {11, 30, 50}, New Integer() {31, 60, 20}}
             Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
             Enter("resstopt_From", Tier(0))
             Enter("resstopt_To", Tier(1))
-            CType(Field("resstopt_Percent"), NumericUpDown).Value = Tier(2)
-            Enter("resstopt_Percent", Nothing)
+            ' The percent is typed, then left.
+            Field("resstopt_Percent").Text = Tier(2).ToString
+            GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Field("resstopt_Percent"), New Object() {EventArgs.Empty})
             Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
             Assert.Equal(FormStates.Browse, Screen.FormState)
         Next
-        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istReservationStornoOption WHERE (resstopt_From = 0 AND resstopt_To = 10) OR (resstopt_From = 11 AND resstopt_To = 30)")))
+        Assert.Equal(3, CInt(Scalar("SELECT COUNT(*) FROM istReservationStornoOption WHERE (resstopt_From = 0 AND resstopt_To = 10 AND resstopt_Percent = 100) OR (resstopt_From = 11 AND resstopt_To = 30 AND resstopt_Percent = 50) OR (resstopt_From = 31 AND resstopt_Percent = 20)")))
         Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.NotEqual(FormStates.Browse, Screen.FormState)
-        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istReservationStornoOption WHERE resstopt_SysActive = 1")))
+        Assert.Equal(3, CInt(Scalar("SELECT COUNT(*) FROM istReservationStornoOption WHERE resstopt_SysActive = 1")))
     End Sub
 
     <Fact>
