@@ -492,7 +492,8 @@ Partial Public Class daldelorProgram
     Private Sub daldelorProgram__AddNew() Handles Me._AddNew
         If Not _isOpenedFromReservation Then
             ' Starts a new program on the -1 placeholder, so a catalog must be chosen before Save
-            ' passes.
+            ' passes. The record holds it too, so that the list bound to it keeps showing it.
+            ParentTableCM.Current("prog_catalog_UniId") = -1
             n_prog_catalog_UniId.SelectedValue = -1
         End If
         

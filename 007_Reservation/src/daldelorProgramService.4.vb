@@ -193,6 +193,11 @@ Partial Public Class daldelorProgramService
         If CBool(ok) Then
 
             'Az átmeneti tárolás áthozza az adatbázisba
+            ' The price takes what its fields show (the net and VAT set as the gross was left, too):
+            ' Mono's EndCurrentEdit doesn't take them.
+            For Each b As Binding In Me.ServicePriceCM.Bindings
+                b.WriteValue()
+            Next
             Me.ServicePriceCM.EndCurrentEdit()
 
             'Mivel mentési eljárás csak egy előzőleg megnyitott input tudja indítani, innen kezdve biztosan legrosszabb esetben

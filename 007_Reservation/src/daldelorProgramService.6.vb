@@ -31,7 +31,7 @@ Partial Public Class daldelorProgramService
         ' Extracts VAT already inside the gross. For example, a gross of 12700 at vat_Multiply
         ' 0.27 gives 12700 - 12700 / 1.27 = 2700 VAT and 10000 net.
         n_servprice_PriceVat.Value = Math.Round(ServicePriceCM.Current("servprice_PriceGross") - ServicePriceCM.Current("servprice_PriceGross") / (RealServRow.vat_Multiply + 1), RoundDigit)
-        n_servprice_PriceNet.Value = ServicePriceCM.Current("servprice_PriceGross") - ServicePriceCM.Current("servprice_PriceVat")
+        n_servprice_PriceNet.Value = ServicePriceCM.Current("servprice_PriceGross") - n_servprice_PriceVat.Value
       End If
 
 

@@ -62,6 +62,21 @@ Partial Public Class MasterDataTests
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istProgramService WHERE progserv_SysActive = 1 AND progserv_servtype_UniId = 4 AND progserv_Name = 'Idegenvezetés' AND progserv_MID = progserv_UniId AND progserv_prog_UniId = " & ProgId.ToString)))
     End Sub
 
+    <Fact>
+    Public Sub NewProgrammeWithoutACatalogIsRefused()
+        Birth(New Reservation.daldelorProgram)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_prog_Name", "Balatoni hét")
+        Enter("c_prog_Code", "BAL")
+        Enter("n_prog_progtype_UniId", 1)
+        Combo("n_progcountry_country_UniId").SelectedValue = 1
+        Click("ProgCountry_AddNewBTN")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.NotEqual(FormStates.Browse, Screen.FormState)
+        Assert.Equal(CaltaVik.Globals.GetMessage(19), Screen.ErrorProvider.GetError(Field("n_prog_catalog_UniId")))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM istProgram")))
+    End Sub
+
 End Class
 
 Partial Public Class MasterDataTests
@@ -122,12 +137,16 @@ Partial Public Class MasterDataTests
             Click("AddNewBTN")
             Enter("n_servprice_priceunittype_UniId", 1)
             Enter("n_servprice_PriceGross", Prices(i))
+            ' Left with Tab: the field's Validated computes the VAT and the net.
+            GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Field("n_servprice_PriceGross"), New Object() {EventArgs.Empty})
             ' The price is kept with its own button (which takes the focus), the service with the toolbar.
             Field("SaveBTN").Focus()
             Click("SaveBTN")
             Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
             Assert.Equal(FormStates.Browse, Screen.FormState)
         Next
+        ' The gross price typed gives its VAT and net (computed as the gross field is left).
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istServicePrice WHERE servprice_PriceVat > 0 AND servprice_PriceNet + servprice_PriceVat = servprice_PriceGross")))
         ' The first service is offered to the other programme.
         Screen.ID = CInt(Scalar("SELECT progserv_UniId FROM istProgramService WHERE progserv_Name = 'Idegenvezetés'"))
         Dim t As New Timer
