@@ -787,7 +787,7 @@ Partial Public Class ReservationXML
             MyBase.Columns.Add(Me.columnresdet_RowState)
             Me.columnresdet_SysActive = New Global.System.Data.DataColumn("resdet_SysActive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdet_SysActive)
-            Me.columnresdet_res_TechId = New Global.System.Data.DataColumn("resdet_res_TechId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdet_res_TechId = New Global.System.Data.DataColumn("resdet_res_TechId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdet_res_TechId)
             Me.columnresdet_progserv_UniId = New Global.System.Data.DataColumn("resdet_progserv_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdet_progserv_UniId)
@@ -884,10 +884,10 @@ Partial Public Class ReservationXML
                 Me(Me.tableistReservationDetail.resdet_SysActiveColumn) = value
             End Set
         End Property
-        Public Property resdet_res_TechId() As String
+        Public Property resdet_res_TechId() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableistReservationDetail.resdet_res_TechIdColumn),String)
+                    Return CType(Me(Me.tableistReservationDetail.resdet_res_TechIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -1137,7 +1137,7 @@ Partial Public Class ReservationXML
             MyBase.Columns.Add(Me.columnresdetcont_UniId)
             Me.columnresdetcont_SysActive = New Global.System.Data.DataColumn("resdetcont_SysActive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_SysActive)
-            Me.columnresdetcont_resdet_UniId = New Global.System.Data.DataColumn("resdetcont_resdet_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdetcont_resdet_UniId = New Global.System.Data.DataColumn("resdetcont_resdet_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_resdet_UniId)
             Me.columnresdetcont_transcont_UniId = New Global.System.Data.DataColumn("resdetcont_transcont_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_transcont_UniId)
@@ -1238,10 +1238,10 @@ Partial Public Class ReservationXML
             End Set
         End Property
         
-        Public Property resdetcont_resdet_UniId() As String
+        Public Property resdetcont_resdet_UniId() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_resdet_UniIdColumn),String)
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_resdet_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
