@@ -110,7 +110,7 @@ Public Class daldelorCurrencyRate
         ' The currency with id 1 cannot be chosen for a new rate; the filter is cleared again when
         ' the form goes idle.
         Me.CurrencyView.RowFilter = "curr_UniId<>1"
-        Me.currrate_Date.Value = Now
+        Me.currrate_Date.Value = Today
 
     End Sub
 
@@ -131,7 +131,7 @@ Public Class daldelorCurrencyRate
             e.Cancel = True
         End If
 
-        If Me.FormState = Enums.FormStates.FnAdd Then
+        If Me.FormState = Enums.FormStates.FnAdd AndAlso Not e.Cancel Then
             ' The duplicate check uses today's server date with the time removed, not the date on
             ' the form.
             If Not ExecuteScalar("SELECT currrate_UniId FROM istCurrencyRate WHERE currrate_Date=cast(convert(nvarchar,getdate(),102) as datetime) AND currrate_sysactive=1 AND currrate_curr_UniId=" & Me.ParentTableCM.Current("currrate_curr_UniId").ToString(), Nothing, False) Is Nothing Then

@@ -212,17 +212,27 @@ Public Class StatementTests
     End Sub
 
     <Fact>
-    Public Sub CurrencyRateIsSavedOnItsOwnRow()
-        P.Scalar("INSERT INTO istCurrency (curr_SysActive, curr_Name) VALUES (1, 'EUR')")
-        Dim eur As Integer = CInt(P.Scalar("SELECT curr_UniId FROM istCurrency WHERE curr_Name = 'EUR'"))
+    Public Sub CurrencyRateIsSavedOnItsOwnRowOncePerDay()
+        P.Scalar("DELETE FROM istCurrencyRate WHERE currrate_curr_UniId = 2")
+        Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
         Dim f As daldelorCurrencyRate = Open(Of daldelorCurrencyRate)("CurrencyRate_Command")
+        ' With no currency only the currency's mark shows; a second EUR rate on the same day is refused.
         Press(f, NavigatorButtons.AddNewBTN)
-        C(f, "currrate_curr_UniId").SelectedValue = eur
-        C(f, "currrate_Rate").Value = 395.5D
-        C(f, "currrate_Amount").Value = 1D
         Press(f, NavigatorButtons.SaveBTN)
-        Assert.Equal(395.5D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = @p0", eur)))
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
+        Assert.NotEqual("", f.ErrorProvider.GetError(C(f, "currrate_curr_UniId")))
+        For Each rate As Decimal In {395.5D, 396D}
+            C(f, "currrate_curr_UniId").SelectedValue = 2
+            C(f, "currrate_Rate").Value = rate
+            C(f, "currrate_Amount").Value = 1D
+            Press(f, NavigatorButtons.SaveBTN)
+            If f.FormState = FormStates.Browse Then Press(f, NavigatorButtons.AddNewBTN)
+        Next
+        Assert.Equal(395.5D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = 2")))
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istCurrencyRate WHERE currrate_curr_UniId = 2")))
+        Assert.Equal(1, Shown.Count)
         Assert.Equal(1D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = 1")))
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
     End Sub
 
     <Fact>
