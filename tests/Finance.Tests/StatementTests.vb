@@ -200,15 +200,24 @@ Public Class StatementTests
     <Fact>
     Public Sub CashRegisterIsMade()
         Dim f As daldelorCashRegister = Open(Of daldelorCashRegister)("CashRegister_Command")
+        ' An empty register is refused with the name's mark alone, no error report.
+        Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
         Press(f, NavigatorButtons.AddNewBTN)
-        C(f, "cashreg_Name").Text = "Valutapénztár"
-        C(f, "cashreg_paymode_UniId").SelectedValue = 1
-        C(f, "cashreg_curr_UniId").SelectedValue = 1
-        C(f, "cashreg_Prefix").Text = "V"
         Press(f, NavigatorButtons.SaveBTN)
-        Assert.Equal(FormStates.Browse, f.FormState)
-        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istCashRegister WHERE cashreg_SysActive = 1 AND cashreg_Name = 'Valutapénztár' AND cashreg_Prefix = 'V'")))
-        Assert.Empty(BRADENO.Tests.TheProgram.Errors)
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
+        Assert.NotEqual("", f.ErrorProvider.GetError(C(f, "cashreg_Name")))
+        Press(f, NavigatorButtons.CancelSaveBTN)
+        For Each curr As Integer In {2, 3}
+            Press(f, NavigatorButtons.AddNewBTN)
+            C(f, "cashreg_Name").Text = "Valutapénztár " & curr
+            C(f, "cashreg_paymode_UniId").SelectedValue = 1
+            C(f, "cashreg_curr_UniId").SelectedValue = curr
+            C(f, "cashreg_Prefix").Text = "V"
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.Browse, f.FormState)
+        Next
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istCashRegister WHERE cashreg_SysActive = 1 AND cashreg_Name LIKE 'Valutapénztár %' AND cashreg_Prefix = 'V' AND cashreg_curr_UniId IN (2, 3)")))
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
     End Sub
 
     <Fact>
