@@ -26,6 +26,8 @@ Public Class daldelorSupplier
     Friend WithEvents d_supp_DeadlineDate As C1.Win.C1Input.C1DateEdit
     Friend WithEvents supp_curr_UniId As System.Windows.Forms.ComboBox
     Friend WithEvents supp_paymode_UniId As System.Windows.Forms.ComboBox
+    Friend WithEvents supp_country_UniId As System.Windows.Forms.ComboBox
+    Friend WithEvents supp_pretence_UniId As System.Windows.Forms.ComboBox
     Friend WithEvents c_supp_CommentHeader As System.Windows.Forms.TextBox
     Public WithEvents n_supp_Price As System.Windows.Forms.TextBox
     Friend WithEvents PayOutBTN As System.Windows.Forms.Button
@@ -33,6 +35,8 @@ Public Class daldelorSupplier
     Friend WithEvents ClientTable As System.Data.DataTable
     Friend WithEvents CurrencyTable As System.Data.DataTable
     Friend WithEvents PaymentModeTable As System.Data.DataTable
+    Friend WithEvents CountryTable As System.Data.DataTable
+    Friend WithEvents PretenceTable As System.Data.DataTable
     Friend WithEvents SupplierDA As System.Data.SqlClient.SqlDataAdapter
     Friend WithEvents SupplierDetailDA As System.Data.SqlClient.SqlDataAdapter
     Friend WithEvents DetailView As System.Data.DataView
@@ -46,7 +50,7 @@ Public Class daldelorSupplier
     Private Const EditedColumns As String = "supp_supptype_UniId:Int supp_paymode_UniId:Int supp_curr_UniId:Int supp_office_UniId:Int supp_user_UniId:Int " & _
         "supp_client_UniId:Int supp_OriginalNumber:NVarChar supp_Name:NVarChar supp_PostCode:NVarChar supp_City:NVarChar supp_Address:NVarChar " & _
         "supp_country_UniId:Int supp_MakeOutDate:DateTime supp_OriginalMakeOutDate:DateTime supp_FulFilmentDate:DateTime supp_DeadlineDate:DateTime " & _
-        "supp_Price:Money supp_NetPrice:Money supp_VAT_UniId:Int supp_CommentHeader:NVarChar supp_MainPassanger:NVarChar supp_fp_UniId:Int"
+        "supp_Price:Money supp_NetPrice:Money supp_VAT_UniId:Int supp_CommentHeader:NVarChar supp_MainPassanger:NVarChar supp_fp_UniId:Int supp_pretence_UniId:Int"
 
     ''' <summary>The invoices of one kind, as the main menu opens them.</summary>
     Public Sub New(ByVal SupplierType As Enums.SupplierType)
@@ -104,6 +108,8 @@ Public Class daldelorSupplier
         Me.ClientTable = New System.Data.DataTable("istClient")
         Me.CurrencyTable = New System.Data.DataTable("istCurrency")
         Me.PaymentModeTable = New System.Data.DataTable("istPaymentMode")
+        Me.CountryTable = New System.Data.DataTable("istCountry")
+        Me.PretenceTable = New System.Data.DataTable("istPretence")
         Me.SupplierGrid = New System.Windows.Forms.DataGrid
         Me.HeaderPanel = New System.Windows.Forms.Panel
         Me.DetailGrid = New System.Windows.Forms.DataGrid
@@ -120,6 +126,8 @@ Public Class daldelorSupplier
         Me.d_supp_DeadlineDate = New C1.Win.C1Input.C1DateEdit
         Me.supp_curr_UniId = New System.Windows.Forms.ComboBox
         Me.supp_paymode_UniId = New System.Windows.Forms.ComboBox
+        Me.supp_country_UniId = New System.Windows.Forms.ComboBox
+        Me.supp_pretence_UniId = New System.Windows.Forms.ComboBox
         Me.c_supp_CommentHeader = New System.Windows.Forms.TextBox
         Me.n_supp_Price = New System.Windows.Forms.TextBox
         Me.SupplierDA = New System.Data.SqlClient.SqlDataAdapter
@@ -133,6 +141,8 @@ Public Class daldelorSupplier
         Lookup(Me.supp_client_UniId, Me.ClientTable, "client_Name", "client_UniId")
         Lookup(Me.supp_curr_UniId, Me.CurrencyTable, "curr_Name", "curr_UniId")
         Lookup(Me.supp_paymode_UniId, Me.PaymentModeTable, "paymode_NameHun", "paymode_UniId")
+        Lookup(Me.supp_country_UniId, Me.CountryTable, "country_NameHun", "country_UniId")
+        Lookup(Me.supp_pretence_UniId, Me.PretenceTable, "pretence_Name", "pretence_UniId")
         '
         'SupplierGrid
         '
@@ -148,7 +158,7 @@ Public Class daldelorSupplier
         '
         Me.HeaderPanel.Dock = System.Windows.Forms.DockStyle.Top
         Me.HeaderPanel.Name = "HeaderPanel"
-        Me.HeaderPanel.Size = New System.Drawing.Size(760, 160)
+        Me.HeaderPanel.Size = New System.Drawing.Size(760, 188)
         AddLabel("Sorszám", 8, 8)
         Place(Me.c_supp_Number, "c_supp_Number", 100, 8, 110, "CONTROL", "Text", "supp_Number")
         Me.c_supp_Number.ReadOnly = True
@@ -175,6 +185,11 @@ Public Class daldelorSupplier
         Place(Me.supp_paymode_UniId, "supp_paymode_UniId", 472, 112, 180, "INPUT", "SelectedValue", "supp_paymode_UniId")
         AddLabel("Végösszeg", 380, 138)
         Place(Me.n_supp_Price, "n_supp_Price", 472, 136, 120, "INPUT", "Text", "supp_Price")
+        ' The country and the pretence give the supplier invoice its ledger number in the bookkeeping export.
+        AddLabel("Ország", 8, 162)
+        Place(Me.supp_country_UniId, "supp_country_UniId", 100, 162, 260, "INPUT", "SelectedValue", "supp_country_UniId")
+        AddLabel("Jogcím", 380, 162)
+        Place(Me.supp_pretence_UniId, "supp_pretence_UniId", 472, 162, 260, "INPUT", "SelectedValue", "supp_pretence_UniId")
         Me.PayOutBTN = New System.Windows.Forms.Button
         Me.PayOutBTN.Name = "PayOutBTN"
         Me.PayOutBTN.Text = "Kifizetés"
@@ -237,6 +252,9 @@ Public Class daldelorSupplier
         AddAssistantView("SELECT client_UniId, client_Name FROM istClient WHERE client_SysActive = 1 AND client_Supplier = 1 ORDER BY client_Name", ClientTable, "--- Üres ---", 1)
         AddAssistantView("SELECT curr_UniId, curr_Name FROM istCurrency WHERE curr_SysActive = 1 ORDER BY curr_UniId", CurrencyTable, "", -1)
         AddAssistantView("SELECT paymode_UniId, paymode_NameHun FROM istPaymentMode WHERE paymode_SysActive = 1 ORDER BY paymode_NameHun", PaymentModeTable, "", -1)
+        AddAssistantView("SELECT country_UniId, country_NameHun FROM istCountry WHERE country_SysActive = 1 ORDER BY country_NameHun", CountryTable, "--- Üres ---", 1)
+        ' The pretences of supplier invoices (istPretenceType 2).
+        AddAssistantView("SELECT pretence_UniId, pretence_Name FROM istPretence WHERE pretence_SysActive = 1 AND pretence_pretencetype_UniId = 2 ORDER BY pretence_Name", PretenceTable, "--- Üres ---", 1)
         SetParentDataSource(SupplierDA, "supp_Number DESC", "")
         AddChildDataSource(SupplierDS1.istSupplierDetail, SupplierDetailDA, "supp_UniId", "suppdet_supp_UniId", True)
     End Sub
@@ -261,6 +279,7 @@ Public Class daldelorSupplier
         ' Its kind (istSupplierType): 1 supplier invoice, 2 financial settlement.
         ParentTableCM.Current("supp_supptype_UniId") = CInt(_SupplierType) \ 2 + 1
         ParentTableCM.Current("supp_paymode_UniId") = 1
+        ParentTableCM.Current("supp_Price") = 0
         ParentTableCM.Current("supp_office_UniId") = CType(MdiParent, Object).OfficeTechID_Client
         ParentTableCM.Current("supp_user_UniId") = CType(MdiParent, Object).User_View.UniId
         ' The bound date boxes take the dates now, so that saving doesn't write their empty values back.

@@ -275,6 +275,32 @@ Public Class StatementTests
     End Sub
 
     <Fact>
+    Public Sub SupplierInvoiceIsSavedWithTheCountryAndPretenceOfItsLedgerNumber()
+        P.Scalar("INSERT INTO istPretence (pretence_TechId, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior) VALUES (602, 2, 'Szállásköltség', '8111')")
+        Dim pretence As Integer = CInt(P.Scalar("SELECT pretence_UniId FROM istPretence WHERE pretence_TechId = 602"))
+        Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
+        Dim f As daldelorSupplier = Open(Of daldelorSupplier)("InvoiceSupplierInterior_Command")
+        ' An empty save shows the screen's marks, no error report.
+        Press(f, NavigatorButtons.AddNewBTN)
+        C(f, "n_supp_Price").Focus()
+        Application.DoEvents()
+        C(f, "c_supp_Name").Focus()
+        Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
+        Assert.Empty(Shown)
+        Assert.NotEqual("", f.ErrorProvider.GetError(C(f, "c_supp_Name")))
+        C(f, "c_supp_Name").Text = "Hotel Kft."
+        C(f, "n_supp_Price").Text = "6350"
+        C(f, "supp_country_UniId").SelectedValue = 1
+        C(f, "supp_pretence_UniId").SelectedValue = pretence
+        Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, f.FormState)
+        ' The bookkeeping export reads the interior ledger number of its pretence, as the country is Hungary.
+        Assert.Equal("8111", CStr(P.Scalar("SELECT pretence_LedgerNumInterior FROM isvBookkeeping_Supplier WHERE supp_Name = 'Hotel Kft.' AND country_IsHungary = 1")))
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
+    End Sub
+
+    <Fact>
     Public Sub BookkeepingExportWritesItsFileAndLeavesTheDeliveredOut()
         For Each folder As String In {"Likvid", "Kontir", "DradeBex"}
             IO.Directory.CreateDirectory(folder)
