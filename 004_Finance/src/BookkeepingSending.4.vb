@@ -63,7 +63,7 @@ Partial Public MustInherit Class BookkeepingSending
                 End If
                 lPosition = dr("supp_PositionNumber")
                 d1 = dr("supp_FulFilmentDate")
-                d2 = dr("supp_OriginalMakeOutDate")
+                If Not IsDBNull(dr("supp_OriginalMakeOutDate")) Then d2 = dr("supp_OriginalMakeOutDate")
                 kiEgysegAr = dr("supp_NetPrice")
                 ' The ledger account depends on the country: Hungary uses the interior account, an
                 ' EU country the EU account, any other country the non-EU account. A null flag
