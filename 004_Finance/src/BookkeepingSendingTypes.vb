@@ -15,11 +15,10 @@ Partial Public MustInherit Class BookkeepingSending
 
     ' Customer invoices (SaveInvoiceDS)
     Protected inv_UniId, invdet_UniId, inv_res_UniId, inv_paymode_UniId As Integer
-    Protected forrasazonosito, EloadoNev, Reservationszam, InvoicePositionNumber, makeoutdate As String
+    Protected Reservationszam, InvoicePositionNumber, makeoutdate As String
     Protected Hataridm_dt, FelszolgaltatasiDatum, TeljesitesiIdoszakTol As Date
-    Protected ItemDescription, SzolgaltatasNev, VAT, AFAKod, ADOVizsgalatElokeszitesehezAdatok, XmlAdoEllenorzesNev As String
-    Protected LedgerNumber2 As String
-    Protected netaosszeg, afaosszeg, ATC, FizetendoOsszeg, FizetendoOsszegEuroAtszamitva As Decimal
+    Protected ItemDescription, SzolgaltatasNev, VAT, AFAKod, XmlAdoEllenorzesNev As String
+    Protected FizetendoOsszeg, FizetendoOsszegEuroAtszamitva As Decimal
     Protected bKorrekcioSzamla As Boolean
 
     ' Clients and realized services (SaveClient, HandleTaxAndRegFee, SaveInvoiceVat)
@@ -41,16 +40,15 @@ Partial Public MustInherit Class BookkeepingSending
     Protected advdate, invdate As Date
 
     ' The Kontir record (BookkeepingSendingKontir)
-    Protected TeljesitesAfasszamlaFokonyviSzam, AfaKonyv_Denatum, Hivatkozasiszam, Szamlaleiras, KulcsAfaEgyediAzonosito As String
+    Protected KulcsAfaEgyediAzonosito As String
     Protected SzamlaLeiras_General As String
-    Protected SzamlaAfakulcs, SzamlaOsszeg_Netto, TeljesitesAfasszamlaAfaja As Decimal
 
 #End Region
 
 #Region " The same fields under the names of the checks and the document routines "
 
     ' CheckErrors and the Likvid fields (Partnernev, Sorszam...), the supplier routine (sPartnerName, lHID...) and the
-    ' invoice routine (PenznemNeve, LedgerNumber1...) and the Kontir record (Bizonylat_PartnerNev...) name the columns that the cash receipt routine and the
+    ' invoice routine (EloadoNev, forrasazonosito, PenznemNeve, LedgerNumber1...) and the Kontir record (Bizonylat_PartnerNev...) name the columns that the cash receipt routine and the
     ' export files hold as a, b, c, k, w, p, q and s: each name is that column.
 
     Protected Property Partnernev() As String
@@ -71,6 +69,15 @@ Partial Public MustInherit Class BookkeepingSending
         End Set
     End Property
 
+    Protected Property EloadoNev() As String
+        Get
+            Return a
+        End Get
+        Set(ByVal value As String)
+            a = value
+        End Set
+    End Property
+
     Protected Property Sorszam() As String
         Get
             Return b
@@ -81,6 +88,15 @@ Partial Public MustInherit Class BookkeepingSending
     End Property
 
     Protected Property lHID() As String
+        Get
+            Return b
+        End Get
+        Set(ByVal value As String)
+            b = value
+        End Set
+    End Property
+
+    Protected Property forrasazonosito() As String
         Get
             Return b
         End Get
@@ -294,6 +310,114 @@ Partial Public MustInherit Class BookkeepingSending
         Set(ByVal value As String)
             w = value
         End Set
+    End Property
+
+    ' The Kontir record's net, VAT, VAT rate, VAT ledger and description are the item's values that the
+    ' supplier routine (NetPrice, VATPrice, VATPriceField, lAfaKonto) and the invoice routine (netaosszeg,
+    ' afaosszeg, ATC, LedgerNumber2, ItemDescription) set; its reference is the one the other formats write,
+    ' its VAT date the supplier's VAT date or the invoice's (inv_VATDate).
+
+    Protected Property netaosszeg() As Decimal
+        Get
+            Return NetPrice
+        End Get
+        Set(ByVal value As Decimal)
+            NetPrice = value
+        End Set
+    End Property
+
+    Protected Property SzamlaOsszeg_Netto() As Decimal
+        Get
+            Return NetPrice
+        End Get
+        Set(ByVal value As Decimal)
+            NetPrice = value
+        End Set
+    End Property
+
+    Protected Property afaosszeg() As Decimal
+        Get
+            Return VATPrice
+        End Get
+        Set(ByVal value As Decimal)
+            VATPrice = value
+        End Set
+    End Property
+
+    Protected Property TeljesitesAfasszamlaAfaja() As Decimal
+        Get
+            Return VATPrice
+        End Get
+        Set(ByVal value As Decimal)
+            VATPrice = value
+        End Set
+    End Property
+
+    Protected Property ATC() As Decimal
+        Get
+            Return VATPriceField
+        End Get
+        Set(ByVal value As Decimal)
+            VATPriceField = value
+        End Set
+    End Property
+
+    Protected Property SzamlaAfakulcs() As Decimal
+        Get
+            Return VATPriceField
+        End Get
+        Set(ByVal value As Decimal)
+            VATPriceField = value
+        End Set
+    End Property
+
+    Protected Property LedgerNumber2() As String
+        Get
+            Return lAfaKonto
+        End Get
+        Set(ByVal value As String)
+            lAfaKonto = value
+        End Set
+    End Property
+
+    Protected Property TeljesitesAfasszamlaFokonyviSzam() As String
+        Get
+            Return lAfaKonto
+        End Get
+        Set(ByVal value As String)
+            lAfaKonto = value
+        End Set
+    End Property
+
+    Protected Property Szamlaleiras() As String
+        Get
+            Return ItemDescription
+        End Get
+        Set(ByVal value As String)
+            ItemDescription = value
+        End Set
+    End Property
+
+    Protected ReadOnly Property Hivatkozasiszam() As String
+        Get
+            Return GetHivatkozasiszam(type)
+        End Get
+    End Property
+
+    Protected Property ADOVizsgalatElokeszitesehezAdatok() As String
+        Get
+            Return AfaKonyv_Denatum
+        End Get
+        Set(ByVal value As String)
+            VegKiSzamlaAFA = CDate(value)
+        End Set
+    End Property
+
+    Protected ReadOnly Property AfaKonyv_Denatum() As String
+        Get
+            If VegKiSzamlaAFA = Nothing Then Return Nothing
+            Return VegKiSzamlaAFA.ToShortDateString
+        End Get
     End Property
 
 #End Region

@@ -301,7 +301,7 @@ Public Class StatementTests
     End Sub
 
     <Fact>
-    Public Sub BookkeepingExportWritesItsFileAndLeavesTheDeliveredOut()
+    Public Sub BookkeepingExportDeliversEachDocumentOnceWithItsValues()
         For Each folder As String In {"Likvid", "Kontir", "DradeBex"}
             IO.Directory.CreateDirectory(folder)
         Next
@@ -315,14 +315,23 @@ Public Class StatementTests
         Dim inv As Integer
         For Each price As Integer In {12700, 25400}
             inv = CInt(P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=1, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_client_UniId=@p2, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_FulFilmentDate=@p0, @inv_DeadlineDate=@p0, @inv_Price=@p1", Today, price, client))
-            P.Scalar("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice) SELECT @p0, realserv_UniId, 1, 'Szállásdíj', 1, @p1 / 1.27, @p1 FROM istRealizeService WHERE realserv_TechId = 701", inv, price)
+            For Each item As String In {"Szoba", "Reggeli"}
+                P.Scalar("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice) SELECT @p0, realserv_UniId, 1, @p2, 1, @p1 / 2.54, @p1 / 2 FROM istRealizeService WHERE realserv_TechId = 701", inv, price, item)
+            Next
+            Receipt(1, Today, price, invoice:=inv)
         Next
-        P.Scalar("UPDATE istInvoice SET inv_inv_UniId_Storno = 0, inv_inv_UniId_Correction = 0, inv_inv_UniId_Advance = 0, inv_res_TechId = 0")
-        Dim supplier As Integer = CInt(P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_paymode_UniId=2, @supp_client_UniId=@p1, @supp_Name='Kiss Anna', @supp_OriginalNumber='H-1', @supp_MakeOutDate=@p0, @supp_FulFilmentDate=@p0, @supp_DeadlineDate=@p0, @supp_Price=6350, @supp_NetPrice=5000, @supp_VATPrice=1350, @supp_VAT_UniId=1", Today, client))
-        P.Scalar("UPDATE istSupplier SET supp_PositionNumber = 'P-1', supp_OriginalMakeOutDate = @p0, supp_CurrRateFulFill = 1, supp_pretence_UniId = (SELECT pretence_UniId FROM istPretence WHERE pretence_TechId = 601)", Today)
-        Receipt(1, Today, 25400, invoice:=inv)
+        P.Scalar("UPDATE istInvoice SET inv_inv_UniId_Storno = 0, inv_inv_UniId_Correction = 0, inv_inv_UniId_Advance = 0, inv_res_TechId = 0, inv_VATDate = @p0", Today)
+        For Each original As Object In {Today, DBNull.Value}
+            Dim supplier As Integer = CInt(P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_paymode_UniId=2, @supp_client_UniId=@p1, @supp_Name='Kiss Anna', @supp_OriginalNumber='H-1', @supp_MakeOutDate=@p0, @supp_FulFilmentDate=@p0, @supp_DeadlineDate=@p0, @supp_Price=6350, @supp_NetPrice=5000, @supp_VATPrice=1350, @supp_VAT_UniId=1", Today, client))
+            P.Scalar("INSERT INTO istSupplierDetail (suppdet_supp_UniId, suppdet_VAT_UniId, suppdet_NetPrice, suppdet_VATPrice) VALUES (@p0, 1, 5000, 1350)", supplier)
+            P.Scalar("UPDATE istSupplier SET supp_PositionNumber = 'P-1', supp_OriginalMakeOutDate = @p1, supp_CurrRateFulFill = 1, supp_VATDate = @p2, supp_confirmed_user_TechId = 1, supp_country_UniId = 1, supp_pretence_UniId = (SELECT pretence_UniId FROM istPretence WHERE pretence_TechId = 601) WHERE supp_UniId = @p0", supplier, original, Today)
+        Next
 
+        ' What each format's files hold after the first run: every invoice, supplier invoice and receipt with its values.
+        Dim kontir As String() = {"s35     VB000001/26", "s35     VB000002/26", "s35     SB000001/2026", "s35     SB000002/2026", "s35     BB1", "s35     BB2",
+                                  "s75     Kiss Anna", "s40     VB000002/26", "s50     Szoba", "s55     27.00", "s65     10000", "s70     2700", "s30     467", "afadat  " & Today.ToShortDateString}
         Dim folders As New Dictionary(Of Integer, String) From {{1, "Likvid"}, {6, "Kontir"}, {7, "Likvid"}, {9, "DradeBex"}}
+        Dim expected As New Dictionary(Of Integer, String()) From {{1, {}}, {6, kontir}, {7, {}}, {9, {}}}
         For Each bookkeeper As Integer In folders.Keys
             P.Scalar("UPDATE istCenter SET center_bookkeeper_UniId = @p0; DELETE FROM istDeliveredElements", bookkeeper)
             For Each run As Integer In {1, 2}
@@ -336,11 +345,18 @@ Public Class StatementTests
                 C(f, "C1DETo").Value = Today
                 CType(C(f, "btnStart"), Button).PerformClick()
                 Application.DoEvents()
-                Assert.NotEmpty(Array.FindAll(IO.Directory.GetFiles(folders(bookkeeper)), Function(n) Not n.EndsWith("hibalista.txt")))
+                Dim written As String = ""
+                For Each n As String In Array.FindAll(IO.Directory.GetFiles(folders(bookkeeper)), Function(x) Not x.EndsWith("hibalista.txt"))
+                    written &= IO.File.ReadAllText(n, Text.Encoding.GetEncoding(1250))
+                Next
+                For Each value As String In expected(bookkeeper)
+                    If run = 1 Then Assert.Contains(value, written) Else Assert.DoesNotContain(value, written)
+                Next
+                ' Each invoice, supplier invoice and receipt is delivered once; the second run delivers nothing new.
+                For Each table As String In {"istInvoice", "istSupplier", "istCashReceipt"}
+                    Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(DISTINCT de_Element_UniId) FROM istDeliveredElements WHERE de_TableName = @p0", table)))
+                Next
             Next
-            ' The two invoices and the receipt paying one are delivered once: the second run leaves them out.
-            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements WHERE de_TableName = 'istInvoice'")))
-            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements WHERE de_TableName = 'istCashReceipt'")))
         Next
     End Sub
 
