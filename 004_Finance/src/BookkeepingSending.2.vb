@@ -492,11 +492,7 @@ Partial Public MustInherit Class BookkeepingSending
 		Me.an = Nothing
 		Me.EAFAAzon = Nothing
 		' The item values of the Kontir record (BookkeepingSendingTypes) start empty for each document.
-		Me.NetPrice = 0
-		Me.VATPrice = 0
 		Me.VATPriceField = 0
-		Me.lAfaKonto = Nothing
-		Me.ItemDescription = Nothing
 		Me.VegKiSzamlaAFA = Nothing
 
 		Me.iktatokonyv = Nothing

@@ -438,7 +438,7 @@ Partial Public MustInherit Class BookkeepingSending
     Private DeliveredElementsDA As SqlDataAdapter
 
     Protected Megjegyzes, Afakulcsnev As String
-    Protected Teljesites, Datum As DateTime
+    Protected Datum As DateTime
     Protected NettoErtek As Decimal
     Protected AFAAzon As String
     Protected AfaErtek, BruttoErtek, OsszegHUF As Decimal

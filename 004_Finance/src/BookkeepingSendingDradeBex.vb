@@ -15,9 +15,49 @@ Public Class BookkeepingSendingDradeBex
     Private OldSorszam(4) As Integer
 
     ' The document being written: its number, header and line fields.
-    Private SorszamErtek, PaymodeId As Integer
-    Private VevoKod, Vevonev, Irsz, Telepules, Utca, FoglalasSzam, PoziciósSzam As String
-    Private Kiallitas, Hataridő As Date
+    Private Irsz, Telepules, Utca As String
+    ' A main row is the document's (its id, partner code and name, booking, position, dates, payment mode), as the base
+    ' model holds them.
+    Private ReadOnly Property SorszamErtek() As Integer
+        Get
+            Return actualId
+        End Get
+    End Property
+    Private ReadOnly Property PaymodeId() As Integer
+        Get
+            Return inv_paymode_UniId
+        End Get
+    End Property
+    Private ReadOnly Property VevoKod() As String
+        Get
+            Return s
+        End Get
+    End Property
+    Private ReadOnly Property Vevonev() As String
+        Get
+            Return a
+        End Get
+    End Property
+    Private ReadOnly Property FoglalasSzam() As String
+        Get
+            Return f
+        End Get
+    End Property
+    Private ReadOnly Property PoziciósSzam() As String
+        Get
+            Return g
+        End Get
+    End Property
+    Private ReadOnly Property Kiallitas() As Date
+        Get
+            Return i
+        End Get
+    End Property
+    Private ReadOnly Property Hataridő() As Date
+        Get
+            Return Hataridm_dt
+        End Get
+    End Property
     Private AzonositoSzam, CikkSorszam, ÁFAAláVetTarkenység As String
     Private NetAr, AFA1, AFA2, Kedvezmenyszazalek As Decimal
 

@@ -22,16 +22,14 @@ Partial Public Class BookkeepingSendingExcel
     Private TableRowIndex(3), SubTableRowIndex(3), OldSorszam(4) As Integer
 
     ' The main row of the document being written (WriteMainTableData).
-    Private mSorszam As Integer
-    Private mSzamlaKelte, mTeljesitesDatuma, mNyomtatasDatuma, mFizetesiHatarido As Date
-    Private mSzallito, mNev, mCim, mFizetesMod, mPenzNem, mJogcim, mBeszerzesiIdoszak, mPenztarkod As String
+    Private mNyomtatasDatuma, mFizetesiHatarido As Date
+    Private mCim, mFizetesMod, mJogcim, mBeszerzesiIdoszak As String
     Private mOsszesAfasorSK1, mOsszesAfasorSK2, mOsszesAfasorSK3 As String
-    Private mOsszeg, mAfaErtek, mAfaOsszeg, mVegOsszegFt, mNettoErtekForintban As Decimal
+    Private mAfaErtek, mAfaOsszeg, mVegOsszegFt, mNettoErtekForintban As Decimal
 
     ' The detail rows (WriteSubTableData, WriteVat) and the ledger type of a cash receipt.
-    Private ag, bj, detailLM, kedveztarol, BSPVATCode As Decimal
-    Private dinsz, dall As String
-    Private cusName, supplierName, departmentName, ldgNumTypeName As String
+    Private bj, detailLM, kedveztarol, BSPVATCode As Decimal
+    Private cusName, supplierName, departmentName As String
     Private AfaKulcs, AfaForintErtek, Marza As String
     Private AfaAlapErtek As Decimal
     Private customerCode, costCenter, material, billInfoNumber, locationOfIssue, rowNumber, fieldNumber1 As String
@@ -39,6 +37,70 @@ Partial Public Class BookkeepingSendingExcel
     Private taxContent, supplierPartnerCode, supplierCostCenter, IgazoltatniKey, jobNumber, TaxAccNum, supplier_KeepBookingCode As String
     Private Azon, Azon2, Doc_No, toSubAccount1_, DogatoKodja, AdoszamSzerviz, Megjegyzes_vectra As String
     Private KiallitasDatuma As Date
+
+    ' The main rows are the document's (its id, number, name, amount, currency, dates and register), the item row's
+    ' amount its gross, as the base model holds them.
+    Private ReadOnly Property mSorszam() As Integer
+        Get
+            Return actualId
+        End Get
+    End Property
+    Private ReadOnly Property dinsz() As String
+        Get
+            Return CStr(actualId)
+        End Get
+    End Property
+    Private ReadOnly Property dall() As String
+        Get
+            Return CStr(actualId)
+        End Get
+    End Property
+    Private ReadOnly Property mSzallito() As String
+        Get
+            Return b
+        End Get
+    End Property
+    Private ReadOnly Property mNev() As String
+        Get
+            Return a
+        End Get
+    End Property
+    Private ReadOnly Property mOsszeg() As Decimal
+        Get
+            Return c
+        End Get
+    End Property
+    Private ReadOnly Property mPenzNem() As String
+        Get
+            Return p
+        End Get
+    End Property
+    Private ReadOnly Property mPenztarkod() As String
+        Get
+            Return Penztarkod
+        End Get
+    End Property
+    Private ReadOnly Property mSzamlaKelte() As Date
+        Get
+            Return i
+        End Get
+    End Property
+    Private ReadOnly Property mTeljesitesDatuma() As Date
+        Get
+            Return h
+        End Get
+    End Property
+    ' The ledger number whose kind a cash receipt's main row names.
+    Private ReadOnly Property ldgNumTypeName() As String
+        Get
+            Return k
+        End Get
+    End Property
+    Private ReadOnly Property ag() As Decimal
+        Get
+            Return FizetendoOsszeg
+        End Get
+    End Property
     Private SzervizAfa, ApoliceAfa As Decimal
 
     Private InvoiceMainTableHeaders() As Column = { _

@@ -4,9 +4,9 @@ Partial Public MustInherit Class BookkeepingSending
 
     ' Supplier invoices (SaveSupplierDS)
     Protected nSupp_UniId As Integer
-    Protected lBooking, lPosition, lAfaKonto, sMegjegyzes, nev, sPlantCode As String
-    Protected kiEgysegAr, kiAfaAr, kiNetAr, kiArHUF, NetPrice, VATPrice, VATPriceField As Decimal
-    Protected d1, d2, VegKiSzamlaAFA, FizetesiHatarido, TeljesitesDatuma, SzamlaSzamElmaradasaDatuma As Date
+    Protected nev As String
+    Protected kiEgysegAr, kiAfaAr, kiNetAr, kiArHUF, VATPriceField As Decimal
+    Protected VegKiSzamlaAFA, FizetesiHatarido, TeljesitesDatuma, SzamlaSzamElmaradasaDatuma As Date
     Protected lBizChage, lire, KiSzamlaAFA, sActualPosition, sActualReservation, sComment As String
     Protected fizmod As Integer
     Protected Partnerszamla, EMegjegyzes, ceCalsaroAfaKod, StCell As String
@@ -15,9 +15,9 @@ Partial Public MustInherit Class BookkeepingSending
 
     ' Customer invoices (SaveInvoiceDS)
     Protected inv_UniId, invdet_UniId, inv_res_UniId, inv_paymode_UniId As Integer
-    Protected Reservationszam, InvoicePositionNumber, makeoutdate As String
-    Protected Hataridm_dt, FelszolgaltatasiDatum, TeljesitesiIdoszakTol As Date
-    Protected ItemDescription, SzolgaltatasNev, VAT, AFAKod, XmlAdoEllenorzesNev As String
+    Protected Reservationszam, InvoicePositionNumber As String
+    Protected Hataridm_dt, FelszolgaltatasiDatum As Date
+    Protected SzolgaltatasNev, VAT, XmlAdoEllenorzesNev As String
     Protected FizetendoOsszeg, FizetendoOsszegEuroAtszamitva As Decimal
     Protected bKorrekcioSzamla As Boolean
 
@@ -309,6 +309,136 @@ Partial Public MustInherit Class BookkeepingSending
         End Get
         Set(ByVal value As String)
             w = value
+        End Set
+    End Property
+
+    ' The Likvid and DradeBex writers read the supplier's and the invoice's item and dates as the columns that the cash
+    ' receipt routine fills: net j, VAT m, VAT ledger l, what is invoiced r, VAT code ae, booking f, position g,
+    ' comment v, plant code t, fulfilment date h, make-out date i.
+
+    Protected Property NetPrice() As Decimal
+        Get
+            Return j
+        End Get
+        Set(ByVal value As Decimal)
+            j = value
+        End Set
+    End Property
+
+    Protected Property VATPrice() As Decimal
+        Get
+            Return m
+        End Get
+        Set(ByVal value As Decimal)
+            m = value
+        End Set
+    End Property
+
+    Protected Property lAfaKonto() As String
+        Get
+            Return l
+        End Get
+        Set(ByVal value As String)
+            l = value
+        End Set
+    End Property
+
+    Protected Property ItemDescription() As String
+        Get
+            Return r
+        End Get
+        Set(ByVal value As String)
+            r = value
+        End Set
+    End Property
+
+    Protected Property AFAKod() As String
+        Get
+            Return ae
+        End Get
+        Set(ByVal value As String)
+            ae = value
+        End Set
+    End Property
+
+    Protected Property d1() As Date
+        Get
+            Return h
+        End Get
+        Set(ByVal value As Date)
+            h = value
+        End Set
+    End Property
+
+    Protected Property TeljesitesiIdoszakTol() As Date
+        Get
+            Return h
+        End Get
+        Set(ByVal value As Date)
+            h = value
+        End Set
+    End Property
+
+    Protected Property Teljesites() As DateTime
+        Get
+            Return h
+        End Get
+        Set(ByVal value As DateTime)
+            h = value
+        End Set
+    End Property
+
+    Protected Property d2() As Date
+        Get
+            Return i
+        End Get
+        Set(ByVal value As Date)
+            i = value
+        End Set
+    End Property
+
+    Protected Property lBooking() As String
+        Get
+            Return f
+        End Get
+        Set(ByVal value As String)
+            f = value
+        End Set
+    End Property
+
+    Protected Property lPosition() As String
+        Get
+            Return g
+        End Get
+        Set(ByVal value As String)
+            g = value
+        End Set
+    End Property
+
+    Protected Property sMegjegyzes() As String
+        Get
+            Return v
+        End Get
+        Set(ByVal value As String)
+            v = value
+        End Set
+    End Property
+
+    Protected Property sPlantCode() As String
+        Get
+            Return t
+        End Get
+        Set(ByVal value As String)
+            t = value
+        End Set
+    End Property
+
+    Protected Property makeoutdate() As String
+        Get
+            Return i.ToShortDateString
+        End Get
+        Set(ByVal value As String)
+            i = CDate(value)
         End Set
     End Property
 

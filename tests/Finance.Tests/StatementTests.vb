@@ -307,7 +307,7 @@ Public Class StatementTests
         Next
         IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BookkeepingSending.ini"), "BookkeepingSending.ini", True)
         P.Scalar("DELETE FROM istCashReceipt; DELETE FROM istInvoice; DELETE FROM istInvoiceDetail; DELETE FROM istSupplier; DELETE FROM istDeliveredElements")
-        P.Scalar("UPDATE istBookKeepingConfig SET bookcfg_Customer = 1, bookcfg_Supplier = 1, bookcfg_CloseAfter = 1, bookcfg_Customer_T = '311', bookcfg_ExternalCustomer_T = '312', bookcfg_Supplier_T = '454', bookcfg_ExternalSupplier_T = '455', bookcfg_CustomerRegisterBook = 'VB', bookcfg_SupplierRegisterBook = 'SB'; UPDATE istCashRegister SET cashreg_BookKeeping = 1, cashreg_Number_T = '3811', cashreg_Number_K = '3811'")
+        P.Scalar("UPDATE istBookKeepingConfig SET bookcfg_Customer = 1, bookcfg_Supplier = 1, bookcfg_CloseAfter = 1, bookcfg_Customer_T = '311', bookcfg_ExternalCustomer_T = '312', bookcfg_Supplier_T = '454', bookcfg_ExternalSupplier_T = '455', bookcfg_Advance_T = '313', bookcfg_Advance_K = '453', bookcfg_ExternalAdvance_T = '314', bookcfg_ExternalAdvance_K = '456', bookcfg_CustomerRegisterBook = 'VB', bookcfg_SupplierRegisterBook = 'SB'; UPDATE istCashRegister SET cashreg_BookKeeping = 1, cashreg_Number_T = '3811', cashreg_Number_K = '3811'")
         P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Code, client_KeepBookingClientCode, client_ClientBookingCode, client_SupplierBookingCode, client_Client, client_Supplier) VALUES (801, 1, 'Kiss Anna', 'K001', 'K001', 'K001', 'K001', 1, 1)")
         P.Scalar("INSERT INTO istPretence (pretence_TechId, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior, pretence_LedgerNumEU, pretence_LedgerNumNonEU, pretence_LedgerNumVAT) VALUES (601, 1, 'Szállás', '9111', '9112', '9113', '467')")
         P.Scalar("INSERT INTO istRealizeService (realserv_TechId, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Interior) VALUES (701, 601, 1, 'Szállásdíj', 1)")
@@ -331,7 +331,10 @@ Public Class StatementTests
         Dim kontir As String() = {"s35     VB000001/26", "s35     VB000002/26", "s35     SB000001/2026", "s35     SB000002/2026", "s35     BB1", "s35     BB2",
                                   "s75     Kiss Anna", "s40     VB000002/26", "s50     Szoba", "s55     27.00", "s65     10000", "s70     2700", "s30     467", "afadat  " & Today.ToShortDateString}
         Dim folders As New Dictionary(Of Integer, String) From {{1, "Likvid"}, {6, "Kontir"}, {7, "Likvid"}, {9, "DradeBex"}}
-        Dim expected As New Dictionary(Of Integer, String()) From {{1, {}}, {6, kontir}, {7, {}}, {9, {}}}
+        Dim likvid As String() = {"VB000001/26,Kiss Anna", "VB000002/26,Kiss Anna", "SB00001/26,Kiss Anna", "SB00002/26,Kiss Anna", "BB1,Kiss Anna", "BB2,Kiss Anna",
+                                  "25400,HUF", "VB000002/26,10000,9111,467,2700,27,Szoba", "SB00002/26,5000,1350"}
+        Dim dradebex As String() = {">VB000001/26<", ">VB000002/26<", ">BB1<", ">BB2<", ">25400<", ">Kiss Anna<"}
+        Dim expected As New Dictionary(Of Integer, String()) From {{1, likvid}, {6, kontir}, {7, likvid}, {9, dradebex}}
         For Each bookkeeper As Integer In folders.Keys
             P.Scalar("UPDATE istCenter SET center_bookkeeper_UniId = @p0; DELETE FROM istDeliveredElements", bookkeeper)
             For Each run As Integer In {1, 2}
