@@ -28,6 +28,7 @@ Public Class daldelorSupplier
     Friend WithEvents supp_paymode_UniId As System.Windows.Forms.ComboBox
     Friend WithEvents supp_country_UniId As System.Windows.Forms.ComboBox
     Friend WithEvents supp_pretence_UniId As System.Windows.Forms.ComboBox
+    Friend WithEvents n_supp_CurrRateFulFill As System.Windows.Forms.TextBox
     Friend WithEvents c_supp_CommentHeader As System.Windows.Forms.TextBox
     Public WithEvents n_supp_Price As System.Windows.Forms.TextBox
     Friend WithEvents PayOutBTN As System.Windows.Forms.Button
@@ -50,7 +51,7 @@ Public Class daldelorSupplier
     Private Const EditedColumns As String = "supp_supptype_UniId:Int supp_paymode_UniId:Int supp_curr_UniId:Int supp_office_UniId:Int supp_user_UniId:Int " & _
         "supp_client_UniId:Int supp_OriginalNumber:NVarChar supp_Name:NVarChar supp_PostCode:NVarChar supp_City:NVarChar supp_Address:NVarChar " & _
         "supp_country_UniId:Int supp_MakeOutDate:DateTime supp_OriginalMakeOutDate:DateTime supp_FulFilmentDate:DateTime supp_DeadlineDate:DateTime " & _
-        "supp_Price:Money supp_NetPrice:Money supp_VAT_UniId:Int supp_CommentHeader:NVarChar supp_MainPassanger:NVarChar supp_fp_UniId:Int supp_pretence_UniId:Int"
+        "supp_Price:Money supp_NetPrice:Money supp_VAT_UniId:Int supp_CommentHeader:NVarChar supp_MainPassanger:NVarChar supp_fp_UniId:Int supp_pretence_UniId:Int supp_CurrRateFulFill:Decimal"
 
     ''' <summary>The invoices of one kind, as the main menu opens them.</summary>
     Public Sub New(ByVal SupplierType As Enums.SupplierType)
@@ -128,6 +129,7 @@ Public Class daldelorSupplier
         Me.supp_paymode_UniId = New System.Windows.Forms.ComboBox
         Me.supp_country_UniId = New System.Windows.Forms.ComboBox
         Me.supp_pretence_UniId = New System.Windows.Forms.ComboBox
+        Me.n_supp_CurrRateFulFill = New System.Windows.Forms.TextBox
         Me.c_supp_CommentHeader = New System.Windows.Forms.TextBox
         Me.n_supp_Price = New System.Windows.Forms.TextBox
         Me.SupplierDA = New System.Data.SqlClient.SqlDataAdapter
@@ -158,7 +160,7 @@ Public Class daldelorSupplier
         '
         Me.HeaderPanel.Dock = System.Windows.Forms.DockStyle.Top
         Me.HeaderPanel.Name = "HeaderPanel"
-        Me.HeaderPanel.Size = New System.Drawing.Size(760, 188)
+        Me.HeaderPanel.Size = New System.Drawing.Size(760, 214)
         AddLabel("Sorszám", 8, 8)
         Place(Me.c_supp_Number, "c_supp_Number", 100, 8, 110, "CONTROL", "Text", "supp_Number")
         Me.c_supp_Number.ReadOnly = True
@@ -185,11 +187,13 @@ Public Class daldelorSupplier
         Place(Me.supp_paymode_UniId, "supp_paymode_UniId", 472, 112, 180, "INPUT", "SelectedValue", "supp_paymode_UniId")
         AddLabel("Végösszeg", 380, 138)
         Place(Me.n_supp_Price, "n_supp_Price", 472, 136, 120, "INPUT", "Text", "supp_Price")
-        ' The country and the pretence give the supplier invoice its ledger number in the bookkeeping export.
+        ' The country and the pretence give the supplier invoice its ledger number in the bookkeeping export, the rate its amount in HUF.
         AddLabel("Ország", 8, 162)
         Place(Me.supp_country_UniId, "supp_country_UniId", 100, 162, 260, "INPUT", "SelectedValue", "supp_country_UniId")
         AddLabel("Jogcím", 380, 162)
         Place(Me.supp_pretence_UniId, "supp_pretence_UniId", 472, 162, 260, "INPUT", "SelectedValue", "supp_pretence_UniId")
+        AddLabel("Árfolyam", 8, 188)
+        Place(Me.n_supp_CurrRateFulFill, "n_supp_CurrRateFulFill", 100, 188, 120, "INPUT", "Text", "supp_CurrRateFulFill")
         Me.PayOutBTN = New System.Windows.Forms.Button
         Me.PayOutBTN.Name = "PayOutBTN"
         Me.PayOutBTN.Text = "Kifizetés"
@@ -270,7 +274,7 @@ Public Class daldelorSupplier
     End Sub
 
     Private Sub daldelorSupplier__AddNew() Handles MyBase._AddNew
-        ' A new invoice dated today, in HUF.
+        ' A new invoice dated today, in HUF (rate 1).
         ParentTableCM.Current("supp_MakeOutDate") = Today
         ParentTableCM.Current("supp_OriginalMakeOutDate") = Today
         ParentTableCM.Current("supp_FulFilmentDate") = Today
@@ -280,6 +284,7 @@ Public Class daldelorSupplier
         ParentTableCM.Current("supp_supptype_UniId") = CInt(_SupplierType) \ 2 + 1
         ParentTableCM.Current("supp_paymode_UniId") = 1
         ParentTableCM.Current("supp_Price") = 0
+        ParentTableCM.Current("supp_CurrRateFulFill") = 1
         ParentTableCM.Current("supp_office_UniId") = CType(MdiParent, Object).OfficeTechID_Client
         ParentTableCM.Current("supp_user_UniId") = CType(MdiParent, Object).User_View.UniId
         ' The bound date boxes take the dates now, so that saving doesn't write their empty values back.

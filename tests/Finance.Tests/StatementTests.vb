@@ -295,8 +295,19 @@ Public Class StatementTests
         C(f, "supp_pretence_UniId").SelectedValue = pretence
         Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, f.FormState)
-        ' The bookkeeping export reads the interior ledger number of its pretence, as the country is Hungary.
-        Assert.Equal("8111", CStr(P.Scalar("SELECT pretence_LedgerNumInterior FROM isvBookkeeping_Supplier WHERE supp_Name = 'Hotel Kft.' AND country_IsHungary = 1")))
+        ' The bookkeeping export books it under the interior ledger number of its pretence, as the country is Hungary.
+        IO.Directory.CreateDirectory("Kontir")
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BookkeepingSending.ini"), "BookkeepingSending.ini", True)
+        P.Scalar("DELETE FROM istInvoice; DELETE FROM istCashReceipt; DELETE FROM istDeliveredElements; UPDATE istCenter SET center_bookkeeper_UniId = 6; UPDATE istBookKeepingConfig SET bookcfg_Supplier = 1, bookcfg_CloseAfter = 1, bookcfg_Supplier_T = '454', bookcfg_SupplierRegisterBook = 'SB'")
+        P.CloseChildren()
+        P.Click("BookkeepingSending_Command")
+        Dim b As daldelorBookkeepingSending = P.Child(Of daldelorBookkeepingSending)()
+        C(b, "C1DEFrom").Value = Today.AddDays(-1)
+        C(b, "C1DETo").Value = Today
+        CType(C(b, "btnStart"), Button).PerformClick()
+        Application.DoEvents()
+        Assert.Contains("^field s25     8111", IO.File.ReadAllText("Kontir/kontir.txt"))
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements WHERE de_TableName = 'istSupplier'")))
         Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
     End Sub
 
