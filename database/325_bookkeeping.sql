@@ -25,8 +25,9 @@ GO
 -- The insurance invoices to export, one row an invoice line, with the currency, its latest rate and the insurer.
 CREATE VIEW dbo.isvBookkeeping_InsuranceInvoice
 AS
-SELECT istInsuranceInvoice.*, istCurrency.*, istCurrencyRate.*, istInsuranceCompany.*, istInsuranceInvoiceDetail.*
+SELECT istInsuranceInvoice.*, istCurrency.*, istCurrencyRate.*, istInsuranceCompany.*, istInsuranceInvoiceDetail.*, res_TechId, res_Number
 FROM istInsuranceInvoice
+LEFT OUTER JOIN istReservation ON res_TechId = insinv_res_TechId AND res_SysActive = 1
 LEFT OUTER JOIN istCurrency ON curr_UniId = insinv_curr_UniId
 LEFT OUTER JOIN istCurrencyRate ON currrate_UniId = (SELECT MAX(currrate_UniId) FROM istCurrencyRate WHERE currrate_SysActive = 1 AND currrate_curr_UniId = insinv_curr_UniId)
 LEFT OUTER JOIN istInsuranceCompany ON insco_TechId = insinv_insco_TechId AND insco_SysActive = 1

@@ -244,10 +244,10 @@ Public Class BookkeepingSendingDradeBex
             End If
 
             If Telepules = "" OrElse Telepules = Nothing Then
-                If Not IsDBNull(Me.actualRow("inv_City")) Then Telepules = Me.actualRow("inv_City")
+                If Not Me.actualRow Is Nothing AndAlso Not IsDBNull(Me.actualRow("inv_City")) Then Telepules = Me.actualRow("inv_City")
             End If
             If Utca = "" OrElse Utca = Nothing Then
-                If Not IsDBNull(Me.actualRow("inv_Address")) Then Utca = Me.actualRow("inv_Address")
+                If Not Me.actualRow Is Nothing AndAlso Not IsDBNull(Me.actualRow("inv_Address")) Then Utca = Me.actualRow("inv_Address")
             End If
 
             If Vevonev <> Nothing Then WorkSheet.Cells.Item(TableRowIndex(Type), 7).value = Vevonev

@@ -27,12 +27,12 @@ Partial Public MustInherit Class BookkeepingSending
     Protected nettoKarton, bruttoKarton, DebitCreditSign, LastPriceVatvalue, LastPriceExVatvalue As Decimal
 
     ' Insurance invoices and insurances (SaveInsuranceInvoiceDS, SaveInsurance)
-    Protected kod, teteldarab, penzugylogo, dev_szorzo As Decimal
-    Protected bizonylatszam, bizonylattipus, feltolto, ugyfelirszam, ugyfelvaros, ugyfelcim As String
-    Protected foglalasszam, elvhelynev, rendelesszam, kiegeszites, emeltszamlaszoveg, penznem, bizonylatsorszamtomb As String
-    Protected elungedelmezett, tetelnev, bank_nev, vevobizonylatszam As String
-    Protected teljesitesidatumtol, bizonylatkeszites, eseddat As Date
-    Protected bsp_netosszeg, bookkeeping_customer_price, nettobiztositas, netosszeg, attetnetosszeg As Decimal
+    Protected kod, teteldarab, penzugylogo As Decimal
+    Protected feltolto, ugyfelirszam, ugyfelvaros, ugyfelcim As String
+    Protected kiegeszites, emeltszamlaszoveg As String
+    Protected elungedelmezett, bank_nev As String
+    Protected eseddat As Date
+    Protected bsp_netosszeg, nettobiztositas, netosszeg, attetnetosszeg As Decimal
     Protected nemetfizetett_netosszeg, ossz_kedvezmeny_egysegarban, netto_alapdij_devizaban, netto_ugy_kezelesi_koltseg As Decimal
     Protected bsp_md, bsp_storno_md As Boolean
 
@@ -439,6 +439,126 @@ Partial Public MustInherit Class BookkeepingSending
         End Get
         Set(ByVal value As String)
             i = CDate(value)
+        End Set
+    End Property
+
+    ' The insurance invoice routine's partner, number, amount, booking, position, dates, ledger numbers, currency, rate,
+    ' item and payment kind are the same columns.
+
+    Protected Property elvhelynev() As String
+        Get
+            Return a
+        End Get
+        Set(ByVal value As String)
+            a = value
+        End Set
+    End Property
+
+    Protected Property bizonylatszam() As String
+        Get
+            Return b
+        End Get
+        Set(ByVal value As String)
+            b = value
+        End Set
+    End Property
+
+    Protected Property bookkeeping_customer_price() As Decimal
+        Get
+            Return c
+        End Get
+        Set(ByVal value As Decimal)
+            c = value
+        End Set
+    End Property
+
+    Protected Property foglalasszam() As String
+        Get
+            Return f
+        End Get
+        Set(ByVal value As String)
+            f = value
+        End Set
+    End Property
+
+    Protected Property rendelesszam() As String
+        Get
+            Return g
+        End Get
+        Set(ByVal value As String)
+            g = value
+        End Set
+    End Property
+
+    Protected Property teljesitesidatumtol() As Date
+        Get
+            Return h
+        End Get
+        Set(ByVal value As Date)
+            h = value
+        End Set
+    End Property
+
+    Protected Property bizonylatkeszites() As Date
+        Get
+            Return i
+        End Get
+        Set(ByVal value As Date)
+            i = value
+        End Set
+    End Property
+
+    Protected Property bizonylatsorszamtomb() As String
+        Get
+            Return k
+        End Get
+        Set(ByVal value As String)
+            k = value
+        End Set
+    End Property
+
+    Protected Property penznem() As String
+        Get
+            Return p
+        End Get
+        Set(ByVal value As String)
+            p = value
+        End Set
+    End Property
+
+    Protected Property dev_szorzo() As Decimal
+        Get
+            Return q
+        End Get
+        Set(ByVal value As Decimal)
+            q = value
+        End Set
+    End Property
+
+    Protected Property tetelnev() As String
+        Get
+            Return r
+        End Get
+        Set(ByVal value As String)
+            r = value
+        End Set
+    End Property
+
+    Protected Property bizonylattipus() As String
+        Get
+            Return s
+        End Get
+        Set(ByVal value As String)
+            s = value
+        End Set
+    End Property
+
+    Protected Property vevobizonylatszam() As String
+        Get
+            Return w
+        End Get
+        Set(ByVal value As String)
+            w = value
         End Set
     End Property
 

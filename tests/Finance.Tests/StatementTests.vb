@@ -338,13 +338,18 @@ Public Class StatementTests
             P.Scalar("UPDATE istSupplier SET supp_PositionNumber = 'P-1', supp_OriginalMakeOutDate = @p1, supp_CurrRateFulFill = 1, supp_VATDate = @p2, supp_confirmed_user_TechId = 1, supp_country_UniId = 1, supp_pretence_UniId = (SELECT pretence_UniId FROM istPretence WHERE pretence_TechId = 601) WHERE supp_UniId = @p0", supplier, original, Today)
         Next
 
-        ' What each format's files hold after the first run: every invoice, supplier invoice and receipt with its values.
-        Dim kontir As String() = {"s35     VB000001/26", "s35     VB000002/26", "s35     SB000001/2026", "s35     SB000002/2026", "s35     BB1", "s35     BB2",
+        ' An insurance invoice of the seeded insurer, booked by its own ledger numbers.
+        P.Scalar("DELETE FROM istInsuranceInvoice; INSERT INTO istBookkeepingConfigInsurance (bookcfgins_insco_TechId, bookcfgins_LedgerNum_K, bookcfgins_LedgerNum_T, bookcfgins_RegisterBook) VALUES (7, '475', '311', 'BH')")
+        P.Scalar("INSERT INTO istInsuranceInvoice (insinv_Name, insinv_Number, insinv_MakeOutDate, insinv_DeadlineDate, insinv_payment_UniId, insinv_Price, insinv_insco_TechId, insinv_curr_UniId) VALUES ('Kiss Anna', 'B0001', @p0, @p0, 1, 5000, 7, 1)", Today)
+        P.Scalar("INSERT INTO istInsuranceInvoiceDetail (insinvdet_insinv_UniId, insinvdet_Name, insinvdet_Price, insinvdet_SumPrice) SELECT MAX(insinv_UniId), 'Útlemondás', 5000, 5000 FROM istInsuranceInvoice")
+
+        ' What each format's files hold after the first run: every invoice, supplier invoice, receipt and insurance invoice with its values.
+        Dim kontir As String() = {"s35     VB000001/26", "s35     VB000002/26", "s35     SB000001/2026", "s35     SB000002/2026", "s35     BB1", "s35     BB2", "s35     B0001",
                                   "s75     Kiss Anna", "s40     VB000002/26", "s50     Szoba", "s55     27.00", "s65     10000", "s70     2700", "s30     467", "afadat  " & Today.ToShortDateString}
         Dim folders As New Dictionary(Of Integer, String) From {{1, "Likvid"}, {6, "Kontir"}, {7, "Likvid"}, {9, "DradeBex"}}
-        Dim likvid As String() = {"VB000001/26,Kiss Anna", "VB000002/26,Kiss Anna", "SB00001/26,Kiss Anna", "SB00002/26,Kiss Anna", "BB1,Kiss Anna", "BB2,Kiss Anna",
+        Dim likvid As String() = {"VB000001/26,Kiss Anna", "VB000002/26,Kiss Anna", "SB00001/26,Kiss Anna", "SB00002/26,Kiss Anna", "BB1,Kiss Anna", "BB2,Kiss Anna", "B0001,Kiss Anna",
                                   "25400,HUF", "VB000002/26,10000,9111,467,2700,27,Szoba", "SB00002/26,5000,1350"}
-        Dim dradebex As String() = {">VB000001/26<", ">VB000002/26<", ">BB1<", ">BB2<", ">25400<", ">Kiss Anna<"}
+        Dim dradebex As String() = {">VB000001/26<", ">VB000002/26<", ">BB1<", ">BB2<", ">B0001<", ">25400<", ">Kiss Anna<"}
         Dim expected As New Dictionary(Of Integer, String()) From {{1, likvid}, {6, kontir}, {7, likvid}, {9, dradebex}}
         For Each bookkeeper As Integer In folders.Keys
             P.Scalar("UPDATE istCenter SET center_bookkeeper_UniId = @p0; DELETE FROM istDeliveredElements", bookkeeper)
@@ -370,6 +375,7 @@ Public Class StatementTests
                 For Each table As String In {"istInvoice", "istSupplier", "istCashReceipt"}
                     Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(DISTINCT de_Element_UniId) FROM istDeliveredElements WHERE de_TableName = @p0", table)))
                 Next
+                Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(DISTINCT de_Element_UniId) FROM istDeliveredElements WHERE de_TableName = 'istInsuranceInvoice'")))
             Next
         Next
     End Sub
