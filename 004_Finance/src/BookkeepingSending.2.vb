@@ -491,6 +491,9 @@ Partial Public MustInherit Class BookkeepingSending
 		Me.am = Nothing
 		Me.an = Nothing
 		Me.EAFAAzon = Nothing
+		' The item values of the Kontir record (BookkeepingSendingTypes) start empty for each document.
+		Me.VATPriceField = 0
+		Me.VegKiSzamlaAFA = Nothing
 
 		Me.iktatokonyv = Nothing
 		Me.insco_TechId = 0

@@ -4,9 +4,9 @@ Partial Public MustInherit Class BookkeepingSending
 
     ' Supplier invoices (SaveSupplierDS)
     Protected nSupp_UniId As Integer
-    Protected lBooking, lPosition, lAfaKonto, sMegjegyzes, nev, sPlantCode As String
-    Protected kiEgysegAr, kiAfaAr, kiNetAr, kiArHUF, NetPrice, VATPrice, VATPriceField As Decimal
-    Protected d1, d2, VegKiSzamlaAFA, FizetesiHatarido, TeljesitesDatuma, SzamlaSzamElmaradasaDatuma As Date
+    Protected nev As String
+    Protected kiEgysegAr, kiAfaAr, kiNetAr, kiArHUF, VATPriceField As Decimal
+    Protected VegKiSzamlaAFA, FizetesiHatarido, TeljesitesDatuma, SzamlaSzamElmaradasaDatuma As Date
     Protected lBizChage, lire, KiSzamlaAFA, sActualPosition, sActualReservation, sComment As String
     Protected fizmod As Integer
     Protected Partnerszamla, EMegjegyzes, ceCalsaroAfaKod, StCell As String
@@ -15,11 +15,10 @@ Partial Public MustInherit Class BookkeepingSending
 
     ' Customer invoices (SaveInvoiceDS)
     Protected inv_UniId, invdet_UniId, inv_res_UniId, inv_paymode_UniId As Integer
-    Protected forrasazonosito, EloadoNev, Reservationszam, InvoicePositionNumber, makeoutdate As String
-    Protected Hataridm_dt, FelszolgaltatasiDatum, TeljesitesiIdoszakTol As Date
-    Protected ItemDescription, SzolgaltatasNev, VAT, AFAKod, ADOVizsgalatElokeszitesehezAdatok, XmlAdoEllenorzesNev As String
-    Protected LedgerNumber2 As String
-    Protected netaosszeg, afaosszeg, ATC, FizetendoOsszeg, FizetendoOsszegEuroAtszamitva As Decimal
+    Protected Reservationszam, InvoicePositionNumber As String
+    Protected Hataridm_dt, FelszolgaltatasiDatum As Date
+    Protected SzolgaltatasNev, VAT, XmlAdoEllenorzesNev As String
+    Protected FizetendoOsszeg, FizetendoOsszegEuroAtszamitva As Decimal
     Protected bKorrekcioSzamla As Boolean
 
     ' Clients and realized services (SaveClient, HandleTaxAndRegFee, SaveInvoiceVat)
@@ -28,12 +27,12 @@ Partial Public MustInherit Class BookkeepingSending
     Protected nettoKarton, bruttoKarton, DebitCreditSign, LastPriceVatvalue, LastPriceExVatvalue As Decimal
 
     ' Insurance invoices and insurances (SaveInsuranceInvoiceDS, SaveInsurance)
-    Protected kod, teteldarab, penzugylogo, dev_szorzo As Decimal
-    Protected bizonylatszam, bizonylattipus, feltolto, ugyfelirszam, ugyfelvaros, ugyfelcim As String
-    Protected foglalasszam, elvhelynev, rendelesszam, kiegeszites, emeltszamlaszoveg, penznem, bizonylatsorszamtomb As String
-    Protected elungedelmezett, tetelnev, bank_nev, vevobizonylatszam As String
-    Protected teljesitesidatumtol, bizonylatkeszites, eseddat As Date
-    Protected bsp_netosszeg, bookkeeping_customer_price, nettobiztositas, netosszeg, attetnetosszeg As Decimal
+    Protected kod, teteldarab, penzugylogo As Decimal
+    Protected feltolto, ugyfelirszam, ugyfelvaros, ugyfelcim As String
+    Protected kiegeszites, emeltszamlaszoveg As String
+    Protected elungedelmezett, bank_nev As String
+    Protected eseddat As Date
+    Protected bsp_netosszeg, nettobiztositas, netosszeg, attetnetosszeg As Decimal
     Protected nemetfizetett_netosszeg, ossz_kedvezmeny_egysegarban, netto_alapdij_devizaban, netto_ugy_kezelesi_koltseg As Decimal
     Protected bsp_md, bsp_storno_md As Boolean
 
@@ -41,16 +40,15 @@ Partial Public MustInherit Class BookkeepingSending
     Protected advdate, invdate As Date
 
     ' The Kontir record (BookkeepingSendingKontir)
-    Protected TeljesitesAfasszamlaFokonyviSzam, AfaKonyv_Denatum, Hivatkozasiszam, Szamlaleiras, KulcsAfaEgyediAzonosito As String
+    Protected KulcsAfaEgyediAzonosito As String
     Protected SzamlaLeiras_General As String
-    Protected SzamlaAfakulcs, SzamlaOsszeg_Netto, TeljesitesAfasszamlaAfaja As Decimal
 
 #End Region
 
 #Region " The same fields under the names of the checks and the document routines "
 
     ' CheckErrors and the Likvid fields (Partnernev, Sorszam...), the supplier routine (sPartnerName, lHID...) and the
-    ' invoice routine (PenznemNeve, LedgerNumber1...) and the Kontir record (Bizonylat_PartnerNev...) name the columns that the cash receipt routine and the
+    ' invoice routine (EloadoNev, forrasazonosito, PenznemNeve, LedgerNumber1...) and the Kontir record (Bizonylat_PartnerNev...) name the columns that the cash receipt routine and the
     ' export files hold as a, b, c, k, w, p, q and s: each name is that column.
 
     Protected Property Partnernev() As String
@@ -71,6 +69,15 @@ Partial Public MustInherit Class BookkeepingSending
         End Set
     End Property
 
+    Protected Property EloadoNev() As String
+        Get
+            Return a
+        End Get
+        Set(ByVal value As String)
+            a = value
+        End Set
+    End Property
+
     Protected Property Sorszam() As String
         Get
             Return b
@@ -81,6 +88,15 @@ Partial Public MustInherit Class BookkeepingSending
     End Property
 
     Protected Property lHID() As String
+        Get
+            Return b
+        End Get
+        Set(ByVal value As String)
+            b = value
+        End Set
+    End Property
+
+    Protected Property forrasazonosito() As String
         Get
             Return b
         End Get
@@ -294,6 +310,364 @@ Partial Public MustInherit Class BookkeepingSending
         Set(ByVal value As String)
             w = value
         End Set
+    End Property
+
+    ' The Likvid and DradeBex writers read the supplier's and the invoice's item and dates as the columns that the cash
+    ' receipt routine fills: net j, VAT m, VAT ledger l, what is invoiced r, VAT code ae, booking f, position g,
+    ' comment v, plant code t, fulfilment date h, make-out date i.
+
+    Protected Property NetPrice() As Decimal
+        Get
+            Return j
+        End Get
+        Set(ByVal value As Decimal)
+            j = value
+        End Set
+    End Property
+
+    Protected Property VATPrice() As Decimal
+        Get
+            Return m
+        End Get
+        Set(ByVal value As Decimal)
+            m = value
+        End Set
+    End Property
+
+    Protected Property lAfaKonto() As String
+        Get
+            Return l
+        End Get
+        Set(ByVal value As String)
+            l = value
+        End Set
+    End Property
+
+    Protected Property ItemDescription() As String
+        Get
+            Return r
+        End Get
+        Set(ByVal value As String)
+            r = value
+        End Set
+    End Property
+
+    Protected Property AFAKod() As String
+        Get
+            Return ae
+        End Get
+        Set(ByVal value As String)
+            ae = value
+        End Set
+    End Property
+
+    Protected Property d1() As Date
+        Get
+            Return h
+        End Get
+        Set(ByVal value As Date)
+            h = value
+        End Set
+    End Property
+
+    Protected Property TeljesitesiIdoszakTol() As Date
+        Get
+            Return h
+        End Get
+        Set(ByVal value As Date)
+            h = value
+        End Set
+    End Property
+
+    Protected Property Teljesites() As DateTime
+        Get
+            Return h
+        End Get
+        Set(ByVal value As DateTime)
+            h = value
+        End Set
+    End Property
+
+    Protected Property d2() As Date
+        Get
+            Return i
+        End Get
+        Set(ByVal value As Date)
+            i = value
+        End Set
+    End Property
+
+    Protected Property lBooking() As String
+        Get
+            Return f
+        End Get
+        Set(ByVal value As String)
+            f = value
+        End Set
+    End Property
+
+    Protected Property lPosition() As String
+        Get
+            Return g
+        End Get
+        Set(ByVal value As String)
+            g = value
+        End Set
+    End Property
+
+    Protected Property sMegjegyzes() As String
+        Get
+            Return v
+        End Get
+        Set(ByVal value As String)
+            v = value
+        End Set
+    End Property
+
+    Protected Property sPlantCode() As String
+        Get
+            Return t
+        End Get
+        Set(ByVal value As String)
+            t = value
+        End Set
+    End Property
+
+    Protected Property makeoutdate() As String
+        Get
+            Return i.ToShortDateString
+        End Get
+        Set(ByVal value As String)
+            i = CDate(value)
+        End Set
+    End Property
+
+    ' The insurance invoice routine's partner, number, amount, booking, position, dates, ledger numbers, currency, rate,
+    ' item and payment kind are the same columns.
+
+    Protected Property elvhelynev() As String
+        Get
+            Return a
+        End Get
+        Set(ByVal value As String)
+            a = value
+        End Set
+    End Property
+
+    Protected Property bizonylatszam() As String
+        Get
+            Return b
+        End Get
+        Set(ByVal value As String)
+            b = value
+        End Set
+    End Property
+
+    Protected Property bookkeeping_customer_price() As Decimal
+        Get
+            Return c
+        End Get
+        Set(ByVal value As Decimal)
+            c = value
+        End Set
+    End Property
+
+    Protected Property foglalasszam() As String
+        Get
+            Return f
+        End Get
+        Set(ByVal value As String)
+            f = value
+        End Set
+    End Property
+
+    Protected Property rendelesszam() As String
+        Get
+            Return g
+        End Get
+        Set(ByVal value As String)
+            g = value
+        End Set
+    End Property
+
+    Protected Property teljesitesidatumtol() As Date
+        Get
+            Return h
+        End Get
+        Set(ByVal value As Date)
+            h = value
+        End Set
+    End Property
+
+    Protected Property bizonylatkeszites() As Date
+        Get
+            Return i
+        End Get
+        Set(ByVal value As Date)
+            i = value
+        End Set
+    End Property
+
+    Protected Property bizonylatsorszamtomb() As String
+        Get
+            Return k
+        End Get
+        Set(ByVal value As String)
+            k = value
+        End Set
+    End Property
+
+    Protected Property penznem() As String
+        Get
+            Return p
+        End Get
+        Set(ByVal value As String)
+            p = value
+        End Set
+    End Property
+
+    Protected Property dev_szorzo() As Decimal
+        Get
+            Return q
+        End Get
+        Set(ByVal value As Decimal)
+            q = value
+        End Set
+    End Property
+
+    Protected Property tetelnev() As String
+        Get
+            Return r
+        End Get
+        Set(ByVal value As String)
+            r = value
+        End Set
+    End Property
+
+    Protected Property bizonylattipus() As String
+        Get
+            Return s
+        End Get
+        Set(ByVal value As String)
+            s = value
+        End Set
+    End Property
+
+    Protected Property vevobizonylatszam() As String
+        Get
+            Return w
+        End Get
+        Set(ByVal value As String)
+            w = value
+        End Set
+    End Property
+
+    ' The Kontir record's net, VAT, VAT rate, VAT ledger and description are the item's values that the
+    ' supplier routine (NetPrice, VATPrice, VATPriceField, lAfaKonto) and the invoice routine (netaosszeg,
+    ' afaosszeg, ATC, LedgerNumber2, ItemDescription) set; its reference is the one the other formats write,
+    ' its VAT date the supplier's VAT date or the invoice's (inv_VATDate).
+
+    Protected Property netaosszeg() As Decimal
+        Get
+            Return NetPrice
+        End Get
+        Set(ByVal value As Decimal)
+            NetPrice = value
+        End Set
+    End Property
+
+    Protected Property SzamlaOsszeg_Netto() As Decimal
+        Get
+            Return NetPrice
+        End Get
+        Set(ByVal value As Decimal)
+            NetPrice = value
+        End Set
+    End Property
+
+    Protected Property afaosszeg() As Decimal
+        Get
+            Return VATPrice
+        End Get
+        Set(ByVal value As Decimal)
+            VATPrice = value
+        End Set
+    End Property
+
+    Protected Property TeljesitesAfasszamlaAfaja() As Decimal
+        Get
+            Return VATPrice
+        End Get
+        Set(ByVal value As Decimal)
+            VATPrice = value
+        End Set
+    End Property
+
+    Protected Property ATC() As Decimal
+        Get
+            Return VATPriceField
+        End Get
+        Set(ByVal value As Decimal)
+            VATPriceField = value
+        End Set
+    End Property
+
+    Protected Property SzamlaAfakulcs() As Decimal
+        Get
+            Return VATPriceField
+        End Get
+        Set(ByVal value As Decimal)
+            VATPriceField = value
+        End Set
+    End Property
+
+    Protected Property LedgerNumber2() As String
+        Get
+            Return lAfaKonto
+        End Get
+        Set(ByVal value As String)
+            lAfaKonto = value
+        End Set
+    End Property
+
+    Protected Property TeljesitesAfasszamlaFokonyviSzam() As String
+        Get
+            Return lAfaKonto
+        End Get
+        Set(ByVal value As String)
+            lAfaKonto = value
+        End Set
+    End Property
+
+    Protected Property Szamlaleiras() As String
+        Get
+            Return ItemDescription
+        End Get
+        Set(ByVal value As String)
+            ItemDescription = value
+        End Set
+    End Property
+
+    Protected ReadOnly Property Hivatkozasiszam() As String
+        Get
+            Return GetHivatkozasiszam(type)
+        End Get
+    End Property
+
+    Protected Property ADOVizsgalatElokeszitesehezAdatok() As String
+        Get
+            Return AfaKonyv_Denatum
+        End Get
+        Set(ByVal value As String)
+            VegKiSzamlaAFA = CDate(value)
+        End Set
+    End Property
+
+    Protected ReadOnly Property AfaKonyv_Denatum() As String
+        Get
+            If VegKiSzamlaAFA = Nothing Then Return Nothing
+            Return VegKiSzamlaAFA.ToShortDateString
+        End Get
     End Property
 
 #End Region

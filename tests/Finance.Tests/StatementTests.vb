@@ -200,29 +200,48 @@ Public Class StatementTests
     <Fact>
     Public Sub CashRegisterIsMade()
         Dim f As daldelorCashRegister = Open(Of daldelorCashRegister)("CashRegister_Command")
+        ' An empty register is refused with the name's mark alone, no error report.
+        Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
         Press(f, NavigatorButtons.AddNewBTN)
-        C(f, "cashreg_Name").Text = "Valutapénztár"
-        C(f, "cashreg_paymode_UniId").SelectedValue = 1
-        C(f, "cashreg_curr_UniId").SelectedValue = 1
-        C(f, "cashreg_Prefix").Text = "V"
         Press(f, NavigatorButtons.SaveBTN)
-        Assert.Equal(FormStates.Browse, f.FormState)
-        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istCashRegister WHERE cashreg_SysActive = 1 AND cashreg_Name = 'Valutapénztár' AND cashreg_Prefix = 'V'")))
-        Assert.Empty(BRADENO.Tests.TheProgram.Errors)
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
+        Assert.NotEqual("", f.ErrorProvider.GetError(C(f, "cashreg_Name")))
+        Press(f, NavigatorButtons.CancelSaveBTN)
+        For Each curr As Integer In {2, 3}
+            Press(f, NavigatorButtons.AddNewBTN)
+            C(f, "cashreg_Name").Text = "Valutapénztár " & curr
+            C(f, "cashreg_paymode_UniId").SelectedValue = 1
+            C(f, "cashreg_curr_UniId").SelectedValue = curr
+            C(f, "cashreg_Prefix").Text = "V"
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.Browse, f.FormState)
+        Next
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istCashRegister WHERE cashreg_SysActive = 1 AND cashreg_Name LIKE 'Valutapénztár %' AND cashreg_Prefix = 'V' AND cashreg_curr_UniId IN (2, 3)")))
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
     End Sub
 
     <Fact>
-    Public Sub CurrencyRateIsSavedOnItsOwnRow()
-        P.Scalar("INSERT INTO istCurrency (curr_SysActive, curr_Name) VALUES (1, 'EUR')")
-        Dim eur As Integer = CInt(P.Scalar("SELECT curr_UniId FROM istCurrency WHERE curr_Name = 'EUR'"))
+    Public Sub CurrencyRateIsSavedOnItsOwnRowOncePerDay()
+        P.Scalar("DELETE FROM istCurrencyRate WHERE currrate_curr_UniId = 2")
+        Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
         Dim f As daldelorCurrencyRate = Open(Of daldelorCurrencyRate)("CurrencyRate_Command")
+        ' With no currency only the currency's mark shows; a second EUR rate on the same day is refused.
         Press(f, NavigatorButtons.AddNewBTN)
-        C(f, "currrate_curr_UniId").SelectedValue = eur
-        C(f, "currrate_Rate").Value = 395.5D
-        C(f, "currrate_Amount").Value = 1D
         Press(f, NavigatorButtons.SaveBTN)
-        Assert.Equal(395.5D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = @p0", eur)))
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
+        Assert.NotEqual("", f.ErrorProvider.GetError(C(f, "currrate_curr_UniId")))
+        For Each rate As Decimal In {395.5D, 396D}
+            C(f, "currrate_curr_UniId").SelectedValue = 2
+            C(f, "currrate_Rate").Value = rate
+            C(f, "currrate_Amount").Value = 1D
+            Press(f, NavigatorButtons.SaveBTN)
+            If f.FormState = FormStates.Browse Then Press(f, NavigatorButtons.AddNewBTN)
+        Next
+        Assert.Equal(395.5D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = 2")))
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istCurrencyRate WHERE currrate_curr_UniId = 2")))
+        Assert.Equal(1, Shown.Count)
         Assert.Equal(1D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = 1")))
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
     End Sub
 
     <Fact>
@@ -256,13 +275,50 @@ Public Class StatementTests
     End Sub
 
     <Fact>
-    Public Sub BookkeepingExportWritesItsFileAndLeavesTheDeliveredOut()
+    Public Sub SupplierInvoiceIsSavedWithTheCountryAndPretenceOfItsLedgerNumber()
+        P.Scalar("INSERT INTO istPretence (pretence_TechId, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior) VALUES (602, 2, 'Szállásköltség', '8111')")
+        Dim pretence As Integer = CInt(P.Scalar("SELECT pretence_UniId FROM istPretence WHERE pretence_TechId = 602"))
+        Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
+        Dim f As daldelorSupplier = Open(Of daldelorSupplier)("InvoiceSupplierInterior_Command")
+        ' An empty save shows the screen's marks, no error report.
+        Press(f, NavigatorButtons.AddNewBTN)
+        C(f, "n_supp_Price").Focus()
+        Application.DoEvents()
+        C(f, "c_supp_Name").Focus()
+        Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
+        Assert.Empty(Shown)
+        Assert.NotEqual("", f.ErrorProvider.GetError(C(f, "c_supp_Name")))
+        C(f, "c_supp_Name").Text = "Hotel Kft."
+        C(f, "n_supp_Price").Text = "6350"
+        C(f, "supp_country_UniId").SelectedValue = 1
+        C(f, "supp_pretence_UniId").SelectedValue = pretence
+        Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, f.FormState)
+        ' The bookkeeping export books it under the interior ledger number of its pretence, as the country is Hungary.
+        IO.Directory.CreateDirectory("Kontir")
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BookkeepingSending.ini"), "BookkeepingSending.ini", True)
+        P.Scalar("DELETE FROM istInvoice; DELETE FROM istCashReceipt; DELETE FROM istDeliveredElements; UPDATE istCenter SET center_bookkeeper_UniId = 6; UPDATE istBookKeepingConfig SET bookcfg_Supplier = 1, bookcfg_CloseAfter = 1, bookcfg_Supplier_T = '454', bookcfg_SupplierRegisterBook = 'SB'")
+        P.CloseChildren()
+        P.Click("BookkeepingSending_Command")
+        Dim b As daldelorBookkeepingSending = P.Child(Of daldelorBookkeepingSending)()
+        C(b, "C1DEFrom").Value = Today.AddDays(-1)
+        C(b, "C1DETo").Value = Today
+        CType(C(b, "btnStart"), Button).PerformClick()
+        Application.DoEvents()
+        Assert.Contains("^field s25     8111", IO.File.ReadAllText("Kontir/kontir.txt"))
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements WHERE de_TableName = 'istSupplier'")))
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
+    End Sub
+
+    <Fact>
+    Public Sub BookkeepingExportDeliversEachDocumentOnceWithItsValues()
         For Each folder As String In {"Likvid", "Kontir", "DradeBex"}
             IO.Directory.CreateDirectory(folder)
         Next
         IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BookkeepingSending.ini"), "BookkeepingSending.ini", True)
         P.Scalar("DELETE FROM istCashReceipt; DELETE FROM istInvoice; DELETE FROM istInvoiceDetail; DELETE FROM istSupplier; DELETE FROM istDeliveredElements")
-        P.Scalar("UPDATE istBookKeepingConfig SET bookcfg_Customer = 1, bookcfg_Supplier = 1, bookcfg_CloseAfter = 1, bookcfg_Customer_T = '311', bookcfg_ExternalCustomer_T = '312', bookcfg_Supplier_T = '454', bookcfg_ExternalSupplier_T = '455', bookcfg_CustomerRegisterBook = 'VB', bookcfg_SupplierRegisterBook = 'SB'; UPDATE istCashRegister SET cashreg_BookKeeping = 1, cashreg_Number_T = '3811', cashreg_Number_K = '3811'")
+        P.Scalar("UPDATE istBookKeepingConfig SET bookcfg_Customer = 1, bookcfg_Supplier = 1, bookcfg_CloseAfter = 1, bookcfg_Customer_T = '311', bookcfg_ExternalCustomer_T = '312', bookcfg_Supplier_T = '454', bookcfg_ExternalSupplier_T = '455', bookcfg_Advance_T = '313', bookcfg_Advance_K = '453', bookcfg_ExternalAdvance_T = '314', bookcfg_ExternalAdvance_K = '456', bookcfg_CustomerRegisterBook = 'VB', bookcfg_SupplierRegisterBook = 'SB'; UPDATE istCashRegister SET cashreg_BookKeeping = 1, cashreg_Number_T = '3811', cashreg_Number_K = '3811'")
         P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Code, client_KeepBookingClientCode, client_ClientBookingCode, client_SupplierBookingCode, client_Client, client_Supplier) VALUES (801, 1, 'Kiss Anna', 'K001', 'K001', 'K001', 'K001', 1, 1)")
         P.Scalar("INSERT INTO istPretence (pretence_TechId, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior, pretence_LedgerNumEU, pretence_LedgerNumNonEU, pretence_LedgerNumVAT) VALUES (601, 1, 'Szállás', '9111', '9112', '9113', '467')")
         P.Scalar("INSERT INTO istRealizeService (realserv_TechId, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Interior) VALUES (701, 601, 1, 'Szállásdíj', 1)")
@@ -270,14 +326,31 @@ Public Class StatementTests
         Dim inv As Integer
         For Each price As Integer In {12700, 25400}
             inv = CInt(P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=1, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_client_UniId=@p2, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_FulFilmentDate=@p0, @inv_DeadlineDate=@p0, @inv_Price=@p1", Today, price, client))
-            P.Scalar("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice) SELECT @p0, realserv_UniId, 1, 'Szállásdíj', 1, @p1 / 1.27, @p1 FROM istRealizeService WHERE realserv_TechId = 701", inv, price)
+            For Each item As String In {"Szoba", "Reggeli"}
+                P.Scalar("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice) SELECT @p0, realserv_UniId, 1, @p2, 1, @p1 / 2.54, @p1 / 2 FROM istRealizeService WHERE realserv_TechId = 701", inv, price, item)
+            Next
+            Receipt(1, Today, price, invoice:=inv)
         Next
-        P.Scalar("UPDATE istInvoice SET inv_inv_UniId_Storno = 0, inv_inv_UniId_Correction = 0, inv_inv_UniId_Advance = 0, inv_res_TechId = 0")
-        Dim supplier As Integer = CInt(P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_paymode_UniId=2, @supp_client_UniId=@p1, @supp_Name='Kiss Anna', @supp_OriginalNumber='H-1', @supp_MakeOutDate=@p0, @supp_FulFilmentDate=@p0, @supp_DeadlineDate=@p0, @supp_Price=6350, @supp_NetPrice=5000, @supp_VATPrice=1350, @supp_VAT_UniId=1", Today, client))
-        P.Scalar("UPDATE istSupplier SET supp_PositionNumber = 'P-1', supp_OriginalMakeOutDate = @p0, supp_CurrRateFulFill = 1, supp_pretence_UniId = (SELECT pretence_UniId FROM istPretence WHERE pretence_TechId = 601)", Today)
-        Receipt(1, Today, 25400, invoice:=inv)
+        P.Scalar("UPDATE istInvoice SET inv_inv_UniId_Storno = 0, inv_inv_UniId_Correction = 0, inv_inv_UniId_Advance = 0, inv_res_TechId = 0, inv_VATDate = @p0", Today)
+        For Each original As Object In {Today, DBNull.Value}
+            Dim supplier As Integer = CInt(P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_paymode_UniId=2, @supp_client_UniId=@p1, @supp_Name='Kiss Anna', @supp_OriginalNumber='H-1', @supp_MakeOutDate=@p0, @supp_FulFilmentDate=@p0, @supp_DeadlineDate=@p0, @supp_Price=6350, @supp_NetPrice=5000, @supp_VATPrice=1350, @supp_VAT_UniId=1", Today, client))
+            P.Scalar("INSERT INTO istSupplierDetail (suppdet_supp_UniId, suppdet_VAT_UniId, suppdet_NetPrice, suppdet_VATPrice) VALUES (@p0, 1, 5000, 1350)", supplier)
+            P.Scalar("UPDATE istSupplier SET supp_PositionNumber = 'P-1', supp_OriginalMakeOutDate = @p1, supp_CurrRateFulFill = 1, supp_VATDate = @p2, supp_confirmed_user_TechId = 1, supp_country_UniId = 1, supp_pretence_UniId = (SELECT pretence_UniId FROM istPretence WHERE pretence_TechId = 601) WHERE supp_UniId = @p0", supplier, original, Today)
+        Next
 
+        ' An insurance invoice of the seeded insurer, booked by its own ledger numbers.
+        P.Scalar("DELETE FROM istInsuranceInvoice; INSERT INTO istBookkeepingConfigInsurance (bookcfgins_insco_TechId, bookcfgins_LedgerNum_K, bookcfgins_LedgerNum_T, bookcfgins_RegisterBook) VALUES (7, '475', '311', 'BH')")
+        P.Scalar("INSERT INTO istInsuranceInvoice (insinv_Name, insinv_Number, insinv_MakeOutDate, insinv_DeadlineDate, insinv_payment_UniId, insinv_Price, insinv_insco_TechId, insinv_curr_UniId) VALUES ('Kiss Anna', 'B0001', @p0, @p0, 1, 5000, 7, 1)", Today)
+        P.Scalar("INSERT INTO istInsuranceInvoiceDetail (insinvdet_insinv_UniId, insinvdet_Name, insinvdet_Price, insinvdet_SumPrice) SELECT MAX(insinv_UniId), 'Útlemondás', 5000, 5000 FROM istInsuranceInvoice")
+
+        ' What each format's files hold after the first run: every invoice, supplier invoice, receipt and insurance invoice with its values.
+        Dim kontir As String() = {"s35     VB000001/26", "s35     VB000002/26", "s35     SB000001/2026", "s35     SB000002/2026", "s35     BB1", "s35     BB2", "s35     B0001",
+                                  "s75     Kiss Anna", "s40     VB000002/26", "s50     Szoba", "s55     27.00", "s65     10000", "s70     2700", "s30     467", "afadat  " & Today.ToShortDateString}
         Dim folders As New Dictionary(Of Integer, String) From {{1, "Likvid"}, {6, "Kontir"}, {7, "Likvid"}, {9, "DradeBex"}}
+        Dim likvid As String() = {"VB000001/26,Kiss Anna", "VB000002/26,Kiss Anna", "SB00001/26,Kiss Anna", "SB00002/26,Kiss Anna", "BB1,Kiss Anna", "BB2,Kiss Anna", "B0001,Kiss Anna",
+                                  "25400,HUF", "VB000002/26,10000,9111,467,2700,27,Szoba", "SB00002/26,5000,1350"}
+        Dim dradebex As String() = {">VB000001/26<", ">VB000002/26<", ">BB1<", ">BB2<", ">B0001<", ">25400<", ">Kiss Anna<"}
+        Dim expected As New Dictionary(Of Integer, String()) From {{1, likvid}, {6, kontir}, {7, likvid}, {9, dradebex}}
         For Each bookkeeper As Integer In folders.Keys
             P.Scalar("UPDATE istCenter SET center_bookkeeper_UniId = @p0; DELETE FROM istDeliveredElements", bookkeeper)
             For Each run As Integer In {1, 2}
@@ -291,11 +364,19 @@ Public Class StatementTests
                 C(f, "C1DETo").Value = Today
                 CType(C(f, "btnStart"), Button).PerformClick()
                 Application.DoEvents()
-                Assert.NotEmpty(Array.FindAll(IO.Directory.GetFiles(folders(bookkeeper)), Function(n) Not n.EndsWith("hibalista.txt")))
+                Dim written As String = ""
+                For Each n As String In Array.FindAll(IO.Directory.GetFiles(folders(bookkeeper)), Function(x) Not x.EndsWith("hibalista.txt"))
+                    written &= IO.File.ReadAllText(n, Text.Encoding.GetEncoding(1250))
+                Next
+                For Each value As String In expected(bookkeeper)
+                    If run = 1 Then Assert.Contains(value, written) Else Assert.DoesNotContain(value, written)
+                Next
+                ' Each invoice, supplier invoice and receipt is delivered once; the second run delivers nothing new.
+                For Each table As String In {"istInvoice", "istSupplier", "istCashReceipt"}
+                    Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(DISTINCT de_Element_UniId) FROM istDeliveredElements WHERE de_TableName = @p0", table)))
+                Next
+                Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(DISTINCT de_Element_UniId) FROM istDeliveredElements WHERE de_TableName = 'istInsuranceInvoice'")))
             Next
-            ' The two invoices and the receipt paying one are delivered once: the second run leaves them out.
-            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements WHERE de_TableName = 'istInvoice'")))
-            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements WHERE de_TableName = 'istCashReceipt'")))
         Next
     End Sub
 
