@@ -8,6 +8,9 @@ Partial Class daldelorInsurancePolicy
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
+        ' Under Mono a screen gets no binding context of its own before it is shown in the main window;
+        ' the lists and fields bound above connect only when it gets one, so it gets its own here.
+        Me.BindingContext = New BindingContext
 
         If userdata.StartsWith("manual") Then manual = True
         insco_TechId = Integer.Parse(userdata.Substring(userdata.IndexOf(":"c) + 1))

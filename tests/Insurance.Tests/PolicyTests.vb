@@ -28,7 +28,7 @@ Public Class PolicyTests
 
     ''' <summary>
     ''' Closes the screens a test opened beside the policy screen, which stays open for the next test as a
-    ''' user keeps it open (a second policy screen in one session gets no products under Mono).
+    ''' user keeps it open.
     ''' </summary>
     Private Sub CloseScreens()
         For Each f As Form In P.Main.MdiChildren
@@ -308,6 +308,22 @@ Public Class PolicyTests
         Assert.True(receipt > 0)
         Assert.Equal(10000D, CDec(P.Scalar("SELECT cashrec_PriceSum FROM istCashReceipt WHERE cashrec_UniId = @p0", receipt)))
         Assert.Equal("Molnár Júlia", CStr(P.Scalar("SELECT cashrec_Name FROM istCashReceipt WHERE cashrec_UniId = @p0", receipt)))
+    End Sub
+
+    <Fact>
+    Public Sub EachPolicyScreenOfTheSessionListsTheProductsAndSavesAPolicy()
+        Dim i As Integer = 0
+        For Each menu As C1.Win.C1Command.C1CommandMenu In New C1.Win.C1Command.C1CommandMenu() {P.Main.InsurancePolicy_Menu, P.Main.InsurancePolicyManual_Menu, P.Main.InsurancePolicy_Menu}
+            i += 1
+            Dim old As daldelorInsurancePolicy = Child(Of daldelorInsurancePolicy)()
+            If Not IsNothing(old) Then old.NoConfirmOnClose = True : old.Close() : old.Dispose()
+            ClickMenu(menu)
+            Dim f As daldelorInsurancePolicy = NewPolicy("Képernyő " & i)
+            Assert.Equal(2, C(Of ComboBox)(f, "ins_insprod_UniId").Items.Count)
+            Dim id As Integer = CInt(P.Scalar("SELECT MAX(ins_UniId) FROM istInsurancePolicy WHERE ins_ClientName = @p0", "Képernyő " & i))
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", id)))
+            Assert.Equal(i = 2, CBool(P.Scalar("SELECT ins_Manual FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
+        Next
     End Sub
 
 End Class
