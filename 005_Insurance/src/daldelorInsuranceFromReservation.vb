@@ -177,7 +177,9 @@ Public Class daldelorInsuranceFromReservation
                 '--- Új Insurance Policy dialogok létrehozása
                 Dim cm As CurrencyManager
                 Dim Row As InsurancePolicyListDS.istInsurancePoliciesRow
-                For Each PassengerRow As DataRow In InsuranceFromReservationDS2.istReservationPassenger
+                ' Each policy closing reloads this screen's passengers, so the loop walks a copy of them
+                ' as they were chosen.
+                For Each PassengerRow As DataRow In InsuranceFromReservationDS2.istReservationPassenger.Copy.Rows
                     If IsDBNull(PassengerRow("selected")) OrElse PassengerRow("selected") Then
                         frm = New daldelorInsurancePolicy("auto:" & SelectedInsuranceCompany("insco_TechId").ToString, CaltaVik.Enums.FormTypes.dlgEdit)
                         MdiParent.formbirth(frm, Me)

@@ -162,6 +162,9 @@ Partial Public Class daldelorInsurancePolicy
         End If
         ' AdditionCM is bound here, so its PositionChanged handler runs only after Load.
         AdditionCM = BindingContext(AdditionView)
+        ' Under Mono a grid on a tab page not shown yet has no window, and an insured person added to
+        ' its list (a policy made from a reservation) can't become its current cell without one.
+        Dim DetailGridWindow As IntPtr = DetailGrid.Handle
         initDetailButtons()
 
         ClearErrors()

@@ -326,6 +326,53 @@ Public Class PolicyTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' A saved reservation for ten days from next week, with two passengers with birth dates, opened on
+    ''' the reservation screen as the main window opens one. Its client country and cancellation
+    ''' insurance flag are given here: the reservation screen's own setting of them is another issue.
+    ''' </summary>
+    Private Function Reservation(ByVal tech As Integer, ByVal stornoInsurance As Boolean) As Global.Reservation.daldelorReservation
+        P.Scalar("INSERT INTO istReservation (res_TechId, res_client_TechId_TourOperator, res_client_TechId_Sales, res_curr_UniId, res_resstat_UniId, res_restype_UniId, res_Number, res_SubNumber, res_PositionNumber, res_DateFrom, res_DateTo, res_BookingDate, res_Price, res_ClientName, res_ClientPostCode, res_ClientCity, res_ClientAddress, res_ClientCountry_UniId, res_StornoInsurance) " &
+                 "VALUES (@p0, 0, 0, 1, 1, 1, @p1, '1', @p2, @p3, @p4, @p5, 100000, 'Szabó Éva', '1111', 'Budapest', 'Fő utca 1.', 1, @p6)", tech, "F" & tech, "P" & tech, Date.Today.AddDays(7), Date.Today.AddDays(16), Date.Today, stornoInsurance)
+        For Each name As String In New String() {"Szabó Éva", "Szabó Ádám"}
+            Dim pass As Integer = CInt(P.Scalar("SELECT ISNULL(MAX(pass_TechId), 0) + 1 FROM istPassenger"))
+            P.Scalar("INSERT INTO istPassenger (pass_TechId, pass_Name, pass_DateOfBirth) VALUES (@p0, @p1, @p2)", pass, name, New Date(1980, 5, 6))
+            P.Scalar("INSERT INTO istReservationPassenger (respass_pass_TechId, respass_res_TechId, respass_Name, respass_DateOfBirth) VALUES (@p0, @p1, @p2, @p3)", pass, tech, name, New Date(1980, 5, 6))
+        Next
+        P.Main.OpenReservationFromPassenger(Nothing, CInt(P.Scalar("SELECT res_UniId FROM istReservation WHERE res_TechId = @p0", tech)))
+        Return Child(Of Global.Reservation.daldelorReservation)()
+    End Function
+
+    <Fact>
+    Public Sub PoliciesFromAReservationOnePerPassengerThenOneForBoth()
+        Click(Reservation(9301, False), "InsuranceBTN")
+        Dim f As daldelorInsuranceFromReservation = Child(Of daldelorInsuranceFromReservation)()
+        Enter(C(Of ComboBox)(f, "CompanyBox"), 7)
+        Enter(C(Of ComboBox)(f, "ProductBox"), 1)
+        C(Of RadioButton)(f, "SeparatePolicy").Checked = True
+        Click(f, "SelectAllButton")
+        Click(f, "NextButton")
+        Assert.Empty(TheProgram.Errors)
+        Dim list As daldelorInsurancePolicyList = Child(Of daldelorInsurancePolicyList)()
+        Assert.Equal(2, list.ParentView.Count)
+        Dim last As Integer = CInt(P.Scalar("SELECT inscardrange_NumberNext FROM istInsuranceCardRange WHERE inscardrange_insco_TechId = 7")) - 1
+        Assert.Equal((last - 1).ToString("00000000"), CStr(list.ParentView(0)("ins_Number")))
+        Assert.Equal(last.ToString("00000000"), CStr(list.ParentView(1)("ins_Number")))
+        For Each r As DataRowView In list.ParentView
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", r("ins_UniId"))))
+        Next
+
+        Click(Reservation(9302, False), "InsuranceBTN")
+        f = Child(Of daldelorInsuranceFromReservation)()
+        Enter(C(Of ComboBox)(f, "CompanyBox"), 7)
+        Enter(C(Of ComboBox)(f, "ProductBox"), 1)
+        Click(f, "SelectAllButton")
+        Click(f, "NextButton")
+        Dim id As Integer = CInt(P.Scalar("SELECT MAX(ins_UniId) FROM istInsurancePolicy"))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", id)))
+        Assert.Equal("P9302", CStr(P.Scalar("SELECT ins_PositionNumber FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
+    End Sub
+
 End Class
 
 End Namespace
