@@ -1351,7 +1351,8 @@ NEXT_CONTROL:
         For Each c As Object In New ArrayList(CType(obj.Controls, ICollection))
             If ((Not OnlyVisible) Or c.visible) And ((Not OnlyEnabled) Or (c.enabled)) Then
                 retval += GetObjectErrorCounter(c, errorprov, blink, OnlyVisible, OnlyEnabled)
-                If errorprov.GetError(c).Length > 0 Then
+                ' Mono: a tab page carries no error (its icon window can't join the TabControl).
+                If Not TypeOf c Is TabPage AndAlso errorprov.GetError(c).Length > 0 Then
                     If blink Then
                         Dim tmp As String = errorprov.GetError(c)
                         errorprov.SetError(c, "")

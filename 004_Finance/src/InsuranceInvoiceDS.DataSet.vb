@@ -1191,7 +1191,7 @@ Partial Public Class InsuranceInvoiceDS
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddistInsuranceInvoiceDetailRow(ByVal insinvdet_TechId As Integer, ByVal insinvdet_SysActive As Boolean, ByVal insinvdet_insinv_UniId As Integer, ByVal insinvdet_InsNumber As String, ByVal insinvdet_Price As Decimal, ByVal insinvdet_Amount As Integer, ByVal insinvdet_Name As String, ByVal insinvdet_SumPrice As Decimal, ByVal insinvdet_Constant As Boolean, ByVal insinvdet_ins_UniId As Integer) As istInsuranceInvoiceDetailRow
+        Public Overloads Function AddistInsuranceInvoiceDetailRow(ByVal insinvdet_TechId As Integer, ByVal insinvdet_SysActive As Boolean, ByVal insinvdet_insinv_UniId As Integer, ByVal insinvdet_InsNumber As String, ByVal insinvdet_Price As Decimal, ByVal insinvdet_Amount As Integer, ByVal insinvdet_Name As String, ByVal insinvdet_SumPrice As Decimal, ByVal insinvdet_Constant As String, ByVal insinvdet_ins_UniId As Integer) As istInsuranceInvoiceDetailRow
             Dim rowistInsuranceInvoiceDetailRow As istInsuranceInvoiceDetailRow = CType(Me.NewRow,istInsuranceInvoiceDetailRow)
             Dim columnValuesArray() As Object = New Object() {Nothing, insinvdet_TechId, insinvdet_SysActive, insinvdet_insinv_UniId, insinvdet_InsNumber, insinvdet_Price, insinvdet_Amount, insinvdet_Name, insinvdet_SumPrice, insinvdet_Constant, insinvdet_ins_UniId}
             rowistInsuranceInvoiceDetailRow.ItemArray = columnValuesArray
@@ -1250,7 +1250,7 @@ Partial Public Class InsuranceInvoiceDS
             MyBase.Columns.Add(Me.columninsinvdet_Name)
             Me.columninsinvdet_SumPrice = New Global.System.Data.DataColumn("insinvdet_SumPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columninsinvdet_SumPrice)
-            Me.columninsinvdet_Constant = New Global.System.Data.DataColumn("insinvdet_Constant", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.columninsinvdet_Constant = New Global.System.Data.DataColumn("insinvdet_Constant", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columninsinvdet_Constant)
             Me.columninsinvdet_ins_UniId = New Global.System.Data.DataColumn("insinvdet_ins_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columninsinvdet_ins_UniId)
@@ -1402,15 +1402,15 @@ Partial Public Class InsuranceInvoiceDS
             End Set
         End Property
 
-        Public Property insinvdet_Constant() As Boolean
+        Public Property insinvdet_Constant() As String
             Get
                 Try
-                    Return CType(Me(Me.tableistInsuranceInvoiceDetail.insinvdet_ConstantColumn),Boolean)
+                    Return CType(Me(Me.tableistInsuranceInvoiceDetail.insinvdet_ConstantColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
-            Set(ByVal value As Boolean)
+            Set(ByVal value As String)
                 Me(Me.tableistInsuranceInvoiceDetail.insinvdet_ConstantColumn) = value
             End Set
         End Property

@@ -373,6 +373,36 @@ Public Class PolicyTests
         Assert.Equal("P9302", CStr(P.Scalar("SELECT ins_PositionNumber FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
     End Sub
 
+    <Fact>
+    Public Sub CancellingAReservationWithCancellationInsuranceGivesItsInvoice()
+        Dim f As Global.Reservation.daldelorReservation = Reservation(9303, True)
+        P.Scalar("INSERT INTO istReservationDetail (resdet_res_TechId, resdet_Name, resdet_PriceGross, resdet_Person, resdet_Amount) VALUES (9303, @p0, 4500, 2, 1)", CaltaVik.Globals.GetMessage(464))
+        Answer()
+        TheProgram.WhenShown("daldelorReservationStornoFinance", Sub(d) d.Close())
+        Click(f, "StornoBTN")
+        Dim invoice As Finance.daldelorInsuranceInvoice = Child(Of Finance.daldelorInsuranceInvoice)()
+        invoice.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
+        Application.DoEvents()
+        Assert.Empty(TheProgram.Errors)
+        Dim inv As Integer = CInt(P.Scalar("SELECT insinv_UniId FROM istInsuranceInvoice WHERE insinv_res_TechId = 9303"))
+        Assert.Equal(4500D, CDec(P.Scalar("SELECT insinv_Price FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv)))
+        Assert.Equal(4500D, CDec(P.Scalar("SELECT insinvdet_SumPrice FROM istInsuranceInvoiceDetail WHERE insinvdet_insinv_UniId = @p0", inv)))
+
+        ClickMenu(P.Main.InsuranceInvoice_Menu)
+        Dim list As Finance.daldelorInsuranceInvoice = Child(Of Finance.daldelorInsuranceInvoice)()
+        Assert.NotSame(invoice, list)
+        ' The menu opens it on a new invoice: that is given up, and the list is walked to the generated one.
+        TheProgram.Press(list, NavigatorButtons.CancelSaveBTN)
+        For i As Integer = 0 To list.ParentTableCM.Count - 1
+            If CInt(CType(list.ParentTableCM.List(i), DataRowView)("insinv_UniId")) = inv Then list.ParentTableCM.Position = i
+        Next
+        Assert.Equal(4500D, CDec(list.ParentTableCM.Current("insinv_Price")))
+        list.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
+        Application.DoEvents()
+        Assert.NotNull(Child(Of CaltaVik.daldelorPrintView)())
+        Assert.Empty(TheProgram.Errors)
+    End Sub
+
 End Class
 
 End Namespace

@@ -27,6 +27,8 @@ Public Enum PaymentMode
     EuroCard = CreditCard
     MasterCard = CreditCard
     Cheque = Check
+    ' A generated cancellation-fee insurance invoice: one of the modes its invoice screen offers
+    GenerateAuto = NeedsFinanceArrangement
     ' Modes of their own
     AtutalasAtvetel = 13
     Voucher = 14
@@ -39,6 +41,5 @@ Public Enum PaymentMode
     SzepKartya = 20
     CofidisEredeti = 21
     CofidisMasolat = 22
-    GenerateAuto = 23
 End Enum
 End Namespace
