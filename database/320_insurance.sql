@@ -666,7 +666,7 @@ SELECT @NewId
 GO
 
 -- daldelorInsuranceInvoice: the invoices of one insurer, with the reservation's number and position number
--- (FoglalasSzam, PoziSzam) and the year of issue (KiallitasEv) the screen sorts by; 0 for @FinanceYear or
+-- (FoglalasSzam, PoziSzam; '' without a reservation) and the year of issue (KiallitasEv) the screen sorts by; 0 for @FinanceYear or
 -- @office_TechId means any.
 CREATE PROCEDURE dbo.istInsuranceInvoiceSP_Select
 (
@@ -676,7 +676,7 @@ CREATE PROCEDURE dbo.istInsuranceInvoiceSP_Select
 )
 AS
 SELECT istInsuranceInvoice.insinv_UniId, istInsuranceInvoice.insinv_SysActive, istInsuranceInvoice.insinv_Name, istInsuranceInvoice.insinv_Postcode, istInsuranceInvoice.insinv_City, istInsuranceInvoice.insinv_Address, istInsuranceInvoice.insinv_country_UniId, istInsuranceInvoice.insinv_MakeOutDate, istInsuranceInvoice.insinv_FulfilmentDateFrom, istInsuranceInvoice.insinv_FulfilmentDateTo, istInsuranceInvoice.insinv_DeadlineDate, istInsuranceInvoice.insinv_PaymentDate, istInsuranceInvoice.insinv_StornoDate, istInsuranceInvoice.insinv_Printed, istInsuranceInvoice.insinv_PrintCount, istInsuranceInvoice.insinv_Storno, istInsuranceInvoice.insinv_Comment, istInsuranceInvoice.insinv_StornoNumber, istInsuranceInvoice.insinv_Number, istInsuranceInvoice.insinv_office_TechId, istInsuranceInvoice.insinv_user_TechId, istInsuranceInvoice.insinv_payment_UniId, istInsuranceInvoice.insinv_Price, istInsuranceInvoice.insinv_insco_TechId, istInsuranceInvoice.insinv_Paid, istInsuranceInvoice.insinv_curr_UniId, istInsuranceInvoice.insinv_Delivered, istInsuranceInvoice.insinv_DeliveredDate, istInsuranceInvoice.insinv_res_TechId,
-    istReservation.res_Number AS FoglalasSzam, istReservation.res_PositionNumber AS PoziSzam, YEAR(istInsuranceInvoice.insinv_MakeOutDate) AS KiallitasEv
+    ISNULL(istReservation.res_Number, '') AS FoglalasSzam, ISNULL(istReservation.res_PositionNumber, '') AS PoziSzam, YEAR(istInsuranceInvoice.insinv_MakeOutDate) AS KiallitasEv
 FROM istInsuranceInvoice
     LEFT OUTER JOIN istReservation ON istReservation.res_TechId = istInsuranceInvoice.insinv_res_TechId AND istReservation.res_SysActive = 1 AND istInsuranceInvoice.insinv_res_TechId <> 0
 WHERE istInsuranceInvoice.insinv_SysActive = 1 AND istInsuranceInvoice.insinv_insco_TechId = @insco_TechId
@@ -725,7 +725,7 @@ VALUES (ISNULL(@insinv_SysActive, 1), @insinv_Name, @insinv_Postcode, @insinv_Ci
 DECLARE @NewId int
 SET @NewId = SCOPE_IDENTITY()
 SELECT istInsuranceInvoice.insinv_UniId, istInsuranceInvoice.insinv_SysActive, istInsuranceInvoice.insinv_Name, istInsuranceInvoice.insinv_Postcode, istInsuranceInvoice.insinv_City, istInsuranceInvoice.insinv_Address, istInsuranceInvoice.insinv_country_UniId, istInsuranceInvoice.insinv_MakeOutDate, istInsuranceInvoice.insinv_FulfilmentDateFrom, istInsuranceInvoice.insinv_FulfilmentDateTo, istInsuranceInvoice.insinv_DeadlineDate, istInsuranceInvoice.insinv_PaymentDate, istInsuranceInvoice.insinv_StornoDate, istInsuranceInvoice.insinv_Printed, istInsuranceInvoice.insinv_PrintCount, istInsuranceInvoice.insinv_Storno, istInsuranceInvoice.insinv_Comment, istInsuranceInvoice.insinv_StornoNumber, istInsuranceInvoice.insinv_Number, istInsuranceInvoice.insinv_office_TechId, istInsuranceInvoice.insinv_user_TechId, istInsuranceInvoice.insinv_payment_UniId, istInsuranceInvoice.insinv_Price, istInsuranceInvoice.insinv_insco_TechId, istInsuranceInvoice.insinv_Paid, istInsuranceInvoice.insinv_curr_UniId, istInsuranceInvoice.insinv_Delivered, istInsuranceInvoice.insinv_DeliveredDate, istInsuranceInvoice.insinv_res_TechId,
-    istReservation.res_Number AS FoglalasSzam, istReservation.res_PositionNumber AS PoziSzam, YEAR(istInsuranceInvoice.insinv_MakeOutDate) AS KiallitasEv
+    ISNULL(istReservation.res_Number, '') AS FoglalasSzam, ISNULL(istReservation.res_PositionNumber, '') AS PoziSzam, YEAR(istInsuranceInvoice.insinv_MakeOutDate) AS KiallitasEv
 FROM istInsuranceInvoice
     LEFT OUTER JOIN istReservation ON istReservation.res_TechId = istInsuranceInvoice.insinv_res_TechId AND istReservation.res_SysActive = 1 AND istInsuranceInvoice.insinv_res_TechId <> 0
 WHERE istInsuranceInvoice.insinv_UniId = @NewId
@@ -796,7 +796,7 @@ UPDATE istInsuranceInvoice SET
     insinv_res_TechId = ISNULL(@insinv_res_TechId, 0)
 WHERE (insinv_UniId = @Original_insinv_UniId);
 SELECT istInsuranceInvoice.insinv_UniId, istInsuranceInvoice.insinv_SysActive, istInsuranceInvoice.insinv_Name, istInsuranceInvoice.insinv_Postcode, istInsuranceInvoice.insinv_City, istInsuranceInvoice.insinv_Address, istInsuranceInvoice.insinv_country_UniId, istInsuranceInvoice.insinv_MakeOutDate, istInsuranceInvoice.insinv_FulfilmentDateFrom, istInsuranceInvoice.insinv_FulfilmentDateTo, istInsuranceInvoice.insinv_DeadlineDate, istInsuranceInvoice.insinv_PaymentDate, istInsuranceInvoice.insinv_StornoDate, istInsuranceInvoice.insinv_Printed, istInsuranceInvoice.insinv_PrintCount, istInsuranceInvoice.insinv_Storno, istInsuranceInvoice.insinv_Comment, istInsuranceInvoice.insinv_StornoNumber, istInsuranceInvoice.insinv_Number, istInsuranceInvoice.insinv_office_TechId, istInsuranceInvoice.insinv_user_TechId, istInsuranceInvoice.insinv_payment_UniId, istInsuranceInvoice.insinv_Price, istInsuranceInvoice.insinv_insco_TechId, istInsuranceInvoice.insinv_Paid, istInsuranceInvoice.insinv_curr_UniId, istInsuranceInvoice.insinv_Delivered, istInsuranceInvoice.insinv_DeliveredDate, istInsuranceInvoice.insinv_res_TechId,
-    istReservation.res_Number AS FoglalasSzam, istReservation.res_PositionNumber AS PoziSzam, YEAR(istInsuranceInvoice.insinv_MakeOutDate) AS KiallitasEv
+    ISNULL(istReservation.res_Number, '') AS FoglalasSzam, ISNULL(istReservation.res_PositionNumber, '') AS PoziSzam, YEAR(istInsuranceInvoice.insinv_MakeOutDate) AS KiallitasEv
 FROM istInsuranceInvoice
     LEFT OUTER JOIN istReservation ON istReservation.res_TechId = istInsuranceInvoice.insinv_res_TechId AND istReservation.res_SysActive = 1 AND istInsuranceInvoice.insinv_res_TechId <> 0
 WHERE istInsuranceInvoice.insinv_UniId = @Original_insinv_UniId

@@ -494,10 +494,24 @@ Partial Public Class InsuranceInvoiceDS
             Me.columninsinv_UniId.AutoIncrementStep = -1
             Me.columninsinv_UniId.AllowDBNull = false
             Me.columninsinv_UniId.Unique = true
+            Me.columninsinv_SysActive.DefaultValue = CType(true, Boolean)
+            Me.columninsinv_Name.DefaultValue = CType("", String)
+            Me.columninsinv_Postcode.DefaultValue = CType("", String)
+            Me.columninsinv_City.DefaultValue = CType("", String)
+            Me.columninsinv_Address.DefaultValue = CType("", String)
+            Me.columninsinv_country_UniId.DefaultValue = CType(0, Integer)
             Me.columninsinv_Printed.DefaultValue = CType(false, Boolean)
             Me.columninsinv_PrintCount.DefaultValue = CType(0, Integer)
             Me.columninsinv_Storno.DefaultValue = CType(false, Boolean)
+            Me.columninsinv_Comment.DefaultValue = CType("", String)
+            Me.columninsinv_StornoNumber.DefaultValue = CType("", String)
+            Me.columninsinv_Number.DefaultValue = CType("", String)
+            Me.columninsinv_office_TechId.DefaultValue = CType(0, Integer)
+            Me.columninsinv_user_TechId.DefaultValue = CType(0, Integer)
+            Me.columninsinv_payment_UniId.DefaultValue = CType(0, Integer)
             Me.columninsinv_Price.DefaultValue = CType(0D, Decimal)
+            Me.columninsinv_insco_TechId.DefaultValue = CType(0, Integer)
+            Me.columninsinv_curr_UniId.DefaultValue = CType(1, Integer)
         End Sub
 
         Public Function NewisvInsuranceInvoiceRow() As isvInsuranceInvoiceRow
@@ -1260,6 +1274,10 @@ Partial Public Class InsuranceInvoiceDS
             Me.columninsinvdet_UniId.AutoIncrementStep = -1
             Me.columninsinvdet_UniId.AllowDBNull = false
             Me.columninsinvdet_UniId.Unique = true
+            Me.columninsinvdet_InsNumber.DefaultValue = CType("", String)
+            Me.columninsinvdet_Price.DefaultValue = CType(0D, Decimal)
+            Me.columninsinvdet_Amount.DefaultValue = CType(1, Integer)
+            Me.columninsinvdet_SumPrice.DefaultValue = CType(0D, Decimal)
         End Sub
 
         Public Function NewistInsuranceInvoiceDetailRow() As istInsuranceInvoiceDetailRow

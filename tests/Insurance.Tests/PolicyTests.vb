@@ -403,6 +403,45 @@ Public Class PolicyTests
         Assert.Empty(TheProgram.Errors)
     End Sub
 
+    <Fact>
+    Public Sub InvoiceOfTwoPoliciesIsMadeFromTheMenuPaidAndPrinted()
+        Dim numbers As New List(Of String)
+        For i As Integer = 1 To 2
+            numbers.Add(CStr(NewPolicy("Pap Rita").ParentTableCM.Current("ins_Number")))
+        Next
+        ClickMenu(P.Main.InsuranceInvoice_Menu)
+        Dim f As Finance.daldelorInsuranceInvoice = Child(Of Finance.daldelorInsuranceInvoice)()
+        Assert.Equal(FormStates.AddNew, f.FormState)
+        Enter(C(Of TextBox)(f, "c_insinv_Name"), "Pap Rita")
+        Enter(C(Of TextBox)(f, "insinv_PostCode"), "6720")
+        Enter(C(Of TextBox)(f, "insinv_City"), "Szeged")
+        Enter(C(Of TextBox)(f, "insinv_Address"), "Kárász utca 2.")
+        Enter(C(Of ComboBox)(f, "insinv_country_UniId"), 1)
+        Enter(C(Of C1.Win.C1Input.C1DateEdit)(f, "insinv_FulfillmentDateFrom"), Date.Today)
+        Enter(C(Of C1.Win.C1Input.C1DateEdit)(f, "insinv_FulfillmentDateTo"), Date.Today.AddDays(9))
+        For Each number As String In numbers
+            Click(f, "AddNewDetailBTN")
+            Enter(C(Of TextBox)(f, "insinvdet_InsNumber"), number)
+            Enter(C(Of Control)(f, "insinvdet_Price"), 10000)
+            Click(f, "SaveDetailBTN")
+        Next
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Empty(TheProgram.Errors)
+        Dim inv As Integer = CInt(P.Scalar("SELECT MAX(insinv_UniId) FROM istInsuranceInvoice WHERE insinv_Name = @p0", "Pap Rita"))
+        Assert.Equal(20000D, CDec(P.Scalar("SELECT insinv_Price FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv)))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceInvoiceDetail WHERE insinvdet_insinv_UniId = @p0 AND insinvdet_InsNumber IN (@p1, @p2)", inv, numbers(0), numbers(1))))
+
+        Answer()
+        Click(f, "PayInBTN")
+        Click(Child(Of Finance.FinanceTool2Insurance)(), "CashReceiptBTN")
+        Assert.Equal(20000D, CDec(P.Scalar("SELECT cashrec_PriceSum FROM istCashReceipt WHERE cashrec_insinv_UniId = @p0", inv)))
+
+        f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
+        Application.DoEvents()
+        Assert.NotNull(Child(Of CaltaVik.daldelorPrintView)())
+        Assert.Empty(TheProgram.Errors)
+    End Sub
+
 End Class
 
 End Namespace
