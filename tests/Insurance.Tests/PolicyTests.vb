@@ -333,8 +333,8 @@ Public Class PolicyTests
     ''' </summary>
     Private Function Reservation(ByVal tech As Integer, ByVal stornoInsurance As Boolean) As Global.Reservation.daldelorReservation
         P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name) VALUES (@p0, 1, @p1)", tech, "Szabó Éva")
-        P.Scalar("INSERT INTO istReservation (res_TechId, res_client_TechId_TourOperator, res_client_TechId_Sales, res_curr_UniId, res_resstat_UniId, res_restype_UniId, res_Number, res_SubNumber, res_PositionNumber, res_DateFrom, res_DateTo, res_BookingDate, res_Price, res_ClientName, res_ClientPostCode, res_ClientCity, res_ClientAddress, res_ClientCountry_UniId, res_StornoInsurance) " &
-                 "VALUES (@p0, 0, @p0, 1, 1, 1, @p1, '1', @p2, @p3, @p4, @p5, 100000, 'Szabó Éva', '1111', 'Budapest', 'Fő utca 1.', 1, @p6)", tech, "F" & tech, "P" & tech, Date.Today.AddDays(7), Date.Today.AddDays(16), Date.Today, stornoInsurance)
+        P.Scalar("INSERT INTO istReservation (res_TechId, res_client_TechId_TourOperator, res_client_TechId_Sales, res_curr_UniId, res_resstat_UniId, res_restype_UniId, res_Number, res_SubNumber, res_PositionNumber, res_DateFrom, res_DateTo, res_BookingDate, res_Price, res_ClientName, res_ClientPostCode, res_ClientCity, res_ClientAddress, res_ClientCountry_UniId, res_StornoInsurance, res_Adult, res_Child, res_Infant) " &
+                 "VALUES (@p0, 0, @p0, 1, 1, 1, @p1, '1', @p2, @p3, @p4, @p5, 100000, 'Szabó Éva', '1111', 'Budapest', 'Fő utca 1.', 1, @p6, 2, 0, 0)", tech, "F" & tech, "P" & tech, Date.Today.AddDays(7), Date.Today.AddDays(16), Date.Today, stornoInsurance)
         For Each name As String In New String() {"Szabó Éva", "Szabó Ádám"}
             Dim pass As Integer = CInt(P.Scalar("SELECT ISNULL(MAX(pass_TechId), 0) + 1 FROM istPassenger"))
             P.Scalar("INSERT INTO istPassenger (pass_TechId, pass_Name, pass_DateOfBirth) VALUES (@p0, @p1, @p2)", pass, name, New Date(1980, 5, 6))
@@ -381,6 +381,7 @@ Public Class PolicyTests
         Answer()
         TheProgram.WhenShown("daldelorReservationStornoFinance", Sub(d) d.Close())
         Click(f, "StornoBTN")
+        Assert.Single(Asked)
         Dim invoice As Finance.daldelorInsuranceInvoice = Child(Of Finance.daldelorInsuranceInvoice)()
         ' Saved from the toolbar, which validates no field: the generated line has no policy number, which
         ' the line's own check flags once its field is left.
