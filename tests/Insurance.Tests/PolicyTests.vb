@@ -332,7 +332,7 @@ Public Class PolicyTests
     ''' insurance flag are given here: the reservation screen's own setting of them is another issue.
     ''' </summary>
     Private Function Reservation(ByVal tech As Integer, ByVal stornoInsurance As Boolean) As Global.Reservation.daldelorReservation
-        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name) VALUES (@p0, 1, @p1)", tech, "Szabó Éva")
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_country_UniId) VALUES (@p0, 1, @p1, 1)", tech, "Szabó Éva")
         P.Scalar("INSERT INTO istReservation (res_TechId, res_client_TechId_TourOperator, res_client_TechId_Sales, res_curr_UniId, res_resstat_UniId, res_restype_UniId, res_Number, res_SubNumber, res_PositionNumber, res_DateFrom, res_DateTo, res_BookingDate, res_Price, res_ClientName, res_ClientPostCode, res_ClientCity, res_ClientAddress, res_ClientCountry_UniId, res_StornoInsurance, res_Adult, res_Child, res_Infant) " &
                  "VALUES (@p0, 0, @p0, 1, 1, 1, @p1, '1', @p2, @p3, @p4, @p5, 100000, 'Szabó Éva', '1111', 'Budapest', 'Fő utca 1.', 1, @p6, 2, 0, 0)", tech, "F" & tech, "P" & tech, Date.Today.AddDays(7), Date.Today.AddDays(16), Date.Today, stornoInsurance)
         For Each name As String In New String() {"Szabó Éva", "Szabó Ádám"}
