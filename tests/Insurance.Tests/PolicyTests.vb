@@ -28,7 +28,7 @@ Public Class PolicyTests
 
     ''' <summary>
     ''' Closes the screens a test opened beside the policy screen, which stays open for the next test as a
-    ''' user keeps it open (a second policy screen in one session gets no products under Mono).
+    ''' user keeps it open.
     ''' </summary>
     Private Sub CloseScreens()
         For Each f As Form In P.Main.MdiChildren
@@ -308,6 +308,142 @@ Public Class PolicyTests
         Assert.True(receipt > 0)
         Assert.Equal(10000D, CDec(P.Scalar("SELECT cashrec_PriceSum FROM istCashReceipt WHERE cashrec_UniId = @p0", receipt)))
         Assert.Equal("Molnár Júlia", CStr(P.Scalar("SELECT cashrec_Name FROM istCashReceipt WHERE cashrec_UniId = @p0", receipt)))
+    End Sub
+
+    <Fact>
+    Public Sub EachPolicyScreenOfTheSessionListsTheProductsAndSavesAPolicy()
+        Dim i As Integer = 0
+        For Each menu As C1.Win.C1Command.C1CommandMenu In New C1.Win.C1Command.C1CommandMenu() {P.Main.InsurancePolicy_Menu, P.Main.InsurancePolicyManual_Menu, P.Main.InsurancePolicy_Menu}
+            i += 1
+            Dim old As daldelorInsurancePolicy = Child(Of daldelorInsurancePolicy)()
+            If Not IsNothing(old) Then old.NoConfirmOnClose = True : old.Close() : old.Dispose()
+            ClickMenu(menu)
+            Dim f As daldelorInsurancePolicy = NewPolicy("Képernyő " & i)
+            Assert.Equal(2, C(Of ComboBox)(f, "ins_insprod_UniId").Items.Count)
+            Dim id As Integer = CInt(P.Scalar("SELECT MAX(ins_UniId) FROM istInsurancePolicy WHERE ins_ClientName = @p0", "Képernyő " & i))
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", id)))
+            Assert.Equal(i = 2, CBool(P.Scalar("SELECT ins_Manual FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A saved reservation for ten days from next week, with two passengers with birth dates, opened on
+    ''' the reservation screen as the main window opens one. Its client country and cancellation
+    ''' insurance flag are given here: the reservation screen's own setting of them is another issue.
+    ''' </summary>
+    Private Function Reservation(ByVal tech As Integer, ByVal stornoInsurance As Boolean) As Global.Reservation.daldelorReservation
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_country_UniId) VALUES (@p0, 1, @p1, 1)", tech, "Szabó Éva")
+        P.Scalar("INSERT INTO istReservation (res_TechId, res_client_TechId_TourOperator, res_client_TechId_Sales, res_curr_UniId, res_resstat_UniId, res_restype_UniId, res_Number, res_SubNumber, res_PositionNumber, res_DateFrom, res_DateTo, res_BookingDate, res_Price, res_ClientName, res_ClientPostCode, res_ClientCity, res_ClientAddress, res_ClientCountry_UniId, res_StornoInsurance, res_Adult, res_Child, res_Infant) " &
+                 "VALUES (@p0, 0, @p0, 1, 1, 1, @p1, '1', @p2, @p3, @p4, @p5, 100000, 'Szabó Éva', '1111', 'Budapest', 'Fő utca 1.', 1, @p6, 2, 0, 0)", tech, "F" & tech, "P" & tech, Date.Today.AddDays(7), Date.Today.AddDays(16), Date.Today, stornoInsurance)
+        For Each name As String In New String() {"Szabó Éva", "Szabó Ádám"}
+            Dim pass As Integer = CInt(P.Scalar("SELECT ISNULL(MAX(pass_TechId), 0) + 1 FROM istPassenger"))
+            P.Scalar("INSERT INTO istPassenger (pass_TechId, pass_Name, pass_DateOfBirth) VALUES (@p0, @p1, @p2)", pass, name, New Date(1980, 5, 6))
+            P.Scalar("INSERT INTO istReservationPassenger (respass_pass_TechId, respass_res_TechId, respass_Name, respass_DateOfBirth) VALUES (@p0, @p1, @p2, @p3)", pass, tech, name, New Date(1980, 5, 6))
+        Next
+        P.Main.OpenReservationFromPassenger(Nothing, CInt(P.Scalar("SELECT res_UniId FROM istReservation WHERE res_TechId = @p0", tech)))
+        Return Child(Of Global.Reservation.daldelorReservation)()
+    End Function
+
+    <Fact>
+    Public Sub PoliciesFromAReservationOnePerPassengerThenOneForBoth()
+        Click(Reservation(9301, False), "InsuranceBTN")
+        Dim f As daldelorInsuranceFromReservation = Child(Of daldelorInsuranceFromReservation)()
+        Enter(C(Of ComboBox)(f, "CompanyBox"), 7)
+        Enter(C(Of ComboBox)(f, "ProductBox"), 1)
+        C(Of RadioButton)(f, "SeparatePolicy").Checked = True
+        Click(f, "SelectAllButton")
+        Click(f, "NextButton")
+        Assert.Empty(TheProgram.Errors)
+        Dim list As daldelorInsurancePolicyList = Child(Of daldelorInsurancePolicyList)()
+        Assert.Equal(2, list.ParentView.Count)
+        Dim last As Integer = CInt(P.Scalar("SELECT inscardrange_NumberNext FROM istInsuranceCardRange WHERE inscardrange_insco_TechId = 7")) - 1
+        Assert.Equal((last - 1).ToString("00000000"), CStr(list.ParentView(0)("ins_Number")))
+        Assert.Equal(last.ToString("00000000"), CStr(list.ParentView(1)("ins_Number")))
+        For Each r As DataRowView In list.ParentView
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", r("ins_UniId"))))
+        Next
+
+        Click(Reservation(9302, False), "InsuranceBTN")
+        f = Child(Of daldelorInsuranceFromReservation)()
+        Enter(C(Of ComboBox)(f, "CompanyBox"), 7)
+        Enter(C(Of ComboBox)(f, "ProductBox"), 1)
+        Click(f, "SelectAllButton")
+        Click(f, "NextButton")
+        Dim id As Integer = CInt(P.Scalar("SELECT MAX(ins_UniId) FROM istInsurancePolicy"))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", id)))
+        Assert.Equal("P9302", CStr(P.Scalar("SELECT ins_PositionNumber FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
+    End Sub
+
+    <Fact>
+    Public Sub CancellingAReservationWithCancellationInsuranceGivesItsInvoice()
+        Dim f As Global.Reservation.daldelorReservation = Reservation(9303, True)
+        P.Scalar("INSERT INTO istReservationDetail (resdet_res_TechId, resdet_Name, resdet_PriceGross, resdet_Person, resdet_Amount) VALUES (9303, @p0, 4500, 2, 1)", CaltaVik.Globals.GetMessage(464))
+        Answer()
+        TheProgram.WhenShown("daldelorReservationStornoFinance", Sub(d) d.Close())
+        Click(f, "StornoBTN")
+        Assert.Single(Asked)
+        Dim invoice As Finance.daldelorInsuranceInvoice = Child(Of Finance.daldelorInsuranceInvoice)()
+        ' Saved from the toolbar, which validates no field: the generated line has no policy number, which
+        ' the line's own check flags once its field is left.
+        invoice.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
+        Application.DoEvents()
+        Assert.Empty(TheProgram.Errors)
+        Dim inv As Integer = CInt(P.Scalar("SELECT insinv_UniId FROM istInsuranceInvoice WHERE insinv_res_TechId = 9303"))
+        Assert.Equal(4500D, CDec(P.Scalar("SELECT insinv_Price FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv)))
+        Assert.Equal(4500D, CDec(P.Scalar("SELECT insinvdet_SumPrice FROM istInsuranceInvoiceDetail WHERE insinvdet_insinv_UniId = @p0", inv)))
+
+        ClickMenu(P.Main.InsuranceInvoice_Menu)
+        Dim list As Finance.daldelorInsuranceInvoice = Child(Of Finance.daldelorInsuranceInvoice)()
+        Assert.NotSame(invoice, list)
+        ' The menu opens it on a new invoice: that is given up, and the list is walked to the generated one.
+        TheProgram.Press(list, NavigatorButtons.CancelSaveBTN)
+        For i As Integer = 0 To list.ParentTableCM.Count - 1
+            If CInt(CType(list.ParentTableCM.List(i), DataRowView)("insinv_UniId")) = inv Then list.ParentTableCM.Position = i
+        Next
+        Assert.Equal(4500D, CDec(list.ParentTableCM.Current("insinv_Price")))
+        list.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
+        Application.DoEvents()
+        Assert.NotNull(Child(Of CaltaVik.daldelorPrintView)())
+        Assert.Empty(TheProgram.Errors)
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceOfTwoPoliciesIsMadeFromTheMenuPaidAndPrinted()
+        Dim numbers As New List(Of String)
+        For i As Integer = 1 To 2
+            numbers.Add(CStr(NewPolicy("Pap Rita").ParentTableCM.Current("ins_Number")))
+        Next
+        ClickMenu(P.Main.InsuranceInvoice_Menu)
+        Dim f As Finance.daldelorInsuranceInvoice = Child(Of Finance.daldelorInsuranceInvoice)()
+        Assert.Equal(FormStates.AddNew, f.FormState)
+        Enter(C(Of TextBox)(f, "c_insinv_Name"), "Pap Rita")
+        Enter(C(Of TextBox)(f, "insinv_PostCode"), "6720")
+        Enter(C(Of TextBox)(f, "insinv_City"), "Szeged")
+        Enter(C(Of TextBox)(f, "insinv_Address"), "Kárász utca 2.")
+        Enter(C(Of ComboBox)(f, "insinv_country_UniId"), 1)
+        Enter(C(Of C1.Win.C1Input.C1DateEdit)(f, "insinv_FulfillmentDateFrom"), Date.Today)
+        Enter(C(Of C1.Win.C1Input.C1DateEdit)(f, "insinv_FulfillmentDateTo"), Date.Today.AddDays(9))
+        For Each number As String In numbers
+            Click(f, "AddNewDetailBTN")
+            Enter(C(Of TextBox)(f, "insinvdet_InsNumber"), number)
+            Enter(C(Of Control)(f, "insinvdet_Price"), 10000)
+            Click(f, "SaveDetailBTN")
+        Next
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Empty(TheProgram.Errors)
+        Dim inv As Integer = CInt(P.Scalar("SELECT MAX(insinv_UniId) FROM istInsuranceInvoice WHERE insinv_Name = @p0", "Pap Rita"))
+        Assert.Equal(20000D, CDec(P.Scalar("SELECT insinv_Price FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv)))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceInvoiceDetail WHERE insinvdet_insinv_UniId = @p0 AND insinvdet_InsNumber IN (@p1, @p2)", inv, numbers(0), numbers(1))))
+
+        Answer()
+        Click(f, "PayInBTN")
+        Click(Child(Of Finance.FinanceTool2Insurance)(), "CashReceiptBTN")
+        Assert.Equal(20000D, CDec(P.Scalar("SELECT cashrec_PriceSum FROM istCashReceipt WHERE cashrec_insinv_UniId = @p0", inv)))
+
+        f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
+        Application.DoEvents()
+        Assert.NotNull(Child(Of CaltaVik.daldelorPrintView)())
+        Assert.Empty(TheProgram.Errors)
     End Sub
 
 End Class
