@@ -491,11 +491,11 @@ SET IDENTITY_INSERT dbo.istPaymentMode OFF
 GO
 
 SET IDENTITY_INSERT dbo.istVAT ON
-INSERT INTO istVAT (vat_UniId, vat_TechId, vat_SysActive, vat_Name, vat_Multiply) VALUES (1, 1, 1, '27%', 1.27)
-INSERT INTO istVAT (vat_UniId, vat_TechId, vat_SysActive, vat_Name, vat_Multiply) VALUES (2, 2, 1, '18%', 1.18)
-INSERT INTO istVAT (vat_UniId, vat_TechId, vat_SysActive, vat_Name, vat_Multiply) VALUES (3, 3, 1, '5%', 1.05)
-INSERT INTO istVAT (vat_UniId, vat_TechId, vat_SysActive, vat_Name, vat_Multiply) VALUES (4, 4, 1, '0%', 1.0)
-INSERT INTO istVAT (vat_UniId, vat_TechId, vat_SysActive, vat_Name, vat_Multiply) VALUES (5, 5, 1, 'Tárgyi adómentes', 1.0)
+INSERT INTO istVAT (vat_UniId, vat_TechId, vat_SysActive, vat_Name, vat_Multiply) VALUES (1, 1, 1, '27%', 0.27)
+INSERT INTO istVAT (vat_UniId, vat_TechId, vat_SysActive, vat_Name, vat_Multiply) VALUES (2, 2, 1, '18%', 0.18)
+INSERT INTO istVAT (vat_UniId, vat_TechId, vat_SysActive, vat_Name, vat_Multiply) VALUES (3, 3, 1, '5%', 0.05)
+INSERT INTO istVAT (vat_UniId, vat_TechId, vat_SysActive, vat_Name, vat_Multiply) VALUES (4, 4, 1, '0%', 0)
+INSERT INTO istVAT (vat_UniId, vat_TechId, vat_SysActive, vat_Name, vat_Multiply) VALUES (5, 5, 1, 'Tárgyi adómentes', 0)
 SET IDENTITY_INSERT dbo.istVAT OFF
 GO
 

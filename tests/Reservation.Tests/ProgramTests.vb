@@ -147,6 +147,8 @@ Partial Public Class MasterDataTests
         Next
         ' The gross price typed gives its VAT and net (computed as the gross field is left).
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istServicePrice WHERE servprice_PriceVat > 0 AND servprice_PriceNet + servprice_PriceVat = servprice_PriceGross")))
+        ' At 27 % a gross of 12,000 holds 2,551.18 VAT.
+        Assert.Equal(2551D, Math.Floor(CDec(Scalar("SELECT servprice_PriceVat FROM istServicePrice WHERE servprice_PriceGross = 12000"))))
         ' The first service is offered to the other programme.
         Screen.ID = CInt(Scalar("SELECT progserv_UniId FROM istProgramService WHERE progserv_Name = 'Idegenvezetés'"))
         Dim t As New Timer
