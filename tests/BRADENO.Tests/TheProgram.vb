@@ -18,7 +18,7 @@ Public Class TheProgram
 
     ''' <summary>The error reports that the program showed (Globals.Log's dialog), answered with "continue".</summary>
     Public Shared ReadOnly Errors As New List(Of String)
-    Private ReadOnly ErrorWatch As New Timer
+    Protected ReadOnly ErrorWatch As New Timer
 
     Public Sub New()
         ErrorWatch.Interval = 200
@@ -43,6 +43,7 @@ Public Class TheProgram
 
         CaltaVik.Globals.Version = GetType(daldelorMain).Assembly.GetName.Version
         Shared_("ReadConfig", New Splash)
+        CaltaVik.Globals.RunTime = True
         daldelorMain.konfig.autologin_Login = "admin"
         daldelorMain.konfig.autologin_Password = "admin"
         Shared_("DoLogin", Nothing, Nothing)
@@ -105,6 +106,7 @@ Public Class TheProgram
     Public Shared Sub Press(ByVal form As DataForm, ByVal button As NavigatorButtons)
         Dim type As NavigatorEventTypes = NavigatorEventTypes.Edit
         If button = NavigatorButtons.TopBTN Or button = NavigatorButtons.UpBTN Or button = NavigatorButtons.DownBTN Or button = NavigatorButtons.BottomBTN Then type = NavigatorEventTypes.Move
+        If button = NavigatorButtons.SearchBTN Or button = NavigatorButtons.SeekBTN Then type = NavigatorEventTypes.Search
         ' What the user typed reaches the record when the field is left, as a click on the toolbar does.
         If button = NavigatorButtons.SaveBTN Then form.ValidateChildren(ValidationConstraints.None)
         form.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(type, button))

@@ -1,19 +1,14 @@
-Imports System.IO
 Imports System.Reflection
-Imports System.Data.SqlClient
 
 Namespace Global.Finance.Tests
 
     ''' <summary>
-    ''' The main program as Sub Main starts it (bradeno.cfg pointing at the stand-in, ReadConfig, the seeded
-    ''' user's login, the main window), so the finance screens find the office, user, centre and finance
-    ''' year on their MdiParent as they do in use.
+    ''' The program as Sub Main starts it (BRADENO.Tests' TheProgram), with the release notes closed and every
+    ''' modal window answered as the user would go on, so the finance screens run their whole job.
     ''' </summary>
     Public Class FinanceProgram
+        Inherits BRADENO.Tests.TheProgram
         Implements IDisposable
-
-        Public ReadOnly Sql As New SqlStandIn()
-        Public ReadOnly Main As BRADENO.daldelorMain
 
         ''' <summary>The error reports and messages that the program showed, each answered as the user would go on.</summary>
         Public ReadOnly Shown As New List(Of String)
@@ -22,40 +17,14 @@ Namespace Global.Finance.Tests
         Private ReadOnly Watch As New Timer
 
         Public Sub New()
-            Watch.Interval = 200
-            AddHandler Watch.Tick, AddressOf Answer
-            Watch.Start()
-            Dim Folder As String = Path.Combine(Path.GetTempPath(), "finance-" & Guid.NewGuid.ToString("N"))
-            Directory.CreateDirectory(Folder)
-            Dim konfig As New CaltaVik.BradeNoConfig(New CaltaVik.BradeNoConfigDS)
-            konfig.SQLHostname = "127.0.0.1"
-            konfig.SQLPort = Sql.Port
-            konfig.SQLDatabase = "BRADENO"
-            konfig.SQLLogin = "sa"
-            konfig.SQLPassword = "sa"
-            konfig.SQLPacketSize = 4096
-            konfig.SQLTimeOut = 5
-            konfig.SQLEncryption = False
-            konfig.Internet_Time = False
-            konfig.OfficeID = 1
-            File.WriteAllText(Path.Combine(Folder, "bradeno.cfg"), konfig.ToString())
-            ' The release notes that ship beside the program, shown at the first start.
-            File.WriteAllText(Path.Combine(Folder, "release_notes.rtf"), "{\rtf1 QuaveVo 3}")
-            Directory.SetCurrentDirectory(Folder)
-            CaltaVik.Globals.Version = GetType(BRADENO.daldelorMain).Assembly.GetName.Version
-            CaltaVik.Globals.RunTime = True
-            Shared_("ReadConfig", New BRADENO.Splash)
-            BRADENO.daldelorMain.konfig.autologin_Login = "admin"
-            BRADENO.daldelorMain.konfig.autologin_Password = "admin"
-            Shared_("DoLogin", Nothing, Nothing)
-            Main = New BRADENO.daldelorMain
-            Main.spl = New BRADENO.Splash
-            Main.Show()
-            Application.DoEvents()
-            ' The release notes that the program shows at its start are closed, as the user does.
             For Each f As Form In Main.MdiChildren
                 If f.GetType.Name = "daldelorReleaseNotes" Then f.Close()
             Next
+            ' Error reports too are answered here, so that Shown holds them.
+            ErrorWatch.Stop()
+            Watch.Interval = 200
+            AddHandler Watch.Tick, AddressOf Answer
+            Watch.Start()
             Application.DoEvents()
         End Sub
 
@@ -73,20 +42,14 @@ Namespace Global.Finance.Tests
                     Console.WriteLine(f.GetType.Name & " " & Text)
                     If f.GetType.Name = "ErrorForm" Then
                         CType(f.Controls.Find("OkButton", True)(0), Button).PerformClick()
+                    ElseIf f.GetType.Name = "MessageBoxForm" AndAlso Replies.Count > 0 Then
+                        f.DialogResult = Replies.Dequeue()
                     Else
-                        If f.GetType.Name = "MessageBoxForm" AndAlso Replies.Count > 0 Then
-                            f.DialogResult = Replies.Dequeue()
-                        Else
-                            f.DialogResult = IIf(f.GetType.Name = "MessageBoxForm", DialogResult.Yes, DialogResult.OK)
-                        End If
+                        f.DialogResult = IIf(f.GetType.Name = "MessageBoxForm", DialogResult.Yes, DialogResult.OK)
                     End If
                     Exit For
                 End If
             Next
-        End Sub
-
-        Private Shared Sub Shared_(ByVal name As String, ByVal ParamArray args() As Object)
-            GetType(BRADENO.daldelorMain).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, args)
         End Sub
 
         ''' <summary>Opens a screen as the menu handlers do.</summary>
@@ -96,41 +59,14 @@ Namespace Global.Finance.Tests
             Return Screen
         End Function
 
-        ''' <summary>The open screen of type T, as the last action opened it.</summary>
-        Public Function Child(Of T As Form)() As T
-            For Each f As Form In Main.MdiChildren
-                If TypeOf f Is T Then Return CType(f, T)
-            Next
-            Return Nothing
-        End Function
-
-        Public Shared Sub Press(ByVal Screen As CaltaVik.DataForm, ByVal Button As NavigatorButtons)
-            If Button = NavigatorButtons.SaveBTN Then Screen.ValidateChildren(ValidationConstraints.None)
-            Dim Type As NavigatorEventTypes = IIf(Button = NavigatorButtons.SearchBTN Or Button = NavigatorButtons.SeekBTN, NavigatorEventTypes.Search, NavigatorEventTypes.Edit)
-            Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(Type, Button))
-            Application.DoEvents()
-        End Sub
-
         ''' <summary>A Friend member of a screen (a control, a view), as its own code reaches it.</summary>
         Public Shared Function Member(ByVal Screen As Object, ByVal Name As String) As Object
             Return Screen.GetType.GetProperty(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase).GetValue(Screen, Nothing)
         End Function
 
-        Public Function Scalar(ByVal Query As String) As Object
-            Using c As New SqlConnection(Sql.ConnectionString), cmd As New SqlCommand(Query, c)
-                c.Open()
-                Return cmd.ExecuteScalar()
-            End Using
-        End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            For Each f As Form In Main.MdiChildren
-                If TypeOf f Is CaltaVik.DataForm Then CType(f, CaltaVik.DataForm).NoConfirmOnClose = True
-                f.Close()
-            Next
-            Main.Dispose()
+        Public Shadows Sub Dispose() Implements IDisposable.Dispose
             Watch.Stop()
-            Sql.Dispose()
+            MyBase.Dispose()
         End Sub
     End Class
 
