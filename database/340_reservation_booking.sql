@@ -653,7 +653,9 @@ GO
 
 -- The invoice of a reservation (the payment tool, the batch invoicing): it is made out today to the
 -- reservation's sales client at the address given, in the reservation's currency, for @inv_Price, and
--- its new key is handed back. Its number follows istInvoiceSP_Insert's.
+-- its new key is handed back. Its number follows istInvoiceSP_Insert's. Its items are the reservation's
+-- invoiceable lines with their invoice item's VAT rate (their amounts in the proportion of @inv_Price to
+-- the lines' sum), and its VAT summary is made from them as the invoice screen makes it.
 CREATE PROCEDURE dbo.istGenerateInvoiceFromReservation
 (
     @inv_office_UniId int, @inv_user_UniId int, @inv_center_UniId int = NULL, @inv_paymode_UniId int, @inv_invtype_UniId int,
@@ -673,7 +675,22 @@ SELECT @inv_invtype_UniId, @inv_paymode_UniId, ISNULL(@curr, 1), @inv_office_Uni
     @clientsales_Name, @clientsales_PostCode, @clientsales_City, @clientsales_address, GETDATE(), ISNULL(@FulFilmentDate, GETDATE()), ISNULL(@FulFilmentDate, GETDATE()),
     res_DateFrom, res_DateTo, @inv_Price, CASE WHEN ISNULL(@curr, 1) = 1 THEN @inv_Price ELSE 0 END, res_PositionNumber, res_Number, 1
 FROM istReservation WHERE res_UniId = @res_UniId;
-SELECT SCOPE_IDENTITY()
+DECLARE @inv int
+DECLARE @Sum decimal(12,2)
+SET @inv = SCOPE_IDENTITY()
+SET @Sum = (SELECT SUM(resdet_PriceSum) FROM istReservationDetail, istReservation
+    WHERE resdet_res_TechId = res_TechId AND res_UniId = @res_UniId AND resdet_SysActive = 1 AND resdet_Invoiceable = 1)
+INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice)
+SELECT @inv, realserv_UniId, dbo.GetVATUniId((SELECT MAX(vat_UniId) FROM istVAT WHERE vat_TechId = realserv_vat_TechId), GETDATE()), resdet_Name, resdet_Amount,
+    (resdet_PriceSum - ISNULL(resdet_PriceVAT, 0)) * @inv_Price / @Sum, resdet_PriceSum * @inv_Price / @Sum
+FROM istReservation
+INNER JOIN istReservationDetail ON resdet_res_TechId = res_TechId AND resdet_SysActive = 1 AND resdet_Invoiceable = 1
+LEFT OUTER JOIN istRealizeService ON realserv_TechId = resdet_realizeservice_TechId AND realserv_SysActive = 1
+WHERE res_UniId = @res_UniId AND @Sum <> 0
+INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice)
+SELECT invdet_inv_UniId, invdet_vat_UniId, SUM(invdet_NetPrice), SUM(invdet_GrossPrice - invdet_NetPrice) FROM istInvoiceDetail
+WHERE invdet_inv_UniId = @inv GROUP BY invdet_inv_UniId, invdet_vat_UniId
+SELECT @inv
 GO
 
 -- The seats of a bus type, by row and column (the seating plan).

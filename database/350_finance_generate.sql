@@ -26,20 +26,20 @@ WHERE res_SysActive = 1 AND ISNULL(res_resstat_UniId, 0) NOT IN (6, 7) AND res_D
 ORDER BY res_Number
 GO
 
--- Reservations to give an advance invoice: active, not cancelled, paid by receipts that are not cancelled,
--- with no advance invoice yet; inv_PaymentDate is the last payment's date.
+-- Paid payment requests (Díjbekérő, kind 3, with a payment date) that have no advance invoice yet and are not
+-- cancelled, of active reservations that are not cancelled: the request's number, its price (what is to be
+-- invoiced, NeedToPay) and its payment date.
 CREATE PROCEDURE dbo.AutomaticAdvanceGenerateTest
 AS
 SELECT res_UniId, res_TechId, Generate = CAST(0 AS bit), res_Number, res_DateFrom, res_DateTo, prog_Name, res_Price,
-    Szamlazando = (SELECT SUM(cashrec_PriceBase) FROM istCashReceipt WHERE cashrec_res_TechId = res_TechId AND cashrec_Storno = 0 AND cashrec_SysActive = 1),
-    curr_Name, res_PositionNumber, client_Name = res_ClientName, respass_Name = res_ClientName, user_TechId = res_user_TechId,
-    inv_PaymentDate = (SELECT MAX(cashrec_Date) FROM istCashReceipt WHERE cashrec_res_TechId = res_TechId AND cashrec_Storno = 0 AND cashrec_SysActive = 1)
-FROM istReservation
+    inv_UniId, inv_Number, inv_Price, NeedToPay = inv_Price, Szamlazando = inv_Price, inv_PaymentDate,
+    curr_Name, res_PositionNumber, client_Name = res_ClientName, respass_Name = res_ClientName, user_TechId = res_user_TechId
+FROM istInvoice
+INNER JOIN istReservation ON res_TechId = inv_res_TechId AND res_SysActive = 1
 LEFT OUTER JOIN istProgram ON prog_UniId = res_program_UniId
 LEFT OUTER JOIN istCurrency ON curr_UniId = res_curr_UniId
-WHERE res_SysActive = 1 AND ISNULL(res_resstat_UniId, 0) NOT IN (6, 7)
-  AND (SELECT COUNT(*) FROM istCashReceipt WHERE cashrec_res_TechId = res_TechId AND cashrec_Storno = 0 AND cashrec_SysActive = 1) > 0
-  AND (SELECT COUNT(*) FROM istInvoice WHERE inv_res_TechId = res_TechId AND inv_invtype_UniId = 2 AND ISNULL(inv_inv_UniId_Storno, 0) = 0) = 0
+WHERE inv_invtype_UniId = 3 AND inv_PaymentDate IS NOT NULL AND ISNULL(inv_inv_UniId_Advance, 0) = 0
+  AND ISNULL(inv_inv_UniId_Storno, 0) = 0 AND ISNULL(res_resstat_UniId, 0) NOT IN (6, 7)
 ORDER BY res_Number
 GO
 

@@ -37,6 +37,9 @@ Public Class daldelorGenerateInvoice
         SetParentDataSource(Me.isvReservationDA, "res_Number", "")
 
         Dim spname As String
+        ' Under Mono a bound grid ends an edit of its not yet laid out rows when a style's name changes: its
+        ' styles are named while it is unbound.
+        ReservationGrid.DataSource = Nothing
         Select Case _InvoiceType
             Case CaltaVik.Enums.InvoiceType.Default
                 spname = "EXEC [dbo].[AutomaticInvoiceGenerateTest]"
@@ -54,6 +57,7 @@ Public Class daldelorGenerateInvoice
                 ReservationGrid.TableStyles(1).MappingName = "isvReservation"
                 Label1.Text = "Fizetés dátuma:"
         End Select
+        ReservationGrid.DataSource = ReservationView
         ' The list shows what the kind's query finds.
         Reload_ParentTable()
         ProgressBar1.Visible = False
