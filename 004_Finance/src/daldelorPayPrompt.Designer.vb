@@ -57,6 +57,8 @@ Partial Class daldelorPayPrompt
         '
         'ParentView
         '
+        ' The list only shows invoices (under Mono an empty grid on a list that allows new rows edits a row it hasn't got).
+        Me.ParentView.AllowNew = False
         Me.ParentView.Sort = "inv_DeadlineDate"
         Me.ParentView.Table = Me.PayPromptDS.isvInvoice
         '

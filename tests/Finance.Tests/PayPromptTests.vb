@@ -2,7 +2,7 @@ Imports Xunit
 
 Namespace Global.Finance.Tests
 
-    ''' <summary>Payment reminders (Fizetési felszólítás ▸ Vevői számlák) in the started program.</summary>
+    ''' <summary>Payment reminders (Fizetési felszólítás ▸ Vevői számlák, Fizetésbekérők, Előlegszámlák) in the started program.</summary>
     <Collection("Globals")>
     Public Class PayPromptTests
         Implements IDisposable
@@ -14,27 +14,42 @@ Namespace Global.Finance.Tests
         End Sub
 
         <Fact>
-        Public Sub ReminderListsAnOverdueInvoiceAndPrints()
-            Dim Invoice As Finance.daldelorInvoice = P.Open(New Finance.daldelorInvoice(CaltaVik.Enums.InvoiceType.InlandCustomer))
-            FinanceProgram.Press(Invoice, NavigatorButtons.AddNewBTN)
-            FinanceProgram.Member(Invoice, "c_inv_Name").Text = "Késő Kft."
-            FinanceProgram.Member(Invoice, "d_inv_DeadlineDate").Value = Today.AddDays(-10)
-            Dim r As DataRowView = CType(FinanceProgram.Member(Invoice, "DetailView"), DataView).AddNew()
-            r("invdet_Name") = "Szállás"
-            r("invdet_vat_UniId") = 1
-            r("invdet_NetPrice") = 1000D
-            r("invdet_GrossPrice") = 1270D
-            r.EndEdit()
-            FinanceProgram.Press(Invoice, NavigatorButtons.SaveBTN)
-
+        Public Sub EachKindListsItsOverdueInvoiceAndPrints()
             ' The centre's forint account, which the reminder names (given on the centre's screen).
             P.Scalar("INSERT INTO istBankAccount (bankacc_TechId, bankacc_SysActive, bankacc_AccountNumber, bankacc_BankName, bankacc_curr_UniId) VALUES (1, 1, '11111111-22222222', 'Minta Bank', 1)")
-            Dim Screen As Finance.daldelorPayPrompt = P.Open(New Finance.daldelorPayPrompt(CaltaVik.Enums.InvoiceType.Invoice))
-            Assert.Equal(1, Screen.ParentView.Count)
-            Assert.Equal("Késő Kft.", CStr(Screen.ParentView(0)("inv_Name")))
-            Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
-            Application.DoEvents()
-            Assert.NotNull(P.Child(Of CaltaVik.daldelorPrintView)())
+            For Each Kind As CaltaVik.Enums.InvoiceType In {CaltaVik.Enums.InvoiceType.Invoice, CaltaVik.Enums.InvoiceType.Paymentrequest, CaltaVik.Enums.InvoiceType.AdvanceInvoice}
+                ' An empty list's grid is left as the user tabs on.
+                Dim Screen As Finance.daldelorPayPrompt = P.Open(New Finance.daldelorPayPrompt(Kind))
+                Assert.Equal(0, Screen.ParentView.Count)
+                FinanceProgram.Member(Screen, "PayPromptDG").Focus()
+                FinanceProgram.Member(Screen, "clientCB").Focus()
+                Application.DoEvents()
+                Screen.Close()
+
+                Dim Invoice As Finance.daldelorInvoice = P.Open(New Finance.daldelorInvoice(Kind))
+                FinanceProgram.Press(Invoice, NavigatorButtons.AddNewBTN)
+                FinanceProgram.Member(Invoice, "c_inv_Name").Text = "Késő Kft. " & Kind
+                FinanceProgram.Member(Invoice, "d_inv_DeadlineDate").Value = Today.AddDays(-10)
+                Dim r As DataRowView = CType(FinanceProgram.Member(Invoice, "DetailView"), DataView).AddNew()
+                r("invdet_Name") = "Szállás"
+                r("invdet_vat_UniId") = 1
+                r("invdet_NetPrice") = 1000D
+                r("invdet_GrossPrice") = 1270D
+                r.EndEdit()
+                FinanceProgram.Press(Invoice, NavigatorButtons.SaveBTN)
+                Invoice.Close()
+
+                Screen = P.Open(New Finance.daldelorPayPrompt(Kind))
+                Assert.Equal(1, Screen.ParentView.Count)
+                Assert.Equal("Késő Kft. " & Kind, CStr(Screen.ParentView(0)("inv_Name")))
+                Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
+                Application.DoEvents()
+                Dim View As CaltaVik.daldelorPrintView = P.Child(Of CaltaVik.daldelorPrintView)()
+                Assert.NotNull(View)
+                View.Close()
+                Screen.Close()
+            Next
+            Assert.Empty(P.Shown)
         End Sub
 
     End Class
