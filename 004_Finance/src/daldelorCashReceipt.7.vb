@@ -160,6 +160,15 @@ Partial Public Class daldelorCashReceipt
         End If
     End Sub
 
+    ''' <summary>
+    ''' The reservation's fields show what is written into the record. Only they are read again: the other
+    ''' fields keep what is typed in them and not yet written (e.g. the voucher's member number).
+    ''' </summary>
+    Private Sub ShowReservation()
+        n_res_Number.DataBindings("Text").ReadValue()
+        c_cashrec_PositionNumber.DataBindings("Text").ReadValue()
+    End Sub
+
     Private Sub n_res_Number_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles n_res_Number.Validated
         Dim res_Number As String
         Dim res_table As DataTable
@@ -173,7 +182,7 @@ Partial Public Class daldelorCashReceipt
                     Me.ParentTableCM.Current("cashrec_res_TechId") = res_table.Rows(0)("res_TechId")
                     Me.ParentTableCM.Current("cashrec_PositionNumber") = res_table.Rows(0)("res_PositionNumber")
                     Me.ParentTableCM.Current("res_Number") = res_Number
-                    Me.ParentTableCM.Refresh()
+                    ShowReservation()
 
                     Me.ErrorProvider.SetError(Me.n_res_Number, "")
                 Else
@@ -185,7 +194,7 @@ Partial Public Class daldelorCashReceipt
                 Me.ParentTableCM.Current("cashrec_res_TechId") = 0
                 Me.ParentTableCM.Current("cashrec_PositionNumber") = ""
                 Me.ParentTableCM.Current("res_Number") = ""
-                Me.ParentTableCM.Refresh()
+                ShowReservation()
 
                 Me.ErrorProvider.SetError(Me.n_res_Number, "")
             End If
