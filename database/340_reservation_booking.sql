@@ -693,6 +693,34 @@ WHERE invdet_inv_UniId = @inv GROUP BY invdet_inv_UniId, invdet_vat_UniId
 SELECT @inv
 GO
 
+-- The penalty (Kötbér) invoice of a cancelled reservation (the storno finance): a customer invoice marked as a
+-- penalty, made out today to the reservation's customer in its currency for @inv_Price, its one item
+-- without VAT; its new key is handed back. Its number follows istGenerateInvoiceFromReservation's.
+CREATE PROCEDURE dbo.istGeneratePenaltyInvoiceFromReservationSP
+(
+    @res_TechId int, @office_UniId int, @user_UniId int, @center_UniId int, @inv_paymode_UniId int, @inv_Price decimal(12,2)
+)
+AS
+DECLARE @curr int
+DECLARE @Prefix nvarchar(2)
+DECLARE @inv int
+DECLARE @vat int
+SET @curr = (SELECT ISNULL(MAX(res_curr_UniId), 1) FROM istReservation WHERE res_TechId = @res_TechId AND res_SysActive = 1)
+SET @Prefix = 'V' + CASE WHEN @curr = 1 THEN 'B' ELSE 'K' END
+SET @vat = (SELECT MIN(vat_UniId) FROM istVAT WHERE vat_SysActive = 1 AND vat_Multiply = 1)
+INSERT INTO istInvoice (inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId, inv_office_UniId, inv_center_UniId, inv_user_UniId, inv_client_UniId, inv_res_TechId, inv_res_UniId, inv_inv_UniId_Storno, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_TripDateFrom, inv_TripDateTo, inv_Price, inv_PriceHUF, inv_PositionNumber, inv_ReservationNumber, inv_Generated, inv_Penalty)
+SELECT 1, @inv_paymode_UniId, @curr, @office_UniId, @center_UniId, @user_UniId, res_client_TechId_Sales, res_TechId, res_UniId, 0,
+    @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
+    res_ClientName, res_ClientPostCode, res_ClientCity, res_ClientAddress, GETDATE(), GETDATE(), GETDATE(),
+    res_DateFrom, res_DateTo, @inv_Price, CASE WHEN @curr = 1 THEN @inv_Price ELSE 0 END, res_PositionNumber, res_Number, 1, 1
+FROM istReservation WHERE res_TechId = @res_TechId AND res_SysActive = 1
+SET @inv = SCOPE_IDENTITY()
+INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice)
+VALUES (@inv, @vat, N'Kötbér', 1, @inv_Price, @inv_Price)
+INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice) VALUES (@inv, @vat, @inv_Price, 0)
+SELECT @inv
+GO
+
 -- The seats of a bus type, by row and column (the seating plan).
 CREATE TABLE dbo.istBusMap (
     busmap_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,

@@ -323,6 +323,11 @@ Partial Public Class daldelorReservation
         Dim OfficeTechId As Integer = MdiParent.OfficeTechID_Client
         Dim CenterTechId As Integer = CInt(ExecuteScalar("SELECT ISNULL(MAX(office_center_TechId), 0) FROM istOffice WHERE office_TechId = " & OfficeTechId.ToString, Connection, False))
         Dim Finance As New Finance.daldelorReservationStornoFinance(MdiParent.User_View.TechId, OfficeTechId, CenterTechId, ResTechId, CDbl(Fee))
+        ' The dialog settles what it is given: the price, what was paid (in less out) and the fee, in the reservation's currency.
+        Finance.res_Payable.Value = Price
+        Finance.res_Paid.Value = New CaltaVik.ReservationClass(ResTechId, Connection).PayedSum(True, True)
+        Finance.res_Penalty.Value = Fee
+        Finance.n_res_curr_UniId.SelectedValue = ParentTableCM.Current("res_curr_UniId")
         Finance.ShowDialog()
         StartEdit()
         ParentTableCM.Current("res_resstat_UniId") = 6

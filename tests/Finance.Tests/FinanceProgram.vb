@@ -14,6 +14,8 @@ Namespace Global.Finance.Tests
         Public ReadOnly Shown As New List(Of String)
         ''' <summary>The answers to the next message boxes, in order (else Yes).</summary>
         Public ReadOnly Replies As New Queue(Of DialogResult)
+        ''' <summary>What the user does in the next dialog of a type (by its type's name) when it shows.</summary>
+        Public ReadOnly Dialogs As New Dictionary(Of String, Action(Of Form))
         Private ReadOnly Watch As New Timer
 
         Public Sub New()
@@ -30,7 +32,13 @@ Namespace Global.Finance.Tests
 
         Private Sub Answer(ByVal sender As Object, ByVal e As System.EventArgs)
             For Each f As Form In Application.OpenForms
-                If f.Visible AndAlso f.Modal Then
+                If f.Visible AndAlso f.Modal AndAlso Dialogs.ContainsKey(f.GetType.Name) Then
+                    Dim Act As Action(Of Form) = Dialogs(f.GetType.Name)
+                    Dialogs.Remove(f.GetType.Name)
+                    ' Out of this tick, so that the watch goes on answering the message boxes the act brings up.
+                    f.BeginInvoke(Act, f)
+                    Exit For
+                ElseIf f.Visible AndAlso f.Modal Then
                     Dim Text As String = f.Text
                     For Each c As Control In f.Controls.Find("DetailTB", True)
                         Text &= ": " & c.Text
