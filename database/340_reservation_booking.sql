@@ -653,7 +653,9 @@ GO
 
 -- The invoice of a reservation (the payment tool, the batch invoicing): it is made out today to the
 -- reservation's sales client at the address given, in the reservation's currency, for @inv_Price, and
--- its new key is handed back. Its number follows istInvoiceSP_Insert's.
+-- its new key is handed back. Its number follows istInvoiceSP_Insert's. Its items are the reservation's
+-- invoiceable lines with their invoice item's VAT rate (their amounts in the proportion of @inv_Price to
+-- the lines' sum), and its VAT summary is made from them as the invoice screen makes it.
 CREATE PROCEDURE dbo.istGenerateInvoiceFromReservation
 (
     @inv_office_UniId int, @inv_user_UniId int, @inv_center_UniId int = NULL, @inv_paymode_UniId int, @inv_invtype_UniId int,
@@ -673,7 +675,50 @@ SELECT @inv_invtype_UniId, @inv_paymode_UniId, ISNULL(@curr, 1), @inv_office_Uni
     @clientsales_Name, @clientsales_PostCode, @clientsales_City, @clientsales_address, GETDATE(), ISNULL(@FulFilmentDate, GETDATE()), ISNULL(@FulFilmentDate, GETDATE()),
     res_DateFrom, res_DateTo, @inv_Price, CASE WHEN ISNULL(@curr, 1) = 1 THEN @inv_Price ELSE 0 END, res_PositionNumber, res_Number, 1
 FROM istReservation WHERE res_UniId = @res_UniId;
-SELECT SCOPE_IDENTITY()
+DECLARE @inv int
+DECLARE @Sum decimal(12,2)
+SET @inv = SCOPE_IDENTITY()
+SET @Sum = (SELECT SUM(resdet_PriceSum) FROM istReservationDetail, istReservation
+    WHERE resdet_res_TechId = res_TechId AND res_UniId = @res_UniId AND resdet_SysActive = 1 AND resdet_Invoiceable = 1)
+INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice)
+SELECT @inv, realserv_UniId, dbo.GetVATUniId((SELECT MAX(vat_UniId) FROM istVAT WHERE vat_TechId = realserv_vat_TechId), GETDATE()), resdet_Name, resdet_Amount,
+    (resdet_PriceSum - ISNULL(resdet_PriceVAT, 0)) * @inv_Price / @Sum, resdet_PriceSum * @inv_Price / @Sum
+FROM istReservation
+INNER JOIN istReservationDetail ON resdet_res_TechId = res_TechId AND resdet_SysActive = 1 AND resdet_Invoiceable = 1
+LEFT OUTER JOIN istRealizeService ON realserv_TechId = resdet_realizeservice_TechId AND realserv_SysActive = 1
+WHERE res_UniId = @res_UniId AND @Sum <> 0
+INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice)
+SELECT invdet_inv_UniId, invdet_vat_UniId, SUM(invdet_NetPrice), SUM(invdet_GrossPrice - invdet_NetPrice) FROM istInvoiceDetail
+WHERE invdet_inv_UniId = @inv GROUP BY invdet_inv_UniId, invdet_vat_UniId
+SELECT @inv
+GO
+
+-- The penalty (Kötbér) invoice of a cancelled reservation (the storno finance): a customer invoice marked as a
+-- penalty, made out today to the reservation's customer in its currency for @inv_Price, its one item
+-- without VAT; its new key is handed back. Its number follows istGenerateInvoiceFromReservation's.
+CREATE PROCEDURE dbo.istGeneratePenaltyInvoiceFromReservationSP
+(
+    @res_TechId int, @office_UniId int, @user_UniId int, @center_UniId int, @inv_paymode_UniId int, @inv_Price decimal(12,2)
+)
+AS
+DECLARE @curr int
+DECLARE @Prefix nvarchar(2)
+DECLARE @inv int
+DECLARE @vat int
+SET @curr = (SELECT ISNULL(MAX(res_curr_UniId), 1) FROM istReservation WHERE res_TechId = @res_TechId AND res_SysActive = 1)
+SET @Prefix = 'V' + CASE WHEN @curr = 1 THEN 'B' ELSE 'K' END
+SET @vat = (SELECT MIN(vat_UniId) FROM istVAT WHERE vat_SysActive = 1 AND vat_Multiply = 1)
+INSERT INTO istInvoice (inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId, inv_office_UniId, inv_center_UniId, inv_user_UniId, inv_client_UniId, inv_res_TechId, inv_res_UniId, inv_inv_UniId_Storno, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_TripDateFrom, inv_TripDateTo, inv_Price, inv_PriceHUF, inv_PositionNumber, inv_ReservationNumber, inv_Generated, inv_Penalty)
+SELECT 1, @inv_paymode_UniId, @curr, @office_UniId, @center_UniId, @user_UniId, res_client_TechId_Sales, res_TechId, res_UniId, 0,
+    @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
+    res_ClientName, res_ClientPostCode, res_ClientCity, res_ClientAddress, GETDATE(), GETDATE(), GETDATE(),
+    res_DateFrom, res_DateTo, @inv_Price, CASE WHEN @curr = 1 THEN @inv_Price ELSE 0 END, res_PositionNumber, res_Number, 1, 1
+FROM istReservation WHERE res_TechId = @res_TechId AND res_SysActive = 1
+SET @inv = SCOPE_IDENTITY()
+INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice)
+VALUES (@inv, @vat, N'Kötbér', 1, @inv_Price, @inv_Price)
+INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice) VALUES (@inv, @vat, @inv_Price, 0)
+SELECT @inv
 GO
 
 -- The seats of a bus type, by row and column (the seating plan).
