@@ -337,15 +337,14 @@ CREATE TABLE dbo.istClosedInsurance (
 )
 GO
 
--- The customer invoices to export, one row an invoice line, with its invoice item, pretence, VAT (vat_Multiply the
--- rate as a fraction, as the export reads it), currency and
+-- The customer invoices to export, one row an invoice line, with its invoice item, pretence, VAT, currency and
 -- latest rate, the client and payment mode, and the type of the register that took the invoice's payment.
 CREATE VIEW dbo.isvBookkeeping_Invoice
 AS
 SELECT istInvoice.*, istRealizeService.*,
     invdet_UniId, invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice,
     invdet_NetPriceHUF, invdet_GrossPriceHUF, invdet_stock_UniId, ISNULL(invdet_ft_UniId, 0) AS invdet_ft_UniId, 0 AS invdet_fp_UniId,
-    istPretence.*, vat_UniId, vat_TechId, vat_SysActive, vat_Name, CASE WHEN vat_Multiply >= 1 THEN vat_Multiply - 1 ELSE vat_Multiply END AS vat_Multiply, istCurrency.*, istCurrencyRate.*, istClient.*, inv_paymode_UniId AS paymode_UniId, paymode_NameHun, inv_office_UniId AS office_TechId,
+    istPretence.*, istVAT.*, istCurrency.*, istCurrencyRate.*, istClient.*, inv_paymode_UniId AS paymode_UniId, paymode_NameHun, inv_office_UniId AS office_TechId,
     (SELECT MIN(cashreg_cashregtype_UniId) FROM istCashReceipt INNER JOIN istCashRegister ON cashreg_UniId = cashrec_cashreg_UniId
      WHERE cashrec_SysActive = 1 AND cashrec_inv_UniId = inv_UniId) AS cashreg_cashregtype_UniId
 FROM istInvoice

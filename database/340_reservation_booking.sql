@@ -707,7 +707,7 @@ DECLARE @inv int
 DECLARE @vat int
 SET @curr = (SELECT ISNULL(MAX(res_curr_UniId), 1) FROM istReservation WHERE res_TechId = @res_TechId AND res_SysActive = 1)
 SET @Prefix = 'V' + CASE WHEN @curr = 1 THEN 'B' ELSE 'K' END
-SET @vat = (SELECT MIN(vat_UniId) FROM istVAT WHERE vat_SysActive = 1 AND vat_Multiply = 1)
+SET @vat = (SELECT MIN(vat_UniId) FROM istVAT WHERE vat_SysActive = 1 AND vat_Multiply = 0)
 INSERT INTO istInvoice (inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId, inv_office_UniId, inv_center_UniId, inv_user_UniId, inv_client_UniId, inv_res_TechId, inv_res_UniId, inv_inv_UniId_Storno, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_TripDateFrom, inv_TripDateTo, inv_Price, inv_PriceHUF, inv_PositionNumber, inv_ReservationNumber, inv_Generated, inv_Penalty)
 SELECT 1, @inv_paymode_UniId, @curr, @office_UniId, @center_UniId, @user_UniId, res_client_TechId_Sales, res_TechId, res_UniId, 0,
     @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),

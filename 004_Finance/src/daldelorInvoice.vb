@@ -482,9 +482,7 @@ Public Class daldelorInvoice
             If Not IsDBNull(s.Rows(0)("vat_UniId")) Then
                 Dim vat As DataRow = Globals.ExecuteReader("SELECT vat_UniId, vat_Multiply FROM istVAT WHERE vat_UniId = dbo.GetVATUniId(" & CInt(s.Rows(0)("vat_UniId")).ToString & ", GETDATE())").Rows(0)
                 Item("invdet_vat_UniId") = vat("vat_UniId")
-                ' The multiplier is kept as 1.27 or as 0.27 (daldelorRealizeService, the bookkeeping views).
-                Dim m As Decimal = Globals.DBNull2Zero(vat("vat_Multiply"))
-                Item("invdet_NetPrice") = Math.Round(Gross / IIf(m >= 1, m, 1 + m), 2)
+                Item("invdet_NetPrice") = Math.Round(Gross / (1 + Globals.DBNull2Zero(vat("vat_Multiply"))), 2)
             End If
         End If
         Item("invdet_Name") = Text.Trim
