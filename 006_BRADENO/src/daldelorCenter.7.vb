@@ -180,7 +180,6 @@ Partial Public Class daldelorCenter
             ErrorProvider.SetError(c_center_Name, "")
             ErrorProvider.SetError(c_center_Name, GetMessage(72))
             e.Cancel = True
-            TabControl1.SelectedTab = CType(c_center_Name.Parent, System.Windows.Forms.TabPage)
         End If
 
         ' Both boxes empty counts as a match. That is the usual case when the login data is
@@ -189,7 +188,7 @@ Partial Public Class daldelorCenter
             ErrorProvider.SetError(c_center_NAPassword2, "")
             ErrorProvider.SetError(c_center_NAPassword2, GetMessage(75))
             e.Cancel = True
-            TabControl1.SelectedTab = CType(c_center_NAPassword2.Parent, System.Windows.Forms.TabPage)
+            TabControl1.SelectedTab = CType(c_center_NAPassword2.Parent.Parent, System.Windows.Forms.TabPage)
         End If
 
         ' Both checks run before leaving, so every failing field gets its error mark. The tab

@@ -48,6 +48,7 @@ Public Class daldelorOffice
             Case "daldelorTravelAgency"
                 objAvailDA.SelectCommand.Parameters("@avail_ForeignTable").Value = "istTravelAgency"
                 objAvailDA.SelectCommand.Parameters("@avail_ForeignId").Value = e.DataRowView("trag_UniId")
+                Me.OfficeDS.objAvail.Clear()
                 objAvailDA.Fill(Me.OfficeDS.objAvail)
                 Dim rowAvail As DataRow
                 For Each rowAvail In Me.OfficeDS.objAvail.Rows

@@ -76,7 +76,7 @@ Public Class daldelorTimeTable
 
         ' The week date starts from the registration date. SetDateForMonday then moves it back to
         ' Monday and fills in the week number and the day labels.
-        ParentTableCM.Current("timetab_Date") = ParentTableCM.Current("timetab_RegDate")
+        ParentTableCM.Current("timetab_Date") = CDate(ParentTableCM.Current("timetab_RegDate")).Date
         Me.SetDateForMonday()
         Dim Act_Monday As Date
         If Me._TimeTableType = Enums.TimeTableType.Jelenlet Then

@@ -38,25 +38,61 @@ Public Class ScreenTests
         Assert.Equal("+36 1 555 0101", f.c_center_Telephone.Text)
     End Sub
 
-    ''' <summary>A new office imported from a travel agency (Importálás) is saved with the program's centre.</summary>
+    ''' <summary>An empty name, then two different passwords: each shows only its message (the password's
+    ''' tab brought up); the mended centre saves.</summary>
     <Fact>
-    Public Sub NewOfficeImportedFromATravelAgencyIsSaved()
+    Public Sub CenterMistakesShowTheirMessagesOnly()
+        Dim errors As Integer = TheProgram.Errors.Count
+        Dim f As daldelorCenter = Open(Of daldelorCenter)("Center_Command")
+        Dim name As String = f.c_center_Name.Text
+        TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        f.c_center_Name.Text = ""
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(GetMessage(72), f.ErrorProvider.GetError(f.c_center_Name))
+        f.c_center_Name.Text = name
+        TheProgram.ShowTab(f.ModifyLoginInfoBTN)
+        f.ModifyLoginInfoBTN.PerformClick()
+        f.c_center_NAPassword.Text = "titok"
+        f.c_center_NAPassword2.Text = "titko"
+        f.TabControl1.SelectedIndex = 0
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(GetMessage(75), f.ErrorProvider.GetError(f.c_center_NAPassword2))
+        Assert.Same(f.c_center_NAPassword2.Parent.Parent, f.TabControl1.SelectedTab)
+        Assert.Equal(errors, TheProgram.Errors.Count)
+        f.c_center_NAPassword2.Text = "titok"
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, f.FormState)
+        Assert.Equal(GetDolphyHash("titok"), CType(P.Scalar("SELECT center_NAPassword FROM istCenter WHERE center_TechId = 1"), Byte()))
+    End Sub
+
+    ''' <summary>Two new offices imported one after the other from travel agencies (Importálás) are saved with
+    ''' the program's centre, each with only its own agency's contacts.</summary>
+    <Fact>
+    Public Sub NewOfficesImportedFromTravelAgenciesAreSaved()
+        Dim szeged As Integer = CInt(P.Scalar("INSERT INTO istTravelAgency (trag_Name, trag_trag_UniId, trag_Active, trag_UID, trag_PCC) VALUES (@p0, 0, 1, 'SZ001', 'SZE1'); SELECT @@IDENTITY", "Szegedi Utazási Iroda"))
+        P.Scalar("INSERT INTO objAvail (avail_AvailType, avail_ForeignTable, avail_ForeignId, avail_Prefix, avail_Number, avail_Fax) VALUES (1, 'istTravelAgency', @p0, '62', '555666', 1)", szeged)
+        P.Scalar("INSERT INTO objAvail (avail_AvailType, avail_ForeignTable, avail_ForeignId, avail_Internet, avail_Mail) VALUES (2, 'istTravelAgency', @p0, 'szeged@iroda.hu', 1)", szeged)
         P.Scalar("INSERT INTO istTravelAgency (trag_Name, trag_trag_UniId, trag_Active, trag_UID, trag_PCC) VALUES (@p0, 0, 1, 'DE001', 'DEB1')", "Debreceni Utazási Iroda")
         Dim f As daldelorOffice = Open(Of daldelorOffice)("Office_Command")
         Assert.Equal("Központi iroda", CStr(f.ParentTableCM.Current("office_Name")))
-        TheProgram.Press(f, NavigatorButtons.AddNewBTN)
-        f.TravelAgencyBTN.PerformClick()
-        Application.DoEvents()
-        Dim agencies As Finance.daldelorTravelAgency = P.Child(Of Finance.daldelorTravelAgency)()
-        Assert.NotNull(agencies)
-        Assert.Equal("Debreceni Utazási Iroda", CStr(agencies.ParentTableCM.Current("trag_Name")))
-        agencies.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Close, NavigatorButtons.InsertBTN))
-        Application.DoEvents()
-        Assert.Equal("Debreceni Utazási Iroda", f.c_office_Name.Text)
-        TheProgram.Press(f, NavigatorButtons.SaveBTN)
-        Assert.Equal(FormStates.Browse, f.FormState)
-        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istOffice WHERE office_Name = @p0 AND office_PCC = 'DEB1' AND office_center_TechId = 1 AND office_SysActive = 1", "Debreceni Utazási Iroda")))
-        P.Scalar("UPDATE istOffice SET office_SysActive = 0 WHERE office_PCC = 'DEB1'")
+        For Each agency As String In New String() {"Szegedi Utazási Iroda", "Debreceni Utazási Iroda"}
+            TheProgram.Press(f, NavigatorButtons.AddNewBTN)
+            f.TravelAgencyBTN.PerformClick()
+            Application.DoEvents()
+            Dim agencies As Finance.daldelorTravelAgency = P.Child(Of Finance.daldelorTravelAgency)()
+            Assert.NotNull(agencies)
+            For i As Integer = 0 To agencies.ParentView.Count - 1
+                If CStr(agencies.ParentView(i)("trag_Name")) = agency Then agencies.ParentTableCM.Position = i
+            Next
+            agencies.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Close, NavigatorButtons.InsertBTN))
+            Application.DoEvents()
+            Assert.Equal(agency, f.c_office_Name.Text)
+            TheProgram.Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(FormStates.Browse, f.FormState)
+        Next
+        Assert.Equal("62/555666 szeged@iroda.hu", CStr(P.Scalar("SELECT office_Fax + ' ' + office_Email FROM istOffice WHERE office_PCC = 'SZE1' AND office_center_TechId = 1 AND office_SysActive = 1")))
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istOffice WHERE office_PCC = 'DEB1' AND office_center_TechId = 1 AND office_SysActive = 1 AND ISNULL(office_Fax, '') + ISNULL(office_Email, '') = ''")))
+        P.Scalar("UPDATE istOffice SET office_SysActive = 0 WHERE office_PCC IN ('SZE1', 'DEB1')")
     End Sub
 
     <Fact>
@@ -166,8 +202,20 @@ Public Class ScreenTests
         P.Main.FormBirth(f, Nothing)
         Application.DoEvents()
         TheProgram.Press(f, NavigatorButtons.AddNewBTN)
+        ' This week's days up to today are locked.
+        Assert.Equal(Today.DayOfWeek = DayOfWeek.Sunday, f.fr_1.Enabled)
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, f.FormState)
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istTimeTable WHERE timetab_PrePost = 0 AND timetab_user_TechId = 1")))
+        ' A second roster for the same person and week is refused with its message.
+        Dim shown As String = Nothing
+        TheProgram.WhenShown("MessageBoxForm", Sub(m)
+                                                   shown = CStr(m.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m))
+                                                   m.DialogResult = DialogResult.OK
+                                               End Sub)
+        TheProgram.Press(f, NavigatorButtons.AddNewBTN)
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(GetMessage(348), shown)
         Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istTimeTable WHERE timetab_PrePost = 0 AND timetab_user_TechId = 1")))
     End Sub
 
