@@ -522,9 +522,11 @@ Public Class daldelorListForm
 
             'ADATOK FELTÖLTÉSE
             Me.DataTable.Rows.Clear()
+            ' Mono: a bound grid follows rows added one by one only in part (its current row stays on the first);
+            ' it is unbound while the list fills.
+            Me.DataGrid.DataSource = Nothing
             CaltaVik.DataReader.Execute(Me.ListFormTable.Rows(0).Item("listform_DefaultQuery").Replace("%FIELDS%", Fields), Me.DataTable)
-            ' Mono: the grid counts its rows only on a list reset, not on rows added one by one.
-            CType(BindingContext(ParentView), CurrencyManager).Refresh()
+            Me.DataGrid.DataSource = ParentView
             Me.DataGrid.CaptionText = Me.ListFormTable.Rows(0).Item("listform_DefaultCaption") + " (" + DataTable.Rows.Count.ToString + " találat)"
 
             AutoSizeGrid()
@@ -752,9 +754,10 @@ Public Class daldelorListForm
             Query = CaltaVik.Globals.MakeQueryStringLikeSQL(Query)
             Query = Query.Replace("#", "<>").Trim
 
+            ' Mono: unbound while the list fills, as above.
+            Me.DataGrid.DataSource = Nothing
             CaltaVik.DataReader.Execute(Query, Me.DataTable)
-            ' Mono: the grid counts its rows only on a list reset, not on rows added one by one.
-            CType(BindingContext(ParentView), CurrencyManager).Refresh()
+            Me.DataGrid.DataSource = ParentView
             Me.DataGrid.CaptionText = "A szűrés eredménye (" + Me.DataTable.Rows.Count.ToString + " találat)"
 
             'MÉRETIGAZÍTÁS

@@ -229,26 +229,30 @@ Public Class ScreenTests
         Assert.True(f.ParentView.Count > 0)
     End Sub
 
-    ''' <summary>A double-click on a list row opens that record's screen (istListForm's assembly and form).</summary>
+    ''' <summary>A double-click on a list row opens that row's record in its screen (istListForm's assembly and form).</summary>
     <Fact>
     Public Sub ListRowsOpenTheirInvoiceReservationAndVoucher()
-        Dim inv As Integer = CInt(P.Scalar("INSERT INTO istInvoice (inv_center_UniId, inv_invtype_UniId, inv_curr_UniId, inv_office_UniId, inv_Number, inv_Name, inv_MakeOutDate, inv_Price) VALUES (1, 1, 1, 1, 'VB000001', 'Kovács Anna', GETDATE(), 150000); SELECT @@IDENTITY"))
-        Dim res As Integer = CInt(P.Scalar("INSERT INTO istReservation (res_SysActive, res_office_TechId, res_Number, res_ClientName, res_BookingDate, res_Price, res_Adult, res_Child, res_Several) VALUES (1, 1, 'F-100', 'Kovács Anna', GETDATE(), 150000, 2, 0, 0); SELECT @@IDENTITY"))
-        Dim token As Integer = CInt(P.Scalar("INSERT INTO istToken (token_Name) VALUES ('Téli akció'); SELECT @@IDENTITY"))
-        P.Scalar("INSERT INTO istTokenDetail (tokendet_token_UniId, tokendet_office_TechId, tokendet_Number, tokendet_Price) VALUES (@p0, 1, 'T-0001', 5000)", token)
+        Dim invs, ress, tokens As New List(Of Integer)
+        For k As Integer = 1 To 3
+            invs.Add(CInt(P.Scalar("INSERT INTO istInvoice (inv_center_UniId, inv_invtype_UniId, inv_curr_UniId, inv_office_UniId, inv_Number, inv_Name, inv_MakeOutDate, inv_Price) VALUES (1, 1, 1, 1, @p0, 'Kovács Anna', GETDATE(), 150000); SELECT @@IDENTITY", "LV00000" & k)))
+            ress.Add(CInt(P.Scalar("INSERT INTO istReservation (res_SysActive, res_office_TechId, res_Number, res_ClientName, res_BookingDate, res_Price, res_Adult, res_Child, res_Several) VALUES (1, 1, @p0, 'Kovács Anna', GETDATE(), 150000, 2, 0, 0); SELECT @@IDENTITY", "LF-10" & k)))
+            tokens.Add(CInt(P.Scalar("INSERT INTO istToken (token_Name) VALUES ('Téli akció'); SELECT @@IDENTITY")))
+            P.Scalar("INSERT INTO istTokenDetail (tokendet_token_UniId, tokendet_office_TechId, tokendet_Number, tokendet_Price) VALUES (@p0, 1, @p1, 5000)", tokens(k - 1), "LT-000" & k)
+        Next
         ' The voucher list opens the main program's own screen, whose classes the tests build into their assembly.
         P.Scalar("UPDATE istListForm SET listform_AssemblyName = @p0 WHERE listform_UniId = 5", IO.Path.GetFileName(GetType(daldelorMain).Assembly.Location))
-        For Each row As Object() In New Object()() {New Object() {1, "inv_Number", "VB000001", GetType(Finance.daldelorInvoice), "inv_UniId", inv}, _
-                                                   New Object() {4, "res_Number", "F-100", GetType(Reservation.daldelorReservation), "res_UniId", res}, _
-                                                   New Object() {5, "tokendet_Number", "T-0001", GetType(daldelorToken), "token_UniId", token}}
+        For Each row As Object() In New Object()() {New Object() {1, "LV00000%", GetType(Finance.daldelorInvoice), "inv_UniId", invs}, _
+                                                   New Object() {4, "LF-10%", GetType(Reservation.daldelorReservation), "res_UniId", ress}, _
+                                                   New Object() {5, "LT-000%", GetType(daldelorToken), "token_UniId", tokens}}
             P.CloseChildren()
             Dim list As New daldelorListForm(CInt(row(0)))
             P.Main.FormBirth(list, Nothing)
             Application.DoEvents()
             CType(list.FilterPanel.Controls.Find("Checkbox0", True)(0), CheckBox).Checked = True
-            list.FilterPanel.Controls.Find("Control0", True)(0).Text = CStr(row(2))
+            CType(list.FilterPanel.Controls.Find("RelationCombobox0", True)(0), ComboBox).SelectedItem = "~"
+            list.FilterPanel.Controls.Find("Control0", True)(0).Text = CStr(row(1))
             GetType(daldelorListForm).GetMethod("FillDataGrid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, Nothing)
-            Assert.Equal(1, list.ParentView.Count)
+            Assert.Equal(3, list.ParentView.Count)
             If CInt(row(0)) = 4 Then
                 ' The price column is as wide as the price it shows (150,000.00), so it is not cut.
                 Using g As Drawing.Graphics = list.DataGrid.CreateGraphics()
@@ -256,22 +260,32 @@ Public Class ScreenTests
                     Assert.True(list.DataGrid.TableStyles(0).GridColumnStyles("res_Price").Width >= CInt(shown))
                 End Using
             End If
-            ' The user double-clicks the row: the list loads the screen's assembly from the program's folder.
+            ' The user double-clicks each row: the list loads the screen's assembly from the program's folder.
             Dim folder As String = IO.Directory.GetCurrentDirectory()
-            IO.Directory.SetCurrentDirectory(IO.Path.GetDirectoryName(GetType(daldelorMain).Assembly.Location))
-            Try
-                Cursor.Position = list.PointToScreen(New Drawing.Point(list.DataGrid.Left + 60, list.DataGrid.Top + 60))
-                GetType(daldelorListForm).GetMethod("DataGrid_DoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, New Object() {list.DataGrid, System.EventArgs.Empty})
-            Finally
-                IO.Directory.SetCurrentDirectory(folder)
-            End Try
-            Application.DoEvents()
-            Dim opened As DataForm = Nothing
-            For Each f As Form In P.Main.MdiChildren
-                If f.GetType Is CType(row(3), Type) Then opened = CType(f, DataForm)
+            Dim opened As New List(Of Integer)
+            For i As Integer = 0 To 2
+                Dim cell As Drawing.Rectangle = list.DataGrid.GetCellBounds(i, 1)
+                Dim at As New Drawing.Point(cell.Left + 5, cell.Top + cell.Height \ 2)
+                GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.DataGrid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0)})
+                GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.DataGrid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0)})
+                Cursor.Position = list.DataGrid.PointToScreen(at)
+                IO.Directory.SetCurrentDirectory(IO.Path.GetDirectoryName(GetType(daldelorMain).Assembly.Location))
+                Try
+                    GetType(daldelorListForm).GetMethod("DataGrid_DoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, New Object() {list.DataGrid, System.EventArgs.Empty})
+                Finally
+                    IO.Directory.SetCurrentDirectory(folder)
+                End Try
+                Application.DoEvents()
+                For Each f As Form In P.Main.MdiChildren
+                    If f.GetType Is CType(row(2), Type) Then
+                        opened.Add(CInt(CType(f, DataForm).ParentTableCM.Current(CStr(row(3)))))
+                        CType(f, DataForm).NoConfirmOnClose = True
+                        f.Close()
+                    End If
+                Next
             Next
-            Assert.NotNull(opened)
-            Assert.Equal(CInt(row(5)), CInt(opened.ParentTableCM.Current(CStr(row(4)))))
+            opened.Sort()
+            Assert.Equal(CType(row(4), List(Of Integer)), opened)
         Next
     End Sub
 
