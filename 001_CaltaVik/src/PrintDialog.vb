@@ -7,10 +7,10 @@ Partial Public Class PrintDialog
     'Alapértelmezett nyomtató és tálca
     Dim DefaultPrinter As String = objPrint.PrinterName 'alapértelmezett nyomtató
     ''' <summary>
-    ''' Captured when the form is built, before the printer selection handler changes
+    ''' Captured on Load once a printer is known to exist, before the printer selection handler changes
     ''' objPrint.PrinterName.
     ''' </summary>
-    Dim DefaultTray As Drawing.Printing.PaperSource = objPrint.DefaultPageSettings.PaperSource 'alapértelmezett tálca
+    Dim DefaultTray As Drawing.Printing.PaperSource 'alapértelmezett tálca
 
     'Konstruktor
     Public Sub New(ByVal ReportDocument As CrystalDecisions.CrystalReports.Engine.ReportDocument)
@@ -40,6 +40,7 @@ Partial Public Class PrintDialog
             ' Without printers the combo boxes stay empty.
             Exit Sub
         End If
+        Me.DefaultTray = objPrint.DefaultPageSettings.PaperSource
 
         ' Setting Text on the drop-down list selects the matching item and raises
         ' SelectedIndexChanged, which refills the trays, so the tray must be set after this line.

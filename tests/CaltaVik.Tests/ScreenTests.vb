@@ -227,6 +227,43 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(f.ParentTableCM.Current("country_cont_UniId"), CType(Find(f, "ContinentCB"), ComboBox).SelectedValue)
         End Sub
 
+        ' 25.7: Print on a machine with no printer (the duty roster's month): the print dialog says so itself.
+        <Fact>
+        Public Sub PrintWithNoPrinterShowsTheMessage()
+            Assert.Equal(0, Drawing.Printing.PrinterSettings.InstalledPrinters.Count)
+            Dim Reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
+            Dim f As BRADENO.daldelorTimeTable = Open(New BRADENO.daldelorTimeTable(TimeTableType.Duty))
+            Dim Shown As String = Nothing
+            ' The user picks the month, reads the message and closes the print dialog.
+            Dim t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each m As Form In Application.OpenForms
+                                       If Not m.Visible Then Continue For
+                                       Select Case m.GetType.Name
+                                           Case "daldelorTimeTableReportFilter"
+                                               CType(Find(m, "OKBTN"), Button).PerformClick()
+                                           Case "MessageBoxForm"
+                                               Shown = CStr(m.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m))
+                                               m.DialogResult = DialogResult.OK
+                                           Case "PrintDialog"
+                                               If Shown IsNot Nothing Then m.DialogResult = DialogResult.Cancel
+                                           Case Else
+                                               Continue For
+                                       End Select
+                                       Exit For
+                                   Next
+                               End Sub
+            t.Start()
+            Try
+                f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.Nyomtat))
+            Finally
+                t.Stop()
+            End Try
+            Assert.Equal("Nincs nyomtató telepítve! Kérem ellenőrizze!", Shown)
+            Assert.Equal(Reports, BRADENO.Tests.TheProgram.Errors.Count)
+            Assert.Same(f, P.Child(Of BRADENO.daldelorTimeTable)())
+        End Sub
+
     End Class
 
 End Namespace
