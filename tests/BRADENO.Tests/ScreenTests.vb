@@ -69,13 +69,13 @@ Public Class ScreenTests
     ''' the program's centre, each with only its own agency's contacts.</summary>
     <Fact>
     Public Sub NewOfficesImportedFromTravelAgenciesAreSaved()
-        Dim szeged As Integer = CInt(P.Scalar("INSERT INTO istTravelAgency (trag_Name, trag_trag_UniId, trag_Active, trag_UID, trag_PCC) VALUES (@p0, 0, 1, 'SZ001', 'SZE1'); SELECT @@IDENTITY", "Szegedi Utazási Iroda"))
-        P.Scalar("INSERT INTO objAvail (avail_AvailType, avail_ForeignTable, avail_ForeignId, avail_Prefix, avail_Number, avail_Fax) VALUES (1, 'istTravelAgency', @p0, '62', '555666', 1)", szeged)
-        P.Scalar("INSERT INTO objAvail (avail_AvailType, avail_ForeignTable, avail_ForeignId, avail_Internet, avail_Mail) VALUES (2, 'istTravelAgency', @p0, 'szeged@iroda.hu', 1)", szeged)
+        Dim pecs As Integer = CInt(P.Scalar("INSERT INTO istTravelAgency (trag_Name, trag_trag_UniId, trag_Active, trag_UID, trag_PCC) VALUES (@p0, 0, 1, 'PE001', 'PEC1'); SELECT @@IDENTITY", "Pécsi Utazási Iroda"))
+        P.Scalar("INSERT INTO objAvail (avail_AvailType, avail_ForeignTable, avail_ForeignId, avail_Prefix, avail_Number, avail_Fax) VALUES (1, 'istTravelAgency', @p0, '72', '555666', 1)", pecs)
+        P.Scalar("INSERT INTO objAvail (avail_AvailType, avail_ForeignTable, avail_ForeignId, avail_Internet, avail_Mail) VALUES (2, 'istTravelAgency', @p0, 'pecs@iroda.hu', 1)", pecs)
         P.Scalar("INSERT INTO istTravelAgency (trag_Name, trag_trag_UniId, trag_Active, trag_UID, trag_PCC) VALUES (@p0, 0, 1, 'DE001', 'DEB1')", "Debreceni Utazási Iroda")
         Dim f As daldelorOffice = Open(Of daldelorOffice)("Office_Command")
         Assert.Equal("Központi iroda", CStr(f.ParentTableCM.Current("office_Name")))
-        For Each agency As String In New String() {"Szegedi Utazási Iroda", "Debreceni Utazási Iroda"}
+        For Each agency As String In New String() {"Pécsi Utazási Iroda", "Debreceni Utazási Iroda"}
             TheProgram.Press(f, NavigatorButtons.AddNewBTN)
             f.TravelAgencyBTN.PerformClick()
             Application.DoEvents()
@@ -90,9 +90,9 @@ Public Class ScreenTests
             TheProgram.Press(f, NavigatorButtons.SaveBTN)
             Assert.Equal(FormStates.Browse, f.FormState)
         Next
-        Assert.Equal("62/555666 szeged@iroda.hu", CStr(P.Scalar("SELECT office_Fax + ' ' + office_Email FROM istOffice WHERE office_PCC = 'SZE1' AND office_center_TechId = 1 AND office_SysActive = 1")))
+        Assert.Equal("72/555666 pecs@iroda.hu", CStr(P.Scalar("SELECT office_Fax + ' ' + office_Email FROM istOffice WHERE office_PCC = 'PEC1' AND office_center_TechId = 1 AND office_SysActive = 1")))
         Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istOffice WHERE office_PCC = 'DEB1' AND office_center_TechId = 1 AND office_SysActive = 1 AND ISNULL(office_Fax, '') + ISNULL(office_Email, '') = ''")))
-        P.Scalar("UPDATE istOffice SET office_SysActive = 0 WHERE office_PCC IN ('SZE1', 'DEB1')")
+        P.Scalar("UPDATE istOffice SET office_SysActive = 0 WHERE office_PCC IN ('PEC1', 'DEB1')")
     End Sub
 
     <Fact>
