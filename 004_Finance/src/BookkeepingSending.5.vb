@@ -432,7 +432,7 @@ Partial Public MustInherit Class BookkeepingSending
 
     End Sub
     '=====================================================================================================
-    Private Function SumOfVat(ByVal inv_UniId As Integer) As Integer
+    Protected Function SumOfVat(ByVal inv_UniId As Integer) As Integer
         Dim str As String
         str = SqlSumOfVat
         str = str.Replace("@inv_UniId", inv_UniId)

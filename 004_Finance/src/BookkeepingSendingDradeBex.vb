@@ -58,8 +58,30 @@ Public Class BookkeepingSendingDradeBex
             Return Hataridm_dt
         End Get
     End Property
-    Private AzonositoSzam, CikkSorszam, ÁFAAláVetTarkenység As String
-    Private NetAr, AFA1, AFA2, Kedvezmenyszazalek As Decimal
+    Private ÁFAAláVetTarkenység As String
+    Private AFA2, Kedvezmenyszazalek As Decimal
+    ' An item row is the item's (its document's id, its VAT code in the AFAKOR column, its gross and VAT), as the base
+    ' model holds them.
+    Private ReadOnly Property AzonositoSzam() As String
+        Get
+            Return CStr(actualId)
+        End Get
+    End Property
+    Private ReadOnly Property CikkSorszam() As String
+        Get
+            Return AFAKod
+        End Get
+    End Property
+    Private ReadOnly Property NetAr() As Decimal
+        Get
+            Return FizetendoOsszeg
+        End Get
+    End Property
+    Private ReadOnly Property AFA1() As Decimal
+        Get
+            Return VATPrice
+        End Get
+    End Property
 
     Private InvoiceMainTableHeaders() As Column = New Column() {New Column("VSA"), _
      New Column("BSZ", "@"), _

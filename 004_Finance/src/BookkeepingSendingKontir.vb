@@ -46,6 +46,9 @@ Public Class BookkeepingSendingKontir
     Const Field_Befektetett_Eszkoz_Mozgasa As String = "^field s95     "
 
     Private Fokonyviszam_Jellege As Char
+    ' The document whose record was written last: its type, id and insurance item (kod).
+    Private WrittenType, WrittenId As Integer
+    Private WrittenKod As Decimal
 
     Public Sub New(ByVal DirName As String, ByRef Connection As SqlClient.SqlConnection, ByRef DS As BookkeepingDS, ByVal DateFrom As Date, ByVal DateTo As Date)
         MyBase.New(DirName, Connection, DS, DateFrom, DateTo)
@@ -111,6 +114,23 @@ Public Class BookkeepingSendingKontir
     End Sub
 
     Protected Overrides Sub AfterSaving(ByVal Type As Integer)
+        ' One record per document, at its first item, as the other formats write their document row (an insurance item
+        ' that the reservation adds to an invoice is a record of its own). It holds the document's net and VAT: an
+        ' invoice's VAT summed over its items (SumOfVat) and the rest of its gross, a supplier invoice's from its header.
+        If Type = WrittenType AndAlso actualId = WrittenId AndAlso kod = WrittenKod Then Exit Sub
+        WrittenType = Type
+        WrittenId = actualId
+        WrittenKod = kod
+        Select Case Type
+            Case 0, 1, 4, 5
+                If SzamlaOsszeg_Netto <> 0 Then
+                    TeljesitesAfasszamlaAfaja = Math.Sign(SzamlaOsszeg_BruttoAfaval) * Math.Abs(SumOfVat(inv_UniId))
+                    SzamlaOsszeg_Netto = SzamlaOsszeg_BruttoAfaval - TeljesitesAfasszamlaAfaja
+                End If
+            Case 2, 3, 13, 14
+                TeljesitesAfasszamlaAfaja = kiAfaAr
+                SzamlaOsszeg_Netto = kiEgysegAr
+        End Select
         File.WriteLine("^startrecord")
         ' This must run before the line that writes Fokonyviszam_Jellege, because it sets that
         ' value.

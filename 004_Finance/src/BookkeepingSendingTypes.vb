@@ -32,7 +32,7 @@ Partial Public MustInherit Class BookkeepingSending
     Protected kiegeszites, emeltszamlaszoveg As String
     Protected elungedelmezett, bank_nev As String
     Protected eseddat As Date
-    Protected bsp_netosszeg, nettobiztositas, netosszeg, attetnetosszeg As Decimal
+    Protected bsp_netosszeg, nettobiztositas, attetnetosszeg As Decimal
     Protected nemetfizetett_netosszeg, ossz_kedvezmeny_egysegarban, netto_alapdij_devizaban, netto_ugy_kezelesi_koltseg As Decimal
     Protected bsp_md, bsp_storno_md As Boolean
 
@@ -573,6 +573,17 @@ Partial Public MustInherit Class BookkeepingSending
         End Get
         Set(ByVal value As Decimal)
             NetPrice = value
+        End Set
+    End Property
+
+    ' The item amount that the checks add up to the document's total and the Likvid item rows write (netosszeg) is the
+    ' item's gross that the invoice routine sets (FizetendoOsszeg) and the insurance routine sets under this name.
+    Protected Property netosszeg() As Decimal
+        Get
+            Return FizetendoOsszeg
+        End Get
+        Set(ByVal value As Decimal)
+            FizetendoOsszeg = value
         End Set
     End Property
 

@@ -331,7 +331,7 @@ Public Class StatementTests
             Next
             Receipt(1, Today, price, invoice:=inv)
         Next
-        P.Scalar("UPDATE istInvoice SET inv_inv_UniId_Storno = 0, inv_inv_UniId_Correction = 0, inv_inv_UniId_Advance = 0, inv_res_TechId = 0, inv_VATDate = @p0", Today)
+        P.Scalar("UPDATE istInvoice SET inv_inv_UniId_Storno = 0, inv_inv_UniId_Correction = 0, inv_inv_UniId_Advance = 0, inv_res_TechId = 0, inv_VATDate = @p0, inv_CurrRateFulFill = 1", Today)
         For Each original As Object In {Today, DBNull.Value}
             Dim supplier As Integer = CInt(P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_paymode_UniId=2, @supp_client_UniId=@p1, @supp_Name='Kiss Anna', @supp_OriginalNumber='H-1', @supp_MakeOutDate=@p0, @supp_FulFilmentDate=@p0, @supp_DeadlineDate=@p0, @supp_Price=6350, @supp_NetPrice=5000, @supp_VATPrice=1350, @supp_VAT_UniId=1", Today, client))
             P.Scalar("INSERT INTO istSupplierDetail (suppdet_supp_UniId, suppdet_VAT_UniId, suppdet_NetPrice, suppdet_VATPrice) VALUES (@p0, 1, 5000, 1350)", supplier)
@@ -345,11 +345,13 @@ Public Class StatementTests
 
         ' What each format's files hold after the first run: every invoice, supplier invoice, receipt and insurance invoice with its values.
         Dim kontir As String() = {"s35     VB000001/26", "s35     VB000002/26", "s35     SB000001/2026", "s35     SB000002/2026", "s35     BB1", "s35     BB2", "s35     B0001",
-                                  "s75     Kiss Anna", "s40     VB000002/26", "s50     Szoba", "s55     27.00", "s65     10000", "s70     2700", "s30     467", "afadat  " & Today.ToShortDateString}
+                                  "s75     Kiss Anna"}
+        ' Kontir: one record per invoice, with its number, partner, reference, description, VAT rate, net, VAT, VAT ledger and VAT date.
+        Dim invoiceRecord As String() = {"s35     VB000002/26", "s75     Kiss Anna", "s40     VB000002/26", "s50     ", "s55     27.00", "s65     20000", "s70     5400", "s30     467", "afadat  " & Today.ToShortDateString}
         Dim folders As New Dictionary(Of Integer, String) From {{1, "Likvid"}, {6, "Kontir"}, {7, "Likvid"}, {9, "DradeBex"}}
         Dim likvid As String() = {"VB000001/26,Kiss Anna", "VB000002/26,Kiss Anna", "SB00001/26,Kiss Anna", "SB00002/26,Kiss Anna", "BB1,Kiss Anna", "BB2,Kiss Anna", "B0001,Kiss Anna",
-                                  "25400,HUF", "VB000002/26,10000,9111,467,2700,27,Szoba", "SB00002/26,5000,1350"}
-        Dim dradebex As String() = {">VB000001/26<", ">VB000002/26<", ">BB1<", ">BB2<", ">B0001<", ">25400<", ">Kiss Anna<"}
+                                  "25400,HUF", "VB000002/26,10000,9111,467,2700,27,Szoba,,12700,,12700,1,", "SB00002/26,5000,1350,,P-1,,,6350,9111,467,6350,"}
+        Dim dradebex As String() = {">VB000001/26<", ">VB000002/26<", ">BB1<", ">BB2<", ">B0001<", ">25400<", ">Kiss Anna<", ">10000<"}
         Dim expected As New Dictionary(Of Integer, String()) From {{1, likvid}, {6, kontir}, {7, likvid}, {9, dradebex}}
         For Each bookkeeper As Integer In folders.Keys
             P.Scalar("UPDATE istCenter SET center_bookkeeper_UniId = @p0; DELETE FROM istDeliveredElements", bookkeeper)
@@ -371,6 +373,13 @@ Public Class StatementTests
                 For Each value As String In expected(bookkeeper)
                     If run = 1 Then Assert.Contains(value, written) Else Assert.DoesNotContain(value, written)
                 Next
+                If bookkeeper = 6 AndAlso run = 1 Then
+                    Dim records As String() = Array.FindAll(written.Split({"^startrecord"}, StringSplitOptions.None), Function(x) x.Contains("s35     VB"))
+                    Assert.Equal(2, records.Length)
+                    For Each value As String In invoiceRecord
+                        Assert.Contains(value, records(1))
+                    Next
+                End If
                 ' Each invoice, supplier invoice and receipt is delivered once; the second run delivers nothing new.
                 For Each table As String In {"istInvoice", "istSupplier", "istCashReceipt"}
                     Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(DISTINCT de_Element_UniId) FROM istDeliveredElements WHERE de_TableName = @p0", table)))
