@@ -1945,11 +1945,14 @@ AS
 DECLARE @Prefix nvarchar(2)
 SET @Prefix = CASE ISNULL(@inv_invtype_UniId, 1) WHEN 2 THEN 'E' WHEN 3 THEN 'D' WHEN 4 THEN 'T' ELSE 'V' END
     + CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN 'B' ELSE 'K' END
-INSERT INTO istInvoice (inv_invtype_UniId, inv_center_UniId, inv_res_TechId, inv_inv_UniId_Storno, inv_inv_UniId_Correction, inv_client_UniId_Agent, inv_country_UniId, inv_bankacc_UniId, inv_lang_UniId, inv_client_UniId, inv_curr_UniId, inv_paymode_UniId, inv_office_UniId, inv_user_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CommentHeader)
+INSERT INTO istInvoice (inv_invtype_UniId, inv_center_UniId, inv_res_TechId, inv_inv_UniId_Storno, inv_inv_UniId_Correction, inv_client_UniId_Agent, inv_country_UniId, inv_bankacc_UniId, inv_lang_UniId, inv_client_UniId, inv_curr_UniId, inv_paymode_UniId, inv_office_UniId, inv_user_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_Price, inv_PriceHUF, inv_CommentHeader, inv_CurrRateFulFill)
 VALUES (@inv_invtype_UniId, @inv_center_UniId, ISNULL(@inv_res_TechId, 0), 0, 0, 0, 1, 0, 1, ISNULL(@inv_client_UniId, 0), ISNULL(@inv_curr_UniId, 1), ISNULL(@inv_paymode_UniId, 1), @inv_office_UniId, @inv_user_UniId,
         @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
         @inv_Name, @inv_PostCode, @inv_City, @inv_Address, @inv_MakeOutDate, @inv_FulFilmentDate, @inv_DeadlineDate, ISNULL(@inv_Price, 0),
-        CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN ISNULL(@inv_Price, 0) ELSE 0 END, @inv_CommentHeader);
+        CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN ISNULL(@inv_Price, 0) ELSE 0 END, @inv_CommentHeader,
+        -- the fulfilment's rate: 1 for the house currency, else the currency's latest rate for one unit
+        CASE WHEN ISNULL(@inv_curr_UniId, 1) = 1 THEN 1 ELSE ISNULL((SELECT TOP 1 currrate_Rate / ISNULL(NULLIF(currrate_Amount, 0), 1) FROM istCurrencyRate
+            WHERE currrate_curr_UniId = @inv_curr_UniId AND currrate_SysActive = 1 AND currrate_Date <= ISNULL(@inv_FulFilmentDate, GETDATE()) ORDER BY currrate_Date DESC), 0) END);
 SELECT istInvoice.* FROM istInvoice WHERE inv_UniId = SCOPE_IDENTITY()
 GO
 
