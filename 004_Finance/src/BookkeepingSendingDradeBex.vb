@@ -453,6 +453,10 @@ Public Class BookkeepingSendingDradeBex
         For i As Integer = 1 To SubTableRowIndex.Length - 1
             SubTableRowIndex(i) = 1
         Next
+        ' The invoice workbooks begin with their header rows; their data follows below them.
+        WriteInvoiceTableHeader()
+        TableRowIndex(TableType.Invoice) = 2
+        SubTableRowIndex(TableType.Invoice) = 2
     End Sub
 
     Protected Overrides Sub AfterSending()

@@ -373,6 +373,8 @@ Public Class StatementTests
                 For Each value As String In expected(bookkeeper)
                     If run = 1 Then Assert.Contains(value, written) Else Assert.DoesNotContain(value, written)
                 Next
+                ' DradeBex's invoice and item workbooks begin with their header rows.
+                If bookkeeper = 9 Then Assert.Contains(">VSA<", written) : Assert.Contains(">SZAZ<", written)
                 If bookkeeper = 6 AndAlso run = 1 Then
                     Dim records As String() = Array.FindAll(written.Split({"^startrecord"}, StringSplitOptions.None), Function(x) x.Contains("s35     VB"))
                     Assert.Equal(2, records.Length)
