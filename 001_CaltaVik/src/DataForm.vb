@@ -500,6 +500,8 @@ Public Class DataForm
             Dim OldKey As Object = Nothing
             If Not IsNothing(Row) Then OldKey = Row.Row.Item(KeyColumn)
             UpdateTable(ParentDA, ParentView.Table, Tran)
+            ' Its new key moves the record in the sort while Mono's position stays: it is made current again.
+            If Not IsNothing(Row) Then Reposition(Row.Row)
             ' Every detail table takes the new key; the screen saves those it doesn't leave to the form.
             For Each c As ChildSource In Children
                 If Not IsNothing(Row) Then SetChildKeys(c, Row, OldKey)

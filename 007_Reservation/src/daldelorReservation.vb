@@ -95,7 +95,12 @@ Partial Public Class daldelorReservation
 
     ''' <summary>A reservation needs its client (partner) and its dates.</summary>
     Private Sub daldelorReservation__BeforeSaveing(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._BeforeSaveing
+        Dim Current As DataRow = CType(ParentTableCM.Current, DataRowView).Row
         Me.BindingContext(ParentView).EndCurrentEdit()
+        ' The sort moves a new row (its key below 0) once its edit ends, and Mono's position stays: the screen stays on it.
+        For i As Integer = 0 To ParentView.Count - 1
+            If ParentView(i).Row Is Current Then ParentTableCM.Position = i
+        Next
         ErrorProvider.SetError(res_client_TechId_Sales, "")
         ErrorProvider.SetError(res_DateFrom, "")
         If IsDBNull(ParentTableCM.Current("res_client_TechId_Sales")) OrElse CInt(ParentTableCM.Current("res_client_TechId_Sales")) = 0 Then

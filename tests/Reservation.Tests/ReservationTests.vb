@@ -407,6 +407,17 @@ Public Class ReservationTests
         TheProgram.WhenShown("daldelorReservationStornoFinance", Sub(d) d.Close())
         ClickOn(f, "StornoBTN")
         Assert.Equal(6, CInt(P.Scalar("SELECT res_resstat_UniId FROM istReservation WHERE res_TechId = @p0", Res)))
+        ' A second reservation entered on the same screen is saved with its passenger and stays shown.
+        TheProgram.Press(f, NavigatorButtons.AddNewBTN)
+        CType(Field(f, "res_client_TechId_Sales"), ComboBox).SelectedValue = 911
+        CType(Field(f, "res_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(30)
+        CType(Field(f, "res_DateTo"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(37)
+        Dim Pass As DataRow = DS(f).istReservationPassenger.NewRow()
+        Pass("respass_Name") = "Kiss Péter"
+        DS(f).istReservationPassenger.Rows.Add(Pass)
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(Res + 1, CInt(f.ParentTableCM.Current("res_TechId")))
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationPassenger WHERE respass_res_TechId = @p0", Res + 1)))
     End Sub
 
     ''' <summary>The reservation takes its partner's country as the client's, and the cancellation-insurance tick of its check box.</summary>
