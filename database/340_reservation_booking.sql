@@ -253,8 +253,15 @@ CREATE PROCEDURE dbo.istReservationDetailSP_Select
     @resdet_res_TechId int
 )
 AS
-SELECT istReservationDetail.*, istAccomodation.accom_Name, istAccomodation.accom_Code, istAccomodation.accom_PostCode, istAccomodation.accom_Address,
-    istAccomodation.accom_Phone, istClient.client_Name, istUnitType.unittype_Name, istUnitType.unittype_Unit, istUnitType.unittype_Person,
+SELECT resdet_UniId, resdet_SysActive, resdet_res_TechId, ISNULL(resdet_progserv_UniId, 0) AS resdet_progserv_UniId, ISNULL(resdet_accom_UniId, 0) AS resdet_accom_UniId,
+    ISNULL(resdet_transgroup_UniId, 0) AS resdet_transgroup_UniId, ISNULL(resdet_client_TechId, 0) AS resdet_client_TechId, ISNULL(resdet_unittype_UniId, 0) AS resdet_unittype_UniId,
+    ISNULL(resdet_realizeservice_TechId, 0) AS resdet_realizeservice_TechId, resdet_Name, ISNULL(resdet_ForeignName, '') AS resdet_ForeignName, resdet_PriceGross, resdet_Margin,
+    resdet_PriceVAT, resdet_Brokerage, resdet_Discount, resdet_Person, resdet_Amount, resdet_PriceSum, resdet_DateFrom, resdet_DateTo, ISNULL(resdet_DiscountPercent, 0) AS resdet_DiscountPercent,
+    resdet_DiscountPercentBit, ISNULL(resdet_BrokeragePercent, 0) AS resdet_BrokeragePercent, resdet_BrokeragePercentBit, ISNULL(resdet_SupplyPrice, 0) AS resdet_SupplyPrice,
+    resdet_servprice_UniId, resdet_Invoiceable, resdet_Insured, resdet_Generated, ISNULL(resdet_supply_UniId, 0) AS resdet_supply_UniId, resdet_Room,
+    ISNULL(resdet_accomroomtype_UniId, 0) AS resdet_accomroomtype_UniId, resdet_resturn_UniId, ISNULL(resdet_supplycurr_UniId, 1) AS resdet_supplycurr_UniId,
+    ISNULL(istAccomodation.accom_Name, '') AS accom_Name, ISNULL(istAccomodation.accom_Code, '') AS accom_Code, istAccomodation.accom_PostCode, istAccomodation.accom_Address,
+    istAccomodation.accom_Phone, ISNULL(istClient.client_Name, '') AS client_Name, istUnitType.unittype_Name, istUnitType.unittype_Unit, istUnitType.unittype_Person,
     istReservationTurn.resturn_Name, istTransportGroup.transgroup_Name, istAccomRoomType.accomroomtype_Bed, istAccomRoomType.accomroomtype_ExtraBed
 FROM istReservationDetail
     LEFT OUTER JOIN istAccomodation ON istAccomodation.accom_UniId = istReservationDetail.resdet_accom_UniId

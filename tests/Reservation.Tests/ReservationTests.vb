@@ -400,6 +400,20 @@ Public Class ReservationTests
             Assert.Equal(1, f.ParentTableCM.Count)
             Assert.Equal(Res, CInt(f.ParentTableCM.Current("res_TechId")))
         Next
+        ' The line editor opens on the service line; its amount changed is saved with the reservation.
+        Dim Reports As Integer = TheProgram.Errors.Count
+        P.Scalar("INSERT INTO istPretence (pretence_TechId, pretence_Name, pretence_Package) VALUES (931, @p0, 0)", "Szervezés")
+        P.Scalar("INSERT INTO istRealizeService (realserv_TechId, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Active, realserv_Service) VALUES (931, 931, 1, @p0, 1, 1)", "Szállás")
+        ClickOn(f, "ResDetBTN")
+        Dim Editor As Reservation.daldelorReservationService = P.Child(Of Reservation.daldelorReservationService)()
+        CType(Field(Editor, "n_resdet_realizeservice_TechId"), ComboBox).SelectedIndex = 1
+        CType(Field(Editor, "n_resdet_unittype_UniId"), ComboBox).SelectedIndex = 1
+        CType(Field(Editor, "n_resdet_Amount"), C1.Win.C1Input.C1TextBox).Value = 6
+        ClickOn(Editor, "resdet_Save")
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(Reports, TheProgram.Errors.Count)
+        Assert.Equal(6, CInt(P.Scalar("SELECT resdet_Amount FROM istReservationDetail WHERE resdet_res_TechId = @p0", Res)))
+        Assert.Equal(Res, CInt(f.ParentTableCM.Current("res_TechId")))
         Assert.Equal(140000D, CDec(P.Scalar("SELECT SUM(cashrec_PriceSum) FROM istCashReceipt WHERE cashrec_res_TechId = @p0", Res)))
         ClickOn(f, "VoucherBTN")
         Assert.True(CBool(P.Scalar("SELECT res_VoucherPrinted FROM istReservation WHERE res_TechId = @p0", Res)))
