@@ -1068,7 +1068,7 @@ Public Class DataForm
     End Function
 
     ''' <summary>Makes Row current without counting it as a move.</summary>
-    Private Sub Reposition(ByVal Row As DataRow)
+    Protected Sub Reposition(ByVal Row As DataRow)
         For i As Integer = 0 To ParentView.Count - 1
             If ParentView(i).Row Is Row Then
                 QuietPosition = True

@@ -98,9 +98,7 @@ Partial Public Class daldelorReservation
         Dim Current As DataRow = CType(ParentTableCM.Current, DataRowView).Row
         Me.BindingContext(ParentView).EndCurrentEdit()
         ' The sort moves a new row (its key below 0) once its edit ends, and Mono's position stays: the screen stays on it.
-        For i As Integer = 0 To ParentView.Count - 1
-            If ParentView(i).Row Is Current Then ParentTableCM.Position = i
-        Next
+        Reposition(Current)
         ErrorProvider.SetError(res_client_TechId_Sales, "")
         ErrorProvider.SetError(res_DateFrom, "")
         If IsDBNull(ParentTableCM.Current("res_client_TechId_Sales")) OrElse CInt(ParentTableCM.Current("res_client_TechId_Sales")) = 0 Then
