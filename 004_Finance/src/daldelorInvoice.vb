@@ -438,11 +438,11 @@ Public Class daldelorInvoice
             Price -= Discount : Discount = 0
         End If
         Dim Text As String = ""
-        If Shown("center_FTinvoiceNumber") Then Text &= " " & Str_(r("ft_Number"))
-        If Shown("center_FTinvoicePassanger") Then Text &= " " & Str_(r("ft_PassangerName"))
-        If Shown("center_FTInvoiceAirline") Then Text &= " " & Str_(Globals.ExecuteScalar("SELECT airline_QUALARACode FROM istAirline WHERE airline_UniId = " & CInt(Globals.DBNull2Zero(r("ft_airlines_UniId"))).ToString, Nothing, False))
-        If Shown("center_FTInvoiceRoute") Then Text &= " " & Str_(r("ft_Route"))
-        If Shown("center_FTInvoiceComment") Then Text &= " " & Str_(r("ft_Comment"))
+        If Shown("center_FTinvoiceNumber") Then Text &= " " & Convert.ToString(r("ft_Number"))
+        If Shown("center_FTinvoicePassanger") Then Text &= " " & Convert.ToString(r("ft_PassangerName"))
+        If Shown("center_FTInvoiceAirline") Then Text &= " " & Convert.ToString(Globals.ExecuteScalar("SELECT airline_QUALARACode FROM istAirline WHERE airline_UniId = " & CInt(Globals.DBNull2Zero(r("ft_airlines_UniId"))).ToString, Nothing, False))
+        If Shown("center_FTInvoiceRoute") Then Text &= " " & Convert.ToString(r("ft_Route"))
+        If Shown("center_FTInvoiceComment") Then Text &= " " & Convert.ToString(r("ft_Comment"))
         Dim Service As Boolean = Shown("center_FTinvoiceRealizeService")
         Dim Pretence As Boolean = Shown("center_FTinvoicePretence")
         AddItem(Center("center_ftpricerealserv_TechId"), Price, Text, Service, Pretence, "invdet_ft_UniId", r("ft_UniId"))
@@ -455,14 +455,14 @@ Public Class daldelorInvoice
     ''' <summary>A low-cost booking's grand total as one item.</summary>
     Private Sub AddFapadTicketItems(ByVal r As DataRow, ByVal Center As DataRow, ByVal Shown As Hashtable)
         Dim Text As String = ""
-        If Shown("center_FPinvoiceNumber") Then Text &= " " & Str_(r("fp_LCC"))
+        If Shown("center_FPinvoiceNumber") Then Text &= " " & Convert.ToString(r("fp_LCC"))
         If Shown("center_FPinvoicePassanger") Then
             For Each p As DataRow In Globals.ExecuteReader("SELECT fppass_Name FROM istFapadTicketPassenger WHERE fppass_fp_UniId = " & CInt(r("fp_UniId")).ToString & " ORDER BY fppass_UniId").Rows
-                Text &= " " & Str_(p("fppass_Name"))
+                Text &= " " & Convert.ToString(p("fppass_Name"))
             Next
         End If
-        If Shown("center_FPinvoiceAirline") Then Text &= " " & Str_(Globals.ExecuteScalar("SELECT airline_Name FROM istAirline WHERE airline_UniId = " & CInt(Globals.DBNull2Zero(r("fp_airline_UniId"))).ToString, Nothing, False))
-        If Shown("center_FPinvoiceRoute") Then Text &= " " & Str_(r("fp_Route"))
+        If Shown("center_FPinvoiceAirline") Then Text &= " " & Convert.ToString(Globals.ExecuteScalar("SELECT airline_Name FROM istAirline WHERE airline_UniId = " & CInt(Globals.DBNull2Zero(r("fp_airline_UniId"))).ToString, Nothing, False))
+        If Shown("center_FPinvoiceRoute") Then Text &= " " & Convert.ToString(r("fp_Route"))
         AddItem(Center("center_fprealserv_TechId"), Globals.DBNull2Zero(r("fp_GTotal")), Text, Shown("center_FPinvoiceRealizeService"), False, "invdet_fp_UniId", r("fp_UniId"))
     End Sub
 
@@ -477,8 +477,8 @@ Public Class daldelorInvoice
         Dim s As DataTable = Globals.ExecuteReader("SELECT realserv_UniId, realserv_Name, pretence_Name, vat_UniId FROM istRealizeService LEFT OUTER JOIN istPretence ON pretence_TechId = realserv_pretence_TechId LEFT OUTER JOIN istVAT ON vat_TechId = realserv_vat_TechId WHERE realserv_SysActive = 1 AND realserv_TechId = " & CInt(Globals.DBNull2Zero(realserv_TechId)).ToString)
         If s.Rows.Count > 0 Then
             Item("invdet_realserv_UniId") = s.Rows(0)("realserv_UniId")
-            If ShowService Then Text = Str_(s.Rows(0)("realserv_Name")) & Text
-            If ShowPretence Then Text = Str_(s.Rows(0)("pretence_Name")) & " " & Text
+            If ShowService Then Text = Convert.ToString(s.Rows(0)("realserv_Name")) & Text
+            If ShowPretence Then Text = Convert.ToString(s.Rows(0)("pretence_Name")) & " " & Text
             If Not IsDBNull(s.Rows(0)("vat_UniId")) Then
                 Dim vat As DataRow = Globals.ExecuteReader("SELECT vat_UniId, vat_Multiply FROM istVAT WHERE vat_UniId = dbo.GetVATUniId(" & CInt(s.Rows(0)("vat_UniId")).ToString & ", GETDATE())").Rows(0)
                 Item("invdet_vat_UniId") = vat("vat_UniId")
@@ -488,11 +488,6 @@ Public Class daldelorInvoice
         Item("invdet_Name") = Text.Trim
         Item.EndEdit()
     End Sub
-
-    Private Shared Function Str_(ByVal Value As Object) As String
-        If IsNothing(Value) OrElse IsDBNull(Value) Then Return ""
-        Return CStr(Value)
-    End Function
 
     ''' <summary>The payment of the saved invoice by a cash receipt (FinanceTool2Invoice).</summary>
     Private Sub PayInBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PayInBTN.Click
