@@ -676,8 +676,8 @@ DECLARE @Prefix nvarchar(2)
 SET @curr = (SELECT ISNULL(res_curr_UniId, 1) FROM istReservation WHERE res_UniId = @res_UniId)
 SET @Prefix = CASE ISNULL(@inv_invtype_UniId, 1) WHEN 2 THEN 'E' WHEN 3 THEN 'D' WHEN 4 THEN 'T' ELSE 'V' END
     + CASE WHEN ISNULL(@curr, 1) = 1 THEN 'B' ELSE 'K' END
-INSERT INTO istInvoice (inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId, inv_office_UniId, inv_center_UniId, inv_user_UniId, inv_client_UniId, inv_res_TechId, inv_res_UniId, inv_inv_UniId_Storno, inv_country_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_TripDateFrom, inv_TripDateTo, inv_Price, inv_PriceHUF, inv_PositionNumber, inv_ReservationNumber, inv_Generated)
-SELECT @inv_invtype_UniId, @inv_paymode_UniId, ISNULL(@curr, 1), @inv_office_UniId, @inv_center_UniId, @inv_user_UniId, res_client_TechId_Sales, res_TechId, res_UniId, 0, @clientsales_country_UniId,
+INSERT INTO istInvoice (inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId, inv_office_UniId, inv_center_UniId, inv_user_UniId, inv_client_UniId, inv_client_UniId_Agent, inv_res_TechId, inv_res_UniId, inv_inv_UniId_Storno, inv_country_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_TripDateFrom, inv_TripDateTo, inv_Price, inv_PriceHUF, inv_PositionNumber, inv_ReservationNumber, inv_Generated)
+SELECT @inv_invtype_UniId, @inv_paymode_UniId, ISNULL(@curr, 1), @inv_office_UniId, @inv_center_UniId, @inv_user_UniId, res_client_TechId_Sales, 0, res_TechId, res_UniId, 0, @clientsales_country_UniId,
     @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
     @clientsales_Name, @clientsales_PostCode, @clientsales_City, @clientsales_address, GETDATE(), ISNULL(@FulFilmentDate, GETDATE()), ISNULL(@FulFilmentDate, GETDATE()),
     res_DateFrom, res_DateTo, @inv_Price, CASE WHEN ISNULL(@curr, 1) = 1 THEN @inv_Price ELSE 0 END, res_PositionNumber, res_Number, 1
@@ -715,8 +715,8 @@ DECLARE @vat int
 SET @curr = (SELECT ISNULL(MAX(res_curr_UniId), 1) FROM istReservation WHERE res_TechId = @res_TechId AND res_SysActive = 1)
 SET @Prefix = 'V' + CASE WHEN @curr = 1 THEN 'B' ELSE 'K' END
 SET @vat = (SELECT MIN(vat_UniId) FROM istVAT WHERE vat_SysActive = 1 AND vat_Multiply = 0)
-INSERT INTO istInvoice (inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId, inv_office_UniId, inv_center_UniId, inv_user_UniId, inv_client_UniId, inv_res_TechId, inv_res_UniId, inv_inv_UniId_Storno, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_TripDateFrom, inv_TripDateTo, inv_Price, inv_PriceHUF, inv_PositionNumber, inv_ReservationNumber, inv_Generated, inv_Penalty)
-SELECT 1, @inv_paymode_UniId, @curr, @office_UniId, @center_UniId, @user_UniId, res_client_TechId_Sales, res_TechId, res_UniId, 0,
+INSERT INTO istInvoice (inv_invtype_UniId, inv_paymode_UniId, inv_curr_UniId, inv_office_UniId, inv_center_UniId, inv_user_UniId, inv_client_UniId, inv_client_UniId_Agent, inv_res_TechId, inv_res_UniId, inv_inv_UniId_Storno, inv_country_UniId, inv_Number, inv_Name, inv_PostCode, inv_City, inv_Address, inv_MakeOutDate, inv_FulFilmentDate, inv_DeadlineDate, inv_TripDateFrom, inv_TripDateTo, inv_Price, inv_PriceHUF, inv_PositionNumber, inv_ReservationNumber, inv_Generated, inv_Penalty)
+SELECT 1, @inv_paymode_UniId, @curr, @office_UniId, @center_UniId, @user_UniId, res_client_TechId_Sales, 0, res_TechId, res_UniId, 0, ISNULL(res_ClientCountry_UniId, 1),
     @Prefix + RIGHT('000000' + CAST((SELECT COUNT(*) + 1 FROM istInvoice WHERE inv_Number LIKE @Prefix + '%') AS nvarchar(10)), 6),
     res_ClientName, res_ClientPostCode, res_ClientCity, res_ClientAddress, GETDATE(), GETDATE(), GETDATE(),
     res_DateFrom, res_DateTo, @inv_Price, CASE WHEN @curr = 1 THEN @inv_Price ELSE 0 END, res_PositionNumber, res_Number, 1, 1

@@ -49,6 +49,16 @@ Namespace Global.Finance.Tests
                     If Kind(1) = 2 Then Assert.Equal(id, CInt(P.Scalar("SELECT inv_inv_UniId_Advance FROM istInvoice WHERE inv_invtype_UniId = 3 AND inv_res_TechId = @p0", i)))
                 Next
             Next
+
+            ' The reminders list the generated advance invoices, unpaid, with their amounts, and print the first.
+            P.Scalar("INSERT INTO istBankAccount (bankacc_TechId, bankacc_SysActive, bankacc_AccountNumber, bankacc_BankName, bankacc_curr_UniId) VALUES (1, 1, '11111111-22222222', 'Minta Bank', 1)")
+            Dim Reminders As Finance.daldelorPayPrompt = P.Open(New Finance.daldelorPayPrompt(CaltaVik.Enums.InvoiceType.AdvanceInvoice))
+            Assert.Equal(2, Reminders.ParentView.Count)
+            Assert.Equal(254000D, CDec(Reminders.ParentView.Table.Compute("SUM(inv_Price)", Nothing)))
+            Reminders.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
+            Application.DoEvents()
+            Assert.NotNull(P.Child(Of CaltaVik.daldelorPrintView)())
+            Assert.Equal(127000D, CType(FinanceProgram.Member(Reminders, "PayPromptDS"), Finance.PayPromptDS).isvInvoiceReport(0).inv_Price)
             Assert.DoesNotContain(P.Shown, Function(s) s.StartsWith("ErrorForm"))
         End Sub
 

@@ -42,6 +42,31 @@ Namespace Global.Finance.Tests
             Assert.DoesNotContain(P.Shown, Function(s) s.StartsWith("ErrorForm"))
         End Sub
 
+        <Fact>
+        Public Sub UnpaidPenaltyInvoiceIsReminded()
+            ' A reservation of 400,000 leaving in 10 days, nothing paid; within 30 days the terms take 25 %. The penalty is not taken in cash.
+            P.Scalar("INSERT INTO istBankAccount (bankacc_TechId, bankacc_SysActive, bankacc_AccountNumber, bankacc_BankName, bankacc_curr_UniId) VALUES (1, 1, '11111111-22222222', 'Minta Bank', 1); INSERT INTO istReservationStornoOption (resstopt_SysActive, resstopt_From, resstopt_To, resstopt_Percent) VALUES (1, 0, 30, 25); INSERT INTO istClient (client_TechId, client_SysActive, client_Name) VALUES (911, 1, N'Kovács')")
+            P.Scalar("INSERT INTO istReservation (res_TechId, res_SysActive, res_Number, res_DateFrom, res_DateTo, res_Price, res_curr_UniId, res_ClientName, res_PositionNumber, res_user_TechId, res_office_TechId, res_client_TechId, res_client_TechId_Sales, res_client_TechId_TourOperator, res_Adult, res_Child, res_Infant) " & _
+                "VALUES (1, 1, 'F0001', DATEADD(day, 10, GETDATE()), DATEADD(day, 17, GETDATE()), 400000, 1, N'Kovács', '', 1, 1, 0, 911, 0, 2, 0, 0)")
+            P.Dialogs("daldelorReservationStornoFinance") = Sub(d)
+                                                                CType(FinanceProgram.Member(d, "CashReceiptIn"), CheckBox).Checked = False
+                                                                CType(FinanceProgram.Member(d, "OKBTN"), Button).PerformClick()
+                                                            End Sub
+            Dim Screen As Reservation.daldelorReservation = P.Open(New Reservation.daldelorReservation(1, CaltaVik.Enums.FormTypes.Browse))
+            CType(FinanceProgram.Member(Screen, "StornoBTN"), Button).PerformClick()
+            Application.DoEvents()
+
+            ' The reminders of customer invoices list the penalty invoice with its amount and print it.
+            Dim Reminders As Finance.daldelorPayPrompt = P.Open(New Finance.daldelorPayPrompt(CaltaVik.Enums.InvoiceType.Invoice))
+            Assert.Equal(1, Reminders.ParentView.Count)
+            Assert.Equal(100000D, CDec(Reminders.ParentView(0)("inv_Price")))
+            Reminders.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
+            Application.DoEvents()
+            Assert.NotNull(P.Child(Of CaltaVik.daldelorPrintView)())
+            Assert.Equal(100000D, CType(FinanceProgram.Member(Reminders, "PayPromptDS"), Finance.PayPromptDS).isvInvoiceReport(0).inv_Price)
+            Assert.DoesNotContain(P.Shown, Function(s) s.StartsWith("ErrorForm"))
+        End Sub
+
     End Class
 
 End Namespace
