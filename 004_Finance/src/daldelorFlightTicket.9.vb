@@ -6,11 +6,12 @@ Partial Public Class daldelorFlightTicket
 
     ''' <summary>
     ''' The scheduled flight tickets of one CRS source, as the main menu's flight ticket items open
-    ''' them.
+    ''' them; the invoice screen also gives its currency, and only tickets of that currency are listed.
     ''' </summary>
-    Public Sub New(ByVal QUALARA As CaltaVik.Enums.SupportedQUALARA)
+    Public Sub New(ByVal QUALARA As CaltaVik.Enums.SupportedQUALARA, Optional ByVal currUniId As Int32 = 0)
         MyBase.New()
         Me.QUALARA = QUALARA
+        Me.currUniId = currUniId
         InitializeComponent()
         ' The type lists are set before the data is bound (_InitializeDataForm), so each box shows its ticket's value.
         InitializeManualCombos()

@@ -371,9 +371,9 @@ Public Class daldelorInvoice
         FlightTicketMenu.Show(FlightTicketBTN, New System.Drawing.Point(0, FlightTicketBTN.Height))
     End Sub
 
-    ''' <summary>The source's tickets not invoiced yet, in the ticket screen's invoice mode: the ticked ones come back by Paste.</summary>
+    ''' <summary>The source's tickets in the invoice's currency not invoiced yet, in the ticket screen's invoice mode: the ticked ones come back by Paste.</summary>
     Private Sub FlightTicketMenu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim F As New daldelorFlightTicket(CType(CInt(sender.Tag), Enums.SupportedQUALARA))
+        Dim F As New daldelorFlightTicket(CType(CInt(sender.Tag), Enums.SupportedQUALARA), CInt(ParentTableCM.Current("inv_curr_UniId")))
         F._CallForm = Me
         F.FormType = Enums.FormTypes.InsertForm
         F.Text = "Repülőjegy - Menetrendszerinti - " & sender.Text
@@ -420,11 +420,12 @@ Public Class daldelorInvoice
     End Sub
 
     ''' <summary>
-    ''' A ticket's price, tax, fees and discount in forints (as the ticket screen totals them); the fees and the
-    ''' discount go where the centre puts them, as the ticket's refund does.
+    ''' A ticket's price, tax, fees and discount in forints (as the ticket screen totals them), on a foreign-currency
+    ''' invoice its price in its own currency; the fees and the discount go where the centre puts them, as the
+    ''' ticket's refund does.
     ''' </summary>
     Private Sub AddFlightTicketItems(ByVal r As DataRow, ByVal Center As DataRow, ByVal Shown As Hashtable)
-        Dim Price As Decimal = IIf(Globals.DBNull2Zero(r("ft_curr_UniId")) = 1, Globals.DBNull2Zero(r("ft_Price")) + Globals.DBNull2Zero(r("ft_PriceExtra")), Globals.DBNull2Zero(r("ft_PriceHUF")))
+        Dim Price As Decimal = IIf(Globals.DBNull2Zero(r("ft_curr_UniId")) = 1 Or CInt(ParentTableCM.Current("inv_curr_UniId")) <> 1, Globals.DBNull2Zero(r("ft_Price")) + Globals.DBNull2Zero(r("ft_PriceExtra")), Globals.DBNull2Zero(r("ft_PriceHUF")))
         Dim Tax As Decimal = Globals.DBNull2Zero(r("ft_TAX")) + Globals.DBNull2Zero(r("ft_TAXExtra"))
         Dim RegFee As Decimal = Globals.DBNull2Zero(r("ft_RegistrationFee"))
         Dim Handling As Decimal = Globals.DBNull2Zero(r("ft_HandlingFee"))

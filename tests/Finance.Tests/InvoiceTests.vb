@@ -125,10 +125,16 @@ Namespace Global.Finance.Tests
                 P.Scalar("INSERT INTO istFapadTicket (fp_LCC, fp_BookDate, fp_curr_UniId, fp_GTotal, fp_Route, fp_airline_UniId, fp_Way, fp_ElectronicTicket, fp_NotInvoice, fp_InvoiceBill, fp_paymode_UniId, fp_office_TechId, fp_curr_UniId_Foreign, fp_ForeignGTotal, fp_TAX, fp_ServiceFee, fp_Segments, fp_LTkDay, fp_ImportDate) " &
                          "VALUES (N'L" & n.Substring(0, 5) & "', GETDATE(), 1, 25400, N'BUD-LTN', 1, 0, 0, 0, 0, 1, 1, 1, 0, 0, 0, 0, GETDATE(), GETDATE())")
             Next
+            ' Two euro tickets, offered to a euro invoice only.
+            For Each n As String In New String() {"3333333333", "4444444444"}
+                P.Scalar("INSERT INTO istFlightTicket (ft_Type, ft_Number, ft_PassangerName, ft_qualara_UniId, ft_curr_UniId, ft_inv_UniId, ft_office_TechId, ft_MakeOutDate, ft_Price, ft_PriceHUF, ft_TAX) " &
+                         "VALUES ('N', N'" & n & "', N'KOVACS/JANOS', 1, 2, 0, 1, GETDATE(), 100, 40000, 0)")
+            Next
 
             Dim Ids As New List(Of Integer)
-            For Each Kind As String In New String() {"FlightTicketBTN", "FapadTicketBTN"}
-                Dim Screen As Finance.daldelorInvoice = P.Open(New Finance.daldelorInvoice(CaltaVik.Enums.InvoiceType.InlandCustomer))
+            For Each Kind As String In New String() {"FlightTicketBTN", "FapadTicketBTN", "FlightTicketBTN EUR"}
+                Dim Screen As Finance.daldelorInvoice = P.Open(New Finance.daldelorInvoice(IIf(Kind.EndsWith("EUR"), CaltaVik.Enums.InvoiceType.ForeignCustomer, CaltaVik.Enums.InvoiceType.InlandCustomer)))
+                Kind = Kind.Split(" "c)(0)
                 FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
                 FinanceProgram.Member(Screen, "c_inv_Name").Text = "Kovács János"
                 CType(FinanceProgram.Member(Screen, Kind), Button).PerformClick()
@@ -158,6 +164,8 @@ Namespace Global.Finance.Tests
             Assert.Equal(5400D, CDec(P.Scalar("SELECT invvat_VATPrice FROM istInvoiceVAT WHERE invvat_vat_UniId = 1 AND invvat_inv_UniId = " & Ids(0))))
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM isvFapadTicket WHERE inv_UniId = " & Ids(1))))
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoiceDetail WHERE invdet_inv_UniId = " & Ids(1) & " AND invdet_Name = N'L11111 BUD-LTN'")))
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicket WHERE ft_curr_UniId = 2 AND ft_inv_UniId = " & Ids(2))))
+            Assert.Equal(200D, CDec(P.Scalar("SELECT inv_Price FROM istInvoice WHERE inv_curr_UniId = 2 AND inv_UniId = " & Ids(2))))
             Assert.DoesNotContain(P.Shown, Function(m) m.StartsWith("ErrorForm"))
 
             ' Neither lists as uninvoiced any more; the booking's "Számla:" button opens its invoice.
