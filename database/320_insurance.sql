@@ -264,7 +264,7 @@ CREATE TABLE dbo.istCashReceipt (
 GO
 
 -- The policies as the screens show them: the product's insurer, the invoice and cash receipt numbers, the
--- reservation of the position number, and for an extension (ins_LengthenNumber) the dates of the original
+-- reservation of the insured persons' passengers, and for an extension (ins_LengthenNumber) the dates of the original
 -- policy it extends.
 CREATE VIEW dbo.isvInsurancePolicy
 AS
@@ -278,8 +278,8 @@ FROM istInsurancePolicy
     LEFT OUTER JOIN istInsuranceInvoice ON istInsuranceInvoice.insinv_UniId = istInsurancePolicy.ins_insinv_UniId
     LEFT OUTER JOIN istInsurancePolicy orig ON orig.ins_Number = istInsurancePolicy.ins_LengthenNumber AND orig.ins_Lengthen = 1
         AND orig.ins_insprod_UniId = istInsurancePolicy.ins_insprod_UniId AND orig.ins_SysActive = 1 AND istInsurancePolicy.ins_LengthenNumber <> ''
-    LEFT OUTER JOIN istReservation ON istReservation.res_Number = istInsurancePolicy.ins_PositionNumber AND istReservation.res_SysActive = 1
-        AND istInsurancePolicy.ins_PositionNumber <> ''
+    LEFT OUTER JOIN istReservation ON istReservation.res_TechId = (SELECT MAX(respass_res_TechId) FROM istInsuranceDetail, istReservationPassenger
+        WHERE insdet_ins_UniId = istInsurancePolicy.ins_UniId AND respass_UniId = insdet_respass_UniId) AND istReservation.res_SysActive = 1
 WHERE istInsurancePolicy.ins_SysActive = 1
 GO
 
@@ -502,6 +502,7 @@ WHERE (istInsuranceDetail.insdet_ins_UniId = @insdet_ins_UniId)
 ORDER BY istInsuranceDetail.insdet_UniId
 GO
 
+-- The reservation passenger the person was taken from (@respass_UniId) is linked to the new row.
 CREATE PROCEDURE dbo.istInsuranceDetailSP_Insert
 (
     @insdet_ins_UniId int,
@@ -526,6 +527,7 @@ INSERT INTO istInsuranceDetail (insdet_ins_UniId, insdet_pass_TechId, insdet_Nam
 VALUES (@insdet_ins_UniId, @insdet_pass_TechId, @insdet_Name, @insdet_PostCode, @insdet_City, @insdet_Address, @insdet_country_UniId, @insdet_DateOfBirth, @insdet_MaidenName, @insdet_Nationality, @insdet_MotherName, @insdet_PassportNumber, @insdet_PassportDate, @insdet_PassportOrg, @respass_UniId, @insdet_Price);
 DECLARE @NewId int
 SET @NewId = SCOPE_IDENTITY()
+UPDATE istReservationPassenger SET respass_insdet_UniId = @NewId WHERE respass_UniId = @respass_UniId
 SELECT istInsuranceDetail.insdet_UniId, istInsuranceDetail.insdet_ins_UniId, istInsuranceDetail.insdet_pass_TechId, istInsuranceDetail.insdet_Name, istInsuranceDetail.insdet_PostCode, istInsuranceDetail.insdet_City, istInsuranceDetail.insdet_Address, istInsuranceDetail.insdet_country_UniId, istInsuranceDetail.insdet_DateOfBirth, istInsuranceDetail.insdet_MaidenName, istInsuranceDetail.insdet_Nationality, istInsuranceDetail.insdet_MotherName, istInsuranceDetail.insdet_PassportNumber, istInsuranceDetail.insdet_PassportDate, istInsuranceDetail.insdet_PassportOrg, istInsuranceDetail.insdet_respass_UniId AS respass_UniId, istInsuranceDetail.insdet_Price
 FROM istInsuranceDetail
 WHERE (istInsuranceDetail.insdet_UniId = @NewId)

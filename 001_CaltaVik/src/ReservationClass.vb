@@ -96,7 +96,7 @@ Public Class ReservationClass
         End Get
     End Property
 
-    Public ReadOnly Property ClientCountryUniId() As Integer
+    Public ReadOnly Property ClientCountryUniId() As Object
         Get
             Return MyDataTable.Rows(0).Item("res_ClientCountry_UniId")
         End Get

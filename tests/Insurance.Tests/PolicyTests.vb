@@ -328,13 +328,14 @@ Public Class PolicyTests
 
     ''' <summary>
     ''' A saved reservation for ten days from next week, with two passengers with birth dates, opened on
-    ''' the reservation screen as the main window opens one. Its client country and cancellation
-    ''' insurance flag are given here: the reservation screen's own setting of them is another issue.
+    ''' the reservation screen as the main window opens one. Its client country (its partner's, as the
+    ''' reservation's save copies it) and cancellation insurance flag are given here: the reservation
+    ''' screen's own setting of them is another issue.
     ''' </summary>
-    Private Function Reservation(ByVal tech As Integer, ByVal stornoInsurance As Boolean) As Global.Reservation.daldelorReservation
-        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_country_UniId) VALUES (@p0, 1, @p1, 1)", tech, "Szabó Éva")
+    Private Function Reservation(ByVal tech As Integer, ByVal stornoInsurance As Boolean, Optional ByVal country As Object = 1) As Global.Reservation.daldelorReservation
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_country_UniId) VALUES (@p0, 1, @p1, @p2)", tech, "Kelemen Éva", country)
         P.Scalar("INSERT INTO istReservation (res_TechId, res_client_TechId_TourOperator, res_client_TechId_Sales, res_curr_UniId, res_resstat_UniId, res_restype_UniId, res_Number, res_SubNumber, res_PositionNumber, res_DateFrom, res_DateTo, res_BookingDate, res_Price, res_ClientName, res_ClientPostCode, res_ClientCity, res_ClientAddress, res_ClientCountry_UniId, res_StornoInsurance, res_Adult, res_Child, res_Infant) " &
-                 "VALUES (@p0, 0, @p0, 1, 1, 1, @p1, '1', @p2, @p3, @p4, @p5, 100000, 'Szabó Éva', '1111', 'Budapest', 'Fő utca 1.', 1, @p6, 2, 0, 0)", tech, "F" & tech, "P" & tech, Date.Today.AddDays(7), Date.Today.AddDays(16), Date.Today, stornoInsurance)
+                 "VALUES (@p0, 0, @p0, 1, 1, 1, @p1, '1', @p2, @p3, @p4, @p5, 100000, 'Kelemen Éva', '1111', 'Budapest', 'Fő utca 1.', @p7, @p6, 2, 0, 0)", tech, "F" & tech, "P" & tech, Date.Today.AddDays(7), Date.Today.AddDays(16), Date.Today, stornoInsurance, country)
         For Each name As String In New String() {"Szabó Éva", "Szabó Ádám"}
             Dim pass As Integer = CInt(P.Scalar("SELECT ISNULL(MAX(pass_TechId), 0) + 1 FROM istPassenger"))
             P.Scalar("INSERT INTO istPassenger (pass_TechId, pass_Name, pass_DateOfBirth) VALUES (@p0, @p1, @p2)", pass, name, New Date(1980, 5, 6))
@@ -344,15 +345,22 @@ Public Class PolicyTests
         Return Child(Of Global.Reservation.daldelorReservation)()
     End Function
 
-    <Fact>
-    Public Sub PoliciesFromAReservationOnePerPassengerThenOneForBoth()
-        Click(Reservation(9301, False), "InsuranceBTN")
+    ''' <summary>Policies from the reservation's insurance button: the products of EUB, all passengers ticked.</summary>
+    Private Function PoliciesFromReservation(ByVal res As Global.Reservation.daldelorReservation, ByVal separate As Boolean) As daldelorInsuranceFromReservation
+        Click(res, "InsuranceBTN")
         Dim f As daldelorInsuranceFromReservation = Child(Of daldelorInsuranceFromReservation)()
         Enter(C(Of ComboBox)(f, "CompanyBox"), 7)
         Enter(C(Of ComboBox)(f, "ProductBox"), 1)
-        C(Of RadioButton)(f, "SeparatePolicy").Checked = True
+        C(Of RadioButton)(f, If(separate, "SeparatePolicy", "OnePolicy")).Checked = True
         Click(f, "SelectAllButton")
         Click(f, "NextButton")
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub PoliciesFromAReservationOnePerPassengerThenOneForBoth()
+        Dim res As Global.Reservation.daldelorReservation = Reservation(9301, False)
+        PoliciesFromReservation(res, True)
         Assert.Empty(TheProgram.Errors)
         Dim list As daldelorInsurancePolicyList = Child(Of daldelorInsurancePolicyList)()
         Assert.Equal(2, list.ParentView.Count)
@@ -362,16 +370,39 @@ Public Class PolicyTests
         For Each r As DataRowView In list.ParentView
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", r("ins_UniId"))))
         Next
+        ' Opened again, it lists no passenger: each has their policy.
+        Click(res, "InsuranceBTN")
+        Assert.Equal(0, Child(Of daldelorInsuranceFromReservation)().ParentView.Count)
 
-        Click(Reservation(9302, False), "InsuranceBTN")
-        f = Child(Of daldelorInsuranceFromReservation)()
-        Enter(C(Of ComboBox)(f, "CompanyBox"), 7)
-        Enter(C(Of ComboBox)(f, "ProductBox"), 1)
-        Click(f, "SelectAllButton")
-        Click(f, "NextButton")
+        ' A reservation whose partner has no country.
+        res = Reservation(9302, False, DBNull.Value)
+        PoliciesFromReservation(res, False)
+        Assert.Empty(TheProgram.Errors)
         Dim id As Integer = CInt(P.Scalar("SELECT MAX(ins_UniId) FROM istInsurancePolicy"))
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", id)))
         Assert.Equal("P9302", CStr(P.Scalar("SELECT ins_PositionNumber FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
+        Click(res, "InsuranceBTN")
+        Assert.Equal(0, Child(Of daldelorInsuranceFromReservation)().ParentView.Count)
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceSelectionOffersThePoliciesOfThePolicysReservation()
+        PoliciesFromReservation(Reservation(9304, False), True)
+        PoliciesFromReservation(Reservation(9305, False), False)
+        Dim f As daldelorInsurancePolicy = Child(Of daldelorInsurancePolicy)()
+        Dim id As Integer = CInt(f.ParentTableCM.Current("ins_UniId"))
+        Click(f, "InvoiceButton")
+        Dim sel As daldelorInsuranceInvoiceSelect = Child(Of daldelorInsuranceInvoiceSelect)()
+        Assert.Equal("Foglalási szám: F9305", C(Of DataGrid)(sel, "DataGrid1").CaptionText)
+        Assert.Equal(1, sel.ParentView.Count)
+        Assert.Equal(id, CInt(sel.ParentView(0)("ins_UniId")))
+
+        Click(NewPolicy("Somogyi Lili"), "InvoiceButton")
+        sel = Child(Of daldelorInsuranceInvoiceSelect)()
+        Assert.Equal("", C(Of DataGrid)(sel, "DataGrid1").CaptionText)
+        For Each r As DataRowView In sel.ParentView
+            Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0 AND insdet_respass_UniId > 0", r("ins_UniId"))))
+        Next
     End Sub
 
     <Fact>
