@@ -264,8 +264,8 @@ CREATE TABLE dbo.istCashReceipt (
 GO
 
 -- The policies as the screens show them: the product's insurer, the invoice and cash receipt numbers, the
--- reservation of the insured persons' passengers, and for an extension (ins_LengthenNumber) the dates of the original
--- policy it extends.
+-- reservation of the insured persons' passengers, and for an extension (ins_LengthenNumber) the dates of the
+-- original policy it extends.
 CREATE VIEW dbo.isvInsurancePolicy
 AS
 SELECT istInsurancePolicy.ins_UniId, istInsurancePolicy.ins_user_TechId, istInsurancePolicy.ins_office_TechId, istInsurancePolicy.ins_insprod_UniId, istInsurancePolicy.ins_client_TechId, istInsurancePolicy.ins_pass_TechId, istInsurancePolicy.ins_PaybackNumber, istInsurancePolicy.ins_insinv_UniId, istInsurancePolicy.ins_cashrec_UniId, istInsurancePolicy.ins_LengthenNumber, istInsurancePolicy.ins_Number, istInsurancePolicy.ins_Date, istInsurancePolicy.ins_DateFrom, istInsurancePolicy.ins_DateTo, istInsurancePolicy.ins_ClientName, istInsurancePolicy.ins_ClientPostCode, istInsurancePolicy.ins_ClientCity, istInsurancePolicy.ins_ClientAddress, istInsurancePolicy.ins_ClientCountry_UniId, istInsurancePolicy.ins_Manual, istInsurancePolicy.ins_Price, istInsurancePolicy.ins_PriceBase, istInsurancePolicy.ins_Comment, istInsurancePolicy.ins_Storno, istInsurancePolicy.ins_Printed, istInsurancePolicy.ins_PrintCount, istInsurancePolicy.ins_SheetNumber, istInsurancePolicy.ins_GeoDateFrom, istInsurancePolicy.ins_GeoDateTo, istInsurancePolicy.ins_Strength, istInsurancePolicy.ins_Strength65, istInsurancePolicy.ins_Group, istInsurancePolicy.ins_Destination, istInsurancePolicy.ins_Lengthen, istInsurancePolicy.ins_PositionNumber, istInsurancePolicy.ins_geo_UniId, istInsurancePolicy.ins_CarPlate, istInsurancePolicy.ins_TrafficPutDate, istInsurancePolicy.ins_Paybacked, istInsurancePolicy.ins_TravelDateFrom, istInsurancePolicy.ins_TravelDateTo, istInsurancePolicy.ins_FlightNumber, istInsurancePolicy.ins_FlightTicketNumber, istInsurancePolicy.ins_CancelDateFrom, istInsurancePolicy.ins_CancelDateTo, istInsurancePolicy.ins_Imported, istInsurancePolicy.ins_PayBack,
@@ -502,7 +502,7 @@ WHERE (istInsuranceDetail.insdet_ins_UniId = @insdet_ins_UniId)
 ORDER BY istInsuranceDetail.insdet_UniId
 GO
 
--- The reservation passenger the person was taken from (@respass_UniId) is linked to the new row.
+-- The reservation passenger the person was taken from (@respass_UniId) gets the new row's id (respass_insdet_UniId).
 CREATE PROCEDURE dbo.istInsuranceDetailSP_Insert
 (
     @insdet_ins_UniId int,
