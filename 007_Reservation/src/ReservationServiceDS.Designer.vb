@@ -256,6 +256,18 @@ Public Class ReservationServiceDS
             MyBase.Columns.Add(Me.columnresdet_DateFrom)
             Me.columnresdet_DateTo = New Global.System.Data.DataColumn("resdet_DateTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdet_DateTo)
+            ' The further values of a line that the editor takes from the line picked by its name; the query gives
+            ' none of them, so they stand at their empty values.
+            For Each Name As String In New String() {"resdet_realizeservice_TechId", "resdet_accom_UniId", "resdet_unittype_UniId", "resdet_Person", "resdet_Amount", "resdet_supply_UniId", "resdet_accomroomtype_UniId", "resdet_supplycurr_UniId"}
+                MyBase.Columns.Add(Name, GetType(Integer)).DefaultValue = 0
+            Next
+            For Each Name As String In New String() {"resdet_Margin", "resdet_PriceVAT", "resdet_PriceSum", "resdet_DiscountPercent", "resdet_BrokeragePercent", "resdet_Discount", "resdet_Brokerage", "resdet_SupplyPrice"}
+                MyBase.Columns.Add(Name, GetType(Decimal)).DefaultValue = 0D
+            Next
+            For Each Name As String In New String() {"resdet_BrokeragePercentBit", "resdet_DiscountPercentBit", "resdet_Invoiceable", "resdet_Insured"}
+                MyBase.Columns.Add(Name, GetType(Boolean)).DefaultValue = False
+            Next
+            MyBase.Columns.Add("resdet_ForeignName", GetType(String)).DefaultValue = ""
         End Sub
         
         Public Function NewistReservationDetailRow() As istReservationDetailRow

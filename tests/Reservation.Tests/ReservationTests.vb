@@ -223,7 +223,7 @@ Public Class ReservationTests
 
     <Fact>
     Public Sub TwoServicesChosenThroughThePickerArePricedAndSaved()
-        P.Scalar("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code, prog_TurnHandler) VALUES (1, @p0, 'HEV', 0)", "Hévízi hét")
+        P.Scalar("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code, prog_TurnHandler, prog_catalog_UniId) VALUES (1, @p0, 'HEV', 0, 1)", "Hévízi hét")
         Dim Prog As Integer = CInt(P.Scalar("SELECT MAX(prog_UniId) FROM istProgram"))
         For Each Serv As Object() In New Object()() {New Object() {"Hotel Napfény, kétágyas szoba", 20000D}, New Object() {"Autóbusz oda-vissza", 15000D}}
             P.Scalar("INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_Name, progserv_Required) VALUES (1, @p0, @p1, 1)", Prog, Serv(0))
@@ -232,7 +232,8 @@ Public Class ReservationTests
         Dim f As Reservation.daldelorReservation = SavedReservation()
         Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
-        f.ParentTableCM.Current("res_program_UniId") = Prog
+        CType(Field(f, "res_program_UniId"), ComboBox).SelectedValue = Prog
+        Field(f, "res_program_UniId").DataBindings("SelectedValue").WriteValue()
         Dim Shown As Integer = -1
         TheProgram.WhenShown("daldelorService", Sub(d)
                                                     CType(Field(d, "search_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(20)
@@ -262,6 +263,20 @@ Public Class ReservationTests
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetail, istProgramService WHERE resdet_progserv_UniId = progserv_UniId AND progserv_prog_UniId = @p0 AND resdet_res_TechId = @p1", Prog, Res)))
         Assert.Equal(140000D + 2 * 20000D + 2 * 15000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
+        ' The line editor opens each picked line with its own price; the bus's amount changed there is saved, and the price follows.
+        Dim Rows As CurrencyManager = CType(f.BindingContext(DS(f).istReservationDetail), CurrencyManager)
+        For Each Line As Object() In New Object()() {New Object() {"Hotel Napfény, kétágyas szoba", 20000D}, New Object() {"Autóbusz oda-vissza", 15000D}}
+            For i As Integer = 0 To Rows.Count - 1
+                If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) Then Rows.Position = i
+            Next
+            ClickOn(f, "ResDetBTN")
+            Dim Editor As Reservation.daldelorReservationService = P.Child(Of Reservation.daldelorReservationService)()
+            Assert.Equal(CDec(Line(1)), CDec(CType(Field(Editor, "n_resdet_PriceGross"), C1.Win.C1Input.C1TextBox).Value))
+            CType(Field(Editor, "n_resdet_Amount"), C1.Win.C1Input.C1TextBox).Value = If(Line(1) = 15000D, 3, 1)
+            ClickOn(Editor, "resdet_Save")
+        Next
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(140000D + 2 * 20000D + 3 * 2 * 15000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
     End Sub
 
     ''' <summary>A saved reservation whose lines go on a bus departure of four seats (the departure's key is handed back).</summary>
