@@ -88,6 +88,12 @@ Partial Public Class daldelorReservation
 
     ''' <summary>The finance grid shows the current reservation's documents.</summary>
     Private Sub daldelorReservation__PositonChanged() Handles MyBase._PositonChanged
+        ' Mono: a grid bound while its rows were filled one by one shows them only in part; once they are in, it is bound again.
+        For Each Grid As DataGrid In New DataGrid() {ResDetGrid, PassengerGrid, TurnGrid}
+            Dim Source As Object = Grid.DataSource
+            Grid.DataSource = Nothing
+            Grid.DataSource = Source
+        Next
         If ParentTableCM.Position < 0 OrElse IsDBNull(ParentTableCM.Current("res_TechId")) Then Exit Sub
         FinanceGrid.ParentId = CInt(ParentTableCM.Current("res_TechId"))
         FinanceGrid.RefreshGrid()

@@ -112,6 +112,12 @@ Public Class ReservationTests
         Assert.Equal("Kiss Péter", Field(f, "res_ClientName").Text)
         Assert.Equal(2, DS(f).istReservationPassenger.Rows.Count)
         Assert.Equal(2, DS(f).istReservationDetail.Rows.Count)
+        ' Each grid holds all its rows (two lines, two passengers, one turn) and shows them from the first.
+        For Each Shown As Object() In New Object()() {New Object() {"ResDetGrid", 2}, New Object() {"PassengerGrid", 2}, New Object() {"TurnGrid", 1}}
+            Dim Lines As DataGrid = CType(Field(f, CStr(Shown(0))), DataGrid)
+            Assert.Equal(Shown(1), GetType(DataGrid).GetProperty("RowsCount", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Lines))
+            Assert.Equal(0, GetType(DataGrid).GetProperty("FirstVisibleRow", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Lines))
+        Next
 
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
         Field(f, "res_Comment").Text = "Tengerre néző szoba"
