@@ -789,23 +789,23 @@ Partial Public Class ReservationXML
             MyBase.Columns.Add(Me.columnresdet_SysActive)
             Me.columnresdet_res_TechId = New Global.System.Data.DataColumn("resdet_res_TechId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdet_res_TechId)
-            Me.columnresdet_progserv_UniId = New Global.System.Data.DataColumn("resdet_progserv_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdet_progserv_UniId = New Global.System.Data.DataColumn("resdet_progserv_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdet_progserv_UniId)
-            Me.columnresdet_accom_UniId = New Global.System.Data.DataColumn("resdet_accom_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdet_accom_UniId = New Global.System.Data.DataColumn("resdet_accom_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdet_accom_UniId)
-            Me.columnresdet_transgroup_UniId = New Global.System.Data.DataColumn("resdet_transgroup_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdet_transgroup_UniId = New Global.System.Data.DataColumn("resdet_transgroup_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdet_transgroup_UniId)
-            Me.columnresdet_client_TechId = New Global.System.Data.DataColumn("resdet_client_TechId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdet_client_TechId = New Global.System.Data.DataColumn("resdet_client_TechId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdet_client_TechId)
-            Me.columnresdet_unittype_UniId = New Global.System.Data.DataColumn("resdet_unittype_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdet_unittype_UniId = New Global.System.Data.DataColumn("resdet_unittype_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdet_unittype_UniId)
-            Me.columnresdet_realizeservice_TechId = New Global.System.Data.DataColumn("resdet_realizeservice_TechId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdet_realizeservice_TechId = New Global.System.Data.DataColumn("resdet_realizeservice_TechId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdet_realizeservice_TechId)
             Me.columnresdet_Name = New Global.System.Data.DataColumn("resdet_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdet_Name)
-            Me.columnresdet_PriceGross = New Global.System.Data.DataColumn("resdet_PriceGross", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdet_PriceGross = New Global.System.Data.DataColumn("resdet_PriceGross", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdet_PriceGross)
-            Me.columnresdet_Margin = New Global.System.Data.DataColumn("resdet_Margin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdet_Margin = New Global.System.Data.DataColumn("resdet_Margin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdet_Margin)
         End Sub
         
@@ -896,10 +896,11 @@ Partial Public Class ReservationXML
                 Me(Me.tableistReservationDetail.resdet_res_TechIdColumn) = value
             End Set
         End Property
-        Public Property resdet_progserv_UniId() As String
+        Public Property resdet_progserv_UniId() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetail.resdet_progserv_UniIdColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetail.resdet_progserv_UniIdColumn),String)
+                    Return CType(Me(Me.tableistReservationDetail.resdet_progserv_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -908,10 +909,11 @@ Partial Public Class ReservationXML
                 Me(Me.tableistReservationDetail.resdet_progserv_UniIdColumn) = value
             End Set
         End Property
-        Public Property resdet_accom_UniId() As String
+        Public Property resdet_accom_UniId() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetail.resdet_accom_UniIdColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetail.resdet_accom_UniIdColumn),String)
+                    Return CType(Me(Me.tableistReservationDetail.resdet_accom_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -920,10 +922,11 @@ Partial Public Class ReservationXML
                 Me(Me.tableistReservationDetail.resdet_accom_UniIdColumn) = value
             End Set
         End Property
-        Public Property resdet_transgroup_UniId() As String
+        Public Property resdet_transgroup_UniId() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetail.resdet_transgroup_UniIdColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetail.resdet_transgroup_UniIdColumn),String)
+                    Return CType(Me(Me.tableistReservationDetail.resdet_transgroup_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -932,10 +935,11 @@ Partial Public Class ReservationXML
                 Me(Me.tableistReservationDetail.resdet_transgroup_UniIdColumn) = value
             End Set
         End Property
-        Public Property resdet_client_TechId() As String
+        Public Property resdet_client_TechId() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetail.resdet_client_TechIdColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetail.resdet_client_TechIdColumn),String)
+                    Return CType(Me(Me.tableistReservationDetail.resdet_client_TechIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -944,10 +948,11 @@ Partial Public Class ReservationXML
                 Me(Me.tableistReservationDetail.resdet_client_TechIdColumn) = value
             End Set
         End Property
-        Public Property resdet_unittype_UniId() As String
+        Public Property resdet_unittype_UniId() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetail.resdet_unittype_UniIdColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetail.resdet_unittype_UniIdColumn),String)
+                    Return CType(Me(Me.tableistReservationDetail.resdet_unittype_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -956,10 +961,11 @@ Partial Public Class ReservationXML
                 Me(Me.tableistReservationDetail.resdet_unittype_UniIdColumn) = value
             End Set
         End Property
-        Public Property resdet_realizeservice_TechId() As String
+        Public Property resdet_realizeservice_TechId() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetail.resdet_realizeservice_TechIdColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetail.resdet_realizeservice_TechIdColumn),String)
+                    Return CType(Me(Me.tableistReservationDetail.resdet_realizeservice_TechIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -980,10 +986,11 @@ Partial Public Class ReservationXML
                 Me(Me.tableistReservationDetail.resdet_NameColumn) = value
             End Set
         End Property
-        Public Property resdet_PriceGross() As String
+        Public Property resdet_PriceGross() As Decimal
             Get
+                If Me.IsNull(Me.tableistReservationDetail.resdet_PriceGrossColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetail.resdet_PriceGrossColumn),String)
+                    Return CType(Me(Me.tableistReservationDetail.resdet_PriceGrossColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -992,10 +999,11 @@ Partial Public Class ReservationXML
                 Me(Me.tableistReservationDetail.resdet_PriceGrossColumn) = value
             End Set
         End Property
-        Public Property resdet_Margin() As String
+        Public Property resdet_Margin() As Decimal
             Get
+                If Me.IsNull(Me.tableistReservationDetail.resdet_MarginColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetail.resdet_MarginColumn),String)
+                    Return CType(Me(Me.tableistReservationDetail.resdet_MarginColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -1133,27 +1141,27 @@ Partial Public Class ReservationXML
             Me.columnresdetcont_Status = MyBase.Columns("resdetcont_Status")
         End Sub
         Private Sub InitClass()
-            Me.columnresdetcont_UniId = New Global.System.Data.DataColumn("resdetcont_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdetcont_UniId = New Global.System.Data.DataColumn("resdetcont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_UniId)
             Me.columnresdetcont_SysActive = New Global.System.Data.DataColumn("resdetcont_SysActive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_SysActive)
             Me.columnresdetcont_resdet_UniId = New Global.System.Data.DataColumn("resdetcont_resdet_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_resdet_UniId)
-            Me.columnresdetcont_transcont_UniId = New Global.System.Data.DataColumn("resdetcont_transcont_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdetcont_transcont_UniId = New Global.System.Data.DataColumn("resdetcont_transcont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_transcont_UniId)
-            Me.columnresdetcont_transstage_UniId = New Global.System.Data.DataColumn("resdetcont_transstage_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdetcont_transstage_UniId = New Global.System.Data.DataColumn("resdetcont_transstage_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_transstage_UniId)
-            Me.columnresdetcont_HeadCount = New Global.System.Data.DataColumn("resdetcont_HeadCount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdetcont_HeadCount = New Global.System.Data.DataColumn("resdetcont_HeadCount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_HeadCount)
-            Me.columnresdetcont_accomcont_UniId = New Global.System.Data.DataColumn("resdetcont_accomcont_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdetcont_accomcont_UniId = New Global.System.Data.DataColumn("resdetcont_accomcont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_accomcont_UniId)
-            Me.columnresdetcont_Amount = New Global.System.Data.DataColumn("resdetcont_Amount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdetcont_Amount = New Global.System.Data.DataColumn("resdetcont_Amount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_Amount)
-            Me.columnresdetcont_headcont_UniId = New Global.System.Data.DataColumn("resdetcont_headcont_UniId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdetcont_headcont_UniId = New Global.System.Data.DataColumn("resdetcont_headcont_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_headcont_UniId)
-            Me.columnresdetcont_Request = New Global.System.Data.DataColumn("resdetcont_Request", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdetcont_Request = New Global.System.Data.DataColumn("resdetcont_Request", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_Request)
-            Me.columnresdetcont_Requested = New Global.System.Data.DataColumn("resdetcont_Requested", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnresdetcont_Requested = New Global.System.Data.DataColumn("resdetcont_Requested", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_Requested)
             Me.columnresdetcont_RowState = New Global.System.Data.DataColumn("resdetcont_RowState", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnresdetcont_RowState)
@@ -1212,10 +1220,11 @@ Partial Public Class ReservationXML
             Me.tableistReservationDetailCont = CType(Me.Table,istReservationDetailContDataTable)
         End Sub
         
-        Public Property resdetcont_UniId() As String
+        Public Property resdetcont_UniId() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetailCont.resdetcont_UniIdColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_UniIdColumn),String)
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -1251,10 +1260,11 @@ Partial Public Class ReservationXML
             End Set
         End Property
         
-        Public Property resdetcont_transcont_UniId() As String
+        Public Property resdetcont_transcont_UniId() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetailCont.resdetcont_transcont_UniIdColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_transcont_UniIdColumn),String)
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_transcont_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -1264,10 +1274,11 @@ Partial Public Class ReservationXML
             End Set
         End Property
         
-        Public Property resdetcont_transstage_UniId() As String
+        Public Property resdetcont_transstage_UniId() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetailCont.resdetcont_transstage_UniIdColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_transstage_UniIdColumn),String)
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_transstage_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -1277,10 +1288,11 @@ Partial Public Class ReservationXML
             End Set
         End Property
         
-        Public Property resdetcont_HeadCount() As String
+        Public Property resdetcont_HeadCount() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetailCont.resdetcont_HeadCountColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_HeadCountColumn),String)
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_HeadCountColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -1290,10 +1302,11 @@ Partial Public Class ReservationXML
             End Set
         End Property
         
-        Public Property resdetcont_accomcont_UniId() As String
+        Public Property resdetcont_accomcont_UniId() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetailCont.resdetcont_accomcont_UniIdColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_accomcont_UniIdColumn),String)
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_accomcont_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -1303,10 +1316,11 @@ Partial Public Class ReservationXML
             End Set
         End Property
         
-        Public Property resdetcont_Amount() As String
+        Public Property resdetcont_Amount() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetailCont.resdetcont_AmountColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_AmountColumn),String)
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_AmountColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -1316,10 +1330,11 @@ Partial Public Class ReservationXML
             End Set
         End Property
         
-        Public Property resdetcont_headcont_UniId() As String
+        Public Property resdetcont_headcont_UniId() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetailCont.resdetcont_headcont_UniIdColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_headcont_UniIdColumn),String)
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_headcont_UniIdColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -1329,10 +1344,11 @@ Partial Public Class ReservationXML
             End Set
         End Property
         
-        Public Property resdetcont_Request() As String
+        Public Property resdetcont_Request() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetailCont.resdetcont_RequestColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_RequestColumn),String)
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_RequestColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
@@ -1342,10 +1358,11 @@ Partial Public Class ReservationXML
             End Set
         End Property
         
-        Public Property resdetcont_Requested() As String
+        Public Property resdetcont_Requested() As Integer
             Get
+                If Me.IsNull(Me.tableistReservationDetailCont.resdetcont_RequestedColumn) Then Return 0
                 Try 
-                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_RequestedColumn),String)
+                    Return CType(Me(Me.tableistReservationDetailCont.resdetcont_RequestedColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try

@@ -29,8 +29,9 @@ Partial Public Class MasterDataTests
             Fill(File.istReservationPassengerTurn.NewRow, "respassturn_RowState", Added, "respassturn_res_TechId", 7, "respassturn_respass_UniId", p(0), "respassturn_resturn_UniId", 21)
         Next
         Fill(File.istReservationTurn.NewRow, "resturn_RowState", Added, "resturn_UniId", 21, "resturn_res_TechId", 7, "resturn_Name", "1. turnus", "resturn_HeadCount", 2)
-        For Each d As Object() In New Object()() {New Object() {31, "Szállás", 50000D}, New Object() {32, "Busz", 12000D}}
-            Fill(File.istReservationDetail.NewRow, "resdet_RowState", Added, "resdet_UniId", d(0), "resdet_res_TechId", 7, "resdet_resturn_UniId", 21, "resdet_Name", d(1), "resdet_PriceGross", d(2), "resdet_Person", 2, "resdet_Amount", 1)
+        ' The bus line's margin and accommodation are empty (not in the file).
+        For Each d As Object() In New Object()() {New Object() {31, "Szállás", 50000D, 0}, New Object() {32, "Busz", 12000D, DBNull.Value}}
+            Fill(File.istReservationDetail.NewRow, "resdet_RowState", Added, "resdet_UniId", d(0), "resdet_res_TechId", 7, "resdet_resturn_UniId", 21, "resdet_Name", d(1), "resdet_PriceGross", d(2), "resdet_Person", 2, "resdet_Amount", 1, "resdet_Margin", d(3), "resdet_accom_UniId", d(3))
             Fill(File.istReservationDetailCont.NewRow, "resdetcont_RowState", Added, "resdetcont_resdet_UniId", d(0), "resdetcont_HeadCount", 2)
         Next
         Dim Path As String = IO.Path.GetTempFileName
@@ -45,6 +46,9 @@ Partial Public Class MasterDataTests
             Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM " & t(0) & " WHERE " & t(1) & " = " & Res.ToString)))
         Next
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istReservationDetailCont, istReservationDetail WHERE resdetcont_resdet_UniId = resdet_UniId AND resdet_res_TechId = " & Res.ToString)))
+        ' Opened by its key, as the list opens it, it shows both lines.
+        Birth(New Reservation.daldelorReservation(Res, FormTypes.View))
+        Assert.Equal(2, CType(Screen.ParentView.Table.DataSet, Reservation.ReservationDS).istReservationDetail.Rows.Count)
     End Sub
 
 End Class
