@@ -1496,7 +1496,7 @@ CREATE PROCEDURE dbo.istTransportContSP_Select
     @DateTo datetime = NULL
 )
 AS
-SELECT istTransportCont.transcont_UniId, istTransportCont.transcont_SysActive, istTransportCont.transcont_transline_UniId, istTransportCont.transcont_bustype_UniId, istTransportCont.transcont_DateTimeFrom, istTransportCont.transcont_DateTimeTo, istTransportCont.transcont_Amount, istTransportCont.transcont_ts, istTransportCont.transcont_B2B, istTransportCont.transcont_B2C, istTransportCont.transcont_Active
+SELECT istTransportCont.transcont_UniId, istTransportCont.transcont_SysActive, istTransportCont.transcont_transline_UniId, istTransportCont.transcont_bustype_UniId, istTransportCont.transcont_DateTimeFrom, istTransportCont.transcont_DateTimeTo, istTransportCont.transcont_Amount, istTransportCont.transcont_ts, istTransportCont.transcont_B2B, istTransportCont.transcont_B2C, istTransportCont.transcont_Active, istTransportCont.transcont_ttt_UniId
 FROM istTransportCont
 WHERE istTransportCont.transcont_SysActive = 1 AND istTransportCont.transcont_transline_UniId = @transcont_transline_UniId AND (@DateFilterType = 0 OR (@DateFilterType = 1 AND istTransportCont.transcont_DateTimeFrom >= @DateFrom) OR (@DateFilterType = 2 AND istTransportCont.transcont_DateTimeFrom >= @DateFrom AND istTransportCont.transcont_DateTimeFrom <= @DateTo))
 ORDER BY transcont_DateTimeFrom

@@ -19,6 +19,16 @@ Partial Public Class daldelorTransportLine
     ' Initialization
     Private Sub daldelorTransportLine__InitializeDataForm() Handles Me._InitializeDataForm
 
+        ' Mono: a tab page takes the form's binding context unannounced when a grid on it asks for its own,
+        ' and the fields on it then never bind to their records (a line opened with its departures showed
+        ' blank departure fields, and saved what AddNew gave); each field is handed the form's context (the grids
+        ' keep theirs).
+        For Each Page As TabPage In TabControl1.TabPages
+            For Each c As Control In Page.Controls
+                If Not TypeOf c Is DataGrid Then c.BindingContext = BindingContext
+            Next
+        Next
+
         ' --- Navigation button setup
         SetNaviButtons(True, GetAccess(72, Nothing), _
                       GetAccess(72, Nothing), GetAccess(72, Nothing), _

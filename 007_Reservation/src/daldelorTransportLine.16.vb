@@ -101,6 +101,9 @@ Partial Public Class daldelorTransportLine
         ' departure takes the dates as well.
         TransContCM.Current("transcont_DateTimeFrom") = Now.Date
         TransContCM.Current("transcont_DateTimeTo") = Now.Date
+        ' It is the line's departure from the start (Multiply's copies take the key from it): a departure added
+        ' to a saved line stays in edit, so the key the save hands the new rows would not reach its record.
+        TransContCM.Current("transcont_transline_UniId") = ParentTableCM.Current("transline_UniId")
         TransCont_State = CaltaVik.Enums.FormStates.Inserting
         ' Mono workaround: Mono's DataView rebuilds its rows when AllowNew changes and drops the row
         ' being added, so AllowNew closes when the input closes (CloseInputCont).

@@ -108,6 +108,25 @@ Partial Public Class MasterDataTests
         Birth(New Reservation.daldelorTransportLine)
         Dim Departures As DataGrid = CType(Field("TransContGrid"), DataGrid)
         Assert.Equal(2, Departures.BindingContext(Departures.DataSource, Departures.DataMember).Count)
+        ' On the reopened line: the first departure's seats changed, a third one added and multiplied once (a week on).
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        ClickOnTab("TransCont_ModifyBTN")
+        Enter("transcont_Amount", 45)
+        ClickOnTab("TransCont_SaveBTN")
+        AddDeparture(21)
+        Dim Dialog As New Timer With {.Interval = 100}
+        AddHandler Dialog.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms
+                                        If TypeOf f Is Reservation.istMultiply Then Dialog.Stop() : CType(f.Controls.Find("NumberOfTurn", True)(0), NumericUpDown).Value = 1 : CType(f.Controls.Find("OkBTN", True)(0), Button).PerformClick() : Exit For
+                                    Next
+                                End Sub
+        Dialog.Start()
+        ClickOnTab("TransCont_MultipleBTN")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Dim Timetable As String = CStr(Scalar("SELECT MAX(ttt_UniId) FROM istTransportTimeTable WHERE ttt_transline_UniId = " & Line.ToString))
+        Assert.Equal(4, Count("istTransportCont", "transcont_transline_UniId = " & Line.ToString & " AND transcont_ttt_UniId = " & Timetable))
+        Assert.Equal(45 + 3 * 49, CInt(Scalar("SELECT SUM(transcont_Amount) FROM istTransportCont WHERE transcont_transline_UniId = " & Line.ToString)))
+        Assert.Equal(1, Count("istTransportCont", "transcont_DateTimeFrom = '" & Today.AddDays(28).AddHours(8).ToString("yyyy-MM-dd HH:mm:ss") & "'"))
     End Sub
 
     <Fact>
