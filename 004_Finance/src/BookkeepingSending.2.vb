@@ -480,6 +480,7 @@ Partial Public MustInherit Class BookkeepingSending
 		Me.EredetiSorszam = Nothing
 
 		Me.AfaKulcs2 = 0
+		Me.LastPriceVatvalue = 0
 		Me.bm = Nothing
 
 		Me.client_KeepBookingClientCode = Nothing

@@ -59,7 +59,7 @@ Public Class BookkeepingSendingDradeBex
         End Get
     End Property
     Private ÁFAAláVetTarkenység As String
-    Private AFA2, Kedvezmenyszazalek As Decimal
+    Private Kedvezmenyszazalek As Decimal
     ' An item row is the item's (its document's id, its VAT code in the AFAKOR column, its gross and VAT), as the base
     ' model holds them.
     Private ReadOnly Property AzonositoSzam() As String
@@ -80,6 +80,12 @@ Public Class BookkeepingSendingDradeBex
     Private ReadOnly Property AFA1() As Decimal
         Get
             Return VATPrice
+        End Get
+    End Property
+    ' A VAT row's VAT amount is the one SaveInvoiceVat reads with its VAT code and rate.
+    Private ReadOnly Property AFA2() As Decimal
+        Get
+            Return LastPriceVatvalue
         End Get
     End Property
 

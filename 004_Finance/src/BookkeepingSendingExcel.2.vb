@@ -79,10 +79,10 @@ Partial Public Class BookkeepingSendingExcel
     Private Function GetLedgerNumType(ByVal inOut As Boolean) As Char
         ' Only the first configuration row is read; customer and advance types count only when
         ' inOut is False, and supplier types only when it is True.
-        If (CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_Customer_T") = ldgNumTypeName Or CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_Advance_T") = ldgNumTypeName Or CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_Advance_K") = ldgNumTypeName Or _
-           CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_ExternalCustomer_T") = ldgNumTypeName Or CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_ExternalAdvance_T") = ldgNumTypeName Or CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_ExternalAdvance_K") = ldgNumTypeName) And inOut = False Then
+        If (CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_Customer_T").Equals(ldgNumTypeName) Or CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_Advance_T").Equals(ldgNumTypeName) Or CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_Advance_K").Equals(ldgNumTypeName) Or _
+           CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_ExternalCustomer_T").Equals(ldgNumTypeName) Or CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_ExternalAdvance_T").Equals(ldgNumTypeName) Or CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_ExternalAdvance_K").Equals(ldgNumTypeName)) And inOut = False Then
             Return "V"c
-        ElseIf (CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_Supplier_T") = ldgNumTypeName Or CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_ExternalSupplier_T") = ldgNumTypeName) And inOut = True Then
+        ElseIf (CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_Supplier_T").Equals(ldgNumTypeName) Or CType(DS, BookkeepingDS).istBookKeepingConfig.Rows(0)("bookcfg_ExternalSupplier_T").Equals(ldgNumTypeName)) And inOut = True Then
             Return "S"c
         End If
         Return Nothing

@@ -25,7 +25,41 @@ Partial Public Class BookkeepingSendingExcel
     Private mNyomtatasDatuma, mFizetesiHatarido As Date
     Private mCim, mFizetesMod, mJogcim, mBeszerzesiIdoszak As String
     Private mOsszesAfasorSK1, mOsszesAfasorSK2, mOsszesAfasorSK3 As String
-    Private mAfaErtek, mAfaOsszeg, mVegOsszegFt, mNettoErtekForintban As Decimal
+    ' Its VAT rate, VAT and forint total are the document's: the rate the invoice and supplier routines set
+    ' (VATPriceField), a supplier invoice's VAT (kiAfaAr) or an invoice's summed over its items (SumOfVat), the forint
+    ' total of an invoice (FizetendoOsszegEuroAtszamitva), a supplier invoice (kiArHUF) or a receipt (bg).
+    Private ReadOnly Property mAfaErtek() As Decimal
+        Get
+            Return VATPriceField
+        End Get
+    End Property
+    Private ReadOnly Property mAfaOsszeg() As Decimal
+        Get
+            Select Case type
+                Case 0, 1, 4, 5
+                    Return SumOfVat(inv_UniId)
+                Case 2, 3, 13, 14
+                    Return kiAfaAr
+            End Select
+        End Get
+    End Property
+    Private ReadOnly Property mVegOsszegFt() As Decimal
+        Get
+            Select Case type
+                Case 0, 1, 4, 5
+                    Return FizetendoOsszegEuroAtszamitva
+                Case 2, 3, 13, 14
+                    Return kiArHUF
+                Case 6 To 11
+                    Return bg
+            End Select
+        End Get
+    End Property
+    Private ReadOnly Property mNettoErtekForintban() As Decimal
+        Get
+            Return mVegOsszegFt
+        End Get
+    End Property
 
     ' The detail rows (WriteSubTableData, WriteVat) and the ledger type of a cash receipt.
     Private bj, detailLM, kedveztarol, BSPVATCode As Decimal

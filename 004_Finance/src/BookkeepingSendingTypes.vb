@@ -27,12 +27,12 @@ Partial Public MustInherit Class BookkeepingSending
     Protected nettoKarton, bruttoKarton, DebitCreditSign, LastPriceVatvalue, LastPriceExVatvalue As Decimal
 
     ' Insurance invoices and insurances (SaveInsuranceInvoiceDS, SaveInsurance)
-    Protected kod, teteldarab, penzugylogo As Decimal
+    Protected kod, teteldarab As Decimal
     Protected feltolto, ugyfelirszam, ugyfelvaros, ugyfelcim As String
     Protected kiegeszites, emeltszamlaszoveg As String
     Protected elungedelmezett, bank_nev As String
     Protected eseddat As Date
-    Protected bsp_netosszeg, nettobiztositas, attetnetosszeg As Decimal
+    Protected attetnetosszeg As Decimal
     Protected nemetfizetett_netosszeg, ossz_kedvezmeny_egysegarban, netto_alapdij_devizaban, netto_ugy_kezelesi_koltseg As Decimal
     Protected bsp_md, bsp_storno_md As Boolean
 
@@ -584,6 +584,36 @@ Partial Public MustInherit Class BookkeepingSending
         End Get
         Set(ByVal value As Decimal)
             FizetendoOsszeg = value
+        End Set
+    End Property
+
+    ' The document amount and the item's net and VAT that the checks add up (bsp_netosszeg for a receipt,
+    ' nettobiztositas + penzugylogo for a supplier invoice's item) are the receipt's amount (c) and the item's net and
+    ' VAT that the supplier routine sets (NetPrice, VATPrice); the insurance routines set them under these names.
+    Protected Property bsp_netosszeg() As Decimal
+        Get
+            Return c
+        End Get
+        Set(ByVal value As Decimal)
+            c = value
+        End Set
+    End Property
+
+    Protected Property nettobiztositas() As Decimal
+        Get
+            Return NetPrice
+        End Get
+        Set(ByVal value As Decimal)
+            NetPrice = value
+        End Set
+    End Property
+
+    Protected Property penzugylogo() As Decimal
+        Get
+            Return VATPrice
+        End Get
+        Set(ByVal value As Decimal)
+            VATPrice = value
         End Set
     End Property
 

@@ -318,7 +318,8 @@ Public Class StatementTests
         Next
         IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BookkeepingSending.ini"), "BookkeepingSending.ini", True)
         P.Scalar("DELETE FROM istCashReceipt; DELETE FROM istInvoice; DELETE FROM istInvoiceDetail; DELETE FROM istSupplier; DELETE FROM istDeliveredElements")
-        P.Scalar("UPDATE istBookKeepingConfig SET bookcfg_Customer = 1, bookcfg_Supplier = 1, bookcfg_CloseAfter = 1, bookcfg_Customer_T = '311', bookcfg_ExternalCustomer_T = '312', bookcfg_Supplier_T = '454', bookcfg_ExternalSupplier_T = '455', bookcfg_Advance_T = '313', bookcfg_Advance_K = '453', bookcfg_ExternalAdvance_T = '314', bookcfg_ExternalAdvance_K = '456', bookcfg_CustomerRegisterBook = 'VB', bookcfg_SupplierRegisterBook = 'SB'; UPDATE istCashRegister SET cashreg_BookKeeping = 1, cashreg_Number_T = '3811', cashreg_Number_K = '3811'")
+        ' The external advance accounts stay as the seed leaves them (empty).
+        P.Scalar("UPDATE istBookKeepingConfig SET bookcfg_Customer = 1, bookcfg_Supplier = 1, bookcfg_CloseAfter = 1, bookcfg_Customer_T = '311', bookcfg_ExternalCustomer_T = '312', bookcfg_Supplier_T = '454', bookcfg_ExternalSupplier_T = '455', bookcfg_Advance_T = '313', bookcfg_Advance_K = '453', bookcfg_CustomerRegisterBook = 'VB', bookcfg_SupplierRegisterBook = 'SB'; UPDATE istCashRegister SET cashreg_BookKeeping = 1, cashreg_Number_T = '3811', cashreg_Number_K = '3811'")
         P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Code, client_KeepBookingClientCode, client_ClientBookingCode, client_SupplierBookingCode, client_Client, client_Supplier) VALUES (801, 1, 'Kiss Anna', 'K001', 'K001', 'K001', 'K001', 1, 1)")
         P.Scalar("INSERT INTO istPretence (pretence_TechId, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior, pretence_LedgerNumEU, pretence_LedgerNumNonEU, pretence_LedgerNumVAT) VALUES (601, 1, 'Szállás', '9111', '9112', '9113', '467')")
         P.Scalar("INSERT INTO istRealizeService (realserv_TechId, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Interior) VALUES (701, 601, 1, 'Szállásdíj', 1)")
@@ -331,9 +332,12 @@ Public Class StatementTests
             Next
             Receipt(1, Today, price, invoice:=inv)
         Next
+        P.Scalar("UPDATE istCashReceipt SET cashrec_inv_UniId = 0, cashrec_pretence_UniId = (SELECT pretence_UniId FROM istPretence WHERE pretence_TechId = 601) WHERE cashrec_inv_UniId = @p0", inv)
         P.Scalar("UPDATE istInvoice SET inv_inv_UniId_Storno = 0, inv_inv_UniId_Correction = 0, inv_inv_UniId_Advance = 0, inv_res_TechId = 0, inv_VATDate = @p0", Today)
+        ' The second invoice is a package invoice with its VAT row.
+        P.Scalar("UPDATE istInvoice SET inv_Package = 1 WHERE inv_UniId = @p0; INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice) VALUES (@p0, 1, 20000, 5400)", inv)
         For Each original As Object In {Today, DBNull.Value}
-            Dim supplier As Integer = CInt(P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_paymode_UniId=2, @supp_client_UniId=@p1, @supp_Name='Kiss Anna', @supp_OriginalNumber='H-1', @supp_MakeOutDate=@p0, @supp_FulFilmentDate=@p0, @supp_DeadlineDate=@p0, @supp_Price=6350, @supp_NetPrice=5000, @supp_VATPrice=1350, @supp_VAT_UniId=1", Today, client))
+            Dim supplier As Integer = CInt(P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_paymode_UniId=2, @supp_client_UniId=@p1, @supp_Name='Kiss Anna', @supp_OriginalNumber='H-1', @supp_MakeOutDate=@p0, @supp_FulFilmentDate=@p0, @supp_DeadlineDate=@p0, @supp_Price=6350, @supp_PriceHUF=6350, @supp_NetPrice=5000, @supp_VATPrice=1350, @supp_VAT_UniId=1", Today, client))
             P.Scalar("INSERT INTO istSupplierDetail (suppdet_supp_UniId, suppdet_VAT_UniId, suppdet_NetPrice, suppdet_VATPrice) VALUES (@p0, 1, 5000, 1350)", supplier)
             P.Scalar("UPDATE istSupplier SET supp_PositionNumber = 'P-1', supp_OriginalMakeOutDate = @p1, supp_CurrRateFulFill = 1, supp_VATDate = @p2, supp_confirmed_user_TechId = 1, supp_country_UniId = 1, supp_pretence_UniId = (SELECT pretence_UniId FROM istPretence WHERE pretence_TechId = 601) WHERE supp_UniId = @p0", supplier, original, Today)
         Next
@@ -350,8 +354,9 @@ Public Class StatementTests
         Dim invoiceRecord As String() = {"s35     VB000002/26", "s75     Kiss Anna", "s40     VB000002/26", "s50     ", "s55     27.00", "s65     20000", "s70     5400", "s30     467", "afadat  " & Today.ToShortDateString}
         Dim folders As New Dictionary(Of Integer, String) From {{1, "Likvid"}, {6, "Kontir"}, {7, "Likvid"}, {9, "DradeBex"}}
         Dim likvid As String() = {"VB000001/26,Kiss Anna", "VB000002/26,Kiss Anna", "SB00001/26,Kiss Anna", "SB00002/26,Kiss Anna", "BB1,Kiss Anna", "BB2,Kiss Anna", "B0001,Kiss Anna",
-                                  "25400,HUF", "VB000002/26,10000,9111,467,2700,27,Szoba,,12700,,12700,1,", "SB00002/26,5000,1350,,P-1,,,6350,9111,467,6350,"}
-        Dim dradebex As String() = {">VB000001/26<", ">VB000002/26<", ">BB1<", ">BB2<", ">B0001<", ">25400<", ">Kiss Anna<", ">10000<"}
+                                  "25400,HUF", "VB000002/26,10000,9111,467,2700,27,Szoba,,12700,,12700,1,", "SB00002/26,5000,1350,,P-1,,,6350,9111,467,6350,",
+                                  "25400,HUF,27,5400,25400,VB000002/26,,25400,", "6350,HUF,27,1350.00,6350,SB00002/26", ",V,25400,2,"}
+        Dim dradebex As String() = {">VB000001/26<", ">VB000002/26<", ">BB1<", ">BB2<", ">B0001<", ">25400<", ">Kiss Anna<", ">10000<", ">5400<"}
         Dim expected As New Dictionary(Of Integer, String()) From {{1, likvid}, {6, kontir}, {7, likvid}, {9, dradebex}}
         For Each bookkeeper As Integer In folders.Keys
             P.Scalar("UPDATE istCenter SET center_bookkeeper_UniId = @p0; DELETE FROM istDeliveredElements", bookkeeper)
@@ -373,6 +378,9 @@ Public Class StatementTests
                 For Each value As String In expected(bookkeeper)
                     If run = 1 Then Assert.Contains(value, written) Else Assert.DoesNotContain(value, written)
                 Next
+                ' No supplier invoice or receipt is in the error list: their items add up to their totals.
+                Dim errors As String = IO.Path.Combine(folders(bookkeeper), "hibalista.txt")
+                If IO.File.Exists(errors) Then Assert.DoesNotMatch("Sorszám: (SB|BB)", IO.File.ReadAllText(errors))
                 ' DradeBex's invoice and item workbooks begin with their header rows.
                 If bookkeeper = 9 Then Assert.Contains(">VSA<", written) : Assert.Contains(">SZAZ<", written)
                 If bookkeeper = 6 AndAlso run = 1 Then
