@@ -35,6 +35,8 @@ Public Class daldelorStockMove
         Me.StockMoveTable.Columns.Add("office_Name", GetType(String))
         Me.StockMoveTable.Columns.Add("user_Name", GetType(String))
         Me.StockMoveTable.Columns.Add("stockmove_Comment", GetType(String))
+        ' The list is read only (under Mono an empty grid on a list that allows new rows edits a row it hasn't got).
+        Me.ParentView.AllowNew = False
         Me.ParentView.Table = Me.StockMoveTable
         '
         'StockMoveGrid

@@ -198,6 +198,22 @@ Public Class StatementTests
     End Sub
 
     <Fact>
+    Public Sub InvoiceItemsAndTheEmptyStockMovesAreSwitchedBetween()
+        P.Scalar("DELETE FROM istStockMove; INSERT INTO istRealizeService (realserv_TechId, realserv_vat_TechId, realserv_Name) VALUES (711, 1, 'Transzfer'), (712, 1, 'Vízum')")
+        Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
+        Dim items As daldelorRealizeService = Open(Of daldelorRealizeService)("RealizeService_Command")
+        P.Click("StockMove_Command")
+        Dim moves As daldelorStockMove = P.Child(Of daldelorStockMove)()
+        For n As Integer = 1 To 3
+            items.Activate()
+            Application.DoEvents()
+            moves.Activate()
+            Application.DoEvents()
+        Next
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
+    End Sub
+
+    <Fact>
     Public Sub CashRegisterIsMade()
         Dim f As daldelorCashRegister = Open(Of daldelorCashRegister)("CashRegister_Command")
         ' An empty register is refused with the name's mark alone, no error report.
