@@ -21,11 +21,13 @@ Partial Public Class daldelorTransportLine
 
         ' Mono: a tab page takes the form's binding context unannounced when a grid on it asks for its own,
         ' and the fields on it then never bind to their records (a line opened with its departures showed
-        ' blank departure fields, and saved what AddNew gave); each field is handed the form's context (the grids
-        ' keep theirs).
+        ' blank departure fields, and saved what AddNew gave); each field is handed the form's context.
+        ' Mono: a DataGrid with no window yet (on a page not shown) refuses the row its list moves to, and the
+        ' list stops before telling it of its rows (the first line opened in the main window showed an error
+        ' report and empty departures); each grid gets its window before the rows come.
         For Each Page As TabPage In TabControl1.TabPages
             For Each c As Control In Page.Controls
-                If Not TypeOf c Is DataGrid Then c.BindingContext = BindingContext
+                If TypeOf c Is DataGrid Then c.Handle.ToString() Else c.BindingContext = BindingContext
             Next
         Next
 

@@ -105,7 +105,15 @@ Partial Public Class MasterDataTests
         Assert.Equal(2, Count("istTransportCont", "transcont_transline_UniId = " & Line.ToString))
         Screen.NoConfirmOnClose = True
         Screen.Close()
+        ' Reopened as the first screen of a new main window (as after a restart), with no error report on the way.
+        Dim Reports As New List(Of Exception)
+        Dim Report As Threading.ThreadExceptionEventHandler = Sub(s, e) Reports.Add(e.Exception)
+        AddHandler Application.ThreadException, Report
+        Host.Dispose()
+        Host = Nothing
         Birth(New Reservation.daldelorTransportLine)
+        RemoveHandler Application.ThreadException, Report
+        Assert.Empty(Reports)
         Dim Departures As DataGrid = CType(Field("TransContGrid"), DataGrid)
         Assert.Equal(2, Departures.BindingContext(Departures.DataSource, Departures.DataMember).Count)
         ' On the reopened line: the first departure's seats changed, a third one added and multiplied once (a week on).
