@@ -93,6 +93,7 @@ Partial Public Class PrintDialog
             MsgBox("Hiba nyomtatás közben!", MsgBoxStyle.Exclamation, "Hiba")
             Me.DialogResult = DialogResult.Cancel
             Me.Close()
+            Exit Sub
         End Try
 
         'Nyomtatás

@@ -320,14 +320,15 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istCashReceipt WHERE cashrec_Name IN (N'Tóth Ede', N'Varga Ida')")))
         End Sub
 
-        ' 25.7: Print on a machine with no printer (the duty roster's month): the print dialog says so itself.
+        ' 25.7: Print on a machine with no printer (the duty roster's month): the print dialog says so itself;
+        ' OK on it then reports the failed print once, and the screen stays.
         <Fact>
         Public Sub PrintWithNoPrinterShowsTheMessage()
             Assert.Equal(0, Drawing.Printing.PrinterSettings.InstalledPrinters.Count)
             Dim Reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
             Dim f As BRADENO.daldelorTimeTable = Open(New BRADENO.daldelorTimeTable(TimeTableType.Duty))
-            Dim Shown As String = Nothing
-            ' The user picks the month, reads the message and closes the print dialog.
+            Dim Shown As New List(Of String)
+            ' The user picks the month, reads the message and presses OK on the print dialog.
             Dim t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    For Each m As Form In Application.OpenForms
@@ -336,10 +337,11 @@ Namespace Global.CaltaVik.Tests
                                            Case "daldelorTimeTableReportFilter"
                                                CType(Find(m, "OKBTN"), Button).PerformClick()
                                            Case "MessageBoxForm"
-                                               Shown = CStr(m.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m))
+                                               Shown.Add(CStr(m.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m)))
                                                m.DialogResult = DialogResult.OK
                                            Case "PrintDialog"
-                                               If Shown IsNot Nothing Then m.DialogResult = DialogResult.Cancel
+                                               If Shown.Count = 0 OrElse Not m.Enabled Then Continue For
+                                               m.BeginInvoke(New MethodInvoker(AddressOf CType(Find(m, "OKBTN"), Button).PerformClick))
                                            Case Else
                                                Continue For
                                        End Select
@@ -352,7 +354,8 @@ Namespace Global.CaltaVik.Tests
             Finally
                 t.Stop()
             End Try
-            Assert.Equal("Nincs nyomtató telepítve! Kérem ellenőrizze!", Shown)
+            Assert.Contains("Nincs nyomtató telepítve! Kérem ellenőrizze!", Shown)
+            Assert.Single(Shown, "Hiba nyomtatás közben!")
             Assert.Equal(Reports, BRADENO.Tests.TheProgram.Errors.Count)
             Assert.Same(f, P.Child(Of BRADENO.daldelorTimeTable)())
         End Sub
