@@ -664,6 +664,7 @@ Partial Public Class daldelorMain
         Try
             If Me.MdiChildren.Length = 0 Then
                 frm.ShowDialog()
+                frm.Dispose()
             Else
                 MsgBox(GetMessage(80), MsgBoxStyle.Exclamation, GetMessage(81))
             End If

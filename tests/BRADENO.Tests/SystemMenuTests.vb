@@ -55,11 +55,15 @@ Public Class SystemMenuTests
         Assert.StartsWith("Központi iroda", P.Main.ViewOffice_Panel.Text)
     End Sub
 
+    ''' <summary>The new password logs in at the next start; the dialog is disposed once done (left to the
+    ''' finalizer, it was laid out again at exit over its freed fonts, and the program ended with a GDI+ error).</summary>
     <Fact>
     Public Sub PasswordChangeStoresTheNewHash()
         Dim old As Object = P.Scalar("SELECT user_Password FROM istUser WHERE user_TechId = 1")
+        Dim dialog As Form = Nothing
         Try
             TheProgram.WhenShown("daldelorChangePwd", Sub(f)
+                                                          dialog = f
                                                           Dim d As daldelorChangePwd = CType(f, daldelorChangePwd)
                                                           d.OldPwdTB.Text = "admin"
                                                           d.NewPwd1TB.Text = "titok"
@@ -69,6 +73,13 @@ Public Class SystemMenuTests
                                                       End Sub)
             P.Click("ChangePassword_Command")
             Assert.Equal(CaltaVik.Globals.GetDolphyHash("titok"), CType(P.Scalar("SELECT user_Password FROM istUser WHERE user_TechId = 1"), Byte()))
+            Assert.True(dialog.IsDisposed)
+            Dim konfig As New BradeNoConfig(New BradeNoConfigDS)
+            konfig.autologin_Login = "admin"
+            konfig.autologin_Password = "titok"
+            Using login As New LoginForm(konfig)
+                Assert.Equal(CaltaVik.Enums.LoginForm.AuthResult.Login, login.AuthReady)
+            End Using
         Finally
             P.Scalar("UPDATE istUser SET user_Password = @p0 WHERE user_TechId = 1", old)
         End Try
