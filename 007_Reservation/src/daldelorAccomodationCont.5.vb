@@ -203,6 +203,7 @@ Partial Public Class daldelorAccomodationCont
                 ' "5", so both places must keep the same wording.
                 n_accomcont_AccomRoomType_UniId.SelectedValue = ParentView.RowFilter.Replace("accomcont_AccomRoomType_UniId = ", "")
             End If
+            Modify.Dispose()
         End If
     End Sub
 
