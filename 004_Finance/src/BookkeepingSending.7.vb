@@ -107,31 +107,31 @@ Partial Public MustInherit Class BookkeepingSending
                             ' A null currency leaves k unchanged. Id 1 gives the domestic account
                             ' and any other id the external one.
                             If Not IsDBNull(row("inv_curr_UniId")) AndAlso row("inv_curr_UniId") = 1 Then
-                                Me.k = dRow("bookcfg_Customer_T")
+                                Me.k = dRow("bookcfg_Customer_T").ToString
                             ElseIf Not IsDBNull(row("inv_curr_UniId")) Then
-                                Me.k = dRow("bookcfg_ExternalCustomer_T")
+                                Me.k = dRow("bookcfg_ExternalCustomer_T").ToString
                             End If
                         Case 2
                             If Not IsDBNull(row("inv_curr_UniId")) AndAlso row("inv_curr_UniId") = 1 Then
-                                Me.k = dRow("bookcfg_Advance_T")
+                                Me.k = dRow("bookcfg_Advance_T").ToString
                             ElseIf Not IsDBNull(row("inv_curr_UniId")) Then
-                                Me.k = dRow("bookcfg_ExternalAdvance_T")
+                                Me.k = dRow("bookcfg_ExternalAdvance_T").ToString
                             End If
                     End Select
                 ElseIf row("cashrec_supp_UniId") <> 0 Then
                     Select Case row("supp_supptype_UniId")
                         Case 1
                             If Not IsDBNull(row("supp_curr_UniId")) AndAlso row("supp_curr_UniId") = 1 Then
-                                Me.k = dRow("bookcfg_Supplier_T")
+                                Me.k = dRow("bookcfg_Supplier_T").ToString
                             ElseIf Not IsDBNull(row("supp_curr_UniId")) Then
-                                Me.k = dRow("bookcfg_ExternalSupplier_T")
+                                Me.k = dRow("bookcfg_ExternalSupplier_T").ToString
                             End If
                     End Select
                 End If
                 ' This is true only when f is non-empty. A partner number then overrides the
                 ' invoice or supplier account with the customer account.
                 If Me.f <> Nothing Then
-                    Me.k = DirectCast(DS, BookkeepingDS).istBookKeepingConfig.Rows(0).Item("bookcfg_Customer_T")
+                    Me.k = DirectCast(DS, BookkeepingDS).istBookKeepingConfig.Rows(0).Item("bookcfg_Customer_T").ToString
                 End If
                 dRow = Nothing
 
@@ -148,9 +148,9 @@ Partial Public MustInherit Class BookkeepingSending
                     ' currency: id 1 gives the domestic account, any other id the external one.
                     If Not IsDBNull(row("res_Number")) AndAlso row("res_Number") = "" Then
                         If row("curr_UniId") = 1 Then
-                            Me.k = DirectCast(DS, BookkeepingDS).istBookKeepingConfig.Rows(0).Item("bookcfg_Customer_T")
+                            Me.k = DirectCast(DS, BookkeepingDS).istBookKeepingConfig.Rows(0).Item("bookcfg_Customer_T").ToString
                         Else
-                            Me.k = DirectCast(DS, BookkeepingDS).istBookKeepingConfig.Rows(0).Item("bookcfg_ExternalCustomer_T")
+                            Me.k = DirectCast(DS, BookkeepingDS).istBookKeepingConfig.Rows(0).Item("bookcfg_ExternalCustomer_T").ToString
                         End If
                     ElseIf (row("cashrec_inv_UniId") = 0 And row("cashrec_supp_UniId") = 0 And row("cashrec_insinv_UniId") = 0) Then
                         Me.s = "EGYEB"
@@ -233,7 +233,7 @@ Partial Public MustInherit Class BookkeepingSending
 
                     'Amennyiben bizonylattal együtt küljük
                     If Not IsDBNull(row("inv_invtype_UniId")) AndAlso row("inv_invtype_UniId") = 3 Then
-                        Me.k = DirectCast(DS, BookkeepingDS).istBookKeepingConfig.Rows(0).Item("bookcfg_Customer_T")
+                        Me.k = DirectCast(DS, BookkeepingDS).istBookKeepingConfig.Rows(0).Item("bookcfg_Customer_T").ToString
                     End If
 
                 End If
@@ -250,9 +250,9 @@ Partial Public MustInherit Class BookkeepingSending
                     ' This reads the second character, so supp_Number must be at least two
                     ' characters long. "B" selects the domestic supplier account.
                     If CStr(row("supp_Number")).Substring(1, 1) = "B" Then
-                        Me.k = DirectCast(DS, BookkeepingDS).istBookKeepingConfig.Rows(0).Item("bookcfg_Supplier_T")
+                        Me.k = DirectCast(DS, BookkeepingDS).istBookKeepingConfig.Rows(0).Item("bookcfg_Supplier_T").ToString
                     Else
-                        Me.k = DirectCast(DS, BookkeepingDS).istBookKeepingConfig.Rows(0).Item("bookcfg_ExternalSupplier_T")
+                        Me.k = DirectCast(DS, BookkeepingDS).istBookKeepingConfig.Rows(0).Item("bookcfg_ExternalSupplier_T").ToString
                     End If
                     If Me.s = "" Then Me.s = tmp
                 End If

@@ -109,13 +109,13 @@ Partial Public Class BookkeepingSendingExcel
                             .cells(SubTableRowIndex(sheetType), 12).value = t
                         End If
                     Else
-                        ' This is written even when none of ae, g, f or v is set. In that case the
+                        ' This is written even when none of EAFAAzon, g, f or v is set. In that case the
                         ' row index stays put and the cell is overwritten later.
                         .Cells(SubTableRowIndex(sheetType), 2).value = j - GetBspTax()
                         .Cells(SubTableRowIndex(sheetType), 3).value = m
-                        If Not ae = Nothing Then
+                        If Not EAFAAzon = Nothing Then
                             hasData = True
-                            .Cells(SubTableRowIndex(sheetType), 4).value = ae
+                            .Cells(SubTableRowIndex(sheetType), 4).value = GetVatMapping(EAFAAzon)
                         End If
                         If Not g = Nothing Then
                             hasData = True

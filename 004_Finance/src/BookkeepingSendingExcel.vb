@@ -27,7 +27,8 @@ Partial Public Class BookkeepingSendingExcel
     Private mOsszesAfasorSK1, mOsszesAfasorSK2, mOsszesAfasorSK3 As String
     ' Its VAT rate, VAT and forint total are the document's: the rate the invoice and supplier routines set
     ' (VATPriceField), a supplier invoice's VAT (kiAfaAr) or an invoice's summed over its items (SumOfVat), the forint
-    ' total of an invoice (FizetendoOsszegEuroAtszamitva), a supplier invoice (kiArHUF) or a receipt (bg).
+    ' total of an invoice (FizetendoOsszegEuroAtszamitva), a supplier invoice (kiArHUF), a receipt (bg) or an insurance
+    ' invoice (its amount, c, as its item rows write theirs).
     Private ReadOnly Property mAfaErtek() As Decimal
         Get
             Return VATPriceField
@@ -52,6 +53,8 @@ Partial Public Class BookkeepingSendingExcel
                     Return kiArHUF
                 Case 6 To 11
                     Return bg
+                Case 12
+                    Return c
             End Select
         End Get
     End Property

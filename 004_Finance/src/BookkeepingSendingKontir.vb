@@ -116,20 +116,22 @@ Public Class BookkeepingSendingKontir
     Protected Overrides Sub AfterSaving(ByVal Type As Integer)
         ' One record per document, at its first item, as the other formats write their document row (an insurance item
         ' that the reservation adds to an invoice is a record of its own). It holds the document's net and VAT: an
-        ' invoice's VAT summed over its items (SumOfVat) and the rest of its gross, a supplier invoice's from its header.
+        ' invoice's VAT summed over its items (SumOfVat) and the rest of its gross, a supplier invoice's from its header;
+        ' the item's own net and VAT stay for the check that adds up the items.
         If Type = WrittenType AndAlso actualId = WrittenId AndAlso kod = WrittenKod Then Exit Sub
         WrittenType = Type
         WrittenId = actualId
         WrittenKod = kod
+        Dim Netto As Decimal = SzamlaOsszeg_Netto, Afa As Decimal = TeljesitesAfasszamlaAfaja
         Select Case Type
             Case 0, 1, 4, 5
-                If SzamlaOsszeg_Netto <> 0 Then
-                    TeljesitesAfasszamlaAfaja = Math.Sign(SzamlaOsszeg_BruttoAfaval) * Math.Abs(SumOfVat(inv_UniId))
-                    SzamlaOsszeg_Netto = SzamlaOsszeg_BruttoAfaval - TeljesitesAfasszamlaAfaja
+                If Netto <> 0 Then
+                    Afa = Math.Sign(SzamlaOsszeg_BruttoAfaval) * Math.Abs(SumOfVat(inv_UniId))
+                    Netto = SzamlaOsszeg_BruttoAfaval - Afa
                 End If
             Case 2, 3, 13, 14
-                TeljesitesAfasszamlaAfaja = kiAfaAr
-                SzamlaOsszeg_Netto = kiEgysegAr
+                Afa = kiAfaAr
+                Netto = kiEgysegAr
         End Select
         File.WriteLine("^startrecord")
         ' This must run before the line that writes Fokonyviszam_Jellege, because it sets that
@@ -171,8 +173,8 @@ Public Class BookkeepingSendingKontir
         ' This can write a second Megnevezes line after the one from Szamlaleiras.
         If SzamlaLeiras_General <> vbNullString Then File.WriteLine(Field_Megnevezes & SzamlaLeiras_General)
         If SzamlaOsszeg_BruttoAfaval <> 0 Then File.WriteLine(Field_Brutto_Ertek & SzamlaOsszeg_BruttoAfaval)
-        If SzamlaOsszeg_Netto <> 0 Then File.WriteLine(Field_Netto_Ertek & SzamlaOsszeg_Netto)
-        If TeljesitesAfasszamlaAfaja <> 0 Then File.WriteLine(Field_AFA & TeljesitesAfasszamlaAfaja)
+        If Netto <> 0 Then File.WriteLine(Field_Netto_Ertek & Netto)
+        If Afa <> 0 Then File.WriteLine(Field_AFA & Afa)
         If Bizonylat_PartnerNev <> vbNullString Then File.WriteLine(Field_Partner_Nev & Bizonylat_PartnerNev)
         ' The due date is written only for the invoice types; raw type values 9, 10 and 11 are
         ' excluded too.

@@ -354,24 +354,24 @@ Public Class StatementTests
         P.Scalar("UPDATE istInvoice SET inv_Package = 1 WHERE inv_UniId = @p0; INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice) VALUES (@p0, 1, 20000, 5400)", inv)
         For Each original As Object In {Today, DBNull.Value}
             Dim supplier As Integer = CInt(P.Scalar("EXEC istSupplierSP_Insert @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_paymode_UniId=2, @supp_client_UniId=@p1, @supp_Name='Kiss Anna', @supp_OriginalNumber='H-1', @supp_MakeOutDate=@p0, @supp_FulFilmentDate=@p0, @supp_DeadlineDate=@p0, @supp_Price=6350, @supp_PriceHUF=6350, @supp_NetPrice=5000, @supp_VATPrice=1350, @supp_VAT_UniId=1", Today, client))
-            P.Scalar("INSERT INTO istSupplierDetail (suppdet_supp_UniId, suppdet_VAT_UniId, suppdet_NetPrice, suppdet_VATPrice) VALUES (@p0, 1, 5000, 1350)", supplier)
-            P.Scalar("UPDATE istSupplier SET supp_PositionNumber = 'P-1', supp_OriginalMakeOutDate = @p1, supp_CurrRateFulFill = 1, supp_VATDate = @p2, supp_confirmed_user_TechId = 1, supp_country_UniId = 1, supp_pretence_UniId = (SELECT pretence_UniId FROM istPretence WHERE pretence_TechId = 601) WHERE supp_UniId = @p0", supplier, original, Today)
+            P.Scalar("INSERT INTO istSupplierDetail (suppdet_supp_UniId, suppdet_VAT_UniId, suppdet_NetPrice, suppdet_VATPrice) VALUES (@p0, 1, 2000, 540), (@p0, 1, 3000, 810)", supplier)
+            P.Scalar("UPDATE istSupplier SET supp_PositionNumber = '', supp_OriginalMakeOutDate = @p1, supp_CurrRateFulFill = 1, supp_VATDate = @p2, supp_confirmed_user_TechId = 1, supp_country_UniId = 1, supp_pretence_UniId = (SELECT pretence_UniId FROM istPretence WHERE pretence_TechId = 601) WHERE supp_UniId = @p0", supplier, original, Today)
         Next
 
         ' An insurance invoice of the seeded insurer, booked by its own ledger numbers.
         P.Scalar("DELETE FROM istInsuranceInvoice; INSERT INTO istBookkeepingConfigInsurance (bookcfgins_insco_TechId, bookcfgins_LedgerNum_K, bookcfgins_LedgerNum_T, bookcfgins_RegisterBook) VALUES (7, '475', '311', 'BH')")
-        P.Scalar("INSERT INTO istInsuranceInvoice (insinv_Name, insinv_Number, insinv_MakeOutDate, insinv_DeadlineDate, insinv_payment_UniId, insinv_Price, insinv_insco_TechId, insinv_curr_UniId) VALUES ('Kiss Anna', 'B0001', @p0, @p0, 1, 5000, 7, 1)", Today)
-        P.Scalar("INSERT INTO istInsuranceInvoiceDetail (insinvdet_insinv_UniId, insinvdet_Name, insinvdet_Price, insinvdet_SumPrice) SELECT MAX(insinv_UniId), 'Útlemondás', 5000, 5000 FROM istInsuranceInvoice")
+        P.Scalar("INSERT INTO istInsuranceInvoice (insinv_Name, insinv_Number, insinv_MakeOutDate, insinv_DeadlineDate, insinv_payment_UniId, insinv_Price, insinv_insco_TechId, insinv_curr_UniId) VALUES ('Kiss Anna', 'B0001', @p0, @p0, 1, 8000, 7, 1)", Today)
+        P.Scalar("INSERT INTO istInsuranceInvoiceDetail (insinvdet_insinv_UniId, insinvdet_Name, insinvdet_Price, insinvdet_SumPrice) SELECT MAX(insinv_UniId), 'Útlemondás', 8000, 8000 FROM istInsuranceInvoice")
 
         ' What each format's files hold after the first run: every invoice, supplier invoice, receipt and insurance invoice with its values.
         Dim kontir As String() = {"s35     VB000001/26", "s35     VB000002/26", "s35     SB000001/2026", "s35     SB000002/2026", "s35     BB1", "s35     BB2", "s35     B0001",
-                                  "s75     Kiss Anna"}
+                                  "s75     Kiss Anna", "s65     5000"}
         ' Kontir: one record per invoice, with its number, partner, reference, description, VAT rate, net, VAT, VAT ledger and VAT date.
         Dim invoiceRecord As String() = {"s35     VB000002/26", "s75     Kiss Anna", "s40     VB000002/26", "s50     ", "s55     27.00", "s65     20000", "s70     5400", "s30     467", "afadat  " & Today.ToShortDateString}
         Dim folders As New Dictionary(Of Integer, String) From {{1, "Likvid"}, {6, "Kontir"}, {7, "Likvid"}, {9, "DradeBex"}}
         Dim likvid As String() = {"VB000001/26,Kiss Anna", "VB000002/26,Kiss Anna", "SB00001/26,Kiss Anna", "SB00002/26,Kiss Anna", "BB1,Kiss Anna", "BB2,Kiss Anna", "B0001,Kiss Anna",
-                                  "25400,HUF", "VB000002/26,10000,9111,467,2700,27,Szoba,,12700,,12700,1,", "SB00002/26,5000,1350,,P-1,,,6350,9111,467,6350,",
-                                  "25400,HUF,27,5400,25400,VB000002/26,,25400,", "6350,HUF,27,1350.00,6350,SB00002/26", ",V,25400,2,"}
+                                  "25400,HUF", "VB000002/26,10000,9111,467,2700,27,Szoba,,12700,,12700,1,", "SB00002/26,2000,540,27,,,,2540,9111,467,2540,", "SB00002/26,3000,810,27,,,,3810,9111,467,3810,",
+                                  "25400,HUF,27,5400,25400,VB000002/26,,25400,", "6350,HUF,27,1350.00,6350,SB00002/26", ",V,25400,2,", "8000,HUF,,,8000,B0001,,8000,"}
         Dim dradebex As String() = {">VB000001/26<", ">VB000002/26<", ">BB1<", ">BB2<", ">B0001<", ">25400<", ">Kiss Anna<", ">10000<", ">5400<"}
         Dim expected As New Dictionary(Of Integer, String()) From {{1, likvid}, {6, kontir}, {7, likvid}, {9, dradebex}}
         For Each bookkeeper As Integer In folders.Keys
@@ -412,6 +412,44 @@ Public Class StatementTests
                 Next
                 Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(DISTINCT de_Element_UniId) FROM istDeliveredElements WHERE de_TableName = 'istInsuranceInvoice'")))
             Next
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub BookkeepingExportRunsOnTheSettingsAsShipped()
+        ' The settings as the seed leaves them, no account filled; the register is marked for bookkeeping with its own
+        ' accounts, the insurer with its own. A receipt of a pretence pays a HUF customer invoice, whose account is such an
+        ' empty one.
+        For Each folder As String In {"Likvid", "Kontir", "DradeBex"}
+            IO.Directory.CreateDirectory(folder)
+        Next
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BookkeepingSending.ini"), "BookkeepingSending.ini", True)
+        P.Scalar("DELETE FROM istBookKeepingConfig; INSERT INTO istBookKeepingConfig DEFAULT VALUES; DELETE FROM istBookkeepingConfigInsurance; INSERT INTO istBookkeepingConfigInsurance (bookcfgins_insco_TechId, bookcfgins_LedgerNum_K, bookcfgins_LedgerNum_T, bookcfgins_RegisterBook) VALUES (7, '475', '311', 'BH'); DELETE FROM istCashReceipt; DELETE FROM istInvoice; DELETE FROM istInsuranceInvoice; UPDATE istCashRegister SET cashreg_BookKeeping = 1, cashreg_Number_T = '3811', cashreg_Number_K = '3811'")
+        Dim inv As Integer = CInt(P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=1, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_client_UniId=0, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_FulFilmentDate=@p0, @inv_DeadlineDate=@p0, @inv_Price=8000", Today))
+        Receipt(1, Today, 8000, invoice:=inv)
+        P.Scalar("INSERT INTO istPretence (pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior) VALUES (1, 'Szállás', '9111'); UPDATE istCashReceipt SET cashrec_pretence_UniId = (SELECT MAX(pretence_UniId) FROM istPretence)")
+        P.Scalar("INSERT INTO istInsuranceInvoice (insinv_Name, insinv_Number, insinv_MakeOutDate, insinv_DeadlineDate, insinv_payment_UniId, insinv_Price, insinv_insco_TechId, insinv_curr_UniId) VALUES ('Kiss Anna', 'B0001', @p0, @p0, 1, 8000, 7, 1)", Today)
+        P.Scalar("INSERT INTO istInsuranceInvoiceDetail (insinvdet_insinv_UniId, insinvdet_Name, insinvdet_Price, insinvdet_SumPrice) SELECT MAX(insinv_UniId), 'Útlemondás', 8000, 8000 FROM istInsuranceInvoice")
+        For Each bookkeeper As Integer In {1, 6, 7, 9}
+            Dim folder As String = If(bookkeeper = 6, "Kontir", If(bookkeeper = 9, "DradeBex", "Likvid"))
+            For Each old As String In IO.Directory.GetFiles(folder)
+                IO.File.Delete(old)
+            Next
+            P.Scalar("UPDATE istCenter SET center_bookkeeper_UniId = @p0", bookkeeper)
+            P.CloseChildren()
+            P.Click("BookkeepingSending_Command")
+            Dim f As daldelorBookkeepingSending = P.Child(Of daldelorBookkeepingSending)()
+            C(f, "C1DEFrom").Value = Today
+            C(f, "C1DETo").Value = Today
+            CType(C(f, "btnStart"), Button).PerformClick()
+            Application.DoEvents()
+            Assert.False(IO.File.Exists(IO.Path.Combine(folder, "hibalista.txt")))
+            Dim written As String = ""
+            For Each n As String In IO.Directory.GetFiles(folder)
+                written &= IO.File.ReadAllText(n, Text.Encoding.GetEncoding(1250))
+            Next
+            Assert.Contains("BB1", written)
+            Assert.Contains("B0001", written)
         Next
     End Sub
 
