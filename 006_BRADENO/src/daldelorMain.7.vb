@@ -294,6 +294,7 @@ Partial Public Class daldelorMain
         ' This window opens modally with ShowDialog, not as an MDI child through FormBirth. It
         ' therefore counts toward neither MdiChildren nor CloseAllChildForm.
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub TokenListForm_Command_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles TokenListForm_Command.Click

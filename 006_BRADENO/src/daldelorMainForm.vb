@@ -189,6 +189,7 @@ Partial Public Class daldelorMain
             retVal = False
             LoggedIn = False
         End If
+        LoginF.Dispose()
         Return retVal
 
     End Function

@@ -188,10 +188,20 @@ Public Class ScreenTests
         f = Open(Of daldelorToken)("Token_Command")
         Assert.Equal(2, f.TokenDS1.istTokenDetail.Rows.Count)
 
-        ' Voucher status change (the Records menu's modal dialog): both vouchers become "Kiadott".
-        Dim changed As Integer = New daldelorChangeTokenStatus().ChangeStatus("U-0001", "U-0002", 3)
-        Assert.Equal(2, changed)
+        ' Voucher status change (the Records menu's modal dialog): both vouchers become "Kiadott"; the dialog is
+        ' disposed once done (left to the finalizer, it was laid out again at exit: GDI+ error, exit code 255).
+        Dim dialog As Form = Nothing
+        TheProgram.WhenShown("daldelorChangeTokenStatus", Sub(d)
+                                                              dialog = d
+                                                              CType(d, daldelorChangeTokenStatus).FromTB.Text = "U-0001"
+                                                              CType(d, daldelorChangeTokenStatus).ToTB.Text = "U-0002"
+                                                              CType(d, daldelorChangeTokenStatus).StatusCB.SelectedValue = 3
+                                                              TheProgram.Confirm()
+                                                              CType(d, daldelorChangeTokenStatus).SetBTN.PerformClick()
+                                                          End Sub)
+        P.Click("TokenModify_Command")
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail WHERE tokendet_tokenstat_UniId = 3 AND tokendet_Number LIKE 'U-000%'")))
+        Assert.True(dialog.IsDisposed)
     End Sub
 
     ''' <summary>The duty roster's menu needs the HR module, which is not licensed: it is opened directly.</summary>
