@@ -539,7 +539,9 @@ Public Class daldelorListForm
     Private Sub DataGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGrid.CurrentCellChanged
         If Me.ParentView.Count > 0 Then
             Me.DataGrid.Select(Me.DataGrid.CurrentRowIndex)
-            Me.DataGrid.CurrentCell = New DataGridCell(Me.DataGrid.CurrentRowIndex, 0)
+            ' Mono: the grid ignores a current cell set while it sets one (its edit box would stay under the mouse and
+            ' take a double-click's second click); it is set once the grid is done, so the edit box keeps to the key column.
+            Me.BeginInvoke(New MethodInvoker(Sub() Me.DataGrid.CurrentCell = New DataGridCell(Me.DataGrid.CurrentRowIndex, 0)))
         End If
     End Sub
 

@@ -278,6 +278,10 @@ Public Class ScreenTests
                 Dim at As New Drawing.Point(cell.Left + 5, cell.Top + cell.Height \ 2)
                 GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.DataGrid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0)})
                 GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.DataGrid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0)})
+                ' The click's row is chosen and the edit box goes to the hidden key column, so a double-click's second
+                ' click lands on the grid, not in the cell's edit box.
+                Application.DoEvents()
+                Assert.Equal(New DataGridCell(i, 0), list.DataGrid.CurrentCell)
                 Cursor.Position = list.DataGrid.PointToScreen(at)
                 IO.Directory.SetCurrentDirectory(IO.Path.GetDirectoryName(GetType(daldelorMain).Assembly.Location))
                 Try
