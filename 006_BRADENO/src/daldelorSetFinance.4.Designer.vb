@@ -569,7 +569,7 @@ Partial Public Class daldelorSetFinance
         'center_PaymentrequestExteriorBegin
         '
         Me.center_PaymentrequestExteriorBegin.BackColor = System.Drawing.Color.LightYellow
-        Me.center_PaymentrequestExteriorBegin.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ParentView, "center_AdvanceExteriorBegin"))
+        Me.center_PaymentrequestExteriorBegin.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ParentView, "center_PaymentrequestExteriorBegin"))
         Me.center_PaymentrequestExteriorBegin.DataType = GetType(Integer)
         Me.center_PaymentrequestExteriorBegin.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.center_PaymentrequestExteriorBegin.FormatType = CType(10, C1.Win.C1Input.FormatTypeEnum)

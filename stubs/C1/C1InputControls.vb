@@ -310,7 +310,7 @@ Namespace Global.C1.Win.C1Input
             If value Is Nothing OrElse IsDBNull(value) Then Return f.NullText
             Dim fmt As String = FormatString(f.FormatType, f.CustomFormat)
             Dim s As String
-            If fmt IsNot Nothing AndAlso TypeOf value Is IFormattable Then
+            If fmt IsNot Nothing AndAlso TypeOf value Is IFormattable AndAlso (TypeOf value Is DateTime OrElse f.FormatType < FormatTypeEnum.ShortDate) Then
                 Try
                     s = DirectCast(value, IFormattable).ToString(fmt, CurrentCulture)
                 Catch ex As FormatException

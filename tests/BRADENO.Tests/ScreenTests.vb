@@ -148,6 +148,17 @@ Public Class ScreenTests
         f = Open(Of daldelorSetFinance)("SetFinance_MenuItem")
         Assert.Equal(7, CInt(f.center_EventLogMonth.Value))
         Assert.True(f.Kedv2RB.Checked)
+        ' The advance and the payment request (foreign) start numbers: each in its own column, shown as numbers.
+        TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        TheProgram.ShowTab(f.center_AdvanceExteriorBegin)
+        f.center_AdvanceExteriorBegin.Value = 6001
+        f.center_PaymentrequestExteriorBegin.Value = 7001
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(7001, CInt(P.Scalar("SELECT center_PaymentrequestExteriorBegin FROM istCenter WHERE center_TechId = 1")))
+        Assert.Equal(6001, CInt(P.Scalar("SELECT center_AdvanceExteriorBegin FROM istCenter WHERE center_TechId = 1")))
+        f = Open(Of daldelorSetFinance)("SetFinance_MenuItem")
+        Assert.Equal("7001", f.center_PaymentrequestExteriorBegin.Text)
+        Assert.Equal("6001", f.center_AdvanceExteriorBegin.Text)
     End Sub
 
     <Fact>
