@@ -148,6 +148,17 @@ Public Class ScreenTests
         f = Open(Of daldelorSetFinance)("SetFinance_MenuItem")
         Assert.Equal(7, CInt(f.center_EventLogMonth.Value))
         Assert.True(f.Kedv2RB.Checked)
+        ' The advance and the payment request (foreign) start numbers: each in its own column, shown as numbers.
+        TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        TheProgram.ShowTab(f.center_AdvanceExteriorBegin)
+        f.center_AdvanceExteriorBegin.Value = 6001
+        f.center_PaymentrequestExteriorBegin.Value = 7001
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(7001, CInt(P.Scalar("SELECT center_PaymentrequestExteriorBegin FROM istCenter WHERE center_TechId = 1")))
+        Assert.Equal(6001, CInt(P.Scalar("SELECT center_AdvanceExteriorBegin FROM istCenter WHERE center_TechId = 1")))
+        f = Open(Of daldelorSetFinance)("SetFinance_MenuItem")
+        Assert.Equal("7001", f.center_PaymentrequestExteriorBegin.Text)
+        Assert.Equal("6001", f.center_AdvanceExteriorBegin.Text)
     End Sub
 
     <Fact>
@@ -188,10 +199,20 @@ Public Class ScreenTests
         f = Open(Of daldelorToken)("Token_Command")
         Assert.Equal(2, f.TokenDS1.istTokenDetail.Rows.Count)
 
-        ' Voucher status change (the Records menu's modal dialog): both vouchers become "Kiadott".
-        Dim changed As Integer = New daldelorChangeTokenStatus().ChangeStatus("U-0001", "U-0002", 3)
-        Assert.Equal(2, changed)
+        ' Voucher status change (the Records menu's modal dialog): both vouchers become "Kiadott"; the dialog is
+        ' disposed once done (left to the finalizer, it was laid out again at exit: GDI+ error, exit code 255).
+        Dim dialog As Form = Nothing
+        TheProgram.WhenShown("daldelorChangeTokenStatus", Sub(d)
+                                                              dialog = d
+                                                              CType(d, daldelorChangeTokenStatus).FromTB.Text = "U-0001"
+                                                              CType(d, daldelorChangeTokenStatus).ToTB.Text = "U-0002"
+                                                              CType(d, daldelorChangeTokenStatus).StatusCB.SelectedValue = 3
+                                                              TheProgram.Confirm()
+                                                              CType(d, daldelorChangeTokenStatus).SetBTN.PerformClick()
+                                                          End Sub)
+        P.Click("TokenModify_Command")
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail WHERE tokendet_tokenstat_UniId = 3 AND tokendet_Number LIKE 'U-000%'")))
+        Assert.True(dialog.IsDisposed)
     End Sub
 
     ''' <summary>The duty roster's menu needs the HR module, which is not licensed: it is opened directly.</summary>
@@ -268,6 +289,10 @@ Public Class ScreenTests
                 Dim at As New Drawing.Point(cell.Left + 5, cell.Top + cell.Height \ 2)
                 GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.DataGrid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0)})
                 GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.DataGrid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0)})
+                ' The click's row is chosen and the edit box goes to the hidden key column, so a double-click's second
+                ' click lands on the grid, not in the cell's edit box.
+                Application.DoEvents()
+                Assert.Equal(New DataGridCell(i, 0), list.DataGrid.CurrentCell)
                 Cursor.Position = list.DataGrid.PointToScreen(at)
                 IO.Directory.SetCurrentDirectory(IO.Path.GetDirectoryName(GetType(daldelorMain).Assembly.Location))
                 Try
