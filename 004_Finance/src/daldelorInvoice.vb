@@ -421,15 +421,16 @@ Public Class daldelorInvoice
 
     ''' <summary>
     ''' A ticket's price, tax, fees and discount in forints (as the ticket screen totals them), on a foreign-currency
-    ''' invoice its price in its own currency; the fees and the discount go where the centre puts them, as the
-    ''' ticket's refund does.
+    ''' invoice in the ticket's own currency (its fees at the ticket's rate, ft_Price/ft_PriceHUF); the fees and the
+    ''' discount go where the centre puts them, as the ticket's refund does.
     ''' </summary>
     Private Sub AddFlightTicketItems(ByVal r As DataRow, ByVal Center As DataRow, ByVal Shown As Hashtable)
         Dim Price As Decimal = IIf(Globals.DBNull2Zero(r("ft_curr_UniId")) = 1 Or CInt(ParentTableCM.Current("inv_curr_UniId")) <> 1, Globals.DBNull2Zero(r("ft_Price")) + Globals.DBNull2Zero(r("ft_PriceExtra")), Globals.DBNull2Zero(r("ft_PriceHUF")))
-        Dim Tax As Decimal = Globals.DBNull2Zero(r("ft_TAX")) + Globals.DBNull2Zero(r("ft_TAXExtra"))
-        Dim RegFee As Decimal = Globals.DBNull2Zero(r("ft_RegistrationFee"))
-        Dim Handling As Decimal = Globals.DBNull2Zero(r("ft_HandlingFee"))
-        Dim Discount As Decimal = Globals.DBNull2Zero(r("ft_Discount2"))
+        Dim Rate As Decimal = If(Globals.DBNull2Zero(r("ft_curr_UniId")) <> 1 And CInt(ParentTableCM.Current("inv_curr_UniId")) <> 1, Globals.DBNull2Zero(r("ft_Price")) / Globals.DBNull2Zero(r("ft_PriceHUF")), 1)
+        Dim Tax As Decimal = Math.Round((Globals.DBNull2Zero(r("ft_TAX")) + Globals.DBNull2Zero(r("ft_TAXExtra"))) * Rate, 2)
+        Dim RegFee As Decimal = Math.Round(Globals.DBNull2Zero(r("ft_RegistrationFee")) * Rate, 2)
+        Dim Handling As Decimal = Math.Round(Globals.DBNull2Zero(r("ft_HandlingFee")) * Rate, 2)
+        Dim Discount As Decimal = Math.Round(Globals.DBNull2Zero(r("ft_Discount2")) * Rate, 2)
         If CBool(Center("center_FTRegFeeToPrice")) Then
             Price += RegFee + Handling : RegFee = 0 : Handling = 0
         ElseIf CBool(Center("center_FTRegFeeToTAX")) Then

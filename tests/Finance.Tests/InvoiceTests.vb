@@ -125,10 +125,10 @@ Namespace Global.Finance.Tests
                 P.Scalar("INSERT INTO istFapadTicket (fp_LCC, fp_BookDate, fp_curr_UniId, fp_GTotal, fp_Route, fp_airline_UniId, fp_Way, fp_ElectronicTicket, fp_NotInvoice, fp_InvoiceBill, fp_paymode_UniId, fp_office_TechId, fp_curr_UniId_Foreign, fp_ForeignGTotal, fp_TAX, fp_ServiceFee, fp_Segments, fp_LTkDay, fp_ImportDate) " &
                          "VALUES (N'L" & n.Substring(0, 5) & "', GETDATE(), 1, 25400, N'BUD-LTN', 1, 0, 0, 0, 0, 1, 1, 1, 0, 0, 0, 0, GETDATE(), GETDATE())")
             Next
-            ' Two euro tickets, offered to a euro invoice only.
+            ' Two euro tickets, offered to a euro invoice only, their tax and fee (in forints) pasted at the ticket's rate.
             For Each n As String In New String() {"3333333333", "4444444444"}
-                P.Scalar("INSERT INTO istFlightTicket (ft_Type, ft_Number, ft_PassangerName, ft_qualara_UniId, ft_curr_UniId, ft_inv_UniId, ft_office_TechId, ft_MakeOutDate, ft_Price, ft_PriceHUF, ft_TAX) " &
-                         "VALUES ('N', N'" & n & "', N'KOVACS/JANOS', 1, 2, 0, 1, GETDATE(), 100, 40000, 0)")
+                P.Scalar("INSERT INTO istFlightTicket (ft_Type, ft_Number, ft_PassangerName, ft_qualara_UniId, ft_curr_UniId, ft_inv_UniId, ft_office_TechId, ft_MakeOutDate, ft_Price, ft_PriceHUF, ft_TAX, ft_HandlingFee) " &
+                         "VALUES ('N', N'" & n & "', N'KOVACS/JANOS', 1, 2, 0, 1, GETDATE(), 100, 40000, 6000, 800)")
             Next
 
             Dim Ids As New List(Of Integer)
@@ -165,7 +165,8 @@ Namespace Global.Finance.Tests
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM isvFapadTicket WHERE inv_UniId = " & Ids(1))))
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoiceDetail WHERE invdet_inv_UniId = " & Ids(1) & " AND invdet_Name = N'L11111 BUD-LTN'")))
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicket WHERE ft_curr_UniId = 2 AND ft_inv_UniId = " & Ids(2))))
-            Assert.Equal(200D, CDec(P.Scalar("SELECT inv_Price FROM istInvoice WHERE inv_curr_UniId = 2 AND inv_UniId = " & Ids(2))))
+            Assert.Equal(234D, CDec(P.Scalar("SELECT inv_Price FROM istInvoice WHERE inv_curr_UniId = 2 AND inv_UniId = " & Ids(2))))
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoiceDetail WHERE invdet_GrossPrice = 15 AND invdet_inv_UniId = " & Ids(2))))
             Assert.DoesNotContain(P.Shown, Function(m) m.StartsWith("ErrorForm"))
 
             ' Neither lists as uninvoiced any more; the booking's "Számla:" button opens its invoice.
