@@ -2454,12 +2454,13 @@ UPDATE istTokenDetail SET tokendet_tokenstat_UniId = 3, tokendet_ReservationNumb
 WHERE tokendet_tokenstat_UniId = 5 AND tokendet_Number IN (SELECT cashrec_TokenNumber FROM istCashReceipt WHERE cashrec_UniId = @cashrec_UniId AND cashrec_TokenNumber <> '')
 GO
 
--- Customer invoices with their currency's name and the sum paid on them by receipts that are not cancelled
+-- Customer invoices with their currency's name and the sum paid on them by receipts that are not cancelled,
+-- an advance invoice's also on the payment request it was made from (inv_inv_UniId_Advance)
 -- (Fizetve: the payment reminders list those whose deadline has passed and that are not paid in full).
 CREATE VIEW dbo.isvInvoice
 AS
 SELECT istInvoice.*, curr_Name,
-    Fizetve = ISNULL((SELECT SUM(cashrec_PriceBase) FROM istCashReceipt WHERE cashrec_inv_UniId = inv_UniId AND cashrec_SysActive = 1 AND cashrec_Storno = 0), 0)
+    Fizetve = ISNULL((SELECT SUM(cashrec_PriceBase) FROM istCashReceipt WHERE (cashrec_inv_UniId = inv_UniId OR cashrec_inv_UniId IN (SELECT req.inv_UniId FROM istInvoice req WHERE req.inv_inv_UniId_Advance = istInvoice.inv_UniId)) AND cashrec_SysActive = 1 AND cashrec_Storno = 0), 0)
 FROM istInvoice LEFT OUTER JOIN istCurrency ON curr_UniId = inv_curr_UniId
 GO
 

@@ -50,11 +50,12 @@ Namespace Global.Finance.Tests
                 Next
             Next
 
-            ' The reminders list the generated advance invoices, unpaid, with their amounts, and print the first.
+            ' The reminders list the generated advance invoice that is unpaid, not the one whose request a receipt paid, and print it.
+            P.Scalar("INSERT INTO istCashReceipt (cashrec_inv_UniId, cashrec_PriceBase) SELECT inv_UniId, 127000 FROM istInvoice WHERE inv_invtype_UniId = 3 AND inv_res_TechId = 1")
             P.Scalar("INSERT INTO istBankAccount (bankacc_TechId, bankacc_SysActive, bankacc_AccountNumber, bankacc_BankName, bankacc_curr_UniId) VALUES (1, 1, '11111111-22222222', 'Minta Bank', 1)")
             Dim Reminders As Finance.daldelorPayPrompt = P.Open(New Finance.daldelorPayPrompt(CaltaVik.Enums.InvoiceType.AdvanceInvoice))
-            Assert.Equal(2, Reminders.ParentView.Count)
-            Assert.Equal(254000D, CDec(Reminders.ParentView.Table.Compute("SUM(inv_Price)", Nothing)))
+            Assert.Equal(1, Reminders.ParentView.Count)
+            Assert.Equal(2, CInt(P.Scalar("SELECT inv_res_TechId FROM istInvoice WHERE inv_UniId = @p0", Reminders.ParentView(0)("inv_UniId"))))
             Reminders.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
             Application.DoEvents()
             Assert.NotNull(P.Child(Of CaltaVik.daldelorPrintView)())
