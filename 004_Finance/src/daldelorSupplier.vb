@@ -51,7 +51,7 @@ Public Class daldelorSupplier
     Private Const EditedColumns As String = "supp_supptype_UniId:Int supp_paymode_UniId:Int supp_curr_UniId:Int supp_office_UniId:Int supp_user_UniId:Int " & _
         "supp_client_UniId:Int supp_OriginalNumber:NVarChar supp_Name:NVarChar supp_PostCode:NVarChar supp_City:NVarChar supp_Address:NVarChar " & _
         "supp_country_UniId:Int supp_MakeOutDate:DateTime supp_OriginalMakeOutDate:DateTime supp_FulFilmentDate:DateTime supp_DeadlineDate:DateTime " & _
-        "supp_Price:Money supp_NetPrice:Money supp_VAT_UniId:Int supp_CommentHeader:NVarChar supp_MainPassanger:NVarChar supp_fp_UniId:Int supp_pretence_UniId:Int supp_CurrRateFulFill:Decimal"
+        "supp_Price:Money supp_PriceHUF:Money supp_NetPrice:Money supp_VATPrice:Money supp_VAT_UniId:Int supp_CommentHeader:NVarChar supp_MainPassanger:NVarChar supp_fp_UniId:Int supp_pretence_UniId:Int supp_CurrRateFulFill:Decimal"
 
     ''' <summary>The invoices of one kind, as the main menu opens them.</summary>
     Public Sub New(ByVal SupplierType As Enums.SupplierType)
@@ -331,6 +331,11 @@ Public Class daldelorSupplier
         Else
             Me.ErrorProvider.SetError(n_supp_Price, "")
         End If
+        If e.Cancel Then Exit Sub
+        ' The items' net and VAT summed into the header (as SupplierModel.Calculate sums them), the total in forints at its rate.
+        ParentTableCM.Current("supp_NetPrice") = SupplierDS1.istSupplierDetail.Compute("SUM(suppdet_NetPrice)", DetailView.RowFilter)
+        ParentTableCM.Current("supp_VATPrice") = SupplierDS1.istSupplierDetail.Compute("SUM(suppdet_VATPrice)", DetailView.RowFilter)
+        ParentTableCM.Current("supp_PriceHUF") = CDec(n_supp_Price.Text) * Globals.DBNull2Zero(ParentTableCM.Current("supp_CurrRateFulFill"))
     End Sub
 
 End Class

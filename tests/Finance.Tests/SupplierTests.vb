@@ -15,10 +15,13 @@ Namespace Global.Finance.Tests
 
         <Fact>
         Public Sub SupplierInvoiceWithTwoItemsIsSavedChangedAndSavedAgain()
-            Dim Screen As Finance.daldelorSupplier = P.Open(New Finance.daldelorSupplier(CaltaVik.Enums.SupplierType.InlandSupplier))
+            ' A euro invoice at 400 Ft.
+            Dim Screen As Finance.daldelorSupplier = P.Open(New Finance.daldelorSupplier(CaltaVik.Enums.SupplierType.ForeignSupplier))
             FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
             FinanceProgram.Member(Screen, "c_supp_Name").Text = "Szállító Kft."
-            FinanceProgram.Member(Screen, "n_supp_Price").Text = "3370"
+            FinanceProgram.Member(Screen, "n_supp_Price").Text = "3810"
+            FinanceProgram.Member(Screen, "supp_curr_UniId").SelectedValue = 2
+            FinanceProgram.Member(Screen, "n_supp_CurrRateFulFill").Text = "400"
             For Each Net As Decimal In New Decimal() {1000D, 2000D}
                 Dim r As DataRowView = CType(FinanceProgram.Member(Screen, "DetailView"), DataView).AddNew()
                 r("suppdet_VAT_UniId") = 1
@@ -31,6 +34,16 @@ Namespace Global.Finance.Tests
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplierDetail WHERE suppdet_supp_UniId = " & id)))
             Assert.Equal(Today, CDate(P.Scalar("SELECT supp_MakeOutDate FROM istSupplier WHERE supp_UniId = " & id)).Date)
             Assert.False(IsDBNull(P.Scalar("SELECT supp_DeadlineDate FROM istSupplier WHERE supp_UniId = " & id)))
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplier WHERE supp_NetPrice = 3000 AND supp_VATPrice = 810 AND supp_PriceHUF = 1524000 AND supp_UniId = " & id)))
+            ' The supplier list (its Frissítés) shows it in forints.
+            P.Click("SupplierListForm_Command")
+            Dim List As BRADENO.daldelorListForm = P.Child(Of BRADENO.daldelorListForm)()
+            CType(List.Controls.Find("Checkbox0", True)(0), CheckBox).Checked = True
+            CType(List.Controls.Find("RelationCombobox0", True)(0), ComboBox).SelectedItem = "~"
+            List.Controls.Find("Control0", True)(0).Text = "SK%"
+            GetType(BRADENO.daldelorListForm).GetMethod("FillDataGrid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(List, Nothing)
+            Assert.Equal(1524000D, CDec(List.ParentView(0)("supp_PriceHUF")))
+            List.Close()
 
             FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
             FinanceProgram.Member(Screen, "c_supp_Name").Text = "Szállító Zrt."
@@ -41,7 +54,8 @@ Namespace Global.Finance.Tests
             Assert.Equal("Szállító Zrt.", CStr(P.Scalar("SELECT supp_Name FROM istSupplier WHERE supp_UniId = " & id)))
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplierDetail WHERE suppdet_Comment = N'javítva' AND suppdet_supp_UniId = " & id)))
 
-            ' Paid out by a cash receipt.
+            ' Paid out by a cash receipt, at the day's euro rate.
+            P.Scalar("INSERT INTO istCurrencyRate (currrate_SysActive, currrate_curr_UniId, currrate_Date, currrate_Rate, currrate_Amount) VALUES (1, 2, GETDATE(), 400, 1)")
             CType(FinanceProgram.Member(Screen, "PayOutBTN"), Button).PerformClick()
             Application.DoEvents()
             Dim Pay As Finance.FinanceTool2Supplier = P.Child(Of Finance.FinanceTool2Supplier)()
