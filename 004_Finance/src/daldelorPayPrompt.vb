@@ -47,7 +47,12 @@ Public Class daldelorPayPrompt
             PayPromptDA.SelectCommand.CommandText = _
                         "SELECT inv_UniId, inv_Number, inv_MakeOutDate, inv_Name, inv_Price, curr_Name, Fizetve, inv_DeadlineDate FROM isvInvoice WHERE inv_inv_UniId_Storno=0 AND inv_deadlinedate<GETDATE() AND inv_invtype_UniId=" & invtype_UniId & " AND Fizetve<inv_Price"
         End If
+        ' Mono: a bound grid moved to the first row while its list fills fails in Edit (IndexOutOfRange) and
+        ' keeps to that row (a click on row 2 stayed on row 1, and the letter printed row 1); it is unbound while
+        ' the list fills.
+        PayPromptDG.DataSource = Nothing
         SetParentDataSource(Me.PayPromptDA, "inv_Deadlinedate")
+        PayPromptDG.DataSource = ParentView
 
         ExecuteReader("SELECT client_TechId, client_Name FROM istClient WHERE client_sysactive=1 AND client_Client=1 ORDER BY client_Name", , PayPromptDS.istClient)
         Dim NV_Client As PayPromptDS.istClientRow

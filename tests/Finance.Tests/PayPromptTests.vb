@@ -26,26 +26,36 @@ Namespace Global.Finance.Tests
                 Application.DoEvents()
                 Screen.Close()
 
-                Dim Invoice As Finance.daldelorInvoice = P.Open(New Finance.daldelorInvoice(Kind))
-                FinanceProgram.Press(Invoice, NavigatorButtons.AddNewBTN)
-                FinanceProgram.Member(Invoice, "c_inv_Name").Text = "Késő Kft. " & Kind
-                FinanceProgram.Member(Invoice, "d_inv_DeadlineDate").Value = Today.AddDays(-10)
-                Dim r As DataRowView = CType(FinanceProgram.Member(Invoice, "DetailView"), DataView).AddNew()
-                r("invdet_Name") = "Szállás"
-                r("invdet_vat_UniId") = 1
-                r("invdet_NetPrice") = 1000D
-                r("invdet_GrossPrice") = 1270D
-                r.EndEdit()
-                FinanceProgram.Press(Invoice, NavigatorButtons.SaveBTN)
-                Invoice.Close()
+                ' Two overdue invoices, the later deadline listed second.
+                For Days As Integer = 10 To 5 Step -5
+                    Dim Invoice As Finance.daldelorInvoice = P.Open(New Finance.daldelorInvoice(Kind))
+                    FinanceProgram.Press(Invoice, NavigatorButtons.AddNewBTN)
+                    FinanceProgram.Member(Invoice, "c_inv_Name").Text = "Késő Kft. " & Kind & "/" & Days
+                    FinanceProgram.Member(Invoice, "d_inv_DeadlineDate").Value = Today.AddDays(-Days)
+                    Dim r As DataRowView = CType(FinanceProgram.Member(Invoice, "DetailView"), DataView).AddNew()
+                    r("invdet_Name") = "Szállás"
+                    r("invdet_vat_UniId") = 1
+                    r("invdet_NetPrice") = 1000D
+                    r("invdet_GrossPrice") = 1270D
+                    r.EndEdit()
+                    FinanceProgram.Press(Invoice, NavigatorButtons.SaveBTN)
+                    Invoice.Close()
+                Next
 
+                ' The user clicks the second row and prints its reminder.
                 Screen = P.Open(New Finance.daldelorPayPrompt(Kind))
-                Assert.Equal(1, Screen.ParentView.Count)
-                Assert.Equal("Késő Kft. " & Kind, CStr(Screen.ParentView(0)("inv_Name")))
+                Assert.Equal(2, Screen.ParentView.Count)
+                Dim Grid As DataGrid = FinanceProgram.Member(Screen, "PayPromptDG")
+                Dim Cell As Drawing.Rectangle = Grid.GetCellBounds(1, 1)
+                For Each Name As String In New String() {"OnMouseDown", "OnMouseUp"}
+                    GetType(DataGrid).GetMethod(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, Cell.Left + 5, Cell.Top + 5, 0)})
+                Next
+                Application.DoEvents()
                 Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
                 Application.DoEvents()
                 Dim View As CaltaVik.daldelorPrintView = P.Child(Of CaltaVik.daldelorPrintView)()
                 Assert.NotNull(View)
+                Assert.Equal("Késő Kft. " & Kind & "/5", CType(FinanceProgram.Member(Screen, "PayPromptDS"), Finance.PayPromptDS).isvInvoiceReport(0).inv_Name)
                 View.Close()
                 Screen.Close()
             Next
