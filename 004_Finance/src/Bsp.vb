@@ -163,7 +163,8 @@ Public Class Bsp
     End Sub
 
     Sub ImportFiles()
-        System.Windows.Forms.Form.ActiveForm.Refresh()
+        ' The import screen is repainted (Mono: once the file dialog has closed no form is active).
+        MyForm.Refresh()
         MyForm.sbpImport.Text = "Importálás folyamatban..."
 
         'BSP állomány importálása

@@ -31,6 +31,34 @@ Namespace Global.Finance.Tests
             Assert.Equal(2000D, CDec(P.Scalar("SELECT supp_NetPrice FROM istSupplier WHERE supp_UniId = " & id)))
         End Sub
 
+        ''' <summary>Two BSP files imported one after the other (BSP importálás ▸ Importálás, each chosen in the file dialog).</summary>
+        <Fact>
+        Public Sub TwoBSPFilesAreImportedOneAfterTheOther()
+            P.Click("BSP_Command")
+            Dim Screen As Finance.daldelorBSP = P.Child(Of Finance.daldelorBSP)()
+            For Each Ticket As String In New String() {"1111111111", "2222222222"}
+                ' A month record (November 2026) and a sale of the ticket, at their fixed offsets.
+                Dim Head As String = New String("0"c, 160), Sale As String = New String("0"c, 160)
+                Mid(Head, 8, 4) = "1126"
+                Mid(Sale, 7, 1) = "1" : Mid(Sale, 16, 3) = "125" : Mid(Sale, 20, 1) = "1" : Mid(Sale, 21, 10) = Ticket : Mid(Sale, 36, 6) = "101126" : Mid(Sale, 160, 1) = "+"
+                Dim File As String = IO.Path.Combine(IO.Path.GetTempPath(), "bsp" & Ticket & ".txt")
+                IO.File.WriteAllLines(File, New String() {Head, Sale})
+                ' Mono's file dialog: the file's name typed, Open.
+                P.Dialogs("DialogForm") = Sub(f As Form)
+                                              For Each c As Control In f.Controls
+                                                  If TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = File
+                                              Next
+                                              For Each c As Control In f.Controls
+                                                  If c.Text = "Open" AndAlso TypeOf c Is Button Then CType(c, Button).PerformClick() : Exit For
+                                              Next
+                                          End Sub
+                CType(FinanceProgram.Member(Screen, "btImport"), Button).PerformClick()
+                Application.DoEvents()
+            Next
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istBSP WHERE bsp_AirlineCode = '125'")))
+            Assert.DoesNotContain(P.Shown, Function(m) m.StartsWith("ErrorForm"))
+        End Sub
+
     End Class
 
 End Namespace
