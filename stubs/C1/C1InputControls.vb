@@ -624,11 +624,10 @@ Namespace Global.C1.Win.C1Input
         Private ReadOnly _dropButton As New EditButton(EditButton.Kind.DropDown)
         Private ReadOnly _upButton As New EditButton(EditButton.Kind.Up)
         Private ReadOnly _downButton As New EditButton(EditButton.Kind.Down)
+        Private _buttonsWidth As Integer
+        Private _textWidth As Integer
 
         Public Sub New()
-            Controls.Add(_dropButton)
-            Controls.Add(_upButton)
-            Controls.Add(_downButton)
             AddHandler _dropButton.MouseDown, Sub(s As Object, e As MouseEventArgs) ButtonPressed(0)
             AddHandler _upButton.MouseDown, Sub(s As Object, e As MouseEventArgs) ButtonPressed(1)
             AddHandler _downButton.MouseDown, Sub(s As Object, e As MouseEventArgs) ButtonPressed(-1)
@@ -723,23 +722,64 @@ Namespace Global.C1.Win.C1Input
             LayoutButtons()
         End Sub
 
+        Protected Overrides Sub OnMove(ByVal e As EventArgs)
+            MyBase.OnMove(e)
+            LayoutButtons()
+        End Sub
+
+        Protected Overrides Sub OnVisibleChanged(ByVal e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            LayoutButtons()
+        End Sub
+
+        Protected Overrides Sub OnEnabledChanged(ByVal e As EventArgs)
+            MyBase.OnEnabledChanged(e)
+            LayoutButtons()
+        End Sub
+
+        ''' <summary>The buttons sit in the box's parent, over the box's right edge.</summary>
+        Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
+            MyBase.OnParentChanged(e)
+            For Each b As Control In New Control() {_dropButton, _upButton, _downButton}
+                b.Parent = Parent
+                b.BringToFront()
+            Next
+            LayoutButtons()
+        End Sub
+
+        ''' <summary>The text area ends where the buttons begin (WM_NCCALCSIZE: the client rectangle leaves them out).</summary>
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            MyBase.WndProc(m)
+            If m.Msg = &H83 Then Runtime.InteropServices.Marshal.WriteInt32(m.LParam, 8, Runtime.InteropServices.Marshal.ReadInt32(m.LParam, 8) - _buttonsWidth)
+            ' Mono's text box lays its text out anew only on a new size, not on a new client width alone.
+            If m.Msg = &H47 AndAlso ClientSize.Width <> _textWidth Then
+                _textWidth = ClientSize.Width
+                OnSizeChanged(EventArgs.Empty)
+            End If
+        End Sub
+
         Private Sub LayoutButtons()
-            Dim h As Integer = Math.Max(ClientSize.Height, 8)
-            Dim right As Integer = ClientSize.Width
+            Dim border As Integer = Math.Max((Height - ClientSize.Height) \ 2, 0)
+            Dim h As Integer = Math.Max(Height - 2 * border, 8)
+            Dim right As Integer = Me.Right - border
             Dim showDrop As Boolean = (_visibleButtons And DropDownControlButtonFlags.DropDown) <> 0 AndAlso HasDropDown
             Dim showUpDown As Boolean = (_visibleButtons And (DropDownControlButtonFlags.UpDown Or DropDownControlButtonFlags.Spinner)) <> 0
-            _dropButton.Visible = showDrop
+            _dropButton.Visible = showDrop AndAlso Visible
             If showDrop Then
                 right -= 16
-                _dropButton.Bounds = New Rectangle(right, 0, 16, h)
+                _dropButton.Bounds = New Rectangle(right, Top + border, 16, h)
             End If
-            _upButton.Visible = showUpDown
-            _downButton.Visible = showUpDown
+            _upButton.Visible = showUpDown AndAlso Visible
+            _downButton.Visible = showUpDown AndAlso Visible
             If showUpDown Then
                 right -= 14
-                _upButton.Bounds = New Rectangle(right, 0, 14, h \ 2)
-                _downButton.Bounds = New Rectangle(right, h \ 2, 14, h - h \ 2)
+                _upButton.Bounds = New Rectangle(right, Top + border, 14, h \ 2)
+                _downButton.Bounds = New Rectangle(right, Top + border + h \ 2, 14, h - h \ 2)
             End If
+            _buttonsWidth = If(showDrop, 16, 0) + If(showUpDown, 14, 0)
+            For Each b As Control In New Control() {_dropButton, _upButton, _downButton}
+                b.Enabled = Enabled
+            Next
         End Sub
 
         ''' <summary>A small button drawn the way the system draws combo and scroll buttons.</summary>

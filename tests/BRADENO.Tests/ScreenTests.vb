@@ -134,6 +134,13 @@ Public Class ScreenTests
         Dim f As daldelorSetFinance = Open(Of daldelorSetFinance)("SetFinance_MenuItem")
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
         TheProgram.ShowTab(f.center_EventLogMonth)
+        ' The months are written beside the up/down buttons, not under them.
+        Dim m As Control = f.center_EventLogMonth, text As Rectangle = m.RectangleToScreen(m.ClientRectangle)
+        Dim near As New ArrayList(m.Controls)
+        near.AddRange(m.Parent.Controls)
+        For Each c As Control In near
+            Assert.False(c IsNot m AndAlso c.Visible AndAlso c.RectangleToScreen(c.ClientRectangle).IntersectsWith(text))
+        Next
         f.center_EventLogMonth.Value = 7
         ' An invoice line pattern needs at least one part, for flight tickets and low-cost tickets alike.
         TheProgram.ShowTab(f.center_FTinvoiceNumber)
