@@ -28,7 +28,10 @@ Public NotInheritable Class SearchResultForm
         Me.SetNaviButtons(True, False, False, False, False, False, True)
         ' Under Mono the grid takes the hits only once their column styles are set (Load).
         SearchResultGrid.DataSource = Nothing
-        ParentView.Table = ParentDataForm.SearchResult
+        ' The list sorts its own copy of the hits: a sorted view of the form's table kept its index over the
+        ' columns that the next search clears, and that search's fill failed (an error report, and a list whose
+        ' grid had fewer rows than its view: IndexOutOfRange once activated again).
+        ParentView.Table = ParentDataForm.SearchResult.Copy()
         ParentView.Sort = ParentDataForm.ParentTableSort
     End Sub
 

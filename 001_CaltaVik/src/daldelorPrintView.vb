@@ -301,6 +301,7 @@ Public Class daldelorPrintView
     If PrintForm.ShowDialog = DialogResult.OK Then
       UpdateTable()
     End If
+    PrintForm.Dispose()
   End Sub
   Public Sub PrintDirect()
     Print()

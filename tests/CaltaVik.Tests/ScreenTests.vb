@@ -290,19 +290,24 @@ Namespace Global.CaltaVik.Tests
         End Sub
 
         ' 25.4: a hit picked in the result list of a screen with no InitSearch opens its own record.
+        ' 40.2: a second search, the first list still open, fills the list with no error report.
         <Fact>
         Public Sub PickedPermissionGroupIsOpened()
+            Dim Reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
             Dim f As BRADENO.daldelorPermissions = Open(Of BRADENO.daldelorPermissions)("Permission_Command")
-            Press(f, NavigatorButtons.SearchBTN)
-            f.NavigatorEvents(New EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN))
-            Application.DoEvents()
-            Dim Hits As SearchResultForm = f.SearchResultFrm
-            Dim Grid As DataGrid = CType(Find(Hits, "SearchResultGrid"), DataGrid)
-            For Each i As Integer In New Integer() {2, 1}
-                Grid.CurrentCell = New DataGridCell(i, 0)
+            For Each Search As Integer In New Integer() {1, 2}
+                Press(f, NavigatorButtons.SearchBTN)
+                f.NavigatorEvents(New EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN))
                 Application.DoEvents()
-                Assert.Equal(Hits.ParentView(i)("group_Name"), f.ParentTableCM.Current("group_Name"))
+                Dim Hits As SearchResultForm = f.SearchResultFrm
+                Dim Grid As DataGrid = CType(Find(Hits, "SearchResultGrid"), DataGrid)
+                For Each i As Integer In New Integer() {2, 1}
+                    Grid.CurrentCell = New DataGridCell(i, 0)
+                    Application.DoEvents()
+                    Assert.Equal(Hits.ParentView(i)("group_Name"), f.ParentTableCM.Current("group_Name"))
+                Next
             Next
+            Assert.Equal(Reports, BRADENO.Tests.TheProgram.Errors.Count)
         End Sub
 
         ' 25.5: two cash receipts entered one after the other on one open screen.
@@ -328,6 +333,7 @@ Namespace Global.CaltaVik.Tests
             Dim Reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
             Dim f As BRADENO.daldelorTimeTable = Open(New BRADENO.daldelorTimeTable(TimeTableType.Duty))
             Dim Shown As New List(Of String)
+            Dim Dialog As Form = Nothing
             ' The user picks the month, reads the message and presses OK on the print dialog.
             Dim t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
@@ -340,6 +346,7 @@ Namespace Global.CaltaVik.Tests
                                                Shown.Add(CStr(m.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m)))
                                                m.DialogResult = DialogResult.OK
                                            Case "PrintDialog"
+                                               Dialog = m
                                                If Shown.Count = 0 OrElse Not m.Enabled Then Continue For
                                                m.BeginInvoke(New MethodInvoker(AddressOf CType(Find(m, "OKBTN"), Button).PerformClick))
                                            Case Else
@@ -358,6 +365,8 @@ Namespace Global.CaltaVik.Tests
             Assert.Single(Shown, "Hiba nyomtatás közben!")
             Assert.Equal(Reports, BRADENO.Tests.TheProgram.Errors.Count)
             Assert.Same(f, P.Child(Of BRADENO.daldelorTimeTable)())
+            ' Disposed once shown: left to the finalizer it was laid out again at exit (a GDI+ error).
+            Assert.True(Dialog.IsDisposed)
         End Sub
 
     End Class
