@@ -1110,12 +1110,14 @@ Public Class DataForm
 
     ''' <summary>
     ''' Under Mono a number box bound in InitializeComponent keeps a binding context of its own, and
-    ''' with it a record of its own: every bound control follows the form's.
+    ''' with it a record of its own: every bound control follows the form's. A field on a tab page may have
+    ''' no manager at all (its page took the form's context unannounced: Utasok opened after another screen
+    ''' saved only the name), and is bound to the form's too.
     ''' </summary>
     Private Sub FollowTheForm(ByVal Parent As Control)
         For Each c As Control In Parent.Controls
             For Each b As Binding In New ArrayList(c.DataBindings)
-                If Not IsNothing(b.BindingManagerBase) AndAlso b.BindingManagerBase IsNot BindingContext(b.DataSource, b.BindingMemberInfo.BindingPath) Then
+                If IsNothing(b.BindingManagerBase) OrElse b.BindingManagerBase IsNot BindingContext(b.DataSource, b.BindingMemberInfo.BindingPath) Then
                     Dim Again As New Binding(b.PropertyName, b.DataSource, b.BindingMemberInfo.BindingMember, b.FormattingEnabled, b.DataSourceUpdateMode, b.NullValue, b.FormatString, b.FormatInfo)
                     ' Mono's removed binding stays hooked to the control and to its own record.
                     c.DataBindings.Remove(b)

@@ -323,6 +323,8 @@ Partial Public Class daldelorTransportLine
         SaveTransTimeTable()
         ' The detail grid is filtered again after saving.
         RefreshDgTimeTableDetail()
+        ' Mono: a list box loses its choice when an item joins its list; the departure's timetable is shown again.
+        cbTtt_UniId.DataBindings("SelectedValue").ReadValue()
     End Sub
     Private Sub TransTimeTable_CancelBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransTimeTable_CancelBTN.Click
         CancelTransTimeTable()

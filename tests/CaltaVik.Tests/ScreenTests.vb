@@ -325,6 +325,34 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istCashReceipt WHERE cashrec_Name IN (N'Tóth Ede', N'Varga Ida')")))
         End Sub
 
+        ' 40.3: Utasok opened after another screen: the fields on its tab pages are saved and shown again.
+        <Fact>
+        Public Sub PassengersOnAScreenOpenedSecondAreSavedWithEveryField()
+            P.CloseChildren()
+            P.Click("Office_Command")
+            P.Click("Passenger_Command")
+            Dim f As Finance.daldelorPassenger = P.Child(Of Finance.daldelorPassenger)()
+            For Each Name As String() In New String()() {New String() {"Fekete", "Anna", "Kiss Éva"}, New String() {"Fehér", "Béla", "Nagy Ida"}}
+                Press(f, NavigatorButtons.AddNewBTN)
+                Find(f, "c_pass_LastName").Text = Name(0)
+                Find(f, "c_pass_FirstName").Text = Name(1)
+                Find(f, "c_pass_MotherName").Text = Name(2)
+                CType(Find(f, "pass_DateOfBirth"), Object).Value = New Date(1980, 5, 6)
+                Press(f, NavigatorButtons.SaveBTN)
+                Assert.Equal(FormStates.Browse, f.FormState)
+            Next
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istPassenger WHERE pass_LastName IN (N'Fekete', N'Fehér') AND pass_MotherName LIKE N'% %' AND pass_DateOfBirth = '1980-05-06'")))
+            P.CloseChildren()
+            P.Click("Office_Command")
+            P.Click("Passenger_Command")
+            f = P.Child(Of Finance.daldelorPassenger)()
+            For Each Name As String In New String() {"Fekete", "Fehér"}
+                f.ID = CInt(P.Scalar("SELECT pass_UniId FROM istPassenger WHERE pass_LastName = @p0", Name))
+                Assert.Equal(Name, Find(f, "c_pass_LastName").Text)
+                Assert.Equal(New Date(1980, 5, 6), CDate(CType(Find(f, "pass_DateOfBirth"), Object).Value))
+            Next
+        End Sub
+
         ' 25.7: Print on a machine with no printer (the duty roster's month): the print dialog says so itself;
         ' OK on it then reports the failed print once, and the screen stays.
         <Fact>

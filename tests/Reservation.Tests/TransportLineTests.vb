@@ -135,6 +135,12 @@ Partial Public Class MasterDataTests
         Assert.Equal(4, Count("istTransportCont", "transcont_transline_UniId = " & Line.ToString & " AND transcont_ttt_UniId = " & Timetable))
         Assert.Equal(45 + 3 * 49, CInt(Scalar("SELECT SUM(transcont_Amount) FROM istTransportCont WHERE transcont_transline_UniId = " & Line.ToString)))
         Assert.Equal(1, Count("istTransportCont", "transcont_DateTimeFrom = '" & Today.AddDays(28).AddHours(8).ToString("yyyy-MM-dd HH:mm:ss") & "'"))
+        ' A timetable added on the reopened line: the current departure's box still shows the departure's timetable.
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        ClickOnTab("TransTimeTable_AddNewBTN")
+        Enter("tbTtt_Name", "Téli menetrend")
+        ClickOnTab("TransTimeTable_SaveBTN")
+        Assert.Equal(CInt(Timetable), CInt(Combo("cbTtt_UniId").SelectedValue))
     End Sub
 
     <Fact>
