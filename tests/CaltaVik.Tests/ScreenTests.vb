@@ -290,19 +290,24 @@ Namespace Global.CaltaVik.Tests
         End Sub
 
         ' 25.4: a hit picked in the result list of a screen with no InitSearch opens its own record.
+        ' 40.2: a second search, the first list still open, fills the list with no error report.
         <Fact>
         Public Sub PickedPermissionGroupIsOpened()
+            Dim Reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
             Dim f As BRADENO.daldelorPermissions = Open(Of BRADENO.daldelorPermissions)("Permission_Command")
-            Press(f, NavigatorButtons.SearchBTN)
-            f.NavigatorEvents(New EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN))
-            Application.DoEvents()
-            Dim Hits As SearchResultForm = f.SearchResultFrm
-            Dim Grid As DataGrid = CType(Find(Hits, "SearchResultGrid"), DataGrid)
-            For Each i As Integer In New Integer() {2, 1}
-                Grid.CurrentCell = New DataGridCell(i, 0)
+            For Each Search As Integer In New Integer() {1, 2}
+                Press(f, NavigatorButtons.SearchBTN)
+                f.NavigatorEvents(New EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN))
                 Application.DoEvents()
-                Assert.Equal(Hits.ParentView(i)("group_Name"), f.ParentTableCM.Current("group_Name"))
+                Dim Hits As SearchResultForm = f.SearchResultFrm
+                Dim Grid As DataGrid = CType(Find(Hits, "SearchResultGrid"), DataGrid)
+                For Each i As Integer In New Integer() {2, 1}
+                    Grid.CurrentCell = New DataGridCell(i, 0)
+                    Application.DoEvents()
+                    Assert.Equal(Hits.ParentView(i)("group_Name"), f.ParentTableCM.Current("group_Name"))
+                Next
             Next
+            Assert.Equal(Reports, BRADENO.Tests.TheProgram.Errors.Count)
         End Sub
 
         ' 25.5: two cash receipts entered one after the other on one open screen.
@@ -320,6 +325,34 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istCashReceipt WHERE cashrec_Name IN (N'Tóth Ede', N'Varga Ida')")))
         End Sub
 
+        ' 40.3: Utasok opened after another screen: the fields on its tab pages are saved and shown again.
+        <Fact>
+        Public Sub PassengersOnAScreenOpenedSecondAreSavedWithEveryField()
+            P.CloseChildren()
+            P.Click("Office_Command")
+            P.Click("Passenger_Command")
+            Dim f As Finance.daldelorPassenger = P.Child(Of Finance.daldelorPassenger)()
+            For Each Name As String() In New String()() {New String() {"Fekete", "Anna", "Kiss Éva"}, New String() {"Fehér", "Béla", "Nagy Ida"}}
+                Press(f, NavigatorButtons.AddNewBTN)
+                Find(f, "c_pass_LastName").Text = Name(0)
+                Find(f, "c_pass_FirstName").Text = Name(1)
+                Find(f, "c_pass_MotherName").Text = Name(2)
+                CType(Find(f, "pass_DateOfBirth"), Object).Value = New Date(1980, 5, 6)
+                Press(f, NavigatorButtons.SaveBTN)
+                Assert.Equal(FormStates.Browse, f.FormState)
+            Next
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istPassenger WHERE pass_LastName IN (N'Fekete', N'Fehér') AND pass_MotherName LIKE N'% %' AND pass_DateOfBirth = '1980-05-06'")))
+            P.CloseChildren()
+            P.Click("Office_Command")
+            P.Click("Passenger_Command")
+            f = P.Child(Of Finance.daldelorPassenger)()
+            For Each Name As String In New String() {"Fekete", "Fehér"}
+                f.ID = CInt(P.Scalar("SELECT pass_UniId FROM istPassenger WHERE pass_LastName = @p0", Name))
+                Assert.Equal(Name, Find(f, "c_pass_LastName").Text)
+                Assert.Equal(New Date(1980, 5, 6), CDate(CType(Find(f, "pass_DateOfBirth"), Object).Value))
+            Next
+        End Sub
+
         ' 25.7: Print on a machine with no printer (the duty roster's month): the print dialog says so itself;
         ' OK on it then reports the failed print once, and the screen stays.
         <Fact>
@@ -328,6 +361,7 @@ Namespace Global.CaltaVik.Tests
             Dim Reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
             Dim f As BRADENO.daldelorTimeTable = Open(New BRADENO.daldelorTimeTable(TimeTableType.Duty))
             Dim Shown As New List(Of String)
+            Dim Dialog As Form = Nothing
             ' The user picks the month, reads the message and presses OK on the print dialog.
             Dim t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
@@ -340,6 +374,7 @@ Namespace Global.CaltaVik.Tests
                                                Shown.Add(CStr(m.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m)))
                                                m.DialogResult = DialogResult.OK
                                            Case "PrintDialog"
+                                               Dialog = m
                                                If Shown.Count = 0 OrElse Not m.Enabled Then Continue For
                                                m.BeginInvoke(New MethodInvoker(AddressOf CType(Find(m, "OKBTN"), Button).PerformClick))
                                            Case Else
@@ -358,6 +393,8 @@ Namespace Global.CaltaVik.Tests
             Assert.Single(Shown, "Hiba nyomtatás közben!")
             Assert.Equal(Reports, BRADENO.Tests.TheProgram.Errors.Count)
             Assert.Same(f, P.Child(Of BRADENO.daldelorTimeTable)())
+            ' Disposed once shown: left to the finalizer it was laid out again at exit (a GDI+ error).
+            Assert.True(Dialog.IsDisposed)
         End Sub
 
     End Class
