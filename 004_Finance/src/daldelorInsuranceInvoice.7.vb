@@ -147,7 +147,7 @@ Partial Public Class daldelorInsuranceInvoice
 
    Private Sub insinv_country_UniId_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles insinv_country_UniId.Validated
       ErrorProvider.SetError(insinv_country_UniId, "")
-      If ParentTableCM.Current("insinv_country_UniId") = 0 Then _
+      If IsDBNull(ParentTableCM.Current("insinv_country_UniId")) OrElse ParentTableCM.Current("insinv_country_UniId") = 0 Then _
          ErrorProvider.SetError(insinv_country_UniId, "Kötelező mező.")
    End Sub
 

@@ -159,6 +159,7 @@ Partial Public Class InsuranceFromReservationDS
             MyBase.Columns.Add(Me.columnrespass_UniId_DataSet)
             Me.columnselected = New DataColumn("selected", GetType(Boolean), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnselected)
+            Me.columnselected.DefaultValue = False
             Me.columnins_UniId = New DataColumn("ins_UniId", GetType(Integer), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnins_UniId)
             Me.columnins_Price = New DataColumn("ins_Price", GetType(Decimal), Nothing, System.Data.MappingType.Element)

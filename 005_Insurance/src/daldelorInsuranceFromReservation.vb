@@ -24,7 +24,11 @@ Public Class daldelorInsuranceFromReservation
         ' The reservation id goes into the adapter's parameter before the adapter is handed over,
         ' so its select runs for this reservation.
         ReservationPassengerDA.SelectCommand.Parameters("@respass_res_TechId").Value = MyReservation.ResTechId
+        ' Mono: the grid, editing the tick of a row it hasn't got, fails when its rows come and then keeps its
+        ' first row (only the first tick could be set by mouse); it is bound once they are in.
+        PassangerGrid.DataSource = Nothing
         SetParentDataSource(ReservationPassengerDA, "", "ins_UniId IS NULL AND respass_res_TechId=" & MyReservation.ResTechId.ToString & " AND respass_SysActive=1")
+        PassangerGrid.DataSource = ParentView
 
         '#### COMPANY
         Dim CompanySelectStr As String
@@ -82,6 +86,8 @@ Public Class daldelorInsuranceFromReservation
             Exit Sub
         End If
 
+        ' The passenger last ticked stays in edit (its tick not yet in the row the count reads) until it is ended.
+        ParentTableCM.EndCurrentEdit()
         ' Only rows whose selected value equals 1 are counted here; DBNull rows are not.
         Dim SelectedPassengerCount As Integer = InsuranceFromReservationDS2.istReservationPassenger.Select("selected=1").Length
         'Ha van kiválasztva UTAS?
@@ -96,7 +102,6 @@ Public Class daldelorInsuranceFromReservation
         Else
             'Kell-e a születési dátum
             For Each PassengerRow As DataRow In InsuranceFromReservationDS2.istReservationPassenger
-                ' A DBNull selected value counts as selected in this loop.
                 If IsDBNull(PassengerRow("selected")) OrElse PassengerRow("selected") Then
                     If IsDBNull(PassengerRow.Item("respass_DateOfBirth")) Then
                         ErrorProvider.SetError(NextButton, "A kiválasztott utasok között van olyan, akinél nincs érvényes születési dátum megadva.")

@@ -66,7 +66,11 @@ Public Class daldelorInsuranceInvoiceSelect
         Me.InsurancePolicyDA.SelectCommand.Parameters("@FilterSQL").Value = FilterSQL
 
         SetNaviButtons(True, False, False, False, False, False, True)
+        ' Mono: the grid, editing the tick of a row it hasn't got, fails when its rows come and then keeps its
+        ' first row (only the first tick could be set by mouse); it is bound once they are in.
+        DataGrid1.DataSource = Nothing
         SetParentDataSource(Me.InsurancePolicyDA, "ins_Number", "insprod_insco_TechId=" & Me.insco_TechId.ToString & " AND ins_insinv_UniId=0 AND ins_Date>=" & Date2SqlStr(min_datum) & " AND ins_Date<" & Date2SqlStr(max_datum))
+        DataGrid1.DataSource = ParentView
 
         ' Expects one active center row. Rows(0) throws if there is none.
         centerRow = ExecuteReader("SELECT center_InsuranceInvoicePassengerName FROM istCenter WHERE center_SysActive=1", Me.Connection, Nothing, False, Nothing, -1).Rows(0)

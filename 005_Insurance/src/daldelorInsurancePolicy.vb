@@ -45,9 +45,9 @@ Partial Public Class daldelorInsurancePolicy
     ''' </summary>
     Public AfterPolicyModified As AfterPolicyModifiedDelegate
     ''' <summary>
-    ''' Being public, this can be set from outside the form, and it starts False.
+    ''' Being public, this can be set from outside the form, and it starts True.
     ''' </summary>
-    Public preSaveChecksEnabled As Boolean
+    Public preSaveChecksEnabled As Boolean = True
     ''' <summary>
     ''' Invoice, cash receipt and sheet each keep a separate edit type, so setting one leaves
     ''' the other two as they were.

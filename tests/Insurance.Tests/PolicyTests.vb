@@ -109,6 +109,18 @@ Public Class PolicyTests
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Two mouse clicks on a row's tick in the first column, as the grid gets them: the first chooses the row, the second sets the tick.</summary>
+    Public Shared Sub Tick(ByVal grid As DataGrid, ByVal row As Integer)
+        Dim cell As Drawing.Rectangle = grid.GetCellBounds(row, 0)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, cell.Left + cell.Width \ 2, cell.Top + cell.Height \ 2, 0)
+        grid.Focus()
+        For i As Integer = 1 To 2
+            GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {e})
+            GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {e})
+            Application.DoEvents()
+        Next
+    End Sub
+
     ''' <summary>Clicks the insurer's command in one of the three insurance menus.</summary>
     Private Sub ClickMenu(ByVal menu As C1.Win.C1Command.C1CommandMenu)
         Dim cmd As C1.Win.C1Command.C1Command = menu.CommandLinks(0).Command
@@ -123,7 +135,7 @@ Public Class PolicyTests
     End Function
 
     ''' <summary>A new policy of the seeded product for ten days from today, with two insured persons, saved.</summary>
-    Private Function NewPolicy(ByVal client As String) As daldelorInsurancePolicy
+    Private Function NewPolicy(ByVal client As String, Optional ByVal number As String = "") As daldelorInsurancePolicy
         Dim f As daldelorInsurancePolicy = OpenPolicies()
         TheProgram.Press(f, NavigatorButtons.AddNewBTN)
         Enter(C(Of ComboBox)(f, "ins_insprod_UniId"), 1)
@@ -132,6 +144,8 @@ Public Class PolicyTests
         Enter(C(Of TextBox)(f, "c_ins_ClientName"), client)
         AddPerson(f, "Kiss Anna", New Date(1980, 3, 1))
         AddPerson(f, "Kiss Béla", New Date(1978, 6, 2))
+        ' A manual policy's number and prices are typed.
+        If number <> "" Then Enter(C(Of TextBox)(f, "c_ins_Number"), number) : Enter(C(Of Control)(f, "ins_PriceBase"), 10000) : Enter(C(Of Control)(f, "ins_Price"), 10000)
         Try
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Catch ex As Exception
@@ -247,15 +261,15 @@ Public Class PolicyTests
 
     <Fact>
     Public Sub TwoPoliciesAreInvoicedTogetherSavedAndPaid()
-        NewPolicy("Varga Zoltán")
+        NewPolicy("Varga Ödön")
+        Dim other As Object = NewPolicy("Varga Zoltán").ParentTableCM.Current("ins_Number")
         Dim f As daldelorInsurancePolicy = NewPolicy("Varga Zoltán")
         Click(f, "InvoiceButton")
         Dim sel As daldelorInsuranceInvoiceSelect = Child(Of daldelorInsuranceInvoiceSelect)()
         Assert.NotNull(sel)
-        ' The policy in hand is chosen (its mark stays empty); the client's other policy is ticked.
-        For Each r As DataRow In sel.ParentView.Table.Rows
-            If Not IsDBNull(r("selected")) Then r("selected") = (CStr(r("ins_ClientName")) = "Varga Zoltán")
-        Next
+        ' The policy in hand is chosen (its mark stays empty); the client's other policy, below Ödön's, is ticked by mouse.
+        Tick(C(Of DataGrid)(sel, "DataGrid1"), sel.ParentView.Find(other))
+        C(Of Button)(sel, "NextButton").Focus()
         Click(sel, "NextButton")
         Dim inv As Integer = CInt(P.Scalar("SELECT MAX(insinv_UniId) FROM istInsuranceInvoice"))
         Assert.Equal(20000D, CDec(P.Scalar("SELECT insinv_Price FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv)))
@@ -313,12 +327,28 @@ Public Class PolicyTests
     <Fact>
     Public Sub EachPolicyScreenOfTheSessionListsTheProductsAndSavesAPolicy()
         Dim i As Integer = 0
+        Dim used As String = ""
         For Each menu As C1.Win.C1Command.C1CommandMenu In New C1.Win.C1Command.C1CommandMenu() {P.Main.InsurancePolicy_Menu, P.Main.InsurancePolicyManual_Menu, P.Main.InsurancePolicy_Menu}
             i += 1
             Dim old As daldelorInsurancePolicy = Child(Of daldelorInsurancePolicy)()
             If Not IsNothing(old) Then old.NoConfirmOnClose = True : old.Close() : old.Dispose()
             ClickMenu(menu)
-            Dim f As daldelorInsurancePolicy = NewPolicy("Képernyő " & i)
+            If i = 1 Then
+                ' A policy with no product is refused.
+                Dim g As daldelorInsurancePolicy = OpenPolicies()
+                TheProgram.Press(g, NavigatorButtons.AddNewBTN)
+                g.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
+                Assert.Equal(CaltaVik.Globals.GetMessage(395), g.ErrorProvider.GetError(C(Of ComboBox)(g, "ins_insprod_UniId")))
+                TheProgram.Press(g, NavigatorButtons.CancelSaveBTN)
+            End If
+            Dim f As daldelorInsurancePolicy = NewPolicy("Képernyő " & i, If(i = 2, used, ""))
+            If i = 2 Then
+                ' A manual number already used is refused; a new one is saved.
+                Assert.Equal("Már létezik ez a kötvényszám az adatbázisban.", f.ErrorProvider.GetError(C(Of TextBox)(f, "c_ins_Number")))
+                Enter(C(Of TextBox)(f, "c_ins_Number"), "00000001")
+                f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
+            End If
+            used = CStr(f.ParentTableCM.Current("ins_Number"))
             Assert.Equal(2, C(Of ComboBox)(f, "ins_insprod_UniId").Items.Count)
             Dim id As Integer = CInt(P.Scalar("SELECT MAX(ins_UniId) FROM istInsurancePolicy WHERE ins_ClientName = @p0", "Képernyő " & i))
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", id)))
@@ -345,20 +375,23 @@ Public Class PolicyTests
         Return Child(Of Global.Reservation.daldelorReservation)()
     End Function
 
-    ''' <summary>Policies from the reservation's insurance button: the products of EUB, all passengers ticked.</summary>
-    Private Function PoliciesFromReservation(ByVal res As Global.Reservation.daldelorReservation, ByVal separate As Boolean) As daldelorInsuranceFromReservation
+    ''' <summary>Policies from the reservation's insurance button: the products of EUB, all passengers ticked or one row's tick clicked.</summary>
+    Private Function PoliciesFromReservation(ByVal res As Global.Reservation.daldelorReservation, ByVal separate As Boolean, Optional ByVal row As Integer = -1) As daldelorInsuranceFromReservation
         Click(res, "InsuranceBTN")
         Dim f As daldelorInsuranceFromReservation = Child(Of daldelorInsuranceFromReservation)()
         Enter(C(Of ComboBox)(f, "CompanyBox"), 7)
         Enter(C(Of ComboBox)(f, "ProductBox"), 1)
         C(Of RadioButton)(f, If(separate, "SeparatePolicy", "OnePolicy")).Checked = True
-        Click(f, "SelectAllButton")
+        If row < 0 Then Click(f, "SelectAllButton") Else Tick(C(Of DataGrid)(f, "PassangerGrid"), row)
+        ' A click on Next takes the focus from the grid.
+        C(Of Button)(f, "NextButton").Focus()
+        Application.DoEvents()
         Click(f, "NextButton")
         Return f
     End Function
 
     <Fact>
-    Public Sub PoliciesFromAReservationOnePerPassengerThenOneForBoth()
+    Public Sub PoliciesFromAReservationOnePerPassengerThenOneForTheTicked()
         Dim res As Global.Reservation.daldelorReservation = Reservation(9301, False)
         PoliciesFromReservation(res, True)
         Assert.Empty(TheProgram.Errors)
@@ -374,13 +407,19 @@ Public Class PolicyTests
         Click(res, "InsuranceBTN")
         Assert.Equal(0, Child(Of daldelorInsuranceFromReservation)().ParentView.Count)
 
-        ' A reservation whose partner has no country.
+        ' A reservation whose partner has no country: the second passenger's tick clicked, one policy for him.
         res = Reservation(9302, False, DBNull.Value)
-        PoliciesFromReservation(res, False)
+        PoliciesFromReservation(res, False, 1)
         Assert.Empty(TheProgram.Errors)
         Dim id As Integer = CInt(P.Scalar("SELECT MAX(ins_UniId) FROM istInsurancePolicy"))
-        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", id)))
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", id)))
+        Assert.Equal("Szabó Ádám", CStr(P.Scalar("SELECT insdet_Name FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", id)))
         Assert.Equal("P9302", CStr(P.Scalar("SELECT ins_PositionNumber FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
+        ' Opened again, the first passenger alone is listed and goes on the next policy; the second keeps his.
+        PoliciesFromReservation(res, False)
+        Assert.Equal("Szabó Éva", CStr(P.Scalar("SELECT insdet_Name FROM istInsuranceDetail WHERE insdet_ins_UniId = (SELECT MAX(ins_UniId) FROM istInsurancePolicy)")))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId >= @p0", id)))
+        Assert.Equal(id, CInt(P.Scalar("SELECT insdet_ins_UniId FROM istInsuranceDetail, istReservationPassenger WHERE respass_insdet_UniId = insdet_UniId AND respass_Name = 'Szabó Ádám' AND respass_res_TechId = 9302")))
         Click(res, "InsuranceBTN")
         Assert.Equal(0, Child(Of daldelorInsuranceFromReservation)().ParentView.Count)
     End Sub
@@ -407,7 +446,8 @@ Public Class PolicyTests
 
     <Fact>
     Public Sub CancellingAReservationWithCancellationInsuranceGivesItsInvoice()
-        Dim f As Global.Reservation.daldelorReservation = Reservation(9303, True)
+        ' Its partner has no country.
+        Dim f As Global.Reservation.daldelorReservation = Reservation(9303, True, DBNull.Value)
         P.Scalar("INSERT INTO istReservationDetail (resdet_res_TechId, resdet_Name, resdet_PriceGross, resdet_Person, resdet_Amount) VALUES (9303, @p0, 4500, 2, 1)", CaltaVik.Globals.GetMessage(464))
         Answer()
         TheProgram.WhenShown("daldelorReservationStornoFinance", Sub(d) d.Close())
@@ -419,6 +459,11 @@ Public Class PolicyTests
         invoice.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
         Application.DoEvents()
         Assert.Empty(TheProgram.Errors)
+        ' The invoice asks for the country and is saved once one is picked.
+        Assert.Equal("Kötelező mező.", invoice.ErrorProvider.GetError(C(Of ComboBox)(invoice, "insinv_country_UniId")))
+        Enter(C(Of ComboBox)(invoice, "insinv_country_UniId"), 1)
+        invoice.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
+        Application.DoEvents()
         Dim inv As Integer = CInt(P.Scalar("SELECT insinv_UniId FROM istInsuranceInvoice WHERE insinv_res_TechId = 9303"))
         Assert.Equal(4500D, CDec(P.Scalar("SELECT insinv_Price FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv)))
         Assert.Equal(4500D, CDec(P.Scalar("SELECT insinvdet_SumPrice FROM istInsuranceInvoiceDetail WHERE insinvdet_insinv_UniId = @p0", inv)))
