@@ -302,7 +302,10 @@ CREATE PROCEDURE dbo.istReservationDetailSP_Update
     @resdet_PriceVAT decimal(12,2) = NULL, @resdet_Brokerage decimal(12,2) = NULL, @resdet_Discount decimal(12,2) = NULL,
     @resdet_Person int = NULL, @resdet_Amount int = NULL, @resdet_PriceSum decimal(12,2) = NULL, @resdet_DateFrom datetime = NULL,
     @resdet_DateTo datetime = NULL, @resdet_SupplyPrice decimal(12,2) = NULL, @resdet_Invoiceable bit = NULL,
-    @resdet_Insured bit = NULL, @resdet_accomroomtype_UniId int = NULL, @resdet_resturn_UniId int = NULL
+    @resdet_Insured bit = NULL, @resdet_accomroomtype_UniId int = NULL, @resdet_resturn_UniId int = NULL,
+    @resdet_supply_UniId int = NULL, @resdet_supplycurr_UniId int = NULL, @resdet_servprice_UniId int = NULL, @resdet_Room int = NULL,
+    @resdet_Generated bit = NULL, @resdet_DiscountPercent decimal(12,2) = NULL, @resdet_DiscountPercentBit bit = NULL,
+    @resdet_BrokeragePercent decimal(12,2) = NULL, @resdet_BrokeragePercentBit bit = NULL
 )
 AS
 UPDATE istReservationDetail
@@ -314,7 +317,11 @@ SET resdet_SysActive = ISNULL(@resdet_SysActive, 1), resdet_res_TechId = @resdet
     resdet_Person = ISNULL(@resdet_Person, 0), resdet_Amount = ISNULL(@resdet_Amount, 0), resdet_PriceSum = ISNULL(@resdet_PriceSum, 0),
     resdet_DateFrom = @resdet_DateFrom, resdet_DateTo = @resdet_DateTo, resdet_SupplyPrice = ISNULL(@resdet_SupplyPrice, 0),
     resdet_Invoiceable = ISNULL(@resdet_Invoiceable, 1), resdet_Insured = ISNULL(@resdet_Insured, 0),
-    resdet_accomroomtype_UniId = @resdet_accomroomtype_UniId, resdet_resturn_UniId = @resdet_resturn_UniId
+    resdet_accomroomtype_UniId = @resdet_accomroomtype_UniId, resdet_resturn_UniId = @resdet_resturn_UniId,
+    resdet_supply_UniId = @resdet_supply_UniId, resdet_supplycurr_UniId = @resdet_supplycurr_UniId, resdet_servprice_UniId = @resdet_servprice_UniId,
+    resdet_Room = @resdet_Room, resdet_Generated = ISNULL(@resdet_Generated, 0), resdet_DiscountPercent = ISNULL(@resdet_DiscountPercent, 0),
+    resdet_DiscountPercentBit = ISNULL(@resdet_DiscountPercentBit, 0), resdet_BrokeragePercent = ISNULL(@resdet_BrokeragePercent, 0),
+    resdet_BrokeragePercentBit = ISNULL(@resdet_BrokeragePercentBit, 0)
 WHERE resdet_UniId = @Original_resdet_UniId;
 SELECT istReservationDetail.* FROM istReservationDetail WHERE resdet_UniId = @Original_resdet_UniId
 GO

@@ -231,9 +231,12 @@ Public Class ReservationTests
     Public Sub TwoServicesChosenThroughThePickerArePricedAndSaved()
         P.Scalar("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code, prog_TurnHandler, prog_catalog_UniId) VALUES (1, @p0, 'HEV', 0, 1)", "Hévízi hét")
         Dim Prog As Integer = CInt(P.Scalar("SELECT MAX(prog_UniId) FROM istProgram"))
-        For Each Serv As Object() In New Object()() {New Object() {"Hotel Napfény, kétágyas szoba", 20000D}, New Object() {"Autóbusz oda-vissza", 15000D}}
-            P.Scalar("INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_Name, progserv_Required) VALUES (1, @p0, @p1, 1)", Prog, Serv(0))
-            P.Scalar("INSERT INTO istServicePrice (servprice_SysActive, servprice_progserv_UniId, servprice_servrule_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_DateFrom, servprice_DateTo) VALUES (1, (SELECT MAX(progserv_UniId) FROM istProgramService), 1, 1, 1, @p0, @p1, @p2)", Serv(1), Today, Today.AddDays(60))
+        ' Name, price, board (3: half board, 0: none), supplier, supplier currency (2: EUR, 3: USD), discount percent typed in the editor, supplier's key.
+        Dim Services As Object()() = {New Object() {"Hotel Napfény, kétágyas szoba", 20000D, 3, "Napfény Szálló Kft.", 2, 10D, 921}, New Object() {"Autóbusz oda-vissza", 15000D, 0, "Volán Busz Zrt.", 3, 0D, 922}}
+        For Each Serv As Object() In Services
+            P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name) VALUES (@p0, 1, @p1)", Serv(6), Serv(3))
+            P.Scalar("INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_Name, progserv_Required, progserv_supply_UniId, progserv_client_TechId) VALUES (1, @p0, @p1, 1, @p2, @p3)", Prog, Serv(0), Serv(2), Serv(6))
+            P.Scalar("INSERT INTO istServicePrice (servprice_SysActive, servprice_progserv_UniId, servprice_servrule_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_DateFrom, servprice_DateTo, servprice_supplycurr_UniId) VALUES (1, (SELECT MAX(progserv_UniId) FROM istProgramService), 1, 1, 1, @p0, @p1, @p2, @p3)", Serv(1), Today, Today.AddDays(60), Serv(4))
         Next
         Dim f As Reservation.daldelorReservation = SavedReservation()
         Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
@@ -269,20 +272,42 @@ Public Class ReservationTests
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetail, istProgramService WHERE resdet_progserv_UniId = progserv_UniId AND progserv_prog_UniId = @p0 AND resdet_res_TechId = @p1", Prog, Res)))
         Assert.Equal(140000D + 2 * 20000D + 2 * 15000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
-        ' The line editor opens each picked line with its own price; the bus's amount changed there is saved, and the price follows.
+        ' The line editor opens each picked line with its own price; the bus's amount changed there and the hotel's
+        ' discount percent are saved, and the price follows.
         Dim Rows As CurrencyManager = CType(f.BindingContext(DS(f).istReservationDetail), CurrencyManager)
-        For Each Line As Object() In New Object()() {New Object() {"Hotel Napfény, kétágyas szoba", 20000D}, New Object() {"Autóbusz oda-vissza", 15000D}}
+        For Each Line As Object() In Services
             For i As Integer = 0 To Rows.Count - 1
                 If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) Then Rows.Position = i
             Next
             ClickOn(f, "ResDetBTN")
-            Dim Editor As Reservation.daldelorReservationService = P.Child(Of Reservation.daldelorReservationService)()
+            Dim Editor As Form = P.Child(Of Reservation.daldelorReservationService)()
             Assert.Equal(CDec(Line(1)), CDec(CType(Field(Editor, "n_resdet_PriceGross"), C1.Win.C1Input.C1TextBox).Value))
             CType(Field(Editor, "n_resdet_Amount"), C1.Win.C1Input.C1TextBox).Value = If(Line(1) = 15000D, 3, 1)
+            If Line(5) > 0 Then CType(Field(Editor, "resdet_DiscountPercentBit"), CheckBox).Checked = True
+            CType(Field(Editor, "n_resdet_DiscountPercent"), NumericUpDown).Value = Line(5)
             ClickOn(Editor, "resdet_Save")
         Next
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
-        Assert.Equal(140000D + 2 * 20000D + 3 * 2 * 15000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
+        Assert.Equal(140000D + 2 * 18000D + 3 * 2 * 15000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
+        Assert.Equal(3, CInt(P.Scalar("SELECT resdet_supply_UniId FROM istReservationDetail WHERE resdet_res_TechId = @p0 AND resdet_DiscountPercent = 10 AND resdet_DiscountPercentBit = 1 AND resdet_supplycurr_UniId = 2 AND resdet_client_TechId = 921", Res)))
+        ' Reopened by its key, as the reservation list opens it: each line shows its board, supplier, supplier currency and discount.
+        P.CloseChildren()
+        P.Main.FormBirth(New Reservation.daldelorReservation(Res, FormTypes.View), Nothing)
+        f = P.Child(Of Reservation.daldelorReservation)()
+        Rows = CType(f.BindingContext(DS(f).istReservationDetail), CurrencyManager)
+        For Each Line As Object() In Services
+            For i As Integer = 0 To Rows.Count - 1
+                If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) Then Rows.Position = i
+            Next
+            ClickOn(f, "ResDetBTN")
+            Dim Editor As Form = P.Child(Of Reservation.daldelorReservationService)()
+            Assert.Equal(Line(2), CType(Field(Editor, "n_resdet_supply_UniId"), ComboBox).SelectedValue)
+            Assert.Equal(Line(3), Field(Editor, "c_client_Name").Text)
+            Assert.Equal(Line(4), CType(Field(Editor, "n_resdet_supplycurr_UniId"), ComboBox).SelectedValue)
+            Assert.Equal(CDec(Line(5)), CType(Field(Editor, "n_resdet_DiscountPercent"), NumericUpDown).Value)
+            If Line(5) > 0 Then Assert.True(CType(Field(Editor, "resdet_DiscountPercentBit"), CheckBox).Checked)
+            ClickOn(Editor, "resdet_Cancel")
+        Next
     End Sub
 
     ''' <summary>A saved reservation whose lines go on a bus departure of four seats (the departure's key is handed back).</summary>
