@@ -222,6 +222,8 @@ Public Class FinanceTool2Reservation
         Else
             inv_invtype_UniId.Enabled = False
         End If
+        ' The filtered list's first kind is shown, as a bound list keeps it on Windows (Mono leaves it unselected).
+        If inv_invtype_UniId.SelectedIndex < 0 AndAlso inv_invtype_UniId.Items.Count > 0 Then inv_invtype_UniId.SelectedIndex = 0
         ' The new filter can change the selected type, so the invoiceable and invoiced amounts are
         ' recalculated at once.
         inv_invtype_UniId_SelectedIndexChanged(Me, Nothing)

@@ -175,10 +175,13 @@ Public Class ReservationTests
         ClickOn(f, "PaymentBTN")
         Dim Tool As Reservation.FinanceTool2Reservation = P.Child(Of Reservation.FinanceTool2Reservation)()
         CType(Field(Tool, "PayCheckBox"), CheckBox).Checked = True
+        CType(Field(Tool, "InvoiceCheckBox"), CheckBox).Checked = True
+        Dim Kind As String = Field(Tool, "inv_invtype_UniId").Text
         ClickOn(Tool, "CashReceiptBTN")
         Assert.Equal(140000D, CDec(P.Scalar("SELECT SUM(cashrec_PriceSum) FROM istCashReceipt WHERE cashrec_res_TechId = @p0", Res)))
+        Assert.Equal(Kind, CStr(P.Scalar("SELECT invtype_Name FROM istInvoice, istInvoiceType WHERE inv_invtype_UniId = invtype_UniId AND inv_res_TechId = @p0", Res)))
         Dim Finance As Reservation.FinanceInfoGridReservation = CType(Field(f, "FinanceGrid"), Reservation.FinanceInfoGridReservation)
-        Assert.Equal(1, Finance.PrintViewTable.Rows.Count)
+        Assert.Equal(2, Finance.PrintViewTable.Rows.Count)
     End Sub
 
     <Fact>
