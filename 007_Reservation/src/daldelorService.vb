@@ -132,10 +132,13 @@ Partial Public Class daldelorService
 
     ''' <summary>
     ''' Mono's grids keep the lists that their views had when they were bound (before ChangeDataSource gave
-    ''' the views their tables, before a reload filled them), and show no rows: they are bound again.
+    ''' the views their tables, before a reload filled them), and show no rows: they are bound again. A grid
+    ''' with no window yet (on the hidden transport panel) refuses the row its list moves to (a turn typed
+    ''' before the picker opened: no line was added), so each gets its window first.
     ''' </summary>
     Private Sub RebindGrids()
         For Each Grid As DataGrid In New DataGrid() {ServPriceGrid, ProgServGrid, ResDetGrid, TurnGrid, TransStageGrid}
+            Grid.Handle.ToString()
             Dim Source As Object = Grid.DataSource
             Grid.DataSource = Nothing
             Grid.SetDataBinding(Source, "")

@@ -246,6 +246,10 @@ Public Class ReservationTests
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
         CType(Field(f, "res_program_UniId"), ComboBox).SelectedValue = Prog
         Field(f, "res_program_UniId").DataBindings("SelectedValue").WriteValue()
+        ' A turn typed first, before the picker opens.
+        Dim Turn As DataRow = DS(f).istReservationTurn.NewRow()
+        Turn("resturn_Name") = "1. turnus" : Turn("resturn_DateFrom") = Today.AddDays(20) : Turn("resturn_DateTo") = Today.AddDays(27)
+        DS(f).istReservationTurn.Rows.Add(Turn)
         Dim Shown As Integer = -1
         TheProgram.WhenShown("daldelorService", Sub(d)
                                                     CType(Field(d, "search_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(20)
