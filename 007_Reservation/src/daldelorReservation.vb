@@ -51,6 +51,10 @@ Partial Public Class daldelorReservation
     End Sub
 
     Private Sub daldelorReservation__InitializeDataForm() Handles MyBase._InitializeDataForm
+        ' Mono: the read-only lines grid bound over no lines fails on the first line that comes (its list moves to it
+        ' before the grid has its row), and from then on no other row can be chosen; it is bound once lines are there
+        ' (on a change of record, or once the pieces added them) and left unbound while they are read again.
+        ResDetGrid.DataSource = Nothing
         SetAdapter(ReservationDA, "istReservation", "res_UniId", "res_UniId", "res_client_TechId_TourOperator", "res_client_TechId_Sales", "res_curr_UniId", "res_client_TechId", "res_resstat_UniId", "res_restype_UniId", "res_program_UniId", "res_catalog_UniId", "res_transtype_UniId", "res_NumberSales", "res_PositionNumber", "res_DateFrom", "res_DateTo", "res_BookingDate", "res_ConditionalDate", "res_DeadlineDate", "res_Adult", "res_Child", "res_Infant", "res_Comment", "res_Price", "res_Margin", "res_Brokerage", "res_Discount", "res_VoucherPrinted", "res_ClientName", "res_ClientPostCode", "res_ClientCity", "res_ClientAddress", "res_ClientCountry_UniId", "res_ClientPhone", "res_ClientMail", "res_Program", "res_Accomodation", "res_ResellerAgent", "res_media_UniId", "res_StornoInsurance", "res_OnlyTransport", "res_StornoDate", "res_Penalty")
         ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_user_TechId", SqlDbType.Int, 4, "res_user_TechId"))
         ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_office_TechId", SqlDbType.Int, 4, "res_office_TechId"))
@@ -89,11 +93,13 @@ Partial Public Class daldelorReservation
     ''' <summary>The finance grid shows the current reservation's documents.</summary>
     Private Sub daldelorReservation__PositonChanged() Handles MyBase._PositonChanged
         ' Mono: a grid bound while its rows were filled one by one shows them only in part; once they are in, it is bound again.
-        For Each Grid As DataGrid In New DataGrid() {ResDetGrid, PassengerGrid, TurnGrid}
+        For Each Grid As DataGrid In New DataGrid() {PassengerGrid, TurnGrid}
             Dim Source As Object = Grid.DataSource
             Grid.DataSource = Nothing
             Grid.DataSource = Source
         Next
+        ResDetGrid.DataSource = Nothing
+        If ReservationDS.istReservationDetail.Rows.Count > 0 Then ResDetGrid.DataSource = ReservationDS.istReservationDetail
         If ParentTableCM.Position < 0 OrElse IsDBNull(ParentTableCM.Current("res_TechId")) Then Exit Sub
         FinanceGrid.ParentId = CInt(ParentTableCM.Current("res_TechId"))
         FinanceGrid.RefreshGrid()
@@ -212,6 +218,7 @@ Partial Public Class daldelorReservation
     ''' </summary>
     Private Sub daldelorReservation__Saved(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Saved
         ReservationDS.AcceptChanges()
+        ResDetGrid.DataSource = Nothing
         If ResTechId > 0 Then ReservationDA.SelectCommand.Parameters("@res_UniId").Value = ParentTableCM.Current("res_UniId")
     End Sub
 
@@ -410,6 +417,7 @@ Partial Public Class daldelorReservation
     ''' off the gross price, times persons, times units.
     ''' </summary>
     Public Sub SetPrices()
+        If IsNothing(ResDetGrid.DataSource) AndAlso ReservationDS.istReservationDetail.Rows.Count > 0 Then ResDetGrid.DataSource = ReservationDS.istReservationDetail
         For Each Row As ReservationDS.istReservationDetailRow In ReservationDS.istReservationDetail.Rows
             If Row.RowState <> DataRowState.Deleted AndAlso Not Row.Isresdet_PriceGrossNull AndAlso Not Row.Isresdet_PersonNull AndAlso Not Row.Isresdet_AmountNull Then
                 Row.resdet_PriceSum = (Row.resdet_PriceGross - IIf(Row.Isresdet_DiscountNull, 0, Row("resdet_Discount"))) * Row.resdet_Person * Row.resdet_Amount

@@ -168,6 +168,15 @@ Public Class ReservationTests
         Application.DoEvents()
     End Sub
 
+    ''' <summary>A real click (mouse down and up) on the grid's row.</summary>
+    Private Shared Sub ClickRow(ByVal Grid As DataGrid, ByVal Row As Integer)
+        Dim Cell As Drawing.Rectangle = Grid.GetCellBounds(Row, 1)
+        For Each Handler As String In New String() {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, Cell.Left + 5, Cell.Top + Cell.Height \ 2, 0)})
+        Next
+        Application.DoEvents()
+    End Sub
+
     <Fact>
     Public Sub PaymentMakesACashReceiptThatTheFinanceGridShows()
         Dim f As Reservation.daldelorReservation = SavedReservation()
@@ -284,7 +293,7 @@ Public Class ReservationTests
         Dim Rows As CurrencyManager = CType(f.BindingContext(DS(f).istReservationDetail), CurrencyManager)
         For Each Line As Object() In Services
             For i As Integer = 0 To Rows.Count - 1
-                If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) Then Rows.Position = i
+                If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) Then ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), i)
             Next
             ClickOn(f, "ResDetBTN")
             Dim Editor As Form = P.Child(Of Reservation.daldelorReservationService)()
@@ -304,7 +313,7 @@ Public Class ReservationTests
         Rows = CType(f.BindingContext(DS(f).istReservationDetail), CurrencyManager)
         For Each Line As Object() In Services
             For i As Integer = 0 To Rows.Count - 1
-                If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) Then Rows.Position = i
+                If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) Then ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), i)
             Next
             ClickOn(f, "ResDetBTN")
             Dim Editor As Form = P.Child(Of Reservation.daldelorReservationService)()
