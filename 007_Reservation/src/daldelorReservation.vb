@@ -51,10 +51,8 @@ Partial Public Class daldelorReservation
     End Sub
 
     Private Sub daldelorReservation__InitializeDataForm() Handles MyBase._InitializeDataForm
-        ' Mono: the read-only lines grid bound over no lines fails on the first line that comes (its list moves to it
-        ' before the grid has its row), and from then on no other row can be chosen; it is bound once lines are there
-        ' (on a change of record, or once the pieces added them) and left unbound while they are read again.
         ResDetGrid.DataSource = Nothing
+        AddHandler ReservationDS.istReservationDetail.TableCleared, AddressOf ReservationDetail_Cleared
         SetAdapter(ReservationDA, "istReservation", "res_UniId", "res_UniId", "res_client_TechId_TourOperator", "res_client_TechId_Sales", "res_curr_UniId", "res_client_TechId", "res_resstat_UniId", "res_restype_UniId", "res_program_UniId", "res_catalog_UniId", "res_transtype_UniId", "res_NumberSales", "res_PositionNumber", "res_DateFrom", "res_DateTo", "res_BookingDate", "res_ConditionalDate", "res_DeadlineDate", "res_Adult", "res_Child", "res_Infant", "res_Comment", "res_Price", "res_Margin", "res_Brokerage", "res_Discount", "res_VoucherPrinted", "res_ClientName", "res_ClientPostCode", "res_ClientCity", "res_ClientAddress", "res_ClientCountry_UniId", "res_ClientPhone", "res_ClientMail", "res_Program", "res_Accomodation", "res_ResellerAgent", "res_media_UniId", "res_StornoInsurance", "res_OnlyTransport", "res_StornoDate", "res_Penalty")
         ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_user_TechId", SqlDbType.Int, 4, "res_user_TechId"))
         ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_office_TechId", SqlDbType.Int, 4, "res_office_TechId"))
@@ -88,6 +86,15 @@ Partial Public Class daldelorReservation
         AddChildDataSource(ReservationDS.istReservationPassengerTurn, ResPassTurnDA, "res_TechId", "respassturn_res_TechId", False)
         InitSearch(New String() {"Azonosító", "Foglalásszám", "Pozíciószám", "Ügyfél"}, New String() {"res_UniId", "res_Number", "res_PositionNumber", "res_ClientName"}, New Short() {0, 100, 150, 200})
         FinanceGrid.PrintViewTable = New Finance.FinanceInfoDS().FinanceTable
+    End Sub
+
+    ''' <summary>
+    ''' Mono: the read-only lines grid bound over no lines fails on the first line that comes (its list moves to it
+    ''' before the grid has its row), and from then on no other row can be chosen; it starts unbound, is unbound while the lines are
+    ''' read again, and bound once they are there (on a change of record, or once the pieces added them).
+    ''' </summary>
+    Private Sub ReservationDetail_Cleared(ByVal sender As Object, ByVal e As DataTableClearEventArgs)
+        ResDetGrid.DataSource = Nothing
     End Sub
 
     ''' <summary>The finance grid shows the current reservation's documents.</summary>
@@ -218,7 +225,6 @@ Partial Public Class daldelorReservation
     ''' </summary>
     Private Sub daldelorReservation__Saved(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Saved
         ReservationDS.AcceptChanges()
-        ResDetGrid.DataSource = Nothing
         If ResTechId > 0 Then ReservationDA.SelectCommand.Parameters("@res_UniId").Value = ParentTableCM.Current("res_UniId")
     End Sub
 
