@@ -51,11 +51,13 @@ Partial Public Class daldelorReservation
     End Sub
 
     Private Sub daldelorReservation__InitializeDataForm() Handles MyBase._InitializeDataForm
+        ResDetGrid.DataSource = Nothing
+        AddHandler ReservationDS.istReservationDetail.TableCleared, AddressOf ReservationDetail_Cleared
         SetAdapter(ReservationDA, "istReservation", "res_UniId", "res_UniId", "res_client_TechId_TourOperator", "res_client_TechId_Sales", "res_curr_UniId", "res_client_TechId", "res_resstat_UniId", "res_restype_UniId", "res_program_UniId", "res_catalog_UniId", "res_transtype_UniId", "res_NumberSales", "res_PositionNumber", "res_DateFrom", "res_DateTo", "res_BookingDate", "res_ConditionalDate", "res_DeadlineDate", "res_Adult", "res_Child", "res_Infant", "res_Comment", "res_Price", "res_Margin", "res_Brokerage", "res_Discount", "res_VoucherPrinted", "res_ClientName", "res_ClientPostCode", "res_ClientCity", "res_ClientAddress", "res_ClientCountry_UniId", "res_ClientPhone", "res_ClientMail", "res_Program", "res_Accomodation", "res_ResellerAgent", "res_media_UniId", "res_StornoInsurance", "res_OnlyTransport", "res_StornoDate", "res_Penalty")
         ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_user_TechId", SqlDbType.Int, 4, "res_user_TechId"))
         ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_office_TechId", SqlDbType.Int, 4, "res_office_TechId"))
         ReservationDA.SelectCommand.Parameters("@res_UniId").Value = IIf(ID > 0, ID, -1)
-        SetAdapter(ResDetDA, "istReservationDetail", "resdet_res_TechId", "resdet_UniId", "resdet_res_TechId", "resdet_progserv_UniId", "resdet_accom_UniId", "resdet_transgroup_UniId", "resdet_client_TechId", "resdet_unittype_UniId", "resdet_realizeservice_TechId", "resdet_Name", "resdet_ForeignName", "resdet_PriceGross", "resdet_Margin", "resdet_PriceVAT", "resdet_Brokerage", "resdet_Discount", "resdet_Person", "resdet_Amount", "resdet_PriceSum", "resdet_DateFrom", "resdet_DateTo", "resdet_SupplyPrice", "resdet_Invoiceable", "resdet_Insured", "resdet_accomroomtype_UniId", "resdet_resturn_UniId")
+        SetAdapter(ResDetDA, "istReservationDetail", "resdet_res_TechId", "resdet_UniId", "resdet_res_TechId", "resdet_progserv_UniId", "resdet_accom_UniId", "resdet_transgroup_UniId", "resdet_client_TechId", "resdet_unittype_UniId", "resdet_realizeservice_TechId", "resdet_Name", "resdet_ForeignName", "resdet_PriceGross", "resdet_Margin", "resdet_PriceVAT", "resdet_Brokerage", "resdet_Discount", "resdet_Person", "resdet_Amount", "resdet_PriceSum", "resdet_DateFrom", "resdet_DateTo", "resdet_SupplyPrice", "resdet_Invoiceable", "resdet_Insured", "resdet_accomroomtype_UniId", "resdet_resturn_UniId", "resdet_supply_UniId", "resdet_supplycurr_UniId", "resdet_servprice_UniId", "resdet_Room", "resdet_Generated", "resdet_DiscountPercent", "resdet_DiscountPercentBit", "resdet_BrokeragePercent", "resdet_BrokeragePercentBit")
         SetAdapter(ResDetContDA, "istReservationDetailCont", "resdet_res_TechId", "resdetcont_UniId", "resdetcont_resdet_UniId", "resdetcont_transcont_UniId", "resdetcont_transstage_UniId", "resdetcont_HeadCount", "resdetcont_accomcont_UniId", "resdetcont_Amount", "resdetcont_headcont_UniId", "resdetcont_Requested", "resdetcont_Request")
         SetAdapter(ResTurnDA, "istReservationTurn", "resturn_res_TechId", "resturn_UniId", "resturn_res_TechId", "resturn_Name", "resturn_DateFrom", "resturn_DateTo")
         SetAdapter(ResPassDA, "istReservationPassenger", "respass_res_TechId", "respass_UniId", "respass_pass_TechId", "respass_res_TechId", "respass_Name", "respass_DateOfBirth", "respass_Child", "respass_Main", "respass_mister_UniId", "respass_accom_UniId")
@@ -86,14 +88,25 @@ Partial Public Class daldelorReservation
         FinanceGrid.PrintViewTable = New Finance.FinanceInfoDS().FinanceTable
     End Sub
 
+    ''' <summary>
+    ''' Mono: the read-only lines grid bound over no lines fails on the first line that comes (its list moves to it
+    ''' before the grid has its row), and from then on no other row can be chosen; it starts unbound, is unbound while the lines are
+    ''' read again, and bound once they are there (on a change of record, or once the pieces added them).
+    ''' </summary>
+    Private Sub ReservationDetail_Cleared(ByVal sender As Object, ByVal e As DataTableClearEventArgs)
+        ResDetGrid.DataSource = Nothing
+    End Sub
+
     ''' <summary>The finance grid shows the current reservation's documents.</summary>
     Private Sub daldelorReservation__PositonChanged() Handles MyBase._PositonChanged
         ' Mono: a grid bound while its rows were filled one by one shows them only in part; once they are in, it is bound again.
-        For Each Grid As DataGrid In New DataGrid() {ResDetGrid, PassengerGrid, TurnGrid}
+        For Each Grid As DataGrid In New DataGrid() {PassengerGrid, TurnGrid}
             Dim Source As Object = Grid.DataSource
             Grid.DataSource = Nothing
             Grid.DataSource = Source
         Next
+        ResDetGrid.DataSource = Nothing
+        If ReservationDS.istReservationDetail.Rows.Count > 0 Then ResDetGrid.DataSource = ReservationDS.istReservationDetail
         If ParentTableCM.Position < 0 OrElse IsDBNull(ParentTableCM.Current("res_TechId")) Then Exit Sub
         FinanceGrid.ParentId = CInt(ParentTableCM.Current("res_TechId"))
         FinanceGrid.RefreshGrid()
@@ -410,6 +423,7 @@ Partial Public Class daldelorReservation
     ''' off the gross price, times persons, times units.
     ''' </summary>
     Public Sub SetPrices()
+        If IsNothing(ResDetGrid.DataSource) AndAlso ReservationDS.istReservationDetail.Rows.Count > 0 Then ResDetGrid.DataSource = ReservationDS.istReservationDetail
         For Each Row As ReservationDS.istReservationDetailRow In ReservationDS.istReservationDetail.Rows
             If Row.RowState <> DataRowState.Deleted AndAlso Not Row.Isresdet_PriceGrossNull AndAlso Not Row.Isresdet_PersonNull AndAlso Not Row.Isresdet_AmountNull Then
                 Row.resdet_PriceSum = (Row.resdet_PriceGross - IIf(Row.Isresdet_DiscountNull, 0, Row("resdet_Discount"))) * Row.resdet_Person * Row.resdet_Amount
