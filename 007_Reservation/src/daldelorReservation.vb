@@ -52,7 +52,7 @@ Partial Public Class daldelorReservation
 
     Private Sub daldelorReservation__InitializeDataForm() Handles MyBase._InitializeDataForm
         ResDetGrid.DataSource = Nothing
-        AddHandler ReservationDS.istReservationDetail.TableCleared, AddressOf ReservationDetail_Cleared
+        AddHandler ReservationDS.istReservationDetail.TableClearing, AddressOf ReservationDetail_Clearing
         SetAdapter(ReservationDA, "istReservation", "res_UniId", "res_UniId", "res_client_TechId_TourOperator", "res_client_TechId_Sales", "res_curr_UniId", "res_client_TechId", "res_resstat_UniId", "res_restype_UniId", "res_program_UniId", "res_catalog_UniId", "res_transtype_UniId", "res_NumberSales", "res_PositionNumber", "res_DateFrom", "res_DateTo", "res_BookingDate", "res_ConditionalDate", "res_DeadlineDate", "res_Adult", "res_Child", "res_Infant", "res_Comment", "res_Price", "res_Margin", "res_Brokerage", "res_Discount", "res_VoucherPrinted", "res_ClientName", "res_ClientPostCode", "res_ClientCity", "res_ClientAddress", "res_ClientCountry_UniId", "res_ClientPhone", "res_ClientMail", "res_Program", "res_Accomodation", "res_ResellerAgent", "res_media_UniId", "res_StornoInsurance", "res_OnlyTransport", "res_StornoDate", "res_Penalty")
         ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_user_TechId", SqlDbType.Int, 4, "res_user_TechId"))
         ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_office_TechId", SqlDbType.Int, 4, "res_office_TechId"))
@@ -91,9 +91,12 @@ Partial Public Class daldelorReservation
     ''' <summary>
     ''' Mono: the read-only lines grid bound over no lines fails on the first line that comes (its list moves to it
     ''' before the grid has its row), and from then on no other row can be chosen; it starts unbound, is unbound while the lines are
-    ''' read again, and bound once they are there (on a change of record, or once the pieces added them).
+    ''' read again, and bound once they are there (on a change of record, or once the pieces added them). Before the lines go (the
+    ''' emptied list moves the grid to its first cell), its cell's edit box is closed: one left shown while a line's editor hid
+    ''' the screen would stay over its row and take the click.
     ''' </summary>
-    Private Sub ReservationDetail_Cleared(ByVal sender As Object, ByVal e As DataTableClearEventArgs)
+    Private Sub ReservationDetail_Clearing(ByVal sender As Object, ByVal e As DataTableClearEventArgs)
+        ResDetGrid.EndEdit(ResDetGridStyle.GridColumnStyles(ResDetGrid.CurrentCell.ColumnNumber), ResDetGrid.CurrentRowIndex, True)
         ResDetGrid.DataSource = Nothing
     End Sub
 

@@ -171,8 +171,12 @@ Public Class ReservationTests
     ''' <summary>A real click (mouse down and up) on the grid's row.</summary>
     Private Shared Sub ClickRow(ByVal Grid As DataGrid, ByVal Row As Integer)
         Dim Cell As Drawing.Rectangle = Grid.GetCellBounds(Row, 1)
+        ' As a real click, it goes to what lies there: the grid or an edit box shown over it.
+        Dim At As New Drawing.Point(Cell.Left + 5, Cell.Top + Cell.Height \ 2)
+        Dim Target As Control = If(Grid.GetChildAtPoint(At, GetChildAtPointSkip.Invisible), Grid)
+        At = Target.PointToClient(Grid.PointToScreen(At))
         For Each Handler As String In New String() {"OnMouseDown", "OnMouseUp"}
-            GetType(Control).GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grid, New Object() {New MouseEventArgs(MouseButtons.Left, 1, Cell.Left + 5, Cell.Top + Cell.Height \ 2, 0)})
+            GetType(Control).GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, New Object() {New MouseEventArgs(MouseButtons.Left, 1, At.X, At.Y, 0)})
         Next
         Application.DoEvents()
     End Sub
@@ -324,6 +328,11 @@ Public Class ReservationTests
             If Line(5) > 0 Then Assert.True(CType(Field(Editor, "resdet_DiscountPercentBit"), CheckBox).Checked)
             ClickOn(Editor, "resdet_Cancel")
         Next
+        ' After Mégse the second line is chosen by a click again.
+        TheProgram.Press(f, NavigatorButtons.CancelSaveBTN)
+        ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), 1)
+        ClickOn(f, "ResDetBTN")
+        Assert.Equal(CDec(CType(Rows.List(1), DataRowView)("resdet_PriceGross")), CDec(CType(Field(P.Child(Of Reservation.daldelorReservationService)(), "n_resdet_PriceGross"), C1.Win.C1Input.C1TextBox).Value))
     End Sub
 
     ''' <summary>A saved reservation whose lines go on a bus departure of four seats (the departure's key is handed back).</summary>
