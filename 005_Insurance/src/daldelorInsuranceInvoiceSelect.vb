@@ -67,10 +67,9 @@ Public Class daldelorInsuranceInvoiceSelect
 
         SetNaviButtons(True, False, False, False, False, False, True)
         ' Mono: the grid, editing the tick of a row it hasn't got, fails when its rows come and then keeps its
-        ' first row (only the first tick could be set by mouse); it is bound once they are in.
+        ' first row (only the first tick could be set by mouse); it is bound once they are in (SelectDefaultPolicy).
         DataGrid1.DataSource = Nothing
         SetParentDataSource(Me.InsurancePolicyDA, "ins_Number", "insprod_insco_TechId=" & Me.insco_TechId.ToString & " AND ins_insinv_UniId=0 AND ins_Date>=" & Date2SqlStr(min_datum) & " AND ins_Date<" & Date2SqlStr(max_datum))
-        DataGrid1.DataSource = ParentView
 
         ' Expects one active center row. Rows(0) throws if there is none.
         centerRow = ExecuteReader("SELECT center_InsuranceInvoicePassengerName FROM istCenter WHERE center_SysActive=1", Me.Connection, Nothing, False, Nothing, -1).Rows(0)
@@ -219,6 +218,7 @@ Public Class daldelorInsuranceInvoiceSelect
     End Sub
 
     Private Sub AllPolicyCB_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AllPolicyCB.CheckedChanged
+        DataGrid1.DataSource = Nothing
         Reload_ParentTable()
         SelectDefaultPolicy()
     End Sub
@@ -228,7 +228,6 @@ Public Class daldelorInsuranceInvoiceSelect
         ' policies dated on ins_Date's day are loaded.
         Me.MainPolicyRow = Me.InsurancePolicyDS1.isvInsurancePolicy.Select("ins_UniId=" & Me.ins_UniId.ToString)(0)
         Me.MainPolicyRow.Item("selected") = System.DBNull.Value
-        Me.DataGrid1_CurrentCellChanged(Me, Nothing)
 
         If IsDBNull(Me.MainPolicyRow.Item("res_TechId")) Then
             ' Without a reservation, the grid shows every listed policy that has no
@@ -239,6 +238,10 @@ Public Class daldelorInsuranceInvoiceSelect
             Me.ParentView.RowFilter = "res_TechId=" & CType(Me.MainPolicyRow.Item("res_TechId"), Integer).ToString
             Me.DataGrid1.CaptionText = "Foglalási szám: " & CType(Me.MainPolicyRow.Item("res_Number"), String)
         End If
+        ' Mono: a bound grid edits the tick of its first row, and once the filter has moved another row there it
+        ' writes that tick into it (the policy in hand lost its mark); it is bound over the marked, filtered rows.
+        DataGrid1.DataSource = ParentView
+        Me.DataGrid1_CurrentCellChanged(Me, Nothing)
 
     End Sub
 

@@ -262,16 +262,33 @@ Public Class PolicyTests
     <Fact>
     Public Sub TwoPoliciesAreInvoicedTogetherSavedAndPaid()
         NewPolicy("Varga Ödön")
+        ' The first policy of a reservation, with Ödön's sorting before it: the reservation's other policy is ticked by mouse.
+        Dim res As Global.Reservation.daldelorReservation = Reservation(9306, False)
+        PoliciesFromReservation(res, False, 1)
+        Dim first As daldelorInsurancePolicy = Child(Of daldelorInsurancePolicy)()
+        PoliciesFromReservation(res, False)
+        Dim second As Object = Child(Of daldelorInsurancePolicy)().ParentTableCM.Current("ins_Number")
+        Click(first, "InvoiceButton")
+        Dim sel As daldelorInsuranceInvoiceSelect = Child(Of daldelorInsuranceInvoiceSelect)()
+        Tick(C(Of DataGrid)(sel, "DataGrid1"), sel.ParentView.Find(second))
+        C(Of Button)(sel, "NextButton").Focus()
+        Click(sel, "NextButton")
+        Dim inv As Integer = CInt(P.Scalar("SELECT MAX(insinv_UniId) FROM istInsuranceInvoice"))
+        Assert.Equal(CDec(P.Scalar("SELECT SUM(ins_Price) FROM istInsurancePolicy WHERE ins_PositionNumber = 'P9306'")), CDec(P.Scalar("SELECT insinv_Price FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv)))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsurancePolicy WHERE ins_insinv_UniId = @p0 AND ins_PositionNumber = 'P9306'", inv)))
+
         Dim other As Object = NewPolicy("Varga Zoltán").ParentTableCM.Current("ins_Number")
         Dim f As daldelorInsurancePolicy = NewPolicy("Varga Zoltán")
         Click(f, "InvoiceButton")
-        Dim sel As daldelorInsuranceInvoiceSelect = Child(Of daldelorInsuranceInvoiceSelect)()
-        Assert.NotNull(sel)
+        sel = Child(Of daldelorInsuranceInvoiceSelect)()
+        ' Every day's policies listed ("Összes").
+        C(Of CheckBox)(sel, "AllPolicyCB").Checked = True
+        Application.DoEvents()
         ' The policy in hand is chosen (its mark stays empty); the client's other policy, below Ödön's, is ticked by mouse.
         Tick(C(Of DataGrid)(sel, "DataGrid1"), sel.ParentView.Find(other))
         C(Of Button)(sel, "NextButton").Focus()
         Click(sel, "NextButton")
-        Dim inv As Integer = CInt(P.Scalar("SELECT MAX(insinv_UniId) FROM istInsuranceInvoice"))
+        inv = CInt(P.Scalar("SELECT MAX(insinv_UniId) FROM istInsuranceInvoice"))
         Assert.Equal(20000D, CDec(P.Scalar("SELECT insinv_Price FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv)))
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceInvoiceDetail WHERE insinvdet_insinv_UniId = @p0", inv)))
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsurancePolicy WHERE ins_insinv_UniId = @p0", inv)))
