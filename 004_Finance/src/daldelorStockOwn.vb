@@ -122,11 +122,12 @@ Public Class daldelorStockOwn
     End Sub
 
     Private Sub stockmove_amount_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles stockmove_Amount.ValueChanged
-        If Me.stockmove_Amount.Focused Then
+        ' Only the user's changes count, so resets made in code skip this: the box has the focus, or a new move is being
+        ' entered, where the code only resets it to 0 (Mono: a click on its arrows does not focus it, as Windows does).
+        If Me.stockmove_Amount.Focused OrElse Me.FormState = CaltaVik.Enums.FormStates.AddNew Then
             ' The remaining quantity is the baseline plus the move type's sign times the amount,
             ' and it must stay at or above zero. For example, with 5 in stock, a sign of -1 and an
-            ' amount of 6, the result is -1, so the new amount is refused. The Focused check
-            ' limits this to user changes, so resets made in code skip it.
+            ' amount of 6, the result is -1, so the new amount is refused.
             If Me.StockOwnAmount + (Me.StockDS.istStockMoveType.Select("stockmovetype_UniId=" & Me.n_stockmove_stockmovetype_id.SelectedValue.ToString)(0).Item("stockmovetype_Sign") * Me.stockmove_Amount.Value) >= 0 Then
                 Me.stockown_amount.Value = Me.StockOwnAmount + (Me.StockDS.istStockMoveType.Select("stockmovetype_UniId=" & Me.n_stockmove_stockmovetype_id.SelectedValue.ToString)(0).Item("stockmovetype_Sign") * Me.stockmove_Amount.Value)
             Else

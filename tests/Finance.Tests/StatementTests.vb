@@ -60,27 +60,49 @@ Public Class StatementTests
         Return f.Controls.Find(name, True)(0)
     End Function
 
+    ''' <summary>A click on the box's up arrow (mouse down/up at its point), as the user sets a read-only amount.</summary>
+    Private Shared Sub ClickUp(ByVal box As Control)
+        Dim At As New Drawing.Point(box.ClientSize.Width - 4, box.ClientSize.Height \ 4)
+        Dim Target As Control = If(box.GetChildAtPoint(At), box)
+        At = Target.PointToClient(box.PointToScreen(At))
+        For Each Handler As String In New String() {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(Handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, New Object() {New MouseEventArgs(MouseButtons.Left, 1, At.X, At.Y, 0)})
+        Next
+        Application.DoEvents()
+    End Sub
+
     <Fact>
     Public Sub StockIsReceivedAndIssuedAndTheMovesAreListed()
         P.Scalar("INSERT INTO istStock (stock_TechId, stock_Name, stock_Price) VALUES (NULL, 'Utalvány', 500); UPDATE istStock SET stock_TechId = stock_UniId")
         Dim f As daldelorStockOwn = Open(Of daldelorStockOwn)("Stock_Command")
-        For Each move As Integer() In {New Integer() {1, 5}, New Integer() {2, 2}}
+        ' Move type, amount, then the stock: the first amount is typed into the box, the others are set by its arrows
+        ' alone (the box never clicked), an issue beyond the stock being held at it.
+        For Each move As Integer() In {New Integer() {1, 5, 5}, New Integer() {2, 2, 3}, New Integer() {2, 4, 0}, New Integer() {1, 3, 3}}
             Press(f, NavigatorButtons.AddNewBTN)
             C(f, "n_stockmove_stockmovetype_id").SelectedValue = move(0)
-            C(f, "stockmove_Amount").Focus()
-            Application.DoEvents()
-            C(f, "stockmove_Amount").Value = move(1)
+            If move(1) = 5 Then
+                C(f, "stockmove_Amount").Focus()
+                Application.DoEvents()
+                C(f, "stockmove_Amount").Value = move(1)
+            Else
+                C(f, "c_stockmove_comment").Focus()
+                For i As Integer = 1 To move(1)
+                    ClickUp(C(f, "stockmove_Amount"))
+                Next
+            End If
             ' The amount is left, as the user tabs on (Mono counts the box focused while it shows the next new record).
             C(f, "c_stockmove_comment").Focus()
             Press(f, NavigatorButtons.SaveBTN)
-            Assert.Equal(FormStates.Browse, f.FormState)
+            ' An item whose stock is 0 leaves the list.
+            Assert.Equal(If(move(2) > 0, FormStates.Browse, FormStates.NoData), f.FormState)
+            Assert.Equal(move(2), CInt(P.Scalar("SELECT ISNULL(SUM(stockown_Amount), 0) FROM istStockOwn WHERE stockown_office_TechId = 1")))
         Next
         Assert.Equal(3, CInt(P.Scalar("SELECT stockown_Amount FROM istStockOwn WHERE stockown_office_TechId = 1")))
         Assert.Equal(3, CInt(f.ParentTableCM.Current("stockown_Amount")))
         Assert.Empty(Shown)
         Dim list As daldelorStockMove = Open(Of daldelorStockMove)("StockMove_Command")
-        Assert.Equal(2, list.ParentTableCM.Count)
-        Assert.Equal(-2, CInt(P.Scalar("SELECT SUM(stockmove_Amount * stockmovetype_Sign) FROM istStockMove, istStockMoveType WHERE stockmovetype_UniId = stockmove_stockmovetype_UniId")) - 5)
+        Assert.Equal(4, list.ParentTableCM.Count)
+        Assert.Equal(3, CInt(P.Scalar("SELECT SUM(stockmove_Amount * stockmovetype_Sign) FROM istStockMove, istStockMoveType WHERE stockmovetype_UniId = stockmove_stockmovetype_UniId")))
     End Sub
 
     ''' <summary>A cash receipt of a register, as the payment tools write it (EXEC istCashReceiptSP_Insert).</summary>
