@@ -167,6 +167,8 @@ Partial Public Class daldelorFlightTicket
 
         SetAdditionalCommandButtons()
         UpdateOriginLabel()
+        ' The first ticket's values came before the list (UpdateCountedFields): its total is counted here.
+        UpdateCountedFields()
     End Sub
 
     Private Sub daldelorFlightTicket__FormStateChanged(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.FormStateChangedEventArg) Handles MyBase._FormStateChanged

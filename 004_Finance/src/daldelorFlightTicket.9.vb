@@ -18,7 +18,7 @@ Partial Public Class daldelorFlightTicket
     End Sub
 
     ''' <summary>
-    ''' The second part of the designer code: the price, discount, tax, date and lookup fields of the
+    ''' The second part of the designer code: the price, discount, tax, fee, date and lookup fields of the
     ''' ticket page with their captions, the invoice panel below them, the tax page, and the segment
     ''' fields the segment page shows.
     ''' </summary>
@@ -36,6 +36,8 @@ Partial Public Class daldelorFlightTicket
         Part2Amount(Me.n_ft_TAXExtra, "ft_TAXExtra", 88, 128)
         Part2Amount(Me.n_ft_RegistrationFee, "ft_RegistrationFee", 88, 152)
         Me.n_ft_RegistrationFee.Size = New System.Drawing.Size(60, 19)
+        Part2Amount(Me.ft_HandlingFee, "ft_HandlingFee", 152, 152)
+        Me.ft_HandlingFee.Size = New System.Drawing.Size(60, 19)
         Part2Caption(Me.Label13, "Összesen:", 8, 176)
         Part2Amount(Me.TogetherTB, Nothing, 88, 176)
         Me.TogetherTB.ReadOnly = True

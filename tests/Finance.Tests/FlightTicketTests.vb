@@ -51,15 +51,27 @@ Namespace Global.Finance.Tests
                          "VALUES ('N', N'" & Ticket & "', N'KOVACS/JANOS', N'BUD-LHR', 1, 1, 0, 1, 1, 1, GETDATE(), 100, 0, 100, 20, 0, 0, 0, 0, 0, 0)")
             Next
             P.Scalar("UPDATE istFlightTicket SET ft_ImportFile = N'AIR0001.AIR' WHERE ft_Number = N'2222222222'")
+            P.Scalar("UPDATE istFlightTicket SET ft_HandlingFee = 800 WHERE ft_Number = N'3333333333'")
             Dim Screen As Finance.daldelorFlightTicket = P.Open(New Finance.daldelorFlightTicket(CaltaVik.Enums.SupportedQUALARA.Galileo))
+            Dim Fee As C1.Win.C1Input.C1TextBox = CType(FinanceProgram.Member(Screen, "ft_HandlingFee"), C1.Win.C1Input.C1TextBox)
+            Dim RegFee As Control = CType(FinanceProgram.Member(Screen, "n_ft_RegistrationFee"), Control)
             For i As Integer = 0 To 1
                 Screen.ParentTableCM.Position = i
                 FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
                 FinanceProgram.Member(Screen, "c_ft_Comment").Text = "Módosítva"
+                If CStr(Screen.ParentTableCM.Current("ft_Number")) = "3333333333" Then
+                    ' The handling fee shows beside the registration fee and counts in the total; a new fee is saved.
+                    Assert.Equal(RegFee.Top, Fee.Top)
+                    Assert.True(Fee.Left >= RegFee.Right)
+                    Assert.Equal(800D, CDec(Fee.Value))
+                    Assert.Equal(920D, CDec(CType(FinanceProgram.Member(Screen, "TogetherTB"), C1.Win.C1Input.C1TextBox).Value))
+                    Fee.Value = 500D
+                End If
                 ' Saved from the toolbar as the user does (the tax page's fields, with no tax, are not left).
                 Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
             Next
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicket WHERE ft_Type = 'N' AND ft_Comment = N'Módosítva'")))
+            Assert.Equal(500D, CDec(P.Scalar("SELECT ft_HandlingFee FROM istFlightTicket WHERE ft_Number = N'3333333333' AND ft_Type = 'N'")))
 
             CType(FinanceProgram.Member(Screen, "RefundButton"), Button).PerformClick()
             Application.DoEvents()
