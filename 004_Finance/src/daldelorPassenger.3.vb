@@ -459,8 +459,9 @@ Partial Public Class daldelorPassenger
         ErrorProvider.SetError(pass_CertFillOutDate, "")
 
         ' Re-runs the position logic so the info rows and the transfer box match the record again
-        ' after the edit is undone.
-        daldelorPassenger__PositonChanged()
+        ' after the edit is undone; with no passenger (Új given up on an empty list) there is no record to match, as
+        ' the framework raises _PositonChanged only for one.
+        If ParentTableCM.Position > -1 Then daldelorPassenger__PositonChanged()
 
     End Sub
 

@@ -16,6 +16,10 @@ Namespace Global.Finance.Tests
         <Fact>
         Public Sub PassengerIsMadeAndMovedIntoTheCustomers()
             Dim Screen As Finance.daldelorPassenger = P.Open(New Finance.daldelorPassenger())
+            ' Új then Mégse on the freshly opened screen, which holds no passenger: no error report.
+            FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+            FinanceProgram.Press(Screen, NavigatorButtons.CancelSaveBTN)
+            Assert.DoesNotContain(P.Shown, Function(s) s.StartsWith("ErrorForm"))
             FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
             FinanceProgram.Member(Screen, "c_pass_LastName").Text = "Kovács"
             FinanceProgram.Member(Screen, "c_pass_FirstName").Text = "János"
@@ -25,6 +29,18 @@ Namespace Global.Finance.Tests
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istPassenger WHERE pass_SysActive = 1 AND pass_Name = N'János Kovács'")))
             Dim Client As Object = P.Scalar("SELECT pass_client_TechId_Transfered FROM istPassenger WHERE pass_Name = N'János Kovács'")
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istClient WHERE client_Client = 1 AND client_Name = N'János Kovács' AND client_TechId = " & CInt(Client))))
+
+            ' Új then Mégse on the saved passenger, opened again, shows him again, transferred.
+            Screen.Close()
+            Screen = P.Open(New Finance.daldelorPassenger())
+            Assert.True(FinanceProgram.Member(Screen, "TransferToClient").Checked)
+            FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+            FinanceProgram.Member(Screen, "c_pass_LastName").Text = "Szabó"
+            FinanceProgram.Member(Screen, "TransferToClient").Checked = False
+            FinanceProgram.Press(Screen, NavigatorButtons.CancelSaveBTN)
+            Assert.Equal("Kovács", FinanceProgram.Member(Screen, "c_pass_LastName").Text)
+            Assert.True(FinanceProgram.Member(Screen, "TransferToClient").Checked)
+            Assert.DoesNotContain(P.Shown, Function(s) s.StartsWith("ErrorForm"))
         End Sub
 
     End Class
