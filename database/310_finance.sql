@@ -1655,7 +1655,7 @@ DELETE FROM istFlightTicketPayment WHERE (ftpay_UniId = @Original_ftpay_UniId)
 GO
 
 -- Bookkeeping settings (daldelorSetBookKeeping; read by the bookkeeping export): one row of ledger numbers,
--- register books and switches.
+-- register books and switches. The export reads the register books as text: left empty, they are '' (not NULL).
 CREATE TABLE dbo.istBookKeepingConfig (
     bookcfg_UniId int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     bookcfg_Customer bit NOT NULL DEFAULT (0),
@@ -1684,14 +1684,14 @@ CREATE TABLE dbo.istBookKeepingConfig (
     bookcfg_SettlementInterior_T nvarchar(50),
     bookcfg_SettlementExterior bit NOT NULL DEFAULT (0),
     bookcfg_SettlementExterior_T nvarchar(50),
-    bookcfg_CustomerRegisterBook nvarchar(50),
-    bookcfg_ExternalCustomerRegisterBook nvarchar(50),
-    bookcfg_AdvanceRegisterBook nvarchar(50),
-    bookcfg_ExternalAdvanceRegisterBook nvarchar(50),
-    bookcfg_SupplierRegisterBook nvarchar(50),
-    bookcfg_ExternalSupplierRegisterBook nvarchar(50),
-    bookcfg_SettlementInteriorRegisterBook nvarchar(50),
-    bookcfg_SettlementExteriorRegisterBook nvarchar(50),
+    bookcfg_CustomerRegisterBook nvarchar(50) DEFAULT (N''),
+    bookcfg_ExternalCustomerRegisterBook nvarchar(50) DEFAULT (N''),
+    bookcfg_AdvanceRegisterBook nvarchar(50) DEFAULT (N''),
+    bookcfg_ExternalAdvanceRegisterBook nvarchar(50) DEFAULT (N''),
+    bookcfg_SupplierRegisterBook nvarchar(50) DEFAULT (N''),
+    bookcfg_ExternalSupplierRegisterBook nvarchar(50) DEFAULT (N''),
+    bookcfg_SettlementInteriorRegisterBook nvarchar(50) DEFAULT (N''),
+    bookcfg_SettlementExteriorRegisterBook nvarchar(50) DEFAULT (N''),
     bookcfg_CustomerFlightTicketNumber nvarchar(50),
     bookcfg_CustomerTaxNumber nvarchar(50),
     bookcfg_CustomerRegFeeNumber nvarchar(50),

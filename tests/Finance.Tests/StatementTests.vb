@@ -452,6 +452,10 @@ Public Class StatementTests
         P.Scalar("INSERT INTO istPretence (pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior) VALUES (1, 'Szállás', '9111'); UPDATE istCashReceipt SET cashrec_pretence_UniId = (SELECT MAX(pretence_UniId) FROM istPretence)")
         P.Scalar("INSERT INTO istInsuranceInvoice (insinv_Name, insinv_Number, insinv_MakeOutDate, insinv_DeadlineDate, insinv_payment_UniId, insinv_Price, insinv_insco_TechId, insinv_curr_UniId) VALUES ('Kiss Anna', 'B0001', @p0, @p0, 1, 8000, 7, 1)", Today)
         P.Scalar("INSERT INTO istInsuranceInvoiceDetail (insinvdet_insinv_UniId, insinvdet_Name, insinvdet_Price, insinvdet_SumPrice) SELECT MAX(insinv_UniId), 'Útlemondás', 8000, 8000 FROM istInsuranceInvoice")
+        ' Foreign supplier invoices switched on with their account, their register book left empty, and one such invoice.
+        P.Scalar("DELETE FROM istSupplier; DELETE FROM istDeliveredElements; UPDATE istBookKeepingConfig SET bookcfg_ExternalSupplier = 1, bookcfg_ExternalSupplier_T = '455'")
+        Dim supplier As Integer = CInt(P.Scalar("EXEC istSupplierSP_Insert @Prefix='SK', @supp_curr_UniId=1, @supp_office_UniId=1, @supp_user_UniId=1, @supp_paymode_UniId=2, @supp_client_UniId=0, @supp_Name=N'Tóth Ödön', @supp_OriginalNumber='H-1', @supp_MakeOutDate=@p0, @supp_OriginalMakeOutDate=@p0, @supp_FulFilmentDate=@p0, @supp_DeadlineDate=@p0, @supp_VATDate=@p0, @supp_Price=6350, @supp_PriceHUF=6350, @supp_NetPrice=5000, @supp_VATPrice=1350, @supp_VAT_UniId=1, @supp_CurrRateFulFill=1, @supp_country_UniId=1, @supp_confirmed_user_TechId=1, @supp_pretence_UniId=@p1", Today, P.Scalar("SELECT MAX(pretence_UniId) FROM istPretence")))
+        P.Scalar("INSERT INTO istSupplierDetail (suppdet_supp_UniId, suppdet_VAT_UniId, suppdet_NetPrice, suppdet_VATPrice) VALUES (@p0, 1, 5000, 1350)", supplier)
         For Each bookkeeper As Integer In {1, 6, 7, 9}
             Dim folder As String = If(bookkeeper = 6, "Kontir", If(bookkeeper = 9, "DradeBex", "Likvid"))
             For Each old As String In IO.Directory.GetFiles(folder)
@@ -472,6 +476,8 @@ Public Class StatementTests
             Next
             Assert.Contains("BB1", written)
             Assert.Contains("B0001", written)
+            ' The foreign supplier invoice too, in the formats that write supplier invoices.
+            If bookkeeper <> 9 Then Assert.Contains("SK0000", written)
         Next
     End Sub
 
