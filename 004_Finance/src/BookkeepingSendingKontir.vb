@@ -100,8 +100,8 @@ Public Class BookkeepingSendingKontir
 
     Protected Overrides Sub BeforeSending()
         ReadPropertiesFile()
-        ' The file is created or overwritten here and stays open until AfterSending.
-        File = New IO.StreamWriter(FileName)
+        ' The file is created or overwritten here and stays open until AfterSending, in the code page its header names.
+        File = New IO.StreamWriter(FileName, False, System.Text.Encoding.GetEncoding(CInt(Props(PropCodepage))))
         File.WriteLine("^programname  " & Props(PropProgramName))
         File.WriteLine("^version      " & Props(PropVersion))
         File.WriteLine("^codepage     " & Props(PropCodepage))

@@ -478,6 +478,8 @@ Public Class StatementTests
             Assert.Contains("B0001", written)
             ' The foreign supplier invoice too, in the formats that write supplier invoices.
             If bookkeeper <> 9 Then Assert.Contains("SK0000", written)
+            ' Kontir's file is in the code page its header names (1250): the partner's accented name reads back.
+            If bookkeeper = 6 Then Assert.Contains("^codepage     1250", written) : Assert.Contains("s75     Tóth Ödön", written)
         Next
     End Sub
 
