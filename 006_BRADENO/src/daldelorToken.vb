@@ -21,6 +21,8 @@ Public Class daldelorToken
 
     Private Sub daldelorToken__InitializeDataForm() Handles MyBase._InitializeDataForm
         Me.SetNaviButtons(True, True, True, False, False, False, True)
+        AddHandler Me.TokenDS1.istTokenDetail.TableClearing, AddressOf TokenDetail_Reading
+        AddHandler Me.TokenDS1.istTokenDetail.RowChanging, AddressOf TokenDetail_Reading
         Me.AddAssistantView("SELECT tokenstat_UniId, tokenstat_Name FROM istTokenStatus ORDER BY tokenstat_UniId", Me.TokenDS1.istTokenStatus, "", -1)
         Me.SetParentDataSource(Me.TokenDA, "token_Name", "")
         Me.AddChildDataSource(Me.TokenDS1.istTokenDetail, Me.TokenDetailDA, "token_UniId", "tokendet_token_UniId", True)
@@ -39,6 +41,27 @@ Public Class daldelorToken
         Dim editing As Boolean = (Me.FormState = CaltaVik.Enums.FormStates.AddNew Or Me.FormState = CaltaVik.Enums.FormStates.Modify)
         Me.DetailGrid.ReadOnly = Not editing
         Me.ListBox1.Enabled = Not editing
+        BindDetails()
+    End Sub
+
+    ''' <summary>
+    ''' Mono: the bound grid fails in Edit (IndexOutOfRange) when vouchers are read into its list (the list moves to the
+    ''' first before the grid has the row) and keeps to that row from then on. While it is read-only, only a reading
+    ''' clears or adds its vouchers: it is unbound then, and bound again once they are there. Its new-row line comes and
+    ''' goes only when it gets its list again, so it is bound again too when it turns editable or read-only.
+    ''' </summary>
+    Private Sub TokenDetail_Reading(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Me.DetailGrid.ReadOnly Then Me.DetailGrid.DataSource = Nothing
+    End Sub
+
+    Private Sub BindDetails() Handles MyBase._PositonChanged
+        Me.DetailGrid.DataSource = Nothing
+        Me.DetailGrid.DataSource = Me.TokenDS1.istTokenDetail
+    End Sub
+
+    ''' <summary>Mono begins a new row only when the cursor moves into the new-row line, which an empty grid starts on.</summary>
+    Private Sub DetailGrid_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailGrid.Enter
+        If Not Me.DetailGrid.ReadOnly AndAlso Me.BindingContext(Me.TokenDS1.istTokenDetail).Count = 0 Then Me.DetailGrid.CurrentCell = New DataGridCell(0, 0)
     End Sub
 
     Private Sub daldelorToken__Save(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Save

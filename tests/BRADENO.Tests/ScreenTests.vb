@@ -194,17 +194,25 @@ Public Class ScreenTests
         Dim f As daldelorToken = Open(Of daldelorToken)("Token_Command")
         TheProgram.Press(f, NavigatorButtons.AddNewBTN)
         f.token_Name.Text = "Nyári akció"
-        For Each n As String In New String() {"U-0001", "U-0002"}
-            Dim r As DataRow = f.TokenDS1.istTokenDetail.NewRow()
-            r("tokendet_Number") = n
-            r("tokendet_Price") = 10000
-            f.TokenDS1.istTokenDetail.Rows.Add(r)
-        Next
+        ' The user types the vouchers into the grid, each after a click on its first cell.
+        TheProgram.ClickCell(f.DetailGrid, 0, 0)
+        TheProgram.Type("U-0001{TAB}A1{TAB}10000{TAB}")
+        TheProgram.ClickCell(f.DetailGrid, 1, 0)
+        TheProgram.Type("U-0002{TAB}A2{TAB}10000{TAB}")
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, f.FormState)
-        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail, istToken WHERE tokendet_token_UniId = token_UniId AND token_Name = 'Nyári akció' AND tokendet_office_TechId = 1")))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail, istToken WHERE tokendet_token_UniId = token_UniId AND token_Name = 'Nyári akció' AND tokendet_office_TechId = 1 AND tokendet_Price = 10000 AND (tokendet_Number = 'U-0001' AND tokendet_Code = 'A1' OR tokendet_Number = 'U-0002' AND tokendet_Code = 'A2')")))
+        ' Opened again: the second voucher's code is changed by a click on it, and a third is added below the lines.
         f = Open(Of daldelorToken)("Token_Command")
         Assert.Equal(2, f.TokenDS1.istTokenDetail.Rows.Count)
+        TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        TheProgram.ClickCell(f.DetailGrid, 1, 1)
+        TheProgram.Type("^aB2{TAB}")
+        TheProgram.ClickCell(f.DetailGrid, 2, 0)
+        TheProgram.Type("U-0003{TAB}A3{TAB}10000{TAB}")
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal("B2", CStr(P.Scalar("SELECT tokendet_Code FROM istTokenDetail WHERE tokendet_Number = 'U-0002'")))
+        Assert.Equal("A3", CStr(P.Scalar("SELECT tokendet_Code FROM istTokenDetail WHERE tokendet_Number = 'U-0003' AND tokendet_Price = 10000")))
 
         ' Voucher status change (the Records menu's modal dialog): both vouchers become "Kiadott"; the dialog is
         ' disposed once done (left to the finalizer, it was laid out again at exit: GDI+ error, exit code 255).

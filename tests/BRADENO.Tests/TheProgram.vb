@@ -113,6 +113,35 @@ Public Class TheProgram
         Application.DoEvents()
     End Sub
 
+    ''' <summary>A real click (mouse down and up) on a grid's cell; it goes to what lies there: the grid or an edit box shown over it.</summary>
+    Public Shared Sub ClickCell(ByVal grid As DataGrid, ByVal row As Integer, ByVal column As Integer)
+        Dim cell As Drawing.Rectangle = grid.GetCellBounds(row, column)
+        Dim at As New Drawing.Point(cell.Left + 5, cell.Top + cell.Height \ 2)
+        Dim target As Control = If(grid.GetChildAtPoint(at, GetChildAtPointSkip.Invisible), grid)
+        at = target.PointToClient(grid.PointToScreen(at))
+        target.Select()
+        For Each handler As String In New String() {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0)})
+        Next
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Keys typed by the user (SendKeys notation), one after the other as real keys to the control that has the focus
+    ''' (SendKeys sends them all at once, to the active window, which a display with no window manager doesn't have).
+    ''' </summary>
+    Public Shared Sub Type(ByVal keys As String)
+        Dim xplat As Type = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI")
+        GetType(SendKeys).GetMethod("Parse", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, New Object() {keys})
+        Dim parsed As Collections.Queue = CType(GetType(SendKeys).GetField("keys", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Collections.Queue)
+        Do While parsed.Count > 0
+            Dim one As New Collections.Queue
+            one.Enqueue(parsed.Dequeue())
+            xplat.GetMethod("SendInput", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, New Object() {xplat.GetMethod("GetFocus", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing), one})
+            Application.DoEvents()
+        Loop
+    End Sub
+
     ''' <summary>Brings up the tab page that holds the control, as the user does before using it.</summary>
     Public Shared Sub ShowTab(ByVal c As Control)
         Dim p As Control = c.Parent
