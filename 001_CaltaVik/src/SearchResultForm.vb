@@ -98,7 +98,9 @@ Public NotInheritable Class SearchResultForm
         If ParentDataForm.SearchResult.Rows.Count > 0 Then
             ' Selects the whole row and moves the current cell back to the first column.
             Me.SearchResultGrid.Select(SearchResultGrid.CurrentRowIndex)
-            Me.SearchResultGrid.CurrentCell = New DataGridCell(SearchResultGrid.CurrentRowIndex, 0)
+            ' Mono: the grid ignores a current cell set while it sets one (its edit box would stay under the mouse and
+            ' take a double-click's second click); it is set once the grid is done, so the edit box keeps to the key column.
+            Me.BeginInvoke(New MethodInvoker(Sub() Me.SearchResultGrid.CurrentCell = New DataGridCell(SearchResultGrid.CurrentRowIndex, 0)))
         End If
         ' The parent is reloaded only when the row really changes; CurrentRow starts at -1 so the
         ' first selection always loads.

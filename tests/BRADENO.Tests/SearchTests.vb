@@ -17,7 +17,7 @@ Public Class SearchTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         P.CloseChildren()
-        P.Sql.Execute("UPDATE istOffice SET office_SysActive = 0 WHERE office_TechId = 90")
+        P.Sql.Execute("UPDATE istOffice SET office_SysActive = 0 WHERE office_TechId IN (90, 91)")
     End Sub
 
     Private Shared Sub Press(ByVal form As DataForm, ByVal button As NavigatorButtons)
@@ -41,6 +41,17 @@ Public Class SearchTests
         Assert.Equal("Szegedi iroda", CStr(f.SearchResult.Rows(0)("office_Name")))
         Assert.Equal("Szegedi iroda", CStr(f.ParentTableCM.Current("office_Name")))
         Assert.Equal(FormStates.Browse, f.FormState)
+
+        ' Two hits are listed: a double-click on the second opens its office and closes the list.
+        P.Sql.Execute("INSERT INTO istOffice (office_TechId, office_SysActive, office_center_TechId, office_Name, office_Active) VALUES (91, 1, 1, @p0, 1)", "Szolnoki iroda")
+        Press(f, NavigatorButtons.SearchBTN)
+        f.c_office_Name.Text = "Sz"
+        Press(f, NavigatorButtons.SeekBTN)
+        Dim hits As SearchResultForm = f.SearchResultFrm
+        Dim second As String = CStr(hits.ParentView(1)("office_Name"))
+        TheProgram.ClickCell(CType(hits.Controls.Find("SearchResultGrid", True)(0), DataGrid), 1, 1, 2)
+        Assert.True(hits.IsDisposed)
+        Assert.Equal(second, CStr(f.ParentTableCM.Current("office_Name")))
     End Sub
 
     ''' <summary>Travel agencies (Finance's screen, behind the module licence, opened directly): a search by name.</summary>

@@ -113,17 +113,25 @@ Public Class TheProgram
         Application.DoEvents()
     End Sub
 
-    ''' <summary>A real click (mouse down and up) on a grid's cell; it goes to what lies there: the grid or an edit box shown over it.</summary>
-    Public Shared Sub ClickCell(ByVal grid As DataGrid, ByVal row As Integer, ByVal column As Integer)
+    ''' <summary>
+    ''' A real click on a grid's cell, or a double-click (clicks 2): each press goes as the mouse's does to what lies at the
+    ''' point, the grid or an edit box shown over it, and a second press on the same control is a double-click.
+    ''' </summary>
+    Public Shared Sub ClickCell(ByVal grid As DataGrid, ByVal row As Integer, ByVal column As Integer, Optional ByVal clicks As Integer = 1)
         Dim cell As Drawing.Rectangle = grid.GetCellBounds(row, column)
         Dim at As New Drawing.Point(cell.Left + 5, cell.Top + cell.Height \ 2)
-        Dim target As Control = If(grid.GetChildAtPoint(at, GetChildAtPointSkip.Invisible), grid)
-        at = target.PointToClient(grid.PointToScreen(at))
-        target.Select()
-        For Each handler As String In New String() {"OnMouseDown", "OnMouseUp"}
-            GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0)})
+        Dim pressed As Control = Nothing
+        For i As Integer = 1 To clicks
+            Dim target As Control = If(grid.GetChildAtPoint(at, GetChildAtPointSkip.Invisible), grid)
+            Dim point As Drawing.Point = target.PointToClient(grid.PointToScreen(at))
+            ' WM_LBUTTONDOWN, or WM_LBUTTONDBLCLK on the control pressed before; then WM_LBUTTONUP.
+            For Each m As Integer In New Integer() {If(target Is pressed, &H203, &H201), &H202}
+                Dim msg As Windows.Forms.Message = Windows.Forms.Message.Create(target.Handle, m, New IntPtr(If(m = &H202, 0, 1)), New IntPtr(point.Y << 16 Or point.X))
+                GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {msg})
+            Next
+            pressed = target
+            Application.DoEvents()
         Next
-        Application.DoEvents()
     End Sub
 
     ''' <summary>
