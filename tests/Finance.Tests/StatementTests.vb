@@ -241,6 +241,11 @@ Public Class StatementTests
         P.Scalar("DELETE FROM istCurrencyRate WHERE currrate_curr_UniId = 2")
         Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
         Dim f As daldelorCurrencyRate = Open(Of daldelorCurrencyRate)("CurrencyRate_Command")
+        ' The rate and its unit are written beside their up/down buttons, not under them.
+        For Each box As String In {"currrate_Rate", "currrate_Amount"}
+            Dim parts As Control.ControlCollection = C(f, box).Controls
+            Assert.False(parts(0).Bounds.IntersectsWith(parts(1).Bounds))
+        Next
         ' With no currency only the currency's mark shows; a second EUR rate on the same day is refused.
         Press(f, NavigatorButtons.AddNewBTN)
         Press(f, NavigatorButtons.SaveBTN)
