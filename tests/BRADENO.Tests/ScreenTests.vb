@@ -132,6 +132,9 @@ Public Class ScreenTests
     <Fact>
     Public Sub SettingIsSaved()
         Dim f As daldelorSetFinance = Open(Of daldelorSetFinance)("SetFinance_MenuItem")
+        ' The vouchers' invoice kind as shipped is one that its box offers; a save that doesn't touch it keeps it.
+        Dim kind As Object = f.ComboBox1.SelectedValue
+        Assert.NotNull(kind)
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
         TheProgram.ShowTab(f.center_EventLogMonth)
         ' The months are written beside the up/down buttons, not under them.
@@ -152,6 +155,7 @@ Public Class ScreenTests
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, f.FormState)
         Assert.Equal(7, CInt(P.Scalar("SELECT center_EventLogMonth FROM istCenter WHERE center_TechId = 1")))
+        Assert.Equal(CInt(kind), CInt(P.Scalar("SELECT center_tokeninvtype_UniId FROM istCenter WHERE center_TechId = 1")))
         f = Open(Of daldelorSetFinance)("SetFinance_MenuItem")
         Assert.Equal(7, CInt(f.center_EventLogMonth.Value))
         Assert.True(f.Kedv2RB.Checked)
