@@ -383,7 +383,7 @@ INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (451, 'daldelorService', N'Az ár ezen a napon nem érvényes!', '', '')
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (452, 'daldelorService', N'A tartózkodás rövidebb, mint az ár legkisebb időtartama!', '', '')
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (453, 'daldelorService', N'A tartózkodás hosszabb, mint az ár legnagyobb időtartama!', '', '')
-INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (454, 'daldelorInsurancePolicy', N'A kötvényszám nem lehet üres!', '', '')
+INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (454, 'daldelorInsurancePolicy', N'Kötelező adat: nem lehet üres vagy nulla!', '', '')
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (456, 'daldelorMain', N'Végrehajtja a módosítást?', '', '')
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (457, 'daldelorInsuranceInvoice', N'Biztosan törli a biztosítási számlát?', '', '')
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHUN, mess_NameENG, mess_NameGER) VALUES (458, 'daldelorInsurancePolicy', N'Az EUB autós és az EU-s kiegészítő együtt nem köthető!', '', '')

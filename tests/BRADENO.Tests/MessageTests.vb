@@ -67,6 +67,10 @@ Public Class MessageTests
             Next
         Next
         Assert.Equal("", String.Join(", ", missing))
+        ' A number asked for by more than one check has a text that fits each: 454 marks a manual policy's empty
+        ' number and each of its prices left at 0 (daldelorInsurancePolicy).
+        Dim both As String = CStr(P.Scalar("SELECT mess_NameHUN FROM istMessage WHERE mess_UniId = 454"))
+        Assert.True(both.Contains("üres") AndAlso both.Contains("nulla") AndAlso Not both.Contains("kötvényszám"), both)
     End Sub
 
 End Class
