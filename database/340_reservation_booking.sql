@@ -593,7 +593,7 @@ ALTER TABLE dbo.istServiceRule ADD servrule_Other bit NOT NULL DEFAULT (0)
 GO
 
 -- The services of programmes with a price for the dates asked (the reservation search and the service
--- picker); 0 in a filter means any. The picker asks for one programme's services.
+-- picker); 0 in a filter means any. The picker asks for one programme's services; none is chosen yet (Selected).
 CREATE PROCEDURE dbo.GetService
 (
     @DateFrom datetime, @DateTo datetime, @Organizer_TechId int = 0, @Country_UniId int = 0, @Region_UniId int = 0,
@@ -624,7 +624,7 @@ SELECT istProgramService.progserv_UniId, istProgramService.progserv_Name, ISNULL
     ISNULL(istAccomodation.accom_Name, '') AS accom_Name, ISNULL(istAccomodation.accom_Code, '') AS accom_Code, ISNULL(istAccomRoomType.accomroomtype_Bed, 0) AS accomroomtype_Bed, ISNULL(istAccomRoomType.accomroomtype_ExtraBed, 0) AS accomroomtype_ExtraBed,
     ISNULL(istAccomRoomType.accomroomtype_DateHandler, 0) AS accomroomtype_DateHandler, ISNULL(istClient.client_Name, '') AS client_Name, ISNULL(istTransportGroup.transgroup_Name, '') AS transgroup_Name,
     ISNULL(istRoomType.roomtype_Name, '') AS roomtype_Name, ISNULL(istSupply.supply_NameHun, '') AS supply_Name,
-    0 AS SumPrice, 0 AS Amount, @HeadCount AS HeadCount
+    0 AS SumPrice, 0 AS Amount, @HeadCount AS HeadCount, CAST(0 AS bit) AS Selected
 FROM istProgramService
     INNER JOIN istProgram ON istProgram.prog_UniId = istProgramService.progserv_prog_UniId AND istProgram.prog_SysActive = 1
     INNER JOIN istServicePrice ON istServicePrice.servprice_progserv_UniId = istProgramService.progserv_UniId AND istServicePrice.servprice_SysActive = 1

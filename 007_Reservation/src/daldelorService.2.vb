@@ -146,8 +146,9 @@ Partial Public Class daldelorService
 #Region " Datasource depending functions"
 
     Private Sub SetServPriceViewFilter()
-        ' With no base services the filters stay as ChangeDataSource left them.
-        If Me.ProgServCM.Count > 0 Then
+        ' With no base services the filters stay as ChangeDataSource left them. Mono tells of the reset list while it
+        ' has rows but no position yet (-1); the filters are set on the position that it takes next.
+        If Me.ProgServCM.Position >= 0 Then
             ' Rule type 5 is excluded. Rows of other rules must cover the base price's date range,
             ' while rule 1 must match that range exactly. Base dates of the 1st to the 7th accept
             ' a non-base price of the 1st to the 31st.

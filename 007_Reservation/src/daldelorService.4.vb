@@ -20,7 +20,7 @@ Partial Public Class daldelorService
         ' selected again after the reload. 0 means there is nothing to restore.
         If ProgramServiceView.Count > 0 Then SavedID = ProgServCM.Current.Item("servprice_UniId")
         ReservationDS.istProgramService.Rows.Clear()
-        RebindGrids() ' Mono: the grids would paint the cleared rows while the web service is asked
+        RebindGrids(False) ' Mono: the grids are unbound while the services are read (see RebindGrids)
         'A szűrési feltételeket meghatározzuk
         Dim ServFilterType As Byte
         Dim DateFilterType As Byte

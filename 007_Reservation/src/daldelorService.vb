@@ -134,14 +134,17 @@ Partial Public Class daldelorService
     ''' Mono's grids keep the lists that their views had when they were bound (before ChangeDataSource gave
     ''' the views their tables, before a reload filled them), and show no rows: they are bound again. A grid
     ''' with no window yet (on the hidden transport panel) refuses the row its list moves to (a turn typed
-    ''' before the picker opened: no line was added), so each gets its window first.
+    ''' before the picker opened: no line was added), so each gets its window first. While the services are read
+    ''' they are left unbound (Bind False): a grid bound while its table fills moves to its first row before it has
+    ''' it, and from then on refuses every click (a price ticked by mouse was not chosen; Hozzáad added nothing).
     ''' </summary>
-    Private Sub RebindGrids()
-        For Each Grid As DataGrid In New DataGrid() {ServPriceGrid, ProgServGrid, ResDetGrid, TurnGrid, TransStageGrid}
-            Grid.Handle.ToString()
-            Dim Source As Object = Grid.DataSource
-            Grid.DataSource = Nothing
-            Grid.SetDataBinding(Source, "")
+    Private Sub RebindGrids(Optional ByVal Bind As Boolean = True)
+        Dim Grids() As DataGrid = {ServPriceGrid, ProgServGrid, ResDetGrid, TurnGrid, TransStageGrid}
+        Dim Sources() As DataView = {ServicePriceView, ProgramServiceView, ReservationDetailView, ResTurnView, TransStageView}
+        For i As Integer = 0 To Grids.Length - 1
+            Grids(i).Handle.ToString()
+            Grids(i).DataSource = Nothing
+            If Bind Then Grids(i).SetDataBinding(Sources(i), "")
         Next
     End Sub
 

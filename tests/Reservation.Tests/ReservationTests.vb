@@ -168,17 +168,34 @@ Public Class ReservationTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>A real click (mouse down and up) on the grid's row.</summary>
-    Private Shared Sub ClickRow(ByVal Grid As DataGrid, ByVal Row As Integer)
-        Dim Cell As Drawing.Rectangle = Grid.GetCellBounds(Row, 1)
+    ''' <summary>A real click on the grid's row (in its second column unless another is given).</summary>
+    Private Shared Sub ClickRow(ByVal Grid As DataGrid, ByVal Row As Integer, Optional ByVal Column As Integer = 1)
+        Dim Cell As Drawing.Rectangle = Grid.GetCellBounds(Row, Column)
         ' As a real click, it goes to what lies there: the grid or an edit box shown over it.
         Dim At As New Drawing.Point(Cell.Left + 5, Cell.Top + Cell.Height \ 2)
         Dim Target As Control = If(Grid.GetChildAtPoint(At, GetChildAtPointSkip.Invisible), Grid)
-        At = Target.PointToClient(Grid.PointToScreen(At))
-        For Each Handler As String In New String() {"OnMouseDown", "OnMouseUp"}
-            GetType(Control).GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, New Object() {New MouseEventArgs(MouseButtons.Left, 1, At.X, At.Y, 0)})
+        ClickAt(Target, Target.PointToClient(Grid.PointToScreen(At)))
+    End Sub
+
+    ''' <summary>A real click at a point of the control: its window gets the left button's down and up messages, as from the mouse (the down gives it the focus).</summary>
+    Private Shared Sub ClickAt(ByVal Target As Control, ByVal At As Drawing.Point)
+        For Each Msg As Integer In New Integer() {&H201, &H202}
+            Dim m As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Target.Handle, Msg, New IntPtr(If(Msg = &H201, 1, 0)), New IntPtr((At.Y << 16) Or (At.X And &HFFFF)))
+            GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, New Object() {m})
         Next
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>A real click in the middle of the control.</summary>
+    Private Shared Sub ClickAt(ByVal Target As Control)
+        ClickAt(Target, New Drawing.Point(Target.Width \ 2, Target.Height \ 2))
+    End Sub
+
+    ''' <summary>A row's tick clicked by mouse as Mono's grid takes it: the row is chosen, then its tick cell, whose second click sets it.</summary>
+    Private Shared Sub Tick(ByVal Grid As DataGrid, ByVal Row As Integer, ByVal Column As Integer)
+        ClickRow(Grid, Row, 0)
+        ClickRow(Grid, Row, Column)
+        ClickRow(Grid, Row, Column)
     End Sub
 
     <Fact>
@@ -254,6 +271,8 @@ Public Class ReservationTests
             P.Scalar("INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_Name, progserv_Required, progserv_supply_UniId, progserv_client_TechId) VALUES (1, @p0, @p1, 1, @p2, @p3)", Prog, Serv(0), Serv(2), Serv(6))
             P.Scalar("INSERT INTO istServicePrice (servprice_SysActive, servprice_progserv_UniId, servprice_servrule_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_DateFrom, servprice_DateTo, servprice_supplycurr_UniId) VALUES (1, (SELECT MAX(progserv_UniId) FROM istProgramService), 1, 1, 1, @p0, @p1, @p2, @p3)", Serv(1), Today, Today.AddDays(60), Serv(4))
         Next
+        ' The hotel's second price: a child on an extra bed.
+        P.Scalar("INSERT INTO istServicePrice (servprice_SysActive, servprice_progserv_UniId, servprice_servrule_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_DateFrom, servprice_DateTo) VALUES (1, (SELECT MIN(progserv_UniId) FROM istProgramService WHERE progserv_prog_UniId = @p0), 2, 1, 1, 8000, @p1, @p2)", Prog, Today, Today.AddDays(60))
         Dim f As Reservation.daldelorReservation = SavedReservation()
         Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
@@ -270,12 +289,11 @@ Public Class ReservationTests
                                                     ClickOn(d, "RefreshBTN")
                                                     Dim Base As DataGrid = CType(Field(d, "ProgServGrid"), DataGrid)
                                                     Shown = CType(Base.BindingContext(Base.DataSource, Base.DataMember), CurrencyManager).Count
-                                                    For i As Integer = 0 To Shown - 1
-                                                        Base.CurrentRowIndex = i
-                                                        Dim Prices As DataGrid = CType(Field(d, "ServPriceGrid"), DataGrid)
-                                                        Dim Price As DataRowView = CType(Prices.DataSource, DataView)(0)
-                                                        Price("Selected") = 1 : Price.EndEdit()
-                                                        ClickOn(d, "AddServiceBTN")
+                                                    ' Each service's first price, then the hotel's (the second service's) second price, ticked by mouse and added
+                                                    For Each Pick As Integer() In New Integer()() {New Integer() {0, 0}, New Integer() {1, 0}, New Integer() {1, 1}}
+                                                        ClickRow(Base, Pick(0))
+                                                        Tick(CType(Field(d, "ServPriceGrid"), DataGrid), Pick(1), 3)
+                                                        ClickAt(Field(d, "AddServiceBTN"))
                                                     Next
                                                     ' Two heads on each line, typed in the grid's person column (the fourth)
                                                     Dim Lines As DataGrid = CType(Field(d, "ResDetGrid"), DataGrid)
@@ -290,14 +308,14 @@ Public Class ReservationTests
         ClickOn(f, "ServiceBTN")
         Assert.Equal(2, Shown)
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
-        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetail, istProgramService WHERE resdet_progserv_UniId = progserv_UniId AND progserv_prog_UniId = @p0 AND resdet_res_TechId = @p1", Prog, Res)))
-        Assert.Equal(140000D + 2 * 20000D + 2 * 15000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
+        Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetail, istProgramService WHERE resdet_progserv_UniId = progserv_UniId AND progserv_prog_UniId = @p0 AND resdet_res_TechId = @p1", Prog, Res)))
+        Assert.Equal(140000D + 2 * 20000D + 2 * 15000D + 8000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
         ' The line editor opens each picked line with its own price; the bus's amount changed there and the hotel's
         ' discount percent are saved, and the price follows.
         Dim Rows As CurrencyManager = CType(f.BindingContext(DS(f).istReservationDetail), CurrencyManager)
         For Each Line As Object() In Services
             For i As Integer = 0 To Rows.Count - 1
-                If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) Then ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), i)
+                If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) AndAlso CDec(CType(Rows.List(i), DataRowView)("resdet_PriceGross")) = CDec(Line(1)) Then ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), i)
             Next
             ClickOn(f, "ResDetBTN")
             Dim Editor As Form = P.Child(Of Reservation.daldelorReservationService)()
@@ -308,7 +326,7 @@ Public Class ReservationTests
             ClickOn(Editor, "resdet_Save")
         Next
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
-        Assert.Equal(140000D + 2 * 18000D + 3 * 2 * 15000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
+        Assert.Equal(140000D + 2 * 18000D + 3 * 2 * 15000D + 8000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
         Assert.Equal(3, CInt(P.Scalar("SELECT resdet_supply_UniId FROM istReservationDetail WHERE resdet_res_TechId = @p0 AND resdet_DiscountPercent = 10 AND resdet_DiscountPercentBit = 1 AND resdet_supplycurr_UniId = 2 AND resdet_client_TechId = 921", Res)))
         ' Reopened by its key, as the reservation list opens it: each line shows its board, supplier, supplier currency and discount.
         P.CloseChildren()
@@ -317,7 +335,7 @@ Public Class ReservationTests
         Rows = CType(f.BindingContext(DS(f).istReservationDetail), CurrencyManager)
         For Each Line As Object() In Services
             For i As Integer = 0 To Rows.Count - 1
-                If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) Then ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), i)
+                If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) AndAlso CDec(CType(Rows.List(i), DataRowView)("resdet_PriceGross")) = CDec(Line(1)) Then ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), i)
             Next
             ClickOn(f, "ResDetBTN")
             Dim Editor As Form = P.Child(Of Reservation.daldelorReservationService)()
