@@ -89,7 +89,8 @@ Partial Public Class daldelorService
             Dim j As Integer
             ' Values are copied by the column names of the local table, so every local column must
             ' exist in the returned table. Extra returned columns are ignored.
-            ' Mono: the rows are loaded as a Fill loads them, or the views' events reach the grids half-way.
+            ' Mono: the rows are loaded as a Fill loads them, or the views' events reach the grids half-way; they are
+            ' accepted before the views hear of them, as a Fill accepts them (the services' new position rejects changes).
             ReservationDS.istProgramService.BeginLoadData()
             For i = 0 To ds.Tables("istProgramService").Rows.Count - 1
                 nrow = ReservationDS.istProgramService.NewistProgramServiceRow
@@ -99,10 +100,10 @@ Partial Public Class daldelorService
                 Next
                 ReservationDS.istProgramService.Rows.Add(nrow)
             Next
-            ReservationDS.istProgramService.EndLoadData()
             ' Marks the copied rows as unchanged so they do not count as pending additions of the
             ' dataset.
             ReservationDS.istProgramService.AcceptChanges()
+            ReservationDS.istProgramService.EndLoadData()
         End If
         RebindGrids() ' Mono
         ' If the saved id is not among the reloaded rows, the position stays wherever the reload
