@@ -14,6 +14,7 @@ Partial Class daldelorReservation
     Friend WithEvents ResPassDA As System.Data.SqlClient.SqlDataAdapter
     Friend WithEvents ResPassTurnDA As System.Data.SqlClient.SqlDataAdapter
     Friend WithEvents ReservationDetailContView As System.Data.DataView
+    Friend WithEvents ResDetEmptyView As System.Data.DataView
     Friend WithEvents HeaderPNL As System.Windows.Forms.Panel
     Friend WithEvents res_client_TechId_TourOperator As System.Windows.Forms.ComboBox
     Friend WithEvents ResTAB As System.Windows.Forms.TabControl
@@ -95,6 +96,7 @@ Partial Class daldelorReservation
         Me.ResPassDA = New System.Data.SqlClient.SqlDataAdapter
         Me.ResPassTurnDA = New System.Data.SqlClient.SqlDataAdapter
         Me.ReservationDetailContView = New System.Data.DataView
+        Me.ResDetEmptyView = New System.Data.DataView
         Me.HeaderPNL = New System.Windows.Forms.Panel
         Me.ResTAB = New System.Windows.Forms.TabControl
         Me.L_res_Number = New System.Windows.Forms.Label
@@ -173,6 +175,12 @@ Partial Class daldelorReservation
         'ReservationDetailContView
         '
         Me.ReservationDetailContView.Table = Me.ReservationDS.istReservationDetailCont
+        '
+        'ResDetEmptyView
+        '
+        Me.ResDetEmptyView.Table = Me.ReservationDS.istReservationDetail
+        Me.ResDetEmptyView.RowStateFilter = System.Data.DataViewRowState.None
+        Me.ResDetEmptyView.AllowNew = False
         '
         'SalesClientTable
         '
@@ -579,7 +587,7 @@ Partial Class daldelorReservation
         'ResDetGrid
         '
         Me.ResDetGrid.DataMember = ""
-        Me.ResDetGrid.DataSource = Me.ReservationDS.istReservationDetail
+        Me.ResDetGrid.DataSource = Me.ResDetEmptyView
         Me.ResDetGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ResDetGrid.Name = "ResDetGrid"
         Me.ResDetGrid.ReadOnly = True

@@ -51,7 +51,6 @@ Partial Public Class daldelorReservation
     End Sub
 
     Private Sub daldelorReservation__InitializeDataForm() Handles MyBase._InitializeDataForm
-        ResDetGrid.DataSource = Nothing
         AddHandler ReservationDS.istReservationDetail.TableClearing, AddressOf ReservationDetail_Clearing
         SetAdapter(ReservationDA, "istReservation", "res_UniId", "res_UniId", "res_client_TechId_TourOperator", "res_client_TechId_Sales", "res_curr_UniId", "res_client_TechId", "res_resstat_UniId", "res_restype_UniId", "res_program_UniId", "res_catalog_UniId", "res_transtype_UniId", "res_NumberSales", "res_PositionNumber", "res_DateFrom", "res_DateTo", "res_BookingDate", "res_ConditionalDate", "res_DeadlineDate", "res_Adult", "res_Child", "res_Infant", "res_Comment", "res_Price", "res_Margin", "res_Brokerage", "res_Discount", "res_VoucherPrinted", "res_ClientName", "res_ClientPostCode", "res_ClientCity", "res_ClientAddress", "res_ClientCountry_UniId", "res_ClientPhone", "res_ClientMail", "res_Program", "res_Accomodation", "res_ResellerAgent", "res_media_UniId", "res_StornoInsurance", "res_OnlyTransport", "res_StornoDate", "res_Penalty")
         ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_user_TechId", SqlDbType.Int, 4, "res_user_TechId"))
@@ -90,14 +89,16 @@ Partial Public Class daldelorReservation
 
     ''' <summary>
     ''' Mono: the read-only lines grid bound over no lines fails on the first line that comes (its list moves to it
-    ''' before the grid has its row), and from then on no other row can be chosen; it starts unbound, is unbound while the lines are
-    ''' read again, and bound once they are there (on a change of record, or once the pieces added them). Before the lines go (the
-    ''' emptied list moves the grid to its first cell), its cell's edit box is closed: one left shown while a line's editor hid
-    ''' the screen would stay over its row and take the click.
+    ''' before the grid has its row), and from then on no other row can be chosen; it starts on a list that never has a line
+    ''' (ResDetEmptyView), is put back on it while the lines are read again, and bound to the lines once they are there (on a
+    ''' change of record, or once the pieces added them). Unbound, or on a list that may take a new line, the read-only grid
+    ''' would edit a row it doesn't have when a click gives it the focus (IndexOutOfRange), and unbound it fails on every Leave.
+    ''' Before the lines go (the emptied list moves the grid to its first cell), its cell's edit box is closed: one left shown
+    ''' while a line's editor hid the screen would stay over its row and take the click.
     ''' </summary>
     Private Sub ReservationDetail_Clearing(ByVal sender As Object, ByVal e As DataTableClearEventArgs)
         ResDetGrid.EndEdit(ResDetGridStyle.GridColumnStyles(ResDetGrid.CurrentCell.ColumnNumber), ResDetGrid.CurrentRowIndex, True)
-        ResDetGrid.DataSource = Nothing
+        ResDetGrid.DataSource = ResDetEmptyView
     End Sub
 
     ''' <summary>The finance grid shows the current reservation's documents.</summary>
@@ -108,7 +109,7 @@ Partial Public Class daldelorReservation
             Grid.DataSource = Nothing
             Grid.DataSource = Source
         Next
-        ResDetGrid.DataSource = Nothing
+        ResDetGrid.DataSource = ResDetEmptyView
         If ReservationDS.istReservationDetail.Rows.Count > 0 Then ResDetGrid.DataSource = ReservationDS.istReservationDetail
         If ParentTableCM.Position < 0 OrElse IsDBNull(ParentTableCM.Current("res_TechId")) Then Exit Sub
         FinanceGrid.ParentId = CInt(ParentTableCM.Current("res_TechId"))
@@ -426,7 +427,7 @@ Partial Public Class daldelorReservation
     ''' off the gross price, times persons, times units.
     ''' </summary>
     Public Sub SetPrices()
-        If IsNothing(ResDetGrid.DataSource) AndAlso ReservationDS.istReservationDetail.Rows.Count > 0 Then ResDetGrid.DataSource = ReservationDS.istReservationDetail
+        If ResDetGrid.DataSource Is ResDetEmptyView AndAlso ReservationDS.istReservationDetail.Rows.Count > 0 Then ResDetGrid.DataSource = ReservationDS.istReservationDetail
         For Each Row As ReservationDS.istReservationDetailRow In ReservationDS.istReservationDetail.Rows
             If Row.RowState <> DataRowState.Deleted AndAlso Not Row.Isresdet_PriceGrossNull AndAlso Not Row.Isresdet_PersonNull AndAlso Not Row.Isresdet_AmountNull Then
                 Row.resdet_PriceSum = (Row.resdet_PriceGross - IIf(Row.Isresdet_DiscountNull, 0, Row("resdet_Discount"))) * Row.resdet_Person * Row.resdet_Amount

@@ -198,6 +198,36 @@ Public Class ReservationTests
         ClickRow(Grid, Row, Column)
     End Sub
 
+    ''' <summary>
+    ''' Keys typed into the control that has the focus ({TAB} and {ENTER} for those keys), each as the message loop hands a key on:
+    ''' its key-down is pre-processed (dialog keys such as Tab), and one not taken there goes to the control with its character.
+    ''' </summary>
+    Private Shared Sub TypeKeys(ByVal Text As String)
+        For Each Part As String In Regex.Split(Text, "(\{TAB\}|\{ENTER\})")
+            For Each Ch As Char In If(Part = "{TAB}", vbTab, If(Part = "{ENTER}", vbCr, Part))
+                Dim Key As Keys = If(Ch = "."c, Keys.OemPeriod, If(Ch = vbTab, Keys.Tab, If(Ch = vbCr, Keys.Return, CType(AscW(Char.ToUpper(Ch)), Keys))))
+                Dim Target As Control = FocusedControl(Application.OpenForms)
+                Dim Down As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Target.Handle, &H100, New IntPtr(Key), IntPtr.Zero)
+                If Target.PreProcessControlMessage(Down) <> PreProcessControlState.MessageProcessed Then
+                    Dim Typed As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Target.Handle, &H102, New IntPtr(AscW(Ch)), IntPtr.Zero)
+                    For Each m As System.Windows.Forms.Message In New System.Windows.Forms.Message() {Down, Typed}
+                        If m.Msg = &H100 OrElse Target.PreProcessControlMessage(m) <> PreProcessControlState.MessageProcessed Then GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, New Object() {m})
+                    Next
+                End If
+                Application.DoEvents()
+            Next
+        Next
+    End Sub
+
+    Private Shared Function FocusedControl(ByVal Controls As IEnumerable) As Control
+        For Each c As Control In Controls
+            If c.Focused Then Return c
+            Dim Inner As Control = FocusedControl(c.Controls)
+            If Not IsNothing(Inner) Then Return Inner
+        Next
+        Return Nothing
+    End Function
+
     <Fact>
     Public Sub PaymentMakesACashReceiptThatTheFinanceGridShows()
         Dim f As Reservation.daldelorReservation = SavedReservation()
@@ -351,6 +381,58 @@ Public Class ReservationTests
         ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), 1)
         ClickOn(f, "ResDetBTN")
         Assert.Equal(CDec(CType(Rows.List(1), DataRowView)("resdet_PriceGross")), CDec(CType(Field(P.Child(Of Reservation.daldelorReservationService)(), "n_resdet_PriceGross"), C1.Win.C1Input.C1TextBox).Value))
+    End Sub
+
+    ''' <summary>
+    ''' A new reservation whose empty lines grid was clicked first takes its partner typed in Ügyfél, and as its lines the prices
+    ''' ticked by mouse in the service picker: a service's only price, and the two prices of a service that has two.
+    ''' </summary>
+    <Fact>
+    Public Sub NewReservationClickedInItsEmptyLinesTakesItsPartnerAndTheTickedPrices()
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_country_UniId) VALUES (941, 1, @p0, 2)", "Zala Utazási Iroda")
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Organizer, client_trag_UniId) VALUES (942, 1, @p0, 1, 1)", "Keszthely Tours")
+        P.Scalar("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code, prog_TurnHandler, prog_catalog_UniId) VALUES (1, @p0, 'KES', 0, 1)", "Keszthelyi hét")
+        Dim Prog As Integer = CInt(P.Scalar("SELECT MAX(prog_UniId) FROM istProgram"))
+        ' Name; its price of each rule (1: base price, 2: child on an extra bed)
+        For Each Serv As Object() In New Object()() {New Object() {"Autóbusz oda-vissza", 15000D}, New Object() {"Hotel Helikon", 20000D, 8000D}}
+            P.Scalar("INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_Name, progserv_Required) VALUES (1, @p0, @p1, 0)", Prog, Serv(0))
+            For Rule As Integer = 1 To Serv.Length - 1
+                P.Scalar("INSERT INTO istServicePrice (servprice_SysActive, servprice_progserv_UniId, servprice_servrule_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_DateFrom, servprice_DateTo) VALUES (1, (SELECT MAX(progserv_UniId) FROM istProgramService), @p0, 1, 1, @p1, @p2, @p3)", Rule, Serv(Rule), Today, Today.AddDays(60))
+            Next
+        Next
+        Dim Reports As Integer = TheProgram.Errors.Count
+        Dim f As Reservation.daldelorReservation = NewReservation()
+        ClickAt(Field(f, "ResDetGrid"))
+        ClickAt(Field(f, "res_client_TechId_Sales"))
+        TypeKeys("Z{ENTER}")
+        Assert.Equal(941, CType(Field(f, "res_client_TechId_Sales"), ComboBox).SelectedValue)
+        CType(Field(f, "res_client_TechId_TourOperator"), ComboBox).SelectedValue = 942
+        CType(Field(f, "res_program_UniId"), ComboBox).SelectedValue = Prog
+        Field(f, "res_program_UniId").DataBindings("SelectedValue").WriteValue()
+        CType(Field(f, "res_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(20)
+        CType(Field(f, "res_DateTo"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(27)
+        TheProgram.WhenShown("daldelorService", Sub(d)
+                                                    CType(Field(d, "search_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(20)
+                                                    CType(Field(d, "search_DateTo"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(27)
+                                                    ClickOn(d, "RefreshBTN")
+                                                    ' The bus's price (its service current as the picker opens), then the hotel's base price and its second price
+                                                    ' (rows of the services, of their prices)
+                                                    For Each Pick As Integer() In New Integer()() {New Integer() {0, 0}, New Integer() {1, 0}, New Integer() {1, 1}}
+                                                        If Pick(0) > 0 Then ClickRow(CType(Field(d, "ProgServGrid"), DataGrid), Pick(0))
+                                                        Tick(CType(Field(d, "ServPriceGrid"), DataGrid), Pick(1), 3)
+                                                        ClickAt(Field(d, "AddServiceBTN"))
+                                                    Next
+                                                    ClickOn(d, "OkBTN")
+                                                End Sub)
+        ClickOn(f, "ServiceBTN")
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(Reports, TheProgram.Errors.Count)
+        Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+        Assert.Equal(941, CInt(P.Scalar("SELECT res_client_TechId_Sales FROM istReservation WHERE res_TechId = @p0", Res)))
+        Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetail WHERE resdet_res_TechId = @p0", Res)))
+        For Each Price As Decimal In New Decimal() {15000D, 20000D, 8000D}
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetail WHERE resdet_res_TechId = @p0 AND resdet_PriceGross = @p1", Res, Price)))
+        Next
     End Sub
 
     ''' <summary>A saved reservation whose lines go on a bus departure of four seats (the departure's key is handed back).</summary>
@@ -510,9 +592,12 @@ Public Class ReservationTests
         TheProgram.WhenShown("daldelorReservationStornoFinance", Sub(d) d.Close())
         ClickOn(f, "StornoBTN")
         Assert.Equal(6, CInt(P.Scalar("SELECT res_resstat_UniId FROM istReservation WHERE res_TechId = @p0", Res)))
-        ' A second reservation entered on the same screen is saved with its passenger and stays shown.
+        ' A second reservation entered on the same screen (Új after its line was clicked, the partner typed in Ügyfél) is
+        ' saved with its partner and passenger and stays shown.
+        ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), 0)
         TheProgram.Press(f, NavigatorButtons.AddNewBTN)
-        CType(Field(f, "res_client_TechId_Sales"), ComboBox).SelectedValue = 911
+        ClickAt(Field(f, "res_client_TechId_Sales"))
+        TypeKeys("Sz{ENTER}")
         CType(Field(f, "res_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(30)
         CType(Field(f, "res_DateTo"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(37)
         Dim Pass As DataRow = DS(f).istReservationPassenger.NewRow()
@@ -520,7 +605,9 @@ Public Class ReservationTests
         DS(f).istReservationPassenger.Rows.Add(Pass)
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(Res + 1, CInt(f.ParentTableCM.Current("res_TechId")))
+        Assert.Equal(911, CInt(P.Scalar("SELECT res_client_TechId_Sales FROM istReservation WHERE res_TechId = @p0", Res + 1)))
         Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationPassenger WHERE respass_res_TechId = @p0", Res + 1)))
+        Assert.Equal(Reports, TheProgram.Errors.Count)
     End Sub
 
     ''' <summary>The reservation takes its partner's country as the client's, and the cancellation-insurance tick of its check box.</summary>
