@@ -604,6 +604,7 @@ Partial Class daldelorReservation
         '
         Me.PassengerGrid_respass_Name.HeaderText = "Név"
         Me.PassengerGrid_respass_Name.MappingName = "respass_Name"
+        Me.PassengerGrid_respass_Name.NullText = ""
         Me.PassengerGrid_respass_Name.Width = 220
         '
         'PassengerGrid_respass_DateOfBirth
@@ -611,6 +612,7 @@ Partial Class daldelorReservation
         Me.PassengerGrid_respass_DateOfBirth.Format = "yyyy.MM.dd"
         Me.PassengerGrid_respass_DateOfBirth.HeaderText = "Születési dátum"
         Me.PassengerGrid_respass_DateOfBirth.MappingName = "respass_DateOfBirth"
+        Me.PassengerGrid_respass_DateOfBirth.NullText = ""
         Me.PassengerGrid_respass_DateOfBirth.Width = 110
         '
         'PassengerGrid_respass_Main
@@ -653,6 +655,7 @@ Partial Class daldelorReservation
         '
         Me.TurnGrid_resturn_Name.HeaderText = "Turnus"
         Me.TurnGrid_resturn_Name.MappingName = "resturn_Name"
+        Me.TurnGrid_resturn_Name.NullText = ""
         Me.TurnGrid_resturn_Name.Width = 200
         '
         'TurnGrid_resturn_DateFrom
@@ -660,6 +663,7 @@ Partial Class daldelorReservation
         Me.TurnGrid_resturn_DateFrom.Format = "yyyy.MM.dd"
         Me.TurnGrid_resturn_DateFrom.HeaderText = "Kezdete"
         Me.TurnGrid_resturn_DateFrom.MappingName = "resturn_DateFrom"
+        Me.TurnGrid_resturn_DateFrom.NullText = ""
         Me.TurnGrid_resturn_DateFrom.Width = 100
         '
         'TurnGrid_resturn_DateTo
@@ -667,6 +671,7 @@ Partial Class daldelorReservation
         Me.TurnGrid_resturn_DateTo.Format = "yyyy.MM.dd"
         Me.TurnGrid_resturn_DateTo.HeaderText = "Vége"
         Me.TurnGrid_resturn_DateTo.MappingName = "resturn_DateTo"
+        Me.TurnGrid_resturn_DateTo.NullText = ""
         Me.TurnGrid_resturn_DateTo.Width = 100
         '
         'TurnGridStyle

@@ -101,6 +101,31 @@ Partial Public Class daldelorReservation
         ResDetGrid.DataSource = ResDetEmptyView
     End Sub
 
+    ''' <summary>
+    ''' Mono: a grid given the focus on its new-row line (an empty list) edits that line without adding it to its
+    ''' list, so the first name typed was lost; the line is added here, as the grid adds it when a click or key moves onto it.
+    ''' Their text columns show an empty cell as empty (NullText ""): a click into a new line's edit box put the cursor
+    ''' inside its "(null)", and the name was typed around it.
+    ''' </summary>
+    Private Sub InputGrid_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TurnGrid.Enter, PassengerGrid.Enter
+        Dim Grid As DataGrid = CType(sender, DataGrid)
+        If Grid.CurrentRowIndex = Grid.BindingContext(Grid.DataSource, Grid.DataMember).Count Then Grid.CurrentCell = Grid.CurrentCell
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a column's edit box stays "typed into" once its edit has ended (.NET's ends it back to navigating), and a later end
+    ''' of an edit, once the list had moved the grid to another row (the save, a reload), wrote the text last typed into that
+    ''' row: after a save both turns showed the name typed last. Leaving, the grid's edit is ended here as the grid would end
+    ''' it, and its edit boxes are put back.
+    ''' </summary>
+    Private Sub InputGrid_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TurnGrid.Leave, PassengerGrid.Leave
+        Dim Grid As DataGrid = CType(sender, DataGrid)
+        Grid.EndEdit(Grid.TableStyles(0).GridColumnStyles(Grid.CurrentCell.ColumnNumber), Grid.CurrentRowIndex, False)
+        For Each Column As DataGridColumnStyle In Grid.TableStyles(0).GridColumnStyles
+            If TypeOf Column Is DataGridTextBoxColumn Then CType(CType(Column, DataGridTextBoxColumn).TextBox, DataGridTextBox).IsInEditOrNavigateMode = True
+        Next
+    End Sub
+
     ''' <summary>The finance grid shows the current reservation's documents.</summary>
     Private Sub daldelorReservation__PositonChanged() Handles MyBase._PositonChanged
         ' Mono: a grid bound while its rows were filled one by one shows them only in part; once they are in, it is bound again.
@@ -118,6 +143,9 @@ Partial Public Class daldelorReservation
 
     ''' <summary>A reservation needs its client (partner) and its dates.</summary>
     Private Sub daldelorReservation__BeforeSaveing(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._BeforeSaveing
+        ' Mono: a grid adds the new line its cursor is on even before anything is typed there, and the save would keep it
+        ' empty; a grid with the focus is left first, as a click elsewhere leaves it, and keeps or drops that line itself.
+        If ResTAB.ContainsFocus Then ResTAB.Focus()
         Dim Current As DataRow = CType(ParentTableCM.Current, DataRowView).Row
         Me.BindingContext(ParentView).EndCurrentEdit()
         ' The sort moves a new row (its key below 0) once its edit ends, and Mono's position stays: the screen stays on it.

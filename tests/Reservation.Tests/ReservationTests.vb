@@ -435,6 +435,46 @@ Public Class ReservationTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' Two turns and two passengers typed by keys into their grids, the lines ended by Tab (onto the next new line, where the
+    ''' second turn's name is typed after a click into its cell; the last turn's date is left by going to the passengers), are
+    ''' saved with the names typed, and no empty line; the screen still shows them as typed.
+    ''' </summary>
+    <Fact>
+    Public Sub TurnsAndPassengersTypedIntoTheirGridsAreSavedAsTyped()
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name) VALUES (951, 1, @p0)", "Tóth Ilona")
+        Dim f As Reservation.daldelorReservation = NewReservation()
+        CType(Field(f, "res_client_TechId_Sales"), ComboBox).SelectedValue = 951
+        CType(Field(f, "res_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(20)
+        CType(Field(f, "res_DateTo"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(27)
+        Dim Tabs As TabControl = CType(Field(f, "ResTAB"), TabControl)
+        Dim Turns As DataGrid = CType(Field(f, "TurnGrid"), DataGrid)
+        ClickAt(Tabs, Tabs.GetTabRect(2).Location + New Drawing.Size(5, 5))
+        ClickRow(Turns, 0, 0)
+        TypeKeys("Turnus A{TAB}" & Today.AddDays(20).ToString("yyyy.MM.dd") & "{TAB}" & Today.AddDays(23).ToString("yyyy.MM.dd") & "{TAB}")
+        ClickRow(Turns, 1, 0)
+        TypeKeys("Turnus B{TAB}" & Today.AddDays(24).ToString("yyyy.MM.dd") & "{TAB}" & Today.AddDays(27).ToString("yyyy.MM.dd"))
+        Dim Passengers As DataGrid = CType(Field(f, "PassengerGrid"), DataGrid)
+        ClickAt(Tabs, Tabs.GetTabRect(1).Location + New Drawing.Size(5, 5))
+        ClickRow(Passengers, 0, 0)
+        TypeKeys("Toth Ilona{TAB}1970.05.06{TAB}{TAB}{TAB}Toth Balazs{TAB}{TAB}{TAB}{TAB}")
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+        For Each Typed As Object() In New Object()() {New Object() {"istReservationTurn", "resturn", "Turnus A", "Turnus B"}, New Object() {"istReservationPassenger", "respass", "Toth Ilona", "Toth Balazs"}}
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM " & CStr(Typed(0)) & " WHERE " & CStr(Typed(1)) & "_res_TechId = @p0", Res)))
+            For Each Name As String In New String() {CStr(Typed(2)), CStr(Typed(3))}
+                Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM " & CStr(Typed(0)) & " WHERE " & CStr(Typed(1)) & "_res_TechId = @p0 AND " & CStr(Typed(1)) & "_Name = @p1", Res, Name)))
+                ' and the screen shows them so after the save
+                Dim Shown As Integer = 0
+                For Each Row As DataRow In DS(f).Tables(CStr(Typed(0))).Rows
+                    If Equals(Row(CStr(Typed(1)) & "_Name"), Name) Then Shown += 1
+                Next
+                Assert.Equal(1, Shown)
+            Next
+        Next
+        Assert.Equal(Today.AddDays(24), CDate(P.Scalar("SELECT resturn_DateFrom FROM istReservationTurn WHERE resturn_res_TechId = @p0 AND resturn_Name = 'Turnus B'", Res)))
+    End Sub
+
     ''' <summary>A saved reservation whose lines go on a bus departure of four seats (the departure's key is handed back).</summary>
     Private Function ReservationOnABus(ByRef Departure As Integer) As Reservation.daldelorReservation
         P.Scalar("INSERT INTO istCity (city_SysActive, city_Name) VALUES (1, 'Budapest')")
