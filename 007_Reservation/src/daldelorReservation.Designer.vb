@@ -14,6 +14,7 @@ Partial Class daldelorReservation
     Friend WithEvents ResPassDA As System.Data.SqlClient.SqlDataAdapter
     Friend WithEvents ResPassTurnDA As System.Data.SqlClient.SqlDataAdapter
     Friend WithEvents ReservationDetailContView As System.Data.DataView
+    Friend WithEvents ResDetEmptyView As System.Data.DataView
     Friend WithEvents HeaderPNL As System.Windows.Forms.Panel
     Friend WithEvents res_client_TechId_TourOperator As System.Windows.Forms.ComboBox
     Friend WithEvents ResTAB As System.Windows.Forms.TabControl
@@ -95,6 +96,7 @@ Partial Class daldelorReservation
         Me.ResPassDA = New System.Data.SqlClient.SqlDataAdapter
         Me.ResPassTurnDA = New System.Data.SqlClient.SqlDataAdapter
         Me.ReservationDetailContView = New System.Data.DataView
+        Me.ResDetEmptyView = New System.Data.DataView
         Me.HeaderPNL = New System.Windows.Forms.Panel
         Me.ResTAB = New System.Windows.Forms.TabControl
         Me.L_res_Number = New System.Windows.Forms.Label
@@ -173,6 +175,12 @@ Partial Class daldelorReservation
         'ReservationDetailContView
         '
         Me.ReservationDetailContView.Table = Me.ReservationDS.istReservationDetailCont
+        '
+        'ResDetEmptyView
+        '
+        Me.ResDetEmptyView.Table = Me.ReservationDS.istReservationDetail
+        Me.ResDetEmptyView.RowStateFilter = System.Data.DataViewRowState.None
+        Me.ResDetEmptyView.AllowNew = False
         '
         'SalesClientTable
         '
@@ -579,7 +587,7 @@ Partial Class daldelorReservation
         'ResDetGrid
         '
         Me.ResDetGrid.DataMember = ""
-        Me.ResDetGrid.DataSource = Me.ReservationDS.istReservationDetail
+        Me.ResDetGrid.DataSource = Me.ResDetEmptyView
         Me.ResDetGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ResDetGrid.Name = "ResDetGrid"
         Me.ResDetGrid.ReadOnly = True
@@ -596,6 +604,7 @@ Partial Class daldelorReservation
         '
         Me.PassengerGrid_respass_Name.HeaderText = "Név"
         Me.PassengerGrid_respass_Name.MappingName = "respass_Name"
+        Me.PassengerGrid_respass_Name.NullText = ""
         Me.PassengerGrid_respass_Name.Width = 220
         '
         'PassengerGrid_respass_DateOfBirth
@@ -603,6 +612,7 @@ Partial Class daldelorReservation
         Me.PassengerGrid_respass_DateOfBirth.Format = "yyyy.MM.dd"
         Me.PassengerGrid_respass_DateOfBirth.HeaderText = "Születési dátum"
         Me.PassengerGrid_respass_DateOfBirth.MappingName = "respass_DateOfBirth"
+        Me.PassengerGrid_respass_DateOfBirth.NullText = ""
         Me.PassengerGrid_respass_DateOfBirth.Width = 110
         '
         'PassengerGrid_respass_Main
@@ -645,6 +655,7 @@ Partial Class daldelorReservation
         '
         Me.TurnGrid_resturn_Name.HeaderText = "Turnus"
         Me.TurnGrid_resturn_Name.MappingName = "resturn_Name"
+        Me.TurnGrid_resturn_Name.NullText = ""
         Me.TurnGrid_resturn_Name.Width = 200
         '
         'TurnGrid_resturn_DateFrom
@@ -652,6 +663,7 @@ Partial Class daldelorReservation
         Me.TurnGrid_resturn_DateFrom.Format = "yyyy.MM.dd"
         Me.TurnGrid_resturn_DateFrom.HeaderText = "Kezdete"
         Me.TurnGrid_resturn_DateFrom.MappingName = "resturn_DateFrom"
+        Me.TurnGrid_resturn_DateFrom.NullText = ""
         Me.TurnGrid_resturn_DateFrom.Width = 100
         '
         'TurnGrid_resturn_DateTo
@@ -659,6 +671,7 @@ Partial Class daldelorReservation
         Me.TurnGrid_resturn_DateTo.Format = "yyyy.MM.dd"
         Me.TurnGrid_resturn_DateTo.HeaderText = "Vége"
         Me.TurnGrid_resturn_DateTo.MappingName = "resturn_DateTo"
+        Me.TurnGrid_resturn_DateTo.NullText = ""
         Me.TurnGrid_resturn_DateTo.Width = 100
         '
         'TurnGridStyle

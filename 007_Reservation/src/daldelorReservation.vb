@@ -51,7 +51,6 @@ Partial Public Class daldelorReservation
     End Sub
 
     Private Sub daldelorReservation__InitializeDataForm() Handles MyBase._InitializeDataForm
-        ResDetGrid.DataSource = Nothing
         AddHandler ReservationDS.istReservationDetail.TableClearing, AddressOf ReservationDetail_Clearing
         SetAdapter(ReservationDA, "istReservation", "res_UniId", "res_UniId", "res_client_TechId_TourOperator", "res_client_TechId_Sales", "res_curr_UniId", "res_client_TechId", "res_resstat_UniId", "res_restype_UniId", "res_program_UniId", "res_catalog_UniId", "res_transtype_UniId", "res_NumberSales", "res_PositionNumber", "res_DateFrom", "res_DateTo", "res_BookingDate", "res_ConditionalDate", "res_DeadlineDate", "res_Adult", "res_Child", "res_Infant", "res_Comment", "res_Price", "res_Margin", "res_Brokerage", "res_Discount", "res_VoucherPrinted", "res_ClientName", "res_ClientPostCode", "res_ClientCity", "res_ClientAddress", "res_ClientCountry_UniId", "res_ClientPhone", "res_ClientMail", "res_Program", "res_Accomodation", "res_ResellerAgent", "res_media_UniId", "res_StornoInsurance", "res_OnlyTransport", "res_StornoDate", "res_Penalty")
         ReservationDA.InsertCommand.Parameters.Add(New SqlParameter("@res_user_TechId", SqlDbType.Int, 4, "res_user_TechId"))
@@ -90,14 +89,41 @@ Partial Public Class daldelorReservation
 
     ''' <summary>
     ''' Mono: the read-only lines grid bound over no lines fails on the first line that comes (its list moves to it
-    ''' before the grid has its row), and from then on no other row can be chosen; it starts unbound, is unbound while the lines are
-    ''' read again, and bound once they are there (on a change of record, or once the pieces added them). Before the lines go (the
-    ''' emptied list moves the grid to its first cell), its cell's edit box is closed: one left shown while a line's editor hid
-    ''' the screen would stay over its row and take the click.
+    ''' before the grid has its row), and from then on no other row can be chosen; it starts on a list that never has a line
+    ''' (ResDetEmptyView), is put back on it while the lines are read again, and bound to the lines once they are there (on a
+    ''' change of record, or once the pieces added them). Unbound, or on a list that may take a new line, the read-only grid
+    ''' would edit a row it doesn't have when a click gives it the focus (IndexOutOfRange), and unbound it fails on every Leave.
+    ''' Before the lines go (the emptied list moves the grid to its first cell), its cell's edit box is closed: one left shown
+    ''' while a line's editor hid the screen would stay over its row and take the click.
     ''' </summary>
     Private Sub ReservationDetail_Clearing(ByVal sender As Object, ByVal e As DataTableClearEventArgs)
         ResDetGrid.EndEdit(ResDetGridStyle.GridColumnStyles(ResDetGrid.CurrentCell.ColumnNumber), ResDetGrid.CurrentRowIndex, True)
-        ResDetGrid.DataSource = Nothing
+        ResDetGrid.DataSource = ResDetEmptyView
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a grid given the focus on its new-row line (an empty list) edits that line without adding it to its
+    ''' list, so the first name typed was lost; the line is added here, as the grid adds it when a click or key moves onto it.
+    ''' Their text columns show an empty cell as empty (NullText ""): a click into a new line's edit box put the cursor
+    ''' inside its "(null)", and the name was typed around it.
+    ''' </summary>
+    Private Sub InputGrid_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TurnGrid.Enter, PassengerGrid.Enter
+        Dim Grid As DataGrid = CType(sender, DataGrid)
+        If Grid.CurrentRowIndex = Grid.BindingContext(Grid.DataSource, Grid.DataMember).Count Then Grid.CurrentCell = Grid.CurrentCell
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a column's edit box stays "typed into" once its edit has ended (.NET's ends it back to navigating), and a later end
+    ''' of an edit, once the list had moved the grid to another row (the save, a reload), wrote the text last typed into that
+    ''' row: after a save both turns showed the name typed last. Leaving, the grid's edit is ended here as the grid would end
+    ''' it, and its edit boxes are put back.
+    ''' </summary>
+    Private Sub InputGrid_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TurnGrid.Leave, PassengerGrid.Leave
+        Dim Grid As DataGrid = CType(sender, DataGrid)
+        Grid.EndEdit(Grid.TableStyles(0).GridColumnStyles(Grid.CurrentCell.ColumnNumber), Grid.CurrentRowIndex, False)
+        For Each Column As DataGridColumnStyle In Grid.TableStyles(0).GridColumnStyles
+            If TypeOf Column Is DataGridTextBoxColumn Then CType(CType(Column, DataGridTextBoxColumn).TextBox, DataGridTextBox).IsInEditOrNavigateMode = True
+        Next
     End Sub
 
     ''' <summary>The finance grid shows the current reservation's documents.</summary>
@@ -108,7 +134,7 @@ Partial Public Class daldelorReservation
             Grid.DataSource = Nothing
             Grid.DataSource = Source
         Next
-        ResDetGrid.DataSource = Nothing
+        ResDetGrid.DataSource = ResDetEmptyView
         If ReservationDS.istReservationDetail.Rows.Count > 0 Then ResDetGrid.DataSource = ReservationDS.istReservationDetail
         If ParentTableCM.Position < 0 OrElse IsDBNull(ParentTableCM.Current("res_TechId")) Then Exit Sub
         FinanceGrid.ParentId = CInt(ParentTableCM.Current("res_TechId"))
@@ -117,6 +143,9 @@ Partial Public Class daldelorReservation
 
     ''' <summary>A reservation needs its client (partner) and its dates.</summary>
     Private Sub daldelorReservation__BeforeSaveing(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._BeforeSaveing
+        ' Mono: a grid adds the new line its cursor is on even before anything is typed there, and the save would keep it
+        ' empty; a grid with the focus is left first, as a click elsewhere leaves it, and keeps or drops that line itself.
+        If ResTAB.ContainsFocus Then ResTAB.Focus()
         Dim Current As DataRow = CType(ParentTableCM.Current, DataRowView).Row
         Me.BindingContext(ParentView).EndCurrentEdit()
         ' The sort moves a new row (its key below 0) once its edit ends, and Mono's position stays: the screen stays on it.
@@ -426,7 +455,7 @@ Partial Public Class daldelorReservation
     ''' off the gross price, times persons, times units.
     ''' </summary>
     Public Sub SetPrices()
-        If IsNothing(ResDetGrid.DataSource) AndAlso ReservationDS.istReservationDetail.Rows.Count > 0 Then ResDetGrid.DataSource = ReservationDS.istReservationDetail
+        If ResDetGrid.DataSource Is ResDetEmptyView AndAlso ReservationDS.istReservationDetail.Rows.Count > 0 Then ResDetGrid.DataSource = ReservationDS.istReservationDetail
         For Each Row As ReservationDS.istReservationDetailRow In ReservationDS.istReservationDetail.Rows
             If Row.RowState <> DataRowState.Deleted AndAlso Not Row.Isresdet_PriceGrossNull AndAlso Not Row.Isresdet_PersonNull AndAlso Not Row.Isresdet_AmountNull Then
                 Row.resdet_PriceSum = (Row.resdet_PriceGross - IIf(Row.Isresdet_DiscountNull, 0, Row("resdet_Discount"))) * Row.resdet_Person * Row.resdet_Amount

@@ -168,18 +168,65 @@ Public Class ReservationTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>A real click (mouse down and up) on the grid's row.</summary>
-    Private Shared Sub ClickRow(ByVal Grid As DataGrid, ByVal Row As Integer)
-        Dim Cell As Drawing.Rectangle = Grid.GetCellBounds(Row, 1)
+    ''' <summary>A real click on the grid's row (in its second column unless another is given).</summary>
+    Private Shared Sub ClickRow(ByVal Grid As DataGrid, ByVal Row As Integer, Optional ByVal Column As Integer = 1)
+        Dim Cell As Drawing.Rectangle = Grid.GetCellBounds(Row, Column)
         ' As a real click, it goes to what lies there: the grid or an edit box shown over it.
         Dim At As New Drawing.Point(Cell.Left + 5, Cell.Top + Cell.Height \ 2)
         Dim Target As Control = If(Grid.GetChildAtPoint(At, GetChildAtPointSkip.Invisible), Grid)
-        At = Target.PointToClient(Grid.PointToScreen(At))
-        For Each Handler As String In New String() {"OnMouseDown", "OnMouseUp"}
-            GetType(Control).GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, New Object() {New MouseEventArgs(MouseButtons.Left, 1, At.X, At.Y, 0)})
+        ClickAt(Target, Target.PointToClient(Grid.PointToScreen(At)))
+    End Sub
+
+    ''' <summary>A real click at a point of the control: its window gets the left button's down and up messages, as from the mouse (the down gives it the focus).</summary>
+    Private Shared Sub ClickAt(ByVal Target As Control, ByVal At As Drawing.Point)
+        For Each Msg As Integer In New Integer() {&H201, &H202}
+            Dim m As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Target.Handle, Msg, New IntPtr(If(Msg = &H201, 1, 0)), New IntPtr((At.Y << 16) Or (At.X And &HFFFF)))
+            GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, New Object() {m})
         Next
         Application.DoEvents()
     End Sub
+
+    ''' <summary>A real click in the middle of the control.</summary>
+    Private Shared Sub ClickAt(ByVal Target As Control)
+        ClickAt(Target, New Drawing.Point(Target.Width \ 2, Target.Height \ 2))
+    End Sub
+
+    ''' <summary>A row's tick clicked by mouse as Mono's grid takes it: the row is chosen, then its tick cell, whose second click sets it.</summary>
+    Private Shared Sub Tick(ByVal Grid As DataGrid, ByVal Row As Integer, ByVal Column As Integer)
+        ClickRow(Grid, Row, 0)
+        ClickRow(Grid, Row, Column)
+        ClickRow(Grid, Row, Column)
+    End Sub
+
+    ''' <summary>
+    ''' Keys typed into the control that has the focus ({TAB} and {ENTER} for those keys), each as the message loop hands a key on:
+    ''' its key-down is pre-processed (dialog keys such as Tab), and one not taken there goes to the control with its character.
+    ''' </summary>
+    Private Shared Sub TypeKeys(ByVal Text As String)
+        For Each Part As String In Regex.Split(Text, "(\{TAB\}|\{ENTER\})")
+            For Each Ch As Char In If(Part = "{TAB}", vbTab, If(Part = "{ENTER}", vbCr, Part))
+                Dim Key As Keys = If(Ch = "."c, Keys.OemPeriod, If(Ch = vbTab, Keys.Tab, If(Ch = vbCr, Keys.Return, CType(AscW(Char.ToUpper(Ch)), Keys))))
+                Dim Target As Control = FocusedControl(Application.OpenForms)
+                Dim Down As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Target.Handle, &H100, New IntPtr(Key), IntPtr.Zero)
+                If Target.PreProcessControlMessage(Down) <> PreProcessControlState.MessageProcessed Then
+                    Dim Typed As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Target.Handle, &H102, New IntPtr(AscW(Ch)), IntPtr.Zero)
+                    For Each m As System.Windows.Forms.Message In New System.Windows.Forms.Message() {Down, Typed}
+                        If m.Msg = &H100 OrElse Target.PreProcessControlMessage(m) <> PreProcessControlState.MessageProcessed Then GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, New Object() {m})
+                    Next
+                End If
+                Application.DoEvents()
+            Next
+        Next
+    End Sub
+
+    Private Shared Function FocusedControl(ByVal Controls As IEnumerable) As Control
+        For Each c As Control In Controls
+            If c.Focused Then Return c
+            Dim Inner As Control = FocusedControl(c.Controls)
+            If Not IsNothing(Inner) Then Return Inner
+        Next
+        Return Nothing
+    End Function
 
     <Fact>
     Public Sub PaymentMakesACashReceiptThatTheFinanceGridShows()
@@ -254,6 +301,8 @@ Public Class ReservationTests
             P.Scalar("INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_Name, progserv_Required, progserv_supply_UniId, progserv_client_TechId) VALUES (1, @p0, @p1, 1, @p2, @p3)", Prog, Serv(0), Serv(2), Serv(6))
             P.Scalar("INSERT INTO istServicePrice (servprice_SysActive, servprice_progserv_UniId, servprice_servrule_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_DateFrom, servprice_DateTo, servprice_supplycurr_UniId) VALUES (1, (SELECT MAX(progserv_UniId) FROM istProgramService), 1, 1, 1, @p0, @p1, @p2, @p3)", Serv(1), Today, Today.AddDays(60), Serv(4))
         Next
+        ' The hotel's second price: a child on an extra bed.
+        P.Scalar("INSERT INTO istServicePrice (servprice_SysActive, servprice_progserv_UniId, servprice_servrule_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_DateFrom, servprice_DateTo) VALUES (1, (SELECT MIN(progserv_UniId) FROM istProgramService WHERE progserv_prog_UniId = @p0), 2, 1, 1, 8000, @p1, @p2)", Prog, Today, Today.AddDays(60))
         Dim f As Reservation.daldelorReservation = SavedReservation()
         Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
@@ -270,12 +319,11 @@ Public Class ReservationTests
                                                     ClickOn(d, "RefreshBTN")
                                                     Dim Base As DataGrid = CType(Field(d, "ProgServGrid"), DataGrid)
                                                     Shown = CType(Base.BindingContext(Base.DataSource, Base.DataMember), CurrencyManager).Count
-                                                    For i As Integer = 0 To Shown - 1
-                                                        Base.CurrentRowIndex = i
-                                                        Dim Prices As DataGrid = CType(Field(d, "ServPriceGrid"), DataGrid)
-                                                        Dim Price As DataRowView = CType(Prices.DataSource, DataView)(0)
-                                                        Price("Selected") = 1 : Price.EndEdit()
-                                                        ClickOn(d, "AddServiceBTN")
+                                                    ' Each service's first price, then the hotel's (the second service's) second price, ticked by mouse and added
+                                                    For Each Pick As Integer() In New Integer()() {New Integer() {0, 0}, New Integer() {1, 0}, New Integer() {1, 1}}
+                                                        ClickRow(Base, Pick(0))
+                                                        Tick(CType(Field(d, "ServPriceGrid"), DataGrid), Pick(1), 3)
+                                                        ClickAt(Field(d, "AddServiceBTN"))
                                                     Next
                                                     ' Two heads on each line, typed in the grid's person column (the fourth)
                                                     Dim Lines As DataGrid = CType(Field(d, "ResDetGrid"), DataGrid)
@@ -290,14 +338,14 @@ Public Class ReservationTests
         ClickOn(f, "ServiceBTN")
         Assert.Equal(2, Shown)
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
-        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetail, istProgramService WHERE resdet_progserv_UniId = progserv_UniId AND progserv_prog_UniId = @p0 AND resdet_res_TechId = @p1", Prog, Res)))
-        Assert.Equal(140000D + 2 * 20000D + 2 * 15000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
+        Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetail, istProgramService WHERE resdet_progserv_UniId = progserv_UniId AND progserv_prog_UniId = @p0 AND resdet_res_TechId = @p1", Prog, Res)))
+        Assert.Equal(140000D + 2 * 20000D + 2 * 15000D + 8000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
         ' The line editor opens each picked line with its own price; the bus's amount changed there and the hotel's
         ' discount percent are saved, and the price follows.
         Dim Rows As CurrencyManager = CType(f.BindingContext(DS(f).istReservationDetail), CurrencyManager)
         For Each Line As Object() In Services
             For i As Integer = 0 To Rows.Count - 1
-                If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) Then ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), i)
+                If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) AndAlso CDec(CType(Rows.List(i), DataRowView)("resdet_PriceGross")) = CDec(Line(1)) Then ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), i)
             Next
             ClickOn(f, "ResDetBTN")
             Dim Editor As Form = P.Child(Of Reservation.daldelorReservationService)()
@@ -308,7 +356,7 @@ Public Class ReservationTests
             ClickOn(Editor, "resdet_Save")
         Next
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
-        Assert.Equal(140000D + 2 * 18000D + 3 * 2 * 15000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
+        Assert.Equal(140000D + 2 * 18000D + 3 * 2 * 15000D + 8000D, CDec(P.Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", Res)))
         Assert.Equal(3, CInt(P.Scalar("SELECT resdet_supply_UniId FROM istReservationDetail WHERE resdet_res_TechId = @p0 AND resdet_DiscountPercent = 10 AND resdet_DiscountPercentBit = 1 AND resdet_supplycurr_UniId = 2 AND resdet_client_TechId = 921", Res)))
         ' Reopened by its key, as the reservation list opens it: each line shows its board, supplier, supplier currency and discount.
         P.CloseChildren()
@@ -317,7 +365,7 @@ Public Class ReservationTests
         Rows = CType(f.BindingContext(DS(f).istReservationDetail), CurrencyManager)
         For Each Line As Object() In Services
             For i As Integer = 0 To Rows.Count - 1
-                If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) Then ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), i)
+                If CStr(CType(Rows.List(i), DataRowView)("resdet_Name")).StartsWith(CStr(Line(0))) AndAlso CDec(CType(Rows.List(i), DataRowView)("resdet_PriceGross")) = CDec(Line(1)) Then ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), i)
             Next
             ClickOn(f, "ResDetBTN")
             Dim Editor As Form = P.Child(Of Reservation.daldelorReservationService)()
@@ -333,6 +381,98 @@ Public Class ReservationTests
         ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), 1)
         ClickOn(f, "ResDetBTN")
         Assert.Equal(CDec(CType(Rows.List(1), DataRowView)("resdet_PriceGross")), CDec(CType(Field(P.Child(Of Reservation.daldelorReservationService)(), "n_resdet_PriceGross"), C1.Win.C1Input.C1TextBox).Value))
+    End Sub
+
+    ''' <summary>
+    ''' A new reservation whose empty lines grid was clicked first takes its partner typed in Ügyfél, and as its lines the prices
+    ''' ticked by mouse in the service picker: a service's only price, and the two prices of a service that has two.
+    ''' </summary>
+    <Fact>
+    Public Sub NewReservationClickedInItsEmptyLinesTakesItsPartnerAndTheTickedPrices()
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_country_UniId) VALUES (941, 1, @p0, 2)", "Zala Utazási Iroda")
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Organizer, client_trag_UniId) VALUES (942, 1, @p0, 1, 1)", "Keszthely Tours")
+        P.Scalar("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code, prog_TurnHandler, prog_catalog_UniId) VALUES (1, @p0, 'KES', 0, 1)", "Keszthelyi hét")
+        Dim Prog As Integer = CInt(P.Scalar("SELECT MAX(prog_UniId) FROM istProgram"))
+        ' Name; its price of each rule (1: base price, 2: child on an extra bed)
+        For Each Serv As Object() In New Object()() {New Object() {"Autóbusz oda-vissza", 15000D}, New Object() {"Hotel Helikon", 20000D, 8000D}}
+            P.Scalar("INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_Name, progserv_Required) VALUES (1, @p0, @p1, 0)", Prog, Serv(0))
+            For Rule As Integer = 1 To Serv.Length - 1
+                P.Scalar("INSERT INTO istServicePrice (servprice_SysActive, servprice_progserv_UniId, servprice_servrule_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_DateFrom, servprice_DateTo) VALUES (1, (SELECT MAX(progserv_UniId) FROM istProgramService), @p0, 1, 1, @p1, @p2, @p3)", Rule, Serv(Rule), Today, Today.AddDays(60))
+            Next
+        Next
+        Dim Reports As Integer = TheProgram.Errors.Count
+        Dim f As Reservation.daldelorReservation = NewReservation()
+        ClickAt(Field(f, "ResDetGrid"))
+        ClickAt(Field(f, "res_client_TechId_Sales"))
+        TypeKeys("Z{ENTER}")
+        Assert.Equal(941, CType(Field(f, "res_client_TechId_Sales"), ComboBox).SelectedValue)
+        CType(Field(f, "res_client_TechId_TourOperator"), ComboBox).SelectedValue = 942
+        CType(Field(f, "res_program_UniId"), ComboBox).SelectedValue = Prog
+        Field(f, "res_program_UniId").DataBindings("SelectedValue").WriteValue()
+        CType(Field(f, "res_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(20)
+        CType(Field(f, "res_DateTo"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(27)
+        TheProgram.WhenShown("daldelorService", Sub(d)
+                                                    CType(Field(d, "search_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(20)
+                                                    CType(Field(d, "search_DateTo"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(27)
+                                                    ClickOn(d, "RefreshBTN")
+                                                    ' The bus's price (its service current as the picker opens), then the hotel's base price and its second price
+                                                    ' (rows of the services, of their prices)
+                                                    For Each Pick As Integer() In New Integer()() {New Integer() {0, 0}, New Integer() {1, 0}, New Integer() {1, 1}}
+                                                        If Pick(0) > 0 Then ClickRow(CType(Field(d, "ProgServGrid"), DataGrid), Pick(0))
+                                                        Tick(CType(Field(d, "ServPriceGrid"), DataGrid), Pick(1), 3)
+                                                        ClickAt(Field(d, "AddServiceBTN"))
+                                                    Next
+                                                    ClickOn(d, "OkBTN")
+                                                End Sub)
+        ClickOn(f, "ServiceBTN")
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(Reports, TheProgram.Errors.Count)
+        Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+        Assert.Equal(941, CInt(P.Scalar("SELECT res_client_TechId_Sales FROM istReservation WHERE res_TechId = @p0", Res)))
+        Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetail WHERE resdet_res_TechId = @p0", Res)))
+        For Each Price As Decimal In New Decimal() {15000D, 20000D, 8000D}
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetail WHERE resdet_res_TechId = @p0 AND resdet_PriceGross = @p1", Res, Price)))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Two turns and two passengers typed by keys into their grids, the lines ended by Tab (onto the next new line, where the
+    ''' second turn's name is typed after a click into its cell; the last turn's date is left by going to the passengers), are
+    ''' saved with the names typed, and no empty line; the screen still shows them as typed.
+    ''' </summary>
+    <Fact>
+    Public Sub TurnsAndPassengersTypedIntoTheirGridsAreSavedAsTyped()
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name) VALUES (951, 1, @p0)", "Tóth Ilona")
+        Dim f As Reservation.daldelorReservation = NewReservation()
+        CType(Field(f, "res_client_TechId_Sales"), ComboBox).SelectedValue = 951
+        CType(Field(f, "res_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(20)
+        CType(Field(f, "res_DateTo"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(27)
+        Dim Tabs As TabControl = CType(Field(f, "ResTAB"), TabControl)
+        Dim Turns As DataGrid = CType(Field(f, "TurnGrid"), DataGrid)
+        ClickAt(Tabs, Tabs.GetTabRect(2).Location + New Drawing.Size(5, 5))
+        ClickRow(Turns, 0, 0)
+        TypeKeys("Turnus A{TAB}" & Today.AddDays(20).ToString("yyyy.MM.dd") & "{TAB}" & Today.AddDays(23).ToString("yyyy.MM.dd") & "{TAB}")
+        ClickRow(Turns, 1, 0)
+        TypeKeys("Turnus B{TAB}" & Today.AddDays(24).ToString("yyyy.MM.dd") & "{TAB}" & Today.AddDays(27).ToString("yyyy.MM.dd"))
+        Dim Passengers As DataGrid = CType(Field(f, "PassengerGrid"), DataGrid)
+        ClickAt(Tabs, Tabs.GetTabRect(1).Location + New Drawing.Size(5, 5))
+        ClickRow(Passengers, 0, 0)
+        TypeKeys("Toth Ilona{TAB}1970.05.06{TAB}{TAB}{TAB}Toth Balazs{TAB}{TAB}{TAB}{TAB}")
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+        For Each Typed As Object() In New Object()() {New Object() {"istReservationTurn", "resturn", "Turnus A", "Turnus B"}, New Object() {"istReservationPassenger", "respass", "Toth Ilona", "Toth Balazs"}}
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM " & CStr(Typed(0)) & " WHERE " & CStr(Typed(1)) & "_res_TechId = @p0", Res)))
+            For Each Name As String In New String() {CStr(Typed(2)), CStr(Typed(3))}
+                Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM " & CStr(Typed(0)) & " WHERE " & CStr(Typed(1)) & "_res_TechId = @p0 AND " & CStr(Typed(1)) & "_Name = @p1", Res, Name)))
+                ' and the screen shows them so after the save
+                Dim Shown As Integer = 0
+                For Each Row As DataRow In DS(f).Tables(CStr(Typed(0))).Rows
+                    If Equals(Row(CStr(Typed(1)) & "_Name"), Name) Then Shown += 1
+                Next
+                Assert.Equal(1, Shown)
+            Next
+        Next
+        Assert.Equal(Today.AddDays(24), CDate(P.Scalar("SELECT resturn_DateFrom FROM istReservationTurn WHERE resturn_res_TechId = @p0 AND resturn_Name = 'Turnus B'", Res)))
     End Sub
 
     ''' <summary>A saved reservation whose lines go on a bus departure of four seats (the departure's key is handed back).</summary>
@@ -492,9 +632,12 @@ Public Class ReservationTests
         TheProgram.WhenShown("daldelorReservationStornoFinance", Sub(d) d.Close())
         ClickOn(f, "StornoBTN")
         Assert.Equal(6, CInt(P.Scalar("SELECT res_resstat_UniId FROM istReservation WHERE res_TechId = @p0", Res)))
-        ' A second reservation entered on the same screen is saved with its passenger and stays shown.
+        ' A second reservation entered on the same screen (Új after its line was clicked, the partner typed in Ügyfél) is
+        ' saved with its partner and passenger and stays shown.
+        ClickRow(CType(Field(f, "ResDetGrid"), DataGrid), 0)
         TheProgram.Press(f, NavigatorButtons.AddNewBTN)
-        CType(Field(f, "res_client_TechId_Sales"), ComboBox).SelectedValue = 911
+        ClickAt(Field(f, "res_client_TechId_Sales"))
+        TypeKeys("Sz{ENTER}")
         CType(Field(f, "res_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(30)
         CType(Field(f, "res_DateTo"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(37)
         Dim Pass As DataRow = DS(f).istReservationPassenger.NewRow()
@@ -502,7 +645,9 @@ Public Class ReservationTests
         DS(f).istReservationPassenger.Rows.Add(Pass)
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(Res + 1, CInt(f.ParentTableCM.Current("res_TechId")))
+        Assert.Equal(911, CInt(P.Scalar("SELECT res_client_TechId_Sales FROM istReservation WHERE res_TechId = @p0", Res + 1)))
         Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationPassenger WHERE respass_res_TechId = @p0", Res + 1)))
+        Assert.Equal(Reports, TheProgram.Errors.Count)
     End Sub
 
     ''' <summary>The reservation takes its partner's country as the client's, and the cancellation-insurance tick of its check box.</summary>
