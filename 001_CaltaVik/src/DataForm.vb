@@ -969,8 +969,13 @@ Public Class DataForm
                 If p.Direction = ParameterDirection.Input Then p.Value = Value
             Next
         End If
-        c.Table.Clear()
-        FillTable(c.DA, c.Table)
+        Dim Grids As ArrayList = Unbind(Me, c.Table)
+        Try
+            c.Table.Clear()
+            FillTable(c.DA, c.Table)
+        Finally
+            Rebind(Grids)
+        End Try
         ' Under Mono a list over the detail rows stays before the first row once they are filled again.
         For Each e As Object In CType(BindingContext, ICollection)
             Dim cm As CurrencyManager = TryCast(CType(e, DictionaryEntry).Value, CurrencyManager)
@@ -1008,6 +1013,39 @@ Public Class DataForm
         If IsNothing(DA.SelectCommand.Connection) Then DA.SelectCommand.Connection = Connection
         If Globals.DataAdapterTimeout > 0 Then DA.SelectCommand.CommandTimeout = Globals.DataAdapterTimeout
         DA.Fill(Table)
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a grid with no new-row line (read-only, or its list takes none) whose list fills from empty is
+    ''' moved to row 1 before it has the row: it fails in Edit (IndexOutOfRange) and keeps its
+    ''' setting_current_cell flag, so no click or key moves it off row 1 again. Such grids over the table are
+    ''' unbound while it is read again, with the edit box of their cell closed before it empties (the emptied
+    ''' list moves the grid to its first cell, and the box of the cell clicked last would stay shown over its
+    ''' row and take the next click); each is given with its data source and member, for Rebind.
+    ''' </summary>
+    Private Function Unbind(ByVal Parent As Control, ByVal Table As DataTable, Optional ByVal Grids As ArrayList = Nothing) As ArrayList
+        If IsNothing(Grids) Then Grids = New ArrayList
+        For Each c As Control In Parent.Controls
+            Dim Grid As DataGrid = TryCast(c, DataGrid)
+            If Not IsNothing(Grid) AndAlso Not IsNothing(Grid.DataSource) AndAlso Not IsNothing(Grid.BindingContext) Then
+                Dim cm As CurrencyManager = CType(Grid.BindingContext(Grid.DataSource, Grid.DataMember), CurrencyManager)
+                Dim View As DataView = TryCast(cm.List, DataView)
+                If Not IsNothing(View) AndAlso View.Table Is Table AndAlso (Grid.ReadOnly OrElse Not View.AllowNew) Then
+                    Dim Style As DataGridTableStyle = Grid.TableStyles(Table.TableName)
+                    If Not IsNothing(Style) AndAlso Grid.CurrentCell.ColumnNumber < Style.GridColumnStyles.Count AndAlso Grid.CurrentRowIndex < cm.Count Then Grid.EndEdit(Style.GridColumnStyles(Grid.CurrentCell.ColumnNumber), Grid.CurrentRowIndex, True)
+                    Grids.Add(New Object() {Grid, Grid.DataSource, Grid.DataMember})
+                    Grid.DataSource = Nothing
+                End If
+            End If
+            Unbind(c, Table, Grids)
+        Next
+        Return Grids
+    End Function
+
+    Private Shared Sub Rebind(ByVal Grids As ArrayList)
+        For Each g As Object() In Grids
+            CType(g(0), DataGrid).SetDataBinding(g(1), CStr(g(2)))
+        Next
     End Sub
 
     Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable, Optional ByVal Clear As Boolean = True)

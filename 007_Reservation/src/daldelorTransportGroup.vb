@@ -83,7 +83,12 @@ Public Class daldelorTransportGroup
                 NewRow("transline_Number") = e.DataRowView("transline_Number")
                 NewRow("transtype_Name") = CaltaVik.Globals.ExecuteScalar("SELECT transtype_Name FROM istTransportType WHERE transtype_SysActive = 1 AND transtype_UniId = " & e.DataRowView("transline_transtype_UniId").ToString, Nothing, False)
                 NewRow("transline_Active") = e.DataRowView("transline_Active")
+                ' Mono: the read-only grid, moved to row 1 as the first line comes to its empty list, fails before it
+                ' has the row and keeps to row 1 (removing line 2 removed line 1); it is unbound while the line comes.
+                Dim Empty As Boolean = (TransportLineGroupView.Count = 0)
+                If Empty Then TransContGrid.DataSource = Nothing
                 TransportGroupDS.istTransportLineGroup.Rows.Add(NewRow)
+                If Empty Then TransContGrid.DataSource = TransportLineGroupView
         End Select
     End Sub
 

@@ -173,6 +173,10 @@ Partial Public Class daldelorTransportLine
         Me.ClearErrors()
     End Sub
     Private Sub RefreshDgTimeTableDetail()
+        ' Mono: the read-only grid, moved to row 1 as the filter brings rows to its empty list, fails before it has
+        ' the row and keeps to row 1 (a click on row 2 stayed there); it is unbound while the filter changes.
+        Dim Empty As Boolean = (TransTimeTableDetailView.Count = 0)
+        If Empty Then dgTimeTableDetail.DataSource = Nothing
         If transTimeTableCM IsNot Nothing AndAlso transTimeTableCM.Count > 0 AndAlso transTimeTableCM.Current IsNot Nothing Then
             TransTimeTableDetailView.RowFilter = "tttdet_ttt_UniId=" & transTimeTableCM.Current("ttt_UniId")
         Else
@@ -180,6 +184,7 @@ Partial Public Class daldelorTransportLine
             ' selected.
             TransTimeTableDetailView.RowFilter = "tttdet_ttt_UniId=0"
         End If
+        If Empty Then dgTimeTableDetail.DataSource = TransTimeTableDetailView
     End Sub
     Private Sub SaveTransTimeTable(ByVal e As CaltaVik.EventArgs.SaveEventArg)
 

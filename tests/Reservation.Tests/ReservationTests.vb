@@ -168,19 +168,6 @@ Public Class ReservationTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>A real click (mouse down and up) on the grid's row.</summary>
-    Private Shared Sub ClickRow(ByVal Grid As DataGrid, ByVal Row As Integer)
-        Dim Cell As Drawing.Rectangle = Grid.GetCellBounds(Row, 1)
-        ' As a real click, it goes to what lies there: the grid or an edit box shown over it.
-        Dim At As New Drawing.Point(Cell.Left + 5, Cell.Top + Cell.Height \ 2)
-        Dim Target As Control = If(Grid.GetChildAtPoint(At, GetChildAtPointSkip.Invisible), Grid)
-        At = Target.PointToClient(Grid.PointToScreen(At))
-        For Each Handler As String In New String() {"OnMouseDown", "OnMouseUp"}
-            GetType(Control).GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, New Object() {New MouseEventArgs(MouseButtons.Left, 1, At.X, At.Y, 0)})
-        Next
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Public Sub PaymentMakesACashReceiptThatTheFinanceGridShows()
         Dim f As Reservation.daldelorReservation = SavedReservation()

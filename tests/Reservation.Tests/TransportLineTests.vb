@@ -26,13 +26,25 @@ Partial Public Class MasterDataTests
 
     ''' <summary>Shows the tab page that holds the button, as the user does, and clicks it.</summary>
     Private Sub ClickOnTab(ByVal Name As String)
+        ShowTab(Name)
+        Click(Name)
+    End Sub
+
+    Private Sub ShowTab(ByVal Name As String)
         Dim c As Control = Field(Name)
-        While Not TypeOf c Is TabPage
+        While Not IsNothing(c) AndAlso Not TypeOf c Is TabPage
             c = c.Parent
         End While
-        CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+        If Not IsNothing(c) Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
         Application.DoEvents()
-        Click(Name)
+    End Sub
+
+    ''' <summary>The user clicks row 2 of the grid on its tab page: the grid's list stands on it.</summary>
+    Private Sub ClickSecondRow(ByVal Name As String)
+        ShowTab(Name)
+        Dim Grid As DataGrid = CType(Field(Name), DataGrid)
+        ClickRow(Grid, 1)
+        Assert.Equal(1, Grid.BindingContext(Grid.DataSource, Grid.DataMember).Position)
     End Sub
 
     Private Sub AddStation(ByVal Region As Integer, ByVal City As Integer)
@@ -116,7 +128,11 @@ Partial Public Class MasterDataTests
         Assert.Empty(Reports)
         Dim Departures As DataGrid = CType(Field("TransContGrid"), DataGrid)
         Assert.Equal(2, Departures.BindingContext(Departures.DataSource, Departures.DataMember).Count)
-        ' On the reopened line: the first departure's seats changed, a third one added and multiplied once (a week on).
+        ' On the reopened line the user chooses row 2 of its stations, timetable and departures by a click.
+        ClickSecondRow("TransStationGrid")
+        ClickSecondRow("dgTimeTableDetail")
+        ClickSecondRow("TransContGrid")
+        ' Departure 2's seats changed, a third one added and multiplied once (a week on).
         Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
         ClickOnTab("TransCont_ModifyBTN")
         Enter("transcont_Amount", 45)
@@ -134,6 +150,7 @@ Partial Public Class MasterDataTests
         Dim Timetable As String = CStr(Scalar("SELECT MAX(ttt_UniId) FROM istTransportTimeTable WHERE ttt_transline_UniId = " & Line.ToString))
         Assert.Equal(4, Count("istTransportCont", "transcont_transline_UniId = " & Line.ToString & " AND transcont_ttt_UniId = " & Timetable))
         Assert.Equal(45 + 3 * 49, CInt(Scalar("SELECT SUM(transcont_Amount) FROM istTransportCont WHERE transcont_transline_UniId = " & Line.ToString)))
+        Assert.Equal(45, CInt(Scalar("SELECT transcont_Amount FROM istTransportCont WHERE transcont_DateTimeFrom = '" & Today.AddDays(14).AddHours(8).ToString("yyyy-MM-dd HH:mm:ss") & "'")))
         Assert.Equal(1, Count("istTransportCont", "transcont_DateTimeFrom = '" & Today.AddDays(28).AddHours(8).ToString("yyyy-MM-dd HH:mm:ss") & "'"))
         ' A timetable added on the reopened line: the current departure's box still shows the departure's timetable.
         Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
@@ -153,17 +170,25 @@ Partial Public Class MasterDataTests
         Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
         Enter("c_transgroup_Name", "Balatoni buszok")
         For Each Line As Integer In New Integer() {0, 1}
-            ' The group opens the line list as a picker; its Paste hands the line chosen back.
+            ' The group opens the line list as a picker, the user clicks a line; its Paste hands it back.
             Click("TransCont_AddNewBTN")
             Screen = Host.WhichForm
             Assert.IsType(Of Reservation.daldelorTransportLine)(Screen)
-            Screen.ParentTableCM.Position = Line
+            ClickRow(CType(Field("TransLineGrid"), DataGrid), Line)
             Press(NavigatorEventTypes.Close, NavigatorButtons.InsertBTN)
             Screen = Group
         Next
+        ' Line 2 is chosen by a click, before the save and after it; the one clicked is removed.
+        ClickSecondRow("TransContGrid")
+        Assert.Equal("202", CStr(CType(Field("TransContGrid"), DataGrid)(1, 0)))
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, Screen.FormState)
         Assert.Equal(2, Count("istTransportLineGroup INNER JOIN istTransportGroup ON translinegroup_transgroup_UniId = transgroup_UniId", "translinegroup_SysActive = 1 AND transgroup_Name = 'Balatoni buszok'"))
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        ClickSecondRow("TransContGrid")
+        Click("TransCont_DeleteBTN")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal("201", CStr(Scalar("SELECT transline_Number FROM istTransportLineGroup INNER JOIN istTransportLine ON translinegroup_transline_UniId = transline_UniId WHERE translinegroup_SysActive = 1")))
     End Sub
 
     <Fact>
