@@ -15,7 +15,11 @@ Public Class daldelorAirport
         'Beállítás
         Me.AirportDA.SelectCommand.Parameters("@where").Value = ""
 
+        ' Mono: the read-only grid, moved to row 1 as the airports come to its empty list, fails before it has the row:
+        ' it showed none and kept to row 1; it is unbound while they are read (here and in the searches below).
+        DataGrid1.DataSource = Nothing
         SetParentDataSource(Me.AirportDA, "airport_Name", "airport_SysActive=1")
+        DataGrid1.DataSource = AirportView
         AddAssistantView("SELECT city_UniId, city_Name FROM istCity WHERE city_SysActive=1 ORDER BY city_Name", AirportDS1.istCity, "--- Üres ---", 1)
     End Sub
 
@@ -31,17 +35,21 @@ Public Class daldelorAirport
     End Sub
 
     Private Sub c_airport_Code_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles c_airport_Code.TextChanged
+        DataGrid1.DataSource = Nothing
         AirportDS1.istAirport.Rows.Clear()
         Me.AirportDA.SelectCommand.Parameters("@where").Value = "airport_Code LIKE '" + c_airport_Code.Text.Replace("'", "''") + "%' AND "
         Me.AirportDA.Fill(AirportDS1.istAirport)
+        DataGrid1.DataSource = AirportView
         ParentTableCM.ResumeBinding()
     End Sub
 
 
     Private Sub c_airport_Name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles c_airport_Name.TextChanged
+        DataGrid1.DataSource = Nothing
         AirportDS1.istAirport.Rows.Clear()
         Me.AirportDA.SelectCommand.Parameters("@where").Value = "airport_Name LIKE '%" + c_airport_Name.Text.Replace("'", "''") + "%' AND "
         Me.AirportDA.Fill(AirportDS1.istAirport)
+        DataGrid1.DataSource = AirportView
         ParentTableCM.ResumeBinding()
     End Sub
 

@@ -128,12 +128,27 @@ Partial Public Class MasterDataTests
     <Fact>
     Public Sub AirportListNarrowsByTheCodeTyped()
         Sql.Execute("INSERT INTO istAirport (airport_SysActive, airport_Name, airport_Code, airport_Important) VALUES (1, @p0, @p1, 1)", "Debrecen", "DEB")
-        Open(New Reservation.daldelorAirport)
+        Birth(New Reservation.daldelorAirport)
+        Dim Grid As DataGrid = CType(Field("DataGrid1"), DataGrid)
         Assert.Equal(CInt(Scalar("SELECT COUNT(*) FROM istAirport")), Screen.ParentView.Count)
+        Assert.Equal(Screen.ParentView.Count, Grid.VisibleRowCount)
+        ' Row 2 (Debrecen) is made not important by clicks in the grid (one chooses the row, one unticks), then row 3 clicked.
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        ClickRow(Grid, 1, 0)
+        ClickRow(Grid, 1, 0)
+        ClickRow(Grid, 2)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.False(CBool(Scalar("SELECT airport_Important FROM istAirport WHERE airport_Code = 'DEB'")))
+        Assert.True(CBool(Scalar("SELECT airport_Important FROM istAirport WHERE airport_Code = 'BUD'")))
         Field("c_airport_Code").Text = "DE"
         Application.DoEvents()
         Assert.Equal(1, Screen.ParentView.Count)
         Assert.Equal("Debrecen", CStr(Screen.ParentView(0)("airport_Name")))
+        ' The search emptied again lists them all, and row 2 is chosen by a click.
+        Field("c_airport_Code").Text = ""
+        Application.DoEvents()
+        ClickRow(Grid, 1)
+        Assert.Equal(1, Grid.BindingContext(Grid.DataSource, Grid.DataMember).Position)
     End Sub
 
 End Class
