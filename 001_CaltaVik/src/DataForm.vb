@@ -1033,7 +1033,7 @@ Public Class DataForm
                 If Not IsNothing(View) AndAlso View.Table Is Table AndAlso (Grid.ReadOnly OrElse Not View.AllowNew) Then
                     Dim Style As DataGridTableStyle = Grid.TableStyles(Table.TableName)
                     If Not IsNothing(Style) AndAlso Grid.CurrentCell.ColumnNumber < Style.GridColumnStyles.Count AndAlso Grid.CurrentRowIndex < cm.Count Then Grid.EndEdit(Style.GridColumnStyles(Grid.CurrentCell.ColumnNumber), Grid.CurrentRowIndex, True)
-                    Grids.Add(New Object() {Grid, Grid.DataSource, Grid.DataMember})
+                    Grids.Add(New Object() {Grid, Grid.DataSource, Grid.DataMember, View})
                     Grid.DataSource = Nothing
                 End If
             End If
@@ -1042,10 +1042,31 @@ Public Class DataForm
         Return Grids
     End Function
 
-    Private Shared Sub Rebind(ByVal Grids As ArrayList)
+    Private Sub Rebind(ByVal Grids As ArrayList)
         For Each g As Object() In Grids
-            CType(g(0), DataGrid).SetDataBinding(g(1), CStr(g(2)))
+            Dim Grid As DataGrid = CType(g(0), DataGrid)
+            Grid.SetDataBinding(g(1), CStr(g(2)))
+            If Not Kept.Contains(Grid) Then
+                Kept.Add(Grid)
+                AddHandler CType(g(3), DataView).ListChanged, Sub(s As Object, e As ListChangedEventArgs) KeepOnRows(Grid, CType(s, DataView), e)
+            End If
         Next
+    End Sub
+
+    Private ReadOnly Kept As New ArrayList
+
+    ''' <summary>
+    ''' Mono: a grid whose last row is deleted while current stays on it, past its rows, and fails
+    ''' (IndexOutOfRange) on the next move or click; it is bound again. Runs after the grid's list manager
+    ''' (added once the grid is bound).
+    ''' </summary>
+    Private Shared Sub KeepOnRows(ByVal Grid As DataGrid, ByVal View As DataView, ByVal e As ListChangedEventArgs)
+        If e.ListChangedType = ListChangedType.ItemDeleted AndAlso Not IsNothing(Grid.DataSource) AndAlso Grid.CurrentRowIndex >= View.Count Then
+            Dim Source As Object = Grid.DataSource
+            Dim Member As String = Grid.DataMember
+            Grid.DataSource = Nothing
+            Grid.SetDataBinding(Source, Member)
+        End If
     End Sub
 
     Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable, Optional ByVal Clear As Boolean = True)

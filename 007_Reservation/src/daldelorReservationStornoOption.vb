@@ -20,10 +20,32 @@ Public Class daldelorReservationStornoOption
 
     Private Sub daldelorReservationStornoOption__InitializeDataForm() Handles Me._InitializeDataForm
         SetNaviButtons(True, True, True, True, False, False, True)
+        ' Mono: the read-only grid, moved to row 1 as tiers come to its empty list (read here, or the first one
+        ' saved), fails before it has the row and keeps to row 1 (a click on row 2 edited row 1); it is unbound
+        ' meanwhile.
+        Grid.DataSource = Nothing
         SetParentDataSource(ReservationStornooptionDA, "resstopt_From", "")
         ' Mono: a grid on the record's own list follows its AddNew to a row it hasn't drawn (and an empty one
         ' edits a cell it hasn't got on the focus), so it shows the tiers through a view of its own that adds none.
-        Grid.DataSource = New DataView(ParentView.Table, "", ParentView.Sort, DataViewRowState.CurrentRows) With {.AllowNew = False}
+        ' The first handler runs before the grid's list manager hears of a change, the second after it.
+        Dim Tiers As New DataView(ParentView.Table, "", ParentView.Sort, DataViewRowState.CurrentRows) With {.AllowNew = False}
+        AddHandler Tiers.ListChanged, AddressOf Tiers_Coming
+        Grid.DataSource = Tiers
+        AddHandler Tiers.ListChanged, AddressOf Tiers_Come
+        TiersShown = Tiers.Count
+    End Sub
+
+    Private TiersShown As Integer
+
+    Private Sub Tiers_Coming(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        If TiersShown = 0 AndAlso CType(sender, DataView).Count > 0 Then Grid.DataSource = Nothing
+    End Sub
+
+    Private Sub Tiers_Come(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        TiersShown = CType(sender, DataView).Count
+        ' A deleted last tier leaves Mono's grid on it, past its rows, and the next move fails: it is bound again.
+        If Not IsNothing(Grid.DataSource) AndAlso Grid.CurrentRowIndex >= TiersShown Then Grid.DataSource = Nothing
+        If IsNothing(Grid.DataSource) Then Grid.DataSource = sender
     End Sub
 
 

@@ -102,11 +102,7 @@ Partial Public Class daldelorTransportLine
                         , TransportLineDS.istTransportGroup, "", -1)
 
         ' --- Declare master data source
-        ' Mono: the read-only list of lines, moved to row 1 while the lines fill, fails before it has the row and
-        ' keeps to row 1 (the line picked for a transport group was always the first); it is unbound meanwhile.
-        TransLineGrid.DataSource = Nothing
         SetParentDataSource(TransLineDA, "transline_Number", "")
-        TransLineGrid.DataSource = ParentView
 
         ' --- Declare child data source: child table, data adaptor, foreign key field in child table
         AddChildDataSource(TransportLineDS.istTransportCont, TransContDA, "transline_UniId", "transcont_transline_UniId", True)

@@ -170,14 +170,26 @@ Partial Public Class MasterDataTests
     <Fact>
     Public Sub ContingentRefusesASecondDayOnTheSameDate()
         Sql.Execute("INSERT INTO istAccomRoomType (accomroomtype_Accom_UniId, accomroomtype_RoomType_UniId, accomroomtype_Attribute, accomroomtype_Bed, accomroomtype_ExtraBed, accomroomtype_DateHandler) VALUES (1, 1, '', 1, 0, 1)")
-        Sql.Execute("INSERT INTO istAccomodationCont (accomcont_AccomRoomType_UniId, accomcont_Amount, accomcont_Booked, accomcont_Date, accomcont_IsCont, accomcont_IsRequest, accomcont_Active, accomcont_Guarantee, accomcont_Request, accomcont_Requested, accomcont_Deleted, accomcont_GaveBack, accomcont_B2B, accomcont_B2C) VALUES (1, 5, 0, @p0, 1, 0, 1, 0, 0, 0, 0, 0, 0, 0)", New Date(2027, 7, 1))
+        For Each Day As Integer In New Integer() {1, 2}
+            Sql.Execute("INSERT INTO istAccomodationCont (accomcont_AccomRoomType_UniId, accomcont_Amount, accomcont_Booked, accomcont_Date, accomcont_IsCont, accomcont_IsRequest, accomcont_Active, accomcont_Guarantee, accomcont_Request, accomcont_Requested, accomcont_Deleted, accomcont_GaveBack, accomcont_B2B, accomcont_B2C) VALUES (1, 5, 0, @p0, 1, 0, 1, 0, 0, 0, 0, 0, 0, 0)", New Date(2027, 7, Day))
+        Next
         Dim Accommodation As New DataTable
         For Each Name As String In New String() {"accom_UniId", "accom_Name", "accom_Code", "accom_DayGuarantee"}
             Accommodation.Columns.Add(Name)
         Next
         Accommodation.Rows.Add(1, "Hotel Aranyhíd", "ARH", 0)
         Birth(New Reservation.daldelorAccomodationCont(Accommodation.DefaultView(0), 1))
-        Assert.Equal(1, Screen.ParentView.Count)
+        Assert.Equal(2, Screen.ParentView.Count)
+        ' Day 2 chosen by a click is the one edited.
+        ClickRow(CType(Field("AccomContGrid"), DataGrid), 1)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        Enter("accomcont_Amount", 4)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(4, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-02'")))
+        Assert.Equal(5, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-01'")))
+        ' A day added just after a click on day 2: refused on day 1's date, then saved on 3 July as a day of its own.
+        Dim Days As DataGrid = CType(Field("AccomContGrid"), DataGrid)
+        ClickRow(Days, 1)
         Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
         Enter("accomcont_Date", New Date(2027, 7, 1))
         CType(Field("accomcont_IsCont"), CheckBox).Checked = True
@@ -186,7 +198,20 @@ Partial Public Class MasterDataTests
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.NotEqual(FormStates.Browse, Screen.FormState)
         Assert.Equal(CaltaVik.Globals.GetMessage(197), Screen.ErrorProvider.GetError(Field("accomcont_Date")))
-        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istAccomodationCont")))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istAccomodationCont")))
+        Enter("accomcont_Date", New Date(2027, 7, 3))
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(3, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-03'")))
+        Assert.Equal(4, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-02'")))
+        ' The last day, clicked and deleted; day 1 is chosen by a click then.
+        ClickRow(Days, 2)
+        Watcher.Stop()
+        Answer(DialogResult.Yes)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.DeleteBTN)
+        Watcher.Start()
+        Assert.Equal(2, Screen.ParentView.Count)
+        ClickRow(Days, 0)
+        Assert.Equal(New Date(2027, 7, 1), CDate(Screen.ParentTableCM.Current("accomcont_Date")))
     End Sub
 
     <Fact>

@@ -59,10 +59,30 @@ Partial Public Class MasterDataTests
             Assert.Equal(FormStates.Browse, Screen.FormState)
         Next
         Assert.Equal(3, CInt(Scalar("SELECT COUNT(*) FROM istReservationStornoOption WHERE (resstopt_From = 0 AND resstopt_To = 10 AND resstopt_Percent = 100) OR (resstopt_From = 11 AND resstopt_To = 30 AND resstopt_Percent = 50) OR (resstopt_From = 31 AND resstopt_Percent = 20)")))
+        ' Tier 2 chosen by a click is the one edited: here, and on the screen opened again.
+        For Each Percent As Integer In New Integer() {40, 30}
+            ClickRow(CType(Field("Grid"), DataGrid), 1)
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+            Field("resstopt_Percent").Text = Percent.ToString
+            GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Field("resstopt_Percent"), New Object() {EventArgs.Empty})
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+            Assert.Equal(Percent, CInt(Scalar("SELECT resstopt_Percent FROM istReservationStornoOption WHERE resstopt_From = 11")))
+            Assert.Equal(100, CInt(Scalar("SELECT resstopt_Percent FROM istReservationStornoOption WHERE resstopt_From = 0")))
+            Screen.Close()
+            Open(New Reservation.daldelorReservationStornoOption)
+        Next
+        ' The last tier, clicked and deleted; tier 1 is chosen by a click then.
+        Dim Tiers As DataGrid = CType(Field("Grid"), DataGrid)
+        ClickRow(Tiers, 2)
+        Answer(DialogResult.Yes)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.DeleteBTN)
+        ClickRow(Tiers, 0)
+        Assert.Equal(0, Tiers.CurrentRowIndex)
+        Assert.Equal(0, CInt(Screen.ParentTableCM.Current("resstopt_From")))
         Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.NotEqual(FormStates.Browse, Screen.FormState)
-        Assert.Equal(3, CInt(Scalar("SELECT COUNT(*) FROM istReservationStornoOption WHERE resstopt_SysActive = 1")))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istReservationStornoOption WHERE resstopt_SysActive = 1")))
     End Sub
 
     <Fact>

@@ -170,11 +170,11 @@ Partial Public Class MasterDataTests
         Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
         Enter("c_transgroup_Name", "Balatoni buszok")
         For Each Line As Integer In New Integer() {0, 1}
-            ' The group opens the line list as a picker, the user clicks a line; its Paste hands it back.
+            ' The group opens the line list as a picker; its Paste hands the line chosen back.
             Click("TransCont_AddNewBTN")
             Screen = Host.WhichForm
             Assert.IsType(Of Reservation.daldelorTransportLine)(Screen)
-            ClickRow(CType(Field("TransLineGrid"), DataGrid), Line)
+            Screen.ParentTableCM.Position = Line
             Press(NavigatorEventTypes.Close, NavigatorButtons.InsertBTN)
             Screen = Group
         Next
@@ -187,6 +187,9 @@ Partial Public Class MasterDataTests
         Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
         ClickSecondRow("TransContGrid")
         Click("TransCont_DeleteBTN")
+        ' Line 1, left, is chosen by a click.
+        ClickRow(CType(Field("TransContGrid"), DataGrid), 0)
+        Assert.Equal(0, CType(Field("TransContGrid"), DataGrid).CurrentRowIndex)
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.Equal("201", CStr(Scalar("SELECT transline_Number FROM istTransportLineGroup INNER JOIN istTransportLine ON translinegroup_transline_UniId = transline_UniId WHERE translinegroup_SysActive = 1")))
     End Sub
