@@ -49,7 +49,7 @@ Public Class SearchTests
         Press(f, NavigatorButtons.SeekBTN)
         Dim hits As SearchResultForm = f.SearchResultFrm
         Dim second As String = CStr(hits.ParentView(1)("office_Name"))
-        TheProgram.ClickCell(CType(hits.Controls.Find("SearchResultGrid", True)(0), DataGrid), 1, 1, 2)
+        ClickRow(CType(hits.Controls.Find("SearchResultGrid", True)(0), DataGrid), 1, 1, 2)
         Assert.True(hits.IsDisposed)
         Assert.Equal(second, CStr(f.ParentTableCM.Current("office_Name")))
     End Sub

@@ -113,43 +113,6 @@ Public Class TheProgram
         Application.DoEvents()
     End Sub
 
-    ''' <summary>
-    ''' A real click on a grid's cell, or a double-click (clicks 2): each press goes as the mouse's does to what lies at the
-    ''' point, the grid or an edit box shown over it, and a second press on the same control is a double-click.
-    ''' </summary>
-    Public Shared Sub ClickCell(ByVal grid As DataGrid, ByVal row As Integer, ByVal column As Integer, Optional ByVal clicks As Integer = 1)
-        Dim cell As Drawing.Rectangle = grid.GetCellBounds(row, column)
-        Dim at As New Drawing.Point(cell.Left + 5, cell.Top + cell.Height \ 2)
-        Dim pressed As Control = Nothing
-        For i As Integer = 1 To clicks
-            Dim target As Control = If(grid.GetChildAtPoint(at, GetChildAtPointSkip.Invisible), grid)
-            Dim point As Drawing.Point = target.PointToClient(grid.PointToScreen(at))
-            ' WM_LBUTTONDOWN, or WM_LBUTTONDBLCLK on the control pressed before; then WM_LBUTTONUP.
-            For Each m As Integer In New Integer() {If(target Is pressed, &H203, &H201), &H202}
-                Dim msg As Windows.Forms.Message = Windows.Forms.Message.Create(target.Handle, m, New IntPtr(If(m = &H202, 0, 1)), New IntPtr(point.Y << 16 Or point.X))
-                GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {msg})
-            Next
-            pressed = target
-            Application.DoEvents()
-        Next
-    End Sub
-
-    ''' <summary>
-    ''' Keys typed by the user (SendKeys notation), one after the other as real keys to the control that has the focus
-    ''' (SendKeys sends them all at once, to the active window, which a display with no window manager doesn't have).
-    ''' </summary>
-    Public Shared Sub Type(ByVal keys As String)
-        Dim xplat As Type = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI")
-        GetType(SendKeys).GetMethod("Parse", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, New Object() {keys})
-        Dim parsed As Collections.Queue = CType(GetType(SendKeys).GetField("keys", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Collections.Queue)
-        Do While parsed.Count > 0
-            Dim one As New Collections.Queue
-            one.Enqueue(parsed.Dequeue())
-            xplat.GetMethod("SendInput", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, New Object() {xplat.GetMethod("GetFocus", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing), one})
-            Application.DoEvents()
-        Loop
-    End Sub
-
     ''' <summary>Brings up the tab page that holds the control, as the user does before using it.</summary>
     Public Shared Sub ShowTab(ByVal c As Control)
         Dim p As Control = c.Parent

@@ -168,66 +168,6 @@ Public Class ReservationTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>A real click on the grid's row (in its second column unless another is given).</summary>
-    Private Shared Sub ClickRow(ByVal Grid As DataGrid, ByVal Row As Integer, Optional ByVal Column As Integer = 1)
-        Dim Cell As Drawing.Rectangle = Grid.GetCellBounds(Row, Column)
-        ' As a real click, it goes to what lies there: the grid or an edit box shown over it.
-        Dim At As New Drawing.Point(Cell.Left + 5, Cell.Top + Cell.Height \ 2)
-        Dim Target As Control = If(Grid.GetChildAtPoint(At, GetChildAtPointSkip.Invisible), Grid)
-        ClickAt(Target, Target.PointToClient(Grid.PointToScreen(At)))
-    End Sub
-
-    ''' <summary>A real click at a point of the control: its window gets the left button's down and up messages, as from the mouse (the down gives it the focus).</summary>
-    Private Shared Sub ClickAt(ByVal Target As Control, ByVal At As Drawing.Point)
-        For Each Msg As Integer In New Integer() {&H201, &H202}
-            Dim m As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Target.Handle, Msg, New IntPtr(If(Msg = &H201, 1, 0)), New IntPtr((At.Y << 16) Or (At.X And &HFFFF)))
-            GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, New Object() {m})
-        Next
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>A real click in the middle of the control.</summary>
-    Private Shared Sub ClickAt(ByVal Target As Control)
-        ClickAt(Target, New Drawing.Point(Target.Width \ 2, Target.Height \ 2))
-    End Sub
-
-    ''' <summary>A row's tick clicked by mouse as Mono's grid takes it: the row is chosen, then its tick cell, whose second click sets it.</summary>
-    Private Shared Sub Tick(ByVal Grid As DataGrid, ByVal Row As Integer, ByVal Column As Integer)
-        ClickRow(Grid, Row, 0)
-        ClickRow(Grid, Row, Column)
-        ClickRow(Grid, Row, Column)
-    End Sub
-
-    ''' <summary>
-    ''' Keys typed into the control that has the focus ({TAB} and {ENTER} for those keys), each as the message loop hands a key on:
-    ''' its key-down is pre-processed (dialog keys such as Tab), and one not taken there goes to the control with its character.
-    ''' </summary>
-    Private Shared Sub TypeKeys(ByVal Text As String)
-        For Each Part As String In Regex.Split(Text, "(\{TAB\}|\{ENTER\})")
-            For Each Ch As Char In If(Part = "{TAB}", vbTab, If(Part = "{ENTER}", vbCr, Part))
-                Dim Key As Keys = If(Ch = "."c, Keys.OemPeriod, If(Ch = vbTab, Keys.Tab, If(Ch = vbCr, Keys.Return, CType(AscW(Char.ToUpper(Ch)), Keys))))
-                Dim Target As Control = FocusedControl(Application.OpenForms)
-                Dim Down As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Target.Handle, &H100, New IntPtr(Key), IntPtr.Zero)
-                If Target.PreProcessControlMessage(Down) <> PreProcessControlState.MessageProcessed Then
-                    Dim Typed As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Target.Handle, &H102, New IntPtr(AscW(Ch)), IntPtr.Zero)
-                    For Each m As System.Windows.Forms.Message In New System.Windows.Forms.Message() {Down, Typed}
-                        If m.Msg = &H100 OrElse Target.PreProcessControlMessage(m) <> PreProcessControlState.MessageProcessed Then GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, New Object() {m})
-                    Next
-                End If
-                Application.DoEvents()
-            Next
-        Next
-    End Sub
-
-    Private Shared Function FocusedControl(ByVal Controls As IEnumerable) As Control
-        For Each c As Control In Controls
-            If c.Focused Then Return c
-            Dim Inner As Control = FocusedControl(c.Controls)
-            If Not IsNothing(Inner) Then Return Inner
-        Next
-        Return Nothing
-    End Function
-
     <Fact>
     Public Sub PaymentMakesACashReceiptThatTheFinanceGridShows()
         Dim f As Reservation.daldelorReservation = SavedReservation()
