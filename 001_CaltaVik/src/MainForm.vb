@@ -235,6 +235,12 @@ Public Class MainForm
     ''' </summary>
     Private Exiting As Boolean
 
+    ''' <summary>Mono raises no Activated for a maximized child that comes back: the active child is set here too.</summary>
+    Protected Overrides Sub OnMdiChildActivate(ByVal e As System.EventArgs)
+        MyBase.OnMdiChildActivate(e)
+        If TypeOf ActiveMdiChild Is DataForm AndAlso ActiveMdiChild.Visible Then WhichForm = ActiveMdiChild
+    End Sub
+
     Private Sub MainForm_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         ' Mono's Application.Exit closes this window again, which would call it once more
         If Exiting Then Exit Sub

@@ -30,6 +30,7 @@ Public Class SearchTests
         P.CloseChildren()
         P.Click("Office_Command")
         Dim f As daldelorOffice = P.Child(Of daldelorOffice)()
+        f.WindowState = FormWindowState.Maximized
         Assert.Equal("Központi iroda", CStr(f.ParentTableCM.Current("office_Name")))
 
         Press(f, NavigatorButtons.SearchBTN)
@@ -52,6 +53,28 @@ Public Class SearchTests
         ClickRow(CType(hits.Controls.Find("SearchResultGrid", True)(0), DataGrid), 1, 1, 2)
         Assert.True(hits.IsDisposed)
         Assert.Equal(second, CStr(f.ParentTableCM.Current("office_Name")))
+
+        ' The maximized screen's tool bar works again once its list, and then another screen, has closed over it.
+        Assert.Same(f, P.Main.WhichForm)
+        P.Click("User_Command")
+        P.Child(Of daldelorUser)().Close()
+        Application.DoEvents()
+        Dim Tool = Sub(c As C1.Win.C1Command.C1Command)
+                       For Each i As ToolStripItem In P.Main.Navigator.Items
+                           If TypeOf i Is ToolStripButton AndAlso CType(i.Tag, C1.Win.C1Command.C1CommandLink).Command Is c Then
+                               ' The mouse comes over the button before its click.
+                               Cursor.Position = P.Main.Navigator.PointToScreen(i.Bounds.Location + New Drawing.Size(5, 5))
+                               Application.DoEvents()
+                               ClickAt(P.Main.Navigator, i.Bounds.Location + New Drawing.Size(5, 5))
+                           End If
+                       Next
+                   End Sub
+        Tool(P.Main.Modify_Command)
+        Assert.Equal(FormStates.Modify, f.FormState)
+        f.c_office_Name.Focus()
+        f.c_office_Name.Text = second & " 2"
+        Tool(P.Main.Ok_Command)
+        Assert.Equal(second & " 2", P.Scalar("SELECT office_Name FROM istOffice WHERE office_TechId = @p0", CInt(f.ParentTableCM.Current("office_TechId"))))
     End Sub
 
     ''' <summary>Travel agencies (Finance's screen, behind the module licence, opened directly): a search by name.</summary>
