@@ -1175,13 +1175,7 @@ Public Class DataForm
     ''' </summary>
     Private Sub FollowTheForm(ByVal Parent As Control)
         For Each c As Control In Parent.Controls
-            ' Mono docks a number box's text (filling) before its up/down buttons, so the text runs under them and a
-            ' right-aligned value is hidden; docked after them (in front), it keeps beside them.
-            If TypeOf c Is UpDownBase Then
-                For Each t As Control In New ArrayList(c.Controls)
-                    If TypeOf t Is TextBox Then t.BringToFront()
-                Next
-            End If
+            If TypeOf c Is UpDownBase Then BesideArrows(c)
             For Each b As Binding In New ArrayList(c.DataBindings)
                 If IsNothing(b.BindingManagerBase) OrElse b.BindingManagerBase IsNot BindingContext(b.DataSource, b.BindingMemberInfo.BindingPath) Then
                     Dim Again As New Binding(b.PropertyName, b.DataSource, b.BindingMemberInfo.BindingMember, b.FormattingEnabled, b.DataSourceUpdateMode, b.NullValue, b.FormatString, b.FormatInfo)
@@ -1194,6 +1188,16 @@ Public Class DataForm
                 End If
             Next
             FollowTheForm(c)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono docks a number box's text (filling) before its up/down buttons, so the text runs under them and a
+    ''' right-aligned value is hidden; docked after them (in front), it keeps beside them.
+    ''' </summary>
+    Friend Shared Sub BesideArrows(ByVal Box As Control)
+        For Each t As Control In New ArrayList(Box.Controls)
+            If TypeOf t Is TextBox Then t.BringToFront()
         Next
     End Sub
 

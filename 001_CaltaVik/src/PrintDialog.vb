@@ -26,6 +26,7 @@ Partial Public Class PrintDialog
 
     'Nyomtatók feltőltése
     Private Sub PrintDialog_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        DataForm.BesideArrows(Issues)
 
         'Nyomtatók és tálcák feltőltése
         Dim PrinterName As String

@@ -362,6 +362,7 @@ Namespace Global.CaltaVik.Tests
             Dim f As BRADENO.daldelorTimeTable = Open(New BRADENO.daldelorTimeTable(TimeTableType.Duty))
             Dim Shown As New List(Of String)
             Dim Dialog As Form = Nothing
+            Dim Under As Boolean = True
             ' The user picks the month, reads the message and presses OK on the print dialog.
             Dim t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
@@ -375,6 +376,8 @@ Namespace Global.CaltaVik.Tests
                                                m.DialogResult = DialogResult.OK
                                            Case "PrintDialog"
                                                Dialog = m
+                                               Dim Parts As Control.ControlCollection = Find(m, "Issues").Controls
+                                               Under = Parts(0).Bounds.IntersectsWith(Parts(1).Bounds)
                                                If Shown.Count = 0 OrElse Not m.Enabled Then Continue For
                                                m.BeginInvoke(New MethodInvoker(AddressOf CType(Find(m, "OKBTN"), Button).PerformClick))
                                            Case Else
@@ -393,6 +396,8 @@ Namespace Global.CaltaVik.Tests
             Assert.Single(Shown, "Hiba nyomtatás közben!")
             Assert.Equal(Reports, BRADENO.Tests.TheProgram.Errors.Count)
             Assert.Same(f, P.Child(Of BRADENO.daldelorTimeTable)())
+            ' Its number of copies shows beside its arrows, not under them.
+            Assert.False(Under)
             ' Disposed once shown: left to the finalizer it was laid out again at exit (a GDI+ error).
             Assert.True(Dialog.IsDisposed)
         End Sub
