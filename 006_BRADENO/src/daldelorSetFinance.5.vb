@@ -141,7 +141,7 @@ Partial Public Class daldelorSetFinance
             And Not ParentTableCM.Current("center_FPinvoiceRoute") Then
             ErrorProvider.SetError(FapadTicketInvoicePattern, "A minta beállítása érvénytelen, válasszon ki legalább egy komponenst!")
             e.Cancel = True
-            TabControl1.SelectedTab = OtherTabPage
+            TabControl1.SelectedTab = FapadTabPage
         Else
             ErrorProvider.SetError(FapadTicketInvoicePattern, "")
         End If

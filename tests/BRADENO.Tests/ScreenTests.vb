@@ -145,11 +145,6 @@ Public Class ScreenTests
             Assert.False(c IsNot m AndAlso c.Visible AndAlso c.RectangleToScreen(c.ClientRectangle).IntersectsWith(text))
         Next
         f.center_EventLogMonth.Value = 7
-        ' An invoice line pattern needs at least one part, for flight tickets and low-cost tickets alike.
-        TheProgram.ShowTab(f.center_FTinvoiceNumber)
-        f.center_FTinvoiceNumber.Checked = True
-        TheProgram.ShowTab(f.center_FPinvoiceNumber)
-        f.center_FPinvoiceNumber.Checked = True
         TheProgram.ShowTab(f.Kedv2RB)
         f.Kedv2RB.Checked = True
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
@@ -161,6 +156,14 @@ Public Class ScreenTests
         Assert.True(f.Kedv2RB.Checked)
         ' The advance and the payment request (foreign) start numbers: each in its own column, shown as numbers.
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        ' A low-cost invoice line with no part is refused, on the page that holds its boxes.
+        TheProgram.ShowTab(f.center_FPinvoiceNumber)
+        f.center_FPinvoiceNumber.Checked = False
+        TheProgram.ShowTab(f.center_AdvanceExteriorBegin)
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.NotEqual(FormStates.Browse, f.FormState)
+        Assert.Same(f.FapadTabPage, f.TabControl1.SelectedTab)
+        f.center_FPinvoiceNumber.Checked = True
         TheProgram.ShowTab(f.center_AdvanceExteriorBegin)
         f.center_AdvanceExteriorBegin.Value = 6001
         f.center_PaymentrequestExteriorBegin.Value = 7001
