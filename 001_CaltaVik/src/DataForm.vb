@@ -93,6 +93,8 @@ Public Class DataForm
     Private QuietPosition As Boolean = False
     Private SearchRowAdded As Boolean = False
     Private SearchPosition As Integer = 0
+    ''' <summary>The record shown when a new one was asked for, shown again when the new one is cancelled.</summary>
+    Private ShownBeforeNew As DataRow
     Private SearchColors As New Hashtable
     ''' <summary>The parent adapter's select parameters as they were at its last fill.</summary>
     Private FilledWith As String = ""
@@ -423,6 +425,7 @@ Public Class DataForm
                 b.ControlUpdateMode = ControlUpdateMode.Never
             End If
         Next
+        ShownBeforeNew = If(ParentTableCM.Count > 0 AndAlso ParentTableCM.Position >= 0, CType(ParentTableCM.Current, DataRowView).Row, Nothing)
         QuietPosition = True
         Try
             NewRow()
@@ -566,6 +569,7 @@ Public Class DataForm
         If ParentTableCM.Count > 0 AndAlso ParentTableCM.Position >= 0 Then Row = CType(ParentTableCM.Current, DataRowView).Row
         ParentTableCM.CancelCurrentEdit()
         ParentView.Table.RejectChanges()
+        If Not IsNothing(Row) AndAlso Row.RowState = DataRowState.Detached Then Row = ShownBeforeNew
         If Not IsNothing(Row) AndAlso Row.RowState <> DataRowState.Detached Then Reposition(Row)
         For Each c As ChildSource In Children
             BindingContext(c.Table).CancelCurrentEdit()

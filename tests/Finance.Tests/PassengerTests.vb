@@ -30,9 +30,15 @@ Namespace Global.Finance.Tests
             Dim Client As Object = P.Scalar("SELECT pass_client_TechId_Transfered FROM istPassenger WHERE pass_Name = N'János Kovács'")
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istClient WHERE client_Client = 1 AND client_Name = N'János Kovács' AND client_TechId = " & CInt(Client))))
 
-            ' Új then Mégse on the saved passenger, opened again, shows him again, transferred.
+            FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+            FinanceProgram.Member(Screen, "c_pass_LastName").Text = "Tóth"
+            FinanceProgram.Member(Screen, "c_pass_FirstName").Text = "Zoltán"
+            FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+
+            ' Új then Mégse on the first of the saved passengers, opened again, shows him again, transferred.
             Screen.Close()
             Screen = P.Open(New Finance.daldelorPassenger())
+            FinanceProgram.Press(Screen, NavigatorButtons.TopBTN)
             Assert.True(FinanceProgram.Member(Screen, "TransferToClient").Checked)
             FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
             FinanceProgram.Member(Screen, "c_pass_LastName").Text = "Szabó"
