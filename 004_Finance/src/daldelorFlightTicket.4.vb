@@ -90,7 +90,10 @@ Partial Public Class daldelorFlightTicket
             RefundButton.Visible = False
         End If
 
+        FlightTicketGrid.DataSource = Nothing
         SetParentDataSource(FlightTicketDA, "ft_MakeOutDate DESC, ft_Number DESC", "")
+        AddHandler ParentView.ListChanged, AddressOf Tickets_ListChanged
+        ShowTickets()
         AddChildDataSource(FlightTicketDS1.istFlightTicketSegments, FlightTicketSegmentsDA, "ft_UniId", "ftseg_ft_UniId", True)
         AddChildDataSource(FlightTicketDS1.istFlightTicketTax, FlightTicketTaxDA, "ft_UniId", "fttax_ft_UniId", True)
         AddChildDataSource(FlightTicketDS1.istFlightTicketPayment, FlightTicketPaymentDA, "ft_UniId", "ftpay_ft_UniId", True)
@@ -200,9 +203,6 @@ Partial Public Class daldelorFlightTicket
                 End If
                 CheckDigitNE.Enabled = True
             Case FormStates.empty
-                ' The grid was unbound before the search, so it is bound again when the form goes
-                ' back to the empty state.
-                FlightTicketGrid.DataSource = ParentView
                 AddNewBTN.Enabled = False
                 ModifyBTN.Enabled = False
                 DeleteBTN.Enabled = False
@@ -219,6 +219,30 @@ Partial Public Class daldelorFlightTicket
                 c_ft_Number.Focus()
         End Select
         SetAdditionalCommandButtons()
+        ShowTickets()
+    End Sub
+
+    ''' <summary>
+    ''' Mono: the read-only list, moved to row 1 as tickets come to its empty list (read, or read again), fails before it
+    ''' has the row and keeps to row 1 (a click or Down on row 2 left row 1 current); it is bound only while its list has
+    ''' tickets and none is being added or searched for (alive, it took the focus then and, left, ended the new one).
+    ''' </summary>
+    Private Sub ShowTickets()
+        If ParentView.Count = 0 Then
+            FlightTicketGrid.DataSource = Nothing
+        ElseIf IsNothing(FlightTicketGrid.DataSource) AndAlso (FormState = FormStates.Browse OrElse FormState = FormStates.NoData) Then
+            FlightTicketGrid.DataSource = ParentView
+        End If
+    End Sub
+
+    ''' <summary>Runs after the list manager has heard of the change: a new ticket unbinds the list, the focus leaving it first.</summary>
+    Private Sub Tickets_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso ParentView(e.NewIndex).IsNew Then
+            If FlightTicketGrid.ContainsFocus Then InvoicedTooCB.Focus()
+            FlightTicketGrid.DataSource = Nothing
+        Else
+            ShowTickets()
+        End If
     End Sub
 
     Private Sub daldelorFlightTicket__AddNew() Handles MyBase._AddNew

@@ -55,8 +55,14 @@ Namespace Global.Finance.Tests
             Dim Screen As Finance.daldelorFlightTicket = P.Open(New Finance.daldelorFlightTicket(CaltaVik.Enums.SupportedQUALARA.Galileo))
             Dim Fee As C1.Win.C1Input.C1TextBox = CType(FinanceProgram.Member(Screen, "ft_HandlingFee"), C1.Win.C1Input.C1TextBox)
             Dim RegFee As Control = CType(FinanceProgram.Member(Screen, "n_ft_RegistrationFee"), Control)
+            ' Each chosen by a click in the list (row 2 also by Down from row 1).
+            Dim Grid As DataGrid = CType(FinanceProgram.Member(Screen, "FlightTicketGrid"), DataGrid)
+            ClickRow(Grid, 0)
+            TypeKeys("{DOWN}")
+            Assert.Equal(1, Screen.ParentTableCM.Position)
             For i As Integer = 0 To 1
-                Screen.ParentTableCM.Position = i
+                ClickRow(Grid, i)
+                Assert.Equal(i, Screen.ParentTableCM.Position)
                 FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
                 FinanceProgram.Member(Screen, "c_ft_Comment").Text = "Módosítva"
                 If CStr(Screen.ParentTableCM.Current("ft_Number")) = "3333333333" Then

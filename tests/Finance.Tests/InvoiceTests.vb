@@ -102,6 +102,31 @@ Namespace Global.Finance.Tests
                 Assert.Equal(270D, CDec(P.Scalar("SELECT SUM(invvat_VATPrice) FROM istInvoiceVAT, istInvoice WHERE invvat_vat_UniId = 1 AND invvat_inv_UniId = inv_UniId AND inv_Name = N'" & Name & "'")))
             Next
 
+            ' Opened again, the list's row 2 (Kovács, the lower number) is chosen by a click and by Down, and is the one modified.
+            Dim Again As Finance.daldelorInvoice = P.Open(New Finance.daldelorInvoice(CaltaVik.Enums.InvoiceType.InlandCustomer))
+            Dim Grid As DataGrid = CType(FinanceProgram.Member(Again, "InvoiceGrid"), DataGrid)
+            ClickRow(Grid, 1)
+            Assert.Equal("Kovács Kft.", CStr(Again.ParentTableCM.Current("inv_Name")))
+            ClickRow(Grid, 0)
+            TypeKeys("{DOWN}")
+            Assert.Equal("Kovács Kft.", CStr(Again.ParentTableCM.Current("inv_Name")))
+            FinanceProgram.Press(Again, NavigatorButtons.ModifyBTN)
+            FinanceProgram.Member(Again, "c_inv_Name").Text = "Kovács Zrt."
+            FinanceProgram.Press(Again, NavigatorButtons.SaveBTN)
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoice WHERE inv_Name IN (N'Kovács Zrt.', N'Nagy Bt.')")))
+            ' Új after a click in the list, then Mégse; Új again, a name typed, Ok: saved with that name, the others kept.
+            FinanceProgram.Press(Again, NavigatorButtons.AddNewBTN)
+            FinanceProgram.Press(Again, NavigatorButtons.CancelSaveBTN)
+            ClickRow(Grid, 0)
+            Assert.Equal("Nagy Bt.", CStr(Again.ParentTableCM.Current("inv_Name")))
+            FinanceProgram.Press(Again, NavigatorButtons.AddNewBTN)
+            ClickAt(CType(FinanceProgram.Member(Again, "c_inv_Name"), Control))
+            TypeKeys("Kiss Kft.")
+            FinanceProgram.Press(Again, NavigatorButtons.SaveBTN)
+            Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoice WHERE inv_Name IN (N'Kovács Zrt.', N'Nagy Bt.', N'Kiss Kft.')")))
+            Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoice")))
+            Again.Close()
+
             Dim id As Integer = CInt(P.Scalar("SELECT inv_UniId FROM istInvoice WHERE inv_Name = N'Nagy Bt.'"))
             Screen.ParentTableCM.Position = Screen.ParentView.Find(CObj(id))
             FinanceProgram.Press(Screen, NavigatorButtons.DeleteBTN)

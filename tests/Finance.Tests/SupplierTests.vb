@@ -62,6 +62,24 @@ Namespace Global.Finance.Tests
             CType(FinanceProgram.Member(Pay, "CashReceiptBTN"), Button).PerformClick()
             Application.DoEvents()
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istCashReceipt WHERE cashrec_supp_UniId = " & id)))
+
+            ' A second invoice; opened again, the list's row 2 (the first invoice) is chosen by a click and by Down, and
+            ' Új then Mégse after the click adds none.
+            FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+            FinanceProgram.Member(Screen, "c_supp_Name").Text = "Második Kft."
+            FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+            Dim Again As Finance.daldelorSupplier = P.Open(New Finance.daldelorSupplier(CaltaVik.Enums.SupplierType.ForeignSupplier))
+            Dim Grid As DataGrid = CType(FinanceProgram.Member(Again, "SupplierGrid"), DataGrid)
+            ClickRow(Grid, 1)
+            Assert.Equal(id, CInt(Again.ParentTableCM.Current("supp_UniId")))
+            ClickRow(Grid, 0)
+            TypeKeys("{DOWN}")
+            Assert.Equal(id, CInt(Again.ParentTableCM.Current("supp_UniId")))
+            FinanceProgram.Press(Again, NavigatorButtons.AddNewBTN)
+            FinanceProgram.Press(Again, NavigatorButtons.CancelSaveBTN)
+            ClickRow(Grid, 0)
+            Assert.Equal("Második Kft.", CStr(Again.ParentTableCM.Current("supp_Name")))
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplier")))
         End Sub
 
     End Class
