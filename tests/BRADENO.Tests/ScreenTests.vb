@@ -176,11 +176,17 @@ Public Class ScreenTests
     Public Sub TemplateTextIsSaved()
         Dim f As daldelorTemplateText = Open(Of daldelorTemplateText)("TemplateText_MenuItem")
         Assert.Equal(CInt(P.Scalar("SELECT COUNT(*) FROM istTemplateText")), f.ParentTableCM.Count)
+        ' Row 2 (Megrendelő, after Jegy) chosen by a click is the one edited and saved.
+        ClickRow(f.dgTemplateText, 1)
+        Assert.Equal("Megrendelő", CStr(f.ParentTableCM.Current("templtext_Name")))
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
         f.tbTemplText_Value.Text = "Kelt: Budapest"
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Dim id As Integer = CInt(f.ParentTableCM.Current("templtext_UniId"))
         Assert.Equal("Kelt: Budapest", CStr(P.Scalar("SELECT templtext_Value FROM istTemplateText WHERE templtext_UniId = @p0", id)))
+        Assert.Equal("Kelt: Budapest", CStr(P.Scalar("SELECT templtext_Value FROM istTemplateText WHERE templtext_Name = N'Megrendelő'")))
+        ClickRow(f.dgTemplateText, 3)
+        Assert.Equal(3, f.ParentTableCM.Position)
     End Sub
 
     <Fact>
