@@ -170,11 +170,20 @@ Partial Public Class MasterDataTests
         Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
         Enter("c_transgroup_Name", "Balatoni buszok")
         For Each Line As Integer In New Integer() {0, 1}
-            ' The group opens the line list as a picker; its Paste hands the line chosen back.
+            ' The group opens the line list as a picker, the user clicks a line; its Paste hands it back.
             Click("TransCont_AddNewBTN")
             Screen = Host.WhichForm
             Assert.IsType(Of Reservation.daldelorTransportLine)(Screen)
-            Screen.ParentTableCM.Position = Line
+            Dim Lines As DataGrid = CType(Field("TransLineGrid"), DataGrid)
+            ' Line 2 is chosen by Down after a click on line 1; Új then Mégse twice after it.
+            ClickRow(Lines, 0)
+            TypeKeys("{DOWN}")
+            Assert.Equal(1, Screen.ParentTableCM.Position)
+            For Each Button As NavigatorButtons In New NavigatorButtons() {NavigatorButtons.AddNewBTN, NavigatorButtons.CancelSaveBTN, NavigatorButtons.AddNewBTN, NavigatorButtons.CancelSaveBTN}
+                Press(NavigatorEventTypes.Edit, Button)
+            Next
+            Assert.Equal(2, Screen.ParentTableCM.Count)
+            ClickRow(Lines, Line)
             Press(NavigatorEventTypes.Close, NavigatorButtons.InsertBTN)
             Screen = Group
         Next
