@@ -357,7 +357,7 @@ Partial Public Class daldelorFlightTicket
     End Sub
 
     Private Sub daldelorFlightTicket__BeforeSearch() Handles MyBase._BeforeSearch
-        ' The grid is unbound while searching and bound again in the empty form state.
+        ' The grid is unbound while searching and bound again once the search is over (ShowTickets).
         FlightTicketGrid.DataSource = Nothing
     End Sub
 
