@@ -238,7 +238,7 @@ Partial Public Class daldelorFlightTicket
     ''' <summary>Runs after the list manager has heard of the change: a new ticket unbinds the list, the focus leaving it first.</summary>
     Private Sub Tickets_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso ParentView(e.NewIndex).IsNew Then
-            If FlightTicketGrid.ContainsFocus Then InvoicedTooCB.Focus()
+            If FlightTicketGrid.ContainsFocus Then TabControl1.Focus()
             FlightTicketGrid.DataSource = Nothing
         Else
             ShowTickets()
@@ -357,7 +357,9 @@ Partial Public Class daldelorFlightTicket
     End Sub
 
     Private Sub daldelorFlightTicket__BeforeSearch() Handles MyBase._BeforeSearch
-        ' The grid is unbound while searching and bound again once the search is over (ShowTickets).
+        ' The grid is unbound while searching and bound again once the search is over (ShowTickets); the focus leaves it
+        ' first (Mono: an unbound grid fails when left).
+        If FlightTicketGrid.ContainsFocus Then TabControl1.Focus()
         FlightTicketGrid.DataSource = Nothing
     End Sub
 

@@ -60,6 +60,9 @@ Namespace Global.Finance.Tests
             ClickRow(Grid, 0)
             TypeKeys("{DOWN}")
             Assert.Equal(1, Screen.ParentTableCM.Position)
+            ' Keresés after the click, then its Mégse: the list chooses by a click again.
+            FinanceProgram.Press(Screen, NavigatorButtons.SearchBTN)
+            Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, NavigatorButtons.CancelSearchBTN))
             For i As Integer = 0 To 1
                 ClickRow(Grid, i)
                 Assert.Equal(i, Screen.ParentTableCM.Position)
