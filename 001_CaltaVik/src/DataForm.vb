@@ -1057,6 +1057,33 @@ Public Class DataForm
         Next
     End Sub
 
+    ''' <summary>
+    ''' Mono: a read-only list grid, moved to row 1 as records come to its empty list (read, or read again), fails before it
+    ''' has the row and keeps to row 1 (a click or Down on row 2 left row 1 current). Given after SetParentDataSource (the
+    ''' grid unbound before it), it is bound only while its list has records and none is being added or searched for
+    ''' (alive then, it took the focus and, left, ended the new one): a new row unbinds it, the focus going first to Leave.
+    ''' The handlers run after the list manager's and the screen's own.
+    ''' </summary>
+    Protected Sub ShowListWhileBrowsing(ByVal Grid As DataGrid, ByVal Leave As Control)
+        Dim Show As Action = Sub()
+                                 If ParentView.Count = 0 Then
+                                     Grid.DataSource = Nothing
+                                 ElseIf IsNothing(Grid.DataSource) AndAlso (FormState = Enums.FormStates.Browse OrElse FormState = Enums.FormStates.NoData) Then
+                                     Grid.DataSource = ParentView
+                                 End If
+                             End Sub
+        AddHandler ParentView.ListChanged, Sub(s As Object, e As ListChangedEventArgs)
+                                               If e.ListChangedType = ListChangedType.ItemAdded AndAlso ParentView(e.NewIndex).IsNew Then
+                                                   If Grid.ContainsFocus Then Leave.Focus()
+                                                   Grid.DataSource = Nothing
+                                               Else
+                                                   Show()
+                                               End If
+                                           End Sub
+        AddHandler _FormStateChanged, Sub(s As Object, e As EventArgs.FormStateChangedEventArg) Show()
+        Show()
+    End Sub
+
     Private ReadOnly Kept As New ArrayList
 
     ''' <summary>

@@ -92,8 +92,7 @@ Partial Public Class daldelorFlightTicket
 
         FlightTicketGrid.DataSource = Nothing
         SetParentDataSource(FlightTicketDA, "ft_MakeOutDate DESC, ft_Number DESC", "")
-        AddHandler ParentView.ListChanged, AddressOf Tickets_ListChanged
-        ShowTickets()
+        ShowListWhileBrowsing(FlightTicketGrid, TabControl1)
         AddChildDataSource(FlightTicketDS1.istFlightTicketSegments, FlightTicketSegmentsDA, "ft_UniId", "ftseg_ft_UniId", True)
         AddChildDataSource(FlightTicketDS1.istFlightTicketTax, FlightTicketTaxDA, "ft_UniId", "fttax_ft_UniId", True)
         AddChildDataSource(FlightTicketDS1.istFlightTicketPayment, FlightTicketPaymentDA, "ft_UniId", "ftpay_ft_UniId", True)
@@ -219,30 +218,6 @@ Partial Public Class daldelorFlightTicket
                 c_ft_Number.Focus()
         End Select
         SetAdditionalCommandButtons()
-        ShowTickets()
-    End Sub
-
-    ''' <summary>
-    ''' Mono: the read-only list, moved to row 1 as tickets come to its empty list (read, or read again), fails before it
-    ''' has the row and keeps to row 1 (a click or Down on row 2 left row 1 current); it is bound only while its list has
-    ''' tickets and none is being added or searched for (alive, it took the focus then and, left, ended the new one).
-    ''' </summary>
-    Private Sub ShowTickets()
-        If ParentView.Count = 0 Then
-            FlightTicketGrid.DataSource = Nothing
-        ElseIf IsNothing(FlightTicketGrid.DataSource) AndAlso (FormState = FormStates.Browse OrElse FormState = FormStates.NoData) Then
-            FlightTicketGrid.DataSource = ParentView
-        End If
-    End Sub
-
-    ''' <summary>Runs after the list manager has heard of the change: a new ticket unbinds the list, the focus leaving it first.</summary>
-    Private Sub Tickets_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso ParentView(e.NewIndex).IsNew Then
-            If FlightTicketGrid.ContainsFocus Then TabControl1.Focus()
-            FlightTicketGrid.DataSource = Nothing
-        Else
-            ShowTickets()
-        End If
     End Sub
 
     Private Sub daldelorFlightTicket__AddNew() Handles MyBase._AddNew
@@ -357,7 +332,7 @@ Partial Public Class daldelorFlightTicket
     End Sub
 
     Private Sub daldelorFlightTicket__BeforeSearch() Handles MyBase._BeforeSearch
-        ' The grid is unbound while searching and bound again once the search is over (ShowTickets); the focus leaves it
+        ' The grid is unbound while searching and bound again once the search is over (ShowListWhileBrowsing); the focus leaves it
         ' first (Mono: an unbound grid fails when left).
         If FlightTicketGrid.ContainsFocus Then TabControl1.Focus()
         FlightTicketGrid.DataSource = Nothing

@@ -267,36 +267,8 @@ Public Class daldelorInvoice
         AddAssistantView("SELECT * FROM istCenter WHERE center_SysActive = 1", InvoiceDS1.istCenter, "", -1)
         InvoiceGrid.DataSource = Nothing
         SetParentDataSource(InvoiceDA, "inv_Number DESC", "")
-        AddHandler ParentView.ListChanged, AddressOf Invoices_ListChanged
-        ShowInvoices()
+        ShowListWhileBrowsing(InvoiceGrid, c_inv_Number)
         AddChildDataSource(InvoiceDS1.istInvoiceDetail, InvoiceDetailDA, "inv_UniId", "invdet_inv_UniId", True)
-    End Sub
-
-    ''' <summary>
-    ''' Mono: the read-only list, moved to row 1 as invoices come to its empty list (read, or read again), fails before
-    ''' it has the row and keeps to row 1 (a click or Down on row 2 left row 1 current); it is bound only while its list
-    ''' has invoices and none is being added or searched for (alive, it took the focus then and, left, ended the new one).
-    ''' </summary>
-    Private Sub ShowInvoices()
-        If ParentView.Count = 0 Then
-            InvoiceGrid.DataSource = Nothing
-        ElseIf IsNothing(InvoiceGrid.DataSource) AndAlso (FormState = FormStates.Browse OrElse FormState = FormStates.NoData) Then
-            InvoiceGrid.DataSource = ParentView
-        End If
-    End Sub
-
-    ''' <summary>Runs after the list manager has heard of the change: a new invoice unbinds the list, the focus leaving it first.</summary>
-    Private Sub Invoices_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso ParentView(e.NewIndex).IsNew Then
-            If InvoiceGrid.ContainsFocus Then c_inv_Number.Focus()
-            InvoiceGrid.DataSource = Nothing
-        Else
-            ShowInvoices()
-        End If
-    End Sub
-
-    Private Sub daldelorInvoice__FormStateChanged(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.FormStateChangedEventArg) Handles MyBase._FormStateChanged
-        ShowInvoices()
     End Sub
 
     Private Sub daldelorInvoice__PositonChanged() Handles MyBase._PositonChanged

@@ -261,36 +261,8 @@ Public Class daldelorSupplier
         AddAssistantView("SELECT pretence_UniId, pretence_Name FROM istPretence WHERE pretence_SysActive = 1 AND pretence_pretencetype_UniId = 2 ORDER BY pretence_Name", PretenceTable, "--- Üres ---", 1)
         SupplierGrid.DataSource = Nothing
         SetParentDataSource(SupplierDA, "supp_Number DESC", "")
-        AddHandler ParentView.ListChanged, AddressOf Invoices_ListChanged
-        ShowInvoices()
+        ShowListWhileBrowsing(SupplierGrid, c_supp_Number)
         AddChildDataSource(SupplierDS1.istSupplierDetail, SupplierDetailDA, "supp_UniId", "suppdet_supp_UniId", True)
-    End Sub
-
-    ''' <summary>
-    ''' Mono: the read-only list, moved to row 1 as invoices come to its empty list, fails before it has the row and keeps
-    ''' to row 1 (a click or Down on row 2 left row 1 current); it is bound only while its list has invoices and none is
-    ''' being added or searched for (alive, it took the focus then and, left, ended the new one).
-    ''' </summary>
-    Private Sub ShowInvoices()
-        If ParentView.Count = 0 Then
-            SupplierGrid.DataSource = Nothing
-        ElseIf IsNothing(SupplierGrid.DataSource) AndAlso (FormState = FormStates.Browse OrElse FormState = FormStates.NoData) Then
-            SupplierGrid.DataSource = ParentView
-        End If
-    End Sub
-
-    ''' <summary>Runs after the list manager has heard of the change: a new invoice unbinds the list, the focus leaving it first.</summary>
-    Private Sub Invoices_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso ParentView(e.NewIndex).IsNew Then
-            If SupplierGrid.ContainsFocus Then c_supp_Number.Focus()
-            SupplierGrid.DataSource = Nothing
-        Else
-            ShowInvoices()
-        End If
-    End Sub
-
-    Private Sub daldelorSupplier__FormStateChanged(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.FormStateChangedEventArg) Handles MyBase._FormStateChanged
-        ShowInvoices()
     End Sub
 
     Private Sub daldelorSupplier__PositonChanged() Handles MyBase._PositonChanged

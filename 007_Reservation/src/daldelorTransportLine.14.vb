@@ -104,8 +104,7 @@ Partial Public Class daldelorTransportLine
         ' --- Declare master data source
         TransLineGrid.DataSource = Nothing
         SetParentDataSource(TransLineDA, "transline_Number", "")
-        AddHandler ParentView.ListChanged, AddressOf Lines_ListChanged
-        ShowLines()
+        ShowListWhileBrowsing(TransLineGrid, TabControl1)
 
         ' --- Declare child data source: child table, data adaptor, foreign key field in child table
         AddChildDataSource(TransportLineDS.istTransportCont, TransContDA, "transline_UniId", "transcont_transline_UniId", True)
@@ -225,32 +224,8 @@ Partial Public Class daldelorTransportLine
                 n_transline_transtype_UniId.SelectedValue = 0
                 c_transline_Number.Focus()
         End Select
-        ShowLines()
 
-    End Sub
 
-    ''' <summary>
-    ''' Mono: the read-only list of lines, moved to row 1 as lines come to its empty list, fails before it has the row
-    ''' and keeps to row 1 (a click or Down on line 2 did nothing; the group's picker pasted the first line); it is bound
-    ''' only while its list has lines and none is being added or searched for (alive, it took the focus then and, left,
-    ''' ended the new one; after Mégse it stood past its rows and failed).
-    ''' </summary>
-    Private Sub ShowLines()
-        If ParentView.Count = 0 Then
-            TransLineGrid.DataSource = Nothing
-        ElseIf IsNothing(TransLineGrid.DataSource) AndAlso (FormState = FormStates.Browse OrElse FormState = FormStates.NoData) Then
-            TransLineGrid.DataSource = ParentView
-        End If
-    End Sub
-
-    ''' <summary>Runs after the list manager has heard of the change: a new line unbinds the list, the focus leaving it first.</summary>
-    Private Sub Lines_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso ParentView(e.NewIndex).IsNew Then
-            If TransLineGrid.ContainsFocus Then TabControl1.Focus()
-            TransLineGrid.DataSource = Nothing
-        Else
-            ShowLines()
-        End If
     End Sub
 
 
