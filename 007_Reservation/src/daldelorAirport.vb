@@ -34,6 +34,23 @@ Public Class daldelorAirport
         DataGrid1.ReadOnly = False
     End Sub
 
+    ''' <summary>
+    ''' Mono: a tick stays in the grid's tick column until its cell is left; the save takes it into the row, Mégse drops it.
+    ''' </summary>
+    Private Sub daldelorAirport__BeforeSaveing(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._BeforeSaveing
+        EndGridEdit(False)
+    End Sub
+
+    Private Sub daldelorAirport__Cancel() Handles MyBase._Cancel
+        EndGridEdit(True)
+    End Sub
+
+    Private Sub EndGridEdit(ByVal Abort As Boolean)
+        If DataGrid1.CurrentRowIndex < 0 OrElse DataGrid1.CurrentRowIndex >= AirportView.Count Then Exit Sub
+        DataGrid1.EndEdit(DataGridTableStyle1.GridColumnStyles(DataGrid1.CurrentCell.ColumnNumber), DataGrid1.CurrentRowIndex, Abort)
+        If Abort Then BindingContext(AirportView).CancelCurrentEdit() Else BindingContext(AirportView).EndCurrentEdit()
+    End Sub
+
     Private Sub c_airport_Code_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles c_airport_Code.TextChanged
         DataGrid1.DataSource = Nothing
         AirportDS1.istAirport.Rows.Clear()
