@@ -474,8 +474,27 @@ Public Class DataForm
         Try
             ' The record takes what the fields show but stays out of the table until _Save has checked it.
             If Not IsNothing(ParentTableCM) Then EndEdit(ParentTableCM, True)
+            ' Mono: what is typed into a grid's cell stays in its edit box until the cell is left, when the grid takes it into
+            ' the line; the grid that has the focus leaves its cell for the next one of its line, and comes back.
+            Dim Grid As Control = ActiveControl
+            Do While Not IsNothing(Grid) AndAlso Not TypeOf Grid Is DataGrid
+                Grid = Grid.Parent
+            Loop
+            If Not IsNothing(Grid) AndAlso CType(Grid, DataGrid).CurrentRowIndex >= 0 Then
+                Dim Cell As DataGridCell = CType(Grid, DataGrid).CurrentCell
+                CType(Grid, DataGrid).CurrentCell = New DataGridCell(Cell.RowNumber, If(Cell.ColumnNumber = 0, 1, Cell.ColumnNumber - 1))
+                CType(Grid, DataGrid).CurrentCell = Cell
+            End If
             For Each c As ChildSource In Children
                 EndEdit(CType(BindingContext(c.Table), CurrencyManager))
+                ' A grid's line still in edit (in a view of the table) is ended too; .NET's grid drops a new line that nothing
+                ' was typed into, where Mono's keeps it once the cursor has moved on from it: such lines are not saved.
+                For Each cm As CurrencyManager In ViewManagers(c.Table)
+                    If cm.Position >= 0 AndAlso cm.Position < cm.Count AndAlso CType(cm.Current, DataRowView).IsNew AndAlso Untouched(CType(cm.Current, DataRowView).Row) Then cm.CancelCurrentEdit() Else cm.EndCurrentEdit()
+                Next
+                For Each r As DataRow In c.Table.Select("", "", DataViewRowState.Added)
+                    If Untouched(r) Then r.Delete()
+                Next
             Next
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, Text)
@@ -977,17 +996,33 @@ Public Class DataForm
             Rebind(Grids)
         End Try
         ' Under Mono a list over the detail rows stays before the first row once they are filled again.
-        For Each e As Object In CType(BindingContext, ICollection)
-            Dim cm As CurrencyManager = TryCast(CType(e, DictionaryEntry).Value, CurrencyManager)
-            If Not IsNothing(cm) AndAlso TypeOf cm.List Is DataView AndAlso cm.Count > 0 AndAlso cm.Position < 0 Then
+        For Each cm As CurrencyManager In ViewManagers(c.Table)
+            If cm.Count > 0 AndAlso cm.Position < 0 Then
                 Try
-                    If CType(cm.List, DataView).Table Is c.Table Then cm.Position = 0
+                    cm.Position = 0
                 Catch ex As Exception
                     ' Mono's DataGrid with no window yet refuses to follow; the position is set.
                 End Try
             End If
         Next
     End Sub
+
+    ''' <summary>A new row that holds only its columns' default values.</summary>
+    Private Shared Function Untouched(ByVal Row As DataRow) As Boolean
+        For Each Col As DataColumn In Row.Table.Columns
+            If Not Col.AutoIncrement AndAlso Not Equals(Row(Col), Col.DefaultValue) Then Return False
+        Next
+        Return True
+    End Function
+
+    ''' <summary>The list managers of the form over views of the table.</summary>
+    Private Function ViewManagers(ByVal Table As DataTable) As List(Of CurrencyManager)
+        ViewManagers = New List(Of CurrencyManager)
+        For Each e As Object In CType(BindingContext, ICollection)
+            Dim cm As CurrencyManager = TryCast(CType(e, DictionaryEntry).Value, CurrencyManager)
+            If Not IsNothing(cm) AndAlso TypeOf cm.List Is DataView AndAlso CType(cm.List, DataView).Table Is Table Then ViewManagers.Add(cm)
+        Next
+    End Function
 
     Private Sub ClearChildren()
         For Each c As ChildSource In Children

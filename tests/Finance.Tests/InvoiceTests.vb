@@ -24,14 +24,10 @@ Namespace Global.Finance.Tests
             Return Screen
         End Function
 
+        ''' <summary>An item typed by keys into the grid's new line, which stays in its cell until the next line or Ok.</summary>
         Private Shared Sub AddItem(ByVal Screen As Finance.daldelorInvoice, ByVal Name As String, ByVal vat As Integer, ByVal Net As Decimal, ByVal Gross As Decimal)
-            Dim r As DataRowView = CType(FinanceProgram.Member(Screen, "DetailView"), DataView).AddNew()
-            r("invdet_Name") = Name
-            r("invdet_vat_UniId") = vat
-            r("invdet_Amount") = 1
-            r("invdet_NetPrice") = Net
-            r("invdet_GrossPrice") = Gross
-            r.EndEdit()
+            ClickRow(CType(FinanceProgram.Member(Screen, "DetailGrid"), DataGrid), CType(FinanceProgram.Member(Screen, "DetailView"), DataView).Count, 3)
+            TypeKeys(vat & "{TAB}" & Name & "{TAB}1{TAB}" & Net & "{TAB}" & Gross)
         End Sub
 
         ''' <summary>Issue 11: both items of the invoice reach the database through the screen's SqlCommandBuilder.</summary>

@@ -22,19 +22,21 @@ Namespace Global.Finance.Tests
             FinanceProgram.Member(Screen, "n_supp_Price").Text = "3810"
             FinanceProgram.Member(Screen, "supp_curr_UniId").SelectedValue = 2
             FinanceProgram.Member(Screen, "n_supp_CurrRateFulFill").Text = "400"
-            For Each Net As Decimal In New Decimal() {1000D, 2000D}
-                Dim r As DataRowView = CType(FinanceProgram.Member(Screen, "DetailView"), DataView).AddNew()
-                r("suppdet_VAT_UniId") = 1
-                r("suppdet_NetPrice") = Net
-                r("suppdet_VATPrice") = Net * 0.27D
-                r.EndEdit()
-            Next
+            ' The items typed into the grid, line 2 still in its comment at Ok.
+            Dim Grid As DataGrid = CType(FinanceProgram.Member(Screen, "DetailGrid"), DataGrid)
+            ClickRow(Grid, 0, 2)
+            TypeKeys("1{TAB}1000{TAB}270{TAB}{TAB}{TAB}3 ej{TAB}")
+            ClickRow(Grid, 1, 2)
+            TypeKeys("1{TAB}2000{TAB}540{TAB}{TAB}{TAB}transzfer")
             FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
             Dim id As Integer = CInt(Screen.ParentTableCM.Current("supp_UniId"))
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplierDetail WHERE suppdet_supp_UniId = " & id)))
             Assert.Equal(Today, CDate(P.Scalar("SELECT supp_MakeOutDate FROM istSupplier WHERE supp_UniId = " & id)).Date)
             Assert.False(IsDBNull(P.Scalar("SELECT supp_DeadlineDate FROM istSupplier WHERE supp_UniId = " & id)))
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplier WHERE supp_NetPrice = 3000 AND supp_VATPrice = 810 AND supp_PriceHUF = 1524000 AND supp_UniId = " & id)))
+            For Each Item As String In New String() {"1000 3 ej", "2000 transzfer"}
+                Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplierDetail WHERE suppdet_NetPrice = " & Item.Split(" "c)(0) & " AND suppdet_Comment = N'" & Item.Substring(5) & "' AND suppdet_supp_UniId = " & id)))
+            Next
             ' The supplier list (its Frissítés) shows it in forints.
             P.Click("SupplierListForm_Command")
             Dim List As BRADENO.daldelorListForm = P.Child(Of BRADENO.daldelorListForm)()
@@ -47,12 +49,18 @@ Namespace Global.Finance.Tests
 
             FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
             FinanceProgram.Member(Screen, "c_supp_Name").Text = "Szállító Zrt."
-            Dim Item As DataRowView = CType(FinanceProgram.Member(Screen, "DetailView"), DataView)(0)
-            Item("suppdet_Comment") = "javítva"
-            Item.EndEdit()
+            ' Line 1's comment clicked, then line 2's net edited and Ok pressed in its cell: each line keeps its comment, and
+            ' the line and the header's sum have the new net.
+            ClickRow(Grid, 0, 7)
+            ClickRow(Grid, 1, 3)
+            TypeKeys("2500")
             FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
             Assert.Equal("Szállító Zrt.", CStr(P.Scalar("SELECT supp_Name FROM istSupplier WHERE supp_UniId = " & id)))
-            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplierDetail WHERE suppdet_Comment = N'javítva' AND suppdet_supp_UniId = " & id)))
+            Assert.Equal(3500D, CDec(P.Scalar("SELECT SUM(suppdet_NetPrice) FROM istSupplierDetail WHERE suppdet_supp_UniId = " & id)))
+            Assert.Equal(3500D, CDec(P.Scalar("SELECT supp_NetPrice FROM istSupplier WHERE supp_UniId = " & id)))
+            For Each Item As String In New String() {"1000 3 ej", "2500 transzfer"}
+                Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplierDetail WHERE suppdet_NetPrice = " & Item.Split(" "c)(0) & " AND suppdet_Comment = N'" & Item.Substring(5) & "' AND suppdet_supp_UniId = " & id)))
+            Next
 
             ' Paid out by a cash receipt, at the day's euro rate.
             P.Scalar("INSERT INTO istCurrencyRate (currrate_SysActive, currrate_curr_UniId, currrate_Date, currrate_Rate, currrate_Amount) VALUES (1, 2, GETDATE(), 400, 1)")
