@@ -434,6 +434,7 @@ Public Class DataForm
         End Try
         ClearChildren()
         Dim Added As DataRow = CType(ParentTableCM.Current, DataRowView).Row
+        EditedRow = Added
         ' The screen fills the new record in the adding state; then it counts as the record moved to.
         FormState = Enums.FormStates.AddNew
         RaiseEvent _AddNew()
@@ -455,7 +456,8 @@ Public Class DataForm
         RaiseEvent _BeforeModify(Me, e)
         If e.Cancel Then Exit Sub
         ' A row that fields show stays in edit, so that the list's sort moves it only when the whole edit is saved.
-        If ParentTableCM.Bindings.Count > 0 Then CType(ParentTableCM.Current, DataRowView).Row.BeginEdit()
+        EditedRow = CType(ParentTableCM.Current, DataRowView).Row
+        If ParentTableCM.Bindings.Count > 0 Then EditedRow.BeginEdit()
         FormState = Enums.FormStates.Modify
         RaiseEvent _Modify()
     End Sub
@@ -925,7 +927,22 @@ Public Class DataForm
         ParentTableCM = CType(BindingContext(ParentView), CurrencyManager)
         RemoveHandler ParentTableCM.PositionChanged, AddressOf ParentTableCM_PositionChanged
         AddHandler ParentTableCM.PositionChanged, AddressOf ParentTableCM_PositionChanged
+        RemoveHandler ParentView.ListChanged, AddressOf ParentView_ListChanged
+        AddHandler ParentView.ListChanged, AddressOf ParentView_ListChanged
     End Sub
+
+    ''' <summary>
+    ''' Mono: a record being edited moves in the list when the field that the list is sorted by changes (or a new one's edit
+    ''' ends), and its list manager stays at the index (.NET's follows it), so the next write went into the record that
+    ''' took the index: the list manager follows the record (after it has heard of the change).
+    ''' </summary>
+    Private Sub ParentView_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+        If (_FormState = Enums.FormStates.AddNew OrElse _FormState = Enums.FormStates.Modify) AndAlso Not IsNothing(EditedRow) AndAlso (e.ListChangedType = ListChangedType.ItemMoved OrElse e.ListChangedType = ListChangedType.ItemAdded) _
+            AndAlso ParentTableCM.Position >= 0 AndAlso ParentTableCM.Position < ParentTableCM.Count AndAlso CType(ParentTableCM.Current, DataRowView).Row IsNot EditedRow Then Reposition(EditedRow)
+    End Sub
+
+    ''' <summary>The record that Új or Módosítás began to edit.</summary>
+    Private EditedRow As DataRow
 
     ''' <summary>A move by a bound list or by code also counts as a change of record.</summary>
     Private Sub ParentTableCM_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -187,21 +187,23 @@ Partial Public Class MasterDataTests
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.Equal(4, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-02'")))
         Assert.Equal(5, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-01'")))
-        ' A day added just after a click on day 2: refused on day 1's date, then saved on 3 July as a day of its own.
+        ' A day added just after a click on day 2, typed by keys (its date, which the list is sorted by, moving it): refused
+        ' on day 1's date, then saved on 3 July as a day of its own.
         Dim Days As DataGrid = CType(Field("AccomContGrid"), DataGrid)
         ClickRow(Days, 1)
         Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
-        Enter("accomcont_Date", New Date(2027, 7, 1))
-        CType(Field("accomcont_IsCont"), CheckBox).Checked = True
-        Enter("accomcont_IsCont", Nothing)
-        Enter("accomcont_Amount", 3)
+        For Each Typed As String() In New String()() {New String() {"accomcont_Date", "2027.07.01"}, New String() {"accomcont_IsCont", ""}, New String() {"accomcont_Amount", "3"}}
+            ClickAt(Field(Typed(0)))
+            If Typed(1) <> "" Then TypeKeys("{END}+{HOME}" & Typed(1))
+        Next
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.NotEqual(FormStates.Browse, Screen.FormState)
         Assert.Equal(CaltaVik.Globals.GetMessage(197), Screen.ErrorProvider.GetError(Field("accomcont_Date")))
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istAccomodationCont")))
-        Enter("accomcont_Date", New Date(2027, 7, 3))
+        ClickAt(Field("accomcont_Date"))
+        TypeKeys("{END}+{HOME}2027.07.03")
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
-        Assert.Equal(3, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-03'")))
+        Assert.Equal(3, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-03' AND accomcont_IsCont = 1")))
         Assert.Equal(4, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-02'")))
         ' The last day, clicked and deleted; day 1 is chosen by a click then.
         ClickRow(Days, 2)

@@ -71,6 +71,17 @@ Partial Public Class MasterDataTests
             Screen.Close()
             Open(New Reservation.daldelorReservationStornoOption)
         Next
+        ' Tier 2's bounds typed by keys, its From (the list's sort) moving it past tier 3: tier 2 alone takes them.
+        ClickRow(CType(Field("Grid"), DataGrid), 1)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        For Each Bound As String() In New String()() {New String() {"resstopt_From", "35"}, New String() {"resstopt_To", "40"}}
+            ClickAt(Field(Bound(0)))
+            TypeKeys("{END}+{HOME}" & Bound(1))
+        Next
+        ClickAt(Field("resstopt_Percent"))
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istReservationStornoOption WHERE resstopt_From = 35 AND resstopt_To = 40 AND resstopt_Percent = 30")))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istReservationStornoOption WHERE resstopt_From = 31 AND resstopt_To = 60 AND resstopt_Percent = 20")))
         ' The last tier, clicked and deleted; tier 1 is chosen by a click then.
         Dim Tiers As DataGrid = CType(Field("Grid"), DataGrid)
         ClickRow(Tiers, 2)
