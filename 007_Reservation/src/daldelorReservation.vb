@@ -121,7 +121,15 @@ Partial Public Class daldelorReservation
     Private Sub InputGrid_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TurnGrid.Leave, PassengerGrid.Leave
         Dim Grid As DataGrid = CType(sender, DataGrid)
         Grid.EndEdit(Grid.TableStyles(0).GridColumnStyles(Grid.CurrentCell.ColumnNumber), Grid.CurrentRowIndex, False)
-        For Each Column As DataGridColumnStyle In Grid.TableStyles(0).GridColumnStyles
+        InputGrid_CurrentCellChanged(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' The boxes are put back on each move of the cursor too: the box of a cell left kept its text "typed into", and Tab
+    ''' through the new line wrote it there (a turn nothing was typed into was saved with the end date typed last).
+    ''' </summary>
+    Private Sub InputGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TurnGrid.CurrentCellChanged, PassengerGrid.CurrentCellChanged
+        For Each Column As DataGridColumnStyle In CType(sender, DataGrid).TableStyles(0).GridColumnStyles
             If TypeOf Column Is DataGridTextBoxColumn Then CType(CType(Column, DataGridTextBoxColumn).TextBox, DataGridTextBox).IsInEditOrNavigateMode = True
         Next
     End Sub

@@ -393,11 +393,12 @@ Public Class ReservationTests
         ClickRow(Turns, 0, 0)
         TypeKeys("Turnus A{TAB}" & Today.AddDays(20).ToString("yyyy.MM.dd") & "{TAB}" & Today.AddDays(23).ToString("yyyy.MM.dd") & "{TAB}")
         ClickRow(Turns, 1, 0)
-        TypeKeys("Turnus B{TAB}" & Today.AddDays(24).ToString("yyyy.MM.dd") & "{TAB}" & Today.AddDays(27).ToString("yyyy.MM.dd"))
+        ' Then Tab through the turns' new line and past it, and one Tab into the passengers' new line: no empty line is saved.
+        TypeKeys("Turnus B{TAB}" & Today.AddDays(24).ToString("yyyy.MM.dd") & "{TAB}" & Today.AddDays(27).ToString("yyyy.MM.dd") & "{TAB}{TAB}{TAB}{TAB}")
         Dim Passengers As DataGrid = CType(Field(f, "PassengerGrid"), DataGrid)
         ClickAt(Tabs, Tabs.GetTabRect(1).Location + New Drawing.Size(5, 5))
         ClickRow(Passengers, 0, 0)
-        TypeKeys("Toth Ilona{TAB}1970.05.06{TAB}{TAB}{TAB}Toth Balazs{TAB}{TAB}{TAB}{TAB}")
+        TypeKeys("Toth Ilona{TAB}1970.05.06{TAB}{TAB}{TAB}Toth Balazs{TAB}{TAB}{TAB}{TAB}{TAB}")
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
         For Each Typed As Object() In New Object()() {New Object() {"istReservationTurn", "resturn", "Turnus A", "Turnus B"}, New Object() {"istReservationPassenger", "respass", "Toth Ilona", "Toth Balazs"}}
