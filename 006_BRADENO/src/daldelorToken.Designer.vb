@@ -194,9 +194,11 @@ Partial Class daldelorToken
         Me.DetailStyle.MappingName = "istTokenDetail"
         Me.c_Number.HeaderText = "Sorszám"
         Me.c_Number.MappingName = "tokendet_Number"
+        Me.c_Number.NullText = ""
         Me.c_Number.Width = 80
         Me.c_Code.HeaderText = "Kód"
         Me.c_Code.MappingName = "tokendet_Code"
+        Me.c_Code.NullText = ""
         Me.c_Code.Width = 60
         Me.c_Price.Format = "N0"
         Me.c_Price.HeaderText = "Érték"
@@ -214,9 +216,11 @@ Partial Class daldelorToken
         Me.c_Status.Width = 90
         Me.c_ReservationNumber.HeaderText = "Foglalás"
         Me.c_ReservationNumber.MappingName = "tokendet_ReservationNumber"
+        Me.c_ReservationNumber.NullText = ""
         Me.c_ReservationNumber.Width = 70
         Me.c_Comment.HeaderText = "Megjegyzés"
         Me.c_Comment.MappingName = "tokendet_Comment"
+        Me.c_Comment.NullText = ""
         Me.c_Comment.Width = 110
         '
         'daldelorToken

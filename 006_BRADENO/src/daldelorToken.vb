@@ -40,6 +40,9 @@ Public Class daldelorToken
     Private Sub daldelorToken__FormStateChanged(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.FormStateChangedEventArg) Handles MyBase._FormStateChanged
         Dim editing As Boolean = (Me.FormState = CaltaVik.Enums.FormStates.AddNew Or Me.FormState = CaltaVik.Enums.FormStates.Modify)
         Me.DetailGrid.ReadOnly = Not editing
+        ' Mono: a read-only grid over an empty list that takes new rows fails in Edit as it gets the focus (Tab or a
+        ' click ended the program); its list takes them only while it is editable.
+        Me.TokenDS1.istTokenDetail.DefaultView.AllowNew = editing
         Me.ListBox1.Enabled = Not editing
         BindDetails()
     End Sub

@@ -196,9 +196,20 @@ Public Class ScreenTests
     <Fact>
     Public Sub TokenWithItsVouchersIsSavedAndTheirStatusChanged()
         Dim f As daldelorToken = Open(Of daldelorToken)("Token_Command")
+        ' With no vouchers, on the screen opened and after Új → Mégse, Tab and a click into the read-only grid end nothing.
+        For Each Cancelled As Boolean In New Boolean() {False, True}
+            If Cancelled Then TheProgram.Press(f, NavigatorButtons.AddNewBTN) : TheProgram.Press(f, NavigatorButtons.CancelSaveBTN)
+            ClickAt(f.ListBox1)
+            PressTab(f.ListBox1)
+            Assert.True(f.DetailGrid.Focused)
+            ClickAt(f.DetailGrid)
+        Next
+        Assert.Empty(TheProgram.Errors)
         TheProgram.Press(f, NavigatorButtons.AddNewBTN)
+        ' The user types the name, Tab, and the vouchers into the grid, each after a click on its first cell.
+        ClickAt(f.token_Name)
         f.token_Name.Text = "Nyári akció"
-        ' The user types the vouchers into the grid, each after a click on its first cell.
+        PressTab(f.token_Name)
         ClickRow(f.DetailGrid, 0, 0)
         TypeKeys("U-0001{TAB}A1{TAB}10000{TAB}")
         ClickRow(f.DetailGrid, 1, 0)

@@ -55,4 +55,13 @@ Friend Module UserInput
         Loop
     End Sub
 
+    ''' <summary>
+    ''' Tab pressed in the control that has the focus, as the message loop takes it: the control's PreProcessMessage moves the
+    ''' focus on (Application.DoEvents, behind TypeKeys, gives keys to the control without it).
+    ''' </summary>
+    Friend Sub PressTab(ByVal Focused As Control)
+        Focused.PreProcessMessage(System.Windows.Forms.Message.Create(Focused.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero))
+        Application.DoEvents()
+    End Sub
+
 End Module
