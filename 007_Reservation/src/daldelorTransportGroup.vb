@@ -46,6 +46,9 @@ Public Class daldelorTransportGroup
 
     Private Sub daldelorTransportGroup__InitializeDataForm() Handles Me._InitializeDataForm
         SetNaviButtons(True, True, True, True, False, False, True)
+        ' Mono: the read-only lines grid, given the focus (Tab, a click) on a list that is empty and takes new rows, edits a
+        ' row it hasn't got and fails: the program ended. Lines come by Paste (Rows.Add), so the list takes none.
+        TransportLineGroupView.AllowNew = False
         SetParentDataSource(TransportGroupDA, "transgroup_Name", "")
         AddChildDataSource(TransportGroupDS.istTransportLineGroup, TransportLineGroupDA, "transgroup_UniId", "translinegroup_transgroup_UniId", True)
         ' The delete and move buttons act on the row this manager marks as current.

@@ -169,6 +169,11 @@ Partial Public Class MasterDataTests
         Dim Group As DataForm = Screen
         Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
         Enter("c_transgroup_Name", "Balatoni buszok")
+        ' Tab from the name and a click into the empty lines grid end nothing.
+        ClickAt(Field("c_transgroup_Name"))
+        PressTab(Field("c_transgroup_Name"))
+        Assert.True(Field("TransContGrid").Focused)
+        ClickAt(Field("TransContGrid"))
         For Each Line As Integer In New Integer() {0, 1}
             ' The group opens the line list as a picker; its Paste hands the line chosen back.
             Click("TransCont_AddNewBTN")
