@@ -245,7 +245,12 @@ Public Class daldelorInsuranceFromReservation
             .LoadData()
         End With
 
+        ' Mono: the policy's read-only grid of persons, moved to the first as it comes to the empty list, fails before it
+        ' has the row and keeps to it (clicks chose no person); it is unbound while it comes.
+        Dim Empty As Boolean = (cm.Count = 0)
+        If Empty Then frm.DetailGrid.DataSource = Nothing
         cm.AddNew()
+        If Empty Then frm.DetailGrid.DataSource = frm.DetailView
         With cm
             .Current("respass_UniId") = dr("respass_UniId")
             .Current("insdet_pass_TechId") = dr("respass_pass_TechId")

@@ -288,7 +288,12 @@ Partial Public Class daldelorInsurancePolicy
             Exit Sub
         End If
 
+        ' Mono: the read-only grid, moved to the first person as it comes to the empty list, fails before it has the row
+        ' and keeps to it (clicks chose no person: Törlés deleted the last one added); it is unbound while it comes.
+        Dim Empty As Boolean = (DetailCM.Count = 0)
+        If Empty Then DetailGrid.DataSource = Nothing
         DetailCM.AddNew()
+        If Empty Then DetailGrid.DataSource = DetailView
         InsuranceDetailState = Enums.FormStates.NEWItem
         setDetailButtonsMode(True)
 

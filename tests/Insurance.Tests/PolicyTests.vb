@@ -135,7 +135,7 @@ Public Class PolicyTests
     End Function
 
     ''' <summary>A new policy of the seeded product for ten days from today, with two insured persons, saved.</summary>
-    Private Function NewPolicy(ByVal client As String, Optional ByVal number As String = "") As daldelorInsurancePolicy
+    Private Function NewPolicy(ByVal client As String, Optional ByVal number As String = "", Optional ByVal save As Boolean = True) As daldelorInsurancePolicy
         Dim f As daldelorInsurancePolicy = OpenPolicies()
         TheProgram.Press(f, NavigatorButtons.AddNewBTN)
         Enter(C(Of ComboBox)(f, "ins_insprod_UniId"), 1)
@@ -146,6 +146,7 @@ Public Class PolicyTests
         AddPerson(f, "Kiss Béla", New Date(1978, 6, 2))
         ' A manual policy's number and prices are typed.
         If number <> "" Then Enter(C(Of TextBox)(f, "c_ins_Number"), number) : Enter(C(Of Control)(f, "ins_PriceBase"), 10000) : Enter(C(Of Control)(f, "ins_Price"), 10000)
+        If Not save Then Return f
         Try
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Catch ex As Exception
@@ -170,9 +171,18 @@ Public Class PolicyTests
 
     <Fact>
     Public Sub PolicyWithTwoInsuredPersonsIsNumberedFromTheCardRangeAndPriced()
-        Dim f As daldelorInsurancePolicy = NewPolicy("Kiss Anna")
+        Dim f As daldelorInsurancePolicy = NewPolicy("Kiss Anna", save:=False)
+        ' A third person added; a click chooses the person shown (that Módosítás edits) and the one Törlés removes.
+        AddPerson(f, "Kiss Cecil", New Date(1985, 1, 5))
+        Dim persons As DataGrid = C(Of DataGrid)(f, "DetailGrid")
+        ClickRow(persons, 0)
+        Assert.Equal("Kiss Anna", C(Of TextBox)(f, "insdet_Name").Text)
+        ClickRow(persons, 1)
+        Answer()
+        Click(f, "DeleteDetailBTN")
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Dim id As Integer = CInt(P.Scalar("SELECT MAX(ins_UniId) FROM istInsurancePolicy WHERE ins_ClientName = @p0", "Kiss Anna"))
-        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", id)))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0 AND insdet_Name IN ('Kiss Anna', 'Kiss Cecil')", id)))
         Assert.Equal(10000D, CDec(P.Scalar("SELECT ins_Price FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
         ' The card range's last number given, eight digits.
         Dim number As String = (CInt(P.Scalar("SELECT inscardrange_NumberNext FROM istInsuranceCardRange WHERE inscardrange_insco_TechId = 7")) - 1).ToString("00000000")
@@ -446,6 +456,11 @@ Public Class PolicyTests
         PoliciesFromReservation(Reservation(9304, False), True)
         PoliciesFromReservation(Reservation(9305, False), False)
         Dim f As daldelorInsurancePolicy = Child(Of daldelorInsurancePolicy)()
+        ' Its two persons: a click chooses the second.
+        Dim persons As DataGrid = C(Of DataGrid)(f, "DetailGrid")
+        TheProgram.ShowTab(persons)
+        ClickRow(persons, 1)
+        Assert.Equal("Szabó Ádám", C(Of TextBox)(f, "insdet_Name").Text)
         Dim id As Integer = CInt(f.ParentTableCM.Current("ins_UniId"))
         Click(f, "InvoiceButton")
         Dim sel As daldelorInsuranceInvoiceSelect = Child(Of daldelorInsuranceInvoiceSelect)()
