@@ -196,10 +196,14 @@ Public Class ScreenTests
     <Fact>
     Public Sub TokenWithItsVouchersIsSavedAndTheirStatusChanged()
         Dim f As daldelorToken = Open(Of daldelorToken)("Token_Command")
-        ' With no vouchers, on the screen opened and after Új → Mégse, Tab and a click into the read-only grid end nothing.
+        ' An issue saved with no vouchers: Tab from the list and a click into its read-only grid end nothing, and so after Új → Mégse.
+        TheProgram.Press(f, NavigatorButtons.AddNewBTN)
+        f.token_Name.Text = "Üres kör"
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
         For Each Cancelled As Boolean In New Boolean() {False, True}
             If Cancelled Then TheProgram.Press(f, NavigatorButtons.AddNewBTN) : TheProgram.Press(f, NavigatorButtons.CancelSaveBTN)
-            ClickAt(f.ListBox1)
+            Assert.Equal(0, f.TokenDS1.istTokenDetail.Rows.Count)
+            f.ListBox1.Focus()
             PressTab(f.ListBox1)
             Assert.True(f.DetailGrid.Focused)
             ClickAt(f.DetailGrid)
