@@ -205,9 +205,24 @@ Public Class ScreenTests
     <Fact>
     Public Sub TokenWithItsVouchersIsSavedAndTheirStatusChanged()
         Dim f As daldelorToken = Open(Of daldelorToken)("Token_Command")
+        ' An issue saved with no vouchers: Tab from the list and a click into its read-only grid end nothing, and so after Új → Mégse.
         TheProgram.Press(f, NavigatorButtons.AddNewBTN)
+        f.token_Name.Text = "Üres kör"
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        For Each Cancelled As Boolean In New Boolean() {False, True}
+            If Cancelled Then TheProgram.Press(f, NavigatorButtons.AddNewBTN) : TheProgram.Press(f, NavigatorButtons.CancelSaveBTN)
+            Assert.Equal(0, f.TokenDS1.istTokenDetail.Rows.Count)
+            f.ListBox1.Focus()
+            PressTab(f.ListBox1)
+            Assert.True(f.DetailGrid.Focused)
+            ClickAt(f.DetailGrid)
+        Next
+        Assert.Empty(TheProgram.Errors)
+        TheProgram.Press(f, NavigatorButtons.AddNewBTN)
+        ' The user types the name, Tab, and the vouchers into the grid, each after a click on its first cell.
+        ClickAt(f.token_Name)
         f.token_Name.Text = "Nyári akció"
-        ' The user types the vouchers into the grid, each after a click on its first cell.
+        PressTab(f.token_Name)
         ClickRow(f.DetailGrid, 0, 0)
         TypeKeys("U-0001{TAB}A1{TAB}10000{TAB}")
         ClickRow(f.DetailGrid, 1, 0)
