@@ -155,6 +155,8 @@ Public Class daldelorCurrencyRate
             ErrorProvider.SetError(currrate_Rate, "")
             ErrorProvider.SetError(currrate_Amount, "")
             Me.CurrencyView.RowFilter = ""
+            ' Mono leaves the bound box unselected when its list's filter changes: the rate's currency is put back.
+            Me.currrate_curr_UniId.DataBindings("SelectedValue").ReadValue()
         End If
 
         If e.FormState = Enums.FormStates.FnEdit Then CType(Me.currrate_curr_UniId, Control).Enabled = False

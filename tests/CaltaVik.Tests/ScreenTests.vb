@@ -175,6 +175,12 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(FormStates.Browse, f.FormState)
             Assert.Equal(390.5D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = 2")))
             Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istCurrencyRate WHERE currrate_curr_UniId = 1 AND currrate_Rate = 390.5")))
+            ' #55.5: the box shows the saved rate's currency, and that rate is modified and saved.
+            Assert.Equal(2, CInt(CType(Find(f, "currrate_curr_UniId"), ComboBox).SelectedValue))
+            Press(f, NavigatorButtons.ModifyBTN)
+            CType(Find(f, "currrate_Rate"), NumericUpDown).Value = 391D
+            Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal(391D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = 2")))
         End Sub
 
         ' 12.7: the policy screen reads its insured persons' current row after every move.
