@@ -150,7 +150,7 @@ Public Class daldelorStockOwn
     End Sub
 
     Private Sub n_stockmove_stockmovetype_id_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles n_stockmove_stockmovetype_id.SelectedValueChanged
-        If FormState = Enums.FormStates.Edit Then
+        If FormState = Enums.FormStates.AddNew Then
             ' A new move type may have the opposite sign, so the quantity and amount go back to
             ' the baseline rather than keeping a result worked out with the old sign.
             Me.stockown_amount.Value = Me.StockOwnAmount

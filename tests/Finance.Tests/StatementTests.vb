@@ -97,12 +97,24 @@ Public Class StatementTests
             Assert.Equal(If(move(2) > 0, FormStates.Browse, FormStates.NoData), f.FormState)
             Assert.Equal(move(2), CInt(P.Scalar("SELECT ISNULL(SUM(stockown_Amount), 0) FROM istStockOwn WHERE stockown_office_TechId = 1")))
         Next
-        Assert.Equal(3, CInt(P.Scalar("SELECT stockown_Amount FROM istStockOwn WHERE stockown_office_TechId = 1")))
-        Assert.Equal(3, CInt(f.ParentTableCM.Current("stockown_Amount")))
+        ' #55.4: a receipt stepped up 2 (3 to 5), then the type changed to an issue: stock and amount start again from 3.
+        Press(f, NavigatorButtons.AddNewBTN)
+        C(f, "n_stockmove_stockmovetype_id").SelectedValue = 1
+        C(f, "c_stockmove_comment").Focus()
+        ClickUp(C(f, "stockmove_Amount"))
+        ClickUp(C(f, "stockmove_Amount"))
+        Assert.Equal(5, CInt(C(f, "stockown_amount").Value))
+        C(f, "n_stockmove_stockmovetype_id").SelectedValue = 2
+        Assert.Equal(3, CInt(C(f, "stockown_amount").Value))
+        ClickUp(C(f, "stockmove_Amount"))
+        ClickUp(C(f, "stockmove_Amount"))
+        Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(1, CInt(P.Scalar("SELECT stockown_Amount FROM istStockOwn WHERE stockown_office_TechId = 1")))
+        Assert.Equal(1, CInt(f.ParentTableCM.Current("stockown_Amount")))
         Assert.Empty(Shown)
         Dim list As daldelorStockMove = Open(Of daldelorStockMove)("StockMove_Command")
-        Assert.Equal(4, list.ParentTableCM.Count)
-        Assert.Equal(3, CInt(P.Scalar("SELECT SUM(stockmove_Amount * stockmovetype_Sign) FROM istStockMove, istStockMoveType WHERE stockmovetype_UniId = stockmove_stockmovetype_UniId")))
+        Assert.Equal(5, list.ParentTableCM.Count)
+        Assert.Equal(1, CInt(P.Scalar("SELECT SUM(stockmove_Amount * stockmovetype_Sign) FROM istStockMove, istStockMoveType WHERE stockmovetype_UniId = stockmove_stockmovetype_UniId")))
     End Sub
 
     ''' <summary>A cash receipt of a register, as the payment tools write it (EXEC istCashReceiptSP_Insert).</summary>
