@@ -790,8 +790,7 @@ CREATE PROCEDURE dbo.istProfileSP_Update
     @prof_Date datetime,
     @prof_Comment nvarchar(100),
     @Original_prof_pass_TechId int,
-    @Original_prof_profiletype_UniId int,
-    @Original_prof_UniId int
+    @Original_prof_profiletype_UniId int
 )
 AS
 UPDATE istProfile
@@ -799,10 +798,10 @@ SET prof_pass_TechId = @prof_pass_TechId,
     prof_profiletype_UniId = @prof_profiletype_UniId,
     prof_Date = @prof_Date,
     prof_Comment = @prof_Comment
-WHERE (prof_UniId = @Original_prof_UniId);
+WHERE (prof_pass_TechId = @Original_prof_pass_TechId AND prof_profiletype_UniId = @Original_prof_profiletype_UniId);
 SELECT istProfile.prof_pass_TechId, istProfile.prof_profiletype_UniId, istProfile.prof_Date, istProfile.prof_Comment
 FROM istProfile
-WHERE (istProfile.prof_UniId = @Original_prof_UniId)
+WHERE (istProfile.prof_pass_TechId = @prof_pass_TechId AND istProfile.prof_profiletype_UniId = @prof_profiletype_UniId)
 GO
 
 CREATE PROCEDURE dbo.istProfileSP_Delete
@@ -811,7 +810,7 @@ CREATE PROCEDURE dbo.istProfileSP_Delete
     @Original_prof_profiletype_UniId int
 )
 AS
-DELETE FROM istProfile WHERE (prof_UniId = @Original_prof_UniId)
+DELETE FROM istProfile WHERE (prof_pass_TechId = @Original_prof_pass_TechId AND prof_profiletype_UniId = @Original_prof_profiletype_UniId)
 GO
 
 -- Commission bands of one partner (daldelorBrokerageZone).
