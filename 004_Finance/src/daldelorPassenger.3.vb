@@ -125,6 +125,9 @@ Partial Public Class daldelorPassenger
             cmd.CommandText = "EXEC [dbo].[istTransferPassangerToClient] @TechId"
             cmd.Parameters.Add(New SqlClient.SqlParameter("@TechId", ParentTableCM.Current("pass_TechId")))
             cmd.ExecuteNonQuery()
+            ' The row on screen takes the customer made, so a later save keeps the link.
+            cmd.CommandText = "SELECT pass_client_TechId_Transfered FROM istPassenger WHERE pass_TechId = @TechId AND pass_SysActive = 1"
+            ParentTableCM.Current("pass_client_TechId_Transfered") = cmd.ExecuteScalar()
         End If
 
     End Sub

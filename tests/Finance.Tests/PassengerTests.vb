@@ -15,6 +15,7 @@ Namespace Global.Finance.Tests
 
         <Fact>
         Public Sub PassengerIsMadeAndMovedIntoTheCustomers()
+            P.Scalar("INSERT INTO istProfileType (profiletype_Name) VALUES (N'Diák'); INSERT INTO istProfileType (profiletype_Name) VALUES (N'Nyugdíjas')")
             Dim Screen As Finance.daldelorPassenger = P.Open(New Finance.daldelorPassenger())
             ' Új then Mégse on the freshly opened screen, which holds no passenger: no error report.
             FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
@@ -24,11 +25,40 @@ Namespace Global.Finance.Tests
             FinanceProgram.Member(Screen, "c_pass_LastName").Text = "Kovács"
             FinanceProgram.Member(Screen, "c_pass_FirstName").Text = "János"
             FinanceProgram.Member(Screen, "TransferToClient").Checked = True
+            FinanceProgram.Member(Screen, "TabControl1").SelectedIndex = 1
+            For Each Type As Integer In New Integer() {1, 2}
+                FinanceProgram.Member(Screen, "AddNewProfileBTN").PerformClick()
+                FinanceProgram.Member(Screen, "prof_profiletype_UniId").Focus()
+                FinanceProgram.Member(Screen, "prof_profiletype_UniId").SelectedValue = Type
+                ' The type is chosen and the profile's Mentés clicked, which takes the focus.
+                FinanceProgram.Member(Screen, "SaveProfileBTN").Focus()
+                FinanceProgram.Member(Screen, "SaveProfileBTN").PerformClick()
+            Next
             FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
 
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istPassenger WHERE pass_SysActive = 1 AND pass_Name = N'János Kovács'")))
             Dim Client As Object = P.Scalar("SELECT pass_client_TechId_Transfered FROM istPassenger WHERE pass_Name = N'János Kovács'")
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istClient WHERE client_Client = 1 AND client_Name = N'János Kovács' AND client_TechId = " & CInt(Client))))
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istProfile")))
+
+            ' #55.3: the screen shows him moved, and a later save (#55.2: profile 2 of 2 deleted) keeps the link.
+            Assert.True(FinanceProgram.Member(Screen, "TransferToClient").Checked)
+            FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
+            Assert.False(FinanceProgram.Member(Screen, "TransferToClient").Enabled)
+            FinanceProgram.Member(Screen, "c_pass_MotherName").Text = "Kiss Mária"
+            Screen.BindingContext(FinanceProgram.Member(Screen, "ProfileView")).Position = 1
+            FinanceProgram.Member(Screen, "DeleteProfileBTN").PerformClick()
+            ' Profile 1's comment changed too (its save, as its delete, is keyed by the passenger and the type).
+            FinanceProgram.Member(Screen, "ModifyProfileBTN").PerformClick()
+            FinanceProgram.Member(Screen, "TextBox3").Focus()
+            FinanceProgram.Member(Screen, "TextBox3").Text = "Diákigazolvány"
+            FinanceProgram.Member(Screen, "SaveProfileBTN").Focus()
+            FinanceProgram.Member(Screen, "SaveProfileBTN").PerformClick()
+            FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+            Assert.Equal(CInt(Client), CInt(P.Scalar("SELECT pass_client_TechId_Transfered FROM istPassenger WHERE pass_SysActive = 1 AND pass_MotherName = N'Kiss Mária'")))
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istClient WHERE client_Name = N'János Kovács'")))
+            Assert.Equal("Diákigazolvány", CStr(P.Scalar("SELECT prof_Comment FROM istProfile WHERE prof_profiletype_UniId = 1")))
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istProfile")))
 
             ' Új then Mégse on the saved passenger, opened again, shows him again, transferred.
             Screen.Close()
