@@ -12,6 +12,7 @@ Partial Public Class daldelorFlightTicket
         MyBase.New()
         Me.QUALARA = QUALARA
         Me.currUniId = currUniId
+        FormStateStack = New Stack
         InitializeComponent()
         ' The type lists are set before the data is bound (_InitializeDataForm), so each box shows its ticket's value.
         InitializeManualCombos()
@@ -134,7 +135,8 @@ Partial Public Class daldelorFlightTicket
         For Each b As System.Windows.Forms.Button In New System.Windows.Forms.Button() {Me.AddNewTaxBTN, Me.ModifyTaxBTN, Me.DeleteTaxBTN, Me.SaveTaxBTN, Me.CancelTaxBTN}
             b.Location = New System.Drawing.Point(x, 348)
             b.Size = New System.Drawing.Size(84, 23)
-            b.Tag = "CONTROL"
+            ' Untagged, as the segment and payment buttons: the input of a tax leaves them as it shows them.
+            b.Tag = ""
             x += 88
         Next
         Me.AddNewTaxBTN.Name = "AddNewTaxBTN"

@@ -52,26 +52,62 @@ Namespace Global.Finance.Tests
             Next
             P.Scalar("UPDATE istFlightTicket SET ft_ImportFile = N'AIR0001.AIR' WHERE ft_Number = N'2222222222'")
             P.Scalar("UPDATE istFlightTicket SET ft_HandlingFee = 800 WHERE ft_Number = N'3333333333'")
+            P.Scalar("INSERT INTO istAirport (airport_Name, airport_Code, airport_Important) VALUES (N'Budapest', N'BUD', 1), (N'London', N'LHR', 1); " &
+                     "INSERT INTO istAirline (airline_Name, airline_BSPCode, airline_QUALARACode, airline_Important) VALUES (N'Malév', N'182', N'MA', 1)")
             Dim Screen As Finance.daldelorFlightTicket = P.Open(New Finance.daldelorFlightTicket(CaltaVik.Enums.SupportedQUALARA.Galileo))
             Dim Fee As C1.Win.C1Input.C1TextBox = CType(FinanceProgram.Member(Screen, "ft_HandlingFee"), C1.Win.C1Input.C1TextBox)
             Dim RegFee As Control = CType(FinanceProgram.Member(Screen, "n_ft_RegistrationFee"), Control)
+            ' A field of the screen filled as the user does (entered, given its value) and a button clicked on its page.
+            Dim Put As Action(Of String, Object) = Sub(Name As String, Value As Object)
+                                                       Dim Field As Object = FinanceProgram.Member(Screen, Name)
+                                                       Field.Focus()
+                                                       If TypeOf Field Is ComboBox Then Field.SelectedValue = Value Else If TypeOf Value Is String Then Field.Text = Value Else Field.Value = Value
+                                                   End Sub
+            Dim Push As Action(Of String) = Sub(Name As String)
+                                                Dim B As Button = CType(FinanceProgram.Member(Screen, Name), Button)
+                                                BRADENO.Tests.TheProgram.ShowTab(B)
+                                                B.Focus()
+                                                B.PerformClick()
+                                            End Sub
             For i As Integer = 0 To 1
                 Screen.ParentTableCM.Position = i
                 FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
-                FinanceProgram.Member(Screen, "c_ft_Comment").Text = "Módosítva"
                 If CStr(Screen.ParentTableCM.Current("ft_Number")) = "3333333333" Then
                     ' The handling fee shows beside the registration fee and counts in the total; a new fee is saved.
                     Assert.Equal(RegFee.Top, Fee.Top)
                     Assert.True(Fee.Left >= RegFee.Right)
                     Assert.Equal(800D, CDec(Fee.Value))
                     Assert.Equal(920D, CDec(CType(FinanceProgram.Member(Screen, "TogetherTB"), C1.Win.C1Input.C1TextBox).Value))
+                    ' #55.1: two taxes, two segments (BUD-LHR) and a payment are added on their pages, one of each changed.
+                    For Each Tax As String In New String() {"HU", "XY"}
+                        Push("AddNewTaxBTN") : Put("fttax_Type", Tax) : Put("fttax_Amount", 10D) : Push("SaveTaxBTN")
+                    Next
+                    Push("ModifyTaxBTN") : Put("fttax_Amount", 25D) : Push("SaveTaxBTN")
+                    For Each Seat As String In New String() {"Y", "C"}
+                        Push("AddNewBTN") : Put("ftseg_ArrivalCode", 2) : Put("ftseg_AirlineQUALARA", "MA") : Put("ftseg_DepartureDate", Today.AddDays(7)) : Put("ftseg_Class", Seat) : Push("SaveBTN")
+                    Next
+                    Push("ModifyBTN") : Put("ftseg_Class", "F") : Push("SaveBTN")
+                    Push("AddPaymentBTN") : Put("ftpay_paymode_UniId", 1) : Put("ftpay_Amount", 3000D) : Push("SavePaymentBTN")
+                    Push("ModifyPaymentBTN") : Put("ftpay_Amount", 3500D) : Push("SavePaymentBTN")
                     Fee.Value = 500D
                 End If
+                FinanceProgram.Member(Screen, "c_ft_Comment").Text = "Módosítva"
                 ' Saved from the toolbar as the user does (the tax page's fields, with no tax, are not left).
                 Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
             Next
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicket WHERE ft_Type = 'N' AND ft_Comment = N'Módosítva'")))
             Assert.Equal(500D, CDec(P.Scalar("SELECT ft_HandlingFee FROM istFlightTicket WHERE ft_Number = N'3333333333' AND ft_Type = 'N'")))
+            Dim Saved As Object = P.Scalar("SELECT ft_UniId FROM istFlightTicket WHERE ft_Number = N'3333333333' AND ft_Type = 'N'")
+            Assert.Equal(35D, CDec(P.Scalar("SELECT SUM(fttax_Amount) FROM istFlightTicketTax WHERE fttax_ft_UniId = @p0 AND fttax_Type IN ('HU', 'XY')", Saved)))
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicketSegments WHERE ftseg_ft_UniId = @p0 AND ftseg_arrivalairport_UniId = 2 AND ftseg_Class IN ('Y', 'F')", Saved)))
+            Assert.Equal(3500D, CDec(P.Scalar("SELECT SUM(ftpay_Amount) FROM istFlightTicketPayment WHERE ftpay_ft_UniId = @p0 AND ftpay_paymode_UniId = 1", Saved)))
+            ' Shown again on reopening.
+            Screen.Close()
+            Screen = P.Open(New Finance.daldelorFlightTicket(CaltaVik.Enums.SupportedQUALARA.Galileo))
+            For i As Integer = 0 To 1
+                If CStr(Screen.ParentView(i)("ft_Number")) = "3333333333" Then Screen.ParentTableCM.Position = i
+            Next
+            Assert.Equal(New Integer() {2, 2, 1}, New Integer() {FinanceProgram.Member(Screen, "FlightTicketTaxView").Count, FinanceProgram.Member(Screen, "FlightTicketSegmentsView").Count, FinanceProgram.Member(Screen, "PaymentView").Count})
 
             CType(FinanceProgram.Member(Screen, "RefundButton"), Button).PerformClick()
             Application.DoEvents()
