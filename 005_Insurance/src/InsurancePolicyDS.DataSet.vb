@@ -1237,6 +1237,7 @@ Partial Public Class InsurancePolicyDS
             MyBase.Columns.Add(Me.columninsdet_ins_UniId)
             Me.columninsdet_pass_TechId = New DataColumn("insdet_pass_TechId", GetType(Integer), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columninsdet_pass_TechId)
+            Me.columninsdet_pass_TechId.DefaultValue = CType(0, Integer)
             Me.columninsdet_Name = New DataColumn("insdet_Name", GetType(String), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columninsdet_Name)
             Me.columninsdet_PostCode = New DataColumn("insdet_PostCode", GetType(String), Nothing, System.Data.MappingType.Element)

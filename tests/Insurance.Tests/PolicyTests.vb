@@ -179,6 +179,13 @@ Public Class PolicyTests
         Assert.InRange(CInt(number), 10000001, 10999999)
         Assert.Equal(number, CStr(P.Scalar("SELECT ins_Number FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
         Assert.Equal(number, CStr(f.ParentTableCM.Current("ins_Number")))
+        ' #55.6: a person typed by hand is modified and saved again.
+        TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        Click(f, "ModifyDetailBTN")
+        Enter(C(Of TextBox)(f, "insdet_Name"), "Kiss Annamária")
+        Click(f, "SaveDetailBTN")
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0 AND insdet_Name = N'Kiss Annamária' AND insdet_pass_TechId = 0", id)))
         Assert.Empty(TheProgram.Errors)
     End Sub
 
