@@ -45,6 +45,7 @@ Public Class daldelorInsuranceInvoiceSelect
     Private MainPolicyRow As DataRow
     Private frm As daldelorInsuranceInvoice
     Private centerRow As DataRow
+    Private DayWindowSQL As String
 
     Private Sub daldelorInsuranceInvoiceSelect__InitializeDataForm() Handles Me._InitializeDataForm
         ' Cuts the time off, so the day window is [midnight, next midnight).
@@ -55,8 +56,9 @@ Public Class daldelorInsuranceInvoiceSelect
         ' szurés
 
         FilterSQL = " AND ins_Price>0 AND insinv_Number IS NULL"
+        DayWindowSQL = " AND ins_Date>=" & Date2SqlStr(min_datum) & " AND ins_Date<" & Date2SqlStr(max_datum)
         If Not AllPolicyCB.Checked Then
-            FilterSQL &= " AND ins_Date>=" & Date2SqlStr(min_datum) & " AND ins_Date<" & Date2SqlStr(max_datum)
+            FilterSQL &= DayWindowSQL
         End If
 
         Me.InsurancePolicyDA.SelectCommand.Parameters("@MaxRowsInPage").Value = 0
@@ -219,6 +221,10 @@ Public Class daldelorInsuranceInvoiceSelect
 
     Private Sub AllPolicyCB_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AllPolicyCB.CheckedChanged
         DataGrid1.DataSource = Nothing
+        ' The select's day window goes while "Összes" is ticked and comes back with the tick off.
+        With Me.InsurancePolicyDA.SelectCommand.Parameters("@FilterSQL")
+            .Value = Replace(.Value, DayWindowSQL, "") & IIf(AllPolicyCB.Checked, "", DayWindowSQL)
+        End With
         Reload_ParentTable()
         SelectDefaultPolicy()
     End Sub

@@ -285,10 +285,19 @@ Public Class PolicyTests
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsurancePolicy WHERE ins_insinv_UniId = @p0 AND ins_PositionNumber = 'P9306'", inv)))
 
         Dim other As Object = NewPolicy("Varga Zoltán").ParentTableCM.Current("ins_Number")
+        ' #55.7: the client's other policy is of the day before.
+        P.Scalar("UPDATE istInsurancePolicy SET ins_Date = DATEADD(day, -1, ins_Date) WHERE ins_Number = @p0", other)
         Dim f As daldelorInsurancePolicy = NewPolicy("Varga Zoltán")
         Click(f, "InvoiceButton")
         sel = Child(Of daldelorInsuranceInvoiceSelect)()
         ' Every day's policies listed ("Összes").
+        C(Of CheckBox)(sel, "AllPolicyCB").Checked = True
+        Application.DoEvents()
+        Assert.True(sel.ParentView.Find(other) >= 0)
+        ' Unticked, the list goes back to the day; ticked again, every day's.
+        C(Of CheckBox)(sel, "AllPolicyCB").Checked = False
+        Application.DoEvents()
+        Assert.Equal(-1, sel.ParentView.Find(other))
         C(Of CheckBox)(sel, "AllPolicyCB").Checked = True
         Application.DoEvents()
         ' The policy in hand is chosen (its mark stays empty); the client's other policy, below Ödön's, is ticked by mouse.
