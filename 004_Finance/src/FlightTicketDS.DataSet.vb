@@ -1323,10 +1323,12 @@ Partial Public Class FlightTicketDS
             MyBase.Columns.Add(Me.columnftseg_Arrival)
             Me.columnftseg_Class = New Global.System.Data.DataColumn("ftseg_Class", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnftseg_Class)
+            Me.columnftseg_Class.DefaultValue = ""
             Me.columnftseg_FlyTime = New Global.System.Data.DataColumn("ftseg_FlyTime", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnftseg_FlyTime)
             Me.columnftseg_AirlineQUALARA = New Global.System.Data.DataColumn("ftseg_AirlineQUALARA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnftseg_AirlineQUALARA)
+            Me.columnftseg_AirlineQUALARA.DefaultValue = ""
             Me.columnftseg_DepartureDate = New Global.System.Data.DataColumn("ftseg_DepartureDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnftseg_DepartureDate)
             Me.columnftseg_FareBase = New Global.System.Data.DataColumn("ftseg_FareBase", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -1873,8 +1875,10 @@ Partial Public Class FlightTicketDS
             MyBase.Columns.Add(Me.columnfttax_ft_UniId)
             Me.columnfttax_Type = New Global.System.Data.DataColumn("fttax_Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfttax_Type)
+            Me.columnfttax_Type.DefaultValue = ""
             Me.columnfttax_Amount = New Global.System.Data.DataColumn("fttax_Amount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfttax_Amount)
+            Me.columnfttax_Amount.DefaultValue = 0D
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnfttax_UniId}, true))
             Me.columnfttax_UniId.AutoIncrement = true
             Me.columnfttax_UniId.AutoIncrementSeed = -1

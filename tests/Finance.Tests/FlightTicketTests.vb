@@ -52,8 +52,6 @@ Namespace Global.Finance.Tests
             Next
             P.Scalar("UPDATE istFlightTicket SET ft_ImportFile = N'AIR0001.AIR' WHERE ft_Number = N'2222222222'")
             P.Scalar("UPDATE istFlightTicket SET ft_HandlingFee = 800 WHERE ft_Number = N'3333333333'")
-            P.Scalar("INSERT INTO istAirport (airport_Name, airport_Code, airport_Important) VALUES (N'Budapest', N'BUD', 1), (N'London', N'LHR', 1); " &
-                     "INSERT INTO istAirline (airline_Name, airline_BSPCode, airline_QUALARACode, airline_Important) VALUES (N'Malév', N'182', N'MA', 1)")
             Dim Screen As Finance.daldelorFlightTicket = P.Open(New Finance.daldelorFlightTicket(CaltaVik.Enums.SupportedQUALARA.Galileo))
             Dim Fee As C1.Win.C1Input.C1TextBox = CType(FinanceProgram.Member(Screen, "ft_HandlingFee"), C1.Win.C1Input.C1TextBox)
             Dim RegFee As Control = CType(FinanceProgram.Member(Screen, "n_ft_RegistrationFee"), Control)
@@ -78,13 +76,14 @@ Namespace Global.Finance.Tests
                     Assert.True(Fee.Left >= RegFee.Right)
                     Assert.Equal(800D, CDec(Fee.Value))
                     Assert.Equal(920D, CDec(CType(FinanceProgram.Member(Screen, "TogetherTB"), C1.Win.C1Input.C1TextBox).Value))
-                    ' #55.1: two taxes, two segments (BUD-LHR) and a payment are added on their pages, one of each changed.
+                    ' #55.1: two taxes, two segments and a payment are added on their pages, one of each changed; an empty
+                    ' new tax or segment is refused by its Mentés, then filled in.
                     For Each Tax As String In New String() {"HU", "XY"}
-                        Push("AddNewTaxBTN") : Put("fttax_Type", Tax) : Put("fttax_Amount", 10D) : Push("SaveTaxBTN")
+                        Push("AddNewTaxBTN") : Push("SaveTaxBTN") : Put("fttax_Type", Tax) : Put("fttax_Amount", 10D) : Push("SaveTaxBTN")
                     Next
                     Push("ModifyTaxBTN") : Put("fttax_Amount", 25D) : Push("SaveTaxBTN")
                     For Each Seat As String In New String() {"Y", "C"}
-                        Push("AddNewBTN") : Put("ftseg_ArrivalCode", 2) : Put("ftseg_AirlineQUALARA", "MA") : Put("ftseg_DepartureDate", Today.AddDays(7)) : Put("ftseg_Class", Seat) : Push("SaveBTN")
+                        Push("AddNewBTN") : Push("SaveBTN") : Put("ftseg_ArrivalCode", 2) : Put("ftseg_AirlineQUALARA", "FR") : Put("ftseg_DepartureDate", Today.AddDays(7)) : Put("ftseg_Class", Seat) : Push("SaveBTN")
                     Next
                     Push("ModifyBTN") : Put("ftseg_Class", "F") : Push("SaveBTN")
                     Push("AddPaymentBTN") : Put("ftpay_paymode_UniId", 1) : Put("ftpay_Amount", 3000D) : Push("SavePaymentBTN")
