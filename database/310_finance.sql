@@ -1438,8 +1438,12 @@ CREATE PROCEDURE dbo.istFlightTicketSegmentsSP_Select
     @ftseg_ft_UniId int = NULL
 )
 AS
-SELECT istFlightTicketSegments.ftseg_UniId, istFlightTicketSegments.ftseg_ft_UniId, istFlightTicketSegments.ftseg_NoOfSegment, istFlightTicketSegments.ftseg_Departure, istFlightTicketSegments.ftseg_Arrival, istFlightTicketSegments.ftseg_Class, istFlightTicketSegments.ftseg_FlyTime, istFlightTicketSegments.ftseg_AirlineQUALARA, istFlightTicketSegments.ftseg_DepartureDate
+SELECT istFlightTicketSegments.ftseg_UniId, istFlightTicketSegments.ftseg_ft_UniId, istFlightTicketSegments.ftseg_NoOfSegment, istFlightTicketSegments.ftseg_Departure, istFlightTicketSegments.ftseg_Arrival, istFlightTicketSegments.ftseg_Class, istFlightTicketSegments.ftseg_FlyTime, istFlightTicketSegments.ftseg_AirlineQUALARA, istFlightTicketSegments.ftseg_DepartureDate,
+    istFlightTicketSegments.ftseg_departureairport_UniId, istFlightTicketSegments.ftseg_arrivalairport_UniId, istFlightTicketSegments.ftseg_FareBase, istFlightTicketSegments.ftseg_Aircraft, istFlightTicketSegments.ftseg_FlightNo, istFlightTicketSegments.ftseg_Baggage,
+    dep.airport_Code AS departureairport_Code, arr.airport_Code AS arrivalairport_Code
 FROM istFlightTicketSegments
+LEFT OUTER JOIN istAirport dep ON dep.airport_UniId = istFlightTicketSegments.ftseg_departureairport_UniId
+LEFT OUTER JOIN istAirport arr ON arr.airport_UniId = istFlightTicketSegments.ftseg_arrivalairport_UniId
 WHERE istFlightTicketSegments.ftseg_ft_UniId = @ftseg_ft_UniId
 ORDER BY ftseg_NoOfSegment
 GO

@@ -107,6 +107,8 @@ Namespace Global.Finance.Tests
                 If CStr(Screen.ParentView(i)("ft_Number")) = "3333333333" Then Screen.ParentTableCM.Position = i
             Next
             Assert.Equal(New Integer() {2, 2, 1}, New Integer() {FinanceProgram.Member(Screen, "FlightTicketTaxView").Count, FinanceProgram.Member(Screen, "FlightTicketSegmentsView").Count, FinanceProgram.Member(Screen, "PaymentView").Count})
+            Assert.Equal("VIE", CStr(FinanceProgram.Member(Screen, "FlightTicketSegmentsView")(1)("arrivalairport_Code")))
+            Assert.Equal(2, CInt(CType(FinanceProgram.Member(Screen, "ftseg_ArrivalCode"), ComboBox).SelectedValue))
 
             CType(FinanceProgram.Member(Screen, "RefundButton"), Button).PerformClick()
             Application.DoEvents()
