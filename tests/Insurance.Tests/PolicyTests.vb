@@ -189,6 +189,13 @@ Public Class PolicyTests
         Assert.InRange(CInt(number), 10000001, 10999999)
         Assert.Equal(number, CStr(P.Scalar("SELECT ins_Number FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
         Assert.Equal(number, CStr(f.ParentTableCM.Current("ins_Number")))
+        ' #55.6: a person typed by hand is modified and saved again.
+        TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        Click(f, "ModifyDetailBTN")
+        Enter(C(Of TextBox)(f, "insdet_Name"), "Kiss Annamária")
+        Click(f, "SaveDetailBTN")
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0 AND insdet_Name = N'Kiss Annamária' AND insdet_pass_TechId = 0", id)))
         Assert.Empty(TheProgram.Errors)
     End Sub
 
@@ -288,10 +295,19 @@ Public Class PolicyTests
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsurancePolicy WHERE ins_insinv_UniId = @p0 AND ins_PositionNumber = 'P9306'", inv)))
 
         Dim other As Object = NewPolicy("Varga Zoltán").ParentTableCM.Current("ins_Number")
+        ' #55.7: the client's other policy is of the day before.
+        P.Scalar("UPDATE istInsurancePolicy SET ins_Date = DATEADD(day, -1, ins_Date) WHERE ins_Number = @p0", other)
         Dim f As daldelorInsurancePolicy = NewPolicy("Varga Zoltán")
         Click(f, "InvoiceButton")
         sel = Child(Of daldelorInsuranceInvoiceSelect)()
         ' Every day's policies listed ("Összes").
+        C(Of CheckBox)(sel, "AllPolicyCB").Checked = True
+        Application.DoEvents()
+        Assert.True(sel.ParentView.Find(other) >= 0)
+        ' Unticked, the list goes back to the day; ticked again, every day's.
+        C(Of CheckBox)(sel, "AllPolicyCB").Checked = False
+        Application.DoEvents()
+        Assert.Equal(-1, sel.ParentView.Find(other))
         C(Of CheckBox)(sel, "AllPolicyCB").Checked = True
         Application.DoEvents()
         ' The policy in hand is chosen (its mark stays empty); the client's other policy, below Ödön's, is ticked by mouse.
