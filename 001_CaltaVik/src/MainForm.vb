@@ -235,10 +235,29 @@ Public Class MainForm
     ''' </summary>
     Private Exiting As Boolean
 
-    ''' <summary>Mono raises no Activated for a maximized child that comes back: the active child is set here too.</summary>
+    ''' <summary>The screens in the order they were active, the active one last.</summary>
+    Private ReadOnly ActiveOrder As New ArrayList
+
+    ''' <summary>
+    ''' Mono raises no Activated for a maximized child that comes back: the active child is set here too. Closing the active
+    ''' screen, Mono brings up another one than the screen active before it (the first opened): that one comes back.
+    ''' </summary>
     Protected Overrides Sub OnMdiChildActivate(ByVal e As System.EventArgs)
         MyBase.OnMdiChildActivate(e)
-        If TypeOf ActiveMdiChild Is DataForm AndAlso ActiveMdiChild.Visible Then WhichForm = ActiveMdiChild
+        If TypeOf ActiveMdiChild Is DataForm AndAlso ActiveMdiChild.Visible Then
+            If ActiveOrder.Contains(ActiveMdiChild) AndAlso Not CType(ActiveOrder(ActiveOrder.Count - 1), Form).Visible Then
+                For i As Integer = ActiveOrder.Count - 2 To 0 Step -1
+                    Dim Back As Form = CType(ActiveOrder(i), Form)
+                    If Back.Visible Then
+                        If Back IsNot ActiveMdiChild Then BeginInvoke(New MethodInvoker(AddressOf Back.Activate))
+                        Exit For
+                    End If
+                Next
+            End If
+            WhichForm = ActiveMdiChild
+            ActiveOrder.Remove(ActiveMdiChild)
+            ActiveOrder.Add(ActiveMdiChild)
+        End If
     End Sub
 
     Private Sub MainForm_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
@@ -306,6 +325,7 @@ Public Class MainForm
         ' Only the active form's death resets the toolbar; closing a background child changes
         ' nothing.
         If _WhichForm Is WhichForm Then Me.WhichForm = Nothing
+        ActiveOrder.Remove(WhichForm)
     End Sub
 
     Public Sub CloseAllChildForm()

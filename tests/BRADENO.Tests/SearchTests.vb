@@ -28,6 +28,8 @@ Public Class SearchTests
     <Fact>
     Public Sub OfficeSearchByNameFindsTheMatchingOffice()
         P.CloseChildren()
+        ' A screen opened first (as the release notes at the start) stays under it.
+        P.Click("Token_Command")
         P.Click("Office_Command")
         Dim f As daldelorOffice = P.Child(Of daldelorOffice)()
         f.WindowState = FormWindowState.Maximized
@@ -54,11 +56,12 @@ Public Class SearchTests
         Assert.True(hits.IsDisposed)
         Assert.Equal(second, CStr(f.ParentTableCM.Current("office_Name")))
 
-        ' The maximized screen's tool bar works again once its list, and then another screen, has closed over it.
+        ' The maximized screen comes back and its tool bar works again once its list, and then another screen, has closed over it.
         Assert.Same(f, P.Main.WhichForm)
         P.Click("User_Command")
         P.Child(Of daldelorUser)().Close()
         Application.DoEvents()
+        Assert.Same(f, P.Main.ActiveMdiChild)
         Dim Tool = Sub(c As C1.Win.C1Command.C1Command)
                        For Each i As ToolStripItem In P.Main.Navigator.Items
                            If TypeOf i Is ToolStripButton AndAlso CType(i.Tag, C1.Win.C1Command.C1CommandLink).Command Is c Then
