@@ -18,13 +18,16 @@ Namespace Global.Finance.Tests
             Dim Screen As Finance.daldelorInvoice = P.Open(New Finance.daldelorInvoice(Kind))
             FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
             FinanceProgram.Member(Screen, "c_inv_Name").Text = "Kovács Kft."
-            AddItem(Screen, "Szállás", 1, 1000, 1270)
-            AddItem(Screen, "Utazás", 2, 2000, 2100)
+            AddItem(Screen, "Szallas", 1, 1000, 1270)
+            AddItem(Screen, "Utazas", 2, 2000, 2100)
             FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
             Return Screen
         End Function
 
-        ''' <summary>An item typed by keys into the grid's new line, which stays in its cell until the next line or Ok.</summary>
+        ''' <summary>
+        ''' An item typed by keys into the grid's new line, which stays in its cell until the next line or Ok (its name without
+        ''' accents: Mono's X11 key lookup once crashed natively on an accented letter typed).
+        ''' </summary>
         Private Shared Sub AddItem(ByVal Screen As Finance.daldelorInvoice, ByVal Name As String, ByVal vat As Integer, ByVal Net As Decimal, ByVal Gross As Decimal)
             ClickRow(CType(FinanceProgram.Member(Screen, "DetailGrid"), DataGrid), CType(FinanceProgram.Member(Screen, "DetailView"), DataView).Count, 3)
             TypeKeys(vat & "{TAB}" & Name & "{TAB}1{TAB}" & Net & "{TAB}" & Gross)
@@ -92,7 +95,7 @@ Namespace Global.Finance.Tests
             Dim Screen As Finance.daldelorInvoice = NewInvoice(CaltaVik.Enums.InvoiceType.InlandCustomer)
             FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
             FinanceProgram.Member(Screen, "c_inv_Name").Text = "Nagy Bt."
-            AddItem(Screen, "Szállás", 1, 1000, 1270)
+            AddItem(Screen, "Szallas", 1, 1000, 1270)
             FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
             For Each Name As String In New String() {"Kovács Kft.", "Nagy Bt."}
                 Assert.Equal(270D, CDec(P.Scalar("SELECT SUM(invvat_VATPrice) FROM istInvoiceVAT, istInvoice WHERE invvat_vat_UniId = 1 AND invvat_inv_UniId = inv_UniId AND inv_Name = N'" & Name & "'")))
