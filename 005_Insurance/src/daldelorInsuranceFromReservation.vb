@@ -249,7 +249,9 @@ Public Class daldelorInsuranceFromReservation
         ' has the row and keeps to it (clicks chose no person); it is unbound while it comes.
         Dim Empty As Boolean = (cm.Count = 0)
         If Empty Then frm.DetailGrid.DataSource = Nothing
+        frm.DetailView.AllowNew = True
         cm.AddNew()
+        frm.DetailView.AllowNew = False
         If Empty Then frm.DetailGrid.DataSource = frm.DetailView
         With cm
             .Current("respass_UniId") = dr("respass_UniId")

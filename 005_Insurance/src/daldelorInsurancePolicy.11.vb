@@ -292,7 +292,9 @@ Partial Public Class daldelorInsurancePolicy
         ' and keeps to it (clicks chose no person: Törlés deleted the last one added); it is unbound while it comes.
         Dim Empty As Boolean = (DetailCM.Count = 0)
         If Empty Then DetailGrid.DataSource = Nothing
+        DetailView.AllowNew = True
         DetailCM.AddNew()
+        DetailView.AllowNew = False
         If Empty Then DetailGrid.DataSource = DetailView
         InsuranceDetailState = Enums.FormStates.NEWItem
         setDetailButtonsMode(True)

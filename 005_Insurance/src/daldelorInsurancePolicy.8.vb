@@ -123,6 +123,9 @@ Partial Public Class daldelorInsurancePolicy
         ' The detail CurrencyManager can only be taken once the child source behind DetailView has
         ' been added.
         Me.DetailCM = DirectCast(Me.BindingContext.Item(Me.DetailView), CurrencyManager)
+        ' Mono: the read-only grid of persons, given the focus (a click) on an empty list that takes new rows, edits a row it
+        ' hasn't got and fails (an error report); the list takes a new person only as one is added.
+        Me.DetailView.AllowNew = False
 
         Me.AddChildDataSource(Me.InsurancePolicyDS1.istInsuranceAdditionDetail, Me.InsuranceAdditionDetailDA, "ins_UniId", "insadddet_ins_UniId", True)
 

@@ -142,6 +142,12 @@ Public Class PolicyTests
         Enter(C(Of C1.Win.C1Input.C1DateEdit)(f, "ins_DateFrom"), Date.Today)
         Enter(C(Of C1.Win.C1Input.C1DateEdit)(f, "ins_DateTo"), Date.Today.AddDays(9))
         Enter(C(Of TextBox)(f, "c_ins_ClientName"), client)
+        ' A person begun and cancelled by clicks; a click into the empty grid of persons gives no error report.
+        For Each Name As String In New String() {"AddNewDetailBTN", "CancelDetailBTN"}
+            TheProgram.ShowTab(C(Of Button)(f, Name))
+            ClickAt(C(Of Button)(f, Name))
+        Next
+        ClickAt(C(Of DataGrid)(f, "DetailGrid"))
         AddPerson(f, "Kiss Anna", New Date(1980, 3, 1))
         AddPerson(f, "Kiss Béla", New Date(1978, 6, 2))
         ' A manual policy's number and prices are typed.
