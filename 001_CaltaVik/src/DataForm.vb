@@ -482,15 +482,15 @@ Public Class DataForm
             ' Mono: what is typed into a grid's cell stays in its edit box until the cell is left, when the grid takes it into
             ' the line; the grid that has the focus (one that takes typing) leaves its cell for the next one of its line, and comes back
             ' (not on its new-row line, which nothing was typed into: the move would add it).
-            Dim Grid As Control = ActiveControl
-            Do While Not IsNothing(Grid) AndAlso Not TypeOf Grid Is DataGrid
-                Grid = Grid.Parent
+            Dim Focused As Control = ActiveControl
+            Do While Not IsNothing(Focused) AndAlso Not TypeOf Focused Is DataGrid
+                Focused = Focused.Parent
             Loop
-            If Not IsNothing(Grid) AndAlso Not CType(Grid, DataGrid).ReadOnly AndAlso CType(Grid, DataGrid).CurrentRowIndex >= 0 _
-                AndAlso CType(Grid, DataGrid).CurrentRowIndex < BindingContext(CType(Grid, DataGrid).DataSource, CType(Grid, DataGrid).DataMember).Count Then
-                Dim Cell As DataGridCell = CType(Grid, DataGrid).CurrentCell
-                CType(Grid, DataGrid).CurrentCell = New DataGridCell(Cell.RowNumber, If(Cell.ColumnNumber = 0, 1, Cell.ColumnNumber - 1))
-                CType(Grid, DataGrid).CurrentCell = Cell
+            Dim Grid As DataGrid = CType(Focused, DataGrid)
+            If Not IsNothing(Grid) AndAlso Not Grid.ReadOnly AndAlso Grid.CurrentRowIndex >= 0 AndAlso Grid.CurrentRowIndex < BindingContext(Grid.DataSource, Grid.DataMember).Count Then
+                Dim Cell As DataGridCell = Grid.CurrentCell
+                Grid.CurrentCell = New DataGridCell(Cell.RowNumber, If(Cell.ColumnNumber = 0, 1, Cell.ColumnNumber - 1))
+                Grid.CurrentCell = Cell
             End If
             For Each c As ChildSource In Children
                 EndEdit(CType(BindingContext(c.Table), CurrencyManager))

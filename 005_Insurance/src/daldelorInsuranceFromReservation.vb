@@ -245,14 +245,8 @@ Public Class daldelorInsuranceFromReservation
             .LoadData()
         End With
 
-        ' Mono: the policy's read-only grid of persons, moved to the first as it comes to the empty list, fails before it
-        ' has the row and keeps to it (clicks chose no person); it is unbound while it comes.
-        Dim Empty As Boolean = (cm.Count = 0)
-        If Empty Then frm.DetailGrid.DataSource = Nothing
-        frm.DetailView.AllowNew = True
-        cm.AddNew()
-        frm.DetailView.AllowNew = False
-        If Empty Then frm.DetailGrid.DataSource = frm.DetailView
+        ' cm is the policy's list of persons (frm.DetailCM)
+        frm.AddNewPerson()
         With cm
             .Current("respass_UniId") = dr("respass_UniId")
             .Current("insdet_pass_TechId") = dr("respass_pass_TechId")
