@@ -494,9 +494,13 @@ Public Class DataForm
             End If
             For Each c As ChildSource In Children
                 EndEdit(CType(BindingContext(c.Table), CurrencyManager))
-                ' A grid's line still in edit (in a view of the table) is ended too; .NET's grid drops a new line that nothing
+                ' A grid's line still in edit (in a view of the table) is ended too, as is a line that fields show, with the text of
+                ' the field that has the focus (Mono takes it only as the field is left); .NET's grid drops a new line that nothing
                 ' was typed into, where Mono's keeps it once the cursor has moved on from it: such lines are not saved.
                 For Each cm As CurrencyManager In ViewManagers(c.Table)
+                    For Each b As Binding In cm.Bindings
+                        If b.Control.ContainsFocus AndAlso cm.Count > 0 Then b.WriteValue()
+                    Next
                     If cm.Position >= 0 AndAlso cm.Position < cm.Count AndAlso CType(cm.Current, DataRowView).IsNew AndAlso Untouched(CType(cm.Current, DataRowView).Row) Then cm.CancelCurrentEdit() Else cm.EndCurrentEdit()
                 Next
                 For Each r As DataRow In c.Table.Select("", "", DataViewRowState.Added)

@@ -32,10 +32,18 @@ Public Class ScreenTests
         Assert.Equal(CStr(P.Scalar("SELECT center_Name FROM istCenter WHERE center_TechId = 1")), f.c_center_Name.Text)
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
         f.c_center_Telephone.Text = "+36 1 555 0101"
-        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        ' A bank account typed by keys (#60.1), the cursor left in its number at the tool bar's Ok.
+        TheProgram.ShowTab(f.AddNewBTN)
+        ClickAt(f.AddNewBTN)
+        TypeKeys("Elso Bank")
+        ClickAt(f.c_bankacc_AccountNumber)
+        TypeKeys("11111111-22222222")
+        f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
+        Application.DoEvents()
         Assert.Equal(FormStates.Browse, f.FormState)
         f = Open(Of daldelorCenter)("Center_Command")
         Assert.Equal("+36 1 555 0101", f.c_center_Telephone.Text)
+        Assert.Equal("11111111-22222222", f.c_bankacc_AccountNumber.Text)
     End Sub
 
     ''' <summary>An empty name, then two different passwords: each shows only its message (the password's
