@@ -132,7 +132,6 @@ Partial Class daldelorToken
         '
         Me.TokenDS1.DataSetName = "TokenDS"
         Me.TokenDS1.Locale = New System.Globalization.CultureInfo("hu-HU")
-        AddHandler Me.TokenDS1.istTokenDetail.TableNewRow, AddressOf Me.TokenDetail_TableNewRow
         '
         'ListBox1
         '

@@ -28,15 +28,6 @@ Public Class daldelorToken
         Me.AddChildDataSource(Me.TokenDS1.istTokenDetail, Me.TokenDetailDA, "token_UniId", "tokendet_token_UniId", True)
     End Sub
 
-    ''' <summary>A new voucher is issued by the client office, valid for a year, in the first status.</summary>
-    Private Sub TokenDetail_TableNewRow(ByVal sender As Object, ByVal e As DataTableNewRowEventArgs)
-        e.Row("tokendet_office_TechId") = daldelorMain.OfficeTechID_Client
-        e.Row("tokendet_Price") = 0
-        e.Row("tokendet_Sheet") = 1
-        e.Row("tokendet_Validity") = Today.AddYears(1)
-        If TokenDS1.istTokenStatus.Rows.Count > 0 Then e.Row("tokendet_tokenstat_UniId") = TokenDS1.istTokenStatus.Rows(0)("tokenstat_UniId")
-    End Sub
-
     Private Sub daldelorToken__FormStateChanged(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.FormStateChangedEventArg) Handles MyBase._FormStateChanged
         Dim editing As Boolean = (Me.FormState = CaltaVik.Enums.FormStates.AddNew Or Me.FormState = CaltaVik.Enums.FormStates.Modify)
         Me.DetailGrid.ReadOnly = Not editing
@@ -44,6 +35,15 @@ Public Class daldelorToken
         ' click ended the program); its list takes them only while it is editable.
         Me.TokenDS1.istTokenDetail.DefaultView.AllowNew = editing
         Me.ListBox1.Enabled = Not editing
+        ' A new voucher is issued by the client office, valid for a year, in the first status: these are its columns' default
+        ' values, so that a line given nothing more (nothing typed into it) is not saved.
+        With Me.TokenDS1.istTokenDetail.Columns
+            .Item("tokendet_office_TechId").DefaultValue = daldelorMain.OfficeTechID_Client
+            .Item("tokendet_Price").DefaultValue = 0D
+            .Item("tokendet_Sheet").DefaultValue = 1
+            .Item("tokendet_Validity").DefaultValue = Today.AddYears(1)
+            If TokenDS1.istTokenStatus.Rows.Count > 0 Then .Item("tokendet_tokenstat_UniId").DefaultValue = TokenDS1.istTokenStatus.Rows(0)("tokenstat_UniId")
+        End With
         BindDetails()
     End Sub
 

@@ -235,9 +235,13 @@ Public Class ScreenTests
         TypeKeys("U-0001{TAB}A1{TAB}10000{TAB}")
         ClickRow(f.DetailGrid, 1, 0)
         TypeKeys("U-0002{TAB}A2{TAB}10000{TAB}")
+        ' Tab past line 2's last cell: the new line that nothing is typed into is not saved (#60.2).
+        ClickRow(f.DetailGrid, 1, 6)
+        TypeKeys("{TAB}")
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, f.FormState)
-        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail, istToken WHERE tokendet_token_UniId = token_UniId AND token_Name = 'Nyári akció' AND tokendet_office_TechId = 1 AND tokendet_Price = 10000 AND (tokendet_Number = 'U-0001' AND tokendet_Code = 'A1' OR tokendet_Number = 'U-0002' AND tokendet_Code = 'A2')")))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail, istToken WHERE tokendet_token_UniId = token_UniId AND token_Name = 'Nyári akció'")))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail, istToken WHERE tokendet_token_UniId = token_UniId AND token_Name = 'Nyári akció' AND tokendet_office_TechId = 1 AND tokendet_Price = 10000 AND tokendet_Sheet = 1 AND tokendet_Validity > GETDATE() AND tokendet_tokenstat_UniId = 1 AND (tokendet_Number = 'U-0001' AND tokendet_Code = 'A1' OR tokendet_Number = 'U-0002' AND tokendet_Code = 'A2')")))
         ' Opened again: the second voucher's code is changed by a click on it, and a third is added below the lines.
         f = Open(Of daldelorToken)("Token_Command")
         Assert.Equal(2, f.TokenDS1.istTokenDetail.Rows.Count)
@@ -246,7 +250,9 @@ Public Class ScreenTests
         TypeKeys("^aB2{TAB}")
         ClickRow(f.DetailGrid, 2, 0)
         TypeKeys("U-0003{TAB}A3{TAB}10000{TAB}")
+        ClickRow(f.DetailGrid, 3, 0)
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail, istToken WHERE tokendet_token_UniId = token_UniId AND token_Name = 'Nyári akció'")))
         Assert.Equal("B2", CStr(P.Scalar("SELECT tokendet_Code FROM istTokenDetail WHERE tokendet_Number = 'U-0002'")))
         Assert.Equal("A3", CStr(P.Scalar("SELECT tokendet_Code FROM istTokenDetail WHERE tokendet_Number = 'U-0003' AND tokendet_Price = 10000")))
 
