@@ -1145,6 +1145,27 @@ Public Class DataForm
     Private ReadOnly Kept As New ArrayList
 
     ''' <summary>
+    ''' Mono: a text column's edit box stays "typed into" once its edit has ended (.NET's ends it back to navigating), and a later
+    ''' end of an edit, once the grid had moved to another line, wrote the text typed last into that line (a move that scrolls the
+    ''' grid ends the edit of the cell moved to: a click on line 1's comment gave it line 2's). A screen's grid puts its boxes back
+    ''' here on each move of its cursor, and once its edit is ended as it is left; the Tab that ends an edit reaches the box, hidden
+    ''' by then, as a key typed into it, and leaves it navigating too.
+    ''' </summary>
+    Protected Shared Sub PutBackEditBoxes(ByVal Grid As DataGrid)
+        For Each Box As Control In Grid.Controls
+            If TypeOf Box Is DataGridTextBox Then
+                CType(Box, DataGridTextBox).IsInEditOrNavigateMode = True
+                RemoveHandler Box.KeyPress, AddressOf KeyIntoHiddenBox
+                AddHandler Box.KeyPress, AddressOf KeyIntoHiddenBox
+            End If
+        Next
+    End Sub
+
+    Private Shared Sub KeyIntoHiddenBox(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+        If Not CType(sender, Control).Visible Then CType(sender, DataGridTextBox).IsInEditOrNavigateMode = True
+    End Sub
+
+    ''' <summary>
     ''' Mono: a grid whose last row is deleted while current stays on it, past its rows, and fails
     ''' (IndexOutOfRange) on the next move or click; it is bound again. Runs after the grid's list manager
     ''' (added once the grid is bound).

@@ -275,6 +275,11 @@ Public Class daldelorSupplier
         End If
     End Sub
 
+    ''' <summary>Each item keeps its own texts (a comment clicked or Tabbed into took the one typed last).</summary>
+    Private Sub DetailGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailGrid.CurrentCellChanged
+        PutBackEditBoxes(DetailGrid)
+    End Sub
+
     Private Sub daldelorSupplier__AddNew() Handles MyBase._AddNew
         ' A new invoice dated today, in HUF (rate 1).
         ParentTableCM.Current("supp_MakeOutDate") = Today

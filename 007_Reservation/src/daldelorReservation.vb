@@ -129,9 +129,7 @@ Partial Public Class daldelorReservation
     ''' through the new line wrote it there (a turn nothing was typed into was saved with the end date typed last).
     ''' </summary>
     Private Sub InputGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TurnGrid.CurrentCellChanged, PassengerGrid.CurrentCellChanged
-        For Each Column As DataGridColumnStyle In CType(sender, DataGrid).TableStyles(0).GridColumnStyles
-            If TypeOf Column Is DataGridTextBoxColumn Then CType(CType(Column, DataGridTextBoxColumn).TextBox, DataGridTextBox).IsInEditOrNavigateMode = True
-        Next
+        PutBackEditBoxes(CType(sender, DataGrid))
     End Sub
 
     ''' <summary>The finance grid shows the current reservation's documents.</summary>

@@ -22,12 +22,14 @@ Namespace Global.Finance.Tests
             FinanceProgram.Member(Screen, "n_supp_Price").Text = "3810"
             FinanceProgram.Member(Screen, "supp_curr_UniId").SelectedValue = 2
             FinanceProgram.Member(Screen, "n_supp_CurrRateFulFill").Text = "400"
-            ' The items typed into the grid, line 2 still in its comment at Ok.
+            ' The items typed into the grid; then line 1's comment clicked, and the new line's (#60.3): each keeps its own.
             Dim Grid As DataGrid = CType(FinanceProgram.Member(Screen, "DetailGrid"), DataGrid)
             ClickRow(Grid, 0, 2)
             TypeKeys("1{TAB}1000{TAB}270{TAB}{TAB}{TAB}3 ej{TAB}")
             ClickRow(Grid, 1, 2)
-            TypeKeys("1{TAB}2000{TAB}540{TAB}{TAB}{TAB}transzfer")
+            TypeKeys("1{TAB}2000{TAB}540{TAB}{TAB}{TAB}transzfer{TAB}")
+            ClickRow(Grid, 0, 7)
+            ClickRow(Grid, 2, 7)
             FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
             Dim id As Integer = CInt(Screen.ParentTableCM.Current("supp_UniId"))
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplierDetail WHERE suppdet_supp_UniId = " & id)))
