@@ -357,6 +357,8 @@ Public Class DataForm
                 NewPosition = ParentTableCM.Count - 1
         End Select
         MoveTo(NewPosition)
+        ' The record moved to is the screen's record (ID), as its _Step handlers read it.
+        If IsNumeric(CurrentKey()) Then _ID = CInt(CurrentKey())
         RaiseEvent _Step()
     End Sub
 

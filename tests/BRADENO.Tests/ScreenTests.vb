@@ -135,6 +135,14 @@ Public Class ScreenTests
         Assert.Equal(FormStates.Browse, f.FormState)
         Dim granted As Integer = CInt(P.Scalar("SELECT COUNT(*) FROM istGroupRule WHERE grouprule_group_UniId = 3"))
         Assert.True(granted > 0)
+        ' The tool bar's moves (#60.7) reach each group, the group saved last too, each shown with its own rules.
+        For Each Move As Integer() In New Integer()() {New Integer() {NavigatorButtons.TopBTN, 0}, New Integer() {NavigatorButtons.DownBTN, 1}, New Integer() {NavigatorButtons.DownBTN, 2}, New Integer() {NavigatorButtons.UpBTN, 1}, New Integer() {NavigatorButtons.BottomBTN, 2}}
+            TheProgram.Press(f, CType(Move(0), NavigatorButtons))
+            Assert.Equal(Move(1), f.ParentTableCM.Position)
+            Dim Group As Integer = CInt(f.ParentTableCM.Current("group_UniId"))
+            Assert.Equal(Group, CInt(f.GroupLB.SelectedValue))
+            Assert.Equal(CInt(P.Scalar("SELECT COUNT(*) FROM istGroupRule WHERE grouprule_group_UniId = @p0", Group)), f.PermCLB.CheckedItems.Count)
+        Next
     End Sub
 
     <Fact>
