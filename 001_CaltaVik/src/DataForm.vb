@@ -357,6 +357,8 @@ Public Class DataForm
                 NewPosition = ParentTableCM.Count - 1
         End Select
         MoveTo(NewPosition)
+        ' The record moved to is the screen's record (ID), as its _Step handlers read it.
+        If IsNumeric(CurrentKey()) Then _ID = CInt(CurrentKey())
         RaiseEvent _Step()
     End Sub
 
@@ -494,9 +496,13 @@ Public Class DataForm
             End If
             For Each c As ChildSource In Children
                 EndEdit(CType(BindingContext(c.Table), CurrencyManager))
-                ' A grid's line still in edit (in a view of the table) is ended too; .NET's grid drops a new line that nothing
+                ' A grid's line still in edit (in a view of the table) is ended too, as is a line that fields show, with the text of
+                ' the field that has the focus (Mono takes it only as the field is left); .NET's grid drops a new line that nothing
                 ' was typed into, where Mono's keeps it once the cursor has moved on from it: such lines are not saved.
                 For Each cm As CurrencyManager In ViewManagers(c.Table)
+                    For Each b As Binding In cm.Bindings
+                        If b.Control.ContainsFocus AndAlso cm.Count > 0 Then b.WriteValue()
+                    Next
                     If cm.Position >= 0 AndAlso cm.Position < cm.Count AndAlso CType(cm.Current, DataRowView).IsNew AndAlso Untouched(CType(cm.Current, DataRowView).Row) Then cm.CancelCurrentEdit() Else cm.EndCurrentEdit()
                 Next
                 For Each r As DataRow In c.Table.Select("", "", DataViewRowState.Added)
@@ -1139,6 +1145,27 @@ Public Class DataForm
     End Sub
 
     Private ReadOnly Kept As New ArrayList
+
+    ''' <summary>
+    ''' Mono: a text column's edit box stays "typed into" once its edit has ended (.NET's ends it back to navigating), and a later
+    ''' end of an edit, once the grid had moved to another line, wrote the text typed last into that line (a move that scrolls the
+    ''' grid ends the edit of the cell moved to: a click on line 1's comment gave it line 2's). A screen's grid puts its boxes back
+    ''' here on each move of its cursor, and once its edit is ended as it is left; the Tab that ends an edit reaches the box, hidden
+    ''' by then, as a key typed into it, and leaves it navigating too.
+    ''' </summary>
+    Protected Shared Sub PutBackEditBoxes(ByVal Grid As DataGrid)
+        For Each Box As Control In Grid.Controls
+            If TypeOf Box Is DataGridTextBox Then
+                CType(Box, DataGridTextBox).IsInEditOrNavigateMode = True
+                RemoveHandler Box.KeyPress, AddressOf KeyIntoHiddenBox
+                AddHandler Box.KeyPress, AddressOf KeyIntoHiddenBox
+            End If
+        Next
+    End Sub
+
+    Private Shared Sub KeyIntoHiddenBox(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+        If Not CType(sender, Control).Visible Then CType(sender, DataGridTextBox).IsInEditOrNavigateMode = True
+    End Sub
 
     ''' <summary>
     ''' Mono: a grid whose last row is deleted while current stays on it, past its rows, and fails

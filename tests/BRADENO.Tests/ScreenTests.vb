@@ -32,10 +32,18 @@ Public Class ScreenTests
         Assert.Equal(CStr(P.Scalar("SELECT center_Name FROM istCenter WHERE center_TechId = 1")), f.c_center_Name.Text)
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
         f.c_center_Telephone.Text = "+36 1 555 0101"
-        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        ' A bank account typed by keys (#60.1), the cursor left in its number at the tool bar's Ok.
+        TheProgram.ShowTab(f.AddNewBTN)
+        ClickAt(f.AddNewBTN)
+        TypeKeys("Elso Bank")
+        ClickAt(f.c_bankacc_AccountNumber)
+        TypeKeys("11111111-22222222")
+        f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
+        Application.DoEvents()
         Assert.Equal(FormStates.Browse, f.FormState)
         f = Open(Of daldelorCenter)("Center_Command")
         Assert.Equal("+36 1 555 0101", f.c_center_Telephone.Text)
+        Assert.Equal("11111111-22222222", f.c_bankacc_AccountNumber.Text)
     End Sub
 
     ''' <summary>An empty name, then two different passwords: each shows only its message (the password's
@@ -127,6 +135,14 @@ Public Class ScreenTests
         Assert.Equal(FormStates.Browse, f.FormState)
         Dim granted As Integer = CInt(P.Scalar("SELECT COUNT(*) FROM istGroupRule WHERE grouprule_group_UniId = 3"))
         Assert.True(granted > 0)
+        ' The tool bar's moves (#60.7) reach each group, the group saved last too, each shown with its own rules.
+        For Each Move As Integer() In New Integer()() {New Integer() {NavigatorButtons.TopBTN, 0}, New Integer() {NavigatorButtons.DownBTN, 1}, New Integer() {NavigatorButtons.DownBTN, 2}, New Integer() {NavigatorButtons.UpBTN, 1}, New Integer() {NavigatorButtons.BottomBTN, 2}}
+            TheProgram.Press(f, CType(Move(0), NavigatorButtons))
+            Assert.Equal(Move(1), f.ParentTableCM.Position)
+            Dim Group As Integer = CInt(f.ParentTableCM.Current("group_UniId"))
+            Assert.Equal(Group, CInt(f.GroupLB.SelectedValue))
+            Assert.Equal(CInt(P.Scalar("SELECT COUNT(*) FROM istGroupRule WHERE grouprule_group_UniId = @p0", Group)), f.PermCLB.CheckedItems.Count)
+        Next
     End Sub
 
     <Fact>
@@ -227,9 +243,13 @@ Public Class ScreenTests
         TypeKeys("U-0001{TAB}A1{TAB}10000{TAB}")
         ClickRow(f.DetailGrid, 1, 0)
         TypeKeys("U-0002{TAB}A2{TAB}10000{TAB}")
+        ' Tab past line 2's last cell: the new line that nothing is typed into is not saved (#60.2).
+        ClickRow(f.DetailGrid, 1, 6)
+        TypeKeys("{TAB}")
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, f.FormState)
-        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail, istToken WHERE tokendet_token_UniId = token_UniId AND token_Name = 'Nyári akció' AND tokendet_office_TechId = 1 AND tokendet_Price = 10000 AND (tokendet_Number = 'U-0001' AND tokendet_Code = 'A1' OR tokendet_Number = 'U-0002' AND tokendet_Code = 'A2')")))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail, istToken WHERE tokendet_token_UniId = token_UniId AND token_Name = 'Nyári akció'")))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail, istToken WHERE tokendet_token_UniId = token_UniId AND token_Name = 'Nyári akció' AND tokendet_office_TechId = 1 AND tokendet_Price = 10000 AND tokendet_Sheet = 1 AND tokendet_Validity > GETDATE() AND tokendet_tokenstat_UniId = 1 AND (tokendet_Number = 'U-0001' AND tokendet_Code = 'A1' OR tokendet_Number = 'U-0002' AND tokendet_Code = 'A2')")))
         ' Opened again: the second voucher's code is changed by a click on it, and a third is added below the lines.
         f = Open(Of daldelorToken)("Token_Command")
         Assert.Equal(2, f.TokenDS1.istTokenDetail.Rows.Count)
@@ -238,7 +258,9 @@ Public Class ScreenTests
         TypeKeys("^aB2{TAB}")
         ClickRow(f.DetailGrid, 2, 0)
         TypeKeys("U-0003{TAB}A3{TAB}10000{TAB}")
+        ClickRow(f.DetailGrid, 3, 0)
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail, istToken WHERE tokendet_token_UniId = token_UniId AND token_Name = 'Nyári akció'")))
         Assert.Equal("B2", CStr(P.Scalar("SELECT tokendet_Code FROM istTokenDetail WHERE tokendet_Number = 'U-0002'")))
         Assert.Equal("A3", CStr(P.Scalar("SELECT tokendet_Code FROM istTokenDetail WHERE tokendet_Number = 'U-0003' AND tokendet_Price = 10000")))
 
