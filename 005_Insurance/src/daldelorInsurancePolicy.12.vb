@@ -146,6 +146,8 @@ Partial Public Class daldelorInsurancePolicy
 #End Region
 
     Private Sub insdet_Name_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles insdet_Name.Validated
+        ' The boxes are open on a new policy before its first person is added: with no person there is nothing to read.
+        If DetailCM.Count = 0 Then Exit Sub
         ' The error marker stays until a name is entered.
         If DetailCM.Current("insdet_Name").length > 0 Then
             ErrorProvider.SetError(insdet_Name, "")
@@ -153,7 +155,7 @@ Partial Public Class daldelorInsurancePolicy
     End Sub
 
     Private Sub insdet_DateOfBirth_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles insdet_DateOfBirth.Validated
-
+        If DetailCM.Count = 0 Then Exit Sub
         If Not IsDBNull(DetailCM.Current("insdet_DateOfBirth")) Then
             detail_age.Value = CalculateAge(Date.Now, CDate(DetailCM.Current("insdet_DateOfBirth")))
             ErrorProvider.SetError(insdet_DateOfBirth, "")

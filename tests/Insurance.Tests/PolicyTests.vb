@@ -382,10 +382,21 @@ Public Class PolicyTests
             Dim old As daldelorInsurancePolicy = Child(Of daldelorInsurancePolicy)()
             If Not IsNothing(old) Then old.NoConfirmOnClose = True : old.Close() : old.Dispose()
             ClickMenu(menu)
+            Dim g As daldelorInsurancePolicy = OpenPolicies()
+            If i = 1 Then TheProgram.Press(g, NavigatorButtons.AddNewBTN)
+            If i < 3 Then
+                ' With no person (a new policy; the Kézi screen with no policy listed): Tab through the persons' boxes, and a
+                ' click into their empty grid and Tab, end nothing.
+                TheProgram.ShowTab(C(Of DataGrid)(g, "DetailGrid"))
+                ClickAt(C(Of Control)(g, "insdet_DateOfBirth"))
+                For j As Integer = 1 To 13
+                    PressTab(g.ActiveControl)
+                Next
+                ClickAt(C(Of DataGrid)(g, "DetailGrid"))
+                PressTab(g.ActiveControl)
+            End If
             If i = 1 Then
                 ' A policy with no product is refused.
-                Dim g As daldelorInsurancePolicy = OpenPolicies()
-                TheProgram.Press(g, NavigatorButtons.AddNewBTN)
                 g.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
                 Assert.Equal(CaltaVik.Globals.GetMessage(395), g.ErrorProvider.GetError(C(Of ComboBox)(g, "ins_insprod_UniId")))
                 TheProgram.Press(g, NavigatorButtons.CancelSaveBTN)
