@@ -1145,7 +1145,7 @@ Public Class DataForm
     ''' (IndexOutOfRange) on the next move or click; it is bound again. Runs after the grid's list manager
     ''' (added once the grid is bound).
     ''' </summary>
-    Private Shared Sub KeepOnRows(ByVal Grid As DataGrid, ByVal View As DataView, ByVal e As ListChangedEventArgs)
+    Protected Shared Sub KeepOnRows(ByVal Grid As DataGrid, ByVal View As DataView, ByVal e As ListChangedEventArgs)
         If e.ListChangedType = ListChangedType.ItemDeleted AndAlso Not IsNothing(Grid.DataSource) AndAlso Grid.CurrentRowIndex >= View.Count Then
             Dim Source As Object = Grid.DataSource
             Dim Member As String = Grid.DataMember

@@ -126,6 +126,10 @@ Partial Public Class daldelorInsurancePolicy
         ' Mono: the read-only grid of persons, given the focus (a click) on an empty list that takes new rows, edits a row it
         ' hasn't got and fails (an error report); the list takes a new person only as one is added.
         Me.DetailView.AllowNew = False
+        ' Mono: the grid, its last person deleted while current, stays past its rows and fails on the next click (error reports,
+        ' no person chosen): it is bound again, also before a policy's persons are read (DataForm keeps only the grids it has
+        ' read rows into). The handler runs after the list manager's.
+        AddHandler Me.DetailView.ListChanged, Sub(s As Object, e As System.ComponentModel.ListChangedEventArgs) KeepOnRows(Me.DetailGrid, Me.DetailView, e)
 
         Me.AddChildDataSource(Me.InsurancePolicyDS1.istInsuranceAdditionDetail, Me.InsuranceAdditionDetailDA, "ins_UniId", "insadddet_ins_UniId", True)
 

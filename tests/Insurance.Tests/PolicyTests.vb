@@ -150,6 +150,14 @@ Public Class PolicyTests
         ClickAt(C(Of DataGrid)(f, "DetailGrid"))
         AddPerson(f, "Kiss Anna", New Date(1980, 3, 1))
         AddPerson(f, "Kiss Béla", New Date(1978, 6, 2))
+        ' The last person deleted by clicks, a click chooses the first; Béla is added again.
+        Dim persons As DataGrid = C(Of DataGrid)(f, "DetailGrid")
+        ClickRow(persons, 1)
+        Answer()
+        Click(f, "DeleteDetailBTN")
+        ClickRow(persons, 0)
+        Assert.Equal("Kiss Anna", C(Of TextBox)(f, "insdet_Name").Text)
+        AddPerson(f, "Kiss Béla", New Date(1978, 6, 2))
         ' A manual policy's number and prices are typed.
         If number <> "" Then Enter(C(Of TextBox)(f, "c_ins_Number"), number) : Enter(C(Of Control)(f, "ins_PriceBase"), 10000) : Enter(C(Of Control)(f, "ins_Price"), 10000)
         If Not save Then Return f
