@@ -150,6 +150,14 @@ Public Class PolicyTests
         ClickAt(C(Of DataGrid)(f, "DetailGrid"))
         AddPerson(f, "Kiss Anna", New Date(1980, 3, 1))
         AddPerson(f, "Kiss Béla", New Date(1978, 6, 2))
+        ' The last person deleted by clicks, a click chooses the first; Béla is added again.
+        Dim persons As DataGrid = C(Of DataGrid)(f, "DetailGrid")
+        ClickRow(persons, 1)
+        Answer()
+        Click(f, "DeleteDetailBTN")
+        ClickRow(persons, 0)
+        Assert.Equal("Kiss Anna", C(Of TextBox)(f, "insdet_Name").Text)
+        AddPerson(f, "Kiss Béla", New Date(1978, 6, 2))
         ' A manual policy's number and prices are typed.
         If number <> "" Then Enter(C(Of TextBox)(f, "c_ins_Number"), number) : Enter(C(Of Control)(f, "ins_PriceBase"), 10000) : Enter(C(Of Control)(f, "ins_Price"), 10000)
         If Not save Then Return f
@@ -382,10 +390,21 @@ Public Class PolicyTests
             Dim old As daldelorInsurancePolicy = Child(Of daldelorInsurancePolicy)()
             If Not IsNothing(old) Then old.NoConfirmOnClose = True : old.Close() : old.Dispose()
             ClickMenu(menu)
+            Dim g As daldelorInsurancePolicy = OpenPolicies()
+            If i = 1 Then TheProgram.Press(g, NavigatorButtons.AddNewBTN)
+            If i < 3 Then
+                ' With no person (a new policy; the Kézi screen with no policy listed): Tab through the persons' boxes, and a
+                ' click into their empty grid and Tab, end nothing.
+                TheProgram.ShowTab(C(Of DataGrid)(g, "DetailGrid"))
+                ClickAt(C(Of Control)(g, "insdet_DateOfBirth"))
+                For j As Integer = 1 To 13
+                    PressTab(g.ActiveControl)
+                Next
+                ClickAt(C(Of DataGrid)(g, "DetailGrid"))
+                PressTab(g.ActiveControl)
+            End If
             If i = 1 Then
                 ' A policy with no product is refused.
-                Dim g As daldelorInsurancePolicy = OpenPolicies()
-                TheProgram.Press(g, NavigatorButtons.AddNewBTN)
                 g.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
                 Assert.Equal(CaltaVik.Globals.GetMessage(395), g.ErrorProvider.GetError(C(Of ComboBox)(g, "ins_insprod_UniId")))
                 TheProgram.Press(g, NavigatorButtons.CancelSaveBTN)
