@@ -541,6 +541,7 @@ INSERT INTO istQUALARA (qualara_UniId, qualara_Name) VALUES (1, 'Galileo')
 INSERT INTO istQUALARA (qualara_UniId, qualara_Name) VALUES (2, 'Amadeus')
 INSERT INTO istQUALARA (qualara_UniId, qualara_Name) VALUES (3, 'Worldspan')
 INSERT INTO istQUALARA (qualara_UniId, qualara_Name) VALUES (4, 'Kézi')
+INSERT INTO istQUALARA (qualara_UniId, qualara_Name) VALUES (5, 'Amadeus WTDS')
 SET IDENTITY_INSERT dbo.istQUALARA OFF
 GO
 

@@ -1597,8 +1597,10 @@ CREATE PROCEDURE dbo.istFlightTicketPaymentSP_Select
     @ftpay_ft_UniId int = NULL
 )
 AS
-SELECT istFlightTicketPayment.ftpay_UniId, istFlightTicketPayment.ftpay_ft_UniId, istFlightTicketPayment.ftpay_PaymentCode, istFlightTicketPayment.ftpay_Amount, istFlightTicketPayment.ftpay_CreditCardType, istFlightTicketPayment.ftpay_CreditCardNumber, istFlightTicketPayment.ftpay_CreditCardExpiry, istFlightTicketPayment.ftpay_CreditCardApproval
+SELECT istFlightTicketPayment.ftpay_UniId, istFlightTicketPayment.ftpay_ft_UniId, istFlightTicketPayment.ftpay_PaymentCode, istFlightTicketPayment.ftpay_Amount, istFlightTicketPayment.ftpay_CreditCardType, istFlightTicketPayment.ftpay_CreditCardNumber, istFlightTicketPayment.ftpay_CreditCardExpiry, istFlightTicketPayment.ftpay_CreditCardApproval,
+    istFlightTicketPayment.ftpay_paymode_UniId, istPaymentMode.paymode_NameHun
 FROM istFlightTicketPayment
+LEFT OUTER JOIN istPaymentMode ON istPaymentMode.paymode_UniId = istFlightTicketPayment.ftpay_paymode_UniId
 WHERE istFlightTicketPayment.ftpay_ft_UniId = @ftpay_ft_UniId
 GO
 

@@ -426,6 +426,8 @@ Public Class DataForm
             End If
         Next
         ShownBeforeNew = If(ParentTableCM.Count > 0 AndAlso ParentTableCM.Position >= 0, CType(ParentTableCM.Current, DataRowView).Row, Nothing)
+        ' A screen whose list takes new records only in the adding state (it opens it there) is put in that state first.
+        If Not ParentView.AllowNew Then FormState = Enums.FormStates.AddNew
         QuietPosition = True
         Try
             NewRow()

@@ -54,7 +54,7 @@ Partial Public Class daldelorFlightTicket
         ' example, 3 becomes 4. The number comes from the last row of the whole table, not from
         ' the current ticket's view.
         If FlightTicketDS1.istFlightTicketSegments.Rows.Count > 0 Then cnt = FlightTicketDS1.istFlightTicketSegments.Rows(FlightTicketDS1.istFlightTicketSegments.Rows.Count - 1)("ftseg_NoOfSegment")
-        FlightTicketSegmentsCM.AddNew()
+        AddNewLine(SegmentsGrid, FlightTicketSegmentsCM)
         'Indulás/érkezés alapértelmezetten BUD reptér
         Dim row() As DataRow = FlightTicketDS1.istAirport.Select("airport_Code='BUD'")
         If row.Length > 0 Then
@@ -132,7 +132,7 @@ Partial Public Class daldelorFlightTicket
 
     Private Sub AddNewTaxBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddNewTaxBTN.Click
         OpenInputTax()
-        FlightTicketTaxCM.AddNew()
+        AddNewLine(TaxGrid, FlightTicketTaxCM)
         fttax_Type.Focus()
     End Sub
 
@@ -295,6 +295,8 @@ Partial Public Class daldelorFlightTicket
             'Egyébként törli
             ParentTableCM.Current("ft_Route") = ""
         End If
+        ' The boxes show the new route (the save takes what they show).
+        ParentTableCM.Refresh()
     End Sub
 
     Private Sub UpdateCountedFields()
@@ -318,6 +320,18 @@ Partial Public Class daldelorFlightTicket
             ' With no current ticket the total is 0.
             TogetherTB.Value = 0
         End If
+    End Sub
+
+    ''' <summary>
+    ''' A new line of a list. Mono: the read-only grid, moved to the first line as it comes to the empty list, fails before
+    ''' it has the line and keeps to it (a click chose no line: Módosítás changed the last one added); it is unbound while it comes.
+    ''' </summary>
+    Private Sub AddNewLine(ByVal Grid As DataGrid, ByVal CM As CurrencyManager)
+        Dim Source As Object = Grid.DataSource
+        Dim Empty As Boolean = (CM.Count = 0)
+        If Empty Then Grid.DataSource = Nothing
+        CM.AddNew()
+        If Empty Then Grid.DataSource = Source
     End Sub
 
     Private Sub OpenInputTax()

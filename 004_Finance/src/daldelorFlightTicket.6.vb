@@ -262,8 +262,8 @@ Partial Public Class daldelorFlightTicket
         ' be paired with exactly one close. A close without a prior open pops an empty Stack,
         ' which throws InvalidOperationException.
         FormStateStack.Push(CType(Me.MdiParent, CaltaVik.MainForm).NavigatorState)
-        ' While payment input is open, the navigator is held in SAVEconditions.
-        CType(Me.MdiParent, CaltaVik.MainForm).NavigatorState = CaltaVik.Enums.FormStates.SAVEconditions
+        ' While payment input is open, the navigator is held as for a tax's or a segment's input (Esc leaves the ticket in edit).
+        CType(Me.MdiParent, CaltaVik.MainForm).NavigatorState = CaltaVik.Enums.NavigatorStates.InputSegOpen
 
         CaltaVik.Globals.OpenCloseInput(PaymentTabPage, True, "INPUT", "CONTROL")
 
@@ -302,7 +302,7 @@ Partial Public Class daldelorFlightTicket
 
         OpenInputPayment()
         ' Adding new item
-        FlightTicketPaymentCM.AddNew()
+        AddNewLine(PaymentGrid, FlightTicketPaymentCM)
         ftpay_paymode_UniId.Focus()
 
     End Sub

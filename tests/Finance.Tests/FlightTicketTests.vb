@@ -42,6 +42,64 @@ Namespace Global.Finance.Tests
             Assert.DoesNotContain(P.Shown, Function(s) s.StartsWith("ErrorForm"))
         End Sub
 
+        ''' <summary>A field of the screen filled as the user does (entered, given its value).</summary>
+        Private Shared Sub Fill(ByVal Screen As Object, ByVal Name As String, ByVal Value As Object)
+            Dim Field As Object = FinanceProgram.Member(Screen, Name)
+            Field.Focus()
+            If TypeOf Field Is ComboBox Then Field.SelectedValue = Value Else If TypeOf Value Is String Then Field.Text = Value Else Field.Value = Value
+        End Sub
+
+        ''' <summary>A key pressed in the control that has the focus, as the message loop gives it: first to PreProcessMessage, then to its window.</summary>
+        Private Shared Sub PressKey(ByVal Focused As Control, ByVal Key As Keys)
+            Dim m As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Focused.Handle, &H100, New IntPtr(Key), IntPtr.Zero)
+            If Not Focused.PreProcessMessage(m) Then GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Focused, New Object() {m})
+            Application.DoEvents()
+        End Sub
+
+        ''' <summary>A button clicked on its page.</summary>
+        Private Shared Sub Click(ByVal Screen As Object, ByVal Name As String)
+            Dim B As Button = CType(FinanceProgram.Member(Screen, Name), Button)
+            BRADENO.Tests.TheProgram.ShowTab(B)
+            B.Focus()
+            B.PerformClick()
+        End Sub
+
+        ''' <summary>
+        ''' Issue 61.1: on the Amadeus WTDS screen (a ticket there as the import leaves it), a ticket typed by hand is saved by
+        ''' Új and Ok, listed, modified and shown again on reopening; Új then Mégse leaves no record.
+        ''' </summary>
+        <Fact>
+        Public Sub TicketIsTypedOnAmadeusWTDS()
+            P.Scalar("INSERT INTO istFlightTicket (ft_Type, ft_Number, ft_PassangerName, ft_qualara_UniId, ft_curr_UniId, ft_inv_UniId, ft_office_TechId, ft_MakeOutDate, ft_ImportFile, ft_Price, ft_PriceHUF, ft_TAX) " &
+                     "VALUES ('N', N'1111111111', N'NAGY/PETER', 5, 1, 0, 1, GETDATE(), N'WTDS0001.XML', 100, 100, 0)")
+            Dim Screen As Finance.daldelorFlightTicket = P.Open(New Finance.daldelorFlightTicket(SupportedQUALARA.AmadeusWTDS))
+            ClickRow(FinanceProgram.Member(Screen, "FlightTicketGrid"), 0)
+            FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+            Fill(Screen, "c_ft_Number", "4444444444") : Fill(Screen, "CheckDigitNE", 4444444444L Mod 7) : Fill(Screen, "c_ft_PassangerName", "SZABO/ANNA")
+            Fill(Screen, "n_ft_Price", 5000D) : Fill(Screen, "n_ft_airlines_UniId", 1)
+            Click(Screen, "AddNewTaxBTN") : Fill(Screen, "fttax_Type", "HU") : Fill(Screen, "fttax_Amount", 10D) : Click(Screen, "SaveTaxBTN")
+            Click(Screen, "AddNewBTN") : Fill(Screen, "ftseg_ArrivalCode", 2) : Fill(Screen, "ftseg_AirlineQUALARA", "FR") : Fill(Screen, "ftseg_DepartureDate", Today.AddDays(7)) : Fill(Screen, "ftseg_Class", "Y") : Click(Screen, "SaveBTN")
+            Click(Screen, "AddPaymentBTN") : Fill(Screen, "ftpay_paymode_UniId", 1) : Fill(Screen, "ftpay_Amount", 5010D) : Click(Screen, "SavePaymentBTN")
+            Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
+            Dim Saved As Object = P.Scalar("SELECT ft_UniId FROM istFlightTicket WHERE ft_Number = N'4444444444' AND ft_PassangerName = N'SZABO/ANNA' AND ft_Price = 5000")
+            Assert.Equal(New Integer() {1, 1, 1}, New Integer() {CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicketTax WHERE fttax_ft_UniId = @p0", Saved)),
+                CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicketSegments WHERE ftseg_ft_UniId = @p0", Saved)), CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicketPayment WHERE ftpay_ft_UniId = @p0", Saved))})
+            Assert.Equal(2, Screen.ParentView.Count)
+            Assert.True(CType(FinanceProgram.Member(P.Main, "Modify_Command"), C1.Win.C1Command.C1Command).Enabled)
+            FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
+            Fill(Screen, "c_ft_Comment", "Modositva")
+            Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
+            Assert.Equal("Modositva", CStr(P.Scalar("SELECT ft_Comment FROM istFlightTicket WHERE ft_UniId = @p0", Saved)))
+            FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+            Fill(Screen, "c_ft_Number", "5555555555")
+            FinanceProgram.Press(Screen, NavigatorButtons.CancelSaveBTN)
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicket")))
+            Screen.Close()
+            Screen = P.Open(New Finance.daldelorFlightTicket(SupportedQUALARA.AmadeusWTDS))
+            Assert.Equal(2, Screen.ParentView.Count)
+            Assert.DoesNotContain(P.Shown, Function(m) m.StartsWith("ErrorForm"))
+        End Sub
+
         ''' <summary>Issue 27.4: an imported and a typed ticket, stored with neither import file nor exchange number, are modified and saved; one is refunded.</summary>
         <Fact>
         Public Sub ImportedAndTypedTicketsAreModified()
@@ -63,18 +121,8 @@ Namespace Global.Finance.Tests
             ' Keresés after the click, then its Mégse: the list chooses by a click again.
             FinanceProgram.Press(Screen, NavigatorButtons.SearchBTN)
             Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Search, NavigatorButtons.CancelSearchBTN))
-            ' A field of the screen filled as the user does (entered, given its value) and a button clicked on its page.
-            Dim Put As Action(Of String, Object) = Sub(Name As String, Value As Object)
-                                                       Dim Field As Object = FinanceProgram.Member(Screen, Name)
-                                                       Field.Focus()
-                                                       If TypeOf Field Is ComboBox Then Field.SelectedValue = Value Else If TypeOf Value Is String Then Field.Text = Value Else Field.Value = Value
-                                                   End Sub
-            Dim Push As Action(Of String) = Sub(Name As String)
-                                                Dim B As Button = CType(FinanceProgram.Member(Screen, Name), Button)
-                                                BRADENO.Tests.TheProgram.ShowTab(B)
-                                                B.Focus()
-                                                B.PerformClick()
-                                            End Sub
+            Dim Put As Action(Of String, Object) = Sub(Name As String, Value As Object) Fill(Screen, Name, Value)
+            Dim Push As Action(Of String) = Sub(Name As String) Click(Screen, Name)
             For i As Integer = 0 To 1
                 ClickRow(Grid, i)
                 Assert.Equal(i, Screen.ParentTableCM.Position)
@@ -90,12 +138,22 @@ Namespace Global.Finance.Tests
                     For Each Tax As String In New String() {"HU", "XY"}
                         Push("AddNewTaxBTN") : Push("SaveTaxBTN") : Put("fttax_Type", Tax) : Put("fttax_Amount", 10D) : Push("SaveTaxBTN")
                     Next
+                    ' #59.4: the line clicked is the one changed (tax 1, segment 1, payment 1).
+                    ClickRow(FinanceProgram.Member(Screen, "TaxGrid"), 0)
                     Push("ModifyTaxBTN") : Put("fttax_Amount", 25D) : Push("SaveTaxBTN")
                     For Each Seat As String In New String() {"Y", "C"}
                         Push("AddNewBTN") : Push("SaveBTN") : Put("ftseg_ArrivalCode", 2) : Put("ftseg_AirlineQUALARA", "FR") : Put("ftseg_DepartureDate", Today.AddDays(7)) : Put("ftseg_Class", Seat) : Push("SaveBTN")
                     Next
+                    ClickRow(FinanceProgram.Member(Screen, "SegmentsGrid"), 0)
                     Push("ModifyBTN") : Put("ftseg_Class", "F") : Push("SaveBTN")
-                    Push("AddPaymentBTN") : Put("ftpay_paymode_UniId", 1) : Put("ftpay_Amount", 3000D) : Push("SavePaymentBTN")
+                    For Each Amount As Decimal In New Decimal() {3000D, 200D}
+                        Push("AddPaymentBTN") : Put("ftpay_paymode_UniId", 1) : Put("ftpay_Amount", Amount)
+                        ' #61.2: Esc while a payment is typed leaves the ticket in edit.
+                        PressKey(Screen.ActiveControl, Keys.Escape)
+                        Assert.Equal(FormStates.Modify, Screen.FormState)
+                        Push("SavePaymentBTN")
+                    Next
+                    ClickRow(FinanceProgram.Member(Screen, "PaymentGrid"), 0)
                     Push("ModifyPaymentBTN") : Put("ftpay_Amount", 3500D) : Push("SavePaymentBTN")
                     Fee.Value = 500D
                 End If
@@ -106,18 +164,27 @@ Namespace Global.Finance.Tests
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicket WHERE ft_Type = 'N' AND ft_Comment = N'Módosítva'")))
             Assert.Equal(500D, CDec(P.Scalar("SELECT ft_HandlingFee FROM istFlightTicket WHERE ft_Number = N'3333333333' AND ft_Type = 'N'")))
             Dim Saved As Object = P.Scalar("SELECT ft_UniId FROM istFlightTicket WHERE ft_Number = N'3333333333' AND ft_Type = 'N'")
+            Assert.Equal("HU", CStr(P.Scalar("SELECT fttax_Type FROM istFlightTicketTax WHERE fttax_ft_UniId = @p0 AND fttax_Amount = 25", Saved)))
             Assert.Equal(35D, CDec(P.Scalar("SELECT SUM(fttax_Amount) FROM istFlightTicketTax WHERE fttax_ft_UniId = @p0 AND fttax_Type IN ('HU', 'XY')", Saved)))
-            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicketSegments WHERE ftseg_ft_UniId = @p0 AND ftseg_arrivalairport_UniId = 2 AND ftseg_Class IN ('Y', 'F')", Saved)))
-            Assert.Equal(3500D, CDec(P.Scalar("SELECT SUM(ftpay_Amount) FROM istFlightTicketPayment WHERE ftpay_ft_UniId = @p0 AND ftpay_paymode_UniId = 1", Saved)))
+            Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicketSegments WHERE ftseg_ft_UniId = @p0 AND ftseg_arrivalairport_UniId = 2 AND ftseg_Class IN ('F', 'C')", Saved)))
+            Assert.Equal(3700D, CDec(P.Scalar("SELECT SUM(ftpay_Amount) FROM istFlightTicketPayment WHERE ftpay_ft_UniId = @p0 AND ftpay_paymode_UniId = 1 AND ftpay_Amount IN (3500, 200)", Saved)))
+            ' #60.4: the route shown after the segments is the one saved.
+            Assert.Equal("BUD->VIE,BUD->VIE", CStr(P.Scalar("SELECT ft_Route FROM istFlightTicket WHERE ft_UniId = @p0", Saved)))
             ' Shown again on reopening.
             Screen.Close()
             Screen = P.Open(New Finance.daldelorFlightTicket(CaltaVik.Enums.SupportedQUALARA.Galileo))
             For i As Integer = 0 To 1
                 If CStr(Screen.ParentView(i)("ft_Number")) = "3333333333" Then Screen.ParentTableCM.Position = i
             Next
-            Assert.Equal(New Integer() {2, 2, 1}, New Integer() {FinanceProgram.Member(Screen, "FlightTicketTaxView").Count, FinanceProgram.Member(Screen, "FlightTicketSegmentsView").Count, FinanceProgram.Member(Screen, "PaymentView").Count})
+            Assert.Equal(New Integer() {2, 2, 2}, New Integer() {FinanceProgram.Member(Screen, "FlightTicketTaxView").Count, FinanceProgram.Member(Screen, "FlightTicketSegmentsView").Count, FinanceProgram.Member(Screen, "PaymentView").Count})
             Assert.Equal("VIE", CStr(FinanceProgram.Member(Screen, "FlightTicketSegmentsView")(1)("arrivalairport_Code")))
             Assert.Equal(2, CInt(CType(FinanceProgram.Member(Screen, "ftseg_ArrivalCode"), ComboBox).SelectedValue))
+            ' #60.5: the payment's mode is shown and kept when the payment is modified.
+            Assert.Equal(1, CInt(CType(FinanceProgram.Member(Screen, "ftpay_paymode_UniId"), ComboBox).SelectedValue))
+            FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
+            Push("ModifyPaymentBTN") : Put("ftpay_Amount", 3200D) : Push("SavePaymentBTN")
+            Screen.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
+            Assert.Equal(3400D, CDec(P.Scalar("SELECT SUM(ftpay_Amount) FROM istFlightTicketPayment WHERE ftpay_ft_UniId = @p0 AND ftpay_paymode_UniId = 1", Saved)))
 
             CType(FinanceProgram.Member(Screen, "RefundButton"), Button).PerformClick()
             Application.DoEvents()
