@@ -324,14 +324,12 @@ Partial Public Class daldelorFlightTicket
 
     ''' <summary>
     ''' A new line of a list. Mono: the read-only grid, moved to the first line as it comes to the empty list, fails before
-    ''' it has the line and keeps to it (a click chose no line: Módosítás changed the last one added); it is unbound while it comes.
+    ''' it has the line and keeps to it (a click chose no line: Módosítás changed the last one added); it is unbound while the
+    ''' first line is typed (bound again as the input closes, the line saved or dropped).
     ''' </summary>
     Private Sub AddNewLine(ByVal Grid As DataGrid, ByVal CM As CurrencyManager)
-        Dim Source As Object = Grid.DataSource
-        Dim Empty As Boolean = (CM.Count = 0)
-        If Empty Then Grid.DataSource = Nothing
+        If CM.Count = 0 Then Grid.DataSource = Nothing
         CM.AddNew()
-        If Empty Then Grid.DataSource = Source
     End Sub
 
     Private Sub OpenInputTax()
@@ -365,6 +363,7 @@ Partial Public Class daldelorFlightTicket
         CancelTaxBTN.Visible = False
         CType(Me.MdiParent, MainForm).NavigatorState = FormStateStack.Pop
         Globals.OpenCloseInput(TaxTabPage, False, "INPUT", "CONTROL")
+        If IsNothing(TaxGrid.DataSource) Then TaxGrid.DataSource = FlightTicketTaxView
         TaxGrid.Refresh()
     End Sub
 
@@ -399,6 +398,7 @@ Partial Public Class daldelorFlightTicket
         CancelBTN.Visible = False
         CType(Me.MdiParent, MainForm).NavigatorState = FormStateStack.Pop
         Globals.OpenCloseInput(SegmentsTabPage, False, "INPUT", "CONTROL")
+        If IsNothing(SegmentsGrid.DataSource) Then SegmentsGrid.DataSource = FlightTicketSegmentsView
         SegmentsGrid.Refresh()
     End Sub
 

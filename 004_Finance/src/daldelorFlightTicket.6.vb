@@ -294,6 +294,7 @@ Partial Public Class daldelorFlightTicket
 
         CaltaVik.Globals.OpenCloseInput(PaymentTabPage, False, "INPUT", "CONTROL")
 
+        If IsNothing(PaymentGrid.DataSource) Then PaymentGrid.DataSource = PaymentView
         PaymentGrid.Refresh()
 
     End Sub
