@@ -54,7 +54,7 @@ Partial Public Class daldelorFlightTicket
         ' example, 3 becomes 4. The number comes from the last row of the whole table, not from
         ' the current ticket's view.
         If FlightTicketDS1.istFlightTicketSegments.Rows.Count > 0 Then cnt = FlightTicketDS1.istFlightTicketSegments.Rows(FlightTicketDS1.istFlightTicketSegments.Rows.Count - 1)("ftseg_NoOfSegment")
-        FlightTicketSegmentsCM.AddNew()
+        AddNewLine(SegmentsGrid, FlightTicketSegmentsCM)
         'Indulás/érkezés alapértelmezetten BUD reptér
         Dim row() As DataRow = FlightTicketDS1.istAirport.Select("airport_Code='BUD'")
         If row.Length > 0 Then
@@ -132,7 +132,7 @@ Partial Public Class daldelorFlightTicket
 
     Private Sub AddNewTaxBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddNewTaxBTN.Click
         OpenInputTax()
-        FlightTicketTaxCM.AddNew()
+        AddNewLine(TaxGrid, FlightTicketTaxCM)
         fttax_Type.Focus()
     End Sub
 
@@ -295,6 +295,8 @@ Partial Public Class daldelorFlightTicket
             'Egyébként törli
             ParentTableCM.Current("ft_Route") = ""
         End If
+        ' The boxes show the new route (the save takes what they show).
+        ParentTableCM.Refresh()
     End Sub
 
     Private Sub UpdateCountedFields()
@@ -318,6 +320,16 @@ Partial Public Class daldelorFlightTicket
             ' With no current ticket the total is 0.
             TogetherTB.Value = 0
         End If
+    End Sub
+
+    ''' <summary>
+    ''' A new line of a list. Mono: the read-only grid, moved to the first line as it comes to the empty list, fails before
+    ''' it has the line and keeps to it (a click chose no line: Módosítás changed the last one added); it is unbound while the
+    ''' first line is typed (bound again as the input closes, the line saved or dropped).
+    ''' </summary>
+    Private Sub AddNewLine(ByVal Grid As DataGrid, ByVal CM As CurrencyManager)
+        If CM.Count = 0 Then Grid.DataSource = Nothing
+        CM.AddNew()
     End Sub
 
     Private Sub OpenInputTax()
@@ -351,6 +363,7 @@ Partial Public Class daldelorFlightTicket
         CancelTaxBTN.Visible = False
         CType(Me.MdiParent, MainForm).NavigatorState = FormStateStack.Pop
         Globals.OpenCloseInput(TaxTabPage, False, "INPUT", "CONTROL")
+        If IsNothing(TaxGrid.DataSource) Then TaxGrid.DataSource = FlightTicketTaxView
         TaxGrid.Refresh()
     End Sub
 
@@ -385,6 +398,7 @@ Partial Public Class daldelorFlightTicket
         CancelBTN.Visible = False
         CType(Me.MdiParent, MainForm).NavigatorState = FormStateStack.Pop
         Globals.OpenCloseInput(SegmentsTabPage, False, "INPUT", "CONTROL")
+        If IsNothing(SegmentsGrid.DataSource) Then SegmentsGrid.DataSource = FlightTicketSegmentsView
         SegmentsGrid.Refresh()
     End Sub
 
