@@ -136,6 +136,11 @@ Partial Public Class daldelorFapadTicket
         SegmentCM = BindingContext.Item(SegmentView)
         PassengerCM = BindingContext.Item(PassengerView)
         FareCM = BindingContext.Item(FareView)
+        ' Mono: a read-only grid given the focus (a click, Tab) on an empty list that takes new rows edits a row it hasn't
+        ' got (IndexOutOfRange; Tab ended the program); the lists take a new row only as one is added (Hozzáadás).
+        SegmentView.AllowNew = False
+        PassengerView.AllowNew = False
+        FareView.AllowNew = False
     End Sub
 
     ''' <summary>
@@ -276,7 +281,9 @@ Partial Public Class daldelorFapadTicket
 #Region " Segments "
 
     Private Sub AddNewBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewBTN.Click
+        SegmentView.AllowNew = True
         Me.SegmentCM.AddNew()
+        SegmentView.AllowNew = False
         Me.SegmentTabpageState = CaltaVik.Enums.FormStates.ADDNEW
         OpenInputSegments()
         UpdateSegmentCommandButtons()
@@ -386,7 +393,9 @@ Partial Public Class daldelorFapadTicket
 #Region " Passengers "
 
     Private Sub AddPassengerBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewPassengerBTN.Click
+        PassengerView.AllowNew = True
         Me.PassengerCM.AddNew()
+        PassengerView.AllowNew = False
         Me.PassengerTabpageState = CaltaVik.Enums.FormStates.ADDNEW
         OpenInputPassenger()
         UpdatePassengerCommandButtons()
@@ -475,7 +484,9 @@ Partial Public Class daldelorFapadTicket
 #Region " fares "
 
     Private Sub AddNewFareBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewFareBTN.Click
+        FareView.AllowNew = True
         Me.FareCM.AddNew()
+        FareView.AllowNew = False
         Me.FareTabpageState = CaltaVik.Enums.FormStates.ADDNEW
         OpenInputFare()
         UpdateFareCommandButtons()

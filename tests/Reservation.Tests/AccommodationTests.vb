@@ -120,6 +120,20 @@ Partial Public Class MasterDataTests
         Enter("fp_BookDate", New Date(2027, 6, 1))
         Enter("fp_BookerName", "Kiss Anna")
         Enter("fp_airline_UniId", 1)
+        ' The empty grids, reached by Tab from their page's tab (clicked) and clicked into: no error report, nothing ends.
+        Dim Reports As New List(Of Exception)
+        Dim Report As Threading.ThreadExceptionEventHandler = Sub(s, e) Reports.Add(e.Exception)
+        AddHandler Application.ThreadException, Report
+        Dim Tabs As TabControl = CType(Field("TabControl1"), TabControl)
+        For Each Grid As String In New String() {"PassengerGrid", "FareGrid", "SegmentsGrid"}
+            Dim r As Drawing.Rectangle = Tabs.GetTabRect(Tabs.TabPages.IndexOf(CType(Field(Grid).Parent, TabPage)))
+            ClickAt(Tabs, New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
+            PressTab(Tabs)
+            Assert.True(Field(Grid).Focused, Grid)
+            ClickAt(Field(Grid))
+        Next
+        RemoveHandler Application.ThreadException, Report
+        Assert.Empty(Reports)
         For Each Name As String In New String() {"Kiss Anna", "Kiss Béla"}
             Tab("PassengerTabPage")
             Click("AddNewPassengerBTN")
