@@ -2466,6 +2466,7 @@ Partial Public Class FapadTicketDS
             MyBase.Columns.Add(Me.columnfpseg_DepartureTerminal)
             Me.columnfpseg_ArrivalTerminal = New Global.System.Data.DataColumn("fpseg_ArrivalTerminal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnfpseg_ArrivalTerminal)
+            MyBase.Columns.Add("fpseg_Plane", GetType(String))
             ' The airports' codes, which the segment list shows and the route is built from.
             MyBase.Columns.Add("departureairport_Code", GetType(String))
             MyBase.Columns.Add("arrivalairport_Code", GetType(String))

@@ -148,6 +148,12 @@ Partial Public Class MasterDataTests
             Enter("fpseg_airline_UniId", 1)
             Enter("fpseg_Date", New Date(2027, 7, Way(0)))
             Enter("fpseg_Class", "Y")
+            ' Tab from Osztály into Géptípus, a plane type typed, and Tab goes on.
+            ClickAt(Field("fpseg_Class"))
+            PressTab(Field("fpseg_Class"))
+            TypeKeys("A320")
+            PressTab(Field("fpseg_Plane"))
+            Assert.False(Field("fpseg_Plane").Focused)
             Click("SaveBTN")
         Next
         Tab("FareTabPage")
@@ -157,7 +163,7 @@ Partial Public Class MasterDataTests
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, Screen.FormState)
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketPassenger")))
-        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketSegment")))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketSegment WHERE fpseg_Plane = 'A320'")))
         Assert.Equal(Host.OfficeTechID_Client, CInt(Scalar("SELECT fp_office_TechId FROM istFapadTicket")))
 
         ' Found in the list when the screen opens again, with its route; the airline's supplier invoice is made from it.
