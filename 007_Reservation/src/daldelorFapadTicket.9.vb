@@ -55,12 +55,15 @@ Partial Public Class daldelorFapadTicket
 
         End Select
 
-        ' The parent list is sorted newest booking first.
+        ' The parent list is sorted newest booking first. Mono: the list grid, bound as the records came, kept to row 1 (its
+        ' ticks took no click); it is bound only while the list has records (ShowListWhileBrowsing).
+        DataGrid1.DataSource = Nothing
         SetParentDataSource( _
                 FapadTicketDA, _
                 "fp_BookDate DESC", _
                 "" _
         )
+        ShowListWhileBrowsing(DataGrid1, TabControl1)
         ' The local view filter and the @InvoicedToo query parameter must change together.
         ' Unchecked shows only rows with inv_UniId=0 and sends 0. Checked removes the filter and
         ' sends 1. The button is hidden in child-edit mode, but its Checked state still decides
@@ -207,7 +210,10 @@ Partial Public Class daldelorFapadTicket
     Private Sub daldelorFapadTicket__Copy(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.InsertEventArg) Handles Me._Copy
         ' Copy works on rows ticked with selected=1 in the loaded list, not on the current row.
         ' The selected rows are handed on through e.UserData. With none ticked the copy is
-        ' cancelled.
+        ' cancelled. Mono: the tick clicked last stays in its cell until the cell is left, which the tool bar's Paste doesn't
+        ' do; its line takes it first.
+        DataGrid1.EndEdit(DataGridBoolColumn1, DataGrid1.CurrentRowIndex, False)
+        ParentTableCM.EndCurrentEdit()
         Dim selectedRows As DataRow() = Me.FapadTicketDS1.isvFapadTicket.Select("selected=1")
         If selectedRows.Length = 0 Then
             MsgBox("Kérem válasszon ki legalább egy foglalást!", MsgBoxStyle.Exclamation, "Hiba")

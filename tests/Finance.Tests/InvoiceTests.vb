@@ -169,10 +169,18 @@ Namespace Global.Finance.Tests
                 End If
                 Dim List As CaltaVik.DataForm = CType(Array.Find(P.Main.MdiChildren, Function(f) f.GetType.Name.EndsWith("Ticket")), CaltaVik.DataForm)
                 Assert.Equal(2, List.ParentView.Count)
-                For Each r As DataRowView In List.ParentView
-                    r("selected") = True
-                    r.EndEdit()
-                Next
+                If Kind = "FapadTicketBTN" Then
+                    ' The low-cost bookings ticked by clicks in their first column: row 1's tick (the cell current from the opening)
+                    ' by one, row 2's by two (the first chooses the row); the tick clicked last is still in its cell at Paste.
+                    For Each Row As Integer In New Integer() {0, 1, 1}
+                        ClickRow(CType(FinanceProgram.Member(List, "DataGrid1"), DataGrid), Row, 0)
+                    Next
+                Else
+                    For Each r As DataRowView In List.ParentView
+                        r("selected") = True
+                        r.EndEdit()
+                    Next
+                End If
                 ' The toolbar's Paste.
                 Assert.True(FinanceProgram.Member(P.Main, "Paste_Command").Enabled, Kind)
                 List.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Close, NavigatorButtons.InsertBTN))
