@@ -284,12 +284,25 @@ Partial Public Class daldelorFapadTicket
         Reload_ParentTable()
     End Sub
 
+    ''' <summary>
+    ''' A new line of a booking's list, for its Hozzáadás. Mono: the read-only grid, moved to the first line as it comes to the
+    ''' empty list, fails before it has the line and keeps to it (clicks chose no line: Módosítás and Törlés took the last one
+    ''' added); it is unbound while the first line comes. The list takes a new line only here.
+    ''' </summary>
+    Private Sub AddNewLine(ByVal Grid As DataGrid, ByVal View As DataView)
+        Dim CM As CurrencyManager = CType(BindingContext(View), CurrencyManager)
+        Dim Empty As Boolean = (CM.Count = 0)
+        If Empty Then Grid.DataSource = Nothing
+        View.AllowNew = True
+        CM.AddNew()
+        View.AllowNew = False
+        If Empty Then Grid.DataSource = View
+    End Sub
+
 #Region " Segments "
 
     Private Sub AddNewBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewBTN.Click
-        SegmentView.AllowNew = True
-        Me.SegmentCM.AddNew()
-        SegmentView.AllowNew = False
+        AddNewLine(SegmentsGrid, SegmentView)
         Me.SegmentTabpageState = CaltaVik.Enums.FormStates.ADDNEW
         OpenInputSegments()
         UpdateSegmentCommandButtons()
@@ -399,9 +412,7 @@ Partial Public Class daldelorFapadTicket
 #Region " Passengers "
 
     Private Sub AddPassengerBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewPassengerBTN.Click
-        PassengerView.AllowNew = True
-        Me.PassengerCM.AddNew()
-        PassengerView.AllowNew = False
+        AddNewLine(PassengerGrid, PassengerView)
         Me.PassengerTabpageState = CaltaVik.Enums.FormStates.ADDNEW
         OpenInputPassenger()
         UpdatePassengerCommandButtons()
@@ -490,9 +501,7 @@ Partial Public Class daldelorFapadTicket
 #Region " fares "
 
     Private Sub AddNewFareBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewFareBTN.Click
-        FareView.AllowNew = True
-        Me.FareCM.AddNew()
-        FareView.AllowNew = False
+        AddNewLine(FareGrid, FareView)
         Me.FareTabpageState = CaltaVik.Enums.FormStates.ADDNEW
         OpenInputFare()
         UpdateFareCommandButtons()

@@ -140,6 +140,11 @@ Partial Public Class MasterDataTests
             Enter("fppass_Name", Name)
             Click("SavePassengerBTN")
         Next
+        ' Passenger 1, chosen by a click, is the one modified.
+        ClickRow(CType(Field("PassengerGrid"), DataGrid), 0)
+        Click("ModifyPassengerBTN")
+        Enter("fppass_Name", "Kiss Anita")
+        Click("SavePassengerBTN")
         For Each Way As Integer() In New Integer()() {New Integer() {1, 2}, New Integer() {2, 1}}
             Tab("SegmentTabPage")
             Click("AddNewBTN")
@@ -162,7 +167,7 @@ Partial Public Class MasterDataTests
         Click("SaveFareBTN")
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, Screen.FormState)
-        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketPassenger")))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketPassenger WHERE fppass_Name IN ('Kiss Anita', N'Kiss Béla')")))
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketSegment WHERE fpseg_Plane = 'A320'")))
         Assert.Equal(Host.OfficeTechID_Client, CInt(Scalar("SELECT fp_office_TechId FROM istFapadTicket")))
 
