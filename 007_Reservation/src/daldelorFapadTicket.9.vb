@@ -55,12 +55,15 @@ Partial Public Class daldelorFapadTicket
 
         End Select
 
-        ' The parent list is sorted newest booking first.
+        ' The parent list is sorted newest booking first. Mono: the list grid, bound as the records came, kept to row 1 (its
+        ' ticks took no click); it is bound only while the list has records (ShowListWhileBrowsing).
+        DataGrid1.DataSource = Nothing
         SetParentDataSource( _
                 FapadTicketDA, _
                 "fp_BookDate DESC", _
                 "" _
         )
+        ShowListWhileBrowsing(DataGrid1, TabControl1)
         ' The local view filter and the @InvoicedToo query parameter must change together.
         ' Unchecked shows only rows with inv_UniId=0 and sends 0. Checked removes the filter and
         ' sends 1. The button is hidden in child-edit mode, but its Checked state still decides
@@ -136,6 +139,11 @@ Partial Public Class daldelorFapadTicket
         SegmentCM = BindingContext.Item(SegmentView)
         PassengerCM = BindingContext.Item(PassengerView)
         FareCM = BindingContext.Item(FareView)
+        ' Mono: a read-only grid given the focus (a click, Tab) on an empty list that takes new rows edits a row it hasn't
+        ' got (IndexOutOfRange; Tab ended the program); the lists take a new row only as one is added (Hozzáadás).
+        SegmentView.AllowNew = False
+        PassengerView.AllowNew = False
+        FareView.AllowNew = False
     End Sub
 
     ''' <summary>
@@ -202,7 +210,10 @@ Partial Public Class daldelorFapadTicket
     Private Sub daldelorFapadTicket__Copy(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.InsertEventArg) Handles Me._Copy
         ' Copy works on rows ticked with selected=1 in the loaded list, not on the current row.
         ' The selected rows are handed on through e.UserData. With none ticked the copy is
-        ' cancelled.
+        ' cancelled. Mono: the tick clicked last stays in its cell until the cell is left, which the tool bar's Paste doesn't
+        ' do; its line takes it first.
+        DataGrid1.EndEdit(DataGridBoolColumn1, DataGrid1.CurrentRowIndex, False)
+        ParentTableCM.EndCurrentEdit()
         Dim selectedRows As DataRow() = Me.FapadTicketDS1.isvFapadTicket.Select("selected=1")
         If selectedRows.Length = 0 Then
             MsgBox("Kérem válasszon ki legalább egy foglalást!", MsgBoxStyle.Exclamation, "Hiba")
@@ -273,10 +284,25 @@ Partial Public Class daldelorFapadTicket
         Reload_ParentTable()
     End Sub
 
+    ''' <summary>
+    ''' A new line of a booking's list, for its Hozzáadás. Mono: the read-only grid, moved to the first line as it comes to the
+    ''' empty list, fails before it has the line and keeps to it (clicks chose no line: Módosítás and Törlés took the last one
+    ''' added); it is unbound while the first line comes. The list takes a new line only here.
+    ''' </summary>
+    Private Sub AddNewLine(ByVal Grid As DataGrid, ByVal View As DataView)
+        Dim CM As CurrencyManager = CType(BindingContext(View), CurrencyManager)
+        Dim Empty As Boolean = (CM.Count = 0)
+        If Empty Then Grid.DataSource = Nothing
+        View.AllowNew = True
+        CM.AddNew()
+        View.AllowNew = False
+        If Empty Then Grid.DataSource = View
+    End Sub
+
 #Region " Segments "
 
     Private Sub AddNewBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewBTN.Click
-        Me.SegmentCM.AddNew()
+        AddNewLine(SegmentsGrid, SegmentView)
         Me.SegmentTabpageState = CaltaVik.Enums.FormStates.ADDNEW
         OpenInputSegments()
         UpdateSegmentCommandButtons()
@@ -386,7 +412,7 @@ Partial Public Class daldelorFapadTicket
 #Region " Passengers "
 
     Private Sub AddPassengerBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewPassengerBTN.Click
-        Me.PassengerCM.AddNew()
+        AddNewLine(PassengerGrid, PassengerView)
         Me.PassengerTabpageState = CaltaVik.Enums.FormStates.ADDNEW
         OpenInputPassenger()
         UpdatePassengerCommandButtons()
@@ -475,7 +501,7 @@ Partial Public Class daldelorFapadTicket
 #Region " fares "
 
     Private Sub AddNewFareBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewFareBTN.Click
-        Me.FareCM.AddNew()
+        AddNewLine(FareGrid, FareView)
         Me.FareTabpageState = CaltaVik.Enums.FormStates.ADDNEW
         OpenInputFare()
         UpdateFareCommandButtons()

@@ -120,12 +120,31 @@ Partial Public Class MasterDataTests
         Enter("fp_BookDate", New Date(2027, 6, 1))
         Enter("fp_BookerName", "Kiss Anna")
         Enter("fp_airline_UniId", 1)
+        ' The empty grids, reached by Tab from their page's tab (clicked) and clicked into: no error report, nothing ends.
+        Dim Reports As New List(Of Exception)
+        Dim Report As Threading.ThreadExceptionEventHandler = Sub(s, e) Reports.Add(e.Exception)
+        AddHandler Application.ThreadException, Report
+        Dim Tabs As TabControl = CType(Field("TabControl1"), TabControl)
+        For Each Grid As String In New String() {"PassengerGrid", "FareGrid", "SegmentsGrid"}
+            Dim r As Drawing.Rectangle = Tabs.GetTabRect(Tabs.TabPages.IndexOf(CType(Field(Grid).Parent, TabPage)))
+            ClickAt(Tabs, New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
+            PressTab(Tabs)
+            Assert.True(Field(Grid).Focused, Grid)
+            ClickAt(Field(Grid))
+        Next
+        RemoveHandler Application.ThreadException, Report
+        Assert.Empty(Reports)
         For Each Name As String In New String() {"Kiss Anna", "Kiss Béla"}
             Tab("PassengerTabPage")
             Click("AddNewPassengerBTN")
             Enter("fppass_Name", Name)
             Click("SavePassengerBTN")
         Next
+        ' Passenger 1, chosen by a click, is the one modified.
+        ClickRow(CType(Field("PassengerGrid"), DataGrid), 0)
+        Click("ModifyPassengerBTN")
+        Enter("fppass_Name", "Kiss Anita")
+        Click("SavePassengerBTN")
         For Each Way As Integer() In New Integer()() {New Integer() {1, 2}, New Integer() {2, 1}}
             Tab("SegmentTabPage")
             Click("AddNewBTN")
@@ -134,6 +153,12 @@ Partial Public Class MasterDataTests
             Enter("fpseg_airline_UniId", 1)
             Enter("fpseg_Date", New Date(2027, 7, Way(0)))
             Enter("fpseg_Class", "Y")
+            ' Tab from Osztály into Géptípus, a plane type typed, and Tab goes on.
+            ClickAt(Field("fpseg_Class"))
+            PressTab(Field("fpseg_Class"))
+            TypeKeys("A320")
+            PressTab(Field("fpseg_Plane"))
+            Assert.False(Field("fpseg_Plane").Focused)
             Click("SaveBTN")
         Next
         Tab("FareTabPage")
@@ -142,8 +167,8 @@ Partial Public Class MasterDataTests
         Click("SaveFareBTN")
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.Equal(FormStates.Browse, Screen.FormState)
-        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketPassenger")))
-        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketSegment")))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketPassenger WHERE fppass_Name IN ('Kiss Anita', N'Kiss Béla')")))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istFapadTicketSegment WHERE fpseg_Plane = 'A320'")))
         Assert.Equal(Host.OfficeTechID_Client, CInt(Scalar("SELECT fp_office_TechId FROM istFapadTicket")))
 
         ' Found in the list when the screen opens again, with its route; the airline's supplier invoice is made from it.
