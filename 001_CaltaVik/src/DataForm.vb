@@ -1115,7 +1115,8 @@ Public Class DataForm
     ''' Mono: a read-only list grid, moved to row 1 as records come to its empty list (read, or read again), fails before it
     ''' has the row and keeps to row 1 (a click or Down on row 2 left row 1 current). Given after SetParentDataSource (the
     ''' grid unbound before it), it is bound only while its list has records and none is being added or searched for
-    ''' (alive then, it took the focus and, left, ended the new one): a new row unbinds it, the focus going first to Leave.
+    ''' (alive then, it took the focus and, left, ended the new one): a new row unbinds it, the focus going first to Leave
+    ''' where it is in the grid or would come back to it (the grid still the screen's active control after another screen was in front).
     ''' The handlers run after the list manager's and the screen's own.
     ''' </summary>
     Protected Sub ShowListWhileBrowsing(ByVal Grid As DataGrid, ByVal Leave As Control)
@@ -1128,7 +1129,7 @@ Public Class DataForm
                              End Sub
         AddHandler ParentView.ListChanged, Sub(s As Object, e As ListChangedEventArgs)
                                                If e.ListChangedType = ListChangedType.ItemAdded AndAlso ParentView(e.NewIndex).IsNew Then
-                                                   If Grid.ContainsFocus Then Leave.Focus()
+                                                   If Grid.ContainsFocus OrElse ActiveControl Is Grid OrElse Grid.Contains(ActiveControl) Then Leave.Focus()
                                                    Grid.DataSource = Nothing
                                                Else
                                                    Show()

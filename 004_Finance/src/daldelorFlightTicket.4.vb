@@ -334,7 +334,7 @@ Partial Public Class daldelorFlightTicket
     Private Sub daldelorFlightTicket__BeforeSearch() Handles MyBase._BeforeSearch
         ' The grid is unbound while searching and bound again once the search is over (ShowListWhileBrowsing); the focus leaves it
         ' first (Mono: an unbound grid fails when left).
-        If FlightTicketGrid.ContainsFocus Then TabControl1.Focus()
+        If FlightTicketGrid.ContainsFocus OrElse ActiveControl Is FlightTicketGrid OrElse FlightTicketGrid.Contains(ActiveControl) Then TabControl1.Focus()
         FlightTicketGrid.DataSource = Nothing
     End Sub
 

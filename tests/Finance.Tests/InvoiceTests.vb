@@ -118,12 +118,22 @@ Namespace Global.Finance.Tests
             FinanceProgram.Press(Again, NavigatorButtons.CancelSaveBTN)
             ClickRow(Grid, 0)
             Assert.Equal("Nagy Bt.", CStr(Again.ParentTableCM.Current("inv_Name")))
+            ' #59.1: a click in the list, the print view opened and closed before Új.
+            ClickRow(Grid, 1)
+            Again.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
+            Application.DoEvents()
+            P.Child(Of CaltaVik.daldelorPrintView)().Close()
+            Application.DoEvents()
+            ' The focus is off the screen's controls then, on the screens' area, as the window manager leaves it (the tests' display has none).
+            Dim Xplat As Type = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI")
+            Xplat.GetMethod("SetFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, New Object() {Again.Parent.Handle})
             FinanceProgram.Press(Again, NavigatorButtons.AddNewBTN)
             ClickAt(CType(FinanceProgram.Member(Again, "c_inv_Name"), Control))
             TypeKeys("Kiss Kft.")
             FinanceProgram.Press(Again, NavigatorButtons.SaveBTN)
             Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoice WHERE inv_Name IN (N'Kovács Zrt.', N'Nagy Bt.', N'Kiss Kft.')")))
             Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoice")))
+            Assert.DoesNotContain(P.Shown, Function(m) m.StartsWith("ErrorForm"))
             Again.Close()
 
             Dim id As Integer = CInt(P.Scalar("SELECT inv_UniId FROM istInvoice WHERE inv_Name = N'Nagy Bt.'"))
