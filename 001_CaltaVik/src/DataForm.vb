@@ -1117,6 +1117,7 @@ Public Class DataForm
     ''' grid unbound before it), it is bound only while its list has records and none is being added or searched for
     ''' (alive then, it took the focus and, left, ended the new one): a new row unbinds it, the focus going first to Leave
     ''' where it is in the grid or would come back to it (the grid still the screen's active control after another screen was in front).
+    ''' Bound, it marks the record shown (Mono's grid starts on row 1, where a click then changed nothing).
     ''' The handlers run after the list manager's and the screen's own.
     ''' </summary>
     Protected Sub ShowListWhileBrowsing(ByVal Grid As DataGrid, ByVal Leave As Control)
@@ -1125,6 +1126,7 @@ Public Class DataForm
                                      Grid.DataSource = Nothing
                                  ElseIf IsNothing(Grid.DataSource) AndAlso (FormState = Enums.FormStates.Browse OrElse FormState = Enums.FormStates.NoData) Then
                                      Grid.DataSource = ParentView
+                                     If Grid.CurrentRowIndex <> ParentTableCM.Position Then Grid.CurrentRowIndex = ParentTableCM.Position
                                  End If
                              End Sub
         AddHandler ParentView.ListChanged, Sub(s As Object, e As ListChangedEventArgs)

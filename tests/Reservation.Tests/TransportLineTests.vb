@@ -208,6 +208,26 @@ Partial Public Class MasterDataTests
         Assert.Equal("201", CStr(Scalar("SELECT transline_Number FROM istTransportLineGroup INNER JOIN istTransportLine ON translinegroup_transline_UniId = transline_UniId WHERE translinegroup_SysActive = 1")))
     End Sub
 
+    ''' <summary>#59.2: after a new line is saved the list marks it, and the line clicked in the list is the one modified.</summary>
+    <Fact>
+    Public Sub LineClickedAfterANewLineIsSavedIsModified()
+        Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Active, client_Supplier) VALUES (1, 1, @p0, 1, 1)", "Balaton Busz Kft.")
+        For Each Number As String In New String() {"100", "105"}
+            NewTransportLine(Number)
+            AddStation(1, 1)
+            AddStation(2, 2)
+            AddTimeTableAndDeparture()
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Next
+        Dim Lines As DataGrid = CType(Field("TransLineGrid"), DataGrid)
+        Assert.Equal(Screen.ParentTableCM.Position, Lines.CurrentRowIndex)
+        ClickRow(Lines, 0, 0)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        Enter("c_transline_Name", "Busz 100")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal("Busz 100", CStr(Scalar("SELECT transline_Name FROM istTransportLine WHERE transline_Number = '100'")))
+    End Sub
+
     <Fact>
     Public Sub LineWithOneStationIsRefused()
         Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Active, client_Supplier) VALUES (1, 1, @p0, 1, 1)", "Balaton Busz Kft.")
