@@ -90,13 +90,15 @@ Partial Public Class daldelorAccomodationCont
     ''' Mono: the read-only grid, moved to row 1 as days come to its empty list (read, filtered for a room
     ''' type, or the first one saved), fails before it has the row and keeps to row 1 (a click on day 2 edited
     ''' day 1); it is bound only while its list has days: unbound before they are read, bound once shown (after
-    ''' the filter, and once a save, cancel or delete is over: bound while a day was being added, it ended it).
+    ''' the filter, and once a save, cancel or delete is over: bound while a day was being added, it ended it). Bound, it
+    ''' marks the day shown (Mono's grid starts on row 1, where a click then changed nothing).
     ''' </summary>
     Private Sub ShowDays()
         If ParentView.Count = 0 Then
             AccomContGrid.DataSource = Nothing
         ElseIf IsNothing(AccomContGrid.DataSource) Then
             AccomContGrid.DataSource = ParentView
+            If AccomContGrid.CurrentRowIndex <> ParentTableCM.Position Then AccomContGrid.CurrentRowIndex = ParentTableCM.Position
         End If
     End Sub
 

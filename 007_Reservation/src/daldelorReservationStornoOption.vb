@@ -102,6 +102,9 @@ Public Class daldelorReservationStornoOption
             Case FormStates.Undefined
                 Me.ErrorProvider.SetError(resstopt_From, "")
                 Me.ErrorProvider.SetError(resstopt_To, "")
+            Case FormStates.Browse
+                ' Mono's grid keeps its row while the sort moves the tier saved (or the new one comes): it marks the tier shown.
+                If Grid.CurrentRowIndex <> ParentTableCM.Position Then Grid.CurrentRowIndex = ParentTableCM.Position
         End Select
     End Sub
 

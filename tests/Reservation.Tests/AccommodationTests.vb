@@ -204,6 +204,8 @@ Partial Public Class MasterDataTests
         TypeKeys("{END}+{HOME}2027.07.03")
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.Equal(3, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-03' AND accomcont_IsCont = 1")))
+        ' #59.2: the list marks the day saved, the one shown.
+        Assert.Equal(Screen.ParentTableCM.Position, Days.CurrentRowIndex)
         Assert.Equal(4, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-02'")))
         ' The last day, clicked and deleted; day 1 is chosen by a click then.
         ClickRow(Days, 2)
