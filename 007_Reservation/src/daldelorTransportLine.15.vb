@@ -278,6 +278,9 @@ Partial Public Class daldelorTransportLine
             MsgBox(MSG_PASSENGERS_ON_SEATS, MsgBoxStyle.Exclamation, "Közlekedés")
             Exit Sub
         End If
+        ' AllowNew is opened just for this AddNew and closed with the input (CloseInputTransStation), as for departures:
+        ' the read-only grid over an empty list that takes new rows fails on a click (Mono).
+        TransStationView.AllowNew = True
         TransStationCM.AddNew()
         OpenInputTransStation()
         ' Value 0 is the empty choice that the lookup filters always keep.
@@ -463,6 +466,7 @@ Partial Public Class daldelorTransportLine
         End If
 
         TransStation_State = FormStates.Unknown
+        TransStationView.AllowNew = False
 
         ' The lookup views are unfiltered so the grid shows names for stations in any country.
         TransStation_AirportView.RowFilter = ""

@@ -118,6 +118,8 @@ Partial Public Class daldelorTransportLine
         ' The key of the new timetable is read right after AddNew so each detail row can be linked
         ' to it. One detail row is made for every station in the view.
         transTimeTableCM.Current("ttt_transline_UniId") = ParentTableCM.Current("transline_UniId")
+        ' The detail rows' view takes new rows only here and for a new station's rows (its read-only grid, empty, fails on a click).
+        TransTimeTableDetailView.AllowNew = True
         For Each dvrTemp As DataRowView In TransStationView
             transTimeTableDetailCM.AddNew()
             transTimeTableDetailCM.Current("tttdet_ttt_UniId") = transTimeTableCM.Current("ttt_UniId")
@@ -127,6 +129,7 @@ Partial Public Class daldelorTransportLine
             ' Each detail row is committed before the next AddNew starts another one.
             transTimeTableDetailCM.EndCurrentEdit()
         Next
+        TransTimeTableDetailView.AllowNew = False
         OpenInputTransTimeTable()
         RefreshDgTimeTableDetail()
         tbTransstation_Name.Focus()
@@ -293,6 +296,7 @@ Partial Public Class daldelorTransportLine
     Private Sub AddNewTransTimeTableDetailToTranstation()
         Dim dvrNewTransStation As DataRowView = TransStationCM.Current
         ' A new station gets a detail row in every timetable in the view.
+        TransTimeTableDetailView.AllowNew = True
         For Each dvrCurrent As DataRowView In TransTimeTableView
             transTimeTableDetailCM.AddNew()
             With CType(transTimeTableDetailCM.Current, dataRowView)
@@ -306,6 +310,7 @@ Partial Public Class daldelorTransportLine
                 .EndEdit()
             End With
         Next
+        TransTimeTableDetailView.AllowNew = False
 
     End Sub
     Private Sub DeleteTimeTableDetailWithTransStation()

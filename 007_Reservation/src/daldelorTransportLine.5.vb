@@ -15,6 +15,7 @@ Partial Public Class daldelorTransportLine
         Me.tbTransstation_Name.TextAlign = CType(resources.GetObject("tbTransstation_Name.TextAlign"), System.Windows.Forms.HorizontalAlignment)
         Me.tbTransstation_Name.Visible = CType(resources.GetObject("tbTransstation_Name.Visible"), Boolean)
         Me.tbTransstation_Name.WordWrap = CType(resources.GetObject("tbTransstation_Name.WordWrap"), Boolean)
+        Me.TransTimeTableDetailView.AllowNew = False
         Me.TransTimeTableDetailView.Sort = "transstation_Number"
         Me.TransTimeTableDetailView.Table = Me.TransportLineDS.istTransportTimeTableDetail
         Me.TransportLineDS.DataSetName = "TransportLineDS"

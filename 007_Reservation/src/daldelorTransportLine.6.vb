@@ -335,6 +335,7 @@ Partial Public Class daldelorTransportLine
         '
         'TransStationView
         '
+        Me.TransStationView.AllowNew = False
         Me.TransStationView.Table = Me.TransportLineDS.istTransportStation
         '
         'TransStation_AirportView

@@ -243,6 +243,18 @@ Partial Public Class MasterDataTests
     <Fact>
     Public Sub DepartureSeatsLeftBelowZeroAreTakenAsNone()
         NewTransportLine("103")
+        ' #59.3: clicks into the empty stations, timetable-detail and departures grids, then on a tab, give no error report.
+        Dim Reports As New List(Of Exception)
+        Dim Report As Threading.ThreadExceptionEventHandler = Sub(s, e) Reports.Add(e.Exception)
+        AddHandler Application.ThreadException, Report
+        For Each Name As String In New String() {"TransStationGrid", "dgTimeTableDetail", "TransContGrid"}
+            ShowTab(Name)
+            ClickAt(Field(Name))
+        Next
+        Dim Tabs As TabControl = CType(Field("TabControl1"), TabControl)
+        ClickAt(Tabs, New Drawing.Point(Tabs.GetTabRect(0).Left + 5, Tabs.GetTabRect(0).Top + 5))
+        RemoveHandler Application.ThreadException, Report
+        Assert.Empty(Reports)
         ClickOnTab("TransCont_AddNewBTN")
         Dim Seats As C1.Win.C1Input.C1NumericEdit = CType(Field("transcont_Amount"), C1.Win.C1Input.C1NumericEdit)
         Seats.Value = -5
