@@ -1264,7 +1264,10 @@ Public Class DataForm
     Private Sub FollowTheForm(ByVal Parent As Control)
         For Each c As Control In Parent.Controls
             If TypeOf c Is UpDownBase Then BesideArrows(c)
-            If TypeOf c Is DataGrid Then TicksOnNoRow(CType(c, DataGrid))
+            If TypeOf c Is DataGrid Then
+                TicksOnNoRow(c, Nothing)
+                AddHandler CType(c, DataGrid).DataSourceChanged, AddressOf TicksOnNoRow
+            End If
             For Each b As Binding In New ArrayList(c.DataBindings)
                 If IsNothing(b.BindingManagerBase) OrElse b.BindingManagerBase IsNot BindingContext(b.DataSource, b.BindingMemberInfo.BindingPath) Then
                     Dim Again As New Binding(b.PropertyName, b.DataSource, b.BindingMemberInfo.BindingMember, b.FormattingEnabled, b.DataSourceUpdateMode, b.NullValue, b.FormatString, b.FormatInfo)
@@ -1282,12 +1285,13 @@ Public Class DataForm
 
     ''' <summary>
     ''' Mono starts a tick column's edit state on row 1, empty (its editing row 0, not -1): row 1 shows unticked whatever its
-    ''' value until a cell of the column is edited. The state is started on no row, as an ended edit leaves it.
+    ''' value until a cell of the column is edited. The state is started on no row, as an ended edit leaves it; so too for the
+    ''' columns that the grid makes for its list as it is bound.
     ''' </summary>
-    Private Shared Sub TicksOnNoRow(ByVal Grid As DataGrid)
+    Private Shared Sub TicksOnNoRow(ByVal Grid As Object, ByVal e As System.EventArgs)
         Dim EditingRow As Reflection.FieldInfo = GetType(DataGridBoolColumn).GetField("editing_row", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         If IsNothing(EditingRow) Then Exit Sub
-        For Each Style As DataGridTableStyle In Grid.TableStyles
+        For Each Style As DataGridTableStyle In CType(Grid, DataGrid).TableStyles
             For Each Column As DataGridColumnStyle In Style.GridColumnStyles
                 If TypeOf Column Is DataGridBoolColumn Then EditingRow.SetValue(Column, -1)
             Next
