@@ -1123,7 +1123,9 @@ Public Class DataForm
     ''' Mono: a read-only list grid, moved to row 1 as records come to its empty list (read, or read again), fails before it
     ''' has the row and keeps to row 1 (a click or Down on row 2 left row 1 current). Given after SetParentDataSource (the
     ''' grid unbound before it), it is bound only while its list has records and none is being added or searched for
-    ''' (alive then, it took the focus and, left, ended the new one): a new row unbinds it, the focus going first to Leave.
+    ''' (alive then, it took the focus and, left, ended the new one): a new row unbinds it, the focus going first to Leave
+    ''' where it is in the grid or would come back to it (the grid still the screen's active control after another screen was in front).
+    ''' Bound, it marks the record shown (Mono's grid starts on row 1, where a click then changed nothing).
     ''' The handlers run after the list manager's and the screen's own.
     ''' </summary>
     Protected Sub ShowListWhileBrowsing(ByVal Grid As DataGrid, ByVal Leave As Control)
@@ -1132,11 +1134,12 @@ Public Class DataForm
                                      Grid.DataSource = Nothing
                                  ElseIf IsNothing(Grid.DataSource) AndAlso (FormState = Enums.FormStates.Browse OrElse FormState = Enums.FormStates.NoData) Then
                                      Grid.DataSource = ParentView
+                                     If Grid.CurrentRowIndex <> ParentTableCM.Position Then Grid.CurrentRowIndex = ParentTableCM.Position
                                  End If
                              End Sub
         AddHandler ParentView.ListChanged, Sub(s As Object, e As ListChangedEventArgs)
                                                If e.ListChangedType = ListChangedType.ItemAdded AndAlso ParentView(e.NewIndex).IsNew Then
-                                                   If Grid.ContainsFocus Then Leave.Focus()
+                                                   If Grid.ContainsFocus OrElse ActiveControl Is Grid OrElse Grid.Contains(ActiveControl) Then Leave.Focus()
                                                    Grid.DataSource = Nothing
                                                Else
                                                    Show()
@@ -1290,6 +1293,10 @@ Public Class DataForm
     Private Sub FollowTheForm(ByVal Parent As Control)
         For Each c As Control In Parent.Controls
             If TypeOf c Is UpDownBase Then BesideArrows(c)
+            If TypeOf c Is DataGrid Then
+                TicksOnNoRow(c, Nothing)
+                AddHandler CType(c, DataGrid).DataSourceChanged, AddressOf TicksOnNoRow
+            End If
             For Each b As Binding In New ArrayList(c.DataBindings)
                 If IsNothing(b.BindingManagerBase) OrElse b.BindingManagerBase IsNot BindingContext(b.DataSource, b.BindingMemberInfo.BindingPath) Then
                     Dim Again As New Binding(b.PropertyName, b.DataSource, b.BindingMemberInfo.BindingMember, b.FormattingEnabled, b.DataSourceUpdateMode, b.NullValue, b.FormatString, b.FormatInfo)
@@ -1302,6 +1309,21 @@ Public Class DataForm
                 End If
             Next
             FollowTheForm(c)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono starts a tick column's edit state on row 1, empty (its editing row 0, not -1): row 1 shows unticked whatever its
+    ''' value until a cell of the column is edited. The state is started on no row, as an ended edit leaves it; so too for the
+    ''' columns that the grid makes for its list as it is bound.
+    ''' </summary>
+    Private Shared Sub TicksOnNoRow(ByVal Grid As Object, ByVal e As System.EventArgs)
+        Dim EditingRow As Reflection.FieldInfo = GetType(DataGridBoolColumn).GetField("editing_row", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If IsNothing(EditingRow) Then Exit Sub
+        For Each Style As DataGridTableStyle In CType(Grid, DataGrid).TableStyles
+            For Each Column As DataGridColumnStyle In Style.GridColumnStyles
+                If TypeOf Column Is DataGridBoolColumn Then EditingRow.SetValue(Column, -1)
+            Next
         Next
     End Sub
 

@@ -208,6 +208,26 @@ Partial Public Class MasterDataTests
         Assert.Equal("201", CStr(Scalar("SELECT transline_Number FROM istTransportLineGroup INNER JOIN istTransportLine ON translinegroup_transline_UniId = transline_UniId WHERE translinegroup_SysActive = 1")))
     End Sub
 
+    ''' <summary>#59.2: after a new line is saved the list marks it, and the line clicked in the list is the one modified.</summary>
+    <Fact>
+    Public Sub LineClickedAfterANewLineIsSavedIsModified()
+        Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Active, client_Supplier) VALUES (1, 1, @p0, 1, 1)", "Balaton Busz Kft.")
+        For Each Number As String In New String() {"100", "105"}
+            NewTransportLine(Number)
+            AddStation(1, 1)
+            AddStation(2, 2)
+            AddTimeTableAndDeparture()
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Next
+        Dim Lines As DataGrid = CType(Field("TransLineGrid"), DataGrid)
+        Assert.Equal(Screen.ParentTableCM.Position, Lines.CurrentRowIndex)
+        ClickRow(Lines, 0, 0)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        Enter("c_transline_Name", "Busz 100")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal("Busz 100", CStr(Scalar("SELECT transline_Name FROM istTransportLine WHERE transline_Number = '100'")))
+    End Sub
+
     <Fact>
     Public Sub LineWithOneStationIsRefused()
         Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Active, client_Supplier) VALUES (1, 1, @p0, 1, 1)", "Balaton Busz Kft.")
@@ -223,6 +243,18 @@ Partial Public Class MasterDataTests
     <Fact>
     Public Sub DepartureSeatsLeftBelowZeroAreTakenAsNone()
         NewTransportLine("103")
+        ' #59.3: clicks into the empty stations, timetable-detail and departures grids, then on a tab, give no error report.
+        Dim Reports As New List(Of Exception)
+        Dim Report As Threading.ThreadExceptionEventHandler = Sub(s, e) Reports.Add(e.Exception)
+        AddHandler Application.ThreadException, Report
+        For Each Name As String In New String() {"TransStationGrid", "dgTimeTableDetail", "TransContGrid"}
+            ShowTab(Name)
+            ClickAt(Field(Name))
+        Next
+        Dim Tabs As TabControl = CType(Field("TabControl1"), TabControl)
+        ClickAt(Tabs, New Drawing.Point(Tabs.GetTabRect(0).Left + 5, Tabs.GetTabRect(0).Top + 5))
+        RemoveHandler Application.ThreadException, Report
+        Assert.Empty(Reports)
         ClickOnTab("TransCont_AddNewBTN")
         Dim Seats As C1.Win.C1Input.C1NumericEdit = CType(Field("transcont_Amount"), C1.Win.C1Input.C1NumericEdit)
         Seats.Value = -5
