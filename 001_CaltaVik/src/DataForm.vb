@@ -1186,6 +1186,21 @@ Public Class DataForm
         End If
     End Sub
 
+    ''' <summary>
+    ''' A new line of a detail list, for a screen's Hozzáadás. Mono: the read-only grid, moved to the first line as it comes to
+    ''' the empty list, fails before it has the line and keeps to it (clicks chose no line: Módosítás and Törlés took the last
+    ''' one added); it is unbound while the first line comes. The list takes a new line only here.
+    ''' </summary>
+    Protected Sub AddNewLine(ByVal Grid As DataGrid, ByVal View As DataView)
+        Dim CM As CurrencyManager = CType(BindingContext(View), CurrencyManager)
+        Dim Empty As Boolean = (CM.Count = 0)
+        If Empty Then Grid.DataSource = Nothing
+        View.AllowNew = True
+        CM.AddNew()
+        View.AllowNew = False
+        If Empty Then Grid.DataSource = View
+    End Sub
+
     Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable, Optional ByVal Clear As Boolean = True)
         If Clear Then Table.Clear()
         ' An empty SQL leaves the list to the screen (it fills it later): only the empty row is added.

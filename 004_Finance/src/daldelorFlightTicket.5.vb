@@ -327,7 +327,7 @@ Partial Public Class daldelorFlightTicket
     ''' it has the line and keeps to it (a click chose no line: Módosítás changed the last one added); it is unbound while the
     ''' first line is typed (bound again as the input closes, the line saved or dropped).
     ''' </summary>
-    Private Sub AddNewLine(ByVal Grid As DataGrid, ByVal CM As CurrencyManager)
+    Private Overloads Sub AddNewLine(ByVal Grid As DataGrid, ByVal CM As CurrencyManager)
         If CM.Count = 0 Then Grid.DataSource = Nothing
         CM.AddNew()
     End Sub

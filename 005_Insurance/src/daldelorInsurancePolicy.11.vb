@@ -272,18 +272,9 @@ Partial Public Class daldelorInsurancePolicy
         End If
     End Sub
 
-    ''' <summary>
-    ''' A new person's row, for the screen's Hozzáadás and a policy made from a reservation. Mono: the read-only grid, moved
-    ''' to the first person as it comes to the empty list, fails before it has the row and keeps to it (clicks chose no
-    ''' person: Törlés deleted the last one added); it is unbound while it comes. The list takes a new row only here.
-    ''' </summary>
+    ''' <summary>A new person's row, for the screen's Hozzáadás and a policy made from a reservation.</summary>
     Friend Sub AddNewPerson()
-        Dim Empty As Boolean = (DetailCM.Count = 0)
-        If Empty Then DetailGrid.DataSource = Nothing
-        DetailView.AllowNew = True
-        DetailCM.AddNew()
-        DetailView.AllowNew = False
-        If Empty Then DetailGrid.DataSource = DetailView
+        AddNewLine(DetailGrid, DetailView)
     End Sub
 
     Private Sub AddNewDetailBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewDetailBTN.Click

@@ -284,21 +284,6 @@ Partial Public Class daldelorFapadTicket
         Reload_ParentTable()
     End Sub
 
-    ''' <summary>
-    ''' A new line of a booking's list, for its Hozzáadás. Mono: the read-only grid, moved to the first line as it comes to the
-    ''' empty list, fails before it has the line and keeps to it (clicks chose no line: Módosítás and Törlés took the last one
-    ''' added); it is unbound while the first line comes. The list takes a new line only here.
-    ''' </summary>
-    Private Sub AddNewLine(ByVal Grid As DataGrid, ByVal View As DataView)
-        Dim CM As CurrencyManager = CType(BindingContext(View), CurrencyManager)
-        Dim Empty As Boolean = (CM.Count = 0)
-        If Empty Then Grid.DataSource = Nothing
-        View.AllowNew = True
-        CM.AddNew()
-        View.AllowNew = False
-        If Empty Then Grid.DataSource = View
-    End Sub
-
 #Region " Segments "
 
     Private Sub AddNewBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewBTN.Click
