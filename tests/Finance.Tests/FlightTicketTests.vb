@@ -29,17 +29,8 @@ Namespace Global.Finance.Tests
             Assert.Equal("1234567890", CStr(Screen.ParentView(0)("ft_Number")))
             ' #59.5: its active box, a column the grid makes for its list, is drawn ticked (black pixels in the cell).
             Dim Grid As DataGrid = CType(FinanceProgram.Member(Screen, "FlightTicketGrid"), DataGrid)
-            Dim Shot As New Drawing.Bitmap(Grid.Width, Grid.Height)
-            Grid.DrawToBitmap(Shot, New Drawing.Rectangle(0, 0, Grid.Width, Grid.Height))
             Dim Columns As GridColumnStylesCollection = Grid.TableStyles("istFlightTicket").GridColumnStyles
-            Dim Cell As Drawing.Rectangle = Drawing.Rectangle.Intersect(Grid.GetCellBounds(0, Columns.IndexOf(Columns("ft_SysActive"))), Grid.ClientRectangle)
-            Dim Black As Integer = 0
-            For x As Integer = Cell.Left To Cell.Right - 1
-                For y As Integer = Cell.Top To Cell.Bottom - 1
-                    If Shot.GetPixel(x, y).GetBrightness < 0.2 Then Black += 1
-                Next
-            Next
-            Assert.True(Black > 0)
+            Assert.True(DarkPixels(Grid, 0, Columns.IndexOf(Columns("ft_SysActive"))) > 0)
             Assert.Empty(P.Shown)
         End Sub
 

@@ -133,19 +133,7 @@ Partial Public Class MasterDataTests
         Assert.Equal(CInt(Scalar("SELECT COUNT(*) FROM istAirport")), Screen.ParentView.Count)
         Assert.Equal(Screen.ParentView.Count, Grid.VisibleRowCount)
         ' #59.5: Budapest, saved as important, shows ticked as Debrecen does (the black pixels of the tick cell drawn).
-        Dim Tick As Func(Of Integer, Integer) = Function(Row As Integer)
-                                                    Dim Shot As New Drawing.Bitmap(Grid.Width, Grid.Height)
-                                                    Grid.DrawToBitmap(Shot, New Drawing.Rectangle(0, 0, Grid.Width, Grid.Height))
-                                                    Dim Cell As Drawing.Rectangle = Grid.GetCellBounds(Row, 0)
-                                                    Dim n As Integer = 0
-                                                    For x As Integer = Cell.Left To Cell.Right - 1
-                                                        For y As Integer = Cell.Top To Cell.Bottom - 1
-                                                            If Shot.GetPixel(x, y).GetBrightness < 0.2 Then n += 1
-                                                        Next
-                                                    Next
-                                                    Return n
-                                                End Function
-        Assert.Equal(Tick(1), Tick(0))
+        Assert.Equal(DarkPixels(Grid, 1, 0), DarkPixels(Grid, 0, 0))
         ' Row 2 (Debrecen) is made not important by clicks in the grid (one chooses the row, one unticks), then row 3 clicked.
         Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
         ClickRow(Grid, 1, 0)

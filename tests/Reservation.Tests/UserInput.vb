@@ -39,6 +39,18 @@ Friend Module UserInput
         ClickRow(Grid, Row, Column)
     End Sub
 
+    ''' <summary>The dark pixels of a grid's cell as drawn (a tick drawn in a tick cell has some, an empty tick none).</summary>
+    Friend Function DarkPixels(ByVal Grid As DataGrid, ByVal Row As Integer, ByVal Column As Integer) As Integer
+        Dim Shot As New Drawing.Bitmap(Grid.Width, Grid.Height)
+        Grid.DrawToBitmap(Shot, New Drawing.Rectangle(0, 0, Grid.Width, Grid.Height))
+        Dim Cell As Drawing.Rectangle = Drawing.Rectangle.Intersect(Grid.GetCellBounds(Row, Column), Grid.ClientRectangle)
+        For x As Integer = Cell.Left To Cell.Right - 1
+            For y As Integer = Cell.Top To Cell.Bottom - 1
+                If Shot.GetPixel(x, y).GetBrightness < 0.2 Then DarkPixels += 1
+            Next
+        Next
+    End Function
+
     ''' <summary>
     ''' Keys typed by the user (SendKeys notation), one after the other as real keys to the control that has the focus
     ''' (SendKeys sends them all at once, to the active window, which a display with no window manager doesn't have).
