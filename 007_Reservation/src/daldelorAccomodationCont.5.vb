@@ -9,9 +9,15 @@ Partial Public Class daldelorAccomodationCont
         SetNaviButtons(True, GetAccess(72, Nothing), GetAccess(72, Nothing), GetAccess(72, Nothing), False, False, True)
         ' The room type list holds only active, date-handled room types of this accommodation.
         AddAssistantView("SELECT accomroomtype_UniId, roomtype_Name + ' (' + CAST(accomroomtype_Bed as nvarchar(15)) + '+' + CAST(accomroomtype_ExtraBed as nvarchar(15))+ ') ' + accomroomtype_Attribute AS roomtype_Name FROM istRoomType, istAccomRoomType WHERE accomroomtype_DateHandler = 1 AND accomroomtype_roomtype_UniId = roomtype_UniId AND accomroomtype_SysActive = 1 AND accomroomtype_accom_UniId = " & AccomodationRow("accom_UniId").ToString, AccomodationContDS.istAccomRoomType, "--- Üres ---", -1)
+        ' The days' grid is bound only while days are shown (read, filtered for a room type, saved) and none is being added
+        ' (ShowListWhileBrowsing). The last day deleted while current, Mono's grid stays on it, past its rows, and fails on the
+        ' next move: it is unbound here, and bound again on the day shown.
         AccomContGrid.DataSource = Nothing
-        AddHandler ParentView.ListChanged, AddressOf Days_ListChanged
+        AddHandler ParentView.ListChanged, Sub(s As Object, e As System.ComponentModel.ListChangedEventArgs)
+                                               If e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted AndAlso AccomContGrid.CurrentRowIndex >= ParentView.Count Then AccomContGrid.DataSource = Nothing
+                                           End Sub
         SetParentDataSource(AccomodationContDA, "accomcont_Date", "")
+        ShowListWhileBrowsing(AccomContGrid, n_accomcont_AccomRoomType_UniId)
 
         AccomodationContDA.SelectCommand.Parameters("@accomroomtype_accom_UniId").Value = AccomodationRow("accom_UniId")
 
@@ -78,45 +84,8 @@ Partial Public Class daldelorAccomodationCont
                 accomcont_DateGuarantee.Enabled = False
                 AccomContGrid.Enabled = True
                 n_accomcont_AccomRoomType_UniId.Focus()
-                ShowDays()
-
-            Case CaltaVik.Enums.FormStates.NoData
-                ShowDays()
 
         End Select
-    End Sub
-
-    ''' <summary>
-    ''' Mono: the read-only grid, moved to row 1 as days come to its empty list (read, filtered for a room
-    ''' type, or the first one saved), fails before it has the row and keeps to row 1 (a click on day 2 edited
-    ''' day 1); it is bound only while its list has days: unbound before they are read, bound once shown (after
-    ''' the filter, and once a save, cancel or delete is over: bound while a day was being added, it ended it). Bound, it
-    ''' marks the day shown (Mono's grid starts on row 1, where a click then changed nothing).
-    ''' </summary>
-    Private Sub ShowDays()
-        If ParentView.Count = 0 Then
-            AccomContGrid.DataSource = Nothing
-        ElseIf IsNothing(AccomContGrid.DataSource) Then
-            AccomContGrid.DataSource = ParentView
-            If AccomContGrid.CurrentRowIndex <> ParentTableCM.Position Then AccomContGrid.CurrentRowIndex = ParentTableCM.Position
-        End If
-    End Sub
-
-    ''' <summary>
-    ''' Runs after the list manager of the days has heard of a change (this handler was added later). A day being
-    ''' added: the grid goes before the list moves to it, and the focus first leaves it (a grid ends its list's
-    ''' edit on leaving: left as the input opens, it ended the new day empty, and the day's values were written
-    ''' over the day left). The last day deleted while current: Mono's grid stays on it, past its rows, and fails
-    ''' on the next move; it is bound again.
-    ''' </summary>
-    Private Sub Days_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso ParentView(e.NewIndex).IsNew Then
-            If AccomContGrid.ContainsFocus Then n_accomcont_AccomRoomType_UniId.Focus()
-            AccomContGrid.DataSource = Nothing
-        ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted AndAlso AccomContGrid.CurrentRowIndex >= ParentView.Count Then
-            AccomContGrid.DataSource = Nothing
-            ShowDays()
-        End If
     End Sub
 
     Private Sub n_accroomtype_roomtype_UniId_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles n_accomcont_AccomRoomType_UniId.SelectedValueChanged
@@ -125,7 +94,6 @@ Partial Public Class daldelorAccomodationCont
             ' modify/delete dialog.
             ' Mono: the table's hu-HU locale finds no column by another case ("cc"), so names keep the table's own case.
             ParentView.RowFilter = "accomcont_AccomRoomType_UniId = " & n_accomcont_AccomRoomType_UniId.SelectedValue.ToString
-            ShowDays()
             If FormState = CaltaVik.Enums.FormStates.NormalValue Then
                 ' The state is only reassigned when it is already NormalValue, so a room type
                 ' change never leaves a new or modified record.
