@@ -1123,8 +1123,7 @@ Public Class DataForm
     ''' Mono: a read-only list grid, moved to row 1 as records come to its empty list (read, or read again), fails before it
     ''' has the row and keeps to row 1 (a click or Down on row 2 left row 1 current). Given after SetParentDataSource (the
     ''' grid unbound before it), it is bound only while its list has records and none is being added or searched for
-    ''' (alive then, it took the focus and, left, ended the new one): a new row unbinds it, the focus going first to Leave
-    ''' where it is in the grid or would come back to it (the grid still the screen's active control after another screen was in front).
+    ''' (alive then, it took the focus and, left, ended the new one): a new row unbinds it (UnbindList).
     ''' Bound, it marks the record shown (Mono's grid starts on row 1, where a click then changed nothing).
     ''' The handlers run after the list manager's and the screen's own.
     ''' </summary>
@@ -1139,14 +1138,22 @@ Public Class DataForm
                              End Sub
         AddHandler ParentView.ListChanged, Sub(s As Object, e As ListChangedEventArgs)
                                                If e.ListChangedType = ListChangedType.ItemAdded AndAlso ParentView(e.NewIndex).IsNew Then
-                                                   If Grid.ContainsFocus OrElse ActiveControl Is Grid OrElse Grid.Contains(ActiveControl) Then Leave.Focus()
-                                                   Grid.DataSource = Nothing
+                                                   UnbindList(Grid, Leave)
                                                Else
                                                    Show()
                                                End If
                                            End Sub
         AddHandler _FormStateChanged, Sub(s As Object, e As EventArgs.FormStateChangedEventArg) Show()
         Show()
+    End Sub
+
+    ''' <summary>
+    ''' A list grid unbound, the focus first going to Leave where it is in the grid or would come back to it (the grid still the
+    ''' screen's active control after another screen was in front). Mono: an unbound grid fails when it is left.
+    ''' </summary>
+    Protected Sub UnbindList(ByVal Grid As DataGrid, ByVal Leave As Control)
+        If Grid.ContainsFocus OrElse ActiveControl Is Grid OrElse Grid.Contains(ActiveControl) Then Leave.Focus()
+        Grid.DataSource = Nothing
     End Sub
 
     Private ReadOnly Kept As New ArrayList

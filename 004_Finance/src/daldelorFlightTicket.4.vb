@@ -332,10 +332,8 @@ Partial Public Class daldelorFlightTicket
     End Sub
 
     Private Sub daldelorFlightTicket__BeforeSearch() Handles MyBase._BeforeSearch
-        ' The grid is unbound while searching and bound again once the search is over (ShowListWhileBrowsing); the focus leaves it
-        ' first (Mono: an unbound grid fails when left).
-        If FlightTicketGrid.ContainsFocus OrElse ActiveControl Is FlightTicketGrid OrElse FlightTicketGrid.Contains(ActiveControl) Then TabControl1.Focus()
-        FlightTicketGrid.DataSource = Nothing
+        ' The grid is unbound while searching and bound again once the search is over (ShowListWhileBrowsing).
+        UnbindList(FlightTicketGrid, TabControl1)
     End Sub
 
     Private Sub daldelorFlightTicket_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

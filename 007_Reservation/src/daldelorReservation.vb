@@ -121,7 +121,7 @@ Partial Public Class daldelorReservation
     Private Sub InputGrid_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TurnGrid.Leave, PassengerGrid.Leave
         Dim Grid As DataGrid = CType(sender, DataGrid)
         Grid.EndEdit(Grid.TableStyles(0).GridColumnStyles(Grid.CurrentCell.ColumnNumber), Grid.CurrentRowIndex, False)
-        InputGrid_CurrentCellChanged(sender, e)
+        PutBackEditBoxes(Grid)
     End Sub
 
     ''' <summary>
