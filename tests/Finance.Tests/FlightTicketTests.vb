@@ -53,13 +53,6 @@ Namespace Global.Finance.Tests
             If TypeOf Field Is ComboBox Then Field.SelectedValue = Value Else If TypeOf Value Is String Then Field.Text = Value Else Field.Value = Value
         End Sub
 
-        ''' <summary>A key pressed in the control that has the focus, as the message loop gives it: first to PreProcessMessage, then to its window.</summary>
-        Private Shared Sub PressKey(ByVal Focused As Control, ByVal Key As Keys)
-            Dim m As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Focused.Handle, &H100, New IntPtr(Key), IntPtr.Zero)
-            If Not Focused.PreProcessMessage(m) Then GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Focused, New Object() {m})
-            Application.DoEvents()
-        End Sub
-
         ''' <summary>A button clicked on its page.</summary>
         Private Shared Sub Click(ByVal Screen As Object, ByVal Name As String)
             Dim B As Button = CType(FinanceProgram.Member(Screen, Name), Button)

@@ -72,7 +72,13 @@ Friend Module UserInput
     ''' focus on (Application.DoEvents, behind TypeKeys, gives keys to the control without it).
     ''' </summary>
     Friend Sub PressTab(ByVal Focused As Control)
-        Focused.PreProcessMessage(System.Windows.Forms.Message.Create(Focused.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero))
+        PressKey(Focused, Keys.Tab)
+    End Sub
+
+    ''' <summary>A key pressed in the control that has the focus, as the message loop gives it: first to PreProcessMessage, then to its window.</summary>
+    Friend Sub PressKey(ByVal Focused As Control, ByVal Key As Keys)
+        Dim m As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Focused.Handle, &H100, New IntPtr(Key), IntPtr.Zero)
+        If Not Focused.PreProcessMessage(m) Then GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Focused, New Object() {m})
         Application.DoEvents()
     End Sub
 
