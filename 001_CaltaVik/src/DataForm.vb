@@ -1181,8 +1181,8 @@ Public Class DataForm
 
     ''' <summary>
     ''' Mono: a grid whose last row is deleted while current stays on it, past its rows, and fails
-    ''' (IndexOutOfRange) on the next move or click; it is bound again. Runs after the grid's list manager
-    ''' (added once the grid is bound).
+    ''' (IndexOutOfRange) on the next move or click; it is bound again, marking the row shown (Mono's grid starts
+    ''' on row 1, the list manager stays on its last row). Runs after the grid's list manager (added once the grid is bound).
     ''' </summary>
     Protected Shared Sub KeepOnRows(ByVal Grid As DataGrid, ByVal View As DataView, ByVal e As ListChangedEventArgs)
         If e.ListChangedType = ListChangedType.ItemDeleted AndAlso Not IsNothing(Grid.DataSource) AndAlso Grid.CurrentRowIndex >= View.Count Then
@@ -1190,13 +1190,17 @@ Public Class DataForm
             Dim Member As String = Grid.DataMember
             Grid.DataSource = Nothing
             Grid.SetDataBinding(Source, Member)
+            Dim Position As Integer = Grid.BindingContext(Source, Member).Position
+            If Position >= 0 AndAlso Grid.CurrentRowIndex <> Position Then Grid.CurrentRowIndex = Position
         End If
     End Sub
 
     ''' <summary>
     ''' A new line of a detail list, for a screen's Hozzáadás. Mono: the read-only grid, moved to the first line as it comes to
     ''' the empty list, fails before it has the line and keeps to it (clicks chose no line: Módosítás and Törlés took the last
-    ''' one added); it is unbound while the first line comes. The list takes a new line only here.
+    ''' one added); it is unbound while the first line comes, and bound again as Rebind binds a grid read into, kept on its
+    ''' lines (KeepOnRows: a screen opened with no record listed had none, and a click after the last line was deleted gave an
+    ''' error report). The list takes a new line only here.
     ''' </summary>
     Protected Sub AddNewLine(ByVal Grid As DataGrid, ByVal View As DataView)
         Dim CM As CurrencyManager = CType(BindingContext(View), CurrencyManager)
@@ -1205,7 +1209,7 @@ Public Class DataForm
         View.AllowNew = True
         CM.AddNew()
         View.AllowNew = False
-        If Empty Then Grid.DataSource = View
+        If Empty Then Rebind(New ArrayList From {New Object() {Grid, View, "", View}})
     End Sub
 
     Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable, Optional ByVal Clear As Boolean = True)

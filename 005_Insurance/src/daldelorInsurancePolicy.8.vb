@@ -128,7 +128,7 @@ Partial Public Class daldelorInsurancePolicy
         Me.DetailView.AllowNew = False
         ' Mono: the grid, its last person deleted while current, stays past its rows and fails on the next click (error reports,
         ' no person chosen): it is bound again, also before a policy's persons are read (DataForm keeps only the grids it has
-        ' read rows into). The handler runs after the list manager's.
+        ' read rows or added a first line into; persons also come from a reservation). The handler runs after the list manager's.
         AddHandler Me.DetailView.ListChanged, Sub(s As Object, e As System.ComponentModel.ListChangedEventArgs) KeepOnRows(Me.DetailGrid, Me.DetailView, e)
 
         Me.AddChildDataSource(Me.InsurancePolicyDS1.istInsuranceAdditionDetail, Me.InsuranceAdditionDetailDA, "ins_UniId", "insadddet_ins_UniId", True)

@@ -186,17 +186,20 @@ Public Class PolicyTests
     <Fact>
     Public Sub PolicyWithTwoInsuredPersonsIsNumberedFromTheCardRangeAndPriced()
         Dim f As daldelorInsurancePolicy = NewPolicy("Kiss Anna", save:=False)
-        ' A third person added; a click chooses the person shown (that Módosítás edits) and the one Törlés removes.
+        ' A third person added; a click chooses the person shown (that Módosítás edits) and the one Törlés removes; with the
+        ' last deleted, the grid marks the person shown.
         AddPerson(f, "Kiss Cecil", New Date(1985, 1, 5))
         Dim persons As DataGrid = C(Of DataGrid)(f, "DetailGrid")
         ClickRow(persons, 0)
         Assert.Equal("Kiss Anna", C(Of TextBox)(f, "insdet_Name").Text)
-        ClickRow(persons, 1)
+        ClickRow(persons, 2)
         Answer()
         Click(f, "DeleteDetailBTN")
+        Assert.Equal(1, persons.CurrentRowIndex)
+        Assert.Equal("Kiss Béla", C(Of TextBox)(f, "insdet_Name").Text)
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Dim id As Integer = CInt(P.Scalar("SELECT MAX(ins_UniId) FROM istInsurancePolicy WHERE ins_ClientName = @p0", "Kiss Anna"))
-        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0 AND insdet_Name IN ('Kiss Anna', 'Kiss Cecil')", id)))
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0 AND insdet_Name IN ('Kiss Anna', N'Kiss Béla')", id)))
         Assert.Equal(10000D, CDec(P.Scalar("SELECT ins_Price FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
         ' The card range's last number given, eight digits.
         Dim number As String = (CInt(P.Scalar("SELECT inscardrange_NumberNext FROM istInsuranceCardRange WHERE inscardrange_insco_TechId = 7")) - 1).ToString("00000000")

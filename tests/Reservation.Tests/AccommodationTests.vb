@@ -132,19 +132,25 @@ Partial Public Class MasterDataTests
             Assert.True(Field(Grid).Focused, Grid)
             ClickAt(Field(Grid))
         Next
-        RemoveHandler Application.ThreadException, Report
-        Assert.Empty(Reports)
-        For Each Name As String In New String() {"Kiss Anna", "Kiss Béla"}
+        For Each Name As String In New String() {"Kiss Anna", "Kiss Béla", "Kiss Cecil"}
             Tab("PassengerTabPage")
             Click("AddNewPassengerBTN")
             Enter("fppass_Name", Name)
             Click("SavePassengerBTN")
         Next
-        ' Passenger 1, chosen by a click, is the one modified.
-        ClickRow(CType(Field("PassengerGrid"), DataGrid), 0)
+        ' Passenger 3, the last, deleted; passenger 1, chosen by a click then (no error report), is the one modified.
+        Dim Passengers As DataGrid = CType(Field("PassengerGrid"), DataGrid)
+        ClickRow(Passengers, 2)
+        Watcher.Stop()
+        Answer(DialogResult.Yes)
+        Click("DeletePassengerBTN")
+        Watcher.Start()
+        ClickRow(Passengers, 0)
         Click("ModifyPassengerBTN")
         Enter("fppass_Name", "Kiss Anita")
         Click("SavePassengerBTN")
+        RemoveHandler Application.ThreadException, Report
+        Assert.Empty(Reports)
         For Each Way As Integer() In New Integer()() {New Integer() {1, 2}, New Integer() {2, 1}}
             Tab("SegmentTabPage")
             Click("AddNewBTN")
