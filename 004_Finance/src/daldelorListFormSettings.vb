@@ -60,6 +60,8 @@ Public Class daldelorListFormSettings
         Dim corder As Integer = ListFormSettingsDS1.istListFormColumn.Select("listformcolumn_UniId=" + cid.ToString)(0).Item("listformcolumn_Order")
         ListFormSettingsDS1.istListFormColumn.Select("listformcolumn_UniId=" + cid.ToString)(0).Item("listformcolumn_Order") = ListFormSettingsDS1.istListFormColumn.Select("listformcolumn_UniId=" + aid.ToString)(0).Item("listformcolumn_Order")
         ListFormSettingsDS1.istListFormColumn.Select("listformcolumn_UniId=" + aid.ToString)(0).Item("listformcolumn_Order") = corder
+        CType(VisibleColumnsListBox.BindingContext(VisibleColumnsView), CurrencyManager).Refresh()
+        VisibleColumnsListBox.SelectedValue = cid
     End Sub
 
     Private Sub DownColumnBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DownColumnBTN.Click
@@ -68,6 +70,8 @@ Public Class daldelorListFormSettings
         Dim corder As Integer = ListFormSettingsDS1.istListFormColumn.Select("listformcolumn_UniId=" + cid.ToString)(0).Item("listformcolumn_Order")
         ListFormSettingsDS1.istListFormColumn.Select("listformcolumn_UniId=" + cid.ToString)(0).Item("listformcolumn_Order") = ListFormSettingsDS1.istListFormColumn.Select("listformcolumn_UniId=" + aid.ToString)(0).Item("listformcolumn_Order")
         ListFormSettingsDS1.istListFormColumn.Select("listformcolumn_UniId=" + aid.ToString)(0).Item("listformcolumn_Order") = corder
+        CType(VisibleColumnsListBox.BindingContext(VisibleColumnsView), CurrencyManager).Refresh()
+        VisibleColumnsListBox.SelectedValue = cid
     End Sub
 
     Private Sub VisibleColumnsListBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisibleColumnsListBox.SelectedIndexChanged

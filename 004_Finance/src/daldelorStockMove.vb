@@ -42,7 +42,6 @@ Public Class daldelorStockMove
         'StockMoveGrid
         '
         Me.StockMoveGrid.CaptionText = "Készlet mozgás"
-        Me.StockMoveGrid.DataSource = Me.ParentView
         Me.StockMoveGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.StockMoveGrid.Name = "StockMoveGrid"
         Me.StockMoveGrid.ReadOnly = True
@@ -71,6 +70,8 @@ Public Class daldelorStockMove
     Private Sub daldelorStockMove__InitializeDataForm() Handles MyBase._InitializeDataForm
         SetNaviButtons(True, False, False, False, False, False, True)
         SetParentDataSource(StockMoveDA, "stockmove_Date DESC", "")
+        ' Bound once the moves are read (Mono: a grid bound to the empty list as they come keeps to row 1 for good).
+        StockMoveGrid.DataSource = ParentView
     End Sub
 
 End Class

@@ -244,10 +244,25 @@ Namespace Global.CaltaVik.Tests
                 CType(Find(f, "VisibleColumnsListBox"), ListBox).SelectedIndex = 0
                 CType(Find(f, "RemoveColumnBTN"), Button).PerformClick()
             Next
+            ' #64.7: a column clicked, then Fel clicked twice, is shown two places higher, still chosen; Le likewise.
+            Dim Visible As ListBox = CType(Find(f, "VisibleColumnsListBox"), ListBox)
+            Dim Moved As New List(Of String)
+            For Each Move As Object() In {New Object() {2, "UpColumnBTN", 0}, New Object() {3, "DownColumnBTN", 5}}
+                Dim Name As String = Visible.GetItemText(Visible.Items(Move(0)))
+                ClickAt(Visible, New Drawing.Point(10, Visible.GetItemRectangle(Move(0)).Top + 5))
+                ClickAt(Find(f, Move(1)))
+                ClickAt(Find(f, Move(1)))
+                Assert.Equal(CInt(Move(2)), Visible.SelectedIndex)
+                Assert.Equal(Name, Visible.GetItemText(Visible.Items(Move(2))))
+                Moved.Add(Name)
+            Next
             Press(f, NavigatorButtons.SaveBTN)
             Assert.Equal(Reports, BRADENO.Tests.TheProgram.Errors.Count)
             f = Open(Of Finance.daldelorListFormSettings)("ListFormSettings_Command")
             Assert.Equal(Hidden + 2, CType(Find(f, "AvailColumnsListBox"), ListBox).Items.Count)
+            Visible = CType(Find(f, "VisibleColumnsListBox"), ListBox)
+            Assert.Equal(Moved(0), Visible.GetItemText(Visible.Items(0)))
+            Assert.Equal(Moved(1), Visible.GetItemText(Visible.Items(5)))
         End Sub
 
         ' 25.2: a second row for the same insurer is refused with the screen's message (the stock screen's

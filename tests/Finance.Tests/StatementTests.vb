@@ -114,6 +114,14 @@ Public Class StatementTests
         Assert.Empty(Shown)
         Dim list As daldelorStockMove = Open(Of daldelorStockMove)("StockMove_Command")
         Assert.Equal(5, list.ParentTableCM.Count)
+        ' A move is marked by a click, by Down and by the tool bar's moves (#64.6).
+        Dim Grid As DataGrid = C(list, "StockMoveGrid")
+        ClickRow(Grid, 1)
+        Assert.Equal(1, list.ParentTableCM.Position)
+        TypeKeys("{DOWN}")
+        Assert.Equal(2, list.ParentTableCM.Position)
+        Press(list, NavigatorButtons.DownBTN)
+        Assert.Equal(3, Grid.CurrentRowIndex)
         Assert.Equal(1, CInt(P.Scalar("SELECT SUM(stockmove_Amount * stockmovetype_Sign) FROM istStockMove, istStockMoveType WHERE stockmovetype_UniId = stockmove_stockmovetype_UniId")))
     End Sub
 
