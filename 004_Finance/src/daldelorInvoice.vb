@@ -196,6 +196,18 @@ Public Class daldelorInvoice
         Me.DetailGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DetailGrid.Name = "DetailGrid"
         Me.DetailGrid.Tag = "INPUT"
+        ' The columns a user fills, the keys left out: Tab from a line's last cell goes on to the next line's first.
+        Dim DetailStyle As New System.Windows.Forms.DataGridTableStyle
+        DetailStyle.MappingName = "istInvoiceDetail"
+        For Each Spec As String In New String() {"invdet_vat_UniId:ÁFA:50", "invdet_Name:Megnevezés:300", "invdet_Amount:Mennyiség:70", "invdet_NetPrice:Nettó:100", "invdet_GrossPrice:Bruttó:100"}
+            Dim Parts() As String = Spec.Split(":"c)
+            Dim Column As New System.Windows.Forms.DataGridTextBoxColumn
+            Column.MappingName = Parts(0)
+            Column.HeaderText = Parts(1)
+            Column.Width = CInt(Parts(2))
+            DetailStyle.GridColumnStyles.Add(Column)
+        Next
+        Me.DetailGrid.TableStyles.Add(DetailStyle)
         '
         'InvoiceDA
         '
@@ -279,6 +291,14 @@ Public Class daldelorInvoice
             ' Items added in the grid belong to the current invoice (and stay in its view).
             InvoiceDS1.istInvoiceDetail.invdet_inv_UniIdColumn.DefaultValue = ParentTableCM.Current("inv_UniId")
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Mono: the grid given the focus on the new line of an invoice with no items edits that line without adding it to its list,
+    ''' and the first cell typed was lost; the line is added here, as the grid adds it when a click or key moves onto it.
+    ''' </summary>
+    Private Sub DetailGrid_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailGrid.Enter
+        If DetailGrid.CurrentRowIndex = DetailView.Count Then DetailGrid.CurrentCell = DetailGrid.CurrentCell
     End Sub
 
     Private Sub daldelorInvoice__AddNew() Handles MyBase._AddNew

@@ -212,6 +212,18 @@ Public Class daldelorSupplier
         Me.DetailGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DetailGrid.Name = "DetailGrid"
         Me.DetailGrid.Tag = "INPUT"
+        ' The columns a user fills, the keys left out: Tab from a line's last cell goes on to the next line's first.
+        Dim DetailStyle As New System.Windows.Forms.DataGridTableStyle
+        DetailStyle.MappingName = "istSupplierDetail"
+        For Each Spec As String In New String() {"suppdet_VAT_UniId:ÁFA:50", "suppdet_NetPrice:Nettó:90", "suppdet_VATPrice:ÁFA összeg:90", "suppdet_PositionNumber:Pozíciószám:100", "suppdet_ReservationNumber:Foglalásszám:100", "suppdet_Comment:Megjegyzés:250"}
+            Dim Parts() As String = Spec.Split(":"c)
+            Dim Column As New System.Windows.Forms.DataGridTextBoxColumn
+            Column.MappingName = Parts(0)
+            Column.HeaderText = Parts(1)
+            Column.Width = CInt(Parts(2))
+            DetailStyle.GridColumnStyles.Add(Column)
+        Next
+        Me.DetailGrid.TableStyles.Add(DetailStyle)
         '
         'SupplierDA
         '
@@ -278,6 +290,14 @@ Public Class daldelorSupplier
     ''' <summary>Each item keeps its own texts (a comment clicked or Tabbed into took the one typed last).</summary>
     Private Sub DetailGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailGrid.CurrentCellChanged
         PutBackEditBoxes(DetailGrid)
+    End Sub
+
+    ''' <summary>
+    ''' Mono: the grid given the focus on the new line of an invoice with no items edits that line without adding it to its list,
+    ''' and the first cell typed was lost; the line is added here, as the grid adds it when a click or key moves onto it.
+    ''' </summary>
+    Private Sub DetailGrid_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailGrid.Enter
+        If DetailGrid.CurrentRowIndex = DetailView.Count Then DetailGrid.CurrentCell = DetailGrid.CurrentCell
     End Sub
 
     Private Sub daldelorSupplier__AddNew() Handles MyBase._AddNew

@@ -19,7 +19,8 @@ Namespace Global.Finance.Tests
             FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
             FinanceProgram.Member(Screen, "c_inv_Name").Text = "Kovács Kft."
             AddItem(Screen, "Szallas", 1, 1000, 1270)
-            AddItem(Screen, "Utazas", 2, 2000, 2100)
+            ' Tab from line 1's last cell goes on to line 2's first (#65.3: it went into the line's keys).
+            TypeKeys("{TAB}2{TAB}Utazas{TAB}1{TAB}2000{TAB}2100")
             FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
             Return Screen
         End Function
@@ -29,7 +30,7 @@ Namespace Global.Finance.Tests
         ''' accents: Mono's X11 key lookup once crashed natively on an accented letter typed).
         ''' </summary>
         Private Shared Sub AddItem(ByVal Screen As Finance.daldelorInvoice, ByVal Name As String, ByVal vat As Integer, ByVal Net As Decimal, ByVal Gross As Decimal)
-            ClickRow(CType(FinanceProgram.Member(Screen, "DetailGrid"), DataGrid), CType(FinanceProgram.Member(Screen, "DetailView"), DataView).Count, 3)
+            ClickRow(CType(FinanceProgram.Member(Screen, "DetailGrid"), DataGrid), CType(FinanceProgram.Member(Screen, "DetailView"), DataView).Count, 0)
             TypeKeys(vat & "{TAB}" & Name & "{TAB}1{TAB}" & Net & "{TAB}" & Gross)
         End Sub
 

@@ -22,14 +22,14 @@ Namespace Global.Finance.Tests
             FinanceProgram.Member(Screen, "n_supp_Price").Text = "3810"
             FinanceProgram.Member(Screen, "supp_curr_UniId").SelectedValue = 2
             FinanceProgram.Member(Screen, "n_supp_CurrRateFulFill").Text = "400"
-            ' The items typed into the grid; then line 1's comment clicked, and the new line's (#60.3): each keeps its own.
+            ' The items typed into the grid, Tab from line 1's last cell going on to line 2's first (#65.3: it went into the line's
+            ' keys); then line 1's comment clicked, and the new line's (#60.3): each keeps its own.
             Dim Grid As DataGrid = CType(FinanceProgram.Member(Screen, "DetailGrid"), DataGrid)
-            ClickRow(Grid, 0, 2)
+            ClickRow(Grid, 0, 0)
             TypeKeys("1{TAB}1000{TAB}270{TAB}{TAB}{TAB}3 ej{TAB}")
-            ClickRow(Grid, 1, 2)
             TypeKeys("1{TAB}2000{TAB}540{TAB}{TAB}{TAB}transzfer{TAB}")
-            ClickRow(Grid, 0, 7)
-            ClickRow(Grid, 2, 7)
+            ClickRow(Grid, 0, 5)
+            ClickRow(Grid, 2, 5)
             FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
             Dim id As Integer = CInt(Screen.ParentTableCM.Current("supp_UniId"))
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplierDetail WHERE suppdet_supp_UniId = " & id)))
@@ -37,7 +37,7 @@ Namespace Global.Finance.Tests
             Assert.False(IsDBNull(P.Scalar("SELECT supp_DeadlineDate FROM istSupplier WHERE supp_UniId = " & id)))
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplier WHERE supp_NetPrice = 3000 AND supp_VATPrice = 810 AND supp_PriceHUF = 1524000 AND supp_UniId = " & id)))
             For Each Item As String In New String() {"1000 3 ej", "2000 transzfer"}
-                Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplierDetail WHERE suppdet_NetPrice = " & Item.Split(" "c)(0) & " AND suppdet_Comment = N'" & Item.Substring(5) & "' AND suppdet_supp_UniId = " & id)))
+                Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplierDetail WHERE suppdet_VAT_UniId = 1 AND suppdet_NetPrice = " & Item.Split(" "c)(0) & " AND suppdet_Comment = N'" & Item.Substring(5) & "' AND suppdet_supp_UniId = " & id)))
             Next
             ' The supplier list (its Frissítés) shows it in forints.
             P.Click("SupplierListForm_Command")
@@ -53,8 +53,8 @@ Namespace Global.Finance.Tests
             FinanceProgram.Member(Screen, "c_supp_Name").Text = "Szállító Zrt."
             ' Line 1's comment clicked, then line 2's net edited and Ok pressed in its cell: each line keeps its comment, and
             ' the line and the header's sum have the new net.
-            ClickRow(Grid, 0, 7)
-            ClickRow(Grid, 1, 3)
+            ClickRow(Grid, 0, 5)
+            ClickRow(Grid, 1, 1)
             TypeKeys("2500")
             FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
             Assert.Equal("Szállító Zrt.", CStr(P.Scalar("SELECT supp_Name FROM istSupplier WHERE supp_UniId = " & id)))
