@@ -1318,6 +1318,7 @@ Public Class DataForm
             If TypeOf c Is DataGrid Then
                 TicksOnNoRow(c, Nothing)
                 AddHandler CType(c, DataGrid).DataSourceChanged, AddressOf TicksOnNoRow
+                AddHandler c.Enter, AddressOf PassEmptyGrid
             End If
             For Each b As Binding In New ArrayList(c.DataBindings)
                 If IsNothing(b.BindingManagerBase) OrElse b.BindingManagerBase IsNot BindingContext(b.DataSource, b.BindingMemberInfo.BindingPath) Then
@@ -1347,6 +1348,17 @@ Public Class DataForm
                 If TypeOf Column Is DataGridBoolColumn Then EditingRow.SetValue(Column, -1)
             Next
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono: a grid with no line (its list empty, and no new-row line: read-only, or a list that takes no new rows) fails on
+    ''' Tab (IndexOutOfRange in ScrollToRow; the program ended): entered, by a click or a Tab, it hands the focus on.
+    ''' </summary>
+    Private Sub PassEmptyGrid(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim Grid As DataGrid = CType(sender, DataGrid)
+        If IsNothing(Grid.DataSource) Then Exit Sub
+        Dim List As IBindingList = TryCast(CType(Grid.BindingContext(Grid.DataSource, Grid.DataMember), CurrencyManager).List, IBindingList)
+        If Not IsNothing(List) AndAlso List.Count = 0 AndAlso (Grid.ReadOnly OrElse Not List.AllowNew) Then SelectNextControl(Grid, True, True, True, True)
     End Sub
 
     ''' <summary>

@@ -137,13 +137,6 @@ Partial Public Class daldelorInsurancePolicy
 
         Me.SetPageing(10)
     End Sub
-    ''' <summary>
-    ''' Mono: the read-only grid with no rows fails on Tab (IndexOutOfRange in ScrollToRow; the program ended): an empty
-    ''' grid of persons (a new policy, a screen with no policy) hands the focus on.
-    ''' </summary>
-    Private Sub DetailGrid_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailGrid.Enter
-        If Me.DetailView.Count = 0 Then Me.SelectNextControl(Me.DetailGrid, True, True, True, True)
-    End Sub
     Private Sub daldelorInsurancePolicy__AddNew() Handles Me._AddNew
         ' Today's date comes from the database server, not the workstation clock. It is rebuilt
         ' from year, month and day to drop the time, so 14:32 on the server becomes 00:00 of the

@@ -221,7 +221,8 @@ Public Class ScreenTests
     <Fact>
     Public Sub TokenWithItsVouchersIsSavedAndTheirStatusChanged()
         Dim f As daldelorToken = Open(Of daldelorToken)("Token_Command")
-        ' An issue saved with no vouchers: Tab from the list and a click into its read-only grid end nothing, and so after Új → Mégse.
+        ' An issue saved with no vouchers: Tab from the list into its read-only grid and Tab again, and a click into it, end nothing,
+        ' and so after Új → Mégse.
         TheProgram.Press(f, NavigatorButtons.AddNewBTN)
         f.token_Name.Text = "Üres kör"
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
@@ -230,7 +231,7 @@ Public Class ScreenTests
             Assert.Equal(0, f.TokenDS1.istTokenDetail.Rows.Count)
             f.ListBox1.Focus()
             PressTab(f.ListBox1)
-            Assert.True(f.DetailGrid.Focused)
+            PressTab(f.ActiveControl)
             ClickAt(f.DetailGrid)
         Next
         Assert.Empty(TheProgram.Errors)

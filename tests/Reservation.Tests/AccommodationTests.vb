@@ -120,7 +120,7 @@ Partial Public Class MasterDataTests
         Enter("fp_BookDate", New Date(2027, 6, 1))
         Enter("fp_BookerName", "Kiss Anna")
         Enter("fp_airline_UniId", 1)
-        ' The empty grids, reached by Tab from their page's tab (clicked) and clicked into: no error report, nothing ends.
+        ' The empty grids, reached by Tab from their page's tab (clicked) and clicked into, each then Tab: no error report, nothing ends.
         Dim Reports As New List(Of Exception)
         Dim Report As Threading.ThreadExceptionEventHandler = Sub(s, e) Reports.Add(e.Exception)
         AddHandler Application.ThreadException, Report
@@ -129,8 +129,9 @@ Partial Public Class MasterDataTests
             Dim r As Drawing.Rectangle = Tabs.GetTabRect(Tabs.TabPages.IndexOf(CType(Field(Grid).Parent, TabPage)))
             ClickAt(Tabs, New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
             PressTab(Tabs)
-            Assert.True(Field(Grid).Focused, Grid)
+            PressTab(Screen.ActiveControl)
             ClickAt(Field(Grid))
+            PressTab(Screen.ActiveControl)
         Next
         RemoveHandler Application.ThreadException, Report
         Assert.Empty(Reports)

@@ -81,6 +81,13 @@ Partial Public Class MasterDataTests
     Public Sub TransportLineWithStationsDepartureAndTimetableIsSavedAndFoundAgain()
         Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Active, client_Supplier) VALUES (1, 1, @p0, 1, 1)", "Balaton Busz Kft.")
         NewTransportLine("101")
+        ' A click into each empty grid, then Tab and Tab again, end nothing; Hozzáadás then adds the lines.
+        For Each Grid As String In New String() {"TransStationGrid", "dgTimeTableDetail", "TransContGrid"}
+            ShowTab(Grid)
+            ClickAt(Field(Grid))
+            PressTab(Screen.ActiveControl)
+            PressTab(Screen.ActiveControl)
+        Next
         AddStation(1, 1)
         AddStation(2, 2)
         AddTimeTableAndDeparture()
@@ -169,11 +176,12 @@ Partial Public Class MasterDataTests
         Dim Group As DataForm = Screen
         Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
         Enter("c_transgroup_Name", "Balatoni buszok")
-        ' Tab from the name and a click into the empty lines grid end nothing.
+        ' Tab from the name into the empty lines grid and Tab again, and a click into it and Tab, end nothing.
         ClickAt(Field("c_transgroup_Name"))
         PressTab(Field("c_transgroup_Name"))
-        Assert.True(Field("TransContGrid").Focused)
+        PressTab(Screen.ActiveControl)
         ClickAt(Field("TransContGrid"))
+        PressTab(Screen.ActiveControl)
         For Each Line As Integer In New Integer() {0, 1}
             ' The group opens the line list as a picker, the user clicks a line; its Paste hands it back.
             Click("TransCont_AddNewBTN")
