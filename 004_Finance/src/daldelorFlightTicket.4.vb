@@ -130,7 +130,10 @@ Partial Public Class daldelorFlightTicket
 
     Private Sub daldelorFlightTicket__Copy(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.InsertEventArg) Handles MyBase._Copy
         ' The selected tickets go to the caller through UserData. With none selected, the copy is
-        ' cancelled.
+        ' cancelled. Mono: the tick clicked last stays in its cell until the cell is left, which the tool bar's Paste doesn't
+        ' do; its line takes it first.
+        FlightTicketGrid.EndEdit(DataGridBoolColumn1, FlightTicketGrid.CurrentRowIndex, False)
+        ParentTableCM.EndCurrentEdit()
         Dim selRows As DataRow() = FlightTicketDS1.istFlightTicket.Select("selected=1")
 
         If selRows.Length = 0 Then

@@ -126,6 +126,7 @@ Partial Public Class daldelorFlightTicket
 
     Private Sub CancelBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelBTN.Click
         FlightTicketSegmentsCM.CancelCurrentEdit()
+        If Not IsNothing(NewLine) AndAlso NewLine.RowState = DataRowState.Added Then NewLine.Delete()
         CloseInputSegments()
         ClearErrors(False, True, False)
     End Sub
@@ -174,6 +175,7 @@ Partial Public Class daldelorFlightTicket
 
     Private Sub CancelTaxBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelTaxBTN.Click
         FlightTicketTaxCM.CancelCurrentEdit()
+        If Not IsNothing(NewLine) AndAlso NewLine.RowState = DataRowState.Added Then NewLine.Delete()
         CloseInputTax()
         ClearErrors(False, False, True)
     End Sub
@@ -330,9 +332,17 @@ Partial Public Class daldelorFlightTicket
     Private Overloads Sub AddNewLine(ByVal Grid As DataGrid, ByVal CM As CurrencyManager)
         If CM.Count = 0 Then Grid.DataSource = Nothing
         CM.AddNew()
+        NewLine = CM.Current.Row
     End Sub
 
+    ''' <summary>
+    ''' The line that Hozzáadás added, which its Mégse removes (Mono: the grid bound to a list with lines ended the new line's
+    ''' edit as it came, and CancelCurrentEdit kept it); none while a line is modified.
+    ''' </summary>
+    Private NewLine As DataRow
+
     Private Sub OpenInputTax()
+        NewLine = Nothing
         AddNewTaxBTN.Visible = False
         ModifyTaxBTN.Visible = False
         DeleteTaxBTN.Visible = False
@@ -368,6 +378,7 @@ Partial Public Class daldelorFlightTicket
     End Sub
 
     Private Sub OpenInputSegments()
+        NewLine = Nothing
         AddNewBTN.Visible = False
         ModifyBTN.Visible = False
         DeleteBTN.Visible = False

@@ -146,7 +146,7 @@ Partial Public Class daldelorFlightTicket
     Private Sub ftseg_AirlineQUALARA_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ftseg_AirlineQUALARA.Validated
 
         If (FlightTicketSegmentsCM.Count > 0) Then
-            If FlightTicketSegmentsCM.Current("ftseg_AirlineQUALARA") <> "" Then
+            If FlightTicketSegmentsCM.Current("ftseg_AirlineQUALARA").ToString <> "" Then
                 ErrorProvider.SetError(ftseg_AirlineQUALARA, "")
             End If
         End If
@@ -251,6 +251,7 @@ Partial Public Class daldelorFlightTicket
 
     Private Sub OpenInputPayment()
 
+        NewLine = Nothing
         AddPaymentBTN.Visible = False
         ModifyPaymentBTN.Visible = False
         DeletePaymentBTN.Visible = False
@@ -343,6 +344,7 @@ Partial Public Class daldelorFlightTicket
     Private Sub CancelPaymentBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelPaymentBTN.Click
 
         FlightTicketPaymentCM.CancelCurrentEdit()
+        If Not IsNothing(NewLine) AndAlso NewLine.RowState = DataRowState.Added Then NewLine.Delete()
 
         CloseInputPayment()
 

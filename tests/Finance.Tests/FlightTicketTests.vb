@@ -135,12 +135,19 @@ Namespace Global.Finance.Tests
                     For Each Tax As String In New String() {"HU", "XY"}
                         Push("AddNewTaxBTN") : Push("SaveTaxBTN") : Put("fttax_Type", Tax) : Put("fttax_Amount", 10D) : Push("SaveTaxBTN")
                     Next
+                    ' #65.1: Hozzáadás then Mégse on a list with lines leaves no new line (tax, segment, payment, also after Esc).
+                    Push("AddNewTaxBTN") : Push("CancelTaxBTN")
                     ' #59.4: the line clicked is the one changed (tax 1, segment 1, payment 1).
                     ClickRow(FinanceProgram.Member(Screen, "TaxGrid"), 0)
                     Push("ModifyTaxBTN") : Put("fttax_Amount", 25D) : Push("SaveTaxBTN")
+                    Dim Airline As ComboBox = CType(FinanceProgram.Member(Screen, "ftseg_AirlineQUALARA"), ComboBox)
                     For Each Seat As String In New String() {"Y", "C"}
-                        Push("AddNewBTN") : Push("SaveBTN") : Put("ftseg_ArrivalCode", 2) : Put("ftseg_AirlineQUALARA", "FR") : Put("ftseg_DepartureDate", Today.AddDays(7)) : Put("ftseg_Class", Seat) : Push("SaveBTN")
+                        Push("AddNewBTN") : Push("SaveBTN") : Put("ftseg_ArrivalCode", 2)
+                        ' #65.4: an airline code not in the list, typed and left by Tab, ends nothing.
+                        Airline.Focus() : TypeKeys("ZZ") : PressTab(Airline)
+                        Put("ftseg_AirlineQUALARA", "FR") : Put("ftseg_DepartureDate", Today.AddDays(7)) : Put("ftseg_Class", Seat) : Push("SaveBTN")
                     Next
+                    Push("AddNewBTN") : Push("CancelBTN")
                     ClickRow(FinanceProgram.Member(Screen, "SegmentsGrid"), 0)
                     Push("ModifyBTN") : Put("ftseg_Class", "F") : Push("SaveBTN")
                     For Each Amount As Decimal In New Decimal() {3000D, 200D}
@@ -150,6 +157,7 @@ Namespace Global.Finance.Tests
                         Assert.Equal(FormStates.Modify, Screen.FormState)
                         Push("SavePaymentBTN")
                     Next
+                    Push("AddPaymentBTN") : PressKey(Screen.ActiveControl, Keys.Escape) : Push("CancelPaymentBTN")
                     ClickRow(FinanceProgram.Member(Screen, "PaymentGrid"), 0)
                     Push("ModifyPaymentBTN") : Put("ftpay_Amount", 3500D) : Push("SavePaymentBTN")
                     Fee.Value = 500D

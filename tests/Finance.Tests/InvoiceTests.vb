@@ -186,9 +186,12 @@ Namespace Global.Finance.Tests
                         ClickRow(CType(FinanceProgram.Member(List, "DataGrid1"), DataGrid), Row, 0)
                     Next
                 Else
-                    For Each r As DataRowView In List.ParentView
-                        r("selected") = True
-                        r.EndEdit()
+                    ' #65.2: the flight tickets ticked by clicks in their tick column, two on each (the first chooses the cell); the
+                    ' tick clicked last is still in its cell at Paste.
+                    Dim Grid As DataGrid = CType(FinanceProgram.Member(List, "FlightTicketGrid"), DataGrid)
+                    Dim Columns As GridColumnStylesCollection = Grid.TableStyles("istFlightTicket").GridColumnStyles
+                    For Each Row As Integer In New Integer() {0, 0, 1, 1}
+                        ClickRow(Grid, Row, Columns.IndexOf(Columns("selected")))
                     Next
                 End If
                 ' The toolbar's Paste.
