@@ -99,7 +99,7 @@ Partial Public Class daldelorFlightTicket
             ErrorProvider.SetError(ftseg_ArrivalCode, Globals.GetMessage(344))
             fError = True
         End If
-        If FlightTicketSegmentsCM.Current.Item("ftseg_AirlineQUALARA") = "" Then
+        If FlightTicketSegmentsCM.Current.Item("ftseg_AirlineQUALARA").ToString = "" Then
             ErrorProvider.SetError(ftseg_AirlineQUALARA, Globals.GetMessage(344))
             fError = True
         End If

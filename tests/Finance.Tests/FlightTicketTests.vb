@@ -143,8 +143,8 @@ Namespace Global.Finance.Tests
                     Dim Airline As ComboBox = CType(FinanceProgram.Member(Screen, "ftseg_AirlineQUALARA"), ComboBox)
                     For Each Seat As String In New String() {"Y", "C"}
                         Push("AddNewBTN") : Push("SaveBTN") : Put("ftseg_ArrivalCode", 2)
-                        ' #65.4: an airline code not in the list, typed and left by Tab, ends nothing.
-                        Airline.Focus() : TypeKeys("ZZ") : PressTab(Airline)
+                        ' #65.4: an airline code not in the list, typed and left by Tab, ends nothing, nor does Mentés (it is marked as missing).
+                        Airline.Focus() : TypeKeys("ZZ") : PressTab(Airline) : Push("SaveBTN")
                         Put("ftseg_AirlineQUALARA", "FR") : Put("ftseg_DepartureDate", Today.AddDays(7)) : Put("ftseg_Class", Seat) : Push("SaveBTN")
                     Next
                     Push("AddNewBTN") : Push("CancelBTN")
