@@ -1212,6 +1212,23 @@ Public Class DataForm
         If Empty Then Rebind(New ArrayList From {New Object() {Grid, View, "", View}})
     End Sub
 
+    ''' <summary>
+    ''' A lines grid's table style: the columns a user fills, each as "column:header:width", the keys left out (Tab from a
+    ''' line's last cell goes on to the next line's first).
+    ''' </summary>
+    Protected Shared Function LineStyle(ByVal Table As String, ByVal ParamArray Columns() As String) As DataGridTableStyle
+        LineStyle = New DataGridTableStyle
+        LineStyle.MappingName = Table
+        For Each Spec As String In Columns
+            Dim Parts() As String = Spec.Split(":"c)
+            Dim Column As New DataGridTextBoxColumn
+            Column.MappingName = Parts(0)
+            Column.HeaderText = Parts(1)
+            Column.Width = CInt(Parts(2))
+            LineStyle.GridColumnStyles.Add(Column)
+        Next
+    End Function
+
     Private Sub FillAssistant(ByVal SQL As String, ByVal Table As DataTable, Optional ByVal Clear As Boolean = True)
         If Clear Then Table.Clear()
         ' An empty SQL leaves the list to the screen (it fills it later): only the empty row is added.

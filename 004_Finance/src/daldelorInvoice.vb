@@ -196,18 +196,8 @@ Public Class daldelorInvoice
         Me.DetailGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DetailGrid.Name = "DetailGrid"
         Me.DetailGrid.Tag = "INPUT"
-        ' The columns a user fills, the keys left out: Tab from a line's last cell goes on to the next line's first.
-        Dim DetailStyle As New System.Windows.Forms.DataGridTableStyle
-        DetailStyle.MappingName = "istInvoiceDetail"
-        For Each Spec As String In New String() {"invdet_vat_UniId:ÁFA:50", "invdet_Name:Megnevezés:300", "invdet_Amount:Mennyiség:70", "invdet_NetPrice:Nettó:100", "invdet_GrossPrice:Bruttó:100"}
-            Dim Parts() As String = Spec.Split(":"c)
-            Dim Column As New System.Windows.Forms.DataGridTextBoxColumn
-            Column.MappingName = Parts(0)
-            Column.HeaderText = Parts(1)
-            Column.Width = CInt(Parts(2))
-            DetailStyle.GridColumnStyles.Add(Column)
-        Next
-        Me.DetailGrid.TableStyles.Add(DetailStyle)
+        ' The columns a user fills, the keys left out.
+        Me.DetailGrid.TableStyles.Add(LineStyle("istInvoiceDetail", "invdet_vat_UniId:ÁFA:50", "invdet_Name:Megnevezés:300", "invdet_Amount:Mennyiség:70", "invdet_NetPrice:Nettó:100", "invdet_GrossPrice:Bruttó:100"))
         '
         'InvoiceDA
         '

@@ -212,18 +212,8 @@ Public Class daldelorSupplier
         Me.DetailGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DetailGrid.Name = "DetailGrid"
         Me.DetailGrid.Tag = "INPUT"
-        ' The columns a user fills, the keys left out: Tab from a line's last cell goes on to the next line's first.
-        Dim DetailStyle As New System.Windows.Forms.DataGridTableStyle
-        DetailStyle.MappingName = "istSupplierDetail"
-        For Each Spec As String In New String() {"suppdet_VAT_UniId:ÁFA:50", "suppdet_NetPrice:Nettó:90", "suppdet_VATPrice:ÁFA összeg:90", "suppdet_PositionNumber:Pozíciószám:100", "suppdet_ReservationNumber:Foglalásszám:100", "suppdet_Comment:Megjegyzés:250"}
-            Dim Parts() As String = Spec.Split(":"c)
-            Dim Column As New System.Windows.Forms.DataGridTextBoxColumn
-            Column.MappingName = Parts(0)
-            Column.HeaderText = Parts(1)
-            Column.Width = CInt(Parts(2))
-            DetailStyle.GridColumnStyles.Add(Column)
-        Next
-        Me.DetailGrid.TableStyles.Add(DetailStyle)
+        ' The columns a user fills, the keys left out.
+        Me.DetailGrid.TableStyles.Add(LineStyle("istSupplierDetail", "suppdet_VAT_UniId:ÁFA:50", "suppdet_NetPrice:Nettó:90", "suppdet_VATPrice:ÁFA összeg:90", "suppdet_PositionNumber:Pozíciószám:100", "suppdet_ReservationNumber:Foglalásszám:100", "suppdet_Comment:Megjegyzés:250"))
         '
         'SupplierDA
         '
