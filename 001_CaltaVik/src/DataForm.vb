@@ -1123,15 +1123,19 @@ Public Class DataForm
     ''' Mono: a read-only list grid, moved to row 1 as records come to its empty list (read, or read again), fails before it
     ''' has the row and keeps to row 1 (a click or Down on row 2 left row 1 current). Given after SetParentDataSource (the
     ''' grid unbound before it), it is bound only while its list has records and none is being added or searched for
-    ''' (alive then, it took the focus and, left, ended the new one): a new row unbinds it (UnbindList).
-    ''' Bound, it marks the record shown (Mono's grid starts on row 1, where a click then changed nothing).
+    ''' (alive then, it took the focus and, left, ended the new one): a new row, or the last record deleted, unbinds it (UnbindList).
+    ''' Bound, it marks the record shown (Mono's grid starts on row 1, where a click then changed nothing). Bound again, it
+    ''' first hides its edit boxes: one left shown over a cell (clicked before the print view) took that cell's clicks.
     ''' The handlers run after the list manager's and the screen's own.
     ''' </summary>
     Protected Sub ShowListWhileBrowsing(ByVal Grid As DataGrid, ByVal Leave As Control)
         Dim Show As Action = Sub()
                                  If ParentView.Count = 0 Then
-                                     Grid.DataSource = Nothing
+                                     UnbindList(Grid, Leave)
                                  ElseIf IsNothing(Grid.DataSource) AndAlso (FormState = Enums.FormStates.Browse OrElse FormState = Enums.FormStates.NoData) Then
+                                     For Each Box As Control In Grid.Controls
+                                         If TypeOf Box Is DataGridTextBox Then Box.Visible = False
+                                     Next
                                      Grid.DataSource = ParentView
                                      If Grid.CurrentRowIndex <> ParentTableCM.Position Then Grid.CurrentRowIndex = ParentTableCM.Position
                                  End If

@@ -14,7 +14,7 @@ Partial Public Class daldelorAccomodationCont
         ' next move: it is unbound here, and bound again on the day shown.
         AccomContGrid.DataSource = Nothing
         AddHandler ParentView.ListChanged, Sub(s As Object, e As System.ComponentModel.ListChangedEventArgs)
-                                               If e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted AndAlso AccomContGrid.CurrentRowIndex >= ParentView.Count Then AccomContGrid.DataSource = Nothing
+                                               If e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted AndAlso AccomContGrid.CurrentRowIndex >= ParentView.Count Then UnbindList(AccomContGrid, n_accomcont_AccomRoomType_UniId)
                                            End Sub
         SetParentDataSource(AccomodationContDA, "accomcont_Date", "")
         ShowListWhileBrowsing(AccomContGrid, n_accomcont_AccomRoomType_UniId)

@@ -134,6 +134,9 @@ Namespace Global.Finance.Tests
             Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoice WHERE inv_Name IN (N'Kovács Zrt.', N'Nagy Bt.', N'Kiss Kft.')")))
             Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoice")))
             Assert.DoesNotContain(P.Shown, Function(m) m.StartsWith("ErrorForm"))
+            ' #64.3: the cell clicked before the print view takes a click again (no old edit box left over it).
+            ClickRow(Grid, 1)
+            Assert.Equal("Nagy Bt.", CStr(Again.ParentTableCM.Current("inv_Name")))
             Again.Close()
 
             Dim id As Integer = CInt(P.Scalar("SELECT inv_UniId FROM istInvoice WHERE inv_Name = N'Nagy Bt.'"))

@@ -241,6 +241,22 @@ Partial Public Class MasterDataTests
         Assert.Equal(2, Screen.ParentView.Count)
         ClickRow(Days, 0)
         Assert.Equal(New Date(2027, 7, 1), CDate(Screen.ParentTableCM.Current("accomcont_Date")))
+        ' #64.2: day 2, then the only day left, clicked and deleted (the grid unbound as the focus leaves it); a new day is saved.
+        For Each Row As Integer In New Integer() {1, 0}
+            ClickRow(Days, Row)
+            Watcher.Stop()
+            Answer(DialogResult.Yes)
+            Press(NavigatorEventTypes.Edit, NavigatorButtons.DeleteBTN)
+            Watcher.Start()
+        Next
+        Assert.Equal(0, Screen.ParentView.Count)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        For Each Typed As String() In New String()() {New String() {"accomcont_Date", "2027.07.05"}, New String() {"accomcont_IsCont", ""}, New String() {"accomcont_Amount", "2"}}
+            ClickAt(Field(Typed(0)))
+            If Typed(1) <> "" Then TypeKeys("{END}+{HOME}" & Typed(1))
+        Next
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(2, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-05' AND accomcont_SysActive = 1")))
     End Sub
 
     <Fact>

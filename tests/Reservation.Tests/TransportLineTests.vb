@@ -101,6 +101,17 @@ Partial Public Class MasterDataTests
         Assert.Equal("101", CStr(Screen.ParentTableCM.Current("transline_Number")))
         Dim Stations As DataGrid = CType(Field("TransStationGrid"), DataGrid)
         Assert.Equal(2, Stations.BindingContext(Stations.DataSource, Stations.DataMember).Count)
+        ' #64.2: the only line, clicked in the list and deleted (the list unbound as the focus leaves it); a new line is saved.
+        ClickRow(CType(Field("TransLineGrid"), DataGrid), 0)
+        Answer(DialogResult.Yes)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.DeleteBTN)
+        Assert.Equal(0, Screen.ParentView.Count)
+        NewTransportLine("106")
+        AddStation(1, 1)
+        AddStation(2, 2)
+        AddTimeTableAndDeparture()
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(1, Count("istTransportLine", "transline_SysActive = 1 AND transline_Number = '106'"))
     End Sub
 
     <Fact>
