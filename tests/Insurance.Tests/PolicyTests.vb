@@ -19,10 +19,12 @@ Public Class PolicyTests
         ' As Main sets it once the program runs (the payment tool loads only then).
         CaltaVik.Globals.RunTime = True
         CloseScreens()
+        AddHandler Application.Idle, AddressOf Idled
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Answering.Stop()
+        RemoveHandler Application.Idle, AddressOf Idled
         CloseScreens()
     End Sub
 
@@ -46,9 +48,13 @@ Public Class PolicyTests
         Return found
     End Function
 
-    ''' <summary>The captions of the questions and messages answered with Yes/OK since Answer started.</summary>
+    ''' <summary>The texts of the questions and messages answered with Yes/OK since Answer started.</summary>
     Private ReadOnly Asked As New List(Of String)
     Private WithEvents Answering As New Timer With {.Interval = 100}
+
+    ''' <summary>The message box last seen, and whether the program has waited for the user (its loop went idle) since.</summary>
+    Private Seen As Form
+    Private Waited As Boolean
 
     ''' <summary>The file name the next save dialog is answered with.</summary>
     Private SaveAs As String
@@ -56,6 +62,10 @@ Public Class PolicyTests
     Private Sub Answer()
         Asked.Clear()
         Answering.Start()
+    End Sub
+
+    Private Sub Idled(ByVal sender As Object, ByVal e As System.EventArgs)
+        Waited = True
     End Sub
 
     Private Sub Answering_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Answering.Tick
@@ -73,7 +83,10 @@ Public Class PolicyTests
                 Exit For
             End If
             If f.GetType.Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
-                Asked.Add(f.Text)
+                ' A user answers a box only once it waits for them: the screen that showed it knows then that it has asked.
+                If Not f Is Seen Then Seen = f : Waited = False
+                If Not Waited Then Exit For
+                Asked.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = DialogResult.Yes
                 Exit For
             End If
@@ -250,7 +263,7 @@ Public Class PolicyTests
         Dim id As Integer = CInt(f.ParentTableCM.Current("ins_UniId"))
         Answer()
         TheProgram.Press(f, NavigatorButtons.DeleteBTN)
-        Assert.Single(Asked)
+        Assert.Equal(CaltaVik.Globals.GetMessage(421), Assert.Single(Asked))
         Assert.Equal(True, CBool(P.Scalar("SELECT ins_Storno FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
         Assert.Equal(0D, CDec(P.Scalar("SELECT ins_Price FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
     End Sub
