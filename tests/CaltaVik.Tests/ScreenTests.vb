@@ -204,21 +204,7 @@ Namespace Global.CaltaVik.Tests
         Public Sub MediumIsDeletedAfterOneQuestion()
             P.Scalar("INSERT INTO istMedia (media_SysActive, media_Name) VALUES (1, N'Rádió')")
             Dim f As Reservation.daldelorMedia = Open(New Reservation.daldelorMedia())
-            Dim Questions As Integer = 0
-            Dim t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   For Each m As Form In Application.OpenForms
-                                       If m.GetType.Name = "MessageBoxForm" AndAlso m.Visible Then
-                                           Questions += 1
-                                           m.DialogResult = DialogResult.Yes
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-            t.Start()
-            Press(f, NavigatorButtons.DeleteBTN)
-            t.Stop()
-            Assert.Equal(1, Questions)
+            Assert.Equal(1, Boxes(Sub() Press(f, NavigatorButtons.DeleteBTN)))
             Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istMedia WHERE media_SysActive = 1 AND media_Name = N'Rádió'")))
         End Sub
 
@@ -282,22 +268,32 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istBookkeepingConfigInsurance WHERE bookcfgins_insco_TechId = 7")))
         End Sub
 
-        ''' <summary>How many message boxes showed while act ran, each answered Yes.</summary>
+        ''' <summary>
+        ''' How many message boxes showed while act ran, each answered Yes once it waits for the user (the program idle since it
+        ''' showed), as a user answers it: a screen whose box was answered before takes it as not asked, and asks again.
+        ''' </summary>
         Private Shared Function Boxes(ByVal act As Action) As Integer
             Dim n As Integer = 0
+            Dim Seen As Form = Nothing
+            Dim Waited As Boolean = False
+            Dim Idled As EventHandler = Sub(s As Object, e As System.EventArgs) Waited = True
             Dim t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    For Each m As Form In Application.OpenForms
                                        If m.GetType.Name = "MessageBoxForm" AndAlso m.Visible Then
+                                           If m IsNot Seen Then Seen = m : Waited = False
+                                           If Not Waited Then Exit For
                                            n += 1
                                            m.DialogResult = DialogResult.Yes
                                            Exit For
                                        End If
                                    Next
                                End Sub
+            AddHandler Application.Idle, Idled
             t.Start()
             act()
             t.Stop()
+            RemoveHandler Application.Idle, Idled
             Return n
         End Function
 
