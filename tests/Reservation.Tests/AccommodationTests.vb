@@ -223,12 +223,15 @@ Partial Public Class MasterDataTests
         ' on day 1's date, then saved on 3 July as a day of its own.
         Dim Days As DataGrid = CType(Field("AccomContGrid"), DataGrid)
         ClickRow(Days, 1)
-        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
-        For Each Typed As String() In New String()() {New String() {"accomcont_Date", "2027.07.01"}, New String() {"accomcont_IsCont", ""}, New String() {"accomcont_Amount", "3"}}
-            ClickAt(Field(Typed(0)))
-            If Typed(1) <> "" Then TypeKeys("{END}+{HOME}" & Typed(1))
-        Next
-        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Dim NewDay As Action(Of String, String) = Sub(Day As String, Amount As String)
+                                                      Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+                                                      For Each Typed As String() In New String()() {New String() {"accomcont_Date", Day}, New String() {"accomcont_IsCont", ""}, New String() {"accomcont_Amount", Amount}}
+                                                          ClickAt(Field(Typed(0)))
+                                                          If Typed(1) <> "" Then TypeKeys("{END}+{HOME}" & Typed(1))
+                                                      Next
+                                                      Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+                                                  End Sub
+        NewDay("2027.07.01", "3")
         Assert.NotEqual(FormStates.Browse, Screen.FormState)
         Assert.Equal(CaltaVik.Globals.GetMessage(197), Screen.ErrorProvider.GetError(Field("accomcont_Date")))
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istAccomodationCont")))
@@ -257,12 +260,7 @@ Partial Public Class MasterDataTests
             Watcher.Start()
         Next
         Assert.Equal(0, Screen.ParentView.Count)
-        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
-        For Each Typed As String() In New String()() {New String() {"accomcont_Date", "2027.07.05"}, New String() {"accomcont_IsCont", ""}, New String() {"accomcont_Amount", "2"}}
-            ClickAt(Field(Typed(0)))
-            If Typed(1) <> "" Then TypeKeys("{END}+{HOME}" & Typed(1))
-        Next
-        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        NewDay("2027.07.05", "2")
         Assert.Equal(2, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-05' AND accomcont_SysActive = 1")))
     End Sub
 
