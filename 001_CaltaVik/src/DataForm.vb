@@ -1179,6 +1179,15 @@ Public Class DataForm
         Next
     End Sub
 
+    ''' <summary>
+    ''' For an input grid's Enter. Mono: a grid given the focus on its new-row line (an empty list) edits that line without
+    ''' adding it to its list, and the first cell typed was lost; the line is added here, as the grid adds it when a click or
+    ''' key moves onto it.
+    ''' </summary>
+    Protected Shared Sub TakeNewLine(ByVal Grid As DataGrid)
+        If Grid.CurrentRowIndex = Grid.BindingContext(Grid.DataSource, Grid.DataMember).Count Then Grid.CurrentCell = Grid.CurrentCell
+    End Sub
+
     Private Shared Sub KeyIntoHiddenBox(ByVal sender As Object, ByVal e As KeyPressEventArgs)
         If Not CType(sender, Control).Visible Then CType(sender, DataGridTextBox).IsInEditOrNavigateMode = True
     End Sub

@@ -283,12 +283,9 @@ Public Class daldelorInvoice
         End If
     End Sub
 
-    ''' <summary>
-    ''' Mono: the grid given the focus on the new line of an invoice with no items edits that line without adding it to its list,
-    ''' and the first cell typed was lost; the line is added here, as the grid adds it when a click or key moves onto it.
-    ''' </summary>
+    ''' <summary>The new line of an invoice with no items is taken as the grid is entered (the first cell typed was lost).</summary>
     Private Sub DetailGrid_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailGrid.Enter
-        If DetailGrid.CurrentRowIndex = DetailView.Count Then DetailGrid.CurrentCell = DetailGrid.CurrentCell
+        TakeNewLine(DetailGrid)
     End Sub
 
     Private Sub daldelorInvoice__AddNew() Handles MyBase._AddNew

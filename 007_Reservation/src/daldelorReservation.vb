@@ -102,14 +102,12 @@ Partial Public Class daldelorReservation
     End Sub
 
     ''' <summary>
-    ''' Mono: a grid given the focus on its new-row line (an empty list) edits that line without adding it to its
-    ''' list, so the first name typed was lost; the line is added here, as the grid adds it when a click or key moves onto it.
+    ''' The new-row line of an empty list is taken as the grid is entered (the first name typed was lost).
     ''' Their text columns show an empty cell as empty (NullText ""): a click into a new line's edit box put the cursor
     ''' inside its "(null)", and the name was typed around it.
     ''' </summary>
     Private Sub InputGrid_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TurnGrid.Enter, PassengerGrid.Enter
-        Dim Grid As DataGrid = CType(sender, DataGrid)
-        If Grid.CurrentRowIndex = Grid.BindingContext(Grid.DataSource, Grid.DataMember).Count Then Grid.CurrentCell = Grid.CurrentCell
+        TakeNewLine(CType(sender, DataGrid))
     End Sub
 
     ''' <summary>
