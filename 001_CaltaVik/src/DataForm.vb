@@ -1136,6 +1136,7 @@ Public Class DataForm
                                      For Each Box As Control In Grid.Controls
                                          If TypeOf Box Is DataGridTextBox Then Box.Visible = False
                                      Next
+                                     Grid.Enabled = True
                                      Grid.DataSource = ParentView
                                      If Grid.CurrentRowIndex <> ParentTableCM.Position Then Grid.CurrentRowIndex = ParentTableCM.Position
                                  End If
@@ -1153,11 +1154,13 @@ Public Class DataForm
 
     ''' <summary>
     ''' A list grid unbound, the focus first going to Leave where it is in the grid or would come back to it (the grid still the
-    ''' screen's active control after another screen was in front). Mono: an unbound grid fails when it is left.
+    ''' screen's active control after another screen was in front). Mono: an unbound grid fails when it is left, and entered (a
+    ''' click, a Tab) it failed on every move of the focus: it stays disabled until it is bound again.
     ''' </summary>
     Protected Sub UnbindList(ByVal Grid As DataGrid, ByVal Leave As Control)
         If Grid.ContainsFocus OrElse ActiveControl Is Grid OrElse Grid.Contains(ActiveControl) Then Leave.Focus()
         Grid.DataSource = Nothing
+        Grid.Enabled = False
     End Sub
 
     Private ReadOnly Kept As New ArrayList

@@ -70,8 +70,9 @@ Public Class daldelorStockMove
     Private Sub daldelorStockMove__InitializeDataForm() Handles MyBase._InitializeDataForm
         SetNaviButtons(True, False, False, False, False, False, True)
         SetParentDataSource(StockMoveDA, "stockmove_Date DESC", "")
-        ' Bound once the moves are read (Mono: a grid bound to the empty list as they come keeps to row 1 for good).
-        StockMoveGrid.DataSource = ParentView
+        ' Bound once the moves are read (Mono: a grid bound to the empty list as they come keeps to row 1 for good), and only
+        ' while there are moves: empty, the screen's only control, it ended the program on Tab.
+        ShowListWhileBrowsing(StockMoveGrid, Me)
     End Sub
 
 End Class

@@ -252,6 +252,9 @@ Public Class StatementTests
             moves.Activate()
             Application.DoEvents()
         Next
+        ' #68.2: the empty list clicked, then Tab: nothing ends.
+        ClickAt(C(moves, "StockMoveGrid"))
+        PressTab(If(moves.ActiveControl, moves))
         Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
     End Sub
 

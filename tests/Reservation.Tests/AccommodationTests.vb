@@ -115,15 +115,17 @@ Partial Public Class MasterDataTests
     <Fact>
     Public Sub LowCostBookingWithTwoPassengersAndTwoSegmentsIsSavedListedAndInvoiced()
         Birth(New Reservation.daldelorFapadTicket(FormTypes.Insert))
+        ' #68.1: the empty list clicked into first.
+        Dim Reports As New List(Of Exception)
+        Dim Report As Threading.ThreadExceptionEventHandler = Sub(s, e) Reports.Add(e.Exception)
+        AddHandler Application.ThreadException, Report
+        ClickAt(Field("DataGrid1"))
         Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
         Enter("c_fp_LCC", "W6")
         Enter("fp_BookDate", New Date(2027, 6, 1))
         Enter("fp_BookerName", "Kiss Anna")
         Enter("fp_airline_UniId", 1)
         ' The empty grids, reached by Tab from their page's tab (clicked) and clicked into, each then Tab: no error report, nothing ends.
-        Dim Reports As New List(Of Exception)
-        Dim Report As Threading.ThreadExceptionEventHandler = Sub(s, e) Reports.Add(e.Exception)
-        AddHandler Application.ThreadException, Report
         Dim Tabs As TabControl = CType(Field("TabControl1"), TabControl)
         For Each Grid As String In New String() {"PassengerGrid", "FareGrid", "SegmentsGrid"}
             Dim r As Drawing.Rectangle = Tabs.GetTabRect(Tabs.TabPages.IndexOf(CType(Field(Grid).Parent, TabPage)))
