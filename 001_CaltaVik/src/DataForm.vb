@@ -1386,13 +1386,19 @@ Public Class DataForm
 
     ''' <summary>
     ''' Mono: a grid with no line (its list empty, and no new-row line: read-only, or a list that takes no new rows) fails on
-    ''' Tab (IndexOutOfRange in ScrollToRow; the program ended): entered, by a click or a Tab, it hands the focus on.
+    ''' Tab (IndexOutOfRange in ScrollToRow; the program ended): entered, by a click or a Tab, it hands the focus on. Its edit
+    ''' controls are hidden first: a combo column's combo stays shown after its edit, and the focus went to it, in the grid.
     ''' </summary>
     Private Sub PassEmptyGrid(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Grid As DataGrid = CType(sender, DataGrid)
         If IsNothing(Grid.DataSource) Then Exit Sub
         Dim List As IBindingList = TryCast(CType(Grid.BindingContext(Grid.DataSource, Grid.DataMember), CurrencyManager).List, IBindingList)
-        If Not IsNothing(List) AndAlso List.Count = 0 AndAlso (Grid.ReadOnly OrElse Not List.AllowNew) Then SelectNextControl(Grid, True, True, True, True)
+        If Not IsNothing(List) AndAlso List.Count = 0 AndAlso (Grid.ReadOnly OrElse Not List.AllowNew) Then
+            For Each Box As Control In Grid.Controls
+                Box.Visible = False
+            Next
+            SelectNextControl(Grid, True, True, True, True)
+        End If
     End Sub
 
     ''' <summary>

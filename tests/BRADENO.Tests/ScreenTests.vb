@@ -264,6 +264,12 @@ Public Class ScreenTests
         Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail, istToken WHERE tokendet_token_UniId = token_UniId AND token_Name = 'Nyári akció'")))
         Assert.Equal("B2", CStr(P.Scalar("SELECT tokendet_Code FROM istTokenDetail WHERE tokendet_Number = 'U-0002'")))
         Assert.Equal("A3", CStr(P.Scalar("SELECT tokendet_Code FROM istTokenDetail WHERE tokendet_Number = 'U-0003' AND tokendet_Price = 10000")))
+        ' A voucher's Állapot cell clicked, then the empty issue chosen in the list: its grid clicked, then Tab, end nothing (#68.3).
+        ClickRow(f.DetailGrid, 0, 4)
+        ClickAt(f.ListBox1, New Drawing.Point(10, f.ListBox1.GetItemRectangle(f.ListBox1.FindStringExact("Üres kör")).Top + 5))
+        ClickAt(f.DetailGrid)
+        PressTab(f.ActiveControl)
+        Assert.Empty(TheProgram.Errors)
 
         ' Voucher status change (the Records menu's modal dialog): both vouchers become "Kiadott"; the dialog is
         ' disposed once done (left to the finalizer, it was laid out again at exit: GDI+ error, exit code 255).
