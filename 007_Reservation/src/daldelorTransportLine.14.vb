@@ -168,9 +168,10 @@ Partial Public Class daldelorTransportLine
     Private Sub daldelorTransportLine__FormStateChanged(ByVal Sender As System.Object, ByVal e As CaltaVik.EventArgs.FormStateChangedEventArg) Handles Me._FormStateChanged
 
         Select Case e.FormState
-            Case FormStates.Normal
+            Case FormStates.Normal, FormStates.NoData
 
-                ' --- Close inputs and disable the child buttons
+                ' --- Close inputs and disable the child buttons; a station left open by the line's Mégse is closed with it.
+                If TransStation_State = FormStates.Inserting Or TransStation_State = FormStates.Modifing Then CloseInputTransStation()
                 CaltaVik.Globals.OpenCloseInput(TransStation_TabPage, False, "INPUT", "CONTROL")
                 TransStation_AddNewBTN.Enabled = False
                 TransStation_ModifyBTN.Enabled = False
@@ -189,6 +190,8 @@ Partial Public Class daldelorTransportLine
                 TransContGrid.TableStyles(0).GridColumnStyles("deleted").ReadOnly = True
 
             Case FormStates.Editing, FormStates.AddNew
+                ' The departure's fields open through its own Hozzáadás or Módosítás.
+                CaltaVik.Globals.OpenCloseInput(Me.TransCont_TabPage, False, "INPUT", "CONTROL")
                 TransStation_AddNewBTN.Enabled = True
                 ' Modify and delete are enabled only when the list has rows. Add is always enabled
                 ' in these states.

@@ -80,13 +80,24 @@ Partial Public Class MasterDataTests
     <Fact>
     Public Sub TransportLineWithStationsDepartureAndTimetableIsSavedAndFoundAgain()
         Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Active, client_Supplier) VALUES (1, 1, @p0, 1, 1)", "Balaton Busz Kft.")
+        ' #68.5: a station begun, the line's Mégse, then Új: the station panel is closed, and stations are added below.
         NewTransportLine("101")
-        ' A click into each empty grid, then Tab and Tab again, end nothing; Hozzáadás then adds the lines.
+        ClickOnTab("TransStation_AddNewBTN")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.CancelSaveBTN)
+        NewTransportLine("101")
+        ' A click into each empty grid, then Tab and Tab again, end nothing, nor does Tab through the page from its tab
+        ' (#68.4: no departure yet); Hozzáadás then adds the lines.
+        Dim Tabs As TabControl = CType(Field("TabControl1"), TabControl)
         For Each Grid As String In New String() {"TransStationGrid", "dgTimeTableDetail", "TransContGrid"}
             ShowTab(Grid)
+            Dim Page As Drawing.Rectangle = Tabs.GetTabRect(Tabs.SelectedIndex)
             ClickAt(Field(Grid))
             PressTab(Screen.ActiveControl)
             PressTab(Screen.ActiveControl)
+            ClickAt(Tabs, New Drawing.Point(Page.Left + 5, Page.Top + 5))
+            For i As Integer = 1 To 8
+                PressTab(Screen.ActiveControl)
+            Next
         Next
         AddStation(1, 1)
         AddStation(2, 2)
