@@ -293,7 +293,14 @@ GO
 
 CREATE PROCEDURE dbo.istDeliveredElementsSP_Select
 AS
-SELECT de_UniId, de_Element_UniId, de_TableName, de_DeliveredDate FROM istDeliveredElements ORDER BY de_UniId
+SELECT de_UniId, de_Element_UniId, de_TableName, de_DeliveredDate,
+    CASE de_TableName WHEN 'istInvoice' THEN inv_Number WHEN 'istSupplier' THEN supp_Number WHEN 'istCashReceipt' THEN cashrec_Number WHEN 'istInsuranceInvoice' THEN insinv_Number END AS ElementNumber
+FROM istDeliveredElements
+    LEFT JOIN istInvoice ON de_TableName = 'istInvoice' AND inv_UniId = de_Element_UniId
+    LEFT JOIN istSupplier ON de_TableName = 'istSupplier' AND supp_UniId = de_Element_UniId
+    LEFT JOIN istCashReceipt ON de_TableName = 'istCashReceipt' AND cashrec_UniId = de_Element_UniId
+    LEFT JOIN istInsuranceInvoice ON de_TableName = 'istInsuranceInvoice' AND insinv_UniId = de_Element_UniId
+ORDER BY de_UniId
 GO
 
 CREATE PROCEDURE dbo.istDeliveredElementsSP_Insert

@@ -8500,6 +8500,7 @@ Partial Public Class BookkeepingDS
             MyBase.Columns.Add(Me.columnde_TableName)
             Me.columnde_DeliveredDate = New Global.System.Data.DataColumn("de_DeliveredDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnde_DeliveredDate)
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("ElementNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnde_UniId}, true))
             Me.columnde_UniId.AutoIncrement = true
             Me.columnde_UniId.AutoIncrementSeed = -1

@@ -89,6 +89,9 @@ Public Class BookkeepingSendingControl
                 ' Relies on implicit conversion: a count of 0 disables the button and any other
                 ' count enables it.
                 frmView.btnClose.Enabled = Args("ElementsCount")
+                ' Bound again to the filled list (Mono: a grid bound to the empty list as its rows come shows none).
+                frmView.dgDeliveredElements.DataSource = Nothing
+                frmView.dgDeliveredElements.DataSource = frmView.ParentView
             End If
         End If
         frmView = Nothing

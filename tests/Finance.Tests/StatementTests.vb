@@ -460,6 +460,23 @@ Public Class StatementTests
                 Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(DISTINCT de_Element_UniId) FROM istDeliveredElements WHERE de_TableName = 'istInsuranceInvoice'")))
             Next
         Next
+        ' Reopened, the screen lists the temporarily closed documents by their numbers, and Lezár closes them (#69.3).
+        Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
+        P.CloseChildren()
+        P.Click("BookkeepingSending_Command")
+        Dim b As daldelorBookkeepingSending = P.Child(Of daldelorBookkeepingSending)()
+        Dim Grid As DataGrid = C(b, "dgDeliveredElements")
+        Dim rows As Integer = CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements"))
+        Assert.NotEqual(0, DarkPixels(Grid, 0, 0))
+        Dim numbers As New List(Of String)
+        For i As Integer = 0 To rows - 1
+            numbers.Add(CStr(Grid(i, 0)))
+        Next
+        Assert.Contains("VB000002", numbers) : Assert.Contains("SB000001/2026", numbers) : Assert.Contains("B1", numbers) : Assert.Contains("B0001", numbers)
+        ClickAt(C(b, "btnClose"))
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
+        Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements")))
+        Assert.Equal(7, CInt(P.Scalar("SELECT COUNT(*) FROM (SELECT inv_DeliveredDate AS d FROM istInvoice WHERE inv_Delivered = 1 UNION ALL SELECT supp_DeliveredDate FROM istSupplier WHERE supp_Delivered = 1 UNION ALL SELECT cashrec_DeliveredDate FROM istCashReceipt WHERE cashrec_Delivered = 1 UNION ALL SELECT insinv_DeliveredDate FROM istInsuranceInvoice WHERE insinv_Delivered = 1) AS x WHERE d = @p0", Today)))
     End Sub
 
     <Fact>
