@@ -72,6 +72,7 @@ Public Class Globals
                         End If
                         If Contr.Tag.IndexOf(KeyWord) <> -1 Then
                             Contr.Enabled = (TurnOn And GetAccess(Rule))
+                            If KeyWord = "INPUT" AndAlso Contr.Enabled Then BeginEdits(Contr)
 
                             Try
                                 If KeyWord = "SEARCH" Then
@@ -92,6 +93,7 @@ Public Class Globals
                         End If
                         If Contr.Tag.IndexOf(KeyWord) <> -1 Then
                             Contr.Enabled = TurnOn
+                            If KeyWord = "INPUT" AndAlso Contr.Enabled Then BeginEdits(Contr)
 
                             Try
                                 If KeyWord = "SEARCH" Then
@@ -115,6 +117,16 @@ NEXT_CONTROL:
 
     End Sub
 
+
+    ''' <summary>
+    ''' Mono's binding writes a typed value into the row with no edit begun (.NET's begins the row's edit first): the row that
+    ''' a field opened for input shows is put in edit, so that CancelCurrentEdit (Mégse) gives back its old values.
+    ''' </summary>
+    Private Shared Sub BeginEdits(ByVal Contr As Control)
+        For Each b As Binding In Contr.DataBindings
+            If b.IsBinding AndAlso b.BindingManagerBase.Position >= 0 AndAlso b.BindingManagerBase.Position < b.BindingManagerBase.Count AndAlso TypeOf b.BindingManagerBase.Current Is DataRowView Then CType(b.BindingManagerBase.Current, DataRowView).BeginEdit()
+        Next
+    End Sub
 
     Public Shared Sub ExecuteNonQurey(ByVal CommandText As String, Optional ByVal Connection As SqlConnection = Nothing, Optional ByVal NoCatch As Boolean = False)
 

@@ -160,6 +160,10 @@ Namespace Global.Finance.Tests
                     Push("AddPaymentBTN") : PressKey(Screen.ActiveControl, Keys.Escape) : Push("CancelPaymentBTN")
                     ClickRow(FinanceProgram.Member(Screen, "PaymentGrid"), 0)
                     Push("ModifyPaymentBTN") : Put("ftpay_Amount", 3500D) : Push("SavePaymentBTN")
+                    ' #69.2: Módosítás, a value typed, then Mégse gives back the old tax, segment and payment.
+                    Push("ModifyTaxBTN") : ClickAt(FinanceProgram.Member(Screen, "fttax_Amount")) : TypeKeys("7777") : Push("CancelTaxBTN")
+                    Push("ModifyBTN") : ClickAt(FinanceProgram.Member(Screen, "ftseg_Class")) : TypeKeys("{END}+{HOME}W") : Push("CancelBTN")
+                    Push("ModifyPaymentBTN") : ClickAt(FinanceProgram.Member(Screen, "ftpay_Amount")) : TypeKeys("9999") : Push("CancelPaymentBTN")
                     Fee.Value = 500D
                 End If
                 FinanceProgram.Member(Screen, "c_ft_Comment").Text = "Módosítva"
