@@ -283,6 +283,11 @@ Public Class daldelorInvoice
         End If
     End Sub
 
+    ''' <summary>Each item keeps its own texts (after Ok, line 1 took line 2's VAT).</summary>
+    Private Sub DetailGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailGrid.CurrentCellChanged
+        PutBackEditBoxes(DetailGrid)
+    End Sub
+
     ''' <summary>The new line of an invoice with no items is taken as the grid is entered (the first cell typed was lost).</summary>
     Private Sub DetailGrid_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailGrid.Enter
         TakeNewLine(DetailGrid)

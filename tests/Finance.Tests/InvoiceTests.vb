@@ -94,6 +94,9 @@ Namespace Global.Finance.Tests
         <Fact>
         Public Sub TwoInvoicesOnOneScreenAndAStornoHaveTheirVAT()
             Dim Screen As Finance.daldelorInvoice = NewInvoice(CaltaVik.Enums.InvoiceType.InlandCustomer)
+            ' #69.1: Módosítás and Ok on it keeps each line's VAT (line 1 took line 2's).
+            FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
+            FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
             FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
             FinanceProgram.Member(Screen, "c_inv_Name").Text = "Nagy Bt."
             AddItem(Screen, "Szallas", 1, 1000, 1270)
