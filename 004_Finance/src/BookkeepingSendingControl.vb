@@ -92,6 +92,8 @@ Public Class BookkeepingSendingControl
                 ' Bound again to the filled list (Mono: a grid bound to the empty list as its rows come shows none).
                 frmView.dgDeliveredElements.DataSource = Nothing
                 frmView.dgDeliveredElements.DataSource = frmView.ParentView
+                ' Mono's grid edits row 0 of an empty list as it is entered (IndexOutOfRange on a click): with no element it takes no input.
+                frmView.dgDeliveredElements.Enabled = (Args("ElementsCount") > 0)
             End If
         End If
         frmView = Nothing

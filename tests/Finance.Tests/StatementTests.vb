@@ -477,6 +477,8 @@ Public Class StatementTests
         Next
         Assert.Contains("VB000002", numbers) : Assert.Contains("SB000001/2026", numbers) : Assert.Contains("B1", numbers) : Assert.Contains("B0001", numbers)
         ClickAt(C(b, "btnClose"))
+        ' The grid, empty after it, takes a click and a key with no error report (#72.4).
+        ClickAt(Grid) : PressKey(Grid, Keys.Down)
         Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
         Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements")))
         Assert.Equal(7, CInt(P.Scalar("SELECT COUNT(*) FROM (SELECT inv_DeliveredDate AS d FROM istInvoice WHERE inv_Delivered = 1 UNION ALL SELECT supp_DeliveredDate FROM istSupplier WHERE supp_Delivered = 1 UNION ALL SELECT cashrec_DeliveredDate FROM istCashReceipt WHERE cashrec_Delivered = 1 UNION ALL SELECT insinv_DeliveredDate FROM istInsuranceInvoice WHERE insinv_Delivered = 1) AS x WHERE d = @p0", Today)))
