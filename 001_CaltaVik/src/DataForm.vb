@@ -1133,9 +1133,7 @@ Public Class DataForm
                                  If ParentView.Count = 0 Then
                                      UnbindList(Grid, Leave)
                                  ElseIf IsNothing(Grid.DataSource) AndAlso (FormState = Enums.FormStates.Browse OrElse FormState = Enums.FormStates.NoData) Then
-                                     For Each Box As Control In Grid.Controls
-                                         If TypeOf Box Is DataGridTextBox Then Box.Visible = False
-                                     Next
+                                     HideEditBoxes(Grid)
                                      Grid.Enabled = True
                                      Grid.DataSource = ParentView
                                      If Grid.CurrentRowIndex <> ParentTableCM.Position Then Grid.CurrentRowIndex = ParentTableCM.Position
@@ -1161,6 +1159,16 @@ Public Class DataForm
         If Grid.ContainsFocus OrElse ActiveControl Is Grid OrElse Grid.Contains(ActiveControl) Then Leave.Focus()
         Grid.DataSource = Nothing
         Grid.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Mono leaves a grid's edit box shown over the cell edited last, with its value; a click there goes to the box, not to the
+    ''' grid. For a list grid bound again, and a lines grid as a new record begins (the new record's first click was lost).
+    ''' </summary>
+    Protected Shared Sub HideEditBoxes(ByVal Grid As DataGrid)
+        For Each Box As Control In Grid.Controls
+            If TypeOf Box Is DataGridTextBox Then Box.Visible = False
+        Next
     End Sub
 
     Private ReadOnly Kept As New ArrayList

@@ -315,6 +315,7 @@ Public Class daldelorInvoice
         ' The bound date boxes take the dates now, so that saving doesn't write their empty values back.
         ParentTableCM.Refresh()
         daldelorInvoice__PositonChanged()
+        HideEditBoxes(DetailGrid)
     End Sub
 
     Private Function CenterUniId() As Integer

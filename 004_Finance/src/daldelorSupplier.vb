@@ -304,6 +304,7 @@ Public Class daldelorSupplier
         ' The bound date boxes take the dates now, so that saving doesn't write their empty values back.
         ParentTableCM.Refresh()
         daldelorSupplier__PositonChanged()
+        HideEditBoxes(DetailGrid)
     End Sub
 
     ''' <summary>

@@ -34,6 +34,29 @@ Namespace Global.Finance.Tests
             TypeKeys(vat & "{TAB}" & Name & "{TAB}1{TAB}" & Net & "{TAB}" & Gross)
         End Sub
 
+        ''' <summary>
+        ''' #73.2: after an invoice saved with line 1's VAT typed and Tab (its name), a list row clicked and Új, the new invoice's
+        ''' name cell clicked takes the name typed (the edit box left shown over it took the click, and the grid went to the VAT).
+        ''' </summary>
+        <Fact>
+        Public Sub NewInvoicesLineTakesTheClickOnItsCell()
+            Dim Screen As Finance.daldelorInvoice = P.Open(New Finance.daldelorInvoice(CaltaVik.Enums.InvoiceType.InlandCustomer))
+            FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+            FinanceProgram.Member(Screen, "c_inv_Name").Text = "Kovács Kft."
+            AddItem(Screen, "Szallas", 1, 1000, 1270)
+            Dim Lines As DataGrid = CType(FinanceProgram.Member(Screen, "DetailGrid"), DataGrid)
+            ClickRow(Lines, 0, 0)
+            TypeKeys("1{TAB}")
+            FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+            ClickRow(CType(FinanceProgram.Member(Screen, "InvoiceGrid"), DataGrid), 0)
+            FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+            FinanceProgram.Member(Screen, "c_inv_Name").Text = "Nagy Bt."
+            ClickRow(Lines, 0, 1)
+            TypeKeys("Utazas")
+            FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+            Assert.Equal("Utazas", CStr(P.Scalar("SELECT invdet_Name FROM istInvoiceDetail JOIN istInvoice ON inv_UniId = invdet_inv_UniId WHERE inv_Name = N'Nagy Bt.'")))
+        End Sub
+
         ''' <summary>Issue 11: both items of the invoice reach the database through the screen's SqlCommandBuilder.</summary>
         <Fact>
         Public Sub InvoiceOfEachKindIsSavedWithTwoItemsAndItsVAT()

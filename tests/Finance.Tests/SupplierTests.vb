@@ -90,6 +90,21 @@ Namespace Global.Finance.Tests
             ClickRow(Invoices, 0)
             Assert.Equal("Második Kft.", CStr(Again.ParentTableCM.Current("supp_Name")))
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplier")))
+
+            ' A line given, its VAT amount typed and Tab (line 1's Pozíciószám), Ok; a list row clicked, Új: the new invoice's
+            ' empty Pozíciószám clicked takes the number typed (#73.2: the edit box left shown over it took the click).
+            FinanceProgram.Press(Again, NavigatorButtons.ModifyBTN)
+            Dim Lines As DataGrid = CType(FinanceProgram.Member(Again, "DetailGrid"), DataGrid)
+            ClickRow(Lines, 0, 0)
+            TypeKeys("1{TAB}100{TAB}27{TAB}")
+            FinanceProgram.Press(Again, NavigatorButtons.SaveBTN)
+            ClickRow(Invoices, 0)
+            FinanceProgram.Press(Again, NavigatorButtons.AddNewBTN)
+            FinanceProgram.Member(Again, "c_supp_Name").Text = "Harmadik Kft."
+            ClickRow(Lines, 0, 3)
+            TypeKeys("77")
+            FinanceProgram.Press(Again, NavigatorButtons.SaveBTN)
+            Assert.Equal("77", CStr(P.Scalar("SELECT suppdet_PositionNumber FROM istSupplierDetail JOIN istSupplier ON supp_UniId = suppdet_supp_UniId WHERE supp_Name = N'Harmadik Kft.'")))
         End Sub
 
     End Class
