@@ -84,6 +84,16 @@ Partial Public Class daldelorInsuranceInvoice
       setDetailButtonsMode(True)
    End Sub
 
+   ' Mono: the read-only lines grid, moved to the first line as it comes to the empty list (Add New Detail, the
+   ' cancellation invoice's line, the policies chosen), fails before it has the line and keeps to it (a click chose no
+   ' line: Módosítás took the last one added). Runs before the list manager's handler: the grid is bound again with it.
+   Private Sub DetailView_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DetailView.ListChanged
+      If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso DetailView.Count = 1 AndAlso Not IsNothing(DetailGrid.DataSource) Then
+         DetailGrid.DataSource = Nothing
+         DetailGrid.SetDataBinding(DetailView, "")
+      End If
+   End Sub
+
    Private Sub DeleteDetailBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteDetailBTN.Click
       If MsgBox(GetMessage(441), MsgBoxStyle.YesNo, GetMessage(442)) = MsgBoxResult.Yes Then
          DetailCM.RemoveAt(DetailCM.Position)

@@ -543,8 +543,21 @@ Public Class PolicyTests
         Click(f, "StornoBTN")
         Assert.Single(Asked)
         Dim invoice As Finance.daldelorInsuranceInvoice = Child(Of Finance.daldelorInsuranceInvoice)()
-        ' Saved from the toolbar, which validates no field: the generated line has no policy number, which
-        ' the line's own check flags once its field is left.
+        ' A second line through the lines panel; the grid draws both, and the line clicked is the one Módosítás changes.
+        Click(invoice, "AddNewDetailBTN")
+        Enter(C(Of TextBox)(invoice, "insinvdet_InsNumber"), "K0002")
+        Enter(C(Of Control)(invoice, "insinvdet_Price"), 2000)
+        Click(invoice, "SaveDetailBTN")
+        Dim lines As DataGrid = C(Of DataGrid)(invoice, "DetailGrid")
+        Assert.True(DarkPixels(lines, 1, 1) > 0)
+        For Each line As Integer In New Integer() {0, 1}
+            ClickRow(lines, line)
+            Click(invoice, "ModifyDetailBTN")
+            Enter(C(Of TextBox)(invoice, "insinvdet_InsNumber"), "K000" & (line + 1).ToString)
+            Enter(C(Of Control)(invoice, "insinvdet_Amount"), line + 2)
+            Click(invoice, "SaveDetailBTN")
+        Next
+        ' Saved from the toolbar, which validates no field.
         invoice.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
         Application.DoEvents()
         Assert.Empty(TheProgram.Errors)
@@ -554,8 +567,9 @@ Public Class PolicyTests
         invoice.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
         Application.DoEvents()
         Dim inv As Integer = CInt(P.Scalar("SELECT insinv_UniId FROM istInsuranceInvoice WHERE insinv_res_TechId = 9303"))
-        Assert.Equal(4500D, CDec(P.Scalar("SELECT insinv_Price FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv)))
-        Assert.Equal(4500D, CDec(P.Scalar("SELECT insinvdet_SumPrice FROM istInsuranceInvoiceDetail WHERE insinvdet_insinv_UniId = @p0", inv)))
+        Assert.Equal(15000D, CDec(P.Scalar("SELECT insinv_Price FROM istInsuranceInvoice WHERE insinv_UniId = @p0", inv)))
+        Assert.Equal(9000D, CDec(P.Scalar("SELECT insinvdet_SumPrice FROM istInsuranceInvoiceDetail WHERE insinvdet_insinv_UniId = @p0 AND insinvdet_InsNumber = 'K0001'", inv)))
+        Assert.Equal(6000D, CDec(P.Scalar("SELECT insinvdet_SumPrice FROM istInsuranceInvoiceDetail WHERE insinvdet_insinv_UniId = @p0 AND insinvdet_InsNumber = 'K0002'", inv)))
 
         ClickMenu(P.Main.InsuranceInvoice_Menu)
         Dim list As Finance.daldelorInsuranceInvoice = Child(Of Finance.daldelorInsuranceInvoice)()
@@ -565,7 +579,7 @@ Public Class PolicyTests
         For i As Integer = 0 To list.ParentTableCM.Count - 1
             If CInt(CType(list.ParentTableCM.List(i), DataRowView)("insinv_UniId")) = inv Then list.ParentTableCM.Position = i
         Next
-        Assert.Equal(4500D, CDec(list.ParentTableCM.Current("insinv_Price")))
+        Assert.Equal(15000D, CDec(list.ParentTableCM.Current("insinv_Price")))
         list.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
         Application.DoEvents()
         Assert.NotNull(Child(Of CaltaVik.daldelorPrintView)())
