@@ -1392,7 +1392,7 @@ Public Class DataForm
     ''' Tab (IndexOutOfRange in ScrollToRow; the program ended): entered, by a click or a Tab, it hands the focus on. Its edit
     ''' controls are hidden first: a combo column's combo stays shown after its edit, and the focus went to it, in the grid.
     ''' </summary>
-    Private Sub PassEmptyGrid(ByVal sender As Object, ByVal e As System.EventArgs)
+    Protected Sub PassEmptyGrid(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Grid As DataGrid = CType(sender, DataGrid)
         If IsNothing(Grid.DataSource) Then Exit Sub
         Dim List As IBindingList = TryCast(CType(Grid.BindingContext(Grid.DataSource, Grid.DataMember), CurrencyManager).List, IBindingList)

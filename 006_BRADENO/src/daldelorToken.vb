@@ -45,6 +45,8 @@ Public Class daldelorToken
             If TokenDS1.istTokenStatus.Rows.Count > 0 Then .Item("tokendet_tokenstat_UniId").DefaultValue = TokenDS1.istTokenStatus.Rows(0)("tokenstat_UniId")
         End With
         BindDetails()
+        ' The grid turned read-only over no lines while it has the focus hands it on, as it does when entered (Tab ended the program).
+        If Me.DetailGrid.ContainsFocus Then PassEmptyGrid(Me.DetailGrid, Nothing)
     End Sub
 
     ''' <summary>
@@ -65,6 +67,11 @@ Public Class daldelorToken
     ''' <summary>Mono begins a new row only when the cursor moves into the new-row line, which an empty grid starts on.</summary>
     Private Sub DetailGrid_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailGrid.Enter
         If Not Me.DetailGrid.ReadOnly AndAlso Me.BindingContext(Me.TokenDS1.istTokenDetail).Count = 0 Then Me.DetailGrid.CurrentCell = New DataGridCell(0, 0)
+    End Sub
+
+    ''' <summary>Each line keeps its own number (at Ok, Mono's edit box wrote line 2's into line 1, which was saved without its issue).</summary>
+    Private Sub DetailGrid_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailGrid.CurrentCellChanged
+        PutBackEditBoxes(DetailGrid)
     End Sub
 
     Private Sub daldelorToken__Save(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles MyBase._Save

@@ -222,17 +222,27 @@ Public Class ScreenTests
     Public Sub TokenWithItsVouchersIsSavedAndTheirStatusChanged()
         Dim f As daldelorToken = Open(Of daldelorToken)("Token_Command")
         ' An issue saved with no vouchers: Tab from the list into its read-only grid and Tab again, and a click into it, end nothing,
-        ' and so after Új → Mégse.
+        ' and so after Új → Mégse. Tab after Ok or Mégse, the grid holding the focus, ends nothing either (#72.1).
         TheProgram.Press(f, NavigatorButtons.AddNewBTN)
+        ClickAt(f.token_Name)
         f.token_Name.Text = "Üres kör"
+        PressTab(f.token_Name)
+        Assert.True(f.DetailGrid.ContainsFocus)
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        PressTab(f.ActiveControl)
         For Each Cancelled As Boolean In New Boolean() {False, True}
-            If Cancelled Then TheProgram.Press(f, NavigatorButtons.AddNewBTN) : TheProgram.Press(f, NavigatorButtons.CancelSaveBTN)
+            If Cancelled Then TheProgram.Press(f, NavigatorButtons.AddNewBTN) : ClickAt(f.DetailGrid) : TheProgram.Press(f, NavigatorButtons.CancelSaveBTN) : PressTab(f.ActiveControl)
             Assert.Equal(0, f.TokenDS1.istTokenDetail.Rows.Count)
             f.ListBox1.Focus()
             PressTab(f.ListBox1)
             PressTab(f.ActiveControl)
             ClickAt(f.DetailGrid)
+        Next
+        For Each Button As NavigatorButtons In New NavigatorButtons() {NavigatorButtons.SaveBTN, NavigatorButtons.CancelSaveBTN}
+            TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+            ClickAt(f.DetailGrid)
+            TheProgram.Press(f, Button)
+            PressTab(f.ActiveControl)
         Next
         Assert.Empty(TheProgram.Errors)
         TheProgram.Press(f, NavigatorButtons.AddNewBTN)
@@ -270,6 +280,14 @@ Public Class ScreenTests
         ClickAt(f.DetailGrid)
         PressTab(f.ActiveControl)
         Assert.Empty(TheProgram.Errors)
+        ' Two vouchers typed into it, Down from line 2 onto the new line, then Ok: both are saved under it (#73.1).
+        TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        ClickRow(f.DetailGrid, 0, 0)
+        TypeKeys("U-0004{TAB}A4{TAB}10000{TAB}")
+        ClickRow(f.DetailGrid, 1, 0)
+        TypeKeys("U-0005{TAB}A5{TAB}10000{TAB}{DOWN}")
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail, istToken WHERE tokendet_token_UniId = token_UniId AND token_Name = 'Üres kör' AND (tokendet_Number = 'U-0004' AND tokendet_Code = 'A4' OR tokendet_Number = 'U-0005' AND tokendet_Code = 'A5')")))
 
         ' Voucher status change (the Records menu's modal dialog): both vouchers become "Kiadott"; the dialog is
         ' disposed once done (left to the finalizer, it was laid out again at exit: GDI+ error, exit code 255).
