@@ -1390,7 +1390,9 @@ Public Class DataForm
     ''' <summary>
     ''' Mono: a grid with no line (its list empty, and no new-row line: read-only, or a list that takes no new rows) fails on
     ''' Tab (IndexOutOfRange in ScrollToRow; the program ended): entered, by a click or a Tab, it hands the focus on. Its edit
-    ''' controls are hidden first: a combo column's combo stays shown after its edit, and the focus went to it, in the grid.
+    ''' controls are hidden first: a combo column's combo stays shown after its edit, and the focus went to it, in the grid; and
+    ''' its tick columns' edit, left on a line gone (a departure begun, then the line's Mégse), is ended on no row: the grid
+    ''' wrote it to that line as the focus left (IndexOutOfRange in Commit).
     ''' </summary>
     Private Sub PassEmptyGrid(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Grid As DataGrid = CType(sender, DataGrid)
@@ -1400,6 +1402,7 @@ Public Class DataForm
             For Each Box As Control In Grid.Controls
                 Box.Visible = False
             Next
+            TicksOnNoRow(Grid, Nothing)
             SelectNextControl(Grid, True, True, True, True)
         End If
     End Sub

@@ -170,8 +170,9 @@ Partial Public Class daldelorTransportLine
         Select Case e.FormState
             Case FormStates.Normal, FormStates.NoData
 
-                ' --- Close inputs and disable the child buttons; a station left open by the line's Mégse is closed with it.
+                ' --- Close inputs and disable the child buttons; a station or departure left open by the line's Mégse is closed with it.
                 If TransStation_State = FormStates.Inserting Or TransStation_State = FormStates.Modifing Then CloseInputTransStation()
+                If TransCont_State = FormStates.Inserting Or TransCont_State = FormStates.Modifying Then CloseInputCont()
                 CaltaVik.Globals.OpenCloseInput(TransStation_TabPage, False, "INPUT", "CONTROL")
                 TransStation_AddNewBTN.Enabled = False
                 TransStation_ModifyBTN.Enabled = False

@@ -84,6 +84,10 @@ Partial Public Class MasterDataTests
         NewTransportLine("101")
         ClickOnTab("TransStation_AddNewBTN")
         Press(NavigatorEventTypes.Edit, NavigatorButtons.CancelSaveBTN)
+        ' #72.2: so is a departure begun.
+        NewTransportLine("101")
+        ClickOnTab("TransCont_AddNewBTN")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.CancelSaveBTN)
         NewTransportLine("101")
         ' A click into each empty grid, then Tab and Tab again, end nothing, nor does Tab through the page from its tab
         ' (#68.4: no departure yet); Hozzáadás then adds the lines.
