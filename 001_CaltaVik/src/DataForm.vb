@@ -1132,7 +1132,7 @@ Public Class DataForm
         Dim Show As Action = Sub()
                                  If ParentView.Count = 0 Then
                                      UnbindList(Grid, Leave)
-                                 ElseIf IsNothing(Grid.DataSource) AndAlso (FormState = Enums.FormStates.Browse OrElse FormState = Enums.FormStates.NoData) Then
+                                 ElseIf IsNothing(Grid.DataSource) AndAlso (FormState = Enums.FormStates.Browse OrElse FormState = Enums.FormStates.NoData) AndAlso Not ParentView(ParentView.Count - 1).IsNew Then
                                      For Each Box As Control In Grid.Controls
                                          If TypeOf Box Is DataGridTextBox Then Box.Visible = False
                                      Next

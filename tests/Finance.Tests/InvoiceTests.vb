@@ -88,6 +88,19 @@ Namespace Global.Finance.Tests
 
             Assert.Equal(1, Screen.SearchResult.Rows.Count)
             Assert.Equal(id, CInt(Screen.ParentTableCM.Current("inv_UniId")))
+
+            ' #72.3: Keresés straight after opening the screen (its record in edit once a field of it is left, as the program's opening leaves
+            ' its first field), a click into the name field, the name typed: the grid took the search row and the click ended it.
+            Dim Again As Finance.daldelorInvoice = P.Open(New Finance.daldelorInvoice(CaltaVik.Enums.InvoiceType.InlandCustomer))
+            ClickAt(CType(FinanceProgram.Member(Again, "c_inv_Number"), Control))
+            ClickAt(CType(FinanceProgram.Member(Again, "c_inv_Address"), Control))
+            FinanceProgram.Press(Again, NavigatorButtons.SearchBTN)
+            ClickAt(CType(FinanceProgram.Member(Again, "c_inv_Name"), Control))
+            TypeKeys("Kov")
+            FinanceProgram.Press(Again, NavigatorButtons.SeekBTN)
+            Assert.Equal(id, CInt(Again.ParentTableCM.Current("inv_UniId")))
+            Assert.Equal(CaltaVik.Enums.FormStates.Browse, Again.FormState)
+            Assert.DoesNotContain(P.Shown, Function(m) m.StartsWith("ErrorForm"))
         End Sub
 
         ''' <summary>Issue 27.2: two invoices saved one after the other on one screen each get their VAT rows, and so does the storno of one (negated).</summary>
