@@ -80,7 +80,8 @@ Partial Public Class daldelorFapadTicket
 
     Private Sub daldelorFapadTicket__BeforeSearch() Handles Me._BeforeSearch
 
-        DataGrid1.DataSource = Nothing
+        ' Mono: the list grid is left before it is unbound (left unbound, it failed).
+        UnbindList(DataGrid1, TabControl1)
 
     End Sub
 

@@ -186,6 +186,15 @@ Partial Public Class MasterDataTests
         Birth(New Reservation.daldelorFapadTicket(FormTypes.Insert))
         Assert.Equal(1, Screen.ParentView.Count)
         Assert.Equal("BUD->VIE->BUD", CStr(Screen.ParentTableCM.Current("fp_Route")))
+        ' #72.3: Keresés straight after opening, the list's grid having the focus (the screen unbinds it for the search), a click into
+        ' the locator, the locator typed, Ok: found, with no error report.
+        ClickRow(CType(Field("DataGrid1"), DataGrid), 0)
+        Press(NavigatorEventTypes.Search, NavigatorButtons.SearchBTN)
+        ClickAt(Field("c_fp_LCC"))
+        TypeKeys("W6")
+        Press(NavigatorEventTypes.Search, NavigatorButtons.SeekBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal("W6", CStr(Screen.ParentTableCM.Current("fp_LCC")))
         Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Supplier, client_Active, client_airline_UniId, client_country_UniId) VALUES (100, 1, @p0, 1, 1, 1, 1)", "Wizz Air Hungary Kft.")
         Dim Booking As DataForm = Screen
         Click("SupplierButton")
