@@ -231,6 +231,8 @@ Partial Public Class daldelorInsurancePolicy
         Select Case Me.FormState
             Case Enums.FormStates.Megtekintes
                 Me.ProductView.RowFilter = ""
+                ' Mono leaves the bound box unselected when its list's filter changes: the policy's product is put back.
+                Me.ins_insprod_UniId.DataBindings("SelectedValue").ReadValue()
 
                 Me.ClearErrors()
                 Me.DetailTabPage.Tag = ""
