@@ -437,6 +437,19 @@ Public Class PolicyTests
             Dim id As Integer = CInt(P.Scalar("SELECT MAX(ins_UniId) FROM istInsurancePolicy WHERE ins_ClientName = @p0", "Képernyő " & i))
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", id)))
             Assert.Equal(i = 2, CBool(P.Scalar("SELECT ins_Manual FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
+            ' #73.3: after Ok the product box shows the policy's product; Módosítás, the client's name typed on and Tab, Ok saves it with the product.
+            Dim product As ComboBox = C(Of ComboBox)(f, "ins_insprod_UniId")
+            Assert.Equal(1, CInt(product.SelectedValue))
+            TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+            TheProgram.ShowTab(C(Of TextBox)(f, "c_ins_ClientName"))
+            ClickAt(C(Of TextBox)(f, "c_ins_ClientName"))
+            TypeKeys("{END} B")
+            PressTab(C(Of TextBox)(f, "c_ins_ClientName"))
+            TheProgram.Press(f, NavigatorButtons.SaveBTN)
+            Assert.Equal("Képernyő " & i & " B", CStr(P.Scalar("SELECT ins_ClientName FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
+            Assert.Equal(1, CInt(P.Scalar("SELECT ins_insprod_UniId FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
+            Assert.Equal(1, CInt(product.SelectedValue))
+            Assert.Empty(TheProgram.Errors)
         Next
     End Sub
 
