@@ -1215,14 +1215,22 @@ GO
 
 -- payments.
 
+-- The search (DataForm's seek) sends the screen's SEARCH fields: the ticket's number, MISRC and position number
+-- as typed, a part of the passenger's name.
 CREATE PROCEDURE dbo.istFlightTicketSP_Select
 (
-    @FilterSQL nvarchar(200) = NULL
+    @FilterSQL nvarchar(200) = NULL,
+    @ft_Number nvarchar(10) = NULL,
+    @ft_PassangerName nvarchar(100) = NULL,
+    @ft_MISRC nvarchar(30) = NULL,
+    @ft_PositionNumber nvarchar(30) = NULL
 )
 AS
 DECLARE @sql nvarchar(4000)
-SET @sql = N'SELECT istFlightTicket.*, inv_Number, inv_MakeOutDate FROM istFlightTicket LEFT OUTER JOIN istInvoice ON inv_UniId = ft_inv_UniId WHERE 1 = 1 '  + ISNULL(@FilterSQL, N'') + N' ORDER BY ft_MakeOutDate DESC'
-EXEC sp_executesql @sql
+SET @sql = N'SELECT istFlightTicket.*, inv_Number, inv_MakeOutDate FROM istFlightTicket LEFT OUTER JOIN istInvoice ON inv_UniId = ft_inv_UniId WHERE 1 = 1 '  + ISNULL(@FilterSQL, N'')
+    + N' AND (@Number IS NULL OR ft_Number = @Number) AND (@Name IS NULL OR ft_PassangerName LIKE ''%'' + @Name + ''%'')'
+    + N' AND (@MISRC IS NULL OR ft_MISRC = @MISRC) AND (@PositionNumber IS NULL OR ft_PositionNumber = @PositionNumber) ORDER BY ft_MakeOutDate DESC'
+EXEC sp_executesql @sql, N'@Number nvarchar(10), @Name nvarchar(100), @MISRC nvarchar(30), @PositionNumber nvarchar(30)', @ft_Number, @ft_PassangerName, @ft_MISRC, @ft_PositionNumber
 GO
 
 CREATE PROCEDURE dbo.istFlightTicketSP_Insert

@@ -110,6 +110,14 @@ Namespace Global.Finance.Tests
             Dim Screen As Finance.daldelorFlightTicket = P.Open(New Finance.daldelorFlightTicket(CaltaVik.Enums.SupportedQUALARA.Galileo))
             Dim Fee As C1.Win.C1Input.C1TextBox = CType(FinanceProgram.Member(Screen, "ft_HandlingFee"), C1.Win.C1Input.C1TextBox)
             Dim RegFee As Control = CType(FinanceProgram.Member(Screen, "n_ft_RegistrationFee"), Control)
+            ' #72.3: Keresés straight after opening, the other ticket's number and a part of the name typed into its empty fields, Ok: that
+            ' ticket is found with no report (the procedure took no search field; the fields showed the current ticket and took the typing).
+            FinanceProgram.Press(Screen, NavigatorButtons.SearchBTN)
+            ClickAt(FinanceProgram.Member(Screen, "c_ft_Number")) : TypeKeys("2222222222")
+            ClickAt(FinanceProgram.Member(Screen, "c_ft_PassangerName")) : TypeKeys("kovacs")
+            FinanceProgram.Press(Screen, NavigatorButtons.SeekBTN)
+            Assert.Equal(FormStates.Browse, Screen.FormState)
+            Assert.Equal(New String() {"3333333333", "2222222222"}, New String() {CStr(Screen.ParentView(0)("ft_Number")), CStr(Screen.ParentTableCM.Current("ft_Number"))})
             ' Each chosen by a click in the list (row 2 also by Down from row 1).
             Dim Grid As DataGrid = CType(FinanceProgram.Member(Screen, "FlightTicketGrid"), DataGrid)
             ClickRow(Grid, 0)
