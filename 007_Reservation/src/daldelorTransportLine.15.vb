@@ -188,6 +188,8 @@ Partial Public Class daldelorTransportLine
         TransStageGroupDA.Update(Me.TransportLineDS.istTransportStageGroup)
         Me.TransportLineDS.istTransportStageGroup.AcceptChanges()
 
+        ' The departures the form has sent (deleted ones too) are accepted before the head counts read them.
+        Me.TransportLineDS.istTransportCont.AcceptChanges()
         ' Head counts are kept only for adjacent stages. There is one row per stage and
         ' contingent, so 3 stages and 2 contingents give 6 rows.
         TransStageView.RowFilter = "transstage_Number > 0"
@@ -240,7 +242,6 @@ Partial Public Class daldelorTransportLine
 
         ' Timetables are saved after stages, after the stage tables are settled. The form has sent the
         ' departures already (AutoSave): what is left to send of them is the timetable keys set below.
-        Me.TransportLineDS.istTransportCont.AcceptChanges()
         SaveTransTimeTable(e)
 
         SaveTransTimeTableDetail(e)

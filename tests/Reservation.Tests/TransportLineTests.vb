@@ -185,6 +185,17 @@ Partial Public Class MasterDataTests
         Assert.Equal(45 + 3 * 49, CInt(Scalar("SELECT SUM(transcont_Amount) FROM istTransportCont WHERE transcont_transline_UniId = " & Line.ToString)))
         Assert.Equal(45, CInt(Scalar("SELECT transcont_Amount FROM istTransportCont WHERE transcont_DateTimeFrom = '" & Today.AddDays(14).AddHours(8).ToString("yyyy-MM-dd HH:mm:ss") & "'")))
         Assert.Equal(1, Count("istTransportCont", "transcont_DateTimeFrom = '" & Today.AddDays(28).AddHours(8).ToString("yyyy-MM-dd HH:mm:ss") & "'"))
+        ' #76.1: departure 2 (45 seats) ticked by a click, Törlés, Yes, then Ok: it is gone; the others keep their head counts.
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        ShowTab("TransContGrid")
+        ClickRow(Departures, 1, 0)
+        ClickRow(Departures, 1, 0)
+        Answer(DialogResult.Yes)
+        ClickAt(Field("TransCont_DeleteBTN"))
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(3 * 49, CInt(Scalar("SELECT SUM(transcont_Amount) FROM istTransportCont WHERE transcont_SysActive = 1 AND transcont_transline_UniId = " & Line.ToString)))
+        Assert.Equal(3, Count("istTransportHeadCount INNER JOIN istTransportCont ON transheadcount_transcont_UniId = transcont_UniId", "transheadcount_SysActive = 1 AND transcont_SysActive = 1 AND transcont_transline_UniId = " & Line.ToString))
         ' A timetable added on the reopened line: the current departure's box still shows the departure's timetable.
         Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
         ClickOnTab("TransTimeTable_AddNewBTN")
