@@ -556,6 +556,14 @@ Public Class PolicyTests
         Click(f, "StornoBTN")
         Assert.Single(Asked)
         Dim invoice As Finance.daldelorInsuranceInvoice = Child(Of Finance.daldelorInsuranceInvoice)()
+        ' Line 1's policy number typed into its open box, and a click where Save Detail sits: it is shown only once a line's edit begins (as it opened, it dropped the invoice to browsing).
+        Dim save As Button = C(Of Button)(invoice, "SaveDetailBTN")
+        TheProgram.ShowTab(save)
+        Enter(C(Of TextBox)(invoice, "insinvdet_InsNumber"), "K0001")
+        Dim spot As New Drawing.Point(save.Left + 5, save.Top + 5)
+        Dim there As Control = If(save.Parent.GetChildAtPoint(spot, GetChildAtPointSkip.Invisible), save.Parent)
+        ClickAt(there, there.PointToClient(save.Parent.PointToScreen(spot)))
+        Assert.Equal(FormStates.AddNew, invoice.FormState)
         ' A second line through the lines panel; the grid draws both, and the line clicked is the one Módosítás changes.
         Click(invoice, "AddNewDetailBTN")
         Enter(C(Of TextBox)(invoice, "insinvdet_InsNumber"), "K0002")
