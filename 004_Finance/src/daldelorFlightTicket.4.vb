@@ -177,13 +177,11 @@ Partial Public Class daldelorFlightTicket
     End Sub
 
     Private Sub daldelorFlightTicket__FormStateChanged(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.FormStateChangedEventArg) Handles MyBase._FormStateChanged
-        ' Only the standalone form controls AllowNew, and it is on only while adding a record or searching (the search row).
-        If _CallForm Is Nothing Then
-            If e.FormState = FormStates.AddNew OrElse e.FormState = FormStates.Search Then
-                ParentView.AllowNew = True
-            Else
-                ParentView.AllowNew = False
-            End If
+        ' AllowNew is on only while searching (the search row) or, on the standalone form, adding a record.
+        If (e.FormState = FormStates.AddNew AndAlso _CallForm Is Nothing) OrElse e.FormState = FormStates.Search Then
+            ParentView.AllowNew = True
+        Else
+            ParentView.AllowNew = False
         End If
 
         Select Case e.FormState
@@ -338,7 +336,7 @@ Partial Public Class daldelorFlightTicket
         ' The grid is unbound while searching and bound again once the search is over (ShowListWhileBrowsing).
         UnbindList(FlightTicketGrid, TabControl1)
         ' The search is typed into an empty search row, not over the current ticket.
-        If _CallForm Is Nothing Then ParentView.AllowNew = True
+        ParentView.AllowNew = True
     End Sub
 
     Private Sub daldelorFlightTicket_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

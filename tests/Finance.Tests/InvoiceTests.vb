@@ -222,6 +222,15 @@ Namespace Global.Finance.Tests
                 End If
                 Dim List As CaltaVik.DataForm = CType(Array.Find(P.Main.MdiChildren, Function(f) f.GetType.Name.EndsWith("Ticket")), CaltaVik.DataForm)
                 Assert.Equal(2, List.ParentView.Count)
+                If Kind = "FlightTicketBTN" AndAlso Ids.Count = 0 Then
+                    ' #77.1: the tool bar's Keresés, the other ticket's number and a part of the name typed into its empty fields, Ok: that
+                    ' ticket is found (from an invoice the fields showed the current ticket and took the typing, then saved or invoiced).
+                    FinanceProgram.Press(List, NavigatorButtons.SearchBTN)
+                    ClickAt(FinanceProgram.Member(List, "c_ft_Number")) : TypeKeys("1111111111")
+                    ClickAt(FinanceProgram.Member(List, "c_ft_PassangerName")) : TypeKeys("kovacs")
+                    FinanceProgram.Press(List, NavigatorButtons.SeekBTN)
+                    Assert.Equal(New Object() {FormStates.Browse, "1111111111", "KOVACS/JANOS"}, New Object() {List.FormState, List.ParentTableCM.Current("ft_Number"), List.ParentTableCM.Current("ft_PassangerName")})
+                End If
                 If Kind = "FapadTicketBTN" Then
                     ' The low-cost bookings ticked by clicks in their first column: row 1's tick (the cell current from the opening)
                     ' by one, row 2's by two (the first chooses the row); the tick clicked last is still in its cell at Paste.
