@@ -150,10 +150,12 @@ Partial Public Class daldelorFapadTicket
     ''' Refresh form state
     ''' </summary>
     Private Sub daldelorFapadTicket__FormStateChanged(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.FormStateChangedEventArg) Handles Me._FormStateChanged
-        ' On return to BROWSE the grid is rebound to the parent view, leftover errors are cleared
-        ' and every sub-list's buttons are refreshed to their read-only state.
+        ' On return to BROWSE the grid is rebound to the parent view and marks the booking shown (Mono's grid starts on
+        ' row 1, where a click then changed nothing), leftover errors are cleared and every sub-list's buttons are
+        ' refreshed to their read-only state.
         If Me.FormState = CaltaVik.Enums.FormStates.BROWSE Then
             DataGrid1.DataSource = Me.ParentView
+            If DataGrid1.CurrentRowIndex <> ParentTableCM.Position Then DataGrid1.CurrentRowIndex = ParentTableCM.Position
             ClearErrorsRecursive(Me, ErrorProvider, False, False)
             UpdatePassengerCommandButtons()
             UpdateSegmentCommandButtons()

@@ -183,12 +183,21 @@ Partial Public Class MasterDataTests
         ' Found in the list when the screen opens again, with its route; the airline's supplier invoice is made from it.
         Screen.NoConfirmOnClose = True
         Screen.Close()
+        ' #77.2: a later booking above it, it chosen by a click, Módosítás + Ok: the list marks it; a click on row 1 chooses the later one.
+        Sql.Execute("INSERT INTO istFapadTicket (fp_LCC, fp_BookDate, fp_Way, fp_ElectronicTicket, fp_NotInvoice, fp_InvoiceBill) VALUES (@p0, @p1, 0, 0, 0, 0)", "FR", New Date(2027, 6, 2))
         Birth(New Reservation.daldelorFapadTicket(FormTypes.Insert))
-        Assert.Equal(1, Screen.ParentView.Count)
+        Assert.Equal(2, Screen.ParentView.Count)
+        Dim List As DataGrid = CType(Field("DataGrid1"), DataGrid)
+        ClickRow(List, 1, 0)
         Assert.Equal("BUD->VIE->BUD", CStr(Screen.ParentTableCM.Current("fp_Route")))
-        ' #72.3: Keresés straight after opening, the list's grid having the focus (the screen unbinds it for the search), a click into
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(1, List.CurrentRowIndex)
+        ClickRow(List, 0, 0)
+        Assert.Equal("FR", CStr(Screen.ParentTableCM.Current("fp_LCC")))
+        ' #72.3: Keresés, the list's grid having the focus (the screen unbinds it for the search), a click into
         ' the locator, the locator typed, Ok: found, with no error report.
-        ClickRow(CType(Field("DataGrid1"), DataGrid), 0)
+        ClickRow(List, 0)
         Press(NavigatorEventTypes.Search, NavigatorButtons.SearchBTN)
         ClickAt(Field("c_fp_LCC"))
         TypeKeys("W6")
