@@ -24,6 +24,11 @@ Public Class daldelorToken
         AddHandler Me.TokenDS1.istTokenDetail.TableClearing, AddressOf TokenDetail_Reading
         AddHandler Me.TokenDS1.istTokenDetail.RowChanging, AddressOf TokenDetail_Reading
         Me.AddAssistantView("SELECT tokenstat_UniId, tokenstat_Name FROM istTokenStatus ORDER BY tokenstat_UniId", Me.TokenDS1.istTokenStatus, "", -1)
+        ' Mono: the Állapot column's list, given the status table while it was still empty, kept none of its rows (the screen
+        ' opened again: its drop-down was empty and did not open); it is given the filled table again.
+        Me.c_Status.DataSource = Nothing
+        Me.c_Status.DataSource = Me.TokenDS1.istTokenStatus
+        Me.c_Status.DisplayMember = "tokenstat_Name"
         Me.SetParentDataSource(Me.TokenDA, "token_Name", "")
         Me.AddChildDataSource(Me.TokenDS1.istTokenDetail, Me.TokenDetailDA, "token_UniId", "tokendet_token_UniId", True)
     End Sub

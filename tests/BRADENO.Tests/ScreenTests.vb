@@ -274,6 +274,16 @@ Public Class ScreenTests
         Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail, istToken WHERE tokendet_token_UniId = token_UniId AND token_Name = 'Nyári akció'")))
         Assert.Equal("B2", CStr(P.Scalar("SELECT tokendet_Code FROM istTokenDetail WHERE tokendet_Number = 'U-0002'")))
         Assert.Equal("A3", CStr(P.Scalar("SELECT tokendet_Code FROM istTokenDetail WHERE tokendet_Number = 'U-0003' AND tokendet_Price = 10000")))
+        ' Line 2's Állapot chosen from its list by mouse (#77.3): it is saved.
+        TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        ClickRow(f.DetailGrid, 1, 4)
+        Dim Status As ComboBox = CType(f.DetailGrid.GetChildAtPoint(f.DetailGrid.GetCellBounds(1, 4).Location + New Drawing.Size(5, 5)), ComboBox)
+        ClickAt(Status)
+        Assert.True(Status.DroppedDown)
+        ClickAt(CType(GetType(ComboBox).GetField("listbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Status), Control), New Drawing.Point(10, Status.ItemHeight * 3 \ 2))
+        ClickRow(f.DetailGrid, 0, 1)
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(2, CInt(P.Scalar("SELECT tokendet_tokenstat_UniId FROM istTokenDetail WHERE tokendet_Number = 'U-0002'")))
         ' A voucher's Állapot cell clicked, then the empty issue chosen in the list: its grid clicked, then Tab, end nothing (#68.3).
         ClickRow(f.DetailGrid, 0, 4)
         ClickAt(f.ListBox1, New Drawing.Point(10, f.ListBox1.GetItemRectangle(f.ListBox1.FindStringExact("Üres kör")).Top + 5))
