@@ -68,8 +68,9 @@ Partial Public Class MasterDataTests
         t.Start()
     End Sub
 
-    ''' <summary>Answers the next message box (or error window) with Button, from inside its modal loop.</summary>
+    ''' <summary>Answers the next message box (or error window) with Button, from inside its modal loop (the watcher, which would answer it with OK, waits meanwhile).</summary>
     Private Sub Answer(ByVal Button As DialogResult)
+        If Not IsNothing(Watcher) Then Watcher.Stop()
         Dim t As New Timer
         t.Interval = 100
         AddHandler t.Tick, Sub()
@@ -77,6 +78,7 @@ Partial Public Class MasterDataTests
                                    If f.GetType.Name = "MessageBoxForm" OrElse TypeOf f Is CaltaVik.ErrorForm Then
                                        t.Stop()
                                        f.DialogResult = Button
+                                       If Not IsNothing(Watcher) Then Watcher.Start()
                                        Exit For
                                    End If
                                Next
