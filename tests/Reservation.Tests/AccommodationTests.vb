@@ -144,10 +144,8 @@ Partial Public Class MasterDataTests
         ' Passenger 3, the last, deleted; passenger 1, chosen by a click then (no error report), is the one modified.
         Dim Passengers As DataGrid = CType(Field("PassengerGrid"), DataGrid)
         ClickRow(Passengers, 2)
-        Watcher.Stop()
         Answer(DialogResult.Yes)
         Click("DeletePassengerBTN")
-        Watcher.Start()
         ClickRow(Passengers, 0)
         Click("ModifyPassengerBTN")
         Enter("fppass_Name", "Kiss Anita")
@@ -264,20 +262,16 @@ Partial Public Class MasterDataTests
         Assert.Equal(4, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-02'")))
         ' The last day, clicked and deleted; day 1 is chosen by a click then.
         ClickRow(Days, 2)
-        Watcher.Stop()
         Answer(DialogResult.Yes)
         Press(NavigatorEventTypes.Edit, NavigatorButtons.DeleteBTN)
-        Watcher.Start()
         Assert.Equal(2, Screen.ParentView.Count)
         ClickRow(Days, 0)
         Assert.Equal(New Date(2027, 7, 1), CDate(Screen.ParentTableCM.Current("accomcont_Date")))
         ' #64.2: day 2, then the only day left, clicked and deleted (the grid unbound as the focus leaves it); a new day is saved.
         For Each Row As Integer In New Integer() {1, 0}
             ClickRow(Days, Row)
-            Watcher.Stop()
             Answer(DialogResult.Yes)
             Press(NavigatorEventTypes.Edit, NavigatorButtons.DeleteBTN)
-            Watcher.Start()
         Next
         Assert.Equal(0, Screen.ParentView.Count)
         NewDay("2027.07.05", "2")
