@@ -60,6 +60,9 @@ Public Class SqlStandIn
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not server.HasExited Then server.Kill()
         server.WaitForExit(5000)
+        ' A later stand-in may get the same port, and with it the same connection string: the pooled
+        ' connections to this one would then be handed out as open, and fail on their first read.
+        SqlConnection.ClearAllPools()
         File.Delete(dbFile)
     End Sub
 End Class
