@@ -71,6 +71,10 @@ Partial Public Class daldelorInsuranceInvoice
 
         ' Save checks DetailCM.Count, so this binding must exist before any save.
         DetailCM = Me.BindingContext(DetailView)
+        ' Mono: the lines grid, its last line removed while current (Cancel Detail of a new line, Delete Detail), stays past its
+        ' lines and fails on the next click or key (error reports, then the program ended): it is bound again. The handler runs
+        ' after the list manager's.
+        AddHandler DetailView.ListChanged, Sub(s As Object, e As System.ComponentModel.ListChangedEventArgs) KeepOnRows(DetailGrid, DetailView, e)
     End Sub
 
     '------------------------------------------------------------------------------
