@@ -126,7 +126,7 @@ Public MustInherit Class AbstractDataClass
         Finally
 
             Try
-                trans.Rollback()
+                If trans IsNot Nothing Then trans.Rollback()
             Catch ex As InvalidOperationException
                 ' Do nothing here
             End Try
