@@ -1,5 +1,6 @@
 Imports System.Windows.Forms
 Imports System.Data.SqlClient
+Imports System.Text.RegularExpressions
 
 Public MustInherit Class AbstractModel
     Inherits Observerable
@@ -341,6 +342,7 @@ Public MustInherit Class AbstractModel
     ''' </summary>
     Public Overridable Sub FilteredLoad(ByVal filterExpr As String, ByVal sortExpr As String, ByVal columns As ArrayList)
         If FilterDataAdapter.SelectCommand Is Nothing Then Exit Sub
+        Table.Clear()
         Dim sqlold As String = FilterDataAdapter.SelectCommand.CommandText
         If FilterDataAdapter.SelectCommand.CommandType = CommandType.Text Then
             Dim columnList As String
@@ -356,14 +358,14 @@ Public MustInherit Class AbstractModel
             End If
             ' Update SELECT: where, order by, columns
             FilterDataAdapter.SelectCommand.CommandText = FilterDataAdapter.SelectCommand.CommandText.Replace("@columns", columnList)
-            FilterDataAdapter.SelectCommand.CommandText = FilterDataAdapter.SelectCommand.CommandText.Replace("@filters", filterExpr)
-            FilterDataAdapter.SelectCommand.CommandText = FilterDataAdapter.SelectCommand.CommandText.Replace("@sort", sortExpr)
             If filterExpr Is Nothing OrElse filterExpr = "" Then
-                FilterDataAdapter.SelectCommand.CommandText = FilterDataAdapter.SelectCommand.CommandText.ToUpper().Replace("WHERE ", "")
+                FilterDataAdapter.SelectCommand.CommandText = Regex.Replace(FilterDataAdapter.SelectCommand.CommandText, "\bWHERE\s+@filters\b", "", RegexOptions.IgnoreCase)
             End If
             If sortExpr Is Nothing OrElse sortExpr = "" Then
-                FilterDataAdapter.SelectCommand.CommandText = FilterDataAdapter.SelectCommand.CommandText.ToUpper().Replace("ORDER BY ", "")
+                FilterDataAdapter.SelectCommand.CommandText = Regex.Replace(FilterDataAdapter.SelectCommand.CommandText, "\bORDER\s+BY\s+@sort\b", "", RegexOptions.IgnoreCase)
             End If
+            FilterDataAdapter.SelectCommand.CommandText = FilterDataAdapter.SelectCommand.CommandText.Replace("@filters", filterExpr)
+            FilterDataAdapter.SelectCommand.CommandText = FilterDataAdapter.SelectCommand.CommandText.Replace("@sort", sortExpr)
         ElseIf FilterDataAdapter.SelectCommand.CommandType = CommandType.StoredProcedure Then
             FilterDataAdapter.SelectCommand.Parameters.Clear()
             FilterDataAdapter.SelectCommand.Parameters.Add("@columns", columns)
@@ -433,12 +435,14 @@ Public MustInherit Class AbstractModel
     Public Sub Commit()
         Transaction.Commit()
         Transaction.Dispose()
+        _transaction = Nothing
         Me.createdRow = Nothing
     End Sub
 
     Public Sub Rollback()
         Transaction.Rollback()
         Transaction.Dispose()
+        _transaction = Nothing
         Me.createdRow = Nothing
     End Sub
 
