@@ -229,8 +229,9 @@ Public Class InvoiceClass
             Dim dr As DataRow
             For counter = 0 To CorrectionTable.Rows.Count - 1
                 dr = CorrectionTable.Rows(counter)
-                WhereStr &= " AND invdet_UniId=" & dr("invdet_UniId").ToString
+                WhereStr &= IIf(counter = 0, " AND (", " OR ") & "invdet_UniId=" & dr("invdet_UniId").ToString
             Next
+            If CorrectionTable.Rows.Count > 0 Then WhereStr &= ")"
 
             sql = "EXEC [dbo].[istInvoiceDetailSP_Duplicate] " & MyID.ToString & ", " & NewInvoiceUniId.ToString & ", '" & WhereStr & "'"
             cmd.CommandText = sql
