@@ -192,7 +192,11 @@ Public Class TextBox
         Try
             If Not Me.ReadOnly Then
                 ' Shows the raw value while editing.
-                MyBase.Text = Me.RemoveFormat(Me.Text)
+                If IsNothing(_Value) Then
+                    MyBase.Text = ""
+                Else
+                    MyBase.Text = Me.RemoveFormat(Me.Text)
+                End If
                 If _SelectAfterEnter Then
                     Me.SelectAll()
                 End If
@@ -255,7 +259,7 @@ Public Class TextBox
                         ' Spaces are inserted every three digits from the right of the integer
                         ' part: "1234567,50" becomes "1 234 567,50".
                         Index = Temp.Split(",")(0).Length
-                        For l = 1 To Index \ 3
+                        For l = 1 To (Index - 1) \ 3
                             NextIndex = l * 3
                             Temp = Temp.Insert(Index - NextIndex, " ")
                         Next
