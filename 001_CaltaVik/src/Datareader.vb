@@ -28,7 +28,7 @@ Public Class DataReader
 				_DataTable.Rows.Add(_Row)
 				' AcceptChanges marks each loaded row Unchanged, so a later adapter update
 				' does not try to insert these rows again.
-				_DataTable.Rows(_Counter - 1).AcceptChanges()
+				_Row.AcceptChanges()
 				_Counter = _Counter + 1
 			Loop
 		Catch SQLEX As SqlClient.SqlException
