@@ -39,6 +39,7 @@ Public Class FinanceToolInitClass
   ''' ReservationType keeps its default of 0 when this overload is used.
   ''' </summary>
   Public Sub New(ByVal Name As String, ByVal PositionNumber As String, ByVal PriceSum As Double, ByVal Payed As Double, ByVal CurrencyUniId As Integer, ByVal CallFormName As String, ByVal ID As Integer, ByVal PaymentModeUniId As Integer)
+    _PaymentModeUniId = PaymentModeUniId
     _Name = Name
     _PositionNumber = PositionNumber
     _PriceSum = PriceSum
@@ -49,6 +50,7 @@ Public Class FinanceToolInitClass
   End Sub
 
   Public Sub New(ByVal Name As String, ByVal PositionNumber As String, ByVal PriceSum As Double, ByVal Payed As Double, ByVal CurrencyUniId As Integer, ByVal CallFormName As String, ByVal ID As Integer, ByVal PaymentModeUniId As Integer, ByVal ReservationType As Short)
+    _PaymentModeUniId = PaymentModeUniId
     _Name = Name
     _PositionNumber = PositionNumber
     _PriceSum = PriceSum
@@ -63,6 +65,7 @@ Public Class FinanceToolInitClass
   ''' Only this overload sets InvoiceableSum. The other constructors leave it at 0.
   ''' </summary>
   Public Sub New(ByVal Name As String, ByVal PositionNumber As String, ByVal PriceSum As Double, ByVal Payed As Double, ByVal CurrencyUniId As Integer, ByVal CallFormName As String, ByVal ID As Integer, ByVal PaymentModeUniId As Integer, ByVal ReservationType As Short, ByVal InvoiceableSum As Double)
+    _PaymentModeUniId = PaymentModeUniId
     _Name = Name
     _PositionNumber = PositionNumber
     _PriceSum = PriceSum
@@ -215,7 +218,7 @@ Public Class FinanceToolInitClass
       Return _SumEnabled
     End Get
     Set(ByVal Value As Boolean)
-      _SumEnabled = False
+      _SumEnabled = Value
     End Set
   End Property
 #End Region
