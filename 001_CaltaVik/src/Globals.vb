@@ -58,7 +58,7 @@ Public Class Globals
                             GoTo NEXT_CONTROL
                         End If
                     End If
-                    OpenCloseInput(Contr, TurnOn, KeyWord)
+                    OpenCloseInput(Contr, TurnOn, KeyWord, kontrol)
 
                 ElseIf Contr.Tag = "" Then
                     'A Tag üres, a vezérlést nem állítjuk be, következő részre lépünk
@@ -580,9 +580,9 @@ NEXT_CONTROL:
                 End If
             Case "ComboBox"
                 If Control.SelectedIndex = -1 Or Control.SelectedIndex = 0 Then
-                    Return False
-                Else
                     Return True
+                Else
+                    Return False
                 End If
             Case "DateTimePicker"
                 If Control.Text = "1900.01.01." Then
@@ -1141,7 +1141,7 @@ NEXT_CONTROL:
             Case dr(dc.ColumnName).ToString.Equals("System.Byte[]")
                 Return Hash2Str(CType(dr(dc.ColumnName), Byte())) & ","
             Case Else
-                Return dr(dc.ColumnName).ToString & ","
+                Return Convert.ToString(dr(dc.ColumnName), Globalization.CultureInfo.InvariantCulture) & ","
         End Select
 
     End Function
@@ -1343,7 +1343,7 @@ NEXT_CONTROL:
         For Each actDr In _CashRegisterTable.Rows
             retstr &= "paymode_UniId=" & actDr("cashreg_cashregtype_UniId").ToString & " OR "
         Next
-        retstr = retstr.Substring(0, retstr.Length - 4)
+        If retstr.Length >= 4 Then retstr = retstr.Substring(0, retstr.Length - 4) Else retstr = "1=0"
         Return retstr
     End Function
 
@@ -1351,7 +1351,7 @@ NEXT_CONTROL:
         Dim sql As String = _
             "select distinct insco_TechId, insco_Name, insco_CompanyName from istInsuranceCompany, istInsuranceCardRange" & _
             " where insco_SysActive=1 and inscardrange_SysActive=1 and insco_TechId=inscardrange_insco_TechId" & _
-            " and ((inscardrange_DateFrom<=GETDATE() or inscardrange_DateFrom is null) or " & _
+            " and ((inscardrange_DateFrom<=GETDATE() or inscardrange_DateFrom is null) and " & _
             "(GETDATE()<=inscardrange_DateTo or inscardrange_DateTo IS NULL))"
         Return ExecuteReader(sql)
     End Function
