@@ -33,12 +33,12 @@ Public Class ScrollText
     End Sub
 
     ''' <summary>
-    ''' Any text set through SetText before the control loads is replaced here by the built-in
-    ''' credits list.
+    ''' If no text was set through SetText before the control loads, the built-in credits list is
+    ''' used.
     ''' </summary>
     Protected Sub ScrollingText_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Panel.Dock = DockStyle.Fill
-        _Text = "Közreműködtek:" + vbCr + vbCr + "Minta Ágnes" + vbCr + "Példa Béla" + vbCr + "Teszt Csaba" + vbCr + "Próba Dóra" + vbCr + "Kitalált Elemér" + vbCr + "Képzelt Flóra" + vbCr + "Álnév Gábor" + vbCr + "Mintás Hajnalka" + vbCr + "Fiktív Imre" + vbCr + "Névtelen Judit" + vbCr + "Helyettes Károly"
+        If String.IsNullOrEmpty(_Text) Then _Text = "Közreműködtek:" + vbCr + vbCr + "Minta Ágnes" + vbCr + "Példa Béla" + vbCr + "Teszt Csaba" + vbCr + "Próba Dóra" + vbCr + "Kitalált Elemér" + vbCr + "Képzelt Flóra" + vbCr + "Álnév Gábor" + vbCr + "Mintás Hajnalka" + vbCr + "Fiktív Imre" + vbCr + "Névtelen Judit" + vbCr + "Helyettes Károly"
         Loadtext()
         'Making The Timer Interval the same as the delay
         Me.tmrScroll.Interval = _Delay
@@ -209,6 +209,12 @@ Public Class ScrollText
         End Set
     End Property
     Public Sub scroll()
+        For Each old As Lines In TextToScroll
+            If old.Label IsNot Nothing Then
+                Panel.Controls.Remove(old.Label)
+                old.Label.Dispose()
+            End If
+        Next
         Loadtext()
         FixFontSize()
         'Making The Timer Interval the same as the delay
@@ -227,7 +233,7 @@ Public Class ScrollText
             ' Splitting is on vbCr only; Trim drops the vbLf that VbCrLf leaves behind. The label
             ' count was fixed when Loadtext ran, so text with fewer lines set later needs a
             ' rebuild, or this index runs past the last line.
-            txt.Label.Text = _Text.Split(New Char() {vbCr})(r).ToString.Trim
+            txt.Label.Text = _Text.Split(New Char() {vbCr})(CInt(txt.Label.Tag)).ToString.Trim
             If r > UBound(_Text.Split(New Char() {vbCr})) Then
                 r = 0
             Else
@@ -239,6 +245,7 @@ Public Class ScrollText
                 txt.Label.Top = txt.Label.Top - 1
             Else
                 txt.Label.Top = Panel.Height
+                txt.Label.Tag = (CInt(txt.Label.Tag) + TextToScroll.Length) Mod (UBound(_Text.Split(New Char() {vbCr})) + 1)
 
             End If
             Application.DoEvents()
