@@ -59,8 +59,8 @@ Namespace SignatureUtils
             doc = New XmlDocument()
             ' The returned document is the Signature element alone, with the original data
             ' embedded in it.
-            doc.LoadXml(xmlDigitalSignatureString)
             doc.PreserveWhitespace = preserveWhitespace
+            doc.LoadXml(xmlDigitalSignatureString)
 
             ' Return the new signed document
             Return doc
