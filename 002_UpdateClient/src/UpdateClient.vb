@@ -140,7 +140,7 @@ Module UpdateClient
 
             Console.WriteLine("Looking for available updates...")
 
-            sql = "SELECT TOP 1 * FROM istUpdate WHERE update_SysActive = 1 AND update_ProgramVersion <> '' AND update_ProgramVersion > '" & Replace(vn, "'", "''") & "'" & _
+            sql = "SELECT TOP 1 * FROM istUpdate WHERE update_SysActive = 1 AND update_ProgramVersion <> '' AND [dbo].[VersionCompare](update_ProgramVersion, '" & Replace(vn, "'", "''") & "') = 1" & _
                     " AND update_ReleaseDate <= '" & DateTime2SQL(Date.Now) & "' ORDER BY update_ReleaseDate DESC"
 
             Dim dt As DataTable
