@@ -43,10 +43,10 @@ Public Class BSPModel
     ''' error, which the caller flags as a wrong position number.
     ''' </summary>
     Private Const SQL_GET_POSITIONNUMBER_FROM_FLIGHTTICKET As String = _
-        "SELECT TOP 1 ISNULL(SUBSTRING(ft_PositionNumber,1,CHARINDEX('/',ft_PositionNumber)-1),'') AS PositionNumber FROM istFlightTicket WHERE ft_Number='@ft_Number'"
+        "SELECT TOP 1 ISNULL(SUBSTRING(ft_PositionNumber,1,CHARINDEX('/',ft_PositionNumber)-1),'') AS PositionNumber FROM istFlightTicket WHERE ft_Number='@ft_Number' AND ft_PositionNumber<>''"
 
     Private Const SQL_GET_DATETO_FROM_FLIGHTTICKET As String = _
-        "SELECT TOP 1 ISNULL(SUBSTRING(ft_PositionNumber,CHARINDEX('/',ft_PositionNumber)+1,6),'') AS DateTo FROM istFlightTicket WHERE ft_Number='@ft_Number'"
+        "SELECT TOP 1 ISNULL(SUBSTRING(ft_PositionNumber,CHARINDEX('/',ft_PositionNumber)+1,6),'') AS DateTo FROM istFlightTicket WHERE ft_Number='@ft_Number' AND ft_PositionNumber<>''"
 
     Private Const SQL_GET_POSITIONNUMBER_AND_DATETO_FROM_FLIGHTTICKET As String = _
         "SELECT TOP 1 ISNULL(ft_PositionNumber,'') AS PositionNumber FROM istFlightTicket WHERE ft_Number='@ft_Number'"
@@ -392,7 +392,6 @@ Public Class BSPModel
                         supplierDr.supp_ContractPrice = supplierDr.supp_Price
                         If supplierDr.supp_NetPrice <> 0 AndAlso supplierDr.supp_Price <> 0 Then
                             supplierModel.Save()
-                            bspDr.bsp_supp_UniId = supplierDr.supp_UniId
                             ' Rows collected since the previous head get the saved invoice id.
                             ' Once saved with a nonzero bsp_supp_UniId, they no longer match
                             ' SQL_BSP_SELECT, so a later run does not invoice them again.
@@ -403,6 +402,7 @@ Public Class BSPModel
                             supplierUniIds.Clear()
                         Else
                             supplierModel.Revert()
+                            supplierUniIds.Clear()
                         End If
                     End If
                     supplierModel.Init()
