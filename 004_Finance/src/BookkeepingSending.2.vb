@@ -236,7 +236,7 @@ Partial Public MustInherit Class BookkeepingSending
 	End Function
 
 	Private Function GetRegisterBook(ByVal client_KeepBookingClientCode As String) As String
-		Return GetRegisterBook(client_ClientBookingCode, 0)
+		Return GetRegisterBook(client_KeepBookingClientCode, 0)
 	End Function
 
 	Private Function GetPlantcodeByOffice_TechId(ByVal office_TechId As Integer) As String
@@ -257,8 +257,11 @@ Partial Public MustInherit Class BookkeepingSending
 			cmd.Parameters.Add("@client_Delivered", True)
 
 			Connection.Open()
-			cmd.ExecuteNonQuery()
-			Connection.Close()
+			Try
+				cmd.ExecuteNonQuery()
+			Finally
+				Connection.Close()
+			End Try
 		End If
 	End Sub
 
