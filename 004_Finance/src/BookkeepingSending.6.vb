@@ -93,7 +93,7 @@ Partial Public MustInherit Class BookkeepingSending
                 Me.makeoutdate = CDate(IIf(inv_MakeoutDate = Nothing, CType(row("inv_MakeOutDate"), Date).ToShortDateString, inv_MakeoutDate.ToShortDateString))
                 Me.RealservCountryType = GetRealservCountryType(row)
 
-                If row("inv_inv_UniId_Correction") <> 0 Then
+                If Not IsDBNull(row("inv_inv_UniId_Correction")) AndAlso row("inv_inv_UniId_Correction") <> 0 Then
                     Dim originalChar() As String = {"Eredeti tételek:", "Erdeti tételek:", "Edeti tételek:", "Eredeti tételk:", "Eredeti ttelek:"}
                     Dim correctionChar() As String = {"Helyes tételek:", "Helys tételek:", "Hejes tételek:", "Helyes tételk:", "Helyes ttelek:"}
 
@@ -162,7 +162,7 @@ Partial Public MustInherit Class BookkeepingSending
                 ' invdet_GrossPrice is taken as the line total, while invdet_NetPrice is
                 ' multiplied by the amount. For example, a gross of 12700, a net of 10000 and an
                 ' amount of 1 give 2700.
-                If Not IsDBNull(row("invdet_Amount")) Then afaosszeg = grossPrice - (netPrice * row("invdet_Amount"))
+                If Not IsDBNull(row("invdet_Amount")) Then afaosszeg = itemCorrectionSulyozo * (grossPrice - (netPrice * row("invdet_Amount")))
                 ' Types 0 and 4 round VAT to whole units, while types 1 and 5 keep two decimals.
                 Select Case invoiceType
                     Case 0, 4
@@ -276,7 +276,7 @@ Partial Public MustInherit Class BookkeepingSending
 
                 ' Tax and registration-fee ledgers apply only to lines that are neither storno nor
                 ' correction. The > 0 checks keep a zero id from matching.
-                If (Not IsDBNull(row("realserv_TechId"))) AndAlso (row("inv_inv_UniId_Storno") = 0) AndAlso (row("inv_inv_UniId_Correction") = 0) Then
+                If (Not IsDBNull(row("realserv_TechId"))) AndAlso (row("inv_inv_UniId_Storno") = 0) AndAlso (IsDBNull(row("inv_inv_UniId_Correction")) OrElse row("inv_inv_UniId_Correction") = 0) Then
                     If (row("realserv_TechId") = Center_ftregfeerealserv_TechId) OrElse (row("realserv_TechId") = Center_fttaxrealserv_TechId) OrElse (row("realserv_TechId") = Center_ftpricerealserv_TechId) Then
                         If (Center_fttaxrealserv_TechId > 0) AndAlso (row("realserv_TechId") = Center_fttaxrealserv_TechId) Then
                             LedgerNumber1 = GetLedgerNum(client_KeepBookingClientCode, BookkeepingSending.RealizeServiceType.Tax)
@@ -309,15 +309,14 @@ Partial Public MustInherit Class BookkeepingSending
 
                 If Not IsDBNull(row("invdet_ft_UniId")) AndAlso Not row("invdet_ft_UniId") = 0 AndAlso ItemDescription <> Nothing Then
                     If ItemDescription.IndexOf("Eredeti tételek:") > -1 Then
-                        ' The length argument is the position of the first space in the whole
-                        ' text, not after the marker. A description with no space makes IndexOf
-                        ' return -1, and Substring then throws. Without a marker, "ABC123
+                        ' The first word after the marker is kept, or the whole remainder when no
+                        ' space follows. Without a marker, "ABC123
                         ' Budapest" becomes "ABC123".
-                        ItemDescription = ItemDescription.Substring("Eredeti tételek: ".Length, ItemDescription.IndexOf(" "))
+                        ItemDescription = FirstWordAfter(ItemDescription, "Eredeti tételek:")
                     ElseIf ItemDescription.IndexOf("Helyes tételek:") > -1 Then
-                        ItemDescription = ItemDescription.Substring("Helyes tételek: ".Length, ItemDescription.IndexOf(" "))
+                        ItemDescription = FirstWordAfter(ItemDescription, "Helyes tételek:")
                     Else
-                        ItemDescription = ItemDescription.Substring(0, ItemDescription.IndexOf(" "))
+                        ItemDescription = FirstWordAfter(ItemDescription, "")
                     End If
                 End If
 
@@ -485,6 +484,17 @@ Partial Public MustInherit Class BookkeepingSending
         If ret Then Me.LogSending(invoiceType)
 
         Return ret
+    End Function
+
+    Private Function FirstWordAfter(ByVal text As String, ByVal marker As String) As String
+        Dim rest As String = text
+        If marker <> "" Then
+            Dim pos As Integer = text.IndexOf(marker)
+            If pos > -1 Then rest = text.Substring(pos + marker.Length).TrimStart()
+        End If
+        Dim spaceIdx As Integer = rest.IndexOf(" ")
+        If spaceIdx < 0 Then Return rest
+        Return rest.Substring(0, spaceIdx)
     End Function
 
 
