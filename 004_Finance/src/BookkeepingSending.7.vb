@@ -77,7 +77,7 @@ Partial Public MustInherit Class BookkeepingSending
                 Else
                     c = CDec(row("cashrec_Price1"))
                     Me.Osszeg2 = CDec(row("cashrec_Price2"))
-                    Me.Osszeg3 = CDec(row("cashrec_Price2"))
+                    Me.Osszeg3 = CDec(row("cashrec_Price3"))
                     bg = Math.Round(row("cashrec_PriceSumHUF"), 2)
                 End If
 
