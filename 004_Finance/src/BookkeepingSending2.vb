@@ -1020,6 +1020,7 @@ Public MustInherit Class BookkeepingSending2
             End If
           End If
         Case BookkeepingSending2.CashReceiptType.PenztarbizonylatBeveteli, _
+             BookkeepingSending2.CashReceiptType.PenztarbizonylatKiadasi, _
              BookkeepingSending2.CashReceiptType.Bankibizonylat, _
              BookkeepingSending2.CashReceiptType.Hitelkartyasbizonylat, _
              BookkeepingSending2.CashReceiptType.HitelkartyasCRSbizonylat, _
@@ -1545,7 +1546,7 @@ Public MustInherit Class BookkeepingSending2
     For Each dr As DataRow In dataRows
       ' Looks for the row whose storno link points at the given id, that is, the invoice this one
       ' cancels.
-      If dr("inv_inv_UniId_Storno") = inv_UniId Then
+      If Not IsDBNull(dr("inv_inv_UniId_Storno")) AndAlso dr("inv_inv_UniId_Storno") = inv_UniId Then
         If Not IsDBNull(dr("inv_Number")) Then
           Return dr("inv_Number")
         End If
@@ -1767,7 +1768,10 @@ Public MustInherit Class BookkeepingSending2
 
       End Select
 
-      Dim ft As DataRow = GetFlightTicket(dr("invdet_ft_UniId"))
+      Dim ft As DataRow = Nothing
+      If Not IsDBNull(dr("invdet_ft_UniId")) Then
+        ft = GetFlightTicket(dr("invdet_ft_UniId"))
+      End If
 
       If Not ft Is Nothing Then
         'BSPCode-t ki kell szednem
@@ -2094,6 +2098,8 @@ Public MustInherit Class BookkeepingSending2
           NotifyAll(nh)
         End If
       Next
+      CType(DS, BookkeepingDS).istCashRegister.Clear()
+      CashRegisterDA.Fill(CType(DS, BookkeepingDS).istCashRegister)
     End If
 
     If SentAnything Then
