@@ -112,7 +112,7 @@ Public Class BookkeepingSendingControl
         InitModel()
         Dim Args As New System.Collections.Hashtable
         Args.Add("Cmd", "StartBookkeepingSending")
-        Model.DoCommand(Me, Args)
+        If Not Model Is Nothing Then Model.DoCommand(Me, Args)
     End Sub
 
     Private Sub InitModel()
