@@ -212,6 +212,7 @@ Public Class BookkeepingSendingLikvid
 
         Select Case Me.fizmod
             Case 0
+                Return " "
             Case 1
                 Return "3"
             Case 2
@@ -846,16 +847,19 @@ Public Class BookkeepingSendingLikvid
                 If Me.megb.IndexOf("REP") >= 0 Then
                     If Me.GetBspTax() <> Nothing Then
                         Me.PU_BTET_Sorszam += 1
-                        ' afaert_Alap is the field the detailed asreal/asadv layout reads, so it
-                        ' is the one swapped and then restored.
+                        ' afaert_Alap is the field the detailed asreal/asadv layout reads and
+                        ' osszerteke the one the other layout reads, so both are swapped and then restored.
                         Dim OsszerteTmp As Decimal = Me.afaert_Alap
+                        Dim OsszerteKeTmp As Decimal = Me.osszerteke
                         Me.afaert_Alap = Me.GetBspTax()
+                        Me.osszerteke = Me.GetBspTax()
                         Dim str As String = Me.CreatePU_BTET(type)
                         Dim item As New ArrayList
                         item.Add(str)
                         item.Add(Me.PU_BIZ_ID)
                         Me.PU_BTET.Add(item)
                         Me.afaert_Alap = OsszerteTmp
+                        Me.osszerteke = OsszerteKeTmp
                     End If
                 End If
         End Select
@@ -914,9 +918,11 @@ Public Class BookkeepingSendingLikvid
                         Me.FK_TETEL_Alap_Sorszam += 1
                         Dim BarTmp As String = Me.megnev
                         Dim OsszerteTmp As Decimal = Me.afaert_Alap
+                        Dim OsszerteKeTmp As Decimal = Me.osszerteke
                         Dim LedgerTmp As String = Me.loc_afakod
                         Me.megnev = Me.megnev & " Regisztációs díj"
                         Me.afaert_Alap = Me.GetBspTax()
+                        Me.osszerteke = Me.GetBspTax()
                         ' The ledger code for this line is looked up from megjegyz, not from
                         ' client_KeepBookingClientCode as in the other tax lines.
                         Me.loc_afakod = GetLedgerNum(Me.megjegyz, RealizeServiceType.Tax)
@@ -932,6 +938,7 @@ Public Class BookkeepingSendingLikvid
                         End If
                         Me.megnev = BarTmp
                         Me.afaert_Alap = OsszerteTmp
+                        Me.osszerteke = OsszerteKeTmp
                         Me.loc_afakod = LedgerTmp
                     End If
                 End If
@@ -987,6 +994,10 @@ Public Class BookkeepingSendingLikvid
         PU_BTET_Old_Id = 0
 
         FileContent = New ArrayList
+        PU_BIZ = New ArrayList
+        PU_BTET = New ArrayList
+        FK_TETEL = New ArrayList
+        PU_ESED = New ArrayList
         Count = 0
 
     End Sub
