@@ -263,7 +263,7 @@ Public Class BookkeepingSendingLikvid2
 
         Else
 
-            Return ("")
+            Return (" ")
 
         End If
 
