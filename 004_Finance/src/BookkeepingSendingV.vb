@@ -243,7 +243,7 @@ Partial Public MustInherit Class BookkeepingSending
                             ' The pay-mode 2 rule only applies when suppliers are to be paid
                             ' after confirmation. The pretence and ledger-number conditions
                             ' are the same as in the branch below.
-                            Return .isvBookkeeping_Supplier.Select("supp_pretence_UniId IS NOT NULL AND supp_pretence_UniId<>0 AND ((country_IsHungary=1 AND pretence_LedgerNumInterior<>'') OR (country_IsHungary=0 AND country_EU=1 AND pretence_LedgerNumEU<>'') OR (country_IsHungary=0 AND country_EU=0 AND pretence_LedgerNumNonEU<>'')) AND supp_paymode_UniId<>2 OR (supp_paymode_UniId=2 AND supp_Confirmed_User_TechId>0)", SortExprSupplier)
+                            Return .isvBookkeeping_Supplier.Select("supp_pretence_UniId IS NOT NULL AND supp_pretence_UniId<>0 AND ((country_IsHungary=1 AND pretence_LedgerNumInterior<>'') OR (country_IsHungary=0 AND country_EU=1 AND pretence_LedgerNumEU<>'') OR (country_IsHungary=0 AND country_EU=0 AND pretence_LedgerNumNonEU<>'')) AND (supp_paymode_UniId<>2 OR (supp_paymode_UniId=2 AND supp_Confirmed_User_TechId>0))", SortExprSupplier)
                         Else
                             Return .isvBookkeeping_Supplier.Select("supp_pretence_UniId IS NOT NULL AND supp_pretence_UniId<>0 AND ((country_IsHungary=1 AND pretence_LedgerNumInterior<>'') OR (country_IsHungary=0 AND country_EU=1 AND pretence_LedgerNumEU<>'') OR (country_IsHungary=0 AND country_EU=0 AND pretence_LedgerNumNonEU<>''))", SortExprSupplier)
                         End If
