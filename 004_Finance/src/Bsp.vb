@@ -96,8 +96,11 @@ Public Class Bsp
         Dim sql As String = "SELECT COUNT(bsp_Line) FROM istBSP WHERE bsp_Line='" & dataRow.bsp_Line.Replace("'", "''") & "'"
         Dim count As Integer
         Connection.Open()
-        count = ExecuteScalar(sql, Nothing, False)
-        Connection.Close()
+        Try
+            count = ExecuteScalar(sql, Nothing, False)
+        Finally
+            Connection.Close()
+        End Try
         If count > 0 Then Return True Else Return False
     End Function
 
@@ -128,8 +131,11 @@ Public Class Bsp
                         dataRow.bsp_CancelationPenalty & ",'" & _
                         dataRow.bsp_Line.Replace("'", "''") & "')"
         Connection.Open()
-        ExecuteNonQurey(sql, Nothing, False)
-        Connection.Close()
+        Try
+            ExecuteNonQurey(sql, Nothing, False)
+        Finally
+            Connection.Close()
+        End Try
     End Sub
 
     Private Sub SaveToDb()
@@ -146,8 +152,9 @@ Public Class Bsp
     End Sub
 
     Private Sub ImportBSP(ByVal fileName As String)
+        Dim file As FileStream = Nothing
         Try
-            Dim file As New FileStream(fileName, FileMode.Open, FileAccess.Read)
+            file = New FileStream(fileName, FileMode.Open, FileAccess.Read)
             Dim sr As New StreamReader(file)
             Dim month As String = ""
             Dim year As String = ""
@@ -159,6 +166,8 @@ Public Class Bsp
             sr.Close()
         Catch ex As Exception
             MsgBox("Az importálás nem sikerült!" & ex.Message, MsgBoxStyle.Exclamation, "Hiba!")
+        Finally
+            If file IsNot Nothing Then file.Close()
         End Try
     End Sub
 
