@@ -28,6 +28,8 @@ Public Class CashRegisterModel
 
         'alap parancs beállítása a filteradapterhez
         FilterDataAdapter.SelectCommand.CommandText = SQL_CASHREGISTER_SELECT
+
+        InitSqlCommands()
     End Sub
 
     ''' <summary>
