@@ -171,7 +171,7 @@ Public Class EInvoiceXmlBuilder
 
         doc.DocumentElement("osszesites").AppendChild(doc.CreateNode(Xml.XmlNodeType.Element, "vegosszeg", Nothing))
         doc.DocumentElement("osszesites")("vegosszeg").AppendChild(doc.CreateNode(Xml.XmlNodeType.Element, "nettoarossz", Nothing))
-        doc.DocumentElement("osszesites")("vegosszeg")("nettoarossz").InnerText = (CDbl(invoiceRow.inv_Price) / CDbl(IIf(GetVatPriceSum() = 0, 1, 0))).ToString
+        doc.DocumentElement("osszesites")("vegosszeg")("nettoarossz").InnerText = (CDbl(invoiceRow.inv_Price) - CDbl(GetVatPriceSum())).ToString
         doc.DocumentElement("osszesites")("vegosszeg").AppendChild(doc.CreateNode(Xml.XmlNodeType.Element, "afaertekossz", Nothing))
         doc.DocumentElement("osszesites")("vegosszeg")("afaertekossz").InnerText = GetVatPriceSum().ToString
         doc.DocumentElement("osszesites")("vegosszeg").AppendChild(doc.CreateNode(Xml.XmlNodeType.Element, "bruttoarossz", Nothing))
