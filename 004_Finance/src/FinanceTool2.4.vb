@@ -228,8 +228,9 @@ Partial Public Class FinanceTool2
         End If
 
         ' The result is the pay currency's value over the unit currency's value. For example,
-        ' values of 400 and 1 give 400. A zero for unit_currency already fails in the Decimal
-        ' division, so only a zero for pay_currency reaches the check below.
+        ' values of 400 and 1 give 400. A zero for either currency is reported as an invalid
+        ' currency.
+        If num_HUF = 0 Then Throw New InvalidCurrencyException
         Dim ret_val As Double = denom_HUF / num_HUF
 
         If ret_val = 0 Then
@@ -348,7 +349,7 @@ Partial Public Class FinanceTool2
         If CurrencyRate_PriceHUF.Value < 1 And CurrencyRate_PriceHUF.Value > 0 Then
             HUFHelpLabel.Visible = True
             Dim helptext As String = Math.Round(1 / CurrencyRate_PriceHUF.Value, 2).ToString
-            If helptext.Length > 6 Then helptext = helptext.Substring(helptext.Length - 6)
+            If helptext.Length > 6 Then helptext = helptext.Substring(0, 6)
             HUFHelpLabel.Text = helptext
         Else
             HUFHelpLabel.Visible = False
@@ -384,7 +385,7 @@ Partial Public Class FinanceTool2
     Private Sub CalculatePriceHUF()
         ' Megkeressük, hogy éppen melyik árat számoljuk újra
         If LockHUFRate.Checked Then
-            If Not IsDBNull(PriceHUF.Value) And Not IsDBNull(Sum.Value) Then CurrencyRate_PriceHUF.Value = PriceHUF.Value / Sum.Value
+            If Not IsDBNull(PriceHUF.Value) And Not IsDBNull(Sum.Value) AndAlso Sum.Value <> 0 Then CurrencyRate_PriceHUF.Value = PriceHUF.Value / Sum.Value
         End If
 
         If LockHUF.Checked Then
@@ -392,7 +393,7 @@ Partial Public Class FinanceTool2
         End If
 
         If LockSumForHUF.Checked Then
-            If Not IsDBNull(PriceHUF.Value) And Not IsDBNull(CurrencyRate_PriceHUF.Value) Then Sum.Value = PriceHUF.Value / CurrencyRate_PriceHUF.Value
+            If Not IsDBNull(PriceHUF.Value) And Not IsDBNull(CurrencyRate_PriceHUF.Value) AndAlso CurrencyRate_PriceHUF.Value <> 0 Then Sum.Value = PriceHUF.Value / CurrencyRate_PriceHUF.Value
         End If
     End Sub
 
@@ -404,6 +405,7 @@ Partial Public Class FinanceTool2
         If LockInvoiceRate.Checked Then
             If Not IsDBNull(PriceBase.Value) And Not IsDBNull(Sum.Value) AndAlso Sum.Value > 0 Then
                 priceBaseCurrencyRate = PriceBase.Value / Sum.Value
+                priceBaseCurrencyRateInverse = priceBaseCurrencyRate < 1
                 CurrencyRate_PriceBase.Value = IIf(priceBaseCurrencyRate >= 1, priceBaseCurrencyRate, 1 / priceBaseCurrencyRate)
             End If
         End If
