@@ -17,9 +17,9 @@ Public Class SupplierModel
     Private NULL_DATE As DateTime = Globals.SqlGetdate
 
     ''' <summary>
-    ''' Only Create assigns this field. Load, FilteredLoad and Revert use it without a null check,
-    ''' so Create must have run on this instance first. Save checks for Nothing and skips the detail
-    ''' step.
+    ''' Create assigns this field, and Load and FilteredLoad assign it when it is still Nothing.
+    ''' Revert uses it without a null check, so Create or a load must have run on this instance
+    ''' first. Save checks for Nothing and skips the detail step.
     ''' </summary>
     Private _supplierDetail As SupplierDetailModel
     Public ReadOnly Property SupplierDetail() As SupplierDetailModel
@@ -145,6 +145,10 @@ Public Class SupplierModel
             ' Only the current header's id is used. When several headers are loaded, only that
             ' one's detail lines come in.
             Dim supp_UniId As Integer = CType(CurrentRow, SupplierDS.istSupplierRow).supp_UniId
+
+            If _supplierDetail Is Nothing Then
+                _supplierDetail = New SupplierDetailModel(Connection)
+            End If
 
             ' Init runs before the filter is added, and the filter value is the header's
             ' supp_UniId.
@@ -429,13 +433,17 @@ Public Class SupplierModel
         ' The item text embeds supp_Number, and payInOut picks the closing word.
         cashReceiptDr.cashrec_Item1 = "A(z) " & suppRow.supp_Number & " számú  szállítói számla " _
                                    & CStr(IIf(payInOut, "Befizetés", "Kifizetés"))
-        cashReceiptDr.cashrec_Price1 = suppRow.supp_Price
-        cashReceiptDr.cashrec_PriceHUF1 = suppRow.supp_PriceHUF
-        ' A True payInOut stores the sums negated and a False one stores them as is. A supp_Price
+        Dim payedPriceHUF As Decimal = suppRow.supp_PriceHUF
+        If suppRow.supp_Price <> 0 Then
+            payedPriceHUF = suppRow.supp_PriceHUF * payedPrice / suppRow.supp_Price
+        End If
+        cashReceiptDr.cashrec_Price1 = payedPrice
+        cashReceiptDr.cashrec_PriceHUF1 = payedPriceHUF
+        ' A True payInOut stores the sums negated and a False one stores them as is. A payedPrice
         ' of 1200.00 gives a PriceSum of -1200.00 for True and 1200.00 for False. Price1 and
-        ' PriceHUF1 keep the unsigned invoice amounts.
-        cashReceiptDr.cashrec_PriceSum = CDec(IIf(payInOut, -suppRow.supp_Price, suppRow.supp_Price))
-        cashReceiptDr.cashrec_PriceSumHUF = CDec(IIf(payInOut, -suppRow.supp_PriceHUF, suppRow.supp_PriceHUF))
+        ' PriceHUF1 keep the unsigned paid amounts.
+        cashReceiptDr.cashrec_PriceSum = CDec(IIf(payInOut, -payedPrice, payedPrice))
+        cashReceiptDr.cashrec_PriceSumHUF = CDec(IIf(payInOut, -payedPriceHUF, payedPriceHUF))
 
         cashReceiptDr.cashrec_BankAccountNumber = ""
         cashReceiptDr.cashrec_BankReceiptDate = Globals.SqlGetdate
@@ -447,7 +455,7 @@ Public Class SupplierModel
         cashReceiptDr.cashrec_tokentype_TechId = 0
         ' PriceBase follows the same sign rule as PriceSum, so the two always agree for a bank
         ' receipt.
-        cashReceiptDr.cashrec_PriceBase = CDec(IIf(payInOut, -suppRow.supp_Price, suppRow.supp_Price))
+        cashReceiptDr.cashrec_PriceBase = CDec(IIf(payInOut, -payedPrice, payedPrice))
     End Sub
 
     ''' <summary>
