@@ -54,9 +54,9 @@ Public Class daldelorBrokerageZone
             Exit Sub
         End If
 
-        ' The duplicate check runs only for new records and counts only active rows of this
+        ' The duplicate check runs only for new and copied records and counts only active rows of this
         ' partner.
-        If Me.FormState = CaltaVik.Enums.FormStates.NewRecord Then
+        If Me.FormState = CaltaVik.Enums.FormStates.NewRecord OrElse Me.FormState = CaltaVik.Enums.FormStates.CopyRecord Then
             If CaltaVik.Globals.ExecuteScalar("SELECT brokzone_UniId FROM istBrokerageZone WHERE brokzone_sysactive=1 AND brokzone_client_TechId=" & brokzone_client_TechId.ToString & " AND brokzone_brokzonename_UniId=" & Me.n_brokzone_brokzonename_UniId.SelectedValue.ToString, Nothing, False) IsNot Nothing Then
                 Me.ErrorProvider.SetError(Me.n_brokzone_brokzonename_UniId, CaltaVik.Globals.GetMessage(307))
                 e.Cancel = True
@@ -89,7 +89,7 @@ Public Class daldelorBrokerageZone
 
     Private Sub brokzone_comission_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles brokzone_comission.Validating
         ' Cancelling keeps focus here, so the conversion in Validated only sees numeric text.
-        If Not IsNumeric(brokzone_comission.Text) Then
+        If Not IsNumeric(brokzone_comission.Text) OrElse Math.Abs(CDbl(brokzone_comission.Text)) > 999.99 Then
             e.Cancel = True
         End If
     End Sub
