@@ -11,11 +11,11 @@ Partial Public Class daldelorCashReceipt
     ''' </summary>
     Private Function GetResellerName() As String
         Dim SQL As String = "SELECT client_Name FROM istClient, istReservation WHERE client_TechId=res_client_TechId_Sales AND res_TechId=@res_TechId AND client_Reseller=1"
-        Dim ResellerName As String
+        Dim ResellerName As Object
         SQL = SQL.Replace("@res_TechId", CType(CType(ParentTableCM.Current, DataRowView)("cashrec_res_TechId"), String))
         ResellerName = CaltaVik.Globals.ExecuteScalar(SQL, Connection, False)
-        If Not IsDBNull(ResellerName) Then
-            Return ResellerName
+        If ResellerName IsNot Nothing AndAlso Not IsDBNull(ResellerName) Then
+            Return CType(ResellerName, String)
         End If
         Return ""
     End Function
