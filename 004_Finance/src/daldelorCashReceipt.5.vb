@@ -60,17 +60,21 @@ Partial Public Class daldelorCashReceipt
                     ErrorProvider.SetError(cashrec_BankReceiptNumber, "")
                 End If
             Case 4, 5, 9 'Átutalás idegen valutában, idegen pénztárbók átvezetése, DE utalás
-                ' These two checks read the bound row, not the text boxes, and never clear
-                ' their error, so a marker stays until something else resets it.
+                ' These two checks read the bound row, not the text boxes, and clear
+                ' their error once the value is present.
                 If (ParentTableCM.Current("cashrec_BankAccountNumber").length = 0) Then
                     ErrorProvider.SetError(c_cashrec_BankAccountNumber, "Kötelező mező.")
                     TabControl1.SelectedTab = TabPage2
                     e.Cancel = True
+                Else
+                    ErrorProvider.SetError(c_cashrec_BankAccountNumber, "")
                 End If
                 If (ParentTableCM.Current("cashrec_TransNumber").length = 0) Then
                     ErrorProvider.SetError(c_cashrec_TransNumber, "Kötelező mező.")
                     TabControl1.SelectedTab = TabPage2
                     e.Cancel = True
+                Else
+                    ErrorProvider.SetError(c_cashrec_TransNumber, "")
                 End If
         End Select
 
@@ -148,10 +152,11 @@ Partial Public Class daldelorCashReceipt
                 Exit Sub
             End If
             ' The token is marked in the database right away: status 5, this office, the
-            ' reservation number and the current date. This happens before the payment check
-            ' below, which can still cancel the save. Single quotes are doubled so the values
+            ' reservation number and the current date. This happens only when no earlier check
+            ' and not the payment check below cancels the save. Single quotes are doubled so the values
             ' fit inside the SQL string literals.
-            If (c_cashrec_TokenNumber.Text.Length > 0) AndAlso (ExecuteScalar("SELECT tokentype_Own FROM istTokenType WHERE tokentype_UniId=" & ParentTableCM.Current.Item("cashrec_tokentype_TechId").ToString, Nothing, False)) Then
+            If (Not e.Cancel) AndAlso (Not ((Not (ParentTableCM.Current("cashrec_curr_UniId") = _CashReg_Table.Rows(0).Item("cashreg_curr_UniId"))) And (ParentTableCM.Current("cashrec_PricePayed") = 0))) _
+                AndAlso (c_cashrec_TokenNumber.Text.Length > 0) AndAlso (ExecuteScalar("SELECT tokentype_Own FROM istTokenType WHERE tokentype_UniId=" & ParentTableCM.Current.Item("cashrec_tokentype_TechId").ToString, Nothing, False)) Then
                 Dim sq As String = "UPDATE istTokenDetail SET tokendet_tokenstat_UniId=5, tokendet_office_TechId=" & CObj(Me.MdiParent).OfficeTechID_Client.ToString _
                     & ", tokendet_ReservationNumber='" & Replace(Convert.ToString(ParentTableCM.Current("res_Number")), "'", "''") & "', tokendet_PayDate=GETDATE() WHERE tokendet_Number='" _
                     & Replace(Convert.ToString(ParentTableCM.Current("cashrec_TokenNumber")), "'", "''") & "'"
@@ -159,10 +164,11 @@ Partial Public Class daldelorCashReceipt
             End If
         End If
 
-        ' Type 2 also ran the currency-pair branch above; this line replaces whatever that
-        ' branch put into PriceHUF1.
+        ' Type 2 also ran the currency-pair branch above; this replaces whatever that
+        ' branch put into PriceHUF1 and recomputes the total.
         If _CashReg_Table.Rows(0).Item("cashreg_cashregtype_UniId") = 2 Then 'transfer
             ParentTableCM.Current.Item("cashrec_PriceHUF1") = Math.Round(CurrencyRate.Value * ParentTableCM.Current.Item("cashrec_Price1"))
+            ParentTableCM.Current.Item("cashrec_PriceSumHUF") = ParentTableCM.Current.Item("cashrec_PriceHUF1") + ParentTableCM.Current.Item("cashrec_PriceHUF2") + ParentTableCM.Current.Item("cashrec_PriceHUF3")
         End If
 
         ' Refreshes the bound controls so they show the computed values before the last check.
