@@ -77,7 +77,7 @@ Partial Public Class daldelorCashReceipt
             ElseIf CanWrite Then
                 Me.MdiParent.Modify_Command.Enabled = True
             End If
-            If ParentTableCM.Current("cashrec_Storno") = True Then
+            If ParentTableCM.Current("cashrec_Storno") = True OrElse ParentTableCM.Current("cashrec_Printed") = True Then
                 Me.MdiParent.Modify_Command.Enabled = False
             ElseIf CanWrite Then
                 Me.MdiParent.Modify_Command.Enabled = True
