@@ -154,6 +154,8 @@ Partial Public Class daldelorCashReceipt
                     Me.TokenIsOK = False
                     MsgBox(Globals.GetMessage(355), MsgBoxStyle.OKOnly Or MsgBoxStyle.Exclamation, "Hiba")
                     Exit Sub
+                Else
+                    Me.TokenIsOK = True
                 End If
             End If
 
