@@ -65,7 +65,7 @@ Public Class daldelorCashRegister
         Else
             ParentTableCM.Current("cashreg_InOut") = 0
         End If
-        If ParentTableCM.Current("cashreg_Name").Length = 0 Then
+        If ParentTableCM.Current("cashreg_Name").ToString.Length = 0 Then
             ErrorProvider.SetError(cashreg_Name, CaltaVik.Globals.GetMessage(371))
             e.Cancel = True
         End If
@@ -101,13 +101,19 @@ Public Class daldelorCashRegister
         ' Only in edit or add mode. While browsing, navigating between records also fires this
         ' event, and it must not filter or clear the stored user.
         If FormState = CaltaVik.Enums.FormStates.dfs_Edit Or FormState = CaltaVik.Enums.FormStates.dfs_AddNew Then
+            Dim User As Object = cashreg_user_TechId.SelectedValue
             If cashreg_office_TechId.SelectedValue() > 0 Then
                 UserView.RowFilter = "user_TechId=0 OR user_office_TechId=" & cashreg_office_TechId.SelectedValue.ToString
             Else
                 UserView.RowFilter = ""
             End If
-            ' A new office clears the user, because the chosen user may belong to another office.
-            cashreg_user_TechId.SelectedValue = 0
+            ' A new office clears the user, unless the chosen user belongs to that office; then the
+            ' user is chosen again, as the filter above may have dropped the selection.
+            If User > 0 AndAlso CashRegisterDS.istUser.Select("user_TechId=" & User.ToString & " AND user_office_TechId=" & cashreg_office_TechId.SelectedValue.ToString).Length > 0 Then
+                cashreg_user_TechId.SelectedValue = User
+            Else
+                cashreg_user_TechId.SelectedValue = 0
+            End If
         End If
     End Sub
 
