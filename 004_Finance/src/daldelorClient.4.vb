@@ -323,7 +323,7 @@ Partial Public Class daldelorClient
         Me.c_client_KeepBookingClientCode.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ParentView, "client_KeepBookingClientCode"))
         Me.c_client_KeepBookingClientCode.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
         Me.c_client_KeepBookingClientCode.Location = New System.Drawing.Point(152, 144)
-        Me.c_client_KeepBookingClientCode.MaxLength = 50
+        Me.c_client_KeepBookingClientCode.MaxLength = 20
         Me.c_client_KeepBookingClientCode.Name = "c_client_KeepBookingClientCode"
         Me.c_client_KeepBookingClientCode.Size = New System.Drawing.Size(200, 20)
         Me.c_client_KeepBookingClientCode.TabIndex = 9
@@ -346,7 +346,7 @@ Partial Public Class daldelorClient
         Me.c_client_SupplierBookingCode.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ParentView, "client_SupplierBookingCode"))
         Me.c_client_SupplierBookingCode.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
         Me.c_client_SupplierBookingCode.Location = New System.Drawing.Point(152, 80)
-        Me.c_client_SupplierBookingCode.MaxLength = 50
+        Me.c_client_SupplierBookingCode.MaxLength = 10
         Me.c_client_SupplierBookingCode.Name = "c_client_SupplierBookingCode"
         Me.c_client_SupplierBookingCode.Size = New System.Drawing.Size(232, 20)
         Me.c_client_SupplierBookingCode.TabIndex = 11
@@ -369,7 +369,7 @@ Partial Public Class daldelorClient
         Me.c_client_ClientBookingCode.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ParentView, "client_ClientBookingCode"))
         Me.c_client_ClientBookingCode.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
         Me.c_client_ClientBookingCode.Location = New System.Drawing.Point(152, 56)
-        Me.c_client_ClientBookingCode.MaxLength = 50
+        Me.c_client_ClientBookingCode.MaxLength = 10
         Me.c_client_ClientBookingCode.Name = "c_client_ClientBookingCode"
         Me.c_client_ClientBookingCode.Size = New System.Drawing.Size(232, 20)
         Me.c_client_ClientBookingCode.TabIndex = 10
