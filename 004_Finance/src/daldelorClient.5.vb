@@ -101,7 +101,7 @@ Partial Public Class daldelorClient
         If _ClientCodeIsNumber Then
             ' Codes are numbered from the largest numeric code: if the top code is "100041", the
             ' new record gets "100042". With no numeric code yet, numbering starts at "100000".
-            Dim ClientCode As String = CStr(ExecuteScalar("SELECT TOP 1 client_KeepBookingClientCode FROM istClient WHERE client_sysactive=1 AND ISNUMERIC(client_KeepBookingClientCode)=1 ORDER BY client_KeepBookingClientCode DESC", Connection, False))
+            Dim ClientCode As String = CStr(ExecuteScalar("SELECT TOP 1 client_KeepBookingClientCode FROM istClient WHERE client_sysactive=1 AND ISNUMERIC(client_KeepBookingClientCode)=1 ORDER BY LEN(client_KeepBookingClientCode) DESC, client_KeepBookingClientCode DESC", Connection, False))
             If ClientCode Is Nothing Then
                 Me.ParentTableCM.Current("client_KeepBookingClientCode") = "100000"
             Else
@@ -286,6 +286,7 @@ Partial Public Class daldelorClient
                     Case 14
                         If Me.c_client_airline_BSPCode.TextLength = 0 Then
                             Me.ErrorProvider.SetError(Me.c_client_airline_BSPCode, "Adja meg a légitársaság kódját.")
+                            e.Cancel = True
                         End If
                 End Select
             End If
