@@ -24,8 +24,10 @@ Public Class daldelorCurrencyRate
     Private Sub ImportFromNetBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportFromNetBTN.Click
         Try
             If MsgBox(GetMessage(305), MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Importálás") = MsgBoxResult.Yes Then
-                Dim wc As System.Net.WebClient = New System.Net.WebClient
-                Dim DocumentContents As String = System.Text.Encoding.UTF8.GetString(wc.DownloadData("http://www.mnb.hu/engine.aspx?page=napiarfolyamok"))
+                Dim DocumentContents As String
+                Using wc As System.Net.WebClient = New System.Net.WebClient
+                    DocumentContents = System.Text.Encoding.UTF8.GetString(wc.DownloadData("http://www.mnb.hu/engine.aspx?page=napiarfolyamok"))
+                End Using
                 Dim PureText As String
 
                 PureText = StripTags(DocumentContents)
