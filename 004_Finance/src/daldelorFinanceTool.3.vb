@@ -258,11 +258,11 @@ Partial Public Class daldelorFinanceTool
             MsgBox(Globals.GetMessage(201), MsgBoxStyle.Information, "Információ")
 
             If _CallFormName = "daldelorInvoice" Then
-                InvoiceAfterPayed.Invoke(CType(cashrec_BankReceiptDate.Value, Date), CType(Arfolyam(), Decimal), CashReceiptGenerated)
+                InvoiceAfterPayed.Invoke(CType(IIf(IsDBNull(cashrec_BankReceiptDate.Value), Globals.ExecuteScalar("SELECT GETDATE()"), cashrec_BankReceiptDate.Value), Date), CType(Arfolyam(), Decimal), CashReceiptGenerated)
             End If
 
             If _CallFormName = "daldelorSupplier" Then
-                InvoiceAfterPayed.Invoke(CType(cashrec_BankReceiptDate.Value, Date), CType(Arfolyam(), Decimal), CashReceiptGenerated)
+                InvoiceAfterPayed.Invoke(CType(IIf(IsDBNull(cashrec_BankReceiptDate.Value), Globals.ExecuteScalar("SELECT GETDATE()"), cashrec_BankReceiptDate.Value), Date), CType(Arfolyam(), Decimal), CashReceiptGenerated)
             End If
         Else
             l2 = New daldelorCashReceipt(a0, Enums.FormTypes.Maintaince)
