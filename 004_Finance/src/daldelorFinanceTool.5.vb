@@ -334,7 +334,7 @@ Partial Public Class daldelorFinanceTool
             Else
                 Sum.Value = (PriceHUF1.Value/CurrencyRateHUF.Value)
             End If
-            PriceBase.Value = Math.Round(Sum.Value*CurrencyRateValuta.Value, 0)
+            PriceBase.Value = IIf(CurrencyBase4.SelectedValue = 1, Math.Round(Sum.Value*CurrencyRateValuta.Value, 0), Sum.Value*CurrencyRateValuta.Value)
         End If
     End Sub
 
