@@ -299,7 +299,8 @@ Partial Public Class daldelorFlightTicket
         If ParentTableCM.Current("ft_Number") <> "" Then
             ' This uses the same mod 7 rule as the position change, so the entered check digit
             ' must match the value shown there.
-            If (Long.Parse(ParentTableCM.Current("ft_Number")) Mod 7) <> CheckDigitNE.Value Then
+            Dim numValue As Long
+            If Not Long.TryParse(ParentTableCM.Current("ft_Number"), numValue) OrElse (numValue Mod 7) <> CheckDigitNE.Value Then
                 ErrorProvider.SetError(CheckDigitNE, GetMessage(346))
                 e.Cancel = True
             End If
