@@ -51,9 +51,8 @@ Partial Public Class daldelorFlightTicket
         'Sorszám növelése
         Dim cnt As Integer = 0
         ' This is read before AddNew, so the new segment gets the last row's number plus one; for
-        ' example, 3 becomes 4. The number comes from the last row of the whole table, not from
-        ' the current ticket's view.
-        If FlightTicketDS1.istFlightTicketSegments.Rows.Count > 0 Then cnt = FlightTicketDS1.istFlightTicketSegments.Rows(FlightTicketDS1.istFlightTicketSegments.Rows.Count - 1)("ftseg_NoOfSegment")
+        ' example, 3 becomes 4. The number comes from the last row of the current ticket's view.
+        If FlightTicketSegmentsView.Count > 0 Then cnt = FlightTicketSegmentsView(FlightTicketSegmentsView.Count - 1)("ftseg_NoOfSegment")
         AddNewLine(SegmentsGrid, FlightTicketSegmentsCM)
         'Indulás/érkezés alapértelmezetten BUD reptér
         Dim row() As DataRow = FlightTicketDS1.istAirport.Select("airport_Code='BUD'")
