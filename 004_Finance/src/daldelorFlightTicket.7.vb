@@ -104,6 +104,7 @@ Partial Public Class daldelorFlightTicket
 
             SqlCmd = Connection.CreateCommand
             SqlTransaction = Connection.BeginTransaction
+            bTransactionStarted = True
             SqlCmd.Connection = Connection
             SqlCmd.Transaction = SqlTransaction
 
@@ -146,6 +147,7 @@ Partial Public Class daldelorFlightTicket
             End If
 
             SqlTransaction.Commit()
+            bTransactionStarted = False
             Globals.WriteToLog(86, "daldelorFlightTicket", "", "", "", "", Nothing)
             FlightTicketDS1.istFlightTicket.Rows.Clear()
             FlightTicketDA.Fill(FlightTicketDS1.istFlightTicket)
@@ -160,14 +162,15 @@ Partial Public Class daldelorFlightTicket
                 MsgBox("Elkészült a visszatérítés.", vbInformation, "Visszatérítés")
             End If
         Catch ex As Exception
-            ' A failure at any step rolls back the copy, the status change and the invoice
-            ' correction together.
-            If Not IsNothing(SqlTransaction) Then SqlTransaction.Rollback()
+            ' A failure at any step before the commit rolls back the copy, the status change and
+            ' the invoice correction together.
+            If bTransactionStarted Then SqlTransaction.Rollback()
             Globals.Log(ex, "Hiba történt a repjegy visszatérítése során.", "daldelorFlightTicket", Sql)
         Finally
             ' This also runs on the early exits before the connection is opened, so it only closes
             ' an open connection.
             If Connection.State <> ConnectionState.Closed Then Connection.Close()
+            FlightTicketGrid.ResumeLayout()
         End Try
     End Sub
 
@@ -229,6 +232,7 @@ Partial Public Class daldelorFlightTicket
                 End If
 
                 SqlTransaction.Commit()
+                SqlTransaction = Nothing
 
                 FlightTicketDS1.istFlightTicket.Rows.Clear()
                 FlightTicketDA.Fill(FlightTicketDS1.istFlightTicket)
