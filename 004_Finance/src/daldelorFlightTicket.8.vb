@@ -14,7 +14,7 @@ Partial Public Class daldelorFlightTicket
     ''' </summary>
     Private Function CheckInvoiceFormat(ByRef InvoiceString As String) As Date
 
-        Trim(InvoiceString)
+        InvoiceString = Trim(InvoiceString)
         Dim cd(3) As Integer
         cd(0) = InvoiceString.IndexOf("/")
         cd(1) = InvoiceString.IndexOf("\")
@@ -23,7 +23,7 @@ Partial Public Class daldelorFlightTicket
 
         Dim max As Integer = -1
         For Each i As Integer In cd
-            If (i > -1) Then max = i
+            If (i > max) Then max = i
         Next
 
         Dim yr As Integer
@@ -121,7 +121,7 @@ Partial Public Class daldelorFlightTicket
 
         ' Position -1 means there is no current row.
         If Me.ParentTableCM.Position <> -1 Then
-            If CStr(ParentTableCM.Current("ft_ExchangeNumber")) <> "" Then
+            If Not IsDBNull(ParentTableCM.Current("ft_ExchangeNumber")) AndAlso CStr(ParentTableCM.Current("ft_ExchangeNumber")) <> "" Then
                 ' Quotes are doubled so the exchange number cannot break the string literal.
                 s = "SELECT COUNT(*) FROM istFlightTicket WHERE ft_Number='" & Replace(CStr(ParentTableCM.Current("ft_ExchangeNumber")), "'", "''") & "'"
                 n = CInt(ExecuteScalar(s, Connection, False))
