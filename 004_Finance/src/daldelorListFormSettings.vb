@@ -21,9 +21,9 @@ Public Class daldelorListFormSettings
         If found Then
             'rename orders
             Dim order As Integer = 1
-            ' Renumbers every row, hidden columns included, in the table's row order rather than
-            ' by the old Order values. For example, orders 1, 2, 2, 5 become 1, 2, 3, 4.
-            For Each row As DataRow In ListFormSettingsDS1.istListFormColumn.Rows
+            ' Renumbers every row, hidden columns included, sorted by the old Order values.
+            ' For example, orders 1, 2, 2, 5 become 1, 2, 3, 4.
+            For Each row As DataRow In ListFormSettingsDS1.istListFormColumn.Select("", "listformcolumn_Order")
                 row.Item("listformcolumn_Order") = order : order += 1
             Next
         End If
@@ -35,7 +35,7 @@ Public Class daldelorListFormSettings
         RemoveColumnBTN.Enabled = VisibleColumnsView.Count > 0
         ' With no selection SelectedIndex is -1, which keeps Up disabled.
         UpColumnBTN.Enabled = VisibleColumnsView.Count > 1 And VisibleColumnsListBox.SelectedIndex > 0
-        DownColumnBTN.Enabled = VisibleColumnsView.Count > 1 And VisibleColumnsListBox.SelectedIndex < VisibleColumnsListBox.Items.Count - 1
+        DownColumnBTN.Enabled = VisibleColumnsView.Count > 1 And VisibleColumnsListBox.SelectedIndex >= 0 And VisibleColumnsListBox.SelectedIndex < VisibleColumnsListBox.Items.Count - 1
     End Sub
 
     Private Sub AddColumnBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddColumnBTN.Click
