@@ -34,13 +34,12 @@ Partial Public Class daldelorPassenger
     End Sub
 
     ''' <summary>
-    ''' The binding Position is used as an index into Rows, so it points at the right booking only
-    ''' while the bound view keeps the table's own row order.
+    ''' The booking is taken from the binding's current view row, so it follows the grid's sort order.
     ''' </summary>
     Private Sub Reservations_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Reservations.DoubleClick
 
         If Me.PassengerDS.istInfo.Rows.Count > 0 Then
-            CObj(Me.MdiParent).OpenReservationFromPassenger(Me, Me.PassengerDS.istInfo.Rows(Me.BindingContext(Me.PassengerDS.istInfo).Position)("res_UniId"))
+            CObj(Me.MdiParent).OpenReservationFromPassenger(Me, CType(Me.BindingContext(Me.PassengerDS.istInfo).Current, DataRowView)("res_UniId"))
         End If
 
     End Sub
@@ -160,8 +159,8 @@ Partial Public Class daldelorPassenger
 
 
     ''' <summary>
-    ''' Ticking the box sets pass_mister_UniId to 4 and requires a birth date. Unticking always
-    ''' resets it to 0, overwriting whatever was selected before.
+    ''' Ticking the box sets pass_mister_UniId to 4 and requires a birth date. Unticking resets it
+    ''' to 0 only when it still holds the child value 4.
     ''' </summary>
     Private Sub pass_Child_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles pass_Child.Validated
         If pass_Child.Checked Then
@@ -172,7 +171,9 @@ Partial Public Class daldelorPassenger
             Me.ParentTableCM.Current("pass_mister_UniId") = 4
         Else
             Me.ErrorProvider.SetError(Me.pass_DateOfBirth, "")
-            Me.ParentTableCM.Current("pass_mister_UniId") = 0
+            If Not IsDBNull(Me.ParentTableCM.Current("pass_mister_UniId")) AndAlso Me.ParentTableCM.Current("pass_mister_UniId") = 4 Then
+                Me.ParentTableCM.Current("pass_mister_UniId") = 0
+            End If
         End If
         ' Refresh pushes the changed pass_mister_UniId back to the bound controls.
         Me.ParentTableCM.Refresh()
@@ -346,7 +347,6 @@ Partial Public Class daldelorPassenger
 
         Dim ir As PassengerDS.istInfoRow
         For Each ir In Me.PassengerDS.istInfo.Rows
-            ir("res_UniId") = 0
             _PrintViewTable.ImportRow(ir)
         Next
 
