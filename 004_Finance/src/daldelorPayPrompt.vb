@@ -89,6 +89,7 @@ Public Class daldelorPayPrompt
             Me.PayPromptDS.isvInvoiceReport.Rows.Clear()
             Me.PayPromptDS.Office.Rows.Clear()
             Me.PayPromptDS.istBankAccount.Rows.Clear()
+            Me.PayPromptDS.istCenter.Rows.Clear()
             Dim FVI As CaltaVik.daldelorPrintView
             Dim ReportName As String
 
