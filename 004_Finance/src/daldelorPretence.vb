@@ -123,7 +123,8 @@ Public Class daldelorPretence
     Private Sub daldelorPretence__AddNew() Handles MyBase._AddNew
         ' A selected type node gives its own id to the new title, and a selected title node gives
         ' its parent's.
-        If PretenceTreeView.SelectedNode.Parent Is Nothing Then
+        If PretenceTreeView.SelectedNode Is Nothing Then
+        ElseIf PretenceTreeView.SelectedNode.Parent Is Nothing Then
             ParentTableCM.Current.Item("pretence_pretencetype_UniId") = PretenceTreeView.SelectedNode.Tag
         Else
             ParentTableCM.Current.Item("pretence_pretencetype_UniId") = PretenceTreeView.SelectedNode.Parent.Tag
