@@ -104,6 +104,9 @@ Partial Public Class daldelorRealizeService
             Me.ErrorProvider.SetError(Me.realserv_vat_TechId, "")
             Me.ErrorProvider.SetError(Me.c_realserv_Code, "")
             Me.ErrorProvider.SetError(Me.c_realserv_Sign, "")
+            Me.ErrorProvider.SetError(Me.realserv_Interior, "")
+            Me.ErrorProvider.SetError(Me.realserv_EU, "")
+            Me.ErrorProvider.SetError(Me.realserv_NonEU, "")
         End If
     End Sub
 
@@ -232,8 +235,9 @@ Partial Public Class daldelorRealizeService
     Private Sub UnitGrossPrice_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnitGrossPrice.Validated
         ' Gross to net: the selected rate's UniId is passed to GetVATUniId with today's date, so
         ' the multiplier used is the rate in force now, which can differ from the stored one when
-        ' a change is scheduled. A VAT item must be selected and both lookups must find a row in
-        ' istVAT; otherwise indexing (0) throws.
+        ' a change is scheduled. Without a selected VAT item nothing is converted; both lookups
+        ' must find a row in istVAT, otherwise indexing (0) throws.
+        If Me.realserv_vat_TechId.SelectedValue Is Nothing Then Exit Sub
         Dim VATUniId As Integer = Me.RealizeServiceDS.istVAT.Select("vat_TechId=" & Me.realserv_vat_TechId.SelectedValue.ToString)(0).Item("vat_UniId")
         VATUniId = CaltaVik.Globals.ExecuteScalar("SELECT [dbo].[GetVATUniId] (" & VATUniId.ToString & ", GETDATE())", Me.Connection, False)
 
@@ -245,6 +249,7 @@ Partial Public Class daldelorRealizeService
     Private Sub UnitNetPrice_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnitNetPrice.Validated
         ' Same rate resolution as the gross handler, so the two prices always convert with the
         ' same multiplier.
+        If Me.realserv_vat_TechId.SelectedValue Is Nothing Then Exit Sub
         Dim VATUniId As Integer = Me.RealizeServiceDS.istVAT.Select("vat_TechId=" & Me.realserv_vat_TechId.SelectedValue.ToString)(0).Item("vat_UniId")
         VATUniId = CaltaVik.Globals.ExecuteScalar("SELECT [dbo].[GetVATUniId] (" & VATUniId.ToString & ", GETDATE())", Me.Connection, False)
 
