@@ -195,7 +195,7 @@ Public Class daldelorReservationStornoFinance
 
         filterstr = GetPaymodeFilter(CashRegisterTable)
 
-        ExecuteReader("SELECT paymode_UniId, paymode_NameHun FROM istPaymentMode WHERE " & filterstr & " AND paymode_UniId=1 OR paymode_UniId=2", Nothing, PaymentModeTable, False, Nothing, -1)
+        ExecuteReader("SELECT paymode_UniId, paymode_NameHun FROM istPaymentMode WHERE (" & filterstr & ") AND (paymode_UniId=1 OR paymode_UniId=2)", Nothing, PaymentModeTable, False, Nothing, -1)
 
         ' These two sums give the net amount that went through type-4 registers, excluding
         ' insurance receipts. For example, 50000 in and 10000 out gives PayedCreditCard 40000. A
@@ -333,12 +333,13 @@ Public Class daldelorReservationStornoFinance
         res_PaidValuta.Visible = cashreg_curr_UniId.Visible
         res_PenaltyValuta.Visible = cashreg_curr_UniId.Visible
 
+        Dim rateC As Double = CDbl(ExecuteScalar("SELECT ISNULL(ROUND(currrate_Rate/currrate_Amount,2),1) FROM istCurrencyRate WHERE currrate_sysactive=1 AND currrate_curr_UniId=" & n_res_curr_UniId.SelectedValue.ToString, Nothing, False))
+        If rateC = 0 Then rateC = 1
+
         If res_PaidValuta.Visible = True Then
 
-            Dim rateC As Double = CDbl(ExecuteScalar("SELECT ISNULL(ROUND(currrate_Rate/currrate_Amount,2),1) FROM istCurrencyRate WHERE currrate_sysactive=1 AND currrate_curr_UniId=" & n_res_curr_UniId.SelectedValue.ToString, Nothing, False))
             Dim rateP As Double = CDbl(ExecuteScalar("SELECT ISNULL(ROUND(currrate_Rate/currrate_Amount,2),1) FROM istCurrencyRate WHERE currrate_sysactive=1 AND currrate_curr_UniId=" & cashreg_curr_UniId.SelectedValue.ToString, Nothing, False))
 
-            If rateC = 0 Then rateC = 1
             If rateP = 0 Then rateP = 1
 
             ' Reservation in currency id 1: the register amount is that amount divided by the
@@ -357,8 +358,8 @@ Public Class daldelorReservationStornoFinance
 
             ' Neither side is currency id 1: the amount is converted through currency id 1. For
             ' example, 100 * 390.25 = 39025.00 is kept rounded to a whole number in PriceHUFPaid,
-            ' then 39025 / 355.5 gives 109.77. PriceHUFPaid and PriceHUFPenalty are only set on
-            ' this path.
+            ' then 39025 / 355.5 gives 109.77. PriceHUFPaid and PriceHUFPenalty are set here and,
+            ' when both sides share one currency, in the Else branch below.
             If (n_res_curr_UniId.SelectedValue <> 1) And (cashreg_curr_UniId.SelectedValue <> 1) Then
                 res_PaidValuta.Value = Math.Round(res_Paid.Value * rateC, 2)
                 res_PenaltyValuta.Value = Math.Round(res_Penalty.Value * rateC, 2)
@@ -370,6 +371,8 @@ Public Class daldelorReservationStornoFinance
 
         Else
 
+            PriceHUFPaid = Math.Round(res_Paid.Value * rateC, 0)
+            PriceHUFPenalty = Math.Round(res_Penalty.Value * rateC, 0)
             res_PaidValuta.Value = DBNull.Value
             res_PenaltyValuta.Value = DBNull.Value
 
@@ -498,12 +501,13 @@ Public Class daldelorReservationStornoFinance
                 res_PaidValuta.Visible = cashreg_curr_UniId.Visible
                 res_PenaltyValuta.Visible = cashreg_curr_UniId.Visible
 
+                Dim rateC As Double = CDbl(ExecuteScalar("SELECT ISNULL(ROUND(currrate_Rate/currrate_Amount,2),1) FROM istCurrencyRate WHERE currrate_sysactive=1 AND currrate_curr_UniId=" & n_res_curr_UniId.SelectedValue.ToString, Nothing, False))
+                If rateC = 0 Then rateC = 1
+
                 If res_PaidValuta.Visible = True Then
 
-                    Dim rateC As Double = CDbl(ExecuteScalar("SELECT ISNULL(ROUND(currrate_Rate/currrate_Amount,2),1) FROM istCurrencyRate WHERE currrate_sysactive=1 AND currrate_curr_UniId=" & n_res_curr_UniId.SelectedValue.ToString, Nothing, False))
                     Dim rateP As Double = CDbl(ExecuteScalar("SELECT ISNULL(ROUND(currrate_Rate/currrate_Amount,2),1) FROM istCurrencyRate WHERE currrate_sysactive=1 AND currrate_curr_UniId=" & cashreg_curr_UniId.SelectedValue.ToString, Nothing, False))
 
-                    If rateC = 0 Then rateC = 1
                     If rateP = 0 Then rateP = 1
 
                     If n_res_curr_UniId.SelectedValue = 1 Then
@@ -522,6 +526,7 @@ Public Class daldelorReservationStornoFinance
 
                 Else
 
+                    PriceHUFCreditCard = Math.Round((res_Paid.Value - PayedCreditCard) * rateC, 0)
                     res_PaidValuta.Value = DBNull.Value
 
                 End If
@@ -765,14 +770,14 @@ Public Class daldelorReservationStornoFinance
                 SP_String = SP_String.Replace("<cashrec_Name>", CStr(CashrecRow.Item("cashrec_Name")).Replace("'", "''"))
 
                 SP_String = SP_String.Replace("<cashrec_curr_UniId>", CType(CashrecRow.Item("cashrec_curr_UniId"), Integer).ToString)
-                SP_String = SP_String.Replace("<cashrec_PriceSum>", CType(CashrecRow.Item("cashrec_PriceSum"), Double).ToString)
-                SP_String = SP_String.Replace("<cashrec_PricePayed>", CType(CashrecRow.Item("cashrec_PricePayed"), Double).ToString)
-                SP_String = SP_String.Replace("<cashrec_PriceBase>", CType(CashrecRow.Item("cashrec_PriceBase"), Double).ToString)
-                SP_String = SP_String.Replace("<cashrec_PriceSumHUF>", CType(CashrecRow.Item("cashrec_PriceSumHUF"), Double).ToString)
+                SP_String = SP_String.Replace("<cashrec_PriceSum>", CType(CashrecRow.Item("cashrec_PriceSum"), Double).ToString.Replace(",", "."))
+                SP_String = SP_String.Replace("<cashrec_PricePayed>", CType(CashrecRow.Item("cashrec_PricePayed"), Double).ToString.Replace(",", "."))
+                SP_String = SP_String.Replace("<cashrec_PriceBase>", CType(CashrecRow.Item("cashrec_PriceBase"), Double).ToString.Replace(",", "."))
+                SP_String = SP_String.Replace("<cashrec_PriceSumHUF>", CType(CashrecRow.Item("cashrec_PriceSumHUF"), Double).ToString.Replace(",", "."))
 
                 SP_String = SP_String.Replace("<cashrec_Item1>", CStr(CashrecRow.Item("cashrec_Item1")).Replace("'", "''"))
-                SP_String = SP_String.Replace("<cashrec_Price1>", CType(CashrecRow.Item("cashrec_Price1"), Double).ToString)
-                SP_String = SP_String.Replace("<cashrec_PriceHUF1>", CType(CashrecRow.Item("cashrec_PriceHUF1"), Double).ToString)
+                SP_String = SP_String.Replace("<cashrec_Price1>", CType(CashrecRow.Item("cashrec_Price1"), Double).ToString.Replace(",", "."))
+                SP_String = SP_String.Replace("<cashrec_PriceHUF1>", CType(CashrecRow.Item("cashrec_PriceHUF1"), Double).ToString.Replace(",", "."))
 
                 SP_String = SP_String.Replace("@cashrec_insinv_UniId=0", "@cashrec_insinv_UniId=" & StornoInsInv_UniId.ToString)
 
@@ -820,7 +825,7 @@ Public Class daldelorReservationStornoFinance
             SP_String = SQL_TOKENDET_INSERT
             SP_String = SP_String.Replace("@tokendet_token_UniId=0", "@tokendet_token_UniId=" & token_UniId_New.ToString)
             SP_String = SP_String.Replace("@tokendet_office_TechId=0", "@tokendet_office_TechId=" & OfficeTechId.ToString)
-            SP_String = SP_String.Replace("@tokendet_Price=0", "@tokendet_Price=" & CType(tokensRow.Item("tokendet_Price"), Double).ToString)
+            SP_String = SP_String.Replace("@tokendet_Price=0", "@tokendet_Price=" & CType(tokensRow.Item("tokendet_Price"), Double).ToString.Replace(",", "."))
             ' tokendet_Validity must not be NULL, because CType to Date fails on DBNull.
             SP_String = SP_String.Replace("@tokendet_Validity=NULL", "@tokendet_Validity=" & Date2SqlStr(CType(tokensRow.Item("tokendet_Validity"), Date)))
             SP_String = SP_String.Replace("@tokendet_Code=''", "@tokendet_Code='" & GenerateTokenDetailCode() & "'")
@@ -879,7 +884,7 @@ Public Class daldelorReservationStornoFinance
             SP_String = SP_String.Replace("@OfficeTechID_Client=0", "@OfficeTechID_Client=" & office_tech_id.ToString)
             SP_String = SP_String.Replace("@User_View_TechId=0", "@User_View_TechId=" & user_tech_id.ToString)
             SP_String = SP_String.Replace("@token_Name=''", "@token_Name='" & Replace(tokenName, "'", "''") & "'")
-            SP_String = SP_String.Replace("@SumPrice=0", "@SumPrice=" & price.ToString)
+            SP_String = SP_String.Replace("@SumPrice=0", "@SumPrice=" & price.ToString.Replace(",", "."))
             ExecuteNonQurey(SP_String, Nothing, False)
 
         Catch ex As Exception
