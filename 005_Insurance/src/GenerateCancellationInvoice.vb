@@ -16,8 +16,8 @@ Public Class GenerateCancellationInvoice
 
 #Region " Properties "
     ''' <summary>
-    ''' Shared across all instances and set only in the constructor. The name used by
-    ''' GetInvoiceByReservation is whatever the latest constructor loaded.
+    ''' Shared across all instances and set in the constructor, or by GetInvoiceByReservation
+    ''' when it is still unset. The name used there is whatever was loaded last.
     ''' </summary>
     Private Shared detail_string As String
 #End Region
@@ -41,6 +41,7 @@ Public Class GenerateCancellationInvoice
                             ByVal res_TechId As Integer _
                             ) As DataRow
         Dim sql As String
+        If detail_string Is Nothing Then detail_string = CaltaVik.Globals.GetMessage(464)
         ' An invoice counts only when its storno flag is 0, it has no storno number, it belongs to
         ' this reservation, and one of its detail lines carries the cancellation detail name.
         ' Quotes in the name are doubled so it stays one SQL string literal.
