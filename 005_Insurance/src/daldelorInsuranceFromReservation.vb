@@ -129,9 +129,6 @@ Public Class daldelorInsuranceFromReservation
             ' EGY A MÁSIK UTÁN - EGY KÖTVÉNYRE
             '===============
             If OnePolicy.Checked Then
-                ' This is set before the group-size check, so it stays True even when that check
-                ' exits.
-                CloseOnRefresh = True
                 '--- Kell-e ellenőrzés: Ki lett-e választva MAXIMÁLIS létszámnál több utas a listában.
                 If SelectedPassengerCount < SelectedInsuranceProduct("insprod_MinimumStrength") Or SelectedPassengerCount > SelectedInsuranceProduct("insprod_MaximumStrength") Then
                     ErrorProvider.SetError(NextButton, "A választott utasokat nem lehet egy kötvényre rakni, mert a létszámuk nem megfelelő. (" & _
@@ -139,6 +136,9 @@ Public Class daldelorInsuranceFromReservation
                             SelectedInsuranceProduct("insprod_MaximumStrength").ToString & ")")
                     Exit Sub
                 End If
+                ' This is set after the group-size check, so it is not changed when that check
+                ' exits.
+                CloseOnRefresh = True
                 '--- Új Insurance Policy dialog létrehozása
                 frm = New daldelorInsurancePolicy("auto:" & SelectedInsuranceCompany("insco_TechId").ToString, CaltaVik.Enums.FormTypes.dlgEdit)
                 MdiParent.formbirth(frm, Me)
@@ -189,7 +189,7 @@ Public Class daldelorInsuranceFromReservation
                         frm = New daldelorInsurancePolicy("auto:" & SelectedInsuranceCompany("insco_TechId").ToString, CaltaVik.Enums.FormTypes.dlgEdit)
                         MdiParent.formbirth(frm, Me)
                         frm.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(CaltaVik.Enums.NavigatorEventTypes.ToNewRecord, CaltaVik.Enums.NavigatorButtons.NewRecord))
-                        ProductView.RowFilter = ""
+                        frm.ProductView.RowFilter = ""
                         AddPassangerToCM(frm.DetailCM, PassengerRow)
                         FillMainCMwithData(frm.ParentTableCM, SelectedInsuranceProduct)
                         frm.ins_insprod_UniId_Validated(Me, Nothing)
