@@ -186,6 +186,14 @@ Partial Public Class daldelorInsurancePolicy
                                             If childAddRow("price") = -1 Then
                                                 'Price on child's hasn't been calculated yet
                                                 childAddRow("price") = (-1) ^ IIf(childAddRow("insadd_Discount"), 1, 0) * (dblPriceBase + rowAddition("price")) * childAddRow("insadd_Percent") / 100
+                                                ' The child row already added -1 to the total, so replace it with the real price.
+                                                If IsDBNull(childAddRow("selected")) OrElse childAddRow("selected") Then
+                                                    If childAddRow("insadd_Auto") Or product("insprod_Family") Then
+                                                        retValue += childAddRow("price") + 1
+                                                    Else
+                                                        retValue += (childAddRow("price") + 1) * childAddRow("headcount")
+                                                    End If
+                                                End If
                                             End If
                                         Next
                                     End If
