@@ -141,6 +141,7 @@ Partial Public Class daldelorInsurancePolicy
                 MsgBox(GetMessage(429), MsgBoxStyle.Exclamation, GetMessage(386))
             End If
         Catch Exc As Exception
+            If Not IsNothing(Reader) AndAlso Not Reader.IsClosed Then Reader.Close()
             If Not IsNothing(SqlTrans) Then SqlTrans.Rollback()
             CaltaVik.Globals.Log(Exc, "Hiba történt a bizonylat generálása során.", "daldelorInsurancePolicy", SQLStr)
         Finally
