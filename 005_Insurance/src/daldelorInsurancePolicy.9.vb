@@ -256,7 +256,7 @@ Partial Public Class daldelorInsurancePolicy
                 Else
                     ' Reverts any pending deletion or edit before the current price and headcount
                     ' are written.
-                    DetailRows(0).RejectChanges()
+                    If DetailRows(0).RowState <> DataRowState.Added Then DetailRows(0).RejectChanges()
                     DetailRows(0).Item("insadddet_Price") = add_drv("price")
                     DetailRows(0).Item("insadddet_HeadCount") = add_drv("headcount")
                 End If
