@@ -117,6 +117,11 @@ Public Class LoginForm
     Private Sub LoginForm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         ' Set on every close, including a successful OK.
         _quit = True
+        idleTimer.Stop()
+    End Sub
+
+    Private Sub LoginForm_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+        If Me.Visible Then idleTimer.Start()
     End Sub
 
     Private Sub LoginForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -143,7 +148,7 @@ Public Class LoginForm
 
             Dim UserID As Integer = CInt(ExecuteScalar(sqlQuery, Nothing, False))
             If UserID > 0 Then
-                usr = New User(UserID, LoginTB.Text)
+                usr = New User(UserID, login)
 
                 ' Members of group 1 or 2 pass even when the user is not Active.
                 If UserIsInGroup(usr.TechId, 1) = True Or UserIsInGroup(usr.TechId, 2) Or usr.Active Then
@@ -163,9 +168,9 @@ Public Class LoginForm
             End If
 
         Catch ex As SqlException
-            Me.Hide()
+            Me.Enabled = False
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "SQL hiba")
-            Me.Show()
+            Me.Enabled = True
             LoginTB.Focus()
         End Try
 
