@@ -1,7 +1,7 @@
 Public Class daldelorAbout
 
   Private Sub daldelorAbout_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-    Dim currentDir As New IO.DirectoryInfo(Environment.CurrentDirectory)
+    Dim currentDir As New IO.DirectoryInfo(Application.StartupPath)
 
     Label4.Text = Label4.Text.Replace("{1}", Now.Year.ToString())
 
@@ -150,11 +150,13 @@ Public Class daldelorAbout
 
       If Not rkTest Is Nothing Then
         objResult = rkTest.GetValue("Path")
+        rkTest.Close()
       End If
       If objResult Is Nothing Then
         rkTest = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Shared Tools Location")
         If rkTest IsNot Nothing Then
           objResult = rkTest.GetValue("MSInfo")
+          rkTest.Close()
           If objResult IsNot Nothing Then
             strPath = System.IO.Path.Combine(objResult.ToString, "MSInfo32.exe")
           End If
