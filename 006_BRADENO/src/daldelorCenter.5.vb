@@ -520,7 +520,7 @@ Partial Public Class daldelorCenter
         Me.d_center_FinancialCloseDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ParentView, "center_FinancialCloseDate"))
         Me.d_center_FinancialCloseDate.EmptyAsNull = True
         Me.d_center_FinancialCloseDate.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.d_center_FinancialCloseDate.FormatType = C1.Win.C1Input.FormatTypeEnum.MediumTime
+        Me.d_center_FinancialCloseDate.FormatType = C1.Win.C1Input.FormatTypeEnum.ShortDate
         Me.d_center_FinancialCloseDate.Location = New System.Drawing.Point(328, 192)
         Me.d_center_FinancialCloseDate.Name = "d_center_FinancialCloseDate"
         Me.d_center_FinancialCloseDate.Size = New System.Drawing.Size(144, 20)
