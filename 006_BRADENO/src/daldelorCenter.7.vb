@@ -276,6 +276,8 @@ Partial Public Class daldelorCenter
             ' The destination rectangle is one pixel wider and taller than the bitmap. The
             ' extra pixel falls outside b and is clipped.
             g.DrawImage(orig, 0, 0, b.Width + 1, b.Height + 1)
+            g.Dispose()
+            orig.Dispose()
             LogoPB.Image = b
         End If
     End Sub
