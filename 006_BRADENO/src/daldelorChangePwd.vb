@@ -34,6 +34,7 @@ Public Class daldelorChangePwd
                      " WHERE user_TechId=" & daldelorMain.User_Logged.TechId.ToString & _
                      " AND user_SysActive=1"
                     CaltaVik.Globals.ExecuteNonQurey(sSQL, connection, False)
+                    daldelorMain.User_Logged.PasswordHash = CaltaVik.Globals.GetDolphyHash(NewPwd1TB.Text)
                     ' Reached only if the update call returns without throwing; an exception skips
                     ' this entry and the success message.
                     WriteToLog(102, "daldelorChangePwd", "", "", "", "", Nothing)
