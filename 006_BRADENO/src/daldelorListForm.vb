@@ -147,6 +147,12 @@ Public Class daldelorListForm
 #Region " Filter control functions "
 
     Private Sub CreateFilterControls()
+        Do While Me.FilterPanel.Controls.Count > 0
+            Dim OldControl As Control = Me.FilterPanel.Controls(0)
+            Dim OldFont As Font = OldControl.Font
+            OldControl.Dispose()
+            If Not OldFont Is Me.FilterPanel.Font Then OldFont.Dispose()
+        Loop
         Me.FilterPanel.Controls.Clear()
 
         Dim CheckBox As CheckBox
@@ -482,7 +488,7 @@ Public Class daldelorListForm
 
         'FilterPanel magasságának növelése
         If Column > 0 Then
-            Me.FilterPanel.Size = New Size(Me.FilterPanel.Height, getControlFromName(FilterPanel, "Control" + (Counter - 1).ToString).Location.Y + 25)
+            Me.FilterPanel.Size = New Size(Me.FilterPanel.Width, getControlFromName(FilterPanel, "Control" + (Counter - 1).ToString).Location.Y + 25)
         End If
     End Sub
 
@@ -577,6 +583,7 @@ Public Class daldelorListForm
                 Select Case DR.Item("listformfilter_ControlType")
                     Case 1
                         'Textbox
+                        Dim FilterStrLength As Int32 = FilterStr.Length
 
                         'A MEZİ NEVE
                         'A RELÁCIÓ TÍPUSA
@@ -589,6 +596,8 @@ Public Class daldelorListForm
                                 Dim NumericValue As Decimal
                                 If Decimal.TryParse(CaltaVik.Globals.ClearInputBoxText(CType(Me.getControlFromName(Me.FilterPanel, "Control" + Counter.ToString), TextBox).Text), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, NumericValue) Then
                                     FilterStr += NumericValue.ToString(Globalization.CultureInfo.InvariantCulture)
+                                Else
+                                    FilterStr = FilterStr.Substring(0, FilterStrLength)
                                 End If
                         End Select
                     Case 2
@@ -662,6 +671,7 @@ Public Class daldelorListForm
                                 Case 2
                                     FilterStr += " AND MONTH(" + DR.Item("listformfilter_DatabaseField") + ") " + Relation + PickedDate.Month.ToString
                                 Case 3
+                                    FilterStr += " AND (YEAR(" + DR.Item("listformfilter_DatabaseField") + ")*100+MONTH(" + DR.Item("listformfilter_DatabaseField") + ")) " + Relation + (PickedDate.Year * 100 + PickedDate.Month).ToString
                                 Case 4
                                     FilterStr += " AND " + DR.Item("listformfilter_DatabaseField") + Relation + "'" + PickedDate.Month.ToString + "/" + PickedDate.Day.ToString + "/" + PickedDate.Year.ToString + "'"
                             End Select
