@@ -87,8 +87,11 @@ Partial Public Class daldelorMain
         Dim comm As SqlClient.SqlCommand
         comm = New SqlClient.SqlCommand("SELECT center_bookkeeper_UniId FROM istCenter WHERE center_SysActive=1", Connection)
         Connection.Open()
-        Bookkeeper = CInt(comm.ExecuteScalar())
-        Connection.Close()
+        Try
+            Bookkeeper = CInt(comm.ExecuteScalar())
+        Finally
+            Connection.Close()
+        End Try
         ' If no active center row exists, ExecuteScalar returns Nothing and CInt gives 0, which
         ' leaves sending disabled.
         Me.BookkeepingSending_Command.Enabled = (Bookkeeper = 7 OrElse Bookkeeper = 1 OrElse Bookkeeper = 9)
