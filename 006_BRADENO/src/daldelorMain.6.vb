@@ -511,13 +511,18 @@ Partial Public Class daldelorMain
 
 #Region " daldelorMain_Closing "
 
+    Private ExitLogged As Boolean = False
+
     ''' <summary>
-    ''' Writes the same exit log entry (42) as Exit_Command_Click.
+    ''' Writes the same exit log entry (42) as Exit_Command_Click, unless that command already wrote it.
     ''' </summary>
     Private Sub daldelorMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         'This is when a user leaves the system
 
-        CaltaVik.Globals.WriteToLog(42, "daldelorMain")
+        If Not ExitLogged Then
+            CaltaVik.Globals.WriteToLog(42, "daldelorMain")
+            ExitLogged = True
+        End If
 
         ' Set before any child form is closed; a closing for a new login keeps the program running.
         If ExitReason <> CaltaVik.Enums.MainFormExitReason.ReLogin Then FinalExit = True
@@ -684,6 +689,7 @@ Partial Public Class daldelorMain
         ' Same log entry as in daldelorMain_Closing. FinalExit is set before Application.Exit, as in
         ' the closing handler.
         CaltaVik.Globals.WriteToLog(42, "daldelorMain")
+        ExitLogged = True
 
         FinalExit = True
         Application.Exit()
