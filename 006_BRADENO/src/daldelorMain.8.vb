@@ -338,8 +338,9 @@ Partial Public Class daldelorMain
     Private Sub About_Command_Click(ByVal sender As System.Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles About_Command.Click
         ' The About box is shown modally with ShowDialog instead of through FormBirth, so the
         ' main window is blocked until it closes.
-        Dim dlg As New daldelorAbout
-        dlg.ShowDialog()
+        Using dlg As New daldelorAbout
+            dlg.ShowDialog()
+        End Using
     End Sub
 
     Private Sub Help_Command_Click(ByVal sender As System.Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles Help_Command.Click
