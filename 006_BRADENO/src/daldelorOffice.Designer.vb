@@ -727,7 +727,7 @@ Partial Class daldelorOffice
         Me.office_NorrivikCode.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
         Me.office_NorrivikCode.ForeColor = System.Drawing.SystemColors.ControlText
         Me.office_NorrivikCode.Location = New System.Drawing.Point(88, 136)
-        Me.office_NorrivikCode.MaxLength = 20
+        Me.office_NorrivikCode.MaxLength = 5
         Me.office_NorrivikCode.Name = "office_NorrivikCode"
         Me.office_NorrivikCode.Size = New System.Drawing.Size(104, 20)
         Me.office_NorrivikCode.TabIndex = 794
