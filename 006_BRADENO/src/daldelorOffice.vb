@@ -96,7 +96,7 @@ Public Class daldelorOffice
         Dim drowv As DataRowView
         For Each drowv In ParentView
             If Not IsDBNull(drowv("office_trag_UniId")) Then
-                If drowv("office_trag_UniId") <> ParentTableCM.Current("office_trag_UniId") Then
+                If IsDBNull(ParentTableCM.Current("office_trag_UniId")) OrElse drowv("office_trag_UniId") <> ParentTableCM.Current("office_trag_UniId") Then
                     If e.DataRowView("trag_UniId") = drowv("office_trag_UniId") Then
                         MsgBox(GetMessage(370), 48, "Hiba")
                         e.Cancel = True
@@ -133,8 +133,8 @@ Public Class daldelorOffice
     End Sub
 
     ''' <summary>
-    ''' Only active users are counted. If the count throws, the error is logged and neither Cancel
-    ''' nor the confirm message is set.
+    ''' Only active users are counted. If the count throws, the error is logged and the delete is
+    ''' cancelled.
     ''' </summary>
     Private Sub daldelorOffice__Delete(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.DeleteEventArg) Handles Me._Delete
         Try
@@ -150,6 +150,7 @@ Public Class daldelorOffice
             End If
         Catch ex As Exception
             Globals.Log(ex)
+            e.Cancel = True
         End Try
     End Sub
 
