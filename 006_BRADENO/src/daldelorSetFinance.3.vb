@@ -211,7 +211,7 @@ Partial Public Class daldelorSetFinance
         Me.Kedv1RB.Size = New System.Drawing.Size(104, 16)
         Me.Kedv1RB.TabIndex = 0
         Me.Kedv1RB.Tag = "INPUT"
-        Me.Kedv1RB.Text = "Árrést csökkentiÁrrést csökkentiÁrrést csökkenti"
+        Me.Kedv1RB.Text = "Árrést csökkenti"
         '
         'FapadTabPage
         '
