@@ -104,7 +104,7 @@ Partial Public Class daldelorSetFinance
         AddAssistantView("SELECT invtype_UniId, invtype_Name FROM istInvoiceType WHERE invtype_SysActive=1", CenterDS.istInvoiceType, "", -1)
         ' An empty comment gives the bare service name; otherwise the comment is appended in
         ' brackets, as in "Name (Comment)".
-        AddAssistantView("SELECT realserv_TechId, realserv_pretence_TechId, realserv_Name=CASE istRealizeService.realserv_Comment WHEN NULL THEN istRealizeService.realserv_Name WHEN '' THEN istRealizeService.realserv_Name ELSE istRealizeService.realserv_Name+' ('+istRealizeService.realserv_Comment+')' END FROM istRealizeService WHERE realserv_SysActive=1 AND realserv_Active=1 ORDER BY realserv_Name", CenterDS.istRealizeService, "--- Üres ---", 2)
+        AddAssistantView("SELECT realserv_TechId, realserv_pretence_TechId, realserv_Name=CASE WHEN istRealizeService.realserv_Comment IS NULL THEN istRealizeService.realserv_Name WHEN istRealizeService.realserv_Comment='' THEN istRealizeService.realserv_Name ELSE istRealizeService.realserv_Name+' ('+istRealizeService.realserv_Comment+')' END FROM istRealizeService WHERE realserv_SysActive=1 AND realserv_Active=1 ORDER BY realserv_Name", CenterDS.istRealizeService, "--- Üres ---", 2)
         AddAssistantView("SELECT pretence_TechId, pretence_Name, pretence_UniId, pretence_pretencetype_UniId FROM istPretence WHERE pretence_SysActive=1 ORDER BY pretence_Name", CenterDS.istPretence, New Object() {0, "--- Üres ---", 0, 0})
         AddAssistantView("SELECT curr_UniId, curr_Name FROM istCurrency WHERE curr_SysActive=1", CenterDS.istCurrency, "", -1)
         AddAssistantView("SELECT tokenstat_UniId, tokenstat_Name FROM istTokenStatus", CenterDS.istTokenStatus, "--- Változatlan ---", 1)
