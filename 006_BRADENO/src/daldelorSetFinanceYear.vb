@@ -43,6 +43,10 @@ Public Class daldelorSetFinanceYear
             ' FinanceYear is 0.
             daldelorMain.FinanceYear = 0
         Else
+            If YearCB.Text.Length = 0 Then
+                ErrorProvider1.SetError(YearCB, "Ezen mezők kitöltése kötelező.")
+                Exit Sub
+            End If
             daldelorMain.FinanceYear = CType(YearCB.Text, Integer)
         End If
 
@@ -71,6 +75,10 @@ Public Class daldelorSetFinanceYear
             daldelorMain.ReservationYearType = 4
             daldelorMain.ReservationFrom = CType(IdoponttolC1DE.Value, Date)
         ElseIf AdottevRB.Checked Then
+            If AdotevCB.SelectedValue Is Nothing Then
+                ErrorProvider1.SetError(AdotevCB, "Ezen mezők kitöltése kötelező.")
+                Exit Sub
+            End If
             daldelorMain.ReservationYearType = 5
             ' With an ArrayList as DataSource, SelectedValue is the year item itself.
             daldelorMain.ReservationYear = CType(AdotevCB.SelectedValue, Integer)
@@ -149,6 +157,7 @@ Public Class daldelorSetFinanceYear
                     IdoponttolC1DE.Value = daldelorMain.ReservationFrom
                 Case 5
                     AdottevRB.Checked = True
+                    AdotevCB.SelectedIndex = foglal.IndexOf(daldelorMain.ReservationYear)
                 ' Unknown codes fall back to option 1.
                 Case Else
                     AktualisRB.Checked = True
