@@ -80,9 +80,9 @@ Public Class daldelorTimeTable
         Me.SetDateForMonday()
         Dim Act_Monday As Date
         If Me._TimeTableType = Enums.TimeTableType.Jelenlet Then
-            ' DayOfWeek counts Monday as 1, so subtracting DayOfWeek-1 days lands on this week's
-            ' Monday. A Wednesday (3) steps back 2 days.
-            Act_Monday = Now.Date.AddDays(-1 * (Now.Date.DayOfWeek - 1))
+            ' Counting Monday as 0 and Sunday as 6, subtracting that many days lands on this week's
+            ' Monday. A Wednesday steps back 2 days.
+            Act_Monday = Now.Date.AddDays(-1 * ((Now.Date.DayOfWeek + 6) Mod 7))
             ParentTableCM.Current("timetab_date") = Act_Monday.Date
             Me.timetab_Date.Enabled = False 'Következő héten ne engedélyezzük, de az aktuálisat ill. aktuális+1 napit igen
             Me.EnableDaysAttendance(Act_Monday.Date, Now.Date)
@@ -278,7 +278,7 @@ Public Class daldelorTimeTable
                 d = ParentTableCM.Current("timetab_date")
                 ' This is the Monday of the current week. A new schedule dated before it is
                 ' refused, while a later week is accepted.
-                AlheteDatum = Now.Date.AddDays(-1 * (Now.Date.DayOfWeek - 1)).Date
+                AlheteDatum = Now.Date.AddDays(-1 * ((Now.Date.DayOfWeek + 6) Mod 7)).Date
                 'ha korábbi mint az adott hét hétfője, akkor nem adható fel.
                 If d < AlheteDatum Then
                     MsgBox("Visszamenőleg nem lehet beosztást készíteni.", MsgBoxStyle.Information + MsgBoxStyle.OKOnly, "Beosztás mentése")
@@ -402,6 +402,7 @@ Public Class daldelorTimeTable
                     ReportForm.Close()
             End Select
         End If
+        FilterForm.Dispose()
     End Sub
 
     Private Sub daldelorTimeTable__FormStateChanged(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.FormStateChangedEventArg) Handles MyBase._FormStateChanged
@@ -467,7 +468,7 @@ Public Class daldelorTimeTable
                         End If
                         ' Attendance can only be edited for the week whose Monday is this week's
                         ' Monday, and any other week switches to read-only.
-                        If Datum <> Ma.AddDays(-1 * (Ma.DayOfWeek - 1)) Then
+                        If Datum <> Ma.AddDays(-1 * ((Ma.DayOfWeek + 6) Mod 7)) Then
                             FormState = Enums.FormStates.ReadOnly
                             MsgBox("Csak az aktuális heti jelenlét szerkeszthető.")
                         Else
@@ -482,12 +483,12 @@ Public Class daldelorTimeTable
         '                           más héten minden nap módosítható.
         Dim z As Integer
         ' Any week other than the current one gives z=0, and every day slot is enabled. In the
-        ' current week, z is today's DayOfWeek and slots 1 to z are disabled. On a Wednesday (3),
-        ' Monday to Wednesday are locked and Thursday onward stay editable.
-        If FormDatum.Date <> MaiDatum.AddDays(-1 * (MaiDatum.DayOfWeek - 1)).Date Then
+        ' current week, z is today's day number (Monday 1 to Sunday 7) and slots 1 to z are
+        ' disabled. On a Wednesday (3), Monday to Wednesday are locked and Thursday onward stay editable.
+        If FormDatum.Date <> MaiDatum.AddDays(-1 * ((MaiDatum.DayOfWeek + 6) Mod 7)).Date Then
             z = 0
         Else
-            z = MaiDatum.DayOfWeek
+            z = (MaiDatum.DayOfWeek + 6) Mod 7 + 1
         End If
 
         ' Outside New and Modify states, no slot's Enabled state is touched.
@@ -570,13 +571,13 @@ Public Class daldelorTimeTable
         Dim Hetfo As Date = FormDatum.AddDays(-1 * (FormDatum.DayOfWeek - 1)).Date
         Dim z As Integer
         ' Weeks other than the current one leave every slot's Enabled state unchanged.
-        If Hetfo.Date <> MaiDatum.AddDays(-1 * (MaiDatum.DayOfWeek - 1)).Date Then Exit Sub
+        If Hetfo.Date <> MaiDatum.AddDays(-1 * ((MaiDatum.DayOfWeek + 6) Mod 7)).Date Then Exit Sub
 
 
         If FormState = Enums.FormStates.New_ Or FormState = Enums.FormStates.Modify Then
             'mai napnál későbbi napokat letiltja
-            z = Now.DayOfWeek
-            If z < 7 Then 'Sunday=0
+            z = (Now.DayOfWeek + 6) Mod 7 + 1
+            If z < 7 Then 'Sunday=7
                 Me.d_7.Enabled = False
                 Me.fr_7.Enabled = False
                 Me.to_7.Enabled = False
@@ -622,7 +623,7 @@ Public Class daldelorTimeTable
         If FormState = Enums.FormStates.ReadOnly Then
             Dim strSEL As String = ""
             Dim intID As Integer
-            Dim d As Date = Now.Date.AddDays(-1 * (Now.DayOfWeek - 1))
+            Dim d As Date = Now.Date.AddDays(-1 * ((Now.DayOfWeek + 6) Mod 7))
             Dim sqlDate As String
             sqlDate = CaltaVik.Globals.Date2SqlStr(d.Date)
             If _TimeTableType = Enums.TimeTableType.Beosztas Then
