@@ -205,7 +205,9 @@ Public Class daldelorUser
 
     Private Sub daldelorUser__AddNew() Handles MyBase._AddNew
         ' A new user goes to the selected office node, or to the office of the selected user node.
-        If UserTV.SelectedNode.Parent Is Nothing Then
+        If UserTV.SelectedNode Is Nothing Then
+            ' With no node selected, the office is left to be chosen in the office combo.
+        ElseIf UserTV.SelectedNode.Parent Is Nothing Then
             ParentTableCM.Current.Item("user_office_TechId") = UserTV.SelectedNode.Tag
         Else
             ParentTableCM.Current.Item("user_office_TechId") = UserTV.SelectedNode.Parent.Tag
