@@ -30,8 +30,11 @@ Friend Class AccomodationTreeNode
             Return False
         End If
 
-        Dim c2 As Reservation.AccomodationTreeNode = CType(obj, _
+        Dim c2 As Reservation.AccomodationTreeNode = TryCast(obj, _
                 Reservation.AccomodationTreeNode)
+        If c2 Is Nothing Then
+            Return False
+        End If
 
         ' Nodes are equal when their accommodation IDs match; the text and child nodes are
         ' ignored.
@@ -40,5 +43,9 @@ Friend Class AccomodationTreeNode
         End If
 
         Return False
+    End Function
+
+    Public Overrides Function GetHashCode() As Integer
+        Return _accom_UniId.GetHashCode()
     End Function
 End Class
