@@ -120,7 +120,7 @@ Partial Public Class daldelorProgram
             ErrorProvider.SetError(n_prog_progtype_UniId, "")
         End If
 
-        If (n_prog_catalog_UniId.SelectedValue = -1) Or (n_prog_catalog_UniId.SelectedIndex = -2) Then
+        If (n_prog_catalog_UniId.SelectedValue = -1) Or (n_prog_catalog_UniId.SelectedIndex = -1) Then
             ErrorProvider.SetError(n_prog_catalog_UniId, Globals.GetMessage(19))
             e.Cancel = True
         Else
@@ -174,7 +174,7 @@ Partial Public Class daldelorProgram
     End Sub
 
     Private Sub n_prog_catalog_UniId_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles n_prog_catalog_UniId.Validated
-        If (Not n_prog_catalog_UniId.SelectedValue = 0) And (Not n_prog_catalog_UniId.SelectedIndex = -1) Then
+        If (Not n_prog_catalog_UniId.SelectedValue = -1) And (Not n_prog_catalog_UniId.SelectedIndex = -1) Then
             ErrorProvider.SetError(n_prog_catalog_UniId, "")
         End If
     End Sub
@@ -242,7 +242,7 @@ Partial Public Class daldelorProgram
     Private Sub daldelorProgram__Saveing(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles Me._Saveing
         ' Finds the saved program again by the code taken in BeforeSaveing, because a new row gets
         ' its prog_UniId only when it is inserted. Select(...)(0) throws if no row has that code.
-        Dim ActualRow As ProgramDS.istProgramRow = CType(ProgramDS.istProgram.Select("prog_Code = '" & ProgCode & "'")(0), ProgramDS.istProgramRow)
+        Dim ActualRow As ProgramDS.istProgramRow = CType(ProgramDS.istProgram.Select("prog_Code = '" & ProgCode.Replace("'", "''") & "'")(0), ProgramDS.istProgramRow)
         Dim i As Int16
         ' Only country rows added in this edit get the parent id; unchanged rows already point to
         ' the program.
@@ -265,7 +265,7 @@ Partial Public Class daldelorProgram
     End Sub
 
     Private Sub daldelorProgram__Saved(ByVal Sender As Object, ByVal e As CaltaVik.EventArgs.SaveEventArg) Handles Me._Saved
-        Dim ActualRow As ProgramDS.istProgramRow = CType(ProgramDS.istProgram.Select("prog_Code = '" & ProgCode & "'")(0), ProgramDS.istProgramRow)
+        Dim ActualRow As ProgramDS.istProgramRow = CType(ProgramDS.istProgram.Select("prog_Code = '" & ProgCode.Replace("'", "''") & "'")(0), ProgramDS.istProgramRow)
 
         ' The filter is set again from the saved row's active flag, so the saved program stays in
         ' the list after switching between active and inactive.
@@ -360,7 +360,7 @@ Partial Public Class daldelorProgram
 
     Private Sub ProgramTree_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProgramTree.DoubleClick
         ' Only program nodes, not catalog nodes, open services on double-click.
-        If ProgramServiceBTN.Enabled And Not IsNothing(ProgramTree.SelectedNode.Parent) Then
+        If ProgramServiceBTN.Enabled AndAlso Not IsNothing(ProgramTree.SelectedNode) AndAlso Not IsNothing(ProgramTree.SelectedNode.Parent) Then
             ProgramServiceBTN_Click(Me, Nothing)
         End If
     End Sub
@@ -443,7 +443,9 @@ Partial Public Class daldelorProgram
     End Sub
 
     Private Sub ProgCountry_DeleteBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProgCountry_DeleteBTN.Click
-        ProgCountryCM.Current.Delete()
+        If ProgCountryCM.Count > 0 Then
+            ProgCountryCM.Current.Delete()
+        End If
     End Sub
 
     Private Sub SetProgServiceAndProgComment()
