@@ -447,16 +447,20 @@ Partial Public Class daldelorAccomodation
         n_accom_city_UniId.BeginUpdate()
 
         Dim drCity As AccomodationDS.istCityRow
-        drCity = AccomodationDS.istCity.Select("city_UniId = " & ParentTableCM.Current("accom_city_UniId").ToString)(0)
+        Dim drCities() As System.Data.DataRow = AccomodationDS.istCity.Select("city_UniId = " & ParentTableCM.Current("accom_city_UniId").ToString)
 
-        CountryView.RowFilter = "country_UniId = 0 OR cont_UniId = " & drCity.cont_UniId.ToString
-        RegionView.RowFilter = "region_UniId = 0 OR country_UniId = " & drCity.country_UniId.ToString
-        CityView.RowFilter = "city_UniId = 0 OR region_UniId = " & drCity.region_UniId.ToString
+        If drCities.Length > 0 Then
+            drCity = drCities(0)
 
-        n_accom_city_UniId.SelectedValue = drCity.city_UniId
-        n_accom_region_UniId.SelectedValue = drCity.region_UniId
-        n_accom_country_UniId.SelectedValue = drCity.country_UniId
-        n_accom_cont_UniId.SelectedValue = drCity.cont_UniId
+            CountryView.RowFilter = "country_UniId = 0 OR cont_UniId = " & drCity.cont_UniId.ToString
+            RegionView.RowFilter = "region_UniId = 0 OR country_UniId = " & drCity.country_UniId.ToString
+            CityView.RowFilter = "city_UniId = 0 OR region_UniId = " & drCity.region_UniId.ToString
+
+            n_accom_city_UniId.SelectedValue = drCity.city_UniId
+            n_accom_region_UniId.SelectedValue = drCity.region_UniId
+            n_accom_country_UniId.SelectedValue = drCity.country_UniId
+            n_accom_cont_UniId.SelectedValue = drCity.cont_UniId
+        End If
 
         n_accom_country_UniId.EndUpdate()
         n_accom_region_UniId.EndUpdate()
