@@ -185,11 +185,11 @@ Partial Public Class daldelorAccomodationCont
     Public Sub NumericUpDownTextChange(ByVal Control As System.Windows.Forms.NumericUpDown, ByVal ColumnName As String)
         If ParentView.Count > 0 AndAlso (FormState = CaltaVik.Enums.FormStates.NewRecord Or FormState = CaltaVik.Enums.FormStates.ModifyRecord) Then
             If IsNumeric(Control.Text) Then
-                If CInt(Control.Text) > Control.Maximum Then
+                If CDbl(Control.Text) > Control.Maximum Then
                     Control.Text = Control.Maximum.ToString
                 End If
 
-                If CInt(Control.Text) < Control.Minimum Then
+                If CDbl(Control.Text) < Control.Minimum Then
                     Control.Text = Control.Minimum.ToString
                 End If
                 ParentTableCM.Current(ColumnName) = CInt(Control.Text)
