@@ -38,11 +38,11 @@ Public Class daldelorCatalog
 
             Case "catalog_Image"
                 _OpenFileDialog.Filter = "Kép fájlok (*.BMP;*.JPG;*.GIF)|*.BMP;*.JPG;*.GIF|Minden fájl (*.*)|*.*"
-                _OpenFileDialog.ShowDialog()
-
-                If _OpenFileDialog.FileName.Length <> 0 Then
-                    Dim Image As Bitmap = New Bitmap(_OpenFileDialog.FileName)
+                If _OpenFileDialog.ShowDialog() = DialogResult.OK AndAlso _OpenFileDialog.FileName.Length <> 0 Then
+                    Dim Image As Bitmap = New Bitmap(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(_OpenFileDialog.FileName)))
+                    Dim OldImage As System.Drawing.Image = catalog_Image.Image
                     catalog_Image.Image = Image
+                    If OldImage IsNot Nothing AndAlso OldImage IsNot Me.EmptyPicture.Image Then OldImage.Dispose()
                 End If
 
             Case "PartnerBTN"
@@ -224,14 +224,14 @@ Public Class daldelorCatalog
             Dim myStream As New System.IO.MemoryStream()
             'Write metódus haldálokban byte a kezdő, vég byte*hossz, Ezt a byte type tömb hossza szolgáltatja.
             myStream.Write(myBytes, 0, myBytes.Length)
+            myStream.Position = 0
 
             'Az utolsó lépésben a stream-be írt képet kiolvassuk
             Dim myImage As Bitmap = New Bitmap(myStream)
             'Ha megvan a feltöltött stream-ből kép, értékül adjuk a binding számára
             e.Value = myImage
 
-            'Akárcsak a File-oknál itt is kell magunknak lezárni a stream-et!
-            myStream.Close()
+            'A stream-et nem zárjuk le, mert a Bitmap-nek a teljes élettartama alatt szüksége van rá.
 
         Else
             e.Value = Me.EmptyPicture.Image
