@@ -301,6 +301,8 @@ Public Class daldelorModDel
         Me.ModifyEditBoxesState(False)
 
         Me.ClearControls()
+
+        Me.ActivateOkBtn()
     End Sub
 
     Private Sub OnEmpty()
