@@ -352,10 +352,16 @@ Partial Public Class daldelorProgramService
         End If
     End Sub
 
+    Private ServTypeEnterValue As Object
+
+    Private Sub n_progserv_ServType_UniId_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles n_progserv_ServType_UniId.Enter
+        ServTypeEnterValue = Me.n_progserv_ServType_UniId.SelectedValue
+    End Sub
+
     Private Sub n_progserv_ServType_UniId_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles n_progserv_ServType_UniId.Validated
         ' A type change wipes the partner, accommodation, room type and the other type-dependent
         ' values entered before it.
-        If Me.n_progserv_ServType_UniId.Enabled Then
+        If Me.n_progserv_ServType_UniId.Enabled AndAlso (Me.FormState = CaltaVik.Enums.FormStates.AddNew OrElse Not Object.Equals(ServTypeEnterValue, Me.n_progserv_ServType_UniId.SelectedValue)) Then
             SetServTypeControlsValue()
         End If
         If Me.n_progserv_ServType_UniId.SelectedValue <> 0 Then ErrorProvider.SetError(Me.n_progserv_ServType_UniId, "")
