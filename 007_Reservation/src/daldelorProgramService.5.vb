@@ -237,7 +237,6 @@ Partial Public Class daldelorProgramService
         AddNewBTN.Visible = True
         ModifyBTN.Visible = True
         DeleteBTN.Visible = True
-        MultipleBTN.Enabled = True
         SaveBTN.Visible = False
         CancelBTN.Visible = False
         n_servprice_Brokerage.Enabled = False
