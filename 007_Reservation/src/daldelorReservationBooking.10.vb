@@ -49,7 +49,8 @@ Partial Public Class daldelorReservationBooking
 
             Dim PriceRow As ReservationBookingDS.istServiceRow
 
-            PriceRow = CType(ServiceTable.Select("servprice_servrule_UniId = 1")(0), ReservationBookingDS.istServiceRow)
+            Dim PriceRows() As DataRow = ServiceTable.Select("progserv_UniId = " & ProgServId.ToString & " AND servprice_servrule_UniId = 1")
+            If PriceRows.Length > 0 Then PriceRow = CType(PriceRows(0), ReservationBookingDS.istServiceRow) Else PriceRow = Nothing
 
             ' SERVICESTABLE KÉNT ESETBEN IS UTOLSÓ SOR DEFAULT VIEWJA LEHET IS
 
@@ -93,8 +94,9 @@ Partial Public Class daldelorReservationBooking
                     servRuleRow = CType(ReservationBookingDS.istServiceRule.Select("servrule_UniId = " & servDV(i)("servprice_servrule_UniId").ToString)(0), ReservationBookingDS.istServiceRuleRow)
 
                     ' Counts the birth dates for this room type whose year value falls in
-                    ' [AgeFrom, AgeTo). Rule 1 skips the count and keeps the previous value.
-                    If servRuleRow.servrule_UniId <> 1 Then BirthDateCounter = ReservationBookingDS.BirthDate.Select("birthdate_Year >= " & servRuleRow.servrule_AgeFrom.ToString & " AND birthdate_Year < " & servRuleRow.servrule_AgeTo.ToString & " AND birthdate_accomroomtype_UniId = " & Me.ReservationBookingDS.istAccomodationCont.Select("accomcont_UniId = " & accomcont_UniId.ToString)(0).Item("accomroomtype_UniId").ToString).Length
+                    ' [AgeFrom, AgeTo). Rule 1, or a service without a contingent, skips the
+                    ' count and keeps the previous value.
+                    If servRuleRow.servrule_UniId <> 1 AndAlso accomcont_UniId <> 0 Then BirthDateCounter = ReservationBookingDS.BirthDate.Select("birthdate_Year >= " & servRuleRow.servrule_AgeFrom.ToString & " AND birthdate_Year < " & servRuleRow.servrule_AgeTo.ToString & " AND birthdate_accomroomtype_UniId = " & Me.ReservationBookingDS.istAccomodationCont.Select("accomcont_UniId = " & accomcont_UniId.ToString)(0).Item("accomroomtype_UniId").ToString).Length
                     Select Case ServRuHeadCount
                         Case 1
                             ' For rule 1 (the base price) every other check is skipped. For
@@ -105,7 +107,7 @@ Partial Public Class daldelorReservationBooking
                             ' servrule_ChildCounter is 0; otherwise it passes only for that
                             ' exact child position, e.g. a target of 2 once one child line has
                             ' been counted.
-                            If servRuleRow.servrule_UniId = 1 OrElse ((BirthDateCounter > 0) And ((servRuleRow.servrule_ExtraBed = ((RoomCont("accomroomtype_ExtraBed") > 0) And (HeadCount > RoomCont("accomroomtype_Bed")))) Or (servRuleRow.servrule_MainBed = (HeadCount > RoomCont("accomroomtype_Bed")))) And servRuleRow.servrule_AdultNumber <= Adults.Value And ((servRuleRow.servrule_ChildCounter > 0) = (servRuleRow.servrule_ChildCounter = ChildCounter + 1))) Then
+                            If servRuleRow.servrule_UniId = 1 OrElse ((BirthDateCounter > 0) AndAlso ((servRuleRow.servrule_ExtraBed = ((RoomCont("accomroomtype_ExtraBed") > 0) And (HeadCount > RoomCont("accomroomtype_Bed")))) Or (servRuleRow.servrule_MainBed = (HeadCount > RoomCont("accomroomtype_Bed")))) And servRuleRow.servrule_AdultNumber <= Adults.Value And ((servRuleRow.servrule_ChildCounter > 0) = (servRuleRow.servrule_ChildCounter = ChildCounter + 1))) Then
                                 Dim tmpPriceRow As ReservationDS.istReservationDetailRow = ReservationFrm.ReservationDS.istReservationDetail.NewistReservationDetailRow
                                 tmpPriceRow.resdet_Discount = 0
                                 tmpPriceRow.resdet_unittype_UniId = servDV(i)("unittype_UniId")
@@ -178,7 +180,7 @@ Partial Public Class daldelorReservationBooking
                         Case 2
                             ' Rule 80 charges for beds left empty, and only when at least one
                             ' is empty. Example: 2 rooms of 3 beds with 5 people gives 1 bed.
-                            If servRuleRow.servrule_UniId = 80 And accomcont_UniId <> 0 And ((RoomCont.accomcont_Amount * RoomCont.accomroomtype_Bed) - AccomContRow_HeadCount) > 0 Then
+                            If servRuleRow.servrule_UniId = 80 And accomcont_UniId <> 0 AndAlso ((RoomCont.accomcont_Amount * RoomCont.accomroomtype_Bed) - AccomContRow_HeadCount) > 0 Then
                                 Dim tmpPriceRow As ReservationDS.istReservationDetailRow = ReservationFrm.ReservationDS.istReservationDetail.NewistReservationDetailRow
                                 tmpPriceRow.resdet_Discount = 0
                                 tmpPriceRow.resdet_Person = (RoomCont.accomcont_Amount * RoomCont.accomroomtype_Bed) - AccomContRow_HeadCount
@@ -216,7 +218,7 @@ Partial Public Class daldelorReservationBooking
                             If servRuleRow.servrule_Age Then
                                 ' Same bed, adult and child-position checks as for age rules
                                 ' in case 1.
-                                If (BirthDateCounter > 0) And ((servRuleRow.servrule_ExtraBed = ((RoomCont("accomroomtype_ExtraBed") > 0) And (HeadCount > RoomCont("accomroomtype_Bed")))) Or (servRuleRow.servrule_MainBed = (HeadCount > RoomCont("accomroomtype_Bed")))) And (servRuleRow.servrule_AdultNumber <= Adults.Value) And ((servRuleRow.servrule_ChildCounter > 0) = (servRuleRow.servrule_ChildCounter = ChildCounter + 1)) Then
+                                If (BirthDateCounter > 0) AndAlso ((servRuleRow.servrule_ExtraBed = ((RoomCont("accomroomtype_ExtraBed") > 0) And (HeadCount > RoomCont("accomroomtype_Bed")))) Or (servRuleRow.servrule_MainBed = (HeadCount > RoomCont("accomroomtype_Bed")))) And (servRuleRow.servrule_AdultNumber <= Adults.Value) And ((servRuleRow.servrule_ChildCounter > 0) = (servRuleRow.servrule_ChildCounter = ChildCounter + 1)) Then
                                     Dim tmpPriceRow As ReservationDS.istReservationDetailRow = ReservationFrm.ReservationDS.istReservationDetail.NewistReservationDetailRow
                                     tmpPriceRow.resdet_Discount = 0
                                     tmpPriceRow.resdet_Person = IIf(BirthDateCounter < servRuleRow.servrule_ChildNumber Or servRuleRow.servrule_ChildNumber = 0, BirthDateCounter, servRuleRow.servrule_ChildNumber)
