@@ -80,8 +80,8 @@ Partial Public Class daldelorReservationBooking
     Public Sub NumericUpDownTextChanged(ByVal Control As NumericUpDown)
         ' Clamps typed text into the control's range; non-numeric text falls back to the minimum.
         If IsNumeric(Control.Text) Then
-            If CInt(Control.Text) > Control.Maximum Then Control.Text = Control.Maximum.ToString
-            If CInt(Control.Text) < Control.Minimum Then Control.Text = Control.Minimum.ToString
+            If CDbl(Control.Text) > Control.Maximum Then Control.Text = Control.Maximum.ToString
+            If CDbl(Control.Text) < Control.Minimum Then Control.Text = Control.Minimum.ToString
         Else
             Control.Text = Control.Minimum.ToString
         End If
@@ -250,7 +250,7 @@ Partial Public Class daldelorReservationBooking
     End Sub
 
     Private Sub BirthDate_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
-        ReservationBookingDS.BirthDate.Rows(BindingContext.Item(ReservationBookingDS, "BirthDate").Position).Item("Date") = CalculateAge(ToDay, CDate(BirthDate.Value).Date)
+        BirthDateView(BindingContext.Item(BirthDateView).Position).Item("birthdate_Year") = CalculateAge(ToDay, CDate(BirthDate.Value).Date)
     End Sub
 
     Private Sub AddBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddBtn.Click
@@ -268,10 +268,10 @@ Partial Public Class daldelorReservationBooking
     End Sub
 
     Private Sub DelBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DelBtn.Click
-        If ReservationBookingDS.BirthDate.Rows.Count > 0 Then
-            ' The removed index is the BirthDate binding position, so the current row in the grid
-            ' is the one deleted.
-            ReservationBookingDS.BirthDate.Rows.RemoveAt(BindingContext.Item(ReservationBookingDS.BirthDate).Position)
+        If BirthDateView.Count > 0 Then
+            ' The removed row is the one at the filtered BirthDateView binding position, so the
+            ' current row in the grid is the one deleted.
+            ReservationBookingDS.BirthDate.Rows.Remove(BirthDateView(BindingContext.Item(BirthDateView).Position).Row)
             ReservationBookingDS.BirthDate.AcceptChanges()
         End If
     End Sub
@@ -280,8 +280,10 @@ Partial Public Class daldelorReservationBooking
 
     Private Sub AccomContCM_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AccomContCM.PositionChanged
         ' Birth dates are narrowed to the selected room type before its limits are recomputed.
-        BirthDateView.RowFilter = "birthdate_accomroomtype_UniId = " & AccomContCM.Current.Item("accomroomtype_UniId").ToString
-        SetNumericUpdownMaximum()
+        If AccomContCM.Count > 0 Then
+            BirthDateView.RowFilter = "birthdate_accomroomtype_UniId = " & AccomContCM.Current.Item("accomroomtype_UniId").ToString
+            SetNumericUpdownMaximum()
+        End If
     End Sub
 
     Private Sub daldelorReservationBooking_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
@@ -314,8 +316,8 @@ Partial Public Class daldelorReservationBooking
 
     Public Sub NumericUpDownTextChange(ByVal Control As NumericUpDown, ByVal ColumnName As String)
         If IsNumeric(Control.Text) Then
-            If CInt(Control.Text) > Control.Maximum Then Control.Text = Control.Maximum.ToString
-            If CInt(Control.Text) < Control.Minimum Then Control.Text = Control.Minimum.ToString
+            If CDbl(Control.Text) > Control.Maximum Then Control.Text = Control.Maximum.ToString
+            If CDbl(Control.Text) < Control.Minimum Then Control.Text = Control.Minimum.ToString
             ' The clamped value is written back to the current room line, so the capacity check
             ' reads the new count.
             AccomContCM.Current.Item(ColumnName) = CInt(Control.Text)
