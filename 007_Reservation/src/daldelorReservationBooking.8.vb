@@ -56,9 +56,10 @@ Partial Public Class daldelorReservationBooking
                     If AccomSelected.Checked Then
                         DateFrom = ReservationBookingDS.istTransportCont.Select("transcont_Selected = 1 AND transline_There = 1")(0).Item("transcont_DateTimeTo")
                         ' Sorting by checkout date puts the latest checkout last. The sort
-                        ' stays on the view afterwards.
-                        AccomContView.Sort = "accomcont_DateTo"
-                        DateTo = AccomContView.Item(AccomContView.Count - 1).Item("accomcont_DateTo")
+                        ' is restored afterwards.
+                        SelectedRoomView.Sort = "accomcont_DateTo"
+                        DateTo = SelectedRoomView.Item(SelectedRoomView.Count - 1).Item("accomcont_DateTo")
+                        SelectedRoomView.Sort = "accomcont_DateFrom"
                     Else
                         DateFrom = ReservationBookingDS.istTransportCont.Select("transcont_Selected = 1 AND transline_There = 1")(0).Item("transcont_DateTimeFrom")
                         DateTo = ReservationBookingDS.istTransportCont.Select("transcont_Selected = 1 AND transline_There = 1")(0).Item("transcont_DateTimeTo")
@@ -67,8 +68,8 @@ Partial Public Class daldelorReservationBooking
                 Case 2  'Csak vissza utazás
                     If AccomSelected.Checked Then
                         ' Sorting by check-in date puts the earliest check-in first.
-                        AccomContView.Sort = "accomcont_DateFrom"
-                        DateFrom = AccomContView.Item(0).Item("accomcont_DateFrom")
+                        SelectedRoomView.Sort = "accomcont_DateFrom"
+                        DateFrom = SelectedRoomView.Item(0).Item("accomcont_DateFrom")
                         DateTo = ReservationBookingDS.istTransportCont.Select("transcont_Selected = 1 AND transline_Back = 1")(0).Item("transcont_DateTimeFrom")
                     Else
                         DateFrom = ReservationBookingDS.istTransportCont.Select("transcont_Selected = 1 AND transline_Back = 1")(0).Item("transcont_DateTimeFrom")
@@ -95,8 +96,8 @@ Partial Public Class daldelorReservationBooking
             ' Infants are not counted against beds.
             HeadCount = Convert.ToInt16(Adults.Value + Children.Value)
             Remain_HeadCount_Transport = HeadCount
-            ' A Byte holds 0 to 255, so the total bed count has to stay within that range.
-            Dim RoomCount As Byte = 0
+            ' An Integer holds the total bed count of all selected rooms.
+            Dim RoomCount As Integer = 0
             Dim RoomRowView As DataRowView
 
             For Each RoomRowView In SelectedRoomView
