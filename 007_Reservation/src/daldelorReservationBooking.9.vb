@@ -109,6 +109,7 @@ Partial Public Class daldelorReservationBooking
         BackBTN.Visible = True
         TransportPNL.Visible = True
         AccomodationPNL.Visible = False
+        RoomOptionPanel.Visible = False
         SearchPNL.Visible = False
         Me.Text = "Foglalás - Közlekedés"
     End Sub
@@ -149,6 +150,7 @@ Partial Public Class daldelorReservationBooking
         BackBTN.Visible = True
         AccomodationPNL.Visible = True
         TransportPNL.Visible = False
+        RoomOptionPanel.Visible = False
         SearchPNL.Visible = False
         Me.Text = "Foglalás - Szállás"
 
@@ -190,8 +192,9 @@ Partial Public Class daldelorReservationBooking
                     If AccomSelected.Checked Then
                         C1DateEdit1.Value = ReservationBookingDS.istTransportCont.Select("transcont_Selected = 1 AND transline_There = 1")(0)("transcont_DateTimeTo")
                         ' Sorted ascending, so the last row holds the latest end date.
-                        AccomContView.Sort = "accomcont_DateTo"
-                        C1DateEdit2.Value = AccomContView(AccomContView.Count - 1)("accomcont_DateTo")
+                        SelectedRoomView.Sort = "accomcont_DateTo"
+                        C1DateEdit2.Value = SelectedRoomView(SelectedRoomView.Count - 1)("accomcont_DateTo")
+                        SelectedRoomView.Sort = "accomcont_DateFrom"
                     Else
                         C1DateEdit1.Value = ReservationBookingDS.istTransportCont.Select("transcont_Selected = 1 AND transline_There = 1")(0)("transcont_DateTimeFrom")
                         C1DateEdit2.Value = ReservationBookingDS.istTransportCont.Select("transcont_Selected = 1 AND transline_There = 1")(0)("transcont_DateTimeTo")
@@ -199,8 +202,8 @@ Partial Public Class daldelorReservationBooking
                 Case 2
                     If AccomSelected.Checked Then
                         ' Sorted ascending, so the first row holds the earliest start date.
-                        AccomContView.Sort = "accomcont_DateFrom"
-                        C1DateEdit1.Value = AccomContView(0)("accomcont_DateFrom")
+                        SelectedRoomView.Sort = "accomcont_DateFrom"
+                        C1DateEdit1.Value = SelectedRoomView(0)("accomcont_DateFrom")
                         C1DateEdit2.Value = ReservationBookingDS.istTransportCont.Select("transcont_Selected = 1 AND transline_Back = 1")(0)("transcont_DateTimeFrom")
                     Else
                         C1DateEdit1.Value = ReservationBookingDS.istTransportCont.Select("transcont_Selected = 1 AND transline_Back = 1")(0)("transcont_DateTimeFrom")
