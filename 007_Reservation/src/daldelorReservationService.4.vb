@@ -109,8 +109,8 @@ Partial Public Class daldelorReservationService
            ' Only active services are listed. When a service has a non-empty comment, it is shown
            ' in parentheses after its name.
            AddAssistantView("SELECT realserv_TechId, realserv_Name, realserv_Margin, pretence_Package, vat_Multiply, " & _
-               "FullName=CASE istRealizeService.realserv_Comment WHEN NULL THEN istRealizeService.realserv_Name " & _
-               "WHEN '' THEN istRealizeService.realserv_Name ELSE istRealizeService.realserv_Name+' ('+istRealizeService.realserv_Comment+')' END " & _
+               "FullName=CASE WHEN istRealizeService.realserv_Comment IS NULL THEN istRealizeService.realserv_Name " & _
+               "WHEN istRealizeService.realserv_Comment = '' THEN istRealizeService.realserv_Name ELSE istRealizeService.realserv_Name+' ('+istRealizeService.realserv_Comment+')' END " & _
                "FROM istRealizeService, istPretence, istVat " & _
                "WHERE realserv_vat_TechId = vat_TechId " & _
                "AND vat_SysActive = 1 " & _
@@ -395,7 +395,6 @@ Partial Public Class daldelorReservationService
 
        Private Sub resdet_DiscountPercentBit_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles resdet_DiscountPercentBit.Validated
 
-           n_resdet_BrokeragePercent_ValueChanged(Nothing, Nothing)
            If resdet_BrokeragePercentBit.Checked = True Then
                n_resdet_BrokeragePercent_ValueChanged(Nothing, Nothing)
            End If
