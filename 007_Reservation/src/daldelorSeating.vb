@@ -701,7 +701,7 @@ Public Class daldelorSeating
                             If drPassenger.Length > 0 Then
                                 Me.PutPassengerOnSeat(drSeat("seat_busmap_UniId"), drSeat("seat_respass_UniId"), drPassenger(0)("respass_Name"), True)
                             Else
-                                Me.PutPassengerOnSeat(drSeat("seat_busmap_UniId"), 0, "")
+                                Me.PutPassengerOnSeat(drSeat("seat_busmap_UniId"), 0, "", True)
                             End If
                         End If
                     End If
@@ -1043,7 +1043,7 @@ Public Class daldelorSeating
                     End If
 
 
-                    If drSeatBusmapNull_Elem.Length > 0 AndAlso drSeatBusmapNull_Elem(0)("seat_respass_UniId") = 0 AndAlso cbBusmap_Name.SelectedValue > 0 Then
+                    If drSeatBusmapNull_Elem.Length > 0 AndAlso drSeatBusmapNull_Elem(0)("seat_respass_UniId") = 0 AndAlso cb.SelectedValue > 0 Then
                         drSeatBusmapNull_Elem(0)("seat_respass_UniId") = cbRespass_Name.SelectedValue
                     ElseIf cb.SelectedValue > 0 AndAlso drSeatBusmapNull_Elem.Length = 0 Then
                         drSeatPassengerNull = CType(Me.SeatingDS.istSeat.NewistSeatRow, SeatingDS.istSeatRow)
@@ -1107,12 +1107,12 @@ Public Class daldelorSeating
     End Sub
 
     ''' <summary>
-    ''' The upper print table is cleared and rebuilt only when the bus has an upper deck.
+    ''' The upper print table is always cleared, and rebuilt only when the bus has an upper deck.
     ''' </summary>
     Private Sub ProduceUpperDataForReport()
-        If Me.Bustype_UpperDeck Then
+        Me.SeatingDS.Tables("BusSeatUpperPrint").Rows.Clear()
 
-            Me.SeatingDS.Tables("BusSeatUpperPrint").Rows.Clear()
+        If Me.Bustype_UpperDeck Then
 
             If Me.SeatingDS.Tables("BusSeatUpper").Rows.Count > 0 Then
                 Dim row As Integer
@@ -1203,17 +1203,18 @@ Public Class daldelorSeating
         Dim transstation_UniIdTo As Integer
 
         If CType(Me.cbTransline_Name.SelectedItem, System.Data.DataRowView)("transline_UseStageCont") = True Then
-            Me.TransportStationToView.Sort = "transstation_Number ASC"
+            Me.TransportStationFromView.Sort = "transstation_Number ASC"
             Me.TransportStationFromView.RowFilter = "transstation_transline_UniId=" & Me.cbTransline_Name.SelectedValue
-            If Me.TransportStationToView.Count > 0 Then
+            If Me.TransportStationFromView.Count > 0 Then
                 transstation_UniIdTo = Me.TransportStationFromView(Me.TransportStationFromView.Count - 1)("transstation_Number")
                 Me.TransportStationFromView.RowFilter = Me.TransportStationFromView.RowFilter & " AND transstation_Number<>" & transstation_UniIdTo
             End If
 
         Else
 
-            Me.TransportStationToView.Sort = "transstation_Number ASC"
-            Me.TransportStationFromView.RowFilter = "transstation_transline_UniId=" & Me.cbTransline_Name.SelectedValue & " AND transstation_UniId=" & Me.TransportStationFromView(0)("transstation_UniId")
+            Me.TransportStationFromView.Sort = "transstation_Number ASC"
+            Me.TransportStationFromView.RowFilter = "transstation_transline_UniId=" & Me.cbTransline_Name.SelectedValue
+            Me.TransportStationFromView.RowFilter = Me.TransportStationFromView.RowFilter & " AND transstation_UniId=" & Me.TransportStationFromView(0)("transstation_UniId")
         End If
         SelectFirstRow(cbTransstation_NameFrom) ' Mono
 
@@ -1239,7 +1240,8 @@ Public Class daldelorSeating
             Else
 
                 Me.TransportStationToView.Sort = "transstation_Number DESC"
-                Me.TransportStationToView.RowFilter = "transstation_transline_UniId=" & Me.cbTransline_Name.SelectedValue & " AND transstation_UniId=" & Me.TransportStationToView(0)("transstation_UniId")
+                Me.TransportStationToView.RowFilter = "transstation_transline_UniId=" & Me.cbTransline_Name.SelectedValue
+                Me.TransportStationToView.RowFilter = Me.TransportStationToView.RowFilter & " AND transstation_UniId=" & Me.TransportStationToView(0)("transstation_UniId")
             End If
             SelectFirstRow(cbTransstation_NameTo) ' Mono
         End If
@@ -1492,10 +1494,11 @@ Public Class daldelorSeating
     End Sub
 
     Private Sub daldelorSeating__Canceled() Handles Me._Canceled
-        Me.PutPassengersOnSeats(False)
         ' RejectChanges restores istSeat to its last accepted state: added rows are dropped and
         ' deleted rows restored.
         Me.SeatingDS.istSeat.RejectChanges()
+        Me.FillBusSeat()
+        Me.PutPassengersOnSeats(False)
     End Sub
 
     ''' <summary>
@@ -1503,7 +1506,9 @@ Public Class daldelorSeating
     ''' mode.
     ''' </summary>
     Private Sub daldelorSeating_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.TransportLineView.RowFilter = "transcont_bustype_UniId=" & Me.cbBusType_Name.SelectedValue
+        If Not Me.cbBusType_Name.SelectedItem Is Nothing Then
+            Me.TransportLineView.RowFilter = "transcont_bustype_UniId=" & Me.cbBusType_Name.SelectedValue
+        End If
         Me.SetTbBusSeatState()
         If Not Me.cbTransline_Name.SelectedItem Is Nothing Then
             Me.FilterTransportContView()
