@@ -243,8 +243,7 @@ Partial Public Class daldelorService
     Private Sub ValidateResDetGridColumns()
         Dim PriceMod As Boolean = False
         ' RowNumber and ColumnNumber still hold the cell being left, so this checks the previous
-        ' edit. If that row is gone from the view, nothing is checked and the saved cell is not
-        ' updated.
+        ' edit. If that row is gone from the view, nothing is checked.
         If Me.ReservationDetailView.Count > Me.RowNumber Then
             Dim ProgServRow As ReservationDS.istProgramServiceRow = GetBaseService(CType(Me.ReservationDetailView.Item(Me.RowNumber).Row, ReservationDS.istReservationDetailRow))
             Dim ResDetRow As ReservationDS.istReservationDetailRow = CType(Me.ReservationDetailView.Item(Me.RowNumber).Row, ReservationDS.istReservationDetailRow)
@@ -265,6 +264,7 @@ Partial Public Class daldelorService
                             ReservedPersons = CType(Me.ReservationDetailView.Item(Me.RowNumber).Row("resdet_Person", DataRowVersion.Original), Int16)
                         End If
                         Dim Free As Int16 = 0
+                        Dim Unlimited As Boolean = False
                         Try
                             ' A numeric accomcont_Free is used as is. Free is Int16, so a value
                             ' above 32767 throws OverflowException.
@@ -280,11 +280,12 @@ Partial Public Class daldelorService
                                 If FreeString.IndexOf("X") = -1 And FreeString.IndexOf("L") = -1 Then
                                     Free = CType(FreeString, Integer)
                                 End If
+                                Unlimited = FreeString.IndexOf("L") <> -1
                             End If
                         End Try
-                        ' An "L" in accomcont_Free skips the room cap.
+                        ' An "L" in accomcont_Free or in the function's result skips the room cap.
                         If ResDetRow.resdet_Room > (Free + ReservedBeds) And _
-                            ProgServRow.accomcont_Free.IndexOf("L") = -1 Then
+                            ProgServRow.accomcont_Free.IndexOf("L") = -1 And Not Unlimited Then
                             MsgBox(CaltaVik.Globals.GetMessage(407), MsgBoxStyle.Exclamation, "Foglalás")
                             ResDetRow.resdet_Room = Free + ReservedBeds
                             ' Focus returns to the corrected cell.
@@ -389,10 +390,10 @@ Partial Public Class daldelorService
                 ResDetRow.resdet_PriceSum = (ResDetRow.resdet_PriceGross - ResDetRow.resdet_Discount) * ResDetRow.resdet_Person * ResDetRow.resdet_Amount
             End If
 
-            ' Remember the cell now current, so the next call validates it.
-            Me.RowNumber = Me.ResDetGrid.CurrentCell.RowNumber
-            Me.ColumnNumber = Me.ResDetGrid.CurrentCell.ColumnNumber
         End If
+        ' Remember the cell now current, so the next call validates it.
+        Me.RowNumber = Me.ResDetGrid.CurrentCell.RowNumber
+        Me.ColumnNumber = Me.ResDetGrid.CurrentCell.ColumnNumber
     End Sub
 
 #End Region
