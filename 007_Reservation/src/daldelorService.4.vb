@@ -371,7 +371,6 @@ Partial Public Class daldelorService
 
         '  3          p   C, Ha van C, akkor nem kell P!!!! Itt is Külön kell nézni a subgroup progamokat!!!!!
         '          err v D, Ha D és C is van, akkor nem kell ez sem.
-        Dim dv2 As New DataView(Reservation.ReservationDS.istGroup)
         Reservation.ReservationDS.istGroups.Rows.Clear()
         Reservation.ReservationDS.istGroup.Rows.Clear()
         AddAssistantView("SELECT DISTINCT progserv_SubGroup FROM istProgramService WHERE progserv_SysActive = 1 AND progserv_prog_UniId = " & Reservation.ParentTableCM.Current("res_program_UniId").ToString _
@@ -387,7 +386,7 @@ Partial Public Class daldelorService
             For Each csrow In dv
                 If Reservation.ReservationDS.istReservationDetail.Select("resdet_progserv_UniId = " + csrow("progserv_UniId").ToString).Length > 0 Then
                     dv.RowFilter = "progserv_Group = '" + row("progserv_SubGroup") + "'"
-                    For i2 = 0 To dv2.Count - 1
+                    For i2 = 0 To dv.Count - 1
                         If Reservation.ReservationDS.istReservationDetail.Select("resdet_progserv_UniId = " + dv(i2)("progserv_UniId").ToString).Length > 0 Then Exit For
                         If i2 = dv.Count - 1 Then
                             MsgBox(CaltaVik.Globals.GetMessage(419), vbOKOnly + vbExclamation, "Foglalás")
