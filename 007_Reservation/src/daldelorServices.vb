@@ -188,27 +188,27 @@ Partial Public Class daldelorService
                     ' -1500 or 1500.
                     ResDetailRow.resdet_Brokerage = CDec(ProgServRow.servprice_brokerage * -1)
                     ResDetailRow.resdet_Discount = 0
-                    ResDetailRow.resdet_Margin = ProgServRow.servprice_Margin * ResDetailRow.resdet_Amount * ResDetailRow.resdet_Person * -1
+                    ResDetailRow.resdet_Margin = ProgServRow.servprice_Margin * -1
                     ResDetailRow.resdet_PriceGross = CDec(ProgServCM.Current("servprice_PriceGross") * ProgServRow.servprice_PricePercent / -100)
-                    ResDetailRow.resdet_PriceVAT = CDec(ProgServRow.servprice_PriceVAT * ProgServRow.servprice_PricePercent / -100) * ResDetailRow.resdet_Amount * ResDetailRow.resdet_Person
+                    ResDetailRow.resdet_PriceVAT = CDec(ProgServRow.servprice_PriceVAT * ProgServRow.servprice_PricePercent / -100)
                 ElseIf ProgServRow.servrule_UniId = 234 Then
                     ResDetailRow.resdet_Brokerage = CDec(ProgServRow.servprice_brokerage)
                     ResDetailRow.resdet_Discount = 0
-                    ResDetailRow.resdet_Margin = ProgServRow.servprice_Margin * ResDetailRow.resdet_Amount * ResDetailRow.resdet_Person
+                    ResDetailRow.resdet_Margin = ProgServRow.servprice_Margin
                     ResDetailRow.resdet_PriceGross = CDec(ProgServCM.Current("servprice_PriceGross") * ProgServRow.servprice_PricePercent / 100)
-                    ResDetailRow.resdet_PriceVAT = CDec(ProgServRow.servprice_PriceVAT * ProgServRow.servprice_PricePercent / 100) * ResDetailRow.resdet_Amount * ResDetailRow.resdet_Person
+                    ResDetailRow.resdet_PriceVAT = CDec(ProgServRow.servprice_PriceVAT * ProgServRow.servprice_PricePercent / 100)
                 Else
                     ResDetailRow.resdet_Brokerage = CDec(ProgServRow.servprice_brokerage)
                     ResDetailRow.resdet_Discount = 0
-                    ResDetailRow.resdet_Margin = ProgServRow.servprice_Margin * ResDetailRow.resdet_Amount * ResDetailRow.resdet_Person
+                    ResDetailRow.resdet_Margin = ProgServRow.servprice_Margin
                     If ProgServRow.servprice_PricePercentBit Then
                         ' With the percent flag, the percentage is taken off the price. Example:
                         ' 10000 at 15 percent gives 8500.
                         ResDetailRow.resdet_PriceGross = CDec(ProgServCM.Current("servprice_PriceGross") * (1 - ProgServRow.servprice_PricePercent / 100))
-                        ResDetailRow.resdet_PriceVAT = CDec(ProgServRow.servprice_PriceVAT * (1 - ProgServRow.servprice_PricePercent / 100) * ResDetailRow.resdet_Amount * ResDetailRow.resdet_Person)
+                        ResDetailRow.resdet_PriceVAT = CDec(ProgServRow.servprice_PriceVAT * (1 - ProgServRow.servprice_PricePercent / 100))
                     Else
                         ResDetailRow.resdet_PriceGross = ProgServRow.servprice_PriceGross
-                        ResDetailRow.resdet_PriceVAT = ProgServRow.servprice_PriceVAT * ResDetailRow.resdet_Amount * ResDetailRow.resdet_Person
+                        ResDetailRow.resdet_PriceVAT = ProgServRow.servprice_PriceVAT
                     End If
                 End If
                 ResDetailRow.resdet_supplycurr_UniId = ProgServRow.servprice_supplycurr_UniId
@@ -294,6 +294,8 @@ Partial Public Class daldelorService
                 ElseIf ProgServRow.unittype_Trip Then
                     ResDetailRow.resdet_Amount = 1
                 End If
+                ResDetailRow.resdet_Margin = ResDetailRow.resdet_Margin * ResDetailRow.resdet_Amount * ResDetailRow.resdet_Person
+                ResDetailRow.resdet_PriceVAT = ResDetailRow.resdet_PriceVAT * ResDetailRow.resdet_Amount * ResDetailRow.resdet_Person
                 ' Example: gross 8500, 1 person, 10 nights gives 85000.
                 ResDetailRow.resdet_PriceSum = ResDetailRow.resdet_PriceGross * ResDetailRow.resdet_Person * ResDetailRow.resdet_Amount
                 ' Overrides the brokerage set above with the reservation-level calculation.
