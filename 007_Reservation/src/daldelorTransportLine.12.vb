@@ -216,7 +216,7 @@ Partial Public Class daldelorTransportLine
         Me.SqlUpdateCommand4.Parameters.Add(New System.Data.SqlClient.SqlParameter("@transstage_SysActive", System.Data.SqlDbType.Bit, 1, "transstage_SysActive"))
         Me.SqlUpdateCommand4.Parameters.Add(New System.Data.SqlClient.SqlParameter("@transstage_transstation_UniId_Departure", System.Data.SqlDbType.Int, 4, "transstage_transstation_UniId_Departure"))
         Me.SqlUpdateCommand4.Parameters.Add(New System.Data.SqlClient.SqlParameter("@transstage_transstation_UniId_Arrival", System.Data.SqlDbType.Int, 4, "transstage_transstation_UniId_Arrival"))
-        Me.SqlUpdateCommand4.Parameters.Add(New System.Data.SqlClient.SqlParameter("@transstage_Number", System.Data.SqlDbType.Bit, 1, "transstage_Number"))
+        Me.SqlUpdateCommand4.Parameters.Add(New System.Data.SqlClient.SqlParameter("@transstage_Number", System.Data.SqlDbType.Int, 4, "transstage_Number"))
         Me.SqlUpdateCommand4.Parameters.Add(New System.Data.SqlClient.SqlParameter("@Original_transstage_UniId", System.Data.SqlDbType.Int, 4, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "transstage_UniId", System.Data.DataRowVersion.Original, Nothing))
         Me.SqlUpdateCommand4.Parameters.Add(New System.Data.SqlClient.SqlParameter("@transstage_UniId", System.Data.SqlDbType.Int, 4, "transstage_UniId"))
         '
