@@ -237,7 +237,7 @@ Partial Public Class daldelorTransportLine
         For Each drIstTransportHeadCountRow In Me.TransportLineDS.istTransportHeadCount.Rows
             drIstTransportHeadCountRow.transheadcount_Exist = False
         Next
-        Me.TransportLineDS.istTransportStageGroup.AcceptChanges()
+        Me.TransportLineDS.istTransportHeadCount.AcceptChanges()
 
 
         ' Timetables are saved after stages, after the stage tables are settled. The form has sent the
