@@ -363,6 +363,7 @@ Partial Public Class daldelorTransportLine
             If Me.TransportLineDS.istTransportCont.Select("transcont_UniId <> " & TransContCM.Current.Item("transcont_UniId").ToString & " AND " & filter).Length > 0 Then
                 TransContCM.CancelCurrentEdit()
                 MsgBox(CaltaVik.Globals.GetMessage(191), MsgBoxStyle.DefaultButton1 + MsgBoxStyle.Exclamation, "Többszörözés")
+                TransContView.AllowNew = False
                 Exit Sub
             End If
             TransContCM.EndCurrentEdit()
