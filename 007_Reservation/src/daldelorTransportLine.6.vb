@@ -140,7 +140,6 @@ Partial Public Class daldelorTransportLine
         Me.transstation_Active.Appearance = CType(resources.GetObject("transstation_Active.Appearance"), System.Windows.Forms.Appearance)
         Me.transstation_Active.BackgroundImage = CType(resources.GetObject("transstation_Active.BackgroundImage"), System.Drawing.Image)
         Me.transstation_Active.CheckAlign = CType(resources.GetObject("transstation_Active.CheckAlign"), System.Drawing.ContentAlignment)
-        Me.transstation_Active.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ParentView, "transline_UseStageCont"))
         Me.transstation_Active.Dock = CType(resources.GetObject("transstation_Active.Dock"), System.Windows.Forms.DockStyle)
         Me.transstation_Active.Enabled = CType(resources.GetObject("transstation_Active.Enabled"), Boolean)
         ErrorProvider.SetError(Me.transstation_Active, resources.GetString("transstation_Active.Error"))
