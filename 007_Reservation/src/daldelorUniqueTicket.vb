@@ -93,11 +93,17 @@ Public Class daldelorUniqueTicket
                     MdiParent.FormBirth(fPrintView, Me)
                     Exit Sub
                 Case Enums.NavigatorButtons.Print
-                    fPrintView.Print()
-                    fPrintView.Close()
+                    Try
+                        fPrintView.Print()
+                    Finally
+                        fPrintView.Close()
+                    End Try
                 Case Enums.NavigatorButtons.Export
-                    fPrintView.Export()
-                    fPrintView.Close()
+                    Try
+                        fPrintView.Export()
+                    Finally
+                        fPrintView.Close()
+                    End Try
             End Select
 
         Catch ex As CrystalDecisions.CrystalReports.Engine.FormattingException
