@@ -42,7 +42,9 @@ Public Class nu3b2bParser
 
             sqlTran.Commit()
         Catch ex As Exception
-            sqlTran.Rollback()
+            If sqlTran IsNot Nothing Then
+                sqlTran.Rollback()
+            End If
             Throw ex
         Finally
             If sqlConn.State <> ConnectionState.Closed Then
