@@ -31,6 +31,37 @@ Namespace Global.Finance.Tests
             Assert.Equal(2000D, CDec(P.Scalar("SELECT supp_NetPrice FROM istSupplier WHERE supp_UniId = " & id)))
         End Sub
 
+        ''' <summary>Three airlines in one run; the middle one's lines add up to nothing, so its invoice is dropped.</summary>
+        <Fact>
+        Public Sub EachBSPInvoiceHoldsOnlyItsOwnLines()
+            For Each Line As String() In {New String() {"1111111111", "125", "1000"}, New String() {"2222222222", "126", "1000"}, New String() {"3333333333", "126", "-1000"}, New String() {"4444444444", "127", "500"}}
+                P.Scalar("INSERT INTO istFlightTicket (ft_Number, ft_PositionNumber, ft_NotInvoice) VALUES ('" & Line(0) & "', '', 1)")
+                P.Scalar("INSERT INTO istBSP (bsp_bsptranstype_UniId, bsp_FlightTicketNumber, bsp_AirlineCode, bsp_IATACode, bsp_PriceNet, bsp_PriceGross, bsp_MakeoutDate, bsp_Month) " & _
+                         "VALUES (2, '" & Line(0) & "', '" & Line(1) & "', '1234567', " & Line(2) & ", " & Line(2) & ", '2026-11-10', '2026-11-01')")
+            Next
+            P.Main.GetType.GetMethod("BSPGenerate_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(P.Main, New Object() {Nothing, Nothing})
+            Application.DoEvents()
+            CType(FinanceProgram.Member(P.Child(Of Finance.daldelorBSPGenerator)(), "btGenerate"), Button).PerformClick()
+            Application.DoEvents()
+            For Each Airline As String In {"125", "127"}
+                Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istBSP WHERE bsp_supp_UniId = (SELECT bsp_supp_UniId FROM istBSP WHERE bsp_AirlineCode = '" & Airline & "')")))
+            Next
+            Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istBSP WHERE bsp_AirlineCode = '126' AND bsp_supp_UniId <> 0")))
+        End Sub
+
+        ''' <summary>A ticket stored twice, first without a position number, then with one.</summary>
+        <Fact>
+        Public Sub BSPInvoiceTakesThePositionNumberOfTheTicket()
+            P.Scalar("INSERT INTO istFlightTicket (ft_Number, ft_PositionNumber, ft_NotInvoice) VALUES ('5555555555', '', 1), ('5555555555', 'P0042/261130', 0)")
+            P.Scalar("INSERT INTO istBSP (bsp_bsptranstype_UniId, bsp_FlightTicketNumber, bsp_AirlineCode, bsp_IATACode, bsp_PriceNet, bsp_PriceGross, bsp_MakeoutDate, bsp_Month) " & _
+                     "VALUES (2, '5555555555', '125', '1234567', 1000, 1000, '2026-11-10', '2026-11-01')")
+            P.Main.GetType.GetMethod("BSPGenerate_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(P.Main, New Object() {Nothing, Nothing})
+            Application.DoEvents()
+            CType(FinanceProgram.Member(P.Child(Of Finance.daldelorBSPGenerator)(), "btGenerate"), Button).PerformClick()
+            Application.DoEvents()
+            Assert.Equal(New Date(2026, 11, 30), CDate(P.Scalar("SELECT supp_FulFilmentDate FROM istSupplier WHERE supp_PositionNumber = 'P0042'")))
+        End Sub
+
         ''' <summary>Two BSP files imported one after the other (BSP importálás ▸ Importálás, each chosen in the file dialog).</summary>
         <Fact>
         Public Sub TwoBSPFilesAreImportedOneAfterTheOther()
