@@ -485,6 +485,17 @@ Public Class StatementTests
     End Sub
 
     <Fact>
+    Public Sub BookkeepingScreenOpensWithNoBookkeepingProgramSet()
+        ' The seed names no bookkeeping program (0): the screen opens with no error report.
+        Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
+        P.Scalar("UPDATE istCenter SET center_bookkeeper_UniId = 0")
+        P.CloseChildren()
+        P.Click("BookkeepingSending_Command")
+        Assert.NotNull(P.Child(Of daldelorBookkeepingSending)())
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
+    End Sub
+
+    <Fact>
     Public Sub BookkeepingExportRunsOnTheSettingsAsShipped()
         ' The settings as the seed leaves them, no account filled; the register is marked for bookkeeping with its own
         ' accounts, the insurer with its own. A receipt of a pretence pays a HUF customer invoice, whose account is such an
