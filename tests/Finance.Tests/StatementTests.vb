@@ -485,6 +485,28 @@ Public Class StatementTests
     End Sub
 
     <Fact>
+    Public Sub BookkeepingExportTakesAnInvoiceWithNoCorrectionLink()
+        ' An invoice as the reservation booking procedure makes it: no correction link (NULL), one item of a service.
+        IO.Directory.CreateDirectory("Kontir")
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BookkeepingSending.ini"), "BookkeepingSending.ini", True)
+        P.Scalar("DELETE FROM istCashReceipt; DELETE FROM istInvoice; DELETE FROM istInvoiceDetail; DELETE FROM istSupplier; DELETE FROM istInsuranceInvoice; DELETE FROM istDeliveredElements; UPDATE istCenter SET center_bookkeeper_UniId = 6")
+        P.Scalar("UPDATE istBookKeepingConfig SET bookcfg_Customer = 1, bookcfg_CloseAfter = 1, bookcfg_Customer_T = '311', bookcfg_CustomerRegisterBook = 'VB'")
+        P.Scalar("INSERT INTO istPretence (pretence_TechId, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior, pretence_LedgerNumEU, pretence_LedgerNumNonEU, pretence_LedgerNumVAT) VALUES (603, 1, 'Szállás', '9111', '9112', '9113', '467')")
+        P.Scalar("INSERT INTO istRealizeService (realserv_TechId, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Interior) VALUES (703, 603, 1, 'Szállásdíj', 1)")
+        Dim inv As Integer = CInt(P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=1, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_client_UniId=0, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_FulFilmentDate=@p0, @inv_DeadlineDate=@p0, @inv_Price=12700", Today))
+        P.Scalar("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice) SELECT @p0, realserv_UniId, 1, 'Szoba', 1, 10000, 12700 FROM istRealizeService WHERE realserv_TechId = 703", inv)
+        P.Scalar("UPDATE istInvoice SET inv_inv_UniId_Correction = NULL, inv_VATDate = @p1 WHERE inv_UniId = @p0", inv, Today)
+        P.CloseChildren()
+        P.Click("BookkeepingSending_Command")
+        Dim f As daldelorBookkeepingSending = P.Child(Of daldelorBookkeepingSending)()
+        C(f, "C1DEFrom").Value = Today
+        C(f, "C1DETo").Value = Today
+        CType(C(f, "btnStart"), Button).PerformClick()
+        Application.DoEvents()
+        Assert.Contains("s65     10000", IO.File.ReadAllText("Kontir/kontir.txt", Text.Encoding.GetEncoding(1250)))
+    End Sub
+
+    <Fact>
     Public Sub BookkeepingScreenOpensWithNoBookkeepingProgramSet()
         ' The seed names no bookkeeping program (0): the screen opens with no error report.
         Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
