@@ -302,6 +302,7 @@ Partial Public Class daldelorFinanceTool
                 MsgBox(GetMessage(357), MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Hiba")
                 Return
             End If
+            TokenIsOK = True
 
         End If
 
