@@ -6,11 +6,9 @@ Partial Public Class daldelorFlightTicket
     Private Sub UpdateCheckDigitTick()
 
         Dim TMP_Number As Long
-        ' An empty number hides the tick and skips Long.Parse, which would throw on an empty
-        ' string. Long.Parse also throws for a number beyond the Long range.
-        If ParentTableCM.Current("ft_Number").length > 0 Then
-            TMP_Number = Long.Parse(ParentTableCM.Current("ft_Number"))
-        Else
+        ' A number that is not a whole number in the Long range (empty, with a letter, too long)
+        ' hides the tick.
+        If Not Long.TryParse(ParentTableCM.Current("ft_Number"), TMP_Number) Then
             CheckDigitTick.Visible = False
             Exit Sub
         End If
@@ -79,9 +77,10 @@ Partial Public Class daldelorFlightTicket
         If ParentTableCM.Position <> -1 Then
             If ParentTableCM.Current("ft_Number") <> "" Then
                 ErrorProvider.SetError(c_ft_Number, "")
+                Dim Number As Long
                 ' The check-digit error is cleared only when the digit matches the number;
                 ' otherwise any error already set on CheckDigitNE stays.
-                If Long.Parse(ParentTableCM.Current("ft_Number")) Mod 7 = CheckDigitNE.Value Then
+                If Long.TryParse(ParentTableCM.Current("ft_Number"), Number) AndAlso Number Mod 7 = CheckDigitNE.Value Then
                     ErrorProvider.SetError(CheckDigitNE, "")
                 End If
             End If
