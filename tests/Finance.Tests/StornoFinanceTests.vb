@@ -43,6 +43,30 @@ Namespace Global.Finance.Tests
         End Sub
 
         <Fact>
+        Public Sub EuroReservationIsRefundedFromTheEuroRegisterWithItsForintValue()
+            ' A reservation of 1,000 euros leaving in 10 days, 300 euros paid in cash into the office's euro register; the euro is at 390 forints.
+            ' Within 30 days the terms take 25 %. The refund and the penalty go through the euro registers.
+            P.Scalar("INSERT INTO istCurrencyRate (currrate_SysActive, currrate_curr_UniId, currrate_Date, currrate_Rate, currrate_Amount) VALUES (1, 2, GETDATE(), 390, 1); INSERT INTO istClient (client_TechId, client_SysActive, client_Name) VALUES (911, 1, N'Kovács'); INSERT INTO istReservationStornoOption (resstopt_SysActive, resstopt_From, resstopt_To, resstopt_Percent) VALUES (1, 0, 30, 25)")
+            For Each InOut As Integer In {1, 0}
+                P.Scalar("INSERT INTO istCashRegister (cashreg_SysActive, cashreg_center_TechId, cashreg_office_TechId, cashreg_user_TechId, cashreg_curr_UniId, cashreg_cashregtype_UniId, cashreg_paymode_UniId, cashreg_Name, cashreg_InOut, cashreg_in_UniId, cashreg_Prefix, cashreg_RegisterBook, cashreg_NumberBegin) VALUES (1, 1, 1, 0, 2, 1, 1, N'Európénztár', @p0, 0, N'E', N'', 1)", InOut)
+            Next
+            Dim Register As Integer = CInt(P.Scalar("SELECT cashreg_UniId FROM istCashRegister WHERE cashreg_curr_UniId = 2 AND cashreg_InOut = 1"))
+            P.Scalar("INSERT INTO istReservation (res_TechId, res_SysActive, res_Number, res_DateFrom, res_DateTo, res_Price, res_curr_UniId, res_ClientName, res_PositionNumber, res_user_TechId, res_office_TechId, res_client_TechId, res_client_TechId_Sales, res_client_TechId_TourOperator, res_Adult, res_Child, res_Infant) " & _
+                "VALUES (1, 1, 'F0001', DATEADD(day, 10, GETDATE()), DATEADD(day, 17, GETDATE()), 1000, 2, N'Kovács', '', 1, 1, 0, 911, 0, 2, 0, 0)")
+            P.Scalar("INSERT INTO istCashReceipt (cashrec_SysActive, cashrec_cashreg_UniId, cashrec_res_TechId, cashrec_inv_UniId, cashrec_insinv_UniId, cashrec_curr_UniId, cashrec_PriceSum, cashrec_PriceBase, cashrec_PriceSumHUF, cashrec_Storno, cashrec_Name, cashrec_Date) VALUES (1, @p0, 1, 0, 0, 2, 300, 300, 117000, 0, N'Kovács', GETDATE())", Register)
+
+            P.Dialogs("daldelorReservationStornoFinance") = Sub(d) CType(FinanceProgram.Member(d, "OKBTN"), Button).PerformClick()
+            Dim Screen As Reservation.daldelorReservation = P.Open(New Reservation.daldelorReservation(1, CaltaVik.Enums.FormTypes.Browse))
+            CType(FinanceProgram.Member(Screen, "StornoBTN"), Button).PerformClick()
+            Application.DoEvents()
+
+            ' The refund of 300 euros and the penalty of 250 euros carry their forint values at the day's rate.
+            Assert.Equal(117000D, CDec(P.Scalar("SELECT cashrec_PriceSumHUF FROM istCashReceipt, istCashRegister WHERE cashrec_cashreg_UniId = cashreg_UniId AND cashreg_InOut = 0 AND cashrec_res_TechId = 1")))
+            Assert.Equal(97500D, CDec(P.Scalar("SELECT cashrec_PriceSumHUF FROM istCashReceipt WHERE cashrec_Item1 = N'Kötbér' AND cashrec_res_TechId = 1")))
+            Assert.DoesNotContain(P.Shown, Function(s) s.StartsWith("ErrorForm"))
+        End Sub
+
+        <Fact>
         Public Sub UnpaidPenaltyInvoiceIsReminded()
             ' A reservation of 400,000 leaving in 10 days, nothing paid; within 30 days the terms take 25 %. The penalty is not taken in cash.
             P.Scalar("INSERT INTO istBankAccount (bankacc_TechId, bankacc_SysActive, bankacc_AccountNumber, bankacc_BankName, bankacc_curr_UniId) VALUES (1, 1, '11111111-22222222', 'Minta Bank', 1); INSERT INTO istReservationStornoOption (resstopt_SysActive, resstopt_From, resstopt_To, resstopt_Percent) VALUES (1, 0, 30, 25); INSERT INTO istClient (client_TechId, client_SysActive, client_Name) VALUES (911, 1, N'Kovács')")
