@@ -282,6 +282,25 @@ Public Class StatementTests
     End Sub
 
     <Fact>
+    Public Sub CashRegisterTakesTheOfficeOfItsChosenUser()
+        ' A register is made for the office, then given to the cashier of the second office: it is his, in his office.
+        P.Scalar("INSERT INTO istOffice (office_TechId, office_SysActive, office_Name, office_center_TechId) VALUES (2, 1, 'Második iroda', 1); INSERT INTO istUser (user_TechId, user_SysActive, user_office_TechId, user_Name) VALUES (2, 1, 2, 'Pénztáros')")
+        Dim f As daldelorCashRegister = Open(Of daldelorCashRegister)("CashRegister_Command")
+        Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
+        Press(f, NavigatorButtons.AddNewBTN)
+        C(f, "cashreg_Name").Text = "Második pénztár"
+        C(f, "cashreg_paymode_UniId").SelectedValue = 1
+        C(f, "cashreg_curr_UniId").SelectedValue = 1
+        C(f, "cashreg_Prefix").Text = "M"
+        C(f, "cashreg_office_TechId").SelectedValue = 1
+        C(f, "cashreg_user_TechId").SelectedValue = 2
+        Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, f.FormState)
+        Assert.Equal(New Integer() {2, 2}, New Integer() {CInt(P.Scalar("SELECT cashreg_user_TechId FROM istCashRegister WHERE cashreg_Name = 'Második pénztár'")), CInt(P.Scalar("SELECT cashreg_office_TechId FROM istCashRegister WHERE cashreg_Name = 'Második pénztár'"))})
+        Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
+    End Sub
+
+    <Fact>
     Public Sub CurrencyRateIsSavedOnItsOwnRowOncePerDay()
         P.Scalar("DELETE FROM istCurrencyRate WHERE currrate_curr_UniId = 2")
         Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
