@@ -79,6 +79,27 @@ Namespace Global.Finance.Tests
             Assert.DoesNotContain(P.Shown, Function(s) s.StartsWith("ErrorForm"))
         End Sub
 
+        <Fact>
+        Public Sub AdultPassengerKeepsHisTitleWhenModified()
+            ' Mr Kovács, an adult, is made; then his mother's name is added, the cursor passing the child box on its way.
+            P.Scalar("INSERT INTO istMister (mist_Name) VALUES (N'Úr')")
+            Dim Screen As Finance.daldelorPassenger = P.Open(New Finance.daldelorPassenger())
+            FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
+            FinanceProgram.Member(Screen, "c_pass_LastName").Text = "Kovács"
+            FinanceProgram.Member(Screen, "c_pass_FirstName").Text = "János"
+            FinanceProgram.Member(Screen, "n_pass_Mister_UniId").SelectedValue = 1
+            FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+            Assert.Equal(1, CInt(P.Scalar("SELECT pass_mister_UniId FROM istPassenger WHERE pass_Name = N'János Kovács'")))
+            FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
+            FinanceProgram.Member(Screen, "pass_Child").Focus()
+            FinanceProgram.Member(Screen, "c_pass_MotherName").Focus()
+            FinanceProgram.Member(Screen, "c_pass_MotherName").Text = "Kiss Mária"
+            FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
+            Assert.Equal("Kiss Mária", CStr(P.Scalar("SELECT pass_MotherName FROM istPassenger WHERE pass_Name = N'János Kovács'")))
+            Assert.Equal(1, CInt(P.Scalar("SELECT pass_mister_UniId FROM istPassenger WHERE pass_Name = N'János Kovács'")))
+            Assert.DoesNotContain(P.Shown, Function(s) s.StartsWith("ErrorForm"))
+        End Sub
+
     End Class
 
 End Namespace
