@@ -77,6 +77,30 @@ Partial Public Class MasterDataTests
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM istProgram")))
     End Sub
 
+    <Fact>
+    Public Sub CountryDeleteWithNoCountryListedLeavesTheNewProgrammeOpen()
+        Birth(New Reservation.daldelorProgram)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Click("ProgCountry_DeleteBTN")
+        Assert.Equal(FormStates.AddNew, Screen.FormState)
+    End Sub
+
+    <Fact>
+    Public Sub ProgrammeWhoseCodeHasAnApostropheIsSavedWithItsCountry()
+        Sql.Execute("INSERT INTO istCatalog (catalog_Name, catalog_Code, catalog_Active, catalog_B2C) VALUES (@p0, @p1, 1, 1)", "Nyár 2027", "NY27")
+        Birth(New Reservation.daldelorProgram)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_prog_Name", "L'Aquila hét")
+        Enter("c_prog_Code", "L'AQ")
+        Enter("n_prog_progtype_UniId", 1)
+        Enter("n_prog_catalog_UniId", 1)
+        Combo("n_progcountry_country_UniId").SelectedValue = 4
+        Click("ProgCountry_AddNewBTN")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istProgramCountry, istProgram WHERE progcountry_prog_UniId = prog_UniId AND progcountry_country_UniId = 4 AND prog_Code = 'L''AQ'")))
+    End Sub
+
 End Class
 
 Partial Public Class MasterDataTests
