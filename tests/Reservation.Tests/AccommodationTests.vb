@@ -113,6 +113,44 @@ Partial Public Class MasterDataTests
     End Sub
 
     <Fact>
+    Public Sub AccommodationWhoseCityWasDeactivatedIsMovedToAnotherCity()
+        Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Supplier, client_Active) VALUES (100, 1, @p0, 1, 1)", "Hotel Kft.")
+        Birth(New Reservation.daldelorAccomodation)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.AddNewBTN)
+        Enter("c_accom_Name", "Hotel Aranypart")
+        Enter("c_accom_Code", "ARP")
+        Enter("n_accom_accomtype_UniId", 1)
+        Enter("n_accom_accomcat_UniId", 2)
+        For Each Place As Object() In New Object()() {New Object() {"n_accom_cont_UniId", 1}, New Object() {"n_accom_country_UniId", 1}, New Object() {"n_accom_region_UniId", 2}, New Object() {"n_accom_city_UniId", 2}}
+            Enter(CStr(Place(0)), Place(1))
+        Next
+        Dim Partner As DataTable = New DataTable
+        Partner.Columns.Add("client_TechId", GetType(Integer))
+        Partner.Columns.Add("client_Name", GetType(String))
+        Partner.Rows.Add(100, "Hotel Kft.")
+        Screen.Pasted(Screen, New CaltaVik.EventArgs.InsertEventArg(False, Partner.DefaultView(0), Nothing, False))
+        AddRoomType(1, False)
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+
+        ' Siófok is taken off the city list; the accommodation there is modified and moved to Budapest.
+        Sql.Execute("UPDATE istCity SET city_SysActive = 0 WHERE city_UniId = 2")
+        Screen.NoConfirmOnClose = True
+        Screen.Close()
+        Birth(New Reservation.daldelorAccomodation)
+        ' Its tree lists no city that is off, so it is found by the search.
+        Screen.ID = CInt(Scalar("SELECT accom_UniId FROM istAccomodation WHERE accom_Code = 'ARP'"))
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        Assert.Equal(FormStates.Modify, Screen.FormState)
+        For Each Place As Object() In New Object()() {New Object() {"n_accom_cont_UniId", 1}, New Object() {"n_accom_country_UniId", 1}, New Object() {"n_accom_region_UniId", 1}, New Object() {"n_accom_city_UniId", 1}}
+            Enter(CStr(Place(0)), Place(1))
+        Next
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(1, CInt(Scalar("SELECT accom_city_UniId FROM istAccomodation WHERE accom_Code = 'ARP'")))
+    End Sub
+
+    <Fact>
     Public Sub LowCostBookingWithTwoPassengersAndTwoSegmentsIsSavedListedAndInvoiced()
         Birth(New Reservation.daldelorFapadTicket(FormTypes.Insert))
         ' #68.1: the empty list clicked into first.
