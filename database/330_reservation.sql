@@ -1611,7 +1611,7 @@ CREATE PROCEDURE dbo.istTransportStageSP_Update
     @transstage_SysActive bit,
     @transstage_transstation_UniId_Departure int,
     @transstage_transstation_UniId_Arrival int,
-    @transstage_Number bit,
+    @transstage_Number int,
     @Original_transstage_UniId int,
     @transstage_UniId int = NULL
 )
