@@ -308,4 +308,35 @@ Partial Public Class MasterDataTests
         Assert.Equal(0, CInt(Seats.Value))
     End Sub
 
+    ''' <summary>
+    ''' A line with stage contingents and four stations loses its second station: the stage from the third station to the
+    ''' fourth, now the second, is saved with number 2.
+    ''' </summary>
+    <Fact>
+    Public Sub StageNumberFollowsTheStationsWhenOneIsDeleted()
+        Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Active, client_Supplier) VALUES (1, 1, @p0, 1, 1)", "Balaton Busz Kft.")
+        NewTransportLine("108")
+        CType(Field("transline_UseStageCont"), CheckBox).Checked = True
+        Enter("transline_UseStageCont", Nothing)
+        For Each Station As Integer In New Integer() {1, 2, 1, 2}
+            AddStation(Station, Station)
+        Next
+        AddTimeTableAndDeparture()
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Dim Line As String = CStr(Scalar("SELECT transline_UniId FROM istTransportLine WHERE transline_Number = '108'"))
+        Dim Stages As String = "istTransportStage INNER JOIN istTransportStation ON transstage_transstation_UniId_Departure = transstation_UniId"
+        Assert.Equal(1, Count(Stages, "transstage_SysActive = 1 AND transstage_Number = 3 AND transstation_transline_UniId = " & Line))
+        ' Reopened, the line's second station is clicked and deleted.
+        Screen.NoConfirmOnClose = True
+        Screen.Close()
+        Birth(New Reservation.daldelorTransportLine)
+        ClickSecondRow("TransStationGrid")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        Answer(DialogResult.Yes)
+        ClickOnTab("TransStation_DeleteBTN")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(FormStates.Browse, Screen.FormState)
+        Assert.Equal(1, Count(Stages, "transstage_SysActive = 1 AND transstage_Number = 2 AND transstation_transline_UniId = " & Line))
+    End Sub
+
 End Class
