@@ -323,6 +323,36 @@ Public Class ReservationTests
         Assert.Equal(CDec(CType(Rows.List(1), DataRowView)("resdet_PriceGross")), CDec(CType(Field(P.Child(Of Reservation.daldelorReservationService)(), "n_resdet_PriceGross"), C1.Win.C1Input.C1TextBox).Value))
     End Sub
 
+    ''' <summary>A nightly price picked for a week gives its line the margin and VAT of all seven nights.</summary>
+    <Fact>
+    Public Sub NightlyPricePickedForAWeekGivesItsLineTheMarginAndVatOfEveryNight()
+        P.Scalar("INSERT INTO istUnitType (unittype_Name, unittype_Night) VALUES (@p0, 1)", "éjszaka")
+        Dim Night As Integer = CInt(P.Scalar("SELECT MAX(unittype_UniId) FROM istUnitType"))
+        P.Scalar("INSERT INTO istProgram (prog_SysActive, prog_Name, prog_Code, prog_TurnHandler, prog_catalog_UniId) VALUES (1, @p0, 'TIH', 0, 1)", "Tihanyi hét")
+        Dim Prog As Integer = CInt(P.Scalar("SELECT MAX(prog_UniId) FROM istProgram"))
+        P.Scalar("INSERT INTO istProgramService (progserv_SysActive, progserv_prog_UniId, progserv_Name, progserv_Required) VALUES (1, @p0, @p1, 1)", Prog, "Hotel Tihany")
+        P.Scalar("INSERT INTO istServicePrice (servprice_SysActive, servprice_progserv_UniId, servprice_servrule_UniId, servprice_pricecurr_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_Margin, servprice_PriceVat, servprice_DateFrom, servprice_DateTo) VALUES (1, (SELECT MAX(progserv_UniId) FROM istProgramService), 1, 1, @p0, 12700, 1270, 270, @p1, @p2)", Night, Today, Today.AddDays(60))
+        Dim f As Reservation.daldelorReservation = SavedReservation()
+        Dim Res As Integer = CInt(f.ParentTableCM.Current("res_TechId"))
+        TheProgram.Press(f, NavigatorButtons.ModifyBTN)
+        CType(Field(f, "res_program_UniId"), ComboBox).SelectedValue = Prog
+        Field(f, "res_program_UniId").DataBindings("SelectedValue").WriteValue()
+        TheProgram.WhenShown("daldelorService", Sub(d)
+                                                    CType(Field(d, "search_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(20)
+                                                    CType(Field(d, "search_DateTo"), C1.Win.C1Input.C1DateEdit).Value = Today.AddDays(27)
+                                                    ClickOn(d, "RefreshBTN")
+                                                    ClickRow(CType(Field(d, "ProgServGrid"), DataGrid), 0)
+                                                    Tick(CType(Field(d, "ServPriceGrid"), DataGrid), 0, 3)
+                                                    ClickAt(Field(d, "AddServiceBTN"))
+                                                    ClickOn(d, "OkBTN")
+                                                End Sub)
+        ClickOn(f, "ServiceBTN")
+        TheProgram.Press(f, NavigatorButtons.SaveBTN)
+        Assert.Equal(7 * 12700D, CDec(P.Scalar("SELECT resdet_PriceSum FROM istReservationDetail WHERE resdet_res_TechId = @p0 AND resdet_Name LIKE 'Hotel Tihany%'", Res)))
+        Assert.Equal(7 * 1270D, CDec(P.Scalar("SELECT resdet_Margin FROM istReservationDetail WHERE resdet_res_TechId = @p0 AND resdet_Name LIKE 'Hotel Tihany%'", Res)))
+        Assert.Equal(7 * 270D, CDec(P.Scalar("SELECT resdet_PriceVAT FROM istReservationDetail WHERE resdet_res_TechId = @p0 AND resdet_Name LIKE 'Hotel Tihany%'", Res)))
+    End Sub
+
     ''' <summary>
     ''' A new reservation whose empty lines grid was clicked first takes its partner typed in Ügyfél, and as its lines the prices
     ''' ticked by mouse in the service picker: a service's only price, and the two prices of a service that has two.
