@@ -351,6 +351,12 @@ Public Class ReservationTests
         Assert.Equal(7 * 12700D, CDec(P.Scalar("SELECT resdet_PriceSum FROM istReservationDetail WHERE resdet_res_TechId = @p0 AND resdet_Name LIKE 'Hotel Tihany%'", Res)))
         Assert.Equal(7 * 1270D, CDec(P.Scalar("SELECT resdet_Margin FROM istReservationDetail WHERE resdet_res_TechId = @p0 AND resdet_Name LIKE 'Hotel Tihany%'", Res)))
         Assert.Equal(7 * 270D, CDec(P.Scalar("SELECT resdet_PriceVAT FROM istReservationDetail WHERE resdet_res_TechId = @p0 AND resdet_Name LIKE 'Hotel Tihany%'", Res)))
+        ' The line editor's name list offers the saved line of the programme's week; chosen, it brings back its margin.
+        ClickOn(f, "ResDetBTN")
+        Dim Editor As Form = P.Child(Of Reservation.daldelorReservationService)()
+        Dim Names As ComboBox = CType(Field(Editor, "n_resdet_Name"), ComboBox)
+        Names.SelectedIndex = Names.FindString("Hotel Tihany")
+        Assert.Equal(7 * 1270D, CDec(CType(Field(Editor, "n_resdet_Margin"), C1.Win.C1Input.C1TextBox).Value))
     End Sub
 
     ''' <summary>
