@@ -495,6 +495,16 @@ Public Class ReservationTests
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(DISTINCT seat_respass_UniId) FROM istSeat, istReservationPassenger WHERE seat_SysActive = 1 AND seat_respass_UniId = respass_UniId AND respass_res_TechId = @p0 AND seat_transcont_UniId = @p1", Res, Departure)))
     End Sub
 
+    ''' <summary>The seating of a reservation that has no bus opens without an error.</summary>
+    <Fact>
+    Public Sub SeatingOfAReservationWithoutABusOpens()
+        Dim f As Reservation.daldelorReservation = SavedReservation()
+        Dim Reports As Integer = TheProgram.Errors.Count
+        ClickOn(f, "SeatingBTN")
+        Assert.NotNull(P.Child(Of Reservation.daldelorSeating)())
+        Assert.Equal(Reports, TheProgram.Errors.Count)
+    End Sub
+
     <Fact>
     Public Sub FetchedReservationIsSentToTheCentralServiceWithItsContingents()
         Dim Port As Integer = SqlStandIn.FreePort()
