@@ -235,7 +235,7 @@ Partial Public MustInherit Class BookkeepingSending
         Catch exp As SqlClient.SqlException
             ' If one of the updating-statement fails, we rollback the whole transaction to avoid
             ' partial updating 
-            Transaction.Rollback()
+            If Not IsNothing(Transaction) Then Transaction.Rollback()
             ' The original exception is rethrown with its stack trace after the rollback.
             Throw
 
