@@ -22,6 +22,15 @@ Public Class SystemMenuTests
         Assert.Equal(0, daldelorMain.FinanceYear)
         Assert.Contains("(Összes év)", P.Main.ViewOffice_Panel.Text)
 
+        ' All years unticked and no year picked: OK keeps the dialog open and the period as it was.
+        Using d As New daldelorSetFinanceYear
+            d.Show()
+            d.AllYearChB.Checked = False
+            d.SetBTN.PerformClick()
+            Assert.True(d.Visible)
+            Assert.Equal(0, daldelorMain.FinanceYear)
+        End Using
+
         TheProgram.WhenShown("daldelorSetFinanceYear", Sub(f)
                                                            Dim d As daldelorSetFinanceYear = CType(f, daldelorSetFinanceYear)
                                                            d.AllYearChB.Checked = False
@@ -80,6 +89,19 @@ Public Class SystemMenuTests
             Using login As New LoginForm(konfig)
                 Assert.Equal(CaltaVik.Enums.LoginForm.AuthResult.Login, login.AuthReady)
             End Using
+
+            ' Opened again in the same session, the dialog takes the new password as the old one.
+            TheProgram.WhenShown("daldelorChangePwd", Sub(f)
+                                                          Dim d As daldelorChangePwd = CType(f, daldelorChangePwd)
+                                                          d.OldPwdTB.Text = "titok"
+                                                          d.NewPwd1TB.Text = "admin"
+                                                          d.NewPwd2TB.Text = "admin"
+                                                          TheProgram.Confirm()
+                                                          d.SetBTN.PerformClick()
+                                                          If f.Visible Then f.Close()
+                                                      End Sub)
+            P.Click("ChangePassword_Command")
+            Assert.Equal(CaltaVik.Globals.GetDolphyHash("admin"), CType(P.Scalar("SELECT user_Password FROM istUser WHERE user_TechId = 1"), Byte()))
         Finally
             P.Scalar("UPDATE istUser SET user_Password = @p0 WHERE user_TechId = 1", old)
         End Try
