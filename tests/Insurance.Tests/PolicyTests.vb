@@ -398,6 +398,34 @@ Public Class PolicyTests
     End Sub
 
     <Fact>
+    Public Sub AnAddOnOfASaveAnsweredNoIsSavedWithThePolicyNextTime()
+        ' Two add-ons of the seeded product: one ticked, and a children's one left unticked, which the save asks about.
+        For Each a As Object() In New Object()() {New Object() {"Baleset", 0}, New Object() {"Gyermek", 1}}
+            P.Scalar("INSERT INTO istInsuranceAddition (insadd_insco_TechId, insadd_Name, insadd_Percent, insadd_Fix, insadd_Child) VALUES (7, @p0, 10, 1, @p1)", a(0), a(1))
+            P.Scalar("INSERT INTO istInsuranceProductAddition (insprodadd_insprod_UniId, insprodadd_insadd_UniId) VALUES (1, (SELECT MAX(insadd_UniId) FROM istInsuranceAddition))")
+        Next
+        Try
+            Dim f As daldelorInsurancePolicy = NewPolicy("Fekete Gábor", save:=False)
+            Dim additions As DataGrid = C(Of DataGrid)(f, "AdditionGrid")
+            ' The first add-on's tick set, as its tick column sets it.
+            CType(additions.DataSource, DataView)(0)("selected") = True
+            ' Saved from the toolbar (which validates no field): No to the question cancels the save; the next save, answered
+            ' Yes, keeps the ticked add-on.
+            TheProgram.WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.No)
+            f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
+            Application.DoEvents()
+            Answer()
+            f.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN))
+            Application.DoEvents()
+            Assert.Single(Asked)
+            Dim id As Integer = CInt(P.Scalar("SELECT MAX(ins_UniId) FROM istInsurancePolicy WHERE ins_ClientName = @p0", "Fekete Gábor"))
+            Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceAdditionDetail, istInsuranceAddition WHERE insadddet_insadd_UniId = insadd_UniId AND insadd_Name = 'Baleset' AND insadddet_ins_UniId = @p0", id)))
+        Finally
+            P.Scalar("UPDATE istInsuranceAddition SET insadd_SysActive = 0 WHERE insadd_Name IN ('Baleset', 'Gyermek')")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub EachPolicyScreenOfTheSessionListsTheProductsAndSavesAPolicy()
         Dim i As Integer = 0
         Dim used As String = ""
