@@ -32,7 +32,7 @@ Public Class ScreenTests
         Assert.Equal(CStr(P.Scalar("SELECT center_Name FROM istCenter WHERE center_TechId = 1")), f.c_center_Name.Text)
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
         f.c_center_Telephone.Text = "+36 1 555 0101"
-        ' A bank account typed by keys (#60.1), the cursor left in its number at the tool bar's Ok.
+        ' A bank account typed by keys, the cursor left in its number at the tool bar's Ok.
         TheProgram.ShowTab(f.AddNewBTN)
         ClickAt(f.AddNewBTN)
         TypeKeys("Elso Bank")
@@ -135,7 +135,7 @@ Public Class ScreenTests
         Assert.Equal(FormStates.Browse, f.FormState)
         Dim granted As Integer = CInt(P.Scalar("SELECT COUNT(*) FROM istGroupRule WHERE grouprule_group_UniId = 3"))
         Assert.True(granted > 0)
-        ' The tool bar's moves (#60.7) reach each group, the group saved last too, each shown with its own rules.
+        ' The tool bar's moves reach each group, the group saved last too, each shown with its own rules.
         For Each Move As Integer() In New Integer()() {New Integer() {NavigatorButtons.TopBTN, 0}, New Integer() {NavigatorButtons.DownBTN, 1}, New Integer() {NavigatorButtons.DownBTN, 2}, New Integer() {NavigatorButtons.UpBTN, 1}, New Integer() {NavigatorButtons.BottomBTN, 2}}
             TheProgram.Press(f, CType(Move(0), NavigatorButtons))
             Assert.Equal(Move(1), f.ParentTableCM.Position)
@@ -222,7 +222,7 @@ Public Class ScreenTests
     Public Sub TokenWithItsVouchersIsSavedAndTheirStatusChanged()
         Dim f As daldelorToken = Open(Of daldelorToken)("Token_Command")
         ' An issue saved with no vouchers: Tab from the list into its read-only grid and Tab again, and a click into it, end nothing,
-        ' and so after Új → Mégse. Tab after Ok or Mégse, the grid holding the focus, ends nothing either (#72.1).
+        ' and so after Új → Mégse. Tab after Ok or Mégse, the grid holding the focus, ends nothing either.
         TheProgram.Press(f, NavigatorButtons.AddNewBTN)
         ClickAt(f.token_Name)
         f.token_Name.Text = "Üres kör"
@@ -254,7 +254,7 @@ Public Class ScreenTests
         TypeKeys("U-0001{TAB}A1{TAB}10000{TAB}")
         ClickRow(f.DetailGrid, 1, 0)
         TypeKeys("U-0002{TAB}A2{TAB}10000{TAB}")
-        ' Tab past line 2's last cell: the new line that nothing is typed into is not saved (#60.2).
+        ' Tab past line 2's last cell: the new line that nothing is typed into is not saved.
         ClickRow(f.DetailGrid, 1, 6)
         TypeKeys("{TAB}")
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
@@ -274,7 +274,7 @@ Public Class ScreenTests
         Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istTokenDetail, istToken WHERE tokendet_token_UniId = token_UniId AND token_Name = 'Nyári akció'")))
         Assert.Equal("B2", CStr(P.Scalar("SELECT tokendet_Code FROM istTokenDetail WHERE tokendet_Number = 'U-0002'")))
         Assert.Equal("A3", CStr(P.Scalar("SELECT tokendet_Code FROM istTokenDetail WHERE tokendet_Number = 'U-0003' AND tokendet_Price = 10000")))
-        ' Line 2's Állapot chosen from its list by mouse (#77.3): it is saved.
+        ' Line 2's Állapot chosen from its list by mouse: it is saved.
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
         ClickRow(f.DetailGrid, 1, 4)
         Dim Status As ComboBox = CType(f.DetailGrid.GetChildAtPoint(f.DetailGrid.GetCellBounds(1, 4).Location + New Drawing.Size(5, 5)), ComboBox)
@@ -284,13 +284,13 @@ Public Class ScreenTests
         ClickRow(f.DetailGrid, 0, 1)
         TheProgram.Press(f, NavigatorButtons.SaveBTN)
         Assert.Equal(2, CInt(P.Scalar("SELECT tokendet_tokenstat_UniId FROM istTokenDetail WHERE tokendet_Number = 'U-0002'")))
-        ' A voucher's Állapot cell clicked, then the empty issue chosen in the list: its grid clicked, then Tab, end nothing (#68.3).
+        ' A voucher's Állapot cell clicked, then the empty issue chosen in the list: its grid clicked, then Tab, end nothing.
         ClickRow(f.DetailGrid, 0, 4)
         ClickAt(f.ListBox1, New Drawing.Point(10, f.ListBox1.GetItemRectangle(f.ListBox1.FindStringExact("Üres kör")).Top + 5))
         ClickAt(f.DetailGrid)
         PressTab(f.ActiveControl)
         Assert.Empty(TheProgram.Errors)
-        ' Two vouchers typed into it, Down from line 2 onto the new line, then Ok: both are saved under it (#73.1).
+        ' Two vouchers typed into it, Down from line 2 onto the new line, then Ok: both are saved under it.
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
         ClickRow(f.DetailGrid, 0, 0)
         TypeKeys("U-0004{TAB}A4{TAB}10000{TAB}")

@@ -134,7 +134,7 @@ Namespace Global.CaltaVik.Tests
             Assert.False(f.AddNewBTN.Enabled)
         End Sub
 
-        ' Issue 16.4: the transport group opens its line picker with FormTypes.New_Form and takes the line back by Paste.
+        ' The transport group opens its line picker with FormTypes.New_Form and takes the line back by Paste.
         <Fact>
         Public Sub LinePickerOffersPaste()
             P.Scalar("INSERT INTO istTokenType (tokentype_SysActive, tokentype_Name, tokentype_Invoice, tokentype_Active, tokentype_Own) VALUES (1, N'Üdülési csekk', 0, 1, 0)")
@@ -175,7 +175,7 @@ Namespace Global.CaltaVik.Tests
             Assert.Equal(FormStates.Browse, f.FormState)
             Assert.Equal(390.5D, CDec(P.Scalar("SELECT currrate_Rate FROM istCurrencyRate WHERE currrate_curr_UniId = 2")))
             Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istCurrencyRate WHERE currrate_curr_UniId = 1 AND currrate_Rate = 390.5")))
-            ' #55.5: the box shows the saved rate's currency, and that rate is modified and saved.
+            ' The box shows the saved rate's currency, and that rate is modified and saved.
             Assert.Equal(2, CInt(CType(Find(f, "currrate_curr_UniId"), ComboBox).SelectedValue))
             Press(f, NavigatorButtons.ModifyBTN)
             CType(Find(f, "currrate_Rate"), NumericUpDown).Value = 391D
@@ -230,7 +230,7 @@ Namespace Global.CaltaVik.Tests
                 CType(Find(f, "VisibleColumnsListBox"), ListBox).SelectedIndex = 0
                 CType(Find(f, "RemoveColumnBTN"), Button).PerformClick()
             Next
-            ' #64.7: a column clicked, then Fel clicked twice, is shown two places higher, still chosen; Le likewise.
+            ' A column clicked, then Fel clicked twice, is shown two places higher, still chosen; Le likewise.
             Dim Visible As ListBox = CType(Find(f, "VisibleColumnsListBox"), ListBox)
             Dim Moved As New List(Of String)
             For Each Move As Object() In {New Object() {2, "UpColumnBTN", 0}, New Object() {3, "DownColumnBTN", 5}}

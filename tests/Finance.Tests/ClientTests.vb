@@ -48,7 +48,7 @@ Namespace Global.Finance.Tests
             Assert.Equal("Kovács Kft.", CStr(Screen.ParentTableCM.Current("client_Name")))
         End Sub
 
-        ''' <summary>Issue 27.1: a travel agency pasted into an existing partner stays on it, so its commission bands open.</summary>
+        ''' <summary>A travel agency pasted into an existing partner stays on it, so its commission bands open.</summary>
         <Fact>
         Public Sub AgencyPastedIntoAPartnerIsKept()
             P.Scalar("INSERT INTO istTravelAgency (trag_Name, trag_Country_UniId, trag_Active, trag_Organizer, trag_Reseller) VALUES (N'Kék Utazási Iroda', 1, 1, 1, 0)")

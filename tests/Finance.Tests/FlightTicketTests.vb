@@ -27,7 +27,7 @@ Namespace Global.Finance.Tests
 
             Assert.Equal(1, Screen.ParentView.Count)
             Assert.Equal("1234567890", CStr(Screen.ParentView(0)("ft_Number")))
-            ' #59.5: its active box, a column the grid makes for its list, is drawn ticked (black pixels in the cell).
+            ' Its active box, a column the grid makes for its list, is drawn ticked (black pixels in the cell).
             Dim Grid As DataGrid = CType(FinanceProgram.Member(Screen, "FlightTicketGrid"), DataGrid)
             Dim Columns As GridColumnStylesCollection = Grid.TableStyles("istFlightTicket").GridColumnStyles
             Assert.True(DarkPixels(Grid, 0, Columns.IndexOf(Columns("ft_SysActive"))) > 0)
@@ -62,7 +62,7 @@ Namespace Global.Finance.Tests
         End Sub
 
         ''' <summary>
-        ''' Issue 61.1: on the Amadeus WTDS screen (a ticket there as the import leaves it), a ticket typed by hand is saved by
+        ''' On the Amadeus WTDS screen (a ticket there as the import leaves it), a ticket typed by hand is saved by
         ''' Új and Ok, listed, modified and shown again on reopening; Új then Mégse leaves no record.
         ''' </summary>
         <Fact>
@@ -97,7 +97,7 @@ Namespace Global.Finance.Tests
             Assert.DoesNotContain(P.Shown, Function(m) m.StartsWith("ErrorForm"))
         End Sub
 
-        ''' <summary>Issue 27.4: an imported and a typed ticket, stored with neither import file nor exchange number, are modified and saved; one is refunded.</summary>
+        ''' <summary>An imported and a typed ticket, stored with neither import file nor exchange number, are modified and saved; one is refunded.</summary>
         <Fact>
         Public Sub ImportedAndTypedTicketsAreModified()
             For Each Ticket As String In New String() {"2222222222", "3333333333"}
@@ -110,7 +110,7 @@ Namespace Global.Finance.Tests
             Dim Screen As Finance.daldelorFlightTicket = P.Open(New Finance.daldelorFlightTicket(CaltaVik.Enums.SupportedQUALARA.Galileo))
             Dim Fee As C1.Win.C1Input.C1TextBox = CType(FinanceProgram.Member(Screen, "ft_HandlingFee"), C1.Win.C1Input.C1TextBox)
             Dim RegFee As Control = CType(FinanceProgram.Member(Screen, "n_ft_RegistrationFee"), Control)
-            ' #72.3: Keresés straight after opening, the other ticket's number and a part of the name typed into its empty fields, Ok: that
+            ' Keresés straight after opening, the other ticket's number and a part of the name typed into its empty fields, Ok: that
             ' ticket is found with no report (the procedure took no search field; the fields showed the current ticket and took the typing).
             FinanceProgram.Press(Screen, NavigatorButtons.SearchBTN)
             ClickAt(FinanceProgram.Member(Screen, "c_ft_Number")) : TypeKeys("2222222222")
@@ -138,20 +138,20 @@ Namespace Global.Finance.Tests
                     Assert.True(Fee.Left >= RegFee.Right)
                     Assert.Equal(800D, CDec(Fee.Value))
                     Assert.Equal(920D, CDec(CType(FinanceProgram.Member(Screen, "TogetherTB"), C1.Win.C1Input.C1TextBox).Value))
-                    ' #55.1: two taxes, two segments and a payment are added on their pages, one of each changed; an empty
+                    ' Two taxes, two segments and a payment are added on their pages, one of each changed; an empty
                     ' new tax or segment is refused by its Mentés, then filled in.
                     For Each Tax As String In New String() {"HU", "XY"}
                         Push("AddNewTaxBTN") : Push("SaveTaxBTN") : Put("fttax_Type", Tax) : Put("fttax_Amount", 10D) : Push("SaveTaxBTN")
                     Next
-                    ' #65.1: Hozzáadás then Mégse on a list with lines leaves no new line (tax, segment, payment, also after Esc).
+                    ' Hozzáadás then Mégse on a list with lines leaves no new line (tax, segment, payment, also after Esc).
                     Push("AddNewTaxBTN") : Push("CancelTaxBTN")
-                    ' #59.4: the line clicked is the one changed (tax 1, segment 1, payment 1).
+                    ' The line clicked is the one changed (tax 1, segment 1, payment 1).
                     ClickRow(FinanceProgram.Member(Screen, "TaxGrid"), 0)
                     Push("ModifyTaxBTN") : Put("fttax_Amount", 25D) : Push("SaveTaxBTN")
                     Dim Airline As ComboBox = CType(FinanceProgram.Member(Screen, "ftseg_AirlineQUALARA"), ComboBox)
                     For Each Seat As String In New String() {"Y", "C"}
                         Push("AddNewBTN") : Push("SaveBTN") : Put("ftseg_ArrivalCode", 2)
-                        ' #65.4: an airline code not in the list, typed and left by Tab, ends nothing, nor does Mentés (it is marked as missing).
+                        ' An airline code not in the list, typed and left by Tab, ends nothing, nor does Mentés (it is marked as missing).
                         Airline.Focus() : TypeKeys("ZZ") : PressTab(Airline) : Push("SaveBTN")
                         Put("ftseg_AirlineQUALARA", "FR") : Put("ftseg_DepartureDate", Today.AddDays(7)) : Put("ftseg_Class", Seat) : Push("SaveBTN")
                     Next
@@ -160,7 +160,7 @@ Namespace Global.Finance.Tests
                     Push("ModifyBTN") : Put("ftseg_Class", "F") : Push("SaveBTN")
                     For Each Amount As Decimal In New Decimal() {3000D, 200D}
                         Push("AddPaymentBTN") : Put("ftpay_paymode_UniId", 1) : Put("ftpay_Amount", Amount)
-                        ' #61.2: Esc while a payment is typed leaves the ticket in edit.
+                        ' Esc while a payment is typed leaves the ticket in edit.
                         PressKey(Screen.ActiveControl, Keys.Escape)
                         Assert.Equal(FormStates.Modify, Screen.FormState)
                         Push("SavePaymentBTN")
@@ -168,7 +168,7 @@ Namespace Global.Finance.Tests
                     Push("AddPaymentBTN") : PressKey(Screen.ActiveControl, Keys.Escape) : Push("CancelPaymentBTN")
                     ClickRow(FinanceProgram.Member(Screen, "PaymentGrid"), 0)
                     Push("ModifyPaymentBTN") : Put("ftpay_Amount", 3500D) : Push("SavePaymentBTN")
-                    ' #69.2: Módosítás, a value typed, then Mégse gives back the old tax, segment and payment.
+                    ' Módosítás, a value typed, then Mégse gives back the old tax, segment and payment.
                     Push("ModifyTaxBTN") : ClickAt(FinanceProgram.Member(Screen, "fttax_Amount")) : TypeKeys("7777") : Push("CancelTaxBTN")
                     Push("ModifyBTN") : ClickAt(FinanceProgram.Member(Screen, "ftseg_Class")) : TypeKeys("{END}+{HOME}W") : Push("CancelBTN")
                     Push("ModifyPaymentBTN") : ClickAt(FinanceProgram.Member(Screen, "ftpay_Amount")) : TypeKeys("9999") : Push("CancelPaymentBTN")
@@ -185,7 +185,7 @@ Namespace Global.Finance.Tests
             Assert.Equal(35D, CDec(P.Scalar("SELECT SUM(fttax_Amount) FROM istFlightTicketTax WHERE fttax_ft_UniId = @p0 AND fttax_Type IN ('HU', 'XY')", Saved)))
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istFlightTicketSegments WHERE ftseg_ft_UniId = @p0 AND ftseg_arrivalairport_UniId = 2 AND ftseg_Class IN ('F', 'C')", Saved)))
             Assert.Equal(3700D, CDec(P.Scalar("SELECT SUM(ftpay_Amount) FROM istFlightTicketPayment WHERE ftpay_ft_UniId = @p0 AND ftpay_paymode_UniId = 1 AND ftpay_Amount IN (3500, 200)", Saved)))
-            ' #60.4: the route shown after the segments is the one saved.
+            ' The route shown after the segments is the one saved.
             Assert.Equal("BUD->VIE,BUD->VIE", CStr(P.Scalar("SELECT ft_Route FROM istFlightTicket WHERE ft_UniId = @p0", Saved)))
             ' Shown again on reopening.
             Screen.Close()
@@ -196,7 +196,7 @@ Namespace Global.Finance.Tests
             Assert.Equal(New Integer() {2, 2, 2}, New Integer() {FinanceProgram.Member(Screen, "FlightTicketTaxView").Count, FinanceProgram.Member(Screen, "FlightTicketSegmentsView").Count, FinanceProgram.Member(Screen, "PaymentView").Count})
             Assert.Equal("VIE", CStr(FinanceProgram.Member(Screen, "FlightTicketSegmentsView")(1)("arrivalairport_Code")))
             Assert.Equal(2, CInt(CType(FinanceProgram.Member(Screen, "ftseg_ArrivalCode"), ComboBox).SelectedValue))
-            ' #60.5: the payment's mode is shown and kept when the payment is modified.
+            ' The payment's mode is shown and kept when the payment is modified.
             Assert.Equal(1, CInt(CType(FinanceProgram.Member(Screen, "ftpay_paymode_UniId"), ComboBox).SelectedValue))
             FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
             Push("ModifyPaymentBTN") : Put("ftpay_Amount", 3200D) : Push("SavePaymentBTN")

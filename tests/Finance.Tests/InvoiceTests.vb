@@ -19,7 +19,7 @@ Namespace Global.Finance.Tests
             FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
             FinanceProgram.Member(Screen, "c_inv_Name").Text = "Kovács Kft."
             AddItem(Screen, "Szallas", 1, 1000, 1270)
-            ' Tab from line 1's last cell goes on to line 2's first (#65.3: it went into the line's keys).
+            ' Tab from line 1's last cell goes on to line 2's first (it once went into the line's keys).
             TypeKeys("{TAB}2{TAB}Utazas{TAB}1{TAB}2000{TAB}2100")
             FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
             Return Screen
@@ -35,7 +35,7 @@ Namespace Global.Finance.Tests
         End Sub
 
         ''' <summary>
-        ''' #73.2: after an invoice saved with line 1's VAT typed and Tab (its name), a list row clicked and Új, the new invoice's
+        ''' After an invoice saved with line 1's VAT typed and Tab (its name), a list row clicked and Új, the new invoice's
         ''' name cell clicked takes the name typed (the edit box left shown over it took the click, and the grid went to the VAT).
         ''' </summary>
         <Fact>
@@ -57,7 +57,7 @@ Namespace Global.Finance.Tests
             Assert.Equal("Utazas", CStr(P.Scalar("SELECT invdet_Name FROM istInvoiceDetail JOIN istInvoice ON inv_UniId = invdet_inv_UniId WHERE inv_Name = N'Nagy Bt.'")))
         End Sub
 
-        ''' <summary>Issue 11: both items of the invoice reach the database through the screen's SqlCommandBuilder.</summary>
+        ''' <summary>Both items of the invoice reach the database through the screen's SqlCommandBuilder.</summary>
         <Fact>
         Public Sub InvoiceOfEachKindIsSavedWithTwoItemsAndItsVAT()
             Dim Prefixes() As String = {"VB", "VK", "EB", "EK", "DB", "DK", "TB", "TK"}
@@ -112,7 +112,7 @@ Namespace Global.Finance.Tests
             Assert.Equal(1, Screen.SearchResult.Rows.Count)
             Assert.Equal(id, CInt(Screen.ParentTableCM.Current("inv_UniId")))
 
-            ' #72.3: Keresés straight after opening the screen (its record in edit once a field of it is left, as the program's opening leaves
+            ' Keresés straight after opening the screen (its record in edit once a field of it is left, as the program's opening leaves
             ' its first field), a click into the name field, the name typed: the grid took the search row and the click ended it.
             Dim Again As Finance.daldelorInvoice = P.Open(New Finance.daldelorInvoice(CaltaVik.Enums.InvoiceType.InlandCustomer))
             ClickAt(CType(FinanceProgram.Member(Again, "c_inv_Number"), Control))
@@ -126,11 +126,11 @@ Namespace Global.Finance.Tests
             Assert.DoesNotContain(P.Shown, Function(m) m.StartsWith("ErrorForm"))
         End Sub
 
-        ''' <summary>Issue 27.2: two invoices saved one after the other on one screen each get their VAT rows, and so does the storno of one (negated).</summary>
+        ''' <summary>Two invoices saved one after the other on one screen each get their VAT rows, and so does the storno of one (negated).</summary>
         <Fact>
         Public Sub TwoInvoicesOnOneScreenAndAStornoHaveTheirVAT()
             Dim Screen As Finance.daldelorInvoice = NewInvoice(CaltaVik.Enums.InvoiceType.InlandCustomer)
-            ' #69.1: Módosítás and Ok on it keeps each line's VAT (line 1 took line 2's).
+            ' Módosítás and Ok on it keeps each line's VAT (line 1 took line 2's).
             FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
             FinanceProgram.Press(Screen, NavigatorButtons.SaveBTN)
             FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
@@ -158,7 +158,7 @@ Namespace Global.Finance.Tests
             FinanceProgram.Press(Again, NavigatorButtons.CancelSaveBTN)
             ClickRow(Grid, 0)
             Assert.Equal("Nagy Bt.", CStr(Again.ParentTableCM.Current("inv_Name")))
-            ' #59.1: a click in the list, the print view opened and closed before Új.
+            ' A click in the list, the print view opened and closed before Új.
             ClickRow(Grid, 1)
             Again.NavigatorEvents(New CaltaVik.EventArgs.NavigatorEventTypeEventArg(NavigatorEventTypes.Print, NavigatorButtons.PrintViewBTN))
             Application.DoEvents()
@@ -174,7 +174,7 @@ Namespace Global.Finance.Tests
             Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoice WHERE inv_Name IN (N'Kovács Zrt.', N'Nagy Bt.', N'Kiss Kft.')")))
             Assert.Equal(3, CInt(P.Scalar("SELECT COUNT(*) FROM istInvoice")))
             Assert.DoesNotContain(P.Shown, Function(m) m.StartsWith("ErrorForm"))
-            ' #64.3: the cell clicked before the print view takes a click again (no old edit box left over it).
+            ' The cell clicked before the print view takes a click again (no old edit box left over it).
             ClickRow(Grid, 1)
             Assert.Equal("Nagy Bt.", CStr(Again.ParentTableCM.Current("inv_Name")))
             Again.Close()
@@ -186,7 +186,7 @@ Namespace Global.Finance.Tests
         End Sub
 
         ''' <summary>
-        ''' Issue 27.3: on a new invoice the user opens the uninvoiced flight tickets (then the low-cost bookings),
+        ''' On a new invoice the user opens the uninvoiced flight tickets (then the low-cost bookings),
         ''' ticks two and hands them on: they become the invoice's items as the centre's options say, and each is
         ''' marked with its invoice (a booking's Számla: button opens it).
         ''' </summary>
@@ -223,7 +223,7 @@ Namespace Global.Finance.Tests
                 Dim List As CaltaVik.DataForm = CType(Array.Find(P.Main.MdiChildren, Function(f) f.GetType.Name.EndsWith("Ticket")), CaltaVik.DataForm)
                 Assert.Equal(2, List.ParentView.Count)
                 If Kind = "FlightTicketBTN" AndAlso Ids.Count = 0 Then
-                    ' #77.1: the tool bar's Keresés, the other ticket's number and a part of the name typed into its empty fields, Ok: that
+                    ' The tool bar's Keresés, the other ticket's number and a part of the name typed into its empty fields, Ok: that
                     ' ticket is found (from an invoice the fields showed the current ticket and took the typing, then saved or invoiced).
                     FinanceProgram.Press(List, NavigatorButtons.SearchBTN)
                     ClickAt(FinanceProgram.Member(List, "c_ft_Number")) : TypeKeys("1111111111")
@@ -238,7 +238,7 @@ Namespace Global.Finance.Tests
                         ClickRow(CType(FinanceProgram.Member(List, "DataGrid1"), DataGrid), Row, 0)
                     Next
                 Else
-                    ' #65.2: the flight tickets ticked by clicks in their tick column, two on each (the first chooses the cell); the
+                    ' The flight tickets ticked by clicks in their tick column, two on each (the first chooses the cell); the
                     ' tick clicked last is still in its cell at Paste.
                     Dim Grid As DataGrid = CType(FinanceProgram.Member(List, "FlightTicketGrid"), DataGrid)
                     Dim Columns As GridColumnStylesCollection = Grid.TableStyles("istFlightTicket").GridColumnStyles

@@ -2,7 +2,7 @@ Imports Xunit
 
 Namespace Global.Finance.Tests
 
-    ''' <summary>Leftovers of issue 19: commission bands of a partner, a passenger's profiles, receipts of each register kind.</summary>
+    ''' <summary>Commission bands of a partner, a passenger's profiles, receipts of each register kind.</summary>
     <Collection("Globals")>
     Public Class PartnerBandTests
         Implements IDisposable

@@ -41,7 +41,7 @@ Namespace Global.Finance.Tests
             Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istClient WHERE client_Client = 1 AND client_Name = N'János Kovács' AND client_TechId = " & CInt(Client))))
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istProfile")))
 
-            ' #55.3: the screen shows him moved, and a later save (#55.2: profile 2 of 2 deleted) keeps the link.
+            ' The screen shows him moved, and a later save (profile 2 of 2 deleted) keeps the link.
             Assert.True(FinanceProgram.Member(Screen, "TransferToClient").Checked)
             FinanceProgram.Press(Screen, NavigatorButtons.ModifyBTN)
             Assert.False(FinanceProgram.Member(Screen, "TransferToClient").Enabled)

@@ -97,7 +97,7 @@ Public Class StatementTests
             Assert.Equal(If(move(2) > 0, FormStates.Browse, FormStates.NoData), f.FormState)
             Assert.Equal(move(2), CInt(P.Scalar("SELECT ISNULL(SUM(stockown_Amount), 0) FROM istStockOwn WHERE stockown_office_TechId = 1")))
         Next
-        ' #55.4: a receipt stepped up 2 (3 to 5), then the type changed to an issue: stock and amount start again from 3.
+        ' A receipt stepped up 2 (3 to 5), then the type changed to an issue: stock and amount start again from 3.
         Press(f, NavigatorButtons.AddNewBTN)
         C(f, "n_stockmove_stockmovetype_id").SelectedValue = 1
         C(f, "c_stockmove_comment").Focus()
@@ -114,7 +114,7 @@ Public Class StatementTests
         Assert.Empty(Shown)
         Dim list As daldelorStockMove = Open(Of daldelorStockMove)("StockMove_Command")
         Assert.Equal(5, list.ParentTableCM.Count)
-        ' A move is marked by a click, by Down and by the tool bar's moves (#64.6).
+        ' A move is marked by a click, by Down and by the tool bar's moves.
         Dim Grid As DataGrid = C(list, "StockMoveGrid")
         ClickRow(Grid, 1)
         Assert.Equal(1, list.ParentTableCM.Position)
@@ -252,7 +252,7 @@ Public Class StatementTests
             moves.Activate()
             Application.DoEvents()
         Next
-        ' #68.2: the empty list clicked, then Tab: nothing ends.
+        ' The empty list clicked, then Tab: nothing ends.
         ClickAt(C(moves, "StockMoveGrid"))
         PressTab(If(moves.ActiveControl, moves))
         Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
@@ -482,7 +482,7 @@ Public Class StatementTests
                 Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(DISTINCT de_Element_UniId) FROM istDeliveredElements WHERE de_TableName = 'istInsuranceInvoice'")))
             Next
         Next
-        ' Reopened, the screen lists the temporarily closed documents by their numbers, and Lezár closes them (#69.3).
+        ' Reopened, the screen lists the temporarily closed documents by their numbers, and Lezár closes them.
         Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
         P.CloseChildren()
         P.Click("BookkeepingSending_Command")
@@ -496,7 +496,7 @@ Public Class StatementTests
         Next
         Assert.Contains("VB000002", numbers) : Assert.Contains("SB000001/2026", numbers) : Assert.Contains("B1", numbers) : Assert.Contains("B0001", numbers)
         ClickAt(C(b, "btnClose"))
-        ' The grid, empty after it, takes a click and a key with no error report (#72.4).
+        ' The grid, empty after it, takes a click and a key with no error report.
         ClickAt(Grid) : PressKey(Grid, Keys.Down)
         Assert.Equal(reports, BRADENO.Tests.TheProgram.Errors.Count)
         Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istDeliveredElements")))

@@ -22,8 +22,8 @@ Namespace Global.Finance.Tests
             FinanceProgram.Member(Screen, "n_supp_Price").Text = "3810"
             FinanceProgram.Member(Screen, "supp_curr_UniId").SelectedValue = 2
             FinanceProgram.Member(Screen, "n_supp_CurrRateFulFill").Text = "400"
-            ' The items typed into the grid, Tab from line 1's last cell going on to line 2's first (#65.3: it went into the line's
-            ' keys); then line 1's comment clicked, and the new line's (#60.3): each keeps its own.
+            ' The items typed into the grid, Tab from line 1's last cell going on to line 2's first (it once went into the line's
+            ' keys); then line 1's comment clicked, and the new line's: each keeps its own.
             Dim Grid As DataGrid = CType(FinanceProgram.Member(Screen, "DetailGrid"), DataGrid)
             ClickRow(Grid, 0, 0)
             TypeKeys("1{TAB}1000{TAB}270{TAB}{TAB}{TAB}3 ej{TAB}")
@@ -92,7 +92,7 @@ Namespace Global.Finance.Tests
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istSupplier")))
 
             ' A line given, its VAT amount typed and Tab (line 1's Pozíciószám), Ok; a list row clicked, Új: the new invoice's
-            ' empty Pozíciószám clicked takes the number typed (#73.2: the edit box left shown over it took the click).
+            ' empty Pozíciószám clicked takes the number typed (once the edit box left shown over it took the click).
             FinanceProgram.Press(Again, NavigatorButtons.ModifyBTN)
             Dim Lines As DataGrid = CType(FinanceProgram.Member(Again, "DetailGrid"), DataGrid)
             ClickRow(Lines, 0, 0)

@@ -219,7 +219,7 @@ Public Class PolicyTests
         Assert.InRange(CInt(number), 10000001, 10999999)
         Assert.Equal(number, CStr(P.Scalar("SELECT ins_Number FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
         Assert.Equal(number, CStr(f.ParentTableCM.Current("ins_Number")))
-        ' #55.6: a person typed by hand is modified and saved again.
+        ' A person typed by hand is modified and saved again.
         TheProgram.Press(f, NavigatorButtons.ModifyBTN)
         Click(f, "ModifyDetailBTN")
         Enter(C(Of TextBox)(f, "insdet_Name"), "Kiss Annamária")
@@ -325,7 +325,7 @@ Public Class PolicyTests
         Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsurancePolicy WHERE ins_insinv_UniId = @p0 AND ins_PositionNumber = 'P9306'", inv)))
 
         Dim other As Object = NewPolicy("Varga Zoltán").ParentTableCM.Current("ins_Number")
-        ' #55.7: the client's other policy is of the day before.
+        ' The client's other policy is of the day before.
         P.Scalar("UPDATE istInsurancePolicy SET ins_Date = DATEADD(day, -1, ins_Date) WHERE ins_Number = @p0", other)
         Dim f As daldelorInsurancePolicy = NewPolicy("Varga Zoltán")
         Click(f, "InvoiceButton")
@@ -465,7 +465,7 @@ Public Class PolicyTests
             Dim id As Integer = CInt(P.Scalar("SELECT MAX(ins_UniId) FROM istInsurancePolicy WHERE ins_ClientName = @p0", "Képernyő " & i))
             Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istInsuranceDetail WHERE insdet_ins_UniId = @p0", id)))
             Assert.Equal(i = 2, CBool(P.Scalar("SELECT ins_Manual FROM istInsurancePolicy WHERE ins_UniId = @p0", id)))
-            ' #73.3: after Ok the product box shows the policy's product; Módosítás, the client's name typed on and Tab, Ok saves it with the product.
+            ' After Ok the product box shows the policy's product; Módosítás, the client's name typed on and Tab, Ok saves it with the product.
             Dim product As ComboBox = C(Of ComboBox)(f, "ins_insprod_UniId")
             Assert.Equal(1, CInt(product.SelectedValue))
             TheProgram.Press(f, NavigatorButtons.ModifyBTN)

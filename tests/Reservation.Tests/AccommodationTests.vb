@@ -153,7 +153,7 @@ Partial Public Class MasterDataTests
     <Fact>
     Public Sub LowCostBookingWithTwoPassengersAndTwoSegmentsIsSavedListedAndInvoiced()
         Birth(New Reservation.daldelorFapadTicket(FormTypes.Insert))
-        ' #68.1: the empty list clicked into first.
+        ' The empty list clicked into first.
         Dim Reports As New List(Of Exception)
         Dim Report As Threading.ThreadExceptionEventHandler = Sub(s, e) Reports.Add(e.Exception)
         AddHandler Application.ThreadException, Report
@@ -219,7 +219,7 @@ Partial Public Class MasterDataTests
         ' Found in the list when the screen opens again, with its route; the airline's supplier invoice is made from it.
         Screen.NoConfirmOnClose = True
         Screen.Close()
-        ' #77.2: a later booking above it, it chosen by a click, Módosítás + Ok: the list marks it; a click on row 1 chooses the later one.
+        ' A later booking above it, it chosen by a click, Módosítás + Ok: the list marks it; a click on row 1 chooses the later one.
         Sql.Execute("INSERT INTO istFapadTicket (fp_LCC, fp_BookDate, fp_Way, fp_ElectronicTicket, fp_NotInvoice, fp_InvoiceBill) VALUES (@p0, @p1, 0, 0, 0, 0)", "FR", New Date(2027, 6, 2))
         Birth(New Reservation.daldelorFapadTicket(FormTypes.Insert))
         Assert.Equal(2, Screen.ParentView.Count)
@@ -231,7 +231,7 @@ Partial Public Class MasterDataTests
         Assert.Equal(1, List.CurrentRowIndex)
         ClickRow(List, 0, 0)
         Assert.Equal("FR", CStr(Screen.ParentTableCM.Current("fp_LCC")))
-        ' #72.3: Keresés, the list's grid having the focus (the screen unbinds it for the search), a click into
+        ' Keresés, the list's grid having the focus (the screen unbinds it for the search), a click into
         ' the locator, the locator typed, Ok: found, with no error report.
         ClickRow(List, 0)
         Press(NavigatorEventTypes.Search, NavigatorButtons.SearchBTN)
@@ -295,7 +295,7 @@ Partial Public Class MasterDataTests
         TypeKeys("{END}+{HOME}2027.07.03")
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.Equal(3, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-03' AND accomcont_IsCont = 1")))
-        ' #59.2: the list marks the day saved, the one shown.
+        ' The list marks the day saved, the one shown.
         Assert.Equal(Screen.ParentTableCM.Position, Days.CurrentRowIndex)
         Assert.Equal(4, CInt(Scalar("SELECT accomcont_Amount FROM istAccomodationCont WHERE accomcont_Date = '2027-07-02'")))
         ' The last day, clicked and deleted; day 1 is chosen by a click then.
@@ -305,7 +305,7 @@ Partial Public Class MasterDataTests
         Assert.Equal(2, Screen.ParentView.Count)
         ClickRow(Days, 0)
         Assert.Equal(New Date(2027, 7, 1), CDate(Screen.ParentTableCM.Current("accomcont_Date")))
-        ' #64.2: day 2, then the only day left, clicked and deleted (the grid unbound as the focus leaves it); a new day is saved.
+        ' Day 2, then the only day left, clicked and deleted (the grid unbound as the focus leaves it); a new day is saved.
         For Each Row As Integer In New Integer() {1, 0}
             ClickRow(Days, Row)
             Answer(DialogResult.Yes)

@@ -82,7 +82,7 @@ Partial Public Class MasterDataTests
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istReservationStornoOption WHERE resstopt_From = 35 AND resstopt_To = 40 AND resstopt_Percent = 30")))
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istReservationStornoOption WHERE resstopt_From = 31 AND resstopt_To = 60 AND resstopt_Percent = 20")))
-        ' #59.2: the list marks tier 35-40, the one shown, and a click chooses 31-60.
+        ' The list marks tier 35-40, the one shown, and a click chooses 31-60.
         Dim Tiers As DataGrid = CType(Field("Grid"), DataGrid)
         Assert.Equal(Screen.ParentTableCM.Position, Tiers.CurrentRowIndex)
         ClickRow(Tiers, 1, 0)

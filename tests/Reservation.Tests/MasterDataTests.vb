@@ -134,7 +134,7 @@ Partial Public Class MasterDataTests
         Dim Grid As DataGrid = CType(Field("DataGrid1"), DataGrid)
         Assert.Equal(CInt(Scalar("SELECT COUNT(*) FROM istAirport")), Screen.ParentView.Count)
         Assert.Equal(Screen.ParentView.Count, Grid.VisibleRowCount)
-        ' #59.5: Budapest, saved as important, shows ticked as Debrecen does (the black pixels of the tick cell drawn).
+        ' Budapest, saved as important, shows ticked as Debrecen does (the black pixels of the tick cell drawn).
         Assert.Equal(DarkPixels(Grid, 1, 0), DarkPixels(Grid, 0, 0))
         ' Row 2 (Debrecen) is made not important by clicks in the grid (one chooses the row, one unticks), then row 3 clicked.
         Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)

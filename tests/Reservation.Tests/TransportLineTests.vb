@@ -80,17 +80,17 @@ Partial Public Class MasterDataTests
     <Fact>
     Public Sub TransportLineWithStationsDepartureAndTimetableIsSavedAndFoundAgain()
         Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Active, client_Supplier) VALUES (1, 1, @p0, 1, 1)", "Balaton Busz Kft.")
-        ' #68.5: a station begun, the line's Mégse, then Új: the station panel is closed, and stations are added below.
+        ' A station begun, the line's Mégse, then Új: the station panel is closed, and stations are added below.
         NewTransportLine("101")
         ClickOnTab("TransStation_AddNewBTN")
         Press(NavigatorEventTypes.Edit, NavigatorButtons.CancelSaveBTN)
-        ' #72.2: so is a departure begun.
+        ' So is a departure begun.
         NewTransportLine("101")
         ClickOnTab("TransCont_AddNewBTN")
         Press(NavigatorEventTypes.Edit, NavigatorButtons.CancelSaveBTN)
         NewTransportLine("101")
         ' A click into each empty grid, then Tab and Tab again, end nothing, nor does Tab through the page from its tab
-        ' (#68.4: no departure yet); Hozzáadás then adds the lines.
+        ' (no departure yet); Hozzáadás then adds the lines.
         Dim Tabs As TabControl = CType(Field("TabControl1"), TabControl)
         For Each Grid As String In New String() {"TransStationGrid", "dgTimeTableDetail", "TransContGrid"}
             ShowTab(Grid)
@@ -123,7 +123,7 @@ Partial Public Class MasterDataTests
         Assert.Equal("101", CStr(Screen.ParentTableCM.Current("transline_Number")))
         Dim Stations As DataGrid = CType(Field("TransStationGrid"), DataGrid)
         Assert.Equal(2, Stations.BindingContext(Stations.DataSource, Stations.DataMember).Count)
-        ' #64.2: the only line, clicked in the list and deleted (the list unbound as the focus leaves it); a new line is saved.
+        ' The only line, clicked in the list and deleted (the list unbound as the focus leaves it); a new line is saved.
         ClickRow(CType(Field("TransLineGrid"), DataGrid), 0)
         Answer(DialogResult.Yes)
         Press(NavigatorEventTypes.Edit, NavigatorButtons.DeleteBTN)
@@ -185,7 +185,7 @@ Partial Public Class MasterDataTests
         Assert.Equal(45 + 3 * 49, CInt(Scalar("SELECT SUM(transcont_Amount) FROM istTransportCont WHERE transcont_transline_UniId = " & Line.ToString)))
         Assert.Equal(45, CInt(Scalar("SELECT transcont_Amount FROM istTransportCont WHERE transcont_DateTimeFrom = '" & Today.AddDays(14).AddHours(8).ToString("yyyy-MM-dd HH:mm:ss") & "'")))
         Assert.Equal(1, Count("istTransportCont", "transcont_DateTimeFrom = '" & Today.AddDays(28).AddHours(8).ToString("yyyy-MM-dd HH:mm:ss") & "'"))
-        ' #76.1: departure 2 (45 seats) ticked by a click, Törlés, Yes, then Ok: it is gone; the others keep their head counts.
+        ' Departure 2 (45 seats) ticked by a click, Törlés, Yes, then Ok: it is gone; the others keep their head counts.
         Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
         ShowTab("TransContGrid")
         ClickRow(Departures, 1, 0)
@@ -253,7 +253,7 @@ Partial Public Class MasterDataTests
         Assert.Equal("201", CStr(Scalar("SELECT transline_Number FROM istTransportLineGroup INNER JOIN istTransportLine ON translinegroup_transline_UniId = transline_UniId WHERE translinegroup_SysActive = 1")))
     End Sub
 
-    ''' <summary>#59.2: after a new line is saved the list marks it, and the line clicked in the list is the one modified.</summary>
+    ''' <summary>After a new line is saved the list marks it, and the line clicked in the list is the one modified.</summary>
     <Fact>
     Public Sub LineClickedAfterANewLineIsSavedIsModified()
         Sql.Execute("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Active, client_Supplier) VALUES (1, 1, @p0, 1, 1)", "Balaton Busz Kft.")
@@ -288,7 +288,7 @@ Partial Public Class MasterDataTests
     <Fact>
     Public Sub DepartureSeatsLeftBelowZeroAreTakenAsNone()
         NewTransportLine("103")
-        ' #59.3: clicks into the empty stations, timetable-detail and departures grids, then on a tab, give no error report.
+        ' Clicks into the empty stations, timetable-detail and departures grids, then on a tab, give no error report.
         Dim Reports As New List(Of Exception)
         Dim Report As Threading.ThreadExceptionEventHandler = Sub(s, e) Reports.Add(e.Exception)
         AddHandler Application.ThreadException, Report
