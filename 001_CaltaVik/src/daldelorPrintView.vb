@@ -148,7 +148,7 @@ Public Class daldelorPrintView
       ReportViewer.Refresh()
       ' Zoom 2 selects whole-page mode rather than a percentage; the click handler treats level 2
       ' as this mode.
-      ReportViewer.Zoom(2)
+      ReportViewer.Zoom(Enums.ZoomFactors.WholePage)
     Catch ex As Exception
       Globals.Log(ex, "Hiba a kimutatás betöltése közben!", Me.GetType.ToString)
     End Try
@@ -365,7 +365,7 @@ Public Class daldelorPrintView
           _DataSet = dsFromRefresh
           Initialize()
           ReportViewer.Refresh()
-          ReportViewer.Zoom(2)
+          ReportViewer.Zoom(Enums.ZoomFactors.WholePage)
           ' Exports in the native report format, the same kind of bytes InitializeSaved loads
           ' back.
           Dim Stream As IO.Stream = ReportDocument.ExportToStream(CrystalDecisions.Shared.ExportFormatType.CrystalReport)
@@ -406,12 +406,12 @@ Public Class daldelorPrintView
     ReportViewer.Refresh()
 
     ' Leaving whole-page mode restarts stepping from 100%.
-    If ZoomLevel = 2 Then
-      ZoomLevel = 100
+    If ZoomLevel = Enums.ZoomFactors.WholePage Then
+      ZoomLevel = Enums.ZoomFactors.Percent100
     End If
 
-    If ZoomLevel > 400 Then
-      ZoomLevel = 400
+    If ZoomLevel > Enums.ZoomFactors.Percent400 Then
+      ZoomLevel = Enums.ZoomFactors.Percent400
     End If
 
     ' Each click adds 10%. Levels above 400 are clamped first, so the zoom climbs to 410 and stays
