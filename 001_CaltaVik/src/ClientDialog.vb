@@ -122,7 +122,7 @@ Public Class ClientDialog
 
         ' With no supplier, OK stays disabled, so Enter does nothing and the dialog can only be
         ' cancelled.
-        OKBTN.Enabled = CBool(Client3DT.Rows.Count > 0)
+        OKBTN.Enabled = Client3DT.Rows.Count > 0
     End Sub
 
     Private Sub OKBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKBTN.Click

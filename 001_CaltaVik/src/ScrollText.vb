@@ -233,7 +233,7 @@ Public Class ScrollText
             ' Splitting is on vbCr only; Trim drops the vbLf that VbCrLf leaves behind. The label
             ' count was fixed when Loadtext ran, so text with fewer lines set later needs a
             ' rebuild, or this index runs past the last line.
-            txt.Label.Text = _Text.Split(New Char() {vbCr})(CInt(txt.Label.Tag)).ToString.Trim
+            txt.Label.Text = _Text.Split(New Char() {vbCr})(CInt(txt.Label.Tag)).Trim
             If r > UBound(_Text.Split(New Char() {vbCr})) Then
                 r = 0
             Else
