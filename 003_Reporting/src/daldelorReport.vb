@@ -648,7 +648,7 @@ Public Class daldelorReport
 
             rowisatlanc = True
             For Each SortField In Report.DataDefinition.SortFields
-                If (SortField.Field.Name.ToString.IndexOf("(") > -1 Or SortField.Field.Name.ToString.IndexOf("{") > -1) And counter = ctrlcounter Then
+                If (SortField.Field.Name.IndexOf("(") > -1 Or SortField.Field.Name.IndexOf("{") > -1) And counter = ctrlcounter Then
                     rowisatlanc = False
                     Exit For
                 End If
@@ -673,8 +673,8 @@ Public Class daldelorReport
 
 
                 For Each SortField In Report.DataDefinition.SortFields
-                    If SortField.Field.Name.ToString.IndexOf("(") = -1 And SortField.Field.Name.ToString.IndexOf("{") = -1 Then
-                        SortControl.Items.Add(SortField.Field.Name.ToString)
+                    If SortField.Field.Name.IndexOf("(") = -1 And SortField.Field.Name.IndexOf("{") = -1 Then
+                        SortControl.Items.Add(SortField.Field.Name)
                     End If
                 Next
                 SortControl.SelectedIndex = ctrlcounter
@@ -820,8 +820,8 @@ Public Class daldelorReport
 
                             If fieldrow("reptabfil_DropDown") Then
                                 ActualFilters = ActualFilters & " AND " & fieldrow("reptabfil_DatabaseField") & CType(getControlFromName(FilterPanel, "RelationCombobox" & Filtercounter.ToString), Windows.Forms.ComboBox).Text
-                                ActualFilters = ActualFilters & "'" & CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.ComboBox).Text.ToString.Replace("'", "''") & "'"
-                                FilterString = CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.ComboBox).Text.ToString
+                                ActualFilters = ActualFilters & "'" & CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.ComboBox).Text.Replace("'", "''") & "'"
+                                FilterString = CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.ComboBox).Text
                             Else
                                 ActualFilters = ActualFilters & " AND " & fieldrow("reptabfil_DatabaseField") & CType(getControlFromName(FilterPanel, "RelationCombobox" & Filtercounter.ToString), Windows.Forms.ComboBox).Text
                                 FilterString = CType(getControlFromName(FilterPanel, "RelationCombobox" & Filtercounter.ToString), Windows.Forms.ComboBox).Text
