@@ -413,7 +413,7 @@ Public Class daldelorReport
                                     Datepick1.CustomFormat = "yyyy. MM. dd"
                             End Select
 
-                            Datepick1.FormatType = 2
+                            Datepick1.FormatType = C1.Win.C1Input.FormatTypeEnum.CustomFormat
                             Datepick1.AllowDbNull = False
                             Datepick1.Calendar.ShowClearButton = False
                             Datepick1.Value = Now
@@ -464,7 +464,7 @@ Public Class daldelorReport
                                     Datepick2.CustomFormat = "yyyy. MM. dd"
                             End Select
 
-                            Datepick2.FormatType = 2
+                            Datepick2.FormatType = C1.Win.C1Input.FormatTypeEnum.CustomFormat
                             Datepick2.Calendar.ShowClearButton = False
 
                             Datepick2.AllowDbNull = False
@@ -512,7 +512,7 @@ Public Class daldelorReport
                             End Select
 
 
-                            Datepick1.FormatType = 2
+                            Datepick1.FormatType = C1.Win.C1Input.FormatTypeEnum.CustomFormat
                             Datepick1.Calendar.ShowClearButton = False
                             Datepick1.AllowDbNull = False
                             Datepick1.Value = Now
