@@ -173,16 +173,16 @@ StartOfSub:
         Dim user_TechId As Integer = Me.MdiParent.User_Logged.TechId
         Dim committent_TechId As Integer = Me.MdiParent.OfficeTechID_Client
         Dim center_TechId As Integer = Me.MdiParent.CenterTechID
-        Dim what As Byte
+        Dim InOut As Byte
 
         ' Only a negative price selects kind 0; zero and positive prices select kind 1.
         If ParentTableCM.Current("ins_Price") < 0 Then
-            what = 0
+            InOut = 0
         Else
-            what = 1
+            InOut = 1
         End If
 
-        If Finance.FinanceTool2.FindSuitableCashregisters(1, 1, what, dt, user_TechId, committent_TechId, center_TechId) Then
+        If Finance.FinanceTool2.FindSuitableCashregisters(1, 1, InOut, dt, user_TechId, committent_TechId, center_TechId) Then
             ' Takes the first suitable register and returns 0 when none is found.
             Return dt.Rows(0)("cashreg_UniId")
         Else

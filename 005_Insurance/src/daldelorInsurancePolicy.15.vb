@@ -221,7 +221,7 @@ Partial Public Class daldelorInsurancePolicy
             Dim DetailNewRow As DataRow
             Dim AdditionNewRow As DataRow
             'Start Add New Record
-            Dim drITZ As DataRow = InsurancePolicyDS1.isvInsurancePolicy.NewRow()
+            Dim NewPolicyRow As DataRow = InsurancePolicyDS1.isvInsurancePolicy.NewRow()
             Dim col As DataColumn
             For Each col In InsurancePolicyDS1.isvInsurancePolicy.Columns
                 Select Case col.ColumnName
@@ -233,31 +233,31 @@ Partial Public Class daldelorInsurancePolicy
                         Dim newDate As Date = ParentTableCM.Current("ins_Date")
                         Dim newDate2 As New Date(newDate.Year, newDate.Month, newDate.Day)
                         newDate = newDate2
-                        drITZ(col) = newDate
+                        NewPolicyRow(col) = newDate
                     Case "orig_DateFrom"
-                        drITZ(col) = ParentTableCM.Current("ins_DateFrom")
+                        NewPolicyRow(col) = ParentTableCM.Current("ins_DateFrom")
                     Case "orig_DateTo"
-                        drITZ(col) = ParentTableCM.Current("ins_DateTo")
+                        NewPolicyRow(col) = ParentTableCM.Current("ins_DateTo")
                     Case "ins_Date"
-                        drITZ(col) = Date.Now
+                        NewPolicyRow(col) = Date.Now
                     Case "ins_DateFrom"
                         ' Both ends start on the day after the old end date, e.g. an old end on
                         ' the 31st gives the 1st. The user then sets the new end, which is why
                         ' focus goes to ins_DateTo.
-                        drITZ(col) = ParentTableCM.Current("ins_DateTo").Add(New TimeSpan(1, 0, 0, 0))
+                        NewPolicyRow(col) = ParentTableCM.Current("ins_DateTo").Add(New TimeSpan(1, 0, 0, 0))
                     Case "ins_DateTo"
-                        drITZ(col) = ParentTableCM.Current("ins_DateTo").Add(New TimeSpan(1, 0, 0, 0))
+                        NewPolicyRow(col) = ParentTableCM.Current("ins_DateTo").Add(New TimeSpan(1, 0, 0, 0))
                     Case "ins_LengthenNumber"
                         ' The renewal points back to the number of the policy it continues.
-                        drITZ(col) = ParentTableCM.Current("ins_Number")
+                        NewPolicyRow(col) = ParentTableCM.Current("ins_Number")
                     Case Else
-                        drITZ(col) = ParentTableCM.Current(col.ColumnName)
+                        NewPolicyRow(col) = ParentTableCM.Current(col.ColumnName)
                 End Select
             Next
             ' The screen is in edit before the new record becomes current, so the move doesn't run
             ' the browsing of a stored policy (which looks up an original already lengthened).
             FormState = FormStates.Edit
-            InsurancePolicyDS1.isvInsurancePolicy.Rows.Add(drITZ)
+            InsurancePolicyDS1.isvInsurancePolicy.Rows.Add(NewPolicyRow)
             'End Add New Record
             ParentTableCM.Position = ParentTableCM.Count - 1
             ' Setting a WithEvents field to Nothing detaches its handlers, so clearing and
