@@ -353,7 +353,7 @@ Partial Public Class daldelorMain
     Private Sub AddDynamicMenuItemsFlightTicket()
         Dim DT As DataTable
         Dim C As C1.Win.C1Command.C1Command
-        Dim unused As Boolean = False
+        Dim ManualListed As Boolean = False
         FlightTicket_Menu.CommandLinks.Clear()
         DT = ExecuteReader(SQL_AVAILABLE_QUALARA, Connection)
         For Each Row As DataRow In DT.Rows
@@ -365,10 +365,10 @@ Partial Public Class daldelorMain
             ' Set when the query already supplies the manual entry, so it is not added a second
             ' time.
             If CInt(Row("qualara_UniId")) = SupportedQUALARA.Manual Then
-                unused = True
+                ManualListed = True
             End If
         Next
-        If unused = False Then
+        If ManualListed = False Then
             C = New C1.Win.C1Command.C1Command
             C.Text = "Kézi"
             C.UserData = SupportedQUALARA.Manual

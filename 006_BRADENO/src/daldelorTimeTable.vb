@@ -242,10 +242,10 @@ Public Class daldelorTimeTable
             SzombatLb.Text = SzombatLb.Text.Replace("x", d.AddDays(5).Day.ToString)
             VasarnapLb.Text = VasarnapLb.Text.Replace("x", d.AddDays(6).Day.ToString)
 
-            Dim pal As System.Globalization.CultureInfo = System.Windows.Forms.Application.CurrentCulture
+            Dim Culture As System.Globalization.CultureInfo = System.Windows.Forms.Application.CurrentCulture
             ' The group box shows the month of the Monday, so a week that crosses two months is
             ' titled with the earlier one.
-            MonthGB.Text = pal.DateTimeFormat.GetMonthName(CDate(ParentTableCM.Current("timetab_Date")).Month)
+            MonthGB.Text = Culture.DateTimeFormat.GetMonthName(CDate(ParentTableCM.Current("timetab_Date")).Month)
             ' The first letter is capitalised because culture month names can be lowercase.
             MonthGB.Text = MonthGB.Text.Substring(0, 1).ToUpper & MonthGB.Text.Substring(1, MonthGB.Text.Length - 1)
             MonthGB.Text = " " & MonthGB.Text & " "
