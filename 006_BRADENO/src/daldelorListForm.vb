@@ -1115,8 +1115,7 @@ Public Class daldelorListForm
     End Sub
 
     Private Function CreateLine(ByVal val1 As String, ByVal val2 As String) As String
-        Dim Str As String = val1 + ControlChars.Tab + val2 + Environment.NewLine
-        Return Str
+        Return val1 + ControlChars.Tab + val2 + Environment.NewLine
     End Function
 
 #End Region
