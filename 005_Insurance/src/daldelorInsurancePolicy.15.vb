@@ -231,9 +231,7 @@ Partial Public Class daldelorInsurancePolicy
                     Case "orig_Date"
                         ' Only the date part is kept, e.g. a time of 14:30 drops to midnight.
                         Dim newDate As Date = ParentTableCM.Current("ins_Date")
-                        Dim newDate2 As New Date(newDate.Year, newDate.Month, newDate.Day)
-                        newDate = newDate2
-                        NewPolicyRow(col) = newDate
+                        NewPolicyRow(col) = New Date(newDate.Year, newDate.Month, newDate.Day)
                     Case "orig_DateFrom"
                         NewPolicyRow(col) = ParentTableCM.Current("ins_DateFrom")
                     Case "orig_DateTo"

@@ -20,7 +20,6 @@ Partial Public Class daldelorInsurancePolicy
     ''' original only shows a message.
     ''' </summary>
     Private Function UpdateLengthenData() As Boolean
-        Dim ret As Boolean = False
         Dim insprod_uniid As Integer
         Dim insnumber As String
         Dim dtb As DataTable
@@ -45,8 +44,7 @@ Partial Public Class daldelorInsurancePolicy
                 End If
             End If
         End If
-        ret = True
-        Return ret
+        Return True
     End Function
 
     ''' <summary>
