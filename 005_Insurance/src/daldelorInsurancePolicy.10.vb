@@ -73,7 +73,7 @@ Partial Public Class daldelorInsurancePolicy
                 CopyInsuranceDetailToReportParameters(ParamValues)
                 Dim Versio As String = ""
                 Select Case CInt(ParentTableCM.Current("ins_insprod_UniId"))
-                    Case 63
+                    Case REPJEGY_BIZTOSITAS_UNIID
                         Versio = "Repulojegy"
                     Case 64
                         Versio = "FakultativUtlemondasi"
