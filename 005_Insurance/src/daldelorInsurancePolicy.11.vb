@@ -38,7 +38,7 @@ Partial Public Class daldelorInsurancePolicy
 
         ' Insurer 7's day limits apply only after the policy has started (nap > 0). Before the
         ' start these products pass to the confirmation.
-        If (insco_TechId = 7) And (nap > 0) Then
+        If (insco_TechId = CaltaVik.Enums.Insurance.Company.EUB) And (nap > 0) Then
             If ((nap < 31) And (insprod_row("insprod_Code") = "784" Or insprod_row("insprod_Code") = "785")) Then
                 MsgBox(insprod_row("insprod_Name") & " módozat csak a 31. naptól téríthető vissza részlegesen.", MsgBoxStyle.Exclamation, "Biztosítás")
                 Exit Sub
@@ -53,7 +53,7 @@ Partial Public Class daldelorInsurancePolicy
         ' this check. Otherwise refund is blocked once nap >= -35, i.e. the start is 36 days away
         ' or less, or has passed. Example: start 36 days ahead gives -35 and is blocked; 37 days
         ' ahead gives -36 and passes.
-        If (insco_TechId = 9) AndAlso (insprod_row("insprod_Code") = "365" Or insprod_row("insprod_Code") = "366") Then
+        If (insco_TechId = CaltaVik.Enums.Insurance.Company.Atlasz) AndAlso (insprod_row("insprod_Code") = "365" Or insprod_row("insprod_Code") = "366") Then
             Dim res As ReservationClass = ReservationClass.CreateFromInsurance(ParentTableCM.Current("ins_UniId"), Connection)
             If Not IsNothing(res) AndAlso res.Status = ReservationStatusTypes.Cancelled Then
             ElseIf (nap >= -35) Then

@@ -49,7 +49,7 @@ Partial Public Class daldelorInsurancePolicy
         End If
         ' Address data is required only when this is the only passenger row, insco_TechId is not 7
         ' and the product is not REPJEGY_BIZTOSITAS_UNIID.
-        If DetailCM.Count = 1 And insco_TechId <> 7 And ParentTableCM.Current("ins_insprod_UniId") <> REPJEGY_BIZTOSITAS_UNIID Then
+        If DetailCM.Count = 1 And insco_TechId <> CaltaVik.Enums.Insurance.Company.EUB And ParentTableCM.Current("ins_insprod_UniId") <> REPJEGY_BIZTOSITAS_UNIID Then
             If DetailCM.Current("insdet_PostCode").length < 1 Or DetailCM.Current("insdet_City").length < 1 Then
                 ErrorProvider.SetError(insdet_PostCode, GetMessage(377))
                 Exit Sub

@@ -156,7 +156,7 @@ Partial Public Class daldelorInsurancePolicy
                     ' For companies 9 and 10, child additions are priced on the base plus the
                     ' insadd_Eu addition's price.
                     Select Case insco_TechId
-                        Case 9, 10
+                        Case CaltaVik.Enums.Insurance.Company.Atlasz, CaltaVik.Enums.Insurance.Company.Winterthur
                             If rowAddition("insadd_Child") Then
                                 Dim childRows() As DataRow = InsurancePolicyDS1.istInsuranceAddition.Select("insadd_Eu=1")
                                 ' Exactly one insadd_Eu addition is required; otherwise the price
@@ -244,7 +244,7 @@ Partial Public Class daldelorInsurancePolicy
             ' For company 9 the Eu addition governs the coverage-region dates. Selecting it
             ' defaults them to the policy dates, and deselecting clears them.
             Select Case insco_TechId
-                Case 9
+                Case CaltaVik.Enums.Insurance.Company.Atlasz
                     If rowAddition("insadd_Eu") Then
                         If IsDBNull(rowAddition("selected")) OrElse rowAddition("selected") Then
                             ins_GeoDateFrom.Enabled = True

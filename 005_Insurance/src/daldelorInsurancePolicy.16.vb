@@ -134,7 +134,7 @@ Partial Public Class daldelorInsurancePolicy
         ' Only insurer 9 is handled. Fields hidden or disabled here are not turned back on for
         ' other insurers.
         Select Case Me.insco_TechId
-            Case 9
+            Case CaltaVik.Enums.Insurance.Company.Atlasz
                 Me.GeoLabel.Visible = False
                 Me.GeoCB.Visible = False
                 Me.ins_GeoDateFrom.Enabled = False

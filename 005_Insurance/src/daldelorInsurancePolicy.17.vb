@@ -67,7 +67,7 @@ Partial Public Class daldelorInsurancePolicy
 
                 ' Lengthening needs insco_TechId 7, ins_Lengthen equal to 0, an empty lengthen
                 ' number, no payback and a non-manual policy. All of these must hold.
-                LengthenButton.Enabled = (insco_TechId = 7 And ParentTableCM.Current("ins_Lengthen") = 0 And ParentTableCM.Current("ins_LengthenNumber") = "") And Not ParentTableCM.Current("ins_Paybacked") And Not manual
+                LengthenButton.Enabled = (insco_TechId = CaltaVik.Enums.Insurance.Company.EUB And ParentTableCM.Current("ins_Lengthen") = 0 And ParentTableCM.Current("ins_LengthenNumber") = "") And Not ParentTableCM.Current("ins_Paybacked") And Not manual
                 InvoiceButton.Enabled = True
                 ' A refund stays possible through the last insured day, ins_DateTo, compared with
                 ' the server's date.
