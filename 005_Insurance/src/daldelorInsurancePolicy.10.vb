@@ -22,7 +22,7 @@ Partial Public Class daldelorInsurancePolicy
         Dim PV As CaltaVik.daldelorPrintView
         Dim RaftingPrice As Double = 0
         Dim Above65Price As Double = 0
-        Dim FollowUpKind As CaltaVik.Enums.Insurance.Company = CType(insco_TechId, CaltaVik.Enums.Insurance.Company)
+        Dim InsuranceCompany As CaltaVik.Enums.Insurance.Company = CType(insco_TechId, CaltaVik.Enums.Insurance.Company)
 
         ' Only the first matching selected addition is used. Its amount is price times headcount,
         ' and it stays 0 when none is selected.
@@ -45,7 +45,7 @@ Partial Public Class daldelorInsurancePolicy
             Above65Price = Above65Rows(0)("price") * Above65Rows(0)("headcount")
         End If
 
-        Select Case FollowUpKind
+        Select Case InsuranceCompany
             Case CaltaVik.Enums.Insurance.Company.AviationPartner
                 Dim AutoRows() As DataRow = InsurancePolicyDS1.istInsuranceAddition.Select("selected<>0 and insadd_Auto=1")
                 Dim SportsRows() As DataRow = InsurancePolicyDS1.istInsuranceAddition.Select("selected<>0 and (insadd_Name='Rafting' or insadd_Name='Sport extra')")
