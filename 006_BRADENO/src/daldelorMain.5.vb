@@ -94,7 +94,7 @@ Partial Public Class daldelorMain
         End Try
         ' If no active center row exists, ExecuteScalar returns Nothing and CInt gives 0, which
         ' leaves sending disabled.
-        Me.BookkeepingSending_Command.Enabled = (Bookkeeper = 7 OrElse Bookkeeper = 1 OrElse Bookkeeper = 9)
+        Me.BookkeepingSending_Command.Enabled = (Bookkeeper = CaltaVik.Enums.BookkeeperType.Likvid_Malev OrElse Bookkeeper = CaltaVik.Enums.BookkeeperType.Likvid OrElse Bookkeeper = CaltaVik.Enums.BookkeeperType.DradeBex_Excel)
     End Sub
 
     Friend Sub UpdateStatusBar()
