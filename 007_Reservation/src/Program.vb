@@ -314,7 +314,7 @@ Partial Public Class daldelorProgram
             ' reservation at once.
             If Not IsNothing(_reservationCM) AndAlso Not _reservationCM.Current Is Nothing _
                 AndAlso _
-                ParentTableCM.Position > -1 AndAlso Not CType(ParentTableCM, CurrencyManager).Current Is Nothing Then
+                ParentTableCM.Position > -1 AndAlso Not ParentTableCM.Current Is Nothing Then
                 daldelorProgram__PositonChanged()
             End If
         End If

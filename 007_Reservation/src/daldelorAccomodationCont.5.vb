@@ -33,7 +33,7 @@ Partial Public Class daldelorAccomodationCont
                 AccomodationContDA.SelectCommand.Parameters("@DateFilterType").Value = 1
                 ' DateAndTime.Now is written out because the private field Now hides the bare name
                 ' inside this class.
-                AccomodationContDA.SelectCommand.Parameters("@DateFrom").Value = CDate(DateAndTime.Now.Date)
+                AccomodationContDA.SelectCommand.Parameters("@DateFrom").Value = DateAndTime.Now.Date
                 AccomodationContDA.SelectCommand.Parameters("@DateTo").Value = "01/01/1900"
             Case 4  ' Valahonnan
                 AccomodationContDA.SelectCommand.Parameters("@DateFilterType").Value = 1

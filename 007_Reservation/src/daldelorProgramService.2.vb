@@ -93,7 +93,7 @@ Partial Public Class daldelorProgramService
                 ServicePriceDA.SelectCommand.Parameters("@DateTo").Value = "01/01/1900"
             Case isMDIContainer.enumYearType.Aktuális
                 ServicePriceDA.SelectCommand.Parameters("@DateFilterType").Value = 1
-                ServicePriceDA.SelectCommand.Parameters("@DateFrom").Value = CDate(Now.Date)
+                ServicePriceDA.SelectCommand.Parameters("@DateFrom").Value = Now.Date
                 ServicePriceDA.SelectCommand.Parameters("@DateTo").Value = "01/01/1900"
             Case isMDIContainer.enumYearType.Egyévesek
                 ServicePriceDA.SelectCommand.Parameters("@DateFilterType").Value = 1

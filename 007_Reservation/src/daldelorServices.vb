@@ -98,7 +98,7 @@ Partial Public Class daldelorService
                 FreeIndicator = ProgServRow.accomcont_Free
                 Caption = ProgServRow.headcount_Free
                 If ProgServRow.servrule_UniId = 1 Then
-                    If CStr(FreeIndicator) = "I" Then
+                    If FreeIndicator = "I" Then
                         If ResTurnCM.Count > 0 Then
                             DateFrom = ResTurnCM.Current("resturn_DateFrom")
                             DateTo = ResTurnCM.Current("resturn_DateTo")
@@ -111,16 +111,16 @@ Partial Public Class daldelorService
 
                     End If
                     ' "X" and "0" each stop the insert with their own message.
-                    If CStr(FreeIndicator) = "X" Then
+                    If FreeIndicator = "X" Then
                         MsgBox(GetMessage(506), MsgBoxStyle.Exclamation, "Szolgáltatások")
                         Exit For
-                    ElseIf CStr(FreeIndicator) = "0" Then
+                    ElseIf FreeIndicator = "0" Then
                         MsgBox(GetMessage(507), MsgBoxStyle.Exclamation, "Szolgáltatások")
                         Exit For
                     End If
 
                     'ilyenkor ellenőrizzük a létszámkontingenst
-                    If CStr(Caption) = "I" Then
+                    If Caption = "I" Then
                         If ResTurnCM.Count > 0 Then
                             DateFrom = ResTurnCM.Current("resturn_DateFrom")
                             DateTo = ResTurnCM.Current("resturn_DateTo")
@@ -142,7 +142,7 @@ Partial Public Class daldelorService
                             Exit For
                         End If
                     End If
-                    If CStr(Caption) = "0" Then
+                    If Caption = "0" Then
                         MsgBox(GetMessage(507), MsgBoxStyle.Exclamation, "Szolgáltatások")
                         Exit For
                     End If

@@ -137,7 +137,7 @@ Partial Public Class daldelorTransportLine
 
             Case 1
                 TransContDA.SelectCommand.Parameters("@DateFilterType").Value = 1
-                TransContDA.SelectCommand.Parameters("@DateFrom").Value = CDate(DateAndTime.Now.Date)
+                TransContDA.SelectCommand.Parameters("@DateFrom").Value = DateAndTime.Now.Date
                 TransContDA.SelectCommand.Parameters("@DateTo").Value = "01/01/1900"
 
             Case 4 ' Ezutan
