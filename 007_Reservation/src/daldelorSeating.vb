@@ -1200,14 +1200,14 @@ Public Class daldelorSeating
     End Sub
 
     Private Sub FilterTransportStationFromView()
-        Dim transstation_UniIdTo As Integer
+        Dim transstation_NumberTo As Integer
 
         If CType(Me.cbTransline_Name.SelectedItem, System.Data.DataRowView)("transline_UseStageCont") = True Then
             Me.TransportStationFromView.Sort = "transstation_Number ASC"
             Me.TransportStationFromView.RowFilter = "transstation_transline_UniId=" & Me.cbTransline_Name.SelectedValue
             If Me.TransportStationFromView.Count > 0 Then
-                transstation_UniIdTo = Me.TransportStationFromView(Me.TransportStationFromView.Count - 1)("transstation_Number")
-                Me.TransportStationFromView.RowFilter = Me.TransportStationFromView.RowFilter & " AND transstation_Number<>" & transstation_UniIdTo
+                transstation_NumberTo = Me.TransportStationFromView(Me.TransportStationFromView.Count - 1)("transstation_Number")
+                Me.TransportStationFromView.RowFilter = Me.TransportStationFromView.RowFilter & " AND transstation_Number<>" & transstation_NumberTo
             End If
 
         Else

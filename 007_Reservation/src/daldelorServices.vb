@@ -87,7 +87,7 @@ Partial Public Class daldelorService
             BrokerageNeeded = Reservation.NeedBrokerAge
             'Insert the new services
             Dim ProgServRow As ReservationDS.istProgramServiceRow
-            Dim Caption, FreeIndicator As String
+            Dim HeadCountFree, FreeIndicator As String
             Dim DateFrom, DateTo As Date
             ' Sorted ascending by servrule_UniId, so rule 1 rows are handled before rule 219 and
             ' 234 rows. Every Exit For below keeps the rows already added in earlier passes and
@@ -96,7 +96,7 @@ Partial Public Class daldelorService
                 ' An "I" in either flag means availability must be read from the database for the
                 ' turn dates, or the search dates if there is no turn.
                 FreeIndicator = ProgServRow.accomcont_Free
-                Caption = ProgServRow.headcount_Free
+                HeadCountFree = ProgServRow.headcount_Free
                 If ProgServRow.servrule_UniId = 1 Then
                     If FreeIndicator = "I" Then
                         If ResTurnCM.Count > 0 Then
@@ -120,7 +120,7 @@ Partial Public Class daldelorService
                     End If
 
                     'ilyenkor ellenőrizzük a létszámkontingenst
-                    If Caption = "I" Then
+                    If HeadCountFree = "I" Then
                         If ResTurnCM.Count > 0 Then
                             DateFrom = ResTurnCM.Current("resturn_DateFrom")
                             DateTo = ResTurnCM.Current("resturn_DateTo")
@@ -130,19 +130,19 @@ Partial Public Class daldelorService
                         End If
                         ' The contingent row must match both dates exactly. Remaining places are
                         ' Headcount minus Booked.
-                        Caption = CStr(ExecuteScalar("SELECT headcont_Headcount - headcont_Booked FROM istHeadCountCont " _
+                        HeadCountFree = CStr(ExecuteScalar("SELECT headcont_Headcount - headcont_Booked FROM istHeadCountCont " _
                                         & "WHERE headcont_DateFrom = " & Date2SqlStr(DateFrom) & " AND " _
                                         & "headcont_DateTo = " & Date2SqlStr(DateTo) & " AND " _
                                         & "headcont_headcount_UniId = " & ProgServRow.progserv_headcount_UniId.ToString, Nothing, False))
                         ' A missing value means no headcount contingent exists for these dates,
                         ' and the loop stops.
-                        If Caption Is Nothing Then
+                        If HeadCountFree Is Nothing Then
                             MsgBox("Az adott időpontra nincs létszámkontingens rögzítve.",
                                        MsgBoxStyle.Exclamation, "Szolgáltatások")
                             Exit For
                         End If
                     End If
-                    If Caption = "0" Then
+                    If HeadCountFree = "0" Then
                         MsgBox(GetMessage(507), MsgBoxStyle.Exclamation, "Szolgáltatások")
                         Exit For
                     End If
