@@ -1186,10 +1186,6 @@ Public Class daldelorSeating
 
 
     ''' <summary>
-    ''' Stage-based lines exclude one station from the From list, matched by transstation_Number
-    ''' against the last row of the From view. Other lines get a single departure station.
-    ''' </summary>
-    ''' <summary>
     ''' Mono leaves a bound list unselected when its view is filled or filtered again; Windows stands it
     ''' on the first row, as the code here expects.
     ''' </summary>
@@ -1199,6 +1195,10 @@ Public Class daldelorSeating
         Next
     End Sub
 
+    ''' <summary>
+    ''' Stage-based lines exclude one station from the From list, matched by transstation_Number
+    ''' against the last row of the From view. Other lines get a single departure station.
+    ''' </summary>
     Private Sub FilterTransportStationFromView()
         Dim transstation_NumberTo As Integer
 
