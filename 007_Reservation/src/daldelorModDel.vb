@@ -71,8 +71,7 @@ Public Class daldelorModDel
                     Next
                     ' Update writes the added rows, and AcceptChanges then marks them unchanged so
                     ' they are not inserted again.
-                    Dim a As Integer = Me.AccomCont.AccomodationContDA.Update(Me.AccomCont.AccomodationContDS.istAccomodationCont)
-                    a.ToString()
+                    Me.AccomCont.AccomodationContDA.Update(Me.AccomCont.AccomodationContDS.istAccomodationCont)
                     Me.AccomCont.AccomodationContDS.istAccomodationCont.AcceptChanges()
                 Case 2 'Modify
                     Dim sqlStr As String = ""
