@@ -222,10 +222,10 @@ Partial Public Class daldelorAccomodation
         Dim ret As Boolean = False
         For Each rwCity In rwa
             Dim ctnode As New CityTreeNode(rwCity.city_Name, rwCity.city_UniId)
-            Dim tmp As Boolean = AddAccomodationTreeNodes(rwCity.city_UniId, ctnode)
+            Dim hasAccomodation As Boolean = AddAccomodationTreeNodes(rwCity.city_UniId, ctnode)
             ' Or keeps a single true result while the loop still visits every city.
-            ret = ret Or tmp
-            If tmp Then
+            ret = ret Or hasAccomodation
+            If hasAccomodation Then
                 parentNode.Nodes.Add(ctnode)
             End If
         Next
