@@ -16,14 +16,14 @@ Partial Public Class daldelorFinanceTool
 
 
     Private Sub CashReceiptBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CashReceiptBTN.Click
-        Dim la As String
-        Dim l As Integer
-        Dim l1 As String
-        Dim d As Double
-        Dim l3, l8, l9 As DataTable
-        Dim a0 As Integer
-        Dim d1 As Integer
-        Dim l2 As daldelorCashReceipt
+        Dim sql As String
+        Dim tokenTypeFound As Integer
+        Dim inOutText As String
+        Dim amount As Double
+        Dim invoiceTable, supplierTable, reservationTable As DataTable
+        Dim cashrec_UniId As Integer
+        Dim res_TechId As Integer
+        Dim receiptForm As daldelorCashReceipt
 
         If Sum.Value = 0 Or (PriceBase.Visible And PriceBase.Value = 0) Or (PriceHUF1.Visible And PriceHUF1.Value = 0) Then
             ErrorProvider.SetError(CashReceiptBTN, Globals.GetMessage(160))
@@ -46,11 +46,11 @@ Partial Public Class daldelorFinanceTool
         ErrorProvider.SetError(cashrec_BankReceiptDate, "")
 
         If UseTokenCode AndAlso _TokenTypeTable.Select("tokentype_UniId=" & n_cashrec_tokentype_Id.SelectedValue.ToString).Length > 0 Then
-            l = 1
+            tokenTypeFound = 1
         Else
-            l = 0
+            tokenTypeFound = 0
         End If
-        If Not Not (l) AndAlso _TokenTypeTable.Select("tokentype_UniId=" & n_cashrec_tokentype_Id.SelectedValue.ToString)(0)("tokentype_Own") AndAlso c_cashrec_TokenMemberNumber.Text.Length = 0 AndAlso c_cashrec_TokenNumber.Text.Length > 0 Then
+        If Not Not (tokenTypeFound) AndAlso _TokenTypeTable.Select("tokentype_UniId=" & n_cashrec_tokentype_Id.SelectedValue.ToString)(0)("tokentype_Own") AndAlso c_cashrec_TokenMemberNumber.Text.Length = 0 AndAlso c_cashrec_TokenNumber.Text.Length > 0 Then
             MsgBox(Globals.GetMessage(356), MsgBoxStyle.Exclamation, "Hiba")
             c_cashrec_TokenMemberNumber.Focus()
             Exit Sub
@@ -62,19 +62,19 @@ Partial Public Class daldelorFinanceTool
         If PaymentMode.SelectedValue = 1 Or PaymentMode.SelectedValue = 3 Then
             If Curr(2) = Curr(0) Then
                 PriceBase.Value = SetSign(Sum.Value)
-                d = Sum.Value
+                amount = Sum.Value
             ElseIf Curr(2) = Curr(1) Then
                 PriceBase.Value = SetSign(Sum.Value)
-                d = Sum.Value
+                amount = Sum.Value
             Else
                 PriceBase.Value = SetSign(PriceBase.Value)
-                d = PriceBase.Value
+                amount = PriceBase.Value
             End If
 
             PriceHUF1.Value = Math.Round(CurrencyRateHUF.Value * SetSign(Sum.Value), 0)
 
         Else
-            d = PriceBase.Value
+            amount = PriceBase.Value
 
             For j1 As Byte = 0 To 3
                 For j As Byte = j1 To 3
@@ -83,8 +83,8 @@ Partial Public Class daldelorFinanceTool
                             Case 1 : Continue For
                             Case 2
                                 Select Case j1
-                                    Case 0 : PriceBase.Value = SetSign(Sum.Value) : d = Sum.Value
-                                    Case 1 : PriceBase.Value = Sum.Value : d = Sum.Value
+                                    Case 0 : PriceBase.Value = SetSign(Sum.Value) : amount = Sum.Value
+                                    Case 1 : PriceBase.Value = Sum.Value : amount = Sum.Value
                                 End Select
                                 Continue For
                             Case 3
@@ -100,16 +100,16 @@ Partial Public Class daldelorFinanceTool
         End If
 
         If Math.Sign(PriceSum.Value) = 1 Then
-            If Payed.Value + d > PriceSum.Value AndAlso MsgBox(Globals.GetMessage(176), 4 + 32 + 256, "Figyelmeztetés") <> 6 Then
+            If Payed.Value + amount > PriceSum.Value AndAlso MsgBox(Globals.GetMessage(176), 4 + 32 + 256, "Figyelmeztetés") <> 6 Then
                 Sum.Focus() : Exit Sub
             End If
         Else
-            If Payed.Value + d < PriceSum.Value AndAlso MsgBox(Globals.GetMessage(176), 4 + 32 + 256, "Figyelmeztetés") <> 6 Then
+            If Payed.Value + amount < PriceSum.Value AndAlso MsgBox(Globals.GetMessage(176), 4 + 32 + 256, "Figyelmeztetés") <> 6 Then
                 Sum.Focus() : Exit Sub
             End If
         End If
 
-        If d < 0 AndAlso _FinanceToolInitClass.CallFormName.IndexOf("daldelorSupplier") = -1 AndAlso Math.Sign(Payed.Value) = 1 AndAlso Payed.Value < Math.Abs(d) Then
+        If amount < 0 AndAlso _FinanceToolInitClass.CallFormName.IndexOf("daldelorSupplier") = -1 AndAlso Math.Sign(Payed.Value) = 1 AndAlso Payed.Value < Math.Abs(amount) Then
             ErrorProvider.SetError(CashReceiptBTN, Globals.GetMessage(306))
             _Trouble = Not Sum.Enabled
             Exit Sub
@@ -134,122 +134,122 @@ Partial Public Class daldelorFinanceTool
 
         OpenCloseInput(Me, False, "INPUT", "CONTROL")
 
-        la = ""
+        sql = ""
 
-        la &= "EXEC istCashReceiptSP_Insert "
-        la &= "@cashrec_SysActive=1,"
-        la &= "@cashrec_cashreg_UniId=" & CashRegister.SelectedValue.ToString & ","
-        la &= "@cashrec_office_TechId=" & CObj(Me.MdiParent).OfficeTechID_Client.ToString & ","
-        la &= "@cashrec_user_TechId=" & CObj(Me.MdiParent).User_View.TechId.ToString & ","
+        sql &= "EXEC istCashReceiptSP_Insert "
+        sql &= "@cashrec_SysActive=1,"
+        sql &= "@cashrec_cashreg_UniId=" & CashRegister.SelectedValue.ToString & ","
+        sql &= "@cashrec_office_TechId=" & CObj(Me.MdiParent).OfficeTechID_Client.ToString & ","
+        sql &= "@cashrec_user_TechId=" & CObj(Me.MdiParent).User_View.TechId.ToString & ","
 
         Select Case _CallFormName
             Case "daldelorInvoice"
-                la &= "@cashrec_res_TechId=0,"
-                la &= "@cashrec_inv_UniId=" & _FinanceToolInitClass.ID.ToString & ","
-                la &= "@cashrec_supp_UniId=0,"
-                la &= "@cashrec_insinv_UniId=0,"
+                sql &= "@cashrec_res_TechId=0,"
+                sql &= "@cashrec_inv_UniId=" & _FinanceToolInitClass.ID.ToString & ","
+                sql &= "@cashrec_supp_UniId=0,"
+                sql &= "@cashrec_insinv_UniId=0,"
             Case "daldelorSupplier"
-                la &= "@cashrec_res_TechId=0,"
-                la &= "@cashrec_inv_UniId=0,"
-                la &= "@cashrec_supp_UniId=" & _FinanceToolInitClass.ID.ToString & ","
-                la &= "@cashrec_insinv_UniId=0,"
+                sql &= "@cashrec_res_TechId=0,"
+                sql &= "@cashrec_inv_UniId=0,"
+                sql &= "@cashrec_supp_UniId=" & _FinanceToolInitClass.ID.ToString & ","
+                sql &= "@cashrec_insinv_UniId=0,"
             Case "daldelorReservation"
-                la &= "@cashrec_res_TechId=" & _FinanceToolInitClass.ID.ToString & ","
+                sql &= "@cashrec_res_TechId=" & _FinanceToolInitClass.ID.ToString & ","
                 'cashrec_inv_UniId
-                la &= "@cashrec_inv_UniId=" & Invoice_UniId.ToString & ","
-                la &= "@cashrec_supp_UniId=0,"
-                la &= "@cashrec_insinv_UniId=0,"
+                sql &= "@cashrec_inv_UniId=" & Invoice_UniId.ToString & ","
+                sql &= "@cashrec_supp_UniId=0,"
+                sql &= "@cashrec_insinv_UniId=0,"
             Case "daldelorInsuranceInvoice"
-                la &= "@cashrec_res_TechId=0,"
-                la &= "@cashrec_inv_UniId=0,"
-                la &= "@cashrec_supp_UniId=0,"
-                la &= "@cashrec_insinv_UniId=" & _FinanceToolInitClass.ID.ToString & ","
+                sql &= "@cashrec_res_TechId=0,"
+                sql &= "@cashrec_inv_UniId=0,"
+                sql &= "@cashrec_supp_UniId=0,"
+                sql &= "@cashrec_insinv_UniId=" & _FinanceToolInitClass.ID.ToString & ","
         End Select
 
         If n_cashrec_tokentype_Id.SelectedValue Is Nothing Then
-            la &= "@cashrec_tokentype_TechId=0,"
+            sql &= "@cashrec_tokentype_TechId=0,"
         Else
-            la &= "@cashrec_tokentype_TechId=" & n_cashrec_tokentype_Id.SelectedValue.ToString & ","
+            sql &= "@cashrec_tokentype_TechId=" & n_cashrec_tokentype_Id.SelectedValue.ToString & ","
         End If
 
-        la &= "@cashrec_Number='',"
-        la &= "@cashrec_Date=NULL,"
-        la &= "@cashrec_Name='" & ClientName.Text.Replace("'", "''") & "',"
+        sql &= "@cashrec_Number='',"
+        sql &= "@cashrec_Date=NULL,"
+        sql &= "@cashrec_Name='" & ClientName.Text.Replace("'", "''") & "',"
 
-        la &= "@cashrec_curr_UniId=" & CurrencySum.SelectedValue.ToString & ","
-        la &= "@cashrec_PriceSum=" & (SignOfSumValue() * Math.Abs(Sum.Value)).ToString.Replace(",", ".") & ","
-        la &= "@cashrec_PricePayed=" & SetSign(Sum.Value).ToString.Replace(",", ".") & ","
-        la &= "@cashrec_PriceBase=" & (SignOfSumValue() * Math.Abs(PriceBase.Value)).ToString.Replace(",", ".") & ","
-        la &= "@cashrec_PriceSumHUF=" & (SignOfSumValue() * Math.Abs(PriceHUF1.Value)).ToString.Replace(",", ".") & ","
+        sql &= "@cashrec_curr_UniId=" & CurrencySum.SelectedValue.ToString & ","
+        sql &= "@cashrec_PriceSum=" & (SignOfSumValue() * Math.Abs(Sum.Value)).ToString.Replace(",", ".") & ","
+        sql &= "@cashrec_PricePayed=" & SetSign(Sum.Value).ToString.Replace(",", ".") & ","
+        sql &= "@cashrec_PriceBase=" & (SignOfSumValue() * Math.Abs(PriceBase.Value)).ToString.Replace(",", ".") & ","
+        sql &= "@cashrec_PriceSumHUF=" & (SignOfSumValue() * Math.Abs(PriceHUF1.Value)).ToString.Replace(",", ".") & ","
 
         If _CashRegisterTable.Select("cashreg_UniId=" & CashRegister.SelectedValue.ToString)(0)("cashreg_InOut") Then
-            l1 = "befizetés"
+            inOutText = "befizetés"
         Else
-            l1 = "kifizetés"
+            inOutText = "kifizetés"
         End If
 
         Select Case _CallFormName
             Case "daldelorInvoice"
-                l3 = New DataTable
-                ExecuteReader("select inv_number+'/'+substring(cast(year(inv_makeoutdate) AS nvarchar),3,2) AS Number, invtype_Name AS Type, curr_Name as Curr from istinvoice, istinvoicetype, istCurrency where inv_curr_uniid=curr_UniId AND inv_invtype_uniid=invtype_uniid AND inv_uniid=" & _FinanceToolInitClass.ID.ToString, Connection, l3, False, Nothing, -1)
-                la &= "@cashrec_Item1='A(z) " & l3.Rows(0)("Number").ToString.Replace("'", "''") & " számú " & l3.Rows(0)("Curr").ToString.Replace("'", "''") & " " & l3.Rows(0)("Type").ToString.ToLower.Replace("'", "''") & " " & l1 & "',"
+                invoiceTable = New DataTable
+                ExecuteReader("select inv_number+'/'+substring(cast(year(inv_makeoutdate) AS nvarchar),3,2) AS Number, invtype_Name AS Type, curr_Name as Curr from istinvoice, istinvoicetype, istCurrency where inv_curr_uniid=curr_UniId AND inv_invtype_uniid=invtype_uniid AND inv_uniid=" & _FinanceToolInitClass.ID.ToString, Connection, invoiceTable, False, Nothing, -1)
+                sql &= "@cashrec_Item1='A(z) " & invoiceTable.Rows(0)("Number").ToString.Replace("'", "''") & " számú " & invoiceTable.Rows(0)("Curr").ToString.Replace("'", "''") & " " & invoiceTable.Rows(0)("Type").ToString.ToLower.Replace("'", "''") & " " & inOutText & "',"
             Case "daldelorSupplier"
-                l8 = New DataTable
-                ExecuteReader("select supp_number AS Number, supptype_Name AS Type, curr_Name as Curr from istsupplier, istsuppliertype, istCurrency where supp_curr_uniid=curr_UniId AND supp_supptype_uniid=supptype_uniid AND supp_uniid=" & _FinanceToolInitClass.ID.ToString, Connection, l8, False, Nothing, -1)
-                la &= "@cashrec_Item1='A(z) " & l8.Rows(0)("Number").ToString.Replace("'", "''") & " számú " & l8.Rows(0)("Curr").ToString.Replace("'", "''") & " " & l8.Rows(0)("Type").ToString.ToLower.Replace("'", "''") & " " & l1 & "',"
+                supplierTable = New DataTable
+                ExecuteReader("select supp_number AS Number, supptype_Name AS Type, curr_Name as Curr from istsupplier, istsuppliertype, istCurrency where supp_curr_uniid=curr_UniId AND supp_supptype_uniid=supptype_uniid AND supp_uniid=" & _FinanceToolInitClass.ID.ToString, Connection, supplierTable, False, Nothing, -1)
+                sql &= "@cashrec_Item1='A(z) " & supplierTable.Rows(0)("Number").ToString.Replace("'", "''") & " számú " & supplierTable.Rows(0)("Curr").ToString.Replace("'", "''") & " " & supplierTable.Rows(0)("Type").ToString.ToLower.Replace("'", "''") & " " & inOutText & "',"
             Case "daldelorReservation"
-                l9 = New DataTable
-                ExecuteReader("SELECT res_Number FROM istReservation WHERE res_sysactive=1 AND res_TechId=" & _FinanceToolInitClass.ID.ToString, Nothing, l9, False, Nothing, -1)
+                reservationTable = New DataTable
+                ExecuteReader("SELECT res_Number FROM istReservation WHERE res_sysactive=1 AND res_TechId=" & _FinanceToolInitClass.ID.ToString, Nothing, reservationTable, False, Nothing, -1)
                 If PriceBase.Value >= PriceSum.Value Then
-                    la &= "@cashrec_Item1='A(z) " & l9.Rows(0)("res_Number").ToString.Replace("'", "''") & " számú foglalás részvételi díj',"
+                    sql &= "@cashrec_Item1='A(z) " & reservationTable.Rows(0)("res_Number").ToString.Replace("'", "''") & " számú foglalás részvételi díj',"
                 Else
-                    la &= "@cashrec_Item1='A(z) " & l9.Rows(0)("res_Number").ToString.Replace("'", "''") & " számú foglalás előleg',"
+                    sql &= "@cashrec_Item1='A(z) " & reservationTable.Rows(0)("res_Number").ToString.Replace("'", "''") & " számú foglalás előleg',"
                 End If
             Case "daldelorInsuranceInvoice"
-                la &= "@cashrec_Item1='',"
+                sql &= "@cashrec_Item1='',"
         End Select
-        la &= "@cashrec_Item2='',"
-        la &= "@cashrec_Item3='',"
-        la &= "@cashrec_Price1=" & (SignOfSumValue() * Math.Abs(Sum.Value)).ToString.Replace(",", ".") & ","
-        la &= "@cashrec_Price2=0,"
-        la &= "@cashrec_Price3=0,"
-        la &= "@cashrec_PriceHUF1=" & (SignOfSumValue() * Math.Abs(PriceHUF1.Value)).ToString.Replace(",", ".") & ","
-        la &= "@cashrec_PriceHUF2=0,"
-        la &= "@cashrec_PriceHUF3=0,"
-        la &= "@cashrec_pretence_UniId=0,"
-        la &= "@cashrec_Printed=0,"
-        la &= "@cashrec_Storno=0,"
-        la &= "@cashrec_TransNumber='" & cashrec_TransNumber.Text.Replace("'", "''") & "',"
-        la &= "@cashrec_BankAccountNumber='" & cashrec_BankAccountNumber.Text.Replace("'", "''") & "',"
-        la &= "@cashrec_TokenNumber='" & c_cashrec_TokenNumber.Text.Replace("'", "''") & "',"
-        la &= "@cashrec_TokenMemberNumber='" & c_cashrec_TokenMemberNumber.Text.Replace("'", "''") & "',"
-        la &= "@cashrec_Delivered=0,"
-        la &= "@cashrec_DeliveredDate=NULL,"
-        la &= "@cashrec_PositionNumber='" & PositionNumber.Text.Replace("'", "''") & "',"
-        la &= "@cashrec_TokenCardNumber='" & c_cashrec_TokenCardNumber.Text.Replace("'", "''") & "',"
-        la &= "@cashrec_TokenLicenseNumber='" & c_cashrec_TokenLicenseNumber.Text.Replace("'", "''") & "',"
-        la &= "@cashrec_BankReceiptNumber='" & cashrec_BankReceiptNumber.Text.Replace("'", "''") & "',"
+        sql &= "@cashrec_Item2='',"
+        sql &= "@cashrec_Item3='',"
+        sql &= "@cashrec_Price1=" & (SignOfSumValue() * Math.Abs(Sum.Value)).ToString.Replace(",", ".") & ","
+        sql &= "@cashrec_Price2=0,"
+        sql &= "@cashrec_Price3=0,"
+        sql &= "@cashrec_PriceHUF1=" & (SignOfSumValue() * Math.Abs(PriceHUF1.Value)).ToString.Replace(",", ".") & ","
+        sql &= "@cashrec_PriceHUF2=0,"
+        sql &= "@cashrec_PriceHUF3=0,"
+        sql &= "@cashrec_pretence_UniId=0,"
+        sql &= "@cashrec_Printed=0,"
+        sql &= "@cashrec_Storno=0,"
+        sql &= "@cashrec_TransNumber='" & cashrec_TransNumber.Text.Replace("'", "''") & "',"
+        sql &= "@cashrec_BankAccountNumber='" & cashrec_BankAccountNumber.Text.Replace("'", "''") & "',"
+        sql &= "@cashrec_TokenNumber='" & c_cashrec_TokenNumber.Text.Replace("'", "''") & "',"
+        sql &= "@cashrec_TokenMemberNumber='" & c_cashrec_TokenMemberNumber.Text.Replace("'", "''") & "',"
+        sql &= "@cashrec_Delivered=0,"
+        sql &= "@cashrec_DeliveredDate=NULL,"
+        sql &= "@cashrec_PositionNumber='" & PositionNumber.Text.Replace("'", "''") & "',"
+        sql &= "@cashrec_TokenCardNumber='" & c_cashrec_TokenCardNumber.Text.Replace("'", "''") & "',"
+        sql &= "@cashrec_TokenLicenseNumber='" & c_cashrec_TokenLicenseNumber.Text.Replace("'", "''") & "',"
+        sql &= "@cashrec_BankReceiptNumber='" & cashrec_BankReceiptNumber.Text.Replace("'", "''") & "',"
         If cashrec_BankReceiptDate.Value.ToString.Length = 0 Then
-            la &= "@cashrec_BankReceiptDate=NULL,"
+            sql &= "@cashrec_BankReceiptDate=NULL,"
         Else
-            la &= "@cashrec_BankReceiptDate='" & cashrec_BankReceiptDate.Value.Year.ToString & "." & cashrec_BankReceiptDate.Value.Month.ToString & "." & cashrec_BankReceiptDate.Value.day.ToString & "',"
+            sql &= "@cashrec_BankReceiptDate='" & cashrec_BankReceiptDate.Value.Year.ToString & "." & cashrec_BankReceiptDate.Value.Month.ToString & "." & cashrec_BankReceiptDate.Value.day.ToString & "',"
         End If
 
-        la &= "@cashrec_Comment='" & cashrec_Comment.Text.Replace("'", "''") & "'"
+        sql &= "@cashrec_Comment='" & cashrec_Comment.Text.Replace("'", "''") & "'"
 
         ErrorProvider.SetError(CashReceiptBTN, "")
 
-        a0 = ExecuteScalar(la, Nothing, False)
+        cashrec_UniId = ExecuteScalar(sql, Nothing, False)
         CashReceiptGenerated = True
 
         If _CallFormName = "daldelorReservation" And Not InvoiceGenerated Then
             InvoiceBTN.Enabled = Not (_FinanceToolInitClass.ReservationType = 4 AndAlso (inv_invtype_UniId = 1 Or inv_invtype_UniId = 2))
         End If
 
-        CashReceipt_UniId = a0
+        CashReceipt_UniId = cashrec_UniId
         If _CallFormName = "daldelorInvoice" Then
-            d1 = ExecuteScalar("SELECT inv_res_TechId FROM istInvoice WHERE inv_UniId=" & _FinanceToolInitClass.ID.ToString, Nothing, False)
-            If d1 > 0 Then ExecuteNonQurey("UPDATE istCashReceipt SET cashrec_res_TechId=" & d1.ToString & " WHERE cashrec_UniId=" & a0.ToString, Nothing, False)
+            res_TechId = ExecuteScalar("SELECT inv_res_TechId FROM istInvoice WHERE inv_UniId=" & _FinanceToolInitClass.ID.ToString, Nothing, False)
+            If res_TechId > 0 Then ExecuteNonQurey("UPDATE istCashReceipt SET cashrec_res_TechId=" & res_TechId.ToString & " WHERE cashrec_UniId=" & cashrec_UniId.ToString, Nothing, False)
 
             If inv_PremiumInvoiceReceived.Checked Then ExecuteNonQurey("UPDATE istInvoice SET inv_PremiumInvoiceReceived=1 WHERE inv_UniId=" & _FinanceToolInitClass.ID.ToString, Nothing, False)
         End If
@@ -265,8 +265,8 @@ Partial Public Class daldelorFinanceTool
                 InvoiceAfterPayed.Invoke(CType(IIf(IsDBNull(cashrec_BankReceiptDate.Value), Globals.ExecuteScalar("SELECT GETDATE()"), cashrec_BankReceiptDate.Value), Date), CType(Arfolyam(), Decimal), CashReceiptGenerated)
             End If
         Else
-            l2 = New daldelorCashReceipt(a0, Enums.FormTypes.Maintaince)
-            CObj(Me.MdiParent).FormBirth(l2, Me)
+            receiptForm = New daldelorCashReceipt(cashrec_UniId, Enums.FormTypes.Maintaince)
+            CObj(Me.MdiParent).FormBirth(receiptForm, Me)
         End If
     End Sub
 

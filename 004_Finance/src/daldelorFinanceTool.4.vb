@@ -260,11 +260,11 @@ Partial Public Class daldelorFinanceTool
                     Else
                         ' On success the amount is fixed to the token price and Sum is locked.
                         Sum.Value = ExecuteScalar("SELECT tokendet_Price FROM istTokenDetail, istToken WHERE tokendet_token_UniId=token_UniId AND tokendet_Number='" & Replace(c_cashrec_TokenNumber.Text, "'", "''") & "'", Nothing, False)
-                        Dim dr As New DataTable
-                        ExecuteReader("SELECT inv_MakeOutDate, inv_Number FROM istInvoice WHERE inv_UniId IN (SELECT token_inv_UniId FROM istToken, istTokenDetail WHERE tokendet_token_UniId=token_UniId AND tokendet_Number='" & Replace(c_cashrec_TokenNumber.Text, "'", "''") & "')", Nothing, dr, False, Nothing, -1)
-                        If dr.Rows.Count > 0 Then
-                            TokenInvoice_Date.Value = dr.Rows(0)("inv_MakeOutDate")
-                            TokenInvoice_Number.Text = dr.Rows(0)("inv_Number")
+                        Dim dt As New DataTable
+                        ExecuteReader("SELECT inv_MakeOutDate, inv_Number FROM istInvoice WHERE inv_UniId IN (SELECT token_inv_UniId FROM istToken, istTokenDetail WHERE tokendet_token_UniId=token_UniId AND tokendet_Number='" & Replace(c_cashrec_TokenNumber.Text, "'", "''") & "')", Nothing, dt, False, Nothing, -1)
+                        If dt.Rows.Count > 0 Then
+                            TokenInvoice_Date.Value = dt.Rows(0)("inv_MakeOutDate")
+                            TokenInvoice_Number.Text = dt.Rows(0)("inv_Number")
                         Else
                             ' No linked invoice clears both fields.
                             TokenInvoice_Date.Value = DBNull.Value
@@ -288,11 +288,11 @@ Partial Public Class daldelorFinanceTool
     Private Sub c_cashrec_TokenMemberNumber_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles c_cashrec_TokenMemberNumber.Validating
 
         If c_cashrec_TokenNumber.Text.Length > 0 Then
-            ' Arr is 1 only when codes are in use and the type exists in _TokenTypeTable. OrElse
+            ' tokenTypeFound is 1 only when codes are in use and the type exists in _TokenTypeTable. OrElse
             ' then keeps the (0) index below from running on an empty result.
-            Dim Arr As Integer = If(UseTokenCode AndAlso _TokenTypeTable.Select("tokentype_UniId=" & n_cashrec_tokentype_Id.SelectedValue.ToString).Length > 0, 1, 0)
+            Dim tokenTypeFound As Integer = If(UseTokenCode AndAlso _TokenTypeTable.Select("tokentype_UniId=" & n_cashrec_tokentype_Id.SelectedValue.ToString).Length > 0, 1, 0)
 
-            If Not CBool(Arr) OrElse Not CBool(_TokenTypeTable.Select("tokentype_UniId=" & n_cashrec_tokentype_Id.SelectedValue.ToString)(0)("tokentype_Own")) OrElse c_cashrec_TokenMemberNumber.Text.Length = 0 OrElse c_cashrec_TokenNumber.Text.Length = 0 Then
+            If Not CBool(tokenTypeFound) OrElse Not CBool(_TokenTypeTable.Select("tokentype_UniId=" & n_cashrec_tokentype_Id.SelectedValue.ToString)(0)("tokentype_Own")) OrElse c_cashrec_TokenMemberNumber.Text.Length = 0 OrElse c_cashrec_TokenNumber.Text.Length = 0 Then
                 Return
             End If
             ' Number and code must match on the same token detail.
