@@ -34,11 +34,11 @@ Public Class daldelorCurrencyRate
 
                 ' The offset 45 is the length of the heading text, so the 13 characters read right
                 ' after it are parsed as the publication date.
-                Dim ave2naptart As Date = CDate(PureText.Substring(PureText.IndexOf("Az MNB legfrissebb hivatalos devizaárfolyamai") + 45, 13))
+                Dim publishedDate As Date = CDate(PureText.Substring(PureText.IndexOf("Az MNB legfrissebb hivatalos devizaárfolyamai") + 45, 13))
 
                 ' Import runs only when the published date is not earlier than today on the
                 ' database server's clock; otherwise message 303 is shown and nothing is written.
-                If ave2naptart.Date >= CDate(ExecuteScalar("SELECT GETDATE()", Nothing, False)).Date Then
+                If publishedDate.Date >= CDate(ExecuteScalar("SELECT GETDATE()", Nothing, False)).Date Then
 
                     ' Only currencies that already have rows in the loaded rate table are looked
                     ' up on the page, and a currency is sent once for each of its loaded rows.
