@@ -219,7 +219,7 @@ Partial Public MustInherit Class BookkeepingSending
 
                 'ügyfélkód táblázatból: bookcfg_ClientMagicNumber helyett client_ClientbookingCodejaval
                 If Me.client_ClientBookingCode <> Nothing AndAlso Me.client_ClientBookingCode <> "" Then
-                    Me.PartnerKod = CStr(Me.client_ClientBookingCode)
+                    Me.PartnerKod = Me.client_ClientBookingCode
                 ElseIf Not IsDBNull(row("inv_office_UniId")) AndAlso Not IsDBNull(row("office_TechId")) AndAlso Me.GetPlantcodeByOffice_TechId(row("office_TechId")) <> "" Then
                     Me.PartnerKod = Me.GetPlantcodeByOffice_TechId(row("office_TechId"))
                 ElseIf Not IsDBNull(row("pretence_PlantCode")) AndAlso row("pretence_PlantCode") <> "" Then

@@ -189,7 +189,7 @@ Partial Public Class daldelorCashReceipt
       New String() {"cashrec_UniId", "cashrec_Number", "cashrec_Name", "cashrec_PriceSum", "cashrec_Date", "cashrec_TransNumber", "cashrec_BankAccountNumber"}, _
       New Int16() {0, 100, 100, 100, 100, 100, 100})
 
-        AddAssistantView("SELECT * FROM istOffice WHERE office_SysActive = 1 ORDER BY office_Name", Me.CashReceiptDS.istOffice, CType("", String), -1)
+        AddAssistantView("SELECT * FROM istOffice WHERE office_SysActive = 1 ORDER BY office_Name", Me.CashReceiptDS.istOffice, "", -1)
         AddAssistantView("SELECT * FROM istUser WHERE user_SysActive = 1 ORDER BY user_Name", Me.CashReceiptDS.istUser, "--- Üres ---", 9)
 
         If _Pretence_Filter.Length > 0 Then
@@ -197,10 +197,10 @@ Partial Public Class daldelorCashReceipt
         Else
             AddAssistantView("SELECT pretence_UniId, pretence_sysactive, pretence_Name FROM istPretence ORDER BY pretence_Name", Me.CashReceiptDS.istPretence, "--- Üres ---", 2)
         End If
-        AddAssistantView("SELECT curr_UniId, curr_Name FROM istCurrency WHERE curr_SysActive = 1", Me.CashReceiptDS.istCurrency, CType("", String), -1)
-        AddAssistantView("SELECT tokentype_UniId, tokentype_Name, tokentype_Own FROM istTokenType WHERE tokentype_SysActive = 1 ORDER BY tokentype_Name", Me.CashReceiptDS.istTokenType, CType("", String), -1)
-        AddAssistantView("SELECT * FROM istCenter WHERE center_SysActive = 1 ORDER BY center_Name", Me.CashReceiptDS.istCenter, CType("", String), -1)
-        AddAssistantView("SELECT * FROM istCashRegister", Me.CashReceiptDS.istCashRegister, CType("", String), -1)
+        AddAssistantView("SELECT curr_UniId, curr_Name FROM istCurrency WHERE curr_SysActive = 1", Me.CashReceiptDS.istCurrency, "", -1)
+        AddAssistantView("SELECT tokentype_UniId, tokentype_Name, tokentype_Own FROM istTokenType WHERE tokentype_SysActive = 1 ORDER BY tokentype_Name", Me.CashReceiptDS.istTokenType, "", -1)
+        AddAssistantView("SELECT * FROM istCenter WHERE center_SysActive = 1 ORDER BY center_Name", Me.CashReceiptDS.istCenter, "", -1)
+        AddAssistantView("SELECT * FROM istCashRegister", Me.CashReceiptDS.istCashRegister, "", -1)
         ' BaseFilter always keeps only active receipts of this register. The office and year parts
         ' are added above.
         SetParentDataSource(Me.CashReceiptDA, "cashrec_Date", BaseFilter)

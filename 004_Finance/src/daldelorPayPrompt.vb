@@ -27,13 +27,13 @@ Public Class daldelorPayPrompt
         Select Case _InvoiceType
             Case InvoiceType.Inv
                 Me.PayPromptDG.CaptionText = "Vevői számlák"
-                invtype_UniId = CStr(1)
+                invtype_UniId = "1"
             Case InvoiceType.Zbek
                 Me.PayPromptDG.CaptionText = "Fizetésbekérők"
-                invtype_UniId = CStr(3)
+                invtype_UniId = "3"
             Case InvoiceType.Szaml_Ek
                 Me.PayPromptDG.CaptionText = "Előlegszámlák"
-                invtype_UniId = CStr(2)
+                invtype_UniId = "2"
         End Select
 
         ' Late binding on MdiParent relies on Option Strict Off; a positive id limits the list to
