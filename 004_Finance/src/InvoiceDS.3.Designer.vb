@@ -159,11 +159,11 @@ Partial Public Class InvoiceDS
         End Sub
 
         Public Overloads Function AddistCenterRow(ByVal center_Name As String, ByVal center_PostCode As String, ByVal center_City As String, ByVal center_Address As String, ByVal center_Country As String, ByVal center_BillPostCode As String, ByVal center_BillCity As String, ByVal center_BillAddress As String, ByVal center_TaxNumber As String, ByVal center_EUTaxNumber As String, ByVal center_UniId As Integer, ByVal center_MediaOnReports As Boolean, ByVal center_InvoiceDeadline As Integer, ByVal center_SysActive As Boolean, ByVal center_Licence As String, ByVal center_Collateral As String, ByVal center_InvoiceInHeader As Boolean, ByVal center_inv_PriceIsZero As Boolean, ByVal center_trag_UniId As Integer, ByVal center_XAirplusTextOnInvoice As String, ByVal center_VATDetailVisible As Boolean) As istCenterRow
-            Dim istCenterRowA As istCenterRow = CType(Me.NewRow, istCenterRow)
+            Dim rowistCenterRow As istCenterRow = CType(Me.NewRow, istCenterRow)
             Dim columnValuesArray() As Object = New Object() {center_Name, center_PostCode, center_City, center_Address, center_Country, center_BillPostCode, center_BillCity, center_BillAddress, center_TaxNumber, center_EUTaxNumber, center_UniId, center_MediaOnReports, center_InvoiceDeadline, center_SysActive, center_Licence, center_Collateral, center_InvoiceInHeader, center_inv_PriceIsZero, center_trag_UniId, center_XAirplusTextOnInvoice, center_VATDetailVisible}
-            istCenterRowA.ItemArray = columnValuesArray
-            Me.Rows.Add(istCenterRowA)
-            Return istCenterRowA
+            rowistCenterRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowistCenterRow)
+            Return rowistCenterRow
         End Function
 
         Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
