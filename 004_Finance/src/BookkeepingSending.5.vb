@@ -73,7 +73,7 @@ Partial Public MustInherit Class BookkeepingSending
         ' For types 4 and 5 the result depends on the client code and AirlineCode. Each service
         ' type has its own 2x2 set of constants.
         If type = 4 OrElse type = 5 Then
-            If bookkeep_UniId = 7 Then 'MALEV
+            If bookkeep_UniId = BookkeeperType.Likvid_Malev Then 'MALEV
                 'MALEV Főkönyvi Konta meghatározása
                 Select Case realservType
                     Case RealizeServiceType.Price
@@ -157,7 +157,7 @@ Partial Public MustInherit Class BookkeepingSending
         ElseIf type = 2 Or type = 3 Then
             ' For types 2 and 3, supp_OriginalNumber must not be DBNull, because CStr would throw.
             ' The "REP" test is a case-sensitive substring match.
-            If bookkeep_UniId = 7 AndAlso CStr(actualRow("supp_OriginalNumber")).IndexOf("REP") >= 0 Then
+            If bookkeep_UniId = BookkeeperType.Likvid_Malev AndAlso CStr(actualRow("supp_OriginalNumber")).IndexOf("REP") >= 0 Then
                 Select Case realservType
                     Case RealizeServiceType.Price
                         If client_KeepBookingClientCode <> Nothing AndAlso client_KeepBookingClientCode = KeepBookkingClientCode_MALEV Then
@@ -193,7 +193,7 @@ Partial Public MustInherit Class BookkeepingSending
                     Case RealizeServiceType.RegFee
                         'nincs konta
                 End Select
-            ElseIf bookkeep_UniId <> 7 AndAlso CStr(actualRow("supp_OriginalNumber")).IndexOf("REP") >= 0 Then
+            ElseIf bookkeep_UniId <> BookkeeperType.Likvid_Malev AndAlso CStr(actualRow("supp_OriginalNumber")).IndexOf("REP") >= 0 Then
                 Select Case realservType
                     Case RealizeServiceType.Price
                         'Ha a a KIÚT SZÁMLA POZÍCIÓJA KITÖLTÖTT, akkor a nem malev legyen..,vagy a kitalalt számlaszám

@@ -194,7 +194,7 @@ Partial Public MustInherit Class BookkeepingSending
                 XmlAdoEllenorzesNev = row("inv_Number") & "/" & CDate(row("inv_MakeOutDate")).Date
                 If Not IsDBNull(row("invdet_Name")) Then Me.ItemDescription = CaltaVik.Globals.RemoveEnterAndTab(CStr(row("invdet_Name")))
                 ' For bookkeep_UniId 1, a non-empty position number replaces the item description.
-                If Me.bookkeep_UniId = 1 AndAlso Not IsDBNull(row("inv_PositionNumber")) AndAlso row("inv_PositionNumber") <> "" Then
+                If Me.bookkeep_UniId = BookkeeperType.Likvid AndAlso Not IsDBNull(row("inv_PositionNumber")) AndAlso row("inv_PositionNumber") <> "" Then
                     Me.ItemDescription = CStr(row("inv_PositionNumber"))
                 End If
                 If Not IsDBNull(row("invdet_Amount")) Then
@@ -212,7 +212,7 @@ Partial Public MustInherit Class BookkeepingSending
                     Me.FelszolgaltatasiDatum = CDate(row("inv_DeadLineDate").AddDays(30))
                 End If
 
-                Dim bExceptionClient As Integer = IIf(Me.bookkeep_UniId <> 7 OrElse Not (invoiceType = 4 Or invoiceType = 5), 0, 1)
+                Dim bExceptionClient As Integer = IIf(Me.bookkeep_UniId <> BookkeeperType.Likvid_Malev OrElse Not (invoiceType = 4 Or invoiceType = 5), 0, 1)
                 If (bExceptionClient And (Me.PartnerAzonosito = KeepBookkingClientCode_MALEV)) Then
                     Me.Jogcim = Me.LN_Malev_Zrt
                 End If
@@ -406,7 +406,7 @@ Partial Public MustInherit Class BookkeepingSending
                     Dim savedOsszeg2 As Decimal = Me.osszeg2
                     Dim savedPartnerKod As String = Me.PartnerKod
 
-                    If Me.bookkeep_UniId = 1 Then
+                    If Me.bookkeep_UniId = BookkeeperType.Likvid Then
                         ' When bookkeep_UniId is 1, the dates and the source identifier are also
                         ' passed on.
                         Me.CreditAdvanceInvoice(row("inv_res_TechId"), CDate(row("inv_FulFilmentDate")), CDate(row("inv_MakeoutDate")), CDate(row("inv_DeadlineDate")), partnerAzonosito, forrasazonosito)

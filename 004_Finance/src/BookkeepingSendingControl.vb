@@ -124,7 +124,7 @@ Public Class BookkeepingSendingControl
         ' only by the code passed in. Any other code assigns no model here, so Model keeps
         ' whatever it held before.
         Select Case i
-            Case 1
+            Case BookkeeperType.Likvid
                 dirName = "Likvid"
                 Model = New BookkeepingSendingExcel(dirName, _
                     frmView.DbConnection, _
@@ -132,14 +132,14 @@ Public Class BookkeepingSendingControl
                     frmView.C1DEFrom.Value, _
                     frmView.C1DETo.Value, _
                     i)
-            Case 6
+            Case BookkeeperType.Kontir_2000
                 dirName = "Kontir"
                 Model = New BookkeepingSendingKontir(dirName, _
                     frmView.DbConnection, _
                     frmView.BookkeepingDS, _
                     frmView.C1DEFrom.Value, _
                     frmView.C1DETo.Value)
-            Case 7
+            Case BookkeeperType.Likvid_Malev
                 dirName = "Likvid"
                 Model = New BookkeepingSendingExcel(dirName, _
                     frmView.DbConnection, _
@@ -147,7 +147,7 @@ Public Class BookkeepingSendingControl
                     frmView.C1DEFrom.Value, _
                     frmView.C1DETo.Value, _
                     i)
-            Case 9
+            Case BookkeeperType.DradeBex_Excel
                 dirName = "DradeBex"
                 Model = New BookkeepingSendingDradeBex(dirName, _
                     frmView.DbConnection, _

@@ -291,7 +291,7 @@ Partial Public Class BookkeepingSendingExcel
     ''' </summary>
     Private Function GetVatMapping(ByVal afaAzon As String) As String
 
-        If bookkeep_UniId = 1 Then
+        If bookkeep_UniId = BookkeeperType.Likvid Then
             ' ÁFA kódok megfeleltetése UNI könyveléshez (UV-001469) (Pribevia Mtsz-riasztó 1579. lista)
             'the code could be optimized, not worth
             If afaAzon = "AN" Then
