@@ -104,7 +104,6 @@ Partial Public Class daldelorFlightTicket
 
             SqlCmd = Connection.CreateCommand
             SqlTransaction = Connection.BeginTransaction
-            bTransactionStarted = True
             SqlCmd.Connection = Connection
             SqlCmd.Transaction = SqlTransaction
 
@@ -147,7 +146,7 @@ Partial Public Class daldelorFlightTicket
             End If
 
             SqlTransaction.Commit()
-            bTransactionStarted = False
+            SqlTransaction = Nothing
             Globals.WriteToLog(86, "daldelorFlightTicket", "", "", "", "", Nothing)
             FlightTicketDS1.istFlightTicket.Rows.Clear()
             FlightTicketDA.Fill(FlightTicketDS1.istFlightTicket)
@@ -164,7 +163,7 @@ Partial Public Class daldelorFlightTicket
         Catch ex As Exception
             ' A failure at any step before the commit rolls back the copy, the status change and
             ' the invoice correction together.
-            If bTransactionStarted Then SqlTransaction.Rollback()
+            If Not IsNothing(SqlTransaction) Then SqlTransaction.Rollback()
             Globals.Log(ex, "Hiba történt a repjegy visszatérítése során.", "daldelorFlightTicket", Sql)
         Finally
             ' This also runs on the early exits before the connection is opened, so it only closes
