@@ -151,17 +151,6 @@ Partial Public Class daldelorCashReceipt
                 e.Cancel = True
                 Exit Sub
             End If
-            ' The token is marked in the database right away: status 5, this office, the
-            ' reservation number and the current date. This happens only when no earlier check
-            ' and not the payment check below cancels the save. Single quotes are doubled so the values
-            ' fit inside the SQL string literals.
-            If (Not e.Cancel) AndAlso (Not ((Not (ParentTableCM.Current("cashrec_curr_UniId") = _CashReg_Table.Rows(0).Item("cashreg_curr_UniId"))) And (ParentTableCM.Current("cashrec_PricePayed") = 0))) _
-                AndAlso (c_cashrec_TokenNumber.Text.Length > 0) AndAlso (ExecuteScalar("SELECT tokentype_Own FROM istTokenType WHERE tokentype_UniId=" & ParentTableCM.Current.Item("cashrec_tokentype_TechId").ToString, Nothing, False)) Then
-                Dim sq As String = "UPDATE istTokenDetail SET tokendet_tokenstat_UniId=5, tokendet_office_TechId=" & CObj(Me.MdiParent).OfficeTechID_Client.ToString _
-                    & ", tokendet_ReservationNumber='" & Replace(Convert.ToString(ParentTableCM.Current("res_Number")), "'", "''") & "', tokendet_PayDate=GETDATE() WHERE tokendet_Number='" _
-                    & Replace(Convert.ToString(ParentTableCM.Current("cashrec_TokenNumber")), "'", "''") & "'"
-                ExecuteNonQurey(sq, Nothing, False)
-            End If
         End If
 
         ' Type 2 also ran the currency-pair branch above; this replaces whatever that
@@ -182,6 +171,17 @@ Partial Public Class daldelorCashReceipt
             e.Cancel = True
         Else
             ErrorProvider.SetError(n_cashrec_PricePayed, "")
+        End If
+
+        ' A type 3 receipt's token is marked in the database once no check has cancelled the
+        ' save: status 5, this office, the reservation number and the current date. Single quotes
+        ' are doubled so the values fit inside the SQL string literals.
+        If (Not e.Cancel) AndAlso _CashReg_Table.Rows(0).Item("cashreg_cashregtype_UniId") = 3 _
+            AndAlso (c_cashrec_TokenNumber.Text.Length > 0) AndAlso (ExecuteScalar("SELECT tokentype_Own FROM istTokenType WHERE tokentype_UniId=" & ParentTableCM.Current.Item("cashrec_tokentype_TechId").ToString, Nothing, False)) Then
+            Dim sq As String = "UPDATE istTokenDetail SET tokendet_tokenstat_UniId=5, tokendet_office_TechId=" & CObj(Me.MdiParent).OfficeTechID_Client.ToString _
+                & ", tokendet_ReservationNumber='" & Replace(Convert.ToString(ParentTableCM.Current("res_Number")), "'", "''") & "', tokendet_PayDate=GETDATE() WHERE tokendet_Number='" _
+                & Replace(Convert.ToString(ParentTableCM.Current("cashrec_TokenNumber")), "'", "''") & "'"
+            ExecuteNonQurey(sq, Nothing, False)
         End If
     End Sub
 
