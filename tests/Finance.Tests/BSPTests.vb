@@ -35,16 +35,16 @@ Namespace Global.Finance.Tests
         <Fact>
         Public Sub EachBSPInvoiceHoldsOnlyItsOwnLines()
             For Each Line As String() In {New String() {"1111111111", "125", "1000"}, New String() {"2222222222", "126", "1000"}, New String() {"3333333333", "126", "-1000"}, New String() {"4444444444", "127", "500"}}
-                P.Scalar("INSERT INTO istFlightTicket (ft_Number, ft_PositionNumber, ft_NotInvoice) VALUES ('" & Line(0) & "', '', 1)")
+                P.Scalar("INSERT INTO istFlightTicket (ft_Number, ft_PositionNumber, ft_NotInvoice) VALUES (@p0, '', 1)", Line(0))
                 P.Scalar("INSERT INTO istBSP (bsp_bsptranstype_UniId, bsp_FlightTicketNumber, bsp_AirlineCode, bsp_IATACode, bsp_PriceNet, bsp_PriceGross, bsp_MakeoutDate, bsp_Month) " & _
-                         "VALUES (2, '" & Line(0) & "', '" & Line(1) & "', '1234567', " & Line(2) & ", " & Line(2) & ", '2026-11-10', '2026-11-01')")
+                         "VALUES (2, @p0, @p1, '1234567', @p2, @p2, '2026-11-10', '2026-11-01')", Line(0), Line(1), CDec(Line(2)))
             Next
             P.Main.GetType.GetMethod("BSPGenerate_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(P.Main, New Object() {Nothing, Nothing})
             Application.DoEvents()
             CType(FinanceProgram.Member(P.Child(Of Finance.daldelorBSPGenerator)(), "btGenerate"), Button).PerformClick()
             Application.DoEvents()
             For Each Airline As String In {"125", "127"}
-                Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istBSP WHERE bsp_supp_UniId = (SELECT bsp_supp_UniId FROM istBSP WHERE bsp_AirlineCode = '" & Airline & "')")))
+                Assert.Equal(1, CInt(P.Scalar("SELECT COUNT(*) FROM istBSP WHERE bsp_supp_UniId = (SELECT bsp_supp_UniId FROM istBSP WHERE bsp_AirlineCode = @p0)", Airline)))
             Next
             Assert.Equal(0, CInt(P.Scalar("SELECT COUNT(*) FROM istBSP WHERE bsp_AirlineCode = '126' AND bsp_supp_UniId <> 0")))
         End Sub
