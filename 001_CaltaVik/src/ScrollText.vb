@@ -231,9 +231,9 @@ Public Class ScrollText
         For Each txt As Lines In TextToScroll
             Application.DoEvents()
             ' Splitting is on vbCr only; Trim drops the vbLf that VbCrLf leaves behind. The label
-            ' count was fixed when Loadtext ran, so text with fewer lines set later needs a
-            ' rebuild, or this index runs past the last line.
-            txt.Label.Text = _Text.Split(New Char() {vbCr})(CInt(txt.Label.Tag)).Trim
+            ' count was fixed when Loadtext ran, so text with fewer lines set later wraps round
+            ' its lines.
+            txt.Label.Text = _Text.Split(New Char() {vbCr})(CInt(txt.Label.Tag) Mod (UBound(_Text.Split(New Char() {vbCr})) + 1)).Trim
             If r > UBound(_Text.Split(New Char() {vbCr})) Then
                 r = 0
             Else
