@@ -243,10 +243,12 @@ Public Class DataGridComboBoxColumn
             ' where it was.
             objBounds.Height -= 2
 
-            ' DataSource must be a DataTable. The filter is built as ValueMember=value, e.g.
-            ' "Id=5", and the text comes from the first matching row's DisplayMember. At least one
-            ' row must match the cell value.
-            Dim text As String = CStr(CType(myCombo.DataSource, DataTable).Select(myCombo.ValueMember & "=" & val.ToString())(0)(myCombo.DisplayMember))
+            ' DataSource must be a DataTable. The filter is built as ValueMember='value', e.g.
+            ' "Id='5'", and the text comes from the first matching row's DisplayMember; a value
+            ' with no matching row paints no text.
+            Dim found() As DataRow = CType(myCombo.DataSource, DataTable).Select(myCombo.ValueMember & "='" & val.ToString().Replace("'", "''") & "'")
+            Dim text As String = ""
+            If found.Length > 0 Then text = CStr(found(0)(myCombo.DisplayMember))
             g.DrawString(text, Me.DataGridTableStyle.DataGrid.Font, foreBrush, RectangleF.FromLTRB(objBounds.X, objBounds.Y, objBounds.Right, objBounds.Bottom))
 
         End If

@@ -22,6 +22,33 @@ Namespace Global.CaltaVik.Tests
             End Using
         End Sub
 
+        ''' <summary>A grid of rows whose text-typed Code is picked from Codes (A: Első, B: Második).</summary>
+        Private Shared Function Grid(ByVal f As Form, ByVal ParamArray codes() As String) As DataGridComboBoxColumn
+            Dim Lookup As New DataTable : Lookup.Columns.Add("Code") : Lookup.Columns.Add("Name")
+            Lookup.Rows.Add("A", "Első") : Lookup.Rows.Add("B", "Második")
+            Dim Rows As New DataTable("Rows") : Rows.Columns.Add("Code")
+            For Each c As String In codes : Rows.Rows.Add(c) : Next
+            Dim Col As New DataGridComboBoxColumn With {.MappingName = "Code", .DataSource = Lookup, .DisplayMember = "Name", .ValueMember = "Code"}
+            Dim Style As New DataGridTableStyle With {.MappingName = "Rows"}
+            Style.GridColumnStyles.Add(Col)
+            Dim g As New DataGrid With {.Dock = DockStyle.Fill}
+            g.TableStyles.Add(Style)
+            f.Controls.Add(g)
+            g.DataSource = Rows
+            Return Col
+        End Function
+
+        <Fact>
+        Public Sub ComboColumnPaintsATextCodeAndOneWithNoRow()
+            Using f As New Form, b As New Drawing.Bitmap(100, 20), gr As Drawing.Graphics = Drawing.Graphics.FromImage(b)
+                Dim Col As DataGridComboBoxColumn = Grid(f, "B", "Z")
+                Dim cm As CurrencyManager = CType(f.BindingContext(Col.DataGridTableStyle.DataGrid.DataSource), CurrencyManager)
+                For r As Integer = 0 To 1
+                    Run(Col, "Paint", gr, New Drawing.Rectangle(0, 0, 100, 20), cm, r, Drawing.Brushes.White, Drawing.Brushes.Black, False)
+                Next
+            End Using
+        End Sub
+
     End Class
 
 End Namespace
