@@ -82,8 +82,8 @@ Public Class DataGridComboBoxColumn
         ' reset the right Bounds of myCombo to hide it
         myCombo.Bounds = Rectangle.Empty
 
-        ' listen for changes of the combo
-        AddHandler myCombo.SelectedValueChanged, AddressOf Me.ComboBoxValueChanged
+        ' stop listening for changes of the hidden combo
+        RemoveHandler myCombo.SelectedValueChanged, AddressOf Me.ComboBoxValueChanged
 
         ' if not editing already return true ( nothing changed ) otherwise Push the changes to the DataSource
         If Not isEditing Then Return True

@@ -49,6 +49,21 @@ Namespace Global.CaltaVik.Tests
             End Using
         End Sub
 
+        ' Moving from cell to cell, picking nothing: a row taken up leaves the combo's edit mark clear.
+        <Fact>
+        Public Sub ComboColumnTakingUpARowIsNoEdit()
+            Using f As New Form
+                Dim Col As DataGridComboBoxColumn = Grid(f, "A", "B", "A")
+                f.Show()
+                Application.DoEvents()
+                For r As Integer = 0 To 2
+                    Col.DataGridTableStyle.DataGrid.CurrentCell = New DataGridCell(r, 0)
+                    Application.DoEvents()
+                    Assert.False(CBool(GetType(DataGridComboBoxColumn).GetField("isEditing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Col)))
+                Next
+            End Using
+        End Sub
+
     End Class
 
 End Namespace
