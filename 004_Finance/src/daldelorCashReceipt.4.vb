@@ -336,7 +336,7 @@ Partial Public Class daldelorCashReceipt
             ' because the difference is 1.
             If (DateDiff(DateInterval.Day, ParentTableCM.Current("cashrec_Date"), CType(CaltaVik.Globals.ExecuteScalar("SELECT GETDATE()", Connection, False), Date)) < 1 And _CashReg_Table.Rows(0).Item("cashreg_cashregtype_UniId") = 1) Or _CashReg_Table.Rows(0).Item("cashreg_cashregtype_UniId") > 1 Then
                 e.ConfirmMessage = CaltaVik.Globals.GetMessage(30)
-                e.Operation = CaltaVik.Enums.OperationTypes.Delete
+                e.Operation = CaltaVik.Enums.OperationTypes.Update
             Else
                 MsgBox(CaltaVik.Globals.GetMessage(92), MsgBoxStyle.Exclamation, "Információ")
                 e.Cancel = True

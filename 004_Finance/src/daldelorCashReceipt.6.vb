@@ -154,7 +154,7 @@ Partial Public Class daldelorCashReceipt
         ' The storno copy is offered only when the center requires it, and it prints only if the
         ' user answers Yes.
         If CashReceiptDS.istCenter.Rows(0).Item("center_StornoMustPrint") AndAlso (MsgBox(GetMessage(484), MsgBoxStyle.Information Or MsgBoxStyle.YesNo, GetMessage(485)) = MsgBoxResult.Yes) Then
-            Me.daldelorCashReceipt__Print(Me, Nothing)
+            Me.daldelorCashReceipt__Print(Me, New PrintEventArg(False, NavigatorButtons.nvPrintNoView))
         End If
         If Not IsNothing(CashreceiptModified) Then CashreceiptModified(ParentTableCM.Current("cashrec_UniId"))
     End Sub

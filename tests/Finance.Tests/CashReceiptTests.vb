@@ -15,6 +15,8 @@ Namespace Global.Finance.Tests
 
         <Fact>
         Public Sub ReceiptIsMadeInTheCurrentYearAndCancelled()
+            ' The centre asks for a storno print, which the user takes.
+            P.Scalar("UPDATE istCenter SET center_StornoMustPrint = 1")
             Dim Screen As Finance.daldelorCashReceipt = P.Open(New Finance.daldelorCashReceipt(1))
             Assert.NotNull(Screen.ParentTableCM)
             FinanceProgram.Press(Screen, NavigatorButtons.AddNewBTN)
@@ -26,6 +28,7 @@ Namespace Global.Finance.Tests
 
             FinanceProgram.Press(Screen, NavigatorButtons.DeleteBTN)
             Assert.True(CBool(P.Scalar("SELECT cashrec_Storno FROM istCashReceipt WHERE cashrec_UniId = " & id)))
+            Assert.True(CBool(P.Scalar("SELECT cashrec_Printed FROM istCashReceipt WHERE cashrec_UniId = " & id)))
         End Sub
 
         <Fact>
