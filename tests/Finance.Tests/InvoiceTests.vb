@@ -279,6 +279,16 @@ Namespace Global.Finance.Tests
             Assert.Equal(Ids(1), CInt(Invoice.ParentTableCM.Current("inv_UniId")))
         End Sub
 
+        ''' <summary>The flight ticket options are confirmed with the route alone ticked (so the airline code and the remark).</summary>
+        <Fact>
+        Public Sub FlightTicketOptionsTakeTheRouteAlone()
+            Dim Options As New Finance.daldelorSetFlightTicketInvoice
+            Options.Show()
+            FinanceProgram.Member(Options, "center_FTInvoiceRoute").Checked = True
+            CType(FinanceProgram.Member(Options, "OkButton"), Button).PerformClick()
+            Assert.Equal(DialogResult.OK, Options.DialogResult)
+        End Sub
+
     End Class
 
 End Namespace
