@@ -251,14 +251,15 @@ Public Class EInvoiceDetailXmlBuilder
             itemNode.AppendChild(doc.CreateNode(Xml.XmlNodeType.Element, "nettoegysegar", Nothing))
             itemNode("nettoegysegar").InnerText = detailRow.invdet_NetPrice.ToString
             itemNode.AppendChild(doc.CreateNode(Xml.XmlNodeType.Element, "bruttoegysegar", Nothing))
-            ' The net unit price multiplied by vat_Multiply. For example, 1000 × 1.27 gives
+            ' vat_Multiply holds the rate as a fraction. For example, 1000 × (1 + 0.27) gives
             ' 1270.
-            itemNode("bruttoegysegar").InnerText = (detailRow.invdet_NetPrice * vatRow.vat_Multiply).ToString
+            itemNode("bruttoegysegar").InnerText = (detailRow.invdet_NetPrice * (1 + vatRow.vat_Multiply)).ToString
             itemNode.AppendChild(doc.CreateNode(Xml.XmlNodeType.Element, "nettoar", Nothing))
             ' The unit net price multiplied by the quantity. For example, 1000 × 3 gives 3000.
             itemNode("nettoar").InnerText = (detailRow.invdet_NetPrice * detailRow.invdet_Amount).ToString
             itemNode.AppendChild(doc.CreateNode(Xml.XmlNodeType.Element, "afakulcs", Nothing))
-            itemNode("afakulcs").InnerText = vatRow.vat_Multiply.ToString
+            ' The rate in percent: 0.27 gives 27.
+            itemNode("afakulcs").InnerText = (vatRow.vat_Multiply * 100).ToString
             itemNode.AppendChild(doc.CreateNode(Xml.XmlNodeType.Element, "afaertek", Nothing))
             ' afaertek and bruttoar are written as stored in the row. They are not computed
             ' from the fields written above.

@@ -289,6 +289,19 @@ Namespace Global.Finance.Tests
             Assert.Equal(DialogResult.OK, Options.DialogResult)
         End Sub
 
+        ''' <summary>An e-invoice line of a 27% item, as the VAT table holds the rate: the rate in percent and the gross unit price.</summary>
+        <Fact>
+        Public Sub EInvoiceLineShowsTheVATRateAndTheGrossUnitPrice()
+            Dim DS As New Finance.InvoiceDS
+            CaltaVik.Globals.ExecuteReader("SELECT vat_UniId, vat_TechId, vat_Name, vat_Multiply FROM istVAT WHERE vat_UniId = 1", Nothing, DS.istVAT)
+            DS.istInvoiceDetail.Rows.Add(1, 7, Nothing, 1, "Szallas", 1D, 1000D, 1270D, "db", 270D)
+            Dim Doc As New Xml.XmlDocument
+            Doc.AppendChild(Doc.CreateElement("szamla"))
+            Call New Finance.EInvoiceDetailXmlBuilder(Doc, DS, 7).Build()
+            Assert.Equal(27D, CDec(Doc.DocumentElement("tetelek")("tetel")("afakulcs").InnerText))
+            Assert.Equal(1270D, CDec(Doc.DocumentElement("tetelek")("tetel")("bruttoegysegar").InnerText))
+        End Sub
+
     End Class
 
 End Namespace
