@@ -821,7 +821,7 @@ NEXT_CONTROL:
     End Function
 
 
-    Public Shared Function ExecuteReader(ByVal CommandText As String, Optional ByVal Connection As SqlConnection = Nothing, Optional ByVal DataTable As DataTable = Nothing, Optional ByVal NoCatch As Boolean = False, Optional ByVal MyTransAction As SqlTransaction = Nothing, Optional ByVal adapterTimeout As Integer = -1) As DataTable
+    Public Shared Function ExecuteReader(ByVal CommandText As String, Optional ByVal Connection As SqlConnection = Nothing, Optional ByVal DataTable As DataTable = Nothing, Optional ByVal NoCatch As Boolean = False, Optional ByVal MyTransAction As SqlTransaction = Nothing, Optional ByVal adapterTimeout As Integer = -1, Optional ByVal Parameters As SqlParameter() = Nothing) As DataTable
         Dim dt As DataTable
         Dim SqlC As SqlCommand
 
@@ -831,6 +831,7 @@ NEXT_CONTROL:
         Else
             SqlC = New SqlCommand(CommandText, New SqlConnection(ConnectionString))
         End If
+        If Not IsNothing(Parameters) Then SqlC.Parameters.AddRange(Parameters)
 
 
         If adapterTimeout = -1 Then

@@ -769,6 +769,7 @@ Public Class daldelorReport
 
             ActualQuery = CType(row("reptab_Query"), String)
             ActualFilters = ""
+            Dim FilterParameters As New List(Of SqlParameter)
 
             Filters_View.RowFilter = "reptabfil_reptab_UniId=" & row("reptab_UniId").ToString
             Filters_View.Sort = "reptabfil_Sort"
@@ -790,7 +791,10 @@ Public Class daldelorReport
                             ActualFilters = ActualFilters & " AND " & fieldrow("reptabfil_DatabaseField") & CType(getControlFromName(FilterPanel, "RelationCombobox" & Filtercounter.ToString), Windows.Forms.ComboBox).Text
                             Select Case fieldrow("reptabfil_Type")
                                 Case 1
-                                    ActualFilters = ActualFilters & "'" & CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.TextBox).Text.Replace("'", "''") & "'"
+                                    Dim FilterText As String = CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.TextBox).Text
+                                    If ActualFilters.EndsWith("~") Then ActualFilters = ActualFilters.TrimEnd("~"c) & " LIKE " : FilterText = "%" & FilterText & "%"
+                                    ActualFilters = ActualFilters & "@Filter" & Filtercounter.ToString
+                                    FilterParameters.Add(New SqlParameter("@Filter" & Filtercounter.ToString, FilterText))
                                     FilterString = "'" & CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.TextBox).Text.Replace("'", "''") & "'"
                                 Case 2
                                     Dim NumText As String = CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.TextBox).Text.Trim
@@ -820,7 +824,10 @@ Public Class daldelorReport
 
                             If fieldrow("reptabfil_DropDown") Then
                                 ActualFilters = ActualFilters & " AND " & fieldrow("reptabfil_DatabaseField") & CType(getControlFromName(FilterPanel, "RelationCombobox" & Filtercounter.ToString), Windows.Forms.ComboBox).Text
-                                ActualFilters = ActualFilters & "'" & CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.ComboBox).Text.Replace("'", "''") & "'"
+                                Dim FilterText As String = CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.ComboBox).Text
+                                If ActualFilters.EndsWith("~") Then ActualFilters = ActualFilters.TrimEnd("~"c) & " LIKE " : FilterText = "%" & FilterText & "%"
+                                ActualFilters = ActualFilters & "@Filter" & Filtercounter.ToString
+                                FilterParameters.Add(New SqlParameter("@Filter" & Filtercounter.ToString, FilterText))
                                 FilterString = CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.ComboBox).Text
                             Else
                                 ActualFilters = ActualFilters & " AND " & fieldrow("reptabfil_DatabaseField") & CType(getControlFromName(FilterPanel, "RelationCombobox" & Filtercounter.ToString), Windows.Forms.ComboBox).Text
@@ -1007,7 +1014,7 @@ Public Class daldelorReport
 
             ProgressBar1.PerformStep()
 
-            ExecuteReader(ActualQuery, Connection, Data.Tables(row("reptab_TableName")), False, , 0)
+            ExecuteReader(ActualQuery, Connection, Data.Tables(row("reptab_TableName")), False, , 0, FilterParameters.ToArray)
             If Data.Tables(row("reptab_TableName")).Rows.Count = 0 Then
                 ExistData = False
             End If

@@ -127,11 +127,11 @@ Namespace Global.Reporting.Tests
 
         ''' <summary>
         ''' A report with a "~" (contains) condition followed by another condition finds its rows, and the wizard
-        ''' runs it a second time (its OK button comes back after a run).
+        ''' runs it a second time (its OK button comes back after a run), then on a text with an apostrophe.
         ''' </summary>
         <Fact>
         Public Sub ALikeConditionWithAnotherFindsItsRowsAndTheReportRunsAgain()
-            For Each p As Object() In New Object()() {New Object() {1, "Szállás", "9110"}, New Object() {2, "Szállás extra", "9130"}, New Object() {3, "Repülőjegy", "9120"}}
+            For Each p As Object() In New Object()() {New Object() {1, "Szállás", "9110"}, New Object() {2, "Szállás extra", "9130"}, New Object() {3, "Repülőjegy", "9120"}, New Object() {4, "Tom's apartman", "9110"}}
                 Sql.Execute("INSERT INTO istPretence (pretence_TechId, pretence_SysActive, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior) VALUES (@p0, 1, 1, @p1, @p2)", p(0), p(1), p(2))
             Next
             Sql.Execute("INSERT INTO istReport (rep_repcat_UniId, rep_rule_UniId, rep_Name, rep_Desc, rep_ReportFileName, rep_ReportDSName) VALUES (2, 0, @p0, '', @p1, @p2)", "Jogcímek szűrve", "Jogcimek.rpt", "PrintViewDS")
@@ -143,11 +143,11 @@ Namespace Global.Reporting.Tests
             SelectReport(Find(Of TreeView)(Wizard, "ReportTV"), 2)
             Find(Of CheckBox)(Wizard, "Checkbox0").Checked = True
             Find(Of ComboBox)(Wizard, "RelationComboBox0").SelectedItem = "~"
-            Find(Of TextBox)(Wizard, "Control0").Text = "Száll"
             Find(Of CheckBox)(Wizard, "Checkbox1").Checked = True
             Find(Of TextBox)(Wizard, "Control1").Text = "9110"
             ' The wizard hides while its print view is open and shows again when that closes.
             For Run As Integer = 1 To 2
+                Find(Of TextBox)(Wizard, "Control0").Text = If(Run = 1, "Száll", "m's")
                 Find(Of Button)(Wizard, "OKBTN").PerformClick()
                 Application.DoEvents()
                 Dim View As CaltaVik.daldelorPrintView = Nothing
@@ -157,7 +157,7 @@ Namespace Global.Reporting.Tests
                 Assert.NotNull(View)
                 Dim Data As Reporting.PrintViewDS = CType(GetType(CaltaVik.daldelorPrintView).GetField("_DataSet", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(View), Reporting.PrintViewDS)
                 Assert.Equal(1, Data.isvPretence.Rows.Count)
-                Assert.Equal("Szállás", CType(Data.isvPretence.Rows(0), Reporting.PrintViewDS.isvPretenceRow).pretence_Name)
+                Assert.Equal(If(Run = 1, "Szállás", "Tom's apartman"), CType(Data.isvPretence.Rows(0), Reporting.PrintViewDS.isvPretenceRow).pretence_Name)
                 View.Close()
                 Application.DoEvents()
                 Assert.True(Wizard.Visible)
