@@ -975,7 +975,6 @@ Public Class daldelorReport
                 End If
             Next
 
-            SetReportparameters(ActualReportUniId)
             ActualQuery = SetDynamicParameters(ActualQuery)
 
             If ActualFilters.Length > 0 Then
@@ -1022,6 +1021,7 @@ Public Class daldelorReport
             ProgressBar1.PerformStep()
 
         Next
+        SetReportparameters(ActualReportUniId)
 
         Me.Cursor = Cursors.Arrow
         If Filtercounter > 0 And DataFound = False Then

@@ -164,6 +164,27 @@ Namespace Global.Reporting.Tests
             Next
         End Sub
 
+        ''' <summary>A report parameter read from a filter of the report's second table gets that filter's value once.</summary>
+        <Fact>
+        Public Sub AParameterFromTheSecondTablesFilterIsSetOnce()
+            Sql.Execute("INSERT INTO istPretence (pretence_TechId, pretence_SysActive, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior) VALUES (1, 1, 1, @p0, @p1)", "Szállás", "9110")
+            Sql.Execute("INSERT INTO istReportTable (reptab_rep_UniId, reptab_TableName, reptab_Query) VALUES (1, 'istCurrency', 'SELECT * FROM istCurrency')")
+            Sql.Execute("INSERT INTO istReportTableFilter (reptabfil_reptab_UniId, reptabfil_Name, reptabfil_DatabaseField, reptabfil_ControlType, reptabfil_Type, reptabfil_Sort) VALUES (2, 'Pénznem', 'curr_Name', 1, 1, 1)")
+            Sql.Execute("INSERT INTO istReportParameters (repparam_rep_UniId, repparam_Name, repparam_Function) VALUES (1, 'Penznem', 'SELECT Kod')")
+            Sql.Execute("INSERT INTO istReportFunctionParameters (repfuncparam_repparam_UniId, repfuncparam_reptabfil_UniId, repfuncparam_Name) VALUES (1, 1, 'Kod')")
+
+            Dim Wizard As Reporting.daldelorReport = Open(New Reporting.daldelorReport)
+            SelectReport(Find(Of TreeView)(Wizard, "ReportTV"), 1)
+            Find(Of CheckBox)(Wizard, "Checkbox0").Checked = True
+            Find(Of TextBox)(Wizard, "Control0").Text = "HUF"
+            Find(Of Button)(Wizard, "OKBTN").PerformClick()
+            Application.DoEvents()
+
+            Dim View As CaltaVik.daldelorPrintView = CType(Array.Find(Main.MdiChildren, Function(f) TypeOf f Is CaltaVik.daldelorPrintView), CaltaVik.daldelorPrintView)
+            Dim Parameters As Specialized.NameValueCollection = CType(GetType(CaltaVik.daldelorPrintView).GetField("ReportParameters", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(View), Specialized.NameValueCollection)
+            Assert.Equal("HUF", Parameters("Penznem"))
+        End Sub
+
         ''' <summary>A user with no favourite yet adds the first one; the wizard then lists it.</summary>
         <Fact>
         Public Sub AFirstFavouriteIsSavedAndListedInTheWizard()
