@@ -221,9 +221,9 @@ Public Class daldelorPrintView
         '--------Csomagos paraméter beállítása SzamlaCsekk és Szamla nyomtatvány esetén-----------
         Dim ReportNameStr As String
         If _ReportFileName.IndexOf("_") > -1 Then
-          ' Drops the last 10 characters, which is the length of "Szamla.rpt"; "X_Szamla.rpt"
-          ' gives the prefix "X_" and the subreport "X_Szamlaelemek.rpt".
-          ReportNameStr = _ReportFileName.Substring(0, _ReportFileName.Length - 10)
+          ' Drops the form's name, the 15 characters of "SzamlaCsekk.rpt" or else the 10 of "Szamla.rpt";
+          ' "X_Szamla.rpt" or "X_SzamlaCsekk.rpt" gives the prefix "X_" and the subreport "X_Szamlaelemek.rpt".
+          ReportNameStr = _ReportFileName.Substring(0, _ReportFileName.Length - If(_ReportFileName.EndsWith("SzamlaCsekk.rpt"), 15, 10))
         Else
           ReportNameStr = ""
         End If

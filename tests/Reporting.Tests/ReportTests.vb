@@ -185,6 +185,30 @@ Namespace Global.Reporting.Tests
             Assert.Equal("HUF", Parameters("Penznem"))
         End Sub
 
+        ''' <summary>An invoice on a prefixed cheque form tells the prefixed item subreport whether it is a package.</summary>
+        <Fact>
+        Public Sub APrefixedChequeInvoiceSetsItsItemSubreport()
+            Dim Form As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Reports", "X_SzamlaCsekk.rpt")
+            File.WriteAllBytes(Form, New Byte() {})
+            Dim Data As New DataSet
+            Data.Tables.Add("istInvoice").Columns.Add("inv_UniId", GetType(Integer))
+            Data.Tables("istInvoice").Columns.Add("inv_Package", GetType(Boolean))
+            Data.Tables("istInvoice").Rows.Add(5, True)
+            Dim View As CaltaVik.daldelorPrintView = Open(New CaltaVik.daldelorPrintView("X_SzamlaCsekk.rpt", Data, "{istInvoice.inv_UniId} = 5", Nothing, Nothing, ""))
+            File.Delete(Form)
+
+            Dim Texts As String = ""
+            Dim Walk As Action(Of Control) = Nothing
+            Walk = Sub(c)
+                       Texts &= c.Text & vbLf
+                       For Each k As Control In c.Controls
+                           Walk(k)
+                       Next
+                   End Sub
+            Walk(View)
+            Assert.Contains("Csomagos (X_Szamlaelemek.rpt): True", Texts)
+        End Sub
+
         ''' <summary>A user with no favourite yet adds the first one; the wizard then lists it.</summary>
         <Fact>
         Public Sub AFirstFavouriteIsSavedAndListedInTheWizard()
