@@ -71,9 +71,11 @@ Public Class daldelorPrintView
   End Sub
 
   ''' <summary>
-  ''' A zero argument keeps the template's own margin for that side.
+  ''' A zero argument keeps the template's own margin for that side. With no template loaded (missing
+  ''' file or failed load) there are no margins to set.
   ''' </summary>
   Private Sub SetMargins(Optional TopMargin As Integer = 0, Optional BottomMargin As Integer = 0, Optional LeftMargin As Integer = 0, Optional RightMargin As Integer = 0)
+    If Not ReportDocument.IsLoaded Then Exit Sub
     Dim pageMarginsBuf As CrystalDecisions.Shared.PageMargins
     pageMarginsBuf = ReportDocument.PrintOptions.PageMargins
     If TopMargin <> 0 Then

@@ -85,6 +85,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End Get
         End Property
 
+        ''' <summary>Whether a layout has been loaded with Load.</summary>
+        Public Overridable ReadOnly Property IsLoaded() As Boolean
+            Get
+                Return _fileName.Length > 0
+            End Get
+        End Property
+
         Public ReadOnly Property PrintOptions() As PrintOptions
             Get
                 Return _printOptions
