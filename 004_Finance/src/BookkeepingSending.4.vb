@@ -371,15 +371,15 @@ Partial Public MustInherit Class BookkeepingSending
 
 
     ''' <summary>
-    ''' Uses the first row only, and also sets AirlineCode and FtPositionNumber. Returns Nothing
-    ''' when the ticket is not found.
+    ''' Uses the first row only, and also sets FtPositionNumber and, when the ticket has an airline,
+    ''' AirlineCode. Returns Nothing when the ticket is not found.
     ''' </summary>
     Private Function GetFlightTicket(ByVal ft_UniId As Integer) As DataRow
         Dim sql As String = SqlFlightTicket
         sql = sql.Replace("@ft_UniId", CStr(ft_UniId))
         Dim reaader As DataTable = Globals.ExecuteReader(sql, Connection, Nothing, False, Nothing, -1)
         If (reaader.Rows.Count > 0) Then
-            AirlineCode = GetArlineCode(reaader.Rows(0)("ft_airlines_UniId"))
+            If Not IsDBNull(reaader.Rows(0)("ft_airlines_UniId")) Then AirlineCode = GetArlineCode(reaader.Rows(0)("ft_airlines_UniId"))
             If reaader.Rows.Count > 0 Then
                 FtPositionNumber = reaader.Rows(0)("ft_Number")
                 Return reaader.Rows(0)

@@ -1588,7 +1588,7 @@ Public MustInherit Class BookkeepingSending2
     Dim dt As DataTable = ExecuteReader(query, Connection, Nothing, False, Nothing, -1)
 
     If dt.Rows.Count > 0 Then
-      Me.AirlineCode = GetArlineCode(dt.Rows(0)("ft_airlines_UniId"))
+      If Not IsDBNull(dt.Rows(0)("ft_airlines_UniId")) Then Me.AirlineCode = GetArlineCode(dt.Rows(0)("ft_airlines_UniId"))
       If dt.Rows.Count > 0 Then
         FlightTicketNumber = dt.Rows(0)("ft_Number")
         Return dt.Rows(0)

@@ -515,6 +515,8 @@ Public Class StatementTests
         Dim inv As Integer = CInt(P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=1, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_client_UniId=0, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_FulFilmentDate=@p0, @inv_DeadlineDate=@p0, @inv_Price=12700", Today))
         P.Scalar("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice) SELECT @p0, realserv_UniId, 1, 'Szoba', 1, 10000, 12700 FROM istRealizeService WHERE realserv_TechId = 703", inv)
         P.Scalar("UPDATE istInvoice SET inv_inv_UniId_Correction = NULL, inv_VATDate = @p1 WHERE inv_UniId = @p0", inv, Today)
+        ' Its item is of a flight ticket that names no airline.
+        P.Scalar("INSERT INTO istFlightTicket (ft_Number, ft_PositionNumber, ft_NotInvoice) VALUES ('1234567890', '', 0); UPDATE istInvoiceDetail SET invdet_ft_UniId = (SELECT MAX(ft_UniId) FROM istFlightTicket) WHERE invdet_inv_UniId = @p0", inv)
         P.CloseChildren()
         P.Click("BookkeepingSending_Command")
         Dim f As daldelorBookkeepingSending = P.Child(Of daldelorBookkeepingSending)()
