@@ -858,6 +858,10 @@ Public Class BookkeepingSendingLikvid2
         Me.FK_TETEL_Afa_Sorszam = 1
         Me.FK_TETEL_Alap_Sorszam = 1
 
+        Me.PU_BIZ = New ArrayList
+        Me.PU_BTET = New ArrayList
+        Me.FK_TETEL = New ArrayList
+        Me.PU_ESED = New ArrayList
 
     End Sub
 
