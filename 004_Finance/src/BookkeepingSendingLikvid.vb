@@ -978,9 +978,9 @@ Public Class BookkeepingSendingLikvid
 
         Me.ReadPropertiesFile()
 
-        ' False truncates any existing file. Encoding.ASCII writes every non-ASCII character as
-        ' "?". Line lengths are checked on the strings, so the character count is unchanged.
-        File = New System.IO.StreamWriter(Me.FileName, False, System.Text.Encoding.ASCII)
+        ' False truncates any existing file. Code page 1250 writes Hungarian letters in one byte
+        ' each, so the line lengths checked on the strings stay the byte counts.
+        File = New System.IO.StreamWriter(Me.FileName, False, System.Text.Encoding.GetEncoding(1250))
 
         ' All ids and sequence numbers restart at 0, so each export numbers its lines from 1.
         PU_BIZ_ID = 0
