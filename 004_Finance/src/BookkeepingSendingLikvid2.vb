@@ -847,8 +847,8 @@ Public Class BookkeepingSendingLikvid2
 
         Me.ReadPropertiesFile()
 
-        ' ASCII encoding writes any non-ASCII character, such as accented letters, as '?'.
-        Me.File = New System.IO.StreamWriter(Me.FileName, False, System.Text.Encoding.ASCII)
+        ' Code page 1250, as Hungarian Windows programs read it, writes accented letters as they are.
+        Me.File = New System.IO.StreamWriter(Me.FileName, False, System.Text.Encoding.GetEncoding(1250))
 
         Me.PU_BIZ_ID = 1
         Me.PU_BTET_ID = 1
