@@ -428,9 +428,8 @@ Public Class BookkeepingSendingDradeBex
                     WorkSheet.Cells.Item(Me.SubTableRowIndex(type), 4).value = AFA2
                     If ÁFAAláVetTarkenység <> Nothing Then WorkSheet.Cells.Item(Me.SubTableRowIndex(type), 6).value = ÁFAAláVetTarkenység
                     If Sorszam <> Nothing Then WorkSheet.Cells.Item(Me.SubTableRowIndex(type), 1).value = Sorszam
+                    Me.SubTableRowIndex(type) += 1
                 End If
-
-                Me.SubTableRowIndex(type) += 1
         End Select
     End Sub
     Protected Overrides Sub BeforeSending()
