@@ -515,7 +515,7 @@ Public Class BookkeepingSendingDradeBex
             ' Type 12 writes invoice rows in AfterSaving but gets no VAT rows here.
             Case 0, TableType.Invoice, 4, 5
                 WriteVat(TableType.Invoice)
-                OldSorszam(TableType.Invoice) = Sorszam
+                OldSorszam(TableType.Invoice) = SorszamErtek
         End Select
     End Sub
 
