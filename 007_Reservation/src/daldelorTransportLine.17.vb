@@ -226,18 +226,19 @@ Partial Public Class daldelorTransportLine
             dvrTransTimeTableView.EndEdit()
         Next
 
-        ' Detail rows refer to stations by the key recorded before saving. Only detail rows
-        ' visible through the current filter are remapped here.
-        ' The timetable's new key moved its details out of the filter, which follows it again here.
-        Me.RefreshDgTimeTableDetail()
+        ' Detail rows refer to stations by the key recorded before saving. The detail rows of every
+        ' timetable are remapped (the filter is lifted), and the stations' recorded keys follow
+        ' their stored keys only after all of them.
+        Me.TransTimeTableDetailView.RowFilter = ""
         For Each dvrTransTimeTableDetailView As DataRowView In Me.TransTimeTableDetailView
             Dim aTransStation() As DataRow = Me.TransportLineDS.istTransportStation.Select("Original_transstation_UniId=" & dvrTransTimeTableDetailView("tttdet_transstation_UniId"))
             For Each dtrCurrent As DataRow In aTransStation
                 dvrTransTimeTableDetailView("tttdet_transstation_UniId") = dtrCurrent("transstation_UniId")
-                dtrCurrent("Original_transstation_UniId") = dtrCurrent("transstation_UniId")
-                dtrCurrent.EndEdit()
                 dvrTransTimeTableDetailView.EndEdit()
             Next
+        Next
+        For Each dtrCurrent As DataRow In Me.TransportLineDS.istTransportStation.Select()
+            dtrCurrent("Original_transstation_UniId") = dtrCurrent("transstation_UniId")
         Next
 
         Me.TransTimeTableDetailView.RowFilter = sRowFilter

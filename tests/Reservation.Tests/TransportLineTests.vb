@@ -128,12 +128,17 @@ Partial Public Class MasterDataTests
         Answer(DialogResult.Yes)
         Press(NavigatorEventTypes.Edit, NavigatorButtons.DeleteBTN)
         Assert.Equal(0, Screen.ParentView.Count)
+        ' With two timetables, the station times of both name the new stations.
         NewTransportLine("106")
         AddStation(1, 1)
         AddStation(2, 2)
         AddTimeTableAndDeparture()
+        ClickOnTab("TransTimeTable_AddNewBTN")
+        Enter("tbTtt_Name", "Téli menetrend")
+        ClickOnTab("TransTimeTable_SaveBTN")
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.Equal(1, Count("istTransportLine", "transline_SysActive = 1 AND transline_Number = '106'"))
+        Assert.Equal(4, Count("istTransportTimeTableDetail INNER JOIN istTransportStation ON tttdet_transstation_UniId = transstation_UniId", "transstation_transline_UniId = " & Scalar("SELECT transline_UniId FROM istTransportLine WHERE transline_Number = '106'").ToString))
     End Sub
 
     <Fact>
