@@ -23,8 +23,8 @@ Partial Public Class daldelorReservationSearch
                 Exit Sub
             End If
 
-            ' Only an explicit 0 is rejected; a Nothing selection passes.
-            If Search_Program_UniId.SelectedValue IsNot Nothing AndAlso Search_Program_UniId.SelectedValue = 0 Then
+            ' No selection is rejected as the empty entry (0) is.
+            If Search_Program_UniId.SelectedValue Is Nothing OrElse Search_Program_UniId.SelectedValue = 0 Then
                 ErrorProvider.SetError(Search_Program_UniId, "Kötelező kiválasztani")
                 Exit Sub
             End If

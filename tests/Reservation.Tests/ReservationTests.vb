@@ -139,6 +139,19 @@ Public Class ReservationTests
         Assert.Equal(Before, CInt(P.Scalar("SELECT COUNT(*) FROM istReservation")))
     End Sub
 
+    <Fact>
+    Public Sub ReservationSearchWithoutAProgrammeIsRefused()
+        Dim Trag As Object = P.Scalar("INSERT INTO istTravelAgency (trag_Name, trag_trag_UniId, trag_Active) VALUES (@p0, 0, 1); SELECT @@IDENTITY", "Tisza Tours")
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Organizer, client_Reseller, client_trag_UniId) VALUES (921, 1, @p0, 1, 1, @p1)", "Tisza Tours", Trag)
+        P.CloseChildren()
+        P.Click("TravelOut_Command")
+        Dim f As Reservation.daldelorReservationSearch = P.Child(Of Reservation.daldelorReservationSearch)()
+        CType(Field(f, "Search_Organizer_TechId"), ComboBox).SelectedValue = 921
+        CType(Field(f, "Search_Reseller_TechId"), ComboBox).SelectedValue = 921
+        ClickOn(f, "NextBTN")
+        Assert.Equal("Kötelező kiválasztani", f.ErrorProvider.GetError(Field(f, "Search_Program_UniId")))
+    End Sub
+
     ''' <summary>A reservation of two passengers and two lines, saved from the screen as the user saves it.</summary>
     Private Function SavedReservation(Optional ByVal Command As String = "Interior_Command") As Reservation.daldelorReservation
         P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_country_UniId) VALUES (911, 1, @p0, 2)", "Szabó Éva")
