@@ -227,7 +227,8 @@ Partial Public Class daldelorReservationSearch
                         ' Only the first candidate stage in translinegroup_Number order is tried.
                         ' If CheckTransCont accepts it for adults plus children, one transport
                         ' contingent row is added and the loop ends. If it refuses, the whole step
-                        ' stops and later candidates are never tried. With no candidates at all,
+                        ' stops, clearing both detail tables so the next click rebuilds them, and
+                        ' later candidates are never tried. With no candidates at all,
                         ' nothing is added and no message is shown.
                         If ExecuteScalar("SELECT [dbo].[CheckTransCont](" & (ParentTableCM.Current.Item("search_Adult") + ParentTableCM.Current.Item("search_Child")).ToString & ", " & TransContRow("transstage_UniId").ToString & ", " & TransContRow("transcont_UniId").ToString & ")", Nothing, False) Then
                             ResDetContRow = ReservationDS.istReservationDetailCont.NewistReservationDetailContRow
@@ -244,6 +245,8 @@ Partial Public Class daldelorReservationSearch
                             Exit For
                         Else
                             MsgBox("Nincs elég kontingens!")
+                            Me.ReservationDS.istReservationDetail.Rows.Clear()
+                            Me.ReservationDS.istReservationDetailCont.Rows.Clear()
                             Exit Sub
                         End If
                     Next
@@ -268,6 +271,8 @@ Partial Public Class daldelorReservationSearch
                                 Exit For
                             Else
                                 MsgBox("Nincs elég kontingens!")
+                                Me.ReservationDS.istReservationDetail.Rows.Clear()
+                                Me.ReservationDS.istReservationDetailCont.Rows.Clear()
                                 Exit Sub
                             End If
                         Next
