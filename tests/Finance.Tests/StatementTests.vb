@@ -528,6 +528,33 @@ Public Class StatementTests
     End Sub
 
     <Fact>
+    Public Sub BookkeepingExportLeavesNoBlankItemRowAfterACreditedCardAdvance()
+        ' A customer invoice of a reservation credits its advance invoice, paid by card (payment mode 5) for a flight
+        ' ticket while only the registration fee is booked for such lines: DradeBex leaves out the advance's VAT row,
+        ' and the next invoice's item follows it with no blank row in the item workbook.
+        IO.Directory.CreateDirectory("DradeBex")
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BookkeepingSending.ini"), "BookkeepingSending.ini", True)
+        P.Scalar("DELETE FROM istCashReceipt; DELETE FROM istInvoice; DELETE FROM istInvoiceDetail; DELETE FROM istSupplier; DELETE FROM istInsuranceInvoice; DELETE FROM istDeliveredElements; UPDATE istCenter SET center_bookkeeper_UniId = 9")
+        P.Scalar("UPDATE istBookKeepingConfig SET bookcfg_Customer = 1, bookcfg_Advance = 1, bookcfg_AdvanceCredit = 1, bookcfg_OnlyRegFeeOnQUALARA = 1, bookcfg_Customer_T = '311', bookcfg_Advance_T = '313', bookcfg_Advance_K = '453', bookcfg_Advance_AFA = '467'")
+        P.Scalar("INSERT INTO istPretence (pretence_TechId, pretence_pretencetype_UniId, pretence_Name, pretence_LedgerNumInterior, pretence_LedgerNumVAT) VALUES (604, 1, 'Repülőjegy', '9111', '467'); INSERT INTO istRealizeService (realserv_TechId, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name, realserv_Interior) VALUES (704, 604, 1, 'Repülőjegy', 1)")
+        P.Scalar("INSERT INTO istFlightTicket (ft_Number, ft_PositionNumber, ft_NotInvoice) VALUES ('1234567891', '', 0)")
+        ' The advance invoice (type 2, by card, its line of the ticket), then two customer invoices, the first of its reservation.
+        For Each kind As Integer() In {New Integer() {2, 5, 901}, New Integer() {1, 1, 901}, New Integer() {1, 1, 0}}
+            Dim inv As Integer = CInt(P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=@p1, @inv_paymode_UniId=@p2, @inv_res_TechId=@p3, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_FulFilmentDate=@p0, @inv_DeadlineDate=@p0, @inv_Price=12700", Today, kind(0), kind(1), kind(2)))
+            P.Scalar("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice, invdet_ft_UniId) SELECT @p0, realserv_UniId, 1, 'Jegy', 1, 10000, 12700, CASE WHEN @p1 = 2 THEN (SELECT MAX(ft_UniId) FROM istFlightTicket) ELSE 0 END FROM istRealizeService WHERE realserv_TechId = 704", inv, kind(0))
+        Next
+        P.Scalar("UPDATE istInvoice SET inv_VATDate = @p0, inv_Package = CASE WHEN inv_invtype_UniId = 2 THEN 1 ELSE 0 END; INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_VATPrice) SELECT inv_UniId, 1, 10000, 2700 FROM istInvoice WHERE inv_invtype_UniId = 2", Today)
+        P.CloseChildren()
+        P.Click("BookkeepingSending_Command")
+        Dim f As daldelorBookkeepingSending = P.Child(Of daldelorBookkeepingSending)()
+        C(f, "C1DEFrom").Value = Today
+        C(f, "C1DETo").Value = Today
+        CType(C(f, "btnStart"), Button).PerformClick()
+        Application.DoEvents()
+        Assert.DoesNotMatch("<ss:Row>(?:(?!<ss:Data|</ss:Row>)[\s\S])*</ss:Row>", IO.File.ReadAllText("DradeBex/vevotetel.xls"))
+    End Sub
+
+    <Fact>
     Public Sub BookkeepingScreenOpensWithNoBookkeepingProgramSet()
         ' The seed names no bookkeeping program (0): the screen opens with no error report.
         Dim reports As Integer = BRADENO.Tests.TheProgram.Errors.Count
