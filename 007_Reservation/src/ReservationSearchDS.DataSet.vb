@@ -587,6 +587,11 @@ Partial Public Class ReservationSearchDS
             MyBase.Columns.Add(Me.columnSearch_TransDirection_UniId)
             Me.columnSearch_PriceInterval_UniId = New Global.System.Data.DataColumn("Search_PriceInterval_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSearch_PriceInterval_UniId)
+            ' A new search asks for any place, accommodation, transport and price interval (0 to GetService),
+            ' and no child or infant until the user sets them.
+            For Each c As Global.System.Data.DataColumn In MyBase.Columns
+                If c.DataType Is GetType(Integer) AndAlso c IsNot Me.columnSearch_DateInterval Then c.DefaultValue = 0
+            Next
         End Sub
         
         Public Function NewistSearchRow() As istSearchRow
