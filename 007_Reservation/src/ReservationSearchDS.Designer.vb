@@ -138,7 +138,7 @@ Partial Public Class ReservationSearchDS
             MyBase.Columns.Add(Me.columnprogserv_Name)
             Me.columnservprice_PriceGross = New Global.System.Data.DataColumn("servprice_PriceGross", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnservprice_PriceGross)
-            Me.columnaccomcont_Free = New Global.System.Data.DataColumn("accomcont_Free", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnaccomcont_Free = New Global.System.Data.DataColumn("accomcont_Free", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnaccomcont_Free)
             Me.columnservrule_UniId = New Global.System.Data.DataColumn("servrule_UniId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnservrule_UniId)
@@ -308,10 +308,10 @@ Partial Public Class ReservationSearchDS
             End Set
         End Property
         
-        Public Property accomcont_Free() As Integer
+        Public Property accomcont_Free() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableistProgramService.accomcont_FreeColumn),Integer)
+                    Return CType(Me(Me.tableistProgramService.accomcont_FreeColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
