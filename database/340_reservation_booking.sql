@@ -592,6 +592,15 @@ GO
 ALTER TABLE dbo.istServiceRule ADD servrule_Other bit NOT NULL DEFAULT (0)
 GO
 
+-- What the reservation search reads besides: the airport an accommodation is flown to (its turn's
+-- transport legs), a line's order in its transport group, and a programme type's code.
+ALTER TABLE dbo.istAccomodation ADD accom_airport_UniId int
+GO
+ALTER TABLE dbo.istTransportLineGroup ADD translinegroup_Number int
+GO
+ALTER TABLE dbo.istProgramType ADD progtype_Code nvarchar(10)
+GO
+
 -- The services of programmes with a price for the dates asked (the reservation search and the service
 -- picker); 0 in a filter means any. The picker asks for one programme's services; none is chosen yet (Selected).
 CREATE PROCEDURE dbo.GetService
@@ -621,7 +630,7 @@ SELECT istProgramService.progserv_UniId, istProgramService.progserv_Name, ISNULL
     CASE WHEN ISNULL(istProgramService.progserv_headcount_UniId, 0) > 0 THEN 'I' ELSE '' END AS headcount_Free,
     istUnitType.unittype_UniId, istUnitType.unittype_Name, ISNULL(istUnitType.unittype_Night, 0) AS unittype_Night, ISNULL(istUnitType.unittype_Unit, 0) AS unittype_Unit, ISNULL(istUnitType.unittype_Day, 0) AS unittype_Day,
     ISNULL(istUnitType.unittype_Trip, 0) AS unittype_Trip, ISNULL(istUnitType.unittype_Person, 0) AS unittype_Person, ISNULL(istUnitType.unittype_Turn, 0) AS unittype_Turn,
-    ISNULL(istAccomodation.accom_Name, '') AS accom_Name, ISNULL(istAccomodation.accom_Code, '') AS accom_Code, ISNULL(istAccomRoomType.accomroomtype_Bed, 0) AS accomroomtype_Bed, ISNULL(istAccomRoomType.accomroomtype_ExtraBed, 0) AS accomroomtype_ExtraBed,
+    ISNULL(istAccomodation.accom_Name, '') AS accom_Name, ISNULL(istAccomodation.accom_Code, '') AS accom_Code, ISNULL(istAccomodation.accom_airport_UniId, 0) AS accom_airport_UniId, ISNULL(istAccomRoomType.accomroomtype_Bed, 0) AS accomroomtype_Bed, ISNULL(istAccomRoomType.accomroomtype_ExtraBed, 0) AS accomroomtype_ExtraBed,
     ISNULL(istAccomRoomType.accomroomtype_DateHandler, 0) AS accomroomtype_DateHandler, ISNULL(istClient.client_Name, '') AS client_Name, ISNULL(istTransportGroup.transgroup_Name, '') AS transgroup_Name,
     ISNULL(istRoomType.roomtype_Name, '') AS roomtype_Name, ISNULL(istSupply.supply_NameHun, '') AS supply_Name,
     0 AS SumPrice, 0 AS Amount, @HeadCount AS HeadCount, CAST(0 AS bit) AS Selected
