@@ -602,7 +602,7 @@ ALTER TABLE dbo.istProgramType ADD progtype_Code nvarchar(10)
 GO
 
 -- The services of programmes with a price for the dates asked (the reservation search and the service
--- picker); 0 in a filter means any. The picker asks for one programme's services; none is chosen yet (Selected).
+-- picker), a price whose period shares a night with them (not the week before or after); 0 in a filter means any. The picker asks for one programme's services; none is chosen yet (Selected).
 CREATE PROCEDURE dbo.GetService
 (
     @DateFrom datetime, @DateTo datetime, @Organizer_TechId int = 0, @Country_UniId int = 0, @Region_UniId int = 0,
@@ -646,7 +646,7 @@ FROM istProgramService
     LEFT OUTER JOIN istRoomType ON istRoomType.roomtype_UniId = istAccomRoomType.accomroomtype_RoomType_UniId
     LEFT OUTER JOIN istSupply ON istSupply.supply_UniId = istProgramService.progserv_supply_UniId
 WHERE istProgramService.progserv_SysActive = 1
-    AND istServicePrice.servprice_DateFrom <= @DateTo AND istServicePrice.servprice_DateTo >= @DateFrom
+    AND istServicePrice.servprice_DateFrom < @DateTo AND istServicePrice.servprice_DateTo > @DateFrom
     AND (ISNULL(@Program_UniId, 0) = 0 OR istProgram.prog_UniId = @Program_UniId)
     AND (ISNULL(@Organizer_TechId, 0) = 0 OR istProgram.prog_Organizer_UniId = @Organizer_TechId)
     AND (ISNULL(@Accom_UniId, 0) = 0 OR istProgramService.progserv_accom_UniId = @Accom_UniId)
