@@ -152,6 +152,62 @@ Public Class ReservationTests
         Assert.Equal("Kötelező kiválasztani", f.ErrorProvider.GetError(Field(f, "Search_Program_UniId")))
     End Sub
 
+    <Fact>
+    Public Sub ReservationSearchBooksTheAccommodationAndBothLegsOfItsTransport()
+        Dim Trag As Object = P.Scalar("INSERT INTO istTravelAgency (trag_Name, trag_trag_UniId, trag_Active, trag_UID) VALUES (@p0, 0, 1, 'DT'); SELECT @@IDENTITY", "Duna Tours")
+        P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_Organizer, client_Reseller, client_ResellerAgent, client_trag_UniId) VALUES (931, 1, @p0, 1, 1, 1, @p1)", "Duna Tours", Trag)
+        Dim Catalog As Object = P.Scalar("INSERT INTO istCatalog (catalog_Name, catalog_Code) VALUES ('Nyár 2027', 'NY27'); SELECT @@IDENTITY")
+        Dim Prog As Object = P.Scalar("INSERT INTO istProgram (prog_Name, prog_Code, prog_progtype_UniId, prog_catalog_UniId, prog_Organizer_UniId, prog_Active) VALUES ('Krétai nyaralás', 'KR', 1, @p0, 931, 1); SELECT @@IDENTITY", Catalog)
+        Dim Accom As Object = P.Scalar("INSERT INTO istAccomodation (accom_Name, accom_Code, accom_airport_UniId) VALUES ('Hotel Knossos', 'KN', 500); SELECT @@IDENTITY")
+        Dim Group As Object = P.Scalar("INSERT INTO istTransportGroup (transgroup_Name) VALUES ('Kréta járat'); SELECT @@IDENTITY")
+        Dim Line As Object = P.Scalar("INSERT INTO istTransportLine (transline_Name) VALUES ('BUD-HER'); SELECT @@IDENTITY")
+        P.Scalar("INSERT INTO istTransportLineGroup (translinegroup_transline_UniId, translinegroup_transgroup_UniId, translinegroup_Number) VALUES (@p0, @p1, 0)", Line, Group)
+        Dim Home As Object = P.Scalar("INSERT INTO istTransportStation (transstation_transline_UniId, transstation_airport_UniId) VALUES (@p0, 12147); SELECT @@IDENTITY", Line)
+        Dim Away As Object = P.Scalar("INSERT INTO istTransportStation (transstation_transline_UniId, transstation_airport_UniId) VALUES (@p0, 500); SELECT @@IDENTITY", Line)
+        P.Scalar("INSERT INTO istTransportStage (transstage_transstation_UniId_Departure, transstage_transstation_UniId_Arrival) VALUES (@p0, @p1), (@p1, @p0)", Home, Away)
+        ' The first departure has one seat left: the party of two doesn't fit until more are given.
+        Dim First As Object = P.Scalar("INSERT INTO istTransportCont (transcont_transline_UniId, transcont_DateTimeFrom, transcont_Amount) VALUES (@p0, @p1, 1); SELECT @@IDENTITY", Line, New Date(2027, 7, 1, 6, 0, 0))
+        P.Scalar("INSERT INTO istTransportCont (transcont_transline_UniId, transcont_DateTimeFrom, transcont_Amount) VALUES (@p0, @p1, 40), (@p0, @p2, 40)", Line, New Date(2027, 7, 8, 6, 0, 0), New Date(2027, 7, 15, 6, 0, 0))
+        Dim Serv As Object = P.Scalar("INSERT INTO istProgramService (progserv_prog_UniId, progserv_accom_UniId, progserv_transgroup_UniId, progserv_Name, progserv_Required) VALUES (@p0, @p1, @p2, 'Hotel Knossos, kétágyas', 1); SELECT @@IDENTITY", Prog, Accom, Group)
+        P.Scalar("INSERT INTO istServicePrice (servprice_progserv_UniId, servprice_servrule_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_DateFrom, servprice_DateTo) VALUES (@p0, 1, 2, 150000, @p1, @p2), (@p0, 1, 2, 160000, @p2, @p3)", Serv, New Date(2027, 7, 1), New Date(2027, 7, 8), New Date(2027, 7, 15))
+        For Each MoreTurn As Boolean In New Boolean() {False, True}
+            P.CloseChildren()
+            P.Click("TravelOut_Command")
+            Dim f As Reservation.daldelorReservationSearch = P.Child(Of Reservation.daldelorReservationSearch)()
+            CType(Field(f, "Search_Organizer_TechId"), ComboBox).SelectedValue = 931
+            CType(Field(f, "Search_Reseller_TechId"), ComboBox).SelectedValue = 931
+            CType(Field(f, "Search_Program_UniId"), ComboBox).SelectedValue = CInt(Prog)
+            CType(Field(f, "Search_DateFrom"), C1.Win.C1Input.C1DateEdit).Value = New Date(2027, 7, 1)
+            CType(Field(f, "Search_DateInterval"), ComboBox).SelectedValue = 7
+            CType(Field(f, "Search_Adult"), NumericUpDown).Value = 2
+            CType(Field(f, "Search_TransType_UniId"), ComboBox).SelectedIndex = 0
+            f.ValidateChildren(ValidationConstraints.None)
+            ClickOn(f, "NextBTN")
+            If MoreTurn Then
+                ' A second week in the same hotel: the next search runs from the first week's end.
+                CType(Field(f, "MoreTurnCB"), RadioButton).Checked = True
+                ClickOn(f, "NextBTN")
+            Else
+                ' No room on the outbound flight: the step stops; with seats added the user goes on.
+                TheProgram.Confirm()
+                ClickOn(f, "NextBTN")
+                Assert.Null(P.Child(Of Reservation.daldelorReservation)())
+                P.Scalar("UPDATE istTransportCont SET transcont_Amount = 40 WHERE transcont_UniId = @p0", First)
+            End If
+            ClickOn(f, "NextBTN")
+            Dim Res As Reservation.daldelorReservation = P.Child(Of Reservation.daldelorReservation)()
+            Assert.Equal(New Date(2027, 7, IIf(MoreTurn, 15, 8)), CDate(Res.ParentTableCM.Current("res_DateTo")))
+            ' The retried step holds its line once; two weeks hold a line each.
+            Assert.Equal(IIf(MoreTurn, 2, 1), DS(Res).istReservationDetail.Rows.Count)
+            If MoreTurn Then
+                ' Out on the first day, home on the last; saved with the reservation.
+                Field(Res, "res_ClientName").Text = "Nagy Béla"
+                TheProgram.Press(Res, NavigatorButtons.SaveBTN)
+                Assert.Equal(2, CInt(P.Scalar("SELECT COUNT(*) FROM istReservationDetailCont WHERE resdetcont_transcont_UniId IN (@p0, @p0 + 2)", First)))
+            End If
+        Next
+    End Sub
+
     ''' <summary>A reservation of two passengers and two lines, saved from the screen as the user saves it.</summary>
     Private Function SavedReservation(Optional ByVal Command As String = "Interior_Command") As Reservation.daldelorReservation
         P.Scalar("INSERT INTO istClient (client_TechId, client_SysActive, client_Name, client_country_UniId) VALUES (911, 1, @p0, 2)", "Szabó Éva")
