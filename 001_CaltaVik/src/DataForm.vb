@@ -257,9 +257,15 @@ Public Class DataForm
     ''' </summary>
     Public Sub AddAssistantView(ByVal SQL As String, ByVal Table As DataTable, ByVal EmptyText As String, ByVal EmptyColumn As Integer)
         Dim Typed As Boolean = EmptyColumn < Table.Columns.Count
-        If Typed Then Table.Clear() Else FillAssistant(SQL, Table)
-        If EmptyColumn >= 0 AndAlso EmptyColumn < Table.Columns.Count Then AddPlaceholder(Table, EmptyText, EmptyColumn)
-        If Typed Then FillAssistant(SQL, Table, False)
+        Dim Grids As ArrayList = Unbind(Me, Table)
+        Try
+            If Typed Then Table.Clear() Else FillAssistant(SQL, Table)
+            If EmptyColumn >= 0 AndAlso EmptyColumn < Table.Columns.Count Then AddPlaceholder(Table, EmptyText, EmptyColumn)
+            If Typed Then FillAssistant(SQL, Table, False)
+        Finally
+            Rebind(Grids)
+        End Try
+        FirstRowCurrent(Table)
     End Sub
 
     Private Sub AddPlaceholder(ByVal Table As DataTable, ByVal EmptyText As String, ByVal EmptyColumn As Integer)
@@ -1026,8 +1032,12 @@ Public Class DataForm
         Finally
             Rebind(Grids)
         End Try
-        ' Under Mono a list over the detail rows stays before the first row once they are filled again.
-        For Each cm As CurrencyManager In ViewManagers(c.Table)
+        FirstRowCurrent(c.Table)
+    End Sub
+
+    ''' <summary>Under Mono a list over the table's rows stays before the first row once they are filled again.</summary>
+    Private Sub FirstRowCurrent(ByVal Table As DataTable)
+        For Each cm As CurrencyManager In ViewManagers(Table)
             If cm.Count > 0 AndAlso cm.Position < 0 Then
                 Try
                     cm.Position = 0

@@ -54,14 +54,6 @@ Partial Public Class daldelorReservationSearch
         ' CurrencyManager.Current throws when there are no rows, so the filter is left
         ' unchanged on an empty list.
         If ProgServCM.Count > 0 Then
-            ' Mono leaves the position at -1 when a fill resets the list; the first row becomes current, as on
-            ' .NET (the grid, with no window yet, refuses to follow; the position is set).
-            If ProgServCM.Position = -1 Then
-                Try
-                    ProgServCM.Position = 0
-                Catch ex As IndexOutOfRangeException
-                End Try
-            End If
             ' Services with a rule other than 1 match any price period that covers the
             ' selected period. Rule 1 needs an exact match on both dates. AND binds tighter
             ' than OR in a DataView filter, so the second branch groups as written.
