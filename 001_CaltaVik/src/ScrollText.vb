@@ -233,7 +233,8 @@ Public Class ScrollText
             ' Splitting is on vbCr only; Trim drops the vbLf that VbCrLf leaves behind. The label
             ' count was fixed when Loadtext ran, so text with fewer lines set later wraps round
             ' its lines.
-            txt.Label.Text = _Text.Split(New Char() {vbCr})(CInt(txt.Label.Tag) Mod (UBound(_Text.Split(New Char() {vbCr})) + 1)).Trim
+            Dim TextLines() As String = _Text.Split(New Char() {vbCr})
+            txt.Label.Text = TextLines(CInt(txt.Label.Tag) Mod TextLines.Length).Trim
             If r > UBound(_Text.Split(New Char() {vbCr})) Then
                 r = 0
             Else
