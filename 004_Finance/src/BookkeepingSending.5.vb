@@ -287,6 +287,11 @@ Partial Public MustInherit Class BookkeepingSending
         Return CaltaVik.Globals.ExecuteScalar(cmdText, Me.Connection, False)
     End Function
 
+    ' The make-out date of the given invoice, whose year its number carries.
+    Private Function FindInv_MakeoutDate(ByVal inv_UniId As Integer) As Date
+        Return CaltaVik.Globals.ExecuteReader(SqlGetInvoiceMakeOutDate, Me.Connection, Nothing, False, Nothing, -1, New System.Data.SqlClient.SqlParameter() {New System.Data.SqlClient.SqlParameter("@inv_UniId", inv_UniId)}).Rows(0)("inv_MakeOutDate")
+    End Function
+
     'Meghatározza,hogy egy meghatározott kliens egy iroda-e?
     Private Function IsClientIsMalevOffice(ByVal client_UniId As Integer) As Boolean
         Dim cmdText As String

@@ -227,7 +227,7 @@ Partial Public MustInherit Class BookkeepingSending
                 Else
                     Me.PartnerKod = Me.DEFAULT_PLANTCODE
                 End If
-                ' These run before the original-number lines below, which read bKorrekcioSzamla
+                ' These run before the original-number lines below, which read bd
                 ' and szamlaHelyesbito.
                 Me.SetStorno(row, invoiceType)
                 Me.SetCorrection(row, invoiceType)
@@ -255,10 +255,9 @@ Partial Public MustInherit Class BookkeepingSending
 
                 If Not IsDBNull(row("realserv_Tax")) Then Me.IsRealservTax = row("realserv_Tax")
 
-                ' The year suffix comes from this row's make-out date, not from the original
-                ' invoice's date.
-                If bKorrekcioSzamla Then Me.EredetiSorszam = Me.FindInv_Number(row("inv_inv_UniId_Storno")) & "/" & CDate(row("inv_MakeoutDate")).Year.ToString.Substring(2, 2)
-                If szamlaHelyesbito Then Me.EredetiSorszam = Me.FindInv_Number(row("inv_inv_UniId_Correction")) & "/" & CDate(row("inv_MakeoutDate")).Year.ToString.Substring(2, 2)
+                ' The year suffix is the original invoice's make-out year.
+                If bd Then Me.EredetiSorszam = Me.FindInv_Number(row("inv_inv_UniId_Storno")) & "/" & Me.FindInv_MakeoutDate(row("inv_inv_UniId_Storno")).Year.ToString.Substring(2, 2)
+                If szamlaHelyesbito Then Me.EredetiSorszam = Me.FindInv_Number(row("inv_inv_UniId_Correction")) & "/" & Me.FindInv_MakeoutDate(row("inv_inv_UniId_Correction")).Year.ToString.Substring(2, 2)
 
                 HandleTaxAndRegFee(row)
 

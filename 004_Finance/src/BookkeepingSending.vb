@@ -272,6 +272,7 @@ Partial Public MustInherit Class BookkeepingSending
     ''' </summary>
     Private Const SqlIsInvoiceFromFlightTicket As String = "SELECT ISNULL(COUNT(*),0) FROM istFlightTicket WHERE ft_inv_UniId=@inv_UniId"
     Private Const SqlGetInvoiceNumber As String = "SELECT inv_Number FROM istInvoice WHERE inv_UniId=@inv_UniId"
+    Private Const SqlGetInvoiceMakeOutDate As String = "SELECT inv_MakeOutDate FROM istInvoice WHERE inv_UniId=@inv_UniId"
     Private Const SqlGetSupplierNumber As String = "SELECT supp_Number FROM istSupplier WHERE supp_UniId=@supp_UniId"
     Private Const SqlGetInvoiceOnReservation As String = "SELECT TOP 1 * FROM isvBookkeeping_Invoice WHERE inv_res_TechId=@res_TechId ORDER BY inv_UniId ASC"
 

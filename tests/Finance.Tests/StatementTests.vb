@@ -517,6 +517,10 @@ Public Class StatementTests
         P.Scalar("UPDATE istInvoice SET inv_inv_UniId_Correction = NULL, inv_VATDate = @p1 WHERE inv_UniId = @p0", inv, Today)
         ' Its item is of a flight ticket that names no airline.
         P.Scalar("INSERT INTO istFlightTicket (ft_Number, ft_PositionNumber, ft_NotInvoice) VALUES ('1234567890', '', 0); UPDATE istInvoiceDetail SET invdet_ft_UniId = (SELECT MAX(ft_UniId) FROM istFlightTicket) WHERE invdet_inv_UniId = @p0", inv)
+        ' And the storno, made out today, of an invoice made out a year ago.
+        Dim original As Integer = CInt(P.Scalar("EXEC istInvoiceSP_Insert @inv_invtype_UniId=1, @inv_curr_UniId=1, @inv_office_UniId=1, @inv_user_UniId=1, @inv_client_UniId=0, @inv_Name='Kiss Anna', @inv_MakeOutDate=@p0, @inv_FulFilmentDate=@p0, @inv_DeadlineDate=@p0, @inv_Price=12700", Today.AddYears(-1)))
+        P.Scalar("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, invdet_GrossPrice) SELECT @p0, realserv_UniId, 1, 'Szoba', 1, 10000, 12700 FROM istRealizeService WHERE realserv_TechId = 703", original)
+        P.Scalar("UPDATE istInvoice SET inv_VATDate = @p1 WHERE inv_UniId = @p0", CInt(P.Scalar("EXEC istInvoiceSP_Delete @inv_UniId=@p0", original)), Today)
         P.CloseChildren()
         P.Click("BookkeepingSending_Command")
         Dim f As daldelorBookkeepingSending = P.Child(Of daldelorBookkeepingSending)()
@@ -524,7 +528,10 @@ Public Class StatementTests
         C(f, "C1DETo").Value = Today
         CType(C(f, "btnStart"), Button).PerformClick()
         Application.DoEvents()
-        Assert.Contains("s65     10000", IO.File.ReadAllText("Kontir/kontir.txt", Text.Encoding.GetEncoding(1250)))
+        Dim written As String = IO.File.ReadAllText("Kontir/kontir.txt", Text.Encoding.GetEncoding(1250))
+        Assert.Contains("s65     10000", written)
+        ' The storno cites the original's number with the original's year.
+        Assert.Contains(String.Format("s40     {0}/{1:yy}", P.Scalar("SELECT inv_Number FROM istInvoice WHERE inv_UniId = @p0", original), Today.AddYears(-1)), written)
     End Sub
 
     <Fact>
