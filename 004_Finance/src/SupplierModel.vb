@@ -481,11 +481,11 @@ Public Class SupplierModel
 
             supDetRow = CType(supDetModel.CurrentRow, SupplierDS.istSupplierDetailRow)
 
-            ' All three totals add the same suppdet_NetPrice. Lines of 100.00 and 50.50 give
-            ' 150.50 in supp_NetPrice, supp_Price and supp_PriceHUF alike.
+            ' The gross adds the line's VAT to its net, and the forint total is the gross at
+            ' the invoice's rate.
             supRow.supp_NetPrice += supDetRow.suppdet_NetPrice
-            supRow.supp_Price += supDetRow.suppdet_NetPrice
-            supRow.supp_PriceHUF += supDetRow.suppdet_NetPrice
+            supRow.supp_Price += supDetRow.suppdet_NetPrice + supDetRow.suppdet_VATPrice
+            supRow.supp_PriceHUF += (supDetRow.suppdet_NetPrice + supDetRow.suppdet_VATPrice) * supRow.supp_CurrRateFulFill
 
             ' Save is called once for each detail row visited, inside the loop.
             supDetModel.Save()
