@@ -368,7 +368,7 @@ Public MustInherit Class AbstractModel
             FilterDataAdapter.SelectCommand.CommandText = FilterDataAdapter.SelectCommand.CommandText.Replace("@sort", sortExpr)
         ElseIf FilterDataAdapter.SelectCommand.CommandType = CommandType.StoredProcedure Then
             FilterDataAdapter.SelectCommand.Parameters.Clear()
-            FilterDataAdapter.SelectCommand.Parameters.Add("@columns", columns)
+            FilterDataAdapter.SelectCommand.Parameters.Add("@columns", If(columns Is Nothing OrElse columns.Count = 0, "*", String.Join(", ", columns.ToArray())))
             FilterDataAdapter.SelectCommand.Parameters.Add("@filters", filterExpr)
             FilterDataAdapter.SelectCommand.Parameters.Add("@sort", sortExpr)
         End If
