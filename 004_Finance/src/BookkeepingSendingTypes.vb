@@ -19,7 +19,6 @@ Partial Public MustInherit Class BookkeepingSending
     Protected Hataridm_dt, FelszolgaltatasiDatum As Date
     Protected SzolgaltatasNev, VAT, XmlAdoEllenorzesNev As String
     Protected FizetendoOsszeg, FizetendoOsszegEuroAtszamitva As Decimal
-    Protected bKorrekcioSzamla As Boolean
 
     ' Clients and realized services (SaveClient, HandleTaxAndRegFee, SaveInvoiceVat)
     Protected ClientName, ClientData, Ledgernum_ServiceFee As String
