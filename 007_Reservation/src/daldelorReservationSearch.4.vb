@@ -96,12 +96,12 @@ Partial Public Class daldelorReservationSearch
                 ReservationDetailRow.resdet_Person = ChoosedServiceRow.Item("HeadCount")
                 ReservationDetailRow.resdet_Amount = 1
                 ' Unit flags are checked in the order night, day, trip, and if none is set the
-                ' amount stays 1. The dates come from ReservationFrm's current row, not from the
-                ' turn. A stay from the 10th to the 17th counts 7 nights or 8 days.
+                ' amount stays 1. The dates come from the latest turn, as the detail's own dates
+                ' do. A stay from the 10th to the 17th counts 7 nights or 8 days.
                 If ChoosedServiceRow.Item("unittype_Night") Then
-                    ReservationDetailRow.resdet_Amount = DateDiff(DateInterval.Day, ReservationFrm.ParentTableCM.Current.Item("res_DateFrom"), ReservationFrm.ParentTableCM.Current.Item("res_DateTo"))
+                    ReservationDetailRow.resdet_Amount = DateDiff(DateInterval.Day, TurnView.Item(TurnView.Count - 1).Item("turn_DateFrom"), TurnView.Item(TurnView.Count - 1).Item("turn_DateTo"))
                 ElseIf ChoosedServiceRow.Item("unittype_Day") Then
-                    ReservationDetailRow.resdet_Amount = DateDiff(DateInterval.Day, ReservationFrm.ParentTableCM.Current.Item("res_DateFrom"), ReservationFrm.ParentTableCM.Current.Item("res_DateTo")) + 1
+                    ReservationDetailRow.resdet_Amount = DateDiff(DateInterval.Day, TurnView.Item(TurnView.Count - 1).Item("turn_DateFrom"), TurnView.Item(TurnView.Count - 1).Item("turn_DateTo")) + 1
                 ElseIf ChoosedServiceRow.Item("unittype_Trip") Then
                     ReservationDetailRow.resdet_Amount = 1
                 End If

@@ -169,7 +169,9 @@ Public Class ReservationTests
         Dim First As Object = P.Scalar("INSERT INTO istTransportCont (transcont_transline_UniId, transcont_DateTimeFrom, transcont_Amount) VALUES (@p0, @p1, 1); SELECT @@IDENTITY", Line, New Date(2027, 7, 1, 6, 0, 0))
         P.Scalar("INSERT INTO istTransportCont (transcont_transline_UniId, transcont_DateTimeFrom, transcont_Amount) VALUES (@p0, @p1, 40), (@p0, @p2, 40)", Line, New Date(2027, 7, 8, 6, 0, 0), New Date(2027, 7, 15, 6, 0, 0))
         Dim Serv As Object = P.Scalar("INSERT INTO istProgramService (progserv_prog_UniId, progserv_accom_UniId, progserv_transgroup_UniId, progserv_Name, progserv_Required) VALUES (@p0, @p1, @p2, 'Hotel Knossos, kétágyas', 1); SELECT @@IDENTITY", Prog, Accom, Group)
-        P.Scalar("INSERT INTO istServicePrice (servprice_progserv_UniId, servprice_servrule_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_DateFrom, servprice_DateTo) VALUES (@p0, 1, 2, 150000, @p1, @p2), (@p0, 1, 2, 160000, @p2, @p3)", Serv, New Date(2027, 7, 1), New Date(2027, 7, 8), New Date(2027, 7, 15))
+        ' Priced per night.
+        Dim Night As Object = P.Scalar("INSERT INTO istUnitType (unittype_Name, unittype_Night) VALUES ('éjszaka', 1); SELECT @@IDENTITY")
+        P.Scalar("INSERT INTO istServicePrice (servprice_progserv_UniId, servprice_servrule_UniId, servprice_priceunittype_UniId, servprice_PriceGross, servprice_DateFrom, servprice_DateTo) VALUES (@p0, 1, @p4, 150000, @p1, @p2), (@p0, 1, @p4, 160000, @p2, @p3)", Serv, New Date(2027, 7, 1), New Date(2027, 7, 8), New Date(2027, 7, 15), Night)
         For Each MoreTurn As Boolean In New Boolean() {False, True}
             P.CloseChildren()
             P.Click("TravelOut_Command")
@@ -199,6 +201,8 @@ Public Class ReservationTests
             Assert.Equal(New Date(2027, 7, IIf(MoreTurn, 15, 8)), CDate(Res.ParentTableCM.Current("res_DateTo")))
             ' The retried step holds its line once; two weeks hold a line each.
             Assert.Equal(IIf(MoreTurn, 2, 1), DS(Res).istReservationDetail.Rows.Count)
+            ' Each line counts its own week's seven nights.
+            For Each Det As DataRow In DS(Res).istReservationDetail.Rows : Assert.Equal(7, CInt(Det("resdet_Amount"))) : Next
             If MoreTurn Then
                 ' Out on the first day, home on the last; saved with the reservation.
                 Field(Res, "res_ClientName").Text = "Nagy Béla"
