@@ -51,9 +51,9 @@ Partial Public Class daldelorReservationSearch
             Dim ReservationDetailRow As ReservationDS.istReservationDetailRow
             Dim n As Short
             For n = 0 To AccomServiceView.Count - 1
-                ' An accommodation is skipped if it already has a row for turn number
-                ' TurnView.Count + 1. Otherwise it is attached to the most recent turn.
-                If ReservationSearchDS.istAccom.Select("accom_UniId = " & AccomServiceView.Item(n).Item("accom_UniId").ToString & " AND accom_TurnNumber = " & TurnView.Count + 1).Length <= 0 Then
+                ' An accommodation already in the latest turn, from that turn's start (a retried
+                ' step), is skipped. Otherwise it is attached to the most recent turn.
+                If ReservationSearchDS.istAccom.Select("accom_UniId = " & AccomServiceView.Item(n).Item("accom_UniId").ToString & " AND accom_TurnNumber = " & TurnView.Count - 1).Length <= 0 OrElse AccomServiceView.Item(n).Item("servprice_DateFrom") <> TurnView.Item(TurnView.Count - 1).Item("turn_DateFrom") Then
                     ' Only the first row in AccomServiceView opens a new turn. Its price dates and
                     ' airport become the turn's dates and airport; the other chosen rows join that
                     ' turn.

@@ -203,6 +203,8 @@ Public Class ReservationTests
             Assert.Equal(IIf(MoreTurn, 2, 1), DS(Res).istReservationDetail.Rows.Count)
             ' Each line counts its own week's seven nights.
             For Each Det As DataRow In DS(Res).istReservationDetail.Rows : Assert.Equal(7, CInt(Det("resdet_Amount"))) : Next
+            ' Both flights are booked, the retried step's return flight too.
+            Assert.Equal(2, DS(Res).istReservationDetailCont.Rows.Count)
             If MoreTurn Then
                 ' Out on the first day, home on the last; saved with the reservation.
                 Field(Res, "res_ClientName").Text = "Nagy Béla"
