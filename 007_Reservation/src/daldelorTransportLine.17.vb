@@ -167,11 +167,15 @@ Partial Public Class daldelorTransportLine
 
     End Sub
     Private Sub CancelTransTimeTable()
+        Dim sRowFilter As String = TransTimeTableDetailView.RowFilter
+        Dim bNew As Boolean = transTimeTableCM.Count > 0 AndAlso CType(transTimeTableCM.Current, DataRowView).IsNew
         Me.transTimeTableCM.CancelCurrentEdit()
         Me.transTimeTableDetailCM.CancelCurrentEdit()
-        ' Rejects every pending change in the detail table, not only those of the current
-        ' timetable.
-        TransTimeTableDetailView.Table.RejectChanges()
+        ' Only the edited timetable's detail rows are put back. A new timetable's rows go with it; an existing one
+        ' keeps the rows added for a new station.
+        For Each drCurrent As DataRow In TransTimeTableDetailView.Table.Select(sRowFilter)
+            If bNew OrElse drCurrent.RowState = DataRowState.Modified Then drCurrent.RejectChanges()
+        Next
         CloseInputTransTimeTable()
         Me.ClearErrors()
     End Sub

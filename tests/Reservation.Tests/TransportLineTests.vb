@@ -138,7 +138,15 @@ Partial Public Class MasterDataTests
         ClickOnTab("TransTimeTable_SaveBTN")
         Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
         Assert.Equal(1, Count("istTransportLine", "transline_SysActive = 1 AND transline_Number = '106'"))
-        Assert.Equal(4, Count("istTransportTimeTableDetail INNER JOIN istTransportStation ON tttdet_transstation_UniId = transstation_UniId", "transstation_transline_UniId = " & Scalar("SELECT transline_UniId FROM istTransportLine WHERE transline_Number = '106'").ToString))
+        Dim Details As String = "transstation_transline_UniId = " & Scalar("SELECT transline_UniId FROM istTransportLine WHERE transline_Number = '106'").ToString
+        Assert.Equal(4, Count("istTransportTimeTableDetail INNER JOIN istTransportStation ON tttdet_transstation_UniId = transstation_UniId", Details))
+        ' A third station, then a timetable's Módosítás and Mégse: both timetables keep their times for it.
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.ModifyBTN)
+        AddStation(1, 1)
+        ClickOnTab("TransTimeTable_ModifyBTN")
+        ClickOnTab("TransTimeTable_CancelBTN")
+        Press(NavigatorEventTypes.Edit, NavigatorButtons.SaveBTN)
+        Assert.Equal(6, Count("istTransportTimeTableDetail INNER JOIN istTransportStation ON tttdet_transstation_UniId = transstation_UniId", Details))
     End Sub
 
     <Fact>
