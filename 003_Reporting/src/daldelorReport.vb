@@ -91,6 +91,16 @@ Public Class daldelorReport
         Next
     End Sub
 
+    ''' <summary>
+    ''' A typed filter value goes to the query as parameter @FilterN; "~" (contains) becomes LIKE with the text between
+    ''' wildcards. Returns the filters with the parameter's name added.
+    ''' </summary>
+    Private Shared Function AddFilterParameter(ByVal Filters As String, ByVal Text As String, ByVal Number As Integer, ByVal Parameters As List(Of SqlParameter)) As String
+        If Filters.EndsWith("~") Then Filters = Filters.TrimEnd("~"c) & " LIKE " : Text = "%" & Text & "%"
+        Parameters.Add(New SqlParameter("@Filter" & Number.ToString, Text))
+        Return Filters & "@Filter" & Number.ToString
+    End Function
+
     Private Function SetDynamicParameters(ByVal SQL_Query_String As String, ByVal isReportParameter As Boolean) As String
 
         Dim actId As Integer = MdiParent.OfficeTechId_View
@@ -791,10 +801,7 @@ Public Class daldelorReport
                             ActualFilters = ActualFilters & " AND " & fieldrow("reptabfil_DatabaseField") & CType(getControlFromName(FilterPanel, "RelationCombobox" & Filtercounter.ToString), Windows.Forms.ComboBox).Text
                             Select Case fieldrow("reptabfil_Type")
                                 Case 1
-                                    Dim FilterText As String = CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.TextBox).Text
-                                    If ActualFilters.EndsWith("~") Then ActualFilters = ActualFilters.TrimEnd("~"c) & " LIKE " : FilterText = "%" & FilterText & "%"
-                                    ActualFilters = ActualFilters & "@Filter" & Filtercounter.ToString
-                                    FilterParameters.Add(New SqlParameter("@Filter" & Filtercounter.ToString, FilterText))
+                                    ActualFilters = AddFilterParameter(ActualFilters, CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.TextBox).Text, Filtercounter, FilterParameters)
                                     FilterString = "'" & CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.TextBox).Text.Replace("'", "''") & "'"
                                 Case 2
                                     Dim NumText As String = CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.TextBox).Text.Trim
@@ -824,10 +831,7 @@ Public Class daldelorReport
 
                             If fieldrow("reptabfil_DropDown") Then
                                 ActualFilters = ActualFilters & " AND " & fieldrow("reptabfil_DatabaseField") & CType(getControlFromName(FilterPanel, "RelationCombobox" & Filtercounter.ToString), Windows.Forms.ComboBox).Text
-                                Dim FilterText As String = CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.ComboBox).Text
-                                If ActualFilters.EndsWith("~") Then ActualFilters = ActualFilters.TrimEnd("~"c) & " LIKE " : FilterText = "%" & FilterText & "%"
-                                ActualFilters = ActualFilters & "@Filter" & Filtercounter.ToString
-                                FilterParameters.Add(New SqlParameter("@Filter" & Filtercounter.ToString, FilterText))
+                                ActualFilters = AddFilterParameter(ActualFilters, CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.ComboBox).Text, Filtercounter, FilterParameters)
                                 FilterString = CType(getControlFromName(FilterPanel, "Control" & Filtercounter.ToString), Windows.Forms.ComboBox).Text
                             Else
                                 ActualFilters = ActualFilters & " AND " & fieldrow("reptabfil_DatabaseField") & CType(getControlFromName(FilterPanel, "RelationCombobox" & Filtercounter.ToString), Windows.Forms.ComboBox).Text
