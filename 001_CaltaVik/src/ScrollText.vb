@@ -235,7 +235,7 @@ Public Class ScrollText
             ' its lines.
             Dim TextLines() As String = _Text.Split(New Char() {vbCr})
             txt.Label.Text = TextLines(CInt(txt.Label.Tag) Mod TextLines.Length).Trim
-            If r > UBound(_Text.Split(New Char() {vbCr})) Then
+            If r > UBound(TextLines) Then
                 r = 0
             Else
                 r = r + 1
